@@ -1,0 +1,744 @@
+Imports MySql.Data.MySqlClient
+Imports MySql.Data
+Imports App.Controls
+Imports App.Lookup
+
+Namespace App.Dialogs
+Partial Public NotInheritable Class MainForm2
+    Inherits Form
+
+    Private Sub LoadData()
+        '' THIS SUB COLLECT THE DATA IN THE QUERIES AND BIND TO THE CONTROLS IN THE CUSTOMER SCREEN
+
+        '' THE VARIABLE conn IS MySQLConnection TO THE DATABSE
+        ''THE VARIABLE comm IS MySqlCommand WHICH LOADS THE CUSTOMER DATA
+        '' THE VARIABLE sda IT LOAD THE DATA AND ASSIGN ALL DATA TO THE DATATABLE
+
+        Dim conn As New MySqlConnection
+        Dim comm As New MySqlCommand
+        Dim sda As New MySqlDataAdapter
+        Dim dbDataSet As New DataTable
+
+        conn.ConnectionString = String.Concat(String.Concat(LookupTables4.GetString(393197369) & LoginForm._lastServerBox.Text & LookupTables6.GetString(393197368) & LoginForm._lastUserBox.Text, LookupTables6.GetString(393197375), LoginForm._lastPasswordBox.Text), LookupTables6.GetString(393197374))
+        Dim query As String
+
+        query = LookupTables2.GetString(393195711)
+
+        conn.ConnectionString = String.Concat(String.Concat(LookupTables5.GetString(393197375) & LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & LoginForm._lastUserBox.Text, Lexicon.GetString(393197368), LoginForm._lastPasswordBox.Text), Lexicon.GetString(393197375))
+
+        Try
+
+
+            conn.Open()
+
+            Try
+
+                comm.Connection = conn
+                comm.CommandText = query
+                sda.SelectCommand = comm
+                sda.Fill(dbDataSet)
+
+
+            Catch myerror As MySqlException
+                MsgBox(LookupTables7.GetString(393197385) & myerror.Message)
+
+
+            End Try
+
+        Catch myerror2 As MySqlException
+            MessageBox.Show(LookupTables.GetString(393197418) & myerror2.Message)
+
+        Finally
+            If conn.State <> ConnectionState.Closed Then
+                conn.Close()
+            End If
+
+
+        End Try
+
+
+        KeyTextBox.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dbDataSet, LookupTables6.GetString(393197097)))
+        EditorTextBox33.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dbDataSet, LookupTables2.GetString(393195710)))
+        EditorTextBox32.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dbDataSet, LookupTables5.GetString(393195584)))
+        EditorTextBox31.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dbDataSet, LookupTables3.GetString(393195707)))
+        EditorTextBox30.DataBindings.Add(New Binding(LookupTables2.GetString(393197344), dbDataSet, LookupTables7.GetString(393195630)))
+        EditorTextBox29.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dbDataSet, LookupTables6.GetString(393195600)))
+        EditorTextBox28.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dbDataSet, LookupTables2.GetString(393195709)))
+        EditorTextBox27.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dbDataSet, LookupTables5.GetString(393195591)))
+        EditorTextBox26.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dbDataSet, LookupTables3.GetString(393195706)))
+        EditorTextBox25.DataBindings.Add(New Binding(LookupTables2.GetString(393197344), dbDataSet, LookupTables7.GetString(393195629)))
+        EditorTextBox24.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dbDataSet, LookupTables6.GetString(393195607)))
+        EditorTextBox23.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dbDataSet, LookupTables2.GetString(393195708)))
+        EditorTextBox22.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dbDataSet, LookupTables5.GetString(393195590)))
+        EditorTextBox21.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dbDataSet, LookupTables3.GetString(393195705)))
+        EditorTextBox20.DataBindings.Add(New Binding(LookupTables2.GetString(393197344), dbDataSet, LookupTables7.GetString(393195628)))
+        EditorTextBox19.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dbDataSet, LookupTables6.GetString(393195606)))
+        EditorTextBox18.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dbDataSet, LookupTables2.GetString(393195699)))
+        EditorTextBox17.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dbDataSet, LookupTables5.GetString(393195589)))
+        EditorTextBox16.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dbDataSet, LookupTables3.GetString(393195704)))
+        EditorTextBox15.DataBindings.Add(New Binding(LookupTables2.GetString(393197344), dbDataSet, LookupTables7.GetString(393195619)))
+        EditorTextBox14.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dbDataSet, LookupTables6.GetString(393195605)))
+        EditorTextBox13.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dbDataSet, LookupTables2.GetString(393195698)))
+        EditorTextBox12.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dbDataSet, LookupTables5.GetString(393195588)))
+        EditorTextBox11.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dbDataSet, LookupTables3.GetString(393195711)))
+        EditorTextBox10.DataBindings.Add(New Binding(LookupTables2.GetString(393197344), dbDataSet, LookupTables7.GetString(393195618)))
+        EditorTextBox09.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dbDataSet, LookupTables6.GetString(393195604)))
+        EditorTextBox08.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dbDataSet, LookupTables2.GetString(393195697)))
+        EditorTextBox07.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dbDataSet, LookupTables5.GetString(393195707)))
+        EditorTextBox06.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dbDataSet, LookupTables3.GetString(393195710)))
+        EditorTextBox05.DataBindings.Add(New Binding(LookupTables2.GetString(393197344), dbDataSet, LookupTables7.GetString(393195617)))
+        EditorTextBox04.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dbDataSet, LookupTables6.GetString(393195595)))
+        EditorTextBox03.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dbDataSet, LookupTables2.GetString(393195696)))
+        EditorTextBox02.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dbDataSet, LookupTables5.GetString(393195706)))
+        InputTextBox08.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dbDataSet, LookupTables3.GetString(393195709)))
+        FieldTextBox01.DataBindings.Add(New Binding(LookupTables2.GetString(393197344), dbDataSet, LookupTables7.GetString(393195616)))
+        FieldTextBox02.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dbDataSet, LookupTables6.GetString(393195594)))
+        FieldTextBox03.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dbDataSet, LookupTables2.GetString(393195703)))
+        FieldTextBox04.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dbDataSet, LookupTables5.GetString(393195705)))
+        FieldTextBox05.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dbDataSet, LookupTables3.GetString(393195708)))
+        FieldTextBox06.DataBindings.Add(New Binding(LookupTables2.GetString(393197344), dbDataSet, LookupTables7.GetString(393195623)))
+        FieldTextBox07.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dbDataSet, LookupTables6.GetString(393195593)))
+        FieldTextBox08.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dbDataSet, LookupTables2.GetString(393195702)))
+        FieldTextBox09.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dbDataSet, LookupTables5.GetString(393195704)))
+        FieldTextBox10.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dbDataSet, LookupTables3.GetString(393195699)))
+        FieldTextBox11.DataBindings.Add(New Binding(LookupTables2.GetString(393197344), dbDataSet, LookupTables7.GetString(393195622)))
+        FieldTextBox12.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dbDataSet, LookupTables6.GetString(393195592)))
+        FieldTextBox13.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dbDataSet, LookupTables2.GetString(393195701)))
+        FieldTextBox14.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dbDataSet, LookupTables5.GetString(393195711)))
+        FieldTextBox15.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dbDataSet, LookupTables3.GetString(393195698)))
+        FieldTextBox16.DataBindings.Add(New Binding(LookupTables2.GetString(393197344), dbDataSet, LookupTables7.GetString(393195621)))
+        FieldTextBox17.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dbDataSet, LookupTables6.GetString(393195599)))
+        FieldTextBox18.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dbDataSet, LookupTables2.GetString(393195700)))
+        FieldTextBox19.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dbDataSet, LookupTables5.GetString(393195710)))
+        FieldTextBox20.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dbDataSet, LookupTables3.GetString(393195697)))
+        FieldTextBox21.DataBindings.Add(New Binding(LookupTables2.GetString(393197344), dbDataSet, LookupTables7.GetString(393195620)))
+        FieldTextBox22.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dbDataSet, LookupTables6.GetString(393195598)))
+        FieldTextBox23.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dbDataSet, LookupTables2.GetString(393195691)))
+        LabelBox57.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dbDataSet, LookupTables5.GetString(393195709)))
+        EditorTextBox36.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dbDataSet, LookupTables3.GetString(393195696)))
+        EditorTextBox35.DataBindings.Add(New Binding(LookupTables2.GetString(393197344), dbDataSet, LookupTables7.GetString(393195611)))
+        EditorTextBox34.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dbDataSet, LookupTables6.GetString(393195597)))
+
+
+    End Sub
+
+    Private Sub EditItem01(ByVal sender As Object, ByVal e As System.EventArgs)
+
+
+        LookupResult = LookupTables.GetString(393195709)
+        PrimaryTextBox = EditorTextBox33
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+
+    End Sub
+
+    Private Sub EditItem02(ByVal sender As Object, ByVal e As System.EventArgs)
+
+
+        LookupResult = LookupTables2.GetString(393195645)
+        PrimaryTextBox = EditorTextBox32
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem03(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = StringTable.GetString(393195617)
+        PrimaryTextBox = EditorTextBox31
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+
+    End Sub
+
+    Private Sub EditItem04(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables5.GetString(393195547)
+        PrimaryTextBox = EditorTextBox30
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem05(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables4.GetString(393195754)
+        PrimaryTextBox = EditorTextBox29
+        SecondaryTextBox = KeyTextBox
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem06(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables3.GetString(393195647)
+        PrimaryTextBox = EditorTextBox28
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem07(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = Messages.StringTables.GetString(1577520982)
+        PrimaryTextBox = EditorTextBox27
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem08(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables7.GetString(393195561)
+        PrimaryTextBox = EditorTextBox26
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem09(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = Lexicon.GetString(393195527)
+        PrimaryTextBox = EditorTextBox25
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem10(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables6.GetString(393195530)
+        PrimaryTextBox = EditorTextBox24
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem11(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables.GetString(393197383)
+        PrimaryTextBox = EditorTextBox23
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem12(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables2.GetString(393195633)
+        PrimaryTextBox = EditorTextBox22
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem13(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = StringTable.GetString(393195616)
+        PrimaryTextBox = EditorTextBox21
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem14(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables5.GetString(393195545)
+        PrimaryTextBox = EditorTextBox20
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+
+    End Sub
+
+    Private Sub EditItem15(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables4.GetString(393195753)
+        PrimaryTextBox = EditorTextBox19
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+
+    End Sub
+
+    Private Sub EditItem16(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables3.GetString(393197483)
+        PrimaryTextBox = EditorTextBox18
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem17(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = Messages.StringTables.GetString(1577519172)
+        PrimaryTextBox = EditorTextBox17
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem18(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables7.GetString(393195565)
+        PrimaryTextBox = EditorTextBox16
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem19(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = Lexicon.GetString(393195525)
+        PrimaryTextBox = EditorTextBox15
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem20(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables6.GetString(393195534)
+        PrimaryTextBox = EditorTextBox14
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem21(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables.GetString(393197382)
+        PrimaryTextBox = EditorTextBox13
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem22(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables2.GetString(393195637)
+        PrimaryTextBox = EditorTextBox12
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem23(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = StringTable.GetString(393195623)
+        PrimaryTextBox = EditorTextBox11
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem24(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables5.GetString(393195551)
+        PrimaryTextBox = EditorTextBox10
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem25(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables4.GetString(393195752)
+        PrimaryTextBox = EditorTextBox09
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem26(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables3.GetString(393197482)
+        PrimaryTextBox = EditorTextBox08
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem27(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = Messages.StringTables.GetString(1577519173)
+        PrimaryTextBox = EditorTextBox07
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem28(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables7.GetString(393195553)
+        PrimaryTextBox = EditorTextBox06
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem29(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = Lexicon.GetString(393195643)
+        PrimaryTextBox = EditorTextBox05
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem30(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables6.GetString(393195522)
+        PrimaryTextBox = EditorTextBox04
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem31(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables.GetString(393197381)
+        PrimaryTextBox = EditorTextBox03
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem32(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables2.GetString(393195625)
+        PrimaryTextBox = EditorTextBox02
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem33(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = StringTable.GetString(393195622)
+        PrimaryTextBox = InputTextBox08
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem34(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables5.GetString(393195549)
+        PrimaryTextBox = FieldTextBox01
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem35(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables4.GetString(393195759)
+        PrimaryTextBox = FieldTextBox02
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem36(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables3.GetString(393195637)
+        PrimaryTextBox = FieldTextBox03
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem37(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = Messages.StringTables.GetString(1577519174)
+        PrimaryTextBox = FieldTextBox04
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem38(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables7.GetString(393195557)
+        PrimaryTextBox = FieldTextBox05
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem39(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = Lexicon.GetString(393195641)
+        PrimaryTextBox = FieldTextBox06
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem40(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables6.GetString(393195526)
+        PrimaryTextBox = FieldTextBox07
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem41(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables.GetString(393195708)
+        PrimaryTextBox = FieldTextBox08
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem42(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables2.GetString(393195629)
+        PrimaryTextBox = FieldTextBox09
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem43(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = StringTable.GetString(393195621)
+        PrimaryTextBox = FieldTextBox10
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem44(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables5.GetString(393195539)
+        PrimaryTextBox = FieldTextBox11
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem45(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables4.GetString(393195758)
+        PrimaryTextBox = FieldTextBox12
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem46(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = LookupTables3.GetString(393195625)
+        PrimaryTextBox = FieldTextBox13
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+    Private Sub EditItem47(ByVal sender As Object, ByVal e As System.EventArgs)
+        LookupResult = Messages.StringTables.GetString(1577519175)
+        PrimaryTextBox = FieldTextBox14
+        SecondaryTextBox = KeyTextBox
+
+        Dim dialog As EditDialog
+        dialog = New EditDialog
+
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+
+    End Sub
+
+End Class
+End Namespace

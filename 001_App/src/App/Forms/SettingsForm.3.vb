@@ -1,0 +1,6 @@
+Namespace App.Forms
+Partial Public NotInheritable Class SettingsForm
+    Inherits System.Windows.Forms.Form
+
+End Class
+End Namespace

@@ -1,0 +1,436 @@
+Imports MySql.Data.MySqlClient
+Imports App.Controls
+Imports App.Lookup
+Imports Messages
+
+Namespace App.Forms
+
+    Partial Public NotInheritable Class SettingsForm
+        Inherits System.Windows.Forms.Form
+
+        ''' <summary>
+        ''' This loads the rule rows into ResultTable, then rebuilds every summary label and text
+        ''' preview from the current field values. The labels read only the text boxes, so they are
+        ''' still refreshed when the database step fails.
+        ''' </summary>
+        Private Sub LoadDataAndFormat()
+
+            Dim Connection As New MySqlConnection
+            Dim Command As New MySqlCommand
+            Dim Da As New MySqlDataAdapter
+            ' Fill adds rows to the table it is given, so clearing first stops rows from an
+            ' earlier load staying next to the new ones. ResultTable must already exist before
+            ' this call.
+            ResultTable.Clear()
+
+            ' The connection uses the server, user and password last entered on LoginForm, so that
+            ' form's boxes must still hold them.
+            Connection.ConnectionString = LookupTables4.GetString(393197369) & LoginForm._lastServerBox.Text & LookupTables6.GetString(393197368) & LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
+            Dim Query As String = LookupTables.GetString(393197561)
+
+            ' The outer Try reports a failure to open the connection. The inner Try reports a
+            ' failure of the query itself. Exceptions that are not MySqlException pass through
+            ' both, but Finally still runs.
+            Try
+                Connection.Open() '''''''''''''''''''''''''''''''''''' open connection 
+                Try
+                    Command.Connection = Connection '''''''''''' define connection 
+                    Command.CommandText = Query '''''''''''''''''''' define query 
+                    Da.SelectCommand = Command '''''''''''''''''''''' define selection 
+
+                    Da.Fill(ResultTable) '''''''''''''''''''''Filling the data table
+                Catch myerror As MySqlException
+                    MsgBox(LookupTables6.GetString(393197401) & myerror.Message)
+                End Try
+            Catch myerror As MySqlException
+                MessageBox.Show(StringTable.GetString(393197383) & myerror.Message)
+            Finally
+                ' Finally also runs after a successful fill, so the connection is closed in every
+                ' case where it got opened.
+                If Connection.State <> ConnectionState.Closed Then
+                    Connection.Close()
+                End If
+            End Try
+
+            ' Each option box below sets a fixed label text for one known value. Any other value,
+            ' including empty, falls to the Else text.
+            If paymentDisbursementEnabledBox2.Text.Trim = LookupTables.GetString(393197322) Then
+                HeadingLabel.Text = LookupTables5.GetString(393197461)
+            Else
+                HeadingLabel.Text = LookupTables4.GetString(393197449)
+            End If
+
+            If disburseFirstBox2.Text.Trim = LookupTables.GetString(393197443) Then
+                TitleLabel.Text = LookupTables5.GetString(393197458)
+            ElseIf disburseFirstBox2.Text.Trim = LookupTables4.GetString(393197457) Then
+                TitleLabel.Text = LookupTables7.GetString(393197529)
+            ElseIf disburseFirstBox2.Text.Trim = Lexicon.GetString(393197446) Then
+                TitleLabel.Text = LookupTables2.GetText(393197558)
+            Else
+                TitleLabel.Text = StringTable.GetString(393197363)
+            End If
+
+            If disburseSecondBox2.Text.Trim = Lexicon.GetString(393197445) Then
+                SubtitleLabel.Text = LookupTables2.GetText(393197564)
+            ElseIf disburseSecondBox2.Text.Trim = StringTable.GetString(393197562) Then
+                SubtitleLabel.Text = LookupTables3.GetString(393197557)
+            ElseIf disburseSecondBox2.Text.Trim = StringTables.GetString(1577520997) Then
+                SubtitleLabel.Text = LookupTables6.GetString(393197451)
+            Else
+                SubtitleLabel.Text = LookupTables.GetString(393197369)
+            End If
+
+            If disburseLastBox2.Text.Trim = StringTables.GetString(1577520973) Then
+                NoteLabel2.Text = LookupTables6.GetString(393197501)
+            ElseIf disburseLastBox2.Text.Trim = LookupTables.GetString(393197560) Then
+                NoteLabel2.Text = LookupTables5.GetString(393197460)
+            ElseIf disburseLastBox2.Text.Trim = LookupTables4.GetString(393197448) Then
+                NoteLabel2.Text = LookupTables7.GetString(393197532)
+            Else
+                NoteLabel2.Text = Lexicon.GetString(393197374)
+            End If
+
+            ' This test and the next compare the text without Trim. Surrounding spaces therefore
+            ' make the value fall to the Else branch, unlike the other option boxes.
+            If InfoOptionBox.Text = LookupTables6.GetString(393197430) Then
+                InfoLabel.Text = StringTable.GetString(393197565)
+            Else
+                InfoLabel.Text = LookupTables5.GetString(393197451)
+            End If
+
+            If WarningOptionBox.Text = LookupTables4.GetString(393197418) Then
+                WarningLabel.Text = LookupTables7.GetString(393197523)
+            Else
+                WarningLabel.Text = Lexicon.GetString(393197562)
+            End If
+
+            If UnitOptionBox.Text.Trim = LookupTables4.GetString(393197418) Then
+                UnitLabel.Text = LookupTables7.GetString(393197522)
+            Else
+                UnitLabel.Text = Lexicon.GetString(393197561)
+            End If
+
+            If CountOptionBox.Text.Trim = LookupTables4.GetString(393197418) Then
+                CountLabel.Text = LookupTables7.GetString(393197521)
+            Else
+                CountLabel.Text = Lexicon.GetString(393197560)
+            End If
+
+            If StatusOptionBox.Text.Trim = LookupTables4.GetString(393197418) Then
+                StatusLabel.Text = LookupTables7.GetString(393197520)
+            Else
+                StatusLabel.Text = Lexicon.GetString(393197567)
+            End If
+
+            ' The six preview labels get their default text first. A block below that does not run
+            ' leaves this default in place. Only the text is reset: a font set by an earlier call
+            ' stays on the label.
+            ColumnLabel.Text = LookupTables4.GetString(393197363)
+            MessageLabel.Text = LookupTables.GetString(393197369)
+            TotalLabel.Text = StringTables.GetString(1577521140)
+            SummaryLabel.Text = StringTable.GetString(393197363)
+            DetailLabel.Text = Lexicon.GetString(393197374)
+            ValueLabel.Text = LookupTables4.GetString(393197363)
+
+            ' The preview is styled only when the text, font name and font size all differ from
+            ' their lookup values. The tests use And, so all three are evaluated even when the
+            ' first one fails.
+            If Not NameBox.Text.Trim = LookupTables.GetString(393197369) And Not Font1NameBox.Text.Trim = LookupTables5.GetString(393197341) And Not Font1SizeBox.Text.Trim = LookupTables7.GetString(393197369) Then
+                Dim Style1 As System.Drawing.FontStyle = System.Drawing.FontStyle.Regular
+                ' The style text is upper-cased before comparing, so only upper-case lookup values
+                ' can match. Each test runs on its own and the last match wins. Only one FontStyle
+                ' flag is ever applied, never a combination. No match leaves Regular.
+                If Font1StyleBox.Text.Trim.ToUpper = LookupTables4.GetString(393197455) Then
+                    Style1 = System.Drawing.FontStyle.Bold
+                End If
+                If Font1StyleBox.Text.Trim.ToUpper = LookupTables3.GetString(393197551) Then
+                    Style1 = System.Drawing.FontStyle.Italic
+                End If
+                If Font1StyleBox.Text.Trim.ToUpper = StringTables.GetString(1577520994) Then
+                    Style1 = System.Drawing.FontStyle.Underline
+                End If
+                If Font1StyleBox.Text.Trim.ToUpper = LookupTables7.GetString(393197527) Then
+                    Style1 = System.Drawing.FontStyle.Italic
+                End If
+                If Font1StyleBox.Text.Trim.ToUpper = Lexicon.GetString(393197566) Then
+                    Style1 = System.Drawing.FontStyle.Strikeout
+                End If
+                If Font1StyleBox.Text.Trim.ToUpper = LookupTables6.GetString(393197443) Then
+                    Style1 = System.Drawing.FontStyle.Underline
+                End If
+                Dim FontName1 As String = Font1NameBox.Text
+                ' CInt throws for text that is not numeric. It rounds fractions to even, e.g.
+                ' "10.5" gives 10 and "11.5" gives 12. A size of zero or below makes the Font
+                ' constructor throw. Either exception leaves this method, so the labels after this
+                ' point are not updated.
+                Dim FontSize1 As Integer = CInt(Font1SizeBox.Text)
+                Dim NewFont1 As New System.Drawing.Font(FontName1, FontSize1, Style1)
+                ColumnLabel.Font = NewFont1
+                ColumnLabel.Text = NameBox.Text
+            End If
+
+            ' This block has the same structure as the first preview, but it checks against a
+            ' different set of lookup values for the empty test and the style names.
+            If Not Text2Box.Text.Trim = LookupTables3.GetString(393197369) And Not Font2NameBox.Text.Trim = Lexicon.GetString(393197374) And Not Font2SizeBox.Text.Trim = StringTable.GetString(393197363) Then
+                Dim Style2 As System.Drawing.FontStyle = System.Drawing.FontStyle.Regular
+                If Font2StyleBox.Text.Trim.ToUpper = LookupTables6.GetString(393197442) Then
+                    Style2 = System.Drawing.FontStyle.Bold
+                End If
+                If Font2StyleBox.Text.Trim.ToUpper = LookupTables.GetString(393197567) Then
+                    Style2 = System.Drawing.FontStyle.Italic
+                End If
+                If Font2StyleBox.Text.Trim.ToUpper = LookupTables2.GetText(393197557) Then
+                    Style2 = System.Drawing.FontStyle.Underline
+                End If
+                If Font2StyleBox.Text.Trim.ToUpper = StringTable.GetString(393197564) Then
+                    Style2 = System.Drawing.FontStyle.Italic
+                End If
+                If Font2StyleBox.Text.Trim.ToUpper = LookupTables5.GetString(393197450) Then
+                    Style2 = System.Drawing.FontStyle.Strikeout
+                End If
+                If Font2StyleBox.Text.Trim.ToUpper = LookupTables4.GetString(393197454) Then
+                    Style2 = System.Drawing.FontStyle.Underline
+                End If
+                Dim FontName2 As String = Font2NameBox.Text
+                Dim FontSize2 As Integer = CInt(Font2SizeBox.Text)
+                Dim NewFont2 As New System.Drawing.Font(FontName2, FontSize2, Style2)
+                MessageLabel.Font = NewFont2
+                MessageLabel.Text = Text2Box.Text
+            End If
+
+            If Not Text3Box.Text.Trim = LookupTables.GetString(393197369) And Not Font3NameBox.Text.Trim = LookupTables5.GetString(393197341) And Not Font3SizeBox.Text.Trim = LookupTables7.GetString(393197369) Then
+                Dim Style3 As System.Drawing.FontStyle = System.Drawing.FontStyle.Regular
+                If Font3StyleBox.Text.Trim.ToUpper = LookupTables4.GetString(393197455) Then
+                    Style3 = System.Drawing.FontStyle.Bold
+                End If
+                If Font3StyleBox.Text.Trim.ToUpper = LookupTables3.GetString(393197551) Then
+                    Style3 = System.Drawing.FontStyle.Italic
+                End If
+                If Font3StyleBox.Text.Trim.ToUpper = StringTables.GetString(1577520994) Then
+                    Style3 = System.Drawing.FontStyle.Underline
+                End If
+                If Font3StyleBox.Text.Trim.ToUpper = LookupTables7.GetString(393197527) Then
+                    Style3 = System.Drawing.FontStyle.Italic
+                End If
+                If Font3StyleBox.Text.Trim.ToUpper = Lexicon.GetString(393197566) Then
+                    Style3 = System.Drawing.FontStyle.Strikeout
+                End If
+                If Font3StyleBox.Text.Trim.ToUpper = LookupTables6.GetString(393197443) Then
+                    Style3 = System.Drawing.FontStyle.Underline
+                End If
+                Dim FontName3 As String = Font3NameBox.Text
+                Dim FontSize3 As Integer = CInt(Font3SizeBox.Text)
+                Dim NewFont3 As New System.Drawing.Font(FontName3, FontSize3, Style3)
+                TotalLabel.Font = NewFont3
+                TotalLabel.Text = Text3Box.Text
+            End If
+
+            If Not Text4Box.Text.Trim = LookupTables3.GetString(393197369) And Not Font4NameBox.Text.Trim = Lexicon.GetString(393197374) And Not Font4SizeBox.Text.Trim = StringTable.GetString(393197363) Then
+                Dim Style4 As System.Drawing.FontStyle = System.Drawing.FontStyle.Regular
+                If Font4StyleBox.Text.Trim.ToUpper = LookupTables6.GetString(393197442) Then
+                    Style4 = System.Drawing.FontStyle.Bold
+                End If
+                If Font4StyleBox.Text.Trim.ToUpper = LookupTables.GetString(393197567) Then
+                    Style4 = System.Drawing.FontStyle.Italic
+                End If
+                If Font4StyleBox.Text.Trim.ToUpper = LookupTables2.GetText(393197557) Then
+                    Style4 = System.Drawing.FontStyle.Underline
+                End If
+                If Font4StyleBox.Text.Trim.ToUpper = StringTable.GetString(393197564) Then
+                    Style4 = System.Drawing.FontStyle.Italic
+                End If
+                If Font4StyleBox.Text.Trim.ToUpper = LookupTables5.GetString(393197450) Then
+                    Style4 = System.Drawing.FontStyle.Strikeout
+                End If
+                If Font4StyleBox.Text.Trim.ToUpper = LookupTables4.GetString(393197454) Then
+                    Style4 = System.Drawing.FontStyle.Underline
+                End If
+                Dim FontName4 As String = Font4NameBox.Text
+                Dim FontSize4 As Integer = CInt(Font4SizeBox.Text)
+                Dim NewFont4 As New System.Drawing.Font(FontName4, FontSize4, Style4)
+                SummaryLabel.Font = NewFont4
+                SummaryLabel.Text = Text4Box.Text
+            End If
+
+            If Not Text5Box.Text.Trim = LookupTables.GetString(393197369) And Not Font5NameBox.Text.Trim = LookupTables5.GetString(393197341) And Not Font5SizeBox.Text.Trim = LookupTables7.GetString(393197369) Then
+                Dim Style5 As System.Drawing.FontStyle = System.Drawing.FontStyle.Regular
+                If Font5StyleBox.Text.Trim.ToUpper = LookupTables4.GetString(393197455) Then
+                    Style5 = System.Drawing.FontStyle.Bold
+                End If
+                If Font5StyleBox.Text.Trim.ToUpper = LookupTables3.GetString(393197551) Then
+                    Style5 = System.Drawing.FontStyle.Italic
+                End If
+                If Font5StyleBox.Text.Trim.ToUpper = StringTables.GetString(1577520994) Then
+                    Style5 = System.Drawing.FontStyle.Underline
+                End If
+                If Font5StyleBox.Text.Trim.ToUpper = LookupTables7.GetString(393197527) Then
+                    Style5 = System.Drawing.FontStyle.Italic
+                End If
+                If Font5StyleBox.Text.Trim.ToUpper = Lexicon.GetString(393197566) Then
+                    Style5 = System.Drawing.FontStyle.Strikeout
+                End If
+                If Font5StyleBox.Text.Trim.ToUpper = LookupTables6.GetString(393197443) Then
+                    Style5 = System.Drawing.FontStyle.Underline
+                End If
+                Dim FontName5 As String = Font5NameBox.Text
+                Dim FontSize5 As Integer = CInt(Font5SizeBox.Text)
+                Dim NewFont5 As New System.Drawing.Font(FontName5, FontSize5, Style5)
+                DetailLabel.Font = NewFont5
+                DetailLabel.Text = Text5Box.Text
+            End If
+
+            If Not Text6Box.Text.Trim = LookupTables3.GetString(393197369) And Not Font6NameBox.Text.Trim = Lexicon.GetString(393197374) And Not Font6SizeBox.Text.Trim = StringTable.GetString(393197363) Then
+                Dim Style6 As System.Drawing.FontStyle = System.Drawing.FontStyle.Regular
+                If Font6StyleBox.Text.Trim.ToUpper = LookupTables6.GetString(393197442) Then
+                    Style6 = System.Drawing.FontStyle.Bold
+                End If
+                If Font6StyleBox.Text.Trim.ToUpper = LookupTables.GetString(393197567) Then
+                    Style6 = System.Drawing.FontStyle.Italic
+                End If
+                If Font6StyleBox.Text.Trim.ToUpper = LookupTables2.GetText(393197557) Then
+                    Style6 = System.Drawing.FontStyle.Underline
+                End If
+                If Font6StyleBox.Text.Trim.ToUpper = StringTable.GetString(393197564) Then
+                    Style6 = System.Drawing.FontStyle.Italic
+                End If
+                If Font6StyleBox.Text.Trim.ToUpper = LookupTables5.GetString(393197450) Then
+                    Style6 = System.Drawing.FontStyle.Strikeout
+                End If
+                If Font6StyleBox.Text.Trim.ToUpper = LookupTables4.GetString(393197454) Then
+                    Style6 = System.Drawing.FontStyle.Underline
+                End If
+                Dim FontName6 As String = Font6NameBox.Text
+                Dim FontSize6 As Integer = CInt(Font6SizeBox.Text)
+                Dim NewFont6 As New System.Drawing.Font(FontName6, FontSize6, Style6)
+                ValueLabel.Font = NewFont6
+                ValueLabel.Text = Text6Box.Text
+            End If
+
+            ' The row summary embeds CodeBox text between two fixed parts, but only when ValueBox
+            ' holds the enabling value.
+            If ValueBox.Text = LookupTables3.GetString(393197334) Then
+                RowLabel.Text = Lexicon.GetString(393197565) & CodeBox.Text & LookupTables4.GetString(393197453)
+            Else
+                RowLabel.Text = LookupTables.GetString(393197566)
+            End If
+
+            If GetPromisesBox.Text = LookupTables2.GetText(393197337) Then
+                GetReminderTitleLabel.Text = LookupTables4.GetString(393197452)
+            Else
+                GetReminderTitleLabel.Text = LookupTables3.GetString(393197550)
+            End If
+
+            If GetSendPromisesLettersBox.Text = StringTables.GetString(1577521144) Then
+                GetReminderDaysLabel.Text = LookupTables6.GetString(393197441)
+            Else
+                GetReminderDaysLabel.Text = LookupTables.GetString(393197565)
+            End If
+
+            ' The letter name is shown only when ValueBox matches and a name other than the lookup
+            ' default is set. Otherwise a fixed text is used.
+            If ValueBox.Text = LookupTables2.GetText(393197337) And Not GetPromisesLetterNameBox.Text = StringTables.GetString(1577521140) Then
+                GetInterestLabel.Text = LookupTables3.GetString(393197549) & GetPromisesLetterNameBox.Text
+            Else
+                GetInterestLabel.Text = StringTable.GetString(393197555)
+            End If
+
+            If GetPaymentReminderBox.Text = LookupTables5.GetString(393197333) Then
+                GetInterestDayLabel.Text = StringTables.GetString(1577520995)
+            Else
+                GetInterestDayLabel.Text = LookupTables7.GetString(393197526)
+            End If
+
+            ' Any reminder-days value other than the lookup value is shown inline between two
+            ' fixed parts. The text is not checked to be a number.
+            If GetPaymentReminderDaysBox.Text <> Lexicon.GetString(393197374) Then
+                GetBackupLabel.Text = LookupTables2.GetText(393197501) & GetPaymentReminderDaysBox.Text & LookupTables7.GetString(393197525)
+            Else
+                GetBackupLabel.Text = LookupTables5.GetString(393197341)
+            End If
+
+            If GetPaymentReminderBox.Text = LookupTables4.GetString(393197418) And Not GetPaymentReminderLetterNameBox.Text = LookupTables6.GetString(393197354) Then
+                GetPromisesLetterLabel.Text = Lexicon.GetString(393197564) & GetPaymentReminderLetterNameBox.Text
+            Else
+                GetPromisesLetterLabel.Text = LookupTables3.GetString(393197548)
+            End If
+
+            ' Three calculation modes are recognised. The first reads the day-of-month box, the
+            ' second reads the day-of-week box, and the third has no day note. Any other value
+            ' uses the fallback pair.
+            If GetCalculateInterestBox.Text.Trim = LookupTables2.GetText(393197556) Then
+                GetPromisesDateLabel.Text = LookupTables4.GetString(393197443)
+                GetPromisesNoteLabel.Text = LookupTables.GetString(393197564) & GetCalculateInterestDayBox.Text & StringTables.GetString(1577521004)
+            ElseIf GetCalculateInterestBox.Text.Trim = StringTable.GetString(393197554) Then
+                GetPromisesDateLabel.Text = LookupTables3.GetString(393197539)
+                GetPromisesNoteLabel.Text = LookupTables2.GetText(393197547) & GetCalculateInterestDayOfWeekBox.Text & LookupTables7.GetString(393197524)
+            ElseIf GetCalculateInterestBox.Text.Trim = LookupTables5.GetString(393197449) Then
+                GetPromisesDateLabel.Text = StringTables.GetString(1577521005)
+                GetPromisesNoteLabel.Text = StringTable.GetString(393197363)
+            Else
+                GetPromisesDateLabel.Text = LookupTables5.GetString(393197448)
+                GetPromisesNoteLabel.Text = LookupTables6.GetString(393197354)
+            End If
+
+            If GetBackupBox.Text.Trim = LookupTables3.GetString(393197334) Then
+                GetPromisesHeadingLabel.Text = Lexicon.GetString(393197555)
+            Else
+                GetPromisesHeadingLabel.Text = LookupTables6.GetString(393197440)
+            End If
+
+            ' The backup location is shown only when it is not equal to the lookup value after
+            ' trimming.
+            If GetBackupLocationBox.Text.Trim <> LookupTables3.GetString(393197369) Then
+                GetPromisesAmountLabel.Text = Lexicon.GetString(393197554) & GetBackupLocationBox.Text
+            Else
+                GetPromisesAmountLabel.Text = LookupTables3.GetString(393197369)
+            End If
+
+        End Sub
+
+        ''' <summary>
+        ''' The shared fields receive references to these same control objects, not copies. Anything
+        ''' LetterRateForm writes through them appears on this form at once. All of them must be
+        ''' assigned before ShowDialog, because the dialog may read them as soon as it opens.
+        ''' </summary>
+        Private Sub OpenDetailDialog(ByVal sender As Object, ByVal e As EventArgs)
+            CapturedText00 = InputBox.Text
+            ' CaptionLabel is the shared field and is set from HeadingLabel. CaptionLabel2 is a
+            ' separate control, passed on as StatusLabel5.
+            CaptionLabel = HeadingLabel
+            CategoryStatusLabel = TitleLabel
+            StatusLabel2 = SubtitleLabel
+            SizeStatusLabel = NoteLabel2
+            SearchTextBox = paymentDisbursementEnabledBox2
+            FilterTextBox = rateFirstBox2
+            CodeTextBox = rateSecondBox2
+            FirstValueBox = InfoOptionBox
+            SecondValueBox = WarningOptionBox
+            StatusLabel5 = CaptionLabel2
+            NoteLabel = FooterLabel
+            InputBox01 = SearchBox
+            Dim RateForm As New LetterRateForm
+            RateForm.ShowInTaskbar = False
+            ' ShowDialog blocks until the dialog closes. The shared fields keep pointing at these
+            ' controls afterwards.
+            RateForm.ShowDialog()
+
+        End Sub
+
+        ''' <summary>
+        ''' This reloads only when SearchBox holds the trigger value. It then replaces that value,
+        ''' so later events do nothing until the trigger is set again.
+        ''' </summary>
+        Private Sub RefreshOnLoad(ByVal sender As Object, ByVal e As EventArgs)
+
+            If SearchBox.Text = Lexicon.GetString(393197553) Then
+                LoadDataAndFormat()
+                ' This line runs only if LoadDataAndFormat returned normally. If a bad font size
+                ' or another error throws, SearchBox keeps the trigger value and the next event
+                ' tries the load again.
+                SearchBox.Text = LookupTables7.GetString(393197369)
+            End If
+
+        End Sub
+
+    End Class
+End Namespace

@@ -1,0 +1,167 @@
+Imports System.IO
+Imports System.Net
+Imports App.Controls
+Imports App.Lookup
+Imports Messages
+Imports DataEntryApp
+Namespace App.Forms
+Public NotInheritable Class UpdaterForm
+    Private _emptyMarker As New EmptyMarker
+    Sub New()
+
+        ' This call is required by the Windows Form Designer.
+        InitializeComponent()
+
+        ' Add any initialization after the InitializeComponent() call.
+
+    End Sub
+
+    <STAThread()> _
+    Public Shared Sub Main()
+        Application.Run(New UpdaterForm)
+    End Sub
+
+    Public Shared DownloadUrl As String
+    Public Shared RemoteVersion As String
+
+    Private Sub UpdaterForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Call Me.EnsureSingleInstance()
+        Call Me.UpdateTimer.Start()
+    End Sub
+
+    Private Sub UpdateTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles UpdateTimer.Tick
+        Call Me.UpdateTimer.Stop()
+        Call Me.UpdateTimer.Dispose()
+        Dim skipFilePath As String = Application.StartupPath & LookupTables5.Ⴃ(393197396)
+        Dim skipFileExists As Boolean = File.Exists(skipFilePath)
+
+        If skipFileExists = True Then
+            Me.Hide()
+
+            Dim login As New LoginForm
+            login.ShowInTaskbar = False
+            login.ShowDialog()
+            Exit Sub
+        End If
+
+        Dim updateSetting As String = LookupTables4.Ⴃ(393197418)
+        DownloadUrl = LookupTables.Ⴃ(393197389)
+        Dim versionFilePath As String = Application.StartupPath & LookupTables3.Ⴃ(393197494)
+        If updateSetting <> Lexicon.Ⴃ(393197401) Then
+            Me.Hide()
+
+            Dim login As New LoginForm
+            login.ShowInTaskbar = False
+            login.ShowDialog()
+            Exit Sub
+        End If
+
+        If IsServerReachable() = True Then
+
+            Dim versionFileExists As Boolean = File.Exists(versionFilePath)
+
+            If versionFileExists = True Then
+
+                Dim path As String = versionFilePath
+                Dim reader As StreamReader = File.OpenText(path)
+                RemoteVersion = reader.ReadToEnd()
+                reader.Close()
+
+                Dim myclient As New WebClient
+                myclient.DownloadFile(DownloadUrl, versionFilePath)
+
+                CloseTimer.Start()
+                Exit Sub
+            Else
+                Dim myclient As New WebClient
+                myclient.DownloadFile(DownloadUrl, versionFilePath)
+                Me.Hide()
+
+                Dim login As New LoginForm
+                login.ShowInTaskbar = False
+                login.ShowDialog()
+                Exit Sub
+            End If
+
+        Else
+            Me.Hide()
+
+            Dim login As New LoginForm
+            login.ShowInTaskbar = False
+            login.ShowDialog()
+            Exit Sub
+        End If
+
+
+    End Sub
+
+    Private Sub CheckVersion()
+
+        Dim localVersionPath As String = Application.StartupPath & StringTable.Ⴃ(393197496)
+
+        Dim versionFile As String = localVersionPath
+        Dim reader As StreamReader = File.OpenText(versionFile)
+        Dim localVersion As String = reader.ReadToEnd()
+        reader.Close()
+
+        If Not IsNumeric(localVersion) Then
+            Call Me.UpdateTimer.Start()
+            Exit Sub
+        End If
+
+        If IsNumeric(RemoteVersion) Then
+            If CInt(localVersion) <= CInt(RemoteVersion) Then
+                Me.Hide()
+
+                Dim login As New LoginForm
+                login.ShowInTaskbar = False
+                login.ShowDialog()
+                Exit Sub
+
+            End If
+
+            Dim updaterName As String = LookupTables4.Ⴃ(393197397)
+
+            System.Diagnostics.Process.Start(Application.StartupPath & StringTables.Ⴃ(1577521065) & updaterName)
+            End
+        End If
+        Call UpdateTimer.Start()
+    End Sub
+
+    Private Sub CloseTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseTimer.Tick
+        Call CloseTimer.Stop()
+        Call CheckVersion()
+    End Sub
+
+    Private Sub SplashPictureBox_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles SplashPictureBox.Click
+
+    End Sub
+
+    Function IsServerReachable() As Boolean
+        Dim address As Uri = New Uri(LookupTables.Ⴃ(393197388))
+        Dim request As WebRequest = WebRequest.Create(address)
+        Dim response As WebResponse
+        Try
+            response = request.GetResponse()
+            response.Close()
+            request = Nothing
+            Return True
+        Catch ex As Exception
+            request = Nothing
+            Return False
+        End Try
+    End Function
+
+    Sub EnsureSingleInstance()
+        '* Check that an instance has not already '* been started. Somebody might try and have '* multiple instances open and this would lead to '*trouble.
+        If System.Diagnostics.Process _
+        .GetProcessesByName(System.Diagnostics.Process _
+        .GetCurrentProcess.ProcessName).Length > 1 Then
+
+            MessageBox.Show(LookupTables7.Ⴃ(393197477), StringTable.Ⴃ(393197503), MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
+            End
+        End If
+    End Sub
+
+End Class
+End Namespace

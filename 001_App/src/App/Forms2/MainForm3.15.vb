@@ -1,0 +1,24 @@
+Namespace App.Forms2
+    Partial Public NotInheritable Class MainForm3
+        Inherits Form
+
+        Private Sub OnSwitchViewTick(ByVal sender As Object, ByVal e As EventArgs)
+            ' Stop first so this runs once; a Forms timer keeps ticking until stopped.
+            RefreshTimer.Stop()
+            NormalizeFields()
+            MainForm.IdleMarker.Visible = True
+            MainForm.BusyMarker.Visible = False
+        End Sub
+
+        Private Sub HideForm()
+            Me.Hide()
+        End Sub
+
+        Private Sub OnSecondTimerTick(ByVal sender As Object, ByVal e As EventArgs)
+            ' Same one-shot pattern: one scheduled run per timer start.
+            AutoSaveTimer.Stop()
+            RunScheduledTask()
+        End Sub
+
+    End Class
+End Namespace

@@ -1,0 +1,6 @@
+Namespace App.Grids
+Partial Public NotInheritable Class MainForm
+    Inherits System.Windows.Forms.Form
+
+End Class
+End Namespace

@@ -1,0 +1,320 @@
+Imports System.Math
+Imports System.Data.DataTable
+Imports System.Data.OleDb
+Imports System.Data.SqlClient
+Imports System.Windows.Forms
+Imports VB = Microsoft.VisualBasic
+Imports ChilkatDotNet
+Imports USAePayAPI
+
+
+Namespace App.Grids
+Partial Public NotInheritable Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' The Do While with an unconditional Exit Sub acts as an If: the body runs at most once.
+    ''' Assigning the DateTime back to Text rewrites the entry in the current culture's short date
+    ''' format. Any other text falls through to the blank "  /  /    " mask.
+    ''' </summary>
+    Private Sub FormatDateOnChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Do While TitleBox.Text <> "  "
+            Dim jc As DateTime = CDate(TitleBox.Text)
+            TitleBox.Text = jc
+            Exit Sub
+        Loop
+        TitleBox.Text = "  /  /    "
+    End Sub
+
+    Private Sub FormatDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Do While ZipBox.Text <> ""
+            Dim jc As DateTime = CDate(ZipBox.Text)
+            ZipBox.Text = jc
+            Exit Sub
+        Loop
+        ZipBox.Text = ""
+    End Sub
+
+    Private Sub FormatAmountOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim I As Double
+        Dim Q As String
+        ' A bare "0" becomes a single space. Anything else is parsed as a number and shown with
+        ' two decimals and group separators, so 1234.5 becomes "1,234.50".
+        Do While ReferenceBox.Text.Trim = "0"
+            Q = " "
+            ReferenceBox.Text = Q
+            Exit Sub
+        Loop
+        I = CDbl(ReferenceBox.Text)
+        Q = Format(I, "##,###,###,###,##0.00")
+        ReferenceBox.Text = Q
+    End Sub
+
+    Private Sub FormatQuantityOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As String
+        ' Blank leaves "0.00" instead of an empty box.
+        Do While StatusBox.Text.Trim <> ""
+            Dim i As Double = CDbl(StatusBox.Text)
+            Q = Format(i, "##,###,###,###,##0.00")
+            StatusBox.Text = Q
+            Exit Sub
+        Loop
+        Q = "0.00"
+        StatusBox.Text = Q
+    End Sub
+
+    Private Sub FormatRateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As String
+        ' Same numeric rule as the amount fields with a "$" prefix: 1234.5 becomes "$1,234.50". A
+        ' bare "0" clears the box.
+        Do While CityBox.Text.Trim <> "0"
+            Dim i As Double = CDbl(CityBox.Text)
+            Q = Format(i, "$###,###,###,##0.00")
+            CityBox.Text = Q
+            Exit Sub
+        Loop
+        CityBox.Text = ""
+    End Sub
+
+    Private Sub FormatTotalOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As String
+        Do While CountryBox.Text.Trim <> "0"
+            Dim i As Double = CDbl(CountryBox.Text)
+            Q = Format(i, "dd-MMM-yyyy")
+            CountryBox.Text = Q
+            Exit Sub
+        Loop
+        CountryBox.Text = ""
+    End Sub
+
+    Private Sub FormatStartDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' A bare "0" is replaced with two spaces. Any other text is reparsed as a date.
+        Do While ConfirmBox.Text <> "0"
+            Dim jc As DateTime = CDate(ConfirmBox.Text)
+            ConfirmBox.Text = jc
+            Exit Sub
+        Loop
+        ConfirmBox.Text = "  "
+    End Sub
+
+    Private Sub FormatEndDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Do While GetSlot34.Text <> "  "
+            Dim jc As DateTime = CDate(GetSlot34.Text)
+            GetSlot34.Text = jc
+            Exit Sub
+        Loop
+        GetSlot34.Text = "  /  /    "
+    End Sub
+
+    Private Sub FormatShortDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As DateTime
+        ' Text of 8 characters or fewer is left exactly as typed. Only longer entries are reparsed
+        ' and rewritten day-first as dd/MM/yyyy.
+        Do While GetInputBox12.Text.Length > 8
+            Q = CDate(GetInputBox12.Text)
+            GetInputBox12.Text = Format(Q, "dd/MM/yyyy")
+            Exit Do
+        Loop
+    End Sub
+
+    Private Sub ValidateDueDate(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Do While GetInputBox16.Text <> "  "
+            Dim jc As DateTime = CDate(GetInputBox16.Text)
+            GetInputBox16.Text = jc
+            Exit Sub
+        Loop
+        GetInputBox16.Text = "  /  /    "
+    End Sub
+
+    Private Sub ValidateReceivedDate(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Do While GetInputBox17.Text <> "  "
+            Dim jc As DateTime = CDate(GetInputBox17.Text)
+            GetInputBox17.Text = jc
+            Exit Sub
+        Loop
+        GetInputBox17.Text = "  /  /    "
+    End Sub
+
+    Private Sub FormatBalanceOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As String
+        Do While GetInputBox19.Text.Trim <> "0"
+            Dim i As Double = CDbl(GetInputBox19.Text)
+            Q = Format(i, "##,###,###,###,##0.00")
+            GetInputBox19.Text = Q
+            Exit Sub
+        Loop
+        Q = "0.00"
+        GetInputBox19.Text = Q
+    End Sub
+
+    Private Sub FormatDiscountOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim I As Double
+        Dim Q As String
+        Do While GetInputBox20.Text.Trim = "0"
+            Q = " "
+            GetInputBox20.Text = Q
+            Exit Sub
+        Loop
+        I = CDbl(GetInputBox20.Text)
+        Q = Format(I, "##,###,###,###,##0.00")
+        GetInputBox20.Text = Q
+    End Sub
+
+    Private Sub FormatTaxOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As String
+        Do While GetInputBox22.Text.Trim <> ""
+            Dim i As Double = CDbl(GetInputBox22.Text)
+            Q = Format(i, "##,###,###,###,##0.00")
+            GetInputBox22.Text = Q
+            Exit Sub
+        Loop
+        Q = "0.00"
+        GetInputBox22.Text = Q
+
+    End Sub
+
+    Private Sub FormatFeeOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As String
+        Do While GetInputBox23.Text.Trim <> "0"
+            Dim i As Double = CDbl(GetInputBox23.Text)
+            Q = Format(i, "$###,###,###,##0.00")
+            GetInputBox23.Text = Q
+            Exit Sub
+        Loop
+        GetInputBox23.Text = ""
+
+    End Sub
+
+    Private Sub FormatFreightOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As String
+        Do While GetInputBox24.Text.Trim <> "0"
+            Dim i As Double = CDbl(GetInputBox24.Text)
+            Q = Format(i, "dd-MMM-yyyy")
+            GetInputBox24.Text = Q
+            Exit Sub
+        Loop
+        GetInputBox24.Text = ""
+    End Sub
+
+    Private Sub FormatSubtotalOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As String
+        Do While GetInputBox25.Text.Trim <> ""
+            Dim i As Double = CDbl(GetInputBox25.Text)
+            ' Pads to five digits with leading zeros, so 42 becomes "00042". Fractions are
+            ' rounded, so 42.6 becomes "00043". Blank becomes "0".
+            Q = Format(i, "00000")
+            GetInputBox25.Text = Q
+            Exit Sub
+        Loop
+        Q = "0"
+        GetInputBox25.Text = Q
+    End Sub
+
+    Private Sub FormatWeightOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As String
+        Do While GetInputBox26.Text.Trim <> ""
+            Dim i As Double = CDbl(GetInputBox26.Text)
+            Q = Format(i, "00000")
+            GetInputBox26.Text = Q
+            Exit Sub
+        Loop
+        Q = "0"
+        GetInputBox26.Text = Q
+
+    End Sub
+
+    Private Sub FormatVolumeOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As String
+        Do While GetInputBox27.Text.Trim <> ""
+            Dim i As Double = CDbl(GetInputBox27.Text)
+            Q = Format(i, "dd-MMMM-yyyy")
+            GetInputBox27.Text = Q
+            Exit Sub
+        Loop
+        Q = ""
+        GetInputBox27.Text = Q
+    End Sub
+    Private Sub FormatLengthOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As String
+        Do While GetInputBox28.Text.Trim <> ""
+            Dim i As Double = CDbl(GetInputBox28.Text)
+            Q = Format(i, "MM/dd/yyyy")
+            GetInputBox28.Text = Q
+            Exit Sub
+        Loop
+        Q = ""
+        GetInputBox28.Text = Q
+
+    End Sub
+
+    Private Sub FormatWidthOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As String
+        Do While GetInputBox29.Text.Trim <> "  "
+            Dim i As Double = CDbl(GetInputBox29.Text)
+            Q = Format(i, "MM/yy")
+            GetInputBox29.Text = Q
+            Exit Sub
+        Loop
+        Q = ""
+        GetInputBox29.Text = Q
+    End Sub
+
+    Private Sub FormatCreatedOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Dim Q As DateTime
+        Do While GetInputBox30.Text.Length > 8
+            Q = CDate(GetInputBox30.Text)
+            GetInputBox30.Text = Format(Q, "dd/MM/yyyy")
+            Exit Do
+        Loop
+    End Sub
+
+    Private Sub OnRunButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        QueryRowCount()
+        Call ProcessRecords()
+    End Sub
+
+    Private Sub ProcessRecords()
+        ' Start at the first row so the loop saves every record from the top.
+        RecordGrid.CurrentRowIndex = 0
+        RecordGrid.Select(0)
+        Dim q As Integer = BindingContext.Item(Records).Count
+        Dim I As Integer = CInt(q.ToString)
+        Dim s As Integer = BindingContext.Item(Records).Count
+        ' The maximum equals the row count, and the loop runs exactly that many times, so the
+        ' value never passes the maximum.
+        GetProgressBar.Maximum = s
+        GetProgressBar.Value = 0
+        Dim boc As Integer = I
+        For I = 1 To boc
+            ' This is checked before each save, not once up front. A change made while DoEvents
+            ' runs other handlers stops the loop before the next row is saved.
+            If SharedStringThree = "BANKS" Then Exit For
+            SaveRecord()
+            ' Saving comes before the move, so the row current on entry is the one written.
+            MoveToNextRecord()
+            GetProgressBar.Value = GetProgressBar.Value + 1
+            ' Lets the progress bar repaint and the window respond between saves.
+            Application.DoEvents()
+        Next
+
+        GetProgressBar.Value = 0
+        ' A finished customer run only marks debtors as next and returns, with no label change and
+        ' no timer start. Every other type, including a run stopped by BANKS, reaches the yellow
+        ' label, the message and the timer below.
+        If SharedStringThree = "CUSTOMER" Then
+            SharedStringThree = "DEBTOR"
+            Exit Sub
+        Else
+            GetErrorLabel.BackColor = Color.Yellow
+        End If
+        GetErrorLabel.Text = "IMPORTING TYPE " + "DEBTOR.TPRT"
+        GetClockTimer.Start()
+    End Sub
+    Private Sub MoveToNextRecord()
+        BindingContext.Item(Records).Position += 1
+    End Sub
+
+
+End Class
+
+End Namespace

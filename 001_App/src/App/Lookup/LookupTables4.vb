@@ -1,0 +1,6 @@
+Namespace App.Lookup
+    Partial Friend NotInheritable Class LookupTables4
+
+    End Class
+
+End Namespace

@@ -1,0 +1,317 @@
+Imports MySql.Data.MySqlClient
+
+Namespace DataEntry
+Partial Public NotInheritable Class DataEntryForm
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Loads the creditor's dockets twice, plus all clients and login ids, over one connection. It
+    ''' then fills the two combos, the grid and the bound fields. The creditor comes from the text
+    ''' in Billing.CustomerSearchForm._currentInput.
+    ''' </summary>
+    Private Sub LoadAllData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+
+        Dim connection As New MySqlConnection
+        Dim command As New MySqlCommand
+        Dim adapter As New MySqlDataAdapter
+        Dim docketData As New DataTable
+        Dim debtData As New DataTable
+        Dim clientData As New DataTable
+        Dim loginData As New DataTable
+
+
+        Dim tableStyle As New DataGridTableStyle
+        tableStyle.AlternatingBackColor = Color.GhostWhite
+        tableStyle.SelectionBackColor = Color.LightSteelBlue
+
+        Dim docketColumn As New DataGridTextBoxColumn
+        docketColumn.MappingName = "DocketId"
+        docketColumn.HeaderText = "DocketId"
+        docketColumn.Width = 63
+        docketColumn.NullText = ""
+        docketColumn.Alignment = HorizontalAlignment.Left
+        docketColumn.ReadOnly = True
+        tableStyle.GridColumnStyles.Add(docketColumn)
+        ' The style is added to the grid before most of its columns. Later columns still show
+        ' because they go into this same style object.
+        GetItemsGrid.TableStyles.Add(tableStyle)
+
+
+        Dim nameColumn As New DataGridTextBoxColumn
+        nameColumn.MappingName = "ClientName"
+        nameColumn.HeaderText = "Name"
+        nameColumn.Width = 115
+        nameColumn.NullText = ""
+        nameColumn.Alignment = HorizontalAlignment.Left
+        nameColumn.ReadOnly = True
+        tableStyle.GridColumnStyles.Add(nameColumn)
+
+        Dim creditorColumn As New DataGridTextBoxColumn
+        creditorColumn.MappingName = "Creditor"
+        creditorColumn.HeaderText = "Creditor"
+        creditorColumn.Width = 115
+        creditorColumn.NullText = ""
+        creditorColumn.Alignment = HorizontalAlignment.Left
+        creditorColumn.ReadOnly = True
+        tableStyle.GridColumnStyles.Add(creditorColumn)
+
+        Dim startColumn As New DataGridTextBoxColumn
+        startColumn.Alignment = HorizontalAlignment.Left
+        startColumn.ReadOnly = True
+        startColumn.MappingName = "StartDate"
+        startColumn.HeaderText = "Start"
+        startColumn.Width = 63
+        startColumn.NullText = ""
+        tableStyle.GridColumnStyles.Add(startColumn)
+
+        Dim resaleColumn As New DataGridTextBoxColumn
+        resaleColumn.MappingName = "UpForResale"
+        resaleColumn.HeaderText = "Resale"
+        resaleColumn.Width = 75
+        resaleColumn.NullText = ""
+        resaleColumn.Alignment = HorizontalAlignment.Left
+        resaleColumn.ReadOnly = True
+        tableStyle.GridColumnStyles.Add(resaleColumn)
+
+        Dim modifiedColumn As New DataGridTextBoxColumn
+        modifiedColumn.MappingName = "DateModified"
+        modifiedColumn.HeaderText = "Modified"
+        modifiedColumn.Width = 100
+        modifiedColumn.NullText = ""
+        modifiedColumn.Alignment = HorizontalAlignment.Left
+        modifiedColumn.ReadOnly = True
+        tableStyle.GridColumnStyles.Add(modifiedColumn)
+
+        Dim logColumn As New DataGridTextBoxColumn
+        logColumn.MappingName = "LogUpdate"
+        logColumn.HeaderText = "LogUpdate"
+        logColumn.Width = 130
+        logColumn.NullText = ""
+        logColumn.Alignment = HorizontalAlignment.Left
+        logColumn.ReadOnly = True
+        tableStyle.GridColumnStyles.Add(logColumn)
+
+        connection.ConnectionString = "Server=" & App.Controls.LoginForm.Server.Text & ";Port=" & App.Controls.LoginForm.Database.Text & ";Database=" & App.Controls.LoginForm.DatabaseBox.Text & ";Uid=" & ";Pwd=" & ""
+
+        Dim docketQuery As String = "Select * From tblDocket  " &
+                            "  WHERE tblDocket.Creditor=@Creditor"
+
+        ' This is the same query as docketQuery, but it fills a separate DataTable, so the bound
+        ' fields keep a position separate from the grid's.
+        Dim debtQuery As String = "Select * From tblDocket  " &
+                            "  WHERE tblDocket.Creditor=@Creditor"
+        ' The parameter stays on the shared command, so the client and login queries also carry
+        ' it. Their SQL does not reference it.
+        command.Parameters.AddWithValue("@Creditor", Billing.CustomerSearchForm._currentInput.Text)
+
+        Dim clientQuery As String = "Select * From tblClient"
+
+        Dim loginQuery As String = "Select * From tblLoginIds"
+        connection.ConnectionString = "Server=" & App.Controls.LoginForm.Server.Text & ";Port=" & App.Controls.LoginForm.Database.Text & ";Database=" & App.Controls.LoginForm.DatabaseBox.Text & ";Uid=" & ";Pwd=" & ""
+
+        ' The outer Catch handles a failed Open. The inner Catch handles a failed Fill and leaves
+        ' the tables filled so far. Finally closes the connection on every path.
+        Try
+            connection.Open()
+            Try
+                command.Connection = connection
+                command.CommandText = docketQuery
+                adapter.SelectCommand = command
+                adapter.Fill(docketData)
+
+                command.Connection = connection
+                command.CommandText = debtQuery
+                adapter.SelectCommand = command
+                adapter.Fill(debtData)
+
+                command.Connection = connection
+                command.CommandText = clientQuery
+                adapter.SelectCommand = command
+                adapter.Fill(clientData)
+
+                command.Connection = connection
+                command.CommandText = loginQuery
+                adapter.SelectCommand = command
+                adapter.Fill(loginData)
+
+                UnitCombo.DataSource = clientData
+                UnitCombo.DisplayMember = "ClientName"
+                UnitCombo.ValueMember = "ClientID"
+
+
+                CategoryCombo.DataSource = loginData
+                CategoryCombo.DisplayMember = "Name"
+                CategoryCombo.ValueMember = "LogInID"
+
+            Catch exp As MySqlException
+                MsgBox("Error: " & exp.Message)
+            End Try
+        Catch exp As MySqlException
+            MessageBox.Show("Connection Failure" & exp.Message)
+        Finally
+            If connection.State <> ConnectionState.Closed Then connection.Close()
+        End Try
+
+        ' Everything from here runs even when loading failed, so the tables may be empty or have
+        ' no columns.
+        GetItemsGrid.DataSource = docketData
+        ' ClientTable is given the docket rows, not the tblClient rows.
+        DataEntryForm.ClientTable = docketData
+        DataEntryForm.DebtTable = debtData
+
+        ' All these controls bind to the same debtData object, so they share one position and move
+        ' together. The grid and GetTextBox17 use docketData, so selecting a grid row does not
+        ' move these fields.
+        GetTextBox3.DataBindings.Add(New Binding("Text", debtData, "DocketId"))
+        get_SearchTextBox.DataBindings.Add(New Binding("Text", debtData, "ClientName"))
+        get_FilterTextBox.DataBindings.Add(New Binding("Text", debtData, "CreditorFileNumber"))
+
+        GetTextBox18.DataBindings.Add(New Binding("Text", debtData, "Creditor"))
+        GetTextBox19.DataBindings.Add(New Binding("Text", debtData, "StartDate"))
+        GetTextBox20.DataBindings.Add(New Binding("Text", debtData, "DateModified"))
+        GetTextBox21.DataBindings.Add(New Binding("Text", debtData, "UpForResale"))
+        get_TotalLabel.DataBindings.Add(New Binding("Text", debtData, "Description"))
+        get_QueryTextBox.DataBindings.Add(New Binding("Text", debtData, "InterestRate"))
+        GetTextBox4.DataBindings.Add(New Binding("Text", debtData, "StartBalance"))
+        GetTextBox5.DataBindings.Add(New Binding("Text", debtData, "CollectionBalance"))
+        GetTextBox6.DataBindings.Add(New Binding("Text", debtData, "Contingency"))
+        GetTextBox9.DataBindings.Add(New Binding("Text", debtData, "Client"))
+
+        GetTextBox12.DataBindings.Add(New Binding("Text", debtData, "DocketId"))
+        GetTextBox13.DataBindings.Add(New Binding("Text", debtData, "ClientName"))
+        GetTextBox14.DataBindings.Add(New Binding("Text", debtData, "CreditorFileNumber"))
+
+        GetTextBox15.DataBindings.Add(New Binding("Text", debtData, "Creditor"))
+        GetTextBox22.DataBindings.Add(New Binding("Text", debtData, "StartDate"))
+        GetTextBox26.DataBindings.Add(New Binding("Text", debtData, "DateModified"))
+        GetTextBox27.DataBindings.Add(New Binding("Text", debtData, "UpForResale"))
+        GetTextBox28.DataBindings.Add(New Binding("Text", debtData, "Description"))
+        GetTextBox29.DataBindings.Add(New Binding("Text", debtData, "InterestRate"))
+        GetTextBox30.DataBindings.Add(New Binding("Text", debtData, "StartBalance"))
+        GetMobileTextBox.DataBindings.Add(New Binding("Text", debtData, "CollectionBalance"))
+        GetFaxTextBox.DataBindings.Add(New Binding("Text", debtData, "Contingency"))
+        GetNotesTextBox.DataBindings.Add(New Binding("Text", debtData, "Client"))
+
+        GetCompanyTextBox.DataBindings.Add(New Binding("Text", debtData, "DocketId"))
+        GetStateTextBox.DataBindings.Add(New Binding("Text", debtData, "ClientName"))
+        GetPhoneTextBox.DataBindings.Add(New Binding("Text", debtData, "CreditorFileNumber"))
+
+        GetCountryTextBox.DataBindings.Add(New Binding("Text", debtData, "Creditor"))
+        GetZipTextBox.DataBindings.Add(New Binding("Text", debtData, "StartDate"))
+        GetCityTextBox.DataBindings.Add(New Binding("Text", debtData, "DateModified"))
+        GetAddressTextBox2.DataBindings.Add(New Binding("Text", debtData, "UpForResale"))
+        GetEmailTextBox2.DataBindings.Add(New Binding("Text", debtData, "Description"))
+        GetNameTextBox.DataBindings.Add(New Binding("Text", debtData, "InterestRate"))
+        GetWebsiteTextBox.DataBindings.Add(New Binding("Text", debtData, "StartBalance"))
+        GetCurrentBalanceBox.DataBindings.Add(New Binding("Text", debtData, "CollectionBalance"))
+
+        GetTextBox17.DataBindings.Add(New Binding("Text", docketData, "DocketId"))
+        ' This joins the two bound values once, at load. It does not change when the position
+        ' moves.
+        get_ErrorLabel.Text = get_SearchTextBox.Text & get_FilterTextBox.Text
+
+        DataEntryForm.StatusMessage = "H0         "
+    End Sub
+
+    ''' <summary>
+    ''' Blank or whitespace-only input clears the label. Any other text goes through CDbl, so
+    ''' non-numeric text throws.
+    ''' </summary>
+    Private Sub NormalizeAmount(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Select Case get_QueryTextBox.Text.Trim()
+            Case ""
+                get_AmountLabel.Text = ""
+
+            Case Else
+                Dim amount As Double = CDbl(get_QueryTextBox.Text)
+                ' The result always has two decimals and comma groups, e.g. 1234.5 gives
+                ' "1,234.50" and 0.5 gives "0.50".
+                get_AmountLabel.Text = Format(amount, "##,##0.00")
+
+        End Select
+    End Sub
+
+    Private Sub ActivateSelectedTab(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Exit Do makes the body run at most once, so this acts as an If.
+        Do While SixthRadio.Checked = True
+            MainTabs.SelectedTab = FirstTab
+            Exit Do
+        Loop
+    End Sub
+
+    ''' <summary>
+    ''' Like the other radio handlers, this only switches when its option is checked. None of them
+    ''' switches back when it is unchecked.
+    ''' </summary>
+    Private Sub SelectFirstTabByChecks(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Select Case FifthRadio.Checked
+            Case True
+                MainTabs.SelectedTab = SecondTab
+        End Select
+    End Sub
+
+    Private Sub SelectSecondTabByChecks(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Select Case FourthRadio.Checked
+            Case True
+                ' Options Four, Three, Two and One all lead to ThirdTab.
+                MainTabs.SelectedTab = ThirdTab
+        End Select
+    End Sub
+
+    Private Sub SelectThirdTabByCheck(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Select Case ThirdRadio.Checked
+            Case True
+                MainTabs.SelectedTab = ThirdTab
+        End Select
+    End Sub
+
+    Private Sub SelectTabOnCheck(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If SecondRadio.Checked = True Then
+            MainTabs.SelectedTab = ThirdTab
+        End If
+    End Sub
+
+    ''' <summary>
+    ''' Only this handler changes InputBox.Enabled, and it sets it both ways.
+    ''' </summary>
+    Private Sub ToggleEnabledOnCheck(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Select Case FirstRadio.Checked
+            Case True
+                MainTabs.SelectedTab = ThirdTab
+                InputBox.Enabled = True
+            Case False
+                InputBox.Enabled = False
+        End Select
+    End Sub
+
+    ''' <summary>
+    ''' Each check is separate, so one call can run several actions in this order: SaveRecord3,
+    ''' SaveRecord2, SaveAmendment, SaveRecord, then delete.
+    ''' </summary>
+    Private Sub UpdateTabSelection(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        If SixthRadio.Checked = True Then
+            SaveRecord3()
+        End If
+
+        If FifthRadio.Checked = True Then
+            SaveRecord2()
+        End If
+
+        ' Or evaluates all four radios, and any one checked runs SaveAmendment once.
+        If FourthRadio.Checked Or ThirdRadio.Checked Or SecondRadio.Checked Or FirstRadio.Checked Then
+            SaveAmendment()
+        End If
+
+        If GetRadioButton22.Checked = True Then
+            SaveRecord()
+        End If
+
+        If EnableCheck.Checked = True Then
+            ' LoadRecords runs only after DeleteRecord, and both depend on EnableCheck alone.
+            DeleteRecord()
+            LoadRecords()
+        End If
+    End Sub
+
+End Class
+End Namespace

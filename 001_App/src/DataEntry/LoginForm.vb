@@ -1,0 +1,56 @@
+Imports System.Data.SqlClient
+Imports MySql.Data
+Imports MySql.Data.MySqlClient
+Imports App.Dialogs
+Namespace DataEntry
+Public Class LoginForm
+#Region "Code and events"
+    Private Sub ImageButton2_Click() Handles ImageButton2.Click
+        Me.Hide()
+        End
+    End Sub
+    Private Sub ImageButton1_Click() Handles ImageButton1.Click
+        Dim dtCount As Integer
+        Dim MyConnection As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection
+        Dim mycommand As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand
+        Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter = New MySql.Data.MySqlClient.MySqlDataAdapter
+        Dim strPassword As String = TextBox1.Text
+        Dim strDecrPass As String
+        ' Key and IV placeholders; supply the deployment's values.
+        Dim encrypmyPassword As TripleDesCipher = New TripleDesCipher(New Byte(23) {}, New Byte(7) {})
+        strDecrPass = encrypmyPassword.Encrypt(strPassword)
+        Dim criteria As String = "SELECT count(*) FROM THELOGIN WHERE iUSER = @password"
+        MyConnection.ConnectionString = "DATABASE=" & Global.App.Controls.LoginForm._lastServerBox.Text & ";PWD=" & Global.App.Controls.LoginForm._lastUserBox.Text &
+      ";UID=" & Global.App.Controls.LoginForm._lastPasswordBox.Text & ";SERVER=localhost;OLD GUIDS = True"
+        Try
+            MyConnection.Open()
+            Try
+                mycommand.Connection = MyConnection
+                mycommand.CommandText = criteria
+                mycommand.Parameters.AddWithValue("@password", strDecrPass)
+                sda.SelectCommand = mycommand
+                dtCount = CInt(mycommand.ExecuteScalar())
+            Catch myerror As MySql.Data.MySqlClient.MySqlException
+                MsgBox("MySQL error: " + myerror.Message)
+            End Try
+        Catch myerror As MySql.Data.MySqlClient.MySqlException
+            MessageBox.Show("It was not possible to connect to the Database: " + myerror.Message)
+        Finally
+            If MyConnection.State <> ConnectionState.Closed Then
+                MyConnection.Close()
+            End If
+        End Try
+        If dtCount > 0 Then
+            Me.Hide()
+            Dim protectedForm As Global.App.Controls.AppState = New Global.App.Controls.AppState
+            Me.Hide()
+            protectedForm.ShowDialog()
+        Else
+            Label2.Text = "Incorrect password."
+            TextBox1.Clear()
+            TextBox1.Focus()
+        End If
+    End Sub
+#End Region
+End Class
+End Namespace

@@ -1,0 +1,259 @@
+Namespace App.Forms
+Partial Friend NotInheritable Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents _label14 As System.Windows.Forms.Label
+    Friend WithEvents _button10 As System.Windows.Forms.Button
+    Friend WithEvents _bankZipBox As System.Windows.Forms.TextBox
+    Friend WithEvents _button9 As System.Windows.Forms.Button
+    Friend WithEvents _bankStateBox As System.Windows.Forms.TextBox
+    Friend WithEvents _groupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents _bankCityBox As System.Windows.Forms.TextBox
+    Friend WithEvents _label17 As System.Windows.Forms.Label
+    Friend WithEvents _label18 As System.Windows.Forms.Label
+    Friend WithEvents _button7 As System.Windows.Forms.Button
+    Friend WithEvents _panel3 As System.Windows.Forms.Panel
+    Friend WithEvents _label13 As System.Windows.Forms.Label
+    Friend WithEvents _accountNumberBox As System.Windows.Forms.TextBox
+    Friend WithEvents _label16 As System.Windows.Forms.Label
+    Friend WithEvents _bankAddressBox As System.Windows.Forms.TextBox
+    Friend WithEvents _bankNameBox As System.Windows.Forms.TextBox
+    Friend WithEvents _label2 As System.Windows.Forms.Label
+    Friend WithEvents _button8 As System.Windows.Forms.Button
+    Friend WithEvents _label9 As System.Windows.Forms.Label
+    Friend WithEvents _label6 As System.Windows.Forms.Label
+    Friend WithEvents _fireBox As System.Windows.Forms.TextBox
+    Friend WithEvents _textBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents _textBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents _button11 As System.Windows.Forms.Button
+    Friend WithEvents _paymentMethodBox As System.Windows.Forms.TextBox
+    Friend WithEvents _radioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents _textBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents _timer1 As System.Windows.Forms.Timer
+    Friend WithEvents _textBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents _textBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents _button6 As System.Windows.Forms.Button
+    Friend WithEvents _textBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents _button4 As System.Windows.Forms.Button
+    Friend WithEvents _button3 As System.Windows.Forms.Button
+    Friend WithEvents _radioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents _label8 As System.Windows.Forms.Label
+    Friend WithEvents _routingBankStateBox As System.Windows.Forms.TextBox
+    Friend WithEvents _dataGrid1 As System.Windows.Forms.DataGrid
+    Friend WithEvents _textBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents _button5 As System.Windows.Forms.Button
+    Friend WithEvents _checkZipBox As System.Windows.Forms.TextBox
+    Friend WithEvents _label5 As System.Windows.Forms.Label
+    Friend WithEvents _idBox As System.Windows.Forms.TextBox
+    Friend WithEvents _routingBankCityBox As System.Windows.Forms.TextBox
+    Friend WithEvents _label15 As System.Windows.Forms.Label
+    Friend WithEvents _button2 As System.Windows.Forms.Button
+    Friend WithEvents _label4 As System.Windows.Forms.Label
+    Friend WithEvents _imageButton1 As VbPowerPack.ImageButton
+    Friend WithEvents _panel1 As System.Windows.Forms.Panel
+    Friend WithEvents _label10 As System.Windows.Forms.Label
+    Friend WithEvents _textBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents _textBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents _groupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents _label7 As System.Windows.Forms.Label
+    Friend WithEvents _textBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents _routingBankNameBox As System.Windows.Forms.TextBox
+    Friend WithEvents _button1 As System.Windows.Forms.Button
+    Friend WithEvents _panel5 As System.Windows.Forms.Panel
+    Friend WithEvents _textBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents _paymentStatusBox As System.Windows.Forms.TextBox
+    Friend WithEvents _textBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents _pictureBox3 As System.Windows.Forms.PictureBox
+    Friend WithEvents _label11 As System.Windows.Forms.Label
+    Friend WithEvents _groupBox4 As System.Windows.Forms.GroupBox
+    Friend WithEvents _label1 As System.Windows.Forms.Label
+    Friend WithEvents _panel4 As System.Windows.Forms.Panel
+    Friend WithEvents _bankPhoneBox As System.Windows.Forms.TextBox
+    Friend WithEvents _radioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents _textBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents _label12 As System.Windows.Forms.Label
+    Friend WithEvents _radioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents _radioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents _textBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents _transactionDateBox As System.Windows.Forms.TextBox
+    Friend WithEvents _checkNumberBox As System.Windows.Forms.TextBox
+    Friend WithEvents _label3 As System.Windows.Forms.Label
+    Friend WithEvents _routingNumberBox As System.Windows.Forms.TextBox
+    Friend WithEvents _amountBox As System.Windows.Forms.TextBox
+    Friend WithEvents _nameOnCheckBox As System.Windows.Forms.TextBox
+    Friend WithEvents _groupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents _checkAddressBox As System.Windows.Forms.TextBox
+    Friend WithEvents _checkCityBox As System.Windows.Forms.TextBox
+    Friend WithEvents _checkStateBox As System.Windows.Forms.TextBox
+    Friend WithEvents _dateTimePicker1 As System.Windows.Forms.DateTimePicker
+    Friend WithEvents _panel2 As System.Windows.Forms.Panel
+    Friend WithEvents _paymentCodeBox As System.Windows.Forms.TextBox
+
+    Public Shared CheckRecords As DataTable
+    Public Shared BankRecords As DataTable
+    Public Shared SharedTextBox1 As TextBox
+    Public Shared SharedTextBox2 As TextBox
+    Public Shared SharedTextBox3 As TextBox
+    Public Shared SharedTextBox4 As TextBox
+    Public Shared SharedTextBox5 As TextBox
+    Public Shared SharedTextBox6 As TextBox
+    Public Shared SharedTextBox7 As TextBox
+    Public Shared SharedTextBox8 As TextBox
+    Public Shared SharedTextBox9 As TextBox
+    Public Shared SharedTextBox10 As TextBox
+    Public Shared SharedTextBox11 As TextBox
+    Public Shared SharedTextBox12 As TextBox
+    Public Shared SharedTextBox13 As TextBox
+    Public Shared SharedTextBox14 As TextBox
+    Public Shared SharedTextBox15 As TextBox
+    Public Shared SharedTextBox16 As TextBox
+    Public Shared SharedTextBox17 As TextBox
+    Public Shared SharedTextBox18 As TextBox
+    Public Shared SharedTextBox19 As TextBox
+    Public Shared DatePicker As DateTimePicker
+
+    Public Shared NameBox As TextBox
+    Public Shared CodeBox As TextBox
+
+    Dim _onesCsv As String = "ZERO,ONE,TWO,THREE,FOUR,FIVE,SIX,SEVEN,EIGHT,NINE,TEN,ELEVEN,TWELVE," & _
+       "THIRTEEN,FOURTEEN,FIFTEEN,SIXTEEN,SEVENTEEN,EIGHTEEN,NINETEEN"
+    Public Shared LookupToken As String = "NULL"
+    Dim _onesWords As String() = _onesCsv.Split(","c)
+    Dim _tensCsv As String = "TWENTY,THIRTY,FORTY,FIFTY,SIXTY,SEVENTY,EIGHTY,NINETY"
+    Dim _tensWords As String() = _tensCsv.Split(","c)
+
+    Private _components As System.ComponentModel.IContainer
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Public Function AmountToWords(ByVal amount As String) As String
+
+        Dim wholePart, centsPart As String
+
+        amount = amount.Replace("$", "") 'remove $ from the string
+        ' The decimal point is marked as X so the split below can find it with IndexOf("X").
+        amount = amount.Replace(".", "X")
+
+        ' The length limit applies after the dollar sign is removed, so "$" never counts toward
+        ' the 12 characters.
+        If amount.Length > 12 Then Return "ERROR"
+
+        ' Only an amount with a comma after its first character takes this branch; otherwise the
+        ' whole string is used as the dollar part and the cents are left empty.
+        If amount.IndexOf(",") > 0 Then
+            wholePart = amount.Substring(0, amount.IndexOf("X")).PadLeft(9, "0")
+            ' Cents are the digits after the X, right-padded to two places, so ".5" reads as 50
+            ' cents, not 5.
+            centsPart = amount.Substring(amount.IndexOf("X") + 1).PadRight(2, "0")
+            If centsPart = "0" Then
+                centsPart = ""
+            End If
+        Else
+            wholePart = amount.PadLeft(9, "0")
+            centsPart = ""
+        End If
+
+        Dim firstGroup, secondGroup, thirdGroup, cents As Integer
+        Dim firstText, secondText, thirdText, result As String
+        ' The nine-digit dollar part is read as three groups of three digits at offsets 0, 3 and
+        ' 6. For example, "001234567" gives 1, 234 and 567.
+        firstGroup = CInt(wholePart.Substring(0, 3))
+        firstText = HundredsToWords(firstGroup)
+        secondGroup = CInt(wholePart.Substring(3, 3))
+        secondText = HundredsToWords(secondGroup)
+        thirdGroup = CInt(wholePart.Substring(6, 3))
+        thirdText = HundredsToWords(thirdGroup)
+        cents = CInt(centsPart)
+        centsPart = HundredsToWords(cents)
+        ' A group whose words are exactly "ZERO" is left out, so only groups with a value appear
+        ' in the text.
+        result = IIf(firstText.Trim = "ZERO", "", firstText + " HUNDRED AND ")
+        result = result + IIf(secondText.Trim = "ZERO", "", secondText + " HUNDREDS AND ")
+        result = result + IIf(thirdText.Trim = "ZERO", "", thirdText)
+        ' If every group is zero, the amount still starts with a word before the cents text.
+        If result.Length = 0 Then
+            result = "ZERO "
+        Else
+            result = result + ""
+        End If
+        result = IIf(result = "ONE", "ONE ", result)
+        ' Every result ends with " CENTS ONLY" after the cents words.
+        result = result + (IIf(centsPart = "01", "CENT ", centsPart) + " CENTS ONLY")
+        Return result
+    End Function
+
+    ''' <summary>
+    ''' Each group is at most 999, so the hundreds index into _onesWords stays within 0..9.
+    ''' </summary>
+    Private Function HundredsToWords(ByVal number As Integer) As String
+        Dim words As String
+
+        If number <= 99 Then
+            words = TensToWords(number)
+        Else
+            words = _onesWords(Int(number / 100)) + " HUNDRED"
+            ' A nonzero remainder converts to True, so " AND " and the tens words are added only
+            ' when the last two digits are not both zero. For example, 305 gives "THREE HUNDRED
+            ' AND FIVE" and 300 gives "THREE HUNDRED".
+            If number - (Int(number / 100) * 100) Then
+                words = words + " AND " + TensToWords(number - (Int(number / 100) * 100))
+            Else
+                words = words + ""
+            End If
+        End If
+
+        Return words
+
+    End Function
+
+
+    ''' <summary>
+    ''' Turns 0..99 into words. Values below 20 use a single entry from _onesWords, whose index
+    ''' equals the value.
+    ''' </summary>
+    Private Function TensToWords(ByVal number As Integer) As String
+
+        Dim words As String
+
+        If number < 20 Then
+
+            words = _onesWords(number)
+
+            ' Setting number to 0 makes the units lookup below return "ZERO", so nothing is
+            ' appended after a word below 20.
+            number = 0
+
+        Else
+
+            words = _tensWords(Int(number / 10))
+
+            ' Only the units digit is kept; for 45 it becomes 5, and FIVE follows the tens word.
+            number = number - (Int(number / 10) * 10)
+
+        End If
+
+        ' "ZERO" is never appended, so a multiple of ten yields only its tens word.
+        words = words + IIf(_onesWords(number).Trim = "ZERO", "", " " + _onesWords(number))
+
+
+        Return words
+
+    End Function
+
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        ' Components are released only on an explicit dispose, not from a finalizer; the base form
+        ' is disposed in both cases.
+        If disposing Then
+            If _components IsNot Nothing Then
+
+
+                _components.Dispose()
+            End If
+        End If
+        MyBase.Dispose(disposing)
+    End Sub
+
+End Class
+End Namespace

@@ -1,0 +1,226 @@
+Imports MySql.Data.MySqlClient
+
+Namespace Dialer
+Partial Friend NotInheritable Class MainForm
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' This mapping must stay identical to CaptureFormValues so both handlers publish the same
+    ''' values. The number order does not follow the control order.
+    ''' </summary>
+    Private Sub SaveFormValues(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        'Apply Details
+        FieldValue1 = SourceBox.Text.Trim
+        FieldValue2 = CountryTextBox.Text.Trim
+        FieldValue3 = ModeBox.Text.Trim
+        FieldValue4 = NotesTextBox.Text.Trim
+
+        FieldValue5 = TextSlot04.Text.Trim
+        FieldValue6 = ValueBox.Text.Trim
+        FieldValue7 = TextSlot09.Text.Trim
+        FieldValue8 = PasswordBox.Text.Trim
+        FieldValue9 = PhoneBox2.Text.Trim
+        FieldValue10 = CityTextBox.Text.Trim
+        FieldValue11 = StatusInput.Text.Trim
+        FieldValue12 = ErrorInput.Text.Trim
+        FieldValue13 = TextSlot02.Text.Trim
+        FieldValue14 = TextSlot05.Text.Trim
+        FieldValue15 = TextSlot07.Text.Trim
+        FieldValue16 = NameBox2.Text.Trim
+        FieldValue17 = SearchTextBox.Text.Trim
+        FieldValue18 = NotesBox.Text.Trim
+        FieldValue19 = AddressBox3.Text.Trim
+        FieldValue20 = RemarksTextBox.Text.Trim
+        FieldValue21 = CodeTextBox.Text.Trim
+        FieldValue22 = FilterBox.Text.Trim
+        FieldValue23 = EmailBox3.Text.Trim
+        FieldValue24 = DetailBox.Text.Trim
+        FieldValue25 = TextSlot03.Text.Trim
+        FieldValue26 = TextSlot06.Text.Trim
+        FieldValue27 = TextSlot08.Text.Trim
+        FieldValue28 = EmailTextBox.Text.Trim
+        FieldValue29 = PhoneTextBox.Text.Trim
+        FieldValue30 = SearchBox.Text.Trim
+        FieldValue31 = AddressTextBox.Text.Trim
+        FieldValue32 = TextSlot10.Text.Trim
+        FieldValue33 = TextSlot11.Text.Trim
+    End Sub
+
+    ''' <summary>
+    ''' These shared values are set before the modal dialog opens, so they hold this form's controls
+    ''' while it is shown.
+    ''' </summary>
+    Private Sub OpenSelectionDialog()
+        StatusText = ZipTextBox.Text
+        ActiveBox = EntryBox
+        SelectedBox = FilterBox2
+        Dim timeClock As New AttorneyDialer.TimeClockForm
+        timeClock.ShowInTaskbar = False
+        timeClock.ShowDialog()
+    End Sub
+
+    Private Sub ValidateAndOpenDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        If EntryBox.Text <> App.Text.LookupTables3.DecodeString(41961797) Then
+            Dim entryText As String
+            entryText = EntryBox.Text.Trim
+            ' A trimmed length under 3 opens nothing; "  ab  " is skipped. ActiveText still keeps
+            ' the untrimmed text.
+            If Len(entryText) > 2 Then
+                ActiveBox = EntryBox
+
+                ActiveText = EntryBox.Text
+
+                Dim blinkingForm As New AttorneyDialer.BlinkingMessageForm
+                blinkingForm.ShowInTaskbar = False
+                blinkingForm.ShowDialog()
+            End If
+
+        End If
+    End Sub
+
+    Private Sub StartTimerClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ProcessTimer.Start()
+
+    End Sub
+
+    'Logs the Details to the Log Table
+    Private Sub LogEntryToDatabase()
+
+        Dim connection As New MySqlConnection
+        Dim command As New MySqlCommand
+        Dim dataAdapter As New MySqlDataAdapter
+        Dim logTime As String = System.DateTime.Now.ToShortTimeString
+        Dim logDate As String = System.DateTime.Now.ToShortDateString
+        Dim separator As String = App.Text.LookupTables2.Decode(41961835)
+        ' The connection is built from the saved server, username and password boxes on LoginForm,
+        ' so those must be filled before the first tick.
+        connection.ConnectionString = App.Text.StringTable.Decode(41961814) + LoginForm.SavedServerBox.Text + App.Text.StringDecryptor.DecryptString(41961807) + LoginForm.SavedUsernameBox.Text + App.Text.StringDecryptor.DecryptString(41961800) + LoginForm.SavedPasswordBox.Text + App.Text.StringDecryptor.DecryptString(41961801)
+        command.Connection = connection
+        ' The username is upper-cased here, so logins differing only in case give the same value.
+        Dim tableUpdate As String = App.Text.StringDecoder3.DecodeString(41962322) & LoginForm.SavedUsernameBox.Text.ToUpper & App.Text.StringDecoder3.DecodeString(41962323)
+        Try
+            connection.Open()
+            command.CommandText = App.Text.LookupTables.Decode(41961755)
+            command.Prepare()
+
+            command.Parameters.Add(App.Text.StringDecryptor2.GetString(41961772), ZipTextBox.Text)
+            command.Parameters.Add(App.Text.LookupTables.Decode(41961736), LoginForm.SavedUsernameBox.Text)
+            command.Parameters.Add(App.Text.LookupTables3.DecodeString(41961765), System.DateTime.Now.ToShortTimeString)
+            ' Both parts use the current culture's short date and time patterns, so the stored
+            ' text changes with the machine's regional settings.
+            command.Parameters.Add(App.Text.LookupTables3.DecodeString(41961766), logDate + separator + logTime)
+            command.Parameters.Add(App.Text.StringDecoder.GetString(41961735), logDate.ToString)
+            command.Parameters.Add(App.Text.StringDecryptor.DecryptString(41961730), tableUpdate)
+            command.ExecuteNonQuery()
+
+        Catch ex As MySqlException
+            MsgBox(App.Text.LookupTables3.DecodeString(41961807) & ex.Message)
+        Finally
+            ' This also runs when Open failed, so the connection is closed on every path that
+            ' leaves it open.
+            If connection.State <> ConnectionState.Closed Then
+                connection.Close()
+            End If
+        End Try
+
+    End Sub
+
+    Private Sub ProcessTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        ' Stopping first makes each StartTimerClick yield at most one tick, and a tick that exits
+        ' early does not restart the timer.
+        ProcessTimer.Stop()
+        If SharedString62 = App.Text.StringDecoder.GetString(41962334) Then Exit Sub
+        If SharedString63 = App.Text.LookupTables4.Decode(41961791) Then Exit Sub
+        ' A case-sensitive comparison, so a name that differs from the saved login only in letter
+        ' case is still logged.
+        If UserBox.Text = LoginForm.SavedUsernameBox.Text Then Exit Sub
+        LogEntryToDatabase()
+    End Sub
+
+    ''' <summary>
+    ''' This mapping must stay identical to SaveFormValues; change both together.
+    ''' </summary>
+    Private Sub CaptureFormValues(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        'Apply Details
+        FieldValue1 = SourceBox.Text.Trim
+        FieldValue2 = CountryTextBox.Text.Trim
+        FieldValue3 = ModeBox.Text.Trim
+        FieldValue4 = NotesTextBox.Text.Trim
+
+        FieldValue5 = TextSlot04.Text.Trim
+        FieldValue6 = ValueBox.Text.Trim
+        FieldValue7 = TextSlot09.Text.Trim
+        FieldValue8 = PasswordBox.Text.Trim
+        FieldValue9 = PhoneBox2.Text.Trim
+        FieldValue10 = CityTextBox.Text.Trim
+        FieldValue11 = StatusInput.Text.Trim
+        FieldValue12 = ErrorInput.Text.Trim
+        FieldValue13 = TextSlot02.Text.Trim
+        FieldValue14 = TextSlot05.Text.Trim
+        FieldValue15 = TextSlot07.Text.Trim
+        FieldValue16 = NameBox2.Text.Trim
+        FieldValue17 = SearchTextBox.Text.Trim
+        FieldValue18 = NotesBox.Text.Trim
+        FieldValue19 = AddressBox3.Text.Trim
+        FieldValue20 = RemarksTextBox.Text.Trim
+        FieldValue21 = CodeTextBox.Text.Trim
+        FieldValue22 = FilterBox.Text.Trim
+        FieldValue23 = EmailBox3.Text.Trim
+        FieldValue24 = DetailBox.Text.Trim
+        FieldValue25 = TextSlot03.Text.Trim
+        FieldValue26 = TextSlot06.Text.Trim
+        FieldValue27 = TextSlot08.Text.Trim
+        FieldValue28 = EmailTextBox.Text.Trim
+        FieldValue29 = PhoneTextBox.Text.Trim
+        FieldValue30 = SearchBox.Text.Trim
+        FieldValue31 = AddressTextBox.Text.Trim
+        FieldValue32 = TextSlot10.Text.Trim
+        FieldValue33 = TextSlot11.Text.Trim
+    End Sub
+
+    Private Sub OpenSecondaryForm()
+        ' For the matching mode only an information message is shown and no shared boxes are set.
+        If ModeText <> App.Text.LookupTables2.Decode(41961619) Then
+            ContextBox = SearchInput
+            EleventhBox = FilterInput
+            Dim assignment As New AssignmentForm
+            assignment.ShowInTaskbar = False
+            assignment.ShowDialog()
+
+        Else
+            MessageBox.Show(App.Text.StringDecoder2.GetString(41962324), App.Text.LookupTables4.Decode(41961627), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End If
+    End Sub
+
+    Private Sub OpenReportForm2()
+        ' ActiveFormName is set before the login dialog opens, so it is already in place while
+        ' that dialog is shown.
+        ActiveFormName = App.Text.StringDecryptor2.GetString(41961624)
+        Dim login As New App.Forms.LoginForm
+        login.ShowInTaskbar = False
+        login.ShowDialog()
+
+    End Sub
+
+    Private Sub CheckStatusTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' This handler never stops itself, so it may call Start on a timer that is already
+        ' running, which leaves it running.
+        If SharedString49 <> App.Text.LookupTables4.Decode(41961791) Then Exit Sub
+        If PasswordBox.Text = App.Text.LookupTables2.Decode(41961798) Then Exit Sub
+        GetTimer3.Start()
+    End Sub
+
+    Private Sub StopTimerClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+
+        ' GetTimer3 is stopped before ApplyScheduleRules, so the rules run with the timer halted.
+        GetTimer3.Stop()
+        ApplyScheduleRules()
+    End Sub
+
+End Class
+
+End Namespace

@@ -1,0 +1,17 @@
+Option Strict Off
+Option Explicit On
+
+Imports Microsoft.Win32
+
+Namespace Dialer
+Partial Friend NotInheritable Class MainForm
+	Inherits System.Windows.Forms.Form
+
+	''' <summary>
+	''' Hides only the status panel; the form itself stays visible.
+	''' </summary>
+	Private Sub HideForm()
+		StatusPanel.Visible = False
+	End Sub
+End Class
+End Namespace
