@@ -14,7 +14,6 @@ Partial Public Class MainForm
     Friend WithEvents FirstTab As System.Windows.Forms.TabPage
     Friend WithEvents SecondTab As System.Windows.Forms.TabPage
     Friend WithEvents HeaderPanel As System.Windows.Forms.Panel
-    Friend WithEvents StatusLabel As System.Windows.Forms.Label
     Friend WithEvents FooterPanel As System.Windows.Forms.Panel
     Friend WithEvents TitleLabel As System.Windows.Forms.Label
     Friend WithEvents OpenMenuItem As System.Windows.Forms.MenuItem

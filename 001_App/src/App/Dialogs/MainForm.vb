@@ -54,7 +54,6 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _twentiethButton As System.Windows.Forms.Button
     Friend WithEvents _fourthDataGrid As System.Windows.Forms.DataGrid
     Friend WithEvents _customBox28 As System.Windows.Forms.TextBox
-    Friend WithEvents _button21 As System.Windows.Forms.Button
     Friend WithEvents _thirdTabPage As System.Windows.Forms.TabPage
     ''' <summary>
     ''' Shared, so every MainForm in the process uses this one table, and Public, so any code can
@@ -94,7 +93,6 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _imageButton As VbPowerPack.ImageButton
     Friend WithEvents _radioFive As System.Windows.Forms.RadioButton
     Friend WithEvents _seventhLabel As System.Windows.Forms.Label
-    Friend WithEvents _button22 As System.Windows.Forms.Button
     Friend WithEvents _radioFourteen As System.Windows.Forms.RadioButton
     Friend WithEvents _firstTextBox As System.Windows.Forms.TextBox
     Friend WithEvents _radioFifteen As System.Windows.Forms.RadioButton
@@ -111,7 +109,6 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _seventeenthButton As System.Windows.Forms.Button
     Friend WithEvents _thirdLabel As System.Windows.Forms.Label
     Friend WithEvents _tenthLabel As System.Windows.Forms.Label
-    Friend WithEvents _button23 As System.Windows.Forms.Button
     Friend WithEvents _radioSixteen As System.Windows.Forms.RadioButton
     ''' <summary>
     ''' Windows Forms timers tick on the UI thread, so Tick handlers can touch these controls
@@ -214,46 +211,25 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _secondDataGrid As System.Windows.Forms.DataGrid
     Friend WithEvents _sixthButton As System.Windows.Forms.Button
     Friend WithEvents _fifthCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _panel12 As System.Windows.Forms.Panel
     Friend WithEvents _fourthCheckBox As System.Windows.Forms.CheckBox
-    Friend WithEvents _dialerJointLastNameBox As System.Windows.Forms.TextBox
-    Friend WithEvents _dialerJointFirstNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _radioThree As System.Windows.Forms.RadioButton
-    Friend WithEvents _dialerCoDebtor2FullNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _radioFour As System.Windows.Forms.RadioButton
-    Friend WithEvents _dialerCoDebtor1FullNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _tenthTimer As System.Windows.Forms.Timer
     Friend WithEvents _thirteenthTimer As System.Windows.Forms.Timer
     Friend WithEvents _saveFileDialog As System.Windows.Forms.SaveFileDialog
-    Friend WithEvents _panel11 As System.Windows.Forms.Panel
-    Friend WithEvents _panel10 As System.Windows.Forms.Panel
-    Friend WithEvents _customBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents _customBox2 As System.Windows.Forms.TextBox
     Friend WithEvents _ninthTimer As System.Windows.Forms.Timer
-    Friend WithEvents _customBox3 As System.Windows.Forms.TextBox
     Friend WithEvents _eighthTimer As System.Windows.Forms.Timer
-    Friend WithEvents _customBox4 As System.Windows.Forms.TextBox
     Friend WithEvents _seventhTimer As System.Windows.Forms.Timer
-    Friend WithEvents _customBox5 As System.Windows.Forms.TextBox
     Friend WithEvents _firstPanel As System.Windows.Forms.Panel
-    Friend WithEvents _customBox6 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox58 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox57 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox56 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox55 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox54 As System.Windows.Forms.TextBox
-    Friend WithEvents _customBox7 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox53 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox52 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox51 As System.Windows.Forms.TextBox
     Friend WithEvents _fifthButton As System.Windows.Forms.Button
-    Friend WithEvents _customBox8 As System.Windows.Forms.TextBox
-    Friend WithEvents _customBox9 As System.Windows.Forms.TextBox
-    Friend WithEvents _customBox10 As System.Windows.Forms.TextBox
-    Friend WithEvents _customBox11 As System.Windows.Forms.TextBox
-    Friend WithEvents _customBox12 As System.Windows.Forms.TextBox
-    Friend WithEvents _customBox13 As System.Windows.Forms.TextBox
-    Friend WithEvents _customBox14 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox50 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox49 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox48 As System.Windows.Forms.TextBox
@@ -267,7 +243,6 @@ Partial Public NotInheritable Class MainForm
     ''' </summary>
     Friend WithEvents _mainMenu As System.Windows.Forms.MainMenu
     Friend WithEvents _customBox45 As System.Windows.Forms.TextBox
-    Friend WithEvents _customBox15 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox44 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox43 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox42 As System.Windows.Forms.TextBox
@@ -275,13 +250,11 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _customBox40 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox39 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox38 As System.Windows.Forms.TextBox
-    Friend WithEvents _customBox16 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox37 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox36 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox35 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox34 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox33 As System.Windows.Forms.TextBox
-    Friend WithEvents _customBox17 As System.Windows.Forms.TextBox
     Friend WithEvents _firstMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents _customBox27 As System.Windows.Forms.TextBox
     Friend WithEvents _statusColorBox As System.Windows.Forms.TextBox
@@ -293,7 +266,6 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _secondMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents _customBox25 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox24 As System.Windows.Forms.TextBox
-    Friend WithEvents _customBox18 As System.Windows.Forms.TextBox
     Friend WithEvents _customBox23 As System.Windows.Forms.TextBox
     Friend WithEvents _thirdMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents _customBox22 As System.Windows.Forms.TextBox

@@ -54,13 +54,10 @@ Partial Public NotInheritable Class MainForm2
     Friend WithEvents _labelBox39 As System.Windows.Forms.TextBox
     Friend WithEvents _button17 As System.Windows.Forms.Button
     Friend WithEvents _labelBox40 As System.Windows.Forms.TextBox
-    Friend WithEvents _labelBox41 As System.Windows.Forms.TextBox
-    Friend WithEvents _labelBox42 As System.Windows.Forms.TextBox
     Friend WithEvents _button18 As System.Windows.Forms.Button
     Friend WithEvents _button54 As System.Windows.Forms.Button
     Friend WithEvents _button55 As System.Windows.Forms.Button
     Friend WithEvents _button56 As System.Windows.Forms.Button
-    Friend WithEvents _labelBox43 As System.Windows.Forms.TextBox
     Friend WithEvents _button57 As System.Windows.Forms.Button
     Friend WithEvents _button58 As System.Windows.Forms.Button
     Friend WithEvents _button5 As System.Windows.Forms.Button
@@ -69,46 +66,30 @@ Partial Public NotInheritable Class MainForm2
     Friend WithEvents _labelBox18 As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox1 As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents _labelBox44 As System.Windows.Forms.TextBox
-    Friend WithEvents _idBox As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox3 As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox4 As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox5 As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox6 As System.Windows.Forms.TextBox
     Friend WithEvents _button38 As System.Windows.Forms.Button
     Friend WithEvents _button37 As System.Windows.Forms.Button
-    Friend WithEvents _labelBox45 As System.Windows.Forms.TextBox
-    Friend WithEvents _labelBox46 As System.Windows.Forms.TextBox
     Friend WithEvents _button19 As System.Windows.Forms.Button
-    Friend WithEvents _labelBox47 As System.Windows.Forms.TextBox
-    Friend WithEvents _labelBox48 As System.Windows.Forms.TextBox
     Friend WithEvents _button2 As System.Windows.Forms.Button
-    Friend WithEvents _labelBox49 As System.Windows.Forms.TextBox
     Friend WithEvents _button20 As System.Windows.Forms.Button
     Friend WithEvents _labelBox17 As System.Windows.Forms.TextBox
-    Friend WithEvents _labelBox50 As System.Windows.Forms.TextBox
     Friend WithEvents _button40 As System.Windows.Forms.Button
     Friend WithEvents _labelBox7 As System.Windows.Forms.TextBox
     Friend WithEvents _button1 As System.Windows.Forms.Button
-    Friend WithEvents _contentPanel As System.Windows.Forms.Panel
     Friend WithEvents _labelBox8 As System.Windows.Forms.TextBox
     Friend WithEvents _button8 As System.Windows.Forms.Button
     Friend WithEvents _labelBox9 As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox10 As System.Windows.Forms.TextBox
-    Friend WithEvents _labelBox51 As System.Windows.Forms.TextBox
     Friend WithEvents _button43 As System.Windows.Forms.Button
-    Friend WithEvents _labelBox52 As System.Windows.Forms.TextBox
-    Friend WithEvents _labelBox53 As System.Windows.Forms.TextBox
-    Friend WithEvents _labelBox54 As System.Windows.Forms.TextBox
     Friend WithEvents _button36 As System.Windows.Forms.Button
     Friend WithEvents _labelBox16 As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox11 As System.Windows.Forms.TextBox
     Friend WithEvents _button6 As System.Windows.Forms.Button
     Friend WithEvents _labelBox12 As System.Windows.Forms.TextBox
-    Friend WithEvents _labelBox55 As System.Windows.Forms.TextBox
-    Friend WithEvents _labelBox56 As System.Windows.Forms.TextBox
     Friend WithEvents _button21 As System.Windows.Forms.Button
-    Friend WithEvents _labelBox57 As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox58 As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox59 As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox60 As System.Windows.Forms.TextBox

@@ -4,7 +4,6 @@ Namespace App.Grids
 Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function GetInputState Lib "user32" Alias "GetInputState" () As Int32
     ''' <summary>
     ''' Runs once per form instance: styles three grids, fills four tables over one connection, then
     ''' binds controls. A second run would fail, because adding a binding to a Text property that is

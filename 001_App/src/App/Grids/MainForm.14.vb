@@ -8,7 +8,6 @@ Partial Public NotInheritable Class MainForm
     ''' GetInputState is nonzero when keyboard or mouse-button messages wait in this thread's queue,
     ''' so the loop can skip pumping messages on records where no input is pending.
     ''' </summary>
-    Private Declare Function GetInputState Lib "user32" () As Integer
     Private Sub ApplyReplacements()
         ' The pass must start at the first record, because the loop advances a fixed number of
         ' times from wherever the current row is.

@@ -4,7 +4,6 @@ Namespace App.Grids
 Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function GetInputState Lib "user32" Alias "GetInputState" () As Integer
 
     Private Sub HandleExportClick(ByVal sender As Object, ByVal e As EventArgs)
         If AppState.UserGroup = "Collections" Then

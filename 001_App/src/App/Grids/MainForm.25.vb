@@ -9,7 +9,6 @@ Namespace App.Grids
         ''' user32 GetInputState returns nonzero when mouse or keyboard input is waiting in the
         ''' thread's queue, so DoEvents is only paid for when there is input to handle.
         ''' </summary>
-        Private Declare Function GetInputState Lib "user32" () As Integer
 
         ''' <summary>
         ''' Two passes over the same records. The first only checks values and can exit on a message

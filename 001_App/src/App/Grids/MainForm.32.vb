@@ -3,7 +3,7 @@ Imports C1.Win.C1FlexGrid
 Imports System.Drawing.Printing
 Imports System.Text
 Imports System.Data.Odbc
-Imports Interop = Microsoft.Office.Interop
+Imports OfficeInterop = Microsoft.Office.Interop
 Imports App.Lookup
 Imports App.Forms2
 Imports Messages
@@ -11,7 +11,6 @@ Namespace App.Grids
 Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function GetInputState Lib "user32" Alias "GetInputState" () As Integer
     Private Sub ShowSelectedRow(ByVal sender As Object, ByVal e As System.EventArgs)
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)

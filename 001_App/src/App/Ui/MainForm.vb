@@ -26,7 +26,6 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _dateTimePicker4 As System.Windows.Forms.DateTimePicker
     Friend WithEvents _label21 As System.Windows.Forms.Label
     Friend WithEvents _groupBox9 As System.Windows.Forms.GroupBox
-    Friend WithEvents _label11 As System.Windows.Forms.Label
     Friend WithEvents _radioButton3 As System.Windows.Forms.RadioButton
     Friend WithEvents _radioButton4 As System.Windows.Forms.RadioButton
     Friend WithEvents _dateTimePicker1 As System.Windows.Forms.DateTimePicker
@@ -39,36 +38,23 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _checkAmountBox As System.Windows.Forms.TextBox
     Friend WithEvents _creditCardAmountBox As System.Windows.Forms.TextBox
     Friend WithEvents _tabPage3 As System.Windows.Forms.TabPage
-    Friend WithEvents _otherAmountBox As System.Windows.Forms.TextBox
     Friend WithEvents _groupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents _button9 As System.Windows.Forms.Button
-    Friend WithEvents _checkNameBox As System.Windows.Forms.TextBox
-    Friend WithEvents _cardNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _label25 As System.Windows.Forms.Label
-    Friend WithEvents _otherNameBox As System.Windows.Forms.TextBox
-    Friend WithEvents _label10 As System.Windows.Forms.Label
-    Friend WithEvents _cardExpirationYearBox As System.Windows.Forms.TextBox
-    Friend WithEvents _cardExpirationMonthBox As System.Windows.Forms.TextBox
     Friend WithEvents _label26 As System.Windows.Forms.Label
     Friend WithEvents _label3 As System.Windows.Forms.Label
-    Friend WithEvents _cardZipCodeBox As System.Windows.Forms.TextBox
-    Friend WithEvents _threeDigitNumberBox As System.Windows.Forms.TextBox
     Friend WithEvents _label4 As System.Windows.Forms.Label
     Friend WithEvents _radioButton5 As System.Windows.Forms.RadioButton
     Friend WithEvents _label27 As System.Windows.Forms.Label
     Friend WithEvents _label28 As System.Windows.Forms.Label
     Friend WithEvents _label5 As System.Windows.Forms.Label
-    Friend WithEvents _label6 As System.Windows.Forms.Label
     Friend WithEvents _label29 As System.Windows.Forms.Label
-    Friend WithEvents _label7 As System.Windows.Forms.Label
     Friend WithEvents _radioButton7 As System.Windows.Forms.RadioButton
     Friend WithEvents _radioButton6 As System.Windows.Forms.RadioButton
     Friend WithEvents _radioButton8 As System.Windows.Forms.RadioButton
     Friend WithEvents _label30 As System.Windows.Forms.Label
-    Friend WithEvents _imageButton1 As VbPowerPack.ImageButton
     Friend WithEvents _radioButton9 As System.Windows.Forms.RadioButton
     Friend WithEvents _label31 As System.Windows.Forms.Label
-    Friend WithEvents _imageButton2 As VbPowerPack.ImageButton
     Friend WithEvents _radioButton10 As System.Windows.Forms.RadioButton
     Friend WithEvents _radioButton11 As System.Windows.Forms.RadioButton
     Friend WithEvents _comboBox2 As System.Windows.Forms.ComboBox
@@ -76,41 +62,25 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _radioButton13 As System.Windows.Forms.RadioButton
     Friend WithEvents _checkNumberBox As System.Windows.Forms.TextBox
     Friend WithEvents _radioButton14 As System.Windows.Forms.RadioButton
-    Friend WithEvents _cardTypeBox As System.Windows.Forms.TextBox
     Friend WithEvents _radioButton15 As System.Windows.Forms.RadioButton
     Friend WithEvents _radioButton16 As System.Windows.Forms.RadioButton
     Friend WithEvents _paymentCodeBox As System.Windows.Forms.TextBox
-    Friend WithEvents _payorNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _paymentMethodBox As System.Windows.Forms.TextBox
-    Friend WithEvents _bankNameBox As System.Windows.Forms.TextBox
-    Friend WithEvents _bankAddressBox As System.Windows.Forms.TextBox
     Friend WithEvents _label38 As System.Windows.Forms.Label
-    Friend WithEvents _bankCityBox As System.Windows.Forms.TextBox
-    Friend WithEvents _bankStateBox As System.Windows.Forms.TextBox
     Friend WithEvents _label39 As System.Windows.Forms.Label
     Friend WithEvents _button8 As System.Windows.Forms.Button
-    Friend WithEvents _bankZipBox As System.Windows.Forms.TextBox
-    Friend WithEvents _bankPhoneBox As System.Windows.Forms.TextBox
     Friend WithEvents _label40 As System.Windows.Forms.Label
-    Friend WithEvents _checkAddressBox As System.Windows.Forms.TextBox
-    Friend WithEvents _checkCityBox As System.Windows.Forms.TextBox
-    Friend WithEvents _checkStateBox As System.Windows.Forms.TextBox
-    Friend WithEvents _checkZipBox As System.Windows.Forms.TextBox
     Friend WithEvents _checkRoutingNumberBox As System.Windows.Forms.TextBox
     Friend WithEvents _radioButton21 As System.Windows.Forms.RadioButton
     Friend WithEvents _checkAccountNumberBox As System.Windows.Forms.TextBox
     Friend WithEvents _textBox7 As System.Windows.Forms.TextBox
     Friend WithEvents _label41 As System.Windows.Forms.Label
-    Friend WithEvents _cardNumberBox As System.Windows.Forms.TextBox
     Friend WithEvents _groupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents _cardAddressBox As System.Windows.Forms.TextBox
     Friend WithEvents _textBox16 As System.Windows.Forms.TextBox
     Friend WithEvents _button3 As System.Windows.Forms.Button
-    Friend WithEvents _paymentAmountPositiveBox As System.Windows.Forms.TextBox
     Friend WithEvents _label1 As System.Windows.Forms.Label
     Friend WithEvents _label42 As System.Windows.Forms.Label
     Friend WithEvents _label8 As System.Windows.Forms.Label
-    Friend WithEvents _panel1 As System.Windows.Forms.Panel
     Friend WithEvents _groupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents _radioButton1 As System.Windows.Forms.RadioButton
     Friend WithEvents _radioButton2 As System.Windows.Forms.RadioButton
