@@ -13,7 +13,7 @@ Partial Public NotInheritable Class MainForm2
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(MainForm2))
         Me.BlendPanel1 = New VbPowerPack.BlendPanel
         Me.Panel51 = New System.Windows.Forms.Panel
-        Me.Txt1User2 = New System.Windows.Forms.TextBox
+        Me.KeyTextBox = New System.Windows.Forms.TextBox
         Me.btn1Browse2 = New System.Windows.Forms.Button
         Me.EditorTextBox34 = New System.Windows.Forms.TextBox
         Me.btn1Pwd2 = New System.Windows.Forms.Button
@@ -23,51 +23,51 @@ Partial Public NotInheritable Class MainForm2
         Me.Btn1sName2 = New System.Windows.Forms.Button
         Me.LabelBox57 = New System.Windows.Forms.TextBox
         Me.Btn1Initial2 = New System.Windows.Forms.Button
-        Me.txt1Firstname2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox23 = New System.Windows.Forms.TextBox
         Me.Btn1fName2 = New System.Windows.Forms.Button
-        Me.txt1Street2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox22 = New System.Windows.Forms.TextBox
         Me.Btn1Street2 = New System.Windows.Forms.Button
-        Me.txt1Address2_2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox21 = New System.Windows.Forms.TextBox
         Me.Btn1Address2_2 = New System.Windows.Forms.Button
-        Me.txt1Address2_1 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox20 = New System.Windows.Forms.TextBox
         Me.Btn1Address2_1 = New System.Windows.Forms.Button
-        Me.txt1City2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox19 = New System.Windows.Forms.TextBox
         Me.Btn1City2 = New System.Windows.Forms.Button
-        Me.Txt1St2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox18 = New System.Windows.Forms.TextBox
         Me.Btn1St2 = New System.Windows.Forms.Button
-        Me.txt1Zip2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox17 = New System.Windows.Forms.TextBox
         Me.Btn1zip2 = New System.Windows.Forms.Button
-        Me.txt1Tel2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox16 = New System.Windows.Forms.TextBox
         Me.btn1Tel2 = New System.Windows.Forms.Button
-        Me.txt123CompanyName = New System.Windows.Forms.TextBox
+        Me.FieldTextBox15 = New System.Windows.Forms.TextBox
         Me.btn123CompanyName = New System.Windows.Forms.Button
-        Me.txt123Acccount2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox14 = New System.Windows.Forms.TextBox
         Me.Btn123Account2 = New System.Windows.Forms.Button
-        Me.txtRightRow6 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox13 = New System.Windows.Forms.TextBox
         Me.btnRightRow5 = New System.Windows.Forms.Button
-        Me.txtRightRow5 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox12 = New System.Windows.Forms.TextBox
         Me.btnRightRow4 = New System.Windows.Forms.Button
-        Me.txtRightRow4 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox11 = New System.Windows.Forms.TextBox
         Me.btnRightRow3 = New System.Windows.Forms.Button
-        Me.txt123User2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox10 = New System.Windows.Forms.TextBox
         Me.btn123User2 = New System.Windows.Forms.Button
-        Me.txtRightRow2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox09 = New System.Windows.Forms.TextBox
         Me.btnRightRow1 = New System.Windows.Forms.Button
-        Me.txt123Pwd2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox08 = New System.Windows.Forms.TextBox
         Me.ActionButton10 = New System.Windows.Forms.Button
-        Me.txt123Fee2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox07 = New System.Windows.Forms.TextBox
         Me.ActionButton11 = New System.Windows.Forms.Button
-        Me.txt123Surname2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox06 = New System.Windows.Forms.TextBox
         Me.ActionButton12 = New System.Windows.Forms.Button
-        Me.txt123Initial2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox05 = New System.Windows.Forms.TextBox
         Me.ActionButton13 = New System.Windows.Forms.Button
-        Me.txt123Firstname2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox04 = New System.Windows.Forms.TextBox
         Me.ActionButton14 = New System.Windows.Forms.Button
-        Me.txt123Street2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox03 = New System.Windows.Forms.TextBox
         Me.ActionButton15 = New System.Windows.Forms.Button
-        Me.txt123Address2_2 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox02 = New System.Windows.Forms.TextBox
         Me.ActionButton16 = New System.Windows.Forms.Button
-        Me.txt123Address2_1 = New System.Windows.Forms.TextBox
+        Me.FieldTextBox01 = New System.Windows.Forms.TextBox
         Me.ActionButton17 = New System.Windows.Forms.Button
         Me.InputTextBox08 = New System.Windows.Forms.TextBox
         Me.ActionButton18 = New System.Windows.Forms.Button
@@ -142,7 +142,7 @@ Partial Public NotInheritable Class MainForm2
         '
         Me.BlendPanel1.Blend = New VbPowerPack.BlendFill(VbPowerPack.BlendStyle.RightDiagonal, System.Drawing.Color.SteelBlue, System.Drawing.SystemColors.Window)
         Me.BlendPanel1.Controls.Add(Me.Panel51)
-        Me.BlendPanel1.Controls.Add(Me.Txt1User2)
+        Me.BlendPanel1.Controls.Add(Me.KeyTextBox)
         Me.BlendPanel1.Controls.Add(Me.btn1Browse2)
         Me.BlendPanel1.Controls.Add(Me.EditorTextBox34)
         Me.BlendPanel1.Controls.Add(Me.btn1Pwd2)
@@ -152,51 +152,51 @@ Partial Public NotInheritable Class MainForm2
         Me.BlendPanel1.Controls.Add(Me.Btn1sName2)
         Me.BlendPanel1.Controls.Add(Me.LabelBox57)
         Me.BlendPanel1.Controls.Add(Me.Btn1Initial2)
-        Me.BlendPanel1.Controls.Add(Me.txt1Firstname2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox23)
         Me.BlendPanel1.Controls.Add(Me.Btn1fName2)
-        Me.BlendPanel1.Controls.Add(Me.txt1Street2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox22)
         Me.BlendPanel1.Controls.Add(Me.Btn1Street2)
-        Me.BlendPanel1.Controls.Add(Me.txt1Address2_2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox21)
         Me.BlendPanel1.Controls.Add(Me.Btn1Address2_2)
-        Me.BlendPanel1.Controls.Add(Me.txt1Address2_1)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox20)
         Me.BlendPanel1.Controls.Add(Me.Btn1Address2_1)
-        Me.BlendPanel1.Controls.Add(Me.txt1City2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox19)
         Me.BlendPanel1.Controls.Add(Me.Btn1City2)
-        Me.BlendPanel1.Controls.Add(Me.Txt1St2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox18)
         Me.BlendPanel1.Controls.Add(Me.Btn1St2)
-        Me.BlendPanel1.Controls.Add(Me.txt1Zip2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox17)
         Me.BlendPanel1.Controls.Add(Me.Btn1zip2)
-        Me.BlendPanel1.Controls.Add(Me.txt1Tel2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox16)
         Me.BlendPanel1.Controls.Add(Me.btn1Tel2)
-        Me.BlendPanel1.Controls.Add(Me.txt123CompanyName)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox15)
         Me.BlendPanel1.Controls.Add(Me.btn123CompanyName)
-        Me.BlendPanel1.Controls.Add(Me.txt123Acccount2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox14)
         Me.BlendPanel1.Controls.Add(Me.Btn123Account2)
-        Me.BlendPanel1.Controls.Add(Me.txtRightRow6)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox13)
         Me.BlendPanel1.Controls.Add(Me.btnRightRow5)
-        Me.BlendPanel1.Controls.Add(Me.txtRightRow5)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox12)
         Me.BlendPanel1.Controls.Add(Me.btnRightRow4)
-        Me.BlendPanel1.Controls.Add(Me.txtRightRow4)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox11)
         Me.BlendPanel1.Controls.Add(Me.btnRightRow3)
-        Me.BlendPanel1.Controls.Add(Me.txt123User2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox10)
         Me.BlendPanel1.Controls.Add(Me.btn123User2)
-        Me.BlendPanel1.Controls.Add(Me.txtRightRow2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox09)
         Me.BlendPanel1.Controls.Add(Me.btnRightRow1)
-        Me.BlendPanel1.Controls.Add(Me.txt123Pwd2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox08)
         Me.BlendPanel1.Controls.Add(Me.ActionButton10)
-        Me.BlendPanel1.Controls.Add(Me.txt123Fee2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox07)
         Me.BlendPanel1.Controls.Add(Me.ActionButton11)
-        Me.BlendPanel1.Controls.Add(Me.txt123Surname2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox06)
         Me.BlendPanel1.Controls.Add(Me.ActionButton12)
-        Me.BlendPanel1.Controls.Add(Me.txt123Initial2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox05)
         Me.BlendPanel1.Controls.Add(Me.ActionButton13)
-        Me.BlendPanel1.Controls.Add(Me.txt123Firstname2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox04)
         Me.BlendPanel1.Controls.Add(Me.ActionButton14)
-        Me.BlendPanel1.Controls.Add(Me.txt123Street2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox03)
         Me.BlendPanel1.Controls.Add(Me.ActionButton15)
-        Me.BlendPanel1.Controls.Add(Me.txt123Address2_2)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox02)
         Me.BlendPanel1.Controls.Add(Me.ActionButton16)
-        Me.BlendPanel1.Controls.Add(Me.txt123Address2_1)
+        Me.BlendPanel1.Controls.Add(Me.FieldTextBox01)
         Me.BlendPanel1.Controls.Add(Me.ActionButton17)
         Me.BlendPanel1.Controls.Add(Me.InputTextBox08)
         Me.BlendPanel1.Controls.Add(Me.ActionButton18)
@@ -277,13 +277,13 @@ Partial Public NotInheritable Class MainForm2
         Me.Panel51.Size = New System.Drawing.Size(80, 48)
         Me.Panel51.TabIndex = 157
         '
-        'Txt1User2
+        'KeyTextBox
         '
-        Me.Txt1User2.Location = New System.Drawing.Point(40, 672)
-        Me.Txt1User2.Name = StringTable.GetString(393197436)
-        Me.Txt1User2.Size = New System.Drawing.Size(40, 20)
-        Me.Txt1User2.TabIndex = 156
-        Me.Txt1User2.Text = LookupTables7.GetString(393197369)
+        Me.KeyTextBox.Location = New System.Drawing.Point(40, 672)
+        Me.KeyTextBox.Name = StringTable.GetString(393197436)
+        Me.KeyTextBox.Size = New System.Drawing.Size(40, 20)
+        Me.KeyTextBox.TabIndex = 156
+        Me.KeyTextBox.Text = LookupTables7.GetString(393197369)
         '
         'btn1Browse2
         '
@@ -389,16 +389,16 @@ Partial Public NotInheritable Class MainForm2
         Me.Btn1Initial2.TabIndex = 147
         Me.Btn1Initial2.Text = StringTables.GetString(1577519292)
         '
-        'txt1Firstname2
+        'FieldTextBox23
         '
-        Me.txt1Firstname2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt1Firstname2.Font = New System.Drawing.Font(LookupTables4.GetString(393197433), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt1Firstname2.Location = New System.Drawing.Point(576, 496)
-        Me.txt1Firstname2.Name = StringTable.GetString(393195926)
-        Me.txt1Firstname2.ReadOnly = True
-        Me.txt1Firstname2.Size = New System.Drawing.Size(184, 22)
-        Me.txt1Firstname2.TabIndex = 146
-        Me.txt1Firstname2.Text = StringTable.GetString(393197363)
+        Me.FieldTextBox23.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox23.Font = New System.Drawing.Font(LookupTables4.GetString(393197433), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox23.Location = New System.Drawing.Point(576, 496)
+        Me.FieldTextBox23.Name = StringTable.GetString(393195926)
+        Me.FieldTextBox23.ReadOnly = True
+        Me.FieldTextBox23.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox23.TabIndex = 146
+        Me.FieldTextBox23.Text = StringTable.GetString(393197363)
         '
         'Btn1fName2
         '
@@ -412,16 +412,16 @@ Partial Public NotInheritable Class MainForm2
         Me.Btn1fName2.TabIndex = 145
         Me.Btn1fName2.Text = LookupTables5.GetString(393195594)
         '
-        'txt1Street2
+        'FieldTextBox22
         '
-        Me.txt1Street2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt1Street2.Font = New System.Drawing.Font(LookupTables2.GetString(393197321), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt1Street2.Location = New System.Drawing.Point(576, 464)
-        Me.txt1Street2.Name = LookupTables6.GetString(393196388)
-        Me.txt1Street2.ReadOnly = True
-        Me.txt1Street2.Size = New System.Drawing.Size(184, 22)
-        Me.txt1Street2.TabIndex = 144
-        Me.txt1Street2.Text = LookupTables6.GetString(393197354)
+        Me.FieldTextBox22.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox22.Font = New System.Drawing.Font(LookupTables2.GetString(393197321), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox22.Location = New System.Drawing.Point(576, 464)
+        Me.FieldTextBox22.Name = LookupTables6.GetString(393196388)
+        Me.FieldTextBox22.ReadOnly = True
+        Me.FieldTextBox22.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox22.TabIndex = 144
+        Me.FieldTextBox22.Text = LookupTables6.GetString(393197354)
         '
         'Btn1Street2
         '
@@ -435,16 +435,16 @@ Partial Public NotInheritable Class MainForm2
         Me.Btn1Street2.TabIndex = 143
         Me.Btn1Street2.Text = LookupTables.GetString(393195611)
         '
-        'txt1Address2_2
+        'FieldTextBox21
         '
-        Me.txt1Address2_2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt1Address2_2.Font = New System.Drawing.Font(Lexicon.GetString(393197434), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt1Address2_2.Location = New System.Drawing.Point(576, 432)
-        Me.txt1Address2_2.Name = StringTables.GetString(1577519701)
-        Me.txt1Address2_2.ReadOnly = True
-        Me.txt1Address2_2.Size = New System.Drawing.Size(184, 22)
-        Me.txt1Address2_2.TabIndex = 142
-        Me.txt1Address2_2.Text = StringTables.GetString(1577521140)
+        Me.FieldTextBox21.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox21.Font = New System.Drawing.Font(Lexicon.GetString(393197434), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox21.Location = New System.Drawing.Point(576, 432)
+        Me.FieldTextBox21.Name = StringTables.GetString(1577519701)
+        Me.FieldTextBox21.ReadOnly = True
+        Me.FieldTextBox21.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox21.TabIndex = 142
+        Me.FieldTextBox21.Text = StringTables.GetString(1577521140)
         '
         'Btn1Address2_2
         '
@@ -458,16 +458,16 @@ Partial Public NotInheritable Class MainForm2
         Me.Btn1Address2_2.TabIndex = 141
         Me.Btn1Address2_2.Text = LookupTables7.GetString(393195637)
         '
-        'txt1Address2_1
+        'FieldTextBox20
         '
-        Me.txt1Address2_1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt1Address2_1.Font = New System.Drawing.Font(LookupTables3.GetString(393197346), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt1Address2_1.Location = New System.Drawing.Point(576, 400)
-        Me.txt1Address2_1.Name = LookupTables5.GetString(393196443)
-        Me.txt1Address2_1.ReadOnly = True
-        Me.txt1Address2_1.Size = New System.Drawing.Size(184, 22)
-        Me.txt1Address2_1.TabIndex = 140
-        Me.txt1Address2_1.Text = LookupTables5.GetString(393197341)
+        Me.FieldTextBox20.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox20.Font = New System.Drawing.Font(LookupTables3.GetString(393197346), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox20.Location = New System.Drawing.Point(576, 400)
+        Me.FieldTextBox20.Name = LookupTables5.GetString(393196443)
+        Me.FieldTextBox20.ReadOnly = True
+        Me.FieldTextBox20.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox20.TabIndex = 140
+        Me.FieldTextBox20.Text = LookupTables5.GetString(393197341)
         '
         'Btn1Address2_1
         '
@@ -481,16 +481,16 @@ Partial Public NotInheritable Class MainForm2
         Me.Btn1Address2_1.TabIndex = 139
         Me.Btn1Address2_1.Text = LookupTables4.GetString(393195676)
         '
-        'txt1City2
+        'FieldTextBox19
         '
-        Me.txt1City2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt1City2.Font = New System.Drawing.Font(StringTable.GetString(393197356), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt1City2.Location = New System.Drawing.Point(576, 368)
-        Me.txt1City2.Name = LookupTables.GetString(393195610)
-        Me.txt1City2.ReadOnly = True
-        Me.txt1City2.Size = New System.Drawing.Size(184, 22)
-        Me.txt1City2.TabIndex = 138
-        Me.txt1City2.Text = LookupTables.GetString(393197369)
+        Me.FieldTextBox19.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox19.Font = New System.Drawing.Font(StringTable.GetString(393197356), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox19.Location = New System.Drawing.Point(576, 368)
+        Me.FieldTextBox19.Name = LookupTables.GetString(393195610)
+        Me.FieldTextBox19.ReadOnly = True
+        Me.FieldTextBox19.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox19.TabIndex = 138
+        Me.FieldTextBox19.Text = LookupTables.GetString(393197369)
         '
         'Btn1City2
         '
@@ -504,16 +504,16 @@ Partial Public NotInheritable Class MainForm2
         Me.Btn1City2.TabIndex = 137
         Me.Btn1City2.Text = LookupTables2.GetString(393195585)
         '
-        'Txt1St2
+        'FieldTextBox18
         '
-        Me.Txt1St2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Txt1St2.Font = New System.Drawing.Font(LookupTables6.GetString(393197486), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Txt1St2.Location = New System.Drawing.Point(576, 336)
-        Me.Txt1St2.Name = LookupTables7.GetString(393196383)
-        Me.Txt1St2.ReadOnly = True
-        Me.Txt1St2.Size = New System.Drawing.Size(184, 22)
-        Me.Txt1St2.TabIndex = 136
-        Me.Txt1St2.Text = LookupTables7.GetString(393197369)
+        Me.FieldTextBox18.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox18.Font = New System.Drawing.Font(LookupTables6.GetString(393197486), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox18.Location = New System.Drawing.Point(576, 336)
+        Me.FieldTextBox18.Name = LookupTables7.GetString(393196383)
+        Me.FieldTextBox18.ReadOnly = True
+        Me.FieldTextBox18.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox18.TabIndex = 136
+        Me.FieldTextBox18.Text = LookupTables7.GetString(393197369)
         '
         'Btn1St2
         '
@@ -527,16 +527,16 @@ Partial Public NotInheritable Class MainForm2
         Me.Btn1St2.TabIndex = 135
         Me.Btn1St2.Text = Lexicon.GetString(393195611)
         '
-        'txt1Zip2
+        'FieldTextBox17
         '
-        Me.txt1Zip2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt1Zip2.Font = New System.Drawing.Font(StringTables.GetString(1577521021), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt1Zip2.Location = New System.Drawing.Point(576, 304)
-        Me.txt1Zip2.Name = LookupTables4.GetString(393196495)
-        Me.txt1Zip2.ReadOnly = True
-        Me.txt1Zip2.Size = New System.Drawing.Size(184, 22)
-        Me.txt1Zip2.TabIndex = 134
-        Me.txt1Zip2.Text = LookupTables4.GetString(393197363)
+        Me.FieldTextBox17.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox17.Font = New System.Drawing.Font(StringTables.GetString(1577521021), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox17.Location = New System.Drawing.Point(576, 304)
+        Me.FieldTextBox17.Name = LookupTables4.GetString(393196495)
+        Me.FieldTextBox17.ReadOnly = True
+        Me.FieldTextBox17.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox17.TabIndex = 134
+        Me.FieldTextBox17.Text = LookupTables4.GetString(393197363)
         '
         'Btn1zip2
         '
@@ -550,16 +550,16 @@ Partial Public NotInheritable Class MainForm2
         Me.Btn1zip2.TabIndex = 133
         Me.Btn1zip2.Text = LookupTables3.GetString(393195594)
         '
-        'txt1Tel2
+        'FieldTextBox16
         '
-        Me.txt1Tel2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt1Tel2.Font = New System.Drawing.Font(LookupTables5.GetString(393197497), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt1Tel2.Location = New System.Drawing.Point(576, 272)
-        Me.txt1Tel2.Name = LookupTables2.GetString(393195584)
-        Me.txt1Tel2.ReadOnly = True
-        Me.txt1Tel2.Size = New System.Drawing.Size(184, 22)
-        Me.txt1Tel2.TabIndex = 132
-        Me.txt1Tel2.Text = LookupTables2.GetString(393197357)
+        Me.FieldTextBox16.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox16.Font = New System.Drawing.Font(LookupTables5.GetString(393197497), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox16.Location = New System.Drawing.Point(576, 272)
+        Me.FieldTextBox16.Name = LookupTables2.GetString(393195584)
+        Me.FieldTextBox16.ReadOnly = True
+        Me.FieldTextBox16.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox16.TabIndex = 132
+        Me.FieldTextBox16.Text = LookupTables2.GetString(393197357)
         '
         'btn1Tel2
         '
@@ -573,16 +573,16 @@ Partial Public NotInheritable Class MainForm2
         Me.btn1Tel2.TabIndex = 131
         Me.btn1Tel2.Text = StringTable.GetString(393195530)
         '
-        'txt123CompanyName
+        'FieldTextBox15
         '
-        Me.txt123CompanyName.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt123CompanyName.Font = New System.Drawing.Font(LookupTables.GetString(393197437), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt123CompanyName.Location = New System.Drawing.Point(576, 240)
-        Me.txt123CompanyName.Name = Lexicon.GetString(393195608)
-        Me.txt123CompanyName.ReadOnly = True
-        Me.txt123CompanyName.Size = New System.Drawing.Size(184, 22)
-        Me.txt123CompanyName.TabIndex = 130
-        Me.txt123CompanyName.Text = Lexicon.GetString(393197374)
+        Me.FieldTextBox15.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox15.Font = New System.Drawing.Font(LookupTables.GetString(393197437), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox15.Location = New System.Drawing.Point(576, 240)
+        Me.FieldTextBox15.Name = Lexicon.GetString(393195608)
+        Me.FieldTextBox15.ReadOnly = True
+        Me.FieldTextBox15.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox15.TabIndex = 130
+        Me.FieldTextBox15.Text = Lexicon.GetString(393197374)
         '
         'btn123CompanyName
         '
@@ -596,16 +596,16 @@ Partial Public NotInheritable Class MainForm2
         Me.btn123CompanyName.TabIndex = 129
         Me.btn123CompanyName.Text = LookupTables6.GetString(393195611)
         '
-        'txt123Acccount2
+        'FieldTextBox14
         '
-        Me.txt123Acccount2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt123Acccount2.Font = New System.Drawing.Font(LookupTables7.GetString(393197395), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt123Acccount2.Location = New System.Drawing.Point(576, 208)
-        Me.txt123Acccount2.Name = LookupTables3.GetString(393195599)
-        Me.txt123Acccount2.ReadOnly = True
-        Me.txt123Acccount2.Size = New System.Drawing.Size(184, 22)
-        Me.txt123Acccount2.TabIndex = 128
-        Me.txt123Acccount2.Text = LookupTables3.GetString(393197369)
+        Me.FieldTextBox14.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox14.Font = New System.Drawing.Font(LookupTables7.GetString(393197395), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox14.Location = New System.Drawing.Point(576, 208)
+        Me.FieldTextBox14.Name = LookupTables3.GetString(393195599)
+        Me.FieldTextBox14.ReadOnly = True
+        Me.FieldTextBox14.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox14.TabIndex = 128
+        Me.FieldTextBox14.Text = LookupTables3.GetString(393197369)
         '
         'Btn123Account2
         '
@@ -619,16 +619,16 @@ Partial Public NotInheritable Class MainForm2
         Me.Btn123Account2.TabIndex = 127
         Me.Btn123Account2.Text = LookupTables5.GetString(393195594)
         '
-        'txtRightRow6
+        'FieldTextBox13
         '
-        Me.txtRightRow6.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtRightRow6.Font = New System.Drawing.Font(LookupTables2.GetString(393197321), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtRightRow6.Location = New System.Drawing.Point(576, 176)
-        Me.txtRightRow6.Name = LookupTables6.GetString(393195608)
-        Me.txtRightRow6.ReadOnly = True
-        Me.txtRightRow6.Size = New System.Drawing.Size(184, 22)
-        Me.txtRightRow6.TabIndex = 126
-        Me.txtRightRow6.Text = StringTables.GetString(1577521140)
+        Me.FieldTextBox13.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox13.Font = New System.Drawing.Font(LookupTables2.GetString(393197321), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox13.Location = New System.Drawing.Point(576, 176)
+        Me.FieldTextBox13.Name = LookupTables6.GetString(393195608)
+        Me.FieldTextBox13.ReadOnly = True
+        Me.FieldTextBox13.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox13.TabIndex = 126
+        Me.FieldTextBox13.Text = StringTables.GetString(1577521140)
         '
         'btnRightRow5
         '
@@ -642,16 +642,16 @@ Partial Public NotInheritable Class MainForm2
         Me.btnRightRow5.TabIndex = 125
         Me.btnRightRow5.Text = LookupTables4.GetString(393195676)
         '
-        'txtRightRow5
+        'FieldTextBox12
         '
-        Me.txtRightRow5.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtRightRow5.Font = New System.Drawing.Font(StringTable.GetString(393197356), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtRightRow5.Location = New System.Drawing.Point(576, 144)
-        Me.txtRightRow5.Name = LookupTables.GetString(393195928)
-        Me.txtRightRow5.ReadOnly = True
-        Me.txtRightRow5.Size = New System.Drawing.Size(184, 22)
-        Me.txtRightRow5.TabIndex = 124
-        Me.txtRightRow5.Text = LookupTables7.GetString(393197369)
+        Me.FieldTextBox12.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox12.Font = New System.Drawing.Font(StringTable.GetString(393197356), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox12.Location = New System.Drawing.Point(576, 144)
+        Me.FieldTextBox12.Name = LookupTables.GetString(393195928)
+        Me.FieldTextBox12.ReadOnly = True
+        Me.FieldTextBox12.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox12.TabIndex = 124
+        Me.FieldTextBox12.Text = LookupTables7.GetString(393197369)
         '
         'btnRightRow4
         '
@@ -665,16 +665,16 @@ Partial Public NotInheritable Class MainForm2
         Me.btnRightRow4.TabIndex = 123
         Me.btnRightRow4.Text = StringTable.GetString(393195530)
         '
-        'txtRightRow4
+        'FieldTextBox11
         '
-        Me.txtRightRow4.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtRightRow4.Font = New System.Drawing.Font(LookupTables.GetString(393197437), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtRightRow4.Location = New System.Drawing.Point(576, 112)
-        Me.txtRightRow4.Name = LookupTables3.GetString(393195598)
-        Me.txtRightRow4.ReadOnly = True
-        Me.txtRightRow4.Size = New System.Drawing.Size(184, 22)
-        Me.txtRightRow4.TabIndex = 122
-        Me.txtRightRow4.Text = StringTable.GetString(393197363)
+        Me.FieldTextBox11.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox11.Font = New System.Drawing.Font(LookupTables.GetString(393197437), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox11.Location = New System.Drawing.Point(576, 112)
+        Me.FieldTextBox11.Name = LookupTables3.GetString(393195598)
+        Me.FieldTextBox11.ReadOnly = True
+        Me.FieldTextBox11.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox11.TabIndex = 122
+        Me.FieldTextBox11.Text = StringTable.GetString(393197363)
         '
         'btnRightRow3
         '
@@ -688,16 +688,16 @@ Partial Public NotInheritable Class MainForm2
         Me.btnRightRow3.TabIndex = 121
         Me.btnRightRow3.Text = LookupTables7.GetString(393195637)
         '
-        'txt123User2
+        'FieldTextBox10
         '
-        Me.txt123User2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt123User2.Font = New System.Drawing.Font(LookupTables3.GetString(393197346), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt123User2.Location = New System.Drawing.Point(576, 80)
-        Me.txt123User2.Name = LookupTables.GetString(393196180)
-        Me.txt123User2.ReadOnly = True
-        Me.txt123User2.Size = New System.Drawing.Size(184, 22)
-        Me.txt123User2.TabIndex = 120
-        Me.txt123User2.Text = LookupTables7.GetString(393197369)
+        Me.FieldTextBox10.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox10.Font = New System.Drawing.Font(LookupTables3.GetString(393197346), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox10.Location = New System.Drawing.Point(576, 80)
+        Me.FieldTextBox10.Name = LookupTables.GetString(393196180)
+        Me.FieldTextBox10.ReadOnly = True
+        Me.FieldTextBox10.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox10.TabIndex = 120
+        Me.FieldTextBox10.Text = LookupTables7.GetString(393197369)
         '
         'btn123User2
         '
@@ -711,16 +711,16 @@ Partial Public NotInheritable Class MainForm2
         Me.btn123User2.TabIndex = 119
         Me.btn123User2.Text = StringTable.GetString(393195530)
         '
-        'txtRightRow2
+        'FieldTextBox09
         '
-        Me.txtRightRow2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txtRightRow2.Font = New System.Drawing.Font(LookupTables.GetString(393197437), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txtRightRow2.Location = New System.Drawing.Point(576, 48)
-        Me.txtRightRow2.Name = LookupTables3.GetString(393195596)
-        Me.txtRightRow2.ReadOnly = True
-        Me.txtRightRow2.Size = New System.Drawing.Size(184, 22)
-        Me.txtRightRow2.TabIndex = 118
-        Me.txtRightRow2.Text = StringTable.GetString(393197363)
+        Me.FieldTextBox09.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox09.Font = New System.Drawing.Font(LookupTables.GetString(393197437), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox09.Location = New System.Drawing.Point(576, 48)
+        Me.FieldTextBox09.Name = LookupTables3.GetString(393195596)
+        Me.FieldTextBox09.ReadOnly = True
+        Me.FieldTextBox09.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox09.TabIndex = 118
+        Me.FieldTextBox09.Text = StringTable.GetString(393197363)
         '
         'btnRightRow1
         '
@@ -734,16 +734,16 @@ Partial Public NotInheritable Class MainForm2
         Me.btnRightRow1.TabIndex = 117
         Me.btnRightRow1.Text = LookupTables7.GetString(393195637)
         '
-        'txt123Pwd2
+        'FieldTextBox08
         '
-        Me.txt123Pwd2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt123Pwd2.Font = New System.Drawing.Font(LookupTables3.GetString(393197346), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt123Pwd2.Location = New System.Drawing.Point(576, 16)
-        Me.txt123Pwd2.Name = LookupTables.GetString(393195614)
-        Me.txt123Pwd2.ReadOnly = True
-        Me.txt123Pwd2.Size = New System.Drawing.Size(184, 22)
-        Me.txt123Pwd2.TabIndex = 116
-        Me.txt123Pwd2.Text = LookupTables7.GetString(393197369)
+        Me.FieldTextBox08.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox08.Font = New System.Drawing.Font(LookupTables3.GetString(393197346), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox08.Location = New System.Drawing.Point(576, 16)
+        Me.FieldTextBox08.Name = LookupTables.GetString(393195614)
+        Me.FieldTextBox08.ReadOnly = True
+        Me.FieldTextBox08.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox08.TabIndex = 116
+        Me.FieldTextBox08.Text = LookupTables7.GetString(393197369)
         '
         'ActionButton10
         '
@@ -757,16 +757,16 @@ Partial Public NotInheritable Class MainForm2
         Me.ActionButton10.TabIndex = 115
         Me.ActionButton10.Text = LookupTables3.GetString(393195594)
         '
-        'txt123Fee2
+        'FieldTextBox07
         '
-        Me.txt123Fee2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt123Fee2.Font = New System.Drawing.Font(LookupTables5.GetString(393197497), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt123Fee2.Location = New System.Drawing.Point(304, 624)
-        Me.txt123Fee2.Name = LookupTables2.GetString(393195590)
-        Me.txt123Fee2.ReadOnly = True
-        Me.txt123Fee2.Size = New System.Drawing.Size(184, 22)
-        Me.txt123Fee2.TabIndex = 114
-        Me.txt123Fee2.Text = Lexicon.GetString(393197374)
+        Me.FieldTextBox07.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox07.Font = New System.Drawing.Font(LookupTables5.GetString(393197497), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox07.Location = New System.Drawing.Point(304, 624)
+        Me.FieldTextBox07.Name = LookupTables2.GetString(393195590)
+        Me.FieldTextBox07.ReadOnly = True
+        Me.FieldTextBox07.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox07.TabIndex = 114
+        Me.FieldTextBox07.Text = Lexicon.GetString(393197374)
         '
         'ActionButton11
         '
@@ -780,16 +780,16 @@ Partial Public NotInheritable Class MainForm2
         Me.ActionButton11.TabIndex = 113
         Me.ActionButton11.Text = StringTables.GetString(1577519292)
         '
-        'txt123Surname2
+        'FieldTextBox06
         '
-        Me.txt123Surname2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt123Surname2.Font = New System.Drawing.Font(LookupTables4.GetString(393197433), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt123Surname2.Location = New System.Drawing.Point(304, 592)
-        Me.txt123Surname2.Name = StringTable.GetString(393195534)
-        Me.txt123Surname2.ReadOnly = True
-        Me.txt123Surname2.Size = New System.Drawing.Size(184, 22)
-        Me.txt123Surname2.TabIndex = 112
-        Me.txt123Surname2.Text = LookupTables6.GetString(393197354)
+        Me.FieldTextBox06.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox06.Font = New System.Drawing.Font(LookupTables4.GetString(393197433), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox06.Location = New System.Drawing.Point(304, 592)
+        Me.FieldTextBox06.Name = StringTable.GetString(393195534)
+        Me.FieldTextBox06.ReadOnly = True
+        Me.FieldTextBox06.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox06.TabIndex = 112
+        Me.FieldTextBox06.Text = LookupTables6.GetString(393197354)
         '
         'ActionButton12
         '
@@ -803,16 +803,16 @@ Partial Public NotInheritable Class MainForm2
         Me.ActionButton12.TabIndex = 111
         Me.ActionButton12.Text = LookupTables7.GetString(393195637)
         '
-        'txt123Initial2
+        'FieldTextBox05
         '
-        Me.txt123Initial2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt123Initial2.Font = New System.Drawing.Font(LookupTables3.GetString(393197346), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt123Initial2.Location = New System.Drawing.Point(304, 560)
-        Me.txt123Initial2.Name = LookupTables5.GetString(393196493)
-        Me.txt123Initial2.ReadOnly = True
-        Me.txt123Initial2.Size = New System.Drawing.Size(184, 22)
-        Me.txt123Initial2.TabIndex = 110
-        Me.txt123Initial2.Text = LookupTables.GetString(393197369)
+        Me.FieldTextBox05.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox05.Font = New System.Drawing.Font(LookupTables3.GetString(393197346), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox05.Location = New System.Drawing.Point(304, 560)
+        Me.FieldTextBox05.Name = LookupTables5.GetString(393196493)
+        Me.FieldTextBox05.ReadOnly = True
+        Me.FieldTextBox05.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox05.TabIndex = 110
+        Me.FieldTextBox05.Text = LookupTables.GetString(393197369)
         '
         'ActionButton13
         '
@@ -826,16 +826,16 @@ Partial Public NotInheritable Class MainForm2
         Me.ActionButton13.TabIndex = 109
         Me.ActionButton13.Text = Lexicon.GetString(393195611)
         '
-        'txt123Firstname2
+        'FieldTextBox04
         '
-        Me.txt123Firstname2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt123Firstname2.Font = New System.Drawing.Font(StringTables.GetString(1577521021), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt123Firstname2.Location = New System.Drawing.Point(304, 528)
-        Me.txt123Firstname2.Name = LookupTables4.GetString(393196257)
-        Me.txt123Firstname2.ReadOnly = True
-        Me.txt123Firstname2.Size = New System.Drawing.Size(184, 22)
-        Me.txt123Firstname2.TabIndex = 108
-        Me.txt123Firstname2.Text = LookupTables2.GetString(393197357)
+        Me.FieldTextBox04.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox04.Font = New System.Drawing.Font(StringTables.GetString(1577521021), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox04.Location = New System.Drawing.Point(304, 528)
+        Me.FieldTextBox04.Name = LookupTables4.GetString(393196257)
+        Me.FieldTextBox04.ReadOnly = True
+        Me.FieldTextBox04.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox04.TabIndex = 108
+        Me.FieldTextBox04.Text = LookupTables2.GetString(393197357)
         '
         'ActionButton14
         '
@@ -849,16 +849,16 @@ Partial Public NotInheritable Class MainForm2
         Me.ActionButton14.TabIndex = 107
         Me.ActionButton14.Text = LookupTables6.GetString(393195611)
         '
-        'txt123Street2
+        'FieldTextBox03
         '
-        Me.txt123Street2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt123Street2.Font = New System.Drawing.Font(LookupTables7.GetString(393197395), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt123Street2.Location = New System.Drawing.Point(304, 496)
-        Me.txt123Street2.Name = LookupTables3.GetString(393195585)
-        Me.txt123Street2.ReadOnly = True
-        Me.txt123Street2.Size = New System.Drawing.Size(184, 22)
-        Me.txt123Street2.TabIndex = 106
-        Me.txt123Street2.Text = StringTable.GetString(393197363)
+        Me.FieldTextBox03.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox03.Font = New System.Drawing.Font(LookupTables7.GetString(393197395), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox03.Location = New System.Drawing.Point(304, 496)
+        Me.FieldTextBox03.Name = LookupTables3.GetString(393195585)
+        Me.FieldTextBox03.ReadOnly = True
+        Me.FieldTextBox03.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox03.TabIndex = 106
+        Me.FieldTextBox03.Text = StringTable.GetString(393197363)
         '
         'ActionButton15
         '
@@ -872,16 +872,16 @@ Partial Public NotInheritable Class MainForm2
         Me.ActionButton15.TabIndex = 105
         Me.ActionButton15.Text = LookupTables.GetString(393195611)
         '
-        'txt123Address2_2
+        'FieldTextBox02
         '
-        Me.txt123Address2_2.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt123Address2_2.Font = New System.Drawing.Font(Lexicon.GetString(393197434), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt123Address2_2.Location = New System.Drawing.Point(304, 464)
-        Me.txt123Address2_2.Name = StringTables.GetString(1577519620)
-        Me.txt123Address2_2.ReadOnly = True
-        Me.txt123Address2_2.Size = New System.Drawing.Size(184, 22)
-        Me.txt123Address2_2.TabIndex = 104
-        Me.txt123Address2_2.Text = LookupTables5.GetString(393197341)
+        Me.FieldTextBox02.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox02.Font = New System.Drawing.Font(Lexicon.GetString(393197434), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox02.Location = New System.Drawing.Point(304, 464)
+        Me.FieldTextBox02.Name = StringTables.GetString(1577519620)
+        Me.FieldTextBox02.ReadOnly = True
+        Me.FieldTextBox02.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox02.TabIndex = 104
+        Me.FieldTextBox02.Text = LookupTables5.GetString(393197341)
         '
         'ActionButton16
         '
@@ -895,16 +895,16 @@ Partial Public NotInheritable Class MainForm2
         Me.ActionButton16.TabIndex = 103
         Me.ActionButton16.Text = LookupTables2.GetString(393195585)
         '
-        'txt123Address2_1
+        'FieldTextBox01
         '
-        Me.txt123Address2_1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.txt123Address2_1.Font = New System.Drawing.Font(LookupTables6.GetString(393197486), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.txt123Address2_1.Location = New System.Drawing.Point(304, 432)
-        Me.txt123Address2_1.Name = LookupTables7.GetString(393195625)
-        Me.txt123Address2_1.ReadOnly = True
-        Me.txt123Address2_1.Size = New System.Drawing.Size(184, 22)
-        Me.txt123Address2_1.TabIndex = 102
-        Me.txt123Address2_1.Text = LookupTables4.GetString(393197363)
+        Me.FieldTextBox01.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.FieldTextBox01.Font = New System.Drawing.Font(LookupTables6.GetString(393197486), 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.FieldTextBox01.Location = New System.Drawing.Point(304, 432)
+        Me.FieldTextBox01.Name = LookupTables7.GetString(393195625)
+        Me.FieldTextBox01.ReadOnly = True
+        Me.FieldTextBox01.Size = New System.Drawing.Size(184, 22)
+        Me.FieldTextBox01.TabIndex = 102
+        Me.FieldTextBox01.Text = LookupTables4.GetString(393197363)
         '
         'ActionButton17
         '

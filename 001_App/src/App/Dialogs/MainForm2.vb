@@ -7,7 +7,6 @@ Partial Public NotInheritable Class MainForm2
     ''' moves its handlers to the new instance. Setting a field to Nothing detaches them.
     ''' </summary>
     Friend WithEvents _labelBox26 As System.Windows.Forms.TextBox
-    Friend WithEvents _button12 As System.Windows.Forms.Button
     Friend WithEvents _labelBox25 As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox27 As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox28 As System.Windows.Forms.TextBox
@@ -22,7 +21,6 @@ Partial Public NotInheritable Class MainForm2
     ''' BlendPanel comes from VbPowerPack rather than Windows Forms, so the form needs that library
     ''' at run time.
     ''' </summary>
-    Friend WithEvents _blendPanel1 As VbPowerPack.BlendPanel
     Friend WithEvents _labelBox31 As System.Windows.Forms.TextBox
     Friend WithEvents _labelBox22 As System.Windows.Forms.TextBox
     Friend WithEvents _button14 As System.Windows.Forms.Button
