@@ -135,7 +135,7 @@ Partial Public NotInheritable Class MainForm
             ' this row is skipped, and only for this record. Rows for one record appear in the
             ' order of these blocks. The LabelFour block comes before the LabelThree block, so the
             ' file order does not follow the label numbering.
-            If OptionsForm.LabelOne = LookupTables7.GetString(393197412) And PortBox.Text <> StringTable.GetString(393197363) Then
+            If App.Grids.OptionsForm.LabelOne = LookupTables7.GetString(393197412) And PortBox.Text <> StringTable.GetString(393197363) Then
                 ' The first twelve fields are the same in every data row and come in this order:
                 ' ServerBox, UserBox, PasswordBox, DomainBox, PathBox, FilterBox2, NoteBox,
                 ' TagBox, LimitBox, SearchBox2, ScopeBox, ModeBox. Each value is wrapped in
@@ -231,7 +231,7 @@ Partial Public NotInheritable Class MainForm
 
             ' LabelTwo row: the phone field comes from LabelBox, and the row is skipped when
             ' LabelBox equals the comparison value.
-            If OptionsForm.LabelTwo = LookupTables3.GetString(393197334) And LabelBox.Text <> LookupTables.GetString(393197369) Then
+            If App.Grids.OptionsForm.LabelTwo = LookupTables3.GetString(393197334) And LabelBox.Text <> LookupTables.GetString(393197369) Then
                 writer.Write(ChrW(34))
                 writer.Write(ServerBox.Text)
                 writer.Write(ChrW(34))
@@ -313,7 +313,7 @@ Partial Public NotInheritable Class MainForm
 
             ' LabelFour row, phone taken from KeyBox. It is written before the LabelThree row of
             ' the same record.
-            If OptionsForm.LabelFour = LookupTables5.GetString(393197333) And KeyBox.Text <> Lexicon.GetString(393197374) Then
+            If App.Grids.OptionsForm.LabelFour = LookupTables5.GetString(393197333) And KeyBox.Text <> Lexicon.GetString(393197374) Then
                 writer.Write(ChrW(34))
                 writer.Write(ServerBox.Text)
                 writer.Write(ChrW(34))
@@ -395,7 +395,7 @@ Partial Public NotInheritable Class MainForm
 
             ' LabelThree row, phone taken from TokenBox. It comes after the LabelFour row in each
             ' record.
-            If OptionsForm.LabelThree = LookupTables2.GetString(393197337) And TokenBox.Text <> StringTables.GetString(1577521140) Then
+            If App.Grids.OptionsForm.LabelThree = LookupTables2.GetString(393197337) And TokenBox.Text <> StringTables.GetString(1577521140) Then
                 writer.Write(ChrW(34))
                 writer.Write(ServerBox.Text)
                 writer.Write(ChrW(34))
@@ -477,7 +477,7 @@ Partial Public NotInheritable Class MainForm
 
             ' LabelFive row, phone taken from QueryBox. Its label is built from
             ' DIALERCODEBTOR1FULLNAMEBOX rather than being a fixed text.
-            If OptionsForm.LabelFive = LookupTables6.GetString(393197430) And QueryBox.Text <> LookupTables4.GetString(393197363) Then
+            If App.Grids.OptionsForm.LabelFive = LookupTables6.GetString(393197430) And QueryBox.Text <> LookupTables4.GetString(393197363) Then
 
                 writer.Write(ChrW(34))
                 writer.Write(ServerBox.Text)
@@ -571,7 +571,7 @@ Partial Public NotInheritable Class MainForm
             ' LabelSix row, phone taken from ValueBox. It uses the same name box as LabelFive, but
             ' its fixed text and prefix come from other lookups, so the two rows can carry
             ' different labels for the same debtor.
-            If OptionsForm.LabelSix = LookupTables5.GetString(393197333) And ValueBox.Text <> Lexicon.GetString(393197374) Then
+            If App.Grids.OptionsForm.LabelSix = LookupTables5.GetString(393197333) And ValueBox.Text <> Lexicon.GetString(393197374) Then
                 writer.Write(ChrW(34))
                 writer.Write(ServerBox.Text)
                 writer.Write(ChrW(34))
@@ -659,7 +659,7 @@ Partial Public NotInheritable Class MainForm
             End If
 
             ' LabelSeven row, phone taken from HostBox. Its label uses DIALERCODEBTOR2FULLNAMEBOX.
-            If OptionsForm.LabelSeven = LookupTables7.GetString(393197412) And HostBox.Text <> StringTable.GetString(393197363) Then
+            If App.Grids.OptionsForm.LabelSeven = LookupTables7.GetString(393197412) And HostBox.Text <> StringTable.GetString(393197363) Then
                 writer.Write(ChrW(34))
                 writer.Write(ServerBox.Text)
                 writer.Write(ChrW(34))
@@ -749,7 +749,7 @@ Partial Public NotInheritable Class MainForm
 
             ' LabelEight row, phone taken from RootBox. Its label also uses
             ' DIALERCODEBTOR2FULLNAMEBOX, with its own lookups for the fixed text and the prefix.
-            If OptionsForm.LabelEight = LookupTables2.GetString(393197337) And RootBox.Text <> StringTables.GetString(1577521140) Then
+            If App.Grids.OptionsForm.LabelEight = LookupTables2.GetString(393197337) And RootBox.Text <> StringTables.GetString(1577521140) Then
 
                 writer.Write(ChrW(34))
                 writer.Write(ServerBox.Text)
@@ -839,7 +839,7 @@ Partial Public NotInheritable Class MainForm
 
             ' LabelNine row, phone taken from MaskBox. Its label is built from the joint first and
             ' last name boxes.
-            If OptionsForm.LabelNine = LookupTables3.GetString(393197334) And MaskBox.Text <> LookupTables.GetString(393197369) Then
+            If App.Grids.OptionsForm.LabelNine = LookupTables3.GetString(393197334) And MaskBox.Text <> LookupTables.GetString(393197369) Then
                 writer.Write(ChrW(34))
                 writer.Write(ServerBox.Text)
                 writer.Write(ChrW(34))
@@ -932,7 +932,7 @@ Partial Public NotInheritable Class MainForm
 
             ' LabelTen row, phone taken from ExtraBox. It uses the same joint name rule as
             ' LabelNine, but with its own lookups for the fixed text and the prefix.
-            If OptionsForm.LabelTen = LookupTables3.GetString(393197334) And ExtraBox.Text <> LookupTables.GetString(393197369) Then
+            If App.Grids.OptionsForm.LabelTen = LookupTables3.GetString(393197334) And ExtraBox.Text <> LookupTables.GetString(393197369) Then
 
                 writer.Write(ChrW(34))
                 writer.Write(ServerBox.Text)
@@ -1026,7 +1026,7 @@ Partial Public NotInheritable Class MainForm
             ' OptionsForm: the first picks the box for the phone field, and the second picks the
             ' box whose text is added to the label. This block uses FirstComboIndex and
             ' SecondComboIndex, and its label text comes from SecondComboText, not FirstComboText.
-            If OptionsForm.FirstKey = LookupTables3.GetString(393197334) Then
+            If App.Grids.OptionsForm.FirstKey = LookupTables3.GetString(393197334) Then
                 ' Declared inside the loop body without an initializer. A Visual Basic local like
                 ' this is not reset on each pass, so an index outside 0 to 59 leaves the value
                 ' assigned on an earlier record, or Nothing on the first pass. Each Key block
@@ -1042,129 +1042,129 @@ Partial Public NotInheritable Class MainForm
                 ' AliasBox, RetryBox, TimeoutBox, ColorBox and ThemeBox. Every If in the chain is
                 ' evaluated, and at most one matches. An index means the same box in every slot
                 ' only while all eight copies stay identical.
-                If OptionsForm.FirstComboIndex = 0 Then fieldValue = CUSTOMBOX1.Text
-                If OptionsForm.FirstComboIndex = 1 Then fieldValue = CUSTOMBOX2.Text
-                If OptionsForm.FirstComboIndex = 2 Then fieldValue = CUSTOMBOX3.Text
-                If OptionsForm.FirstComboIndex = 3 Then fieldValue = CUSTOMBOX4.Text
-                If OptionsForm.FirstComboIndex = 4 Then fieldValue = CUSTOMBOX5.Text
-                If OptionsForm.FirstComboIndex = 5 Then fieldValue = CUSTOMBOX6.Text
-                If OptionsForm.FirstComboIndex = 6 Then fieldValue = CUSTOMBOX7.Text
-                If OptionsForm.FirstComboIndex = 7 Then fieldValue = CUSTOMBOX8.Text
-                If OptionsForm.FirstComboIndex = 8 Then fieldValue = CUSTOMBOX9.Text
-                If OptionsForm.FirstComboIndex = 9 Then fieldValue = CUSTOMBOX10.Text
-                If OptionsForm.FirstComboIndex = 10 Then fieldValue = CUSTOMBOX11.Text
-                If OptionsForm.FirstComboIndex = 11 Then fieldValue = CUSTOMBOX12.Text
-                If OptionsForm.FirstComboIndex = 12 Then fieldValue = CUSTOMBOX13.Text
-                If OptionsForm.FirstComboIndex = 13 Then fieldValue = CUSTOMBOX14.Text
-                If OptionsForm.FirstComboIndex = 14 Then fieldValue = CUSTOMBOX15.Text
-                If OptionsForm.FirstComboIndex = 15 Then fieldValue = CUSTOMBOX16.Text
-                If OptionsForm.FirstComboIndex = 16 Then fieldValue = CUSTOMBOX17.Text
-                If OptionsForm.FirstComboIndex = 17 Then fieldValue = InputBox38.Text
-                If OptionsForm.FirstComboIndex = 18 Then fieldValue = InputBox37.Text
-                If OptionsForm.FirstComboIndex = 19 Then fieldValue = InputBox36.Text
-                If OptionsForm.FirstComboIndex = 20 Then fieldValue = InputBox35.Text
-                If OptionsForm.FirstComboIndex = 21 Then fieldValue = InputBox34.Text
-                If OptionsForm.FirstComboIndex = 22 Then fieldValue = InputBox33.Text
-                If OptionsForm.FirstComboIndex = 23 Then fieldValue = InputBox32.Text
-                If OptionsForm.FirstComboIndex = 24 Then fieldValue = InputBox31.Text
-                If OptionsForm.FirstComboIndex = 25 Then fieldValue = InputBox30.Text
-                If OptionsForm.FirstComboIndex = 26 Then fieldValue = InputBox29.Text
-                If OptionsForm.FirstComboIndex = 27 Then fieldValue = InputBox28.Text
-                If OptionsForm.FirstComboIndex = 28 Then fieldValue = InputBox27.Text
-                If OptionsForm.FirstComboIndex = 29 Then fieldValue = InputBox26.Text
-                If OptionsForm.FirstComboIndex = 30 Then fieldValue = InputBox25.Text
-                If OptionsForm.FirstComboIndex = 31 Then fieldValue = InputBox24.Text
-                If OptionsForm.FirstComboIndex = 32 Then fieldValue = InputBox23.Text
-                If OptionsForm.FirstComboIndex = 33 Then fieldValue = InputBox22.Text
-                If OptionsForm.FirstComboIndex = 34 Then fieldValue = InputBox21.Text
-                If OptionsForm.FirstComboIndex = 35 Then fieldValue = InputBox20.Text
-                If OptionsForm.FirstComboIndex = 36 Then fieldValue = InputBox19.Text
-                If OptionsForm.FirstComboIndex = 37 Then fieldValue = InputBox18.Text
-                If OptionsForm.FirstComboIndex = 38 Then fieldValue = InputBox17.Text
-                If OptionsForm.FirstComboIndex = 39 Then fieldValue = InputBox16.Text
-                If OptionsForm.FirstComboIndex = 40 Then fieldValue = InputBox15.Text
-                If OptionsForm.FirstComboIndex = 41 Then fieldValue = InputBox14.Text
-                If OptionsForm.FirstComboIndex = 42 Then fieldValue = InputBox13.Text
-                If OptionsForm.FirstComboIndex = 43 Then fieldValue = InputBox12.Text
-                If OptionsForm.FirstComboIndex = 44 Then fieldValue = InputBox11.Text
-                If OptionsForm.FirstComboIndex = 45 Then fieldValue = InputBox10.Text
-                If OptionsForm.FirstComboIndex = 46 Then fieldValue = InputBox09.Text
-                If OptionsForm.FirstComboIndex = 47 Then fieldValue = InputBox08.Text
-                If OptionsForm.FirstComboIndex = 48 Then fieldValue = InputBox07.Text
-                If OptionsForm.FirstComboIndex = 49 Then fieldValue = InputBox06.Text
-                If OptionsForm.FirstComboIndex = 50 Then fieldValue = InputBox05.Text
-                If OptionsForm.FirstComboIndex = 51 Then fieldValue = InputBox04.Text
-                If OptionsForm.FirstComboIndex = 52 Then fieldValue = InputBox03.Text
-                If OptionsForm.FirstComboIndex = 53 Then fieldValue = InputBox02.Text
-                If OptionsForm.FirstComboIndex = 54 Then fieldValue = InputBox01.Text
-                If OptionsForm.FirstComboIndex = 55 Then fieldValue = AliasBox.Text
-                If OptionsForm.FirstComboIndex = 56 Then fieldValue = RetryBox.Text
-                If OptionsForm.FirstComboIndex = 57 Then fieldValue = TimeoutBox.Text
-                If OptionsForm.FirstComboIndex = 58 Then fieldValue = ColorBox.Text
-                If OptionsForm.FirstComboIndex = 59 Then fieldValue = ThemeBox.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 0 Then fieldValue = CUSTOMBOX1.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 1 Then fieldValue = CUSTOMBOX2.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 2 Then fieldValue = CUSTOMBOX3.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 3 Then fieldValue = CUSTOMBOX4.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 4 Then fieldValue = CUSTOMBOX5.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 5 Then fieldValue = CUSTOMBOX6.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 6 Then fieldValue = CUSTOMBOX7.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 7 Then fieldValue = CUSTOMBOX8.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 8 Then fieldValue = CUSTOMBOX9.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 9 Then fieldValue = CUSTOMBOX10.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 10 Then fieldValue = CUSTOMBOX11.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 11 Then fieldValue = CUSTOMBOX12.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 12 Then fieldValue = CUSTOMBOX13.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 13 Then fieldValue = CUSTOMBOX14.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 14 Then fieldValue = CUSTOMBOX15.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 15 Then fieldValue = CUSTOMBOX16.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 16 Then fieldValue = CUSTOMBOX17.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 17 Then fieldValue = InputBox38.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 18 Then fieldValue = InputBox37.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 19 Then fieldValue = InputBox36.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 20 Then fieldValue = InputBox35.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 21 Then fieldValue = InputBox34.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 22 Then fieldValue = InputBox33.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 23 Then fieldValue = InputBox32.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 24 Then fieldValue = InputBox31.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 25 Then fieldValue = InputBox30.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 26 Then fieldValue = InputBox29.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 27 Then fieldValue = InputBox28.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 28 Then fieldValue = InputBox27.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 29 Then fieldValue = InputBox26.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 30 Then fieldValue = InputBox25.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 31 Then fieldValue = InputBox24.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 32 Then fieldValue = InputBox23.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 33 Then fieldValue = InputBox22.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 34 Then fieldValue = InputBox21.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 35 Then fieldValue = InputBox20.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 36 Then fieldValue = InputBox19.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 37 Then fieldValue = InputBox18.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 38 Then fieldValue = InputBox17.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 39 Then fieldValue = InputBox16.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 40 Then fieldValue = InputBox15.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 41 Then fieldValue = InputBox14.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 42 Then fieldValue = InputBox13.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 43 Then fieldValue = InputBox12.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 44 Then fieldValue = InputBox11.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 45 Then fieldValue = InputBox10.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 46 Then fieldValue = InputBox09.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 47 Then fieldValue = InputBox08.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 48 Then fieldValue = InputBox07.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 49 Then fieldValue = InputBox06.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 50 Then fieldValue = InputBox05.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 51 Then fieldValue = InputBox04.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 52 Then fieldValue = InputBox03.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 53 Then fieldValue = InputBox02.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 54 Then fieldValue = InputBox01.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 55 Then fieldValue = AliasBox.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 56 Then fieldValue = RetryBox.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 57 Then fieldValue = TimeoutBox.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 58 Then fieldValue = ColorBox.Text
+                If App.Grids.OptionsForm.FirstComboIndex = 59 Then fieldValue = ThemeBox.Text
 
                 ' The label box is chosen with the same map. It may equal the phone index, in
                 ' which case the label repeats the phone text.
-                If OptionsForm.SecondComboIndex = 0 Then suffixValue = CUSTOMBOX1.Text
-                If OptionsForm.SecondComboIndex = 1 Then suffixValue = CUSTOMBOX2.Text
-                If OptionsForm.SecondComboIndex = 2 Then suffixValue = CUSTOMBOX3.Text
-                If OptionsForm.SecondComboIndex = 3 Then suffixValue = CUSTOMBOX4.Text
-                If OptionsForm.SecondComboIndex = 4 Then suffixValue = CUSTOMBOX5.Text
-                If OptionsForm.SecondComboIndex = 5 Then suffixValue = CUSTOMBOX6.Text
-                If OptionsForm.SecondComboIndex = 6 Then suffixValue = CUSTOMBOX7.Text
-                If OptionsForm.SecondComboIndex = 7 Then suffixValue = CUSTOMBOX8.Text
-                If OptionsForm.SecondComboIndex = 8 Then suffixValue = CUSTOMBOX9.Text
-                If OptionsForm.SecondComboIndex = 9 Then suffixValue = CUSTOMBOX10.Text
-                If OptionsForm.SecondComboIndex = 10 Then suffixValue = CUSTOMBOX11.Text
-                If OptionsForm.SecondComboIndex = 11 Then suffixValue = CUSTOMBOX12.Text
-                If OptionsForm.SecondComboIndex = 12 Then suffixValue = CUSTOMBOX13.Text
-                If OptionsForm.SecondComboIndex = 13 Then suffixValue = CUSTOMBOX14.Text
-                If OptionsForm.SecondComboIndex = 14 Then suffixValue = CUSTOMBOX15.Text
-                If OptionsForm.SecondComboIndex = 15 Then suffixValue = CUSTOMBOX16.Text
-                If OptionsForm.SecondComboIndex = 16 Then suffixValue = CUSTOMBOX17.Text
-                If OptionsForm.SecondComboIndex = 17 Then suffixValue = InputBox38.Text
-                If OptionsForm.SecondComboIndex = 18 Then suffixValue = InputBox37.Text
-                If OptionsForm.SecondComboIndex = 19 Then suffixValue = InputBox36.Text
-                If OptionsForm.SecondComboIndex = 20 Then suffixValue = InputBox35.Text
-                If OptionsForm.SecondComboIndex = 21 Then suffixValue = InputBox34.Text
-                If OptionsForm.SecondComboIndex = 22 Then suffixValue = InputBox33.Text
-                If OptionsForm.SecondComboIndex = 23 Then suffixValue = InputBox32.Text
-                If OptionsForm.SecondComboIndex = 24 Then suffixValue = InputBox31.Text
-                If OptionsForm.SecondComboIndex = 25 Then suffixValue = InputBox30.Text
-                If OptionsForm.SecondComboIndex = 26 Then suffixValue = InputBox29.Text
-                If OptionsForm.SecondComboIndex = 27 Then suffixValue = InputBox28.Text
-                If OptionsForm.SecondComboIndex = 28 Then suffixValue = InputBox27.Text
-                If OptionsForm.SecondComboIndex = 29 Then suffixValue = InputBox26.Text
-                If OptionsForm.SecondComboIndex = 30 Then suffixValue = InputBox25.Text
-                If OptionsForm.SecondComboIndex = 31 Then suffixValue = InputBox24.Text
-                If OptionsForm.SecondComboIndex = 32 Then suffixValue = InputBox23.Text
-                If OptionsForm.SecondComboIndex = 33 Then suffixValue = InputBox22.Text
-                If OptionsForm.SecondComboIndex = 34 Then suffixValue = InputBox21.Text
-                If OptionsForm.SecondComboIndex = 35 Then suffixValue = InputBox20.Text
-                If OptionsForm.SecondComboIndex = 36 Then suffixValue = InputBox19.Text
-                If OptionsForm.SecondComboIndex = 37 Then suffixValue = InputBox18.Text
-                If OptionsForm.SecondComboIndex = 38 Then suffixValue = InputBox17.Text
-                If OptionsForm.SecondComboIndex = 39 Then suffixValue = InputBox16.Text
-                If OptionsForm.SecondComboIndex = 40 Then suffixValue = InputBox15.Text
-                If OptionsForm.SecondComboIndex = 41 Then suffixValue = InputBox14.Text
-                If OptionsForm.SecondComboIndex = 42 Then suffixValue = InputBox13.Text
-                If OptionsForm.SecondComboIndex = 43 Then suffixValue = InputBox12.Text
-                If OptionsForm.SecondComboIndex = 44 Then suffixValue = InputBox11.Text
-                If OptionsForm.SecondComboIndex = 45 Then suffixValue = InputBox10.Text
-                If OptionsForm.SecondComboIndex = 46 Then suffixValue = InputBox09.Text
-                If OptionsForm.SecondComboIndex = 47 Then suffixValue = InputBox08.Text
-                If OptionsForm.SecondComboIndex = 48 Then suffixValue = InputBox07.Text
-                If OptionsForm.SecondComboIndex = 49 Then suffixValue = InputBox06.Text
-                If OptionsForm.SecondComboIndex = 50 Then suffixValue = InputBox05.Text
-                If OptionsForm.SecondComboIndex = 51 Then suffixValue = InputBox04.Text
-                If OptionsForm.SecondComboIndex = 52 Then suffixValue = InputBox03.Text
-                If OptionsForm.SecondComboIndex = 53 Then suffixValue = InputBox02.Text
-                If OptionsForm.SecondComboIndex = 54 Then suffixValue = InputBox01.Text
-                If OptionsForm.SecondComboIndex = 55 Then suffixValue = AliasBox.Text
-                If OptionsForm.SecondComboIndex = 56 Then suffixValue = RetryBox.Text
-                If OptionsForm.SecondComboIndex = 57 Then suffixValue = TimeoutBox.Text
-                If OptionsForm.SecondComboIndex = 58 Then suffixValue = ColorBox.Text
-                If OptionsForm.SecondComboIndex = 59 Then suffixValue = ThemeBox.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 0 Then suffixValue = CUSTOMBOX1.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 1 Then suffixValue = CUSTOMBOX2.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 2 Then suffixValue = CUSTOMBOX3.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 3 Then suffixValue = CUSTOMBOX4.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 4 Then suffixValue = CUSTOMBOX5.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 5 Then suffixValue = CUSTOMBOX6.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 6 Then suffixValue = CUSTOMBOX7.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 7 Then suffixValue = CUSTOMBOX8.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 8 Then suffixValue = CUSTOMBOX9.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 9 Then suffixValue = CUSTOMBOX10.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 10 Then suffixValue = CUSTOMBOX11.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 11 Then suffixValue = CUSTOMBOX12.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 12 Then suffixValue = CUSTOMBOX13.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 13 Then suffixValue = CUSTOMBOX14.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 14 Then suffixValue = CUSTOMBOX15.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 15 Then suffixValue = CUSTOMBOX16.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 16 Then suffixValue = CUSTOMBOX17.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 17 Then suffixValue = InputBox38.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 18 Then suffixValue = InputBox37.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 19 Then suffixValue = InputBox36.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 20 Then suffixValue = InputBox35.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 21 Then suffixValue = InputBox34.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 22 Then suffixValue = InputBox33.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 23 Then suffixValue = InputBox32.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 24 Then suffixValue = InputBox31.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 25 Then suffixValue = InputBox30.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 26 Then suffixValue = InputBox29.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 27 Then suffixValue = InputBox28.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 28 Then suffixValue = InputBox27.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 29 Then suffixValue = InputBox26.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 30 Then suffixValue = InputBox25.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 31 Then suffixValue = InputBox24.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 32 Then suffixValue = InputBox23.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 33 Then suffixValue = InputBox22.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 34 Then suffixValue = InputBox21.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 35 Then suffixValue = InputBox20.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 36 Then suffixValue = InputBox19.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 37 Then suffixValue = InputBox18.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 38 Then suffixValue = InputBox17.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 39 Then suffixValue = InputBox16.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 40 Then suffixValue = InputBox15.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 41 Then suffixValue = InputBox14.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 42 Then suffixValue = InputBox13.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 43 Then suffixValue = InputBox12.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 44 Then suffixValue = InputBox11.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 45 Then suffixValue = InputBox10.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 46 Then suffixValue = InputBox09.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 47 Then suffixValue = InputBox08.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 48 Then suffixValue = InputBox07.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 49 Then suffixValue = InputBox06.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 50 Then suffixValue = InputBox05.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 51 Then suffixValue = InputBox04.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 52 Then suffixValue = InputBox03.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 53 Then suffixValue = InputBox02.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 54 Then suffixValue = InputBox01.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 55 Then suffixValue = AliasBox.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 56 Then suffixValue = RetryBox.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 57 Then suffixValue = TimeoutBox.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 58 Then suffixValue = ColorBox.Text
+                If App.Grids.OptionsForm.SecondComboIndex = 59 Then suffixValue = ThemeBox.Text
 
                 ' The row is written only when the chosen phone value differs from the comparison
                 ' value. fieldValue is an Object, so this comparison is resolved at run time and
@@ -1245,11 +1245,11 @@ Partial Public NotInheritable Class MainForm
                     ' give T, joiner, S.
                     If suffixValue = LookupTables6.GetString(393197354) Then
                         writer.Write(ChrW(34))
-                        writer.Write(OptionsForm.SecondComboText)
+                        writer.Write(App.Grids.OptionsForm.SecondComboText)
                         writer.Write(ChrW(34))
                     Else
                         writer.Write(ChrW(34))
-                        writer.Write(OptionsForm.SecondComboText & StringTable.GetString(393197537) & suffixValue)
+                        writer.Write(App.Grids.OptionsForm.SecondComboText & StringTable.GetString(393197537) & suffixValue)
                         writer.Write(ChrW(34))
                     End If
                     Try
@@ -1263,7 +1263,7 @@ Partial Public NotInheritable Class MainForm
 
             ' Second configurable row. The phone comes from ThirdComboIndex, the label box from
             ' FourthComboIndex, and the label text from FourthComboText.
-            If OptionsForm.SecondKey = LookupTables7.GetString(393197412) Then
+            If App.Grids.OptionsForm.SecondKey = LookupTables7.GetString(393197412) Then
                 ' These are new block-level variables, separate from the FirstKey block's. Like
                 ' those, they keep their value across passes when no index matches.
                 Dim fieldValue As Object
@@ -1271,127 +1271,127 @@ Partial Public NotInheritable Class MainForm
 
                 ' Same map as under FirstKey: index + 1 for CUSTOMBOX, 55 - index for InputBox,
                 ' then AliasBox to ThemeBox for 55 to 59.
-                If OptionsForm.ThirdComboIndex = 0 Then fieldValue = CUSTOMBOX1.Text
-                If OptionsForm.ThirdComboIndex = 1 Then fieldValue = CUSTOMBOX2.Text
-                If OptionsForm.ThirdComboIndex = 2 Then fieldValue = CUSTOMBOX3.Text
-                If OptionsForm.ThirdComboIndex = 3 Then fieldValue = CUSTOMBOX4.Text
-                If OptionsForm.ThirdComboIndex = 4 Then fieldValue = CUSTOMBOX5.Text
-                If OptionsForm.ThirdComboIndex = 5 Then fieldValue = CUSTOMBOX6.Text
-                If OptionsForm.ThirdComboIndex = 6 Then fieldValue = CUSTOMBOX7.Text
-                If OptionsForm.ThirdComboIndex = 7 Then fieldValue = CUSTOMBOX8.Text
-                If OptionsForm.ThirdComboIndex = 8 Then fieldValue = CUSTOMBOX9.Text
-                If OptionsForm.ThirdComboIndex = 9 Then fieldValue = CUSTOMBOX10.Text
-                If OptionsForm.ThirdComboIndex = 10 Then fieldValue = CUSTOMBOX11.Text
-                If OptionsForm.ThirdComboIndex = 11 Then fieldValue = CUSTOMBOX12.Text
-                If OptionsForm.ThirdComboIndex = 12 Then fieldValue = CUSTOMBOX13.Text
-                If OptionsForm.ThirdComboIndex = 13 Then fieldValue = CUSTOMBOX14.Text
-                If OptionsForm.ThirdComboIndex = 14 Then fieldValue = CUSTOMBOX15.Text
-                If OptionsForm.ThirdComboIndex = 15 Then fieldValue = CUSTOMBOX16.Text
-                If OptionsForm.ThirdComboIndex = 16 Then fieldValue = CUSTOMBOX17.Text
-                If OptionsForm.ThirdComboIndex = 17 Then fieldValue = InputBox38.Text
-                If OptionsForm.ThirdComboIndex = 18 Then fieldValue = InputBox37.Text
-                If OptionsForm.ThirdComboIndex = 19 Then fieldValue = InputBox36.Text
-                If OptionsForm.ThirdComboIndex = 20 Then fieldValue = InputBox35.Text
-                If OptionsForm.ThirdComboIndex = 21 Then fieldValue = InputBox34.Text
-                If OptionsForm.ThirdComboIndex = 22 Then fieldValue = InputBox33.Text
-                If OptionsForm.ThirdComboIndex = 23 Then fieldValue = InputBox32.Text
-                If OptionsForm.ThirdComboIndex = 24 Then fieldValue = InputBox31.Text
-                If OptionsForm.ThirdComboIndex = 25 Then fieldValue = InputBox30.Text
-                If OptionsForm.ThirdComboIndex = 26 Then fieldValue = InputBox29.Text
-                If OptionsForm.ThirdComboIndex = 27 Then fieldValue = InputBox28.Text
-                If OptionsForm.ThirdComboIndex = 28 Then fieldValue = InputBox27.Text
-                If OptionsForm.ThirdComboIndex = 29 Then fieldValue = InputBox26.Text
-                If OptionsForm.ThirdComboIndex = 30 Then fieldValue = InputBox25.Text
-                If OptionsForm.ThirdComboIndex = 31 Then fieldValue = InputBox24.Text
-                If OptionsForm.ThirdComboIndex = 32 Then fieldValue = InputBox23.Text
-                If OptionsForm.ThirdComboIndex = 33 Then fieldValue = InputBox22.Text
-                If OptionsForm.ThirdComboIndex = 34 Then fieldValue = InputBox21.Text
-                If OptionsForm.ThirdComboIndex = 35 Then fieldValue = InputBox20.Text
-                If OptionsForm.ThirdComboIndex = 36 Then fieldValue = InputBox19.Text
-                If OptionsForm.ThirdComboIndex = 37 Then fieldValue = InputBox18.Text
-                If OptionsForm.ThirdComboIndex = 38 Then fieldValue = InputBox17.Text
-                If OptionsForm.ThirdComboIndex = 39 Then fieldValue = InputBox16.Text
-                If OptionsForm.ThirdComboIndex = 40 Then fieldValue = InputBox15.Text
-                If OptionsForm.ThirdComboIndex = 41 Then fieldValue = InputBox14.Text
-                If OptionsForm.ThirdComboIndex = 42 Then fieldValue = InputBox13.Text
-                If OptionsForm.ThirdComboIndex = 43 Then fieldValue = InputBox12.Text
-                If OptionsForm.ThirdComboIndex = 44 Then fieldValue = InputBox11.Text
-                If OptionsForm.ThirdComboIndex = 45 Then fieldValue = InputBox10.Text
-                If OptionsForm.ThirdComboIndex = 46 Then fieldValue = InputBox09.Text
-                If OptionsForm.ThirdComboIndex = 47 Then fieldValue = InputBox08.Text
-                If OptionsForm.ThirdComboIndex = 48 Then fieldValue = InputBox07.Text
-                If OptionsForm.ThirdComboIndex = 49 Then fieldValue = InputBox06.Text
-                If OptionsForm.ThirdComboIndex = 50 Then fieldValue = InputBox05.Text
-                If OptionsForm.ThirdComboIndex = 51 Then fieldValue = InputBox04.Text
-                If OptionsForm.ThirdComboIndex = 52 Then fieldValue = InputBox03.Text
-                If OptionsForm.ThirdComboIndex = 53 Then fieldValue = InputBox02.Text
-                If OptionsForm.ThirdComboIndex = 54 Then fieldValue = InputBox01.Text
-                If OptionsForm.ThirdComboIndex = 55 Then fieldValue = AliasBox.Text
-                If OptionsForm.ThirdComboIndex = 56 Then fieldValue = RetryBox.Text
-                If OptionsForm.ThirdComboIndex = 57 Then fieldValue = TimeoutBox.Text
-                If OptionsForm.ThirdComboIndex = 58 Then fieldValue = ColorBox.Text
-                If OptionsForm.ThirdComboIndex = 59 Then fieldValue = ThemeBox.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 0 Then fieldValue = CUSTOMBOX1.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 1 Then fieldValue = CUSTOMBOX2.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 2 Then fieldValue = CUSTOMBOX3.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 3 Then fieldValue = CUSTOMBOX4.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 4 Then fieldValue = CUSTOMBOX5.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 5 Then fieldValue = CUSTOMBOX6.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 6 Then fieldValue = CUSTOMBOX7.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 7 Then fieldValue = CUSTOMBOX8.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 8 Then fieldValue = CUSTOMBOX9.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 9 Then fieldValue = CUSTOMBOX10.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 10 Then fieldValue = CUSTOMBOX11.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 11 Then fieldValue = CUSTOMBOX12.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 12 Then fieldValue = CUSTOMBOX13.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 13 Then fieldValue = CUSTOMBOX14.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 14 Then fieldValue = CUSTOMBOX15.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 15 Then fieldValue = CUSTOMBOX16.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 16 Then fieldValue = CUSTOMBOX17.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 17 Then fieldValue = InputBox38.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 18 Then fieldValue = InputBox37.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 19 Then fieldValue = InputBox36.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 20 Then fieldValue = InputBox35.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 21 Then fieldValue = InputBox34.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 22 Then fieldValue = InputBox33.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 23 Then fieldValue = InputBox32.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 24 Then fieldValue = InputBox31.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 25 Then fieldValue = InputBox30.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 26 Then fieldValue = InputBox29.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 27 Then fieldValue = InputBox28.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 28 Then fieldValue = InputBox27.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 29 Then fieldValue = InputBox26.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 30 Then fieldValue = InputBox25.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 31 Then fieldValue = InputBox24.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 32 Then fieldValue = InputBox23.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 33 Then fieldValue = InputBox22.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 34 Then fieldValue = InputBox21.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 35 Then fieldValue = InputBox20.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 36 Then fieldValue = InputBox19.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 37 Then fieldValue = InputBox18.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 38 Then fieldValue = InputBox17.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 39 Then fieldValue = InputBox16.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 40 Then fieldValue = InputBox15.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 41 Then fieldValue = InputBox14.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 42 Then fieldValue = InputBox13.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 43 Then fieldValue = InputBox12.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 44 Then fieldValue = InputBox11.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 45 Then fieldValue = InputBox10.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 46 Then fieldValue = InputBox09.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 47 Then fieldValue = InputBox08.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 48 Then fieldValue = InputBox07.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 49 Then fieldValue = InputBox06.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 50 Then fieldValue = InputBox05.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 51 Then fieldValue = InputBox04.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 52 Then fieldValue = InputBox03.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 53 Then fieldValue = InputBox02.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 54 Then fieldValue = InputBox01.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 55 Then fieldValue = AliasBox.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 56 Then fieldValue = RetryBox.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 57 Then fieldValue = TimeoutBox.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 58 Then fieldValue = ColorBox.Text
+                If App.Grids.OptionsForm.ThirdComboIndex = 59 Then fieldValue = ThemeBox.Text
 
-                If OptionsForm.FourthComboIndex = 0 Then suffixValue = CUSTOMBOX1.Text
-                If OptionsForm.FourthComboIndex = 1 Then suffixValue = CUSTOMBOX2.Text
-                If OptionsForm.FourthComboIndex = 2 Then suffixValue = CUSTOMBOX3.Text
-                If OptionsForm.FourthComboIndex = 3 Then suffixValue = CUSTOMBOX4.Text
-                If OptionsForm.FourthComboIndex = 4 Then suffixValue = CUSTOMBOX5.Text
-                If OptionsForm.FourthComboIndex = 5 Then suffixValue = CUSTOMBOX6.Text
-                If OptionsForm.FourthComboIndex = 6 Then suffixValue = CUSTOMBOX7.Text
-                If OptionsForm.FourthComboIndex = 7 Then suffixValue = CUSTOMBOX8.Text
-                If OptionsForm.FourthComboIndex = 8 Then suffixValue = CUSTOMBOX9.Text
-                If OptionsForm.FourthComboIndex = 9 Then suffixValue = CUSTOMBOX10.Text
-                If OptionsForm.FourthComboIndex = 10 Then suffixValue = CUSTOMBOX11.Text
-                If OptionsForm.FourthComboIndex = 11 Then suffixValue = CUSTOMBOX12.Text
-                If OptionsForm.FourthComboIndex = 12 Then suffixValue = CUSTOMBOX13.Text
-                If OptionsForm.FourthComboIndex = 13 Then suffixValue = CUSTOMBOX14.Text
-                If OptionsForm.FourthComboIndex = 14 Then suffixValue = CUSTOMBOX15.Text
-                If OptionsForm.FourthComboIndex = 15 Then suffixValue = CUSTOMBOX16.Text
-                If OptionsForm.FourthComboIndex = 16 Then suffixValue = CUSTOMBOX17.Text
-                If OptionsForm.FourthComboIndex = 17 Then suffixValue = InputBox38.Text
-                If OptionsForm.FourthComboIndex = 18 Then suffixValue = InputBox37.Text
-                If OptionsForm.FourthComboIndex = 19 Then suffixValue = InputBox36.Text
-                If OptionsForm.FourthComboIndex = 20 Then suffixValue = InputBox35.Text
-                If OptionsForm.FourthComboIndex = 21 Then suffixValue = InputBox34.Text
-                If OptionsForm.FourthComboIndex = 22 Then suffixValue = InputBox33.Text
-                If OptionsForm.FourthComboIndex = 23 Then suffixValue = InputBox32.Text
-                If OptionsForm.FourthComboIndex = 24 Then suffixValue = InputBox31.Text
-                If OptionsForm.FourthComboIndex = 25 Then suffixValue = InputBox30.Text
-                If OptionsForm.FourthComboIndex = 26 Then suffixValue = InputBox29.Text
-                If OptionsForm.FourthComboIndex = 27 Then suffixValue = InputBox28.Text
-                If OptionsForm.FourthComboIndex = 28 Then suffixValue = InputBox27.Text
-                If OptionsForm.FourthComboIndex = 29 Then suffixValue = InputBox26.Text
-                If OptionsForm.FourthComboIndex = 30 Then suffixValue = InputBox25.Text
-                If OptionsForm.FourthComboIndex = 31 Then suffixValue = InputBox24.Text
-                If OptionsForm.FourthComboIndex = 32 Then suffixValue = InputBox23.Text
-                If OptionsForm.FourthComboIndex = 33 Then suffixValue = InputBox22.Text
-                If OptionsForm.FourthComboIndex = 34 Then suffixValue = InputBox21.Text
-                If OptionsForm.FourthComboIndex = 35 Then suffixValue = InputBox20.Text
-                If OptionsForm.FourthComboIndex = 36 Then suffixValue = InputBox19.Text
-                If OptionsForm.FourthComboIndex = 37 Then suffixValue = InputBox18.Text
-                If OptionsForm.FourthComboIndex = 38 Then suffixValue = InputBox17.Text
-                If OptionsForm.FourthComboIndex = 39 Then suffixValue = InputBox16.Text
-                If OptionsForm.FourthComboIndex = 40 Then suffixValue = InputBox15.Text
-                If OptionsForm.FourthComboIndex = 41 Then suffixValue = InputBox14.Text
-                If OptionsForm.FourthComboIndex = 42 Then suffixValue = InputBox13.Text
-                If OptionsForm.FourthComboIndex = 43 Then suffixValue = InputBox12.Text
-                If OptionsForm.FourthComboIndex = 44 Then suffixValue = InputBox11.Text
-                If OptionsForm.FourthComboIndex = 45 Then suffixValue = InputBox10.Text
-                If OptionsForm.FourthComboIndex = 46 Then suffixValue = InputBox09.Text
-                If OptionsForm.FourthComboIndex = 47 Then suffixValue = InputBox08.Text
-                If OptionsForm.FourthComboIndex = 48 Then suffixValue = InputBox07.Text
-                If OptionsForm.FourthComboIndex = 49 Then suffixValue = InputBox06.Text
-                If OptionsForm.FourthComboIndex = 50 Then suffixValue = InputBox05.Text
-                If OptionsForm.FourthComboIndex = 51 Then suffixValue = InputBox04.Text
-                If OptionsForm.FourthComboIndex = 52 Then suffixValue = InputBox03.Text
-                If OptionsForm.FourthComboIndex = 53 Then suffixValue = InputBox02.Text
-                If OptionsForm.FourthComboIndex = 54 Then suffixValue = InputBox01.Text
-                If OptionsForm.FourthComboIndex = 55 Then suffixValue = AliasBox.Text
-                If OptionsForm.FourthComboIndex = 56 Then suffixValue = RetryBox.Text
-                If OptionsForm.FourthComboIndex = 57 Then suffixValue = TimeoutBox.Text
-                If OptionsForm.FourthComboIndex = 58 Then suffixValue = ColorBox.Text
-                If OptionsForm.FourthComboIndex = 59 Then suffixValue = ThemeBox.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 0 Then suffixValue = CUSTOMBOX1.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 1 Then suffixValue = CUSTOMBOX2.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 2 Then suffixValue = CUSTOMBOX3.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 3 Then suffixValue = CUSTOMBOX4.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 4 Then suffixValue = CUSTOMBOX5.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 5 Then suffixValue = CUSTOMBOX6.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 6 Then suffixValue = CUSTOMBOX7.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 7 Then suffixValue = CUSTOMBOX8.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 8 Then suffixValue = CUSTOMBOX9.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 9 Then suffixValue = CUSTOMBOX10.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 10 Then suffixValue = CUSTOMBOX11.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 11 Then suffixValue = CUSTOMBOX12.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 12 Then suffixValue = CUSTOMBOX13.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 13 Then suffixValue = CUSTOMBOX14.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 14 Then suffixValue = CUSTOMBOX15.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 15 Then suffixValue = CUSTOMBOX16.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 16 Then suffixValue = CUSTOMBOX17.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 17 Then suffixValue = InputBox38.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 18 Then suffixValue = InputBox37.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 19 Then suffixValue = InputBox36.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 20 Then suffixValue = InputBox35.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 21 Then suffixValue = InputBox34.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 22 Then suffixValue = InputBox33.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 23 Then suffixValue = InputBox32.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 24 Then suffixValue = InputBox31.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 25 Then suffixValue = InputBox30.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 26 Then suffixValue = InputBox29.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 27 Then suffixValue = InputBox28.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 28 Then suffixValue = InputBox27.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 29 Then suffixValue = InputBox26.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 30 Then suffixValue = InputBox25.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 31 Then suffixValue = InputBox24.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 32 Then suffixValue = InputBox23.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 33 Then suffixValue = InputBox22.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 34 Then suffixValue = InputBox21.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 35 Then suffixValue = InputBox20.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 36 Then suffixValue = InputBox19.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 37 Then suffixValue = InputBox18.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 38 Then suffixValue = InputBox17.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 39 Then suffixValue = InputBox16.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 40 Then suffixValue = InputBox15.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 41 Then suffixValue = InputBox14.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 42 Then suffixValue = InputBox13.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 43 Then suffixValue = InputBox12.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 44 Then suffixValue = InputBox11.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 45 Then suffixValue = InputBox10.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 46 Then suffixValue = InputBox09.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 47 Then suffixValue = InputBox08.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 48 Then suffixValue = InputBox07.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 49 Then suffixValue = InputBox06.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 50 Then suffixValue = InputBox05.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 51 Then suffixValue = InputBox04.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 52 Then suffixValue = InputBox03.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 53 Then suffixValue = InputBox02.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 54 Then suffixValue = InputBox01.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 55 Then suffixValue = AliasBox.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 56 Then suffixValue = RetryBox.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 57 Then suffixValue = TimeoutBox.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 58 Then suffixValue = ColorBox.Text
+                If App.Grids.OptionsForm.FourthComboIndex = 59 Then suffixValue = ThemeBox.Text
 
                 ' This row is skipped when the selected phone value equals its comparison value.
                 ' The comparison is late bound, as in the FirstKey block.
@@ -1469,11 +1469,11 @@ Partial Public NotInheritable Class MainForm
                     ' label box text in one field.
                     If suffixValue = LookupTables2.GetString(393197357) Then
                         writer.Write(ChrW(34))
-                        writer.Write(OptionsForm.FourthComboText)
+                        writer.Write(App.Grids.OptionsForm.FourthComboText)
                         writer.Write(ChrW(34))
                     Else
                         writer.Write(ChrW(34))
-                        writer.Write(OptionsForm.FourthComboText & LookupTables4.GetString(393197264) & suffixValue)
+                        writer.Write(App.Grids.OptionsForm.FourthComboText & LookupTables4.GetString(393197264) & suffixValue)
                         writer.Write(ChrW(34))
                     End If
                     Try
@@ -1487,132 +1487,132 @@ Partial Public NotInheritable Class MainForm
 
             ' Third configurable row. The phone comes from FifthComboIndex, the label box from
             ' SixthComboIndex, and the label text from SixthComboText.
-            If OptionsForm.ThirdKey = LookupTables6.GetString(393197430) Then
+            If App.Grids.OptionsForm.ThirdKey = LookupTables6.GetString(393197430) Then
                 Dim fieldValue As Object
                 Dim suffixValue As Object
 
                 ' Same index map as the other selectors; all eight copies must agree.
-                If OptionsForm.FifthComboIndex = 0 Then fieldValue = CUSTOMBOX1.Text
-                If OptionsForm.FifthComboIndex = 1 Then fieldValue = CUSTOMBOX2.Text
-                If OptionsForm.FifthComboIndex = 2 Then fieldValue = CUSTOMBOX3.Text
-                If OptionsForm.FifthComboIndex = 3 Then fieldValue = CUSTOMBOX4.Text
-                If OptionsForm.FifthComboIndex = 4 Then fieldValue = CUSTOMBOX5.Text
-                If OptionsForm.FifthComboIndex = 5 Then fieldValue = CUSTOMBOX6.Text
-                If OptionsForm.FifthComboIndex = 6 Then fieldValue = CUSTOMBOX7.Text
-                If OptionsForm.FifthComboIndex = 7 Then fieldValue = CUSTOMBOX8.Text
-                If OptionsForm.FifthComboIndex = 8 Then fieldValue = CUSTOMBOX9.Text
-                If OptionsForm.FifthComboIndex = 9 Then fieldValue = CUSTOMBOX10.Text
-                If OptionsForm.FifthComboIndex = 10 Then fieldValue = CUSTOMBOX11.Text
-                If OptionsForm.FifthComboIndex = 11 Then fieldValue = CUSTOMBOX12.Text
-                If OptionsForm.FifthComboIndex = 12 Then fieldValue = CUSTOMBOX13.Text
-                If OptionsForm.FifthComboIndex = 13 Then fieldValue = CUSTOMBOX14.Text
-                If OptionsForm.FifthComboIndex = 14 Then fieldValue = CUSTOMBOX15.Text
-                If OptionsForm.FifthComboIndex = 15 Then fieldValue = CUSTOMBOX16.Text
-                If OptionsForm.FifthComboIndex = 16 Then fieldValue = CUSTOMBOX17.Text
-                If OptionsForm.FifthComboIndex = 17 Then fieldValue = InputBox38.Text
-                If OptionsForm.FifthComboIndex = 18 Then fieldValue = InputBox37.Text
-                If OptionsForm.FifthComboIndex = 19 Then fieldValue = InputBox36.Text
-                If OptionsForm.FifthComboIndex = 20 Then fieldValue = InputBox35.Text
-                If OptionsForm.FifthComboIndex = 21 Then fieldValue = InputBox34.Text
-                If OptionsForm.FifthComboIndex = 22 Then fieldValue = InputBox33.Text
-                If OptionsForm.FifthComboIndex = 23 Then fieldValue = InputBox32.Text
-                If OptionsForm.FifthComboIndex = 24 Then fieldValue = InputBox31.Text
-                If OptionsForm.FifthComboIndex = 25 Then fieldValue = InputBox30.Text
-                If OptionsForm.FifthComboIndex = 26 Then fieldValue = InputBox29.Text
-                If OptionsForm.FifthComboIndex = 27 Then fieldValue = InputBox28.Text
-                If OptionsForm.FifthComboIndex = 28 Then fieldValue = InputBox27.Text
-                If OptionsForm.FifthComboIndex = 29 Then fieldValue = InputBox26.Text
-                If OptionsForm.FifthComboIndex = 30 Then fieldValue = InputBox25.Text
-                If OptionsForm.FifthComboIndex = 31 Then fieldValue = InputBox24.Text
-                If OptionsForm.FifthComboIndex = 32 Then fieldValue = InputBox23.Text
-                If OptionsForm.FifthComboIndex = 33 Then fieldValue = InputBox22.Text
-                If OptionsForm.FifthComboIndex = 34 Then fieldValue = InputBox21.Text
-                If OptionsForm.FifthComboIndex = 35 Then fieldValue = InputBox20.Text
-                If OptionsForm.FifthComboIndex = 36 Then fieldValue = InputBox19.Text
-                If OptionsForm.FifthComboIndex = 37 Then fieldValue = InputBox18.Text
-                If OptionsForm.FifthComboIndex = 38 Then fieldValue = InputBox17.Text
-                If OptionsForm.FifthComboIndex = 39 Then fieldValue = InputBox16.Text
-                If OptionsForm.FifthComboIndex = 40 Then fieldValue = InputBox15.Text
-                If OptionsForm.FifthComboIndex = 41 Then fieldValue = InputBox14.Text
-                If OptionsForm.FifthComboIndex = 42 Then fieldValue = InputBox13.Text
-                If OptionsForm.FifthComboIndex = 43 Then fieldValue = InputBox12.Text
-                If OptionsForm.FifthComboIndex = 44 Then fieldValue = InputBox11.Text
-                If OptionsForm.FifthComboIndex = 45 Then fieldValue = InputBox10.Text
-                If OptionsForm.FifthComboIndex = 46 Then fieldValue = InputBox09.Text
-                If OptionsForm.FifthComboIndex = 47 Then fieldValue = InputBox08.Text
-                If OptionsForm.FifthComboIndex = 48 Then fieldValue = InputBox07.Text
-                If OptionsForm.FifthComboIndex = 49 Then fieldValue = InputBox06.Text
-                If OptionsForm.FifthComboIndex = 50 Then fieldValue = InputBox05.Text
-                If OptionsForm.FifthComboIndex = 51 Then fieldValue = InputBox04.Text
-                If OptionsForm.FifthComboIndex = 52 Then fieldValue = InputBox03.Text
-                If OptionsForm.FifthComboIndex = 53 Then fieldValue = InputBox02.Text
-                If OptionsForm.FifthComboIndex = 54 Then fieldValue = InputBox01.Text
-                If OptionsForm.FifthComboIndex = 55 Then fieldValue = AliasBox.Text
-                If OptionsForm.FifthComboIndex = 56 Then fieldValue = RetryBox.Text
-                If OptionsForm.FifthComboIndex = 57 Then fieldValue = TimeoutBox.Text
-                If OptionsForm.FifthComboIndex = 58 Then fieldValue = ColorBox.Text
-                If OptionsForm.FifthComboIndex = 59 Then fieldValue = ThemeBox.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 0 Then fieldValue = CUSTOMBOX1.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 1 Then fieldValue = CUSTOMBOX2.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 2 Then fieldValue = CUSTOMBOX3.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 3 Then fieldValue = CUSTOMBOX4.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 4 Then fieldValue = CUSTOMBOX5.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 5 Then fieldValue = CUSTOMBOX6.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 6 Then fieldValue = CUSTOMBOX7.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 7 Then fieldValue = CUSTOMBOX8.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 8 Then fieldValue = CUSTOMBOX9.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 9 Then fieldValue = CUSTOMBOX10.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 10 Then fieldValue = CUSTOMBOX11.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 11 Then fieldValue = CUSTOMBOX12.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 12 Then fieldValue = CUSTOMBOX13.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 13 Then fieldValue = CUSTOMBOX14.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 14 Then fieldValue = CUSTOMBOX15.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 15 Then fieldValue = CUSTOMBOX16.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 16 Then fieldValue = CUSTOMBOX17.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 17 Then fieldValue = InputBox38.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 18 Then fieldValue = InputBox37.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 19 Then fieldValue = InputBox36.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 20 Then fieldValue = InputBox35.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 21 Then fieldValue = InputBox34.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 22 Then fieldValue = InputBox33.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 23 Then fieldValue = InputBox32.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 24 Then fieldValue = InputBox31.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 25 Then fieldValue = InputBox30.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 26 Then fieldValue = InputBox29.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 27 Then fieldValue = InputBox28.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 28 Then fieldValue = InputBox27.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 29 Then fieldValue = InputBox26.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 30 Then fieldValue = InputBox25.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 31 Then fieldValue = InputBox24.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 32 Then fieldValue = InputBox23.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 33 Then fieldValue = InputBox22.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 34 Then fieldValue = InputBox21.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 35 Then fieldValue = InputBox20.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 36 Then fieldValue = InputBox19.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 37 Then fieldValue = InputBox18.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 38 Then fieldValue = InputBox17.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 39 Then fieldValue = InputBox16.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 40 Then fieldValue = InputBox15.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 41 Then fieldValue = InputBox14.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 42 Then fieldValue = InputBox13.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 43 Then fieldValue = InputBox12.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 44 Then fieldValue = InputBox11.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 45 Then fieldValue = InputBox10.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 46 Then fieldValue = InputBox09.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 47 Then fieldValue = InputBox08.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 48 Then fieldValue = InputBox07.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 49 Then fieldValue = InputBox06.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 50 Then fieldValue = InputBox05.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 51 Then fieldValue = InputBox04.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 52 Then fieldValue = InputBox03.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 53 Then fieldValue = InputBox02.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 54 Then fieldValue = InputBox01.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 55 Then fieldValue = AliasBox.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 56 Then fieldValue = RetryBox.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 57 Then fieldValue = TimeoutBox.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 58 Then fieldValue = ColorBox.Text
+                If App.Grids.OptionsForm.FifthComboIndex = 59 Then fieldValue = ThemeBox.Text
 
-                If OptionsForm.SixthComboIndex = 0 Then suffixValue = CUSTOMBOX1.Text
-                If OptionsForm.SixthComboIndex = 1 Then suffixValue = CUSTOMBOX2.Text
-                If OptionsForm.SixthComboIndex = 2 Then suffixValue = CUSTOMBOX3.Text
-                If OptionsForm.SixthComboIndex = 3 Then suffixValue = CUSTOMBOX4.Text
-                If OptionsForm.SixthComboIndex = 4 Then suffixValue = CUSTOMBOX5.Text
-                If OptionsForm.SixthComboIndex = 5 Then suffixValue = CUSTOMBOX6.Text
-                If OptionsForm.SixthComboIndex = 6 Then suffixValue = CUSTOMBOX7.Text
-                If OptionsForm.SixthComboIndex = 7 Then suffixValue = CUSTOMBOX8.Text
-                If OptionsForm.SixthComboIndex = 8 Then suffixValue = CUSTOMBOX9.Text
-                If OptionsForm.SixthComboIndex = 9 Then suffixValue = CUSTOMBOX10.Text
-                If OptionsForm.SixthComboIndex = 10 Then suffixValue = CUSTOMBOX11.Text
-                If OptionsForm.SixthComboIndex = 11 Then suffixValue = CUSTOMBOX12.Text
-                If OptionsForm.SixthComboIndex = 12 Then suffixValue = CUSTOMBOX13.Text
-                If OptionsForm.SixthComboIndex = 13 Then suffixValue = CUSTOMBOX14.Text
-                If OptionsForm.SixthComboIndex = 14 Then suffixValue = CUSTOMBOX15.Text
-                If OptionsForm.SixthComboIndex = 15 Then suffixValue = CUSTOMBOX16.Text
-                If OptionsForm.SixthComboIndex = 16 Then suffixValue = CUSTOMBOX17.Text
-                If OptionsForm.SixthComboIndex = 17 Then suffixValue = InputBox38.Text
-                If OptionsForm.SixthComboIndex = 18 Then suffixValue = InputBox37.Text
-                If OptionsForm.SixthComboIndex = 19 Then suffixValue = InputBox36.Text
-                If OptionsForm.SixthComboIndex = 20 Then suffixValue = InputBox35.Text
-                If OptionsForm.SixthComboIndex = 21 Then suffixValue = InputBox34.Text
-                If OptionsForm.SixthComboIndex = 22 Then suffixValue = InputBox33.Text
-                If OptionsForm.SixthComboIndex = 23 Then suffixValue = InputBox32.Text
-                If OptionsForm.SixthComboIndex = 24 Then suffixValue = InputBox31.Text
-                If OptionsForm.SixthComboIndex = 25 Then suffixValue = InputBox30.Text
-                If OptionsForm.SixthComboIndex = 26 Then suffixValue = InputBox29.Text
-                If OptionsForm.SixthComboIndex = 27 Then suffixValue = InputBox28.Text
-                If OptionsForm.SixthComboIndex = 28 Then suffixValue = InputBox27.Text
-                If OptionsForm.SixthComboIndex = 29 Then suffixValue = InputBox26.Text
-                If OptionsForm.SixthComboIndex = 30 Then suffixValue = InputBox25.Text
-                If OptionsForm.SixthComboIndex = 31 Then suffixValue = InputBox24.Text
-                If OptionsForm.SixthComboIndex = 32 Then suffixValue = InputBox23.Text
-                If OptionsForm.SixthComboIndex = 33 Then suffixValue = InputBox22.Text
-                If OptionsForm.SixthComboIndex = 34 Then suffixValue = InputBox21.Text
-                If OptionsForm.SixthComboIndex = 35 Then suffixValue = InputBox20.Text
-                If OptionsForm.SixthComboIndex = 36 Then suffixValue = InputBox19.Text
-                If OptionsForm.SixthComboIndex = 37 Then suffixValue = InputBox18.Text
-                If OptionsForm.SixthComboIndex = 38 Then suffixValue = InputBox17.Text
-                If OptionsForm.SixthComboIndex = 39 Then suffixValue = InputBox16.Text
-                If OptionsForm.SixthComboIndex = 40 Then suffixValue = InputBox15.Text
-                If OptionsForm.SixthComboIndex = 41 Then suffixValue = InputBox14.Text
-                If OptionsForm.SixthComboIndex = 42 Then suffixValue = InputBox13.Text
-                If OptionsForm.SixthComboIndex = 43 Then suffixValue = InputBox12.Text
-                If OptionsForm.SixthComboIndex = 44 Then suffixValue = InputBox11.Text
-                If OptionsForm.SixthComboIndex = 45 Then suffixValue = InputBox10.Text
-                If OptionsForm.SixthComboIndex = 46 Then suffixValue = InputBox09.Text
-                If OptionsForm.SixthComboIndex = 47 Then suffixValue = InputBox08.Text
-                If OptionsForm.SixthComboIndex = 48 Then suffixValue = InputBox07.Text
-                If OptionsForm.SixthComboIndex = 49 Then suffixValue = InputBox06.Text
-                If OptionsForm.SixthComboIndex = 50 Then suffixValue = InputBox05.Text
-                If OptionsForm.SixthComboIndex = 51 Then suffixValue = InputBox04.Text
-                If OptionsForm.SixthComboIndex = 52 Then suffixValue = InputBox03.Text
-                If OptionsForm.SixthComboIndex = 53 Then suffixValue = InputBox02.Text
-                If OptionsForm.SixthComboIndex = 54 Then suffixValue = InputBox01.Text
-                If OptionsForm.SixthComboIndex = 55 Then suffixValue = AliasBox.Text
-                If OptionsForm.SixthComboIndex = 56 Then suffixValue = RetryBox.Text
-                If OptionsForm.SixthComboIndex = 57 Then suffixValue = TimeoutBox.Text
-                If OptionsForm.SixthComboIndex = 58 Then suffixValue = ColorBox.Text
-                If OptionsForm.SixthComboIndex = 59 Then suffixValue = ThemeBox.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 0 Then suffixValue = CUSTOMBOX1.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 1 Then suffixValue = CUSTOMBOX2.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 2 Then suffixValue = CUSTOMBOX3.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 3 Then suffixValue = CUSTOMBOX4.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 4 Then suffixValue = CUSTOMBOX5.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 5 Then suffixValue = CUSTOMBOX6.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 6 Then suffixValue = CUSTOMBOX7.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 7 Then suffixValue = CUSTOMBOX8.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 8 Then suffixValue = CUSTOMBOX9.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 9 Then suffixValue = CUSTOMBOX10.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 10 Then suffixValue = CUSTOMBOX11.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 11 Then suffixValue = CUSTOMBOX12.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 12 Then suffixValue = CUSTOMBOX13.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 13 Then suffixValue = CUSTOMBOX14.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 14 Then suffixValue = CUSTOMBOX15.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 15 Then suffixValue = CUSTOMBOX16.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 16 Then suffixValue = CUSTOMBOX17.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 17 Then suffixValue = InputBox38.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 18 Then suffixValue = InputBox37.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 19 Then suffixValue = InputBox36.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 20 Then suffixValue = InputBox35.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 21 Then suffixValue = InputBox34.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 22 Then suffixValue = InputBox33.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 23 Then suffixValue = InputBox32.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 24 Then suffixValue = InputBox31.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 25 Then suffixValue = InputBox30.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 26 Then suffixValue = InputBox29.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 27 Then suffixValue = InputBox28.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 28 Then suffixValue = InputBox27.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 29 Then suffixValue = InputBox26.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 30 Then suffixValue = InputBox25.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 31 Then suffixValue = InputBox24.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 32 Then suffixValue = InputBox23.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 33 Then suffixValue = InputBox22.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 34 Then suffixValue = InputBox21.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 35 Then suffixValue = InputBox20.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 36 Then suffixValue = InputBox19.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 37 Then suffixValue = InputBox18.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 38 Then suffixValue = InputBox17.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 39 Then suffixValue = InputBox16.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 40 Then suffixValue = InputBox15.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 41 Then suffixValue = InputBox14.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 42 Then suffixValue = InputBox13.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 43 Then suffixValue = InputBox12.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 44 Then suffixValue = InputBox11.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 45 Then suffixValue = InputBox10.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 46 Then suffixValue = InputBox09.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 47 Then suffixValue = InputBox08.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 48 Then suffixValue = InputBox07.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 49 Then suffixValue = InputBox06.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 50 Then suffixValue = InputBox05.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 51 Then suffixValue = InputBox04.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 52 Then suffixValue = InputBox03.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 53 Then suffixValue = InputBox02.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 54 Then suffixValue = InputBox01.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 55 Then suffixValue = AliasBox.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 56 Then suffixValue = RetryBox.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 57 Then suffixValue = TimeoutBox.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 58 Then suffixValue = ColorBox.Text
+                If App.Grids.OptionsForm.SixthComboIndex = 59 Then suffixValue = ThemeBox.Text
 
                 ' The row is written only when the selected phone value differs from the
                 ' comparison value.
@@ -1689,11 +1689,11 @@ Partial Public NotInheritable Class MainForm
                     ' box text in one field.
                     If suffixValue = LookupTables5.GetString(393197341) Then
                         writer.Write(ChrW(34))
-                        writer.Write(OptionsForm.SixthComboText)
+                        writer.Write(App.Grids.OptionsForm.SixthComboText)
                         writer.Write(ChrW(34))
                     Else
                         writer.Write(ChrW(34))
-                        writer.Write(OptionsForm.SixthComboText & StringTables.GetString(1577520711) & suffixValue)
+                        writer.Write(App.Grids.OptionsForm.SixthComboText & StringTables.GetString(1577520711) & suffixValue)
                         writer.Write(ChrW(34))
                     End If
                     Try
@@ -1707,132 +1707,132 @@ Partial Public NotInheritable Class MainForm
 
             ' Fourth configurable row. The phone comes from SeventhComboIndex, the label box from
             ' EighthComboIndex, and the label text from EighthComboText.
-            If OptionsForm.FourthKey = LookupTables2.GetString(393197337) Then
+            If App.Grids.OptionsForm.FourthKey = LookupTables2.GetString(393197337) Then
                 Dim fieldValue As Object
                 Dim suffixValue As Object
 
                 ' Same index map as the other selectors; all eight copies must agree.
-                If OptionsForm.SeventhComboIndex = 0 Then fieldValue = CUSTOMBOX1.Text
-                If OptionsForm.SeventhComboIndex = 1 Then fieldValue = CUSTOMBOX2.Text
-                If OptionsForm.SeventhComboIndex = 2 Then fieldValue = CUSTOMBOX3.Text
-                If OptionsForm.SeventhComboIndex = 3 Then fieldValue = CUSTOMBOX4.Text
-                If OptionsForm.SeventhComboIndex = 4 Then fieldValue = CUSTOMBOX5.Text
-                If OptionsForm.SeventhComboIndex = 5 Then fieldValue = CUSTOMBOX6.Text
-                If OptionsForm.SeventhComboIndex = 6 Then fieldValue = CUSTOMBOX7.Text
-                If OptionsForm.SeventhComboIndex = 7 Then fieldValue = CUSTOMBOX8.Text
-                If OptionsForm.SeventhComboIndex = 8 Then fieldValue = CUSTOMBOX9.Text
-                If OptionsForm.SeventhComboIndex = 9 Then fieldValue = CUSTOMBOX10.Text
-                If OptionsForm.SeventhComboIndex = 10 Then fieldValue = CUSTOMBOX11.Text
-                If OptionsForm.SeventhComboIndex = 11 Then fieldValue = CUSTOMBOX12.Text
-                If OptionsForm.SeventhComboIndex = 12 Then fieldValue = CUSTOMBOX13.Text
-                If OptionsForm.SeventhComboIndex = 13 Then fieldValue = CUSTOMBOX14.Text
-                If OptionsForm.SeventhComboIndex = 14 Then fieldValue = CUSTOMBOX15.Text
-                If OptionsForm.SeventhComboIndex = 15 Then fieldValue = CUSTOMBOX16.Text
-                If OptionsForm.SeventhComboIndex = 16 Then fieldValue = CUSTOMBOX17.Text
-                If OptionsForm.SeventhComboIndex = 17 Then fieldValue = InputBox38.Text
-                If OptionsForm.SeventhComboIndex = 18 Then fieldValue = InputBox37.Text
-                If OptionsForm.SeventhComboIndex = 19 Then fieldValue = InputBox36.Text
-                If OptionsForm.SeventhComboIndex = 20 Then fieldValue = InputBox35.Text
-                If OptionsForm.SeventhComboIndex = 21 Then fieldValue = InputBox34.Text
-                If OptionsForm.SeventhComboIndex = 22 Then fieldValue = InputBox33.Text
-                If OptionsForm.SeventhComboIndex = 23 Then fieldValue = InputBox32.Text
-                If OptionsForm.SeventhComboIndex = 24 Then fieldValue = InputBox31.Text
-                If OptionsForm.SeventhComboIndex = 25 Then fieldValue = InputBox30.Text
-                If OptionsForm.SeventhComboIndex = 26 Then fieldValue = InputBox29.Text
-                If OptionsForm.SeventhComboIndex = 27 Then fieldValue = InputBox28.Text
-                If OptionsForm.SeventhComboIndex = 28 Then fieldValue = InputBox27.Text
-                If OptionsForm.SeventhComboIndex = 29 Then fieldValue = InputBox26.Text
-                If OptionsForm.SeventhComboIndex = 30 Then fieldValue = InputBox25.Text
-                If OptionsForm.SeventhComboIndex = 31 Then fieldValue = InputBox24.Text
-                If OptionsForm.SeventhComboIndex = 32 Then fieldValue = InputBox23.Text
-                If OptionsForm.SeventhComboIndex = 33 Then fieldValue = InputBox22.Text
-                If OptionsForm.SeventhComboIndex = 34 Then fieldValue = InputBox21.Text
-                If OptionsForm.SeventhComboIndex = 35 Then fieldValue = InputBox20.Text
-                If OptionsForm.SeventhComboIndex = 36 Then fieldValue = InputBox19.Text
-                If OptionsForm.SeventhComboIndex = 37 Then fieldValue = InputBox18.Text
-                If OptionsForm.SeventhComboIndex = 38 Then fieldValue = InputBox17.Text
-                If OptionsForm.SeventhComboIndex = 39 Then fieldValue = InputBox16.Text
-                If OptionsForm.SeventhComboIndex = 40 Then fieldValue = InputBox15.Text
-                If OptionsForm.SeventhComboIndex = 41 Then fieldValue = InputBox14.Text
-                If OptionsForm.SeventhComboIndex = 42 Then fieldValue = InputBox13.Text
-                If OptionsForm.SeventhComboIndex = 43 Then fieldValue = InputBox12.Text
-                If OptionsForm.SeventhComboIndex = 44 Then fieldValue = InputBox11.Text
-                If OptionsForm.SeventhComboIndex = 45 Then fieldValue = InputBox10.Text
-                If OptionsForm.SeventhComboIndex = 46 Then fieldValue = InputBox09.Text
-                If OptionsForm.SeventhComboIndex = 47 Then fieldValue = InputBox08.Text
-                If OptionsForm.SeventhComboIndex = 48 Then fieldValue = InputBox07.Text
-                If OptionsForm.SeventhComboIndex = 49 Then fieldValue = InputBox06.Text
-                If OptionsForm.SeventhComboIndex = 50 Then fieldValue = InputBox05.Text
-                If OptionsForm.SeventhComboIndex = 51 Then fieldValue = InputBox04.Text
-                If OptionsForm.SeventhComboIndex = 52 Then fieldValue = InputBox03.Text
-                If OptionsForm.SeventhComboIndex = 53 Then fieldValue = InputBox02.Text
-                If OptionsForm.SeventhComboIndex = 54 Then fieldValue = InputBox01.Text
-                If OptionsForm.SeventhComboIndex = 55 Then fieldValue = AliasBox.Text
-                If OptionsForm.SeventhComboIndex = 56 Then fieldValue = RetryBox.Text
-                If OptionsForm.SeventhComboIndex = 57 Then fieldValue = TimeoutBox.Text
-                If OptionsForm.SeventhComboIndex = 58 Then fieldValue = ColorBox.Text
-                If OptionsForm.SeventhComboIndex = 59 Then fieldValue = ThemeBox.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 0 Then fieldValue = CUSTOMBOX1.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 1 Then fieldValue = CUSTOMBOX2.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 2 Then fieldValue = CUSTOMBOX3.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 3 Then fieldValue = CUSTOMBOX4.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 4 Then fieldValue = CUSTOMBOX5.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 5 Then fieldValue = CUSTOMBOX6.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 6 Then fieldValue = CUSTOMBOX7.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 7 Then fieldValue = CUSTOMBOX8.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 8 Then fieldValue = CUSTOMBOX9.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 9 Then fieldValue = CUSTOMBOX10.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 10 Then fieldValue = CUSTOMBOX11.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 11 Then fieldValue = CUSTOMBOX12.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 12 Then fieldValue = CUSTOMBOX13.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 13 Then fieldValue = CUSTOMBOX14.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 14 Then fieldValue = CUSTOMBOX15.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 15 Then fieldValue = CUSTOMBOX16.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 16 Then fieldValue = CUSTOMBOX17.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 17 Then fieldValue = InputBox38.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 18 Then fieldValue = InputBox37.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 19 Then fieldValue = InputBox36.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 20 Then fieldValue = InputBox35.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 21 Then fieldValue = InputBox34.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 22 Then fieldValue = InputBox33.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 23 Then fieldValue = InputBox32.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 24 Then fieldValue = InputBox31.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 25 Then fieldValue = InputBox30.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 26 Then fieldValue = InputBox29.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 27 Then fieldValue = InputBox28.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 28 Then fieldValue = InputBox27.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 29 Then fieldValue = InputBox26.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 30 Then fieldValue = InputBox25.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 31 Then fieldValue = InputBox24.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 32 Then fieldValue = InputBox23.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 33 Then fieldValue = InputBox22.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 34 Then fieldValue = InputBox21.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 35 Then fieldValue = InputBox20.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 36 Then fieldValue = InputBox19.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 37 Then fieldValue = InputBox18.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 38 Then fieldValue = InputBox17.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 39 Then fieldValue = InputBox16.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 40 Then fieldValue = InputBox15.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 41 Then fieldValue = InputBox14.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 42 Then fieldValue = InputBox13.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 43 Then fieldValue = InputBox12.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 44 Then fieldValue = InputBox11.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 45 Then fieldValue = InputBox10.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 46 Then fieldValue = InputBox09.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 47 Then fieldValue = InputBox08.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 48 Then fieldValue = InputBox07.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 49 Then fieldValue = InputBox06.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 50 Then fieldValue = InputBox05.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 51 Then fieldValue = InputBox04.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 52 Then fieldValue = InputBox03.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 53 Then fieldValue = InputBox02.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 54 Then fieldValue = InputBox01.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 55 Then fieldValue = AliasBox.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 56 Then fieldValue = RetryBox.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 57 Then fieldValue = TimeoutBox.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 58 Then fieldValue = ColorBox.Text
+                If App.Grids.OptionsForm.SeventhComboIndex = 59 Then fieldValue = ThemeBox.Text
 
-                If OptionsForm.EighthComboIndex = 0 Then suffixValue = CUSTOMBOX1.Text
-                If OptionsForm.EighthComboIndex = 1 Then suffixValue = CUSTOMBOX2.Text
-                If OptionsForm.EighthComboIndex = 2 Then suffixValue = CUSTOMBOX3.Text
-                If OptionsForm.EighthComboIndex = 3 Then suffixValue = CUSTOMBOX4.Text
-                If OptionsForm.EighthComboIndex = 4 Then suffixValue = CUSTOMBOX5.Text
-                If OptionsForm.EighthComboIndex = 5 Then suffixValue = CUSTOMBOX6.Text
-                If OptionsForm.EighthComboIndex = 6 Then suffixValue = CUSTOMBOX7.Text
-                If OptionsForm.EighthComboIndex = 7 Then suffixValue = CUSTOMBOX8.Text
-                If OptionsForm.EighthComboIndex = 8 Then suffixValue = CUSTOMBOX9.Text
-                If OptionsForm.EighthComboIndex = 9 Then suffixValue = CUSTOMBOX10.Text
-                If OptionsForm.EighthComboIndex = 10 Then suffixValue = CUSTOMBOX11.Text
-                If OptionsForm.EighthComboIndex = 11 Then suffixValue = CUSTOMBOX12.Text
-                If OptionsForm.EighthComboIndex = 12 Then suffixValue = CUSTOMBOX13.Text
-                If OptionsForm.EighthComboIndex = 13 Then suffixValue = CUSTOMBOX14.Text
-                If OptionsForm.EighthComboIndex = 14 Then suffixValue = CUSTOMBOX15.Text
-                If OptionsForm.EighthComboIndex = 15 Then suffixValue = CUSTOMBOX16.Text
-                If OptionsForm.EighthComboIndex = 16 Then suffixValue = CUSTOMBOX17.Text
-                If OptionsForm.EighthComboIndex = 17 Then suffixValue = InputBox38.Text
-                If OptionsForm.EighthComboIndex = 18 Then suffixValue = InputBox37.Text
-                If OptionsForm.EighthComboIndex = 19 Then suffixValue = InputBox36.Text
-                If OptionsForm.EighthComboIndex = 20 Then suffixValue = InputBox35.Text
-                If OptionsForm.EighthComboIndex = 21 Then suffixValue = InputBox34.Text
-                If OptionsForm.EighthComboIndex = 22 Then suffixValue = InputBox33.Text
-                If OptionsForm.EighthComboIndex = 23 Then suffixValue = InputBox32.Text
-                If OptionsForm.EighthComboIndex = 24 Then suffixValue = InputBox31.Text
-                If OptionsForm.EighthComboIndex = 25 Then suffixValue = InputBox30.Text
-                If OptionsForm.EighthComboIndex = 26 Then suffixValue = InputBox29.Text
-                If OptionsForm.EighthComboIndex = 27 Then suffixValue = InputBox28.Text
-                If OptionsForm.EighthComboIndex = 28 Then suffixValue = InputBox27.Text
-                If OptionsForm.EighthComboIndex = 29 Then suffixValue = InputBox26.Text
-                If OptionsForm.EighthComboIndex = 30 Then suffixValue = InputBox25.Text
-                If OptionsForm.EighthComboIndex = 31 Then suffixValue = InputBox24.Text
-                If OptionsForm.EighthComboIndex = 32 Then suffixValue = InputBox23.Text
-                If OptionsForm.EighthComboIndex = 33 Then suffixValue = InputBox22.Text
-                If OptionsForm.EighthComboIndex = 34 Then suffixValue = InputBox21.Text
-                If OptionsForm.EighthComboIndex = 35 Then suffixValue = InputBox20.Text
-                If OptionsForm.EighthComboIndex = 36 Then suffixValue = InputBox19.Text
-                If OptionsForm.EighthComboIndex = 37 Then suffixValue = InputBox18.Text
-                If OptionsForm.EighthComboIndex = 38 Then suffixValue = InputBox17.Text
-                If OptionsForm.EighthComboIndex = 39 Then suffixValue = InputBox16.Text
-                If OptionsForm.EighthComboIndex = 40 Then suffixValue = InputBox15.Text
-                If OptionsForm.EighthComboIndex = 41 Then suffixValue = InputBox14.Text
-                If OptionsForm.EighthComboIndex = 42 Then suffixValue = InputBox13.Text
-                If OptionsForm.EighthComboIndex = 43 Then suffixValue = InputBox12.Text
-                If OptionsForm.EighthComboIndex = 44 Then suffixValue = InputBox11.Text
-                If OptionsForm.EighthComboIndex = 45 Then suffixValue = InputBox10.Text
-                If OptionsForm.EighthComboIndex = 46 Then suffixValue = InputBox09.Text
-                If OptionsForm.EighthComboIndex = 47 Then suffixValue = InputBox08.Text
-                If OptionsForm.EighthComboIndex = 48 Then suffixValue = InputBox07.Text
-                If OptionsForm.EighthComboIndex = 49 Then suffixValue = InputBox06.Text
-                If OptionsForm.EighthComboIndex = 50 Then suffixValue = InputBox05.Text
-                If OptionsForm.EighthComboIndex = 51 Then suffixValue = InputBox04.Text
-                If OptionsForm.EighthComboIndex = 52 Then suffixValue = InputBox03.Text
-                If OptionsForm.EighthComboIndex = 53 Then suffixValue = InputBox02.Text
-                If OptionsForm.EighthComboIndex = 54 Then suffixValue = InputBox01.Text
-                If OptionsForm.EighthComboIndex = 55 Then suffixValue = AliasBox.Text
-                If OptionsForm.EighthComboIndex = 56 Then suffixValue = RetryBox.Text
-                If OptionsForm.EighthComboIndex = 57 Then suffixValue = TimeoutBox.Text
-                If OptionsForm.EighthComboIndex = 58 Then suffixValue = ColorBox.Text
-                If OptionsForm.EighthComboIndex = 59 Then suffixValue = ThemeBox.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 0 Then suffixValue = CUSTOMBOX1.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 1 Then suffixValue = CUSTOMBOX2.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 2 Then suffixValue = CUSTOMBOX3.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 3 Then suffixValue = CUSTOMBOX4.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 4 Then suffixValue = CUSTOMBOX5.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 5 Then suffixValue = CUSTOMBOX6.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 6 Then suffixValue = CUSTOMBOX7.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 7 Then suffixValue = CUSTOMBOX8.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 8 Then suffixValue = CUSTOMBOX9.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 9 Then suffixValue = CUSTOMBOX10.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 10 Then suffixValue = CUSTOMBOX11.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 11 Then suffixValue = CUSTOMBOX12.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 12 Then suffixValue = CUSTOMBOX13.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 13 Then suffixValue = CUSTOMBOX14.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 14 Then suffixValue = CUSTOMBOX15.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 15 Then suffixValue = CUSTOMBOX16.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 16 Then suffixValue = CUSTOMBOX17.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 17 Then suffixValue = InputBox38.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 18 Then suffixValue = InputBox37.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 19 Then suffixValue = InputBox36.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 20 Then suffixValue = InputBox35.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 21 Then suffixValue = InputBox34.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 22 Then suffixValue = InputBox33.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 23 Then suffixValue = InputBox32.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 24 Then suffixValue = InputBox31.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 25 Then suffixValue = InputBox30.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 26 Then suffixValue = InputBox29.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 27 Then suffixValue = InputBox28.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 28 Then suffixValue = InputBox27.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 29 Then suffixValue = InputBox26.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 30 Then suffixValue = InputBox25.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 31 Then suffixValue = InputBox24.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 32 Then suffixValue = InputBox23.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 33 Then suffixValue = InputBox22.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 34 Then suffixValue = InputBox21.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 35 Then suffixValue = InputBox20.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 36 Then suffixValue = InputBox19.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 37 Then suffixValue = InputBox18.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 38 Then suffixValue = InputBox17.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 39 Then suffixValue = InputBox16.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 40 Then suffixValue = InputBox15.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 41 Then suffixValue = InputBox14.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 42 Then suffixValue = InputBox13.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 43 Then suffixValue = InputBox12.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 44 Then suffixValue = InputBox11.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 45 Then suffixValue = InputBox10.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 46 Then suffixValue = InputBox09.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 47 Then suffixValue = InputBox08.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 48 Then suffixValue = InputBox07.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 49 Then suffixValue = InputBox06.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 50 Then suffixValue = InputBox05.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 51 Then suffixValue = InputBox04.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 52 Then suffixValue = InputBox03.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 53 Then suffixValue = InputBox02.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 54 Then suffixValue = InputBox01.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 55 Then suffixValue = AliasBox.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 56 Then suffixValue = RetryBox.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 57 Then suffixValue = TimeoutBox.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 58 Then suffixValue = ColorBox.Text
+                If App.Grids.OptionsForm.EighthComboIndex = 59 Then suffixValue = ThemeBox.Text
 
                 ' The row is written only when the selected phone value differs from the
                 ' comparison value.
@@ -1909,11 +1909,11 @@ Partial Public NotInheritable Class MainForm
                     ' label box text in one field.
                     If suffixValue = LookupTables3.GetString(393197369) Then
                         writer.Write(ChrW(34))
-                        writer.Write(OptionsForm.EighthComboText)
+                        writer.Write(App.Grids.OptionsForm.EighthComboText)
                         writer.Write(ChrW(34))
                     Else
                         writer.Write(ChrW(34))
-                        writer.Write(OptionsForm.EighthComboText & Lexicon.GetString(393197417) & suffixValue)
+                        writer.Write(App.Grids.OptionsForm.EighthComboText & Lexicon.GetString(393197417) & suffixValue)
                         writer.Write(ChrW(34))
                     End If
                     Try

@@ -6,6 +6,6 @@ Imports System.Data.SqlClient
 Namespace App.Dialogs
 Partial Public NotInheritable Class MainForm
 	Inherits System.Windows.Forms.Form
-	Friend WithEvents _filterTextBox As System.Windows.Forms.TextBox
+	Friend WithEvents FilterTextBox As System.Windows.Forms.TextBox
 End Class
 End Namespace

@@ -2531,6 +2531,418 @@ Namespace App.Dialogs
             'Timer13
             '
             Me.Timer13.Interval = 1000
+            Me.RecordsTab = New System.Windows.Forms.TabPage
+            Me.FilterTextBox = New System.Windows.Forms.TextBox
+            Me.CodesGrid = New System.Windows.Forms.DataGrid
+            Me.GroupsGrid = New System.Windows.Forms.DataGrid
+            Me.RecordsGrid = New System.Windows.Forms.DataGrid
+            Me.RecordGrid = New System.Windows.Forms.DataGrid
+            Me.TypeCombo = New System.Windows.Forms.ComboBox
+            Me.OptionCombo = New System.Windows.Forms.ComboBox
+            Me.TableCombo = New System.Windows.Forms.ComboBox
+            Me.ColumnCombo = New System.Windows.Forms.ComboBox
+            Me.CmbSiteOpt = New System.Windows.Forms.ComboBox
+            Me.cmbPaysRng2 = New System.Windows.Forms.ComboBox
+            Me.BranchComboBox = New System.Windows.Forms.ComboBox
+            Me.UserComboBox = New System.Windows.Forms.ComboBox
+            Me.CodeBox = New System.Windows.Forms.TextBox
+            Me.CodeDescriptionBox = New System.Windows.Forms.TextBox
+            Me.RecordBox1 = New System.Windows.Forms.TextBox
+            Me.RecordBox2 = New System.Windows.Forms.TextBox
+            Me.RecordBox3 = New System.Windows.Forms.TextBox
+            Me.RecordBox4 = New System.Windows.Forms.TextBox
+            Me.EntityNameBox = New System.Windows.Forms.TextBox
+            Me.DateBox = New System.Windows.Forms.TextBox
+            Me.ExportTypeBox = New System.Windows.Forms.TextBox
+            Me.FirstNameBox = New System.Windows.Forms.TextBox
+            Me.LastNameBox = New System.Windows.Forms.TextBox
+            Me.EmployeeNumberBox = New System.Windows.Forms.TextBox
+            Me.TransTypeBox = New System.Windows.Forms.TextBox
+            Me.txtDailyYear = New System.Windows.Forms.TextBox
+            Me.txtDailyStore = New System.Windows.Forms.TextBox
+            Me.txtPaysValue2 = New System.Windows.Forms.TextBox
+            Me.chkAdvanced = New System.Windows.Forms.CheckBox
+            Me.ChkAllSite = New System.Windows.Forms.CheckBox
+            Me.chkSeserav = New System.Windows.Forms.CheckBox
+            Me.chkDateRng1 = New System.Windows.Forms.CheckBox
+            Me.chkLoanType = New System.Windows.Forms.CheckBox
+            Me.ChkDateName = New System.Windows.Forms.CheckBox
+            Me.ChkMonthGen = New System.Windows.Forms.CheckBox
+            Me.ChkWeekGen = New System.Windows.Forms.CheckBox
+            Me.ChkYearGen = New System.Windows.Forms.CheckBox
+            Me.HideFooterCheckBox = New System.Windows.Forms.CheckBox
+            Me.rdbseserAll = New System.Windows.Forms.RadioButton
+            Me.SearchButton = New System.Windows.Forms.Button
+            Me.EditButton = New System.Windows.Forms.Button
+            Me.ExportButton = New System.Windows.Forms.Button
+            Me.RecordCountLabel = New System.Windows.Forms.Label
+            Me.lblLoanType = New System.Windows.Forms.Label
+            Me.lb00359load = New System.Windows.Forms.Label
+            Me.pnPaidAmt = New System.Windows.Forms.Panel
+            Me.pnTotalPays = New System.Windows.Forms.Panel
+            Me.ExportProgressBar = New System.Windows.Forms.ProgressBar
+            Me.RecordProgressBar = New System.Windows.Forms.ProgressBar
+            Me.ExportFileDialog = New System.Windows.Forms.SaveFileDialog
+            Me.saveExcel = New System.Windows.Forms.SaveFileDialog
+            Me.AutoSearchTimer = New System.Windows.Forms.Timer(Me._components)
+            Me.CsvExportTimer = New System.Windows.Forms.Timer(Me._components)
+            Me.ExcelExportTimer = New System.Windows.Forms.Timer(Me._components)
+            Me.UsersTimer = New System.Windows.Forms.Timer(Me._components)
+            '
+            'FilterTextBox
+            '
+            Me.FilterTextBox.Location = New System.Drawing.Point(8, 8)
+            Me.FilterTextBox.Name = "FilterTextBox"
+            Me.FilterTextBox.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.FilterTextBox)
+            '
+            'CodesGrid
+            '
+            Me.CodesGrid.Location = New System.Drawing.Point(173, 8)
+            Me.CodesGrid.Name = "CodesGrid"
+            Me.CodesGrid.Size = New System.Drawing.Size(322, 120)
+            Me.RecordsTab.Controls.Add(Me.CodesGrid)
+            '
+            'GroupsGrid
+            '
+            Me.GroupsGrid.Location = New System.Drawing.Point(8, 148)
+            Me.GroupsGrid.Name = "GroupsGrid"
+            Me.GroupsGrid.Size = New System.Drawing.Size(322, 120)
+            Me.RecordsTab.Controls.Add(Me.GroupsGrid)
+            '
+            'RecordsGrid
+            '
+            Me.RecordsGrid.Location = New System.Drawing.Point(8, 288)
+            Me.RecordsGrid.Name = "RecordsGrid"
+            Me.RecordsGrid.Size = New System.Drawing.Size(322, 120)
+            Me.RecordsTab.Controls.Add(Me.RecordsGrid)
+            '
+            'RecordGrid
+            '
+            Me.RecordGrid.Location = New System.Drawing.Point(8, 428)
+            Me.RecordGrid.Name = "RecordGrid"
+            Me.RecordGrid.Size = New System.Drawing.Size(322, 120)
+            Me.RecordsTab.Controls.Add(Me.RecordGrid)
+            '
+            'TypeCombo
+            '
+            Me.TypeCombo.Location = New System.Drawing.Point(8, 568)
+            Me.TypeCombo.Name = "TypeCombo"
+            Me.TypeCombo.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.TypeCombo)
+            '
+            'OptionCombo
+            '
+            Me.OptionCombo.Location = New System.Drawing.Point(173, 568)
+            Me.OptionCombo.Name = "OptionCombo"
+            Me.OptionCombo.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.OptionCombo)
+            '
+            'TableCombo
+            '
+            Me.TableCombo.Location = New System.Drawing.Point(338, 568)
+            Me.TableCombo.Name = "TableCombo"
+            Me.TableCombo.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.TableCombo)
+            '
+            'ColumnCombo
+            '
+            Me.ColumnCombo.Location = New System.Drawing.Point(503, 568)
+            Me.ColumnCombo.Name = "ColumnCombo"
+            Me.ColumnCombo.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.ColumnCombo)
+            '
+            'CmbSiteOpt
+            '
+            Me.CmbSiteOpt.Location = New System.Drawing.Point(668, 568)
+            Me.CmbSiteOpt.Name = "CmbSiteOpt"
+            Me.CmbSiteOpt.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.CmbSiteOpt)
+            '
+            'cmbPaysRng2
+            '
+            Me.cmbPaysRng2.Location = New System.Drawing.Point(833, 568)
+            Me.cmbPaysRng2.Name = "cmbPaysRng2"
+            Me.cmbPaysRng2.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.cmbPaysRng2)
+            '
+            'BranchComboBox
+            '
+            Me.BranchComboBox.Location = New System.Drawing.Point(8, 596)
+            Me.BranchComboBox.Name = "BranchComboBox"
+            Me.BranchComboBox.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.BranchComboBox)
+            '
+            'UserComboBox
+            '
+            Me.UserComboBox.Location = New System.Drawing.Point(173, 596)
+            Me.UserComboBox.Name = "UserComboBox"
+            Me.UserComboBox.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.UserComboBox)
+            '
+            'CodeBox
+            '
+            Me.CodeBox.Location = New System.Drawing.Point(338, 596)
+            Me.CodeBox.Name = "CodeBox"
+            Me.CodeBox.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.CodeBox)
+            '
+            'CodeDescriptionBox
+            '
+            Me.CodeDescriptionBox.Location = New System.Drawing.Point(503, 596)
+            Me.CodeDescriptionBox.Name = "CodeDescriptionBox"
+            Me.CodeDescriptionBox.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.CodeDescriptionBox)
+            '
+            'RecordBox1
+            '
+            Me.RecordBox1.Location = New System.Drawing.Point(668, 596)
+            Me.RecordBox1.Name = "RecordBox1"
+            Me.RecordBox1.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.RecordBox1)
+            '
+            'RecordBox2
+            '
+            Me.RecordBox2.Location = New System.Drawing.Point(833, 596)
+            Me.RecordBox2.Name = "RecordBox2"
+            Me.RecordBox2.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.RecordBox2)
+            '
+            'RecordBox3
+            '
+            Me.RecordBox3.Location = New System.Drawing.Point(8, 624)
+            Me.RecordBox3.Name = "RecordBox3"
+            Me.RecordBox3.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.RecordBox3)
+            '
+            'RecordBox4
+            '
+            Me.RecordBox4.Location = New System.Drawing.Point(173, 624)
+            Me.RecordBox4.Name = "RecordBox4"
+            Me.RecordBox4.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.RecordBox4)
+            '
+            'EntityNameBox
+            '
+            Me.EntityNameBox.Location = New System.Drawing.Point(338, 624)
+            Me.EntityNameBox.Name = "EntityNameBox"
+            Me.EntityNameBox.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.EntityNameBox)
+            '
+            'DateBox
+            '
+            Me.DateBox.Location = New System.Drawing.Point(503, 624)
+            Me.DateBox.Name = "DateBox"
+            Me.DateBox.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.DateBox)
+            '
+            'ExportTypeBox
+            '
+            Me.ExportTypeBox.Location = New System.Drawing.Point(668, 624)
+            Me.ExportTypeBox.Name = "ExportTypeBox"
+            Me.ExportTypeBox.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.ExportTypeBox)
+            '
+            'FirstNameBox
+            '
+            Me.FirstNameBox.Location = New System.Drawing.Point(833, 624)
+            Me.FirstNameBox.Name = "FirstNameBox"
+            Me.FirstNameBox.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.FirstNameBox)
+            '
+            'LastNameBox
+            '
+            Me.LastNameBox.Location = New System.Drawing.Point(8, 652)
+            Me.LastNameBox.Name = "LastNameBox"
+            Me.LastNameBox.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.LastNameBox)
+            '
+            'EmployeeNumberBox
+            '
+            Me.EmployeeNumberBox.Location = New System.Drawing.Point(173, 652)
+            Me.EmployeeNumberBox.Name = "EmployeeNumberBox"
+            Me.EmployeeNumberBox.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.EmployeeNumberBox)
+            '
+            'TransTypeBox
+            '
+            Me.TransTypeBox.Location = New System.Drawing.Point(338, 652)
+            Me.TransTypeBox.Name = "TransTypeBox"
+            Me.TransTypeBox.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.TransTypeBox)
+            '
+            'txtDailyYear
+            '
+            Me.txtDailyYear.Location = New System.Drawing.Point(503, 652)
+            Me.txtDailyYear.Name = "txtDailyYear"
+            Me.txtDailyYear.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.txtDailyYear)
+            '
+            'txtDailyStore
+            '
+            Me.txtDailyStore.Location = New System.Drawing.Point(668, 652)
+            Me.txtDailyStore.Name = "txtDailyStore"
+            Me.txtDailyStore.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.txtDailyStore)
+            '
+            'txtPaysValue2
+            '
+            Me.txtPaysValue2.Location = New System.Drawing.Point(833, 652)
+            Me.txtPaysValue2.Name = "txtPaysValue2"
+            Me.txtPaysValue2.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.txtPaysValue2)
+            '
+            'chkAdvanced
+            '
+            Me.chkAdvanced.Location = New System.Drawing.Point(8, 680)
+            Me.chkAdvanced.Name = "chkAdvanced"
+            Me.chkAdvanced.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.chkAdvanced)
+            '
+            'ChkAllSite
+            '
+            Me.ChkAllSite.Location = New System.Drawing.Point(173, 680)
+            Me.ChkAllSite.Name = "ChkAllSite"
+            Me.ChkAllSite.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.ChkAllSite)
+            '
+            'chkSeserav
+            '
+            Me.chkSeserav.Location = New System.Drawing.Point(338, 680)
+            Me.chkSeserav.Name = "chkSeserav"
+            Me.chkSeserav.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.chkSeserav)
+            '
+            'chkDateRng1
+            '
+            Me.chkDateRng1.Location = New System.Drawing.Point(503, 680)
+            Me.chkDateRng1.Name = "chkDateRng1"
+            Me.chkDateRng1.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.chkDateRng1)
+            '
+            'chkLoanType
+            '
+            Me.chkLoanType.Location = New System.Drawing.Point(668, 680)
+            Me.chkLoanType.Name = "chkLoanType"
+            Me.chkLoanType.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.chkLoanType)
+            '
+            'ChkDateName
+            '
+            Me.ChkDateName.Location = New System.Drawing.Point(833, 680)
+            Me.ChkDateName.Name = "ChkDateName"
+            Me.ChkDateName.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.ChkDateName)
+            '
+            'ChkMonthGen
+            '
+            Me.ChkMonthGen.Location = New System.Drawing.Point(8, 708)
+            Me.ChkMonthGen.Name = "ChkMonthGen"
+            Me.ChkMonthGen.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.ChkMonthGen)
+            '
+            'ChkWeekGen
+            '
+            Me.ChkWeekGen.Location = New System.Drawing.Point(173, 708)
+            Me.ChkWeekGen.Name = "ChkWeekGen"
+            Me.ChkWeekGen.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.ChkWeekGen)
+            '
+            'ChkYearGen
+            '
+            Me.ChkYearGen.Location = New System.Drawing.Point(338, 708)
+            Me.ChkYearGen.Name = "ChkYearGen"
+            Me.ChkYearGen.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.ChkYearGen)
+            '
+            'HideFooterCheckBox
+            '
+            Me.HideFooterCheckBox.Location = New System.Drawing.Point(503, 708)
+            Me.HideFooterCheckBox.Name = "HideFooterCheckBox"
+            Me.HideFooterCheckBox.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.HideFooterCheckBox)
+            '
+            'rdbseserAll
+            '
+            Me.rdbseserAll.Location = New System.Drawing.Point(668, 708)
+            Me.rdbseserAll.Name = "rdbseserAll"
+            Me.rdbseserAll.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.rdbseserAll)
+            '
+            'SearchButton
+            '
+            Me.SearchButton.Location = New System.Drawing.Point(833, 708)
+            Me.SearchButton.Name = "SearchButton"
+            Me.SearchButton.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.SearchButton)
+            '
+            'EditButton
+            '
+            Me.EditButton.Location = New System.Drawing.Point(8, 736)
+            Me.EditButton.Name = "EditButton"
+            Me.EditButton.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.EditButton)
+            '
+            'ExportButton
+            '
+            Me.ExportButton.Location = New System.Drawing.Point(173, 736)
+            Me.ExportButton.Name = "ExportButton"
+            Me.ExportButton.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.ExportButton)
+            '
+            'RecordCountLabel
+            '
+            Me.RecordCountLabel.Location = New System.Drawing.Point(338, 736)
+            Me.RecordCountLabel.Name = "RecordCountLabel"
+            Me.RecordCountLabel.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.RecordCountLabel)
+            '
+            'lblLoanType
+            '
+            Me.lblLoanType.Location = New System.Drawing.Point(503, 736)
+            Me.lblLoanType.Name = "lblLoanType"
+            Me.lblLoanType.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.lblLoanType)
+            '
+            'lb00359load
+            '
+            Me.lb00359load.Location = New System.Drawing.Point(668, 736)
+            Me.lb00359load.Name = "lb00359load"
+            Me.lb00359load.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.lb00359load)
+            '
+            'pnPaidAmt
+            '
+            Me.pnPaidAmt.Location = New System.Drawing.Point(833, 736)
+            Me.pnPaidAmt.Name = "pnPaidAmt"
+            Me.pnPaidAmt.Size = New System.Drawing.Size(157, 60)
+            Me.RecordsTab.Controls.Add(Me.pnPaidAmt)
+            '
+            'pnTotalPays
+            '
+            Me.pnTotalPays.Location = New System.Drawing.Point(8, 820)
+            Me.pnTotalPays.Name = "pnTotalPays"
+            Me.pnTotalPays.Size = New System.Drawing.Size(157, 60)
+            Me.RecordsTab.Controls.Add(Me.pnTotalPays)
+            '
+            'ExportProgressBar
+            '
+            Me.ExportProgressBar.Location = New System.Drawing.Point(8, 904)
+            Me.ExportProgressBar.Name = "ExportProgressBar"
+            Me.ExportProgressBar.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.ExportProgressBar)
+            '
+            'RecordProgressBar
+            '
+            Me.RecordProgressBar.Location = New System.Drawing.Point(173, 904)
+            Me.RecordProgressBar.Name = "RecordProgressBar"
+            Me.RecordProgressBar.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.RecordProgressBar)
+            '
+            'RecordsTab
+            '
+            Me.RecordsTab.Name = "RecordsTab"
+            Me.MainTabs.Controls.Add(Me.RecordsTab)
             '
             'MainForm
             '

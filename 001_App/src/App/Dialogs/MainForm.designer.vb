@@ -31,5 +31,61 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents CUSTOMBOX16 As System.Windows.Forms.TextBox
     Friend WithEvents CUSTOMBOX17 As System.Windows.Forms.TextBox
     Friend WithEvents CUSTOMBOX18 As System.Windows.Forms.TextBox
+    Friend WithEvents RecordsTab As System.Windows.Forms.TabPage
+    Friend WithEvents CodesGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents GroupsGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents RecordsGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents RecordGrid As System.Windows.Forms.DataGrid
+    Friend WithEvents TypeCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents OptionCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents TableCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents ColumnCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents CmbSiteOpt As System.Windows.Forms.ComboBox
+    Friend WithEvents cmbPaysRng2 As System.Windows.Forms.ComboBox
+    Friend WithEvents BranchComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents UserComboBox As System.Windows.Forms.ComboBox
+    Friend WithEvents CodeBox As System.Windows.Forms.TextBox
+    Friend WithEvents CodeDescriptionBox As System.Windows.Forms.TextBox
+    Friend WithEvents RecordBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents RecordBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents RecordBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents RecordBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents EntityNameBox As System.Windows.Forms.TextBox
+    Friend WithEvents DateBox As System.Windows.Forms.TextBox
+    Friend WithEvents ExportTypeBox As System.Windows.Forms.TextBox
+    Friend WithEvents FirstNameBox As System.Windows.Forms.TextBox
+    Friend WithEvents LastNameBox As System.Windows.Forms.TextBox
+    Friend WithEvents EmployeeNumberBox As System.Windows.Forms.TextBox
+    Friend WithEvents TransTypeBox As System.Windows.Forms.TextBox
+    Friend WithEvents txtDailyYear As System.Windows.Forms.TextBox
+    Friend WithEvents txtDailyStore As System.Windows.Forms.TextBox
+    Friend WithEvents txtPaysValue2 As System.Windows.Forms.TextBox
+    Friend WithEvents chkAdvanced As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkAllSite As System.Windows.Forms.CheckBox
+    Friend WithEvents chkSeserav As System.Windows.Forms.CheckBox
+    Friend WithEvents chkDateRng1 As System.Windows.Forms.CheckBox
+    Friend WithEvents chkLoanType As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkDateName As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkMonthGen As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkWeekGen As System.Windows.Forms.CheckBox
+    Friend WithEvents ChkYearGen As System.Windows.Forms.CheckBox
+    Friend WithEvents HideFooterCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents rdbseserAll As System.Windows.Forms.RadioButton
+    Friend WithEvents SearchButton As System.Windows.Forms.Button
+    Friend WithEvents EditButton As System.Windows.Forms.Button
+    Friend WithEvents ExportButton As System.Windows.Forms.Button
+    Friend WithEvents RecordCountLabel As System.Windows.Forms.Label
+    Friend WithEvents lblLoanType As System.Windows.Forms.Label
+    Friend WithEvents lb00359load As System.Windows.Forms.Label
+    Friend WithEvents pnPaidAmt As System.Windows.Forms.Panel
+    Friend WithEvents pnTotalPays As System.Windows.Forms.Panel
+    Friend WithEvents ExportProgressBar As System.Windows.Forms.ProgressBar
+    Friend WithEvents RecordProgressBar As System.Windows.Forms.ProgressBar
+    Friend WithEvents ExportFileDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents saveExcel As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents AutoSearchTimer As System.Windows.Forms.Timer
+    Friend WithEvents CsvExportTimer As System.Windows.Forms.Timer
+    Friend WithEvents ExcelExportTimer As System.Windows.Forms.Timer
+    Friend WithEvents UsersTimer As System.Windows.Forms.Timer
 End Class
 End Namespace
