@@ -94,7 +94,7 @@ Public Class ManagerForm
 
         Me.MANAGERLOGINNAMEBOX.DataBindings.Add(New Binding("Text", managerDataSet, "fullname"))
         Me.MANAGERFULLNAMEBOX.DataBindings.Add(New Binding("Text", managerDataSet, "sexman"))
-        Me.MANAGERPASSWORDBOX.DataBindings.Add(New Binding("Text", managerDataSet, "LOGNAME"))
+        Me.MANAGERPASSWORDBOX.DataBindings.Add(New Binding("Text", managerDataSet, "pword"))
         Me.BONUSAFTERBOX.DataBindings.Add(New Binding("Text", managerDataSet, "BONUSAFTER"))
 
     End Sub
@@ -145,7 +145,7 @@ Public Class ManagerForm
             'open the connection to the SQLServer
             sqlServerConnection.Open()
 
-            sqlServerStatement = "update maumaurp set fullname=@fullnames, logname=@lognames, pword=@pswords, sexman=@fullman, bonusafter=@bonuses"
+            sqlServerStatement = "update maumaurp set fullname=@fullnames, logname=@lognames, pword=@pswords, sexman=@fullman, bonusafter=@bonuses WHERE logname=@lognames"
 
 
             sqlServerCommand.CommandText = sqlServerStatement

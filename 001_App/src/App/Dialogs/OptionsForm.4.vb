@@ -5,7 +5,7 @@ Partial Public NotInheritable Class OptionsForm
 
     Inherits System.Windows.Forms.Form
 
-    Private Sub LoadRecords()
+    Private Sub LoadRecords() Handles MyBase.Load
         Dim conn As MySql.Data.MySqlClient.MySqlConnection = New MySql.Data.MySqlClient.MySqlConnection
         Dim comm As MySql.Data.MySqlClient.MySqlCommand = New MySql.Data.MySqlClient.MySqlCommand
         Dim adapter As New MySql.Data.MySqlClient.MySqlDataAdapter
@@ -14,17 +14,17 @@ Partial Public NotInheritable Class OptionsForm
 
 
         conn.ConnectionString =
-            "server=" & LoginForm.Server.Text & ";" _
-            & "user id=" & LoginForm.Database.Text & ";" _
-            & "password=" & LoginForm.DatabaseBox.Text & ";" _
+            "server=" & LoginForm._lastServerBox.Text & ";" _
+            & "user id=" & LoginForm._lastUserBox.Text & ";" _
+            & "password=" & LoginForm._lastPasswordBox.Text & ";" _
             & "database=mysql"
 
         str = "select * from kashrut"
 
-        conn.ConnectionString = "server=" & LoginForm.Server.Text & ";" _
-                   & "user id=" & LoginForm.Database.Text & ";" _
-                   & "password=" & LoginForm.DatabaseBox.Text & ";" _
-                   & "database="
+        conn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" _
+                   & "user id=" & LoginForm._lastUserBox.Text & ";" _
+                   & "password=" & LoginForm._lastPasswordBox.Text & ";" _
+                   & "database=mysql"
 
 
         Try
@@ -51,80 +51,80 @@ Partial Public NotInheritable Class OptionsForm
         End Try
 
 
-        GetIdBox.DataBindings.Add(New Binding("Text", dTable, "AllIDs"))
+        IdBox.DataBindings.Add(New Binding("Text", dTable, "AllIDs"))
 
-        GetLabelBox1.DataBindings.Add(New Binding("Text", dTable, "Allnames"))
-        GetLabelBox2.DataBindings.Add(New Binding("Text", dTable, "Allnames"))
-        GetLabelBox3.DataBindings.Add(New Binding("Text", dTable, "Allnames"))
-        GetLabelBox4.DataBindings.Add(New Binding("Text", dTable, "Allnames"))
-        GetLabelBox5.DataBindings.Add(New Binding("Text", dTable, "Allnames"))
+        LabelBox1.DataBindings.Add(New Binding("Text", dTable, "Allnames"))
+        LabelBox2.DataBindings.Add(New Binding("Text", dTable, "Allnames"))
+        LabelBox3.DataBindings.Add(New Binding("Text", dTable, "Allnames"))
+        LabelBox4.DataBindings.Add(New Binding("Text", dTable, "Allnames"))
+        LabelBox5.DataBindings.Add(New Binding("Text", dTable, "Allnames"))
 
-        GetLabelBox6.DataBindings.Add(New Binding("Text", dTable, "NameinternalAccount"))
-        GetLabelBox7.DataBindings.Add(New Binding("Text", dTable, "NameinternalAccount"))
-        GetLabelBox8.DataBindings.Add(New Binding("Text", dTable, "NameinternalAccount"))
-        GetLabelBox9.DataBindings.Add(New Binding("Text", dTable, "NameinternalAccount"))
-        GetLabelBox10.DataBindings.Add(New Binding("Text", dTable, "NameinternalAccount"))
+        LabelBox6.DataBindings.Add(New Binding("Text", dTable, "NameinternalAccount"))
+        LabelBox7.DataBindings.Add(New Binding("Text", dTable, "NameinternalAccount"))
+        LabelBox8.DataBindings.Add(New Binding("Text", dTable, "NameinternalAccount"))
+        LabelBox9.DataBindings.Add(New Binding("Text", dTable, "NameinternalAccount"))
+        LabelBox10.DataBindings.Add(New Binding("Text", dTable, "NameinternalAccount"))
 
-        GetLabelBox11.DataBindings.Add(New Binding("Text", dTable, "InternalAccountID"))
-        GetLabelBox12.DataBindings.Add(New Binding("Text", dTable, "InternalAccountID"))
-        GetLabelBox13.DataBindings.Add(New Binding("Text", dTable, "InternalAccountID"))
-        GetLabelBox14.DataBindings.Add(New Binding("Text", dTable, "InternalAccountID"))
-        GetLabelBox15.DataBindings.Add(New Binding("Text", dTable, "InternalAccountID"))
+        LabelBox11.DataBindings.Add(New Binding("Text", dTable, "InternalAccountID"))
+        LabelBox12.DataBindings.Add(New Binding("Text", dTable, "InternalAccountID"))
+        LabelBox13.DataBindings.Add(New Binding("Text", dTable, "InternalAccountID"))
+        LabelBox14.DataBindings.Add(New Binding("Text", dTable, "InternalAccountID"))
+        LabelBox15.DataBindings.Add(New Binding("Text", dTable, "InternalAccountID"))
 
-        GetLabelBox16.DataBindings.Add(New Binding("Text", dTable, "TypeAccount"))
-        GetLabelBox17.DataBindings.Add(New Binding("Text", dTable, "TypeAccount"))
-        GetLabelBox18.DataBindings.Add(New Binding("Text", dTable, "TypeAccount"))
-        GetLabelBox19.DataBindings.Add(New Binding("Text", dTable, "TypeAccount"))
-        GetLabelBox20.DataBindings.Add(New Binding("Text", dTable, "TypeAccount"))
+        LabelBox16.DataBindings.Add(New Binding("Text", dTable, "TypeAccount"))
+        LabelBox17.DataBindings.Add(New Binding("Text", dTable, "TypeAccount"))
+        LabelBox18.DataBindings.Add(New Binding("Text", dTable, "TypeAccount"))
+        LabelBox19.DataBindings.Add(New Binding("Text", dTable, "TypeAccount"))
+        LabelBox20.DataBindings.Add(New Binding("Text", dTable, "TypeAccount"))
 
-        GetLabelBox21.DataBindings.Add(New Binding("Text", dTable, "ErrorCodeVariable"))
-        GetLabelBox22.DataBindings.Add(New Binding("Text", dTable, "ErrorCodeVariable"))
-        GetLabelBox23.DataBindings.Add(New Binding("Text", dTable, "ErrorCodeVariable"))
-        GetLabelBox24.DataBindings.Add(New Binding("Text", dTable, "ErrorCodeVariable"))
-        GetLabelBox25.DataBindings.Add(New Binding("Text", dTable, "ErrorCodeVariable"))
+        LabelBox21.DataBindings.Add(New Binding("Text", dTable, "ErrorCodeVariable"))
+        LabelBox22.DataBindings.Add(New Binding("Text", dTable, "ErrorCodeVariable"))
+        LabelBox23.DataBindings.Add(New Binding("Text", dTable, "ErrorCodeVariable"))
+        LabelBox24.DataBindings.Add(New Binding("Text", dTable, "ErrorCodeVariable"))
+        LabelBox25.DataBindings.Add(New Binding("Text", dTable, "ErrorCodeVariable"))
 
-        GetLabelBox26.DataBindings.Add(New Binding("Text", dTable, "MainStartDate"))
-        GetLabelBox27.DataBindings.Add(New Binding("Text", dTable, "MainStartDate"))
-        GetLabelBox28.DataBindings.Add(New Binding("Text", dTable, "MainStartDate"))
-        GetLabelBox29.DataBindings.Add(New Binding("Text", dTable, "MainStartDate"))
-        GetLabelBox30.DataBindings.Add(New Binding("Text", dTable, "MainStartDate"))
+        LabelBox26.DataBindings.Add(New Binding("Text", dTable, "MainStartDate"))
+        LabelBox27.DataBindings.Add(New Binding("Text", dTable, "MainStartDate"))
+        LabelBox28.DataBindings.Add(New Binding("Text", dTable, "MainStartDate"))
+        LabelBox29.DataBindings.Add(New Binding("Text", dTable, "MainStartDate"))
+        LabelBox30.DataBindings.Add(New Binding("Text", dTable, "MainStartDate"))
 
 
-        GetLabelBox31.DataBindings.Add(New Binding("Text", dTable, "MainBegBalance"))
-        GetLabelBox32.DataBindings.Add(New Binding("Text", dTable, "MainBegBalance"))
-        GetLabelBox33.DataBindings.Add(New Binding("Text", dTable, "MainBegBalance"))
-        GetLabelBox34.DataBindings.Add(New Binding("Text", dTable, "MainBegBalance"))
-        GetLabelBox35.DataBindings.Add(New Binding("Text", dTable, "MainBegBalance"))
+        LabelBox31.DataBindings.Add(New Binding("Text", dTable, "MainBegBalance"))
+        LabelBox32.DataBindings.Add(New Binding("Text", dTable, "MainBegBalance"))
+        LabelBox33.DataBindings.Add(New Binding("Text", dTable, "MainBegBalance"))
+        LabelBox34.DataBindings.Add(New Binding("Text", dTable, "MainBegBalance"))
+        LabelBox35.DataBindings.Add(New Binding("Text", dTable, "MainBegBalance"))
 
-        GetLabelBox36.DataBindings.Add(New Binding("Text", dTable, "MainEndDate"))
-        GetLabelBox37.DataBindings.Add(New Binding("Text", dTable, "MainEndDate"))
-        GetLabelBox38.DataBindings.Add(New Binding("Text", dTable, "MainEndDate"))
-        GetLabelBox39.DataBindings.Add(New Binding("Text", dTable, "MainEndDate"))
-        GetLabelBox40.DataBindings.Add(New Binding("Text", dTable, "MainEndDate"))
+        LabelBox36.DataBindings.Add(New Binding("Text", dTable, "MainEndDate"))
+        LabelBox37.DataBindings.Add(New Binding("Text", dTable, "MainEndDate"))
+        LabelBox38.DataBindings.Add(New Binding("Text", dTable, "MainEndDate"))
+        LabelBox39.DataBindings.Add(New Binding("Text", dTable, "MainEndDate"))
+        LabelBox40.DataBindings.Add(New Binding("Text", dTable, "MainEndDate"))
 
-        GetLabelBox41.DataBindings.Add(New Binding("Text", dTable, "Phonenumber"))
-        GetLabelBox42.DataBindings.Add(New Binding("Text", dTable, "Phonenumber"))
-        GetLabelBox43.DataBindings.Add(New Binding("Text", dTable, "Phonenumber"))
-        GetLabelBox44.DataBindings.Add(New Binding("Text", dTable, "Phonenumber"))
-        GetLabelBox45.DataBindings.Add(New Binding("Text", dTable, "Phonenumber"))
+        LabelBox41.DataBindings.Add(New Binding("Text", dTable, "Phonenumber"))
+        LabelBox42.DataBindings.Add(New Binding("Text", dTable, "Phonenumber"))
+        LabelBox43.DataBindings.Add(New Binding("Text", dTable, "Phonenumber"))
+        LabelBox44.DataBindings.Add(New Binding("Text", dTable, "Phonenumber"))
+        LabelBox45.DataBindings.Add(New Binding("Text", dTable, "Phonenumber"))
 
-        GetLabelBox46.DataBindings.Add(New Binding("Text", dTable, "PhoneExtension"))
-        GetLabelBox47.DataBindings.Add(New Binding("Text", dTable, "PhoneExtension"))
-        GetLabelBox48.DataBindings.Add(New Binding("Text", dTable, "PhoneExtension"))
-        GetLabelBox49.DataBindings.Add(New Binding("Text", dTable, "PhoneExtension"))
-        GetLabelBox50.DataBindings.Add(New Binding("Text", dTable, "PhoneExtension"))
+        LabelBox46.DataBindings.Add(New Binding("Text", dTable, "PhoneExtension"))
+        LabelBox47.DataBindings.Add(New Binding("Text", dTable, "PhoneExtension"))
+        LabelBox48.DataBindings.Add(New Binding("Text", dTable, "PhoneExtension"))
+        LabelBox49.DataBindings.Add(New Binding("Text", dTable, "PhoneExtension"))
+        LabelBox50.DataBindings.Add(New Binding("Text", dTable, "PhoneExtension"))
 
-        GetLabelBox51.DataBindings.Add(New Binding("Text", dTable, "MainFirstName"))
-        GetLabelBox52.DataBindings.Add(New Binding("Text", dTable, "MainFirstName"))
-        GetLabelBox53.DataBindings.Add(New Binding("Text", dTable, "MainFirstName"))
-        GetLabelBox54.DataBindings.Add(New Binding("Text", dTable, "MainFirstName"))
-        GetLabelBox55.DataBindings.Add(New Binding("Text", dTable, "MainFirstName"))
+        LabelBox51.DataBindings.Add(New Binding("Text", dTable, "MainFirstName"))
+        LabelBox52.DataBindings.Add(New Binding("Text", dTable, "MainFirstName"))
+        LabelBox53.DataBindings.Add(New Binding("Text", dTable, "MainFirstName"))
+        LabelBox54.DataBindings.Add(New Binding("Text", dTable, "MainFirstName"))
+        LabelBox55.DataBindings.Add(New Binding("Text", dTable, "MainFirstName"))
 
-        GetLabelBox56.DataBindings.Add(New Binding("Text", dTable, "MainSecondName"))
-        GetLabelBox57.DataBindings.Add(New Binding("Text", dTable, "MainSecondName"))
-        GetLabelBox58.DataBindings.Add(New Binding("Text", dTable, "MainSecondName"))
-        GetLabelBox59.DataBindings.Add(New Binding("Text", dTable, "MainSecondName"))
-        GetLabelBox60.DataBindings.Add(New Binding("Text", dTable, "MainSecondName"))
+        LabelBox56.DataBindings.Add(New Binding("Text", dTable, "MainSecondName"))
+        LabelBox57.DataBindings.Add(New Binding("Text", dTable, "MainSecondName"))
+        LabelBox58.DataBindings.Add(New Binding("Text", dTable, "MainSecondName"))
+        LabelBox59.DataBindings.Add(New Binding("Text", dTable, "MainSecondName"))
+        LabelBox60.DataBindings.Add(New Binding("Text", dTable, "MainSecondName"))
 
     End Sub
 End Class

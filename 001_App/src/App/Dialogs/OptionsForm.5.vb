@@ -11,7 +11,7 @@ Partial Public NotInheritable Class OptionsForm
     ''' dialog and starts the timer. It counts nine fixed-column boxes, seven combo boxes and the
     ''' Primary, Secondary and Tertiary boxes, which makes nineteen in all.
     ''' </summary>
-    Private Sub ValidateSelectionAndStart()
+    Private Sub ValidateSelectionAndStart() Handles OkButton.Click
         Dim Counter As Integer
         If Column6Check.Checked = True Then
             ' The first box sets Counter instead of adding to it, so every call counts from zero
@@ -669,7 +669,7 @@ Partial Public NotInheritable Class OptionsForm
     ''' The first combo can be used only while its box is ticked. The other toggle handlers follow
     ''' the same rule for their own pairs.
     ''' </summary>
-    Private Sub ToggleFirstComboBox(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleFirstComboBox(ByVal sender As Object, ByVal e As EventArgs) Handles FirstComboCheck.CheckedChanged
         If Me.FirstComboCheck.Checked = True Then
             ComboBox1.Enabled = True
         Else
@@ -677,7 +677,7 @@ Partial Public NotInheritable Class OptionsForm
         End If
     End Sub
 
-    Private Sub ToggleSecondComboBox(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleSecondComboBox(ByVal sender As Object, ByVal e As EventArgs) Handles SecondComboCheck.CheckedChanged
         If Me.SecondComboCheck.Checked = True Then
             CPTCTWO_1.Enabled = True
         Else
@@ -685,7 +685,7 @@ Partial Public NotInheritable Class OptionsForm
         End If
     End Sub
 
-    Private Sub ToggleThirdComboBox(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleThirdComboBox(ByVal sender As Object, ByVal e As EventArgs) Handles ThirdComboCheck.CheckedChanged
         If Me.ThirdComboCheck.Checked = True Then
             ComboThree_0.Enabled = True
         Else
@@ -693,7 +693,7 @@ Partial Public NotInheritable Class OptionsForm
         End If
     End Sub
 
-    Private Sub ToggleFourthComboBox(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleFourthComboBox(ByVal sender As Object, ByVal e As EventArgs) Handles FourthComboCheck.CheckedChanged
         If Me.FourthComboCheck.Checked = True Then
             ComboThree_1.Enabled = True
         Else
@@ -701,7 +701,7 @@ Partial Public NotInheritable Class OptionsForm
         End If
     End Sub
 
-    Private Sub ToggleSixthComboBox(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleSixthComboBox(ByVal sender As Object, ByVal e As EventArgs) Handles SixthComboCheck.CheckedChanged
         If Me.SixthComboCheck.Checked = True Then
             ComboFive_1.Enabled = True
         Else
@@ -710,7 +710,7 @@ Partial Public NotInheritable Class OptionsForm
     End Sub
 
 
-    Private Sub ToggleFifthComboBox(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleFifthComboBox(ByVal sender As Object, ByVal e As EventArgs) Handles FifthComboCheck.CheckedChanged
         If Me.FifthComboCheck.Checked = True Then
             ComboFive_0.Enabled = True
         Else
@@ -722,7 +722,7 @@ Partial Public NotInheritable Class OptionsForm
     ''' SeventhComboCheck enables SecondaryCombo, which is the same combo WriteCsv reads for this
     ''' box.
     ''' </summary>
-    Private Sub ToggleSeventhComboBox(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleSeventhComboBox(ByVal sender As Object, ByVal e As EventArgs) Handles SeventhComboCheck.CheckedChanged
         If Me.SeventhComboCheck.Checked = True Then
             SecondaryCombo.Enabled = True
         Else

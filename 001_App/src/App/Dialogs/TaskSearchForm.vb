@@ -62,7 +62,7 @@ Partial Public NotInheritable Class TaskSearchForm
         '//////////////////////////////////////////////////////////////////
         Dim strSQLCommand As String = "SELECT * FROM ADMINLOGINS"
         '///////////////////////////////////////////////////////////////////////        
-        conConnection.ConnectionString = "SERVER=" & LoginForm.Server.Text & ";" & LoginForm.Database.Text & ";DATABASE=" & LoginForm.DatabaseBox.Text & ";"
+        conConnection.ConnectionString = "SERVER=" & LoginForm._lastServerBox.Text & ";UID=" & LoginForm._lastUserBox.Text & ";PWD=" & LoginForm._lastPasswordBox.Text & ";DATABASE=" & App.Controls.AppState.ActiveDatabase & ";"
         '////////////////////////////////////////////////////////////////////////
         Try
             conConnection.Open()
@@ -113,7 +113,7 @@ Partial Public NotInheritable Class TaskSearchForm
 
         '///////////////////////////////////////////////////////////////////////////////
 
-        conConnection.ConnectionString = "SERVER=" & LoginForm.Server.Text & ";" & LoginForm.Database.Text & ";DATABASE=" & LoginForm.DatabaseBox.Text & ";"
+        conConnection.ConnectionString = "SERVER=" & LoginForm._lastServerBox.Text & ";UID=" & LoginForm._lastUserBox.Text & ";PWD=" & LoginForm._lastPasswordBox.Text & ";DATABASE=" & App.Controls.AppState.ActiveDatabase & ";"
         '////////////////////////////////////////////////////////////////////////
         Try
             conConnection.Open()
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class TaskSearchForm
                 cmdSelect.Connection = conConnection
                 cmdSelect.CommandText = strSQLCommand
                 datAdapter.SelectCommand = cmdSelect
-                datAdapter.Fill(MainForm.ResultSet)
+                datAdapter.Fill(MainForm.ResultTable)
             Catch exMySQL As MySqlException
                 MsgBox("Error retrieving data." & exMySQL.Message)
             End Try
@@ -132,7 +132,7 @@ Partial Public NotInheritable Class TaskSearchForm
             Then conConnection.Close()
         End Try
         '///////////////////////////////////////////////////
-        MainForm.ResultCountLabel.Text = Me.BindingContext(MainForm.ResultSet).Count.ToString & " Record(s)"
+        MainForm.ResultLabel.Text = Me.BindingContext(MainForm.ResultTable).Count.ToString & " Record(s)"
 
         Me.Hide()
     End Sub
