@@ -219,7 +219,7 @@ Partial Public NotInheritable Class MainForm
         Me.ItemsGrid.DataSource = COMMENTSREG
         ' Like the lists at the top, this needs at least one item or SelectedIndex 0 throws.
         Me.ModeComboBox2.SelectedIndex = 0
-        Me.GetCategoryComboBox.SelectedIndex = 0
+        Me.CategoryComboBox.SelectedIndex = 0
 
     End Sub
 End Class

@@ -32,9 +32,9 @@ Partial Public NotInheritable Class MainForm
                 Dim replaced As String = NoteBox.Text.Replace(StringTables.GetString(1577521026), LookupTables2.GetText(393197357))
                 NoteBox.Text = replaced
             End If
-            If GetPriceTextBox().Text <> LookupTables7.GetString(393197369) Then
-                Dim replaced As String = GetPriceTextBox().Text.Replace(LookupTables3.GetString(393197399), LookupTables.GetString(393197369))
-                GetPriceTextBox().Text = replaced
+            If PriceTextBox.Text <> LookupTables7.GetString(393197369) Then
+                Dim replaced As String = PriceTextBox.Text.Replace(LookupTables3.GetString(393197399), LookupTables.GetString(393197369))
+                PriceTextBox.Text = replaced
             End If
             If TotalBox.Text <> StringTables.GetString(1577521140) Then
                 Dim replaced As String = TotalBox.Text.Replace(LookupTables4.GetString(393197450), LookupTables6.GetString(393197354))
@@ -48,9 +48,9 @@ Partial Public NotInheritable Class MainForm
                 Dim replaced As String = PriceBox.Text.Replace(StringTable.GetString(393197427), LookupTables7.GetString(393197369))
                 PriceBox.Text = replaced
             End If
-            If GetAddressTextBox().Text <> LookupTables5.GetString(393197341) Then
-                Dim replaced As String = GetAddressTextBox().Text.Replace(LookupTables2.GetText(393197436), StringTables.GetString(1577521140))
-                GetAddressTextBox().Text = replaced
+            If AddressTextBox.Text <> LookupTables5.GetString(393197341) Then
+                Dim replaced As String = AddressTextBox.Text.Replace(LookupTables2.GetText(393197436), StringTables.GetString(1577521140))
+                AddressTextBox.Text = replaced
             End If
             If QuantityBox.Text <> StringTable.GetString(393197363) Then
                 Dim replaced As String = QuantityBox.Text.Replace(LookupTables.GetString(393197329), LookupTables3.GetString(393197369))
@@ -64,61 +64,61 @@ Partial Public NotInheritable Class MainForm
                 Dim replaced As String = PhoneBox.Text.Replace(Lexicon.GetString(393197510), LookupTables5.GetString(393197341))
                 PhoneBox.Text = replaced
             End If
-            If GetSlot14().Text <> LookupTables6.GetString(393197354) Then
-                Dim replaced As String = GetSlot14().Text.Replace(LookupTables7.GetString(393197511), StringTable.GetString(393197363))
-                GetSlot14().Text = replaced
+            If Slot14.Text <> LookupTables6.GetString(393197354) Then
+                Dim replaced As String = Slot14.Text.Replace(LookupTables7.GetString(393197511), StringTable.GetString(393197363))
+                Slot14.Text = replaced
             End If
-            If GetEmailTextBox().Text <> Lexicon.GetString(393197374) Then
-                Dim replaced As String = GetEmailTextBox().Text.Replace(StringTables.GetString(1577521026), LookupTables2.GetText(393197357))
-                GetEmailTextBox().Text = replaced
+            If EmailTextBox.Text <> Lexicon.GetString(393197374) Then
+                Dim replaced As String = EmailTextBox.Text.Replace(StringTables.GetString(1577521026), LookupTables2.GetText(393197357))
+                EmailTextBox.Text = replaced
             End If
-            If GetSlot15().Text <> LookupTables7.GetString(393197369) Then
-                Dim replaced As String = GetSlot15().Text.Replace(LookupTables3.GetString(393197399), LookupTables.GetString(393197369))
-                GetSlot15().Text = replaced
+            If Slot15.Text <> LookupTables7.GetString(393197369) Then
+                Dim replaced As String = Slot15.Text.Replace(LookupTables3.GetString(393197399), LookupTables.GetString(393197369))
+                Slot15.Text = replaced
             End If
-            If GetSlot16().Text <> StringTables.GetString(1577521140) Then
-                Dim replaced As String = GetSlot16().Text.Replace(LookupTables4.GetString(393197450), LookupTables6.GetString(393197354))
-                GetSlot16().Text = replaced
+            If Slot16.Text <> StringTables.GetString(1577521140) Then
+                Dim replaced As String = Slot16.Text.Replace(LookupTables4.GetString(393197450), LookupTables6.GetString(393197354))
+                Slot16.Text = replaced
             End If
-            If GetSlot23().Text <> LookupTables3.GetString(393197369) Then
-                Dim replaced As String = GetSlot23().Text.Replace(LookupTables5.GetString(393197369), Lexicon.GetString(393197374))
-                GetSlot23().Text = replaced
+            If Slot23.Text <> LookupTables3.GetString(393197369) Then
+                Dim replaced As String = Slot23.Text.Replace(LookupTables5.GetString(393197369), Lexicon.GetString(393197374))
+                Slot23.Text = replaced
             End If
-            If GetTagsTextBox().Text <> LookupTables4.GetString(393197363) Then
-                Dim replaced As String = GetTagsTextBox().Text.Replace(StringTable.GetString(393197427), LookupTables7.GetString(393197369))
-                GetTagsTextBox().Text = replaced
+            If TagsTextBox.Text <> LookupTables4.GetString(393197363) Then
+                Dim replaced As String = TagsTextBox.Text.Replace(StringTable.GetString(393197427), LookupTables7.GetString(393197369))
+                TagsTextBox.Text = replaced
             End If
-            If GetSlot24().Text <> LookupTables5.GetString(393197341) Then
-                Dim replaced As String = GetSlot24().Text.Replace(LookupTables2.GetText(393197436), StringTables.GetString(1577521140))
-                GetSlot24().Text = replaced
+            If Slot24.Text <> LookupTables5.GetString(393197341) Then
+                Dim replaced As String = Slot24.Text.Replace(LookupTables2.GetText(393197436), StringTables.GetString(1577521140))
+                Slot24.Text = replaced
             End If
-            If GetSlot25().Text <> StringTable.GetString(393197363) Then
-                Dim replaced As String = GetSlot25().Text.Replace(LookupTables.GetString(393197329), LookupTables3.GetString(393197369))
-                GetSlot25().Text = replaced
+            If Slot25.Text <> StringTable.GetString(393197363) Then
+                Dim replaced As String = Slot25.Text.Replace(LookupTables.GetString(393197329), LookupTables3.GetString(393197369))
+                Slot25.Text = replaced
             End If
-            If GetSlot17().Text <> LookupTables2.GetText(393197357) Then
-                Dim replaced As String = GetSlot17().Text.Replace(LookupTables6.GetString(393197362), LookupTables4.GetString(393197363))
-                GetSlot17().Text = replaced
+            If Slot17.Text <> LookupTables2.GetText(393197357) Then
+                Dim replaced As String = Slot17.Text.Replace(LookupTables6.GetString(393197362), LookupTables4.GetString(393197363))
+                Slot17.Text = replaced
             End If
-            If GetNotesTextBox().Text <> LookupTables.GetString(393197369) Then
-                Dim replaced As String = GetNotesTextBox().Text.Replace(Lexicon.GetString(393197510), LookupTables5.GetString(393197341))
-                GetNotesTextBox().Text = replaced
+            If NotesTextBox.Text <> LookupTables.GetString(393197369) Then
+                Dim replaced As String = NotesTextBox.Text.Replace(Lexicon.GetString(393197510), LookupTables5.GetString(393197341))
+                NotesTextBox.Text = replaced
             End If
-            If GetSlot26().Text <> LookupTables6.GetString(393197354) Then
-                Dim replaced As String = GetSlot26().Text.Replace(LookupTables7.GetString(393197511), StringTable.GetString(393197363))
-                GetSlot26().Text = replaced
+            If Slot26.Text <> LookupTables6.GetString(393197354) Then
+                Dim replaced As String = Slot26.Text.Replace(LookupTables7.GetString(393197511), StringTable.GetString(393197363))
+                Slot26.Text = replaced
             End If
-            If GetSearchTextBox().Text <> Lexicon.GetString(393197374) Then
-                Dim replaced As String = GetSearchTextBox().Text.Replace(StringTables.GetString(1577521026), LookupTables2.GetText(393197357))
-                GetSearchTextBox().Text = replaced
+            If SearchTextBox.Text <> Lexicon.GetString(393197374) Then
+                Dim replaced As String = SearchTextBox.Text.Replace(StringTables.GetString(1577521026), LookupTables2.GetText(393197357))
+                SearchTextBox.Text = replaced
             End If
             If MemoBox.Text <> LookupTables7.GetString(393197369) Then
                 Dim replaced As String = MemoBox.Text.Replace(LookupTables3.GetString(393197399), LookupTables.GetString(393197369))
                 MemoBox.Text = replaced
             End If
-            If GetSlot02().Text <> StringTables.GetString(1577521140) Then
-                Dim replaced As String = GetSlot02().Text.Replace(LookupTables4.GetString(393197450), LookupTables6.GetString(393197354))
-                GetSlot02().Text = replaced
+            If Slot02.Text <> StringTables.GetString(1577521140) Then
+                Dim replaced As String = Slot02.Text.Replace(LookupTables4.GetString(393197450), LookupTables6.GetString(393197354))
+                Slot02.Text = replaced
             End If
             If DateBox.Text <> LookupTables3.GetString(393197369) Then
                 Dim replaced As String = DateBox.Text.Replace(LookupTables5.GetString(393197369), Lexicon.GetString(393197374))
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class MainForm
             End If
             ' With this option checked, messages are pumped after every record, even when no input
             ' waits.
-            If GetRadioButton02().Checked Then
+            If RadioButton02.Checked Then
                 System.Windows.Forms.Application.DoEvents()
             End If
         Next

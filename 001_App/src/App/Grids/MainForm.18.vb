@@ -276,7 +276,7 @@ Partial Public NotInheritable Class MainForm
             Me.Cursor = Cursors.WaitCursor
             ' Starting the timer lets this handler return before the file is processed, so the
             ' dialog has closed by the time any processing begins.
-            GetTimer03.Start()
+            Timer03.Start()
         End If
     End Sub
 End Class

@@ -20,7 +20,7 @@ Partial Public NotInheritable Class MainForm
             RefreshButton2.BackColor = Color.Yellow
             RefreshButton2.Text = "Busy..."
             ' The file is written by the timed work, so the busy marker is set before it starts.
-            GetRefreshTimer().Start()
+            RefreshTimer.Start()
         End If
     End Sub
 

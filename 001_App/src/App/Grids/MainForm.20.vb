@@ -8,7 +8,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Builds the fixed report layout on a blank worksheet: column widths, column number formats,
     ''' bold header cells and red columns. It then saves the workbook to the path already chosen in
-    ''' SaveDialog, quits Excel, and confirms to the user. Progress is shown on GetProgressBar
+    ''' SaveDialog, quits Excel, and confirms to the user. Progress is shown on ProgressBar
     ''' throughout, and the bar is reset to 0 afterwards.
     ''' </summary>
     Private Sub ExportToExcel2()
@@ -16,8 +16,8 @@ Partial Public NotInheritable Class MainForm
 
         ' Maximum is set before any Value. A ProgressBar throws ArgumentOutOfRangeException when
         ' Value goes above Maximum, so every checkpoint below must stay within 0 to 100.
-        GetProgressBar.Maximum = 100
-        GetProgressBar.Value = 0
+        ProgressBar.Maximum = 100
+        ProgressBar.Value = 0
         ' Creating the Application starts a separate Excel instance through COM interop, so Excel
         ' must be installed on the machine. This instance is the one closed and quit at the end.
         Dim xlApp As New Excel.Application
@@ -83,14 +83,14 @@ Partial Public NotInheritable Class MainForm
             ' The progress values are checkpoints placed by hand among the writes: 20, 30, 40,
             ' then steps of 10 up to 100. They only ever rise while the sheet is built, and the
             ' gaps between them do not match equal amounts of work.
-            GetProgressBar.Value = 20
+            ProgressBar.Value = 20
             ' This column format and a later one use the same format lookup. Changing that entry
             ' changes both columns.
             .Range(StringTables.GetText(1577520756)).EntireColumn.Cells.NumberFormat = LookupTables2.GetString(393197226)
             .Range(StringTable.GetText(393196331)).Value = StringTable.GetText(393196766)
             .Range(LookupTables5.GetText(393196596)).Font.Bold = True
 
-            GetProgressBar.Value = 30
+            ProgressBar.Value = 30
             .Range(Lexicon.GetText(393196995)).EntireColumn.Cells.NumberFormat = LookupTables5.GetText(393197215)
 
             .Range(LookupTables4.GetText(393196313)).Value = LookupTables4.GetText(393196421)
@@ -134,7 +134,7 @@ Partial Public NotInheritable Class MainForm
             .Range(LookupTables6.GetText(393197210)).Font.Bold = True
 
             .Range(LookupTables2.GetString(393197231)).Font.Color() = RGB(255, 0, 0)
-            GetProgressBar.Value = 40
+            ProgressBar.Value = 40
             .Range(LookupTables7.GetText(393196409)).Value = LookupTables7.GetText(393196755)
             .Range(Lexicon.GetText(393196692)).Font.Bold = True
             .Range(LookupTables.GetText(393196597)).Value = LookupTables.GetText(393196356)
@@ -169,7 +169,7 @@ Partial Public NotInheritable Class MainForm
             .Range(LookupTables5.GetText(393196568)).EntireColumn.Cells.NumberFormat = Lexicon.GetText(393197297)
             .Range(LookupTables6.GetText(393196269)).Value = LookupTables6.GetText(393196287)
             .Range(LookupTables.GetText(393196297)).Font.Bold = True
-            GetProgressBar.Value = 50
+            ProgressBar.Value = 50
             .Range(LookupTables3.GetText(393196289)).Value = LookupTables3.GetText(393196240)
             .Range(StringTables.GetText(1577519499)).Font.Bold = True
             .Range(Lexicon.GetText(393196365)).Value = Lexicon.GetText(393196364)
@@ -233,7 +233,7 @@ Partial Public NotInheritable Class MainForm
             .Range(LookupTables4.GetText(393195849)).Value = LookupTables4.GetText(393196533)
             .Range(LookupTables3.GetText(393196245)).Font.Bold = True
 
-            GetProgressBar.Value = 60
+            ProgressBar.Value = 60
             .Range(LookupTables.GetText(393196568)).Value = LookupTables.GetText(393196417)
             .Range(LookupTables2.GetString(393196302)).Font.Bold = True
             .Range(LookupTables5.GetText(393195834)).Value = LookupTables5.GetText(393195833)
@@ -269,7 +269,7 @@ Partial Public NotInheritable Class MainForm
 
             .Range(LookupTables5.GetText(393195832)).Font.Bold = True
 
-            GetProgressBar.Value = 70
+            ProgressBar.Value = 70
             .Range(Lexicon.GetText(393196572)).Value = Lexicon.GetText(393196487)
             .Range(LookupTables6.GetText(393196583)).Font.Bold = True
             .Range(LookupTables2.GetString(393196576)).Value = LookupTables2.GetString(393196227)
@@ -326,7 +326,7 @@ Partial Public NotInheritable Class MainForm
             .Range(StringTable.GetText(393196572)).Font.Bold = True
             .Range(LookupTables4.GetText(393196555)).Value = LookupTables4.GetText(393195872)
             .Range(LookupTables3.GetText(393196373)).Font.Bold = True
-            GetProgressBar.Value = 80
+            ProgressBar.Value = 80
             .Range(LookupTables.GetText(393196465)).Value = LookupTables.GetText(393196464)
             .Range(LookupTables2.GetString(393196229)).Font.Bold = True
             .Range(LookupTables5.GetText(393196355)).Value = LookupTables5.GetText(393196349)
@@ -342,7 +342,7 @@ Partial Public NotInheritable Class MainForm
             .Range(StringTables.GetText(1577520363)).Font.Bold = True
             .Range(Lexicon.GetText(393196546)).Value = Lexicon.GetText(393196095)
             .Range(LookupTables6.GetText(393196569)).Font.Bold = True
-            GetProgressBar.Value = 90
+            ProgressBar.Value = 90
             .Range(LookupTables4.GetText(393196437)).Value = LookupTables4.GetText(393196436)
             .Range(LookupTables3.GetText(393196233)).Font.Bold = True
             .Range(LookupTables7.GetText(393196300)).Value = LookupTables7.GetText(393196762)
@@ -514,7 +514,7 @@ Partial Public NotInheritable Class MainForm
 
         ' The bar reads full before the save starts. SaveAs, Close and Quit still run after this,
         ' so the file is not yet on disk while the bar shows 100.
-        GetProgressBar.Value = 100
+        ProgressBar.Value = 100
         ' Drops this method's reference to the worksheet before Excel is told to quit.
         sheet = Nothing
         ' Keeps the Excel window out of sight while the workbook is saved and closed.
@@ -546,7 +546,7 @@ Partial Public NotInheritable Class MainForm
         xlApp = Nothing
         ' Resets the bar to 0 so the next export starts from an empty bar. The value stays within
         ' the Maximum of 100 set at the start.
-        GetProgressBar.Value = 0
+        ProgressBar.Value = 0
         ' Setting the references to Nothing first, then forcing a collection, lets the runtime
         ' finalize the COM wrappers for the application, workbook and sheet. The Excel process can
         ' only end once those wrappers are gone.

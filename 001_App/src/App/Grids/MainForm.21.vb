@@ -98,172 +98,172 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub FormatEndDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Do While GetSlot34.Text <> "  "
-            Dim jc As DateTime = CDate(GetSlot34.Text)
-            GetSlot34.Text = jc
+        Do While Slot34.Text <> "  "
+            Dim jc As DateTime = CDate(Slot34.Text)
+            Slot34.Text = jc
             Exit Sub
         Loop
-        GetSlot34.Text = "  /  /    "
+        Slot34.Text = "  /  /    "
     End Sub
 
     Private Sub FormatShortDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Q As DateTime
         ' Text of 8 characters or fewer is left exactly as typed. Only longer entries are reparsed
         ' and rewritten day-first as dd/MM/yyyy.
-        Do While GetInputBox12.Text.Length > 8
-            Q = CDate(GetInputBox12.Text)
-            GetInputBox12.Text = Format(Q, "dd/MM/yyyy")
+        Do While InputBox12.Text.Length > 8
+            Q = CDate(InputBox12.Text)
+            InputBox12.Text = Format(Q, "dd/MM/yyyy")
             Exit Do
         Loop
     End Sub
 
     Private Sub ValidateDueDate(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Do While GetInputBox16.Text <> "  "
-            Dim jc As DateTime = CDate(GetInputBox16.Text)
-            GetInputBox16.Text = jc
+        Do While InputBox16.Text <> "  "
+            Dim jc As DateTime = CDate(InputBox16.Text)
+            InputBox16.Text = jc
             Exit Sub
         Loop
-        GetInputBox16.Text = "  /  /    "
+        InputBox16.Text = "  /  /    "
     End Sub
 
     Private Sub ValidateReceivedDate(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Do While GetInputBox17.Text <> "  "
-            Dim jc As DateTime = CDate(GetInputBox17.Text)
-            GetInputBox17.Text = jc
+        Do While InputBox17.Text <> "  "
+            Dim jc As DateTime = CDate(InputBox17.Text)
+            InputBox17.Text = jc
             Exit Sub
         Loop
-        GetInputBox17.Text = "  /  /    "
+        InputBox17.Text = "  /  /    "
     End Sub
 
     Private Sub FormatBalanceOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Q As String
-        Do While GetInputBox19.Text.Trim <> "0"
-            Dim i As Double = CDbl(GetInputBox19.Text)
+        Do While InputBox19.Text.Trim <> "0"
+            Dim i As Double = CDbl(InputBox19.Text)
             Q = Format(i, "##,###,###,###,##0.00")
-            GetInputBox19.Text = Q
+            InputBox19.Text = Q
             Exit Sub
         Loop
         Q = "0.00"
-        GetInputBox19.Text = Q
+        InputBox19.Text = Q
     End Sub
 
     Private Sub FormatDiscountOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim I As Double
         Dim Q As String
-        Do While GetInputBox20.Text.Trim = "0"
+        Do While InputBox20.Text.Trim = "0"
             Q = " "
-            GetInputBox20.Text = Q
+            InputBox20.Text = Q
             Exit Sub
         Loop
-        I = CDbl(GetInputBox20.Text)
+        I = CDbl(InputBox20.Text)
         Q = Format(I, "##,###,###,###,##0.00")
-        GetInputBox20.Text = Q
+        InputBox20.Text = Q
     End Sub
 
     Private Sub FormatTaxOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Q As String
-        Do While GetInputBox22.Text.Trim <> ""
-            Dim i As Double = CDbl(GetInputBox22.Text)
+        Do While InputBox22.Text.Trim <> ""
+            Dim i As Double = CDbl(InputBox22.Text)
             Q = Format(i, "##,###,###,###,##0.00")
-            GetInputBox22.Text = Q
+            InputBox22.Text = Q
             Exit Sub
         Loop
         Q = "0.00"
-        GetInputBox22.Text = Q
+        InputBox22.Text = Q
 
     End Sub
 
     Private Sub FormatFeeOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Q As String
-        Do While GetInputBox23.Text.Trim <> "0"
-            Dim i As Double = CDbl(GetInputBox23.Text)
+        Do While InputBox23.Text.Trim <> "0"
+            Dim i As Double = CDbl(InputBox23.Text)
             Q = Format(i, "$###,###,###,##0.00")
-            GetInputBox23.Text = Q
+            InputBox23.Text = Q
             Exit Sub
         Loop
-        GetInputBox23.Text = ""
+        InputBox23.Text = ""
 
     End Sub
 
     Private Sub FormatFreightOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Q As String
-        Do While GetInputBox24.Text.Trim <> "0"
-            Dim i As Double = CDbl(GetInputBox24.Text)
+        Do While InputBox24.Text.Trim <> "0"
+            Dim i As Double = CDbl(InputBox24.Text)
             Q = Format(i, "dd-MMM-yyyy")
-            GetInputBox24.Text = Q
+            InputBox24.Text = Q
             Exit Sub
         Loop
-        GetInputBox24.Text = ""
+        InputBox24.Text = ""
     End Sub
 
     Private Sub FormatSubtotalOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Q As String
-        Do While GetInputBox25.Text.Trim <> ""
-            Dim i As Double = CDbl(GetInputBox25.Text)
+        Do While InputBox25.Text.Trim <> ""
+            Dim i As Double = CDbl(InputBox25.Text)
             ' Pads to five digits with leading zeros, so 42 becomes "00042". Fractions are
             ' rounded, so 42.6 becomes "00043". Blank becomes "0".
             Q = Format(i, "00000")
-            GetInputBox25.Text = Q
+            InputBox25.Text = Q
             Exit Sub
         Loop
         Q = "0"
-        GetInputBox25.Text = Q
+        InputBox25.Text = Q
     End Sub
 
     Private Sub FormatWeightOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Q As String
-        Do While GetInputBox26.Text.Trim <> ""
-            Dim i As Double = CDbl(GetInputBox26.Text)
+        Do While InputBox26.Text.Trim <> ""
+            Dim i As Double = CDbl(InputBox26.Text)
             Q = Format(i, "00000")
-            GetInputBox26.Text = Q
+            InputBox26.Text = Q
             Exit Sub
         Loop
         Q = "0"
-        GetInputBox26.Text = Q
+        InputBox26.Text = Q
 
     End Sub
 
     Private Sub FormatVolumeOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Q As String
-        Do While GetInputBox27.Text.Trim <> ""
-            Dim i As Double = CDbl(GetInputBox27.Text)
+        Do While InputBox27.Text.Trim <> ""
+            Dim i As Double = CDbl(InputBox27.Text)
             Q = Format(i, "dd-MMMM-yyyy")
-            GetInputBox27.Text = Q
+            InputBox27.Text = Q
             Exit Sub
         Loop
         Q = ""
-        GetInputBox27.Text = Q
+        InputBox27.Text = Q
     End Sub
     Private Sub FormatLengthOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Q As String
-        Do While GetInputBox28.Text.Trim <> ""
-            Dim i As Double = CDbl(GetInputBox28.Text)
+        Do While InputBox28.Text.Trim <> ""
+            Dim i As Double = CDbl(InputBox28.Text)
             Q = Format(i, "MM/dd/yyyy")
-            GetInputBox28.Text = Q
+            InputBox28.Text = Q
             Exit Sub
         Loop
         Q = ""
-        GetInputBox28.Text = Q
+        InputBox28.Text = Q
 
     End Sub
 
     Private Sub FormatWidthOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Q As String
-        Do While GetInputBox29.Text.Trim <> "  "
-            Dim i As Double = CDbl(GetInputBox29.Text)
+        Do While InputBox29.Text.Trim <> "  "
+            Dim i As Double = CDbl(InputBox29.Text)
             Q = Format(i, "MM/yy")
-            GetInputBox29.Text = Q
+            InputBox29.Text = Q
             Exit Sub
         Loop
         Q = ""
-        GetInputBox29.Text = Q
+        InputBox29.Text = Q
     End Sub
 
     Private Sub FormatCreatedOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Dim Q As DateTime
-        Do While GetInputBox30.Text.Length > 8
-            Q = CDate(GetInputBox30.Text)
-            GetInputBox30.Text = Format(Q, "dd/MM/yyyy")
+        Do While InputBox30.Text.Length > 8
+            Q = CDate(InputBox30.Text)
+            InputBox30.Text = Format(Q, "dd/MM/yyyy")
             Exit Do
         Loop
     End Sub
@@ -282,8 +282,8 @@ Partial Public NotInheritable Class MainForm
         Dim s As Integer = BindingContext.Item(Records).Count
         ' The maximum equals the row count, and the loop runs exactly that many times, so the
         ' value never passes the maximum.
-        GetProgressBar.Maximum = s
-        GetProgressBar.Value = 0
+        ProgressBar.Maximum = s
+        ProgressBar.Value = 0
         Dim boc As Integer = I
         For I = 1 To boc
             ' This is checked before each save, not once up front. A change made while DoEvents
@@ -292,12 +292,12 @@ Partial Public NotInheritable Class MainForm
             SaveRecord()
             ' Saving comes before the move, so the row current on entry is the one written.
             MoveToNextRecord()
-            GetProgressBar.Value = GetProgressBar.Value + 1
+            ProgressBar.Value = ProgressBar.Value + 1
             ' Lets the progress bar repaint and the window respond between saves.
             Application.DoEvents()
         Next
 
-        GetProgressBar.Value = 0
+        ProgressBar.Value = 0
         ' A finished customer run only marks debtors as next and returns, with no label change and
         ' no timer start. Every other type, including a run stopped by BANKS, reaches the yellow
         ' label, the message and the timer below.
@@ -305,10 +305,10 @@ Partial Public NotInheritable Class MainForm
             SharedStringThree = "DEBTOR"
             Exit Sub
         Else
-            GetErrorLabel.BackColor = Color.Yellow
+            ErrorLabel.BackColor = Color.Yellow
         End If
-        GetErrorLabel.Text = "IMPORTING TYPE " + "DEBTOR.TPRT"
-        GetClockTimer.Start()
+        ErrorLabel.Text = "IMPORTING TYPE " + "DEBTOR.TPRT"
+        ClockTimer.Start()
     End Sub
     Private Sub MoveToNextRecord()
         BindingContext.Item(Records).Position += 1

@@ -60,10 +60,10 @@ Namespace App.Grids
             Dim phone1a, phone1b, phone1c, phone1d, phone1e As String
             Dim phone1Number As Long
             Dim phone1Formatted As String
-            ' Formatting runs only when GetLogCheck is unchecked and the trimmed text differs from
+            ' Formatting runs only when LogCheck is unchecked and the trimmed text differs from
             ' the compared value. Otherwise the raw, untrimmed text goes on to SanitizeName
             ' unchanged.
-            If Not GetLogCheck().Checked AndAlso LabelBox().Text.Trim() <> LookupTables5.Ⴃ(393197341) Then
+            If Not LogCheck.Checked AndAlso LabelBox().Text.Trim() <> LookupTables5.Ⴃ(393197341) Then
                 phone1a = Replace(phone1, StringTable.Ⴃ(393197537), LookupTables7.Ⴃ(393197369))
                 phone1b = Replace(phone1a, LookupTables4.Ⴃ(393195853), LookupTables6.Ⴃ(393197354))
                 phone1c = Replace(phone1b, StringTables.Ⴃ(1577519546), LookupTables2.jip(393197357))
@@ -85,7 +85,7 @@ Namespace App.Grids
             Dim phone2a, phone2b, phone2c, phone2d, phone2e As String
             Dim phone2Number As Long
             Dim phone2Formatted As String
-            If Not GetLogCheck().Checked AndAlso CommentBox().Text.Trim() <> LookupTables6.Ⴃ(393197354) Then
+            If Not LogCheck.Checked AndAlso CommentBox().Text.Trim() <> LookupTables6.Ⴃ(393197354) Then
                 phone2a = Replace(phone2, Lexicon.Ⴃ(393197417), LookupTables5.Ⴃ(393197341))
                 phone2b = Replace(phone2a, LookupTables.Ⴃ(393196318), LookupTables3.Ⴃ(393197369))
                 phone2c = Replace(phone2b, StringTable.Ⴃ(393196740), LookupTables7.Ⴃ(393197369))
@@ -98,11 +98,11 @@ Namespace App.Grids
                 End If
             End If
 
-            Dim phone3 As String = Me.GetSlot09().Text
+            Dim phone3 As String = Me.Slot09.Text
             Dim phone3a, phone3b, phone3c, phone3d, phone3e As String
             Dim phone3Number As Long
             Dim phone3Formatted As String
-            If Not GetLogCheck().Checked AndAlso Me.GetSlot09().Text.Trim() <> LookupTables3.Ⴃ(393197369) Then
+            If Not LogCheck.Checked AndAlso Me.Slot09.Text.Trim() <> LookupTables3.Ⴃ(393197369) Then
                 phone3a = Replace(phone3, LookupTables4.Ⴃ(393197264), LookupTables6.Ⴃ(393197354))
                 phone3b = Replace(phone3a, StringTables.Ⴃ(1577520834), LookupTables2.jip(393197357))
                 phone3c = Replace(phone3b, Lexicon.Ⴃ(393195857), LookupTables5.Ⴃ(393197341))
@@ -119,7 +119,7 @@ Namespace App.Grids
             Dim phone4a, phone4b, phone4c, phone4d, phone4e As String
             Dim phone4Number As Long
             Dim phone4Formatted As String
-            If Not GetLogCheck().Checked AndAlso UserBox().Text.Trim() <> LookupTables2.jip(393197357) Then
+            If Not LogCheck.Checked AndAlso UserBox().Text.Trim() <> LookupTables2.jip(393197357) Then
                 phone4a = Replace(phone4, LookupTables.Ⴃ(393197424), LookupTables3.Ⴃ(393197369))
                 phone4b = Replace(phone4a, StringTable.Ⴃ(393195796), LookupTables7.Ⴃ(393197369))
                 phone4c = Replace(phone4b, LookupTables4.Ⴃ(393197094), LookupTables6.Ⴃ(393197354))
@@ -136,7 +136,7 @@ Namespace App.Grids
             Dim phone5a, phone5b, phone5c, phone5d, phone5e As String
             Dim phone5Number As Long
             Dim phone5Formatted As String
-            If Not GetLogCheck().Checked AndAlso PasswordBox().Text.Trim() <> LookupTables7.Ⴃ(393197369) Then
+            If Not LogCheck.Checked AndAlso PasswordBox().Text.Trim() <> LookupTables7.Ⴃ(393197369) Then
                 phone5a = Replace(phone5, StringTables.Ⴃ(1577520711), LookupTables2.jip(393197357))
                 phone5b = Replace(phone5a, Lexicon.Ⴃ(393195863), LookupTables5.Ⴃ(393197341))
                 phone5c = Replace(phone5b, LookupTables.Ⴃ(393195858), LookupTables3.Ⴃ(393197369))
@@ -149,11 +149,11 @@ Namespace App.Grids
                 End If
             End If
 
-            Dim phone6 As String = GetSlot21().Text
+            Dim phone6 As String = Slot21.Text
             Dim phone6a, phone6b, phone6c, phone6d, phone6e As String
             Dim phone6Number As Long
             Dim phone6Formatted As String
-            If Not GetLogCheck().Checked AndAlso GetSlot21().Text.Trim() <> LookupTables5.Ⴃ(393197341) Then
+            If Not LogCheck.Checked AndAlso Slot21.Text.Trim() <> LookupTables5.Ⴃ(393197341) Then
                 ' phone6 uses exactly the same keys, compared value and pattern as phone1, and
                 ' phone11 does too. The three blocks stay identical only if they are edited
                 ' together.
@@ -169,11 +169,11 @@ Namespace App.Grids
                 End If
             End If
 
-            Dim phone7 As String = GetSlot30().Text
+            Dim phone7 As String = Slot30.Text
             Dim phone7a, phone7b, phone7c, phone7d, phone7e As String
             Dim phone7Number As Long
             Dim phone7Formatted As String
-            If Not GetLogCheck().Checked AndAlso GetSlot30().Text.Trim() <> LookupTables6.Ⴃ(393197354) Then
+            If Not LogCheck.Checked AndAlso Slot30.Text.Trim() <> LookupTables6.Ⴃ(393197354) Then
                 ' phone7 repeats phone2's keys, compared value and pattern, so edits to one belong
                 ' in both.
                 phone7a = Replace(phone7, Lexicon.Ⴃ(393197417), LookupTables5.Ⴃ(393197341))
@@ -188,11 +188,11 @@ Namespace App.Grids
                 End If
             End If
 
-            Dim phone8 As String = GetSlot22().Text
+            Dim phone8 As String = Slot22.Text
             Dim phone8a, phone8b, phone8c, phone8d, phone8e As String
             Dim phone8Number As Long
             Dim phone8Formatted As String
-            If Not GetLogCheck().Checked AndAlso GetSlot22().Text.Trim() <> LookupTables3.Ⴃ(393197369) Then
+            If Not LogCheck.Checked AndAlso Slot22.Text.Trim() <> LookupTables3.Ⴃ(393197369) Then
                 ' phone8 repeats phone3's keys, compared value and pattern, so edits to one belong
                 ' in both.
                 phone8a = Replace(phone8, LookupTables4.Ⴃ(393197264), LookupTables6.Ⴃ(393197354))
@@ -207,11 +207,11 @@ Namespace App.Grids
                 End If
             End If
 
-            Dim phone9 As String = GetSlot31().Text
+            Dim phone9 As String = Slot31.Text
             Dim phone9a, phone9b, phone9c, phone9d, phone9e As String
             Dim phone9Number As Long
             Dim phone9Formatted As String
-            If Not GetLogCheck().Checked AndAlso GetSlot31().Text.Trim() <> LookupTables2.jip(393197357) Then
+            If Not LogCheck.Checked AndAlso Slot31.Text.Trim() <> LookupTables2.jip(393197357) Then
                 ' phone9 repeats phone4's keys, compared value and pattern, so edits to one belong
                 ' in both.
                 phone9a = Replace(phone9, LookupTables.Ⴃ(393197424), LookupTables3.Ⴃ(393197369))
@@ -226,11 +226,11 @@ Namespace App.Grids
                 End If
             End If
 
-            Dim phone10 As String = GetTextBox09().Text
+            Dim phone10 As String = TextBox09.Text
             Dim phone10a, phone10b, phone10c, phone10d, phone10e As String
             Dim phone10Number As Long
             Dim phone10Formatted As String
-            If Not GetLogCheck().Checked AndAlso GetTextBox09().Text.Trim() <> LookupTables7.Ⴃ(393197369) Then
+            If Not LogCheck.Checked AndAlso TextBox09.Text.Trim() <> LookupTables7.Ⴃ(393197369) Then
                 ' phone10 repeats phone5's keys, compared value and pattern, so edits to one
                 ' belong in both.
                 phone10a = Replace(phone10, StringTables.Ⴃ(1577520711), LookupTables2.jip(393197357))
@@ -245,11 +245,11 @@ Namespace App.Grids
                 End If
             End If
 
-            Dim phone11 As String = GetTextBox10().Text
+            Dim phone11 As String = TextBox10.Text
             Dim phone11a, phone11b, phone11c, phone11d, phone11e As String
             Dim phone11Number As Long
             Dim phone11Formatted As String
-            If Not GetLogCheck().Checked AndAlso GetTextBox10().Text.Trim() <> LookupTables5.Ⴃ(393197341) Then
+            If Not LogCheck.Checked AndAlso TextBox10.Text.Trim() <> LookupTables5.Ⴃ(393197341) Then
                 phone11a = Replace(phone11, StringTable.Ⴃ(393197537), LookupTables7.Ⴃ(393197369))
                 phone11b = Replace(phone11a, LookupTables4.Ⴃ(393195853), LookupTables6.Ⴃ(393197354))
                 phone11c = Replace(phone11b, StringTables.Ⴃ(1577519546), LookupTables2.jip(393197357))
@@ -265,9 +265,9 @@ Namespace App.Grids
             Dim ssn As String = KeywordBox().Text
             Dim ssnA, ssnB, ssnC As String
             Dim ssnBuilder As StringBuilder
-            ' The SSN and the three dates are controlled by GetCompressCheck, not GetLogCheck. The
-            ' phones answer only to GetLogCheck, and the amounts answer to neither.
-            If Not GetCompressCheck().Checked Then
+            ' The SSN and the three dates are controlled by CompressCheck, not LogCheck. The
+            ' phones answer only to LogCheck, and the amounts answer to neither.
+            If Not CompressCheck.Checked Then
                 ' This comparison uses Text without Trim. A value with surrounding spaces does not
                 ' take this branch and goes through the cleaning path instead.
                 If KeywordBox().Text = LookupTables4.Ⴃ(393197363) Then
@@ -295,13 +295,13 @@ Namespace App.Grids
                 End If
             End If
 
-            Dim date1 As String = GetInputBox31().Text
+            Dim date1 As String = InputBox31.Text
             Dim date1a, date1b, date1c As String
             Dim date1Builder As StringBuilder
             ' Unlike the phone checks, the date checks compare Text untrimmed. Text made only of
             ' spaces is therefore cleaned and split rather than skipped.
-            If Not GetCompressCheck().Checked AndAlso GetInputBox31().Text <> LookupTables3.Ⴃ(393197369) Then
-                date1a = Replace(GetInputBox31().Text, LookupTables5.Ⴃ(393197426), Lexicon.Ⴃ(393197374))
+            If Not CompressCheck.Checked AndAlso InputBox31.Text <> LookupTables3.Ⴃ(393197369) Then
+                date1a = Replace(InputBox31.Text, LookupTables5.Ⴃ(393197426), Lexicon.Ⴃ(393197374))
                 date1b = Replace(date1a, LookupTables3.Ⴃ(393197309), LookupTables.Ⴃ(393197369))
                 date1c = Replace(date1b, LookupTables7.Ⴃ(393196501), StringTable.Ⴃ(393197363))
                 date1Builder = New StringBuilder(date1c)
@@ -313,13 +313,13 @@ Namespace App.Grids
                 date1 = date1Builder.ToString()
             End If
 
-            Dim date2 As String = GetInputBox32().Text
+            Dim date2 As String = InputBox32.Text
             Dim date2a, date2b, date2c As String
             Dim date2Builder As StringBuilder
-            If Not GetCompressCheck().Checked AndAlso GetInputBox32().Text <> LookupTables5.Ⴃ(393197341) Then
+            If Not CompressCheck.Checked AndAlso InputBox32.Text <> LookupTables5.Ⴃ(393197341) Then
                 ' date2 and date3 use their own Replace keys and separators, which differ from
                 ' date1's, so each date block has to be edited separately.
-                date2a = Replace(GetInputBox32().Text, LookupTables2.jip(393197095), StringTables.Ⴃ(1577521140))
+                date2a = Replace(InputBox32.Text, LookupTables2.jip(393197095), StringTables.Ⴃ(1577521140))
                 date2b = Replace(date2a, LookupTables5.Ⴃ(393197160), Lexicon.Ⴃ(393197374))
                 date2c = Replace(date2b, LookupTables3.Ⴃ(393196480), LookupTables.Ⴃ(393197369))
                 date2Builder = New StringBuilder(date2c)
@@ -328,11 +328,11 @@ Namespace App.Grids
                 date2 = date2Builder.ToString()
             End If
 
-            Dim date3 As String = GetTextBox08().Text
+            Dim date3 As String = TextBox08.Text
             Dim date3a, date3b, date3c As String
             Dim date3Builder As StringBuilder
-            If Not GetCompressCheck().Checked AndAlso GetTextBox08().Text <> LookupTables2.jip(393197357) Then
-                date3a = Replace(GetTextBox08().Text, LookupTables6.Ⴃ(393197544), LookupTables4.Ⴃ(393197363))
+            If Not CompressCheck.Checked AndAlso TextBox08.Text <> LookupTables2.jip(393197357) Then
+                date3a = Replace(TextBox08.Text, LookupTables6.Ⴃ(393197544), LookupTables4.Ⴃ(393197363))
                 date3b = Replace(date3a, LookupTables2.jip(393197074), StringTables.Ⴃ(1577521140))
                 date3c = Replace(date3b, LookupTables5.Ⴃ(393196067), Lexicon.Ⴃ(393197374))
                 date3Builder = New StringBuilder(date3c)
@@ -351,45 +351,45 @@ Namespace App.Grids
                 amount1 = amount1Clean
             End If
 
-            Dim amount2 As String = Me.GetSlot13().Text
+            Dim amount2 As String = Me.Slot13.Text
             Dim amount2Clean As String
-            If Me.GetSlot13().Text <> LookupTables6.Ⴃ(393197354) Then
-                amount2Clean = Replace(Me.GetSlot13().Text, LookupTables7.Ⴃ(393196501), StringTable.Ⴃ(393197363))
+            If Me.Slot13.Text <> LookupTables6.Ⴃ(393197354) Then
+                amount2Clean = Replace(Me.Slot13.Text, LookupTables7.Ⴃ(393196501), StringTable.Ⴃ(393197363))
                 amount2 = amount2Clean
             End If
 
-            Dim amount3 As String = GetTextBox07().Text
+            Dim amount3 As String = TextBox07.Text
             Dim amount3Clean As String
-            If GetTextBox07().Text <> LookupTables3.Ⴃ(393197369) Then
-                amount3Clean = Replace(GetTextBox07().Text, LookupTables5.Ⴃ(393196067), Lexicon.Ⴃ(393197374))
+            If TextBox07.Text <> LookupTables3.Ⴃ(393197369) Then
+                amount3Clean = Replace(TextBox07.Text, LookupTables5.Ⴃ(393196067), Lexicon.Ⴃ(393197374))
                 amount3 = amount3Clean
             End If
 
-            Dim amount4 As String = GetTextBox15().Text
+            Dim amount4 As String = TextBox15.Text
             Dim amount4Clean As String
-            If GetTextBox15().Text <> LookupTables2.jip(393197357) Then
-                amount4Clean = Replace(GetTextBox15().Text, LookupTables6.Ⴃ(393196241), LookupTables4.Ⴃ(393197363))
+            If TextBox15.Text <> LookupTables2.jip(393197357) Then
+                amount4Clean = Replace(TextBox15.Text, LookupTables6.Ⴃ(393196241), LookupTables4.Ⴃ(393197363))
                 amount4 = amount4Clean
             End If
 
-            Dim amount5 As String = GetSlot20().Text
+            Dim amount5 As String = Slot20.Text
             Dim amount5Clean As String
-            If GetSlot20().Text <> LookupTables7.Ⴃ(393197369) Then
-                amount5Clean = Replace(GetSlot20().Text, LookupTables3.Ⴃ(393196480), LookupTables.Ⴃ(393197369))
+            If Slot20.Text <> LookupTables7.Ⴃ(393197369) Then
+                amount5Clean = Replace(Slot20.Text, LookupTables3.Ⴃ(393196480), LookupTables.Ⴃ(393197369))
                 amount5 = amount5Clean
             End If
 
-            Dim amount6 As String = GetSlot29().Text
+            Dim amount6 As String = Slot29.Text
             Dim amount6Clean As String
-            If GetSlot29().Text <> LookupTables5.Ⴃ(393197341) Then
-                amount6Clean = Replace(GetSlot29().Text, LookupTables2.jip(393196155), StringTables.Ⴃ(1577521140))
+            If Slot29.Text <> LookupTables5.Ⴃ(393197341) Then
+                amount6Clean = Replace(Slot29.Text, LookupTables2.jip(393196155), StringTables.Ⴃ(1577521140))
                 amount6 = amount6Clean
             End If
 
-            Dim amount7 As String = GetInputBox07().Text
+            Dim amount7 As String = InputBox07.Text
             Dim amount7Clean As String
-            If GetInputBox07().Text <> LookupTables6.Ⴃ(393197354) Then
-                amount7Clean = Replace(GetInputBox07().Text, LookupTables7.Ⴃ(393196501), StringTable.Ⴃ(393197363))
+            If InputBox07.Text <> LookupTables6.Ⴃ(393197354) Then
+                amount7Clean = Replace(InputBox07.Text, LookupTables7.Ⴃ(393196501), StringTable.Ⴃ(393197363))
                 amount7 = amount7Clean
             End If
 
@@ -408,11 +408,11 @@ Namespace App.Grids
             'final data cleaning
             Dim cash1 As String = SanitizeName(TertiaryTextBox().Text)
             Dim cash2 As String = SanitizeName(NoteBox().Text)
-            Dim cash3 As String = SanitizeName(GetPriceTextBox().Text)
+            Dim cash3 As String = SanitizeName(PriceTextBox.Text)
             Dim cash4 As String = SanitizeName(TotalBox().Text)
             Dim cash5 As String = SanitizeName(SizeBox().Text)
             Dim cash6 As String = SanitizeName(PriceBox().Text)
-            Dim cash7 As String = SanitizeName(GetAddressTextBox().Text)
+            Dim cash7 As String = SanitizeName(AddressTextBox.Text)
             Dim cash8 As String = SanitizeName(QuantityBox().Text)
             Dim cash9 As String = SanitizeName(AddressBox().Text)
             ' The formatted values are sanitized in place, after the formatting above, so
@@ -427,7 +427,7 @@ Namespace App.Grids
             Dim cash13 As String = SanitizeName(EmailBox().Text)
             Dim cash14 As String = SanitizeName(RegionBox().Text)
             Dim cash15 As String = SanitizeName(CityBox().Text)
-            Dim cash16 As String = SanitizeName(GetUserTextBox().Text)
+            Dim cash16 As String = SanitizeName(UserTextBox.Text)
             Dim cash17 As String = SanitizeName(CountryBox().Text)
             Dim cash18 As String = SanitizeName(ReferenceBox().Text)
             ssn = SanitizeName(ssn)
@@ -436,156 +436,156 @@ Namespace App.Grids
             Dim cash19 As String = SanitizeName(SourceBox().Text)
             phone4 = SanitizeName(phone4)
             phone5 = SanitizeName(phone5)
-            Dim cash20 As String = SanitizeName(GetLeadBox01().Text)
-            Dim cash21 As String = SanitizeName(GetLeadBox02().Text)
-            Dim cash22 As String = SanitizeName(GetTextBox01().Text)
-            Dim cash23 As String = SanitizeName(GetTextBox02().Text)
-            Dim cash24 As String = SanitizeName(GetTextBox03().Text)
-            Dim cash25 As String = SanitizeName(GetTextBox04().Text)
-            Dim cash26 As String = SanitizeName(GetTextBox05().Text)
-            Dim cash27 As String = SanitizeName(GetTextBox06().Text)
+            Dim cash20 As String = SanitizeName(LeadBox01.Text)
+            Dim cash21 As String = SanitizeName(LeadBox02.Text)
+            Dim cash22 As String = SanitizeName(TextBox01.Text)
+            Dim cash23 As String = SanitizeName(TextBox02.Text)
+            Dim cash24 As String = SanitizeName(TextBox03.Text)
+            Dim cash25 As String = SanitizeName(TextBox04.Text)
+            Dim cash26 As String = SanitizeName(TextBox05.Text)
+            Dim cash27 As String = SanitizeName(TextBox06.Text)
             amount3 = SanitizeName(amount3)
             date3 = SanitizeName(date3)
             phone10 = SanitizeName(phone10)
             phone11 = SanitizeName(phone11)
-            Dim cash28 As String = SanitizeName(GetTextBox11().Text)
-            Dim cash29 As String = SanitizeName(GetTextBox12().Text)
-            Dim cash30 As String = SanitizeName(GetTextBox13().Text)
-            Dim cash31 As String = SanitizeName(GetTextBox14().Text)
+            Dim cash28 As String = SanitizeName(TextBox11.Text)
+            Dim cash29 As String = SanitizeName(TextBox12.Text)
+            Dim cash30 As String = SanitizeName(TextBox13.Text)
+            Dim cash31 As String = SanitizeName(TextBox14.Text)
             amount4 = SanitizeName(amount4)
             Dim cash32 As String = SanitizeName(MemoBox().Text)
-            Dim cash33 As String = SanitizeName(GetSlot02().Text)
-            Dim cash34 As String = SanitizeName(GetSlot03().Text)
-            Dim cash35 As String = SanitizeName(GetSlot04().Text)
-            Dim cash36 As String = SanitizeName(GetSlot05().Text)
-            Dim cash37 As String = SanitizeName(Me.GetSlot07().Text)
-            Dim cash38 As String = SanitizeName(Me.GetSlot08().Text)
+            Dim cash33 As String = SanitizeName(Slot02.Text)
+            Dim cash34 As String = SanitizeName(Slot03.Text)
+            Dim cash35 As String = SanitizeName(Slot04.Text)
+            Dim cash36 As String = SanitizeName(Slot05.Text)
+            Dim cash37 As String = SanitizeName(Me.Slot07.Text)
+            Dim cash38 As String = SanitizeName(Me.Slot08.Text)
             phone3 = SanitizeName(phone3)
-            Dim cash39 As String = SanitizeName(Me.GetSlot14().Text)
-            Dim cash40 As String = SanitizeName(GetEmailTextBox().Text)
-            Dim cash41 As String = SanitizeName(Me.GetSlot15().Text)
-            Dim cash42 As String = SanitizeName(Me.GetSlot16().Text)
-            Dim cash43 As String = SanitizeName(GetSlot17().Text)
-            Dim cash44 As String = SanitizeName(GetNotesTextBox().Text)
-            Dim cash45 As String = SanitizeName(GetSlot18().Text)
-            Dim cash46 As String = SanitizeName(GetSlot19().Text)
+            Dim cash39 As String = SanitizeName(Me.Slot14.Text)
+            Dim cash40 As String = SanitizeName(EmailTextBox.Text)
+            Dim cash41 As String = SanitizeName(Me.Slot15.Text)
+            Dim cash42 As String = SanitizeName(Me.Slot16.Text)
+            Dim cash43 As String = SanitizeName(Slot17.Text)
+            Dim cash44 As String = SanitizeName(NotesTextBox.Text)
+            Dim cash45 As String = SanitizeName(Slot18.Text)
+            Dim cash46 As String = SanitizeName(Slot19.Text)
             amount5 = SanitizeName(amount5)
             phone6 = SanitizeName(phone6)
             phone8 = SanitizeName(phone8)
-            Dim cash47 As String = SanitizeName(GetSlot23().Text)
-            Dim cash48 As String = SanitizeName(GetTagsTextBox().Text)
-            Dim cash49 As String = SanitizeName(GetSlot24().Text)
-            Dim cash50 As String = SanitizeName(GetSlot25().Text)
-            Dim cash51 As String = SanitizeName(GetSlot26().Text)
-            Dim cash52 As String = SanitizeName(GetSearchTextBox().Text)
-            Dim cash53 As String = SanitizeName(GetSlot27().Text)
-            Dim cash54 As String = SanitizeName(GetSlot28().Text)
+            Dim cash47 As String = SanitizeName(Slot23.Text)
+            Dim cash48 As String = SanitizeName(TagsTextBox.Text)
+            Dim cash49 As String = SanitizeName(Slot24.Text)
+            Dim cash50 As String = SanitizeName(Slot25.Text)
+            Dim cash51 As String = SanitizeName(Slot26.Text)
+            Dim cash52 As String = SanitizeName(SearchTextBox.Text)
+            Dim cash53 As String = SanitizeName(Slot27.Text)
+            Dim cash54 As String = SanitizeName(Slot28.Text)
             amount6 = SanitizeName(amount6)
             phone7 = SanitizeName(phone7)
             phone9 = SanitizeName(phone9)
-            Dim cash55 As String = SanitizeName(GetSlot32().Text)
-            Dim cash56 As String = SanitizeName(GetSlot33().Text)
-            Dim cash57 As String = SanitizeName(GetSlot35().Text)
-            Dim cash58 As String = SanitizeName(GetSlot36().Text)
-            Dim cash59 As String = SanitizeName(GetSlot37().Text)
-            Dim cash60 As String = SanitizeName(GetSlot38().Text)
-            Dim cash61 As String = SanitizeName(GetInputBox01().Text)
-            Dim cash62 As String = SanitizeName(GetInputBox02().Text)
-            Dim cash63 As String = SanitizeName(GetInputBox03().Text)
-            Dim cash64 As String = SanitizeName(GetInputBox04().Text)
-            Dim cash65 As String = SanitizeName(GetInputBox05().Text)
-            Dim cash66 As String = SanitizeName(GetInputBox06().Text)
+            Dim cash55 As String = SanitizeName(Slot32.Text)
+            Dim cash56 As String = SanitizeName(Slot33.Text)
+            Dim cash57 As String = SanitizeName(Slot35.Text)
+            Dim cash58 As String = SanitizeName(Slot36.Text)
+            Dim cash59 As String = SanitizeName(Slot37.Text)
+            Dim cash60 As String = SanitizeName(Slot38.Text)
+            Dim cash61 As String = SanitizeName(InputBox01.Text)
+            Dim cash62 As String = SanitizeName(InputBox02.Text)
+            Dim cash63 As String = SanitizeName(InputBox03.Text)
+            Dim cash64 As String = SanitizeName(InputBox04.Text)
+            Dim cash65 As String = SanitizeName(InputBox05.Text)
+            Dim cash66 As String = SanitizeName(InputBox06.Text)
             amount7 = SanitizeName(amount7)
-            Dim cash67 As String = SanitizeName(GetInputBox10().Text)
-            Dim cash68 As String = SanitizeName(GetInputBox11().Text)
-            Dim cash69 As String = SanitizeName(GetInputBox08().Text)
-            Dim cash70 As String = SanitizeName(GetInputBox09().Text)
-            Dim cash71 As String = SanitizeName(Me.GetSlot10().Text)
-            Dim cash72 As String = SanitizeName(Me.GetSlot11().Text)
-            Dim cash73 As String = SanitizeName(Me.GetSlot12().Text)
+            Dim cash67 As String = SanitizeName(InputBox10.Text)
+            Dim cash68 As String = SanitizeName(InputBox11.Text)
+            Dim cash69 As String = SanitizeName(InputBox08.Text)
+            Dim cash70 As String = SanitizeName(InputBox09.Text)
+            Dim cash71 As String = SanitizeName(Me.Slot10.Text)
+            Dim cash72 As String = SanitizeName(Me.Slot11.Text)
+            Dim cash73 As String = SanitizeName(Me.Slot12.Text)
             amount2 = SanitizeName(amount2)
-            Dim cash74 As String = SanitizeName(GetInputBox13().Text)
-            Dim cash75 As String = SanitizeName(GetInputBox14().Text)
-            Dim cash76 As String = SanitizeName(GetInputBox15().Text)
-            Dim cash77 As String = SanitizeName(GetInputBox19().Text)
-            Dim cash78 As String = SanitizeName(GetInputBox20().Text)
-            Dim cash79 As String = SanitizeName(GetInputBox21().Text)
-            Dim cash80 As String = SanitizeName(GetInputBox22().Text)
-            Dim cash81 As String = SanitizeName(Me.GetInputBox23().Text)
-            Dim cash82 As String = SanitizeName(GetInputBox24().Text)
-            Dim cash83 As String = SanitizeName(GetInputBox25().Text)
-            Dim cash84 As String = SanitizeName(GetInputBox26().Text)
-            Dim cash85 As String = SanitizeName(GetInputBox27().Text)
-            Dim cash86 As String = SanitizeName(GetLogTextBox().Text)
+            Dim cash74 As String = SanitizeName(InputBox13.Text)
+            Dim cash75 As String = SanitizeName(InputBox14.Text)
+            Dim cash76 As String = SanitizeName(InputBox15.Text)
+            Dim cash77 As String = SanitizeName(InputBox19.Text)
+            Dim cash78 As String = SanitizeName(InputBox20.Text)
+            Dim cash79 As String = SanitizeName(InputBox21.Text)
+            Dim cash80 As String = SanitizeName(InputBox22.Text)
+            Dim cash81 As String = SanitizeName(Me.InputBox23.Text)
+            Dim cash82 As String = SanitizeName(InputBox24.Text)
+            Dim cash83 As String = SanitizeName(InputBox25.Text)
+            Dim cash84 As String = SanitizeName(InputBox26.Text)
+            Dim cash85 As String = SanitizeName(InputBox27.Text)
+            Dim cash86 As String = SanitizeName(LogTextBox.Text)
             Dim cash87 As String = SanitizeName(PrimaryTextBox().Text)
             Dim cash88 As String = SanitizeName(SecondaryTextBox().Text)
-            Dim cash89 As String = SanitizeName(GetInputBox28().Text)
-            Dim cash90 As String = SanitizeName(GetInputBox29().Text)
+            Dim cash89 As String = SanitizeName(InputBox28.Text)
+            Dim cash90 As String = SanitizeName(InputBox29.Text)
             Dim cash91 As String = SanitizeName(Me.CodeBox().Text)
-            Dim cash92 As String = SanitizeName(GetNameTextBox().Text)
+            Dim cash92 As String = SanitizeName(NameTextBox.Text)
             Dim cash93 As String = SanitizeName(FilterBox().Text)
-            Dim cash94 As String = SanitizeName(GetHostBox().Text)
-            Dim cash95 As String = SanitizeName(GetPortBox().Text)
-            Dim cash96 As String = SanitizeName(GetUserBox().Text)
-            Dim cash97 As String = SanitizeName(GetPasswordBox().Text)
-            Dim cash98 As String = SanitizeName(GetTimeoutBox().Text)
-            Dim cash99 As String = SanitizeName(GetCommentBox().Text)
-            Dim cash100 As String = SanitizeName(GetTitleBox().Text)
-            Dim cash101 As String = SanitizeName(GetNameBox().Text)
-            Dim cash102 As String = SanitizeName(GetBackupBox().Text)
-            Dim cash103 As String = SanitizeName(GetPathBox().Text)
-            Dim cash104 As String = SanitizeName(GetLimitBox().Text)
-            Dim cash105 As String = SanitizeName(GetOffsetBox().Text)
-            Dim cash106 As String = SanitizeName(GetSizeBox().Text)
-            Dim cash107 As String = SanitizeName(GetStyleBox().Text)
-            Dim cash108 As String = SanitizeName(GetFontBox().Text)
-            Dim cash109 As String = SanitizeName(GetColorBox().Text)
-            Dim cash110 As String = SanitizeName(GetDepthBox().Text)
-            Dim cash111 As String = SanitizeName(GetHeightBox().Text)
-            Dim cash112 As String = SanitizeName(GetWidthBox().Text)
-            Dim cash113 As String = SanitizeName(GetNoteBox().Text)
-            Dim cash114 As String = SanitizeName(GetExtraBox01().Text)
-            Dim cash115 As String = SanitizeName(GetExtraBox02().Text)
-            Dim cash116 As String = SanitizeName(GetExtraBox03().Text)
-            Dim cash117 As String = SanitizeName(GetExtraBox04().Text)
-            Dim cash118 As String = SanitizeName(GetExtraBox05().Text)
-            Dim cash119 As String = SanitizeName(GetExtraBox06().Text)
-            Dim cash120 As String = SanitizeName(GetExtraBox07().Text)
-            Dim cash121 As String = SanitizeName(GetExtraBox08().Text)
-            Dim cash122 As String = SanitizeName(GetOptionBox01().Text)
-            Dim cash123 As String = SanitizeName(GetOptionBox02().Text)
-            Dim cash124 As String = SanitizeName(GetOptionBox03().Text)
-            Dim cash125 As String = SanitizeName(GetOptionBox04().Text)
-            Dim cash126 As String = SanitizeName(GetSuffixBox().Text)
-            Dim cash127 As String = SanitizeName(GetPrefixBox().Text)
-            Dim cash128 As String = SanitizeName(GetFilterBox().Text)
-            Dim cash129 As String = SanitizeName(GetModeBox().Text)
-            Dim cash130 As String = SanitizeName(GetLevelBox().Text)
-            Dim cash131 As String = SanitizeName(GetScaleBox().Text)
-            Dim cash132 As String = SanitizeName(GetDelayBox().Text)
-            Dim cash133 As String = SanitizeName(GetRetryBox().Text)
-            Dim cash134 As String = SanitizeName(GetDetailBox01().Text)
-            Dim cash135 As String = SanitizeName(GetDetailBox02().Text)
-            Dim cash136 As String = SanitizeName(GetDetailBox03().Text)
-            Dim cash137 As String = SanitizeName(GetDetailBox04().Text)
-            Dim cash138 As String = SanitizeName(GetDetailBox05().Text)
-            Dim cash139 As String = SanitizeName(GetDetailBox06().Text)
-            Dim cash140 As String = SanitizeName(GetDetailBox07().Text)
-            Dim cash141 As String = SanitizeName(GetDetailBox08().Text)
-            Dim cash142 As String = SanitizeName(GetHistoryBox01().Text)
-            Dim cash143 As String = SanitizeName(GetHistoryBox02().Text)
-            Dim cash144 As String = SanitizeName(GetHistoryBox03().Text)
-            Dim cash145 As String = SanitizeName(GetHistoryBox04().Text)
-            Dim cash146 As String = SanitizeName(GetHistoryBox05().Text)
-            Dim cash147 As String = SanitizeName(GetHistoryBox06().Text)
-            Dim cash148 As String = SanitizeName(GetHistoryBox07().Text)
-            Dim cash149 As String = SanitizeName(GetHistoryBox08().Text)
-            Dim cash150 As String = SanitizeName(GetHistoryBox09().Text)
-            Dim cash151 As String = SanitizeName(GetHistoryBox10().Text)
-            Dim cash152 As String = SanitizeName(GetExtraBox09().Text)
-            Dim cash153 As String = SanitizeName(GetExtraBox10().Text)
-            Dim cash154 As String = SanitizeName(GetTextBox16().Text)
-            Dim cash155 As String = SanitizeName(GetTextBox17().Text)
+            Dim cash94 As String = SanitizeName(HostBox.Text)
+            Dim cash95 As String = SanitizeName(PortBox.Text)
+            Dim cash96 As String = SanitizeName(UserBox.Text)
+            Dim cash97 As String = SanitizeName(PasswordBox.Text)
+            Dim cash98 As String = SanitizeName(TimeoutBox.Text)
+            Dim cash99 As String = SanitizeName(CommentBox.Text)
+            Dim cash100 As String = SanitizeName(TitleBox.Text)
+            Dim cash101 As String = SanitizeName(NameBox.Text)
+            Dim cash102 As String = SanitizeName(BackupBox.Text)
+            Dim cash103 As String = SanitizeName(PathBox.Text)
+            Dim cash104 As String = SanitizeName(LimitBox.Text)
+            Dim cash105 As String = SanitizeName(OffsetBox.Text)
+            Dim cash106 As String = SanitizeName(SizeBox.Text)
+            Dim cash107 As String = SanitizeName(StyleBox.Text)
+            Dim cash108 As String = SanitizeName(FontBox.Text)
+            Dim cash109 As String = SanitizeName(ColorBox.Text)
+            Dim cash110 As String = SanitizeName(DepthBox.Text)
+            Dim cash111 As String = SanitizeName(HeightBox.Text)
+            Dim cash112 As String = SanitizeName(WidthBox.Text)
+            Dim cash113 As String = SanitizeName(NoteBox.Text)
+            Dim cash114 As String = SanitizeName(ExtraBox01.Text)
+            Dim cash115 As String = SanitizeName(ExtraBox02.Text)
+            Dim cash116 As String = SanitizeName(ExtraBox03.Text)
+            Dim cash117 As String = SanitizeName(ExtraBox04.Text)
+            Dim cash118 As String = SanitizeName(ExtraBox05.Text)
+            Dim cash119 As String = SanitizeName(ExtraBox06.Text)
+            Dim cash120 As String = SanitizeName(ExtraBox07.Text)
+            Dim cash121 As String = SanitizeName(ExtraBox08.Text)
+            Dim cash122 As String = SanitizeName(OptionBox01.Text)
+            Dim cash123 As String = SanitizeName(OptionBox02.Text)
+            Dim cash124 As String = SanitizeName(OptionBox03.Text)
+            Dim cash125 As String = SanitizeName(OptionBox04.Text)
+            Dim cash126 As String = SanitizeName(SuffixBox.Text)
+            Dim cash127 As String = SanitizeName(PrefixBox.Text)
+            Dim cash128 As String = SanitizeName(FilterBox.Text)
+            Dim cash129 As String = SanitizeName(ModeBox.Text)
+            Dim cash130 As String = SanitizeName(LevelBox.Text)
+            Dim cash131 As String = SanitizeName(ScaleBox.Text)
+            Dim cash132 As String = SanitizeName(DelayBox.Text)
+            Dim cash133 As String = SanitizeName(RetryBox.Text)
+            Dim cash134 As String = SanitizeName(DetailBox01.Text)
+            Dim cash135 As String = SanitizeName(DetailBox02.Text)
+            Dim cash136 As String = SanitizeName(DetailBox03.Text)
+            Dim cash137 As String = SanitizeName(DetailBox04.Text)
+            Dim cash138 As String = SanitizeName(DetailBox05.Text)
+            Dim cash139 As String = SanitizeName(DetailBox06.Text)
+            Dim cash140 As String = SanitizeName(DetailBox07.Text)
+            Dim cash141 As String = SanitizeName(DetailBox08.Text)
+            Dim cash142 As String = SanitizeName(HistoryBox01.Text)
+            Dim cash143 As String = SanitizeName(HistoryBox02.Text)
+            Dim cash144 As String = SanitizeName(HistoryBox03.Text)
+            Dim cash145 As String = SanitizeName(HistoryBox04.Text)
+            Dim cash146 As String = SanitizeName(HistoryBox05.Text)
+            Dim cash147 As String = SanitizeName(HistoryBox06.Text)
+            Dim cash148 As String = SanitizeName(HistoryBox07.Text)
+            Dim cash149 As String = SanitizeName(HistoryBox08.Text)
+            Dim cash150 As String = SanitizeName(HistoryBox09.Text)
+            Dim cash151 As String = SanitizeName(HistoryBox10.Text)
+            Dim cash152 As String = SanitizeName(ExtraBox09.Text)
+            Dim cash153 As String = SanitizeName(ExtraBox10.Text)
+            Dim cash154 As String = SanitizeName(TextBox16.Text)
+            Dim cash155 As String = SanitizeName(TextBox17.Text)
 
             'add command
             Try
@@ -595,9 +595,9 @@ Namespace App.Grids
                 newCommand.CommandText = sqlstrw + sqlstg + sqlstd + sqlstm + sqlstfn + sqlstfs + sqlstfl + sqlstfr + sqlsta + _
                     sqlstb + sqlstc + sqlstd1 + sqlste + sqlstf + sqlstg1 + sqlsth + sqlsti + sqlstj
                 newCommand.Prepare()
-                ' Every value added is a String. TitleBox, ZipBox, ConfirmBox, GetTextBox18,
-                ' GetSlot34, GetInputBox16, GetInputBox17, GetInputBox30, GetPhoneTextBox and
-                ' GetInputBox12 are bound as typed, without SanitizeName. date1 and date2 are
+                ' Every value added is a String. TitleBox, ZipBox, ConfirmBox, TextBox18,
+                ' Slot34, InputBox16, InputBox17, InputBox30, PhoneTextBox and
+                ' InputBox12 are bound as typed, without SanitizeName. date1 and date2 are
                 ' bound as formatted, also without SanitizeName.
                 newCommand.Parameters.Add(LookupTables7.Ⴃ(393196996), cash1)
                 newCommand.Parameters.Add(StringTables.Ⴃ(1577520426), cash2)
@@ -640,7 +640,7 @@ Namespace App.Grids
                 newCommand.Parameters.Add(StringTables.Ⴃ(1577519524), date3)
                 newCommand.Parameters.Add(LookupTables3.Ⴃ(393196225), phone10)
                 newCommand.Parameters.Add(LookupTables4.Ⴃ(393196249), phone11)
-                newCommand.Parameters.Add(LookupTables5.Ⴃ(393195816), GetTextBox18().Text)
+                newCommand.Parameters.Add(LookupTables5.Ⴃ(393195816), TextBox18.Text)
                 newCommand.Parameters.Add(LookupTables2.jip(393195837), cash28)
                 newCommand.Parameters.Add(LookupTables.Ⴃ(393195863), cash29)
                 newCommand.Parameters.Add(LookupTables6.Ⴃ(393196247), cash30)
@@ -695,7 +695,7 @@ Namespace App.Grids
                 newCommand.Parameters.Add(StringTables.Ⴃ(1577519520), mydbnull)
                 newCommand.Parameters.Add(LookupTables3.Ⴃ(393196980), cash55)
                 newCommand.Parameters.Add(LookupTables4.Ⴃ(393196957), cash56)
-                newCommand.Parameters.Add(LookupTables5.Ⴃ(393195821), GetSlot34().Text)
+                newCommand.Parameters.Add(LookupTables5.Ⴃ(393195821), Slot34.Text)
                 newCommand.Parameters.Add(LookupTables2.jip(393197383), cash57)
                 newCommand.Parameters.Add(LookupTables.Ⴃ(393195850), cash58)
                 newCommand.Parameters.Add(LookupTables6.Ⴃ(393197402), cash59)
@@ -791,8 +791,8 @@ Namespace App.Grids
                 newCommand.Parameters.Add(LookupTables2.jip(393196138), cash74)
                 newCommand.Parameters.Add(LookupTables.Ⴃ(393196117), cash75)
                 newCommand.Parameters.Add(LookupTables6.Ⴃ(393196232), cash76)
-                newCommand.Parameters.Add(Lexicon.Ⴃ(393196201), GetInputBox16().Text)
-                newCommand.Parameters.Add(StringTables.Ⴃ(1577519688), GetInputBox17().Text)
+                newCommand.Parameters.Add(Lexicon.Ⴃ(393196201), InputBox16.Text)
+                newCommand.Parameters.Add(StringTables.Ⴃ(1577519688), InputBox17.Text)
                 newCommand.Parameters.Add(LookupTables4.Ⴃ(393196204), cash77)
                 newCommand.Parameters.Add(LookupTables5.Ⴃ(393197267), cash78)
                 newCommand.Parameters.Add(StringTable.Ⴃ(393196159), cash79)
@@ -808,16 +808,16 @@ Namespace App.Grids
                 newCommand.Parameters.Add(StringTable.Ⴃ(393196157), cash89)
                 newCommand.Parameters.Add(LookupTables2.jip(393195830), cash90)
                 newCommand.Parameters.Add(LookupTables.Ⴃ(393195854), mydbnull)
-                newCommand.Parameters.Add(LookupTables6.Ⴃ(393196836), GetInputBox30().Text)
+                newCommand.Parameters.Add(LookupTables6.Ⴃ(393196836), InputBox30.Text)
                 newCommand.Parameters.Add(LookupTables7.Ⴃ(393196239), mydbnull)
                 newCommand.Parameters.Add(StringTables.Ⴃ(1577520414), cash91)
                 newCommand.Parameters.Add(LookupTables3.Ⴃ(393196149), mydbnull)
-                newCommand.Parameters.Add(LookupTables4.Ⴃ(393196233), GetPhoneTextBox().Text)
+                newCommand.Parameters.Add(LookupTables4.Ⴃ(393196233), PhoneTextBox.Text)
                 newCommand.Parameters.Add(StringTable.Ⴃ(393196191), cash92)
                 newCommand.Parameters.Add(LookupTables2.jip(393195829), mydbnull)
                 newCommand.Parameters.Add(LookupTables.Ⴃ(393196237), cash93)
                 newCommand.Parameters.Add(LookupTables6.Ⴃ(393196238), presetValue1)
-                newCommand.Parameters.Add(Lexicon.Ⴃ(393195843), GetInputBox12().Text)
+                newCommand.Parameters.Add(Lexicon.Ⴃ(393195843), InputBox12.Text)
                 newCommand.Parameters.Add(StringTables.Ⴃ(1577519533), mydbnull)
                 newCommand.Parameters.Add(LookupTables3.Ⴃ(393195839), cash94)
                 newCommand.Parameters.Add(LookupTables4.Ⴃ(393196195), cash95)

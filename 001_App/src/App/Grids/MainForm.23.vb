@@ -91,7 +91,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetUserTextBox.Text = "CUST ID" Then
+			If UserTextBox.Text = "CUST ID" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetSlot32.Text = "SPAN" Then
+			If Slot32.Text = "SPAN" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -115,7 +115,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetSlot33.Text = "DOC ID" Then
+			If Slot33.Text = "DOC ID" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetSlot34.Text = "TERM" Then
+			If Slot34.Text = "TERM" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetSlot35.Text = "ALL" Then
+			If Slot35.Text = "ALL" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -151,7 +151,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetSlot38.Text = "ASC" Then
+			If Slot38.Text = "ASC" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -163,7 +163,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetInputBox12.Text = "DESC" Then
+			If InputBox12.Text = "DESC" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -175,7 +175,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetInputBox30.Text = "DEPT" Then
+			If InputBox30.Text = "DEPT" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -187,7 +187,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetInputBox03.Text = "DOC ID" Then
+			If InputBox03.Text = "DOC ID" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -199,7 +199,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetInputBox04.Text = "INV DT" Then
+			If InputBox04.Text = "INV DT" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -211,7 +211,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetInputBox05.Text = "CUST ID" Then
+			If InputBox05.Text = "CUST ID" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -223,7 +223,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetInputBox06.Text = "SPAN" Then
+			If InputBox06.Text = "SPAN" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -235,7 +235,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetInputBox07.Text = "DOC ID" Then
+			If InputBox07.Text = "DOC ID" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -271,7 +271,7 @@ Partial Public NotInheritable Class MainForm
 				Exit Sub
 			End If
 
-			If GetInputBox21.Text = "ASC" Then
+			If InputBox21.Text = "ASC" Then
 				RecordGrid.UnSelect(oldrow)
 				' find new row
 				cell = RecordGrid.CurrentCell
@@ -284,14 +284,14 @@ Partial Public NotInheritable Class MainForm
 			End If
 
 			' This only counts; it never stops the run.
-			If GetEnableCheck.Checked = False Then
+			If EnableCheck.Checked = False Then
 				If KeywordBox.Text = "ALL" Then
 					star2 = star2 + 1
 				End If
 			End If
 
-			' The minimum-length rule applies only while GetAutoSaveCheck is unchecked.
-			If GetAutoSaveCheck.Checked = False Then
+			' The minimum-length rule applies only while AutoSaveCheck is unchecked.
+			If AutoSaveCheck.Checked = False Then
 				' A box holding its own keyword is exempt from the length rule. For example, "ALL"
 				' has Len 3 and would fail the six-character minimum without this exemption.
 				If LabelBox.Text <> "ALL" Then
@@ -321,8 +321,8 @@ Partial Public NotInheritable Class MainForm
 					End If
 				End If
 
-				If Me.GetSlot09.Text <> "DOC ID" Then
-					If Len(Me.GetSlot09.Text) < 6 Then
+				If Me.Slot09.Text <> "DOC ID" Then
+					If Len(Me.Slot09.Text) < 6 Then
 						RecordGrid.UnSelect(oldrow)
 						' find new row
 						cell = RecordGrid.CurrentCell
@@ -360,8 +360,8 @@ Partial Public NotInheritable Class MainForm
 					End If
 				End If
 
-				If GetSlot21.Text <> "INV DT" Then
-					If Len(GetSlot21.Text) < 6 Then
+				If Slot21.Text <> "INV DT" Then
+					If Len(Slot21.Text) < 6 Then
 						RecordGrid.UnSelect(oldrow)
 						' find new row
 						cell = RecordGrid.CurrentCell
@@ -373,8 +373,8 @@ Partial Public NotInheritable Class MainForm
 					End If
 				End If
 
-				If GetSlot30.Text <> "DOC ID" Then
-					If Len(GetSlot30.Text) < 6 Then
+				If Slot30.Text <> "DOC ID" Then
+					If Len(Slot30.Text) < 6 Then
 						RecordGrid.UnSelect(oldrow)
 						' find new row
 						cell = RecordGrid.CurrentCell
@@ -386,8 +386,8 @@ Partial Public NotInheritable Class MainForm
 					End If
 				End If
 
-				If GetSlot22.Text <> "DEPT" Then
-					If Len(GetSlot22.Text) < 6 Then
+				If Slot22.Text <> "DEPT" Then
+					If Len(Slot22.Text) < 6 Then
 						RecordGrid.UnSelect(oldrow)
 						' find new row
 						cell = RecordGrid.CurrentCell
@@ -399,8 +399,8 @@ Partial Public NotInheritable Class MainForm
 					End If
 				End If
 
-				If GetSlot31.Text <> "DESC" Then
-					If Len(GetSlot31.Text) < 6 Then
+				If Slot31.Text <> "DESC" Then
+					If Len(Slot31.Text) < 6 Then
 						RecordGrid.UnSelect(oldrow)
 						' find new row
 						cell = RecordGrid.CurrentCell
@@ -424,9 +424,9 @@ Partial Public NotInheritable Class MainForm
 				Application.DoEvents()
 			End If
 
-			' With GetRadioButton02 checked, messages are pumped on every row, so the user can
+			' With RadioButton02 checked, messages are pumped on every row, so the user can
 			' pause or interact between records.
-			If GetRadioButton02.Checked = True Then
+			If RadioButton02.Checked = True Then
 				Application.DoEvents()
 			End If
 		Next
@@ -436,11 +436,11 @@ Partial Public NotInheritable Class MainForm
 		' Row 0 is selected again so the grid ends where it started.
 		RecordGrid.CurrentRowIndex = 0
 		RecordGrid.Select(0)
-		If GetEnableCheck.Checked = True Then
+		If EnableCheck.Checked = True Then
 		End If
-		' GetCheckBox02 chooses between the two endings: checked reloads the data, unchecked saves
+		' CheckBox02 chooses between the two endings: checked reloads the data, unchecked saves
 		' the changed row instead.
-		If GetCheckBox02.Checked = True Then
+		If CheckBox02.Checked = True Then
 			LoadData()
 		Else
 			SaveChangedRow()

@@ -30,8 +30,8 @@ Partial Public NotInheritable Class MainForm
 
             ' The source text is read again on every step. Because DoEvents can run inside the
             ' loop, an edit made during the pass reaches only the later records.
-            GetSlot32.Text = get_NameTextBox.Text
-            GetSlot33.Text = get_FilterTextBox.Text
+            Slot32.Text = NameTextBox.Text
+            Slot33.Text = FilterTextBox.Text
 
             ' The write must come before the move, or the first record would be skipped and the
             ' move past the last record would carry the value.
@@ -45,7 +45,7 @@ Partial Public NotInheritable Class MainForm
 
             ' While this option is checked, messages are pumped on every record, whatever
             ' GetInputState reports.
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -75,9 +75,9 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartCount To intTotal
 
-            GetSlot35.Text = get_EmailTextBox.Text
-            GetSlot37.Text = get_AddressTextBox.Text
-            GetSlot36.Text = get_CityTextBox.Text
+            Slot35.Text = EmailTextBox.Text
+            Slot37.Text = AddressTextBox.Text
+            Slot36.Text = CityTextBox.Text
 
             MoveToNextRecord()
 
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -113,9 +113,9 @@ Partial Public NotInheritable Class MainForm
 
         ' Compared with the string from the lookup table, not with a literal. Changing that entry
         ' changes which input is refused.
-        If get_CommentTextBox.Text = LookupTables4.GetString(393197363) Then
+        If CommentTextBox.Text = LookupTables4.GetString(393197363) Then
             MessageBox.Show(LookupTables2.Lookup(393195809), StringTables.GetString(1577521116), MessageBoxButtons.OK, MessageBoxIcon.Information)
-            get_CommentTextBox.Focus()
+            CommentTextBox.Focus()
             Exit Sub
         End If
 
@@ -123,14 +123,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartCount To intTotal
 
-            GetSlot38.Text = get_CommentTextBox.Text
+            Slot38.Text = CommentTextBox.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -170,14 +170,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartCount To intTotal
 
-            GetInputBox01.Text = CStr(CategoryBox.SelectedValue)
+            InputBox01.Text = CStr(CategoryBox.SelectedValue)
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -211,14 +211,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartaaCount To intaaTotal2
 
-            GetInputBox02.Text = NameBox2.Text
+            InputBox02.Text = NameBox2.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -247,14 +247,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartaaCount To intaaTotal2
 
-            GetInputBox13.Text = TypeBox.Text
+            InputBox13.Text = TypeBox.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -289,7 +289,7 @@ Partial Public NotInheritable Class MainForm
             firstPart = NoteBox.Text
             secondPart = TotalBox.Text
 
-            GetInputBox14.Text = firstPart + StringTable.GetString(393197120) + secondPart
+            InputBox14.Text = firstPart + StringTable.GetString(393197120) + secondPart
 
             MoveToNextRecord()
 
@@ -297,7 +297,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -331,14 +331,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartaaCount To intaaTotal2
 
-            GetInputBox03.Text = FilterBox2.Text
+            InputBox03.Text = FilterBox2.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -372,14 +372,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartaaCount To intaaTotal2
 
-            GetInputBox04.Text = PhoneBox2.Text
+            InputBox04.Text = PhoneBox2.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -422,14 +422,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartCount To intTotal
 
-            GetInputBox05.Text = EmailBox2.Text
+            InputBox05.Text = EmailBox2.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -463,14 +463,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartaaCount To intaaTotal2
 
-            GetInputBox06.Text = UserBox2.Text
+            InputBox06.Text = UserBox2.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -505,14 +505,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartaaCount To intaaTotal2
 
-            GetInputBox07.Text = SortBox.Text
+            InputBox07.Text = SortBox.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 

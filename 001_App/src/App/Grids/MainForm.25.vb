@@ -29,7 +29,7 @@ Namespace App.Grids
                     MessageBox.Show(LookupTables.GetString(393195847), LookupTables3.GetString(393195818), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     Exit Sub
                 End If
-                If Me.GetInputBox16().Text = LookupTables2.Lookup(393197357) Then
+                If Me.InputBox16.Text = LookupTables2.Lookup(393197357) Then
                     MessageBox.Show(Lexicon.GetString(393195967), LookupTables5.GetString(393195792), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     Exit Sub
                 End If
@@ -41,7 +41,7 @@ Namespace App.Grids
                 Me.MoveToNextRecord()
                 ' With this option checked, every row yields to the message loop so the grid
                 ' repaints as it moves.
-                If Me.GetRadioButton02().Checked Then
+                If Me.RadioButton02.Checked Then
                     Application.DoEvents()
                 End If
             Next
@@ -60,7 +60,7 @@ Namespace App.Grids
                     Application.DoEvents()
                 End If
                 Me.MoveToNextRecord()
-                If Me.GetRadioButton02().Checked Then
+                If Me.RadioButton02.Checked Then
                     Application.DoEvents()
                 End If
             Next
@@ -82,12 +82,12 @@ Namespace App.Grids
             Dim rowCount As Integer = rowTotal
             Dim index As Integer
             For index = 1 To rowCount
-                Me.GetInputBox29().Text = Me.CountryBox.Text
+                Me.InputBox29.Text = Me.CountryBox.Text
                 Me.MoveToNextRecord()
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If Me.GetRadioButton02().Checked Then
+                If Me.RadioButton02.Checked Then
                     Application.DoEvents()
                 End If
             Next
@@ -139,21 +139,21 @@ Namespace App.Grids
                     ' Indexes 0 to 8 each map to one category field. Any other index, including -1
                     ' when nothing is selected, writes no field.
                     If Me.ModeComboBox.SelectedIndex = 0 Then
-                        Me.GetInputBox20().Text = amount.ToString
+                        Me.InputBox20.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 1 Then
-                        Me.GetInputBox22().Text = amount.ToString
+                        Me.InputBox22.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 2 Then
-                        Me.GetInputBox23().Text = amount.ToString
+                        Me.InputBox23.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 3 Then
-                        Me.GetLogTextBox().Text = amount.ToString
+                        Me.LogTextBox.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 4 Then
-                        Me.GetInputBox24().Text = amount.ToString
+                        Me.InputBox24.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 5 Then
-                        Me.GetInputBox25().Text = amount.ToString
+                        Me.InputBox25.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 6 Then
-                        Me.GetInputBox26().Text = amount.ToString
+                        Me.InputBox26.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 7 Then
-                        Me.GetInputBox27().Text = amount.ToString
+                        Me.InputBox27.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 8 Then
                         Me.PrimaryTextBox.Text = amount.ToString
                     End If
@@ -163,7 +163,7 @@ Namespace App.Grids
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If Me.GetRadioButton02().Checked Then
+                If Me.RadioButton02.Checked Then
                     Application.DoEvents()
                 End If
             Next
@@ -210,21 +210,21 @@ Namespace App.Grids
                 ' indexes 0 to 8 write a field.
                 If Not Me.EnableCheckBox.Checked Then
                     If Me.ModeComboBox.SelectedIndex = 0 Then
-                        Me.GetInputBox20().Text = share.ToString
+                        Me.InputBox20.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 1 Then
-                        Me.GetInputBox22().Text = share.ToString
+                        Me.InputBox22.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 2 Then
-                        Me.GetInputBox23().Text = share.ToString
+                        Me.InputBox23.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 3 Then
-                        Me.GetLogTextBox().Text = share.ToString
+                        Me.LogTextBox.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 4 Then
-                        Me.GetInputBox24().Text = share.ToString
+                        Me.InputBox24.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 5 Then
-                        Me.GetInputBox25().Text = share.ToString
+                        Me.InputBox25.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 6 Then
-                        Me.GetInputBox26().Text = share.ToString
+                        Me.InputBox26.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 7 Then
-                        Me.GetInputBox27().Text = share.ToString
+                        Me.InputBox27.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 8 Then
                         Me.PrimaryTextBox.Text = share.ToString
                     End If
@@ -234,7 +234,7 @@ Namespace App.Grids
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If Me.GetRadioButton02().Checked Then
+                If Me.RadioButton02.Checked Then
                     Application.DoEvents()
                 End If
             Next

@@ -43,7 +43,7 @@ Partial Public NotInheritable Class MainForm
         For counter As Integer = 1 To limitex
             If SizeBox.Text <> "All" Then
                 Dim theitems As String = SizeBox.Text
-                ' Split on single spaces. "a b c d" gives NoteBox "a", GetPriceTextBox "b" and
+                ' Split on single spaces. "a b c d" gives NoteBox "a", PriceTextBox "b" and
                 ' TotalBox "c - d". With "a b c d e", TotalBox is "c - e" and "d" is dropped.
                 Dim st1() As String = Split(theitems, " ")
                 If UBound(st1) >= 3 Then
@@ -52,19 +52,19 @@ Partial Public NotInheritable Class MainForm
                     Dim yr1 As String = st1(2) & " - " & st1(UBound(st1))
                     TotalBox.Text = yr1
                     NoteBox.Text = dt1
-                    GetPriceTextBox.Text = mt1
+                    PriceTextBox.Text = mt1
                 ElseIf UBound(st1) >= 2 Then
                     Dim dt1 As String = st1(0)
-                    ' "a b c" gives GetPriceTextBox "b " with a trailing space, and TotalBox "c".
+                    ' "a b c" gives PriceTextBox "b " with a trailing space, and TotalBox "c".
                     Dim mt1 As String = st1(1) & " "
                     Dim yr1 As String = st1(UBound(st1))
 
                     TotalBox.Text = yr1
                     NoteBox.Text = dt1
-                    GetPriceTextBox.Text = mt1
+                    PriceTextBox.Text = mt1
 
                 ElseIf UBound(st1) > 0 Then
-                    ' With two parts GetPriceTextBox is left unchanged. A single word or "All"
+                    ' With two parts PriceTextBox is left unchanged. A single word or "All"
                     ' changes nothing.
                     Dim dt1 As String = st1(0)
                     Dim yr1 As String = st1(1)
@@ -76,12 +76,12 @@ Partial Public NotInheritable Class MainForm
             End If
 
             ' Messages are pumped only when GetInputState reports waiting input, or always when
-            ' GetRadioButton02 is checked, so a long walk can still repaint and respond.
+            ' RadioButton02 is checked, so a long walk can still repaint and respond.
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -109,13 +109,13 @@ Partial Public NotInheritable Class MainForm
         For counter As Integer = 1 To limitex
 
             ' The same quantity text is copied onto every record in turn.
-            GetInputBox21.Text = GetQuantityTextBox.Text
+            InputBox21.Text = QuantityTextBox.Text
             Call MoveToNextRecord()
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -133,13 +133,13 @@ Partial Public NotInheritable Class MainForm
         Dim limitex As Integer = subbid
         For counter As Integer = 1 To limitex
 
-            GetNameTextBox.Text = GetCategoryComboBox.Text
+            NameTextBox.Text = CategoryComboBox.Text
             Call MoveToNextRecord()
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -152,13 +152,13 @@ Partial Public NotInheritable Class MainForm
     Private Sub StopFirstTimer(ByVal sender As System.Object, ByVal e As System.EventArgs)
         ' The timer is stopped before the work starts, so each tick runs the export only once and
         ' cannot fire again while it is running.
-        GetRefreshTimer.Stop()
+        RefreshTimer.Stop()
         Call ExportToExcel2()
     End Sub
 
 
     Private Sub StopSecondTimer(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        GetPollTimer.Stop()
+        PollTimer.Stop()
         Call RunPollTask()
     End Sub
 
@@ -169,8 +169,8 @@ Partial Public NotInheritable Class MainForm
         Dim subbid As Integer = CInt(record_count.ToString())
         Dim limitex As Integer = subbid
         For counter As Integer = 1 To limitex
-            If GetSlot25.Text <> "All" Then
-                Dim theitems As String = GetSlot25.Text
+            If Slot25.Text <> "All" Then
+                Dim theitems As String = Slot25.Text
                 ' Stops when the first record comes up as a duplicate: the connection is closed,
                 ' the grid is left on that record, and LoadData is skipped. LoadData runs only
                 ' after every record has passed.
@@ -179,25 +179,25 @@ Partial Public NotInheritable Class MainForm
                     Dim dt1 As String = st1(0)
                     Dim mt1 As String = st1(1)
                     Dim yr1 As String = st1(2) & " " & st1(UBound(st1))
-                    GetSlot24.Text = yr1
-                    GetSlot23.Text = dt1
-                    GetTagsTextBox.Text = mt1
+                    Slot24.Text = yr1
+                    Slot23.Text = dt1
+                    TagsTextBox.Text = mt1
 
                 ElseIf UBound(st1) >= 2 Then
                     Dim dt1 As String = st1(0)
                     Dim mt1 As String = st1(1) & " "
                     Dim yr1 As String = st1(UBound(st1))
 
-                    GetSlot24.Text = yr1
-                    GetSlot23.Text = dt1
-                    GetTagsTextBox.Text = mt1
+                    Slot24.Text = yr1
+                    Slot23.Text = dt1
+                    TagsTextBox.Text = mt1
 
                 ElseIf UBound(st1) > 0 Then
                     Dim dt1 As String = st1(0)
                     Dim yr1 As String = st1(1)
                     Dim mt1 As String = "All"
-                    GetSlot24.Text = yr1
-                    GetSlot23.Text = dt1
+                    Slot24.Text = yr1
+                    Slot23.Text = dt1
 
                 End If
             End If
@@ -206,7 +206,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -227,34 +227,34 @@ Partial Public NotInheritable Class MainForm
         For counter As Integer = 1 To limitex
 
 
-            If Me.GetSlot16.Text <> "All" Then
+            If Me.Slot16.Text <> "All" Then
 
-                Dim theitems As String = Me.GetSlot16.Text
-                ' Same " - " split as ReloadGridRows, written to GetSlot15, GetSlot14 and
-                ' GetEmailTextBox.
+                Dim theitems As String = Me.Slot16.Text
+                ' Same " - " split as ReloadGridRows, written to Slot15, Slot14 and
+                ' EmailTextBox.
                 Dim st1() As String = Split(theitems, " - ")
                 If UBound(st1) >= 3 Then
                     Dim dt1 As String = st1(0)
                     Dim mt1 As String = st1(1)
                     Dim yr1 As String = st1(2) & " " & st1(UBound(st1))
-                    Me.GetSlot15.Text = yr1
-                    Me.GetSlot14.Text = dt1
-                    GetEmailTextBox.Text = mt1
+                    Me.Slot15.Text = yr1
+                    Me.Slot14.Text = dt1
+                    EmailTextBox.Text = mt1
 
                 ElseIf UBound(st1) >= 2 Then
                     Dim dt1 As String = st1(0)
                     Dim mt1 As String = st1(1) & " "
                     Dim yr1 As String = st1(UBound(st1))
-                    Me.GetSlot15.Text = yr1
-                    Me.GetSlot14.Text = dt1
-                    GetEmailTextBox.Text = mt1
+                    Me.Slot15.Text = yr1
+                    Me.Slot14.Text = dt1
+                    EmailTextBox.Text = mt1
 
                 ElseIf UBound(st1) > 0 Then
                     Dim dt1 As String = st1(0)
                     Dim yr1 As String = st1(1)
                     Dim mt1 As String = "All"
-                    Me.GetSlot15.Text = yr1
-                    Me.GetSlot14.Text = dt1
+                    Me.Slot15.Text = yr1
+                    Me.Slot14.Text = dt1
 
                 End If
 
@@ -264,7 +264,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -285,10 +285,10 @@ Partial Public NotInheritable Class MainForm
         Dim sql As String = "SELECT COUNT( * ) FROM bill "
 
         connection.ConnectionString = _
-        "Server=" & LoginForm.Server.Text & _
-        ";Database=" & LoginForm.Database.Text & _
-        ";User ID=" & LoginForm.DatabaseBox.Text & _
-        ";"
+        "Server=" & LoginForm._lastServerBox.Text & _
+        ";Database=" & App.Controls.AppState.ActiveDatabase & _
+        ";User ID=" & LoginForm._lastUserBox.Text & _
+        ";Password=" & LoginForm._lastPasswordBox.Text & ";"
         Try
             connection.Open()
             Try
@@ -331,10 +331,10 @@ Partial Public NotInheritable Class MainForm
         Dim adapter As New MySql.Data.MySqlClient.MySqlDataAdapter
         Dim sql As String
         connection.ConnectionString = _
-        "Server=" & LoginForm.Server.Text & _
-        ";Database=" & LoginForm.Database.Text & _
-        ";User = '" & LoginForm.DatabaseBox.Text & _
-        "';PASSWORD = '" & "'" & _
+        "Server=" & LoginForm._lastServerBox.Text & _
+        ";Database=" & App.Controls.AppState.ActiveDatabase & _
+        ";User = '" & LoginForm._lastUserBox.Text & _
+        "';PASSWORD = '" & LoginForm._lastPasswordBox.Text & "'" & _
         ";"
         ' A DateBox value of "Name" is not used as a name. The previous name is kept, and on the
         ' first record that is the literal "Name".
@@ -379,7 +379,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
         Next

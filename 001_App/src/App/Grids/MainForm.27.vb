@@ -22,8 +22,8 @@ Namespace App.Grids
             Dim rowCount As Integer = Me.BindingContext(Records).Count
             ' The maximum is the record count plus 5. With 100 records it is 105, and with an
             ' empty Records it is 5. The loop below advances Value by one per record.
-            Me.GetProgressBar.Maximum = rowCount + 5
-            Me.GetProgressBar.Value = 0
+            Me.ProgressBar.Maximum = rowCount + 5
+            Me.ProgressBar.Value = 0
 
             ' Each call starts a separate Excel instance through COM interop. That instance has to
             ' be closed and quit further down, or it stays running.
@@ -87,7 +87,7 @@ Namespace App.Grids
 
                 ' The heading stage moves the bar to fixed checkpoints (20, 30, up to 90). These
                 ' values do not depend on rowCount.
-                Me.GetProgressBar.Value = 20
+                Me.ProgressBar.Value = 20
 
                 ' This column gets the same format string as the first formatted column
                 ' (LookupTables2.GetText(393197226)). Keep the two in step if that format changes.
@@ -95,7 +95,7 @@ Namespace App.Grids
                 .Range(LookupTables5.GetString(393196596)).Value = LookupTables5.GetString(393196864)
                 .Range(LookupTables3.GetString(393196386)).Font.Bold = True
 
-                Me.GetProgressBar.Value = 30
+                Me.ProgressBar.Value = 30
 
                 ' This format string is shared with other columns further down
                 ' (StringTables.GetString(1577520652)). Changing it here alone makes those columns
@@ -136,7 +136,7 @@ Namespace App.Grids
                 .Range(LookupTables2.GetText(393197231)).Font.Bold = True
                 .Range(LookupTables4.GetString(393196682)).Font.Color = RGB(255, 0, 0)
 
-                Me.GetProgressBar.Value = 40
+                Me.ProgressBar.Value = 40
 
                 .Range(LookupTables2.GetText(393196307)).Value = LookupTables2.GetText(393196677)
                 .Range(LookupTables5.GetString(393196588)).Font.Bold = True
@@ -166,7 +166,7 @@ Namespace App.Grids
                 .Range(Lexicon.GetString(393196672)).Value = Lexicon.GetString(393196366)
                 .Range(LookupTables.GetString(393196297)).Font.Bold = True
 
-                Me.GetProgressBar.Value = 50
+                Me.ProgressBar.Value = 50
 
                 .Range(StringTables.GetString(1577519499)).Value = StringTables.GetString(1577520068)
                 .Range(Lexicon.GetString(393196599)).Font.Bold = True
@@ -229,7 +229,7 @@ Namespace App.Grids
                 .Range(LookupTables6.GetString(393195831)).Value = LookupTables6.GetString(393195830)
                 .Range(LookupTables2.GetText(393196579)).Font.Bold = True
 
-                Me.GetProgressBar.Value = 60
+                Me.ProgressBar.Value = 60
 
                 .Range(LookupTables7.GetString(393196631)).Value = LookupTables7.GetString(393195828)
                 .Range(LookupTables6.GetString(393195829)).Font.Bold = True
@@ -259,7 +259,7 @@ Namespace App.Grids
                 .Range(LookupTables4.GetString(393196570)).Value = LookupTables4.GetString(393195943)
                 .Range(StringTables.GetString(1577520377)).Font.Bold = True
 
-                Me.GetProgressBar.Value = 70
+                Me.ProgressBar.Value = 70
 
                 .Range(StringTable.GetString(393195893)).Value = StringTable.GetString(393195892)
                 .Range(LookupTables4.GetString(393196674)).Font.Bold = True
@@ -318,7 +318,7 @@ Namespace App.Grids
                 .Range(LookupTables.GetString(393195965)).Value = LookupTables.GetString(393195964)
                 .Range(StringTable.GetString(393196703)).Font.Bold = True
 
-                Me.GetProgressBar.Value = 80
+                Me.ProgressBar.Value = 80
 
                 .Range(Lexicon.GetString(393196557)).Value = Lexicon.GetString(393196293)
                 .Range(LookupTables.GetString(393196465)).Font.Bold = True
@@ -336,7 +336,7 @@ Namespace App.Grids
                 .Range(LookupTables7.GetString(393196301)).Value = LookupTables7.GetString(393195820)
                 .Range(LookupTables6.GetString(393196569)).Font.Bold = True
 
-                Me.GetProgressBar.Value = 90
+                Me.ProgressBar.Value = 90
 
                 .Range(LookupTables3.GetString(393196233)).Value = LookupTables3.GetString(393195803)
                 .Range(LookupTables7.GetString(393195811)).Font.Bold = True
@@ -706,7 +706,7 @@ Namespace App.Grids
                     ' headings.
                     lRow = lRow + 1
                     ' Advances the bar by one step per record written.
-                    Me.GetProgressBar.Value += 1
+                    Me.ProgressBar.Value += 1
                 Next
             End With
             ' Keeps the Excel instance from showing while the workbook is saved and closed.
@@ -731,7 +731,7 @@ Namespace App.Grids
             wb = Nothing
             xlApp = Nothing
             ' Resets the bar so a later export starts from zero.
-            Me.GetProgressBar.Value = 0
+            Me.ProgressBar.Value = 0
             ' Restores the default cursor on the success path. This method does not set any other
             ' cursor itself.
             Me.Cursor = Cursors.Default

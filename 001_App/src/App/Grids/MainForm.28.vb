@@ -7,7 +7,7 @@ Namespace App.Grids
 
             ' Stops the timer before exporting so a slow export is not entered again by the next
             ' tick. Nothing here restarts it, so it fires once per start.
-            GetAutoSaveTimer().Stop()
+            AutoSaveTimer.Stop()
 
             ExportToExcel()
 
@@ -24,7 +24,7 @@ Namespace App.Grids
             ' The loop runs once per bound record and advances after each one, so the text boxes
             ' hold the current row's values. With zero records the body never runs.
             For rowIndex As Integer = 1 To lastRow
-                If GetInputBox16().Text.Trim() = "DEFAULT" Then
+                If InputBox16.Text.Trim() = "DEFAULT" Then
                     Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                     ' After the earlier advances, the current cell's row is the failing record. It
                     ' stays selected while the message shows, and the pass stops there.
@@ -36,7 +36,7 @@ Namespace App.Grids
                     Exit Sub
                 End If
 
-                If GetInputBox21().Text.Trim() = "MEMO" Then
+                If InputBox21.Text.Trim() = "MEMO" Then
                     Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                     Dim currentRow As Integer = cell.RowNumber
                     Me.RecordGrid.CurrentRowIndex = currentRow
@@ -63,7 +63,7 @@ Namespace App.Grids
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If GetRadioButton02().Checked = True Then
+                If RadioButton02.Checked = True Then
                     Application.DoEvents()
                 End If
 
@@ -84,7 +84,7 @@ Namespace App.Grids
 
                 Dim today As Date = Date.Now
                 Dim todayText As String = today.ToShortDateString
-                Dim dueText As String = GetInputBox16().Text
+                Dim dueText As String = InputBox16.Text
                 Dim dayDiff As String
                 Dim daysElapsed As String
                 Try
@@ -100,7 +100,7 @@ Namespace App.Grids
                 Dim days As Integer = CInt(daysElapsed)
 
                 Dim balance As Double = CountryBox.Text
-                Dim rate As Double = GetInputBox21().Text
+                Dim rate As Double = InputBox21.Text
                 ' Worked example: a balance of 1000 at rate 5 gives 5000, then 50 a year, then
                 ' 0.136986 a day. Over 30 days that is 4.1096, which rounds to 4.11, so the new
                 ' balance is 1004.11.
@@ -114,16 +114,16 @@ Namespace App.Grids
                 Dim newBalance As Double = (balance + interest)
                 ' Keeps the pre-interest balance in the user text box before the balance is
                 ' overwritten; RecalculateAccruedInterest reads this copy as its base.
-                GetUserTextBox().Text = CountryBox.Text
+                UserTextBox.Text = CountryBox.Text
                 CountryBox.Text = newBalance.ToString
-                GetInputBox19().Text = interest.ToString
+                InputBox19.Text = interest.ToString
                 StatusBox.Text = CountryBox.Text
                 MoveToNextRecord()
                 If GetInputState() <> 0 Then
 
                     Application.DoEvents()
                 End If
-                If GetRadioButton02().Checked = True Then Application.DoEvents()
+                If RadioButton02.Checked = True Then Application.DoEvents()
 
             Next rowIndex
             Me.RecordGrid.CurrentRowIndex = 0
@@ -133,8 +133,8 @@ Namespace App.Grids
 
         Private Sub HandleAboutClick(ByVal sender As Object, ByVal e As System.EventArgs)
             ' The clock timer is stopped here and is not restarted in this handler.
-            GetClockTimer().Stop()
-            GetErrorLabel().BackColor = Color.WhiteSmoke
+            ClockTimer.Stop()
+            ErrorLabel.BackColor = Color.WhiteSmoke
 
             UpdateRowCountLabel()
             Dim intakeForm As New CreditIntakeForm()
@@ -151,12 +151,12 @@ Namespace App.Grids
             Dim lastRow As Integer = rowCount.ToString()
             For rowIndex As Integer = 1 To lastRow
 
-                GetUserTextBox().Text = CountryBox.Text
+                UserTextBox.Text = CountryBox.Text
                 MoveToNextRecord()
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If GetRadioButton02().Checked = True Then
+                If RadioButton02.Checked = True Then
                     Application.DoEvents()
                 End If
             Next rowIndex
@@ -176,8 +176,8 @@ Namespace App.Grids
 
                 NoteBox.Text = NoteBox.Text.ToUpper()
                 NoteBox.Text = NoteBox.Text.Trim()
-                GetPriceTextBox().Text = GetPriceTextBox().Text.ToUpper()
-                GetPriceTextBox().Text = GetPriceTextBox().Text.Trim()
+                PriceTextBox.Text = PriceTextBox.Text.ToUpper()
+                PriceTextBox.Text = PriceTextBox.Text.Trim()
                 TotalBox.Text = TotalBox.Text.ToUpper()
                 TotalBox.Text = TotalBox.Text.Trim()
                 SizeBox.Text = SizeBox.Text.ToUpper()
@@ -194,7 +194,7 @@ Namespace App.Grids
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If GetRadioButton02().Checked = True Then
+                If RadioButton02.Checked = True Then
                     Application.DoEvents()
                 End If
             Next rowIndex
@@ -214,7 +214,7 @@ Namespace App.Grids
                 ' Adds the stored interest onto the current balance, so each run of this handler
                 ' adds it once more. Two runs add it twice.
                 Dim balance As Double = CountryBox.Text
-                Dim interest As Double = GetInputBox19().Text
+                Dim interest As Double = InputBox19.Text
                 Dim total As Double = 0.0
                 total = (balance + interest)
                 CountryBox.Text = total.ToString
@@ -222,7 +222,7 @@ Namespace App.Grids
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If GetRadioButton02().Checked = True Then
+                If RadioButton02.Checked = True Then
                     Application.DoEvents()
                 End If
             Next rowIndex
@@ -269,7 +269,7 @@ Namespace App.Grids
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If GetRadioButton02().Checked = True Then
+                If RadioButton02.Checked = True Then
                     Application.DoEvents()
                 End If
             Next rowIndex
@@ -298,7 +298,7 @@ Namespace App.Grids
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If GetRadioButton02().Checked = True Then
+                If RadioButton02.Checked = True Then
                     Application.DoEvents()
                 End If
             Next rowIndex
@@ -314,7 +314,7 @@ Namespace App.Grids
             Dim rowCount As Integer = Me.BindingContext(Records).Count
             Dim lastRow As Integer = rowCount.ToString()
             For rowIndex As Integer = 1 To lastRow
-                If GetInputBox16().Text.Trim() = "DEFAULT" Then
+                If InputBox16.Text.Trim() = "DEFAULT" Then
                     Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                     Dim currentRow As Integer = cell.RowNumber
                     Me.RecordGrid.CurrentRowIndex = currentRow
@@ -324,7 +324,7 @@ Namespace App.Grids
                     Exit Sub
                 End If
 
-                If GetInputBox21().Text.Trim() = "DELETE" Then
+                If InputBox21.Text.Trim() = "DELETE" Then
                     Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                     Dim currentRow As Integer = cell.RowNumber
                     Me.RecordGrid.CurrentRowIndex = currentRow
@@ -334,7 +334,7 @@ Namespace App.Grids
                     Exit Sub
                 End If
 
-                If GetUserTextBox().Text.Trim() = "DEFAULT" Then
+                If UserTextBox.Text.Trim() = "DEFAULT" Then
                     Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                     Dim currentRow As Integer = cell.RowNumber
                     Me.RecordGrid.CurrentRowIndex = currentRow
@@ -349,7 +349,7 @@ Namespace App.Grids
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If GetRadioButton02().Checked = True Then
+                If RadioButton02.Checked = True Then
                     Application.DoEvents()
                 End If
 
@@ -371,7 +371,7 @@ Namespace App.Grids
 
                 Dim today As Date = Date.Now
                 Dim todayText As String = today.ToShortDateString
-                Dim dueText As String = GetInputBox16().Text
+                Dim dueText As String = InputBox16.Text
                 Dim dayDiff As String
                 Dim daysElapsed As String
                 Try
@@ -385,8 +385,8 @@ Namespace App.Grids
                 ' Uses the balance saved in the user text box rather than the live balance, so
                 ' running this again recomputes from the same base instead of compounding.
                 ' HandleScrollRows and RecalculateInterest write that saved copy.
-                Dim balance As Double = GetUserTextBox().Text
-                Dim rate As Double = GetInputBox21().Text
+                Dim balance As Double = UserTextBox.Text
+                Dim rate As Double = InputBox21.Text
                 Dim yearlyProduct As Double = (balance * rate)
                 Dim yearlyInterest As Double = (yearlyProduct / 100)
                 Dim interest As Decimal = (yearlyInterest / 365)
@@ -396,13 +396,13 @@ Namespace App.Grids
                 Dim newBalance As Double = (balance + interest)
 
                 CountryBox.Text = newBalance.ToString
-                GetInputBox19().Text = interest.ToString
+                InputBox19.Text = interest.ToString
                 StatusBox.Text = CountryBox.Text
                 MoveToNextRecord()
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If GetRadioButton02().Checked = True Then
+                If RadioButton02.Checked = True Then
                     Application.DoEvents()
                 End If
             Next rowIndex

@@ -27,7 +27,7 @@ Partial Public NotInheritable Class MainForm
                 Exit Sub
             End If
 
-            If Me.GetInputBox21.Text.Trim = "" Then
+            If Me.InputBox21.Text.Trim = "" Then
                 Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                 Dim rowNumber As Integer = cell.RowNumber
                 Me.RecordGrid.CurrentRowIndex = rowNumber
@@ -46,11 +46,11 @@ Partial Public NotInheritable Class MainForm
             End If
 
             Me.MoveToNextRecord()
-            ' DoEvents runs only when GetInputState reports pending input, unless GetRadioButton02
+            ' DoEvents runs only when GetInputState reports pending input, unless RadioButton02
             ' forces it on every row. Pumping messages here lets other handlers run while the loop
             ' still depends on the current row.
             If GetInputState() <> 0 Then Application.DoEvents()
-            If Me.GetRadioButton02.Checked = True Then Application.DoEvents()
+            If Me.RadioButton02.Checked = True Then Application.DoEvents()
 
         Next
         Me.RecordGrid.CurrentRowIndex = 0
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class MainForm
 
             Dim elapsedDays As Integer = CInt(elapsedText)
             Dim amount As Double = Me.CountryBox.Text
-            Dim rate As Double = Me.GetInputBox21.Text
+            Dim rate As Double = Me.InputBox21.Text
             ' Simple daily interest on the amount, with the rate as a yearly percentage. For
             ' example, 1000 at rate 5 for 30 days: 1000 * 5 = 5000, / 100 = 50 a year, / 365 ≈
             ' 0.136986 a day, * 30 ≈ 4.109589, rounded to 4.11, so the new balance is 1004.11.
@@ -98,16 +98,16 @@ Partial Public NotInheritable Class MainForm
 
             Dim newBalance As Double = amount + interest
 
-            ' The amount is copied to GetUserTextBox before CountryBox is overwritten with the new
+            ' The amount is copied to UserTextBox before CountryBox is overwritten with the new
             ' balance. CalculateAccruedInterest reads that copy, so it rebuilds the balance from
             ' the saved amount rather than adding interest on top of interest.
-            Me.GetUserTextBox.Text = Me.CountryBox.Text
+            Me.UserTextBox.Text = Me.CountryBox.Text
             Me.CountryBox.Text = newBalance.ToString
-            Me.GetInputBox19.Text = interest.ToString
+            Me.InputBox19.Text = interest.ToString
             Me.StatusBox.Text = Me.CountryBox.Text
             Me.MoveToNextRecord()
             If GetInputState() <> 0 Then Application.DoEvents()
-            If Me.GetRadioButton02.Checked = True Then Application.DoEvents()
+            If Me.RadioButton02.Checked = True Then Application.DoEvents()
 
         Next
         Me.RecordGrid.CurrentRowIndex = 0
@@ -133,7 +133,7 @@ Partial Public NotInheritable Class MainForm
                 Exit Sub
             End If
 
-            If Me.GetInputBox21.Text.Trim = "" Then
+            If Me.InputBox21.Text.Trim = "" Then
                 Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                 Dim rowNumber As Integer = cell.RowNumber
                 Me.RecordGrid.CurrentRowIndex = rowNumber
@@ -142,7 +142,7 @@ Partial Public NotInheritable Class MainForm
                 Exit Sub
             End If
 
-            If Me.GetUserTextBox.Text.Trim = "" Then
+            If Me.UserTextBox.Text.Trim = "" Then
                 Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                 Dim rowNumber As Integer = cell.RowNumber
                 Me.RecordGrid.CurrentRowIndex = rowNumber
@@ -154,7 +154,7 @@ Partial Public NotInheritable Class MainForm
             Me.MoveToNextRecord()
 
             If GetInputState() <> 0 Then Application.DoEvents()
-            If Me.GetRadioButton02.Checked = True Then Application.DoEvents()
+            If Me.RadioButton02.Checked = True Then Application.DoEvents()
 
         Next
 
@@ -184,10 +184,10 @@ Partial Public NotInheritable Class MainForm
             End Try
 
             Dim elapsedDays As Integer = CInt(elapsedText)
-            ' The amount comes from GetUserTextBox, not CountryBox. CountryBox may already hold a
+            ' The amount comes from UserTextBox, not CountryBox. CountryBox may already hold a
             ' balance that includes interest, so each run restarts from the saved amount.
-            Dim amount As Double = Me.GetUserTextBox.Text
-            Dim rate As Double = Me.GetInputBox21.Text
+            Dim amount As Double = Me.UserTextBox.Text
+            Dim rate As Double = Me.InputBox21.Text
             Dim yearlyAmount As Double = amount * rate
             Dim yearlyInterest As Double = yearlyAmount / 100
             Dim interest As Decimal = yearlyInterest / 365
@@ -196,11 +196,11 @@ Partial Public NotInheritable Class MainForm
 
             Dim newBalance As Double = amount + interest
             Me.CountryBox.Text = newBalance.ToString
-            Me.GetInputBox19.Text = interest.ToString
+            Me.InputBox19.Text = interest.ToString
             Me.StatusBox.Text = Me.CountryBox.Text
             Me.MoveToNextRecord()
             If GetInputState() <> 0 Then Application.DoEvents()
-            If Me.GetRadioButton02.Checked = True Then Application.DoEvents()
+            If Me.RadioButton02.Checked = True Then Application.DoEvents()
 
         Next
 
@@ -252,7 +252,7 @@ Partial Public NotInheritable Class MainForm
 
             Me.MoveToNextRecord()
             If GetInputState() <> 0 Then Application.DoEvents()
-            If Me.GetRadioButton02.Checked = True Then Application.DoEvents()
+            If Me.RadioButton02.Checked = True Then Application.DoEvents()
 
         Next
 
@@ -262,8 +262,8 @@ Partial Public NotInheritable Class MainForm
         FileDialog.Filter = "Excel Files (*.xls)|*.xls|Csv Files (*.csv)|*.csv"
         If FileDialog.ShowDialog = System.Windows.Forms.DialogResult.OK And FileDialog.FileName.Trim <> "" Then
             Me.Cursor = Cursors.WaitCursor
-            ' The file is not loaded here. Only the wait cursor is set and GetTimer03 is started.
-            GetTimer03.Start()
+            ' The file is not loaded here. Only the wait cursor is set and Timer03 is started.
+            Timer03.Start()
         End If
     End Sub
 
@@ -308,7 +308,7 @@ Partial Public NotInheritable Class MainForm
         Records = table
         UpdateRowCountLabel()
         Me.Cursor = Cursors.Default
-        GetTimer01.Start()
+        Timer01.Start()
 
     End Sub
 End Class

@@ -17,7 +17,7 @@ Partial Public NotInheritable Class MainForm
         FileMenuItem.Visible = True
         ToolsMenuItem.Visible = True
         RecentMenuItem.Visible = True
-        GetClearMenuItem.Visible = True
+        ClearMenuItem.Visible = True
         FirstMenuItem.Visible = True
         ' FifteenthMenuItem is the only menu item this method hides. Every other menu item set
         ' here is made visible, whatever the designer had set.
@@ -27,7 +27,7 @@ Partial Public NotInheritable Class MainForm
         PrimaryButton.Enabled = False
         ' Each button's Enabled flag is set on its own, and no button's state here depends on
         ' another. Changing the order of these lines has no effect.
-        GetActionButton.Enabled = True
+        ActionButton.Enabled = True
         CommandButton1.Enabled = True
         CommandButton2.Enabled = True
         BrowseButton.Enabled = True
@@ -37,14 +37,14 @@ Partial Public NotInheritable Class MainForm
         CommandButton6.Enabled = True
         CommandButton7.Enabled = True
         CommandButton8.Enabled = True
-        get_SaveButton.Enabled = True
-        get_CancelButton.Enabled = True
-        get_ResetButton.Enabled = True
-        get_CloseButton.Enabled = True
-        get_ExportButton.Enabled = True
-        get_RefreshButton.Enabled = True
+        SaveButton.Enabled = True
         CancelButton.Enabled = True
-        get_ApplyButton.Enabled = True
+        ResetButton.Enabled = True
+        CloseButton.Enabled = True
+        ExportButton.Enabled = True
+        RefreshButton.Enabled = True
+        CancelButton.Enabled = True
+        ApplyButton.Enabled = True
         OkButton.Enabled = True
         EditButton.Enabled = True
         DeleteButton.Enabled = True
@@ -53,12 +53,12 @@ Partial Public NotInheritable Class MainForm
         CancelButton2.Enabled = True
         ApplyButton.Enabled = True
         CloseButton.Enabled = True
-        get_SearchButton.Enabled = True
+        SearchButton.Enabled = True
         ResetButton3.Enabled = True
         ApplyButton3.Enabled = True
-        GetConfirmButton.Enabled = True
-        GetSaveButton.Enabled = True
-        GetCancelButton.Enabled = True
+        ConfirmButton.Enabled = True
+        SaveButton.Enabled = True
+        CancelButton.Enabled = True
         ApplyButton2.Enabled = True
         ResetButton2.Enabled = True
 
@@ -91,11 +91,11 @@ Partial Public NotInheritable Class MainForm
         ' Data-member keys differ from line to line, and a number seen under one table says
         ' nothing about the member another table returns for the same number. Compare two lines
         ' only when both use the same table and the same key.
-        GetPriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195866)))
+        PriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195866)))
         TotalBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196740)))
         SizeBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196306)))
         PriceBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393197241)))
-        GetAddressTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196221)))
+        AddressTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196221)))
         QuantityBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196759)))
         AddressBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393197204)))
         PhoneBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196787)))
@@ -105,7 +105,7 @@ Partial Public NotInheritable Class MainForm
         EmailBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196347)))
         RegionBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393195783)))
         CityBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195847)))
-        GetUserTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195880)))
+        UserTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195880)))
         CountryBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195864)))
         ZipBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196346)))
         ReferenceBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196646)))
@@ -120,126 +120,126 @@ Partial Public NotInheritable Class MainForm
         ' property would throw, as with a second call of the whole method.
         FieldBox01.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196294)))
         FieldBox02.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393195871)))
-        GetTextBox01.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196749)))
-        GetTextBox02.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195776)))
-        GetTextBox03.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196292)))
-        GetTextBox04.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195870)))
-        GetTextBox05.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196784)))
-        GetTextBox06.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196624)))
-        GetTextBox07.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196281)))
-        GetTextBox08.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195886)))
-        GetTextBox09.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195869)))
-        GetTextBox10.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196668)))
+        TextBox01.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196749)))
+        TextBox02.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195776)))
+        TextBox03.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196292)))
+        TextBox04.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195870)))
+        TextBox05.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196784)))
+        TextBox06.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196624)))
+        TextBox07.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196281)))
+        TextBox08.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195886)))
+        TextBox09.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195869)))
+        TextBox10.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196668)))
         ' Binding order here follows the listed lines, not the numbers in the box names.
-        ' GetTextBox18 is bound before GetTextBox11, and GetInputBox08 and 09 are bound well
-        ' before GetInputBox01.
-        GetTextBox18.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196748)))
-        GetTextBox11.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195835)))
-        GetTextBox12.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196345)))
-        GetTextBox13.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195868)))
-        GetTextBox14.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196779)))
-        GetTextBox15.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196739)))
-        GetTextBox16.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196454)))
-        GetTextBox17.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195804)))
-        GetInputBox08.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196378)))
-        GetInputBox09.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196345)))
+        ' TextBox18 is bound before TextBox11, and InputBox08 and 09 are bound well
+        ' before InputBox01.
+        TextBox18.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196748)))
+        TextBox11.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195835)))
+        TextBox12.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196345)))
+        TextBox13.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195868)))
+        TextBox14.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196779)))
+        TextBox15.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196739)))
+        TextBox16.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196454)))
+        TextBox17.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195804)))
+        InputBox08.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196378)))
+        InputBox09.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196345)))
         MemoBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196272)))
-        GetSlot02.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196633)))
-        GetSlot03.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195885)))
-        GetSlot04.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195859)))
-        GetSlot05.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196799)))
+        Slot02.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196633)))
+        Slot03.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195885)))
+        Slot04.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195859)))
+        Slot05.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196799)))
         ' The Me. prefix used on some lines refers to the same form members as the unqualified
         ' lines. It does not change which box is bound or how.
-        Me.GetSlot07.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196402)))
-        Me.GetSlot08.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195844)))
-        Me.GetSlot09.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196213)))
-        Me.GetSlot10.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196627)))
-        Me.GetSlot11.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196344)))
-        Me.GetSlot12.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196279)))
-        Me.GetSlot13.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195788)))
-        GetInputBox31.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195830)))
-        Me.GetSlot14.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196624)))
-        GetEmailTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196777)))
-        Me.GetSlot15.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393195819)))
-        Me.GetSlot16.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196287)))
-        GetSlot17.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196201)))
-        GetNotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196235)))
-        GetSlot18.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196351)))
-        GetSlot19.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196278)))
-        GetSlot20.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195963)))
-        GetSlot21.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195818)))
-        GetSlot22.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195858)))
-        GetInputBox32.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196780)))
-        GetSlot23.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393195782)))
-        GetSlot24.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196286)))
-        GetTagsTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195789)))
-        GetSlot25.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195857)))
-        GetSlot26.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196350)))
-        GetSearchTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196393)))
-        GetSlot27.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195838)))
-        GetSlot28.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195884)))
-        GetSlot29.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196402)))
-        GetSlot30.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196651)))
-        GetSlot31.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393195781)))
-        GetSlot32.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195962)))
-        GetSlot33.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196956)))
-        GetSlot34.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196616)))
-        GetSlot35.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196349)))
-        GetSlot36.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196277)))
-        GetSlot37.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196476)))
-        GetSlot38.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195875)))
-        GetInputBox01.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195856)))
-        GetInputBox02.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196763)))
-        GetInputBox03.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393195780)))
-        GetInputBox04.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195897)))
-        GetInputBox05.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196342)))
-        GetInputBox06.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196615)))
-        GetInputBox07.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196348)))
-        GetInputBox10.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196276)))
-        GetInputBox11.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196617)))
-        GetInputBox12.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195817)))
-        GetInputBox13.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195896)))
-        GetInputBox14.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196339)))
-        GetInputBox15.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196609)))
-        GetInputBox16.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196349)))
-        GetInputBox17.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196402)))
-        GetInputBox19.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196389)))
-        GetInputBox20.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196653)))
-        GetInputBox21.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196267)))
-        GetNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195785)))
-        GetInputBox22.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196407)))
-        Me.GetInputBox23.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195802)))
-        GetInputBox24.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196766)))
-        GetInputBox25.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393195899)))
-        GetInputBox26.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195961)))
-        GetInputBox27.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195874)))
-        GetLogTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196392)))
+        Me.Slot07.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196402)))
+        Me.Slot08.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195844)))
+        Me.Slot09.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196213)))
+        Me.Slot10.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196627)))
+        Me.Slot11.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196344)))
+        Me.Slot12.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196279)))
+        Me.Slot13.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195788)))
+        InputBox31.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195830)))
+        Me.Slot14.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196624)))
+        EmailTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196777)))
+        Me.Slot15.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393195819)))
+        Me.Slot16.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196287)))
+        Slot17.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196201)))
+        NotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196235)))
+        Slot18.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196351)))
+        Slot19.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196278)))
+        Slot20.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195963)))
+        Slot21.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195818)))
+        Slot22.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195858)))
+        InputBox32.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196780)))
+        Slot23.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393195782)))
+        Slot24.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196286)))
+        TagsTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195789)))
+        Slot25.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195857)))
+        Slot26.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196350)))
+        SearchTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196393)))
+        Slot27.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195838)))
+        Slot28.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195884)))
+        Slot29.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196402)))
+        Slot30.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196651)))
+        Slot31.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393195781)))
+        Slot32.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195962)))
+        Slot33.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196956)))
+        Slot34.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196616)))
+        Slot35.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196349)))
+        Slot36.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196277)))
+        Slot37.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196476)))
+        Slot38.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195875)))
+        InputBox01.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195856)))
+        InputBox02.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196763)))
+        InputBox03.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393195780)))
+        InputBox04.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195897)))
+        InputBox05.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196342)))
+        InputBox06.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196615)))
+        InputBox07.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196348)))
+        InputBox10.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196276)))
+        InputBox11.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196617)))
+        InputBox12.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195817)))
+        InputBox13.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195896)))
+        InputBox14.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196339)))
+        InputBox15.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196609)))
+        InputBox16.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196349)))
+        InputBox17.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196402)))
+        InputBox19.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196389)))
+        InputBox20.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196653)))
+        InputBox21.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196267)))
+        NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195785)))
+        InputBox22.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196407)))
+        Me.InputBox23.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195802)))
+        InputBox24.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196766)))
+        InputBox25.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393195899)))
+        InputBox26.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195961)))
+        InputBox27.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195874)))
+        LogTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393196392)))
         PrimaryTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196645)))
         SecondaryTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196266)))
-        GetInputBox28.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196165)))
-        GetInputBox29.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196398)))
-        GetInputBox30.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195863)))
-        GetPhoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196648)))
-        GetHostBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196612)))
-        GetPortBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195877)))
-        GetUserBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196329)))
-        GetPasswordBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195902)))
-        GetTimeoutBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196755)))
-        GetCommentBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196729)))
-        GetTitleBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195867)))
-        GetNameBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195822)))
-        GetBackupBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195900)))
-        GetPathBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196337)))
-        GetLimitBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196734)))
-        GetOffsetBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195865)))
-        GetSizeBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196323)))
-        GetStyleBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195890)))
-        GetFontBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196759)))
-        GetColorBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196723)))
-        GetDepthBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195871)))
-        GetHeightBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195811)))
-        GetWidthBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195888)))
-        GetNoteBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196336)))
+        InputBox28.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393196165)))
+        InputBox29.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196398)))
+        InputBox30.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195863)))
+        PhoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196648)))
+        HostBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196612)))
+        PortBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195877)))
+        UserBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196329)))
+        PasswordBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195902)))
+        TimeoutBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196755)))
+        CommentBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196729)))
+        TitleBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195867)))
+        NameBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195822)))
+        BackupBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195900)))
+        PathBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196337)))
+        LimitBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196734)))
+        OffsetBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195865)))
+        SizeBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196323)))
+        StyleBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195890)))
+        FontBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196759)))
+        ColorBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196723)))
+        DepthBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195871)))
+        HeightBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195811)))
+        WidthBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195888)))
+        NoteBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196336)))
         FieldBox03.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196720)))
         FieldBox04.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195869)))
         FieldBox05.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196325)))
@@ -252,14 +252,14 @@ Partial Public NotInheritable Class MainForm
         FieldBox12.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196343)))
         FieldBox13.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196714)))
         FieldBox14.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195857)))
-        GetSuffixBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196319)))
-        GetPrefixBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195882)))
-        GetFilterBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196751)))
-        GetModeBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196719)))
-        GetLevelBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195863)))
-        GetScaleBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195813)))
-        GetDelayBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195880)))
-        GetRetryBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196342)))
+        SuffixBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196319)))
+        PrefixBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195882)))
+        FilterBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196751)))
+        ModeBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196719)))
+        LevelBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195863)))
+        ScaleBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393195813)))
+        DelayBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables3.GetString(393197340), Records, LookupTables3.GetString(393195880)))
+        RetryBox.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables2.GetString(393197344), Records, LookupTables2.GetString(393196342)))
         FieldBox15.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables7.GetString(393197338), Records, LookupTables7.GetString(393196716)))
         FieldBox16.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables5.GetString(393197330), Records, LookupTables5.GetString(393195861)))
         FieldBox17.DataBindings.Add(New System.Windows.Forms.Binding(LookupTables6.GetString(393197342), Records, LookupTables6.GetString(393196305)))

@@ -70,11 +70,11 @@ Partial Public NotInheritable Class MainForm
         FileMenuItem.Visible = True
         ToolsMenuItem.Visible = True
         RecentMenuItem.Visible = True
-        GetClearMenuItem.Visible = True
+        ClearMenuItem.Visible = True
         FirstMenuItem.Visible = True
         PrimaryButton.Enabled = False
         ExportButton.Enabled = True
-        GetActionButton.Enabled = True
+        ActionButton.Enabled = True
         ToolButton1.Enabled = True
         ToolButton2.Enabled = True
         BrowseButton.Enabled = True
@@ -84,14 +84,14 @@ Partial Public NotInheritable Class MainForm
         ToolButton6.Enabled = True
         ToolButton7.Enabled = True
         ToolButton8.Enabled = True
-        get_SaveButton.Enabled = True
-        get_CancelButton.Enabled = True
-        get_ResetButton.Enabled = True
-        get_CloseButton.Enabled = True
-        get_ExportButton.Enabled = True
-        get_RefreshButton.Enabled = True
+        SaveButton.Enabled = True
         CancelButton.Enabled = True
-        get_ApplyButton.Enabled = True
+        ResetButton.Enabled = True
+        CloseButton.Enabled = True
+        ExportButton.Enabled = True
+        RefreshButton.Enabled = True
+        CancelButton.Enabled = True
+        ApplyButton.Enabled = True
         OkButton.Enabled = True
         EditButton.Enabled = True
         DeleteButton.Enabled = True
@@ -100,12 +100,12 @@ Partial Public NotInheritable Class MainForm
         CancelButton2.Enabled = True
         ApplyButton.Enabled = True
         CloseButton.Enabled = True
-        get_SearchButton.Enabled = True
+        SearchButton.Enabled = True
         ResetButton3.Enabled = True
         ApplyButton3.Enabled = True
-        GetConfirmButton.Enabled = True
-        GetSaveButton.Enabled = True
-        GetCancelButton.Enabled = True
+        ConfirmButton.Enabled = True
+        SaveButton.Enabled = True
+        CancelButton.Enabled = True
         ApplyButton2.Enabled = True
         ResetButton2.Enabled = True
         ' The grid and all these bindings use the same table, so they share one currency manager
@@ -118,11 +118,11 @@ Partial Public NotInheritable Class MainForm
         CodeBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 2))
         NoteBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 3))
         TertiaryTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 4))
-        GetPriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 5))
+        PriceTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 5))
         TotalBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 6))
         SizeBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 7))
         PriceBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 8))
-        GetAddressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 9))
+        AddressTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 9))
         QuantityBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 10))
         AddressBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 11))
         PhoneBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 12))
@@ -132,7 +132,7 @@ Partial Public NotInheritable Class MainForm
         EmailBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 16))
         RegionBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 17))
         CityBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 18))
-        GetUserTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 19))
+        UserTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 19))
         CountryBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 20))
         ZipBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 21))
         ReferenceBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 22))
@@ -143,84 +143,84 @@ Partial Public NotInheritable Class MainForm
         UserBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 27))
         PasswordBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 28))
         ConfirmBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 29))
-        GetInputBox08.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 30))
-        GetInputBox09.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 31))
+        InputBox08.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 30))
+        InputBox09.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 31))
         MemoBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 32))
-        GetSlot02.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 33))
-        GetSlot03.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 34))
-        GetSlot04.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 35))
-        GetSlot05.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 36))
-        Me.GetSlot07.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 37))
-        Me.GetSlot08.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 38))
-        Me.GetSlot09.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 39))
-        Me.GetSlot10.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 40))
-        Me.GetSlot11.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 41))
-        Me.GetSlot12.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 42))
-        Me.GetSlot13.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 43))
-        GetInputBox31.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 44))
-        Me.GetSlot14.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 45))
-        GetEmailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 46))
-        Me.GetSlot15.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 47))
-        Me.GetSlot16.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 48))
-        GetSlot17.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 49))
-        GetNotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 50))
-        GetSlot18.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 51))
-        GetSlot19.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 52))
-        GetSlot20.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 53))
-        GetSlot21.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 54))
-        GetSlot22.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 55))
-        GetInputBox32.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 56))
-        GetSlot23.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 57))
-        GetSlot24.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 58))
-        GetTagsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 59))
-        GetSlot25.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 60))
-        GetSlot26.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 61))
-        GetSearchTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 62))
-        GetSlot27.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 63))
-        GetSlot28.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 64))
-        GetSlot29.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 65))
-        GetSlot30.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 66))
-        GetSlot31.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 67))
-        GetSlot32.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 68))
-        GetSlot33.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 69))
-        GetSlot34.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 70))
-        GetSlot35.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 71))
-        GetSlot36.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 72))
-        GetSlot37.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 73))
-        GetSlot38.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 74))
-        GetInputBox01.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 75))
-        GetInputBox02.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 76))
-        GetInputBox03.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 77))
-        GetInputBox04.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 78))
-        GetInputBox05.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 79))
-        GetInputBox06.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 80))
-        GetInputBox07.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 81))
-        GetInputBox10.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 82))
-        GetInputBox11.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 83))
-        GetInputBox12.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 84))
-        GetInputBox13.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 85))
-        GetInputBox14.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 86))
-        GetInputBox15.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 87))
-        GetInputBox16.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 88))
-        GetInputBox17.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 89))
-        GetInputBox19.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 90))
-        GetInputBox20.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 91))
-        GetInputBox21.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 92))
-        GetNameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 93))
+        Slot02.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 33))
+        Slot03.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 34))
+        Slot04.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 35))
+        Slot05.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 36))
+        Me.Slot07.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 37))
+        Me.Slot08.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 38))
+        Me.Slot09.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 39))
+        Me.Slot10.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 40))
+        Me.Slot11.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 41))
+        Me.Slot12.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 42))
+        Me.Slot13.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 43))
+        InputBox31.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 44))
+        Me.Slot14.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 45))
+        EmailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 46))
+        Me.Slot15.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 47))
+        Me.Slot16.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 48))
+        Slot17.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 49))
+        NotesTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 50))
+        Slot18.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 51))
+        Slot19.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 52))
+        Slot20.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 53))
+        Slot21.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 54))
+        Slot22.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 55))
+        InputBox32.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 56))
+        Slot23.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 57))
+        Slot24.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 58))
+        TagsTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 59))
+        Slot25.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 60))
+        Slot26.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 61))
+        SearchTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 62))
+        Slot27.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 63))
+        Slot28.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 64))
+        Slot29.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 65))
+        Slot30.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 66))
+        Slot31.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 67))
+        Slot32.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 68))
+        Slot33.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 69))
+        Slot34.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 70))
+        Slot35.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 71))
+        Slot36.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 72))
+        Slot37.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 73))
+        Slot38.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 74))
+        InputBox01.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 75))
+        InputBox02.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 76))
+        InputBox03.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 77))
+        InputBox04.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 78))
+        InputBox05.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 79))
+        InputBox06.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 80))
+        InputBox07.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 81))
+        InputBox10.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 82))
+        InputBox11.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 83))
+        InputBox12.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 84))
+        InputBox13.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 85))
+        InputBox14.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 86))
+        InputBox15.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 87))
+        InputBox16.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 88))
+        InputBox17.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 89))
+        InputBox19.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 90))
+        InputBox20.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 91))
+        InputBox21.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 92))
+        NameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 93))
 
-        GetInputBox22.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 94))
-        Me.GetInputBox23.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 95))
-        GetInputBox24.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 96))
-        GetInputBox25.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 97))
-        GetInputBox26.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 98))
-        GetInputBox27.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 99))
-        GetLogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 100))
+        InputBox22.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 94))
+        Me.InputBox23.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 95))
+        InputBox24.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 96))
+        InputBox25.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 97))
+        InputBox26.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 98))
+        InputBox27.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 99))
+        LogTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 100))
         PrimaryTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 101))
         SecondaryTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 102))
-        GetInputBox28.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 103))
-        GetInputBox29.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 104))
-        GetInputBox30.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 105))
-        GetPhoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 106))
+        InputBox28.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 103))
+        InputBox29.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 104))
+        InputBox30.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 105))
+        PhoneTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", oDataTable, 106))
         ' Set only after the bindings exist, because ComputeDifference takes its row count and
         ' position from BindingContext(Records).
         Records = oDataTable
@@ -235,7 +235,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
     ''' <summary>
     ''' Steps through every record once, starting at the current position. For each one it writes
-    ''' the value in CountryBox minus the value in GetUserTextBox into GetInputBox19. For example,
+    ''' the value in CountryBox minus the value in UserTextBox into InputBox19. For example,
     ''' 150.5 and 40 give "110.5".
     ''' </summary>
     Private Sub ComputeDifference(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -248,10 +248,10 @@ Partial Public NotInheritable Class MainForm
             ' CDbl uses the current culture and throws on empty or non-numeric text, which stops
             ' the pass at that record.
             m1 = CDbl(CType(CountryBox, System.Windows.Forms.TextBox).Text())
-            m2 = CDbl(CType(GetUserTextBox, System.Windows.Forms.TextBox).Text)
+            m2 = CDbl(CType(UserTextBox, System.Windows.Forms.TextBox).Text)
             m3 = m1 - m2
-            ' The result reaches the record only through GetInputBox19's binding to column "90".
-            CType(GetInputBox19, System.Windows.Forms.TextBox).Text() = m3.ToString()
+            ' The result reaches the record only through InputBox19's binding to column "90".
+            CType(InputBox19, System.Windows.Forms.TextBox).Text() = m3.ToString()
             MoveToNextRecord()
             ' Messages are pumped only when GetInputState is nonzero or the radio button is
             ' checked. While pumping, other handlers can run and move the position in the middle
@@ -259,7 +259,7 @@ Partial Public NotInheritable Class MainForm
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
-            If GetRadioButton02.Checked = True Then
+            If RadioButton02.Checked = True Then
                 Application.DoEvents()
             End If
         Next

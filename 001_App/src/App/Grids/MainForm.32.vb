@@ -27,10 +27,10 @@ Partial Public NotInheritable Class MainForm
         For index = 1 To upperBound
 
             ' The placeholder text skips parsing, but the record still advances.
-            If GetTextBox02().Text = "Input Source Text" Then
+            If TextBox02.Text = "Input Source Text" Then
             Else
 
-                Dim sourceText As String = GetTextBox02().Text
+                Dim sourceText As String = TextBox02.Text
                 Dim parts() As String
                 parts = Split(sourceText, " ")
                 ' With four or more words, the last field is the third word plus the final word,
@@ -40,22 +40,22 @@ Partial Public NotInheritable Class MainForm
                     firstPart = parts(0)
                     middlePart = parts(1)
                     lastPart = parts(2) & " " & parts(UBound(parts))
-                    GetTextBox01().Text = lastPart
-                    GetFirstPartBox().Text = firstPart
-                    GetMiddlePartBox().Text = middlePart
+                    TextBox01.Text = lastPart
+                    FirstPartBox.Text = firstPart
+                    MiddlePartBox.Text = middlePart
                 ElseIf UBound(parts) >= 2 Then
                     firstPart = parts(0)
                     middlePart = parts(1) & "-"
                     lastPart = parts(UBound(parts))
-                    GetTextBox01().Text = lastPart
-                    GetFirstPartBox().Text = firstPart
-                    GetMiddlePartBox().Text = middlePart
+                    TextBox01.Text = lastPart
+                    FirstPartBox.Text = firstPart
+                    MiddlePartBox.Text = middlePart
                 ElseIf UBound(parts) > 0 Then
                     firstPart = parts(0)
                     lastPart = parts(1)
                     middlePart = "Source"
-                    GetTextBox01().Text = lastPart
-                    GetFirstPartBox().Text = firstPart
+                    TextBox01.Text = lastPart
+                    FirstPartBox.Text = firstPart
                 End If
 
             End If
@@ -66,7 +66,7 @@ Partial Public NotInheritable Class MainForm
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
-            If GetRadioButton02().Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
         Next
@@ -77,20 +77,20 @@ Partial Public NotInheritable Class MainForm
     End Sub
     Private Sub OnStopTimerClick(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        GetTimer01().Stop()
+        Timer01.Stop()
         ConfigureControls()
 
     End Sub
     Private Sub OnPauseClick(ByVal sender As Object, ByVal e As System.EventArgs)
 
-        GetTimer02().Stop()
+        Timer02.Stop()
 
         ProcessPendingStep()
 
     End Sub
     Private Sub OnResumeClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetTimer03().Stop()
-        GetTimer02().Start()
+        Timer03.Stop()
+        Timer02.Start()
 
     End Sub
     Public Function LoadTableFromOdbc(ByVal source As String, ByVal table As String) As DataTable
@@ -130,18 +130,18 @@ Partial Public NotInheritable Class MainForm
     End Function
 
     Private Sub OnBrowseClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetSaveDialog01().Filter = "Excel Files|*.xls"
-        GetSaveDialog01().OverwritePrompt = False
-        If GetSaveDialog01().ShowDialog = System.Windows.Forms.DialogResult.OK Then
+        SaveDialog01.Filter = "Excel Files|*.xls"
+        SaveDialog01.OverwritePrompt = False
+        If SaveDialog01.ShowDialog = System.Windows.Forms.DialogResult.OK Then
             ' The wait cursor stays until OnExportClick resets it.
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
-            GetTimer04().Start()
+            Timer04.Start()
         End If
     End Sub
 
     Private Sub OnExportClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        GetTimer04().Stop()
-        ExportToCsv(GetSaveDialog01().FileName, Records, -1)
+        Timer04.Stop()
+        ExportToCsv(SaveDialog01.FileName, Records, -1)
         Me.Cursor = System.Windows.Forms.Cursors.Default
         System.Windows.Forms.MessageBox.Show("CSV file has been exported!", "Export CSV", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
     End Sub

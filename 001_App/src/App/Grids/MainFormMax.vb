@@ -72,7 +72,7 @@ Partial Public NotInheritable Class MainForm
 
             ' With this option checked, the window repaints after every record, which costs speed
             ' during the run.
-            If (GetRadioButton02.Checked = True) Then
+            If (RadioButton02.Checked = True) Then
                 Application.DoEvents()
             End If
 
@@ -107,7 +107,7 @@ Partial Public NotInheritable Class MainForm
 
             Me.NameBox.Text = FirstNameBox.Text
             Me.CodeBox.Text = LastNameBox.Text
-            GetInputBox11.Text = CompanyNameBox.Text
+            InputBox11.Text = CompanyNameBox.Text
 
             MoveToNextRecord()
 
@@ -115,7 +115,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If (GetRadioButton02.Checked = True) Then
+            If (RadioButton02.Checked = True) Then
                 Application.DoEvents()
             End If
 
@@ -123,7 +123,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Builds SizeBox from NoteBox and TotalBox. GetPriceTextBox goes between them only when it
+    ''' Builds SizeBox from NoteBox and TotalBox. PriceTextBox goes between them only when it
     ''' differs from the compared value.
     ''' </summary>
     Private Sub BuildDetailMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -145,12 +145,12 @@ Partial Public NotInheritable Class MainForm
             Dim tSearchByText As String
 
             tAccNo = NoteBox.Text
-            tSearchBy = GetPriceTextBox.Text
+            tSearchBy = PriceTextBox.Text
             tSearchByText = TotalBox.Text
 
             ' This branch leaves out the middle field and its separator, giving a two-part join
             ' instead of a three-part one.
-            If (GetPriceTextBox.Text = LookupTables7.GetString(393197369)) Then
+            If (PriceTextBox.Text = LookupTables7.GetString(393197369)) Then
 
                 SizeBox.Text = tAccNo + LookupTables6.GetString(393197296) + tSearchByText
 
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If (GetRadioButton02.Checked = True) Then
+            If (RadioButton02.Checked = True) Then
                 Application.DoEvents()
             End If
 
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If (GetRadioButton02.Checked = True) Then
+            If (RadioButton02.Checked = True) Then
                 Application.DoEvents()
             End If
 
@@ -245,7 +245,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If (GetRadioButton02.Checked = True) Then
+            If (RadioButton02.Checked = True) Then
                 Application.DoEvents()
             End If
 
@@ -260,7 +260,7 @@ Partial Public NotInheritable Class MainForm
     ''' Shows how many rows the binding exposes for Records, not how many rows the table holds.
     ''' </summary>
     Public Sub UpdateRowCountLabel()
-        GetErrorLabel.Text = Me.BindingContext(Records).Count.ToString + LookupTables4.GetString(393197022)
+        ErrorLabel.Text = Me.BindingContext(Records).Count.ToString + LookupTables4.GetString(393197022)
     End Sub
 
     Private Sub ValidateAndCopyField(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -295,7 +295,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If (GetRadioButton02.Checked = True) Then
+            If (RadioButton02.Checked = True) Then
                 Application.DoEvents()
             End If
 
@@ -324,7 +324,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If (GetRadioButton02.Checked = True) Then
+            If (RadioButton02.Checked = True) Then
                 Application.DoEvents()
             End If
 
@@ -362,7 +362,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If (GetRadioButton02.Checked = True) Then
+            If (RadioButton02.Checked = True) Then
                 Application.DoEvents()
             End If
 
@@ -374,7 +374,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Joins GetSlot14 and GetSlot15, with GetEmailTextBox between them only when it differs from
+    ''' Joins Slot14 and Slot15, with EmailTextBox between them only when it differs from
     ''' the compared value. Each record's own field values are read on its pass.
     ''' </summary>
     Private Sub ConcatenateThreeFields(ByVal sender As System.Object, ByVal e As System.EventArgs)
@@ -394,15 +394,15 @@ Partial Public NotInheritable Class MainForm
             Dim tSearchByText As String
 
 
-            tAccNo = Me.GetSlot14.Text
-            tSearchBy = GetEmailTextBox.Text
-            tSearchByText = Me.GetSlot15.Text
+            tAccNo = Me.Slot14.Text
+            tSearchBy = EmailTextBox.Text
+            tSearchByText = Me.Slot15.Text
 
-            If (GetEmailTextBox.Text = LookupTables4.GetString(393197363)) Then
-                Me.GetSlot16.Text = tAccNo + StringTables.GetString(1577520895) + tSearchByText
+            If (EmailTextBox.Text = LookupTables4.GetString(393197363)) Then
+                Me.Slot16.Text = tAccNo + StringTables.GetString(1577520895) + tSearchByText
             Else
 
-                Me.GetSlot16.Text = tAccNo + LookupTables4.GetString(393197195) + tSearchBy + LookupTables6.GetString(393197296) + tSearchByText
+                Me.Slot16.Text = tAccNo + LookupTables4.GetString(393197195) + tSearchBy + LookupTables6.GetString(393197296) + tSearchByText
 
             End If
 
@@ -412,7 +412,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If (GetRadioButton02.Checked = True) Then
+            If (RadioButton02.Checked = True) Then
                 Application.DoEvents()
             End If
 
@@ -425,8 +425,8 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Same join pattern as ConcatenateThreeFields, but for GetSlot23, GetTagsTextBox and GetSlot24
-    ''' into GetSlot25.
+    ''' Same join pattern as ConcatenateThreeFields, but for Slot23, TagsTextBox and Slot24
+    ''' into Slot25.
     ''' </summary>
     Private Sub ComposeSummaryLine(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.RecordGrid.CurrentRowIndex = 0
@@ -444,18 +444,18 @@ Partial Public NotInheritable Class MainForm
             Dim tSearchBy As String
             Dim tSearchByText As String
 
-            tAccNo = GetSlot23.Text
-            tSearchBy = GetTagsTextBox.Text
-            tSearchByText = GetSlot24.Text
+            tAccNo = Slot23.Text
+            tSearchBy = TagsTextBox.Text
+            tSearchByText = Slot24.Text
 
-            If (GetTagsTextBox.Text = LookupTables3.GetString(393197369)) Then
+            If (TagsTextBox.Text = LookupTables3.GetString(393197369)) Then
 
-                Me.GetSlot25.Text = tAccNo + LookupTables7.GetString(393197159) + tSearchByText
+                Me.Slot25.Text = tAccNo + LookupTables7.GetString(393197159) + tSearchByText
 
 
             Else
 
-                Me.GetSlot25.Text = tAccNo + LookupTables3.GetString(393197309) + tSearchBy + LookupTables.GetString(393197070) + tSearchByText
+                Me.Slot25.Text = tAccNo + LookupTables3.GetString(393197309) + tSearchBy + LookupTables.GetString(393197070) + tSearchByText
 
             End If
 
@@ -467,7 +467,7 @@ Partial Public NotInheritable Class MainForm
 
             MoveToNextRecord()
 
-            If (GetRadioButton02.Checked = True) Then
+            If (RadioButton02.Checked = True) Then
                 Application.DoEvents()
             End If
 
@@ -497,14 +497,14 @@ Partial Public NotInheritable Class MainForm
 
         For i = 1 To totalCount
 
-            GetSlot34.Text = temp
+            Slot34.Text = temp
             MoveToNextRecord()
 
             If (GetInputState() <> 0) Then
                 Application.DoEvents()
             End If
 
-            If (GetRadioButton02.Checked = True) Then
+            If (RadioButton02.Checked = True) Then
                 Application.DoEvents()
             End If
 
@@ -517,7 +517,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Copies the end date's display text into GetInputBox17 on every record.
+    ''' Copies the end date's display text into InputBox17 on every record.
     ''' </summary>
     Private Sub TransferFieldText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.RecordGrid.CurrentRowIndex = 0
@@ -533,14 +533,14 @@ Partial Public NotInheritable Class MainForm
 
         For i As Integer = 1 To totalCount
 
-            GetInputBox17.Text = rep
+            InputBox17.Text = rep
             MoveToNextRecord()
 
             If (GetInputState() <> 0) Then
                 Application.DoEvents()
             End If
 
-            If (GetRadioButton02.Checked = True) Then
+            If (RadioButton02.Checked = True) Then
                 Application.DoEvents()
             End If
 
@@ -551,7 +551,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Copies the due date's display text into GetInputBox12 on every record.
+    ''' Copies the due date's display text into InputBox12 on every record.
     ''' </summary>
     Private Sub TransferNextText(ByVal sender As System.Object, ByVal e As System.EventArgs)
         Me.RecordGrid.CurrentRowIndex = 0
@@ -567,14 +567,14 @@ Partial Public NotInheritable Class MainForm
 
         For i As Integer = 1 To totalCount
 
-            GetInputBox12.Text = rep
+            InputBox12.Text = rep
             MoveToNextRecord()
 
             If (GetInputState() <> 0) Then
                 Application.DoEvents()
             End If
 
-            If (GetRadioButton02.Checked = True) Then
+            If (RadioButton02.Checked = True) Then
                 Application.DoEvents()
             End If
 

@@ -8,7 +8,7 @@ Partial Public NotInheritable Class OptionsForm
     ''' Hiding rather than closing keeps this instance and its loaded values alive. Showing it again
     ''' does not raise Load, so the settings check and insert run once per instance.
     ''' </summary>
-    Private Sub HideForm()
+    Private Sub HideForm() Handles ImageButton1.Click
         Me.Hide()
     End Sub
 
@@ -24,8 +24,8 @@ Partial Public NotInheritable Class OptionsForm
         Dim adapter As New MySqlDataAdapter
         Dim query As String = Lookup.TitleTexts.GetString(393195881)
 
-        conn.ConnectionString = Lookup.HintTexts.GetString(393197369) & App.Controls.LoginForm.Server.Text & Lookup.TextResources.GetString(393197368) & App.Controls.LoginForm.Database.Text & _
-            Lookup.TextResources.GetString(393197375) & App.Controls.LoginForm.DatabaseBox.Text & Lookup.TextResources.GetString(393197374)
+        conn.ConnectionString = Lookup.HintTexts.GetString(393197369) & App.Controls.LoginForm._lastServerBox.Text & Lookup.TextResources.GetString(393197368) & App.Controls.LoginForm._lastUserBox.Text & _
+            Lookup.TextResources.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & Lookup.TextResources.GetString(393197374)
 
         Try
 
@@ -99,8 +99,8 @@ Partial Public NotInheritable Class OptionsForm
         ' strings, not SQL NULL.
         Dim emptyValue As String = System.DBNull.Value.ToString()
 
-        conn.ConnectionString = Lookup.LabelTexts.GetString(393197360) & App.Controls.LoginForm.Server.Text & Lookup.MessageTexts.GetString(393197366) & App.Controls.LoginForm.Database.Text & _
-            Lookup.MessageTexts.GetString(393197365) & App.Controls.LoginForm.DatabaseBox.Text & Lookup.MessageTexts.GetString(393197364)
+        conn.ConnectionString = Lookup.LabelTexts.GetString(393197360) & App.Controls.LoginForm._lastServerBox.Text & Lookup.MessageTexts.GetString(393197366) & App.Controls.LoginForm._lastUserBox.Text & _
+            Lookup.MessageTexts.GetString(393197365) & App.Controls.LoginForm._lastPasswordBox.Text & Lookup.MessageTexts.GetString(393197364)
 
         cmd.Connection = conn
 

@@ -13,9 +13,9 @@ Public Class SearchForm
                      "UNION ALL" & vbCrLf & _
                      "SELECT DISTINCT colcode FROM colcode ORDER BY colcode"
         mysqlquery = mysqlquery
-        mySqlConnection.ConnectionString = "USER ID=" & LoginForm.Server.Text & ";" & _
-                                            "PASSWORD=" & LoginForm.Database.Text & ";" & _
-                                           "SERVER=" & LoginForm.DatabaseBox.Text & ";" & _
+        mySqlConnection.ConnectionString = "USER ID=" & LoginForm._lastUserBox.Text & ";" & _
+                                            "PASSWORD=" & LoginForm._lastPasswordBox.Text & ";" & _
+                                           "SERVER=" & LoginForm._lastServerBox.Text & ";" & _
                                            "DATABASE=data;" & _
                                             "CONNECTION TIMEOUT=9999"
         Try
@@ -54,20 +54,20 @@ Public Class SearchForm
         Dim Newstring As String = ""
 
         If RadioTop.Checked = True Then
-            Newstring = Newstring + ValueCombo.SelectedValue + mystring + " name  =('"
+            Newstring = mystring + " (@colcode) order by name"
         End If
         If RadioUpper.Checked = True Then
-            Newstring = Newstring + ValueCombo.SelectedValue + mystring + " state  =('"
+            Newstring = mystring + " (@colcode) order by state"
         End If
         If RadioLower.Checked = True Then
-            Newstring = Newstring + ValueCombo.SelectedValue + mystring + " city  =('"
+            Newstring = mystring + " (@colcode) order by city"
         End If
         If RadioBottom.Checked = True Then
-            Newstring = Newstring + ValueCombo.SelectedValue + mystring + " zip  =('"
+            Newstring = mystring + " (@colcode) order by zip"
         End If
-        mySqlConnection.ConnectionString = "USER ID=" & LoginForm.Server.Text & ";" & _
-                                            "PASSWORD=" & LoginForm.Database.Text & ";" & _
-                                           "SERVER=" & LoginForm.DatabaseBox.Text & ";" & _
+        mySqlConnection.ConnectionString = "USER ID=" & LoginForm._lastUserBox.Text & ";" & _
+                                            "PASSWORD=" & LoginForm._lastPasswordBox.Text & ";" & _
+                                           "SERVER=" & LoginForm._lastServerBox.Text & ";" & _
                                            "DATABASE=data;" & _
                                             "CONNECTION TIMEOUT=9999"
         Try
@@ -75,9 +75,10 @@ Public Class SearchForm
             Try
                 myMySqlCommand.Connection = mySqlConnection
                 myMySqlCommand.CommandText = Newstring
+                myMySqlCommand.Parameters.AddWithValue("@colcode", ValueCombo.SelectedValue)
                 myMySqlDataAdapter.SelectCommand = myMySqlCommand
 
-                myMySqlDataAdapter.Fill(MainForm.ResultSet)
+                myMySqlDataAdapter.Fill(App.Dialogs.MainForm.ResultTable)
             Catch myerror As MySql.Data.MySqlClient.MySqlException
                 MsgBox("Error in retrieving value" & myerror.Message)
             End Try
@@ -88,7 +89,7 @@ Public Class SearchForm
                 mySqlConnection.Close()
             End If
         End Try
-        MainForm.ResultCountLabel.Text = Me.BindingContext(MainForm.ResultSet).Count.ToString + " records"
+        App.Dialogs.MainForm.ResultLabel.Text = Me.BindingContext(App.Dialogs.MainForm.ResultTable).Count.ToString + " records"
         Me.Hide()
     End Sub
 
