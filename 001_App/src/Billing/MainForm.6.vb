@@ -84,9 +84,9 @@ Namespace Billing
             Dim da As New MySqlDataAdapter
             DetailTable.Clear()
             DetailTable2.Clear()
-            con.ConnectionString = "user id=" + Config.LoginForm._lastServerBox.Text + ";" _
-                                 & "password=" + Config.LoginForm._lastUserBox.Text + ";" _
-                                 & "server=" + Config.LoginForm._lastPasswordBox.Text + ";" _
+            con.ConnectionString = "user id=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
+                                 & "password=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
+                                 & "server=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
                                  & "Trusted_Connection=yes;" _
                                  & "database=dbcollectmax; " _
                                  & "connection timeout=500"
@@ -171,9 +171,9 @@ Namespace Billing
             REM 'Clear Grid values
             MainTable.Clear()
 
-            con.ConnectionString = "user id=" + Config.LoginForm._lastServerBox.Text + ";" _
-                                 & "password=" + Config.LoginForm._lastUserBox.Text + ";" _
-                                 & "server=" + Config.LoginForm._lastPasswordBox.Text + ";" _
+            con.ConnectionString = "user id=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
+                                 & "password=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
+                                 & "server=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
                                  & "Trusted_Connection=yes;" _
                                  & "database=dbcollectmax; " _
                                  & "connection timeout=500"
@@ -182,9 +182,9 @@ Namespace Billing
                                 + "' AND '" + EndDatePicker.Value.Year.ToString + "/" + EndDatePicker.Value.Month.ToString + "/" + EndDatePicker.Value.Day.ToString + "')"
 
             REM 'Connecting second time
-            con.ConnectionString = "user id=" + Config.LoginForm._lastServerBox.Text + ";" _
-                                 & "password=" + Config.LoginForm._lastUserBox.Text + ";" _
-                                 & "server=" + Config.LoginForm._lastPasswordBox.Text + ";" _
+            con.ConnectionString = "user id=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
+                                 & "password=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
+                                 & "server=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
                                  & "Trusted_Connection=yes;" _
                                  & "database=dbcollectmax; " _
                                  & "connection timeout=500"
@@ -232,9 +232,9 @@ Namespace Billing
             ' The custom format always pads. Month 3 and day 5 give "Y-03-05".
             Dim strDate As String = get_DateTimePicker1.Value.ToString("yyyy-MM-dd")
             Dim GetQuerry As String = "Select * From tblpayment Where IdDelete = 1 AND (TransDate='" & strDate & "')"
-            con.ConnectionString = "user id=" + Config.LoginForm._lastServerBox.Text + ";" _
-                                + "password=" + Config.LoginForm._lastUserBox.Text + ";" _
-                                + "server=" + Config.LoginForm._lastPasswordBox.Text + ";" _
+            con.ConnectionString = "user id=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
+                                + "password=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
+                                + "server=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
                                 + "Trusted_Connection=yes;" _
                                 + "database=dbcollectmax; " _
                                 + "connection timeout=500"
@@ -383,9 +383,9 @@ Namespace Billing
                 Dim con As New MySqlConnection
                 Dim cmd As New MySqlCommand
                 Dim da As New MySqlDataAdapter
-                con.ConnectionString = "user id=" + Config.LoginForm._lastServerBox.Text + ";" _
-                                 + "password=" + Config.LoginForm._lastUserBox.Text + ";" _
-                                 + "server=" + Config.LoginForm._lastPasswordBox.Text + ";" _
+                con.ConnectionString = "user id=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
+                                 + "password=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
+                                 + "server=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
                                  + "Trusted_Connection=yes;" _
                                  + "database=dbcollectmax; " _
                                  + "connection timeout=500"

@@ -264,7 +264,7 @@ Partial Public NotInheritable Class MainForm
 
         ' The server, database and credential values are read from the login form's controls at
         ' save time and concatenated between the looked-up fragments.
-        myconn.ConnectionString = ResourceStrings.LookupTables4.GetString(393197369) & Global.Config.LoginForm.Server.Text & ResourceStrings.LookupTables6.GetString(393197368) & Global.Config.LoginForm.Database.Text & ResourceStrings.LookupTables6.GetString(393197375) & Global.Config.LoginForm.DatabaseBox.Text & ResourceStrings.LookupTables6.GetString(393197374)
+        myconn.ConnectionString = ResourceStrings.LookupTables4.GetString(393197369) & Global.App.Controls.LoginForm._lastServerBox.Text & ResourceStrings.LookupTables6.GetString(393197368) & Global.App.Controls.LoginForm._lastUserBox.Text & ResourceStrings.LookupTables6.GetString(393197375) & Global.App.Controls.LoginForm._lastPasswordBox.Text & ResourceStrings.LookupTables6.GetString(393197374)
         mycomm.Connection = myconn
         mycomm.CommandText = ResourceStrings.LookupTables3.GetString(393196835)
 

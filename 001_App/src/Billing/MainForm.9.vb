@@ -33,7 +33,7 @@ Partial Public NotInheritable Class MainForm
         ' parameter and not spliced into the SQL.
         Dim Details As String = "'" & "Statues Changed to " & chargesTotalFormatted & "'"
 
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables.GetString(393197430) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables.GetString(393197430) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         cmdComm.Connection = cnnComm
 
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class MainForm
 
         Dim strSelect As String = "Select * from request"
 
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables.GetString(393197430) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables.GetString(393197430) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         cmdComm.Connection = cnnComm
         cmdComm.CommandText = "Update request set order_account = ? where Order_account =? "
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class MainForm
 
         Dim strOrderAdd As String = "Request Form"
 
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables5.GetString(393197367) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables5.GetString(393197367) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         cmdComm.Connection = cnnComm
 
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class MainForm
         Dim sdaComm As New MySqlDataAdapter
 
         Dim WorkingState As String = "CPPS Transfer"
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         cmdComm.Connection = cnnComm
 
@@ -222,7 +222,7 @@ Partial Public NotInheritable Class MainForm
         Dim sdaComm As New MySqlDataAdapter
         Dim datTransRegister As New DataTable
 
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         cmdComm.Connection = cnnComm
         cmdComm.CommandText = "insert into request (Order_account) values(?)"
@@ -258,7 +258,7 @@ Partial Public NotInheritable Class MainForm
         DetailTable2.Clear()
 
 
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         Dim strCriteria As String = " Where Order_account LIKE ?"
         Dim strSelection As String = "Select * from request Inner Join default_value on request.Company_state=default_value.Company_state"
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class MainForm
 
         ' This assignment replaces the one above and is the string in force when the connection
         ' opens.
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         Try
             cnnComm.Open()
@@ -363,7 +363,7 @@ Partial Public NotInheritable Class MainForm
         ' the text as -3-7.
         Dim strDate As String = DateTimePicker1.Value.Year & "-" & DateTimePicker1.Value.Month & "-" & DateTimePicker1.Value.Day
 
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         Dim strCriteriaDate As String = LookupTables4.GetString(393197450)
 

@@ -10,10 +10,10 @@ Public NotInheritable Class PaymentDialog2
         Dim pendingText As String
         ' Only the exact text "0.00" counts as nothing pending; any other value must convert to
         ' Double.
-        If MainForm.paidTextBox.Text.Trim = "0.00" Then
+        If MainForm.EntryTextBox42.Text.Trim = "0.00" Then
             pendingText = "Nada por Abonar "
         Else
-            Dim pendingAmount As Double = CDbl(MainForm.paidTextBox.Text)
+            Dim pendingAmount As Double = CDbl(MainForm.EntryTextBox42.Text)
             pendingText = Format(pendingAmount, "0.00")
         End If
 
@@ -35,9 +35,9 @@ Public NotInheritable Class PaymentDialog2
 
         ' An empty string cannot convert to Double, so a blank paid box is set to "0", on the main
         ' screen as well.
-        If MainForm.paidTextBox.Text.Trim = "" Then MainForm.paidTextBox.Text = "0"
-        Dim paidAmount As Double = MainForm.paidTextBox.Text
-        Dim totalAmount As Double = MainForm.TotalBox2.Text
+        If MainForm.EntryTextBox42.Text.Trim = "" Then MainForm.EntryTextBox42.Text = "0"
+        Dim paidAmount As Double = MainForm.EntryTextBox42.Text
+        Dim totalAmount As Double = MainForm.ContactBox2.Text
         Dim paymentAmount As Double = TextBox1.Text
         ' With total 100, paid 40 and payment 25, the difference is 60 and newTotal is 85.
         Dim difference As Double = totalAmount - paidAmount
@@ -45,16 +45,16 @@ Public NotInheritable Class PaymentDialog2
         ' Rounding keeps floating-point remainders out of the stored and displayed figures.
         newTotal = Math.Round(newTotal, 2)
 
-        connection.ConnectionString = "server=" & App.Controls.LoginForm.Server.Text & _
-                                                ";port=" & App.Controls.LoginForm.Database.Text & _
-                                                ";Database=" & App.Controls.LoginForm.DatabaseBox.Text & _
-                                                ";Uid=root;Pwd=YOUR_PASSWORD;"
+        connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & _
+                                                ";Uid=" & App.Controls.LoginForm._lastUserBox.Text & _
+                                                ";Database=" & App.Controls.AppState.ActiveDatabase & _
+                                                ";Pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
 
         command.Connection = connection
         command.CommandText = "update DBFCT set SDOFCT = @Par1, ADLFT = @Par2 where NROFCT = @Par3"
 
-        command.Parameters.Add("@Par3", MainForm.OrderBox.Text)
+        command.Parameters.Add("@Par3", MainForm.CodeBox.Text)
         command.Parameters.Add("@Par1", TextBox1.Text)
         command.Parameters.Add("@Par2", newTotal.ToString)
 
@@ -78,11 +78,11 @@ Public NotInheritable Class PaymentDialog2
         Dim totalValue As Double = newTotal
         Dim totalText As String = Format(totalValue, "0.00")
 
-        FeeSummaryForm.changeLabel.Text = enteredText
-        FeeSummaryForm.PaidDisplay.Text = totalText
+        FeeSummaryForm.SharedReimbursedFees.Text = enteredText
+        FeeSummaryForm.SharedCurrentBalance.Text = totalText
 
-        MainForm.paidTextBox.Text = TextBox1.Text
-        MainForm.TotalBox2.Text = newTotal
+        MainForm.EntryTextBox42.Text = TextBox1.Text
+        MainForm.ContactBox2.Text = newTotal
         Me.Hide()
 
     End Sub

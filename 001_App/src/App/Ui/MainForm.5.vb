@@ -109,8 +109,8 @@ Partial Public NotInheritable Class MainForm
         Dim SaveClient As String = "Select * From search where client = @client"
         Dim Savedisposition As String = "Select * From lookups where Act = ''"
         Dim clientNumber As String = Billing.MainForm.EntryTextBox30.Text
-        myConnection.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";user id=" & _
-        Config.LoginForm._lastUserBox.Text & ";password=" & Config.LoginForm._lastPasswordBox.Text & "; database=collections;"
+        myConnection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & _
+        App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; database=collections;"
 
         Try
             myConnection.Open()

@@ -77,7 +77,7 @@ Namespace App.Ui
                 AccountType = NameTextBox.Text
             End If
 
-            oCon.ConnectionString = MessageTexts.FifthErrorTexts.GetText(393197375) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.SixthErrorTexts.GetText(393197369) & Global.Config.LoginForm._lastUserBox.Text & MessageTexts.SixthErrorTexts.GetText(393197368) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.SixthErrorTexts.GetText(393197375)
+            oCon.ConnectionString = MessageTexts.FifthErrorTexts.GetText(393197375) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.SixthErrorTexts.GetText(393197369) & Global.App.Controls.LoginForm._lastUserBox.Text & MessageTexts.SixthErrorTexts.GetText(393197368) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.SixthErrorTexts.GetText(393197375)
             oCmd.Connection = oCon
 
             Try
@@ -230,7 +230,7 @@ Namespace App.Ui
             If Me.OptionCustomRadio.Checked Then
                 TypeOfPayment = Me.FilterTextBox.Text
             End If
-            oCon.ConnectionString = MessageTexts.FifthErrorTexts.GetText(393197375) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.SixthErrorTexts.GetText(393197369) & Global.Config.LoginForm._lastUserBox.Text & MessageTexts.SixthErrorTexts.GetText(393197368) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.SixthErrorTexts.GetText(393197375)
+            oCon.ConnectionString = MessageTexts.FifthErrorTexts.GetText(393197375) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.SixthErrorTexts.GetText(393197369) & Global.App.Controls.LoginForm._lastUserBox.Text & MessageTexts.SixthErrorTexts.GetText(393197368) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.SixthErrorTexts.GetText(393197375)
             oCmd.Connection = oCon
             Try
                 oCon.Open()

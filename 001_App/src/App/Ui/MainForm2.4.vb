@@ -90,7 +90,7 @@ Partial Public NotInheritable Class MainForm2
         Dim da As New MySqlDataAdapter
         ' Server, user and password come from the last values in LoginForm, and every save method
         ' builds this string anew.
-        con.ConnectionString = (MessageTexts.SecondErrorTexts.GetText(393197404) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.FirstErrorTexts.GetText(393197431) & Global.Config.LoginForm._lastUserBox.Text) & MessageTexts.FirstErrorTexts.GetText(393197430) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.FirstErrorTexts.GetText(393197429)
+        con.ConnectionString = (MessageTexts.SecondErrorTexts.GetText(393197404) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.FirstErrorTexts.GetText(393197431) & Global.App.Controls.LoginForm._lastUserBox.Text) & MessageTexts.FirstErrorTexts.GetText(393197430) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.FirstErrorTexts.GetText(393197429)
         cmd.Connection = con
         cmd.CommandText = MessageTexts.FifthErrorTexts.GetText(393197277)
 
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class MainForm2
         Dim con As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim da As New MySqlDataAdapter
-        con.ConnectionString = MessageTexts.ThirdErrorTexts.GetText(393197409) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.FourthErrorTexts.GetText(393197499) & Global.Config.LoginForm._lastUserBox.Text & MessageTexts.FourthErrorTexts.GetText(393197498) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.FourthErrorTexts.GetText(393197497)
+        con.ConnectionString = MessageTexts.ThirdErrorTexts.GetText(393197409) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.FourthErrorTexts.GetText(393197499) & Global.App.Controls.LoginForm._lastUserBox.Text & MessageTexts.FourthErrorTexts.GetText(393197498) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.FourthErrorTexts.GetText(393197497)
         cmd.Connection = con
         cmd.CommandText = MessageTexts.FirstErrorTexts.GetText(393197286)
 
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class MainForm2
         Dim da As New MySqlDataAdapter
 
 
-        con.ConnectionString = MessageTexts.FifthErrorTexts.GetText(393197375) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.SixthErrorTexts.GetText(393197369) & Global.Config.LoginForm._lastUserBox.Text & MessageTexts.SixthErrorTexts.GetText(393197368) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.SixthErrorTexts.GetText(393197375)
+        con.ConnectionString = MessageTexts.FifthErrorTexts.GetText(393197375) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.SixthErrorTexts.GetText(393197369) & Global.App.Controls.LoginForm._lastUserBox.Text & MessageTexts.SixthErrorTexts.GetText(393197368) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.SixthErrorTexts.GetText(393197375)
         cmd.Connection = con
         cmd.CommandText = MessageTexts.SharedErrorTexts.GetString(393197286)
 
@@ -219,7 +219,7 @@ Partial Public NotInheritable Class MainForm2
         Dim da As New MySqlDataAdapter
 
 
-        con.ConnectionString = MessageTexts.SeventhErrorTexts.GetText(393197369) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.EighthErrorTexts.GetText(393197368) & Global.Config.LoginForm._lastUserBox.Text & MessageTexts.EighthErrorTexts.GetText(393197375) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.EighthErrorTexts.GetText(393197374)
+        con.ConnectionString = MessageTexts.SeventhErrorTexts.GetText(393197369) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.EighthErrorTexts.GetText(393197368) & Global.App.Controls.LoginForm._lastUserBox.Text & MessageTexts.EighthErrorTexts.GetText(393197375) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.EighthErrorTexts.GetText(393197374)
         cmd.Connection = con
 
         cmd.CommandText = MessageTexts.ThirdErrorTexts.GetText(393197286)
@@ -285,7 +285,7 @@ Partial Public NotInheritable Class MainForm2
         Dim ref As String = year & dash & month & dash & day
         Dim recurring As String = Global.Billing.MainForm.EntryTextBox47.Text
 
-        con.ConnectionString = MessageTexts.SixthErrorTexts.GetText(393197360) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.FifthErrorTexts.GetText(393197360) & Global.Config.LoginForm._lastUserBox.Text & MessageTexts.FifthErrorTexts.GetText(393197367) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.FifthErrorTexts.GetText(393197366)
+        con.ConnectionString = MessageTexts.SixthErrorTexts.GetText(393197360) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.FifthErrorTexts.GetText(393197360) & Global.App.Controls.LoginForm._lastUserBox.Text & MessageTexts.FifthErrorTexts.GetText(393197367) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.FifthErrorTexts.GetText(393197366)
         Dim description As String = recurring & MessageTexts.FirstErrorTexts.GetText(393197275)
         cmd.Connection = con
 
@@ -398,7 +398,7 @@ Partial Public NotInheritable Class MainForm2
         Dim da As New MySqlDataAdapter
 
 
-        con.ConnectionString = CaptionTexts.ErrorCaptions.GetText(1577521052) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.SharedErrorTexts.GetString(393197433) & Global.Config.LoginForm._lastUserBox.Text & MessageTexts.SharedErrorTexts.GetString(393197432) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.SharedErrorTexts.GetString(393197439)
+        con.ConnectionString = CaptionTexts.ErrorCaptions.GetText(1577521052) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.SharedErrorTexts.GetString(393197433) & Global.App.Controls.LoginForm._lastUserBox.Text & MessageTexts.SharedErrorTexts.GetString(393197432) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.SharedErrorTexts.GetString(393197439)
         cmd.Connection = con
         cmd.CommandText = MessageTexts.SeventhErrorTexts.GetText(393197277)
 

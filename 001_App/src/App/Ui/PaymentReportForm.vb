@@ -103,9 +103,9 @@ Public NotInheritable Class PaymentReportForm
 
         Grid.DataSource = MainForm.MainTable
         Dim sql As String = "SELECT NULL amount, NULL acctnum, NULL account, cardnum, processdate, paymentnotes, NULL paymentdate WHERE status = '1'"
-        connection.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" _
-                    & "user id=" & LoginForm._lastUserBox.Text & ";" _
-                    & "password=" & LoginForm._lastPasswordBox.Text & ";" _
+        connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+                    & "user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+                    & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
                     & "database=billresults"
         Try
             ' Connection and query errors are reported separately. In both cases the result table
@@ -524,9 +524,9 @@ Dopen:
         Dim mdaper As New MySqlDataAdapter
         Dim newpayment As String = LookupTables4.GetString(393197196)
 
-        connection.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" _
-        & "user id=" & LoginForm._lastUserBox.Text & ";" _
-        & "password=" & LoginForm._lastPasswordBox.Text & ";" _
+        connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+        & "user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+        & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
         & "database=billresults"
         command.Connection = connection
         command.CommandText = "UPDATE paymentdetails2 SET paymentmethod=@paymentmethod WHERE idreference=@IREFIN"
@@ -578,9 +578,9 @@ Dopen:
         Dim mdaper As New MySqlDataAdapter
         Dim newpayment As String = LookupTables7.GetString(393197369)
 
-        connection.ConnectionString = LookupTables4.GetString(393197369) & LoginForm._lastServerBox.Text _
-        & LookupTables6.GetString(393197368) & LoginForm._lastUserBox.Text _
-        & LookupTables6.GetString(393197375) & LoginForm._lastPasswordBox.Text _
+        connection.ConnectionString = LookupTables4.GetString(393197369) & App.Controls.LoginForm._lastServerBox.Text _
+        & LookupTables6.GetString(393197368) & App.Controls.LoginForm._lastUserBox.Text _
+        & LookupTables6.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text _
         & LookupTables6.GetString(393197374)
         command.Connection = connection
         command.CommandText = StringTable.GetString(393197192)
@@ -615,9 +615,9 @@ Dopen:
         Dim mdaper As New MySqlDataAdapter
         Dim newpayment As String = Lexicon.GetString(393197307)
 
-        connection.ConnectionString = LookupTables3.GetString(393197404) & LoginForm._lastServerBox.Text _
-        & LookupTables.GetString(393197431) & LoginForm._lastUserBox.Text _
-        & LookupTables.GetString(393197430) & LoginForm._lastPasswordBox.Text _
+        connection.ConnectionString = LookupTables3.GetString(393197404) & App.Controls.LoginForm._lastServerBox.Text _
+        & LookupTables.GetString(393197431) & App.Controls.LoginForm._lastUserBox.Text _
+        & LookupTables.GetString(393197430) & App.Controls.LoginForm._lastPasswordBox.Text _
         & LookupTables.GetString(393197429)
         command.Connection = connection
         command.CommandText = LookupTables5.GetString(393197310)
