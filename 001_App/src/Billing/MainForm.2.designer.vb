@@ -1731,6 +1731,415 @@ Partial Public NotInheritable Class MainForm
         Me.Controls.Add(Me.StartDatePicker)
         Me.Controls.Add(Me.RadioButton2)
         Me.Controls.Add(Me.DateTimePicker1)
+        Me.RecordPanel = New System.Windows.Forms.Panel
+        Me.TransactionTypeBox = New System.Windows.Forms.TextBox
+        Me.StatusIndicatorBox = New System.Windows.Forms.TextBox
+        Me.StatusIndicatorLabel = New System.Windows.Forms.Label
+        Me.StatusBox = New System.Windows.Forms.TextBox
+        Me.PhoneBox2 = New System.Windows.Forms.TextBox
+        Me.PayerEmailBox = New System.Windows.Forms.TextBox
+        Me.InsurerPhoneBox = New System.Windows.Forms.TextBox
+        Me.EntryBox = New System.Windows.Forms.TextBox
+        Me.DetailBox = New System.Windows.Forms.TextBox
+        Me.TypeIdBox = New System.Windows.Forms.TextBox
+        Me.TransferToBox = New System.Windows.Forms.TextBox
+        Me.SystemIdBox = New System.Windows.Forms.TextBox
+        Me.SpouseBox = New System.Windows.Forms.TextBox
+        Me.SecurityTokenBox = New System.Windows.Forms.TextBox
+        Me.SaveStatusLabel = New System.Windows.Forms.Label
+        Me.PublicCaseBox = New System.Windows.Forms.TextBox
+        Me.PromptBox = New System.Windows.Forms.TextBox
+        Me.PhclidBox = New System.Windows.Forms.TextBox
+        Me.PacketTypeBox = New System.Windows.Forms.TextBox
+        Me.OrderLinkBox = New System.Windows.Forms.TextBox
+        Me.OrderCategoryBox = New System.Windows.Forms.TextBox
+        Me.OptionBox = New System.Windows.Forms.TextBox
+        Me.NameBox2 = New System.Windows.Forms.TextBox
+        Me.ModifiedByBox = New System.Windows.Forms.TextBox
+        Me.ModeTextBox = New System.Windows.Forms.TextBox
+        Me.MiddleInitialBox = New System.Windows.Forms.TextBox
+        Me.LeadRepBox = New System.Windows.Forms.TextBox
+        Me.InqStatusBox = New System.Windows.Forms.TextBox
+        Me.InfoTextBox3 = New System.Windows.Forms.TextBox
+        Me.InfoTextBox2 = New System.Windows.Forms.TextBox
+        Me.InfoTextBox1 = New System.Windows.Forms.TextBox
+        Me.FirstComFromBox = New System.Windows.Forms.TextBox
+        Me.FaxBox = New System.Windows.Forms.TextBox
+        Me.ExtraBox = New System.Windows.Forms.TextBox
+        Me.EntryTypeBox = New System.Windows.Forms.TextBox
+        Me.EmployerBox = New System.Windows.Forms.TextBox
+        Me.EmployeeIdBox = New System.Windows.Forms.TextBox
+        Me.DeceasedIdBox = New System.Windows.Forms.TextBox
+        Me.DateClosedBox = New System.Windows.Forms.TextBox
+        Me.CustomerLastNameBox = New System.Windows.Forms.TextBox
+        Me.CustomerIdBox = New System.Windows.Forms.TextBox
+        Me.CustomerFirstNameBox = New System.Windows.Forms.TextBox
+        Me.CustomerEmailBox = New System.Windows.Forms.TextBox
+        Me.CreatedByBox = New System.Windows.Forms.TextBox
+        Me.ClosedBox = New System.Windows.Forms.TextBox
+        Me.CellPhoneBox = New System.Windows.Forms.TextBox
+        Me.CaseLinkBox = New System.Windows.Forms.TextBox
+        Me.CaseFromBox = New System.Windows.Forms.TextBox
+        Me.CaseCreatedByBox = New System.Windows.Forms.TextBox
+        Me.AmtBox = New System.Windows.Forms.TextBox
+        '
+        'TransactionTypeBox
+        '
+        Me.TransactionTypeBox.Location = New System.Drawing.Point(8, 8)
+        Me.TransactionTypeBox.Name = "TransactionTypeBox"
+        Me.TransactionTypeBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.TransactionTypeBox)
+        '
+        'StatusIndicatorBox
+        '
+        Me.StatusIndicatorBox.Location = New System.Drawing.Point(173, 8)
+        Me.StatusIndicatorBox.Name = "StatusIndicatorBox"
+        Me.StatusIndicatorBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.StatusIndicatorBox)
+        '
+        'StatusIndicatorLabel
+        '
+        Me.StatusIndicatorLabel.Location = New System.Drawing.Point(338, 8)
+        Me.StatusIndicatorLabel.Name = "StatusIndicatorLabel"
+        Me.StatusIndicatorLabel.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.StatusIndicatorLabel)
+        '
+        'StatusBox
+        '
+        Me.StatusBox.Location = New System.Drawing.Point(503, 8)
+        Me.StatusBox.Name = "StatusBox"
+        Me.StatusBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.StatusBox)
+        '
+        'PhoneBox2
+        '
+        Me.PhoneBox2.Location = New System.Drawing.Point(668, 8)
+        Me.PhoneBox2.Name = "PhoneBox2"
+        Me.PhoneBox2.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.PhoneBox2)
+        '
+        'PayerEmailBox
+        '
+        Me.PayerEmailBox.Location = New System.Drawing.Point(833, 8)
+        Me.PayerEmailBox.Name = "PayerEmailBox"
+        Me.PayerEmailBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.PayerEmailBox)
+        '
+        'InsurerPhoneBox
+        '
+        Me.InsurerPhoneBox.Location = New System.Drawing.Point(8, 36)
+        Me.InsurerPhoneBox.Name = "InsurerPhoneBox"
+        Me.InsurerPhoneBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.InsurerPhoneBox)
+        '
+        'EntryBox
+        '
+        Me.EntryBox.Location = New System.Drawing.Point(173, 36)
+        Me.EntryBox.Name = "EntryBox"
+        Me.EntryBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.EntryBox)
+        '
+        'DetailBox
+        '
+        Me.DetailBox.Location = New System.Drawing.Point(338, 36)
+        Me.DetailBox.Name = "DetailBox"
+        Me.DetailBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.DetailBox)
+        '
+        'TypeIdBox
+        '
+        Me.TypeIdBox.Location = New System.Drawing.Point(503, 36)
+        Me.TypeIdBox.Name = "TypeIdBox"
+        Me.TypeIdBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.TypeIdBox)
+        '
+        'TransferToBox
+        '
+        Me.TransferToBox.Location = New System.Drawing.Point(668, 36)
+        Me.TransferToBox.Name = "TransferToBox"
+        Me.TransferToBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.TransferToBox)
+        '
+        'SystemIdBox
+        '
+        Me.SystemIdBox.Location = New System.Drawing.Point(833, 36)
+        Me.SystemIdBox.Name = "SystemIdBox"
+        Me.SystemIdBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.SystemIdBox)
+        '
+        'SpouseBox
+        '
+        Me.SpouseBox.Location = New System.Drawing.Point(8, 64)
+        Me.SpouseBox.Name = "SpouseBox"
+        Me.SpouseBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.SpouseBox)
+        '
+        'SecurityTokenBox
+        '
+        Me.SecurityTokenBox.Location = New System.Drawing.Point(173, 64)
+        Me.SecurityTokenBox.Name = "SecurityTokenBox"
+        Me.SecurityTokenBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.SecurityTokenBox)
+        '
+        'SaveStatusLabel
+        '
+        Me.SaveStatusLabel.Location = New System.Drawing.Point(338, 64)
+        Me.SaveStatusLabel.Name = "SaveStatusLabel"
+        Me.SaveStatusLabel.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.SaveStatusLabel)
+        '
+        'PublicCaseBox
+        '
+        Me.PublicCaseBox.Location = New System.Drawing.Point(503, 64)
+        Me.PublicCaseBox.Name = "PublicCaseBox"
+        Me.PublicCaseBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.PublicCaseBox)
+        '
+        'PromptBox
+        '
+        Me.PromptBox.Location = New System.Drawing.Point(668, 64)
+        Me.PromptBox.Name = "PromptBox"
+        Me.PromptBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.PromptBox)
+        '
+        'PhclidBox
+        '
+        Me.PhclidBox.Location = New System.Drawing.Point(833, 64)
+        Me.PhclidBox.Name = "PhclidBox"
+        Me.PhclidBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.PhclidBox)
+        '
+        'PacketTypeBox
+        '
+        Me.PacketTypeBox.Location = New System.Drawing.Point(8, 92)
+        Me.PacketTypeBox.Name = "PacketTypeBox"
+        Me.PacketTypeBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.PacketTypeBox)
+        '
+        'OrderLinkBox
+        '
+        Me.OrderLinkBox.Location = New System.Drawing.Point(173, 92)
+        Me.OrderLinkBox.Name = "OrderLinkBox"
+        Me.OrderLinkBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.OrderLinkBox)
+        '
+        'OrderCategoryBox
+        '
+        Me.OrderCategoryBox.Location = New System.Drawing.Point(338, 92)
+        Me.OrderCategoryBox.Name = "OrderCategoryBox"
+        Me.OrderCategoryBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.OrderCategoryBox)
+        '
+        'OptionBox
+        '
+        Me.OptionBox.Location = New System.Drawing.Point(503, 92)
+        Me.OptionBox.Name = "OptionBox"
+        Me.OptionBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.OptionBox)
+        '
+        'NameBox2
+        '
+        Me.NameBox2.Location = New System.Drawing.Point(668, 92)
+        Me.NameBox2.Name = "NameBox2"
+        Me.NameBox2.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.NameBox2)
+        '
+        'ModifiedByBox
+        '
+        Me.ModifiedByBox.Location = New System.Drawing.Point(833, 92)
+        Me.ModifiedByBox.Name = "ModifiedByBox"
+        Me.ModifiedByBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.ModifiedByBox)
+        '
+        'ModeTextBox
+        '
+        Me.ModeTextBox.Location = New System.Drawing.Point(8, 120)
+        Me.ModeTextBox.Name = "ModeTextBox"
+        Me.ModeTextBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.ModeTextBox)
+        '
+        'MiddleInitialBox
+        '
+        Me.MiddleInitialBox.Location = New System.Drawing.Point(173, 120)
+        Me.MiddleInitialBox.Name = "MiddleInitialBox"
+        Me.MiddleInitialBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.MiddleInitialBox)
+        '
+        'LeadRepBox
+        '
+        Me.LeadRepBox.Location = New System.Drawing.Point(338, 120)
+        Me.LeadRepBox.Name = "LeadRepBox"
+        Me.LeadRepBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.LeadRepBox)
+        '
+        'InqStatusBox
+        '
+        Me.InqStatusBox.Location = New System.Drawing.Point(503, 120)
+        Me.InqStatusBox.Name = "InqStatusBox"
+        Me.InqStatusBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.InqStatusBox)
+        '
+        'InfoTextBox3
+        '
+        Me.InfoTextBox3.Location = New System.Drawing.Point(668, 120)
+        Me.InfoTextBox3.Name = "InfoTextBox3"
+        Me.InfoTextBox3.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.InfoTextBox3)
+        '
+        'InfoTextBox2
+        '
+        Me.InfoTextBox2.Location = New System.Drawing.Point(833, 120)
+        Me.InfoTextBox2.Name = "InfoTextBox2"
+        Me.InfoTextBox2.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.InfoTextBox2)
+        '
+        'InfoTextBox1
+        '
+        Me.InfoTextBox1.Location = New System.Drawing.Point(8, 148)
+        Me.InfoTextBox1.Name = "InfoTextBox1"
+        Me.InfoTextBox1.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.InfoTextBox1)
+        '
+        'FirstComFromBox
+        '
+        Me.FirstComFromBox.Location = New System.Drawing.Point(173, 148)
+        Me.FirstComFromBox.Name = "FirstComFromBox"
+        Me.FirstComFromBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.FirstComFromBox)
+        '
+        'FaxBox
+        '
+        Me.FaxBox.Location = New System.Drawing.Point(338, 148)
+        Me.FaxBox.Name = "FaxBox"
+        Me.FaxBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.FaxBox)
+        '
+        'ExtraBox
+        '
+        Me.ExtraBox.Location = New System.Drawing.Point(503, 148)
+        Me.ExtraBox.Name = "ExtraBox"
+        Me.ExtraBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.ExtraBox)
+        '
+        'EntryTypeBox
+        '
+        Me.EntryTypeBox.Location = New System.Drawing.Point(668, 148)
+        Me.EntryTypeBox.Name = "EntryTypeBox"
+        Me.EntryTypeBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.EntryTypeBox)
+        '
+        'EmployerBox
+        '
+        Me.EmployerBox.Location = New System.Drawing.Point(833, 148)
+        Me.EmployerBox.Name = "EmployerBox"
+        Me.EmployerBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.EmployerBox)
+        '
+        'EmployeeIdBox
+        '
+        Me.EmployeeIdBox.Location = New System.Drawing.Point(8, 176)
+        Me.EmployeeIdBox.Name = "EmployeeIdBox"
+        Me.EmployeeIdBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.EmployeeIdBox)
+        '
+        'DeceasedIdBox
+        '
+        Me.DeceasedIdBox.Location = New System.Drawing.Point(173, 176)
+        Me.DeceasedIdBox.Name = "DeceasedIdBox"
+        Me.DeceasedIdBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.DeceasedIdBox)
+        '
+        'DateClosedBox
+        '
+        Me.DateClosedBox.Location = New System.Drawing.Point(338, 176)
+        Me.DateClosedBox.Name = "DateClosedBox"
+        Me.DateClosedBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.DateClosedBox)
+        '
+        'CustomerLastNameBox
+        '
+        Me.CustomerLastNameBox.Location = New System.Drawing.Point(503, 176)
+        Me.CustomerLastNameBox.Name = "CustomerLastNameBox"
+        Me.CustomerLastNameBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.CustomerLastNameBox)
+        '
+        'CustomerIdBox
+        '
+        Me.CustomerIdBox.Location = New System.Drawing.Point(668, 176)
+        Me.CustomerIdBox.Name = "CustomerIdBox"
+        Me.CustomerIdBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.CustomerIdBox)
+        '
+        'CustomerFirstNameBox
+        '
+        Me.CustomerFirstNameBox.Location = New System.Drawing.Point(833, 176)
+        Me.CustomerFirstNameBox.Name = "CustomerFirstNameBox"
+        Me.CustomerFirstNameBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.CustomerFirstNameBox)
+        '
+        'CustomerEmailBox
+        '
+        Me.CustomerEmailBox.Location = New System.Drawing.Point(8, 204)
+        Me.CustomerEmailBox.Name = "CustomerEmailBox"
+        Me.CustomerEmailBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.CustomerEmailBox)
+        '
+        'CreatedByBox
+        '
+        Me.CreatedByBox.Location = New System.Drawing.Point(173, 204)
+        Me.CreatedByBox.Name = "CreatedByBox"
+        Me.CreatedByBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.CreatedByBox)
+        '
+        'ClosedBox
+        '
+        Me.ClosedBox.Location = New System.Drawing.Point(338, 204)
+        Me.ClosedBox.Name = "ClosedBox"
+        Me.ClosedBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.ClosedBox)
+        '
+        'CellPhoneBox
+        '
+        Me.CellPhoneBox.Location = New System.Drawing.Point(503, 204)
+        Me.CellPhoneBox.Name = "CellPhoneBox"
+        Me.CellPhoneBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.CellPhoneBox)
+        '
+        'CaseLinkBox
+        '
+        Me.CaseLinkBox.Location = New System.Drawing.Point(668, 204)
+        Me.CaseLinkBox.Name = "CaseLinkBox"
+        Me.CaseLinkBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.CaseLinkBox)
+        '
+        'CaseFromBox
+        '
+        Me.CaseFromBox.Location = New System.Drawing.Point(833, 204)
+        Me.CaseFromBox.Name = "CaseFromBox"
+        Me.CaseFromBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.CaseFromBox)
+        '
+        'CaseCreatedByBox
+        '
+        Me.CaseCreatedByBox.Location = New System.Drawing.Point(8, 232)
+        Me.CaseCreatedByBox.Name = "CaseCreatedByBox"
+        Me.CaseCreatedByBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.CaseCreatedByBox)
+        '
+        'AmtBox
+        '
+        Me.AmtBox.Location = New System.Drawing.Point(173, 232)
+        Me.AmtBox.Name = "AmtBox"
+        Me.AmtBox.Size = New System.Drawing.Size(157, 22)
+        Me.RecordPanel.Controls.Add(Me.AmtBox)
+        '
+        'RecordPanel
+        '
+        Me.RecordPanel.Name = "RecordPanel"
+        Me.RecordPanel.AutoScroll = True
+        Me.RecordPanel.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.RecordPanel.Size = New System.Drawing.Size(1000, 120)
+        Me.Controls.Add(Me.RecordPanel)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.MaximumSize = New System.Drawing.Size(1024, 768)
         Me.Menu = Me.MenuBar

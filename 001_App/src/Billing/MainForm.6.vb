@@ -18,15 +18,15 @@ Namespace Billing
             If Me.BindingContext(MainTable).Count < 1 Then
                 ApplyButton.Enabled = False
                 StatusIndicatorBox.Enabled = False
-                get_FileMenuItem.Enabled = False
-                get_OpenMenuItem.Enabled = False
-                get_SaveMenuItem.Enabled = False
-                get_EditMenuItem.Enabled = False
-                get_ExitMenuItem.Enabled = False
-                get_HelpMenuItem.Enabled = False
-                get_ViewMenuItem.Enabled = False
-                get_ToolsMenuItem.Enabled = False
-                get_SettingsMenuItem.Enabled = False
+                FileMenuItem.Enabled = False
+                OpenMenuItem.Enabled = False
+                SaveMenuItem.Enabled = False
+                EditMenuItem.Enabled = False
+                ExitMenuItem.Enabled = False
+                HelpMenuItem.Enabled = False
+                ViewMenuItem.Enabled = False
+                ToolsMenuItem.Enabled = False
+                SettingsMenuItem.Enabled = False
                 ExitMenuItem.Enabled = False
                 SaveMenuItem.Enabled = False
                 PrintMenuItem.Enabled = False
@@ -39,15 +39,15 @@ Namespace Billing
 
             ApplyButton.Enabled = True
             StatusIndicatorBox.Enabled = True
-            get_FileMenuItem.Enabled = True
-            get_OpenMenuItem.Enabled = True
-            get_SaveMenuItem.Enabled = True
-            get_EditMenuItem.Enabled = True
-            get_ExitMenuItem.Enabled = True
-            get_HelpMenuItem.Enabled = True
-            get_ViewMenuItem.Enabled = True
-            get_ToolsMenuItem.Enabled = True
-            get_SettingsMenuItem.Enabled = True
+            FileMenuItem.Enabled = True
+            OpenMenuItem.Enabled = True
+            SaveMenuItem.Enabled = True
+            EditMenuItem.Enabled = True
+            ExitMenuItem.Enabled = True
+            HelpMenuItem.Enabled = True
+            ViewMenuItem.Enabled = True
+            ToolsMenuItem.Enabled = True
+            SettingsMenuItem.Enabled = True
             ExitMenuItem.Enabled = True
             SaveMenuItem.Enabled = True
             ClearMenuItem.Enabled = True
@@ -146,12 +146,12 @@ Namespace Billing
         ''' UpdateControlStates, so it runs twice per switch.
         ''' </summary>
         Private Sub OnModeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
-            If get_RadioButton1.Checked = True Then
+            If RadioButton1.Checked = True Then
                 LoadDataForDay()
                 ActiveFilter = "1"
                 UpdateControlStates()
             End If
-            If get_RadioButton2.Checked = True Then
+            If RadioButton2.Checked = True Then
                 LoadDataByDateRange()
                 ActiveFilter = "0"
                 UpdateControlStates()
@@ -230,7 +230,7 @@ Namespace Billing
             Dim da As New MySqlDataAdapter
             MainTable.Clear()
             ' The custom format always pads. Month 3 and day 5 give "Y-03-05".
-            Dim strDate As String = get_DateTimePicker1.Value.ToString("yyyy-MM-dd")
+            Dim strDate As String = DateTimePicker1.Value.ToString("yyyy-MM-dd")
             Dim GetQuerry As String = "Select * From tblpayment Where IdDelete = 1 AND (TransDate='" & strDate & "')"
             con.ConnectionString = "user id=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
                                 + "password=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
@@ -288,10 +288,10 @@ Namespace Billing
                 ' at this form's live text boxes until the next save.
                 CodeBox = NameTextBox
                 EntryTextBox30 = NotesTextBox
-                EntryTextBox71 = get_CommentTextBox
+                EntryTextBox71 = CommentTextBox
                 AmountBox = CodeTextBox
                 EntryTextBox78 = PaymentAmountPositiveBox
-                CategoryBox2 = get_NotesTextBox
+                CategoryBox2 = NotesTextBox
                 EntryTextBox32 = AmountBox2
                 EntryTextBox33 = QuantityBox
                 EntryTextBox34 = DiscountBox2
@@ -301,23 +301,23 @@ Namespace Billing
                 BatchBox = CommentBox
                 EntryTextBox47 = EntryTypeBox
                 ContactBox2 = SearchTextBox
-                EmailBox2 = get_TitleTextBox
-                EntryTextBox41 = get_SubjectTextBox
-                EntryTextBox42 = get_PriceTextBox
-                EntryTextBox73 = get_QuantityTextBox
-                BrandBox = get_CodeTextBox
-                ColorBox2 = get_UnitTextBox
+                EmailBox2 = TitleTextBox
+                EntryTextBox41 = SubjectTextBox
+                EntryTextBox42 = PriceTextBox
+                EntryTextBox73 = QuantityTextBox
+                BrandBox = CodeTextBox
+                ColorBox2 = UnitTextBox
                 EntryTextBox76 = TransactionTypeBox
-                EntryTextBox77 = get_FilterTextBox
+                EntryTextBox77 = FilterTextBox
 
                 DateBox = EmailBox3
                 AddressBox = PasswordBox
-                EntryTextBox13 = get_NameTextBox
-                EmailBox = get_EmailTextBox
-                CityBox = get_PhoneTextBox
-                EntryTextBox16 = get_AddressTextBox
-                BarcodeBox = get_CityTextBox
-                ColorBox = get_ZipTextBox
+                EntryTextBox13 = NameTextBox
+                EmailBox = EmailTextBox
+                CityBox = PhoneTextBox
+                EntryTextBox16 = AddressTextBox
+                BarcodeBox = CityTextBox
+                ColorBox = ZipTextBox
                 ContactBox = PhoneBox
                 EntryTextBox20 = CityBox3
                 DimensionBox = CountryBox

@@ -46,5 +46,39 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents Panel1 As System.Windows.Forms.Panel
 
 
+    Friend WithEvents PhoneTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ZipTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CodeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NotesTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CountryTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents SearchTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CaptionLabel2 As System.Windows.Forms.Label
+    Friend WithEvents HeaderLabel As System.Windows.Forms.Label
+    Friend WithEvents FooterLabel As System.Windows.Forms.Label
+    Friend WithEvents NoteLabel As System.Windows.Forms.Label
+    Friend WithEvents HintLabel2 As System.Windows.Forms.Label
+    Friend WithEvents ErrorLabel As System.Windows.Forms.Label
+    Friend WithEvents StartDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents TotalLabel2 As System.Windows.Forms.Label
+    Friend WithEvents CategoryCombo As System.Windows.Forms.ComboBox
+    Friend WithEvents SummaryLabel As System.Windows.Forms.Label
+    Friend WithEvents DetailsGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents SaveButton As System.Windows.Forms.Button
+    Friend WithEvents EndDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents DateLabel As System.Windows.Forms.Label
+    Friend WithEvents StatusLabel As System.Windows.Forms.Label
+    Friend WithEvents CountLabel As System.Windows.Forms.Label
+    Friend WithEvents ResultLabel As System.Windows.Forms.Label
+    Friend WithEvents OptionsGroup As System.Windows.Forms.GroupBox
+    Friend WithEvents YesOption As System.Windows.Forms.RadioButton
+    Friend WithEvents NameTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents NoOption As System.Windows.Forms.RadioButton
+    Friend WithEvents MaleOption As System.Windows.Forms.RadioButton
+    Friend WithEvents FemaleOption As System.Windows.Forms.RadioButton
+    Friend WithEvents OtherOption As System.Windows.Forms.RadioButton
+    Friend WithEvents EmailTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents AddressTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents CityTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents FilterTextBox2 As System.Windows.Forms.TextBox
 End Class
 End Namespace

@@ -1385,6 +1385,14 @@ Partial Public NotInheritable Class MainForm
         Me.Controls.Add(Me.EmailTextBox)
         Me.Controls.Add(Me.TabControl1)
         Me.Controls.Add(Me.GroupBox1)
+        '
+        'FilterTextBox2
+        '
+        Me.FilterTextBox2 = New System.Windows.Forms.TextBox
+        Me.FilterTextBox2.Location = New System.Drawing.Point(8, 8)
+        Me.FilterTextBox2.Name = "FilterTextBox2"
+        Me.FilterTextBox2.Size = New System.Drawing.Size(100, 20)
+        Me.Controls.Add(Me.FilterTextBox2)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
         Me.Name = StringTables.GetString(1577520728)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -20,7 +20,7 @@ Namespace App.Ui
                 Exit Sub
             End If
 
-            If GetRadioButton6.Checked = True And PhoneTextBox.Text.Trim = MessageTexts.FifthErrorTexts.GetText(393197341) Then
+            If RadioButton6.Checked = True And PhoneTextBox.Text.Trim = MessageTexts.FifthErrorTexts.GetText(393197341) Then
                 MessageBox.Show(MessageTexts.FifthErrorTexts.GetText(393197224), MessageTexts.SixthErrorTexts.GetText(393197323), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 PhoneTextBox.Focus()
                 Exit Sub
@@ -43,19 +43,19 @@ Namespace App.Ui
             Dim DueDate As String = Year & Separator & Month & Separator & Day
             Dim Remarks As String = CaptionTexts.ErrorCaptions.GetText(1577520708)
             Dim TypeOfPayment As String
-            If GetRadioButton3.Checked = True Then
+            If RadioButton3.Checked = True Then
                 TypeOfPayment = MessageTexts.EighthErrorTexts.GetText(393197247)
             End If
-            If GetRadioButton4.Checked = True Then
+            If RadioButton4.Checked = True Then
                 TypeOfPayment = MessageTexts.ThirdErrorTexts.GetText(393197238)
             End If
-            If GetRadioButton5.Checked = True Then
+            If RadioButton5.Checked = True Then
                 TypeOfPayment = MessageTexts.SecondErrorTexts.GetText(393197232)
             End If
-            If GetRadioButton6.Checked = True Then
+            If RadioButton6.Checked = True Then
                 TypeOfPayment = PhoneTextBox.Text
             End If
-            If GetRadioButton22.Checked = True Then
+            If RadioButton22.Checked = True Then
                 TypeOfPayment = MessageTexts.FourthErrorTexts.GetText(393197222)
             End If
             Dim temp = CDbl(FilterTextBox2.Text)
@@ -107,7 +107,7 @@ Namespace App.Ui
                 oCmd.Parameters.Add(MessageTexts.FifthErrorTexts.GetText(393197100), nullValue)
                 oCmd.Parameters.Add(MessageTexts.ThirdErrorTexts.GetText(393197126), nullValue)
                 oCmd.Parameters.Add(MessageTexts.SharedErrorTexts.GetText(393197144), AmountPaid)
-                If GetRadioButton22.Checked = True Then
+                If RadioButton22.Checked = True Then
                     Dim ref = CDbl(FilterTextBox2.Text) * -1
                     oCmd.Parameters.Add(MessageTexts.FirstErrorTexts.GetText(393197120), CInt(ref).ToString)
                 Else
@@ -183,7 +183,7 @@ Namespace App.Ui
 
 
 
-            If GetRadioButton6.Checked = True And PhoneTextBox.Text.Trim = MessageTexts.EighthErrorTexts.GetText(393197354) Then
+            If RadioButton6.Checked = True And PhoneTextBox.Text.Trim = MessageTexts.EighthErrorTexts.GetText(393197354) Then
                 MessageBox.Show(MessageTexts.EighthErrorTexts.GetText(393197244), MessageTexts.SeventhErrorTexts.GetText(393197361), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 PhoneTextBox.Focus()
                 Exit Sub

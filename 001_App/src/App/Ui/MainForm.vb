@@ -8,7 +8,7 @@ Partial Public NotInheritable Class MainForm
     ''' and detaches them from the old one.
     ''' </summary>
     Friend WithEvents _label15 As System.Windows.Forms.Label
-    Friend WithEvents _groupBox7 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents _label14 As System.Windows.Forms.Label
     Friend WithEvents _groupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents _label16 As System.Windows.Forms.Label
@@ -17,40 +17,40 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _label19 As System.Windows.Forms.Label
     Friend WithEvents _groupBox8 As System.Windows.Forms.GroupBox
     Friend WithEvents _dateTimePicker3 As System.Windows.Forms.DateTimePicker
-    Friend WithEvents _label20 As System.Windows.Forms.Label
-    Friend WithEvents _tabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents Label20 As System.Windows.Forms.Label
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
     Friend WithEvents _label13 As System.Windows.Forms.Label
     Friend WithEvents _label12 As System.Windows.Forms.Label
-    Friend WithEvents _tabPage2 As System.Windows.Forms.TabPage
-    Friend WithEvents _tabPage1 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
     Friend WithEvents _dateTimePicker4 As System.Windows.Forms.DateTimePicker
     Friend WithEvents _label21 As System.Windows.Forms.Label
     Friend WithEvents _groupBox9 As System.Windows.Forms.GroupBox
-    Friend WithEvents _radioButton3 As System.Windows.Forms.RadioButton
-    Friend WithEvents _radioButton4 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton3 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton4 As System.Windows.Forms.RadioButton
     Friend WithEvents _dateTimePicker1 As System.Windows.Forms.DateTimePicker
     Friend WithEvents _label22 As System.Windows.Forms.Label
-    Friend WithEvents _groupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
     Friend WithEvents _label23 As System.Windows.Forms.Label
     Friend WithEvents _paymentOtherBox As System.Windows.Forms.TextBox
     Friend WithEvents _paymentDateFormatBox As System.Windows.Forms.TextBox
     Friend WithEvents _label24 As System.Windows.Forms.Label
     Friend WithEvents _checkAmountBox As System.Windows.Forms.TextBox
     Friend WithEvents _creditCardAmountBox As System.Windows.Forms.TextBox
-    Friend WithEvents _tabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
     Friend WithEvents _groupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents _button9 As System.Windows.Forms.Button
     Friend WithEvents _label25 As System.Windows.Forms.Label
     Friend WithEvents _label26 As System.Windows.Forms.Label
     Friend WithEvents _label3 As System.Windows.Forms.Label
     Friend WithEvents _label4 As System.Windows.Forms.Label
-    Friend WithEvents _radioButton5 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton5 As System.Windows.Forms.RadioButton
     Friend WithEvents _label27 As System.Windows.Forms.Label
     Friend WithEvents _label28 As System.Windows.Forms.Label
     Friend WithEvents _label5 As System.Windows.Forms.Label
     Friend WithEvents _label29 As System.Windows.Forms.Label
     Friend WithEvents _radioButton7 As System.Windows.Forms.RadioButton
-    Friend WithEvents _radioButton6 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton6 As System.Windows.Forms.RadioButton
     Friend WithEvents _radioButton8 As System.Windows.Forms.RadioButton
     Friend WithEvents _label30 As System.Windows.Forms.Label
     Friend WithEvents _radioButton9 As System.Windows.Forms.RadioButton
@@ -82,10 +82,10 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _label42 As System.Windows.Forms.Label
     Friend WithEvents _label8 As System.Windows.Forms.Label
     Friend WithEvents _groupBox4 As System.Windows.Forms.GroupBox
-    Friend WithEvents _radioButton1 As System.Windows.Forms.RadioButton
-    Friend WithEvents _radioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton2 As System.Windows.Forms.RadioButton
     Friend WithEvents _label9 As System.Windows.Forms.Label
-    Friend WithEvents _radioButton22 As System.Windows.Forms.RadioButton
+    Friend WithEvents RadioButton22 As System.Windows.Forms.RadioButton
     Friend WithEvents _radioButton17 As System.Windows.Forms.RadioButton
     Friend WithEvents _textBox26 As System.Windows.Forms.TextBox
     Friend WithEvents _label2 As System.Windows.Forms.Label

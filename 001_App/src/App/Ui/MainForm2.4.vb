@@ -21,16 +21,16 @@ Partial Public NotInheritable Class MainForm2
             End If
         End If
 
-        ' At least one of GetCheckBox2 and GetCheckBox3 must be checked, because RunSaveSequence
+        ' At least one of CheckBox2 and CheckBox3 must be checked, because RunSaveSequence
         ' has no save branch for both unchecked.
-        If (GetCheckBox2.Checked = False And GetCheckBox3.Checked = False) Then
+        If (CheckBox2.Checked = False And CheckBox3.Checked = False) Then
             MessageBox.Show(MessageTexts.SharedErrorTexts.GetString(393197287), CaptionTexts.ErrorCaptions.GetText(1577521069), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
 
-        ' With GetCheckBox4 checked, the trimmed PortTextBox text must differ from this resource
+        ' With CheckBox4 checked, the trimmed PortTextBox text must differ from this resource
         ' text. SaveDescription writes the box untrimmed.
-        If (GetCheckBox4.Checked = True And PortTextBox.Text.Trim = MessageTexts.SixthErrorTexts.GetText(393197374)) Then
+        If (CheckBox4.Checked = True And PortTextBox.Text.Trim = MessageTexts.SixthErrorTexts.GetText(393197374)) Then
             MessageBox.Show(MessageTexts.SixthErrorTexts.GetText(393197274), MessageTexts.FifthErrorTexts.GetText(393197355), MessageBoxButtons.OK, MessageBoxIcon.Error)
             PortTextBox.Focus()
             Exit Sub
@@ -53,16 +53,16 @@ Partial Public NotInheritable Class MainForm2
     Private Sub RunSaveSequence()
         ' These three tests are mutually exclusive, so at most one of SaveHeader, SaveSummary and
         ' SaveFullDetails runs.
-        If (GetCheckBox2.Checked = True And GetCheckBox3.Checked = False) Then
+        If (CheckBox2.Checked = True And CheckBox3.Checked = False) Then
             SaveHeader()
         End If
-        If (GetCheckBox2.Checked = False And GetCheckBox3.Checked = True) Then
+        If (CheckBox2.Checked = False And CheckBox3.Checked = True) Then
             SaveSummary()
         End If
-        If (GetCheckBox2.Checked = True And GetCheckBox3.Checked = True) Then
+        If (CheckBox2.Checked = True And CheckBox3.Checked = True) Then
             SaveFullDetails()
         End If
-        If (GetCheckBox4.Checked = True) Then
+        If (CheckBox4.Checked = True) Then
             SaveDescription()
         End If
         If (AgreeCheckBox.Checked = True) Then
@@ -148,7 +148,7 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     ''' <summary>
-    ''' Runs when both GetCheckBox2 and GetCheckBox3 are checked. It writes the SaveSummary fields
+    ''' Runs when both CheckBox2 and CheckBox3 are checked. It writes the SaveSummary fields
     ''' plus LogTextBox.
     ''' </summary>
     Private Sub SaveFullDetails()
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     ''' <summary>
-    ''' Runs when only GetCheckBox3 is checked. It writes the same fields as SaveFullDetails minus
+    ''' Runs when only CheckBox3 is checked. It writes the same fields as SaveFullDetails minus
     ''' LogTextBox.
     ''' </summary>
     Private Sub SaveSummary()
@@ -304,7 +304,7 @@ Partial Public NotInheritable Class MainForm2
         Dim amchh As Decimal
         ' When unchecked, fixed resource amounts are used. The pairs amcha/amchf, amchb/amchg and
         ' amchc/amchh read the same keys, so each pair is equal.
-        If GetCheckBox3.Checked = False Then
+        If CheckBox3.Checked = False Then
             amcha = CDec(MessageTexts.FirstErrorTexts.GetText(393197112))
             amchb = CDec(MessageTexts.ThirdErrorTexts.GetText(393197307))
             amchc = CDec(MessageTexts.SeventhErrorTexts.GetText(393197102))
@@ -389,7 +389,7 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     ''' <summary>
-    ''' Runs when only GetCheckBox2 is checked. It writes CodeBox, SearchTextBox and LogTextBox
+    ''' Runs when only CheckBox2 is checked. It writes CodeBox, SearchTextBox and LogTextBox
     ''' only.
     ''' </summary>
     Private Sub SaveHeader()

@@ -12,58 +12,58 @@ Partial Public NotInheritable Class MainForm2
     ''' </summary>
     Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Global.Billing.MainForm.EntryTextBox78.Text.Trim = MessageTexts.FifthErrorTexts.GetText(393197341) Then
-            GetLabel3.Text = CaptionTexts.ErrorCaptions.GetText(1577520804)
+            Label3.Text = CaptionTexts.ErrorCaptions.GetText(1577520804)
         Else
             Dim amount1 As Double = CDbl(Global.Billing.MainForm.EntryTextBox78.Text)
-            GetLabel3.Text = Format(amount1, MessageTexts.FifthErrorTexts.GetText(393197061))
+            Label3.Text = Format(amount1, MessageTexts.FifthErrorTexts.GetText(393197061))
         End If
         If Global.Billing.MainForm.EntryTextBox71.Text.Trim = MessageTexts.SharedErrorTexts.GetText(393197357) Then
-            GetLabel4.Text = MessageTexts.SeventhErrorTexts.GetText(393197102)
+            Label4.Text = MessageTexts.SeventhErrorTexts.GetText(393197102)
         Else
             Dim amount2 As Double = CDbl(Global.Billing.MainForm.EntryTextBox71.Text)
-            GetLabel4.Text = Format(amount2, MessageTexts.SharedErrorTexts.GetText(393197273))
+            Label4.Text = Format(amount2, MessageTexts.SharedErrorTexts.GetText(393197273))
         End If
         If Global.Billing.MainForm.CategoryBox2.Text.Trim = MessageTexts.EighthErrorTexts.GetText(393197354) Then
-            GetLabel5.Text = MessageTexts.ThirdErrorTexts.GetText(393197307)
+            Label5.Text = MessageTexts.ThirdErrorTexts.GetText(393197307)
         Else
             Dim amount3 As Double = CDbl(Global.Billing.MainForm.CategoryBox2.Text)
-            GetLabel5.Text = Format(amount3, MessageTexts.SharedErrorTexts.GetText(393197273))
+            Label5.Text = Format(amount3, MessageTexts.SharedErrorTexts.GetText(393197273))
         End If
         If Global.Billing.MainForm.EntryTextBox32.Text.Trim = MessageTexts.SharedErrorTexts.GetText(393197357) Then
-            GetLabel7.Text = MessageTexts.SeventhErrorTexts.GetText(393197102)
+            Label7.Text = MessageTexts.SeventhErrorTexts.GetText(393197102)
         Else
             Dim amount4 As Double = CDbl(Global.Billing.MainForm.EntryTextBox32.Text)
-            GetLabel7.Text = Format(amount4, MessageTexts.FifthErrorTexts.GetText(393197271))
+            Label7.Text = Format(amount4, MessageTexts.FifthErrorTexts.GetText(393197271))
         End If
         If Global.Billing.MainForm.EntryTextBox33.Text.Trim = MessageTexts.FifthErrorTexts.GetText(393197341) Then
-            GetLabel15.Text = CaptionTexts.ErrorCaptions.GetText(1577520686)
+            Label15.Text = CaptionTexts.ErrorCaptions.GetText(1577520686)
         Else
             Dim amount5 As Double = CDbl(Global.Billing.MainForm.EntryTextBox33.Text)
-            GetLabel15.Text = Format(amount5, MessageTexts.SecondErrorTexts.GetText(393197278))
+            Label15.Text = Format(amount5, MessageTexts.SecondErrorTexts.GetText(393197278))
         End If
         If Global.Billing.MainForm.EntryTextBox34.Text.Trim = MessageTexts.SecondErrorTexts.GetText(393197369) Then
-            GetLabel16.Text = MessageTexts.SixthErrorTexts.GetText(393197196)
+            Label16.Text = MessageTexts.SixthErrorTexts.GetText(393197196)
         Else
             Dim amount6 As Double = CDbl(Global.Billing.MainForm.EntryTextBox34.Text)
-            GetLabel16.Text = Format(amount6, MessageTexts.FourthErrorTexts.GetText(393197256))
+            Label16.Text = Format(amount6, MessageTexts.FourthErrorTexts.GetText(393197256))
         End If
         If Global.Billing.MainForm.EntryTextBox35.Text.Trim = MessageTexts.FourthErrorTexts.GetText(393197369) Then
-            GetLabel17.Text = MessageTexts.FirstErrorTexts.GetText(393197112)
+            Label17.Text = MessageTexts.FirstErrorTexts.GetText(393197112)
         Else
             Dim amount7 As Double = CDbl(Global.Billing.MainForm.EntryTextBox35.Text)
-            GetLabel17.Text = Format(amount7, MessageTexts.EighthErrorTexts.GetText(393197276))
+            Label17.Text = Format(amount7, MessageTexts.EighthErrorTexts.GetText(393197276))
         End If
         If Global.Billing.MainForm.CityBox2.Text.Trim = MessageTexts.EighthErrorTexts.GetText(393197354) Then
-            GetLabel18.Text = MessageTexts.ThirdErrorTexts.GetText(393197307)
+            Label18.Text = MessageTexts.ThirdErrorTexts.GetText(393197307)
         Else
             Dim amount8 As Double = CDbl(Global.Billing.MainForm.CityBox2.Text)
-            GetLabel18.Text = Format(amount8, MessageTexts.SharedErrorTexts.GetText(393197273))
+            Label18.Text = Format(amount8, MessageTexts.SharedErrorTexts.GetText(393197273))
         End If
         If Global.Billing.MainForm.EntryTextBox37.Text.Trim = MessageTexts.SharedErrorTexts.GetText(393197357) Then
-            GetLabel19.Text = MessageTexts.SeventhErrorTexts.GetText(393197102)
+            Label19.Text = MessageTexts.SeventhErrorTexts.GetText(393197102)
         Else
             Dim amount9 As Double = CDbl(Global.Billing.MainForm.EntryTextBox37.Text)
-            GetLabel19.Text = Format(amount9, MessageTexts.FifthErrorTexts.GetText(393197271))
+            Label19.Text = Format(amount9, MessageTexts.FifthErrorTexts.GetText(393197271))
         End If
         If Global.Billing.MainForm.BatchBox.Text.Trim = MessageTexts.FifthErrorTexts.GetText(393197341) Then
             TitleLabel.Text = CaptionTexts.ErrorCaptions.GetText(1577520686)
@@ -90,11 +90,11 @@ Partial Public NotInheritable Class MainForm2
             DetailLabel.Text = Format(amount13, MessageTexts.SharedErrorTexts.GetText(393197273))
         End If
         If Global.Billing.MainForm.EntryTextBox73.Text.Trim = MessageTexts.SharedErrorTexts.GetText(393197357) Then
-            GetLabel6.Text = MessageTexts.SeventhErrorTexts.GetText(393197276)
+            Label6.Text = MessageTexts.SeventhErrorTexts.GetText(393197276)
         Else
             ' Unlike the blocks above, this appends a suffix to the raw text instead of formatting
             ' it, so non-numeric input passes through.
-            GetLabel6.Text = Global.Billing.MainForm.EntryTextBox73.Text + MessageTexts.SecondErrorTexts.GetText(393197277)
+            Label6.Text = Global.Billing.MainForm.EntryTextBox73.Text + MessageTexts.SecondErrorTexts.GetText(393197277)
         End If
         ' These checks compare untrimmed text and can only tick the box. Any other value leaves
         ' the box in its designer state.
@@ -169,9 +169,9 @@ Partial Public NotInheritable Class MainForm2
     ''' hold numbers, so a fallback caption here makes CDec throw.
     ''' </summary>
     Private Sub CalculateTotals()
-        GetCheckBox2.Checked = True
-        Dim paid As Decimal = CDec(GetLabel3.Text)
-        Dim due As Decimal = CDec(GetLabel5.Text)
+        CheckBox2.Checked = True
+        Dim paid As Decimal = CDec(Label3.Text)
+        Dim due As Decimal = CDec(Label5.Text)
         ' QuantityBox is used as a percentage. For example, paid 1250 at 12.5 gives 15625, then
         ' 156.25.
         Dim percent As Double = CDbl(QuantityBox.Text)

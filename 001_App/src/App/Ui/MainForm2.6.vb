@@ -3,11 +3,11 @@ Partial Public NotInheritable Class MainForm2
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Accepts the amount in GetLabel16 only if it is strictly below the limit. The other
+    ''' Accepts the amount in Label16 only if it is strictly below the limit. The other
     ''' ValidateAndCopy handlers apply the same rule to their own label and field.
     ''' </summary>
     Private Sub ValidateAndCopyFirst(ByVal sender As Object, ByVal e As EventArgs)
-        Dim amount As Decimal = CDec(GetLabel16.Text)
+        Dim amount As Decimal = CDec(Label16.Text)
         ' The limit is read from EntryTextBox78 on the Billing MainForm default instance on every
         ' call, so edits there take effect at once. CDec parses with the current culture and
         ' throws InvalidCastException on text it cannot convert.
@@ -20,40 +20,40 @@ Partial Public NotInheritable Class MainForm2
         Else
             ' The label text is copied as shown, not the parsed Decimal, so its formatting is
             ' kept.
-            EmailTextBox.Text = GetLabel16.Text
+            EmailTextBox.Text = Label16.Text
         End If
     End Sub
 
     Private Sub ValidateAndCopyThird(ByVal sender As Object, ByVal e As EventArgs)
-        Dim amount As Decimal = CDec(GetLabel17.Text)
+        Dim amount As Decimal = CDec(Label17.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If amount >= limit Then
             MessageBox.Show(MessageTexts.SharedErrorTexts.GetMessage(393197279), CaptionTexts.ErrorCaptions.GetText(1577521116), MessageBoxButtons.OK, MessageBoxIcon.Error)
             PhoneTextBox.Focus()
         Else
-            PhoneTextBox.Text = GetLabel17.Text
+            PhoneTextBox.Text = Label17.Text
         End If
     End Sub
 
     Private Sub ValidateAndCopySecond(ByVal sender As Object, ByVal e As EventArgs)
-        Dim amount As Decimal = CDec(GetLabel18.Text)
+        Dim amount As Decimal = CDec(Label18.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If amount >= limit Then
             MessageBox.Show(MessageTexts.ThirdErrorTexts.GetText(393197279), MessageTexts.FourthErrorTexts.GetText(393197363), MessageBoxButtons.OK, MessageBoxIcon.Error)
             AddressTextBox.Focus()
         Else
-            AddressTextBox.Text = GetLabel18.Text
+            AddressTextBox.Text = Label18.Text
         End If
     End Sub
 
     Private Sub ValidateAndCopyFourth(ByVal sender As Object, ByVal e As EventArgs)
-        Dim amount As Decimal = CDec(GetLabel19.Text)
+        Dim amount As Decimal = CDec(Label19.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If amount >= limit Then
             MessageBox.Show(MessageTexts.FifthErrorTexts.GetText(393197269), MessageTexts.SixthErrorTexts.GetText(393197323), MessageBoxButtons.OK, MessageBoxIcon.Error)
             CityTextBox.Focus()
         Else
-            CityTextBox.Text = GetLabel19.Text
+            CityTextBox.Text = Label19.Text
         End If
     End Sub
 

@@ -6,17 +6,17 @@ Partial Public NotInheritable Class MainForm2
 
 #End Region
     ''' <summary>
-    ''' Runs one of four mutually exclusive branches chosen by GetCheckBox2 and GetCheckBox3. Every
+    ''' Runs one of four mutually exclusive branches chosen by CheckBox2 and CheckBox3. Every
     ''' later check repeats that test, so falling through a label never runs a second branch. Text
     ''' fields are converted implicitly to Decimal or Double, so text that is not a number in the
     ''' current culture throws.
     ''' </summary>
     Private Sub RunCalculation()
 
-        ' When GetCheckBox2 is checked, a matching NameTextBox value stops the whole calculation
+        ' When CheckBox2 is checked, a matching NameTextBox value stops the whole calculation
         ' before any field is changed.
         Select Case True
-            Case GetCheckBox2.Checked And NameTextBox.Text.Trim = MessageTexts.FirstErrorTexts.GetString(393197369)
+            Case CheckBox2.Checked And NameTextBox.Text.Trim = MessageTexts.FirstErrorTexts.GetString(393197369)
                 GoTo NameError
             Case Else
                 GoTo CheckNameDefault
@@ -25,12 +25,12 @@ NameError:
         MessageBox.Show(MessageTexts.FirstErrorTexts.GetString(393197276), MessageTexts.SecondErrorTexts.GetString(393197379), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Exit Sub
 CheckNameDefault:
-        ' The default fills below run only when GetCheckBox3 is checked. Each field is tested on
+        ' The default fills below run only when CheckBox3 is checked. Each field is tested on
         ' its own and replaced only when it matches its own text. They run before CalculateTotals
         ' so that the sums read the filled values.
         Select Case True
 
-            Case GetCheckBox3.Checked And NameTextBox.Text.Trim = MessageTexts.FourthErrorTexts.GetString(393197369)
+            Case CheckBox3.Checked And NameTextBox.Text.Trim = MessageTexts.FourthErrorTexts.GetString(393197369)
 
                 GoTo SetNameDefault
 
@@ -44,7 +44,7 @@ SetNameDefault:
 CheckUserDefault:
         Select Case True
 
-            Case GetCheckBox3.Checked And UserTextBox.Text.Trim = MessageTexts.FirstErrorTexts.GetString(393197369)
+            Case CheckBox3.Checked And UserTextBox.Text.Trim = MessageTexts.FirstErrorTexts.GetString(393197369)
 
                 GoTo SetUserDefault
 
@@ -58,7 +58,7 @@ SetUserDefault:
 CheckPasswordDefault:
         Select Case True
 
-            Case GetCheckBox3.Checked And PasswordTextBox.Text.Trim = MessageTexts.FifthErrorTexts.GetString(393197341)
+            Case CheckBox3.Checked And PasswordTextBox.Text.Trim = MessageTexts.FifthErrorTexts.GetString(393197341)
 
                 GoTo SetPasswordDefault
 
@@ -72,7 +72,7 @@ SetPasswordDefault:
 CheckEmailDefault:
         Select Case True
 
-            Case GetCheckBox3.Checked And EmailTextBox.Text.Trim = CaptionTexts.ErrorCaptions.GetString(1577521140)
+            Case CheckBox3.Checked And EmailTextBox.Text.Trim = CaptionTexts.ErrorCaptions.GetString(1577521140)
 
                 GoTo SetEmailDefault
 
@@ -85,7 +85,7 @@ SetEmailDefault:
 CheckPhoneDefault:
         Select Case True
 
-            Case GetCheckBox3.Checked And PhoneTextBox.Text.Trim = MessageTexts.EighthErrorTexts.GetString(393197354)
+            Case CheckBox3.Checked And PhoneTextBox.Text.Trim = MessageTexts.EighthErrorTexts.GetString(393197354)
 
                 GoTo SetPhoneDefault
 
@@ -98,7 +98,7 @@ SetPhoneDefault:
 CheckAddressDefault:
         Select Case True
 
-            Case GetCheckBox3.Checked And AddressTextBox.Text.Trim = MessageTexts.ThirdErrorTexts.GetString(393197363)
+            Case CheckBox3.Checked And AddressTextBox.Text.Trim = MessageTexts.ThirdErrorTexts.GetString(393197363)
 
                 GoTo SetAddressDefault
 
@@ -111,7 +111,7 @@ SetAddressDefault:
 CheckCityDefault:
         Select Case True
 
-            Case GetCheckBox3.Checked And CityTextBox.Text.Trim = MessageTexts.SecondErrorTexts.GetString(393197369)
+            Case CheckBox3.Checked And CityTextBox.Text.Trim = MessageTexts.SecondErrorTexts.GetString(393197369)
                 GoTo SetCityDefault
             Case Else
                 GoTo CheckZipDefault
@@ -121,7 +121,7 @@ SetCityDefault:
 CheckZipDefault:
         Select Case True
 
-            Case GetCheckBox3.Checked And ZipTextBox.Text.Trim = MessageTexts.SixthErrorTexts.GetString(393197374)
+            Case CheckBox3.Checked And ZipTextBox.Text.Trim = MessageTexts.SixthErrorTexts.GetString(393197374)
                 GoTo SetZipDefault
             Case Else
                 GoTo CheckPasswordBoxDefault
@@ -131,7 +131,7 @@ SetZipDefault:
 CheckPasswordBoxDefault:
         Select Case True
 
-            Case GetCheckBox3.Checked And PasswordBox.Text.Trim = MessageTexts.SharedErrorTexts.GetString(393197357)
+            Case CheckBox3.Checked And PasswordBox.Text.Trim = MessageTexts.SharedErrorTexts.GetString(393197357)
                 GoTo SetPasswordBoxDefault
             Case Else
                 GoTo CheckCityBoxDefault
@@ -141,7 +141,7 @@ SetPasswordBoxDefault:
 CheckCityBoxDefault:
         Select Case True
 
-            Case GetCheckBox3.Checked And CityBox.Text.Trim = MessageTexts.SeventhErrorTexts.GetString(393197363)
+            Case CheckBox3.Checked And CityBox.Text.Trim = MessageTexts.SeventhErrorTexts.GetString(393197363)
                 GoTo SetCityBoxDefault
             Case Else
                 GoTo CalculateTotals
@@ -154,7 +154,7 @@ CalculateTotals:
         Dim entryValue As Double = Global.Billing.MainForm.EntryTextBox78.Text
         Dim formattedEntry As String = Format(entryValue, MessageTexts.ThirdErrorTexts.GetString(393197226))
 
-        Select Case Not GetCheckBox2.Checked And Not GetCheckBox3.Checked
+        Select Case Not CheckBox2.Checked And Not CheckBox3.Checked
             Case True
 
                 GoTo NoOptions
@@ -167,12 +167,12 @@ NoOptions:
         Dim labelAmount, entryAmount, difference As Decimal
 
         ' difference is label minus entry, for example 900 - 250 = 650.
-        labelAmount = GetLabel4.Text
+        labelAmount = Label4.Text
         entryAmount = Global.Billing.MainForm.EntryTextBox78.Text
 
         difference = labelAmount - entryAmount
 
-        ' A SelectedKind match skips the balance check. An entry equal to GetLabel4 passes; only a
+        ' A SelectedKind match skips the balance check. An entry equal to Label4 passes; only a
         ' larger entry is rejected.
         If Global.Billing.MainForm.SelectedKind = MessageTexts.SeventhErrorTexts.GetString(393197418) Then
             GoTo ShowNoOptionsResult
@@ -199,7 +199,7 @@ ShowNoOptionsAmount:
         SearchTextBox.Text = difference.ToString
         DescriptionLabel.Text = formattedEntry
 CheckSecondOnly:
-        Select Case GetCheckBox2.Checked And Not GetCheckBox3.Checked
+        Select Case CheckBox2.Checked And Not CheckBox3.Checked
 
             Case True
                 GoTo SecondOnly
@@ -215,13 +215,13 @@ SecondOnly:
 
         nameAmount = NameTextBox.Text
         entryTotal = Global.Billing.MainForm.EntryTextBox78.Text
-        labelTotal = GetLabel4.Text
+        labelTotal = Label4.Text
 
         entryLessName = entryTotal - nameAmount
         PathTextBox.Text = entryLessName.ToString
         Dim label5Amount, label5LessName As Decimal
         Dim label5Value As Double
-        label5Amount = GetLabel5.Text
+        label5Amount = Label5.Text
         label5LessName = label5Amount - nameAmount
         ' The Decimal goes through ToString into a Double so that Format applies a numeric
         ' pattern.
@@ -253,7 +253,7 @@ SecondAmountError:
         MessageBox.Show(MessageTexts.SharedErrorTexts.GetString(393197277), CaptionTexts.ErrorCaptions.GetString(1577521116), MessageBoxButtons.OK, MessageBoxIcon.Error)
         Exit Sub
 CheckSecondKind:
-        ' Matching this SelectedKind skips the check that pathAmount does not exceed GetLabel4.
+        ' Matching this SelectedKind skips the check that pathAmount does not exceed Label4.
         ' Both display paths write the same values.
         If Global.Billing.MainForm.SelectedKind = CaptionTexts.ErrorCaptions.GetString(1577521144) Then
             GoTo ShowSecondResult
@@ -289,7 +289,7 @@ ShowSecondAmount:
 
         SearchTextBox.Text = labelLessPath2.ToString
 CheckThirdOnly:
-        Select Case Not GetCheckBox2.Checked And GetCheckBox3.Checked
+        Select Case Not CheckBox2.Checked And CheckBox3.Checked
             Case True
                 GoTo ThirdOnly
             Case Else
@@ -303,7 +303,7 @@ ThirdOnly:
 
 
         balance = Global.Billing.MainForm.EntryTextBox78.Text
-        labelTotal = GetLabel4.Text
+        labelTotal = Label4.Text
         userAmount = UserTextBox.Text
         passwordAmount = PasswordTextBox.Text
         emailAmount = EmailTextBox.Text
@@ -343,32 +343,32 @@ ThirdTotalError:
 AdjustThirdOnly:
         Dim sourceAmount, adjustedAmount As Decimal
         Dim adjustedValue As Double
-        sourceAmount = GetLabel7.Text
+        sourceAmount = Label7.Text
         adjustedAmount = sourceAmount - userAmount
         adjustedValue = adjustedAmount.ToString
         ResultBox.Text = Format(adjustedValue, MessageTexts.ThirdErrorTexts.GetString(393197285))
 
-        sourceAmount = GetLabel15.Text
+        sourceAmount = Label15.Text
         adjustedAmount = sourceAmount - passwordAmount
         adjustedValue = adjustedAmount.ToString
         InputBox.Text = Format(adjustedValue, MessageTexts.FifthErrorTexts.GetString(393197271))
 
-        sourceAmount = GetLabel16.Text
+        sourceAmount = Label16.Text
         adjustedAmount = sourceAmount - emailAmount
         adjustedValue = adjustedAmount.ToString
         SearchBox.Text = Format(adjustedValue, MessageTexts.SeventhErrorTexts.GetString(393197267))
 
-        sourceAmount = GetLabel17.Text
+        sourceAmount = Label17.Text
         adjustedAmount = sourceAmount - phoneAmount
         adjustedValue = adjustedAmount.ToString
         TitleBox.Text = Format(adjustedValue, MessageTexts.SecondErrorTexts.GetString(393197278))
 
-        sourceAmount = GetLabel18.Text
+        sourceAmount = Label18.Text
         adjustedAmount = sourceAmount - addressAmount
         adjustedValue = adjustedAmount.ToString
         NoteBox.Text = Format(adjustedValue, CaptionTexts.ErrorCaptions.GetString(1577520596))
 
-        sourceAmount = GetLabel19.Text
+        sourceAmount = Label19.Text
         adjustedAmount = sourceAmount - cityAmount
         adjustedValue = adjustedAmount.ToString
         CommentBox.Text = Format(adjustedValue, MessageTexts.FourthErrorTexts.GetString(393197256))
@@ -399,17 +399,17 @@ AdjustThirdOnly:
         ZipBox.Text = CityBox.Text
 
         Dim remainingBalance, labelAmount4, labelRemaining As Decimal
-        ' For example, balance 1000 and total 300 give 700. With GetLabel4 at 900, SearchTextBox
+        ' For example, balance 1000 and total 300 give 700. With Label4 at 900, SearchTextBox
         ' then shows 200.
         remainingBalance = balance - total
         PathTextBox.Text = remainingBalance.ToString
         DescriptionLabel.Text = formattedEntry
-        labelAmount4 = GetLabel4.Text
+        labelAmount4 = Label4.Text
         labelRemaining = labelAmount4 - remainingBalance
         SearchTextBox.Text = labelRemaining.ToString
 CheckBothOptions:
 
-        Select Case GetCheckBox2.Checked And GetCheckBox3.Checked
+        Select Case CheckBox2.Checked And CheckBox3.Checked
             Case True
                 GoTo BothOptions
             Case Else
@@ -420,7 +420,7 @@ CheckBothOptions:
 BothOptions:
 
         balance = Global.Billing.MainForm.EntryTextBox78.Text
-        labelTotal = GetLabel4.Text
+        labelTotal = Label4.Text
         userAmount = UserTextBox.Text
         passwordAmount = PasswordTextBox.Text
         emailAmount = EmailTextBox.Text
@@ -459,32 +459,32 @@ BothTotalError:
 
         Exit Sub
 AdjustBothOptions:
-        sourceAmount = GetLabel7.Text
+        sourceAmount = Label7.Text
         adjustedAmount = sourceAmount - userAmount
         adjustedValue = adjustedAmount.ToString
         ResultBox.Text = Format(adjustedValue, MessageTexts.EighthErrorTexts.GetString(393197276))
 
-        sourceAmount = GetLabel15.Text
+        sourceAmount = Label15.Text
         adjustedAmount = sourceAmount - passwordAmount
         adjustedValue = adjustedAmount.ToString
         InputBox.Text = Format(adjustedValue, MessageTexts.FirstErrorTexts.GetString(393197279))
 
-        sourceAmount = GetLabel16.Text
+        sourceAmount = Label16.Text
         adjustedAmount = sourceAmount - emailAmount
         adjustedValue = adjustedAmount.ToString
         SearchBox.Text = Format(adjustedValue, MessageTexts.SharedErrorTexts.GetString(393197273))
 
-        sourceAmount = GetLabel17.Text
+        sourceAmount = Label17.Text
         adjustedAmount = sourceAmount - phoneAmount
         adjustedValue = adjustedAmount.ToString
         TitleBox.Text = Format(adjustedValue, MessageTexts.ThirdErrorTexts.GetString(393197285))
 
-        sourceAmount = GetLabel18.Text
+        sourceAmount = Label18.Text
         adjustedAmount = sourceAmount - addressAmount
         adjustedValue = adjustedAmount.ToString
         NoteBox.Text = Format(adjustedValue, MessageTexts.FifthErrorTexts.GetString(393197271))
 
-        sourceAmount = GetLabel19.Text
+        sourceAmount = Label19.Text
         adjustedAmount = sourceAmount - cityAmount
         adjustedValue = adjustedAmount.ToString
         CommentBox.Text = Format(adjustedValue, MessageTexts.SeventhErrorTexts.GetString(393197267))
@@ -513,12 +513,12 @@ AdjustBothOptions:
         remainingBalance = balance - total
         PathTextBox.Text = remainingBalance.ToString
         DescriptionLabel.Text = formattedEntry
-        labelAmount4 = GetLabel4.Text
+        labelAmount4 = Label4.Text
         labelRemaining = labelAmount4 - remainingBalance
         SearchTextBox.Text = labelRemaining.ToString
 
-        ' The name amount also reduces GetLabel5, as in the second-only branch.
-        label5Amount = GetLabel5.Text
+        ' The name amount also reduces Label5, as in the second-only branch.
+        label5Amount = Label5.Text
         label5LessName = label5Amount - nameAmount
         label5Value = label5LessName.ToString
         LogTextBox.Text = Format(label5Value, MessageTexts.EighthErrorTexts.GetString(393197276))

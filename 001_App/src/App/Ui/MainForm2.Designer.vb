@@ -5,13 +5,13 @@ Partial Public NotInheritable Class MainForm2
     Public Shared Remainder As Decimal
 
     Private Sub RecalculateBudget()
-        GetCheckBox3.Checked = True
-        Dim rate1 As Decimal = CDec(GetLabel7.Text.Trim())
-        Dim rate2 As Decimal = CDec(GetLabel15.Text.Trim())
-        Dim rate3 As Decimal = CDec(GetLabel16.Text.Trim())
-        Dim rate4 As Decimal = CDec(GetLabel17.Text.Trim())
-        Dim rate5 As Decimal = CDec(GetLabel18.Text.Trim())
-        Dim rate6 As Decimal = CDec(GetLabel19.Text.Trim())
+        CheckBox3.Checked = True
+        Dim rate1 As Decimal = CDec(Label7.Text.Trim())
+        Dim rate2 As Decimal = CDec(Label15.Text.Trim())
+        Dim rate3 As Decimal = CDec(Label16.Text.Trim())
+        Dim rate4 As Decimal = CDec(Label17.Text.Trim())
+        Dim rate5 As Decimal = CDec(Label18.Text.Trim())
+        Dim rate6 As Decimal = CDec(Label19.Text.Trim())
         Dim rate7 As Decimal = CDec(TitleLabel.Text.Trim())
         Dim rate8 As Decimal = CDec(StatusLabel2.Text.Trim())
         Dim rate9 As Decimal = CDec(FooterLabel.Text.Trim())
@@ -19,84 +19,84 @@ Partial Public NotInheritable Class MainForm2
 
         If CDbl(total) <> 0 Then
             If CDbl(rate1) > 0 Then
-                Dim percent As Decimal = CDec(GetLabel7.Text)
+                Dim percent As Decimal = CDec(Label7.Text)
                 Dim price As Double = CDbl(PriceBox.Text)
                 Dim product As Double = percent * price
                 Dim value As Double = product / 100
                 Dim amount As Decimal = CDec(Math.Round(value, 2))
                 Dim shown As Double = CDbl(amount.ToString())
                 If Remainder > amount Then
-                    GetCheckBox3.Checked = True
+                    CheckBox3.Checked = True
                     UserTextBox.Text = Format(shown, MessageTexts.EighthErrorTexts.GetText(393197276))
                     Remainder = Remainder - amount
                 End If
             End If
 
             If CDbl(rate2) > 0 Then
-                Dim percent As Decimal = CDec(GetLabel15.Text)
+                Dim percent As Decimal = CDec(Label15.Text)
                 Dim price As Double = CDbl(PriceBox.Text)
                 Dim product As Double = percent * price
                 Dim value As Double = product / 100
                 Dim amount As Decimal = CDec(Math.Round(value, 2))
                 Dim shown As Double = CDbl(amount.ToString())
                 If Remainder > amount Then
-                    GetCheckBox3.Checked = True
+                    CheckBox3.Checked = True
                     PasswordTextBox.Text = Format(shown, MessageTexts.SecondErrorTexts.GetText(393197278))
                     Remainder = Remainder - amount
                 End If
             End If
 
             If CDbl(rate3) > 0 Then
-                Dim percent As Decimal = CDec(GetLabel16.Text)
+                Dim percent As Decimal = CDec(Label16.Text)
                 Dim price As Double = CDbl(PriceBox.Text)
                 Dim product As Double = percent * price
                 Dim value As Double = product / 100
                 Dim amount As Decimal = CDec(Math.Round(value, 2))
                 Dim shown As Double = CDbl(amount.ToString())
                 If Remainder > amount Then
-                    GetCheckBox3.Checked = True
+                    CheckBox3.Checked = True
                     Me.EmailTextBox.Text = Format(shown, MessageTexts.SharedErrorTexts.LookupText(393197273))
                     Remainder = Remainder - amount
                 End If
             End If
 
             If CDbl(rate4) > 0 Then
-                Dim percent As Decimal = CDec(GetLabel17.Text)
+                Dim percent As Decimal = CDec(Label17.Text)
                 Dim price As Double = CDbl(PriceBox.Text)
                 Dim product As Double = percent * price
                 Dim value As Double = product / 100
                 Dim amount As Decimal = CDec(Math.Round(value, 2))
                 Dim shown As Double = CDbl(amount.ToString())
                 If Remainder > amount Then
-                    GetCheckBox3.Checked = True
+                    CheckBox3.Checked = True
                     Me.PhoneTextBox.Text = Format(shown, MessageTexts.FourthErrorTexts.GetText(393197256))
                     Remainder = Remainder - amount
                 End If
             End If
 
             If CDbl(rate5) > 0 Then
-                Dim percent As Decimal = CDec(GetLabel18.Text)
+                Dim percent As Decimal = CDec(Label18.Text)
                 Dim price As Double = CDbl(PriceBox.Text)
                 Dim product As Double = percent * price
                 Dim value As Double = product / 100
                 Dim amount As Decimal = CDec(Math.Round(value, 2))
                 Dim shown As Double = CDbl(amount.ToString())
                 If Remainder > amount Then
-                    GetCheckBox3.Checked = True
+                    CheckBox3.Checked = True
                     Me.AddressTextBox.Text = Format(shown, MessageTexts.SeventhErrorTexts.GetText(393197267))
                     Remainder = Remainder - amount
                 End If
             End If
 
             If CDbl(rate6) > 0 Then
-                Dim percent As Decimal = CDec(GetLabel19.Text)
+                Dim percent As Decimal = CDec(Label19.Text)
                 Dim price As Double = CDbl(PriceBox.Text)
                 Dim product As Double = percent * price
                 Dim value As Double = product / 100
                 Dim amount As Decimal = CDec(Math.Round(value, 2))
                 Dim shown As Double = CDbl(amount.ToString())
                 If Remainder > amount Then
-                    GetCheckBox3.Checked = True
+                    CheckBox3.Checked = True
                     Me.CityTextBox.Text = Format(shown, MessageTexts.SharedErrorTexts.LookupText(393197273))
                     Remainder = Remainder - amount
                 End If
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class MainForm2
                 Dim amount As Decimal = CDec(Math.Round(value, 2))
                 Dim shown As Double = CDbl(amount.ToString())
                 If Remainder > amount Then
-                    GetCheckBox3.Checked = True
+                    CheckBox3.Checked = True
                     Me.ZipTextBox.Text = Format(shown, MessageTexts.SixthErrorTexts.GetText(393197267))
                     Remainder = Remainder - amount
                 End If
@@ -124,7 +124,7 @@ Partial Public NotInheritable Class MainForm2
                 Dim amount As Decimal = CDec(Math.Round(value, 2))
                 Dim shown As Double = CDbl(amount.ToString())
                 If Remainder > amount Then
-                    GetCheckBox3.Checked = True
+                    CheckBox3.Checked = True
                     PasswordBox.Text = Format(shown, MessageTexts.SecondErrorTexts.GetText(393197278))
                     Remainder = Remainder - amount
                 End If
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class MainForm2
                 Dim amount As Decimal = CDec(Math.Round(value, 2))
                 Dim shown As Double = CDbl(amount.ToString())
                 If Remainder > amount Then
-                    GetCheckBox3.Checked = True
+                    CheckBox3.Checked = True
                     CityBox.Text = Format(shown, MessageTexts.ThirdErrorTexts.GetText(393197285))
                     Remainder = Remainder - amount
                 End If
@@ -166,7 +166,7 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     Private Sub OnToggleLockChanged(ByVal sender As Object, ByVal e As EventArgs)
-        If GetCheckBox2.Checked = True Then
+        If CheckBox2.Checked = True Then
             NameTextBox.Enabled = True
             NameTextBox.ReadOnly = False
             OkButton.Enabled = True
@@ -180,13 +180,13 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     Private Sub OnAmountChanged(ByVal sender As Object, ByVal e As EventArgs)
-        Dim entered As Decimal = CDec(GetLabel5.Text)
+        Dim entered As Decimal = CDec(Label5.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If entered >= limit Then
             MessageBox.Show(MessageTexts.FourthErrorTexts.GetText(393197263), MessageTexts.ThirdErrorTexts.GetText(393197322), MessageBoxButtons.OK, MessageBoxIcon.Stop)
             NameTextBox.Focus()
         Else
-            NameTextBox.Text = GetLabel5.Text
+            NameTextBox.Text = Label5.Text
         End If
     End Sub
 
@@ -272,7 +272,7 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     Private Sub EnableInputFields(ByVal sender As Object, ByVal e As EventArgs)
-        If GetCheckBox3.Checked = True Then
+        If CheckBox3.Checked = True Then
             UserTextBox.Enabled = True
             UserTextBox.ReadOnly = False
             CancelButton2.Enabled = True
@@ -350,24 +350,24 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     Private Sub ValidateFirstField(ByVal sender As Object, ByVal e As EventArgs)
-        Dim entered As Decimal = CDec(GetLabel7.Text)
+        Dim entered As Decimal = CDec(Label7.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If entered >= limit Then
             MessageBox.Show(MessageTexts.SixthErrorTexts.GetText(393197266), MessageTexts.FifthErrorTexts.GetText(393197323), MessageBoxButtons.OK, MessageBoxIcon.Stop)
             UserTextBox.Focus()
         Else
-            UserTextBox.Text = GetLabel7.Text
+            UserTextBox.Text = Label7.Text
         End If
     End Sub
 
     Private Sub ValidateSecondField(ByVal sender As Object, ByVal e As EventArgs)
-        Dim entered As Decimal = CDec(GetLabel15.Text)
+        Dim entered As Decimal = CDec(Label15.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If entered >= limit Then
             MessageBox.Show(MessageTexts.EighthErrorTexts.GetText(393197271), MessageTexts.SeventhErrorTexts.GetText(393197361), MessageBoxButtons.OK, MessageBoxIcon.Stop)
             PasswordTextBox.Focus()
         Else
-            PasswordTextBox.Text = GetLabel15.Text
+            PasswordTextBox.Text = Label15.Text
         End If
     End Sub
 End Class

@@ -24,7 +24,7 @@ Namespace App.Ui
         ''' Hides rather than closes, so this instance and the Shared tables stay alive.
         ''' </summary>
         Private Sub PrintButton_Click() Handles PrintButton.Click
-            MainForm.EntryTextBox31.Text = "Client Entry Form..."
+            Billing.MainForm.EntryTextBox31.Text = "Client Entry Form..."
             Me.Hide()
         End Sub
 
@@ -201,17 +201,17 @@ Namespace App.Ui
             ' One mode radio is expected to be checked, because CREDITCARDLEADQUERY is assigned
             ' only inside these two branches. The pasted dates come from pickers formatted
             ' yyyy-MM-dd.
-            If MainForm.ModeAllRadio.Checked = True Then
-                Dim FROMDATE As String = MainForm.FromDatePicker.Value.ToString("yyyy-MM-dd")
+            If Billing.MainForm.ModeAllRadio.Checked = True Then
+                Dim FROMDATE As String = Billing.MainForm.FromDatePicker.Value.ToString("yyyy-MM-dd")
                 Dim RANGEEND As String = EighthErrorTexts.Ⴃ(393197544)
                 Dim RANGESUFFIX As String = ErrorCaptions.Ⴃ(1577521026)
                 CREDITCARDLEADQUERY = FifthErrorTexts.Ⴃ(393197296)
                 CREDITCARDLEADQUERY = CREDITCARDLEADQUERY & FROMDATE & RANGESUFFIX
             End If
-            If MainForm.ModeSelectedRadio.Checked = True Then
+            If Billing.MainForm.ModeSelectedRadio.Checked = True Then
                 Dim QUOTE As String = SixthErrorTexts.Ⴃ(393197510)
-                Dim STARTDATE As String = MainForm.ToDatePicker.Value.ToString("yyyy-MM-dd")
-                Dim ENDDATE As String = MainForm.ExportDatePicker.Value.ToString("yyyy-MM-dd")
+                Dim STARTDATE As String = Billing.MainForm.ToDatePicker.Value.ToString("yyyy-MM-dd")
+                Dim ENDDATE As String = Billing.MainForm.ExportDatePicker.Value.ToString("yyyy-MM-dd")
                 CREDITCARDLEADQUERY = FourthErrorTexts.Ⴃ(393197076)
                 Dim BETWEENTEXT As String = SeventhErrorTexts.Ⴃ(393197184)
                 Dim CLOSINGTEXT As String = SharedErrorTexts.jip(393197190)
@@ -252,10 +252,10 @@ Namespace App.Ui
             ' PaymentMethodTextBox shows CARDNUMBER, IdTextBox shows ZIP and PaymentStatusTextBox
             ' shows DAY. Changing a column name here changes what the filters compare and what the
             ' updates send.
-            PaymentMethodTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", MainForm.MainTable, "CARDNUMBER"))
-            IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", MainForm.MainTable, "ZIP"))
-            PaymentStatusTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", MainForm.MainTable, "DAY"))
-            PrintedTextBox.DataBindings.Add(New System.Windows.Forms.Binding(FifthErrorTexts.Ⴃ(393197330), MainForm.MainTable, FifthErrorTexts.Ⴃ(393197303)))
+            PaymentMethodTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", Billing.MainForm.MainTable, "CARDNUMBER"))
+            IdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", Billing.MainForm.MainTable, "ZIP"))
+            PaymentStatusTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", Billing.MainForm.MainTable, "DAY"))
+            PrintedTextBox.DataBindings.Add(New System.Windows.Forms.Binding(FifthErrorTexts.Ⴃ(393197330), Billing.MainForm.MainTable, FifthErrorTexts.Ⴃ(393197303)))
 
             CardPaymentMethodTextBox.DataBindings.Add(New System.Windows.Forms.Binding(EighthErrorTexts.Ⴃ(393197342), CreditCardLeadsDataTable, ErrorCaptions.Ⴃ(1577520661)))
             CardPaymentStatusTextBox.DataBindings.Add(New System.Windows.Forms.Binding(ThirdErrorTexts.Ⴃ(393197328), CreditCardLeadsDataTable, EighthErrorTexts.Ⴃ(393197310)))
@@ -265,16 +265,16 @@ Namespace App.Ui
             ' of the current lead row once the position moves.
             CardPrintedTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", CreditCardLeadsDataTable, "rangercode"))
 
-            ' _searchData is the same DataTable object as MainForm.MainTable.
+            ' _searchData is the same DataTable object as Billing.MainForm.MainTable.
             ' BindingContext(_searchData) is therefore the same currency manager that SearchGrid
             ' and the hidden text boxes use, and every removal or Clear in this form changes
             ' MainForm's table.
-            _searchData = MainForm.MainTable
+            _searchData = Billing.MainForm.MainTable
             ' _reportData keeps pointing at this table. ExportButton_Click and
             ' MOVEPAYMENTMETHODFROMCREDITCARDLEAD clear and refill it rather than replace it,
             ' which keeps ReportGrid and the Card text box bindings attached.
             _reportData = CreditCardLeadsDataTable
-            SearchGrid.DataSource = MainForm.MainTable
+            SearchGrid.DataSource = Billing.MainForm.MainTable
             ReportGrid.DataSource = CreditCardLeadsDataTable
             ' The timer defers filtering until Load has returned and the form is shown. The chain
             ' runs SearchTimer, then TRANSACTIONPAYMENTSUB, then ReportTimer, then
@@ -301,7 +301,7 @@ Namespace App.Ui
             ' not follow.
             If PaymentCheckBox.Checked Then
                 _searchData.Clear()
-                MainForm.EntryTextBox31.Text = ErrorCaptions.Ⴃ(1577520849)
+                Billing.MainForm.EntryTextBox31.Text = ErrorCaptions.Ⴃ(1577520849)
                 TRANSACTIONMETHODCHECK()
                 Exit Sub
             End If
@@ -369,19 +369,19 @@ Namespace App.Ui
 
         ''' <summary>
         ''' Advancing the position also moves SearchGrid's current row and refreshes every text box
-        ''' bound to MainForm.MainTable.
+        ''' bound to Billing.MainForm.MainTable.
         ''' </summary>
         Private Sub CONTINUEDELETION()
             Me.BindingContext(_searchData).Position = Me.BindingContext(_searchData).Position + 1
         End Sub
 
         ''' <summary>
-        ''' Removes the grid's current row from MainForm.MainTable, the same table as _searchData.
+        ''' Removes the grid's current row from Billing.MainForm.MainTable, the same table as _searchData.
         ''' </summary>
         Private Sub REMOVEROWFROMTRANSACTIONDATAGRID()
             Dim CURRENTCELL As DataGridCell = SearchGrid.CurrentCell
             Dim intrownumber As Integer = CURRENTCELL.RowNumber
-            MainForm.MainTable.Rows.RemoveAt(intrownumber)
+            Billing.MainForm.MainTable.Rows.RemoveAt(intrownumber)
         End Sub
 
         Private Sub ReportTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportTimer.Tick
@@ -612,7 +612,7 @@ Namespace App.Ui
             _searchData.Clear()
             ExportCheckBox.Enabled = True
             ExportCheckBox.Checked = False
-            MainForm.EntryTextBox31.Text = "New Payments Successfully Imported"
+            Billing.MainForm.EntryTextBox31.Text = "New Payments Successfully Imported"
             TRANSACTIONPAYMENTSUB()
         End Sub
 
@@ -891,17 +891,17 @@ Namespace App.Ui
             ' Fill appends, so the table is cleared first. PrintCheckBox is reset so the
             ' printed-lead removal can run again on the new rows.
             _reportData.Clear()
-            If MainForm.ModeAllRadio.Checked = True Then
-                Dim FROMDATE As String = MainForm.FromDatePicker.Value.ToString("yyyy-MM-dd")
+            If Billing.MainForm.ModeAllRadio.Checked = True Then
+                Dim FROMDATE As String = Billing.MainForm.FromDatePicker.Value.ToString("yyyy-MM-dd")
                 Dim RANGEEND As String = FirstErrorTexts.Ⴃ(393197424)
                 Dim RANGESUFFIX As String = FourthErrorTexts.Ⴃ(393197511)
                 CREDITCARDLEADQUERY = SeventhErrorTexts.Ⴃ(393197299)
                 CREDITCARDLEADQUERY = CREDITCARDLEADQUERY & FROMDATE & RANGESUFFIX
             End If
-            If MainForm.ModeSelectedRadio.Checked = True Then
+            If Billing.MainForm.ModeSelectedRadio.Checked = True Then
                 Dim QUOTE As String = EighthErrorTexts.Ⴃ(393197362)
-                Dim STARTDATE As String = MainForm.ToDatePicker.Value.ToString("yyyy-MM-dd")
-                Dim ENDDATE As String = MainForm.ExportDatePicker.Value.ToString("yyyy-MM-dd")
+                Dim STARTDATE As String = Billing.MainForm.ToDatePicker.Value.ToString("yyyy-MM-dd")
+                Dim ENDDATE As String = Billing.MainForm.ExportDatePicker.Value.ToString("yyyy-MM-dd")
                 CREDITCARDLEADQUERY = ErrorCaptions.Ⴃ(1577520648)
                 Dim BETWEENTEXT As String = FifthErrorTexts.Ⴃ(393197291)
                 Dim CLOSINGTEXT As String = FirstErrorTexts.Ⴃ(393197308)
@@ -1181,17 +1181,17 @@ Namespace App.Ui
 
             Dim GartenixDataAdapter As New MySql.Data.MySqlClient.MySqlDataAdapter
             Dim CREDITCARDLEADQUERY As String
-            If MainForm.ModeAllRadio.Checked = True Then
-                Dim FROMDATE As String = MainForm.FromDatePicker.Value.ToString("yyyy-MM-dd")
+            If Billing.MainForm.ModeAllRadio.Checked = True Then
+                Dim FROMDATE As String = Billing.MainForm.FromDatePicker.Value.ToString("yyyy-MM-dd")
                 Dim RANGEEND As String = FirstErrorTexts.Ⴃ(393197424)
                 Dim RANGESUFFIX As String = FourthErrorTexts.Ⴃ(393197511)
                 CREDITCARDLEADQUERY = SeventhErrorTexts.Ⴃ(393197299)
                 CREDITCARDLEADQUERY = CREDITCARDLEADQUERY & FROMDATE & RANGESUFFIX
             End If
-            If MainForm.ModeSelectedRadio.Checked = True Then
+            If Billing.MainForm.ModeSelectedRadio.Checked = True Then
                 Dim QUOTE As String = EighthErrorTexts.Ⴃ(393197362)
-                Dim STARTDATE As String = MainForm.ToDatePicker.Value.ToString("yyyy-MM-dd")
-                Dim ENDDATE As String = MainForm.ExportDatePicker.Value.ToString("yyyy-MM-dd")
+                Dim STARTDATE As String = Billing.MainForm.ToDatePicker.Value.ToString("yyyy-MM-dd")
+                Dim ENDDATE As String = Billing.MainForm.ExportDatePicker.Value.ToString("yyyy-MM-dd")
                 CREDITCARDLEADQUERY = ErrorCaptions.Ⴃ(1577520648)
                 Dim BETWEENTEXT As String = FifthErrorTexts.Ⴃ(393197291)
                 Dim CLOSINGTEXT As String = FirstErrorTexts.Ⴃ(393197308)

@@ -18,7 +18,7 @@ Public NotInheritable Class PaymentReportForm
     Public Shared SaveDialog As New SaveFileDialog
 
     Private Sub CloseButton2_Click() Handles CloseButton2.Click
-        MainForm.EntryTextBox31.Text = "Cancelled Database Import"
+        Billing.MainForm.EntryTextBox31.Text = "Cancelled Database Import"
         ' Hide keeps the instance, and Load runs only on its first show, so the table style and
         ' bindings are not added twice.
         Me.Hide()
@@ -101,7 +101,7 @@ Public NotInheritable Class PaymentReportForm
         TextCol9.ReadOnly = True
         DataGridTableStyle1.GridColumnStyles.Add(TextCol9)
 
-        Grid.DataSource = MainForm.MainTable
+        Grid.DataSource = Billing.MainForm.MainTable
         Dim sql As String = "SELECT NULL amount, NULL acctnum, NULL account, cardnum, processdate, paymentnotes, NULL paymentdate WHERE status = '1'"
         connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
                     & "user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
@@ -131,14 +131,14 @@ Public NotInheritable Class PaymentReportForm
         ' SettingsBox2 shows idreference from the first row of this query's result, not from
         ' MainTable. Countrows writes that single value into every exported row.
         SettingsBox2.DataBindings.Add(New Binding("text", mdasports, "idreference"))
-        PaymentMethodBox.DataBindings.Add(New Binding("text", MainForm.MainTable, "paymentmethod"))
-        IdBox2.DataBindings.Add(New Binding("text", MainForm.MainTable, "cardnum"))
-        PrintedBox2.DataBindings.Add(New Binding("text", MainForm.MainTable, "emailbool"))
-        StatusBox2.DataBindings.Add(New Binding("text", MainForm.MainTable, "ePayActive"))
-        ' PaymentTable is the same object as MainForm.MainTable, which the grid and the hidden
+        PaymentMethodBox.DataBindings.Add(New Binding("text", Billing.MainForm.MainTable, "paymentmethod"))
+        IdBox2.DataBindings.Add(New Binding("text", Billing.MainForm.MainTable, "cardnum"))
+        PrintedBox2.DataBindings.Add(New Binding("text", Billing.MainForm.MainTable, "emailbool"))
+        StatusBox2.DataBindings.Add(New Binding("text", Billing.MainForm.MainTable, "ePayActive"))
+        ' PaymentTable is the same object as Billing.MainForm.MainTable, which the grid and the hidden
         ' text boxes are bound to. Moving BindingContext(PaymentTable).Position therefore moves
         ' the grid row and changes what those boxes show.
-        PaymentTable = MainForm.MainTable
+        PaymentTable = Billing.MainForm.MainTable
         ' This one-shot 500 ms tick runs the first filter pass after Load. Only then does it
         ' enable the export and delete buttons, which start disabled.
         RefreshTimer2.Start()
@@ -153,10 +153,10 @@ Public NotInheritable Class PaymentReportForm
                 GoTo SkipAutoProcess
         End Select
 AutoProcess:
-        ' Clearing here also empties MainForm.MainTable, since both names refer to one table.
+        ' Clearing here also empties Billing.MainForm.MainTable, since both names refer to one table.
         ' FilterByPaymentMethod then finds no rows and exits at once.
         PaymentTable.Clear()
-        MainForm.EntryTextBox31.Text = "Continuing Process"
+        Billing.MainForm.EntryTextBox31.Text = "Continuing Process"
         FilterByPaymentMethod()
         Exit Sub
 SkipAutoProcess:
@@ -236,9 +236,9 @@ SkipAutoProcess:
     Private Sub DeleteImportError(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteRowButton2.Click
         Dim currentCellLocation As DataGridCell = Grid.CurrentCell
         Dim R As Integer = currentCellLocation.RowNumber
-        ' MainForm.MainTable is PaymentTable, so this is the same removal the filters do, applied
+        ' Billing.MainForm.MainTable is PaymentTable, so this is the same removal the filters do, applied
         ' to the selected grid row.
-        MainForm.MainTable.Rows.RemoveAt(R)
+        Billing.MainForm.MainTable.Rows.RemoveAt(R)
     End Sub
     Private Sub BeginImport(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton2.Click
         ' Export is refused only when the box is ticked and the trimmed reference reads IMPORTED.
@@ -464,7 +464,7 @@ Dopen:
             MarkAllRows()
         End If
         ExportProgress2.Value = 0
-        MainForm.EntryTextBox31.Text = LookupTables2.GetString(393197466)
+        Billing.MainForm.EntryTextBox31.Text = LookupTables2.GetString(393197466)
         Me.Hide()
         MessageBox.Show(LookupTables7.GetString(393197296), StringTable.GetString(393197193), MessageBoxButtons.OK, MessageBoxIcon.Asterisk)
         Kill(tempPath)
@@ -560,7 +560,7 @@ Dopen:
 
     Private Sub ResetButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton2.Click
         PaymentTable.Clear()
-        MainForm.EntryTextBox31.Text = LookupTables5.GetString(393197129)
+        Billing.MainForm.EntryTextBox31.Text = LookupTables5.GetString(393197129)
         ' Unticking raises CheckedChanged, which does nothing when unchecked, so no removal runs
         ' here.
         AutoRefreshCheckBox2.Checked = False
