@@ -62,7 +62,7 @@ Public NotInheritable Class ChangeForm
         myconnect.ConnectionString = "SERVER=" & App.Controls.LoginForm._lastServerBox.Text _
     & ";USER ID=" & App.Controls.LoginForm._lastUserBox.Text _
     & ";PASSWORD=" & App.Controls.LoginForm._lastPasswordBox.Text _
-    & ";"
+    & ";DATABASE=" & App.Controls.AppState.ActiveDatabase & ";"
 
         mycommand.Connection = myconnect
         mycommand.CommandText = "UPDATE `cms_customer_pay` " _
@@ -73,6 +73,7 @@ Public NotInheritable Class ChangeForm
 
         mycommand.Parameters.Add("@ast_note", TextBox1.Text)
         mycommand.Parameters.Add("@paid_amt_paid", our_new_balance.ToString)
+        mycommand.Parameters.Add("@ast_bal", our_new_balance.ToString)
 
         Try
             myconnect.Open()

@@ -177,15 +177,15 @@ Partial Public NotInheritable Class MainForm
         ' customers. Allow user variables lets the SQL use @name session variables without
         ' Connector/NET treating them as command parameters.
         connect.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";userid=" & LoginForm._lastUserBox.Text & "; password=" & LoginForm._lastPasswordBox.Text & "; database=customers ;allow user variables=true"
-        Dim sqlEnd As String = ""
-        Dim sql1 As String = ""
-        Dim sql2 As String = ""
+        Dim sqlEnd As String = "'"
+        Dim sql1 As String = "SELECT * FROM customerdetails"
+        Dim sql2 As String = "SELECT * FROM tempcustinfo WHERE case_id = '"
         ' EscapeString escapes quotes and backslashes for use inside a MySQL string literal. It
         ' does not add the surrounding quotes.
         sql2 = sql2 & MySqlHelper.EscapeString(NameTextBox.Text) & sqlEnd
-        Dim sql3 As String = ""
+        Dim sql3 As String = "SELECT * FROM casesactivity WHERE case_id = '"
         sql3 = sql3 & MySqlHelper.EscapeString(NameTextBox.Text) & sqlEnd
-        Dim sql4 As String = ""
+        Dim sql4 As String = "SELECT * FROM tempcaseactivities"
         connect.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";userid=" & LoginForm._lastUserBox.Text & "; password=" & LoginForm._lastPasswordBox.Text & "; database=customers ;allow user variables=true"
         ' The outer Try catches a failed Open, and the inner Try catches a failed query. If one
         ' query fails, the fills after it are skipped, and those tables stay empty with no

@@ -84,10 +84,9 @@ Namespace Billing
             Dim da As New MySqlDataAdapter
             DetailTable.Clear()
             DetailTable2.Clear()
-            con.ConnectionString = "user id=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
-                                 & "password=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
-                                 & "server=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
-                                 & "Trusted_Connection=yes;" _
+            con.ConnectionString = "user id=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
+                                 & "password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
+                                 & "server=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
                                  & "database=dbcollectmax; " _
                                  & "connection timeout=500"
             REM 'Load data into datagrid
@@ -171,10 +170,9 @@ Namespace Billing
             REM 'Clear Grid values
             MainTable.Clear()
 
-            con.ConnectionString = "user id=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
-                                 & "password=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
-                                 & "server=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
-                                 & "Trusted_Connection=yes;" _
+            con.ConnectionString = "user id=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
+                                 & "password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
+                                 & "server=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
                                  & "database=dbcollectmax; " _
                                  & "connection timeout=500"
             REM 'Retrieve with date from-to
@@ -182,10 +180,9 @@ Namespace Billing
                                 + "' AND '" + EndDatePicker.Value.Year.ToString + "/" + EndDatePicker.Value.Month.ToString + "/" + EndDatePicker.Value.Day.ToString + "')"
 
             REM 'Connecting second time
-            con.ConnectionString = "user id=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
-                                 & "password=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
-                                 & "server=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
-                                 & "Trusted_Connection=yes;" _
+            con.ConnectionString = "user id=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
+                                 & "password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
+                                 & "server=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
                                  & "database=dbcollectmax; " _
                                  & "connection timeout=500"
 
@@ -232,10 +229,9 @@ Namespace Billing
             ' The custom format always pads. Month 3 and day 5 give "Y-03-05".
             Dim strDate As String = DateTimePicker1.Value.ToString("yyyy-MM-dd")
             Dim GetQuerry As String = "Select * From tblpayment Where IdDelete = 1 AND (TransDate='" & strDate & "')"
-            con.ConnectionString = "user id=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
-                                + "password=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
-                                + "server=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
-                                + "Trusted_Connection=yes;" _
+            con.ConnectionString = "user id=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
+                                + "password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
+                                + "server=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
                                 + "database=dbcollectmax; " _
                                 + "connection timeout=500"
             REM Open Connection
@@ -383,10 +379,9 @@ Namespace Billing
                 Dim con As New MySqlConnection
                 Dim cmd As New MySqlCommand
                 Dim da As New MySqlDataAdapter
-                con.ConnectionString = "user id=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
-                                 + "password=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
-                                 + "server=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
-                                 + "Trusted_Connection=yes;" _
+                con.ConnectionString = "user id=" + App.Controls.LoginForm._lastUserBox.Text + ";" _
+                                 + "password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" _
+                                 + "server=" + App.Controls.LoginForm._lastServerBox.Text + ";" _
                                  + "database=dbcollectmax; " _
                                  + "connection timeout=500"
                 ' Counts the remarks already stored for this account. Any match opens the record

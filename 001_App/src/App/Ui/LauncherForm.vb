@@ -20,17 +20,17 @@ Public NotInheritable Class LauncherForm
         Dim tbl3 As New DataTable
 
 
-        strSQLCompanyName.ConnectionString = "DangerSense=true;Data Source=" + LoginForm._lastServerBox.Text + ";Database=" + LoginForm._lastUserBox.Text + ";password=" + LoginForm._lastPasswordBox.Text + ";username="
+        strSQLCompanyName.ConnectionString = "Data Source=" + LoginForm._lastServerBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ";password=" + LoginForm._lastPasswordBox.Text + ";username=" + LoginForm._lastUserBox.Text
         Dim strCompanyName As String = "SELECT CompanyName FROM tblcompany_info"
         Dim stsql As String = "SELECT max(CompanyCode) FROM tblcompany_info"
 
-        strSQLCompanyName.ConnectionString = "DangerSense=true;Data Source=" + LoginForm._lastServerBox.Text + ";Database=" + LoginForm._lastUserBox.Text + ";password=" + LoginForm._lastPasswordBox.Text + ";username="
+        strSQLCompanyName.ConnectionString = "Data Source=" + LoginForm._lastServerBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ";password=" + LoginForm._lastPasswordBox.Text + ";username=" + LoginForm._lastUserBox.Text
         Try
 
             strSQLCompanyName.Open()
             Try
                 mdstarAdapter2.Connection = strSQLCompanyName
-                mdstarAdapter2.CommandText = stsql
+                mdstarAdapter2.CommandText = strCompanyName
                 mdstarAdapter.SelectCommand = mdstarAdapter2
                 mdstarAdapter.Fill(mdstable2)
                 DatabaseComboBox.DataSource = mdstable2

@@ -36,9 +36,9 @@ Public NotInheritable Class LoanFeesForm
         Dim queryText As String = "FROM LEDGER "
         queryText = selectText & queryText & "WHERE CASENO = @CASENO"
 
-        connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastServerBox.Text & _
-                                  ";password=" & App.Controls.LoginForm._lastUserBox.Text & _
-                                  ";server=" & App.Controls.LoginForm._lastPasswordBox.Text & _
+        connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+                                  ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & _
+                                  ";server=" & App.Controls.LoginForm._lastServerBox.Text & _
                                  ";database=COLLECTIONS;"
         Try
             connection.Open()
@@ -84,9 +84,9 @@ Public NotInheritable Class LoanFeesForm
         Dim selectText As String = "SELECT BALANCE "
         Dim queryText As String = "FROM LEDGER "
         queryText = selectText & queryText & "WHERE CASENO = @CASENO"
-        connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastServerBox.Text & _
-                                  ";password=" & App.Controls.LoginForm._lastUserBox.Text & _
-                                  ";server=" & App.Controls.LoginForm._lastPasswordBox.Text & _
+        connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+                                  ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & _
+                                  ";server=" & App.Controls.LoginForm._lastServerBox.Text & _
                                  ";database=COLLECTIONS;"
         Try
             connection.Open()
@@ -335,9 +335,9 @@ Public NotInheritable Class LoanFeesForm
         ' 100.00 stored minus 30.00 reimbursed gives 70.00.
         Dim reimbursedTotal As Decimal = reimbursedDbase - reimbursedValue
 
-        connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastServerBox.Text & _
-                                  ";password=" & App.Controls.LoginForm._lastUserBox.Text & _
-                                  ";server=" & App.Controls.LoginForm._lastPasswordBox.Text & _
+        connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+                                  ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & _
+                                  ";server=" & App.Controls.LoginForm._lastServerBox.Text & _
                                  ";database=COLLECTIONS;"
 
         command.Connection = connection
@@ -408,9 +408,9 @@ Public NotInheritable Class LoanFeesForm
         ' Unused columns receive an empty string, not NULL. Any column defaults are therefore not
         ' applied to them.
         Dim emptyValue As String = ""
-        connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastServerBox.Text & _
-                                  ";password=" & App.Controls.LoginForm._lastUserBox.Text & _
-                                  ";server=" & App.Controls.LoginForm._lastPasswordBox.Text & _
+        connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+                                  ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & _
+                                  ";server=" & App.Controls.LoginForm._lastServerBox.Text & _
                                  ";database=daltenix_userdata;"
         command.Connection = connection
         command.CommandText = "insert into col10base " & _
