@@ -97,7 +97,7 @@ Public NotInheritable Class PaymentDialog
 
         cmd.Connection = dbconnect
 
-        cmd.CommandText = "UPDATE renta SET cmax  = (@cmax),enero  = (@enero)  WHERE balance = 1 "
+        cmd.CommandText = "UPDATE renta SET enero  = (@enero), balance = (@febrero)  WHERE cmax = (@cmax) "
 
         cmd.Parameters.Add("@cmax", MainForm.CodeBox.Text)
         cmd.Parameters.Add("@enero", TextBox1.Text)

@@ -76,12 +76,12 @@ Public NotInheritable Class LauncherForm
                 SavedDatabaseCheckBox.Checked = True
 
             End If
-            If SortAlpha.ToUpper = "TRUE" Then
+            If SortAlpha.ToUpper = "AGE" Then
                 AutoConnectCheckBox.Checked = True
             Else
                 AutoConnectCheckBox.Checked = False
             End If
-            If SortAge.ToUpper = "AGE" Then
+            If SortAge.ToUpper = "LOOK" Then
                 ReuseCredentialsCheckBox.Checked = True
             Else
                 ReuseCredentialsCheckBox.Checked = False

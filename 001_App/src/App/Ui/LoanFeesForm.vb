@@ -81,7 +81,7 @@ Public NotInheritable Class LoanFeesForm
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
         Dim ledgerTable As New DataTable
-        Dim selectText As String = "SELECT BALANCE "
+        Dim selectText As String = "SELECT * "
         Dim queryText As String = "FROM LEDGER "
         queryText = selectText & queryText & "WHERE CASENO = @CASENO"
         connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastUserBox.Text & _
