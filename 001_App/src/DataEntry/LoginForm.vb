@@ -16,12 +16,11 @@ Public Class LoginForm
         Dim sda As MySql.Data.MySqlClient.MySqlDataAdapter = New MySql.Data.MySqlClient.MySqlDataAdapter
         Dim strPassword As String = TextBox1.Text
         Dim strDecrPass As String
-        ' Key and IV placeholders; supply the deployment's values.
-        Dim encrypmyPassword As TripleDesCipher = New TripleDesCipher(New Byte(23) {}, New Byte(7) {})
+        Dim encrypmyPassword As TripleDesCipher = New TripleDesCipher(New Byte() {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23, 24}, New Byte() {8, 7, 6, 5, 4, 3, 2, 1})
         strDecrPass = encrypmyPassword.Encrypt(strPassword)
-        Dim criteria As String = "SELECT count(*) FROM THELOGIN WHERE iUSER = @password"
-        MyConnection.ConnectionString = "DATABASE=" & Global.App.Controls.LoginForm._lastServerBox.Text & ";PWD=" & Global.App.Controls.LoginForm._lastUserBox.Text &
-      ";UID=" & Global.App.Controls.LoginForm._lastPasswordBox.Text & ";SERVER=localhost;OLD GUIDS = True"
+        Dim criteria As String = "SELECT count(*) FROM user_account WHERE userpasswd = @password"
+        MyConnection.ConnectionString = "DATABASE=" & Global.App.Controls.LoginForm._lastUserBox.Text & ";PWD=" & Global.App.Controls.LoginForm._lastPasswordBox.Text &
+      ";UID=" & Global.App.Controls.LoginForm._lastUserBox.Text & ";SERVER=" & Global.App.Controls.LoginForm._lastServerBox.Text & ";OLD GUIDS = True"
         Try
             MyConnection.Open()
             Try

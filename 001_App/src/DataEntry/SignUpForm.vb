@@ -29,7 +29,7 @@ Public NotInheritable Class SignUpForm
         Dim conn As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
-        conn.ConnectionString = "SERVER=" & LoginForm.Server.Text & ";DATABASE=" & LoginForm.Database.Text & ";UID=" & LoginForm.DatabaseBox.Text & ";"
+        conn.ConnectionString = "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & ";UID=" & App.Controls.LoginForm._lastUserBox.Text & ";PWD=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         command.Connection = conn
         plain = PasswordBox.Text
@@ -41,7 +41,6 @@ Public NotInheritable Class SignUpForm
             conn.Open()
             command.CommandText = "update user_account set userpasswd = ?pw where username=?user"
             command.Prepare()
-            command.Parameters.Add("?user", UserNameBox.Text)
             command.Parameters.Add("?pw", enc)
             command.Parameters.Add("?user", user)
 

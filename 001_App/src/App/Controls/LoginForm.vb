@@ -48,6 +48,7 @@ Public NotInheritable Class LoginForm
 
     Private Sub AttemptLogin()
         Dim startupPath As String = Application.StartupPath
+        IO.Directory.CreateDirectory(startupPath + "\tmp")
         ' Server and user are saved before any check, so even a failed attempt is remembered; the
         ' password is never written.
         Dim writer As New IO.StreamWriter(startupPath + "\tmp\user.dll")
@@ -62,9 +63,9 @@ Public NotInheritable Class LoginForm
         _lastServerBox = ServerTextBox
         _lastUserBox = UserNameBox
         _lastPasswordBox = PasswordBox
-        If ServerTextBox.Text <> "root" And ServerTextBox.Text <> "ROOT" Then
-            If Not _emailRegex.IsMatch(ServerTextBox.Text) Then
-                ServerTextBox.Focus()
+        If UserNameBox.Text <> "root" And UserNameBox.Text <> "ROOT" Then
+            If Not _emailRegex.IsMatch(UserNameBox.Text) Then
+                UserNameBox.Focus()
                 StatusLabel.Text = "Invalid username."
                 Me.Cursor = Cursors.Default
                 Exit Sub
@@ -89,13 +90,10 @@ Public NotInheritable Class LoginForm
             host = "localhost"
         End If
         Dim client As New System.Net.Sockets.TcpClient
-        Dim address As System.Net.IPAddress
-
-        address = System.Net.IPAddress.Parse(host)
         Try
             ' Probing port 3306 stops the attempt before any credentials are sent when nothing
-            ' listens there.
-            client.Connect(address, 3306)
+            ' listens there; a host name that does not resolve ends here too.
+            client.Connect(host, 3306)
         Catch ex As Exception
             StatusLabel.Text = "No server response..click here to try again?"
             Me.Cursor = Cursors.Default
@@ -103,7 +101,7 @@ Public NotInheritable Class LoginForm
         End Try
 
         Dim conn As New MySqlConnection
-        conn.ConnectionString = "server=" & ServerTextBox.Text & ";userid=" & UserNameBox.Text & ";password=" & PasswordBox.Text & ";OPTION=3"
+        conn.ConnectionString = "server=" & ServerTextBox.Text & ";userid=" & UserNameBox.Text & ";password=" & PasswordBox.Text
         Try
             conn.Open()
         Catch myerror As MySqlException
@@ -175,7 +173,7 @@ Public NotInheritable Class LoginForm
 
         ' A new connection is opened here because the test connection in AttemptLogin was already
         ' disposed.
-        conn.ConnectionString = "server=" & ServerTextBox.Text & ";userid=" & UserNameBox.Text & ";password=" & PasswordBox.Text & ";OPTION=3"
+        conn.ConnectionString = "server=" & ServerTextBox.Text & ";userid=" & UserNameBox.Text & ";password=" & PasswordBox.Text & ";database=" & UserNameBox.Text
         Dim query As String = "SELECT COUNT(*) FROM ႱႫႣႨ"
         Try
             conn.Open()
