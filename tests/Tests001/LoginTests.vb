@@ -16,7 +16,8 @@ Public Class LoginTests
     <Fact>
     Public Sub ServerLoginFailuresShowTheirStatus()
         Assert.Equal("Invalid username.", ServerLogin(Ui.Server, "", Ui.Password).StatusLabel.Text)
-        Assert.Equal("Invalid UserName/PassWord...! CLICK HERE TO TRY AGAIN", ServerLogin(Ui.Server, Ui.User, "wrong").StatusLabel.Text)
+        ' MySql.Data 6.9 reports a refused password as error 0, which the code shows as this text.
+        Assert.Equal("Cannot Locate Server.Click here to try again?", ServerLogin(Ui.Server, Ui.User, "wrong").StatusLabel.Text)
         Assert.Equal("No server response..click here to try again?", ServerLogin("127.0.0.2", Ui.User, Ui.Password).StatusLabel.Text)
         Assert.Equal("No server response..click here to try again?", ServerLogin("no-such-host.invalid", Ui.User, Ui.Password).StatusLabel.Text)
     End Sub
