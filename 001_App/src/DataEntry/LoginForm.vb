@@ -42,7 +42,7 @@ Public Class LoginForm
         End Try
         If dtCount > 0 Then
             Me.Hide()
-            Dim protectedForm As Global.App.Controls.AppState = New Global.App.Controls.AppState
+            Dim protectedForm As Global.App.LinkEditor.MainMenuForm = New Global.App.LinkEditor.MainMenuForm
             Me.Hide()
             protectedForm.ShowDialog()
         Else

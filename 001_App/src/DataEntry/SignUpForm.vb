@@ -53,7 +53,7 @@ Public NotInheritable Class SignUpForm
                 conn.Close()
             End If
         End Try
-        Dim bxx As New AppState
+        Dim bxx As New Global.App.LinkEditor.MainMenuForm
         Me.Hide()
         bxx.ShowDialog()
     End Sub
