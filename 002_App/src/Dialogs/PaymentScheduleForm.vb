@@ -8,6 +8,7 @@ Partial Class PaymentScheduleForm
     Public Shared RecurringAmount As String
     Public Shared LastAmount As String
     Public Shared RecurrenceSummary As String
+    Public Shared Status As String
 
     Private Sub CloseButton_Click() Handles CloseButton.Click
         Me.Hide()

@@ -10,6 +10,7 @@ Friend NotInheritable Class PrintPreviewForm
     ''' matched neither payadmin value.
     ''' </summary>
     Public Shared CurrentReportName As String
+    Public Shared StatusText As String
 
     ''' <summary>
     ''' Order is fixed by Load: index 0 is PayAdminReport, 1 is PayAdminCcReport, 2 is
@@ -33,10 +34,10 @@ Friend NotInheritable Class PrintPreviewForm
 
         ' StatusText takes precedence over CurrentReportName. If no branch matches, no Document is
         ' assigned and the preview stays empty.
-        If MainMenuForm.StatusText = "payadmin" Then
+        If StatusText = "payadmin" Then
             Call ShowPayAdminReport()
 
-        ElseIf MainMenuForm.StatusText = "payadminpplan" Then
+        ElseIf StatusText = "payadminpplan" Then
             Call ShowPayPlanReport()
 
         ElseIf CurrentReportName = "payadminach" Then
@@ -51,7 +52,7 @@ Friend NotInheritable Class PrintPreviewForm
     Private Sub ShowPayAdminReport()
         Me.PayPlanReport.DataSource.Recordset = MainForm.OrdersTable
         CurrentReportName = "payadmin"
-        MainMenuForm.StatusText = "payadmin"
+        StatusText = "payadmin"
         Me.PayPlanReport.Fields("lbldate").Text = Dialer.MainForm.DateBox.Text
         Me.PayPlanReport.Fields("lb3f4f99").Text = Dialer.MainForm.CompanyBox.Text & App.Text.LookupTables4.Decode(41961736) & Dialer.MainForm.CompanyBox2.Text
         ' Chr(10) is a line feed, so the rest of the text starts on a second line inside the same
@@ -84,7 +85,7 @@ Friend NotInheritable Class PrintPreviewForm
     Private Sub ShowPayPlanReport()
         Me.PayPlanReport.DataSource.Recordset = App.Forms.MainForm.CheckRecords
         CurrentReportName = "payadminppland"
-        MainMenuForm.StatusText = "payadminppland"
+        StatusText = "payadminppland"
         Me.PayPlanReport.Fields("lbldate").Text = Dialer.MainForm.DateBox.Text
         Me.PayPlanReport.Fields("lb3f4f99").Text = Dialer.MainForm.CompanyBox.Text & App.Text.StringDecryptor.DecryptString(41961750) & Dialer.MainForm.CompanyBox2.Text
         Me.PayPlanReport.Fields("field_1").Text = Dialer.MainForm.EmailBox.Text & Chr(10) & Dialer.MainForm.AddressBox.Text & App.Text.LookupTables4.Decode(41961736) & Dialer.MainForm.FaxBox.Text

@@ -40,7 +40,7 @@ Friend NotInheritable Class EntryForm2
         Dim separador As String = " "
         ' Records the old and new amounts, e.g. "Modify amount. 10.00-->12.50".
         Dim desc As String = "Modify amount. " & MainForm.SharedTextBox53.Text & "-->" & TextBox1.Text
-        dal.ConnectionString = "Database=" & LoginForm.SavedServerBox.Text & ";Server=" & LoginForm.SavedUsernameBox.Text & ";Uid=" & LoginForm.SavedPasswordBox.Text & ";Pwd="
+        dal.ConnectionString = "Database=" & Dialer.LoginForm.SavedServerBox.Text & ";Server=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Uid=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Pwd="
         cmd.Connection = dal
         Try
 
@@ -49,7 +49,7 @@ Friend NotInheritable Class EntryForm2
                               "VALUES(@id_orden,@factura,@hora_mod,@hora,@fecha_mod,@Descripcion)"
             cmd.Prepare()
             cmd.Parameters.Add("@id_orden", MainForm.StatusText.ToString)
-            cmd.Parameters.Add("@factura", LoginForm.SavedUsernameBox.Text)
+            cmd.Parameters.Add("@factura", Dialer.LoginForm.SavedUsernameBox.Text)
             cmd.Parameters.Add("@hora_mod", Date.Now.ToShortTimeString)
             ' Joins date and time with one space into a single value.
             cmd.Parameters.Add("@hora", Fecha + separador + hora)
@@ -71,7 +71,7 @@ Friend NotInheritable Class EntryForm2
         ' Cleared first so the rows don't pile up on repeated saves. If the query fails, the table
         ' stays empty.
         MainForm.DataTable7.Clear()
-        cr.ConnectionString = "DataSource=" & LoginForm.SavedServerBox.Text & ";Server=" & LoginForm.SavedUsernameBox.Text & ";user id=" & LoginForm.SavedPasswordBox.Text & ";password="
+        cr.ConnectionString = "DataSource=" & Dialer.LoginForm.SavedServerBox.Text & ";Server=" & Dialer.LoginForm.SavedUsernameBox.Text & ";user id=" & Dialer.LoginForm.SavedPasswordBox.Text & ";password="
         Try
             cr.Open()
             Try
@@ -97,7 +97,7 @@ Friend NotInheritable Class EntryForm2
         Dim dal As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim da As New MySqlDataAdapter
-        dal.ConnectionString = "Database=" & LoginForm.SavedServerBox.Text & ";Server=" & LoginForm.SavedUsernameBox.Text & ";Uid=" & LoginForm.SavedPasswordBox.Text & ";Pwd="
+        dal.ConnectionString = "Database=" & Dialer.LoginForm.SavedServerBox.Text & ";Server=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Uid=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Pwd="
         cmd.Connection = dal
         cmd.CommandText = "UPDATE mod_pos_debitos SET Prepayments=@Prepayments WHERE id_orden=@id_orden"
         cmd.Parameters.Add("@id_orden", MainForm.StatusText.ToString)

@@ -20,7 +20,7 @@ Friend NotInheritable Class RecordEntryDialog
         Dim currentdate As String = Date.Now.ToShortDateString
         Dim authno As String = " AUTH NO. "
 
-        mysqlconn.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" + "user id=" & LoginForm.SavedUsernameBox.Text & "; password = " & LoginForm.SavedPasswordBox.Text & "; database=SURLMS"
+        mysqlconn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" + "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password = " & Dialer.LoginForm.SavedPasswordBox.Text & "; database=SURLMS"
 
 
         command.Connection = mysqlconn
@@ -33,7 +33,7 @@ Friend NotInheritable Class RecordEntryDialog
             command.CommandText = "INSERT INTO Moni_Hist (Cli_No, user, Amount, Date, Pay_Method, Notes)VALUES(?Cli_No1, ?User1, ?Amount1, ?Date1, ?Pay_Method1, ?Notes1)"
             command.Prepare()
             command.Parameters.Add("?Cli_No1", MainForm.StatusText.ToString)
-            command.Parameters.Add("?User1", LoginForm.SavedUsernameBox.Text)
+            command.Parameters.Add("?User1", Dialer.LoginForm.SavedUsernameBox.Text)
             command.Parameters.Add("?Date1", DateTime.Now.ToShortTimeString)
             ' Holds the date, then " AUTH NO. ", then the time, all as text.
             command.Parameters.Add("?Pay_Method1", currentdate + authno + currenttime)
@@ -71,7 +71,7 @@ Friend NotInheritable Class RecordEntryDialog
 
         Dim query As String = "SELECT * FROM contract_collection WHERE Cli_No=?Cli_No1"
 
-        mysqlconn.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & "; user id = " & LoginForm.SavedUsernameBox.Text & "; password = " & LoginForm.SavedPasswordBox.Text & "; database=SURLMS"
+        mysqlconn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & "; user id = " & Dialer.LoginForm.SavedUsernameBox.Text & "; password = " & Dialer.LoginForm.SavedPasswordBox.Text & "; database=SURLMS"
 
         Try
             mysqlconn.Open()
@@ -105,7 +105,7 @@ Friend NotInheritable Class RecordEntryDialog
         Dim sqladptr As New MySqlDataAdapter
 
 
-        mysqlconn.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" + "user id=" & LoginForm.SavedUsernameBox.Text & "; password = " & LoginForm.SavedPasswordBox.Text & "; database=SURLMS"
+        mysqlconn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" + "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password = " & Dialer.LoginForm.SavedPasswordBox.Text & "; database=SURLMS"
 
 
         command.Connection = mysqlconn

@@ -20,19 +20,19 @@ Friend Class AccountDetailForm
         Dim da As New MySqlDataAdapter
         Dim dt As New System.Data.DataTable
 
-        cn.ConnectionString = "Database=" & LoginForm.SavedServerBox.Text & ";" _
-                            & "Data Source=" & LoginForm.SavedUsernameBox.Text & ";" _
+        cn.ConnectionString = "Database=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+                            & "Data Source=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
                             & "User Id=root;" _
-                            & "Password=" & LoginForm.SavedPasswordBox.Text & ";"
+                            & "Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
 
         Dim strQuery As String = "Select * from ez_lm"
         Dim Query As String = "Select ENTRY_DATE from ez_lm where # = "
-        Query = Query + MainForm.StatusText.ToString + strQuery
+        Query = Query + Dialer.MainForm.StatusText.ToString + strQuery
 
-        cn.ConnectionString = "Database=" & LoginForm.SavedServerBox.Text & ";" _
-                              & "Data Source= " & LoginForm.SavedUsernameBox.Text & ";" _
+        cn.ConnectionString = "Database=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+                              & "Data Source= " & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
                               & "User Id=root;" _
-                              & "Password=" & LoginForm.SavedPasswordBox.Text & ";"
+                              & "Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
 
         Try
             cn.Open()

@@ -9,8 +9,8 @@ Friend NotInheritable Class LauncherForm
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' The launcher stays hidden after the editor closes; nothing here shows it again.
         Me.Hide()
-        Dim e1 As Dialogs.MainForm
-        e1 = New Dialogs.MainForm
+        Dim e1 As Global.Dialogs.MainForm
+        e1 = New Global.Dialogs.MainForm
         e1.ShowInTaskbar = False
         e1.ShowDialog()
     End Sub

@@ -8,13 +8,13 @@ Partial Friend NotInheritable Class MainForm
     Inherits Form
 
 #Region "BUTTON EVENTS"
-    Private Sub ConfirmClick(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub ConfirmClick(ByVal sender As System.Object, ByVal e As EventArgs) Handles BrowseButton2.Click
 
-        If GetHeaderBox.Text = StringDecryptor2.GetString(41961506) Then
+        If HeaderBox.Text = StringDecryptor2.GetString(41961506) Then
             MessageBox.Show(StringDecryptor.DecryptString(41961490), StringTable.Decode(41961927), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-        ElseIf GetHeaderBox.Text = LookupTables.Decode(41961914) Then
+        ElseIf HeaderBox.Text = LookupTables.Decode(41961914) Then
             MessageBox.Show(LookupTables3.DecodeString(41961665), StringDecryptor2.GetString(41961923), MessageBoxButtons.OK, MessageBoxIcon.Warning)
-        ElseIf GetClearBox.Text = LookupTables4.Decode(41961548) Then
+        ElseIf ClearBox.Text = LookupTables4.Decode(41961548) Then
             If MessageBox.Show(StringDecoder.GetString(41961504), LookupTables.Decode(41961508), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
                 SaveAuditEntry()
                 InsertRecord()
@@ -30,17 +30,17 @@ Partial Friend NotInheritable Class MainForm
         Dim comm As New MySqlCommand
         Dim adapt As New MySqlDataAdapter
         conn.ConnectionString = StringDecoder3.DecodeString(41961792) & _
-                                           LoginForm.SavedServerBox.Text & _
+                                           Dialer.LoginForm.SavedServerBox.Text & _
                                            LookupTables2.Decode(41961793) & _
-                                           LoginForm.SavedUsernameBox.Text & _
+                                           Dialer.LoginForm.SavedUsernameBox.Text & _
                                            LookupTables2.Decode(41961794) & _
-                                            LoginForm.SavedPasswordBox.Text & _
+                                            Dialer.LoginForm.SavedPasswordBox.Text & _
                                             LookupTables2.Decode(41961795)
 
         comm.Connection = conn
 
         comm.CommandText = StringDecryptor.DecryptString(41961491)
-        comm.Parameters.Add(StringDecoder.GetString(41961752), GetApplyBox.Text)
+        comm.Parameters.Add(StringDecoder.GetString(41961752), ApplyBox.Text)
         Try
             conn.Open()
             comm.ExecuteNonQuery()
@@ -60,10 +60,10 @@ Partial Friend NotInheritable Class MainForm
 
         End Try
     End Sub
-    Private Sub ShowDetailsDialog(ByVal sender As System.Object, ByVal e As EventArgs)
-        If GetClearBox.Text = StringTable.Decode(41961906) Then
+    Private Sub ShowDetailsDialog(ByVal sender As System.Object, ByVal e As EventArgs) Handles EditButton.Click
+        If ClearBox.Text = StringTable.Decode(41961906) Then
             PrintPreviewForm.CurrentReportName = StringDecoder3.DecodeString(41961914)
-            Dim frm As New MainMenuForm
+            Dim frm As New PrintPreviewForm
             frm.ShowInTaskbar = False
             frm.ShowDialog()
         Else
@@ -71,14 +71,14 @@ Partial Friend NotInheritable Class MainForm
             Exit Sub
         End If
     End Sub
-    Private Sub UpdateConvertedText(ByVal sender As System.Object, ByVal e As EventArgs)
-        Select Case GetTextBox6.Text
+    Private Sub UpdateConvertedText(ByVal sender As System.Object, ByVal e As EventArgs) Handles TextBox6.TextChanged
+        Select Case TextBox6.Text
             Case StringDecoder.GetString(41961796)
             Case Else
-                GetStatusLabel.Text = AmountToWords(GetTextBox6.Text)
+                StatusLabel.Text = AmountToWords(TextBox6.Text)
         End Select
     End Sub
-    Private Sub ShowHistoryDialog()
+    Private Sub ShowHistoryDialog() Handles ResetButton.Click
         Dim frm As New LoanCalculatorForm
         frm.ShowInTaskbar = False
         frm.ShowDialog()
@@ -86,8 +86,8 @@ Partial Friend NotInheritable Class MainForm
 #End Region
 
 #Region "TEXT EVENTS"
-    Private Sub RunWhileValidLength(ByVal sender As System.Object, ByVal e As EventArgs)
-        If Len(GetTextBox3.Text) = 9 Then
+    Private Sub RunWhileValidLength(ByVal sender As System.Object, ByVal e As EventArgs) Handles TextBox3.TextChanged
+        If Len(TextBox3.Text) = 9 Then
             CheckRecordExists()
         End If
 
@@ -100,14 +100,14 @@ Partial Friend NotInheritable Class MainForm
         Dim count As Integer
         Dim sqlCommand As String = StringDecoder.GetString(41961829)
         Dim sqlItem As String = StringDecoder3.DecodeString(41961506)
-        sqlItem &= GetTextBox3.Text.Replace("\", "\\").Replace("'", "''") & sqlCommand
+        sqlItem &= TextBox3.Text.Replace("\", "\\").Replace("'", "''") & sqlCommand
 
         conn.ConnectionString = LookupTables.Decode(41961733) & _
-                                           LoginForm.SavedServerBox.Text & _
+                                           Dialer.LoginForm.SavedServerBox.Text & _
                                            StringDecoder.GetString(41961854) & _
-                                           LoginForm.SavedUsernameBox.Text & _
+                                           Dialer.LoginForm.SavedUsernameBox.Text & _
                                            StringDecoder.GetString(41961855) & _
-                                            LoginForm.SavedPasswordBox.Text & _
+                                            Dialer.LoginForm.SavedPasswordBox.Text & _
                                             StringDecoder.GetString(41961848)
         Try
             conn.Open()
@@ -134,15 +134,15 @@ Partial Friend NotInheritable Class MainForm
         End Try
 
         If count > 0 Then
-            GetVersionLabel.BackColor = Color.Green
-            GetVersionLabel.ForeColor = Color.White
-            GetVersionLabel.Text = LookupTables.Decode(41961509)
+            VersionLabel.BackColor = Color.Green
+            VersionLabel.ForeColor = Color.White
+            VersionLabel.Text = LookupTables.Decode(41961509)
             LoadResults()
         Else
-            GetVersionLabel.BackColor = Color.Red
-            GetVersionLabel.ForeColor = Color.Black
-            GetVersionLabel.Text = StringDecoder.GetString(41961505)
-            If ValidateCheckDigit(GetTextBox3.Text) Then
+            VersionLabel.BackColor = Color.Red
+            VersionLabel.ForeColor = Color.Black
+            VersionLabel.Text = StringDecoder.GetString(41961505)
+            If ValidateCheckDigit(TextBox3.Text) Then
                 MessageBox.Show(LookupTables3.DecodeString(41961666))
             Else
                 MessageBox.Show(StringDecoder2.GetString(41961496))
@@ -157,14 +157,14 @@ Partial Friend NotInheritable Class MainForm
         BankRecords.Clear()
         Dim sqlCommand As String = LookupTables2.Decode(41961746)
         Dim sqlItem As String = StringDecryptor2.GetString(41961507)
-        sqlItem &= GetTextBox3.Text.Replace("\", "\\").Replace("'", "''") & sqlCommand
+        sqlItem &= TextBox3.Text.Replace("\", "\\").Replace("'", "''") & sqlCommand
 
         conn.ConnectionString = StringDecoder3.DecodeString(41961792) & _
-                                           LoginForm.SavedServerBox.Text & _
+                                           Dialer.LoginForm.SavedServerBox.Text & _
                                            LookupTables2.Decode(41961793) & _
-                                           LoginForm.SavedUsernameBox.Text & _
+                                           Dialer.LoginForm.SavedUsernameBox.Text & _
                                            LookupTables2.Decode(41961794) & _
-                                            LoginForm.SavedPasswordBox.Text & _
+                                            Dialer.LoginForm.SavedPasswordBox.Text & _
                                             LookupTables2.Decode(41961795)
 
         Try
@@ -192,9 +192,9 @@ Partial Friend NotInheritable Class MainForm
         End Try
 
 
-        GetUserBox.Text = GetFooterBox.Text
-        GetNotesBox.Text = GetInfoBox.Text
-        GetCodeBox.Text = GetInfoLabelBox.Text
+        UserBox.Text = FooterBox.Text
+        NotesBox.Text = InfoBox.Text
+        CodeBox.Text = InfoLabelBox.Text
     End Sub
     Public Function ValidateCheckDigit(ByVal value As String) As Boolean
         Dim lngSum As Long
@@ -213,10 +213,10 @@ Partial Friend NotInheritable Class MainForm
 #End Region
 
 #Region "COMBOBOX EVENTS"
-    Private Sub ValidateCodeField(ByVal sender As System.Object, ByVal e As EventArgs)
-        If GetTextBox3.Text.Trim = LookupTables2.Decode(41961798) Then
+    Private Sub ValidateCodeField(ByVal sender As System.Object, ByVal e As EventArgs) Handles BrowseButton.Click
+        If TextBox3.Text.Trim = LookupTables2.Decode(41961798) Then
             MessageBox.Show(StringDecoder2.GetString(41961497))
-        ElseIf ValidateCheckDigit(GetTextBox3.Text) = False Then
+        ElseIf ValidateCheckDigit(TextBox3.Text) = False Then
             MessageBox.Show(StringDecoder2.GetString(41961496))
         Else
             MessageBox.Show(LookupTables3.DecodeString(41961667))
@@ -233,19 +233,19 @@ Partial Friend NotInheritable Class MainForm
         Dim time As String = Date.Now.ToShortTimeString
         Dim mydate As String = Date.Now.ToShortDateString
         Dim vbSlash As String = StringDecryptor.DecryptString(41961793)
-        Dim amountfixer As Double = CDbl(GetTextBox6.Text)
+        Dim amountfixer As Double = CDbl(TextBox6.Text)
         Dim amountfixer2 As String = Format(amountfixer, StringDecoder3.DecodeString(41961799))
         conn.ConnectionString = StringTable.Decode(41961814) & _
-                                           LoginForm.SavedServerBox.Text & _
+                                           Dialer.LoginForm.SavedServerBox.Text & _
                                            StringDecryptor.DecryptString(41961807) & _
-                                           LoginForm.SavedUsernameBox.Text & _
+                                           Dialer.LoginForm.SavedUsernameBox.Text & _
                                            StringDecryptor.DecryptString(41961800) & _
-                                            LoginForm.SavedPasswordBox.Text & _
+                                            Dialer.LoginForm.SavedPasswordBox.Text & _
                                             StringDecryptor.DecryptString(41961801)
 
         comm.Connection = conn
 
-        Dim narration As String = StringDecryptor2.GetString(41961516) & GetTextBox2.Text & LookupTables2.Decode(41961500) & amountfixer2 & StringDecoder3.DecodeString(41961507) & GetDateTimePicker1.Text
+        Dim narration As String = StringDecryptor2.GetString(41961516) & TextBox2.Text & LookupTables2.Decode(41961500) & amountfixer2 & StringDecoder3.DecodeString(41961507) & DateTimePicker1.Text
 
 
         Try
@@ -253,7 +253,7 @@ Partial Friend NotInheritable Class MainForm
             comm.CommandText = LookupTables4.Decode(41961806)
             comm.Prepare()
             comm.Parameters.Add(LookupTables.Decode(41961794), Dialer.MainForm.StatusText.ToString)
-            comm.Parameters.Add(LookupTables3.DecodeString(41961896), LoginForm.SavedUsernameBox.Text)
+            comm.Parameters.Add(LookupTables3.DecodeString(41961896), Dialer.LoginForm.SavedUsernameBox.Text)
             comm.Parameters.Add(StringTable.Decode(41961869), Date.Now.ToShortTimeString)
             comm.Parameters.Add(StringTable.Decode(41961870), mydate & vbSlash & time)
             comm.Parameters.Add(StringDecryptor2.GetString(41961878), mydate.ToString)
@@ -277,6 +277,13 @@ Partial Friend NotInheritable Class MainForm
         End Try
     End Sub
 
+    ''' <summary>
+    ''' The stocks update ConfirmClick calls is written nowhere in the project, and nothing tells
+    ''' what it updates: it does nothing.
+    ''' </summary>
+    Private Sub UpdateStocks()
+    End Sub
+
     Private Sub SaveAuditEntry()
         Dim conn As New MySqlConnection
         Dim comm As New MySqlCommand
@@ -285,16 +292,16 @@ Partial Friend NotInheritable Class MainForm
         Dim mydate As String = Date.Now.ToShortDateString
         Dim vbSlash As String = LookupTables.Decode(41961742)
         conn.ConnectionString = LookupTables4.Decode(41961793) & _
-                                           LoginForm.SavedServerBox.Text & _
+                                           Dialer.LoginForm.SavedServerBox.Text & _
                                            StringDecoder2.GetString(41961804) & _
-                                           LoginForm.SavedUsernameBox.Text & _
+                                           Dialer.LoginForm.SavedUsernameBox.Text & _
                                            StringDecoder2.GetString(41961805) & _
-                                            LoginForm.SavedPasswordBox.Text & _
+                                            Dialer.LoginForm.SavedPasswordBox.Text & _
                                             StringDecoder2.GetString(41961806)
 
         comm.Connection = conn
 
-        Dim narration As String = StringDecoder.GetString(41961506) & GetPathBox.Text
+        Dim narration As String = StringDecoder.GetString(41961506) & PathBox.Text
 
 
         Try
@@ -302,7 +309,7 @@ Partial Friend NotInheritable Class MainForm
             comm.CommandText = StringDecoder.GetString(41961750)
             comm.Prepare()
             comm.Parameters.Add(LookupTables3.DecodeString(41961771), Dialer.MainForm.StatusText.ToString)
-            comm.Parameters.Add(StringTable.Decode(41961750), LoginForm.SavedUsernameBox.Text)
+            comm.Parameters.Add(StringTable.Decode(41961750), Dialer.LoginForm.SavedUsernameBox.Text)
             comm.Parameters.Add(StringDecoder3.DecodeString(41961744), Date.Now.ToShortTimeString)
             comm.Parameters.Add(StringDecoder3.DecodeString(41961745), mydate & vbSlash & time)
             comm.Parameters.Add(StringDecryptor.DecryptString(41961743), mydate.ToString)
@@ -325,71 +332,71 @@ Partial Friend NotInheritable Class MainForm
 
         End Try
     End Sub
-    Private Sub ValidateFormFields(ByVal sender As System.Object, ByVal e As EventArgs)
-        If GetTextBox2.Text.Trim = StringDecryptor.DecryptString(41961799) Then
+    Private Sub ValidateFormFields(ByVal sender As System.Object, ByVal e As EventArgs) Handles SubmitButton.Click
+        If TextBox2.Text.Trim = StringDecryptor.DecryptString(41961799) Then
             MessageBox.Show(LookupTables2.Decode(41961501), StringDecoder3.DecodeString(41961833), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox2.Focus()
+            TextBox2.Focus()
             Exit Sub
-        ElseIf GetTextBox1.Text.Trim = StringTable.Decode(41961797) Then
+        ElseIf TextBox1.Text.Trim = StringTable.Decode(41961797) Then
             MessageBox.Show(StringDecoder3.DecodeString(41961516), LookupTables2.Decode(41961844), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox1.Focus()
+            TextBox1.Focus()
             Exit Sub
-        ElseIf GetTextBox3.Text.Trim = StringDecryptor.DecryptString(41961799) Then
+        ElseIf TextBox3.Text.Trim = StringDecryptor.DecryptString(41961799) Then
             MessageBox.Show(LookupTables2.Decode(41961502), StringDecoder3.DecodeString(41961833), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox3.Focus()
+            TextBox3.Focus()
             Exit Sub
-        ElseIf GetTextBox6.Text.Trim = StringTable.Decode(41961797) Then
+        ElseIf TextBox6.Text.Trim = StringTable.Decode(41961797) Then
             MessageBox.Show(StringDecoder3.DecodeString(41961479), LookupTables2.Decode(41961844), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox6.Focus()
+            TextBox6.Focus()
             Exit Sub
-        ElseIf GetNameBox2.Text.Trim = StringDecryptor.DecryptString(41961799) Then
+        ElseIf NameBox2.Text.Trim = StringDecryptor.DecryptString(41961799) Then
             MessageBox.Show(LookupTables2.Decode(41961503), StringDecoder3.DecodeString(41961833), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetNameBox2.Focus()
+            NameBox2.Focus()
             Exit Sub
-        ElseIf GetEmailBox.Text.Trim = StringTable.Decode(41961797) Then
+        ElseIf EmailBox.Text.Trim = StringTable.Decode(41961797) Then
             MessageBox.Show(StringDecoder3.DecodeString(41961517), LookupTables2.Decode(41961844), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetEmailBox.Focus()
+            EmailBox.Focus()
             Exit Sub
-        ElseIf GetPhoneBox.Text.Trim = StringDecryptor.DecryptString(41961799) Then
+        ElseIf PhoneBox.Text.Trim = StringDecryptor.DecryptString(41961799) Then
             MessageBox.Show(LookupTables2.Decode(41961496), StringDecoder3.DecodeString(41961833), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetPhoneBox.Focus()
+            PhoneBox.Focus()
             Exit Sub
-        ElseIf GetAddressBox.Text.Trim = StringTable.Decode(41961797) Then
+        ElseIf AddressBox.Text.Trim = StringTable.Decode(41961797) Then
             MessageBox.Show(StringDecoder3.DecodeString(41961518), LookupTables2.Decode(41961844), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetAddressBox.Focus()
+            AddressBox.Focus()
             Exit Sub
-        ElseIf GetCommentBox.Text.Trim = StringDecryptor.DecryptString(41961799) Then
+        ElseIf CommentBox.Text.Trim = StringDecryptor.DecryptString(41961799) Then
             MessageBox.Show(LookupTables2.Decode(41961497), StringDecoder3.DecodeString(41961833), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetCommentBox.Focus()
+            CommentBox.Focus()
             Exit Sub
-        ElseIf GetUserBox.Text.Trim = StringTable.Decode(41961797) Then
+        ElseIf UserBox.Text.Trim = StringTable.Decode(41961797) Then
             MessageBox.Show(StringDecoder3.DecodeString(41961519), LookupTables2.Decode(41961844), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetUserBox.Focus()
+            UserBox.Focus()
             Exit Sub
-        ElseIf GetCodeBox.Text.Trim = StringDecryptor.DecryptString(41961799) Then
+        ElseIf CodeBox.Text.Trim = StringDecryptor.DecryptString(41961799) Then
             MessageBox.Show(LookupTables2.Decode(41961498), StringDecoder3.DecodeString(41961833), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetCodeBox.Focus()
+            CodeBox.Focus()
             Exit Sub
-        ElseIf GetOptionNo.Checked = True And GetTotalBox.Text.Trim = StringDecoder.GetString(41961796) Then
+        ElseIf OptionNo.Checked = True And TotalBox.Text.Trim = StringDecoder.GetString(41961796) Then
             MessageBox.Show(StringDecoder.GetString(41961595), LookupTables.Decode(41961921), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTotalBox.Focus()
+            TotalBox.Focus()
             Exit Sub
         Else
-            DatePicker = GetDateTimePicker1
-            NameBox = GetTextBox6
-            CodeBox = GetScanBox
-            Dim frmz As New PaymentForm
+            Global.Dialogs.MainForm.DatePicker = DateTimePicker1
+            Global.Dialogs.MainForm.NoteBox = TextBox6
+            Global.Dialogs.MainForm.CommentBox = ScanBox
+            Dim frmz As New PaymentScheduleForm
             frmz.ShowInTaskbar = False
             frmz.ShowDialog()
 
 
         End If
     End Sub
-    Private Sub EnsureNumericInput(ByVal sender As System.Object, ByVal e As EventArgs)
-        If Not IsNumeric(GetTextBox2.Text) Then
+    Private Sub EnsureNumericInput(ByVal sender As System.Object, ByVal e As EventArgs) Handles TextBox2.TextChanged
+        If Not IsNumeric(TextBox2.Text) Then
             MessageBox.Show(StringDecoder.GetString(41961971), LookupTables.Decode(41961921), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox2.Clear()
-            GetTextBox2.Focus()
+            TextBox2.Clear()
+            TextBox2.Focus()
             Exit Sub
         End If
     End Sub

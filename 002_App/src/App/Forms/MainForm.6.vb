@@ -10,7 +10,7 @@ Partial Friend NotInheritable Class MainForm
     ''' Only restarts polling while the toggle reads "Hide Actions"; once ResetSchedule sets it to
     ''' "Show Actions", ticks stop rearming.
     ''' </summary>
-    Private Sub OnPollTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnPollTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         If Me.ScanBox.Text = "Hide Actions" Then
             Me.Panel3.Visible = True
             Application.DoEvents()
@@ -22,7 +22,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' The timer stops first so polling cannot reshow the panel while the schedule posts.
     ''' </summary>
-    Private Sub OnStopClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnStopClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitButton2.Click
         Me.Timer1.Stop()
         ResetSchedule()
     End Sub
@@ -37,7 +37,7 @@ Partial Friend NotInheritable Class MainForm
     ''' three times in the loop and once after it. That is five posts in all.
     ''' </summary>
     Private Sub ResetSchedule()
-        Dim remaining As Integer = Dialogs.PaymentForm.PaymentNumber
+        Dim remaining As Integer = Global.Dialogs.PaymentScheduleForm.PaymentNumber
         Me.SecondRadio.Checked = True
         Me.BrowseButton2.PerformClick()
         remaining = remaining - 1
@@ -48,18 +48,18 @@ Partial Friend NotInheritable Class MainForm
             End If
             ' Each frequency match moves the date on by one month, one week or two weeks before
             ' the payment is posted.
-            If Dialogs.PaymentForm.Frequency = App.Text.StringDecoder.GetString(41961859) Then
+            If Global.Dialogs.PaymentScheduleForm.Frequency = App.Text.StringDecoder.GetString(41961859) Then
                 Me.DateTimePicker1.Value = Me.DateTimePicker1.Value.AddMonths(1)
             End If
-            If Dialogs.PaymentForm.Frequency = App.Text.StringDecryptor.DecryptString(41961906) Then
+            If Global.Dialogs.PaymentScheduleForm.Frequency = App.Text.StringDecryptor.DecryptString(41961906) Then
                 Me.DateTimePicker1.Value = Me.DateTimePicker1.Value.AddDays(7)
             End If
-            If Dialogs.PaymentForm.Frequency = App.Text.StringDecoder3.DecodeString(41961860) Then
+            If Global.Dialogs.PaymentScheduleForm.Frequency = App.Text.StringDecoder3.DecodeString(41961860) Then
                 Me.DateTimePicker1.Value = Me.DateTimePicker1.Value.AddDays(14)
             End If
-            Me.TextBox6.Text = Dialogs.PaymentForm.RecurringAmount
+            Me.TextBox6.Text = Global.Dialogs.PaymentScheduleForm.RecurringAmount
             Me.SecondRadio.Checked = True
-            If Dialogs.PaymentForm.Status = App.Text.StringDecoder3.DecodeString(41961536) Then
+            If Global.Dialogs.PaymentScheduleForm.Status = App.Text.StringDecoder3.DecodeString(41961536) Then
                 ' CInt throws if TextBox2 is empty or not numeric.
                 Dim count As Integer = CInt(Me.TextBox2.Text)
                 count = count + 1
@@ -68,33 +68,33 @@ Partial Friend NotInheritable Class MainForm
             Me.BrowseButton2.PerformClick()
             remaining = remaining - 1
         Next
-        If Dialogs.PaymentForm.Frequency = App.Text.StringDecoder3.DecodeString(41961484) Then
+        If Global.Dialogs.PaymentScheduleForm.Frequency = App.Text.StringDecoder3.DecodeString(41961484) Then
             Me.DateTimePicker1.Value = Me.DateTimePicker1.Value.AddMonths(1)
         End If
-        If Dialogs.PaymentForm.Frequency = App.Text.StringDecoder.GetString(41961556) Then
+        If Global.Dialogs.PaymentScheduleForm.Frequency = App.Text.StringDecoder.GetString(41961556) Then
             Me.DateTimePicker1.Value = Me.DateTimePicker1.Value.AddDays(7)
         End If
-        If Dialogs.PaymentForm.Frequency = App.Text.LookupTables3.DecodeString(41961891) Then
+        If Global.Dialogs.PaymentScheduleForm.Frequency = App.Text.LookupTables3.DecodeString(41961891) Then
             Me.DateTimePicker1.Value = Me.DateTimePicker1.Value.AddDays(14)
         End If
-        Me.TextBox6.Text = Dialogs.PaymentForm.LastAmount
+        Me.TextBox6.Text = Global.Dialogs.PaymentScheduleForm.LastAmount
         ' Only the last payment can turn OptionYes on.
-        If Dialogs.PaymentForm.Message = App.Text.StringDecoder.GetString(41961876) Then
+        If Global.Dialogs.PaymentScheduleForm.RecurrenceSummary = App.Text.StringDecoder.GetString(41961876) Then
             Me.OptionYes.Checked = True
         End If
-        If Dialogs.PaymentForm.Status = App.Text.StringDecryptor.DecryptString(41961918) Then
+        If Global.Dialogs.PaymentScheduleForm.Status = App.Text.StringDecryptor.DecryptString(41961918) Then
             Dim lastCount As Integer = CInt(Me.TextBox2.Text)
             lastCount = lastCount + 1
             Me.TextBox2.Text = lastCount.ToString()
         End If
         Me.BrowseButton2.PerformClick()
         ' Clears the shared dialog values so the next run does not reuse this schedule.
-        Dialogs.PaymentForm.PaymentNumber = 0
+        Global.Dialogs.PaymentScheduleForm.PaymentNumber = 0
         remaining = 0
-        Dialogs.PaymentForm.Frequency = Nothing
-        Dialogs.PaymentForm.FirstAmount = Nothing
-        Dialogs.PaymentForm.RecurringAmount = Nothing
-        Dialogs.PaymentForm.LastAmount = Nothing
+        Global.Dialogs.PaymentScheduleForm.Frequency = Nothing
+        Global.Dialogs.PaymentScheduleForm.FirstAmount = Nothing
+        Global.Dialogs.PaymentScheduleForm.RecurringAmount = Nothing
+        Global.Dialogs.PaymentScheduleForm.LastAmount = Nothing
         Me.ScanBox.Text = "Show Actions"
         Me.Panel3.Visible = False
     End Sub

@@ -8,6 +8,9 @@ Partial Friend NotInheritable Class MainForm
     Friend WithEvents Label15 As System.Windows.Forms.Label
     Friend WithEvents Panel5 As System.Windows.Forms.Panel
     Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    ' The schedule toggle OnPollTick and ResetSchedule read ("Hide Actions"/"Show Actions"); no
+    ' part lays it out, so it stays off the form.
+    Friend WithEvents ScanBox As New System.Windows.Forms.TextBox
     Friend WithEvents BrowseButton As System.Windows.Forms.Button
     Friend WithEvents StatusLabel2 As System.Windows.Forms.Label
     Friend WithEvents TitleLabel As System.Windows.Forms.Label

@@ -89,7 +89,7 @@ Partial Friend NotInheritable Class MainForm
         secondText = HundredsToWords(secondGroup)
         thirdGroup = CInt(wholePart.Substring(6, 3))
         thirdText = HundredsToWords(thirdGroup)
-        cents = CInt(centsPart)
+        cents = CInt(Val(centsPart))
         centsPart = HundredsToWords(cents)
         ' A group whose words are exactly "ZERO" is left out, so only groups with a value appear
         ' in the text.

@@ -46,9 +46,9 @@ Friend NotInheritable Class LedgerForm
 
         'Conexion
         Cone.ConnectionString = _
-        "server=" & LoginForm.SavedServerBox.Text & _
-        ";User ID=" & LoginForm.SavedUsernameBox.Text & _
-        ";Password=" & LoginForm.SavedPasswordBox.Text & _
+        "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+        ";User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+        ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
         ";Database=" & "pvdb" & _
         ";Connect Timeout=30"
 
@@ -65,7 +65,7 @@ Friend NotInheritable Class LedgerForm
             Micm.CommandText = "INSERT INTO concepto (folio,usuario,fecha_hora,concepto,fecha,comentarios,importe) VALUES (@FOLIO, @USUARIO, @FECHA_HORA, @CONCEPTO, @FECHA, @COMENTARIOS, @IMPORTE)"
             Micm.Prepare()
             Micm.Parameters.Add("@FOLIO", MainForm.StatusText.ToString)
-            Micm.Parameters.Add("@USUARIO", LoginForm.SavedUsernameBox.Text)
+            Micm.Parameters.Add("@USUARIO", Dialer.LoginForm.SavedUsernameBox.Text)
             Micm.Parameters.Add("@FECHA_HORA", Date.Now.ToShortTimeString)
             Micm.Parameters.Add("@CONCEPTO", s_Fecha + Hora + s_time)
             Micm.Parameters.Add("@FECHA", s_Fecha.ToString)
@@ -108,9 +108,9 @@ Friend NotInheritable Class LedgerForm
 
         'Conexion
         Con.ConnectionString = _
-        "server=" & LoginForm.SavedServerBox.Text & _
-        ";User ID=" & LoginForm.SavedUsernameBox.Text & _
-        ";Password=" & LoginForm.SavedPasswordBox.Text & _
+        "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+        ";User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+        ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
         ";Database=" & "pvdb" & _
         ";Connect Timeout=30"
 
@@ -150,9 +150,9 @@ Friend NotInheritable Class LedgerForm
 
         'Conexion
         Cone.ConnectionString = _
-        "server=" & LoginForm.SavedServerBox.Text & _
-        ";User ID=" & LoginForm.SavedUsernameBox.Text & _
-        ";Password=" & LoginForm.SavedPasswordBox.Text & _
+        "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+        ";User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+        ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
         ";Database=" & "pvdb" & _
         ";Connect Timeout=30"
 

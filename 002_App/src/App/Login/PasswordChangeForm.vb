@@ -24,7 +24,7 @@ Dim myTime As String = DateTime.Now.ToShortTimeString
 Dim myDate As String = DateTime.Now.ToShortDateString
 Dim concatinate As String = "      "
 Dim title As String
-objConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True"
+objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True"
 objCommand.Connection = objConnection
 ' For example, PhoneBox "Ann" with input "Bob" gives "To: Ann - Bob"; when PhoneBox is "USA" it is
 ' left out of the title.
@@ -38,7 +38,7 @@ objConnection.Open()
 objCommand.CommandText = "INSERT INTO notes_mail_message (account_no, note_mall_from, note_mall_time_msg, note_mall_date_msg, note_mall_subject, note_mall_body) VALUES (?sAccountNumber, ?Userid, ?Timemsg, ?Datemsg, ?title, ?Body)"
 objCommand.Prepare()
 objCommand.Parameters.Add("?sAccountNumber", MainForm.StatusText.ToString)
-objCommand.Parameters.Add("?Userid", LoginForm.SavedUsernameBox.Text)
+objCommand.Parameters.Add("?Userid", Dialer.LoginForm.SavedUsernameBox.Text)
 objCommand.Parameters.Add("?Timemsg", DateTime.Now.ToShortTimeString)
 ' Holds the date, six spaces, then the time as one value.
 objCommand.Parameters.Add("?Datemsg", myDate & concatinate & myTime)
@@ -65,7 +65,7 @@ MainForm.DataTable7.Clear()
 Dim accountNo As String = MainForm.StatusText
 sql = "SELECT accts_assignedto.assigned_to_txt FROM accts_assignedto where account_no = ?account_no"
 
-objConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True"
+objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True"
 
 Try
 objConnection.Open()
@@ -97,7 +97,7 @@ Dim objConnection As New MySqlConnection
 Dim objCommand As New MySqlCommand
 Dim objDataAdapter As New MySqlDataAdapter
 
-objConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True"
+objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True"
 objCommand.Connection = objConnection
 objCommand.CommandText = "UPDATE accts_assignedto SET assigned_to_txt=?assigned_to_txt WHERE account_no = ?account_no"
 objCommand.Parameters.Add("?account_no", MainForm.StatusText.ToString)

@@ -8,14 +8,14 @@ Friend NotInheritable Class RecordEntryForm
         Dim Command As New MySqlCommand
         Dim DataAdapter As New MySqlDataAdapter
         Dim DataTable As New DataTable
-        Connection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
-        ";user id=" & LoginForm.SavedUsernameBox.Text & _
-        ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+        Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+        ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+        ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
 
         Dim SQLQuery1 As String = "SELECT first_name from customer_account"
-        Connection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
-    ";user id=" & LoginForm.SavedUsernameBox.Text & _
-    ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+        Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+    ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+    ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
         Try
             Connection.Open()
             Try
@@ -60,16 +60,16 @@ Friend NotInheritable Class RecordEntryForm
         Dim DataAdapter As New MySqlDataAdapter
         Dim DataTable As New DataTable
 
-        Connection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
-        ";user id=" & LoginForm.SavedUsernameBox.Text & _
-        ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+        Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+        ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+        ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
 
         Dim sq As String
         sq = "SELECT Method FROM payment_method where first_name=@first_name"
 
-        Connection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
-        ";user id=" & LoginForm.SavedUsernameBox.Text & _
-        ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+        Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+        ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+        ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
 
         Try
             Connection.Open()
@@ -116,9 +116,9 @@ Friend NotInheritable Class RecordEntryForm
         today = Date.Now.ToShortDateString()
         Dim dash As String
         dash = " - "
-        Connection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
-            ";user id=" & LoginForm.SavedUsernameBox.Text & _
-            ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+        Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+            ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+            ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
         Command.Connection = Connection
         Dim description As String
         ' The description is built before the connection opens, from the main window values as
@@ -131,7 +131,7 @@ Friend NotInheritable Class RecordEntryForm
             Command.Prepare()
 
             Command.Parameters.Add("@customer_id", MainForm.StatusText.ToString())
-            Command.Parameters.Add("@account_id", LoginForm.SavedUsernameBox.Text)
+            Command.Parameters.Add("@account_id", Dialer.LoginForm.SavedUsernameBox.Text)
             Command.Parameters.Add("@transaction_time", Date.Now.ToShortTimeString())
             Command.Parameters.Add("@transaction_description", today + dash + time)
             Command.Parameters.Add("@first_name", today.ToString())
@@ -166,9 +166,9 @@ Friend NotInheritable Class RecordEntryForm
 
         Dim SQLQuery As String = "select secondary_password from terminal where ipaddress=@ipaddress"
 
-        Connection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
-            ";user id=" & LoginForm.SavedUsernameBox.Text & _
-            ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+        Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+            ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+            ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
 
         Try
             Connection.Open()
@@ -202,9 +202,9 @@ Friend NotInheritable Class RecordEntryForm
         Dim Command As New MySqlCommand
         Dim DataAdapter As New MySqlDataAdapter
 
-        Connection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
-            ";user id=" & LoginForm.SavedUsernameBox.Text & _
-            ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+        Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+            ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+            ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
 
         Command.Connection = Connection
         ' The row must match account, name and method together. No match changes zero rows and
