@@ -59,7 +59,7 @@ Friend NotInheritable Class AttorneyDetailsForm
 
         CellEditorTextBox = CellPhoneTextBox
 
-        Dim ACCOUNT As New CodeEntryForm
+        Dim ACCOUNT As New AttorneyDialer.CodeEntryForm
         ACCOUNT.ShowInTaskbar = False
 
         ACCOUNT.ShowDialog()

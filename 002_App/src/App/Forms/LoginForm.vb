@@ -96,7 +96,7 @@ Friend NotInheritable Class LoginForm
                 frmRecord.ShowDialog()
             End If
             If Dialer.MainForm.ActiveFormName = StringDecryptor.DecryptString(41961508) Then
-                Dim frmRegistration As New AboutBox.RegistrationForm
+                Dim frmRegistration As New AttorneyDialer.RegistrationForm
                 frmRegistration.ShowInTaskbar = False
                 frmRegistration.ShowDialog()
             End If
@@ -146,7 +146,7 @@ Friend NotInheritable Class LoginForm
                 frmAttendance.ShowDialog()
             End If
             If Dialer.MainForm.ActiveFormName = StringDecryptor.DecryptString(41961511) Then
-                Dim frmEntryDialog As New App.Dialogs.EntryDialog
+                Dim frmEntryDialog As New App.Placeholder.EntryDialog
                 frmEntryDialog.ShowInTaskbar = False
                 frmEntryDialog.ShowDialog()
             End If
@@ -176,7 +176,7 @@ Friend NotInheritable Class LoginForm
                 frmPayment.ShowDialog()
             End If
             If Dialer.MainForm.ActiveFormName = StringDecryptor.DecryptString(41961506) Then
-                Dim frmSchedule As New App.Records.ScheduleForm
+                Dim frmSchedule As New App.Dialogs.ScheduleDialog
                 frmSchedule.ShowInTaskbar = False
                 frmSchedule.ShowDialog()
             End If

@@ -60,7 +60,7 @@ Friend NotInheritable Class LookupForm
     End Sub
 
     Private Sub OkButton_Click() Handles OkButton.Click
-        Dialogs.RecordForm.SharedInput.Text = CStr(Me.LookupComboBox.SelectedValue)
+        Global.Dialogs.RecordForm.SharedInput.Text = CStr(Me.LookupComboBox.SelectedValue)
         Me.Hide()
     End Sub
 
