@@ -1,6 +1,13 @@
 Imports SKYPE4COMLib
 Namespace App.Placeholder
 Friend NotInheritable Class CoBorrowerForm
+    ' The database of the two accounts connections below is named nowhere; like
+    ' Dialer/MainForm.17.vb:72 it is the login user's own database.
+    Private ReadOnly Property mdbname As String
+        Get
+            Return Dialer.LoginForm.SavedUsernameBox.Text
+        End Get
+    End Property
     ''' <summary>
     ''' Shared fields belong to the class, not to an instance. Whichever button ran last decides
     ''' what every reader of these fields sees.
