@@ -3,19 +3,6 @@ Namespace Dialer
 Partial NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Passes a number to the Windows TAPI call manager, which places the call through whatever
-    ''' dialer application is registered for it.
-    ''' </summary>
-    Private Declare Function TapiRequestMakeCall Lib "tapi32" _
-        Alias "tapiRequestMakeCall" _
-        ( _
-            ByVal destAddress As String, _
-            ByVal appName As String, _
-            ByVal calledParty As String, _
-            ByVal comment As String _
-        ) As Long
-
     Private Sub OnCallStatusChanged(ByVal incomingCall As SKYPE4COMLib.Call, ByVal status As SKYPE4COMLib.TCallStatus)
         ' In this mode every Skype call status change is ignored, so no prompt opens for any call.
         If CurrentMode = App.Text.StringDecoder2.GetString(41961883) Then

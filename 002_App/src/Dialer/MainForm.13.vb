@@ -6,12 +6,6 @@ Partial Friend NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Declares the telephony request for placing a call. With Ansi, the strings are marshalled as
-    ''' ANSI text.
-    ''' </summary>
-    Private Declare Ansi Function TapiRequestMakeCall Lib "tapi32" Alias "tapiRequestMakeCall" (ByRef destAddress As String, ByRef appName As String, ByRef calledParty As String, ByRef comment As String) As Long
-
-    ''' <summary>
     ''' Publishes the shared fields before any dialog opens, so these assignments must stay above
     ''' ShowDialog. EmailBox2 is set here but not by the other two section handlers.
     ''' </summary>

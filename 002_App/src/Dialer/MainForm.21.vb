@@ -5,12 +5,6 @@ Partial Friend NotInheritable Class MainForm
 	Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Assisted Telephony request: this only passes the number to the call-manager application
-    ''' registered with TAPI, which does the dialing itself.
-    ''' </summary>
-    Private Declare Function TapiRequestMakeCall Lib "tapi32" Alias "tapiRequestMakeCall" (ByRef destAddress As String, ByRef appName As String, ByRef calledParty As String, ByRef comment As String) As Long
-
-    ''' <summary>
     ''' Colours HighlightBox12 from the trimmed text of WatchedBox26 and shows it with TextBox12.
     ''' The three groups are tried in order, and Exit Sub makes the first match win, so a code
     ''' listed in two groups always gets the earlier colour. Text that matches no group leaves both

@@ -661,15 +661,5 @@ Partial Friend NotInheritable Class MainForm
 	Private _components As System.ComponentModel.IContainer
 #End Region 
 
-	''' <summary>
-	''' Private Declare makes this entry point callable only from MainForm code, which includes
-	''' every partial part of the class. The Alias supplies the exact export name in tapi32. The
-	''' library is loaded on the first call, so a missing DLL or export shows up as an exception
-	''' when a number is dialed, not at startup. Ansi converts each string to the system ANSI code
-	''' page before the call, so characters that code page cannot represent do not reach the
-	''' telephony service intact. The function passes the request to the application registered with
-	''' Windows telephony to place calls, so the dialing itself is not done by this form.
-	''' </summary>
-	Private Declare Ansi Function TapiRequestMakeCall Lib "tapi32" Alias "tapiRequestMakeCall" (ByRef destAddress As String, ByRef appName As String, ByRef calledParty As String, ByRef comment As String) As Long
 End Class
 End Namespace
