@@ -20,7 +20,6 @@ Partial Public NotInheritable Class ExportForm
     Private _components As System.ComponentModel.IContainer
 
     Friend WithEvents _titleLabel As System.Windows.Forms.Label
-    Friend WithEvents _statusBox As System.Windows.Forms.TextBox
     Public Shared ResultTable As DataTable
 
     Public Shared ExportPath As String
@@ -30,23 +29,15 @@ Partial Public NotInheritable Class ExportForm
     Public Shared SharedButton As Button
     Public Shared StatusText As String
 
-    Friend WithEvents _mainMenu As System.Windows.Forms.MainMenu
-    Friend WithEvents _headerLabel As System.Windows.Forms.Label
     Friend WithEvents _optionsGroup As System.Windows.Forms.GroupBox
     Friend WithEvents _sixthRadioButton As System.Windows.Forms.RadioButton
-    Friend WithEvents _firstButton As System.Windows.Forms.Button
     Friend WithEvents _fileMenuItem As System.Windows.Forms.MenuItem
-    Friend WithEvents _progress As System.Windows.Forms.ProgressBar
     Friend WithEvents _filterGroup As System.Windows.Forms.GroupBox
-    Friend WithEvents _firstPanel As System.Windows.Forms.Panel
     Friend WithEvents _saveButton As System.Windows.Forms.Button
     Friend WithEvents _exitMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents _numberTextBox As System.Windows.Forms.TextBox
     Friend WithEvents _exportButton As System.Windows.Forms.Button
-    Friend WithEvents _firstImageButton As VbPowerPack.ImageButton
-    Friend WithEvents _fourthMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents TwentyThirdButton As System.Windows.Forms.Button
-    Friend WithEvents _firstTimer As System.Windows.Forms.Timer
     Friend WithEvents _aboutMenuItem As System.Windows.Forms.MenuItem
     Friend WithEvents _autoSaveTimer As System.Windows.Forms.Timer
     Friend WithEvents _fifthRadioButton As System.Windows.Forms.RadioButton
@@ -58,19 +49,13 @@ Partial Public NotInheritable Class ExportForm
     Friend WithEvents _resultGrid As System.Windows.Forms.DataGrid
     Friend WithEvents _deleteButton As System.Windows.Forms.Button
     Friend WithEvents _applyButton As System.Windows.Forms.Button
-    Friend WithEvents _counterLabel As System.Windows.Forms.Label
     Friend WithEvents _countTimer As System.Windows.Forms.Timer
     Friend WithEvents _printButton As System.Windows.Forms.Button
     Friend WithEvents _letterStatusBox As System.Windows.Forms.TextBox
-    Friend WithEvents _excludeNumberBox As System.Windows.Forms.TextBox
-    Friend WithEvents _excludeStatusBox As System.Windows.Forms.TextBox
     Friend WithEvents _rightPanel As System.Windows.Forms.Panel
-    Friend WithEvents _sortLabel As System.Windows.Forms.Label
-    Friend WithEvents _ninthButton As System.Windows.Forms.Button
     Friend WithEvents _moveUpButton As System.Windows.Forms.Button
     Friend WithEvents _clearButton As System.Windows.Forms.Button
     Friend WithEvents _idBox As System.Windows.Forms.TextBox
-    Friend WithEvents _eleventhButton As System.Windows.Forms.Button
     Friend WithEvents _secondRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents _firstRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents _startDatePicker As System.Windows.Forms.DateTimePicker

@@ -92,17 +92,17 @@ Partial Public NotInheritable Class SettingsForm
         FooterLabel.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197554)))
         ValueBox.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197540)))
         CodeBox.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197462)))
-        GetPromisesBox().DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197560)))
+        promisesBox.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197560)))
         GetSendPromisesLettersBox().DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197469)))
-        GetPromisesLetterNameBox().DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197553)))
-        GetPaymentReminderBox().DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197531)))
-        GetPaymentReminderDaysBox().DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197461)))
-        GetPaymentReminderLetterNameBox().DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197567)))
-        GetCalculateInterestBox().DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197468)))
-        GetCalculateInterestDayBox().DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197552)))
-        GetCalculateInterestDayOfWeekBox().DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197530)))
-        GetBackupBox().DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197460)))
-        GetBackupLocationBox().DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197566)))
+        promisesLetterNameBox.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197553)))
+        paymentReminderBox.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197531)))
+        paymentReminderDaysBox.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197461)))
+        paymentReminderLetterNameBox.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197567)))
+        calculateInterestBox.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197468)))
+        calculateInterestDayBox.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197552)))
+        calculateInterestDayOfWeekBox.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197530)))
+        backupBox.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197460)))
+        backupLocationBox.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197566)))
 
         ' Each stored code is mapped to a readable caption. The comparisons are exact and
         ' case-sensitive after Trim, and any value that is not listed falls to the Else text.
@@ -342,7 +342,7 @@ Partial Public NotInheritable Class SettingsForm
         Else
             RowLabel.Text = StringTables.GetString(1577520999)
         End If
-        If GetPromisesBox().Text = LookupTables7.GetString(393197412) Then
+        If promisesBox.Text = LookupTables7.GetString(393197412) Then
             GetReminderTitleLabel().Text = LookupTables.GetString(393197563)
         Else
             GetReminderTitleLabel().Text = LookupTables2.Decode(393197554)
@@ -354,53 +354,53 @@ Partial Public NotInheritable Class SettingsForm
         End If
         ' The letter name is appended only when both conditions hold. In every other case the
         ' fixed text is shown.
-        If ValueBox.Text = LookupTables7.GetString(393197412) And Not (GetPromisesLetterNameBox().Text = StringTable.GetString(393197363)) Then
-            GetInterestLabel().Text = LookupTables2.Decode(393197553) + GetPromisesLetterNameBox().Text
+        If ValueBox.Text = LookupTables7.GetString(393197412) And Not (promisesLetterNameBox.Text = StringTable.GetString(393197363)) Then
+            interestLabel.Text = LookupTables2.Decode(393197553) + promisesLetterNameBox.Text
         Else
-            GetInterestLabel().Text = Lexicon.GetString(393197563)
+            interestLabel.Text = Lexicon.GetString(393197563)
         End If
-        If GetPaymentReminderBox().Text = LookupTables6.GetString(393197430) Then
-            GetInterestDayLabel().Text = StringTable.GetString(393197560)
+        If paymentReminderBox.Text = LookupTables6.GetString(393197430) Then
+            interestDayLabel.Text = StringTable.GetString(393197560)
         Else
-            GetInterestDayLabel().Text = LookupTables5.GetString(393197456)
+            interestDayLabel.Text = LookupTables5.GetString(393197456)
         End If
         ' The day count is shown inside fixed text whenever it differs from the tested value. The
         ' text is compared without Trim, so a value made only of spaces counts as different.
-        If GetPaymentReminderDaysBox().Text <> LookupTables4.GetString(393197363) Then
-            GetBackupLabel().Text = LookupTables7.GetString(393197535) + GetPaymentReminderDaysBox().Text + LookupTables5.GetString(393197463)
+        If paymentReminderDaysBox.Text <> LookupTables4.GetString(393197363) Then
+            backupLabel.Text = LookupTables7.GetString(393197535) + paymentReminderDaysBox.Text + LookupTables5.GetString(393197463)
         Else
-            GetBackupLabel().Text = LookupTables6.GetString(393197354)
+            backupLabel.Text = LookupTables6.GetString(393197354)
         End If
-        If GetPaymentReminderBox().Text = LookupTables.GetString(393197322) And Not (GetPaymentReminderLetterNameBox().Text = LookupTables3.GetString(393197369)) Then
-            GetPromisesLetterLabel().Text = LookupTables4.GetString(393197461) + GetPaymentReminderLetterNameBox().Text
+        If paymentReminderBox.Text = LookupTables.GetString(393197322) And Not (paymentReminderLetterNameBox.Text = LookupTables3.GetString(393197369)) Then
+            GetPromisesLetterLabel().Text = LookupTables4.GetString(393197461) + paymentReminderLetterNameBox.Text
         Else
             GetPromisesLetterLabel().Text = LookupTables2.Decode(393197552)
         End If
         ' Each branch sets the date label and the note label together, so the two always describe
         ' the same schedule. The first branch uses the day box, the second uses the day-of-week
         ' box, and the others ignore both.
-        If GetCalculateInterestBox().Text.Trim = LookupTables7.GetString(393197534) Then
+        If calculateInterestBox.Text.Trim = LookupTables7.GetString(393197534) Then
             GetPromisesDateLabel().Text = LookupTables.GetString(393197562)
-            GetPromisesNoteLabel().Text = StringTables.GetString(1577520993) + GetCalculateInterestDayBox().Text + StringTable.GetString(393197567)
-        ElseIf GetCalculateInterestBox().Text.Trim = Lexicon.GetString(393197494) Then
+            GetPromisesNoteLabel().Text = StringTables.GetString(1577520993) + calculateInterestDayBox.Text + StringTable.GetString(393197567)
+        ElseIf calculateInterestBox.Text.Trim = Lexicon.GetString(393197494) Then
             GetPromisesDateLabel().Text = LookupTables2.Decode(393197559)
-            GetPromisesNoteLabel().Text = LookupTables7.GetString(393197533) + GetCalculateInterestDayOfWeekBox().Text + LookupTables5.GetString(393197462)
-        ElseIf GetCalculateInterestBox().Text.Trim = LookupTables6.GetString(393197453) Then
+            GetPromisesNoteLabel().Text = LookupTables7.GetString(393197533) + calculateInterestDayOfWeekBox.Text + LookupTables5.GetString(393197462)
+        ElseIf calculateInterestBox.Text.Trim = LookupTables6.GetString(393197453) Then
             GetPromisesDateLabel().Text = StringTable.GetString(393197566)
             GetPromisesNoteLabel().Text = Lexicon.GetString(393197374)
         Else
             GetPromisesDateLabel().Text = LookupTables6.GetString(393197452)
             GetPromisesNoteLabel().Text = LookupTables3.GetString(393197369)
         End If
-        If GetBackupBox().Text.Trim = LookupTables2.Decode(393197337) Then
+        If backupBox.Text.Trim = LookupTables2.Decode(393197337) Then
             GetPromisesHeadingLabel().Text = LookupTables4.GetString(393197460)
         Else
             GetPromisesHeadingLabel().Text = LookupTables3.GetString(393197544)
         End If
         ' This is compared after Trim, so a location made only of spaces is treated the same as
         ' the tested value.
-        If GetBackupLocationBox().Text.Trim <> LookupTables2.Decode(393197357) Then
-            GetPromisesAmountLabel().Text = LookupTables4.GetString(393197451) + GetBackupLocationBox().Text
+        If backupLocationBox.Text.Trim <> LookupTables2.Decode(393197357) Then
+            GetPromisesAmountLabel().Text = LookupTables4.GetString(393197451) + backupLocationBox.Text
         Else
             GetPromisesAmountLabel().Text = LookupTables2.Decode(393197357)
         End If

@@ -25,7 +25,7 @@ Partial Public NotInheritable Class MainForm
     ''' </summary>
     Private Sub RunImport(ByVal sender As System.Object, ByVal e As System.EventArgs)
         StartButton = ApplyButton
-        ResetButton = GetButton01()
+        ResetButton = Button01
 
         'Clear the dropdowns of existing mapping data...
         SortCombo.Items.Clear()
@@ -39,159 +39,159 @@ Partial Public NotInheritable Class MainForm
         TypeCombo.Items.Clear()
         YearCombo.Items.Clear()
         MonthCombo.Items.Clear()
-        GetRegionCombo().Items.Clear()
-        GetSizeCombo().Items.Clear()
-        GetZoneCombo().Items.Clear()
-        GetUnitCombo().Items.Clear()
-        GetFormatCombo().Items.Clear()
-        GetThemeCombo().Items.Clear()
-        GetLanguageCombo().Items.Clear()
+        RegionCombo.Items.Clear()
+        SizeCombo.Items.Clear()
+        ZoneCombo.Items.Clear()
+        UnitCombo.Items.Clear()
+        FormatCombo.Items.Clear()
+        ThemeCombo.Items.Clear()
+        LanguageCombo.Items.Clear()
 
-        GetGroupCombo().Items.Clear()
-        GetSortCombo().Items.Clear()
-        GetFilterCombo().Items.Clear()
-        GetTargetCombo().Items.Clear()
-        GetSourceCombo().Items.Clear()
-        GetScaleCombo().Items.Clear()
-        GetFontCombo().Items.Clear()
-        GetColorCombo().Items.Clear()
-        GetStyleCombo().Items.Clear()
-        GetModeCombo().Items.Clear()
-        GetLevelCombo().Items.Clear()
-        GetComboBoxSlot05().Items.Clear()
-        GetComboBoxSlot04().Items.Clear()
-        GetComboBoxSlot03().Items.Clear()
-        GetComboBoxSlot02().Items.Clear()
-        GetComboBoxSlot01().Items.Clear()
-        GetPriorityCombo().Items.Clear()
-        GetOrderCombo().Items.Clear()
-        GetComboBoxSlot12().Items.Clear()
-        GetComboBoxSlot11().Items.Clear()
-        GetComboBoxSlot10().Items.Clear()
-        GetComboBoxSlot09().Items.Clear()
-        GetComboBoxSlot08().Items.Clear()
-        GetComboBoxSlot07().Items.Clear()
-        GetComboBoxSlot06().Items.Clear()
-        GetComboBoxSlot24().Items.Clear()
-        GetComboBoxSlot23().Items.Clear()
-        GetComboBoxSlot22().Items.Clear()
-        GetComboBoxSlot21().Items.Clear()
-        GetComboBoxSlot20().Items.Clear()
-        GetComboBoxSlot19().Items.Clear()
-        GetComboBoxSlot18().Items.Clear()
-        GetComboBoxSlot17().Items.Clear()
-        GetComboBoxSlot16().Items.Clear()
-        GetComboBoxSlot15().Items.Clear()
-        GetComboBoxSlot14().Items.Clear()
-        GetComboBoxSlot13().Items.Clear()
-        GetComboBoxSlot36().Items.Clear()
-        GetComboBoxSlot35().Items.Clear()
-        GetComboBoxSlot34().Items.Clear()
-        GetComboBoxSlot33().Items.Clear()
-        GetComboBoxSlot32().Items.Clear()
-        GetComboBoxSlot31().Items.Clear()
-        GetComboBoxSlot30().Items.Clear()
-        GetComboBoxSlot29().Items.Clear()
-        GetComboBoxSlot28().Items.Clear()
-        GetComboBoxSlot27().Items.Clear()
-        GetComboBoxSlot26().Items.Clear()
-        GetComboBoxSlot25().Items.Clear()
-        get_Selector28().Items.Clear()
-        get_Selector27().Items.Clear()
-        get_Selector26().Items.Clear()
-        get_Selector25().Items.Clear()
-        get_Selector24().Items.Clear()
-        get_Selector23().Items.Clear()
-        get_Selector22().Items.Clear()
-        get_Selector21().Items.Clear()
-        get_Selector20().Items.Clear()
-        get_Selector19().Items.Clear()
-        get_Selector18().Items.Clear()
-        get_Selector17().Items.Clear()
-        get_Selector16().Items.Clear()
-        get_Selector15().Items.Clear()
-        get_Selector14().Items.Clear()
-        get_Selector13().Items.Clear()
-        get_Selector12().Items.Clear()
-        get_Selector11().Items.Clear()
-        get_Selector10().Items.Clear()
-        get_Selector09().Items.Clear()
-        get_Selector08().Items.Clear()
-        get_Selector07().Items.Clear()
-        get_Selector06().Items.Clear()
-        get_Selector05().Items.Clear()
-        get_Selector04().Items.Clear()
-        get_Selector03().Items.Clear()
-        get_Selector02().Items.Clear()
-        GetComboBoxSlot39().Items.Clear()
-        GetComboBoxSlot38().Items.Clear()
-        GetComboBoxSlot37().Items.Clear()
-        GetComboSlot21().Items.Clear()
-        GetComboSlot20().Items.Clear()
-        GetComboSlot19().Items.Clear()
-        GetComboSlot18().Items.Clear()
-        GetComboSlot17().Items.Clear()
-        GetComboSlot16().Items.Clear()
-        GetComboSlot15().Items.Clear()
-        GetComboSlot14().Items.Clear()
-        GetComboSlot13().Items.Clear()
-        GetComboSlot12().Items.Clear()
-        GetComboSlot11().Items.Clear()
-        GetComboSlot10().Items.Clear()
-        GetComboSlot9().Items.Clear()
-        GetComboSlot8().Items.Clear()
-        GetComboSlot7().Items.Clear()
-        GetComboSlot6().Items.Clear()
-        GetComboSlot5().Items.Clear()
-        GetComboSlot4().Items.Clear()
-        GetComboSlot3().Items.Clear()
-        GetComboSlot2().Items.Clear()
-        get_Selector38().Items.Clear()
-        get_Selector37().Items.Clear()
-        get_Selector36().Items.Clear()
-        get_Selector35().Items.Clear()
-        get_Selector34().Items.Clear()
-        get_Selector33().Items.Clear()
-        get_Selector32().Items.Clear()
-        get_Selector31().Items.Clear()
-        get_Selector30().Items.Clear()
-        get_Selector29().Items.Clear()
-        GetComboBox16().Items.Clear()
-        GetComboBox15().Items.Clear()
-        GetComboBox14().Items.Clear()
-        GetComboBox13().Items.Clear()
-        GetComboBox12().Items.Clear()
-        GetComboBox11().Items.Clear()
-        GetComboBox10().Items.Clear()
-        GetComboBox09().Items.Clear()
-        GetComboBox08().Items.Clear()
-        GetComboBox07().Items.Clear()
-        GetComboBox06().Items.Clear()
-        GetComboBox05().Items.Clear()
-        GetComboBox04().Items.Clear()
-        GetComboBox03().Items.Clear()
-        GetComboBox02().Items.Clear()
-        GetComboBox17().Items.Clear()
-        GetComboBox18().Items.Clear()
-        GetComboBox19().Items.Clear()
-        GetModeComboBox().Items.Clear()
-        GetZoneComboBox().Items.Clear()
-        GetRegionComboBox().Items.Clear()
-        GetThemeComboBox().Items.Clear()
-        GetLanguageComboBox().Items.Clear()
-        GetDayComboBox().Items.Clear()
-        GetMonthComboBox().Items.Clear()
-        GetYearComboBox().Items.Clear()
-        GetGroupComboBox().Items.Clear()
-        GetSizeComboBox().Items.Clear()
-        GetFilterComboBox().Items.Clear()
-        GetSortComboBox().Items.Clear()
-        GetOutputComboBox().Items.Clear()
-        GetFormatComboBox().Items.Clear()
-        GetEncodingComboBox().Items.Clear()
-        GetFontComboBox().Items.Clear()
-        GetColorComboBox().Items.Clear()
-        GetStyleComboBox().Items.Clear()
+        GroupCombo.Items.Clear()
+        SortCombo.Items.Clear()
+        FilterCombo.Items.Clear()
+        TargetCombo.Items.Clear()
+        SourceCombo.Items.Clear()
+        ScaleCombo.Items.Clear()
+        FontCombo.Items.Clear()
+        ColorCombo.Items.Clear()
+        StyleCombo.Items.Clear()
+        ModeCombo.Items.Clear()
+        LevelCombo.Items.Clear()
+        ComboBoxSlot05.Items.Clear()
+        ComboBoxSlot04.Items.Clear()
+        ComboBoxSlot03.Items.Clear()
+        ComboBoxSlot02.Items.Clear()
+        ComboBoxSlot01.Items.Clear()
+        PriorityCombo.Items.Clear()
+        OrderCombo.Items.Clear()
+        ComboBoxSlot12.Items.Clear()
+        ComboBoxSlot11.Items.Clear()
+        ComboBoxSlot10.Items.Clear()
+        ComboBoxSlot09.Items.Clear()
+        ComboBoxSlot08.Items.Clear()
+        ComboBoxSlot07.Items.Clear()
+        ComboBoxSlot06.Items.Clear()
+        ComboBoxSlot24.Items.Clear()
+        ComboBoxSlot23.Items.Clear()
+        ComboBoxSlot22.Items.Clear()
+        ComboBoxSlot21.Items.Clear()
+        ComboBoxSlot20.Items.Clear()
+        ComboBoxSlot19.Items.Clear()
+        ComboBoxSlot18.Items.Clear()
+        ComboBoxSlot17.Items.Clear()
+        ComboBoxSlot16.Items.Clear()
+        ComboBoxSlot15.Items.Clear()
+        ComboBoxSlot14.Items.Clear()
+        ComboBoxSlot13.Items.Clear()
+        ComboBoxSlot36.Items.Clear()
+        ComboBoxSlot35.Items.Clear()
+        ComboBoxSlot34.Items.Clear()
+        ComboBoxSlot33.Items.Clear()
+        ComboBoxSlot32.Items.Clear()
+        ComboBoxSlot31.Items.Clear()
+        ComboBoxSlot30.Items.Clear()
+        ComboBoxSlot29.Items.Clear()
+        ComboBoxSlot28.Items.Clear()
+        ComboBoxSlot27.Items.Clear()
+        ComboBoxSlot26.Items.Clear()
+        ComboBoxSlot25.Items.Clear()
+        Selector28.Items.Clear()
+        Selector27.Items.Clear()
+        Selector26.Items.Clear()
+        Selector25.Items.Clear()
+        Selector24.Items.Clear()
+        Selector23.Items.Clear()
+        Selector22.Items.Clear()
+        Selector21.Items.Clear()
+        Selector20.Items.Clear()
+        Selector19.Items.Clear()
+        Selector18.Items.Clear()
+        Selector17.Items.Clear()
+        Selector16.Items.Clear()
+        Selector15.Items.Clear()
+        Selector14.Items.Clear()
+        Selector13.Items.Clear()
+        Selector12.Items.Clear()
+        Selector11.Items.Clear()
+        Selector10.Items.Clear()
+        Selector09.Items.Clear()
+        Selector08.Items.Clear()
+        Selector07.Items.Clear()
+        Selector06.Items.Clear()
+        Selector05.Items.Clear()
+        Selector04.Items.Clear()
+        Selector03.Items.Clear()
+        Selector02.Items.Clear()
+        ComboBoxSlot39.Items.Clear()
+        ComboBoxSlot38.Items.Clear()
+        ComboBoxSlot37.Items.Clear()
+        ComboSlot21.Items.Clear()
+        ComboSlot20.Items.Clear()
+        ComboSlot19.Items.Clear()
+        ComboSlot18.Items.Clear()
+        ComboSlot17.Items.Clear()
+        ComboSlot16.Items.Clear()
+        ComboSlot15.Items.Clear()
+        ComboSlot14.Items.Clear()
+        ComboSlot13.Items.Clear()
+        ComboSlot12.Items.Clear()
+        ComboSlot11.Items.Clear()
+        ComboSlot10.Items.Clear()
+        ComboSlot9.Items.Clear()
+        ComboSlot8.Items.Clear()
+        ComboSlot7.Items.Clear()
+        ComboSlot6.Items.Clear()
+        ComboSlot5.Items.Clear()
+        ComboSlot4.Items.Clear()
+        ComboSlot3.Items.Clear()
+        ComboSlot2.Items.Clear()
+        Selector38.Items.Clear()
+        Selector37.Items.Clear()
+        Selector36.Items.Clear()
+        Selector35.Items.Clear()
+        Selector34.Items.Clear()
+        Selector33.Items.Clear()
+        Selector32.Items.Clear()
+        Selector31.Items.Clear()
+        Selector30.Items.Clear()
+        Selector29.Items.Clear()
+        ComboBox16.Items.Clear()
+        ComboBox15.Items.Clear()
+        ComboBox14.Items.Clear()
+        ComboBox13.Items.Clear()
+        ComboBox12.Items.Clear()
+        ComboBox11.Items.Clear()
+        ComboBox10.Items.Clear()
+        ComboBox09.Items.Clear()
+        ComboBox08.Items.Clear()
+        ComboBox07.Items.Clear()
+        ComboBox06.Items.Clear()
+        ComboBox05.Items.Clear()
+        ComboBox04.Items.Clear()
+        ComboBox03.Items.Clear()
+        ComboBox02.Items.Clear()
+        ComboBox17.Items.Clear()
+        ComboBox18.Items.Clear()
+        ComboBox19.Items.Clear()
+        ModeComboBox.Items.Clear()
+        ZoneComboBox.Items.Clear()
+        RegionComboBox.Items.Clear()
+        ThemeComboBox.Items.Clear()
+        LanguageComboBox.Items.Clear()
+        DayComboBox.Items.Clear()
+        MonthComboBox.Items.Clear()
+        YearComboBox.Items.Clear()
+        GroupComboBox.Items.Clear()
+        SizeComboBox.Items.Clear()
+        FilterComboBox.Items.Clear()
+        SortComboBox.Items.Clear()
+        OutputComboBox.Items.Clear()
+        FormatComboBox.Items.Clear()
+        EncodingComboBox.Items.Clear()
+        FontComboBox.Items.Clear()
+        ColorComboBox.Items.Clear()
+        StyleComboBox.Items.Clear()
 
         ' The fields refer to the dropdown controls themselves, not to copies of their items.
         ' Anything added to a dropdown later is therefore visible through its field, and the other
@@ -208,163 +208,163 @@ Partial Public NotInheritable Class MainForm
         ChoiceBox010 = YearCombo
         ChoiceBox011 = MonthCombo
         ' This is the same count label that receives the yellow notice below.
-        StatusLabel = get_CountLabel()
-        ChoiceBox012 = GetRegionCombo()
-        ChoiceBox013 = GetSizeCombo()
-        ChoiceBox014 = GetZoneCombo()
-        ChoiceBox015 = GetUnitCombo()
-        ChoiceBox016 = GetFormatCombo()
-        ChoiceBox017 = GetThemeCombo()
-        ChoiceBox018 = GetLanguageCombo()
-        ChoiceBox019 = GetGroupCombo()
+        StatusLabel = CountLabel
+        ChoiceBox012 = RegionCombo
+        ChoiceBox013 = SizeCombo
+        ChoiceBox014 = ZoneCombo
+        ChoiceBox015 = UnitCombo
+        ChoiceBox016 = FormatCombo
+        ChoiceBox017 = ThemeCombo
+        ChoiceBox018 = LanguageCombo
+        ChoiceBox019 = GroupCombo
         ' ChoiceBox020 and ChoiceBox021 are skipped here because they are set further down from
         ' GetComboBox17() and GetComboBox18().
-        ChoiceBox022 = GetSortCombo()
-        ChoiceBox023 = GetFilterCombo()
-        ChoiceBox024 = GetTargetCombo()
-        ChoiceBox025 = GetSourceCombo()
-        ChoiceBox026 = GetScaleCombo()
-        ChoiceBox027 = GetFontCombo()
-        ChoiceBox028 = GetColorCombo()
-        ChoiceBox029 = GetStyleCombo()
-        ChoiceBox030 = GetModeCombo()
-        ChoiceBox031 = GetLevelCombo()
-        ChoiceBox032 = GetComboBoxSlot05()
-        ChoiceBox033 = GetComboBoxSlot04()
-        ChoiceBox034 = GetComboBoxSlot03()
-        ChoiceBox035 = GetComboBoxSlot02()
-        ChoiceBox036 = GetComboBoxSlot01()
-        ChoiceBox037 = GetPriorityCombo()
-        ChoiceBox038 = GetOrderCombo()
-        ChoiceBox039 = GetComboBoxSlot12()
-        ChoiceBox040 = GetComboBoxSlot11()
-        ChoiceBox041 = GetComboBoxSlot10()
-        ChoiceBox042 = GetComboBoxSlot09()
-        ChoiceBox043 = GetComboBoxSlot08()
-        ChoiceBox044 = GetComboBoxSlot07()
-        ChoiceBox045 = GetComboBoxSlot06()
-        ChoiceBox046 = GetComboBoxSlot24()
-        ChoiceBox047 = GetComboBoxSlot23()
-        ChoiceBox048 = GetComboBoxSlot22()
-        ChoiceBox049 = GetComboBoxSlot21()
-        ChoiceBox050 = GetComboBoxSlot20()
-        ChoiceBox051 = GetComboBoxSlot19()
-        ChoiceBox052 = GetComboBoxSlot18()
-        ChoiceBox053 = GetComboBoxSlot17()
-        ChoiceBox054 = GetComboBoxSlot16()
-        ChoiceBox055 = GetComboBoxSlot15()
-        ChoiceBox056 = GetComboBoxSlot14()
-        ChoiceBox057 = GetComboBoxSlot13()
-        ChoiceBox058 = GetComboBoxSlot36()
-        ChoiceBox059 = GetComboBoxSlot35()
-        ChoiceBox060 = GetComboBoxSlot34()
-        ChoiceBox061 = GetComboBoxSlot33()
-        ChoiceBox062 = GetComboBoxSlot32()
-        ChoiceBox063 = GetComboBoxSlot31()
-        ChoiceBox064 = GetComboBoxSlot30()
-        ChoiceBox065 = GetComboBoxSlot29()
-        ChoiceBox066 = GetComboBoxSlot28()
-        ChoiceBox067 = GetComboBoxSlot27()
-        ChoiceBox068 = GetComboBoxSlot26()
-        ChoiceBox069 = GetComboBoxSlot25()
-        ChoiceBox070 = get_Selector28()
-        ChoiceBox071 = get_Selector27()
-        ChoiceBox072 = get_Selector26()
-        ChoiceBox073 = get_Selector25()
-        ChoiceBox074 = get_Selector24()
-        ChoiceBox075 = get_Selector23()
-        ChoiceBox076 = get_Selector22()
-        ChoiceBox077 = get_Selector21()
-        ChoiceBox078 = get_Selector20()
-        ChoiceBox079 = get_Selector19()
-        ChoiceBox080 = get_Selector18()
-        ChoiceBox081 = get_Selector17()
-        ChoiceBox082 = get_Selector16()
-        ChoiceBox083 = get_Selector15()
-        ChoiceBox084 = get_Selector14()
-        ChoiceBox085 = get_Selector13()
-        ChoiceBox086 = get_Selector12()
-        ChoiceBox087 = get_Selector11()
-        ChoiceBox088 = get_Selector10()
-        ChoiceBox089 = get_Selector09()
-        ChoiceBox090 = get_Selector08()
-        ChoiceBox091 = get_Selector07()
-        ChoiceBox092 = get_Selector06()
-        ChoiceBox093 = get_Selector05()
-        ChoiceBox094 = get_Selector04()
-        ChoiceBox095 = get_Selector03()
-        ChoiceBox096 = get_Selector02()
-        ChoiceBox097 = GetComboBoxSlot39()
-        ChoiceBox098 = GetComboBoxSlot38()
-        ChoiceBox099 = GetComboBoxSlot37()
-        ChoiceBox100 = GetComboSlot21()
-        ChoiceBox101 = GetComboSlot20()
-        ChoiceBox102 = GetComboSlot19()
-        ChoiceBox103 = GetComboSlot18()
-        ChoiceBox104 = GetComboSlot17()
-        ChoiceBox105 = GetComboSlot16()
-        ChoiceBox106 = GetComboSlot15()
-        ChoiceBox107 = GetComboSlot14()
-        ChoiceBox108 = GetComboSlot13()
-        ChoiceBox109 = GetComboSlot12()
-        ChoiceBox110 = GetComboSlot11()
-        ChoiceBox111 = GetComboSlot10()
-        ChoiceBox112 = GetComboSlot9()
-        ChoiceBox113 = GetComboSlot8()
-        ChoiceBox114 = GetComboSlot7()
-        ChoiceBox115 = GetComboSlot6()
-        ChoiceBox116 = GetComboSlot5()
-        ChoiceBox117 = GetComboSlot4()
-        ChoiceBox118 = GetComboSlot3()
-        ChoiceBox119 = GetComboSlot2()
-        ChoiceBox120 = get_Selector38()
-        ChoiceBox121 = get_Selector37()
-        ChoiceBox122 = get_Selector36()
-        ChoiceBox123 = get_Selector35()
-        ChoiceBox124 = get_Selector34()
-        ChoiceBox125 = get_Selector33()
-        ChoiceBox126 = get_Selector32()
-        ChoiceBox127 = get_Selector31()
-        ChoiceBox128 = get_Selector30()
-        ChoiceBox129 = get_Selector29()
-        ChoiceBox130 = GetComboBox16()
-        ChoiceBox131 = GetComboBox15()
-        ChoiceBox132 = GetComboBox14()
-        ChoiceBox133 = GetComboBox13()
-        ChoiceBox134 = GetComboBox12()
-        ChoiceBox135 = GetComboBox11()
-        ChoiceBox136 = GetComboBox10()
-        ChoiceBox137 = GetComboBox09()
-        ChoiceBox138 = GetComboBox08()
-        ChoiceBox139 = GetComboBox07()
-        ChoiceBox140 = GetComboBox06()
-        ChoiceBox141 = GetComboBox05()
-        ChoiceBox142 = GetComboBox04()
-        ChoiceBox143 = GetComboBox03()
-        ChoiceBox144 = GetComboBox02()
-        ChoiceBox145 = GetComboBox01()
+        ChoiceBox022 = SortCombo
+        ChoiceBox023 = FilterCombo
+        ChoiceBox024 = TargetCombo
+        ChoiceBox025 = SourceCombo
+        ChoiceBox026 = ScaleCombo
+        ChoiceBox027 = FontCombo
+        ChoiceBox028 = ColorCombo
+        ChoiceBox029 = StyleCombo
+        ChoiceBox030 = ModeCombo
+        ChoiceBox031 = LevelCombo
+        ChoiceBox032 = ComboBoxSlot05
+        ChoiceBox033 = ComboBoxSlot04
+        ChoiceBox034 = ComboBoxSlot03
+        ChoiceBox035 = ComboBoxSlot02
+        ChoiceBox036 = ComboBoxSlot01
+        ChoiceBox037 = PriorityCombo
+        ChoiceBox038 = OrderCombo
+        ChoiceBox039 = ComboBoxSlot12
+        ChoiceBox040 = ComboBoxSlot11
+        ChoiceBox041 = ComboBoxSlot10
+        ChoiceBox042 = ComboBoxSlot09
+        ChoiceBox043 = ComboBoxSlot08
+        ChoiceBox044 = ComboBoxSlot07
+        ChoiceBox045 = ComboBoxSlot06
+        ChoiceBox046 = ComboBoxSlot24
+        ChoiceBox047 = ComboBoxSlot23
+        ChoiceBox048 = ComboBoxSlot22
+        ChoiceBox049 = ComboBoxSlot21
+        ChoiceBox050 = ComboBoxSlot20
+        ChoiceBox051 = ComboBoxSlot19
+        ChoiceBox052 = ComboBoxSlot18
+        ChoiceBox053 = ComboBoxSlot17
+        ChoiceBox054 = ComboBoxSlot16
+        ChoiceBox055 = ComboBoxSlot15
+        ChoiceBox056 = ComboBoxSlot14
+        ChoiceBox057 = ComboBoxSlot13
+        ChoiceBox058 = ComboBoxSlot36
+        ChoiceBox059 = ComboBoxSlot35
+        ChoiceBox060 = ComboBoxSlot34
+        ChoiceBox061 = ComboBoxSlot33
+        ChoiceBox062 = ComboBoxSlot32
+        ChoiceBox063 = ComboBoxSlot31
+        ChoiceBox064 = ComboBoxSlot30
+        ChoiceBox065 = ComboBoxSlot29
+        ChoiceBox066 = ComboBoxSlot28
+        ChoiceBox067 = ComboBoxSlot27
+        ChoiceBox068 = ComboBoxSlot26
+        ChoiceBox069 = ComboBoxSlot25
+        ChoiceBox070 = Selector28
+        ChoiceBox071 = Selector27
+        ChoiceBox072 = Selector26
+        ChoiceBox073 = Selector25
+        ChoiceBox074 = Selector24
+        ChoiceBox075 = Selector23
+        ChoiceBox076 = Selector22
+        ChoiceBox077 = Selector21
+        ChoiceBox078 = Selector20
+        ChoiceBox079 = Selector19
+        ChoiceBox080 = Selector18
+        ChoiceBox081 = Selector17
+        ChoiceBox082 = Selector16
+        ChoiceBox083 = Selector15
+        ChoiceBox084 = Selector14
+        ChoiceBox085 = Selector13
+        ChoiceBox086 = Selector12
+        ChoiceBox087 = Selector11
+        ChoiceBox088 = Selector10
+        ChoiceBox089 = Selector09
+        ChoiceBox090 = Selector08
+        ChoiceBox091 = Selector07
+        ChoiceBox092 = Selector06
+        ChoiceBox093 = Selector05
+        ChoiceBox094 = Selector04
+        ChoiceBox095 = Selector03
+        ChoiceBox096 = Selector02
+        ChoiceBox097 = ComboBoxSlot39
+        ChoiceBox098 = ComboBoxSlot38
+        ChoiceBox099 = ComboBoxSlot37
+        ChoiceBox100 = ComboSlot21
+        ChoiceBox101 = ComboSlot20
+        ChoiceBox102 = ComboSlot19
+        ChoiceBox103 = ComboSlot18
+        ChoiceBox104 = ComboSlot17
+        ChoiceBox105 = ComboSlot16
+        ChoiceBox106 = ComboSlot15
+        ChoiceBox107 = ComboSlot14
+        ChoiceBox108 = ComboSlot13
+        ChoiceBox109 = ComboSlot12
+        ChoiceBox110 = ComboSlot11
+        ChoiceBox111 = ComboSlot10
+        ChoiceBox112 = ComboSlot9
+        ChoiceBox113 = ComboSlot8
+        ChoiceBox114 = ComboSlot7
+        ChoiceBox115 = ComboSlot6
+        ChoiceBox116 = ComboSlot5
+        ChoiceBox117 = ComboSlot4
+        ChoiceBox118 = ComboSlot3
+        ChoiceBox119 = ComboSlot2
+        ChoiceBox120 = Selector38
+        ChoiceBox121 = Selector37
+        ChoiceBox122 = Selector36
+        ChoiceBox123 = Selector35
+        ChoiceBox124 = Selector34
+        ChoiceBox125 = Selector33
+        ChoiceBox126 = Selector32
+        ChoiceBox127 = Selector31
+        ChoiceBox128 = Selector30
+        ChoiceBox129 = Selector29
+        ChoiceBox130 = ComboBox16
+        ChoiceBox131 = ComboBox15
+        ChoiceBox132 = ComboBox14
+        ChoiceBox133 = ComboBox13
+        ChoiceBox134 = ComboBox12
+        ChoiceBox135 = ComboBox11
+        ChoiceBox136 = ComboBox10
+        ChoiceBox137 = ComboBox09
+        ChoiceBox138 = ComboBox08
+        ChoiceBox139 = ComboBox07
+        ChoiceBox140 = ComboBox06
+        ChoiceBox141 = ComboBox05
+        ChoiceBox142 = ComboBox04
+        ChoiceBox143 = ComboBox03
+        ChoiceBox144 = ComboBox02
+        ChoiceBox145 = ComboBox01
         ' These two fill the gap left after ChoiceBox019 above.
-        ChoiceBox020 = GetComboBox17()
-        ChoiceBox021 = GetComboBox18()
-        ChoiceBox146 = GetComboBox19()
-        ChoiceBox147 = GetModeComboBox()
-        ChoiceBox148 = GetZoneComboBox()
-        ChoiceBox149 = GetRegionComboBox()
-        ChoiceBox150 = GetThemeComboBox()
-        ChoiceBox151 = GetLanguageComboBox()
-        ChoiceBox152 = GetDayComboBox()
-        ChoiceBox153 = GetMonthComboBox()
-        ChoiceBox154 = GetYearComboBox()
-        ChoiceBox155 = GetGroupComboBox()
-        ChoiceBox156 = GetSizeComboBox()
-        ChoiceBox157 = GetFilterComboBox()
-        ChoiceBox158 = GetSortComboBox()
-        ChoiceBox159 = GetOutputComboBox()
-        ChoiceBox160 = GetFormatComboBox()
-        ChoiceBox161 = GetEncodingComboBox()
-        ChoiceBox162 = GetFontComboBox()
-        ChoiceBox163 = GetColorComboBox()
-        ChoiceBox164 = GetStyleComboBox()
+        ChoiceBox020 = ComboBox17
+        ChoiceBox021 = ComboBox18
+        ChoiceBox146 = ComboBox19
+        ChoiceBox147 = ModeComboBox
+        ChoiceBox148 = ZoneComboBox
+        ChoiceBox149 = RegionComboBox
+        ChoiceBox150 = ThemeComboBox
+        ChoiceBox151 = LanguageComboBox
+        ChoiceBox152 = DayComboBox
+        ChoiceBox153 = MonthComboBox
+        ChoiceBox154 = YearComboBox
+        ChoiceBox155 = GroupComboBox
+        ChoiceBox156 = SizeComboBox
+        ChoiceBox157 = FilterComboBox
+        ChoiceBox158 = SortComboBox
+        ChoiceBox159 = OutputComboBox
+        ChoiceBox160 = FormatComboBox
+        ChoiceBox161 = EncodingComboBox
+        ChoiceBox162 = FontComboBox
+        ChoiceBox163 = ColorComboBox
+        ChoiceBox164 = StyleComboBox
 
         ' The filter text comes from a string table. It must keep the "description|pattern" pairs
         ' that OpenFileDialog expects, or setting Filter throws an ArgumentException.
@@ -381,11 +381,11 @@ Partial Public NotInheritable Class MainForm
 
             ' The notice text is looked up from a lookup table. It goes into the label that was
             ' published as StatusLabel above.
-            get_CountLabel().Text = Global.App.Lookup.LookupTables6.GetString(393196463)
-            get_CountLabel().BackColor = Color.Yellow
+            CountLabel.Text = Global.App.Lookup.LookupTables6.GetString(393196463)
+            CountLabel.BackColor = Color.Yellow
             ' The timer starts last, after the tab, dialog, grid and notice are in place. Anything
             ' a tick reads from these fields is already set for this import.
-            get_RefreshTimer().Start() 'Start the import timer to display new content...
+            RefreshTimer.Start() 'Start the import timer to display new content...
         End If
     End Sub
 
@@ -396,7 +396,7 @@ Partial Public NotInheritable Class MainForm
         ' The timer is stopped before the modal dialog opens. A Windows Forms timer keeps raising
         ' Tick while a modal dialog runs its message loop, so without this the timer would go on
         ' firing while CsvImportForm is open.
-        get_RefreshTimer().Stop()
+        RefreshTimer.Stop()
         ' With ShowInTaskbar set to False, the import form gets no taskbar button of its own.
         ' ShowDialog blocks until the form closes, and the timer is not restarted here afterwards.
         Dim frmshow As New Global.App.Login.CsvImportForm With {.ShowInTaskbar = False}

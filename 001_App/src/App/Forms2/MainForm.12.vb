@@ -383,7 +383,7 @@ Partial Public NotInheritable Class MainForm
 
         ' These fields are assigned only here, at the end of Load, so they stay Nothing if Load
         ' ends early with an exception.
-        _submitButton = GetSubmitButton()
+        _submitButton = SubmitButton
         _cancelButton = GetCancelButton()
 
 

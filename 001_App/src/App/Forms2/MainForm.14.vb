@@ -322,162 +322,162 @@ Partial Public NotInheritable Class MainForm
         ' From here on, most dropdowns and labels are reached through accessor methods. Each block
         ' calls its dropdown accessor four times and relies on every call returning the same
         ' ComboBox.
-        GetRegionCombo().SelectedIndex = GetRegionCombo().FindStringExact(s12)
-        If GetRegionCombo().Text = LookupTables2.jip(393197357) Then
-            GetRegionCombo().SelectedIndex = 0
+        RegionCombo.SelectedIndex = RegionCombo.FindStringExact(s12)
+        If RegionCombo.Text = LookupTables2.jip(393197357) Then
+            RegionCombo.SelectedIndex = 0
             RowLabel.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
             issueNote12 = LookupTables5.Ⴃ(393196535)
         End If
 
-        GetSizeCombo().SelectedIndex = GetSizeCombo().FindStringExact(s13)
-        If GetSizeCombo().Text = Lexicon.Ⴃ(393197374) Then
-            GetSizeCombo().SelectedIndex = 0
+        SizeCombo.SelectedIndex = SizeCombo.FindStringExact(s13)
+        If SizeCombo.Text = Lexicon.Ⴃ(393197374) Then
+            SizeCombo.SelectedIndex = 0
             ColumnLabel.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
             issueNote13 = LookupTables.Ⴃ(393196069)
         End If
 
-        GetZoneCombo().SelectedIndex = GetZoneCombo().FindStringExact(s14)
-        If GetZoneCombo().Text = LookupTables3.Ⴃ(393197369) Then
-            GetZoneCombo().SelectedIndex = 0
+        ZoneCombo.SelectedIndex = ZoneCombo.FindStringExact(s14)
+        If ZoneCombo.Text = LookupTables3.Ⴃ(393197369) Then
+            ZoneCombo.SelectedIndex = 0
             LineLabel.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
             issueNote14 = LookupTables7.Ⴃ(393196461)
         End If
 
-        GetUnitCombo().SelectedIndex = GetUnitCombo().FindStringExact(s15)
-        If GetUnitCombo().Text = StringTable.Ⴃ(393197363) Then
-            GetUnitCombo().SelectedIndex = 0
+        UnitCombo.SelectedIndex = UnitCombo.FindStringExact(s15)
+        If UnitCombo.Text = StringTable.Ⴃ(393197363) Then
+            UnitCombo.SelectedIndex = 0
             WordLabel.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
             issueNote15 = LookupTables4.Ⴃ(393196037)
         End If
 
-        GetFormatCombo().SelectedIndex = GetFormatCombo().FindStringExact(s16)
-        If GetFormatCombo().Text = LookupTables6.Ⴃ(393197354) Then
-            GetFormatCombo().SelectedIndex = 0
+        FormatCombo.SelectedIndex = FormatCombo.FindStringExact(s16)
+        If FormatCombo.Text = LookupTables6.Ⴃ(393197354) Then
+            FormatCombo.SelectedIndex = 0
             TimeLabel.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
             issueNote16 = LookupTables2.jip(393196355)
         End If
 
-        GetThemeCombo().SelectedIndex = GetThemeCombo().FindStringExact(s17)
-        If GetThemeCombo().Text = StringTables.Ⴃ(1577521140) Then
-            GetThemeCombo().SelectedIndex = 0
+        ThemeCombo.SelectedIndex = ThemeCombo.FindStringExact(s17)
+        If ThemeCombo.Text = StringTables.Ⴃ(1577521140) Then
+            ThemeCombo.SelectedIndex = 0
             DateLabel.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
             issueNote17 = Lexicon.Ⴃ(393196135)
         End If
 
-        GetLanguageCombo().SelectedIndex = GetLanguageCombo().FindStringExact(s18)
-        If GetLanguageCombo().Text = LookupTables5.Ⴃ(393197341) Then
-            GetLanguageCombo().SelectedIndex = 0
-            get_RateLabel().BackColor = Color.Red
+        LanguageCombo.SelectedIndex = LanguageCombo.FindStringExact(s18)
+        If LanguageCombo.Text = LookupTables5.Ⴃ(393197341) Then
+            LanguageCombo.SelectedIndex = 0
+            rateLabel.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
             issueNote18 = LookupTables3.Ⴃ(393196431)
         End If
 
-        GetComboBox17().SelectedIndex = GetComboBox17().FindStringExact(s19)
-        If GetComboBox17().Text = LookupTables.Ⴃ(393197369) Then
-            GetComboBox17().SelectedIndex = 0
-            GetLabel01().BackColor = Color.Red
+        ComboBox17.SelectedIndex = ComboBox17.FindStringExact(s19)
+        If ComboBox17.Text = LookupTables.Ⴃ(393197369) Then
+            ComboBox17.SelectedIndex = 0
+            Label01.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
             issueNote19 = StringTable.Ⴃ(393196491)
         End If
 
-        GetComboBox18().SelectedIndex = GetComboBox18().FindStringExact(s20)
-        If GetComboBox18().Text = LookupTables7.Ⴃ(393197369) Then
-            GetComboBox18().SelectedIndex = 0
-            GetLabel02().BackColor = Color.Red
+        ComboBox18.SelectedIndex = ComboBox18.FindStringExact(s20)
+        If ComboBox18.Text = LookupTables7.Ⴃ(393197369) Then
+            ComboBox18.SelectedIndex = 0
+            Label02.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
             issueNote20 = LookupTables6.Ⴃ(393196461)
         End If
 
-        GetGroupCombo().SelectedIndex = GetGroupCombo().FindStringExact(s21)
-        If GetGroupCombo().Text = LookupTables4.Ⴃ(393197363) Then
-            GetGroupCombo().SelectedIndex = 0
+        GroupCombo.SelectedIndex = GroupCombo.FindStringExact(s21)
+        If GroupCombo.Text = LookupTables4.Ⴃ(393197363) Then
+            GroupCombo.SelectedIndex = 0
             UserLabel.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
             issueNote21 = StringTables.Ⴃ(1577519775)
         End If
 
-        GetSortCombo().SelectedIndex = GetSortCombo().FindStringExact(s22)
-        If GetSortCombo().Text = LookupTables2.jip(393197357) Then
-            GetSortCombo().SelectedIndex = 0
+        SortCombo.SelectedIndex = SortCombo.FindStringExact(s22)
+        If SortCombo.Text = LookupTables2.jip(393197357) Then
+            SortCombo.SelectedIndex = 0
             OwnerLabel.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
             issueNote22 = LookupTables5.Ⴃ(393196534)
         End If
 
-        GetFilterCombo().SelectedIndex = GetFilterCombo().FindStringExact(s23)
-        If GetFilterCombo().Text = Lexicon.Ⴃ(393197374) Then
-            GetFilterCombo().SelectedIndex = 0
-            get_TotalLabel().BackColor = Color.Red
+        FilterCombo.SelectedIndex = FilterCombo.FindStringExact(s23)
+        If FilterCombo.Text = Lexicon.Ⴃ(393197374) Then
+            FilterCombo.SelectedIndex = 0
+            TotalLabel.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
             issueNote23 = LookupTables.Ⴃ(393196495)
         End If
 
-        GetTargetCombo().SelectedIndex = GetTargetCombo().FindStringExact(s24)
-        If GetTargetCombo().Text = LookupTables3.Ⴃ(393197369) Then
-            GetTargetCombo().SelectedIndex = 0
-            get_ErrorLabel().BackColor = Color.Red
+        TargetCombo.SelectedIndex = TargetCombo.FindStringExact(s24)
+        If TargetCombo.Text = LookupTables3.Ⴃ(393197369) Then
+            TargetCombo.SelectedIndex = 0
+            ErrorLabel.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
             issueNote24 = LookupTables7.Ⴃ(393196460)
         End If
 
-        GetSourceCombo().SelectedIndex = GetSourceCombo().FindStringExact(s25)
-        If GetSourceCombo().Text = StringTable.Ⴃ(393197363) Then
-            GetSourceCombo().SelectedIndex = 0
-            get_NameLabel().BackColor = Color.Red
+        SourceCombo.SelectedIndex = SourceCombo.FindStringExact(s25)
+        If SourceCombo.Text = StringTable.Ⴃ(393197363) Then
+            SourceCombo.SelectedIndex = 0
+            nameLabel.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
             issueNote25 = LookupTables4.Ⴃ(393196036)
         End If
 
-        GetScaleCombo().SelectedIndex = GetScaleCombo().FindStringExact(s26)
-        If GetScaleCombo().Text = LookupTables6.Ⴃ(393197354) Then
-            GetScaleCombo().SelectedIndex = 0
-            get_ValueLabel().BackColor = Color.Red
+        ScaleCombo.SelectedIndex = ScaleCombo.FindStringExact(s26)
+        If ScaleCombo.Text = LookupTables6.Ⴃ(393197354) Then
+            ScaleCombo.SelectedIndex = 0
+            valueLabel.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
             issueNote26 = LookupTables2.jip(393196452)
         End If
 
-        GetFontCombo().SelectedIndex = GetFontCombo().FindStringExact(s27)
-        If GetFontCombo().Text = StringTables.Ⴃ(1577521140) Then
-            GetFontCombo().SelectedIndex = 0
-            get_MessageLabel().BackColor = Color.Red
+        FontCombo.SelectedIndex = FontCombo.FindStringExact(s27)
+        If FontCombo.Text = StringTables.Ⴃ(1577521140) Then
+            FontCombo.SelectedIndex = 0
+            messageLabel.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
             issueNote27 = Lexicon.Ⴃ(393196054)
         End If
 
-        GetColorCombo().SelectedIndex = GetColorCombo().FindStringExact(s28)
-        If GetColorCombo().Text = LookupTables5.Ⴃ(393197341) Then
-            GetColorCombo().SelectedIndex = 0
-            get_TitleLabel().BackColor = Color.Red
+        ColorCombo.SelectedIndex = ColorCombo.FindStringExact(s28)
+        If ColorCombo.Text = LookupTables5.Ⴃ(393197341) Then
+            ColorCombo.SelectedIndex = 0
+            TitleLabel.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
             issueNote28 = LookupTables3.Ⴃ(393196430)
         End If
 
-        GetStyleCombo().SelectedIndex = GetStyleCombo().FindStringExact(s29)
-        If GetStyleCombo().Text = LookupTables.Ⴃ(393197369) Then
-            GetStyleCombo().SelectedIndex = 0
-            get_DetailLabel().BackColor = Color.Red
+        StyleCombo.SelectedIndex = StyleCombo.FindStringExact(s29)
+        If StyleCombo.Text = LookupTables.Ⴃ(393197369) Then
+            StyleCombo.SelectedIndex = 0
+            detailLabel.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
             issueNote29 = StringTable.Ⴃ(393196764)
         End If
 
-        GetLevelCombo().SelectedIndex = GetLevelCombo().FindStringExact(s30)
-        If GetLevelCombo().Text = LookupTables7.Ⴃ(393197369) Then
-            GetLevelCombo().SelectedIndex = 0
-            get_StateLabel().BackColor = Color.Red
+        LevelCombo.SelectedIndex = LevelCombo.FindStringExact(s30)
+        If LevelCombo.Text = LookupTables7.Ⴃ(393197369) Then
+            LevelCombo.SelectedIndex = 0
+            stateLabel.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
             issueNote30 = LookupTables6.Ⴃ(393196460)
         End If
 
-        GetModeCombo().SelectedIndex = GetModeCombo().FindStringExact(s31)
-        If GetModeCombo().Text = LookupTables4.Ⴃ(393197363) Then
-            GetModeCombo().SelectedIndex = 0
-            get_TimeLabel().BackColor = Color.Red
+        ModeCombo.SelectedIndex = ModeCombo.FindStringExact(s31)
+        If ModeCombo.Text = LookupTables4.Ⴃ(393197363) Then
+            ModeCombo.SelectedIndex = 0
+            TimeLabel.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
             issueNote31 = StringTables.Ⴃ(1577520825)
         End If
@@ -485,1061 +485,1061 @@ Partial Public NotInheritable Class MainForm
         ' Blocks s32 to s91 append the paired label's current Text to the note. Such a note
         ' carries whatever caption the label shows at load time, so changing those captions
         ' changes the stored notes. The blocks before s32 and from s92 on store the value alone.
-        get_Selector28().SelectedIndex = get_Selector28().FindStringExact(s32)
-        If get_Selector28().Text = LookupTables2.jip(393197357) Then
-            get_Selector28().SelectedIndex = 0
-            get_StatusLabel29().BackColor = Color.Red
+        Selector28.SelectedIndex = Selector28.FindStringExact(s32)
+        If Selector28.Text = LookupTables2.jip(393197357) Then
+            Selector28.SelectedIndex = 0
+            StatusLabel29.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
             ' The label Text is read after BackColor is set. Only the colour changes, so the
             ' caption appended here is the label's existing text.
-            issueNote32 = LookupTables5.Ⴃ(393196533) & get_StatusLabel29().Text
+            issueNote32 = LookupTables5.Ⴃ(393196533) & StatusLabel29.Text
         End If
 
-        get_Selector27().SelectedIndex = get_Selector27().FindStringExact(s33)
-        If get_Selector27().Text = LookupTables4.Ⴃ(393197363) Then
-            get_Selector27().SelectedIndex = 0
-            get_StatusLabel28().BackColor = Color.Red
+        Selector27.SelectedIndex = Selector27.FindStringExact(s33)
+        If Selector27.Text = LookupTables4.Ⴃ(393197363) Then
+            Selector27.SelectedIndex = 0
+            StatusLabel28.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
-            issueNote33 = StringTables.Ⴃ(1577519768) & get_StatusLabel28().Text
+            issueNote33 = StringTables.Ⴃ(1577519768) & StatusLabel28.Text
         End If
 
-        get_Selector26().SelectedIndex = get_Selector26().FindStringExact(s34)
-        If get_Selector26().Text = LookupTables7.Ⴃ(393197369) Then
-            get_Selector26().SelectedIndex = 0
-            get_StatusLabel27().BackColor = Color.Red
+        Selector26.SelectedIndex = Selector26.FindStringExact(s34)
+        If Selector26.Text = LookupTables7.Ⴃ(393197369) Then
+            Selector26.SelectedIndex = 0
+            StatusLabel27.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
-            issueNote34 = LookupTables6.Ⴃ(393196451) & get_StatusLabel27().Text
+            issueNote34 = LookupTables6.Ⴃ(393196451) & StatusLabel27.Text
         End If
 
-        get_Selector25().SelectedIndex = get_Selector25().FindStringExact(s35)
-        If get_Selector25().Text = LookupTables.Ⴃ(393197369) Then
-            get_Selector25().SelectedIndex = 0
-            get_StatusLabel26().BackColor = Color.Red
+        Selector25.SelectedIndex = Selector25.FindStringExact(s35)
+        If Selector25.Text = LookupTables.Ⴃ(393197369) Then
+            Selector25.SelectedIndex = 0
+            StatusLabel26.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
-            issueNote35 = StringTable.Ⴃ(393196490) & get_StatusLabel26().Text
+            issueNote35 = StringTable.Ⴃ(393196490) & StatusLabel26.Text
         End If
 
-        get_Selector24().SelectedIndex = get_Selector24().FindStringExact(s36)
-        If get_Selector24().Text = LookupTables5.Ⴃ(393197341) Then
-            get_Selector24().SelectedIndex = 0
-            get_StatusLabel25().BackColor = Color.Red
+        Selector24.SelectedIndex = Selector24.FindStringExact(s36)
+        If Selector24.Text = LookupTables5.Ⴃ(393197341) Then
+            Selector24.SelectedIndex = 0
+            StatusLabel25.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
-            issueNote36 = LookupTables3.Ⴃ(393196429) & get_StatusLabel25().Text
+            issueNote36 = LookupTables3.Ⴃ(393196429) & StatusLabel25.Text
         End If
 
-        get_Selector23().SelectedIndex = get_Selector23().FindStringExact(s37)
-        If get_Selector23().Text = StringTables.Ⴃ(1577521140) Then
-            get_Selector23().SelectedIndex = 0
-            get_StatusLabel24().BackColor = Color.Red
+        Selector23.SelectedIndex = Selector23.FindStringExact(s37)
+        If Selector23.Text = StringTables.Ⴃ(1577521140) Then
+            Selector23.SelectedIndex = 0
+            StatusLabel24.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
-            issueNote37 = Lexicon.Ⴃ(393196134) & get_StatusLabel24().Text
+            issueNote37 = Lexicon.Ⴃ(393196134) & StatusLabel24.Text
         End If
 
-        get_Selector22().SelectedIndex = get_Selector22().FindStringExact(s38)
-        If get_Selector22().Text = LookupTables6.Ⴃ(393197354) Then
-            get_Selector22().SelectedIndex = 0
-            get_StatusLabel23().BackColor = Color.Red
+        Selector22.SelectedIndex = Selector22.FindStringExact(s38)
+        If Selector22.Text = LookupTables6.Ⴃ(393197354) Then
+            Selector22.SelectedIndex = 0
+            StatusLabel23.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
-            issueNote38 = LookupTables2.jip(393196443) & get_StatusLabel23().Text
+            issueNote38 = LookupTables2.jip(393196443) & StatusLabel23.Text
         End If
 
-        get_Selector21().SelectedIndex = get_Selector21().FindStringExact(s39)
-        If get_Selector21().Text = StringTable.Ⴃ(393197363) Then
-            get_Selector21().SelectedIndex = 0
+        Selector21.SelectedIndex = Selector21.FindStringExact(s39)
+        If Selector21.Text = StringTable.Ⴃ(393197363) Then
+            Selector21.SelectedIndex = 0
             Me.get_StatusLabel22().BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
             issueNote39 = LookupTables4.Ⴃ(393196155) & Me.get_StatusLabel22().Text
         End If
 
-        get_Selector20().SelectedIndex = get_Selector20().FindStringExact(s40)
-        If get_Selector20().Text = LookupTables3.Ⴃ(393197369) Then
-            get_Selector20().SelectedIndex = 0
+        Selector20.SelectedIndex = Selector20.FindStringExact(s40)
+        If Selector20.Text = LookupTables3.Ⴃ(393197369) Then
+            Selector20.SelectedIndex = 0
             Me.get_StatusLabel21().BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
             issueNote40 = LookupTables7.Ⴃ(393196451) & Me.get_StatusLabel21().Text
         End If
 
-        get_Selector19().SelectedIndex = get_Selector19().FindStringExact(s41)
-        If get_Selector19().Text = Lexicon.Ⴃ(393197374) Then
-            get_Selector19().SelectedIndex = 0
-            get_StatusLabel20().BackColor = Color.Red
+        Selector19.SelectedIndex = Selector19.FindStringExact(s41)
+        If Selector19.Text = Lexicon.Ⴃ(393197374) Then
+            Selector19.SelectedIndex = 0
+            StatusLabel20.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
-            issueNote41 = LookupTables.Ⴃ(393196068) & get_StatusLabel20().Text
+            issueNote41 = LookupTables.Ⴃ(393196068) & StatusLabel20.Text
         End If
 
-        get_Selector18().SelectedIndex = get_Selector18().FindStringExact(s42)
-        If get_Selector18().Text = LookupTables2.jip(393197357) Then
-            get_Selector18().SelectedIndex = 0
-            get_StatusLabel19().BackColor = Color.Red
+        Selector18.SelectedIndex = Selector18.FindStringExact(s42)
+        If Selector18.Text = LookupTables2.jip(393197357) Then
+            Selector18.SelectedIndex = 0
+            StatusLabel19.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
-            issueNote42 = LookupTables5.Ⴃ(393196533) & get_StatusLabel19().Text
+            issueNote42 = LookupTables5.Ⴃ(393196533) & StatusLabel19.Text
         End If
 
-        get_Selector17().SelectedIndex = get_Selector17().FindStringExact(s43)
-        If get_Selector17().Text = LookupTables4.Ⴃ(393197363) Then
-            get_Selector17().SelectedIndex = 0
-            get_StatusLabel18().BackColor = Color.Red
+        Selector17.SelectedIndex = Selector17.FindStringExact(s43)
+        If Selector17.Text = LookupTables4.Ⴃ(393197363) Then
+            Selector17.SelectedIndex = 0
+            StatusLabel18.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
-            issueNote43 = StringTables.Ⴃ(1577519768) & get_StatusLabel18().Text
+            issueNote43 = StringTables.Ⴃ(1577519768) & StatusLabel18.Text
         End If
 
-        get_Selector16().SelectedIndex = get_Selector16().FindStringExact(s44)
-        If get_Selector16().Text = LookupTables7.Ⴃ(393197369) Then
-            get_Selector16().SelectedIndex = 0
-            get_StatusLabel17().BackColor = Color.Red
+        Selector16.SelectedIndex = Selector16.FindStringExact(s44)
+        If Selector16.Text = LookupTables7.Ⴃ(393197369) Then
+            Selector16.SelectedIndex = 0
+            StatusLabel17.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
-            issueNote44 = LookupTables6.Ⴃ(393196451) & get_StatusLabel17().Text
+            issueNote44 = LookupTables6.Ⴃ(393196451) & StatusLabel17.Text
         End If
 
-        get_Selector15().SelectedIndex = get_Selector15().FindStringExact(s45)
-        If get_Selector15().Text = LookupTables.Ⴃ(393197369) Then
-            get_Selector15().SelectedIndex = 0
-            get_StatusLabel16().BackColor = Color.Red
+        Selector15.SelectedIndex = Selector15.FindStringExact(s45)
+        If Selector15.Text = LookupTables.Ⴃ(393197369) Then
+            Selector15.SelectedIndex = 0
+            StatusLabel16.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
-            issueNote45 = StringTable.Ⴃ(393196490) & get_StatusLabel16().Text
+            issueNote45 = StringTable.Ⴃ(393196490) & StatusLabel16.Text
         End If
 
-        get_Selector14().SelectedIndex = get_Selector14().FindStringExact(s46)
-        If get_Selector14().Text = LookupTables5.Ⴃ(393197341) Then
-            get_Selector14().SelectedIndex = 0
-            get_StatusLabel15().BackColor = Color.Red
+        Selector14.SelectedIndex = Selector14.FindStringExact(s46)
+        If Selector14.Text = LookupTables5.Ⴃ(393197341) Then
+            Selector14.SelectedIndex = 0
+            StatusLabel15.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
-            issueNote46 = LookupTables3.Ⴃ(393196429) & get_StatusLabel15().Text
+            issueNote46 = LookupTables3.Ⴃ(393196429) & StatusLabel15.Text
         End If
 
-        get_Selector13().SelectedIndex = get_Selector13().FindStringExact(s47)
-        If get_Selector13().Text = StringTables.Ⴃ(1577521140) Then
-            get_Selector13().SelectedIndex = 0
-            get_StatusLabel14().BackColor = Color.Red
+        Selector13.SelectedIndex = Selector13.FindStringExact(s47)
+        If Selector13.Text = StringTables.Ⴃ(1577521140) Then
+            Selector13.SelectedIndex = 0
+            StatusLabel14.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
-            issueNote47 = Lexicon.Ⴃ(393196134) & get_StatusLabel14().Text
+            issueNote47 = Lexicon.Ⴃ(393196134) & StatusLabel14.Text
         End If
 
-        get_Selector12().SelectedIndex = get_Selector12().FindStringExact(s48)
-        If get_Selector12().Text = LookupTables6.Ⴃ(393197354) Then
-            get_Selector12().SelectedIndex = 0
-            get_StatusLabel13().BackColor = Color.Red
+        Selector12.SelectedIndex = Selector12.FindStringExact(s48)
+        If Selector12.Text = LookupTables6.Ⴃ(393197354) Then
+            Selector12.SelectedIndex = 0
+            StatusLabel13.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
-            issueNote48 = LookupTables2.jip(393196443) & get_StatusLabel13().Text
+            issueNote48 = LookupTables2.jip(393196443) & StatusLabel13.Text
         End If
 
-        get_Selector11().SelectedIndex = get_Selector11().FindStringExact(s49)
-        If get_Selector11().Text = StringTable.Ⴃ(393197363) Then
-            get_Selector11().SelectedIndex = 0
-            get_StatusLabel12().BackColor = Color.Red
+        Selector11.SelectedIndex = Selector11.FindStringExact(s49)
+        If Selector11.Text = StringTable.Ⴃ(393197363) Then
+            Selector11.SelectedIndex = 0
+            StatusLabel12.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
-            issueNote49 = LookupTables4.Ⴃ(393196155) & get_StatusLabel12().Text
+            issueNote49 = LookupTables4.Ⴃ(393196155) & StatusLabel12.Text
         End If
 
-        get_Selector10().SelectedIndex = get_Selector10().FindStringExact(s50)
-        If get_Selector10().Text = LookupTables3.Ⴃ(393197369) Then
-            get_Selector10().SelectedIndex = 0
-            get_StatusLabel11().BackColor = Color.Red
+        Selector10.SelectedIndex = Selector10.FindStringExact(s50)
+        If Selector10.Text = LookupTables3.Ⴃ(393197369) Then
+            Selector10.SelectedIndex = 0
+            StatusLabel11.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
-            issueNote50 = LookupTables7.Ⴃ(393196451) & get_StatusLabel11().Text
+            issueNote50 = LookupTables7.Ⴃ(393196451) & StatusLabel11.Text
         End If
 
-        get_Selector09().SelectedIndex = get_Selector09().FindStringExact(s51)
-        If get_Selector09().Text = Lexicon.Ⴃ(393197374) Then
-            get_Selector09().SelectedIndex = 0
-            get_StatusLabel10().BackColor = Color.Red
+        Selector09.SelectedIndex = Selector09.FindStringExact(s51)
+        If Selector09.Text = Lexicon.Ⴃ(393197374) Then
+            Selector09.SelectedIndex = 0
+            StatusLabel10.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
-            issueNote51 = LookupTables.Ⴃ(393196068) & get_StatusLabel10().Text
+            issueNote51 = LookupTables.Ⴃ(393196068) & StatusLabel10.Text
         End If
 
-        get_Selector08().SelectedIndex = get_Selector08().FindStringExact(s52)
-        If get_Selector08().Text = LookupTables2.jip(393197357) Then
-            get_Selector08().SelectedIndex = 0
-            get_StatusLabel09().BackColor = Color.Red
+        Selector08.SelectedIndex = Selector08.FindStringExact(s52)
+        If Selector08.Text = LookupTables2.jip(393197357) Then
+            Selector08.SelectedIndex = 0
+            StatusLabel09.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
-            issueNote52 = LookupTables5.Ⴃ(393196533) & get_StatusLabel09().Text
+            issueNote52 = LookupTables5.Ⴃ(393196533) & StatusLabel09.Text
         End If
 
-        get_Selector07().SelectedIndex = get_Selector07().FindStringExact(s53)
-        If get_Selector07().Text = LookupTables4.Ⴃ(393197363) Then
-            get_Selector07().SelectedIndex = 0
-            get_StatusLabel08().BackColor = Color.Red
+        Selector07.SelectedIndex = Selector07.FindStringExact(s53)
+        If Selector07.Text = LookupTables4.Ⴃ(393197363) Then
+            Selector07.SelectedIndex = 0
+            StatusLabel08.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
-            issueNote53 = StringTables.Ⴃ(1577519768) & get_StatusLabel08().Text
+            issueNote53 = StringTables.Ⴃ(1577519768) & StatusLabel08.Text
         End If
 
-        get_Selector06().SelectedIndex = get_Selector06().FindStringExact(s54)
-        If get_Selector06().Text = LookupTables7.Ⴃ(393197369) Then
-            get_Selector06().SelectedIndex = 0
-            get_StatusLabel07().BackColor = Color.Red
+        Selector06.SelectedIndex = Selector06.FindStringExact(s54)
+        If Selector06.Text = LookupTables7.Ⴃ(393197369) Then
+            Selector06.SelectedIndex = 0
+            StatusLabel07.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
-            issueNote54 = LookupTables6.Ⴃ(393196451) & get_StatusLabel07().Text
+            issueNote54 = LookupTables6.Ⴃ(393196451) & StatusLabel07.Text
         End If
 
-        get_Selector05().SelectedIndex = get_Selector05().FindStringExact(s55)
-        If get_Selector05().Text = LookupTables.Ⴃ(393197369) Then
-            get_Selector05().SelectedIndex = 0
-            get_StatusLabel06().BackColor = Color.Red
+        Selector05.SelectedIndex = Selector05.FindStringExact(s55)
+        If Selector05.Text = LookupTables.Ⴃ(393197369) Then
+            Selector05.SelectedIndex = 0
+            StatusLabel06.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
-            issueNote55 = StringTable.Ⴃ(393196490) & get_StatusLabel06().Text
+            issueNote55 = StringTable.Ⴃ(393196490) & StatusLabel06.Text
         End If
 
-        get_Selector04().SelectedIndex = get_Selector04().FindStringExact(s56)
-        If get_Selector04().Text = LookupTables5.Ⴃ(393197341) Then
-            get_Selector04().SelectedIndex = 0
-            get_StatusLabel05().BackColor = Color.Red
+        Selector04.SelectedIndex = Selector04.FindStringExact(s56)
+        If Selector04.Text = LookupTables5.Ⴃ(393197341) Then
+            Selector04.SelectedIndex = 0
+            StatusLabel05.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
-            issueNote56 = LookupTables3.Ⴃ(393196429) & get_StatusLabel05().Text
+            issueNote56 = LookupTables3.Ⴃ(393196429) & StatusLabel05.Text
         End If
 
-        get_Selector03().SelectedIndex = get_Selector03().FindStringExact(s57)
-        If get_Selector03().Text = StringTables.Ⴃ(1577521140) Then
-            get_Selector03().SelectedIndex = 0
-            get_StatusLabel04().BackColor = Color.Red
+        Selector03.SelectedIndex = Selector03.FindStringExact(s57)
+        If Selector03.Text = StringTables.Ⴃ(1577521140) Then
+            Selector03.SelectedIndex = 0
+            StatusLabel04.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
-            issueNote57 = Lexicon.Ⴃ(393196134) & get_StatusLabel04().Text
+            issueNote57 = Lexicon.Ⴃ(393196134) & StatusLabel04.Text
         End If
 
-        get_Selector02().SelectedIndex = get_Selector02().FindStringExact(s58)
-        If get_Selector02().Text = LookupTables6.Ⴃ(393197354) Then
-            get_Selector02().SelectedIndex = 0
-            get_StatusLabel03().BackColor = Color.Red
+        Selector02.SelectedIndex = Selector02.FindStringExact(s58)
+        If Selector02.Text = LookupTables6.Ⴃ(393197354) Then
+            Selector02.SelectedIndex = 0
+            StatusLabel03.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
-            issueNote58 = LookupTables2.jip(393196443) & get_StatusLabel03().Text
+            issueNote58 = LookupTables2.jip(393196443) & StatusLabel03.Text
         End If
 
-        GetComboBoxSlot39().SelectedIndex = GetComboBoxSlot39().FindStringExact(s59)
-        If GetComboBoxSlot39().Text = StringTable.Ⴃ(393197363) Then
-            GetComboBoxSlot39().SelectedIndex = 0
-            get_StatusLabel02().BackColor = Color.Red
+        ComboBoxSlot39.SelectedIndex = ComboBoxSlot39.FindStringExact(s59)
+        If ComboBoxSlot39.Text = StringTable.Ⴃ(393197363) Then
+            ComboBoxSlot39.SelectedIndex = 0
+            StatusLabel02.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
-            issueNote59 = LookupTables4.Ⴃ(393196155) & get_StatusLabel02().Text
+            issueNote59 = LookupTables4.Ⴃ(393196155) & StatusLabel02.Text
         End If
 
-        GetComboBoxSlot38().SelectedIndex = GetComboBoxSlot38().FindStringExact(s60)
-        If GetComboBoxSlot38().Text = LookupTables3.Ⴃ(393197369) Then
-            GetComboBoxSlot38().SelectedIndex = 0
-            GetLabelSlot40().BackColor = Color.Red
+        ComboBoxSlot38.SelectedIndex = ComboBoxSlot38.FindStringExact(s60)
+        If ComboBoxSlot38.Text = LookupTables3.Ⴃ(393197369) Then
+            ComboBoxSlot38.SelectedIndex = 0
+            LabelSlot40.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
-            issueNote60 = LookupTables7.Ⴃ(393196451) & GetLabelSlot40().Text
+            issueNote60 = LookupTables7.Ⴃ(393196451) & LabelSlot40.Text
         End If
 
-        GetComboBoxSlot37().SelectedIndex = GetComboBoxSlot37().FindStringExact(s61)
-        If GetComboBoxSlot37().Text = Lexicon.Ⴃ(393197374) Then
-            GetComboBoxSlot37().SelectedIndex = 0
-            GetLabelSlot39().BackColor = Color.Red
+        ComboBoxSlot37.SelectedIndex = ComboBoxSlot37.FindStringExact(s61)
+        If ComboBoxSlot37.Text = Lexicon.Ⴃ(393197374) Then
+            ComboBoxSlot37.SelectedIndex = 0
+            LabelSlot39.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
-            issueNote61 = LookupTables.Ⴃ(393196068) & GetLabelSlot39().Text
+            issueNote61 = LookupTables.Ⴃ(393196068) & LabelSlot39.Text
         End If
 
-        GetComboSlot21().SelectedIndex = GetComboSlot21().FindStringExact(s62)
-        If GetComboSlot21().Text = LookupTables2.jip(393197357) Then
-            GetComboSlot21().SelectedIndex = 0
+        ComboSlot21.SelectedIndex = ComboSlot21.FindStringExact(s62)
+        If ComboSlot21.Text = LookupTables2.jip(393197357) Then
+            ComboSlot21.SelectedIndex = 0
             get_LabelTwenty().BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
             issueNote62 = LookupTables5.Ⴃ(393196533) & get_LabelTwenty().Text
         End If
 
-        GetComboSlot20().SelectedIndex = GetComboSlot20().FindStringExact(s63)
-        If GetComboSlot20().Text = LookupTables4.Ⴃ(393197363) Then
-            GetComboSlot20().SelectedIndex = 0
+        ComboSlot20.SelectedIndex = ComboSlot20.FindStringExact(s63)
+        If ComboSlot20.Text = LookupTables4.Ⴃ(393197363) Then
+            ComboSlot20.SelectedIndex = 0
             get_LabelNineteen().BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
             issueNote63 = StringTables.Ⴃ(1577519768) & get_LabelNineteen().Text
         End If
 
-        GetComboSlot19().SelectedIndex = GetComboSlot19().FindStringExact(s64)
-        If GetComboSlot19().Text = LookupTables7.Ⴃ(393197369) Then
-            GetComboSlot19().SelectedIndex = 0
+        ComboSlot19.SelectedIndex = ComboSlot19.FindStringExact(s64)
+        If ComboSlot19.Text = LookupTables7.Ⴃ(393197369) Then
+            ComboSlot19.SelectedIndex = 0
             get_LabelEighteen().BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
             issueNote64 = LookupTables6.Ⴃ(393196451) & get_LabelEighteen().Text
         End If
 
-        GetComboSlot18().SelectedIndex = GetComboSlot18().FindStringExact(s65)
-        If GetComboSlot18().Text = LookupTables.Ⴃ(393197369) Then
-            GetComboSlot18().SelectedIndex = 0
+        ComboSlot18.SelectedIndex = ComboSlot18.FindStringExact(s65)
+        If ComboSlot18.Text = LookupTables.Ⴃ(393197369) Then
+            ComboSlot18.SelectedIndex = 0
             get_LabelSeventeen().BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
             issueNote65 = StringTable.Ⴃ(393196490) & get_LabelSeventeen().Text
         End If
 
-        GetComboSlot17().SelectedIndex = GetComboSlot17().FindStringExact(s66)
-        If GetComboSlot17().Text = LookupTables5.Ⴃ(393197341) Then
-            GetComboSlot17().SelectedIndex = 0
+        ComboSlot17.SelectedIndex = ComboSlot17.FindStringExact(s66)
+        If ComboSlot17.Text = LookupTables5.Ⴃ(393197341) Then
+            ComboSlot17.SelectedIndex = 0
             get_LabelSixteen().BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
             issueNote66 = LookupTables3.Ⴃ(393196429) & get_LabelSixteen().Text
         End If
 
-        GetComboSlot16().SelectedIndex = GetComboSlot16().FindStringExact(s67)
-        If GetComboSlot16().Text = StringTables.Ⴃ(1577521140) Then
-            GetComboSlot16().SelectedIndex = 0
+        ComboSlot16.SelectedIndex = ComboSlot16.FindStringExact(s67)
+        If ComboSlot16.Text = StringTables.Ⴃ(1577521140) Then
+            ComboSlot16.SelectedIndex = 0
             get_LabelFifteen().BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
             issueNote67 = Lexicon.Ⴃ(393196134) & get_LabelFifteen().Text
         End If
 
-        GetComboSlot15().SelectedIndex = GetComboSlot15().FindStringExact(s68)
-        If GetComboSlot15().Text = LookupTables6.Ⴃ(393197354) Then
-            GetComboSlot15().SelectedIndex = 0
+        ComboSlot15.SelectedIndex = ComboSlot15.FindStringExact(s68)
+        If ComboSlot15.Text = LookupTables6.Ⴃ(393197354) Then
+            ComboSlot15.SelectedIndex = 0
             Me.get_LabelFourteen().BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
             issueNote68 = LookupTables2.jip(393196443) & Me.get_LabelFourteen().Text
         End If
 
-        GetComboSlot14().SelectedIndex = GetComboSlot14().FindStringExact(s69)
-        If GetComboSlot14().Text = StringTable.Ⴃ(393197363) Then
-            GetComboSlot14().SelectedIndex = 0
+        ComboSlot14.SelectedIndex = ComboSlot14.FindStringExact(s69)
+        If ComboSlot14.Text = StringTable.Ⴃ(393197363) Then
+            ComboSlot14.SelectedIndex = 0
             Me.get_LabelThirteen().BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
             issueNote69 = LookupTables4.Ⴃ(393196155) & Me.get_LabelThirteen().Text
         End If
 
-        GetComboSlot13().SelectedIndex = GetComboSlot13().FindStringExact(s70)
-        If GetComboSlot13().Text = LookupTables3.Ⴃ(393197369) Then
-            GetComboSlot13().SelectedIndex = 0
+        ComboSlot13.SelectedIndex = ComboSlot13.FindStringExact(s70)
+        If ComboSlot13.Text = LookupTables3.Ⴃ(393197369) Then
+            ComboSlot13.SelectedIndex = 0
             Me.get_LabelTwelve().BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
             issueNote70 = LookupTables7.Ⴃ(393196451) & Me.get_LabelTwelve().Text
         End If
 
-        GetComboSlot12().SelectedIndex = GetComboSlot12().FindStringExact(s71)
-        If GetComboSlot12().Text = Lexicon.Ⴃ(393197374) Then
-            GetComboSlot12().SelectedIndex = 0
+        ComboSlot12.SelectedIndex = ComboSlot12.FindStringExact(s71)
+        If ComboSlot12.Text = Lexicon.Ⴃ(393197374) Then
+            ComboSlot12.SelectedIndex = 0
             Me.get_LabelEleven().BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
             issueNote71 = LookupTables.Ⴃ(393196068) & Me.get_LabelEleven().Text
         End If
 
-        GetComboSlot11().SelectedIndex = GetComboSlot11().FindStringExact(s72)
-        If GetComboSlot11().Text = LookupTables2.jip(393197357) Then
-            GetComboSlot11().SelectedIndex = 0
+        ComboSlot11.SelectedIndex = ComboSlot11.FindStringExact(s72)
+        If ComboSlot11.Text = LookupTables2.jip(393197357) Then
+            ComboSlot11.SelectedIndex = 0
             Me.get_LabelTen().BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
             issueNote72 = LookupTables5.Ⴃ(393196533) & Me.get_LabelTen().Text
         End If
 
-        GetComboSlot10().SelectedIndex = GetComboSlot10().FindStringExact(s73)
-        If GetComboSlot10().Text = LookupTables4.Ⴃ(393197363) Then
-            GetComboSlot10().SelectedIndex = 0
+        ComboSlot10.SelectedIndex = ComboSlot10.FindStringExact(s73)
+        If ComboSlot10.Text = LookupTables4.Ⴃ(393197363) Then
+            ComboSlot10.SelectedIndex = 0
             Me.get_LabelNine().BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
             issueNote73 = StringTables.Ⴃ(1577519768) & Me.get_LabelNine().Text
         End If
 
-        GetComboSlot9().SelectedIndex = GetComboSlot9().FindStringExact(s74)
-        If GetComboSlot9().Text = LookupTables7.Ⴃ(393197369) Then
-            GetComboSlot9().SelectedIndex = 0
+        ComboSlot9.SelectedIndex = ComboSlot9.FindStringExact(s74)
+        If ComboSlot9.Text = LookupTables7.Ⴃ(393197369) Then
+            ComboSlot9.SelectedIndex = 0
             Me.get_LabelEight().BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
             issueNote74 = LookupTables6.Ⴃ(393196451) & Me.get_LabelEight().Text
         End If
 
-        GetComboSlot8().SelectedIndex = GetComboSlot8().FindStringExact(s75)
-        If GetComboSlot8().Text = LookupTables.Ⴃ(393197369) Then
-            GetComboSlot8().SelectedIndex = 0
+        ComboSlot8.SelectedIndex = ComboSlot8.FindStringExact(s75)
+        If ComboSlot8.Text = LookupTables.Ⴃ(393197369) Then
+            ComboSlot8.SelectedIndex = 0
             Me.get_LabelSeven().BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
             issueNote75 = StringTable.Ⴃ(393196490) & Me.get_LabelSeven().Text
         End If
 
-        GetComboSlot7().SelectedIndex = GetComboSlot7().FindStringExact(s76)
-        If GetComboSlot7().Text = LookupTables5.Ⴃ(393197341) Then
-            GetComboSlot7().SelectedIndex = 0
+        ComboSlot7.SelectedIndex = ComboSlot7.FindStringExact(s76)
+        If ComboSlot7.Text = LookupTables5.Ⴃ(393197341) Then
+            ComboSlot7.SelectedIndex = 0
             Me.get_LabelSix().BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
             issueNote76 = LookupTables3.Ⴃ(393196429) & Me.get_LabelSix().Text
         End If
 
-        GetComboSlot6().SelectedIndex = GetComboSlot6().FindStringExact(s77)
-        If GetComboSlot6().Text = StringTables.Ⴃ(1577521140) Then
-            GetComboSlot6().SelectedIndex = 0
+        ComboSlot6.SelectedIndex = ComboSlot6.FindStringExact(s77)
+        If ComboSlot6.Text = StringTables.Ⴃ(1577521140) Then
+            ComboSlot6.SelectedIndex = 0
             Me.get_LabelFive().BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
             issueNote77 = Lexicon.Ⴃ(393196134) & Me.get_LabelFive().Text
         End If
 
-        GetComboSlot5().SelectedIndex = GetComboSlot5().FindStringExact(s78)
-        If GetComboSlot5().Text = LookupTables6.Ⴃ(393197354) Then
-            GetComboSlot5().SelectedIndex = 0
+        ComboSlot5.SelectedIndex = ComboSlot5.FindStringExact(s78)
+        If ComboSlot5.Text = LookupTables6.Ⴃ(393197354) Then
+            ComboSlot5.SelectedIndex = 0
             get_LabelFour().BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
             issueNote78 = LookupTables2.jip(393196443) & get_LabelFour().Text
         End If
 
-        GetComboSlot4().SelectedIndex = GetComboSlot4().FindStringExact(s79)
-        If GetComboSlot4().Text = StringTable.Ⴃ(393197363) Then
-            GetComboSlot4().SelectedIndex = 0
+        ComboSlot4.SelectedIndex = ComboSlot4.FindStringExact(s79)
+        If ComboSlot4.Text = StringTable.Ⴃ(393197363) Then
+            ComboSlot4.SelectedIndex = 0
             get_LabelThree().BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
             issueNote79 = LookupTables4.Ⴃ(393196155) & get_LabelThree().Text
         End If
 
-        GetComboSlot3().SelectedIndex = GetComboSlot3().FindStringExact(s80)
-        If GetComboSlot3().Text = LookupTables3.Ⴃ(393197369) Then
-            GetComboSlot3().SelectedIndex = 0
+        ComboSlot3.SelectedIndex = ComboSlot3.FindStringExact(s80)
+        If ComboSlot3.Text = LookupTables3.Ⴃ(393197369) Then
+            ComboSlot3.SelectedIndex = 0
             get_LabelTwo().BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
             issueNote80 = LookupTables7.Ⴃ(393196451) & get_LabelTwo().Text
         End If
 
-        GetComboSlot2().SelectedIndex = GetComboSlot2().FindStringExact(s81)
-        If GetComboSlot2().Text = Lexicon.Ⴃ(393197374) Then
-            GetComboSlot2().SelectedIndex = 0
-            get_StatusLabel40().BackColor = Color.Red
+        ComboSlot2.SelectedIndex = ComboSlot2.FindStringExact(s81)
+        If ComboSlot2.Text = Lexicon.Ⴃ(393197374) Then
+            ComboSlot2.SelectedIndex = 0
+            StatusLabel40.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
-            issueNote81 = LookupTables.Ⴃ(393196068) & get_StatusLabel40().Text
+            issueNote81 = LookupTables.Ⴃ(393196068) & StatusLabel40.Text
         End If
 
-        get_Selector38().SelectedIndex = get_Selector38().FindStringExact(s82)
-        If get_Selector38().Text = LookupTables2.jip(393197357) Then
-            get_Selector38().SelectedIndex = 0
-            get_StatusLabel39().BackColor = Color.Red
+        Selector38.SelectedIndex = Selector38.FindStringExact(s82)
+        If Selector38.Text = LookupTables2.jip(393197357) Then
+            Selector38.SelectedIndex = 0
+            StatusLabel39.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
-            issueNote82 = LookupTables5.Ⴃ(393196533) & get_StatusLabel39().Text
+            issueNote82 = LookupTables5.Ⴃ(393196533) & StatusLabel39.Text
         End If
 
-        get_Selector37().SelectedIndex = get_Selector37().FindStringExact(s83)
-        If get_Selector37().Text = LookupTables4.Ⴃ(393197363) Then
-            get_Selector37().SelectedIndex = 0
-            get_StatusLabel38().BackColor = Color.Red
+        Selector37.SelectedIndex = Selector37.FindStringExact(s83)
+        If Selector37.Text = LookupTables4.Ⴃ(393197363) Then
+            Selector37.SelectedIndex = 0
+            StatusLabel38.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
-            issueNote83 = StringTables.Ⴃ(1577519768) & get_StatusLabel38().Text
+            issueNote83 = StringTables.Ⴃ(1577519768) & StatusLabel38.Text
         End If
 
-        get_Selector36().SelectedIndex = get_Selector36().FindStringExact(s84)
-        If get_Selector36().Text = LookupTables7.Ⴃ(393197369) Then
-            get_Selector36().SelectedIndex = 0
-            get_StatusLabel37().BackColor = Color.Red
+        Selector36.SelectedIndex = Selector36.FindStringExact(s84)
+        If Selector36.Text = LookupTables7.Ⴃ(393197369) Then
+            Selector36.SelectedIndex = 0
+            StatusLabel37.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
-            issueNote84 = LookupTables6.Ⴃ(393196451) & get_StatusLabel37().Text
+            issueNote84 = LookupTables6.Ⴃ(393196451) & StatusLabel37.Text
         End If
 
-        get_Selector35().SelectedIndex = get_Selector35().FindStringExact(s85)
-        If get_Selector35().Text = LookupTables.Ⴃ(393197369) Then
-            get_Selector35().SelectedIndex = 0
-            get_StatusLabel36().BackColor = Color.Red
+        Selector35.SelectedIndex = Selector35.FindStringExact(s85)
+        If Selector35.Text = LookupTables.Ⴃ(393197369) Then
+            Selector35.SelectedIndex = 0
+            StatusLabel36.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
-            issueNote85 = StringTable.Ⴃ(393196490) & get_StatusLabel36().Text
+            issueNote85 = StringTable.Ⴃ(393196490) & StatusLabel36.Text
         End If
 
-        get_Selector34().SelectedIndex = get_Selector34().FindStringExact(s86)
-        If get_Selector34().Text = LookupTables5.Ⴃ(393197341) Then
-            get_Selector34().SelectedIndex = 0
-            get_StatusLabel35().BackColor = Color.Red
+        Selector34.SelectedIndex = Selector34.FindStringExact(s86)
+        If Selector34.Text = LookupTables5.Ⴃ(393197341) Then
+            Selector34.SelectedIndex = 0
+            StatusLabel35.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
-            issueNote86 = LookupTables3.Ⴃ(393196429) & get_StatusLabel35().Text
+            issueNote86 = LookupTables3.Ⴃ(393196429) & StatusLabel35.Text
         End If
 
-        get_Selector33().SelectedIndex = get_Selector33().FindStringExact(s87)
-        If get_Selector33().Text = StringTables.Ⴃ(1577521140) Then
-            get_Selector33().SelectedIndex = 0
-            get_StatusLabel34().BackColor = Color.Red
+        Selector33.SelectedIndex = Selector33.FindStringExact(s87)
+        If Selector33.Text = StringTables.Ⴃ(1577521140) Then
+            Selector33.SelectedIndex = 0
+            StatusLabel34.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
-            issueNote87 = Lexicon.Ⴃ(393196134) & get_StatusLabel34().Text
+            issueNote87 = Lexicon.Ⴃ(393196134) & StatusLabel34.Text
         End If
 
-        get_Selector32().SelectedIndex = get_Selector32().FindStringExact(s88)
-        If get_Selector32().Text = LookupTables6.Ⴃ(393197354) Then
-            get_Selector32().SelectedIndex = 0
-            get_StatusLabel33().BackColor = Color.Red
+        Selector32.SelectedIndex = Selector32.FindStringExact(s88)
+        If Selector32.Text = LookupTables6.Ⴃ(393197354) Then
+            Selector32.SelectedIndex = 0
+            StatusLabel33.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
-            issueNote88 = LookupTables2.jip(393196443) & get_StatusLabel33().Text
+            issueNote88 = LookupTables2.jip(393196443) & StatusLabel33.Text
         End If
 
-        get_Selector31().SelectedIndex = get_Selector31().FindStringExact(s89)
-        If get_Selector31().Text = StringTable.Ⴃ(393197363) Then
-            get_Selector31().SelectedIndex = 0
-            get_StatusLabel32().BackColor = Color.Red
+        Selector31.SelectedIndex = Selector31.FindStringExact(s89)
+        If Selector31.Text = StringTable.Ⴃ(393197363) Then
+            Selector31.SelectedIndex = 0
+            StatusLabel32.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
-            issueNote89 = LookupTables4.Ⴃ(393196155) & get_StatusLabel32().Text
+            issueNote89 = LookupTables4.Ⴃ(393196155) & StatusLabel32.Text
         End If
 
-        get_Selector30().SelectedIndex = get_Selector30().FindStringExact(s90)
-        If get_Selector30().Text = LookupTables3.Ⴃ(393197369) Then
-            get_Selector30().SelectedIndex = 0
-            get_StatusLabel31().BackColor = Color.Red
+        Selector30.SelectedIndex = Selector30.FindStringExact(s90)
+        If Selector30.Text = LookupTables3.Ⴃ(393197369) Then
+            Selector30.SelectedIndex = 0
+            StatusLabel31.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
-            issueNote90 = LookupTables7.Ⴃ(393196451) & get_StatusLabel31().Text
+            issueNote90 = LookupTables7.Ⴃ(393196451) & StatusLabel31.Text
         End If
 
-        get_Selector29().SelectedIndex = get_Selector29().FindStringExact(s91)
-        If get_Selector29().Text = Lexicon.Ⴃ(393197374) Then
-            get_Selector29().SelectedIndex = 0
-            get_StatusLabel30().BackColor = Color.Red
+        Selector29.SelectedIndex = Selector29.FindStringExact(s91)
+        If Selector29.Text = Lexicon.Ⴃ(393197374) Then
+            Selector29.SelectedIndex = 0
+            StatusLabel30.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
-            issueNote91 = LookupTables.Ⴃ(393196068) & get_StatusLabel30().Text
+            issueNote91 = LookupTables.Ⴃ(393196068) & StatusLabel30.Text
         End If
 
         ' From s92 on, the note again holds the value alone, without the label caption.
-        GetSizeComboBox().SelectedIndex = GetSizeComboBox().FindStringExact(s92)
-        If GetSizeComboBox().Text = LookupTables2.jip(393197357) Then
-            GetSizeComboBox().SelectedIndex = 0
-            GetTotalLabel().BackColor = Color.Red
+        SizeComboBox.SelectedIndex = SizeComboBox.FindStringExact(s92)
+        If SizeComboBox.Text = LookupTables2.jip(393197357) Then
+            SizeComboBox.SelectedIndex = 0
+            TotalLabel.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
             issueNote92 = LookupTables5.Ⴃ(393196532)
         End If
 
-        GetModeComboBox().SelectedIndex = GetModeComboBox().FindStringExact(s93)
-        If GetModeComboBox().Text = Lexicon.Ⴃ(393197374) Then
-            GetModeComboBox().SelectedIndex = 0
-            GetCountLabel().BackColor = Color.Red
+        ModeComboBox.SelectedIndex = ModeComboBox.FindStringExact(s93)
+        If ModeComboBox.Text = Lexicon.Ⴃ(393197374) Then
+            ModeComboBox.SelectedIndex = 0
+            CountLabel.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
             issueNote93 = LookupTables.Ⴃ(393196059)
         End If
 
-        GetZoneComboBox().SelectedIndex = GetZoneComboBox().FindStringExact(s94)
-        If GetZoneComboBox().Text = LookupTables3.Ⴃ(393197369) Then
-            GetZoneComboBox().SelectedIndex = 0
-            GetTitleLabel().BackColor = Color.Red
+        ZoneComboBox.SelectedIndex = ZoneComboBox.FindStringExact(s94)
+        If ZoneComboBox.Text = LookupTables3.Ⴃ(393197369) Then
+            ZoneComboBox.SelectedIndex = 0
+            TitleLabel.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
             issueNote94 = LookupTables7.Ⴃ(393196450)
         End If
 
-        GetRegionComboBox().SelectedIndex = GetRegionComboBox().FindStringExact(s95)
-        If GetRegionComboBox().Text = StringTable.Ⴃ(393197363) Then
-            GetRegionComboBox().SelectedIndex = 0
-            GetDateLabel().BackColor = Color.Red
+        RegionComboBox.SelectedIndex = RegionComboBox.FindStringExact(s95)
+        If RegionComboBox.Text = StringTable.Ⴃ(393197363) Then
+            RegionComboBox.SelectedIndex = 0
+            DateLabel.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
             issueNote95 = LookupTables4.Ⴃ(393196154)
         End If
 
-        GetThemeComboBox().SelectedIndex = GetThemeComboBox().FindStringExact(s96)
-        If GetThemeComboBox().Text = LookupTables6.Ⴃ(393197354) Then
-            GetThemeComboBox().SelectedIndex = 0
-            GetTimeLabel().BackColor = Color.Red
+        ThemeComboBox.SelectedIndex = ThemeComboBox.FindStringExact(s96)
+        If ThemeComboBox.Text = LookupTables6.Ⴃ(393197354) Then
+            ThemeComboBox.SelectedIndex = 0
+            TimeLabel.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
             issueNote96 = LookupTables2.jip(393196442)
         End If
 
-        GetLanguageComboBox().SelectedIndex = GetLanguageComboBox().FindStringExact(s97)
-        If GetLanguageComboBox().Text = StringTables.Ⴃ(1577521140) Then
-            GetLanguageComboBox().SelectedIndex = 0
-            GetStatusLabel().BackColor = Color.Red
+        LanguageComboBox.SelectedIndex = LanguageComboBox.FindStringExact(s97)
+        If LanguageComboBox.Text = StringTables.Ⴃ(1577521140) Then
+            LanguageComboBox.SelectedIndex = 0
+            StatusLabel.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
             issueNote97 = Lexicon.Ⴃ(393196133)
         End If
 
-        GetDayComboBox().SelectedIndex = GetDayComboBox().FindStringExact(s98)
-        If GetDayComboBox().Text = LookupTables5.Ⴃ(393197341) Then
-            GetDayComboBox().SelectedIndex = 0
-            GetHeaderLabel().BackColor = Color.Red
+        DayComboBox.SelectedIndex = DayComboBox.FindStringExact(s98)
+        If DayComboBox.Text = LookupTables5.Ⴃ(393197341) Then
+            DayComboBox.SelectedIndex = 0
+            HeaderLabel.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
             issueNote98 = LookupTables3.Ⴃ(393196428)
         End If
 
-        GetMonthComboBox().SelectedIndex = GetMonthComboBox().FindStringExact(s99)
-        If GetMonthComboBox().Text = LookupTables.Ⴃ(393197369) Then
-            GetMonthComboBox().SelectedIndex = 0
-            GetLabel08().BackColor = Color.Red
+        MonthComboBox.SelectedIndex = MonthComboBox.FindStringExact(s99)
+        If MonthComboBox.Text = LookupTables.Ⴃ(393197369) Then
+            MonthComboBox.SelectedIndex = 0
+            Label08.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
             issueNote99 = StringTable.Ⴃ(393196489)
         End If
 
-        GetYearComboBox().SelectedIndex = GetYearComboBox().FindStringExact(s100)
-        If GetYearComboBox().Text = LookupTables7.Ⴃ(393197369) Then
-            GetYearComboBox().SelectedIndex = 0
-            GetLabel07().BackColor = Color.Red
+        YearComboBox.SelectedIndex = YearComboBox.FindStringExact(s100)
+        If YearComboBox.Text = LookupTables7.Ⴃ(393197369) Then
+            YearComboBox.SelectedIndex = 0
+            Label07.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
             issueNote100 = LookupTables6.Ⴃ(393196450)
         End If
 
-        GetGroupComboBox().SelectedIndex = GetGroupComboBox().FindStringExact(s101)
-        If GetGroupComboBox().Text = LookupTables4.Ⴃ(393197363) Then
-            GetGroupComboBox().SelectedIndex = 0
-            GetLabel06().BackColor = Color.Red
+        GroupComboBox.SelectedIndex = GroupComboBox.FindStringExact(s101)
+        If GroupComboBox.Text = LookupTables4.Ⴃ(393197363) Then
+            GroupComboBox.SelectedIndex = 0
+            Label06.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
             issueNote101 = StringTables.Ⴃ(1577519861)
         End If
 
-        GetFilterComboBox().SelectedIndex = GetFilterComboBox().FindStringExact(s102)
-        If GetFilterComboBox().Text = LookupTables2.jip(393197357) Then
-            GetFilterComboBox().SelectedIndex = 0
-            GetLabel05().BackColor = Color.Red
+        FilterComboBox.SelectedIndex = FilterComboBox.FindStringExact(s102)
+        If FilterComboBox.Text = LookupTables2.jip(393197357) Then
+            FilterComboBox.SelectedIndex = 0
+            Label05.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
             issueNote102 = LookupTables5.Ⴃ(393196759)
         End If
 
-        GetSortComboBox().SelectedIndex = GetSortComboBox().FindStringExact(s103)
-        If GetSortComboBox().Text = Lexicon.Ⴃ(393197374) Then
-            GetSortComboBox().SelectedIndex = 0
-            GetLabel04().BackColor = Color.Red
+        SortComboBox.SelectedIndex = SortComboBox.FindStringExact(s103)
+        If SortComboBox.Text = Lexicon.Ⴃ(393197374) Then
+            SortComboBox.SelectedIndex = 0
+            Label04.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
             issueNote103 = LookupTables.Ⴃ(393196058)
         End If
 
-        GetOutputComboBox().SelectedIndex = GetOutputComboBox().FindStringExact(s104)
-        If GetOutputComboBox().Text = LookupTables3.Ⴃ(393197369) Then
-            GetOutputComboBox().SelectedIndex = 0
-            GetPrefixLabel().BackColor = Color.Red
+        OutputComboBox.SelectedIndex = OutputComboBox.FindStringExact(s104)
+        If OutputComboBox.Text = LookupTables3.Ⴃ(393197369) Then
+            OutputComboBox.SelectedIndex = 0
+            PrefixLabel.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
             issueNote104 = LookupTables7.Ⴃ(393196449)
         End If
 
-        GetFormatComboBox().SelectedIndex = GetFormatComboBox().FindStringExact(s105)
-        If GetFormatComboBox().Text = StringTable.Ⴃ(393197363) Then
-            GetFormatComboBox().SelectedIndex = 0
-            GetSummaryLabel().BackColor = Color.Red
+        FormatComboBox.SelectedIndex = FormatComboBox.FindStringExact(s105)
+        If FormatComboBox.Text = StringTable.Ⴃ(393197363) Then
+            FormatComboBox.SelectedIndex = 0
+            SummaryLabel.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
             issueNote105 = LookupTables4.Ⴃ(393196153)
         End If
 
-        GetEncodingComboBox().SelectedIndex = GetEncodingComboBox().FindStringExact(s106)
-        If GetEncodingComboBox().Text = LookupTables6.Ⴃ(393197354) Then
-            GetEncodingComboBox().SelectedIndex = 0
-            GetHintLabel().BackColor = Color.Red
+        EncodingComboBox.SelectedIndex = EncodingComboBox.FindStringExact(s106)
+        If EncodingComboBox.Text = LookupTables6.Ⴃ(393197354) Then
+            EncodingComboBox.SelectedIndex = 0
+            HintLabel.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
             issueNote106 = LookupTables2.jip(393196441)
         End If
 
-        GetFontComboBox().SelectedIndex = GetFontComboBox().FindStringExact(s107)
-        If GetFontComboBox().Text = StringTables.Ⴃ(1577521140) Then
-            GetFontComboBox().SelectedIndex = 0
-            GetFooterLabel().BackColor = Color.Red
+        FontComboBox.SelectedIndex = FontComboBox.FindStringExact(s107)
+        If FontComboBox.Text = StringTables.Ⴃ(1577521140) Then
+            FontComboBox.SelectedIndex = 0
+            FooterLabel.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
             issueNote107 = Lexicon.Ⴃ(393196316)
         End If
 
-        GetColorComboBox().SelectedIndex = GetColorComboBox().FindStringExact(s108)
-        If GetColorComboBox().Text = LookupTables5.Ⴃ(393197341) Then
-            GetColorComboBox().SelectedIndex = 0
-            GetNoteLabel().BackColor = Color.Red
+        ColorComboBox.SelectedIndex = ColorComboBox.FindStringExact(s108)
+        If ColorComboBox.Text = LookupTables5.Ⴃ(393197341) Then
+            ColorComboBox.SelectedIndex = 0
+            NoteLabel.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
             issueNote108 = LookupTables3.Ⴃ(393196450)
         End If
 
-        GetStyleComboBox().SelectedIndex = GetStyleComboBox().FindStringExact(s109)
-        If GetStyleComboBox().Text = LookupTables.Ⴃ(393197369) Then
-            GetStyleComboBox().SelectedIndex = 0
-            GetErrorLabel().BackColor = Color.Red
+        StyleComboBox.SelectedIndex = StyleComboBox.FindStringExact(s109)
+        If StyleComboBox.Text = LookupTables.Ⴃ(393197369) Then
+            StyleComboBox.SelectedIndex = 0
+            ErrorLabel.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
             issueNote109 = StringTable.Ⴃ(393196543)
         End If
 
-        GetComboBoxSlot24().SelectedIndex = GetComboBoxSlot24().FindStringExact(s110)
-        If GetComboBoxSlot24().Text = LookupTables7.Ⴃ(393197369) Then
-            GetComboBoxSlot24().SelectedIndex = 0
-            get_SummaryLabel().BackColor = Color.Red
+        ComboBoxSlot24.SelectedIndex = ComboBoxSlot24.FindStringExact(s110)
+        If ComboBoxSlot24.Text = LookupTables7.Ⴃ(393197369) Then
+            ComboBoxSlot24.SelectedIndex = 0
+            SummaryLabel.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
             issueNote110 = LookupTables6.Ⴃ(393196449)
         End If
 
-        GetComboBoxSlot23().SelectedIndex = GetComboBoxSlot23().FindStringExact(s111)
-        If GetComboBoxSlot23().Text = LookupTables4.Ⴃ(393197363) Then
-            GetComboBoxSlot23().SelectedIndex = 0
-            get_ResultLabel().BackColor = Color.Red
+        ComboBoxSlot23.SelectedIndex = ComboBoxSlot23.FindStringExact(s111)
+        If ComboBoxSlot23.Text = LookupTables4.Ⴃ(393197363) Then
+            ComboBoxSlot23.SelectedIndex = 0
+            resultLabel.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
             issueNote111 = StringTables.Ⴃ(1577519769)
         End If
 
-        GetComboBoxSlot22().SelectedIndex = GetComboBoxSlot22().FindStringExact(s112)
-        If GetComboBoxSlot22().Text = LookupTables2.jip(393197357) Then
-            GetComboBoxSlot22().SelectedIndex = 0
-            get_CaptionLabel().BackColor = Color.Red
+        ComboBoxSlot22.SelectedIndex = ComboBoxSlot22.FindStringExact(s112)
+        If ComboBoxSlot22.Text = LookupTables2.jip(393197357) Then
+            ComboBoxSlot22.SelectedIndex = 0
+            captionLabel.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
             issueNote112 = LookupTables5.Ⴃ(393196523)
         End If
 
-        GetComboBoxSlot21().SelectedIndex = GetComboBoxSlot21().FindStringExact(s113)
-        If GetComboBoxSlot21().Text = Lexicon.Ⴃ(393197374) Then
-            GetComboBoxSlot21().SelectedIndex = 0
-            get_BadgeLabel().BackColor = Color.Red
+        ComboBoxSlot21.SelectedIndex = ComboBoxSlot21.FindStringExact(s113)
+        If ComboBoxSlot21.Text = Lexicon.Ⴃ(393197374) Then
+            ComboBoxSlot21.SelectedIndex = 0
+            badgeLabel.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
             issueNote113 = LookupTables.Ⴃ(393196057)
         End If
 
-        GetComboBoxSlot20().SelectedIndex = GetComboBoxSlot20().FindStringExact(s114)
-        If GetComboBoxSlot20().Text = LookupTables3.Ⴃ(393197369) Then
-            GetComboBoxSlot20().SelectedIndex = 0
-            get_ScoreLabel().BackColor = Color.Red
+        ComboBoxSlot20.SelectedIndex = ComboBoxSlot20.FindStringExact(s114)
+        If ComboBoxSlot20.Text = LookupTables3.Ⴃ(393197369) Then
+            ComboBoxSlot20.SelectedIndex = 0
+            scoreLabel.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
             issueNote114 = LookupTables7.Ⴃ(393196448)
         End If
 
-        GetComboBoxSlot19().SelectedIndex = GetComboBoxSlot19().FindStringExact(s115)
-        If GetComboBoxSlot19().Text = StringTable.Ⴃ(393197363) Then
-            GetComboBoxSlot19().SelectedIndex = 0
-            get_CodeLabel().BackColor = Color.Red
+        ComboBoxSlot19.SelectedIndex = ComboBoxSlot19.FindStringExact(s115)
+        If ComboBoxSlot19.Text = StringTable.Ⴃ(393197363) Then
+            ComboBoxSlot19.SelectedIndex = 0
+            codeLabel.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
             issueNote115 = LookupTables4.Ⴃ(393196152)
         End If
 
-        GetComboBoxSlot18().SelectedIndex = GetComboBoxSlot18().FindStringExact(s116)
-        If GetComboBoxSlot18().Text = LookupTables6.Ⴃ(393197354) Then
-            GetComboBoxSlot18().SelectedIndex = 0
-            get_FilterLabel().BackColor = Color.Red
+        ComboBoxSlot18.SelectedIndex = ComboBoxSlot18.FindStringExact(s116)
+        If ComboBoxSlot18.Text = LookupTables6.Ⴃ(393197354) Then
+            ComboBoxSlot18.SelectedIndex = 0
+            filterLabel.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
             issueNote116 = LookupTables2.jip(393196440)
         End If
 
-        GetComboBoxSlot17().SelectedIndex = GetComboBoxSlot17().FindStringExact(s117)
-        If GetComboBoxSlot17().Text = StringTables.Ⴃ(1577521140) Then
-            GetComboBoxSlot17().SelectedIndex = 0
-            get_OwnerLabel().BackColor = Color.Red
+        ComboBoxSlot17.SelectedIndex = ComboBoxSlot17.FindStringExact(s117)
+        If ComboBoxSlot17.Text = StringTables.Ⴃ(1577521140) Then
+            ComboBoxSlot17.SelectedIndex = 0
+            ownerLabel.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
             issueNote117 = Lexicon.Ⴃ(393196132)
         End If
 
-        GetComboBoxSlot16().SelectedIndex = GetComboBoxSlot16().FindStringExact(s118)
-        If GetComboBoxSlot16().Text = LookupTables5.Ⴃ(393197341) Then
-            GetComboBoxSlot16().SelectedIndex = 0
-            get_LogLabel().BackColor = Color.Red
+        ComboBoxSlot16.SelectedIndex = ComboBoxSlot16.FindStringExact(s118)
+        If ComboBoxSlot16.Text = LookupTables5.Ⴃ(393197341) Then
+            ComboBoxSlot16.SelectedIndex = 0
+            logLabel.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
             issueNote118 = LookupTables3.Ⴃ(393196419)
         End If
 
-        GetComboBoxSlot15().SelectedIndex = GetComboBoxSlot15().FindStringExact(s119)
-        If GetComboBoxSlot15().Text = LookupTables.Ⴃ(393197369) Then
-            GetComboBoxSlot15().SelectedIndex = 0
-            GetTitleLabel2().BackColor = Color.Red
+        ComboBoxSlot15.SelectedIndex = ComboBoxSlot15.FindStringExact(s119)
+        If ComboBoxSlot15.Text = LookupTables.Ⴃ(393197369) Then
+            ComboBoxSlot15.SelectedIndex = 0
+            TitleLabel2.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
             issueNote119 = StringTable.Ⴃ(393196488)
         End If
 
-        GetComboBoxSlot14().SelectedIndex = GetComboBoxSlot14().FindStringExact(s120)
-        If GetComboBoxSlot14().Text = LookupTables7.Ⴃ(393197369) Then
-            GetComboBoxSlot14().SelectedIndex = 0
-            GetSubtitleLabel().BackColor = Color.Red
+        ComboBoxSlot14.SelectedIndex = ComboBoxSlot14.FindStringExact(s120)
+        If ComboBoxSlot14.Text = LookupTables7.Ⴃ(393197369) Then
+            ComboBoxSlot14.SelectedIndex = 0
+            SubtitleLabel.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
             issueNote120 = LookupTables6.Ⴃ(393196360)
         End If
 
-        GetComboBoxSlot13().SelectedIndex = GetComboBoxSlot13().FindStringExact(s121)
-        If GetComboBoxSlot13().Text = LookupTables4.Ⴃ(393197363) Then
-            GetComboBoxSlot13().SelectedIndex = 0
-            GetStatusLabel2().BackColor = Color.Red
+        ComboBoxSlot13.SelectedIndex = ComboBoxSlot13.FindStringExact(s121)
+        If ComboBoxSlot13.Text = LookupTables4.Ⴃ(393197363) Then
+            ComboBoxSlot13.SelectedIndex = 0
+            StatusLabel2.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
             issueNote121 = StringTables.Ⴃ(1577519770)
         End If
 
-        GetComboBoxSlot36().SelectedIndex = GetComboBoxSlot36().FindStringExact(s122)
-        If GetComboBoxSlot36().Text = LookupTables2.jip(393197357) Then
-            GetComboBoxSlot36().SelectedIndex = 0
-            GetVersionLabel().BackColor = Color.Red
+        ComboBoxSlot36.SelectedIndex = ComboBoxSlot36.FindStringExact(s122)
+        If ComboBoxSlot36.Text = LookupTables2.jip(393197357) Then
+            ComboBoxSlot36.SelectedIndex = 0
+            VersionLabel.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
             issueNote122 = LookupTables5.Ⴃ(393196522)
         End If
 
-        GetComboBoxSlot35().SelectedIndex = GetComboBoxSlot35().FindStringExact(s123)
-        If GetComboBoxSlot35().Text = Lexicon.Ⴃ(393197374) Then
-            GetComboBoxSlot35().SelectedIndex = 0
-            GetTimeLabel2().BackColor = Color.Red
+        ComboBoxSlot35.SelectedIndex = ComboBoxSlot35.FindStringExact(s123)
+        If ComboBoxSlot35.Text = Lexicon.Ⴃ(393197374) Then
+            ComboBoxSlot35.SelectedIndex = 0
+            TimeLabel2.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
             issueNote123 = LookupTables.Ⴃ(393196056)
         End If
 
-        GetComboBoxSlot34().SelectedIndex = GetComboBoxSlot34().FindStringExact(s124)
-        If GetComboBoxSlot34().Text = LookupTables3.Ⴃ(393197369) Then
-            GetComboBoxSlot34().SelectedIndex = 0
-            GetDateLabel2().BackColor = Color.Red
+        ComboBoxSlot34.SelectedIndex = ComboBoxSlot34.FindStringExact(s124)
+        If ComboBoxSlot34.Text = LookupTables3.Ⴃ(393197369) Then
+            ComboBoxSlot34.SelectedIndex = 0
+            DateLabel2.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
             issueNote124 = LookupTables7.Ⴃ(393196455)
         End If
 
-        GetComboBoxSlot33().SelectedIndex = GetComboBoxSlot33().FindStringExact(s125)
-        If GetComboBoxSlot33().Text = StringTable.Ⴃ(393197363) Then
-            GetComboBoxSlot33().SelectedIndex = 0
-            GetUserLabel().BackColor = Color.Red
+        ComboBoxSlot33.SelectedIndex = ComboBoxSlot33.FindStringExact(s125)
+        If ComboBoxSlot33.Text = StringTable.Ⴃ(393197363) Then
+            ComboBoxSlot33.SelectedIndex = 0
+            userLabel.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
             issueNote125 = LookupTables4.Ⴃ(393196159)
         End If
 
-        GetComboBoxSlot32().SelectedIndex = GetComboBoxSlot32().FindStringExact(s126)
-        If GetComboBoxSlot32().Text = LookupTables6.Ⴃ(393197354) Then
-            GetComboBoxSlot32().SelectedIndex = 0
-            GetPathLabel().BackColor = Color.Red
+        ComboBoxSlot32.SelectedIndex = ComboBoxSlot32.FindStringExact(s126)
+        If ComboBoxSlot32.Text = LookupTables6.Ⴃ(393197354) Then
+            ComboBoxSlot32.SelectedIndex = 0
+            PathLabel.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
             issueNote126 = LookupTables2.jip(393196359)
         End If
 
-        GetComboBoxSlot31().SelectedIndex = GetComboBoxSlot31().FindStringExact(s127)
-        If GetComboBoxSlot31().Text = StringTables.Ⴃ(1577521140) Then
-            GetComboBoxSlot31().SelectedIndex = 0
-            GetNoteLabel2().BackColor = Color.Red
+        ComboBoxSlot31.SelectedIndex = ComboBoxSlot31.FindStringExact(s127)
+        If ComboBoxSlot31.Text = StringTables.Ⴃ(1577521140) Then
+            ComboBoxSlot31.SelectedIndex = 0
+            NoteLabel2.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
             issueNote127 = Lexicon.Ⴃ(393196044)
         End If
 
-        GetComboBoxSlot30().SelectedIndex = GetComboBoxSlot30().FindStringExact(s128)
-        If GetComboBoxSlot30().Text = LookupTables5.Ⴃ(393197341) Then
-            GetComboBoxSlot30().SelectedIndex = 0
-            GetCaptionLabel().BackColor = Color.Red
+        ComboBoxSlot30.SelectedIndex = ComboBoxSlot30.FindStringExact(s128)
+        If ComboBoxSlot30.Text = LookupTables5.Ⴃ(393197341) Then
+            ComboBoxSlot30.SelectedIndex = 0
+            captionLabel.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
             issueNote128 = LookupTables3.Ⴃ(393196456)
         End If
 
-        GetComboBoxSlot29().SelectedIndex = GetComboBoxSlot29().FindStringExact(s129)
-        If GetComboBoxSlot29().Text = LookupTables.Ⴃ(393197369) Then
-            GetComboBoxSlot29().SelectedIndex = 0
-            GetInfoLabel().BackColor = Color.Red
+        ComboBoxSlot29.SelectedIndex = ComboBoxSlot29.FindStringExact(s129)
+        If ComboBoxSlot29.Text = LookupTables.Ⴃ(393197369) Then
+            ComboBoxSlot29.SelectedIndex = 0
+            InfoLabel.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
             issueNote129 = StringTable.Ⴃ(393196539)
         End If
 
-        GetComboBoxSlot28().SelectedIndex = GetComboBoxSlot28().FindStringExact(s130)
-        If GetComboBoxSlot28().Text = LookupTables7.Ⴃ(393197369) Then
-            GetComboBoxSlot28().SelectedIndex = 0
-            GetWarningLabel().BackColor = Color.Red
+        ComboBoxSlot28.SelectedIndex = ComboBoxSlot28.FindStringExact(s130)
+        If ComboBoxSlot28.Text = LookupTables7.Ⴃ(393197369) Then
+            ComboBoxSlot28.SelectedIndex = 0
+            WarningLabel.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
             issueNote130 = LookupTables6.Ⴃ(393196375)
         End If
 
-        GetComboBoxSlot27().SelectedIndex = GetComboBoxSlot27().FindStringExact(s131)
-        If GetComboBoxSlot27().Text = LookupTables4.Ⴃ(393197363) Then
-            GetComboBoxSlot27().SelectedIndex = 0
-            GetErrorLabel2().BackColor = Color.Red
+        ComboBoxSlot27.SelectedIndex = ComboBoxSlot27.FindStringExact(s131)
+        If ComboBoxSlot27.Text = LookupTables4.Ⴃ(393197363) Then
+            ComboBoxSlot27.SelectedIndex = 0
+            ErrorLabel2.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
             issueNote131 = StringTables.Ⴃ(1577519810)
         End If
 
-        GetComboBoxSlot26().SelectedIndex = GetComboBoxSlot26().FindStringExact(s132)
-        If GetComboBoxSlot26().Text = LookupTables2.jip(393197357) Then
-            GetComboBoxSlot26().SelectedIndex = 0
-            GetHintLabel2().BackColor = Color.Red
+        ComboBoxSlot26.SelectedIndex = ComboBoxSlot26.FindStringExact(s132)
+        If ComboBoxSlot26.Text = LookupTables2.jip(393197357) Then
+            ComboBoxSlot26.SelectedIndex = 0
+            HintLabel2.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
             issueNote132 = LookupTables5.Ⴃ(393196439)
         End If
 
-        GetComboBoxSlot25().SelectedIndex = GetComboBoxSlot25().FindStringExact(s133)
-        If GetComboBoxSlot25().Text = Lexicon.Ⴃ(393197374) Then
-            GetComboBoxSlot25().SelectedIndex = 0
-            GetFooterLabel2().BackColor = Color.Red
+        ComboBoxSlot25.SelectedIndex = ComboBoxSlot25.FindStringExact(s133)
+        If ComboBoxSlot25.Text = Lexicon.Ⴃ(393197374) Then
+            ComboBoxSlot25.SelectedIndex = 0
+            FooterLabel2.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
             issueNote133 = LookupTables.Ⴃ(393196481)
         End If
 
-        GetComboBoxSlot05().SelectedIndex = GetComboBoxSlot05().FindStringExact(s134)
-        If GetComboBoxSlot05().Text = LookupTables3.Ⴃ(393197369) Then
-            GetComboBoxSlot05().SelectedIndex = 0
-            get_SpeedLabel().BackColor = Color.Red
+        ComboBoxSlot05.SelectedIndex = ComboBoxSlot05.FindStringExact(s134)
+        If ComboBoxSlot05.Text = LookupTables3.Ⴃ(393197369) Then
+            ComboBoxSlot05.SelectedIndex = 0
+            speedLabel.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
             issueNote134 = LookupTables7.Ⴃ(393196454)
         End If
 
-        GetComboBoxSlot04().SelectedIndex = GetComboBoxSlot04().FindStringExact(s135)
-        If GetComboBoxSlot04().Text = StringTable.Ⴃ(393197363) Then
-            GetComboBoxSlot04().SelectedIndex = 0
-            get_LimitLabel().BackColor = Color.Red
+        ComboBoxSlot04.SelectedIndex = ComboBoxSlot04.FindStringExact(s135)
+        If ComboBoxSlot04.Text = StringTable.Ⴃ(393197363) Then
+            ComboBoxSlot04.SelectedIndex = 0
+            limitLabel.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
             issueNote135 = LookupTables4.Ⴃ(393196158)
         End If
 
-        GetComboBoxSlot03().SelectedIndex = GetComboBoxSlot03().FindStringExact(s136)
-        If GetComboBoxSlot03().Text = LookupTables6.Ⴃ(393197354) Then
-            GetComboBoxSlot03().SelectedIndex = 0
-            get_HostLabel().BackColor = Color.Red
+        ComboBoxSlot03.SelectedIndex = ComboBoxSlot03.FindStringExact(s136)
+        If ComboBoxSlot03.Text = LookupTables6.Ⴃ(393197354) Then
+            ComboBoxSlot03.SelectedIndex = 0
+            hostLabel.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
             issueNote136 = LookupTables2.jip(393196793)
         End If
 
-        GetComboBoxSlot02().SelectedIndex = GetComboBoxSlot02().FindStringExact(s137)
-        If GetComboBoxSlot02().Text = StringTables.Ⴃ(1577521140) Then
-            GetComboBoxSlot02().SelectedIndex = 0
-            get_PortLabel().BackColor = Color.Red
+        ComboBoxSlot02.SelectedIndex = ComboBoxSlot02.FindStringExact(s137)
+        If ComboBoxSlot02.Text = StringTables.Ⴃ(1577521140) Then
+            ComboBoxSlot02.SelectedIndex = 0
+            portLabel.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
             issueNote137 = Lexicon.Ⴃ(393196321)
         End If
 
-        GetComboBoxSlot01().SelectedIndex = GetComboBoxSlot01().FindStringExact(s138)
-        If GetComboBoxSlot01().Text = LookupTables5.Ⴃ(393197341) Then
-            GetComboBoxSlot01().SelectedIndex = 0
-            get_UserLabel().BackColor = Color.Red
+        ComboBoxSlot01.SelectedIndex = ComboBoxSlot01.FindStringExact(s138)
+        If ComboBoxSlot01.Text = LookupTables5.Ⴃ(393197341) Then
+            ComboBoxSlot01.SelectedIndex = 0
+            userLabel.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
             issueNote138 = LookupTables3.Ⴃ(393196418)
         End If
 
-        GetPriorityCombo().SelectedIndex = GetPriorityCombo().FindStringExact(s139)
-        If GetPriorityCombo().Text = LookupTables.Ⴃ(393197369) Then
-            GetPriorityCombo().SelectedIndex = 0
-            get_SourceLabel().BackColor = Color.Red
+        PriorityCombo.SelectedIndex = PriorityCombo.FindStringExact(s139)
+        If PriorityCombo.Text = LookupTables.Ⴃ(393197369) Then
+            PriorityCombo.SelectedIndex = 0
+            sourceLabel.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
             issueNote139 = StringTable.Ⴃ(393196495)
         End If
 
-        GetOrderCombo().SelectedIndex = GetOrderCombo().FindStringExact(s140)
-        If GetOrderCombo().Text = LookupTables7.Ⴃ(393197369) Then
-            GetOrderCombo().SelectedIndex = 0
-            get_TargetLabel().BackColor = Color.Red
+        OrderCombo.SelectedIndex = OrderCombo.FindStringExact(s140)
+        If OrderCombo.Text = LookupTables7.Ⴃ(393197369) Then
+            OrderCombo.SelectedIndex = 0
+            targetLabel.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
             issueNote140 = LookupTables6.Ⴃ(393196448)
         End If
 
-        GetComboBoxSlot12().SelectedIndex = GetComboBoxSlot12().FindStringExact(s141)
-        If GetComboBoxSlot12().Text = LookupTables4.Ⴃ(393197363) Then
-            GetComboBoxSlot12().SelectedIndex = 0
-            get_AlertLabel().BackColor = Color.Red
+        ComboBoxSlot12.SelectedIndex = ComboBoxSlot12.FindStringExact(s141)
+        If ComboBoxSlot12.Text = LookupTables4.Ⴃ(393197363) Then
+            ComboBoxSlot12.SelectedIndex = 0
+            alertLabel.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
             issueNote141 = StringTables.Ⴃ(1577519771)
         End If
 
-        GetComboBoxSlot11().SelectedIndex = GetComboBoxSlot11().FindStringExact(s142)
-        If GetComboBoxSlot11().Text = LookupTables2.jip(393197357) Then
-            GetComboBoxSlot11().SelectedIndex = 0
-            get_HeaderLabel().BackColor = Color.Red
+        ComboBoxSlot11.SelectedIndex = ComboBoxSlot11.FindStringExact(s142)
+        If ComboBoxSlot11.Text = LookupTables2.jip(393197357) Then
+            ComboBoxSlot11.SelectedIndex = 0
+            HeaderLabel.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
             issueNote142 = LookupTables5.Ⴃ(393196767)
         End If
 
-        GetComboBoxSlot10().SelectedIndex = GetComboBoxSlot10().FindStringExact(s143)
-        If GetComboBoxSlot10().Text = Lexicon.Ⴃ(393197374) Then
-            GetComboBoxSlot10().SelectedIndex = 0
-            get_FooterLabel().BackColor = Color.Red
+        ComboBoxSlot10.SelectedIndex = ComboBoxSlot10.FindStringExact(s143)
+        If ComboBoxSlot10.Text = Lexicon.Ⴃ(393197374) Then
+            ComboBoxSlot10.SelectedIndex = 0
+            FooterLabel.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
             issueNote143 = LookupTables.Ⴃ(393196063)
         End If
 
-        GetComboBoxSlot09().SelectedIndex = GetComboBoxSlot09().FindStringExact(s144)
-        If GetComboBoxSlot09().Text = LookupTables3.Ⴃ(393197369) Then
-            GetComboBoxSlot09().SelectedIndex = 0
-            get_NoteLabel().BackColor = Color.Red
+        ComboBoxSlot09.SelectedIndex = ComboBoxSlot09.FindStringExact(s144)
+        If ComboBoxSlot09.Text = LookupTables3.Ⴃ(393197369) Then
+            ComboBoxSlot09.SelectedIndex = 0
+            NoteLabel.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
             issueNote144 = LookupTables7.Ⴃ(393196453)
         End If
 
-        GetComboBoxSlot08().SelectedIndex = GetComboBoxSlot08().FindStringExact(s145)
-        If GetComboBoxSlot08().Text = StringTable.Ⴃ(393197363) Then
-            GetComboBoxSlot08().SelectedIndex = 0
-            get_HintLabel().BackColor = Color.Red
+        ComboBoxSlot08.SelectedIndex = ComboBoxSlot08.FindStringExact(s145)
+        If ComboBoxSlot08.Text = StringTable.Ⴃ(393197363) Then
+            ComboBoxSlot08.SelectedIndex = 0
+            HintLabel.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
             issueNote145 = LookupTables4.Ⴃ(393196157)
         End If
 
-        GetComboBoxSlot07().SelectedIndex = GetComboBoxSlot07().FindStringExact(s146)
-        If GetComboBoxSlot07().Text = LookupTables6.Ⴃ(393197354) Then
-            GetComboBoxSlot07().SelectedIndex = 0
-            get_StepLabel().BackColor = Color.Red
+        ComboBoxSlot07.SelectedIndex = ComboBoxSlot07.FindStringExact(s146)
+        If ComboBoxSlot07.Text = LookupTables6.Ⴃ(393197354) Then
+            ComboBoxSlot07.SelectedIndex = 0
+            stepLabel.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
             issueNote146 = LookupTables2.jip(393196447)
         End If
 
-        GetComboBoxSlot06().SelectedIndex = GetComboBoxSlot06().FindStringExact(s147)
-        If GetComboBoxSlot06().Text = StringTables.Ⴃ(1577521140) Then
-            GetComboBoxSlot06().SelectedIndex = 0
-            get_ModeLabel().BackColor = Color.Red
+        ComboBoxSlot06.SelectedIndex = ComboBoxSlot06.FindStringExact(s147)
+        If ComboBoxSlot06.Text = StringTables.Ⴃ(1577521140) Then
+            ComboBoxSlot06.SelectedIndex = 0
+            modeLabel.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
             issueNote147 = Lexicon.Ⴃ(393196324)
         End If
 
-        GetComboBox16().SelectedIndex = GetComboBox16().FindStringExact(s148)
-        If GetComboBox16().Text = LookupTables5.Ⴃ(393197341) Then
-            GetComboBox16().SelectedIndex = 0
-            GetLabelSlot23().BackColor = Color.Red
+        ComboBox16.SelectedIndex = ComboBox16.FindStringExact(s148)
+        If ComboBox16.Text = LookupTables5.Ⴃ(393197341) Then
+            ComboBox16.SelectedIndex = 0
+            LabelSlot23.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
             issueNote148 = LookupTables3.Ⴃ(393196417)
         End If
 
-        GetComboBox15().SelectedIndex = GetComboBox15().FindStringExact(s149)
-        If GetComboBox15().Text = LookupTables.Ⴃ(393197369) Then
-            GetComboBox15().SelectedIndex = 0
-            GetLabelSlot24().BackColor = Color.Red
+        ComboBox15.SelectedIndex = ComboBox15.FindStringExact(s149)
+        If ComboBox15.Text = LookupTables.Ⴃ(393197369) Then
+            ComboBox15.SelectedIndex = 0
+            LabelSlot24.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
             issueNote149 = StringTable.Ⴃ(393196494)
         End If
 
-        GetComboBox14().SelectedIndex = GetComboBox14().FindStringExact(s150)
-        If GetComboBox14().Text = LookupTables7.Ⴃ(393197369) Then
-            GetComboBox14().SelectedIndex = 0
-            GetLabelSlot25().BackColor = Color.Red
+        ComboBox14.SelectedIndex = ComboBox14.FindStringExact(s150)
+        If ComboBox14.Text = LookupTables7.Ⴃ(393197369) Then
+            ComboBox14.SelectedIndex = 0
+            LabelSlot25.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
             issueNote150 = LookupTables6.Ⴃ(393196455)
         End If
 
-        GetComboBox13().SelectedIndex = GetComboBox13().FindStringExact(s151)
-        If GetComboBox13().Text = LookupTables4.Ⴃ(393197363) Then
-            GetComboBox13().SelectedIndex = 0
-            GetLabelSlot26().BackColor = Color.Red
+        ComboBox13.SelectedIndex = ComboBox13.FindStringExact(s151)
+        If ComboBox13.Text = LookupTables4.Ⴃ(393197363) Then
+            ComboBox13.SelectedIndex = 0
+            LabelSlot26.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
             issueNote151 = StringTables.Ⴃ(1577519748)
         End If
 
-        GetComboBox12().SelectedIndex = GetComboBox12().FindStringExact(s152)
-        If GetComboBox12().Text = LookupTables2.jip(393197357) Then
-            GetComboBox12().SelectedIndex = 0
-            GetLabelSlot27().BackColor = Color.Red
+        ComboBox12.SelectedIndex = ComboBox12.FindStringExact(s152)
+        If ComboBox12.Text = LookupTables2.jip(393197357) Then
+            ComboBox12.SelectedIndex = 0
+            LabelSlot27.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
             issueNote152 = LookupTables5.Ⴃ(393196521)
         End If
 
-        GetComboBox11().SelectedIndex = GetComboBox11().FindStringExact(s153)
-        If GetComboBox11().Text = Lexicon.Ⴃ(393197374) Then
-            GetComboBox11().SelectedIndex = 0
-            GetLabelSlot28().BackColor = Color.Red
+        ComboBox11.SelectedIndex = ComboBox11.FindStringExact(s153)
+        If ComboBox11.Text = Lexicon.Ⴃ(393197374) Then
+            ComboBox11.SelectedIndex = 0
+            LabelSlot28.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
             issueNote153 = LookupTables.Ⴃ(393196924)
         End If
 
-        GetComboBox10().SelectedIndex = GetComboBox10().FindStringExact(s154)
-        If GetComboBox10().Text = LookupTables3.Ⴃ(393197369) Then
-            GetComboBox10().SelectedIndex = 0
-            GetLabelSlot29().BackColor = Color.Red
+        ComboBox10.SelectedIndex = ComboBox10.FindStringExact(s154)
+        If ComboBox10.Text = LookupTables3.Ⴃ(393197369) Then
+            ComboBox10.SelectedIndex = 0
+            LabelSlot29.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
             issueNote154 = LookupTables7.Ⴃ(393196452)
         End If
 
-        GetComboBox09().SelectedIndex = GetComboBox09().FindStringExact(s155)
-        If GetComboBox09().Text = StringTable.Ⴃ(393197363) Then
-            GetComboBox09().SelectedIndex = 0
-            GetLabelSlot30().BackColor = Color.Red
+        ComboBox09.SelectedIndex = ComboBox09.FindStringExact(s155)
+        If ComboBox09.Text = StringTable.Ⴃ(393197363) Then
+            ComboBox09.SelectedIndex = 0
+            LabelSlot30.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
             issueNote155 = LookupTables4.Ⴃ(393196156)
         End If
 
-        GetComboBox08().SelectedIndex = GetComboBox08().FindStringExact(s156)
-        If GetComboBox08().Text = LookupTables6.Ⴃ(393197354) Then
-            GetComboBox08().SelectedIndex = 0
-            GetLabelSlot31().BackColor = Color.Red
+        ComboBox08.SelectedIndex = ComboBox08.FindStringExact(s156)
+        If ComboBox08.Text = LookupTables6.Ⴃ(393197354) Then
+            ComboBox08.SelectedIndex = 0
+            LabelSlot31.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
             issueNote156 = LookupTables2.jip(393196446)
         End If
 
-        GetComboBox07().SelectedIndex = GetComboBox07().FindStringExact(s157)
-        If GetComboBox07().Text = StringTables.Ⴃ(1577521140) Then
-            GetComboBox07().SelectedIndex = 0
-            GetLabelSlot32().BackColor = Color.Red
+        ComboBox07.SelectedIndex = ComboBox07.FindStringExact(s157)
+        If ComboBox07.Text = StringTables.Ⴃ(1577521140) Then
+            ComboBox07.SelectedIndex = 0
+            LabelSlot32.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
             issueNote157 = Lexicon.Ⴃ(393196986)
         End If
 
-        GetComboBox06().SelectedIndex = GetComboBox06().FindStringExact(s158)
-        If GetComboBox06().Text = LookupTables5.Ⴃ(393197341) Then
-            GetComboBox06().SelectedIndex = 0
-            GetLabelSlot33().BackColor = Color.Red
+        ComboBox06.SelectedIndex = ComboBox06.FindStringExact(s158)
+        If ComboBox06.Text = LookupTables5.Ⴃ(393197341) Then
+            ComboBox06.SelectedIndex = 0
+            LabelSlot33.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
             issueNote158 = LookupTables3.Ⴃ(393196351)
         End If
 
-        GetComboBox05().SelectedIndex = GetComboBox05().FindStringExact(s159)
-        If GetComboBox05().Text = LookupTables.Ⴃ(393197369) Then
-            GetComboBox05().SelectedIndex = 0
-            GetLabelSlot34().BackColor = Color.Red
+        ComboBox05.SelectedIndex = ComboBox05.FindStringExact(s159)
+        If ComboBox05.Text = LookupTables.Ⴃ(393197369) Then
+            ComboBox05.SelectedIndex = 0
+            LabelSlot34.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
             issueNote159 = StringTable.Ⴃ(393196493)
         End If
 
-        GetComboBox04().SelectedIndex = GetComboBox04().FindStringExact(s160)
-        If GetComboBox04().Text = LookupTables7.Ⴃ(393197369) Then
-            GetComboBox04().SelectedIndex = 0
-            GetLabelSlot35().BackColor = Color.Red
+        ComboBox04.SelectedIndex = ComboBox04.FindStringExact(s160)
+        If ComboBox04.Text = LookupTables7.Ⴃ(393197369) Then
+            ComboBox04.SelectedIndex = 0
+            LabelSlot35.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
             issueNote160 = LookupTables6.Ⴃ(393196454)
         End If
 
-        GetComboBox03().SelectedIndex = GetComboBox03().FindStringExact(s161)
-        If GetComboBox03().Text = LookupTables4.Ⴃ(393197363) Then
-            GetComboBox03().SelectedIndex = 0
-            GetLabelSlot36().BackColor = Color.Red
+        ComboBox03.SelectedIndex = ComboBox03.FindStringExact(s161)
+        If ComboBox03.Text = LookupTables4.Ⴃ(393197363) Then
+            ComboBox03.SelectedIndex = 0
+            LabelSlot36.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
             issueNote161 = StringTables.Ⴃ(1577519749)
         End If
 
-        GetComboBox02().SelectedIndex = GetComboBox02().FindStringExact(s162)
-        If GetComboBox02().Text = LookupTables2.jip(393197357) Then
-            GetComboBox02().SelectedIndex = 0
-            GetLabelSlot37().BackColor = Color.Red
+        ComboBox02.SelectedIndex = ComboBox02.FindStringExact(s162)
+        If ComboBox02.Text = LookupTables2.jip(393197357) Then
+            ComboBox02.SelectedIndex = 0
+            LabelSlot37.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
             issueNote162 = LookupTables5.Ⴃ(393196520)
         End If
 
-        GetComboBox19().SelectedIndex = GetComboBox19().FindStringExact(s163)
-        If GetComboBox19().Text = Lexicon.Ⴃ(393197374) Then
-            GetComboBox19().SelectedIndex = 0
-            GetLabel03().BackColor = Color.Red
+        ComboBox19.SelectedIndex = ComboBox19.FindStringExact(s163)
+        If ComboBox19.Text = Lexicon.Ⴃ(393197374) Then
+            ComboBox19.SelectedIndex = 0
+            Label03.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
             issueNote163 = LookupTables.Ⴃ(393196062)
         End If
@@ -1547,10 +1547,10 @@ Partial Public NotInheritable Class MainForm
         ' This is the last block, so a rejection here always leaves stib at
         ' LookupTables.Ⴃ(393197322). The dialog then opens regardless of which fields were
         ' rejected earlier.
-        GetComboBox01().SelectedIndex = GetComboBox01().FindStringExact(s164)
-        If GetComboBox01().Text = LookupTables3.Ⴃ(393197369) Then
-            GetComboBox01().SelectedIndex = 0
-            GetLabelSlot38().BackColor = Color.Red
+        ComboBox01.SelectedIndex = ComboBox01.FindStringExact(s164)
+        If ComboBox01.Text = LookupTables3.Ⴃ(393197369) Then
+            ComboBox01.SelectedIndex = 0
+            LabelSlot38.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
             issueNote164 = LookupTables7.Ⴃ(393196443)
         End If

@@ -3,7 +3,6 @@ Partial Public NotInheritable Class MainForm
     Inherits Form
 
     Friend WithEvents HeaderLabel As Label
-    Friend WithEvents StatusLabel As Label
     Friend WithEvents TimeLabel As Label
     Friend WithEvents DateLabel As Label
     Friend WithEvents TitleLabel As Label

@@ -74,18 +74,13 @@ Partial Public NotInheritable Class MainForm
     ''' This is a separate timer from _refreshTimer and refreshTimer2. Each has its own Interval and
     ''' Enabled state, and stopping one leaves the others running.
     ''' </summary>
-    Friend WithEvents _pollTimer As System.Windows.Forms.Timer
+    Friend WithEvents PollTimer As System.Windows.Forms.Timer
     ''' <summary>
     ''' The CODEBTOR1 and CODEBTOR2 combos come in parallel sets with the same field names apart
     ''' from the digit. When a field is added to one set, the matching field in the other set is a
     ''' separate declaration.
     ''' </summary>
     Friend WithEvents CODEBTOR1FIRSTNAMEBOX As System.Windows.Forms.ComboBox
-    ''' <summary>
-    ''' _refreshTimer and refreshTimer2 are distinct fields despite the similar names. A handler
-    ''' bound to one with Handles does not fire for the other.
-    ''' </summary>
-    Friend WithEvents _refreshTimer As System.Windows.Forms.Timer
     Friend WithEvents CODEBTOR1LASTNAMEBOX As System.Windows.Forms.ComboBox
     Friend WithEvents Label9 As System.Windows.Forms.Label
     Friend WithEvents CODEBTOR1FULLNAMEBOX As System.Windows.Forms.ComboBox
@@ -357,11 +352,6 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents CUSTOM23BOX As System.Windows.Forms.ComboBox
     Friend WithEvents Label89 As System.Windows.Forms.Label
     Friend WithEvents CUSTOM22BOX As System.Windows.Forms.ComboBox
-    ''' <summary>
-    ''' This instance field and the Shared StatusLabel are separate slots. Setting the text on one
-    ''' has no effect on the control held by the other unless both were assigned the same Label.
-    ''' </summary>
-    Friend WithEvents _statusLabel As System.Windows.Forms.Label
     Friend WithEvents CUSTOM21BOX As System.Windows.Forms.ComboBox
     Friend WithEvents CUSTOM60BOX As System.Windows.Forms.ComboBox
     Friend WithEvents CUSTOM59BOX As System.Windows.Forms.ComboBox
@@ -412,7 +402,7 @@ Partial Public NotInheritable Class MainForm
     ''' A SaveFileDialog's FileName is meaningful only after ShowDialog returns DialogResult.OK. On
     ''' Cancel, the earlier FileName is left in place.
     ''' </summary>
-    Friend WithEvents _saveDialog As System.Windows.Forms.SaveFileDialog
+    Friend WithEvents SaveDialog As System.Windows.Forms.SaveFileDialog
     Friend WithEvents badgeLabel As System.Windows.Forms.Label
     ''' <summary>
     ''' LABELBOX1 through LABELBOX60 are TextBox fields, unlike the CUSTOMLABEL Label fields of the
@@ -521,11 +511,6 @@ Partial Public NotInheritable Class MainForm
     Public Shared ChoiceBox009 As System.Windows.Forms.ComboBox
     Public Shared ChoiceBox010 As System.Windows.Forms.ComboBox
     Public Shared ChoiceBox011 As System.Windows.Forms.ComboBox
-    ''' <summary>
-    ''' VB identifiers are case-insensitive. A new member named statusLabel would collide with
-    ''' StatusLabel, while _statusLabel stays distinct only because of its leading underscore.
-    ''' </summary>
-    Public Shared StatusLabel As System.Windows.Forms.Label
     ''' <summary>
     ''' Like the ChoiceBox fields, StartButton, ResetButton and the ActionButton fields are Shared
     ''' and not WithEvents. Click handlers must be attached with AddHandler and removed with

@@ -17,14 +17,14 @@ Partial Public NotInheritable Class MainForm2
             GetReportBox().Focus()
             Exit Sub
         End If
-        If get_RadioButton1().Checked AndAlso (GetPaymentTypeBox().Text = "" And get_InputBox06().Text = "ဒုံးယမုန်းထ်" And get_InputBox05().Text = "") Then
+        If RadioButton1.Checked AndAlso (GetPaymentTypeBox().Text = "" And get_InputBox06().Text = "ဒုံးယမုန်းထ်" And get_InputBox05().Text = "") Then
             MessageBox.Show("Please Select Payment Type")
             GetPaymentTypeBox().Focus()
             Exit Sub
         End If
-        If get_RadioButton2().Checked AndAlso get_FullNameBox().Text = "" Then
+        If RadioButton2.Checked AndAlso FullNameBox.Text = "" Then
             MessageBox.Show("Check No. cannot be blank.")
-            get_FullNameBox().Focus()
+            FullNameBox.Focus()
             Exit Sub
         End If
         If GetAmountBox().Text = "" Then
@@ -45,9 +45,9 @@ Partial Public NotInheritable Class MainForm2
                 GetLoanBalanceBox().Focus()
                 Exit Sub
             End If
-            If GetPrincipalBox().Text = "ဒုံးယမုန်းထ်" Then
+            If PrincipalBox.Text = "ဒုံးယမုန်းထ်" Then
                 MessageBox.Show("Enter Principal Amount.")
-                GetPrincipalBox().Focus()
+                PrincipalBox.Focus()
                 Exit Sub
             End If
             If GetInterestBox().Text = "" Then
@@ -122,8 +122,8 @@ Partial Public NotInheritable Class MainForm2
             End Try
             ' The pair is crossed: SharedRadioButton1 holds RadioButton2 and SharedRadioButton2
             ' holds RadioButton1. They are set before the modal dialog opens.
-            SharedRadioButton1 = get_RadioButton2()
-            SharedRadioButton2 = get_RadioButton1()
+            SharedRadioButton1 = RadioButton2
+            SharedRadioButton2 = RadioButton1
 
             Dim cp As New DataContext()
             cp.ShowInTaskbar = False

@@ -64,46 +64,46 @@ Partial Public NotInheritable Class MainForm4
         GetEditor02().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
         GetEditor03().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
         GetEditor05().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
-        GetInputBox36().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetInputBox33().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetInputBox34().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
-        GetInputBox35().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
-        GetInputBox37().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
-        GetInputBox31().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
-        GetInputBox28().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetInputBox29().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetInputBox30().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
-        GetInputBox32().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
-        GetInputBox26().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
-        GetInputBox23().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
-        GetInputBox24().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetInputBox25().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
-        GetInputBox27().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetInputBox21().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
-        GetInputBox18().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
-        GetInputBox19().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
-        GetInputBox20().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetInputBox22().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetInputBox16().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
-        GetInputBox13().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
-        GetInputBox14().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
-        GetInputBox15().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
-        GetInputBox17().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetInputBox11().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetInputBox08().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
-        GetInputBox09().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
-        GetInputBox10().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
-        GetInputBox12().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
-        GetInputBox06().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetInputBox03().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetInputBox04().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
-        GetInputBox05().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
-        GetInputBox07().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
-        GetInputBox01().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
+        InputBox36.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        InputBox33.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        InputBox34.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
+        InputBox35.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
+        InputBox37.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
+        InputBox31.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
+        InputBox28.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        InputBox29.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        InputBox30.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
+        InputBox32.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
+        InputBox26.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
+        InputBox23.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
+        InputBox24.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        InputBox25.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
+        InputBox27.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        InputBox21.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
+        InputBox18.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
+        InputBox19.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
+        InputBox20.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        InputBox22.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        InputBox16.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
+        InputBox13.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
+        InputBox14.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
+        InputBox15.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
+        InputBox17.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        InputBox11.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        InputBox08.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
+        InputBox09.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
+        InputBox10.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
+        InputBox12.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
+        InputBox06.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        InputBox03.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        InputBox04.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
+        InputBox05.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
+        InputBox07.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
+        InputBox01.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
         NotesBox2().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
         FilterBox().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
         AliasBox().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
-        GetInputBox02().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
+        InputBox02.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
         SecretBox().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
         KeyBox().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
         TokenBox().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
@@ -170,148 +170,148 @@ Partial Public NotInheritable Class MainForm4
             SexdenaryLabel().Text = GetEditor05().Text
             SexdenaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox36().Text.Trim <> "" Then
-            DenaryLabel().Text = GetInputBox36().Text
+        If InputBox36.Text.Trim <> "" Then
+            DenaryLabel().Text = InputBox36.Text
             DenaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox33().Text.Trim <> "" Then
-            NonaryLabel().Text = GetInputBox33().Text
+        If InputBox33.Text.Trim <> "" Then
+            NonaryLabel().Text = InputBox33.Text
             NonaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox34().Text.Trim <> "" Then
-            OctonaryLabel().Text = GetInputBox34().Text
+        If InputBox34.Text.Trim <> "" Then
+            OctonaryLabel().Text = InputBox34.Text
             OctonaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox35().Text.Trim <> "" Then
-            SeptenaryLabel().Text = GetInputBox35().Text
+        If InputBox35.Text.Trim <> "" Then
+            SeptenaryLabel().Text = InputBox35.Text
             SeptenaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox37().Text.Trim <> "" Then
-            SenaryLabel().Text = GetInputBox37().Text
+        If InputBox37.Text.Trim <> "" Then
+            SenaryLabel().Text = InputBox37.Text
             SenaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox31().Text.Trim <> "" Then
-            QuinaryLabel().Text = GetInputBox31().Text
+        If InputBox31.Text.Trim <> "" Then
+            QuinaryLabel().Text = InputBox31.Text
             QuinaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox28().Text.Trim <> "" Then
-            QuaternaryLabel().Text = GetInputBox28().Text
+        If InputBox28.Text.Trim <> "" Then
+            QuaternaryLabel().Text = InputBox28.Text
             QuaternaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox29().Text.Trim <> "" Then
-            TertiaryLabel().Text = GetInputBox29().Text
+        If InputBox29.Text.Trim <> "" Then
+            TertiaryLabel().Text = InputBox29.Text
             TertiaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox30().Text.Trim <> "" Then
-            SecondaryLabel().Text = GetInputBox30().Text
+        If InputBox30.Text.Trim <> "" Then
+            SecondaryLabel().Text = InputBox30.Text
             SecondaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox32().Text.Trim <> "" Then
-            PrimaryLabel().Text = GetInputBox32().Text
+        If InputBox32.Text.Trim <> "" Then
+            PrimaryLabel().Text = InputBox32.Text
             PrimaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox26().Text.Trim <> "" Then
-            LabelSlot22().Text = GetInputBox26().Text
+        If InputBox26.Text.Trim <> "" Then
+            LabelSlot22().Text = InputBox26.Text
             LabelSlot22().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox23().Text.Trim <> "" Then
-            LabelSlot21().Text = GetInputBox23().Text
+        If InputBox23.Text.Trim <> "" Then
+            LabelSlot21().Text = InputBox23.Text
             LabelSlot21().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox24().Text.Trim <> "" Then
-            LabelSlot20().Text = GetInputBox24().Text
+        If InputBox24.Text.Trim <> "" Then
+            LabelSlot20().Text = InputBox24.Text
             LabelSlot20().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox25().Text.Trim <> "" Then
-            LabelSlot19().Text = GetInputBox25().Text
+        If InputBox25.Text.Trim <> "" Then
+            LabelSlot19().Text = InputBox25.Text
             LabelSlot19().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox27().Text.Trim <> "" Then
-            LabelSlot18().Text = GetInputBox27().Text
+        If InputBox27.Text.Trim <> "" Then
+            LabelSlot18().Text = InputBox27.Text
             LabelSlot18().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox21().Text.Trim <> "" Then
-            PanelLabel17().Text = GetInputBox21().Text
+        If InputBox21.Text.Trim <> "" Then
+            PanelLabel17().Text = InputBox21.Text
             PanelLabel17().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox18().Text.Trim <> "" Then
-            PanelLabel16().Text = GetInputBox18().Text
+        If InputBox18.Text.Trim <> "" Then
+            PanelLabel16().Text = InputBox18.Text
             PanelLabel16().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox19().Text.Trim <> "" Then
-            PanelLabel15().Text = GetInputBox19().Text
+        If InputBox19.Text.Trim <> "" Then
+            PanelLabel15().Text = InputBox19.Text
             PanelLabel15().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox20().Text.Trim <> "" Then
-            PanelLabel14().Text = GetInputBox20().Text
+        If InputBox20.Text.Trim <> "" Then
+            PanelLabel14().Text = InputBox20.Text
             PanelLabel14().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox22().Text.Trim <> "" Then
-            PanelLabel13().Text = GetInputBox22().Text
+        If InputBox22.Text.Trim <> "" Then
+            PanelLabel13().Text = InputBox22.Text
             PanelLabel13().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox16().Text.Trim <> "" Then
-            PanelLabel12().Text = GetInputBox16().Text
+        If InputBox16.Text.Trim <> "" Then
+            PanelLabel12().Text = InputBox16.Text
             PanelLabel12().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox13().Text.Trim <> "" Then
-            PanelLabel11().Text = GetInputBox13().Text
+        If InputBox13.Text.Trim <> "" Then
+            PanelLabel11().Text = InputBox13.Text
             PanelLabel11().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox14().Text.Trim <> "" Then
-            PanelLabel10().Text = GetInputBox14().Text
+        If InputBox14.Text.Trim <> "" Then
+            PanelLabel10().Text = InputBox14.Text
             PanelLabel10().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox15().Text.Trim <> "" Then
-            PanelLabel9().Text = GetInputBox15().Text
+        If InputBox15.Text.Trim <> "" Then
+            PanelLabel9().Text = InputBox15.Text
             PanelLabel9().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox17().Text.Trim <> "" Then
-            PanelLabel8().Text = GetInputBox17().Text
+        If InputBox17.Text.Trim <> "" Then
+            PanelLabel8().Text = InputBox17.Text
             PanelLabel8().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox11().Text.Trim <> "" Then
-            PanelLabel7().Text = GetInputBox11().Text
+        If InputBox11.Text.Trim <> "" Then
+            PanelLabel7().Text = InputBox11.Text
             PanelLabel7().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox08().Text.Trim <> "" Then
-            PanelLabel6().Text = GetInputBox08().Text
+        If InputBox08.Text.Trim <> "" Then
+            PanelLabel6().Text = InputBox08.Text
             PanelLabel6().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox09().Text.Trim <> "" Then
-            PanelLabel5().Text = GetInputBox09().Text
+        If InputBox09.Text.Trim <> "" Then
+            PanelLabel5().Text = InputBox09.Text
             PanelLabel5().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox10().Text.Trim <> "" Then
-            PanelLabel4().Text = GetInputBox10().Text
+        If InputBox10.Text.Trim <> "" Then
+            PanelLabel4().Text = InputBox10.Text
             PanelLabel4().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox12().Text.Trim <> "" Then
-            PanelLabel3().Text = GetInputBox12().Text
+        If InputBox12.Text.Trim <> "" Then
+            PanelLabel3().Text = InputBox12.Text
             PanelLabel3().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox06().Text.Trim <> "" Then
-            PanelLabel2().Text = GetInputBox06().Text
+        If InputBox06.Text.Trim <> "" Then
+            PanelLabel2().Text = InputBox06.Text
             PanelLabel2().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox03().Text.Trim <> "" Then
-            Label23().Text = GetInputBox03().Text
+        If InputBox03.Text.Trim <> "" Then
+            Label23().Text = InputBox03.Text
             Label23().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox04().Text.Trim <> "" Then
-            Label22().Text = GetInputBox04().Text
+        If InputBox04.Text.Trim <> "" Then
+            Label22().Text = InputBox04.Text
             Label22().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox05().Text.Trim <> "" Then
-            Label21().Text = GetInputBox05().Text
+        If InputBox05.Text.Trim <> "" Then
+            Label21().Text = InputBox05.Text
             Label21().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox07().Text.Trim <> "" Then
-            Label20().Text = GetInputBox07().Text
+        If InputBox07.Text.Trim <> "" Then
+            Label20().Text = InputBox07.Text
             Label20().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox01().Text.Trim <> "" Then
-            Label19().Text = GetInputBox01().Text
+        If InputBox01.Text.Trim <> "" Then
+            Label19().Text = InputBox01.Text
             Label19().BackColor = Color.LightSteelBlue
         End If
         If NotesBox2().Text.Trim <> "" Then
@@ -326,8 +326,8 @@ Partial Public NotInheritable Class MainForm4
             Label16().Text = AliasBox().Text
             Label16().BackColor = Color.LightSteelBlue
         End If
-        If GetInputBox02().Text.Trim <> "" Then
-            Label15().Text = GetInputBox02().Text
+        If InputBox02.Text.Trim <> "" Then
+            Label15().Text = InputBox02.Text
             Label15().BackColor = Color.LightSteelBlue
         End If
         If SecretBox().Text.Trim <> "" Then
@@ -354,7 +354,7 @@ Partial Public NotInheritable Class MainForm4
         StartDatePicker().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "analista"))
         EndDatePicker().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "analista1"))
         ThirteenthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "analista2"))
-        GetSalesmanPercentageBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao"))
+        SALESMANPERCENTAGEBOX.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao"))
         TwelfthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade2"))
         EleventhTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao1"))
         GetEditor28().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade3"))
@@ -362,7 +362,7 @@ Partial Public NotInheritable Class MainForm4
         NameBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao1"))
         TextSlot07().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade3"))
         TextSlot06().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao1"))
-        GetFullNameBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade2"))
+        FULLNAMEBOX.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade2"))
         TextSlot05().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "margemextra"))
         TextSlot04().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao2"))
         TextSlot03().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade2"))
@@ -391,9 +391,9 @@ Partial Public NotInheritable Class MainForm4
         CountryBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "mes2"))
         CodeBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "mes3"))
         PhoneBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "mes4"))
-        GetSecondTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "mes5"))
-        GetClientBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "mes6"))
-        GetPortfolioBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "mes7"))
+        SecondTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "mes5"))
+        CLIENTBOX.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "mes6"))
+        PORTFOLIOBOX.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "mes7"))
         NinthInputBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "mes8"))
         EighthInputBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "mes9"))
         SeventhInputBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "mes10"))
@@ -512,25 +512,25 @@ Partial Public NotInheritable Class MainForm4
         GetEditor34().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd20"))
         GetSixteenthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd21"))
         GetFifteenthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd22"))
-        GetFourteenthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd23"))
-        GetThirteenthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd24"))
-        GetTwelfthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd25"))
-        GetEleventhTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd26"))
-        GetTenthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd27"))
-        GetNinthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd28"))
-        GetEighthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd29"))
-        GetSeventhTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd30"))
-        GetSixthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd31"))
-        GetFifthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd32"))
-        GetFourthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd33"))
-        GetThirdTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd34"))
+        FourteenthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd23"))
+        ThirteenthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd24"))
+        TwelfthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd25"))
+        EleventhTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd26"))
+        TenthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd27"))
+        NinthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd28"))
+        EighthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd29"))
+        SeventhTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd30"))
+        SixthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd31"))
+        FifthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd32"))
+        FourthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd33"))
+        ThirdTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd34"))
 
         Tabs().SelectedTab = MainTab()
         Tabs().SelectedTab = FirstPage()
 
         If TwelfthTextBox().Text = "CNT" Then
-            GetRadioButton2().Checked = True
-        Else : GetRadioButton1().Checked = True
+            RadioButton2.Checked = True
+        Else : RadioButton1.Checked = True
         End If
 
     End Sub

@@ -13,18 +13,13 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _captionLabel52 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel22 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel20 As System.Windows.Forms.Label
-    Friend WithEvents _codebtor1SecondaryPhoneBox As System.Windows.Forms.TextBox
     Friend WithEvents _captionLabel53 As System.Windows.Forms.Label
     Friend WithEvents _labelValueBox25 As System.Windows.Forms.TextBox
     Friend WithEvents _customFieldBox27 As System.Windows.Forms.TextBox
-    Friend WithEvents _codebtor1PrimaryPhoneBox As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox24 As System.Windows.Forms.TextBox
     Friend WithEvents _captionLabel54 As System.Windows.Forms.Label
-    Friend WithEvents _tabPage9 As System.Windows.Forms.TabPage
     Friend WithEvents _captionLabel55 As System.Windows.Forms.Label
-    Friend WithEvents _codebtor2SecondaryPhoneBox As System.Windows.Forms.TextBox
     Friend WithEvents _customFieldLabel59 As System.Windows.Forms.Label
-    Friend WithEvents _codebtor2PrimaryPhoneBox As System.Windows.Forms.TextBox
     Friend WithEvents _customFieldLabel21 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel56 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel22 As System.Windows.Forms.Label
@@ -40,7 +35,6 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _customFieldLabel27 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel58 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel20 As System.Windows.Forms.Label
-    Friend WithEvents _middleNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _customFieldLabel28 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel29 As System.Windows.Forms.Label
     Friend WithEvents _labelValueBox27 As System.Windows.Forms.TextBox
@@ -49,7 +43,6 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _calculateInterestBox As System.Windows.Forms.TextBox
     Friend WithEvents _customFieldLabel30 As System.Windows.Forms.Label
     Friend WithEvents _address2Box As System.Windows.Forms.TextBox
-    Friend WithEvents _codebtor1MiddleNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _captionLabel30 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel57 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel56 As System.Windows.Forms.Label
@@ -105,7 +98,6 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _labelValueBox43 As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox44 As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox45 As System.Windows.Forms.TextBox
-    Friend WithEvents _fileNumberBox As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox46 As System.Windows.Forms.TextBox
     ''' <summary>
     ''' The TabControl shows its pages in the order of its TabPages collection, not by the number in
@@ -125,20 +117,15 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _labelValueBox50 As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox17 As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox51 As System.Windows.Forms.TextBox
-    Friend WithEvents _firstNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox52 As System.Windows.Forms.TextBox
-    Friend WithEvents _lastNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox53 As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox54 As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox55 As System.Windows.Forms.TextBox
-    Friend WithEvents _addressBox As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox56 As System.Windows.Forms.TextBox
-    Friend WithEvents _cityBox As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox57 As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox16 As System.Windows.Forms.TextBox
     Friend WithEvents _stateBox As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox58 As System.Windows.Forms.TextBox
-    Friend WithEvents _zipBox As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox59 As System.Windows.Forms.TextBox
     Friend WithEvents _labelValueBox60 As System.Windows.Forms.TextBox
     Friend WithEvents _accountNumberBox As System.Windows.Forms.TextBox
@@ -154,35 +141,21 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _currentBalanceBox As System.Windows.Forms.TextBox
     Friend WithEvents _lastPaymentDateBox As System.Windows.Forms.TextBox
     Friend WithEvents _captionLabel50 As System.Windows.Forms.Label
-    Friend WithEvents _labelValueBox15 As System.Windows.Forms.TextBox
     Friend WithEvents _lastPaymentAmountBox As System.Windows.Forms.TextBox
     Friend WithEvents _socialSecurityNumberBox As System.Windows.Forms.TextBox
-    Friend WithEvents _primaryPhoneBox As System.Windows.Forms.TextBox
-    Friend WithEvents _workPhoneBox As System.Windows.Forms.TextBox
     Friend WithEvents _emailAddressBox As System.Windows.Forms.TextBox
-    Friend WithEvents _beeperNumberBox As System.Windows.Forms.TextBox
-    Friend WithEvents _cellPhoneBox As System.Windows.Forms.TextBox
     Friend WithEvents _birthDateBox As System.Windows.Forms.TextBox
     Friend WithEvents _employerBox As System.Windows.Forms.TextBox
     Friend WithEvents _employerAddressBox As System.Windows.Forms.TextBox
     Friend WithEvents _employerCityBox As System.Windows.Forms.TextBox
-    Friend WithEvents _labelValueBox14 As System.Windows.Forms.TextBox
     Friend WithEvents _employerStateBox As System.Windows.Forms.TextBox
     Friend WithEvents _employerZipBox As System.Windows.Forms.TextBox
     Friend WithEvents _spouseNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _spouseEmployerBox As System.Windows.Forms.TextBox
-    Friend WithEvents _spouseWorkPhoneBox As System.Windows.Forms.TextBox
     Friend WithEvents _spouseEmployerAddressBox As System.Windows.Forms.TextBox
     Friend WithEvents _spouseEmployerCityBox As System.Windows.Forms.TextBox
     Friend WithEvents _spouseEmployerStateBox As System.Windows.Forms.TextBox
     Friend WithEvents _spouseEmployerZipBox As System.Windows.Forms.TextBox
-    Friend WithEvents _codebtor1FirstNameBox As System.Windows.Forms.TextBox
-    Friend WithEvents _codebtor1LastNameBox As System.Windows.Forms.TextBox
-    Friend WithEvents _codebtor1AddressBox As System.Windows.Forms.TextBox
-    Friend WithEvents _labelValueBox13 As System.Windows.Forms.TextBox
-    Friend WithEvents _codebtor1CityBox As System.Windows.Forms.TextBox
-    Friend WithEvents _codebtor1StateBox As System.Windows.Forms.TextBox
-    Friend WithEvents _codebtor1ZipBox As System.Windows.Forms.TextBox
     Friend WithEvents _codebtor2FirstNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _codebtor2LastNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _codebtor2AddressBox As System.Windows.Forms.TextBox
@@ -192,7 +165,6 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _customFieldBox23 As System.Windows.Forms.TextBox
     Friend WithEvents _tabPage5 As System.Windows.Forms.TabPage
     Friend WithEvents _captionLabel90 As System.Windows.Forms.Label
-    Friend WithEvents _labelValueBox12 As System.Windows.Forms.TextBox
     Friend WithEvents _customFieldLabel2 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel3 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel28 As System.Windows.Forms.Label
@@ -205,7 +177,6 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _customFieldLabel49 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel48 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel36 As System.Windows.Forms.Label
-    Friend WithEvents _labelValueBox11 As System.Windows.Forms.TextBox
     ''' <summary>
     ''' A DateTimePicker's Value is a DateTime and is never empty. Setting it outside
     ''' MinDate..MaxDate throws ArgumentOutOfRangeException, so a missing or out-of-range stored
@@ -223,7 +194,6 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _customFieldLabel41 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel40 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel39 As System.Windows.Forms.Label
-    Friend WithEvents _labelValueBox10 As System.Windows.Forms.TextBox
     Friend WithEvents _customFieldLabel5 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel38 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel37 As System.Windows.Forms.Label
@@ -234,12 +204,10 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _customFieldLabel32 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel31 As System.Windows.Forms.Label
     Friend WithEvents _typeOfDebtBox As System.Windows.Forms.TextBox
-    Friend WithEvents _labelValueBox9 As System.Windows.Forms.TextBox
     ''' <summary>
     ''' Same rule as the other pickers: this always holds some date and cannot show "no date"
     ''' through Value alone.
     ''' </summary>
-    Friend WithEvents _soldDateBox As System.Windows.Forms.DateTimePicker
     Friend WithEvents _customFieldLabel6 As System.Windows.Forms.Label
     Friend WithEvents _contingencyAmountBox As System.Windows.Forms.TextBox
     Friend WithEvents _imageButton2 As VbPowerPack.ImageButton
@@ -250,18 +218,13 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _captionLabel7 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel86 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel85 As System.Windows.Forms.Label
-    Friend WithEvents _labelValueBox8 As System.Windows.Forms.TextBox
-    Friend WithEvents _codebtor1Address2Box As System.Windows.Forms.TextBox
     Friend WithEvents _codebtor2MiddleNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _codebtor2Address2Box As System.Windows.Forms.TextBox
     Friend WithEvents _principalBox As System.Windows.Forms.TextBox
-    Friend WithEvents _labelValueBox7 As System.Windows.Forms.TextBox
-    Friend WithEvents _labelValueBox6 As System.Windows.Forms.TextBox
     Friend WithEvents _salesmanBox As System.Windows.Forms.TextBox
     Friend WithEvents _makePayableToNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _customFieldLabel7 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel26 As System.Windows.Forms.Label
-    Friend WithEvents _labelValueBox5 As System.Windows.Forms.TextBox
     Friend WithEvents _customFieldLabel8 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel69 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel70 As System.Windows.Forms.Label
@@ -273,7 +236,6 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _makePayableToAddressBox As System.Windows.Forms.TextBox
     Friend WithEvents _captionLabel58 As System.Windows.Forms.Label
     Friend WithEvents _tabPage4 As System.Windows.Forms.TabPage
-    Friend WithEvents _labelValueBox4 As System.Windows.Forms.TextBox
     Friend WithEvents _customFieldLabel10 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel25 As System.Windows.Forms.Label
     Friend WithEvents _customFieldLabel11 As System.Windows.Forms.Label
@@ -285,7 +247,6 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _makePayableToStateBox As System.Windows.Forms.TextBox
     Friend WithEvents _makePayableToZipBox As System.Windows.Forms.TextBox
     Friend WithEvents _currentlyEmployedBox As System.Windows.Forms.TextBox
-    Friend WithEvents _labelValueBox3 As System.Windows.Forms.TextBox
     Friend WithEvents _customerTypeBox As System.Windows.Forms.TextBox
     ''' <summary>
     ''' Same rule again: a date outside MinDate..MaxDate cannot be assigned to Value.
@@ -294,8 +255,6 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _captionLabel1 As System.Windows.Forms.Label
     Friend WithEvents _button1 As System.Windows.Forms.Button
     Friend WithEvents _accruedInterestBox As System.Windows.Forms.TextBox
-    Friend WithEvents _labelValueBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents _titleBox As System.Windows.Forms.TextBox
     Friend WithEvents _captionLabel8 As System.Windows.Forms.Label
     Friend WithEvents _interestPercentageBox As System.Windows.Forms.TextBox
     Friend WithEvents _captionLabel79 As System.Windows.Forms.Label
@@ -303,7 +262,6 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _captionLabel4 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel81 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel82 As System.Windows.Forms.Label
-    Friend WithEvents _labelValueBox1 As System.Windows.Forms.TextBox
     Friend WithEvents _captionLabel5 As System.Windows.Forms.Label
     Friend WithEvents _chargedOffPrincipalBox As System.Windows.Forms.TextBox
     ''' <summary>
@@ -312,7 +270,6 @@ Partial Public NotInheritable Class MainForm4
     ''' called. A slow Tick handler freezes the whole screen while it runs.
     ''' </summary>
     Friend WithEvents _timer1 As System.Windows.Forms.Timer
-    Friend WithEvents _codebtor1SocialSecurityNumberBox As System.Windows.Forms.TextBox
     Friend WithEvents _codebtor2SocialSecurityNumberBox As System.Windows.Forms.TextBox
     Friend WithEvents _button6 As System.Windows.Forms.Button
     Friend WithEvents _customFieldBox22 As System.Windows.Forms.TextBox
@@ -358,7 +315,6 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _customFieldBox19 As System.Windows.Forms.TextBox
     Friend WithEvents _customFieldBox18 As System.Windows.Forms.TextBox
     Friend WithEvents _customFieldBox17 As System.Windows.Forms.TextBox
-    Friend WithEvents _panel1 As System.Windows.Forms.Panel
     Friend WithEvents _captionLabel16 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel138 As System.Windows.Forms.Label
     Friend WithEvents _customFieldBox16 As System.Windows.Forms.TextBox
@@ -399,8 +355,6 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents _captionLabel83 As System.Windows.Forms.Label
     Friend WithEvents _captionLabel84 As System.Windows.Forms.Label
     Friend WithEvents _jointEmployerBox As System.Windows.Forms.TextBox
-    Friend WithEvents _jointSecondaryPhoneBox As System.Windows.Forms.TextBox
-    Friend WithEvents _jointPrimaryPhoneBox As System.Windows.Forms.TextBox
     Friend WithEvents _jointSocialBox As System.Windows.Forms.TextBox
     Friend WithEvents _jointZipBox As System.Windows.Forms.TextBox
     Friend WithEvents _jointStateBox As System.Windows.Forms.TextBox
