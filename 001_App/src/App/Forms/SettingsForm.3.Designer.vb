@@ -109,17 +109,17 @@ Partial Public NotInheritable Class SettingsForm
         InputBox01 = SearchBox
         InputBox04 = ValueBox
         InputBox05 = CodeBox
-        InputBox06 = GetPromisesBox
+        InputBox06 = promisesBox
         InputBox07 = GetSendPromisesLettersBox
-        InputBox08 = GetPromisesLetterNameBox
-        InputBox09 = GetPaymentReminderBox
-        InputBox10 = GetPaymentReminderLetterNameBox
-        InputBox11 = GetPaymentReminderDaysBox
-        InputBox12 = GetCalculateInterestBox
-        InputBox13 = GetCalculateInterestDayBox
-        InputBox14 = GetCalculateInterestDayOfWeekBox
-        InputBox15 = GetBackupBox
-        InputBox16 = GetBackupLocationBox
+        InputBox08 = promisesLetterNameBox
+        InputBox09 = paymentReminderBox
+        InputBox10 = paymentReminderLetterNameBox
+        InputBox11 = paymentReminderDaysBox
+        InputBox12 = calculateInterestBox
+        InputBox13 = calculateInterestDayBox
+        InputBox14 = calculateInterestDayOfWeekBox
+        InputBox15 = backupBox
+        InputBox16 = backupLocationBox
         Dim reminder As New ReminderForm()
         reminder.ShowInTaskbar = False
         reminder.ShowDialog()

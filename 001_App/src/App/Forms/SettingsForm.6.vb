@@ -314,7 +314,7 @@ Namespace App.Forms
                 RowLabel.Text = LookupTables.GetString(393197566)
             End If
 
-            If GetPromisesBox.Text = LookupTables2.GetText(393197337) Then
+            If promisesBox.Text = LookupTables2.GetText(393197337) Then
                 GetReminderTitleLabel.Text = LookupTables4.GetString(393197452)
             Else
                 GetReminderTitleLabel.Text = LookupTables3.GetString(393197550)
@@ -328,28 +328,28 @@ Namespace App.Forms
 
             ' The letter name is shown only when ValueBox matches and a name other than the lookup
             ' default is set. Otherwise a fixed text is used.
-            If ValueBox.Text = LookupTables2.GetText(393197337) And Not GetPromisesLetterNameBox.Text = StringTables.GetString(1577521140) Then
-                GetInterestLabel.Text = LookupTables3.GetString(393197549) & GetPromisesLetterNameBox.Text
+            If ValueBox.Text = LookupTables2.GetText(393197337) And Not promisesLetterNameBox.Text = StringTables.GetString(1577521140) Then
+                interestLabel.Text = LookupTables3.GetString(393197549) & promisesLetterNameBox.Text
             Else
-                GetInterestLabel.Text = StringTable.GetString(393197555)
+                interestLabel.Text = StringTable.GetString(393197555)
             End If
 
-            If GetPaymentReminderBox.Text = LookupTables5.GetString(393197333) Then
-                GetInterestDayLabel.Text = StringTables.GetString(1577520995)
+            If paymentReminderBox.Text = LookupTables5.GetString(393197333) Then
+                interestDayLabel.Text = StringTables.GetString(1577520995)
             Else
-                GetInterestDayLabel.Text = LookupTables7.GetString(393197526)
+                interestDayLabel.Text = LookupTables7.GetString(393197526)
             End If
 
             ' Any reminder-days value other than the lookup value is shown inline between two
             ' fixed parts. The text is not checked to be a number.
-            If GetPaymentReminderDaysBox.Text <> Lexicon.GetString(393197374) Then
-                GetBackupLabel.Text = LookupTables2.GetText(393197501) & GetPaymentReminderDaysBox.Text & LookupTables7.GetString(393197525)
+            If paymentReminderDaysBox.Text <> Lexicon.GetString(393197374) Then
+                backupLabel.Text = LookupTables2.GetText(393197501) & paymentReminderDaysBox.Text & LookupTables7.GetString(393197525)
             Else
-                GetBackupLabel.Text = LookupTables5.GetString(393197341)
+                backupLabel.Text = LookupTables5.GetString(393197341)
             End If
 
-            If GetPaymentReminderBox.Text = LookupTables4.GetString(393197418) And Not GetPaymentReminderLetterNameBox.Text = LookupTables6.GetString(393197354) Then
-                GetPromisesLetterLabel.Text = Lexicon.GetString(393197564) & GetPaymentReminderLetterNameBox.Text
+            If paymentReminderBox.Text = LookupTables4.GetString(393197418) And Not paymentReminderLetterNameBox.Text = LookupTables6.GetString(393197354) Then
+                GetPromisesLetterLabel.Text = Lexicon.GetString(393197564) & paymentReminderLetterNameBox.Text
             Else
                 GetPromisesLetterLabel.Text = LookupTables3.GetString(393197548)
             End If
@@ -357,13 +357,13 @@ Namespace App.Forms
             ' Three calculation modes are recognised. The first reads the day-of-month box, the
             ' second reads the day-of-week box, and the third has no day note. Any other value
             ' uses the fallback pair.
-            If GetCalculateInterestBox.Text.Trim = LookupTables2.GetText(393197556) Then
+            If calculateInterestBox.Text.Trim = LookupTables2.GetText(393197556) Then
                 GetPromisesDateLabel.Text = LookupTables4.GetString(393197443)
-                GetPromisesNoteLabel.Text = LookupTables.GetString(393197564) & GetCalculateInterestDayBox.Text & StringTables.GetString(1577521004)
-            ElseIf GetCalculateInterestBox.Text.Trim = StringTable.GetString(393197554) Then
+                GetPromisesNoteLabel.Text = LookupTables.GetString(393197564) & calculateInterestDayBox.Text & StringTables.GetString(1577521004)
+            ElseIf calculateInterestBox.Text.Trim = StringTable.GetString(393197554) Then
                 GetPromisesDateLabel.Text = LookupTables3.GetString(393197539)
-                GetPromisesNoteLabel.Text = LookupTables2.GetText(393197547) & GetCalculateInterestDayOfWeekBox.Text & LookupTables7.GetString(393197524)
-            ElseIf GetCalculateInterestBox.Text.Trim = LookupTables5.GetString(393197449) Then
+                GetPromisesNoteLabel.Text = LookupTables2.GetText(393197547) & calculateInterestDayOfWeekBox.Text & LookupTables7.GetString(393197524)
+            ElseIf calculateInterestBox.Text.Trim = LookupTables5.GetString(393197449) Then
                 GetPromisesDateLabel.Text = StringTables.GetString(1577521005)
                 GetPromisesNoteLabel.Text = StringTable.GetString(393197363)
             Else
@@ -371,7 +371,7 @@ Namespace App.Forms
                 GetPromisesNoteLabel.Text = LookupTables6.GetString(393197354)
             End If
 
-            If GetBackupBox.Text.Trim = LookupTables3.GetString(393197334) Then
+            If backupBox.Text.Trim = LookupTables3.GetString(393197334) Then
                 GetPromisesHeadingLabel.Text = Lexicon.GetString(393197555)
             Else
                 GetPromisesHeadingLabel.Text = LookupTables6.GetString(393197440)
@@ -379,8 +379,8 @@ Namespace App.Forms
 
             ' The backup location is shown only when it is not equal to the lookup value after
             ' trimming.
-            If GetBackupLocationBox.Text.Trim <> LookupTables3.GetString(393197369) Then
-                GetPromisesAmountLabel.Text = Lexicon.GetString(393197554) & GetBackupLocationBox.Text
+            If backupLocationBox.Text.Trim <> LookupTables3.GetString(393197369) Then
+                GetPromisesAmountLabel.Text = Lexicon.GetString(393197554) & backupLocationBox.Text
             Else
                 GetPromisesAmountLabel.Text = LookupTables3.GetString(393197369)
             End If

@@ -66,12 +66,12 @@ Partial Public NotInheritable Class MainForm
         ' its binding has just set. Each line pairs one box with one column: the first argument
         ' names the box property to bind and the third names the column. The rows form five blocks
         ' of ten that match, in order, the five blocks of checks below.
-        Me.GetTextBox05().DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519849)))
-        Me.GetTextBox04().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196139)))
-        Me.GetTextBox03().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196075)))
-        Me.GetTextBox02().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196504)))
-        Me.GetInputBox37().DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196042)))
-        Me.GetInputBox36().DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519850)))
+        Me.TextBox05.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519849)))
+        Me.TextBox04.DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196139)))
+        Me.TextBox03.DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196075)))
+        Me.TextBox02.DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196504)))
+        Me.InputBox37.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196042)))
+        Me.InputBox36.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519850)))
         Me.get_TextBoxFour().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196138)))
         Me.get_TextBoxThree().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196074)))
         Me.get_TextBoxTwo().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196511)))
@@ -90,295 +90,295 @@ Partial Public NotInheritable Class MainForm
         Me.get_TextBoxFifteen().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196143)))
         Me.get_TextBoxSixteen().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196079)))
         Me.get_TextBoxSeventeen().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196508)))
-        Me.GetInputBox02().DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196046)))
-        Me.GetInputBox06().DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519766)))
-        Me.GetInputBox03().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196142)))
-        Me.GetInputBox04().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196078)))
-        Me.GetInputBox05().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196499)))
-        Me.GetInputBox07().DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196045)))
-        Me.GetInputBox11().DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519767)))
-        Me.GetInputBox08().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196141)))
-        Me.GetInputBox09().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196077)))
-        Me.GetInputBox10().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196498)))
-        Me.GetInputBox12().DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196044)))
-        Me.GetInputBox14().DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519760)))
-        Me.GetInputBox13().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196140)))
-        Me.GetTextBox06().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196076)))
-        Me.GetTextBox07().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196497)))
-        Me.GetInputBox15().DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196035)))
-        Me.GetInputBox19().DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519761)))
-        Me.GetInputBox16().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196131)))
-        Me.GetInputBox17().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196067)))
-        Me.GetInputBox18().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196496)))
-        Me.GetInputBox20().DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196034)))
-        Me.GetInputBox24().DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519762)))
-        Me.GetInputBox21().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196130)))
-        Me.GetInputBox22().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196066)))
-        Me.GetInputBox23().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196503)))
-        Me.GetInputBox25().DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196033)))
-        Me.GetInputBox29().DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519763)))
-        Me.GetInputBox26().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196129)))
-        Me.GetInputBox27().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196065)))
-        Me.GetInputBox28().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196502)))
-        Me.GetInputBox30().DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196032)))
-        Me.GetInputBox34().DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519772)))
-        Me.GetInputBox31().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196128)))
-        Me.GetInputBox32().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196064)))
-        Me.GetInputBox33().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196501)))
-        Me.GetInputBox35().DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196039)))
+        Me.InputBox02.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196046)))
+        Me.InputBox06.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519766)))
+        Me.InputBox03.DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196142)))
+        Me.InputBox04.DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196078)))
+        Me.InputBox05.DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196499)))
+        Me.InputBox07.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196045)))
+        Me.InputBox11.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519767)))
+        Me.InputBox08.DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196141)))
+        Me.InputBox09.DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196077)))
+        Me.InputBox10.DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196498)))
+        Me.InputBox12.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196044)))
+        Me.InputBox14.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519760)))
+        Me.InputBox13.DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196140)))
+        Me.TextBox06.DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196076)))
+        Me.TextBox07.DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196497)))
+        Me.InputBox15.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196035)))
+        Me.InputBox19.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519761)))
+        Me.InputBox16.DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196131)))
+        Me.InputBox17.DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196067)))
+        Me.InputBox18.DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196496)))
+        Me.InputBox20.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196034)))
+        Me.InputBox24.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519762)))
+        Me.InputBox21.DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196130)))
+        Me.InputBox22.DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196066)))
+        Me.InputBox23.DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196503)))
+        Me.InputBox25.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196033)))
+        Me.InputBox29.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519763)))
+        Me.InputBox26.DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196129)))
+        Me.InputBox27.DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196065)))
+        Me.InputBox28.DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196502)))
+        Me.InputBox30.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196032)))
+        Me.InputBox34.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519772)))
+        Me.InputBox31.DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196128)))
+        Me.InputBox32.DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196064)))
+        Me.InputBox33.DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196501)))
+        Me.InputBox35.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196039)))
 
         ' A box's text is copied onto its label, and the label is coloured, only when the trimmed
         ' text differs from the default looked up for that position. Equal values leave the label
         ' with its designer text and colour. Because of Trim, a value that is the default plus a
         ' trailing space counts as the default, yet any text that is copied keeps its spaces.
-        If Me.GetTextBox05().Text.Trim <> LookupTables3.GetString(393197369) Then
-            Me.get_StatusLabel29().Text = Me.GetTextBox05().Text
-            Me.get_StatusLabel29().BackColor = Color.LightSteelBlue
+        If Me.TextBox05.Text.Trim <> LookupTables3.GetString(393197369) Then
+            Me.StatusLabel29.Text = Me.TextBox05.Text
+            Me.StatusLabel29.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetTextBox04().Text.Trim <> StringTables.GetString(1577521140) Then
-            Me.get_StatusLabel28().Text = Me.GetTextBox04().Text
-            Me.get_StatusLabel28().BackColor = Color.LightSteelBlue
+        If Me.TextBox04.Text.Trim <> StringTables.GetString(1577521140) Then
+            Me.StatusLabel28.Text = Me.TextBox04.Text
+            Me.StatusLabel28.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetTextBox03().Text.Trim <> LookupTables7.GetString(393197369) Then
-            Me.get_StatusLabel27().Text = Me.GetTextBox03().Text
-            Me.get_StatusLabel27().BackColor = Color.LightSteelBlue
+        If Me.TextBox03.Text.Trim <> LookupTables7.GetString(393197369) Then
+            Me.StatusLabel27.Text = Me.TextBox03.Text
+            Me.StatusLabel27.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetTextBox02().Text.Trim <> Lexicon.GetString(393197374) Then
-            Me.get_StatusLabel26().Text = Me.GetTextBox02().Text
-            Me.get_StatusLabel26().BackColor = Color.LightSteelBlue
+        If Me.TextBox02.Text.Trim <> Lexicon.GetString(393197374) Then
+            Me.StatusLabel26.Text = Me.TextBox02.Text
+            Me.StatusLabel26.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox37().Text.Trim <> LookupTables6.GetString(393197354) Then
-            Me.get_StatusLabel25().Text = Me.GetInputBox37().Text
-            Me.get_StatusLabel25().BackColor = Color.LightSteelBlue
+        If Me.InputBox37.Text.Trim <> LookupTables6.GetString(393197354) Then
+            Me.StatusLabel25.Text = Me.InputBox37.Text
+            Me.StatusLabel25.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox36().Text.Trim <> LookupTables.GetString(393197369) Then
-            Me.get_StatusLabel24().Text = Me.GetInputBox36().Text
-            Me.get_StatusLabel24().BackColor = Color.LightSteelBlue
+        If Me.InputBox36.Text.Trim <> LookupTables.GetString(393197369) Then
+            Me.StatusLabel24.Text = Me.InputBox36.Text
+            Me.StatusLabel24.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxFour().Text.Trim <> LookupTables2.GetText(393197357) Then
-            Me.get_StatusLabel23().Text = Me.get_TextBoxFour().Text
-            Me.get_StatusLabel23().BackColor = Color.LightSteelBlue
+            Me.StatusLabel23.Text = Me.get_TextBoxFour().Text
+            Me.StatusLabel23.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxThree().Text.Trim <> StringTable.GetString(393197363) Then
-            Me.get_StatusLabel22().Text = Me.get_TextBoxThree().Text
-            Me.get_StatusLabel22().BackColor = Color.LightSteelBlue
+            Me.StatusLabel22.Text = Me.get_TextBoxThree().Text
+            Me.StatusLabel22.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxTwo().Text.Trim <> LookupTables5.GetString(393197341) Then
-            Me.get_StatusLabel21().Text = Me.get_TextBoxTwo().Text
-            Me.get_StatusLabel21().BackColor = Color.LightSteelBlue
+            Me.StatusLabel21.Text = Me.get_TextBoxTwo().Text
+            Me.StatusLabel21.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxOne().Text.Trim <> LookupTables4.GetString(393197363) Then
-            Me.get_StatusLabel20().Text = Me.get_TextBoxOne().Text
-            Me.get_StatusLabel20().BackColor = Color.LightSteelBlue
+            Me.StatusLabel20.Text = Me.get_TextBoxOne().Text
+            Me.StatusLabel20.BackColor = Color.LightSteelBlue
         End If
 
         ' Every block of ten checks uses the same ten default lookups in the same order. Moving a
         ' box to another position within a block changes which default it is compared with.
         If Me.get_TextBoxEight().Text.Trim <> LookupTables3.GetString(393197369) Then
-            Me.get_StatusLabel19().Text = Me.get_TextBoxEight().Text
-            Me.get_StatusLabel19().BackColor = Color.LightSteelBlue
+            Me.StatusLabel19.Text = Me.get_TextBoxEight().Text
+            Me.StatusLabel19.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxFive().Text.Trim <> StringTables.GetString(1577521140) Then
-            Me.get_StatusLabel18().Text = Me.get_TextBoxFive().Text
-            Me.get_StatusLabel18().BackColor = Color.LightSteelBlue
+            Me.StatusLabel18.Text = Me.get_TextBoxFive().Text
+            Me.StatusLabel18.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxSix().Text.Trim <> LookupTables7.GetString(393197369) Then
-            Me.get_StatusLabel17().Text = Me.get_TextBoxSix().Text
-            Me.get_StatusLabel17().BackColor = Color.LightSteelBlue
+            Me.StatusLabel17.Text = Me.get_TextBoxSix().Text
+            Me.StatusLabel17.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxSeven().Text.Trim <> Lexicon.GetString(393197374) Then
-            Me.get_StatusLabel16().Text = Me.get_TextBoxSeven().Text
-            Me.get_StatusLabel16().BackColor = Color.LightSteelBlue
+            Me.StatusLabel16.Text = Me.get_TextBoxSeven().Text
+            Me.StatusLabel16.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxNine().Text.Trim <> LookupTables6.GetString(393197354) Then
-            Me.get_StatusLabel15().Text = Me.get_TextBoxNine().Text
-            Me.get_StatusLabel15().BackColor = Color.LightSteelBlue
+            Me.StatusLabel15.Text = Me.get_TextBoxNine().Text
+            Me.StatusLabel15.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxThirteen().Text.Trim <> LookupTables.GetString(393197369) Then
-            Me.get_StatusLabel14().Text = Me.get_TextBoxThirteen().Text
-            Me.get_StatusLabel14().BackColor = Color.LightSteelBlue
+            Me.StatusLabel14.Text = Me.get_TextBoxThirteen().Text
+            Me.StatusLabel14.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxTen().Text.Trim <> LookupTables2.GetText(393197357) Then
-            Me.get_StatusLabel13().Text = Me.get_TextBoxTen().Text
-            Me.get_StatusLabel13().BackColor = Color.LightSteelBlue
+            Me.StatusLabel13.Text = Me.get_TextBoxTen().Text
+            Me.StatusLabel13.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxEleven().Text.Trim <> StringTable.GetString(393197363) Then
-            Me.get_StatusLabel12().Text = Me.get_TextBoxEleven().Text
-            Me.get_StatusLabel12().BackColor = Color.LightSteelBlue
+            Me.StatusLabel12.Text = Me.get_TextBoxEleven().Text
+            Me.StatusLabel12.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxTwelve().Text.Trim <> LookupTables5.GetString(393197341) Then
-            Me.get_StatusLabel11().Text = Me.get_TextBoxTwelve().Text
-            Me.get_StatusLabel11().BackColor = Color.LightSteelBlue
+            Me.StatusLabel11.Text = Me.get_TextBoxTwelve().Text
+            Me.StatusLabel11.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxFourteen().Text.Trim <> LookupTables4.GetString(393197363) Then
-            Me.get_StatusLabel10().Text = Me.get_TextBoxFourteen().Text
-            Me.get_StatusLabel10().BackColor = Color.LightSteelBlue
+            Me.StatusLabel10.Text = Me.get_TextBoxFourteen().Text
+            Me.StatusLabel10.BackColor = Color.LightSteelBlue
         End If
 
         If Me.get_TextBoxEighteen().Text.Trim <> LookupTables3.GetString(393197369) Then
-            Me.get_StatusLabel09().Text = Me.get_TextBoxEighteen().Text
-            Me.get_StatusLabel09().BackColor = Color.LightSteelBlue
+            Me.StatusLabel09.Text = Me.get_TextBoxEighteen().Text
+            Me.StatusLabel09.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxFifteen().Text.Trim <> StringTables.GetString(1577521140) Then
-            Me.get_StatusLabel08().Text = Me.get_TextBoxFifteen().Text
-            Me.get_StatusLabel08().BackColor = Color.LightSteelBlue
+            Me.StatusLabel08.Text = Me.get_TextBoxFifteen().Text
+            Me.StatusLabel08.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxSixteen().Text.Trim <> LookupTables7.GetString(393197369) Then
-            Me.get_StatusLabel07().Text = Me.get_TextBoxSixteen().Text
-            Me.get_StatusLabel07().BackColor = Color.LightSteelBlue
+            Me.StatusLabel07.Text = Me.get_TextBoxSixteen().Text
+            Me.StatusLabel07.BackColor = Color.LightSteelBlue
         End If
         If Me.get_TextBoxSeventeen().Text.Trim <> Lexicon.GetString(393197374) Then
-            Me.get_StatusLabel06().Text = Me.get_TextBoxSeventeen().Text
-            Me.get_StatusLabel06().BackColor = Color.LightSteelBlue
+            Me.StatusLabel06.Text = Me.get_TextBoxSeventeen().Text
+            Me.StatusLabel06.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox02().Text.Trim <> LookupTables6.GetString(393197354) Then
-            Me.get_StatusLabel05().Text = Me.GetInputBox02().Text
-            Me.get_StatusLabel05().BackColor = Color.LightSteelBlue
+        If Me.InputBox02.Text.Trim <> LookupTables6.GetString(393197354) Then
+            Me.StatusLabel05.Text = Me.InputBox02.Text
+            Me.StatusLabel05.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox06().Text.Trim <> LookupTables.GetString(393197369) Then
-            Me.get_StatusLabel04().Text = Me.GetInputBox06().Text
-            Me.get_StatusLabel04().BackColor = Color.LightSteelBlue
+        If Me.InputBox06.Text.Trim <> LookupTables.GetString(393197369) Then
+            Me.StatusLabel04.Text = Me.InputBox06.Text
+            Me.StatusLabel04.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox03().Text.Trim <> LookupTables2.GetText(393197357) Then
-            Me.get_StatusLabel03().Text = Me.GetInputBox03().Text
-            Me.get_StatusLabel03().BackColor = Color.LightSteelBlue
+        If Me.InputBox03.Text.Trim <> LookupTables2.GetText(393197357) Then
+            Me.StatusLabel03.Text = Me.InputBox03.Text
+            Me.StatusLabel03.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox04().Text.Trim <> StringTable.GetString(393197363) Then
-            Me.get_StatusLabel02().Text = Me.GetInputBox04().Text
-            Me.get_StatusLabel02().BackColor = Color.LightSteelBlue
+        If Me.InputBox04.Text.Trim <> StringTable.GetString(393197363) Then
+            Me.StatusLabel02.Text = Me.InputBox04.Text
+            Me.StatusLabel02.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox05().Text.Trim <> LookupTables5.GetString(393197341) Then
-            Me.GetLabelSlot40().Text = Me.GetInputBox05().Text
-            Me.GetLabelSlot40().BackColor = Color.LightSteelBlue
+        If Me.InputBox05.Text.Trim <> LookupTables5.GetString(393197341) Then
+            Me.LabelSlot40.Text = Me.InputBox05.Text
+            Me.LabelSlot40.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox07().Text.Trim <> LookupTables4.GetString(393197363) Then
-            Me.GetLabelSlot39().Text = Me.GetInputBox07().Text
-            Me.GetLabelSlot39().BackColor = Color.LightSteelBlue
+        If Me.InputBox07.Text.Trim <> LookupTables4.GetString(393197363) Then
+            Me.LabelSlot39.Text = Me.InputBox07.Text
+            Me.LabelSlot39.BackColor = Color.LightSteelBlue
         End If
 
         ' Boxes are not paired with labels in name or number order, so the pairing is set only by
         ' these lines.
-        If Me.GetInputBox11().Text.Trim <> LookupTables3.GetString(393197369) Then
-            Me.get_LabelTwenty().Text = Me.GetInputBox11().Text
+        If Me.InputBox11.Text.Trim <> LookupTables3.GetString(393197369) Then
+            Me.get_LabelTwenty().Text = Me.InputBox11.Text
             Me.get_LabelTwenty().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox08().Text.Trim <> StringTables.GetString(1577521140) Then
-            Me.get_LabelNineteen().Text = Me.GetInputBox08().Text
+        If Me.InputBox08.Text.Trim <> StringTables.GetString(1577521140) Then
+            Me.get_LabelNineteen().Text = Me.InputBox08.Text
             Me.get_LabelNineteen().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox09().Text.Trim <> LookupTables7.GetString(393197369) Then
-            Me.get_LabelEighteen().Text = Me.GetInputBox09().Text
+        If Me.InputBox09.Text.Trim <> LookupTables7.GetString(393197369) Then
+            Me.get_LabelEighteen().Text = Me.InputBox09.Text
             Me.get_LabelEighteen().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox10().Text.Trim <> Lexicon.GetString(393197374) Then
-            Me.get_LabelSeventeen().Text = Me.GetInputBox10().Text
+        If Me.InputBox10.Text.Trim <> Lexicon.GetString(393197374) Then
+            Me.get_LabelSeventeen().Text = Me.InputBox10.Text
             Me.get_LabelSeventeen().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox12().Text.Trim <> LookupTables6.GetString(393197354) Then
-            Me.get_LabelSixteen().Text = Me.GetInputBox12().Text
+        If Me.InputBox12.Text.Trim <> LookupTables6.GetString(393197354) Then
+            Me.get_LabelSixteen().Text = Me.InputBox12.Text
             Me.get_LabelSixteen().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox14().Text.Trim <> LookupTables.GetString(393197369) Then
-            Me.get_LabelFifteen().Text = Me.GetInputBox14().Text
+        If Me.InputBox14.Text.Trim <> LookupTables.GetString(393197369) Then
+            Me.get_LabelFifteen().Text = Me.InputBox14.Text
             Me.get_LabelFifteen().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox13().Text.Trim <> LookupTables2.GetText(393197357) Then
-            Me.get_LabelFourteen().Text = Me.GetInputBox13().Text
+        If Me.InputBox13.Text.Trim <> LookupTables2.GetText(393197357) Then
+            Me.get_LabelFourteen().Text = Me.InputBox13.Text
             Me.get_LabelFourteen().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetTextBox06().Text.Trim <> StringTable.GetString(393197363) Then
-            Me.get_LabelThirteen().Text = Me.GetTextBox06().Text
+        If Me.TextBox06.Text.Trim <> StringTable.GetString(393197363) Then
+            Me.get_LabelThirteen().Text = Me.TextBox06.Text
             Me.get_LabelThirteen().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetTextBox07().Text.Trim <> LookupTables5.GetString(393197341) Then
-            Me.get_LabelTwelve().Text = Me.GetTextBox07().Text
+        If Me.TextBox07.Text.Trim <> LookupTables5.GetString(393197341) Then
+            Me.get_LabelTwelve().Text = Me.TextBox07.Text
             Me.get_LabelTwelve().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox15().Text.Trim <> LookupTables4.GetString(393197363) Then
-            Me.get_LabelEleven().Text = Me.GetInputBox15().Text
+        If Me.InputBox15.Text.Trim <> LookupTables4.GetString(393197363) Then
+            Me.get_LabelEleven().Text = Me.InputBox15.Text
             Me.get_LabelEleven().BackColor = Color.LightSteelBlue
         End If
 
-        If Me.GetInputBox19().Text.Trim <> LookupTables3.GetString(393197369) Then
-            Me.get_LabelTen().Text = Me.GetInputBox19().Text
+        If Me.InputBox19.Text.Trim <> LookupTables3.GetString(393197369) Then
+            Me.get_LabelTen().Text = Me.InputBox19.Text
             Me.get_LabelTen().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox16().Text.Trim <> StringTables.GetString(1577521140) Then
-            Me.get_LabelNine().Text = Me.GetInputBox16().Text
+        If Me.InputBox16.Text.Trim <> StringTables.GetString(1577521140) Then
+            Me.get_LabelNine().Text = Me.InputBox16.Text
             Me.get_LabelNine().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox17().Text.Trim <> LookupTables7.GetString(393197369) Then
-            Me.get_LabelEight().Text = Me.GetInputBox17().Text
+        If Me.InputBox17.Text.Trim <> LookupTables7.GetString(393197369) Then
+            Me.get_LabelEight().Text = Me.InputBox17.Text
             Me.get_LabelEight().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox18().Text.Trim <> Lexicon.GetString(393197374) Then
-            Me.get_LabelSeven().Text = Me.GetInputBox18().Text
+        If Me.InputBox18.Text.Trim <> Lexicon.GetString(393197374) Then
+            Me.get_LabelSeven().Text = Me.InputBox18.Text
             Me.get_LabelSeven().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox20().Text.Trim <> LookupTables6.GetString(393197354) Then
-            Me.get_LabelSix().Text = Me.GetInputBox20().Text
+        If Me.InputBox20.Text.Trim <> LookupTables6.GetString(393197354) Then
+            Me.get_LabelSix().Text = Me.InputBox20.Text
             Me.get_LabelSix().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox24().Text.Trim <> LookupTables.GetString(393197369) Then
-            Me.get_LabelFive().Text = Me.GetInputBox24().Text
+        If Me.InputBox24.Text.Trim <> LookupTables.GetString(393197369) Then
+            Me.get_LabelFive().Text = Me.InputBox24.Text
             Me.get_LabelFive().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox21().Text.Trim <> LookupTables2.GetText(393197357) Then
-            Me.get_LabelFour().Text = Me.GetInputBox21().Text
+        If Me.InputBox21.Text.Trim <> LookupTables2.GetText(393197357) Then
+            Me.get_LabelFour().Text = Me.InputBox21.Text
             Me.get_LabelFour().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox22().Text.Trim <> StringTable.GetString(393197363) Then
-            Me.get_LabelThree().Text = Me.GetInputBox22().Text
+        If Me.InputBox22.Text.Trim <> StringTable.GetString(393197363) Then
+            Me.get_LabelThree().Text = Me.InputBox22.Text
             Me.get_LabelThree().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox23().Text.Trim <> LookupTables5.GetString(393197341) Then
-            Me.get_LabelTwo().Text = Me.GetInputBox23().Text
+        If Me.InputBox23.Text.Trim <> LookupTables5.GetString(393197341) Then
+            Me.get_LabelTwo().Text = Me.InputBox23.Text
             Me.get_LabelTwo().BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox25().Text.Trim <> LookupTables4.GetString(393197363) Then
-            Me.get_StatusLabel40().Text = Me.GetInputBox25().Text
-            Me.get_StatusLabel40().BackColor = Color.LightSteelBlue
+        If Me.InputBox25.Text.Trim <> LookupTables4.GetString(393197363) Then
+            Me.StatusLabel40.Text = Me.InputBox25.Text
+            Me.StatusLabel40.BackColor = Color.LightSteelBlue
         End If
 
-        If Me.GetInputBox29().Text.Trim <> LookupTables3.GetString(393197369) Then
-            Me.get_StatusLabel39().Text = Me.GetInputBox29().Text
-            Me.get_StatusLabel39().BackColor = Color.LightSteelBlue
+        If Me.InputBox29.Text.Trim <> LookupTables3.GetString(393197369) Then
+            Me.StatusLabel39.Text = Me.InputBox29.Text
+            Me.StatusLabel39.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox26().Text.Trim <> StringTables.GetString(1577521140) Then
-            Me.get_StatusLabel38().Text = Me.GetInputBox26().Text
-            Me.get_StatusLabel38().BackColor = Color.LightSteelBlue
+        If Me.InputBox26.Text.Trim <> StringTables.GetString(1577521140) Then
+            Me.StatusLabel38.Text = Me.InputBox26.Text
+            Me.StatusLabel38.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox27().Text.Trim <> LookupTables7.GetString(393197369) Then
-            Me.get_StatusLabel37().Text = Me.GetInputBox27().Text
-            Me.get_StatusLabel37().BackColor = Color.LightSteelBlue
+        If Me.InputBox27.Text.Trim <> LookupTables7.GetString(393197369) Then
+            Me.StatusLabel37.Text = Me.InputBox27.Text
+            Me.StatusLabel37.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox28().Text.Trim <> Lexicon.GetString(393197374) Then
-            Me.get_StatusLabel36().Text = Me.GetInputBox28().Text
-            Me.get_StatusLabel36().BackColor = Color.LightSteelBlue
+        If Me.InputBox28.Text.Trim <> Lexicon.GetString(393197374) Then
+            Me.StatusLabel36.Text = Me.InputBox28.Text
+            Me.StatusLabel36.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox30().Text.Trim <> LookupTables6.GetString(393197354) Then
-            Me.get_StatusLabel35().Text = Me.GetInputBox30().Text
-            Me.get_StatusLabel35().BackColor = Color.LightSteelBlue
+        If Me.InputBox30.Text.Trim <> LookupTables6.GetString(393197354) Then
+            Me.StatusLabel35.Text = Me.InputBox30.Text
+            Me.StatusLabel35.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox34().Text.Trim <> LookupTables.GetString(393197369) Then
-            Me.get_StatusLabel34().Text = Me.GetInputBox34().Text
-            Me.get_StatusLabel34().BackColor = Color.LightSteelBlue
+        If Me.InputBox34.Text.Trim <> LookupTables.GetString(393197369) Then
+            Me.StatusLabel34.Text = Me.InputBox34.Text
+            Me.StatusLabel34.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox31().Text.Trim <> LookupTables2.GetText(393197357) Then
-            Me.get_StatusLabel33().Text = Me.GetInputBox31().Text
-            Me.get_StatusLabel33().BackColor = Color.LightSteelBlue
+        If Me.InputBox31.Text.Trim <> LookupTables2.GetText(393197357) Then
+            Me.StatusLabel33.Text = Me.InputBox31.Text
+            Me.StatusLabel33.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox32().Text.Trim <> StringTable.GetString(393197363) Then
-            Me.get_StatusLabel32().Text = Me.GetInputBox32().Text
-            Me.get_StatusLabel32().BackColor = Color.LightSteelBlue
+        If Me.InputBox32.Text.Trim <> StringTable.GetString(393197363) Then
+            Me.StatusLabel32.Text = Me.InputBox32.Text
+            Me.StatusLabel32.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox33().Text.Trim <> LookupTables5.GetString(393197341) Then
-            Me.get_StatusLabel31().Text = Me.GetInputBox33().Text
-            Me.get_StatusLabel31().BackColor = Color.LightSteelBlue
+        If Me.InputBox33.Text.Trim <> LookupTables5.GetString(393197341) Then
+            Me.StatusLabel31.Text = Me.InputBox33.Text
+            Me.StatusLabel31.BackColor = Color.LightSteelBlue
         End If
-        If Me.GetInputBox35().Text.Trim <> LookupTables4.GetString(393197363) Then
-            Me.get_StatusLabel30().Text = Me.GetInputBox35().Text
-            Me.get_StatusLabel30().BackColor = Color.LightSteelBlue
+        If Me.InputBox35.Text.Trim <> LookupTables4.GetString(393197363) Then
+            Me.StatusLabel30.Text = Me.InputBox35.Text
+            Me.StatusLabel30.BackColor = Color.LightSteelBlue
         End If
 
         ' These fields are assigned only here, at the end of Load, so they stay Nothing if Load

@@ -546,17 +546,17 @@ Partial Public NotInheritable Class MainForm
         Selector21.SelectedIndex = Selector21.FindStringExact(s39)
         If Selector21.Text = StringTable.Ⴃ(393197363) Then
             Selector21.SelectedIndex = 0
-            Me.get_StatusLabel22().BackColor = Color.Red
+            Me.StatusLabel22.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
-            issueNote39 = LookupTables4.Ⴃ(393196155) & Me.get_StatusLabel22().Text
+            issueNote39 = LookupTables4.Ⴃ(393196155) & Me.StatusLabel22.Text
         End If
 
         Selector20.SelectedIndex = Selector20.FindStringExact(s40)
         If Selector20.Text = LookupTables3.Ⴃ(393197369) Then
             Selector20.SelectedIndex = 0
-            Me.get_StatusLabel21().BackColor = Color.Red
+            Me.StatusLabel21.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
-            issueNote40 = LookupTables7.Ⴃ(393196451) & Me.get_StatusLabel21().Text
+            issueNote40 = LookupTables7.Ⴃ(393196451) & Me.StatusLabel21.Text
         End If
 
         Selector19.SelectedIndex = Selector19.FindStringExact(s41)

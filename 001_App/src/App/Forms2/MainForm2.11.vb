@@ -460,7 +460,7 @@ Partial Public Class MainForm2
 
         ' These two assignments are reached only if every binding above was added without an
         ' exception.
-        SharedLabel = GetStatusLabel
+        SharedLabel = StatusLabel
         SharedTextBox = GetQueryBox
 
 

@@ -169,10 +169,10 @@ Partial Public NotInheritable Class MainForm4
         ' This runs after stu21 is joined, so when GetRadioButton2 is checked the full name
         ' replaces the joined value. It also rewrites TextSlot08, 07 and 06 on the form, and that
         ' must happen before those boxes are read as parameters below.
-        If GetRadioButton2.Checked = True Then
+        If RadioButton2.Checked = True Then
 
-            stu21 = GetFullNameBox.Text
-            TextSlot08.Text = GetFullNameBox.Text
+            stu21 = FULLNAMEBOX.Text
+            TextSlot08.Text = FULLNAMEBOX.Text
             ' ins is DBNull.Value.ToString(), which is String.Empty, so these two slots are
             ' cleared and then sent blank.
             TextSlot07.Text = ins
@@ -305,7 +305,7 @@ Partial Public NotInheritable Class MainForm4
             coms.Parameters.Add(StringTable.GetString(393196155), SanitizeText(GetEditor38.Text))
             coms.Parameters.Add(StringTables.GetString(1577519692), StartDatePicker.Text)
             coms.Parameters.Add(LookupTables4.GetString(393196207), SanitizeText(HostBox.Text))
-            coms.Parameters.Add(Lexicon.GetString(393196212), SanitizeText(GetSalesmanPercentageBox.Text))
+            coms.Parameters.Add(Lexicon.GetString(393196212), SanitizeText(SALESMANPERCENTAGEBOX.Text))
             coms.Parameters.Add(StringTable.GetString(393196154), SanitizeText(PortBox.Text))
             coms.Parameters.Add(StringTables.GetString(1577520510), SanitizeText(UserBox.Text))
             coms.Parameters.Add(LookupTables.GetString(393197167), SanitizeText(SearchBox.Text))
@@ -322,26 +322,26 @@ Partial Public NotInheritable Class MainForm4
             coms.Parameters.Add(StringTables.GetString(1577519694), SanitizeText(stu3))
             coms.Parameters.Add(LookupTables2.Lookup(393196094), SanitizeText(stu4))
             coms.Parameters.Add(StringTables.GetString(1577519695), SanitizeText(TwelfthTextBox.Text))
-            coms.Parameters.Add(LookupTables.GetString(393196117), SanitizeText(GetThirdTextBox.Text))
-            coms.Parameters.Add(LookupTables4.GetString(393196205), SanitizeText(GetSecondTextBox.Text))
-            coms.Parameters.Add(Lexicon.GetString(393196201), GetFourthTextBox.Text)
+            coms.Parameters.Add(LookupTables.GetString(393196117), SanitizeText(ThirdTextBox.Text))
+            coms.Parameters.Add(LookupTables4.GetString(393196205), SanitizeText(SecondTextBox.Text))
+            coms.Parameters.Add(Lexicon.GetString(393196201), FourthTextBox.Text)
             coms.Parameters.Add(StringTables.GetString(1577519688), EndDatePicker.Text)
             coms.Parameters.Add(LookupTables4.GetString(393196204), SanitizeText(ZipBox.Text))
             coms.Parameters.Add(Lexicon.GetString(393196200), SanitizeText(GetSixteenthTextBox.Text))
             coms.Parameters.Add(StringTable.GetString(393196159), SanitizeText(PhoneBox.Text))
             coms.Parameters.Add(StringTables.GetString(1577519689), SanitizeText(GetFifteenthTextBox.Text))
-            coms.Parameters.Add(LookupTables.GetString(393196116), SanitizeText(GetFourteenthTextBox.Text))
-            coms.Parameters.Add(LookupTables4.GetString(393197274), SanitizeText(GetThirteenthTextBox.Text))
-            coms.Parameters.Add(Lexicon.GetString(393196207), SanitizeText(GetTwelfthTextBox.Text))
-            coms.Parameters.Add(StringTable.GetString(393196158), SanitizeText(GetEleventhTextBox.Text))
-            coms.Parameters.Add(StringTables.GetString(1577519690), SanitizeText(GetTenthTextBox.Text))
-            coms.Parameters.Add(LookupTables.GetString(393196107), SanitizeText(GetNinthTextBox.Text))
-            coms.Parameters.Add(LookupTables4.GetString(393197273), SanitizeText(GetEighthTextBox.Text))
-            coms.Parameters.Add(Lexicon.GetString(393196206), SanitizeText(GetSeventhTextBox.Text))
-            coms.Parameters.Add(StringTable.GetString(393196157), SanitizeText(GetSixthTextBox.Text))
+            coms.Parameters.Add(LookupTables.GetString(393196116), SanitizeText(FourteenthTextBox.Text))
+            coms.Parameters.Add(LookupTables4.GetString(393197274), SanitizeText(ThirteenthTextBox.Text))
+            coms.Parameters.Add(Lexicon.GetString(393196207), SanitizeText(TwelfthTextBox.Text))
+            coms.Parameters.Add(StringTable.GetString(393196158), SanitizeText(EleventhTextBox.Text))
+            coms.Parameters.Add(StringTables.GetString(1577519690), SanitizeText(TenthTextBox.Text))
+            coms.Parameters.Add(LookupTables.GetString(393196107), SanitizeText(NinthTextBox.Text))
+            coms.Parameters.Add(LookupTables4.GetString(393197273), SanitizeText(EighthTextBox.Text))
+            coms.Parameters.Add(Lexicon.GetString(393196206), SanitizeText(SeventhTextBox.Text))
+            coms.Parameters.Add(StringTable.GetString(393196157), SanitizeText(SixthTextBox.Text))
             coms.Parameters.Add(StringTables.GetString(1577519691), SanitizeText(NotesBox.Text))
             coms.Parameters.Add(LookupTables.GetString(393196106), GetEditor34.Text)
-            coms.Parameters.Add(Lexicon.GetString(393196205), GetFifthTextBox.Text)
+            coms.Parameters.Add(Lexicon.GetString(393196205), FifthTextBox.Text)
             coms.Parameters.Add(StringTables.GetString(1577520675), SanitizeText(EleventhTextBox.Text))
             coms.Parameters.Add(LookupTables.GetString(393196105), SanitizeText(ThirtiethTextBox.Text))
             coms.Parameters.Add(LookupTables4.GetString(393196195), SanitizeText(TwentyNinthTextBox.Text))

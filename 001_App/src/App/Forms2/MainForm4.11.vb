@@ -22,8 +22,8 @@ Partial Public NotInheritable Class MainForm4
     End Sub
 
     Private Sub OnFirstButtonClick(ByVal sender As Object, ByVal e As System.EventArgs)
-        FirstInput = GetClientBox
-        SecondInput = GetPortfolioBox
+        FirstInput = CLIENTBOX
+        SecondInput = PORTFOLIOBOX
         'ShowDialog stops the program until the modal form is closed
         Dim dialog As New DataSourceForm
         dialog.ShowInTaskbar = False
@@ -43,17 +43,17 @@ Partial Public NotInheritable Class MainForm4
 
     Private Sub OnOptionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
         ' Checked shows the three specific-setting boxes, and unchecked shows only GetFullNameBox.
-        If GetRadioButton1.Checked Then
+        If RadioButton1.Checked Then
             TextSlot08.Visible = True
             TextSlot07.Visible = True
             TextSlot06.Visible = True
-            GetFullNameBox.Visible = False
+            FULLNAMEBOX.Visible = False
             LabelSlot17.Text = "Specific"
         Else
             TextSlot08.Visible = False
             TextSlot07.Visible = False
             TextSlot06.Visible = False
-            GetFullNameBox.Visible = True
+            FULLNAMEBOX.Visible = True
             LabelSlot17.Text = "Local Computer"
         End If
     End Sub

@@ -27,8 +27,8 @@ Partial Public NotInheritable Class ExcelExportForm
         ' throws. With zero records Maximum is 0, the loop does not run, and a workbook with
         ' headings only is saved.
         rec_count = Me.BindingContext(CsvImportForm.LoadedTable).Count
-        Me.GetProgressBar.Maximum = rec_count
-        Me.GetProgressBar.Value = 0
+        Me.ProgressBar.Maximum = rec_count
+        Me.ProgressBar.Value = 0
         ' All files are resolved under Application.StartupPath, the folder of the executable, so
         ' that folder must be writable.
         Dim strfilename As String = Application.StartupPath & Lexicon.GetString(393196728)
@@ -1365,7 +1365,7 @@ Partial Public NotInheritable Class ExcelExportForm
                     rwInstallment = rwInstallment + 1
                     ' The bar moves one step per record. It stays within Maximum only while the
                     ' row count matches the count taken at the start.
-                    Me.GetProgressBar.Value += 1
+                    Me.ProgressBar.Value += 1
                 Next
             Catch ex As Exception
                 MessageBox.Show(StringTable.GetString(393196798))
