@@ -72,24 +72,24 @@ Partial Public NotInheritable Class MainForm
         Me.TextBox02.DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196504)))
         Me.InputBox37.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196042)))
         Me.InputBox36.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519850)))
-        Me.get_TextBoxFour().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196138)))
-        Me.get_TextBoxThree().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196074)))
-        Me.get_TextBoxTwo().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196511)))
-        Me.get_TextBoxOne().DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196041)))
-        Me.get_TextBoxEight().DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519851)))
-        Me.get_TextBoxFive().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196137)))
-        Me.get_TextBoxSix().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196073)))
-        Me.get_TextBoxSeven().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196510)))
-        Me.get_TextBoxNine().DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196040)))
-        Me.get_TextBoxThirteen().DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519764)))
-        Me.get_TextBoxTen().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196136)))
-        Me.get_TextBoxEleven().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196072)))
-        Me.get_TextBoxTwelve().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196509)))
-        Me.get_TextBoxFourteen().DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196047)))
-        Me.get_TextBoxEighteen().DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519765)))
-        Me.get_TextBoxFifteen().DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196143)))
-        Me.get_TextBoxSixteen().DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196079)))
-        Me.get_TextBoxSeventeen().DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196508)))
+        Me.TextBoxFour.DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196138)))
+        Me.TextBoxThree.DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196074)))
+        Me.TextBoxTwo.DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196511)))
+        Me.TextBoxOne.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196041)))
+        Me.TextBoxEight.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519851)))
+        Me.TextBoxFive.DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196137)))
+        Me.TextBoxSix.DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196073)))
+        Me.TextBoxSeven.DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196510)))
+        Me.TextBoxNine.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196040)))
+        Me.TextBoxThirteen.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519764)))
+        Me.TextBoxTen.DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196136)))
+        Me.TextBoxEleven.DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196072)))
+        Me.TextBoxTwelve.DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196509)))
+        Me.TextBoxFourteen.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196047)))
+        Me.TextBoxEighteen.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519765)))
+        Me.TextBoxFifteen.DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196143)))
+        Me.TextBoxSixteen.DataBindings.Add(New Binding(LookupTables4.GetString(393197368), dataTable, LookupTables.GetString(393196079)))
+        Me.TextBoxSeventeen.DataBindings.Add(New Binding(StringTables.GetString(1577521111), dataTable, StringTable.GetString(393196508)))
         Me.InputBox02.DataBindings.Add(New Binding(Lexicon.GetString(393197367), dataTable, LookupTables4.GetString(393196046)))
         Me.InputBox06.DataBindings.Add(New Binding(LookupTables.GetString(393197328), dataTable, StringTables.GetString(1577519766)))
         Me.InputBox03.DataBindings.Add(New Binding(StringTable.GetString(393197328), dataTable, Lexicon.GetString(393196142)))
@@ -155,80 +155,80 @@ Partial Public NotInheritable Class MainForm
             Me.StatusLabel24.Text = Me.InputBox36.Text
             Me.StatusLabel24.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxFour().Text.Trim <> LookupTables2.GetText(393197357) Then
-            Me.StatusLabel23.Text = Me.get_TextBoxFour().Text
+        If Me.TextBoxFour.Text.Trim <> LookupTables2.GetText(393197357) Then
+            Me.StatusLabel23.Text = Me.TextBoxFour.Text
             Me.StatusLabel23.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxThree().Text.Trim <> StringTable.GetString(393197363) Then
-            Me.StatusLabel22.Text = Me.get_TextBoxThree().Text
+        If Me.TextBoxThree.Text.Trim <> StringTable.GetString(393197363) Then
+            Me.StatusLabel22.Text = Me.TextBoxThree.Text
             Me.StatusLabel22.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxTwo().Text.Trim <> LookupTables5.GetString(393197341) Then
-            Me.StatusLabel21.Text = Me.get_TextBoxTwo().Text
+        If Me.TextBoxTwo.Text.Trim <> LookupTables5.GetString(393197341) Then
+            Me.StatusLabel21.Text = Me.TextBoxTwo.Text
             Me.StatusLabel21.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxOne().Text.Trim <> LookupTables4.GetString(393197363) Then
-            Me.StatusLabel20.Text = Me.get_TextBoxOne().Text
+        If Me.TextBoxOne.Text.Trim <> LookupTables4.GetString(393197363) Then
+            Me.StatusLabel20.Text = Me.TextBoxOne.Text
             Me.StatusLabel20.BackColor = Color.LightSteelBlue
         End If
 
         ' Every block of ten checks uses the same ten default lookups in the same order. Moving a
         ' box to another position within a block changes which default it is compared with.
-        If Me.get_TextBoxEight().Text.Trim <> LookupTables3.GetString(393197369) Then
-            Me.StatusLabel19.Text = Me.get_TextBoxEight().Text
+        If Me.TextBoxEight.Text.Trim <> LookupTables3.GetString(393197369) Then
+            Me.StatusLabel19.Text = Me.TextBoxEight.Text
             Me.StatusLabel19.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxFive().Text.Trim <> StringTables.GetString(1577521140) Then
-            Me.StatusLabel18.Text = Me.get_TextBoxFive().Text
+        If Me.TextBoxFive.Text.Trim <> StringTables.GetString(1577521140) Then
+            Me.StatusLabel18.Text = Me.TextBoxFive.Text
             Me.StatusLabel18.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxSix().Text.Trim <> LookupTables7.GetString(393197369) Then
-            Me.StatusLabel17.Text = Me.get_TextBoxSix().Text
+        If Me.TextBoxSix.Text.Trim <> LookupTables7.GetString(393197369) Then
+            Me.StatusLabel17.Text = Me.TextBoxSix.Text
             Me.StatusLabel17.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxSeven().Text.Trim <> Lexicon.GetString(393197374) Then
-            Me.StatusLabel16.Text = Me.get_TextBoxSeven().Text
+        If Me.TextBoxSeven.Text.Trim <> Lexicon.GetString(393197374) Then
+            Me.StatusLabel16.Text = Me.TextBoxSeven.Text
             Me.StatusLabel16.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxNine().Text.Trim <> LookupTables6.GetString(393197354) Then
-            Me.StatusLabel15.Text = Me.get_TextBoxNine().Text
+        If Me.TextBoxNine.Text.Trim <> LookupTables6.GetString(393197354) Then
+            Me.StatusLabel15.Text = Me.TextBoxNine.Text
             Me.StatusLabel15.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxThirteen().Text.Trim <> LookupTables.GetString(393197369) Then
-            Me.StatusLabel14.Text = Me.get_TextBoxThirteen().Text
+        If Me.TextBoxThirteen.Text.Trim <> LookupTables.GetString(393197369) Then
+            Me.StatusLabel14.Text = Me.TextBoxThirteen.Text
             Me.StatusLabel14.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxTen().Text.Trim <> LookupTables2.GetText(393197357) Then
-            Me.StatusLabel13.Text = Me.get_TextBoxTen().Text
+        If Me.TextBoxTen.Text.Trim <> LookupTables2.GetText(393197357) Then
+            Me.StatusLabel13.Text = Me.TextBoxTen.Text
             Me.StatusLabel13.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxEleven().Text.Trim <> StringTable.GetString(393197363) Then
-            Me.StatusLabel12.Text = Me.get_TextBoxEleven().Text
+        If Me.TextBoxEleven.Text.Trim <> StringTable.GetString(393197363) Then
+            Me.StatusLabel12.Text = Me.TextBoxEleven.Text
             Me.StatusLabel12.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxTwelve().Text.Trim <> LookupTables5.GetString(393197341) Then
-            Me.StatusLabel11.Text = Me.get_TextBoxTwelve().Text
+        If Me.TextBoxTwelve.Text.Trim <> LookupTables5.GetString(393197341) Then
+            Me.StatusLabel11.Text = Me.TextBoxTwelve.Text
             Me.StatusLabel11.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxFourteen().Text.Trim <> LookupTables4.GetString(393197363) Then
-            Me.StatusLabel10.Text = Me.get_TextBoxFourteen().Text
+        If Me.TextBoxFourteen.Text.Trim <> LookupTables4.GetString(393197363) Then
+            Me.StatusLabel10.Text = Me.TextBoxFourteen.Text
             Me.StatusLabel10.BackColor = Color.LightSteelBlue
         End If
 
-        If Me.get_TextBoxEighteen().Text.Trim <> LookupTables3.GetString(393197369) Then
-            Me.StatusLabel09.Text = Me.get_TextBoxEighteen().Text
+        If Me.TextBoxEighteen.Text.Trim <> LookupTables3.GetString(393197369) Then
+            Me.StatusLabel09.Text = Me.TextBoxEighteen.Text
             Me.StatusLabel09.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxFifteen().Text.Trim <> StringTables.GetString(1577521140) Then
-            Me.StatusLabel08.Text = Me.get_TextBoxFifteen().Text
+        If Me.TextBoxFifteen.Text.Trim <> StringTables.GetString(1577521140) Then
+            Me.StatusLabel08.Text = Me.TextBoxFifteen.Text
             Me.StatusLabel08.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxSixteen().Text.Trim <> LookupTables7.GetString(393197369) Then
-            Me.StatusLabel07.Text = Me.get_TextBoxSixteen().Text
+        If Me.TextBoxSixteen.Text.Trim <> LookupTables7.GetString(393197369) Then
+            Me.StatusLabel07.Text = Me.TextBoxSixteen.Text
             Me.StatusLabel07.BackColor = Color.LightSteelBlue
         End If
-        If Me.get_TextBoxSeventeen().Text.Trim <> Lexicon.GetString(393197374) Then
-            Me.StatusLabel06.Text = Me.get_TextBoxSeventeen().Text
+        If Me.TextBoxSeventeen.Text.Trim <> Lexicon.GetString(393197374) Then
+            Me.StatusLabel06.Text = Me.TextBoxSeventeen.Text
             Me.StatusLabel06.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox02.Text.Trim <> LookupTables6.GetString(393197354) Then
@@ -259,81 +259,81 @@ Partial Public NotInheritable Class MainForm
         ' Boxes are not paired with labels in name or number order, so the pairing is set only by
         ' these lines.
         If Me.InputBox11.Text.Trim <> LookupTables3.GetString(393197369) Then
-            Me.get_LabelTwenty().Text = Me.InputBox11.Text
-            Me.get_LabelTwenty().BackColor = Color.LightSteelBlue
+            Me.LabelTwenty.Text = Me.InputBox11.Text
+            Me.LabelTwenty.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox08.Text.Trim <> StringTables.GetString(1577521140) Then
-            Me.get_LabelNineteen().Text = Me.InputBox08.Text
-            Me.get_LabelNineteen().BackColor = Color.LightSteelBlue
+            Me.LabelNineteen.Text = Me.InputBox08.Text
+            Me.LabelNineteen.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox09.Text.Trim <> LookupTables7.GetString(393197369) Then
-            Me.get_LabelEighteen().Text = Me.InputBox09.Text
-            Me.get_LabelEighteen().BackColor = Color.LightSteelBlue
+            Me.LabelEighteen.Text = Me.InputBox09.Text
+            Me.LabelEighteen.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox10.Text.Trim <> Lexicon.GetString(393197374) Then
-            Me.get_LabelSeventeen().Text = Me.InputBox10.Text
-            Me.get_LabelSeventeen().BackColor = Color.LightSteelBlue
+            Me.LabelSeventeen.Text = Me.InputBox10.Text
+            Me.LabelSeventeen.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox12.Text.Trim <> LookupTables6.GetString(393197354) Then
-            Me.get_LabelSixteen().Text = Me.InputBox12.Text
-            Me.get_LabelSixteen().BackColor = Color.LightSteelBlue
+            Me.LabelSixteen.Text = Me.InputBox12.Text
+            Me.LabelSixteen.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox14.Text.Trim <> LookupTables.GetString(393197369) Then
-            Me.get_LabelFifteen().Text = Me.InputBox14.Text
-            Me.get_LabelFifteen().BackColor = Color.LightSteelBlue
+            Me.LabelFifteen.Text = Me.InputBox14.Text
+            Me.LabelFifteen.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox13.Text.Trim <> LookupTables2.GetText(393197357) Then
-            Me.get_LabelFourteen().Text = Me.InputBox13.Text
-            Me.get_LabelFourteen().BackColor = Color.LightSteelBlue
+            Me.LabelFourteen.Text = Me.InputBox13.Text
+            Me.LabelFourteen.BackColor = Color.LightSteelBlue
         End If
         If Me.TextBox06.Text.Trim <> StringTable.GetString(393197363) Then
-            Me.get_LabelThirteen().Text = Me.TextBox06.Text
-            Me.get_LabelThirteen().BackColor = Color.LightSteelBlue
+            Me.LabelThirteen.Text = Me.TextBox06.Text
+            Me.LabelThirteen.BackColor = Color.LightSteelBlue
         End If
         If Me.TextBox07.Text.Trim <> LookupTables5.GetString(393197341) Then
-            Me.get_LabelTwelve().Text = Me.TextBox07.Text
-            Me.get_LabelTwelve().BackColor = Color.LightSteelBlue
+            Me.LabelTwelve.Text = Me.TextBox07.Text
+            Me.LabelTwelve.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox15.Text.Trim <> LookupTables4.GetString(393197363) Then
-            Me.get_LabelEleven().Text = Me.InputBox15.Text
-            Me.get_LabelEleven().BackColor = Color.LightSteelBlue
+            Me.LabelEleven.Text = Me.InputBox15.Text
+            Me.LabelEleven.BackColor = Color.LightSteelBlue
         End If
 
         If Me.InputBox19.Text.Trim <> LookupTables3.GetString(393197369) Then
-            Me.get_LabelTen().Text = Me.InputBox19.Text
-            Me.get_LabelTen().BackColor = Color.LightSteelBlue
+            Me.LabelTen.Text = Me.InputBox19.Text
+            Me.LabelTen.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox16.Text.Trim <> StringTables.GetString(1577521140) Then
-            Me.get_LabelNine().Text = Me.InputBox16.Text
-            Me.get_LabelNine().BackColor = Color.LightSteelBlue
+            Me.LabelNine.Text = Me.InputBox16.Text
+            Me.LabelNine.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox17.Text.Trim <> LookupTables7.GetString(393197369) Then
-            Me.get_LabelEight().Text = Me.InputBox17.Text
-            Me.get_LabelEight().BackColor = Color.LightSteelBlue
+            Me.LabelEight.Text = Me.InputBox17.Text
+            Me.LabelEight.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox18.Text.Trim <> Lexicon.GetString(393197374) Then
-            Me.get_LabelSeven().Text = Me.InputBox18.Text
-            Me.get_LabelSeven().BackColor = Color.LightSteelBlue
+            Me.LabelSeven.Text = Me.InputBox18.Text
+            Me.LabelSeven.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox20.Text.Trim <> LookupTables6.GetString(393197354) Then
-            Me.get_LabelSix().Text = Me.InputBox20.Text
-            Me.get_LabelSix().BackColor = Color.LightSteelBlue
+            Me.LabelSix.Text = Me.InputBox20.Text
+            Me.LabelSix.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox24.Text.Trim <> LookupTables.GetString(393197369) Then
-            Me.get_LabelFive().Text = Me.InputBox24.Text
-            Me.get_LabelFive().BackColor = Color.LightSteelBlue
+            Me.LabelFive.Text = Me.InputBox24.Text
+            Me.LabelFive.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox21.Text.Trim <> LookupTables2.GetText(393197357) Then
-            Me.get_LabelFour().Text = Me.InputBox21.Text
-            Me.get_LabelFour().BackColor = Color.LightSteelBlue
+            Me.LabelFour.Text = Me.InputBox21.Text
+            Me.LabelFour.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox22.Text.Trim <> StringTable.GetString(393197363) Then
-            Me.get_LabelThree().Text = Me.InputBox22.Text
-            Me.get_LabelThree().BackColor = Color.LightSteelBlue
+            Me.LabelThree.Text = Me.InputBox22.Text
+            Me.LabelThree.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox23.Text.Trim <> LookupTables5.GetString(393197341) Then
-            Me.get_LabelTwo().Text = Me.InputBox23.Text
-            Me.get_LabelTwo().BackColor = Color.LightSteelBlue
+            Me.LabelTwo.Text = Me.InputBox23.Text
+            Me.LabelTwo.BackColor = Color.LightSteelBlue
         End If
         If Me.InputBox25.Text.Trim <> LookupTables4.GetString(393197363) Then
             Me.StatusLabel40.Text = Me.InputBox25.Text

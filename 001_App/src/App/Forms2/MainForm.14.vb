@@ -730,153 +730,153 @@ Partial Public NotInheritable Class MainForm
         ComboSlot21.SelectedIndex = ComboSlot21.FindStringExact(s62)
         If ComboSlot21.Text = LookupTables2.jip(393197357) Then
             ComboSlot21.SelectedIndex = 0
-            get_LabelTwenty().BackColor = Color.Red
+            LabelTwenty.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
-            issueNote62 = LookupTables5.Ⴃ(393196533) & get_LabelTwenty().Text
+            issueNote62 = LookupTables5.Ⴃ(393196533) & LabelTwenty.Text
         End If
 
         ComboSlot20.SelectedIndex = ComboSlot20.FindStringExact(s63)
         If ComboSlot20.Text = LookupTables4.Ⴃ(393197363) Then
             ComboSlot20.SelectedIndex = 0
-            get_LabelNineteen().BackColor = Color.Red
+            LabelNineteen.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
-            issueNote63 = StringTables.Ⴃ(1577519768) & get_LabelNineteen().Text
+            issueNote63 = StringTables.Ⴃ(1577519768) & LabelNineteen.Text
         End If
 
         ComboSlot19.SelectedIndex = ComboSlot19.FindStringExact(s64)
         If ComboSlot19.Text = LookupTables7.Ⴃ(393197369) Then
             ComboSlot19.SelectedIndex = 0
-            get_LabelEighteen().BackColor = Color.Red
+            LabelEighteen.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
-            issueNote64 = LookupTables6.Ⴃ(393196451) & get_LabelEighteen().Text
+            issueNote64 = LookupTables6.Ⴃ(393196451) & LabelEighteen.Text
         End If
 
         ComboSlot18.SelectedIndex = ComboSlot18.FindStringExact(s65)
         If ComboSlot18.Text = LookupTables.Ⴃ(393197369) Then
             ComboSlot18.SelectedIndex = 0
-            get_LabelSeventeen().BackColor = Color.Red
+            LabelSeventeen.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
-            issueNote65 = StringTable.Ⴃ(393196490) & get_LabelSeventeen().Text
+            issueNote65 = StringTable.Ⴃ(393196490) & LabelSeventeen.Text
         End If
 
         ComboSlot17.SelectedIndex = ComboSlot17.FindStringExact(s66)
         If ComboSlot17.Text = LookupTables5.Ⴃ(393197341) Then
             ComboSlot17.SelectedIndex = 0
-            get_LabelSixteen().BackColor = Color.Red
+            LabelSixteen.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
-            issueNote66 = LookupTables3.Ⴃ(393196429) & get_LabelSixteen().Text
+            issueNote66 = LookupTables3.Ⴃ(393196429) & LabelSixteen.Text
         End If
 
         ComboSlot16.SelectedIndex = ComboSlot16.FindStringExact(s67)
         If ComboSlot16.Text = StringTables.Ⴃ(1577521140) Then
             ComboSlot16.SelectedIndex = 0
-            get_LabelFifteen().BackColor = Color.Red
+            LabelFifteen.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
-            issueNote67 = Lexicon.Ⴃ(393196134) & get_LabelFifteen().Text
+            issueNote67 = Lexicon.Ⴃ(393196134) & LabelFifteen.Text
         End If
 
         ComboSlot15.SelectedIndex = ComboSlot15.FindStringExact(s68)
         If ComboSlot15.Text = LookupTables6.Ⴃ(393197354) Then
             ComboSlot15.SelectedIndex = 0
-            Me.get_LabelFourteen().BackColor = Color.Red
+            Me.LabelFourteen.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
-            issueNote68 = LookupTables2.jip(393196443) & Me.get_LabelFourteen().Text
+            issueNote68 = LookupTables2.jip(393196443) & Me.LabelFourteen.Text
         End If
 
         ComboSlot14.SelectedIndex = ComboSlot14.FindStringExact(s69)
         If ComboSlot14.Text = StringTable.Ⴃ(393197363) Then
             ComboSlot14.SelectedIndex = 0
-            Me.get_LabelThirteen().BackColor = Color.Red
+            Me.LabelThirteen.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
-            issueNote69 = LookupTables4.Ⴃ(393196155) & Me.get_LabelThirteen().Text
+            issueNote69 = LookupTables4.Ⴃ(393196155) & Me.LabelThirteen.Text
         End If
 
         ComboSlot13.SelectedIndex = ComboSlot13.FindStringExact(s70)
         If ComboSlot13.Text = LookupTables3.Ⴃ(393197369) Then
             ComboSlot13.SelectedIndex = 0
-            Me.get_LabelTwelve().BackColor = Color.Red
+            Me.LabelTwelve.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
-            issueNote70 = LookupTables7.Ⴃ(393196451) & Me.get_LabelTwelve().Text
+            issueNote70 = LookupTables7.Ⴃ(393196451) & Me.LabelTwelve.Text
         End If
 
         ComboSlot12.SelectedIndex = ComboSlot12.FindStringExact(s71)
         If ComboSlot12.Text = Lexicon.Ⴃ(393197374) Then
             ComboSlot12.SelectedIndex = 0
-            Me.get_LabelEleven().BackColor = Color.Red
+            Me.LabelEleven.BackColor = Color.Red
             stib = LookupTables5.Ⴃ(393197333)
-            issueNote71 = LookupTables.Ⴃ(393196068) & Me.get_LabelEleven().Text
+            issueNote71 = LookupTables.Ⴃ(393196068) & Me.LabelEleven.Text
         End If
 
         ComboSlot11.SelectedIndex = ComboSlot11.FindStringExact(s72)
         If ComboSlot11.Text = LookupTables2.jip(393197357) Then
             ComboSlot11.SelectedIndex = 0
-            Me.get_LabelTen().BackColor = Color.Red
+            Me.LabelTen.BackColor = Color.Red
             stib = StringTables.Ⴃ(1577521144)
-            issueNote72 = LookupTables5.Ⴃ(393196533) & Me.get_LabelTen().Text
+            issueNote72 = LookupTables5.Ⴃ(393196533) & Me.LabelTen.Text
         End If
 
         ComboSlot10.SelectedIndex = ComboSlot10.FindStringExact(s73)
         If ComboSlot10.Text = LookupTables4.Ⴃ(393197363) Then
             ComboSlot10.SelectedIndex = 0
-            Me.get_LabelNine().BackColor = Color.Red
+            Me.LabelNine.BackColor = Color.Red
             stib = LookupTables6.Ⴃ(393197430)
-            issueNote73 = StringTables.Ⴃ(1577519768) & Me.get_LabelNine().Text
+            issueNote73 = StringTables.Ⴃ(1577519768) & Me.LabelNine.Text
         End If
 
         ComboSlot9.SelectedIndex = ComboSlot9.FindStringExact(s74)
         If ComboSlot9.Text = LookupTables7.Ⴃ(393197369) Then
             ComboSlot9.SelectedIndex = 0
-            Me.get_LabelEight().BackColor = Color.Red
+            Me.LabelEight.BackColor = Color.Red
             stib = StringTable.Ⴃ(393197437)
-            issueNote74 = LookupTables6.Ⴃ(393196451) & Me.get_LabelEight().Text
+            issueNote74 = LookupTables6.Ⴃ(393196451) & Me.LabelEight.Text
         End If
 
         ComboSlot8.SelectedIndex = ComboSlot8.FindStringExact(s75)
         If ComboSlot8.Text = LookupTables.Ⴃ(393197369) Then
             ComboSlot8.SelectedIndex = 0
-            Me.get_LabelSeven().BackColor = Color.Red
+            Me.LabelSeven.BackColor = Color.Red
             stib = LookupTables3.Ⴃ(393197334)
-            issueNote75 = StringTable.Ⴃ(393196490) & Me.get_LabelSeven().Text
+            issueNote75 = StringTable.Ⴃ(393196490) & Me.LabelSeven.Text
         End If
 
         ComboSlot7.SelectedIndex = ComboSlot7.FindStringExact(s76)
         If ComboSlot7.Text = LookupTables5.Ⴃ(393197341) Then
             ComboSlot7.SelectedIndex = 0
-            Me.get_LabelSix().BackColor = Color.Red
+            Me.LabelSix.BackColor = Color.Red
             stib = Lexicon.Ⴃ(393197401)
-            issueNote76 = LookupTables3.Ⴃ(393196429) & Me.get_LabelSix().Text
+            issueNote76 = LookupTables3.Ⴃ(393196429) & Me.LabelSix.Text
         End If
 
         ComboSlot6.SelectedIndex = ComboSlot6.FindStringExact(s77)
         If ComboSlot6.Text = StringTables.Ⴃ(1577521140) Then
             ComboSlot6.SelectedIndex = 0
-            Me.get_LabelFive().BackColor = Color.Red
+            Me.LabelFive.BackColor = Color.Red
             stib = LookupTables2.jip(393197337)
-            issueNote77 = Lexicon.Ⴃ(393196134) & Me.get_LabelFive().Text
+            issueNote77 = Lexicon.Ⴃ(393196134) & Me.LabelFive.Text
         End If
 
         ComboSlot5.SelectedIndex = ComboSlot5.FindStringExact(s78)
         If ComboSlot5.Text = LookupTables6.Ⴃ(393197354) Then
             ComboSlot5.SelectedIndex = 0
-            get_LabelFour().BackColor = Color.Red
+            LabelFour.BackColor = Color.Red
             stib = LookupTables4.Ⴃ(393197418)
-            issueNote78 = LookupTables2.jip(393196443) & get_LabelFour().Text
+            issueNote78 = LookupTables2.jip(393196443) & LabelFour.Text
         End If
 
         ComboSlot4.SelectedIndex = ComboSlot4.FindStringExact(s79)
         If ComboSlot4.Text = StringTable.Ⴃ(393197363) Then
             ComboSlot4.SelectedIndex = 0
-            get_LabelThree().BackColor = Color.Red
+            LabelThree.BackColor = Color.Red
             stib = LookupTables7.Ⴃ(393197412)
-            issueNote79 = LookupTables4.Ⴃ(393196155) & get_LabelThree().Text
+            issueNote79 = LookupTables4.Ⴃ(393196155) & LabelThree.Text
         End If
 
         ComboSlot3.SelectedIndex = ComboSlot3.FindStringExact(s80)
         If ComboSlot3.Text = LookupTables3.Ⴃ(393197369) Then
             ComboSlot3.SelectedIndex = 0
-            get_LabelTwo().BackColor = Color.Red
+            LabelTwo.BackColor = Color.Red
             stib = LookupTables.Ⴃ(393197322)
-            issueNote80 = LookupTables7.Ⴃ(393196451) & get_LabelTwo().Text
+            issueNote80 = LookupTables7.Ⴃ(393196451) & LabelTwo.Text
         End If
 
         ComboSlot2.SelectedIndex = ComboSlot2.FindStringExact(s81)

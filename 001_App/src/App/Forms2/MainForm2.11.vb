@@ -130,17 +130,17 @@ Partial Public Class MainForm2
 
         ' These four boxes and DataBox35 are bound like the DataBox fields. The names differ, but
         ' each binding still only pairs one control property with one column.
-        get_InputCode.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), MyTable, LookupTables5.GetString(393196130)))
-        get_InputZip.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), MyTable, LookupTables3.GetString(393196032)))
-        get_InputNotes.DataBindings.Add(New Binding(LookupTables2.Lookup(393197344), MyTable, LookupTables7.GetString(393196046)))
-        get_InputSearch.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), MyTable, LookupTables6.GetString(393196048)))
+        InputCode.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), MyTable, LookupTables5.GetString(393196130)))
+        InputZip.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), MyTable, LookupTables3.GetString(393196032)))
+        InputNotes.DataBindings.Add(New Binding(LookupTables2.Lookup(393197344), MyTable, LookupTables7.GetString(393196046)))
+        InputSearch.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), MyTable, LookupTables6.GetString(393196048)))
         DataBox35.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), MyTable, LookupTables2.Lookup(393196039)))
 
-        get_InputAddress.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), MyTable, LookupTables5.GetString(393196129)))
-        get_InputName.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), MyTable, LookupTables3.GetString(393196039)))
-        get_InputEmail.DataBindings.Add(New Binding(LookupTables2.Lookup(393197344), MyTable, LookupTables7.GetString(393196045)))
-        get_InputPhone.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), MyTable, LookupTables6.GetString(393196055)))
-        get_InputCity.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), MyTable, LookupTables2.Lookup(393196038)))
+        InputAddress.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), MyTable, LookupTables5.GetString(393196129)))
+        InputName.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), MyTable, LookupTables3.GetString(393196039)))
+        InputEmail.DataBindings.Add(New Binding(LookupTables2.Lookup(393197344), MyTable, LookupTables7.GetString(393196045)))
+        InputPhone.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), MyTable, LookupTables6.GetString(393196055)))
+        InputCity.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), MyTable, LookupTables2.Lookup(393196038)))
 
 
         ' Every check below reads Text filled in by the bindings above, so these checks must stay
@@ -408,23 +408,23 @@ Partial Public Class MainForm2
         ' As above, only the pairing written inside each block decides which label shows which
         ' box. Each check is independent of the others, so the order of the blocks does not matter
         ' once all the bindings are in place.
-        If get_InputCode.Text.Trim <> StringTable.GetString(393197363) Then
-            NoticeLabel.Text = get_InputCode.Text
+        If InputCode.Text.Trim <> StringTable.GetString(393197363) Then
+            NoticeLabel.Text = InputCode.Text
             NoticeLabel.BackColor = System.Drawing.Color.LightSteelBlue
         End If
 
-        If get_InputZip.Text.Trim <> LookupTables5.GetString(393197341) Then
-            HintLabel.Text = get_InputZip.Text
+        If InputZip.Text.Trim <> LookupTables5.GetString(393197341) Then
+            HintLabel.Text = InputZip.Text
             HintLabel.BackColor = System.Drawing.Color.LightSteelBlue
         End If
 
-        If get_InputNotes.Text.Trim <> LookupTables4.GetString(393197363) Then
-            CaptionLabel.Text = get_InputNotes.Text
+        If InputNotes.Text.Trim <> LookupTables4.GetString(393197363) Then
+            CaptionLabel.Text = InputNotes.Text
             CaptionLabel.BackColor = System.Drawing.Color.LightSteelBlue
         End If
 
-        If get_InputSearch.Text.Trim <> LookupTables3.GetString(393197369) Then
-            TooltipLabel.Text = get_InputSearch.Text
+        If InputSearch.Text.Trim <> LookupTables3.GetString(393197369) Then
+            TooltipLabel.Text = InputSearch.Text
             TooltipLabel.BackColor = System.Drawing.Color.LightSteelBlue
         End If
 
@@ -433,28 +433,28 @@ Partial Public Class MainForm2
             StatusLabel.BackColor = System.Drawing.Color.LightSteelBlue
         End If
 
-        If get_InputAddress.Text.Trim <> LookupTables7.GetString(393197369) Then
-            SidebarLabel.Text = get_InputAddress.Text
+        If InputAddress.Text.Trim <> LookupTables7.GetString(393197369) Then
+            SidebarLabel.Text = InputAddress.Text
             SidebarLabel.BackColor = System.Drawing.Color.LightSteelBlue
         End If
 
-        If get_InputName.Text.Trim <> Lexicon.GetString(393197374) Then
-            FooterLabel.Text = get_InputName.Text
+        If InputName.Text.Trim <> Lexicon.GetString(393197374) Then
+            FooterLabel.Text = InputName.Text
             FooterLabel.BackColor = System.Drawing.Color.LightSteelBlue
         End If
 
-        If get_InputEmail.Text.Trim <> LookupTables6.GetString(393197354) Then
-            HeaderLabel.Text = get_InputEmail.Text
+        If InputEmail.Text.Trim <> LookupTables6.GetString(393197354) Then
+            HeaderLabel.Text = InputEmail.Text
             HeaderLabel.BackColor = System.Drawing.Color.LightSteelBlue
         End If
 
-        If get_InputPhone.Text.Trim <> LookupTables.GetString(393197369) Then
-            SubtitleLabel.Text = get_InputPhone.Text
+        If InputPhone.Text.Trim <> LookupTables.GetString(393197369) Then
+            SubtitleLabel.Text = InputPhone.Text
             SubtitleLabel.BackColor = System.Drawing.Color.LightSteelBlue
         End If
 
-        If get_InputCity.Text.Trim <> LookupTables2.Lookup(393197357) Then
-            TitleLabel.Text = get_InputCity.Text
+        If InputCity.Text.Trim <> LookupTables2.Lookup(393197357) Then
+            TitleLabel.Text = InputCity.Text
             TitleLabel.BackColor = System.Drawing.Color.LightSteelBlue
         End If
 
