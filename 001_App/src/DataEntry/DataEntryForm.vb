@@ -9,19 +9,15 @@ Partial Public NotInheritable Class DataEntryForm
     ''' Handles-bound handlers from the old control and attaches them to the new one. Setting a
     ''' field to Nothing silently stops its handlers from firing.
     ''' </summary>
-    Friend WithEvents _panel2 As System.Windows.Forms.Panel
     Friend WithEvents _idBox As System.Windows.Forms.TextBox
-    Friend WithEvents _panel3 As System.Windows.Forms.Panel
     Friend WithEvents _radioButton5 As System.Windows.Forms.RadioButton
     Friend WithEvents _button7 As System.Windows.Forms.Button
     Friend WithEvents _button10 As System.Windows.Forms.Button
-    Friend WithEvents _button11 As System.Windows.Forms.Button
     Friend WithEvents _label11 As System.Windows.Forms.Label
     Friend WithEvents _label12 As System.Windows.Forms.Label
     Friend WithEvents _label13 As System.Windows.Forms.Label
     Friend WithEvents _label14 As System.Windows.Forms.Label
     Friend WithEvents _comboBox1 As System.Windows.Forms.ComboBox
-    Friend WithEvents _button6 As System.Windows.Forms.Button
     Friend WithEvents _portfolioBox As System.Windows.Forms.TextBox
     Friend WithEvents _dateTimePicker1 As System.Windows.Forms.DateTimePicker
     Friend WithEvents _label15 As System.Windows.Forms.Label
@@ -43,7 +39,6 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents _label4 As System.Windows.Forms.Label
     Friend WithEvents _label5 As System.Windows.Forms.Label
     Friend WithEvents _label22 As System.Windows.Forms.Label
-    Friend WithEvents _label51 As System.Windows.Forms.Label
     Friend WithEvents _radioButton4 As System.Windows.Forms.RadioButton
     Friend WithEvents _label23 As System.Windows.Forms.Label
     Friend WithEvents _label6 As System.Windows.Forms.Label
@@ -63,7 +58,6 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents _groupBox6 As System.Windows.Forms.GroupBox
     Friend WithEvents _oleDbUpdateCommand2 As System.Data.OleDb.OleDbCommand
     Friend WithEvents _tabPage3 As System.Windows.Forms.TabPage
-    Friend WithEvents _imageButton2 As VbPowerPack.ImageButton
     Friend WithEvents _oleDbInsertCommand1 As System.Data.OleDb.OleDbCommand
     Friend WithEvents _groupBox2 As System.Windows.Forms.GroupBox
     Friend WithEvents _oleDbDeleteCommand1 As System.Data.OleDb.OleDbCommand
@@ -75,12 +69,10 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents _oleDbUpdateCommand3 As System.Data.OleDb.OleDbCommand
     Friend WithEvents _oleDbInsertCommand3 As System.Data.OleDb.OleDbCommand
     Friend WithEvents _label26 As System.Windows.Forms.Label
-    Friend WithEvents _panel4 As System.Windows.Forms.Panel
     Friend WithEvents _oleDbSelectCommand3 As System.Data.OleDb.OleDbCommand
     Friend WithEvents _label48 As System.Windows.Forms.Label
     Friend WithEvents _textBox7 As System.Windows.Forms.TextBox
     Friend WithEvents _textBox6 As System.Windows.Forms.TextBox
-    Friend WithEvents _adjustmentsBox As System.Windows.Forms.TextBox
     Friend WithEvents _label27 As System.Windows.Forms.Label
     Friend WithEvents _textBox8 As System.Windows.Forms.TextBox
     Friend WithEvents _label28 As System.Windows.Forms.Label
@@ -89,7 +81,6 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents _textBox10 As System.Windows.Forms.TextBox
     Friend WithEvents _label29 As System.Windows.Forms.Label
     Friend WithEvents _radioButton16 As System.Windows.Forms.RadioButton
-    Friend WithEvents _nsfFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _textBox11 As System.Windows.Forms.TextBox
     Friend WithEvents _textBox12 As System.Windows.Forms.TextBox
     Friend WithEvents _textBox13 As System.Windows.Forms.TextBox
@@ -97,26 +88,19 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents _textBox14 As System.Windows.Forms.TextBox
     Friend WithEvents _radioButton15 As System.Windows.Forms.RadioButton
     Friend WithEvents _label31 As System.Windows.Forms.Label
-    Friend WithEvents _penaltyFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _textBox15 As System.Windows.Forms.TextBox
     Friend WithEvents _label32 As System.Windows.Forms.Label
     Friend WithEvents _textBox17 As System.Windows.Forms.TextBox
     Friend WithEvents _label33 As System.Windows.Forms.Label
     Friend WithEvents _radioButton14 As System.Windows.Forms.RadioButton
-    Friend WithEvents _miscFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _radioButton13 As System.Windows.Forms.RadioButton
-    Friend WithEvents _lateFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _radioButton12 As System.Windows.Forms.RadioButton
-    Friend WithEvents _courtFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _textBox4 As System.Windows.Forms.TextBox
-    Friend WithEvents _collectionFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _textBox3 As System.Windows.Forms.TextBox
     Friend WithEvents _textBox18 As System.Windows.Forms.TextBox
     Friend WithEvents _comboBox2 As System.Windows.Forms.ComboBox
     Friend WithEvents _radioButton11 As System.Windows.Forms.RadioButton
-    Friend WithEvents _attorneyFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _radioButton10 As System.Windows.Forms.RadioButton
-    Friend WithEvents _accruedInterestBox As System.Windows.Forms.TextBox
     Friend WithEvents _radioButton9 As System.Windows.Forms.RadioButton
     Friend WithEvents _button5 As System.Windows.Forms.Button
     Friend WithEvents _radioButton8 As System.Windows.Forms.RadioButton
@@ -156,32 +140,15 @@ Partial Public NotInheritable Class DataEntryForm
     ''' A Windows Forms Timer raises Tick on the UI thread, so a long Tick handler blocks the form.
     ''' It only ticks while it is enabled.
     ''' </summary>
-    Friend WithEvents _timer1 As System.Windows.Forms.Timer
-    Friend WithEvents _newReimbursedFeesBox As System.Windows.Forms.TextBox
-    Friend WithEvents _newAdvancedFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _label41 As System.Windows.Forms.Label
-    Friend WithEvents _newNsfFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _label9 As System.Windows.Forms.Label
-    Friend WithEvents _newPenaltyFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _groupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents _newMiscFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _payableToCityBox As System.Windows.Forms.TextBox
-    Friend WithEvents _newLateFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _label2 As System.Windows.Forms.Label
-    Friend WithEvents _newJudgementFeesBox As System.Windows.Forms.TextBox
-    Friend WithEvents _newCourtFeesBox As System.Windows.Forms.TextBox
-    Friend WithEvents _newCollectionFeesBox As System.Windows.Forms.TextBox
-    Friend WithEvents _newAttorneyFeesBox As System.Windows.Forms.TextBox
-    Friend WithEvents _newPrincipalBox As System.Windows.Forms.TextBox
-    Friend WithEvents _accruedInterestBox2 As System.Windows.Forms.TextBox
     Friend WithEvents _payableToAddressBox As System.Windows.Forms.TextBox
     Friend WithEvents _tabPage4 As System.Windows.Forms.TabPage
-    Friend WithEvents _adjustmentsBox2 As System.Windows.Forms.TextBox
     Friend WithEvents _label42 As System.Windows.Forms.Label
-    Friend WithEvents _myNewCurrentBalanceBox As System.Windows.Forms.TextBox
-    Friend WithEvents _currentBalanceBox As System.Windows.Forms.TextBox
     Friend WithEvents _label43 As System.Windows.Forms.Label
-    Friend WithEvents _radioButton22 As System.Windows.Forms.RadioButton
     Friend WithEvents _groupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents _label44 As System.Windows.Forms.Label
     Friend WithEvents _radioButton1 As System.Windows.Forms.RadioButton
@@ -191,14 +158,7 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents _label46 As System.Windows.Forms.Label
     Friend WithEvents _label47 As System.Windows.Forms.Label
     Friend WithEvents _button8 As System.Windows.Forms.Button
-    Friend WithEvents _label49 As System.Windows.Forms.Label
-    Friend WithEvents _label50 As System.Windows.Forms.Label
     Friend WithEvents _button3 As System.Windows.Forms.Button
-    Friend WithEvents _label52 As System.Windows.Forms.Label
-    Friend WithEvents _label53 As System.Windows.Forms.Label
-    Friend WithEvents _label54 As System.Windows.Forms.Label
-    Friend WithEvents _label55 As System.Windows.Forms.Label
-    Friend WithEvents _label56 As System.Windows.Forms.Label
     Friend WithEvents _textBox1 As System.Windows.Forms.TextBox
     Friend WithEvents _dataGrid1 As System.Windows.Forms.DataGrid
     Friend WithEvents _contingencyAmountBox As System.Windows.Forms.TextBox
@@ -209,24 +169,16 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents ASSIGNEDTOBOX As System.Windows.Forms.TextBox
     Friend WithEvents _firstNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _lastNameBox As System.Windows.Forms.TextBox
-    Friend WithEvents _principalBox As System.Windows.Forms.TextBox
     Friend WithEvents _groupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents _label57 As System.Windows.Forms.Label
-    Friend WithEvents _label58 As System.Windows.Forms.Label
     Friend WithEvents _addressBox As System.Windows.Forms.TextBox
     Friend WithEvents _cityBox As System.Windows.Forms.TextBox
-    Friend WithEvents _judgementFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _stateBox As System.Windows.Forms.TextBox
-    Friend WithEvents _advancedFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _zipBox As System.Windows.Forms.TextBox
-    Friend WithEvents _reimbursedFeesBox As System.Windows.Forms.TextBox
     Friend WithEvents _button9 As System.Windows.Forms.Button
     Friend WithEvents _groupBox7 As System.Windows.Forms.GroupBox
     Friend WithEvents _accountNumberBox As System.Windows.Forms.TextBox
-    Friend WithEvents _label59 As System.Windows.Forms.Label
     Friend WithEvents _originalCreditorBox As System.Windows.Forms.TextBox
     Friend WithEvents _currentBalanceBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents _checkBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents _socialSecurityNumberBox As System.Windows.Forms.TextBox
     Friend WithEvents GroupBox8 As System.Windows.Forms.GroupBox
     Friend WithEvents _radioButton6 As System.Windows.Forms.RadioButton
