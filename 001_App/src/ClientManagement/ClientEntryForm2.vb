@@ -31,9 +31,9 @@ Public NotInheritable Class ClientEntryForm2
         Dim s As String
         s = "SELECT CLIENTNUM,NICKNAME, NAME, ADDRESS, CITY, STATE, ZIP, PHONENUM, CONTACTPERSON, NOTES FROM CMAD_ClientData where delete_DateTime is NULL order by CAST(CLIENTNUM as int)"
         conn.ConnectionString = _
-       "SERVER=" & LoginForm.Server.Text & _
-       ";USER ID=" & LoginForm.Database.Text & _
-       ";PASSWORD=" & LoginForm.DatabaseBox.Text & _
+       "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
+       ";USER ID=" & App.Controls.LoginForm._lastUserBox.Text & _
+       ";PASSWORD=" & App.Controls.LoginForm._lastPasswordBox.Text & _
        ";DATABASE=" & "CMSDB" & _
        ";OLD GUIDS=true"
         Try
@@ -93,9 +93,9 @@ Public NotInheritable Class ClientEntryForm2
         Dim da As MySqlDataAdapter = New MySqlDataAdapter()
 
         conn.ConnectionString = _
-           "SERVER=" & LoginForm.Server.Text & _
-           ";USER ID=" & LoginForm.Database.Text & _
-           ";PASSWORD=" & LoginForm.DatabaseBox.Text & _
+           "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
+           ";USER ID=" & App.Controls.LoginForm._lastUserBox.Text & _
+           ";PASSWORD=" & App.Controls.LoginForm._lastPasswordBox.Text & _
            ";DATABASE=" & "CMSDB" & _
            ";OLD GUIDS=true"
 
@@ -167,9 +167,9 @@ Public NotInheritable Class ClientEntryForm2
         Dim s As String
         s = "SELECT * FROM CMAD_ClientData"
         conn.ConnectionString = _
-       "SERVER=" & LoginForm.Server.Text & _
-       ";USER ID=" & LoginForm.Database.Text & _
-       ";PASSWORD=" & LoginForm.DatabaseBox.Text & _
+       "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
+       ";USER ID=" & App.Controls.LoginForm._lastUserBox.Text & _
+       ";PASSWORD=" & App.Controls.LoginForm._lastPasswordBox.Text & _
        ";DATABASE=" & "CMSDB" & _
        ";OLD GUIDS=true"
         Try
@@ -215,9 +215,9 @@ Public NotInheritable Class ClientEntryForm2
         GROUP BY CMAD_TimeData.CMRAClientID
         ORDER BY CMAD_TimeData.CMRAClient;"
         conn.ConnectionString = _
-       "SERVER=" & LoginForm.Server.Text & _
-       ";USER ID=" & LoginForm.Database.Text & _
-       ";PASSWORD=" & LoginForm.DatabaseBox.Text & _
+       "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
+       ";USER ID=" & App.Controls.LoginForm._lastUserBox.Text & _
+       ";PASSWORD=" & App.Controls.LoginForm._lastPasswordBox.Text & _
        ";DATABASE=" & "CMSDB" & _
        ";OLD GUIDS=true"
         Try

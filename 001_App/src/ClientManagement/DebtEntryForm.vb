@@ -32,7 +32,7 @@ Public NotInheritable Class DebtEntryForm
     ' two fixed query pieces.
     SQL = SQL & MySqlHelper.EscapeString(DataCache.PortfolioInput.Text) & STRCLIENT_ADJUSTMENT
 
-    requestconnect.ConnectionString = StringTable.GetString(393197409) & LoginForm.Server.Text & LookupTables7.GetString(393197499) & LoginForm.Database.Text & LookupTables7.GetString(393197498) & LoginForm.DatabaseBox.Text & LookupTables7.GetString(393197497)
+    requestconnect.ConnectionString = StringTable.GetString(393197409) & App.Controls.LoginForm._lastServerBox.Text & LookupTables7.GetString(393197499) & App.Controls.LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
 
     ' The outer Catch handles a failed Open and the inner Catch a failed Fill. Either way Finally
     ' closes the connection and the method carries on.
@@ -93,7 +93,7 @@ Public NotInheritable Class DebtEntryForm
     Dim SQL As String
     SQL = LookupTables2.GetString(393197539)
 
-    requestconnect.ConnectionString = LookupTables.GetString(393197360) & LoginForm.Server.Text & LookupTables3.GetString(393197366) & LoginForm.Database.Text & LookupTables3.GetString(393197365) & LoginForm.DatabaseBox.Text & LookupTables3.GetString(393197364)
+    requestconnect.ConnectionString = LookupTables.GetString(393197360) & App.Controls.LoginForm._lastServerBox.Text & LookupTables3.GetString(393197366) & App.Controls.LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
 
     Try
       requestconnect.Open()
@@ -142,7 +142,7 @@ Public NotInheritable Class DebtEntryForm
     STR_DUE_DATE = date_year & dateSeparator & date_month & dateSeparator & date_day
     Cntrol = SanitizeText(PORTFOLIOBOX.Text)
 
-    requestconnect.ConnectionString = StringTables.GetString(1577521052) & LoginForm.Server.Text & LookupTables2.GetString(393197433) & LoginForm.Database.Text & LookupTables2.GetString(393197432) & LoginForm.DatabaseBox.Text & LookupTables2.GetString(393197439)
+    requestconnect.ConnectionString = StringTables.GetString(1577521052) & App.Controls.LoginForm._lastServerBox.Text & LookupTables2.GetString(393197433) & App.Controls.LoginForm._lastUserBox.Text & LookupTables2.GetString(393197432) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables2.GetString(393197439)
     With requestCommand
       .Connection = requestconnect
       .CommandText = LookupTables4.GetString(393195727)

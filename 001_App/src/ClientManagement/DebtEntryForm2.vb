@@ -23,13 +23,13 @@ Public NotInheritable Class DebtEntryForm2
         Dim table As New DataTable
 
         ' Login values are read on every call, so a later login applies to the next query.
-        connect.ConnectionString = "Persist Security Info=False;server=" & LoginForm._lastServerBox.Text & ";username=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & ";"
+        connect.ConnectionString = "Persist Security Info=False;server=" & App.Controls.LoginForm._lastServerBox.Text & ";username=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
         Dim sqlCommand1 As String = "Select AccountName FROM vallarex.account"
 
         Dim query As String
         query = "select AccountName from vallarex.account;"
 
-        connect.ConnectionString = "Persist Security Info=False;server=" & LoginForm._lastServerBox.Text & ";username=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & ";"
+        connect.ConnectionString = "Persist Security Info=False;server=" & App.Controls.LoginForm._lastServerBox.Text & ";username=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
         Try
             connect.Open()
 
@@ -74,7 +74,7 @@ Public NotInheritable Class DebtEntryForm2
         Dim query As String
         query = ID
 
-        connect.ConnectionString = "Persist Security Info=False;server=" & LoginForm._lastServerBox.Text & ";username=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & ";"
+        connect.ConnectionString = "Persist Security Info=False;server=" & App.Controls.LoginForm._lastServerBox.Text & ";username=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
         Try
             connect.Open()
 
@@ -166,7 +166,7 @@ Public NotInheritable Class DebtEntryForm2
         Dim command As New MySqlCommand
         Dim adap As New MySqlDataAdapter
 
-        connect.ConnectionString = "Persist Security Info=False;server=" & LoginForm._lastServerBox.Text & ";username=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & ";"
+        connect.ConnectionString = "Persist Security Info=False;server=" & App.Controls.LoginForm._lastServerBox.Text & ";username=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         command.Connection = connect
         Dim Accountinformations As String = NormalizeText(PortfolioBox.Text)

@@ -34,7 +34,7 @@ Partial Public NotInheritable Class DataEntryForm
         tableStyle.GridColumnStyles.Add(docketColumn)
         ' The style is added to the grid before most of its columns. Later columns still show
         ' because they go into this same style object.
-        GetItemsGrid.TableStyles.Add(tableStyle)
+        ItemsGrid.TableStyles.Add(tableStyle)
 
 
         Dim nameColumn As New DataGridTextBoxColumn
@@ -91,7 +91,7 @@ Partial Public NotInheritable Class DataEntryForm
         logColumn.ReadOnly = True
         tableStyle.GridColumnStyles.Add(logColumn)
 
-        connection.ConnectionString = "Server=" & App.Controls.LoginForm.Server.Text & ";Port=" & App.Controls.LoginForm.Database.Text & ";Database=" & App.Controls.LoginForm.DatabaseBox.Text & ";Uid=" & ";Pwd=" & ""
+        connection.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";Database=" & App.Controls.LoginForm._lastUserBox.Text & ";Uid=" & App.Controls.LoginForm._lastUserBox.Text & ";Pwd=" & App.Controls.LoginForm._lastPasswordBox.Text
 
         Dim docketQuery As String = "Select * From tblDocket  " &
                             "  WHERE tblDocket.Creditor=@Creditor"
@@ -107,7 +107,7 @@ Partial Public NotInheritable Class DataEntryForm
         Dim clientQuery As String = "Select * From tblClient"
 
         Dim loginQuery As String = "Select * From tblLoginIds"
-        connection.ConnectionString = "Server=" & App.Controls.LoginForm.Server.Text & ";Port=" & App.Controls.LoginForm.Database.Text & ";Database=" & App.Controls.LoginForm.DatabaseBox.Text & ";Uid=" & ";Pwd=" & ""
+        connection.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";Database=" & App.Controls.LoginForm._lastUserBox.Text & ";Uid=" & App.Controls.LoginForm._lastUserBox.Text & ";Pwd=" & App.Controls.LoginForm._lastPasswordBox.Text
 
         ' The outer Catch handles a failed Open. The inner Catch handles a failed Fill and leaves
         ' the tables filled so far. Finally closes the connection on every path.
@@ -154,61 +154,61 @@ Partial Public NotInheritable Class DataEntryForm
 
         ' Everything from here runs even when loading failed, so the tables may be empty or have
         ' no columns.
-        GetItemsGrid.DataSource = docketData
+        ItemsGrid.DataSource = docketData
         ' ClientTable is given the docket rows, not the tblClient rows.
         DataEntryForm.ClientTable = docketData
         DataEntryForm.DebtTable = debtData
 
         ' All these controls bind to the same debtData object, so they share one position and move
-        ' together. The grid and GetTextBox17 use docketData, so selecting a grid row does not
+        ' together. The grid and TextBox17 use docketData, so selecting a grid row does not
         ' move these fields.
-        GetTextBox3.DataBindings.Add(New Binding("Text", debtData, "DocketId"))
-        get_SearchTextBox.DataBindings.Add(New Binding("Text", debtData, "ClientName"))
-        get_FilterTextBox.DataBindings.Add(New Binding("Text", debtData, "CreditorFileNumber"))
+        TextBox3.DataBindings.Add(New Binding("Text", debtData, "DocketId"))
+        SearchTextBox.DataBindings.Add(New Binding("Text", debtData, "ClientName"))
+        FilterTextBox.DataBindings.Add(New Binding("Text", debtData, "CreditorFileNumber"))
 
-        GetTextBox18.DataBindings.Add(New Binding("Text", debtData, "Creditor"))
-        GetTextBox19.DataBindings.Add(New Binding("Text", debtData, "StartDate"))
-        GetTextBox20.DataBindings.Add(New Binding("Text", debtData, "DateModified"))
-        GetTextBox21.DataBindings.Add(New Binding("Text", debtData, "UpForResale"))
-        get_TotalLabel.DataBindings.Add(New Binding("Text", debtData, "Description"))
-        get_QueryTextBox.DataBindings.Add(New Binding("Text", debtData, "InterestRate"))
-        GetTextBox4.DataBindings.Add(New Binding("Text", debtData, "StartBalance"))
-        GetTextBox5.DataBindings.Add(New Binding("Text", debtData, "CollectionBalance"))
-        GetTextBox6.DataBindings.Add(New Binding("Text", debtData, "Contingency"))
-        GetTextBox9.DataBindings.Add(New Binding("Text", debtData, "Client"))
+        TextBox18.DataBindings.Add(New Binding("Text", debtData, "Creditor"))
+        TextBox19.DataBindings.Add(New Binding("Text", debtData, "StartDate"))
+        TextBox20.DataBindings.Add(New Binding("Text", debtData, "DateModified"))
+        TextBox21.DataBindings.Add(New Binding("Text", debtData, "UpForResale"))
+        TotalLabel.DataBindings.Add(New Binding("Text", debtData, "Description"))
+        QueryTextBox.DataBindings.Add(New Binding("Text", debtData, "InterestRate"))
+        TextBox4.DataBindings.Add(New Binding("Text", debtData, "StartBalance"))
+        TextBox5.DataBindings.Add(New Binding("Text", debtData, "CollectionBalance"))
+        TextBox6.DataBindings.Add(New Binding("Text", debtData, "Contingency"))
+        TextBox9.DataBindings.Add(New Binding("Text", debtData, "Client"))
 
-        GetTextBox12.DataBindings.Add(New Binding("Text", debtData, "DocketId"))
-        GetTextBox13.DataBindings.Add(New Binding("Text", debtData, "ClientName"))
-        GetTextBox14.DataBindings.Add(New Binding("Text", debtData, "CreditorFileNumber"))
+        TextBox12.DataBindings.Add(New Binding("Text", debtData, "DocketId"))
+        TextBox13.DataBindings.Add(New Binding("Text", debtData, "ClientName"))
+        TextBox14.DataBindings.Add(New Binding("Text", debtData, "CreditorFileNumber"))
 
-        GetTextBox15.DataBindings.Add(New Binding("Text", debtData, "Creditor"))
-        GetTextBox22.DataBindings.Add(New Binding("Text", debtData, "StartDate"))
-        GetTextBox26.DataBindings.Add(New Binding("Text", debtData, "DateModified"))
-        GetTextBox27.DataBindings.Add(New Binding("Text", debtData, "UpForResale"))
-        GetTextBox28.DataBindings.Add(New Binding("Text", debtData, "Description"))
-        GetTextBox29.DataBindings.Add(New Binding("Text", debtData, "InterestRate"))
-        GetTextBox30.DataBindings.Add(New Binding("Text", debtData, "StartBalance"))
-        GetMobileTextBox.DataBindings.Add(New Binding("Text", debtData, "CollectionBalance"))
-        GetFaxTextBox.DataBindings.Add(New Binding("Text", debtData, "Contingency"))
-        GetNotesTextBox.DataBindings.Add(New Binding("Text", debtData, "Client"))
+        TextBox15.DataBindings.Add(New Binding("Text", debtData, "Creditor"))
+        TextBox22.DataBindings.Add(New Binding("Text", debtData, "StartDate"))
+        TextBox26.DataBindings.Add(New Binding("Text", debtData, "DateModified"))
+        TextBox27.DataBindings.Add(New Binding("Text", debtData, "UpForResale"))
+        TextBox28.DataBindings.Add(New Binding("Text", debtData, "Description"))
+        TextBox29.DataBindings.Add(New Binding("Text", debtData, "InterestRate"))
+        TextBox30.DataBindings.Add(New Binding("Text", debtData, "StartBalance"))
+        MobileTextBox.DataBindings.Add(New Binding("Text", debtData, "CollectionBalance"))
+        FaxTextBox.DataBindings.Add(New Binding("Text", debtData, "Contingency"))
+        NotesTextBox.DataBindings.Add(New Binding("Text", debtData, "Client"))
 
-        GetCompanyTextBox.DataBindings.Add(New Binding("Text", debtData, "DocketId"))
-        GetStateTextBox.DataBindings.Add(New Binding("Text", debtData, "ClientName"))
-        GetPhoneTextBox.DataBindings.Add(New Binding("Text", debtData, "CreditorFileNumber"))
+        CompanyTextBox.DataBindings.Add(New Binding("Text", debtData, "DocketId"))
+        StateTextBox.DataBindings.Add(New Binding("Text", debtData, "ClientName"))
+        PhoneTextBox.DataBindings.Add(New Binding("Text", debtData, "CreditorFileNumber"))
 
-        GetCountryTextBox.DataBindings.Add(New Binding("Text", debtData, "Creditor"))
-        GetZipTextBox.DataBindings.Add(New Binding("Text", debtData, "StartDate"))
-        GetCityTextBox.DataBindings.Add(New Binding("Text", debtData, "DateModified"))
-        GetAddressTextBox2.DataBindings.Add(New Binding("Text", debtData, "UpForResale"))
-        GetEmailTextBox2.DataBindings.Add(New Binding("Text", debtData, "Description"))
-        GetNameTextBox.DataBindings.Add(New Binding("Text", debtData, "InterestRate"))
-        GetWebsiteTextBox.DataBindings.Add(New Binding("Text", debtData, "StartBalance"))
-        GetCurrentBalanceBox.DataBindings.Add(New Binding("Text", debtData, "CollectionBalance"))
+        CountryTextBox.DataBindings.Add(New Binding("Text", debtData, "Creditor"))
+        ZipTextBox.DataBindings.Add(New Binding("Text", debtData, "StartDate"))
+        CityTextBox.DataBindings.Add(New Binding("Text", debtData, "DateModified"))
+        AddressTextBox2.DataBindings.Add(New Binding("Text", debtData, "UpForResale"))
+        EmailTextBox2.DataBindings.Add(New Binding("Text", debtData, "Description"))
+        NameTextBox.DataBindings.Add(New Binding("Text", debtData, "InterestRate"))
+        WebsiteTextBox.DataBindings.Add(New Binding("Text", debtData, "StartBalance"))
+        CurrentBalanceBox.DataBindings.Add(New Binding("Text", debtData, "CollectionBalance"))
 
-        GetTextBox17.DataBindings.Add(New Binding("Text", docketData, "DocketId"))
+        TextBox17.DataBindings.Add(New Binding("Text", docketData, "DocketId"))
         ' This joins the two bound values once, at load. It does not change when the position
         ' moves.
-        get_ErrorLabel.Text = get_SearchTextBox.Text & get_FilterTextBox.Text
+        ErrorLabel.Text = SearchTextBox.Text & FilterTextBox.Text
 
         DataEntryForm.StatusMessage = "H0         "
     End Sub
@@ -217,21 +217,21 @@ Partial Public NotInheritable Class DataEntryForm
     ''' Blank or whitespace-only input clears the label. Any other text goes through CDbl, so
     ''' non-numeric text throws.
     ''' </summary>
-    Private Sub NormalizeAmount(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        Select Case get_QueryTextBox.Text.Trim()
+    Private Sub NormalizeAmount(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QueryTextBox.Leave
+        Select Case QueryTextBox.Text.Trim()
             Case ""
-                get_AmountLabel.Text = ""
+                AmountLabel.Text = ""
 
             Case Else
-                Dim amount As Double = CDbl(get_QueryTextBox.Text)
+                Dim amount As Double = CDbl(QueryTextBox.Text)
                 ' The result always has two decimals and comma groups, e.g. 1234.5 gives
                 ' "1,234.50" and 0.5 gives "0.50".
-                get_AmountLabel.Text = Format(amount, "##,##0.00")
+                AmountLabel.Text = Format(amount, "##,##0.00")
 
         End Select
     End Sub
 
-    Private Sub ActivateSelectedTab(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ActivateSelectedTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SixthRadio.CheckedChanged
         ' Exit Do makes the body run at most once, so this acts as an If.
         Do While SixthRadio.Checked = True
             MainTabs.SelectedTab = FirstTab
@@ -243,14 +243,14 @@ Partial Public NotInheritable Class DataEntryForm
     ''' Like the other radio handlers, this only switches when its option is checked. None of them
     ''' switches back when it is unchecked.
     ''' </summary>
-    Private Sub SelectFirstTabByChecks(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectFirstTabByChecks(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FifthRadio.CheckedChanged
         Select Case FifthRadio.Checked
             Case True
                 MainTabs.SelectedTab = SecondTab
         End Select
     End Sub
 
-    Private Sub SelectSecondTabByChecks(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectSecondTabByChecks(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourthRadio.CheckedChanged
         Select Case FourthRadio.Checked
             Case True
                 ' Options Four, Three, Two and One all lead to ThirdTab.
@@ -258,14 +258,14 @@ Partial Public NotInheritable Class DataEntryForm
         End Select
     End Sub
 
-    Private Sub SelectThirdTabByCheck(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectThirdTabByCheck(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirdRadio.CheckedChanged
         Select Case ThirdRadio.Checked
             Case True
                 MainTabs.SelectedTab = ThirdTab
         End Select
     End Sub
 
-    Private Sub SelectTabOnCheck(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SelectTabOnCheck(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondRadio.CheckedChanged
         If SecondRadio.Checked = True Then
             MainTabs.SelectedTab = ThirdTab
         End If
@@ -274,7 +274,7 @@ Partial Public NotInheritable Class DataEntryForm
     ''' <summary>
     ''' Only this handler changes InputBox.Enabled, and it sets it both ways.
     ''' </summary>
-    Private Sub ToggleEnabledOnCheck(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleEnabledOnCheck(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstRadio.CheckedChanged
         Select Case FirstRadio.Checked
             Case True
                 MainTabs.SelectedTab = ThirdTab
@@ -288,7 +288,7 @@ Partial Public NotInheritable Class DataEntryForm
     ''' Each check is separate, so one call can run several actions in this order: SaveRecord3,
     ''' SaveRecord2, SaveAmendment, SaveRecord, then delete.
     ''' </summary>
-    Private Sub UpdateTabSelection(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateTabSelection(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
         If SixthRadio.Checked = True Then
             SaveRecord3()
         End If
@@ -302,7 +302,7 @@ Partial Public NotInheritable Class DataEntryForm
             SaveAmendment()
         End If
 
-        If GetRadioButton22.Checked = True Then
+        If RadioButton22.Checked = True Then
             SaveRecord()
         End If
 

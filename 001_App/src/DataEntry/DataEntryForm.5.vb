@@ -22,22 +22,22 @@ Partial Public NotInheritable Class DataEntryForm
             Exit Sub
         End If
 
-        If GetTextBox7.Text.Trim = LookupTables.GetString(393197369) Then
+        If TextBox7.Text.Trim = LookupTables.GetString(393197369) Then
             MessageBox.Show(LookupTables7.GetString(393196982), StringTable.GetString(393197322), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox7.Focus()
+            TextBox7.Focus()
             Exit Sub
         End If
 
-        If get_CodeTextBox.Text.Trim = LookupTables3.GetString(393197369) Then
+        If CodeTextBox.Text.Trim = LookupTables3.GetString(393197369) Then
             MessageBox.Show(StringTable.GetString(393197151), LookupTables7.GetString(393197363), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            get_CodeTextBox.Focus()
+            CodeTextBox.Focus()
             Exit Sub
         End If
-        ' The reference is required only with get_OptionTwoRadio checked, because that is the only
+        ' The reference is required only with OptionTwoRadio checked, because that is the only
         ' case where it becomes mycheck.
-        If get_ReferenceTextBox.Text.Trim = LookupTables.GetString(393197369) And get_OptionTwoRadio.Checked = True Then
+        If ReferenceTextBox.Text.Trim = LookupTables.GetString(393197369) And OptionTwoRadio.Checked = True Then
             MessageBox.Show(LookupTables2.GetString(393196970), StringTables.GetString(1577521116), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            get_ReferenceTextBox.Focus()
+            ReferenceTextBox.Focus()
             Exit Sub
         End If
 
@@ -50,15 +50,15 @@ Partial Public NotInheritable Class DataEntryForm
         Dim adminTime As String = Date.Now.ToShortTimeString
         Dim adminDate As String = Date.Now.ToShortDateString
         Dim TransType As String = LookupTables6.GetString(393197093)
-        Dim AdminCommand As String = get_SearchTextBox.Text & LookupTables7.GetString(393197159) & get_FilterTextBox.Text
+        Dim AdminCommand As String = SearchTextBox.Text & LookupTables7.GetString(393197159) & FilterTextBox.Text
         ' DBNull.Value.ToString returns an empty string, so every parameter bound to AdminAction
         ' gets an empty string, not a database NULL.
         Dim AdminAction As String = DBNull.Value.ToString
         ' The parts come from Value, so they do not depend on the picker's display format. The
         ' picker Text bound further down does depend on that format.
-        Dim cpYear As String = CStr(get_StartDatePicker.Value.Year)
-        Dim cpMonthNum As String = CStr(get_StartDatePicker.Value.Month)
-        Dim cpDay As String = CStr(get_StartDatePicker.Value.Day)
+        Dim cpYear As String = CStr(StartDatePicker.Value.Year)
+        Dim cpMonthNum As String = CStr(StartDatePicker.Value.Month)
+        Dim cpDay As String = CStr(StartDatePicker.Value.Day)
         Dim dateSeparator As String = LookupTables5.GetString(393197426)
         ' No zero padding, so month 3 and day 7 give "3" and "7". The string length varies, and
         ' text ordering differs from date order: month 12 sorts before month 3.
@@ -71,61 +71,61 @@ Partial Public NotInheritable Class DataEntryForm
         If ThirdRadio.Checked Then crCheck = LookupTables5.GetString(393196971)
         If SecondRadio.Checked Then crCheck = StringTables.GetString(1577520731)
         If FirstRadio.Checked Then crCheck = InputBox.Text
-        ' GetRadioButton22 also sets mycheck below. SaveAmendment looks at this radio in neither
+        ' RadioButton22 also sets mycheck below. SaveAmendment looks at this radio in neither
         ' place.
-        If GetRadioButton22.Checked Then crCheck = Lexicon.GetString(393196840)
+        If RadioButton22.Checked Then crCheck = Lexicon.GetString(393196840)
 
         Dim HWID As String = LookupTables3.GetString(393197069)
         ' CDbl parses with the current culture and throws InvalidCastException on non-numeric
         ' text. This runs before the Try block, so the exception leaves SaveRecord before any
         ' connection opens and StatusMessage is left unchanged. The field check above rejects one
         ' value only.
-        Dim amt_paid As Double = CDbl(get_CodeTextBox.Text)
+        Dim amt_paid As Double = CDbl(CodeTextBox.Text)
         Dim formatAmtPd As String = Format(amt_paid, LookupTables7.GetString(393197244))
-        If GetRadioButton2.Checked Then mycheck = LookupTables3.GetString(393196984)
-        If GetRadioButton1.Checked Then mycheck = Lexicon.GetString(393196841)
-        If get_OptionThreeRadio.Checked Then mycheck = LookupTables2.GetString(393196969)
-        If get_OptionOneRadio.Checked Then mycheck = LookupTables4.GetString(393196845)
-        If GetRadioButton22.Checked Then mycheck = LookupTables7.GetString(393197222)
+        If RadioButton2.Checked Then mycheck = LookupTables3.GetString(393196984)
+        If RadioButton1.Checked Then mycheck = Lexicon.GetString(393196841)
+        If OptionThreeRadio.Checked Then mycheck = LookupTables2.GetString(393196969)
+        If OptionOneRadio.Checked Then mycheck = LookupTables4.GetString(393196845)
+        If RadioButton22.Checked Then mycheck = LookupTables7.GetString(393197222)
         ' Placed last, so the typed reference overrides any other choice. The check at the top has
         ' already refused the rejected value for this field while this radio is checked.
-        If get_OptionTwoRadio.Checked Then mycheck = get_ReferenceTextBox.Text
+        If OptionTwoRadio.Checked Then mycheck = ReferenceTextBox.Text
 
         ' Negated copy of the amount, so text "25.50" gives -25.5. It passes through Double first,
         ' so it follows the current culture's number parsing and carries Double precision into the
         ' Decimal.
-        Dim changetoDecimal As Decimal = CDec(CDbl(get_CodeTextBox.Text) * -1)
+        Dim changetoDecimal As Decimal = CDec(CDbl(CodeTextBox.Text) * -1)
         ' Built at call time from the login form's last server, user and password boxes, so those
         ' controls must still hold the values used to sign in.
-        myConnection.ConnectionString = LookupTables7.GetString(393197375) & LoginForm._lastServerBox.Text _
-                                        & StringTable.GetString(393197374) & LoginForm._lastUserBox.Text _
-                                        & StringTable.GetString(393197373) & LoginForm._lastPasswordBox.Text _
+        myConnection.ConnectionString = LookupTables7.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text _
+                                        & StringTable.GetString(393197374) & App.Controls.LoginForm._lastUserBox.Text _
+                                        & StringTable.GetString(393197373) & App.Controls.LoginForm._lastPasswordBox.Text _
                                         & StringTable.GetString(393197372)
         myCmd.Connection = myConnection
         Try
             myConnection.Open()
             myCmd.CommandText = LookupTables2.GetString(393196968)
             myCmd.Prepare()
-            Dim accountLongName As String = FilterBox.Text & LookupTables5.GetString(393197426) & ExcludeBox.Text & LookupTables7.GetString(393197150) & GetSearchTextBox2.Text
+            Dim accountLongName As String = FilterBox.Text & LookupTables5.GetString(393197426) & ExcludeBox.Text & LookupTables7.GetString(393197150) & SearchTextBox2.Text
             ' Values are bound as named parameters rather than placed in the SQL text. Each name
             ' must match a placeholder in the command text loaded above, or the value is not used.
-            myCmd.Parameters.Add(LookupTables5.GetString(393197085), GetTextBox3.Text)
-            myCmd.Parameters.Add(LookupTables2.GetString(393197073), GetTextBox4.Text)
+            myCmd.Parameters.Add(LookupTables5.GetString(393197085), TextBox3.Text)
+            myCmd.Parameters.Add(LookupTables2.GetString(393197073), TextBox4.Text)
             myCmd.Parameters.Add(LookupTables6.GetString(393197232), cpmonth)
-            myCmd.Parameters.Add(Lexicon.GetString(393197218), get_StartDatePicker.Text)
+            myCmd.Parameters.Add(Lexicon.GetString(393197218), StartDatePicker.Text)
             myCmd.Parameters.Add(StringTables.GetString(1577520718), cpMonthNum)
             myCmd.Parameters.Add(LookupTables3.GetString(393197225), cpYear)
-            myCmd.Parameters.Add(LookupTables4.GetString(393197236), GetTextBox7.Text)
+            myCmd.Parameters.Add(LookupTables4.GetString(393197236), TextBox7.Text)
             myCmd.Parameters.Add(StringTable.GetString(393196864), AdminCommand)
-            myCmd.Parameters.Add(LookupTables2.GetString(393196844), GetTextBox5.Text)
-            myCmd.Parameters.Add(LookupTables6.GetString(393196990), GetTextBox6.Text)
-            myCmd.Parameters.Add(LookupTables7.GetString(393196981), GetTextBox9.Text)
-            myCmd.Parameters.Add(LookupTables3.GetString(393196991), GetTextBox12.Text)
+            myCmd.Parameters.Add(LookupTables2.GetString(393196844), TextBox5.Text)
+            myCmd.Parameters.Add(LookupTables6.GetString(393196990), TextBox6.Text)
+            myCmd.Parameters.Add(LookupTables7.GetString(393196981), TextBox9.Text)
+            myCmd.Parameters.Add(LookupTables3.GetString(393196991), TextBox12.Text)
             myCmd.Parameters.Add(LookupTables5.GetString(393196970), crCheck)
             myCmd.Parameters.Add(StringTable.GetString(393196844), HWID)
-            myCmd.Parameters.Add(LookupTables2.GetString(393196975), GetTextBox13.Text)
-            myCmd.Parameters.Add(LookupTables6.GetString(393196989), GetTextBox14.Text)
-            myCmd.Parameters.Add(LookupTables7.GetString(393196980), GetTextBox15.Text)
+            myCmd.Parameters.Add(LookupTables2.GetString(393196975), TextBox13.Text)
+            myCmd.Parameters.Add(LookupTables6.GetString(393196989), TextBox14.Text)
+            myCmd.Parameters.Add(LookupTables7.GetString(393196980), TextBox15.Text)
             myCmd.Parameters.Add(LookupTables3.GetString(393197140), AccountChanges)
             myCmd.Parameters.Add(LookupTables4.GetString(393197142), AdminAction)
             myCmd.Parameters.Add(LookupTables5.GetString(393197141), AdminAction)
@@ -152,14 +152,14 @@ Partial Public NotInheritable Class DataEntryForm
             ' Only SaveRecord binds the negated amount. SaveAmendment binds the amount exactly as
             ' typed in this position.
             myCmd.Parameters.Add(StringTable.GetString(393196871), changetoDecimal.ToString)
-            myCmd.Parameters.Add(StringTables.GetString(1577520456), get_CodeTextBox.Text)
+            myCmd.Parameters.Add(StringTables.GetString(1577520456), CodeTextBox.Text)
             myCmd.Parameters.Add(LookupTables4.GetString(393196960), mycheck)
-            myCmd.Parameters.Add(LookupTables5.GetString(393196834), GetTextBox22.Text)
-            myCmd.Parameters.Add(LookupTables2.GetString(393196973), GetTextBox26.Text)
-            myCmd.Parameters.Add(LookupTables6.GetString(393196988), GetTextBox27.Text)
-            myCmd.Parameters.Add(LookupTables7.GetString(393196971), GetTextBox28.Text)
-            myCmd.Parameters.Add(LookupTables3.GetString(393196989), GetTextBox29.Text)
-            myCmd.Parameters.Add(LookupTables5.GetString(393196968), GetTextBox30.Text)
+            myCmd.Parameters.Add(LookupTables5.GetString(393196834), TextBox22.Text)
+            myCmd.Parameters.Add(LookupTables2.GetString(393196973), TextBox26.Text)
+            myCmd.Parameters.Add(LookupTables6.GetString(393196988), TextBox27.Text)
+            myCmd.Parameters.Add(LookupTables7.GetString(393196971), TextBox28.Text)
+            myCmd.Parameters.Add(LookupTables3.GetString(393196989), TextBox29.Text)
+            myCmd.Parameters.Add(LookupTables5.GetString(393196968), TextBox30.Text)
             myCmd.Parameters.Add(LookupTables2.GetString(393196972), AdminAction)
             myCmd.Parameters.Add(LookupTables.GetString(393197188), AdminAction)
             myCmd.Parameters.Add(LookupTables6.GetString(393196979), AdminAction)
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class DataEntryForm
     End Sub
 
     ''' <summary>
-    ''' Same flow as SaveRecord, with these differences: GetRadioButton22 is ignored, the amount is
+    ''' Same flow as SaveRecord, with these differences: RadioButton22 is ignored, the amount is
     ''' never negated, and the lookup strings for messages, SQL text and parameter names differ.
     ''' </summary>
     Private Sub SaveAmendment()
@@ -195,22 +195,22 @@ Partial Public NotInheritable Class DataEntryForm
             Exit Sub
         End If
 
-        If GetTextBox7.Text.Trim = LookupTables2.GetString(393197357) Then
+        If TextBox7.Text.Trim = LookupTables2.GetString(393197357) Then
             MessageBox.Show(Lexicon.GetString(393196982), LookupTables5.GetString(393197323), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox7.Focus()
+            TextBox7.Focus()
             Exit Sub
         End If
 
         ' As in SaveRecord, this rejects one value only. Other non-numeric text reaches CDbl below
         ' and throws outside the Try.
-        If get_CodeTextBox.Text.Trim = StringTables.GetString(1577521140) Then
+        If CodeTextBox.Text.Trim = StringTables.GetString(1577521140) Then
             MessageBox.Show(LookupTables5.GetString(393196974), Lexicon.GetString(393197323), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            get_CodeTextBox.Focus()
+            CodeTextBox.Focus()
             Exit Sub
         End If
-        If get_ReferenceTextBox.Text.Trim = LookupTables2.GetString(393197357) And get_OptionTwoRadio.Checked = True Then
+        If ReferenceTextBox.Text.Trim = LookupTables2.GetString(393197357) And OptionTwoRadio.Checked = True Then
             MessageBox.Show(StringTable.GetString(393196870), LookupTables7.GetString(393197363), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            get_ReferenceTextBox.Focus()
+            ReferenceTextBox.Focus()
             Exit Sub
         End If
 
@@ -223,11 +223,11 @@ Partial Public NotInheritable Class DataEntryForm
         Dim adminTime As String = Date.Now.ToShortTimeString
         Dim adminDate As String = Date.Now.ToShortDateString
         Dim TransType As String = LookupTables.GetString(393197228)
-        Dim AdminCommand As String = get_SearchTextBox.Text & Lexicon.GetString(393197078) & get_FilterTextBox.Text
+        Dim AdminCommand As String = SearchTextBox.Text & Lexicon.GetString(393197078) & FilterTextBox.Text
         Dim AdminAction As String = DBNull.Value.ToString
-        Dim cpYear As String = CStr(get_StartDatePicker.Value.Year)
-        Dim cpMonthNum As String = CStr(get_StartDatePicker.Value.Month)
-        Dim cpDay As String = CStr(get_StartDatePicker.Value.Day)
+        Dim cpYear As String = CStr(StartDatePicker.Value.Year)
+        Dim cpMonthNum As String = CStr(StartDatePicker.Value.Month)
+        Dim cpDay As String = CStr(StartDatePicker.Value.Day)
         Dim dateSeparator As String = LookupTables4.GetString(393197264)
         Dim cpmonth As String = cpYear & dateSeparator & cpMonthNum & dateSeparator & cpDay
         Dim AccountChanges As String = Lexicon.GetString(393196981)
@@ -238,41 +238,41 @@ Partial Public NotInheritable Class DataEntryForm
         If FirstRadio.Checked Then crCheck = InputBox.Text
 
         Dim HWID As String = LookupTables5.GetString(393197302)
-        Dim amt_paid As Double = CDbl(get_CodeTextBox.Text)
+        Dim amt_paid As Double = CDbl(CodeTextBox.Text)
         Dim formatAmtPd As String = Format(amt_paid, LookupTables3.GetString(393197123))
-        If GetRadioButton2.Checked Then mycheck = LookupTables5.GetString(393197162)
-        If GetRadioButton1.Checked Then mycheck = StringTables.GetString(1577520457)
-        If get_OptionThreeRadio.Checked Then mycheck = LookupTables6.GetString(393197267)
-        If get_OptionOneRadio.Checked Then mycheck = StringTable.GetString(393197237)
-        If get_OptionTwoRadio.Checked Then mycheck = get_ReferenceTextBox.Text
+        If RadioButton2.Checked Then mycheck = LookupTables5.GetString(393197162)
+        If RadioButton1.Checked Then mycheck = StringTables.GetString(1577520457)
+        If OptionThreeRadio.Checked Then mycheck = LookupTables6.GetString(393197267)
+        If OptionOneRadio.Checked Then mycheck = StringTable.GetString(393197237)
+        If OptionTwoRadio.Checked Then mycheck = ReferenceTextBox.Text
 
-        myConnection.ConnectionString = LookupTables6.GetString(393197373) & LoginForm._lastServerBox.Text _
-                                        & LookupTables4.GetString(393197375) & LoginForm._lastUserBox.Text _
-                                        & LookupTables4.GetString(393197374) & LoginForm._lastPasswordBox.Text _
+        myConnection.ConnectionString = LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text _
+                                        & LookupTables4.GetString(393197375) & App.Controls.LoginForm._lastUserBox.Text _
+                                        & LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text _
                                         & LookupTables4.GetString(393197373)
         myCmd.Connection = myConnection
         Try
             myConnection.Open()
             myCmd.CommandText = LookupTables5.GetString(393196973)
             myCmd.Prepare()
-            Dim accountLongName As String = FilterBox.Text & LookupTables3.GetString(393197392) & ExcludeBox.Text & LookupTables6.GetString(393197544) & GetSearchTextBox2.Text
-            myCmd.Parameters.Add(LookupTables3.GetString(393196861), GetTextBox3.Text)
-            myCmd.Parameters.Add(LookupTables5.GetString(393197397), GetTextBox4.Text)
+            Dim accountLongName As String = FilterBox.Text & LookupTables3.GetString(393197392) & ExcludeBox.Text & LookupTables6.GetString(393197544) & SearchTextBox2.Text
+            myCmd.Parameters.Add(LookupTables3.GetString(393196861), TextBox3.Text)
+            myCmd.Parameters.Add(LookupTables5.GetString(393197397), TextBox4.Text)
             myCmd.Parameters.Add(LookupTables2.GetString(393196963), cpmonth)
-            myCmd.Parameters.Add(LookupTables.GetString(393196869), get_StartDatePicker.Text)
+            myCmd.Parameters.Add(LookupTables.GetString(393196869), StartDatePicker.Text)
             myCmd.Parameters.Add(Lexicon.GetString(393196980), cpMonthNum)
             myCmd.Parameters.Add(LookupTables7.GetString(393196969), cpYear)
-            myCmd.Parameters.Add(StringTables.GetString(1577520458), GetTextBox7.Text)
+            myCmd.Parameters.Add(StringTables.GetString(1577520458), TextBox7.Text)
             myCmd.Parameters.Add(LookupTables4.GetString(393196966), AdminCommand)
-            myCmd.Parameters.Add(LookupTables5.GetString(393196817), GetTextBox5.Text)
-            myCmd.Parameters.Add(LookupTables2.GetString(393196962), GetTextBox6.Text)
-            myCmd.Parameters.Add(LookupTables6.GetString(393196978), GetTextBox9.Text)
-            myCmd.Parameters.Add(LookupTables7.GetString(393196968), GetTextBox12.Text)
+            myCmd.Parameters.Add(LookupTables5.GetString(393196817), TextBox5.Text)
+            myCmd.Parameters.Add(LookupTables2.GetString(393196962), TextBox6.Text)
+            myCmd.Parameters.Add(LookupTables6.GetString(393196978), TextBox9.Text)
+            myCmd.Parameters.Add(LookupTables7.GetString(393196968), TextBox12.Text)
             myCmd.Parameters.Add(LookupTables3.GetString(393196988), crCheck)
             myCmd.Parameters.Add(LookupTables4.GetString(393197133), HWID)
-            myCmd.Parameters.Add(LookupTables5.GetString(393196972), GetTextBox13.Text)
-            myCmd.Parameters.Add(LookupTables2.GetString(393196961), GetTextBox14.Text)
-            myCmd.Parameters.Add(LookupTables6.GetString(393196977), GetTextBox15.Text)
+            myCmd.Parameters.Add(LookupTables5.GetString(393196972), TextBox13.Text)
+            myCmd.Parameters.Add(LookupTables2.GetString(393196961), TextBox14.Text)
+            myCmd.Parameters.Add(LookupTables6.GetString(393196977), TextBox15.Text)
             myCmd.Parameters.Add(LookupTables7.GetString(393196975), AccountChanges)
             myCmd.Parameters.Add(StringTables.GetString(1577520459), AdminAction)
             myCmd.Parameters.Add(LookupTables3.GetString(393197074), AdminAction)
@@ -298,15 +298,15 @@ Partial Public NotInheritable Class DataEntryForm
             myCmd.Parameters.Add(LookupTables3.GetString(393196979), formatAmtPd)
             ' This parameter and the next both take the amount text exactly as typed, with no
             ' negated copy as in SaveRecord.
-            myCmd.Parameters.Add(LookupTables4.GetString(393196955), get_CodeTextBox.Text)
-            myCmd.Parameters.Add(StringTable.GetString(393196868), get_CodeTextBox.Text)
+            myCmd.Parameters.Add(LookupTables4.GetString(393196955), CodeTextBox.Text)
+            myCmd.Parameters.Add(StringTable.GetString(393196868), CodeTextBox.Text)
             myCmd.Parameters.Add(LookupTables.GetString(393196987), mycheck)
-            myCmd.Parameters.Add(LookupTables6.GetString(393196983), GetTextBox22.Text)
-            myCmd.Parameters.Add(LookupTables7.GetString(393196974), GetTextBox26.Text)
-            myCmd.Parameters.Add(LookupTables3.GetString(393196978), GetTextBox27.Text)
-            myCmd.Parameters.Add(LookupTables5.GetString(393196962), GetTextBox28.Text)
-            myCmd.Parameters.Add(LookupTables2.GetString(393196967), GetTextBox29.Text)
-            myCmd.Parameters.Add(LookupTables6.GetString(393196982), GetTextBox30.Text)
+            myCmd.Parameters.Add(LookupTables6.GetString(393196983), TextBox22.Text)
+            myCmd.Parameters.Add(LookupTables7.GetString(393196974), TextBox26.Text)
+            myCmd.Parameters.Add(LookupTables3.GetString(393196978), TextBox27.Text)
+            myCmd.Parameters.Add(LookupTables5.GetString(393196962), TextBox28.Text)
+            myCmd.Parameters.Add(LookupTables2.GetString(393196967), TextBox29.Text)
+            myCmd.Parameters.Add(LookupTables6.GetString(393196982), TextBox30.Text)
             myCmd.Parameters.Add(LookupTables7.GetString(393196973), AdminAction)
             myCmd.Parameters.Add(StringTables.GetString(1577520659), AdminAction)
             myCmd.Parameters.Add(LookupTables3.GetString(393197130), AdminAction)

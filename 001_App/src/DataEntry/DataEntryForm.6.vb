@@ -12,66 +12,66 @@ Partial Public NotInheritable Class DataEntryForm
         Dim class1 As String
         ' Trim makes a whitespace-only box count as blank. The checks stop at the first blank box,
         ' in this fixed order, and move focus to it.
-        If GetLimitTextBox.Text.Trim() = "" Then
+        If LimitTextBox.Text.Trim() = "" Then
             MessageBox.Show("Please complete the required field.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-            GetLimitTextBox.Focus()
+            LimitTextBox.Focus()
             Exit Sub
         End If
-        If GetReferenceTextBox.Text.Trim() = "" Then
+        If ReferenceTextBox.Text.Trim() = "" Then
             MessageBox.Show("Please complete the required field.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-            GetReferenceTextBox.Focus()
+            ReferenceTextBox.Focus()
             Exit Sub
         End If
-        If GetPriceTextBox.Text.Trim() = "" Then
+        If PriceTextBox.Text.Trim() = "" Then
             MessageBox.Show("Please complete the required field.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-            GetPriceTextBox.Focus()
+            PriceTextBox.Focus()
             Exit Sub
         End If
-        If GetQuantityTextBox.Text.Trim() = "" Then
+        If QuantityTextBox.Text.Trim() = "" Then
             MessageBox.Show("Please complete the required field.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-            GetQuantityTextBox.Focus()
+            QuantityTextBox.Focus()
             Exit Sub
         End If
-        If GetCommentTextBox.Text.Trim() = "" Then
+        If CommentTextBox.Text.Trim() = "" Then
             MessageBox.Show("Please complete the required field.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-            GetCommentTextBox.Focus()
+            CommentTextBox.Focus()
             Exit Sub
         End If
-        If GetAddressTextBox.Text.Trim() = "" Then
+        If AddressTextBox.Text.Trim() = "" Then
             MessageBox.Show("Please complete the required field.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-            GetAddressTextBox.Focus()
+            AddressTextBox.Focus()
             Exit Sub
         End If
-        If GetEmailTextBox.Text.Trim() = "" Then
+        If EmailTextBox.Text.Trim() = "" Then
             MessageBox.Show("Please complete the required field.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-            GetEmailTextBox.Focus()
+            EmailTextBox.Focus()
             Exit Sub
         End If
-        If GetCodeTextBox2.Text.Trim() = "" Then
+        If CodeTextBox2.Text.Trim() = "" Then
             MessageBox.Show("Please complete the required field.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-            GetCodeTextBox2.Focus()
+            CodeTextBox2.Focus()
             Exit Sub
         End If
-        If GetSearchTextBox2.Text.Trim() = "" Then
+        If SearchTextBox2.Text.Trim() = "" Then
             MessageBox.Show("Please complete the required field.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-            GetSearchTextBox2.Focus()
+            SearchTextBox2.Focus()
             Exit Sub
         End If
-        If get_NotesTextBox.Text.Trim() = "" Then
+        If NotesTextBox.Text.Trim() = "" Then
             MessageBox.Show("Please complete the required field.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-            get_NotesTextBox.Focus()
+            NotesTextBox.Focus()
             Exit Sub
         End If
-        If get_EmailTextBox.Text.Trim() = "" Then
+        If EmailTextBox.Text.Trim() = "" Then
             MessageBox.Show("Please complete the required field.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-            get_EmailTextBox.Focus()
+            EmailTextBox.Focus()
             Exit Sub
         End If
         ' The free-text class is required only when mode B is selected, because only then is it
         ' stored as Class.
-        If GetModeRadioB.Checked And GetNameTextBox2.Text.Trim() = "" Then
+        If ModeRadioB.Checked And NameTextBox2.Text.Trim() = "" Then
             MessageBox.Show("Please complete the required field.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
-            GetNameTextBox2.Focus()
+            NameTextBox2.Focus()
             Exit Sub
         End If
         Dim conn As New MySqlConnection
@@ -90,11 +90,11 @@ Partial Public NotInheritable Class DataEntryForm
         addclient = "∞"
         ' Client holds two box values joined by "∞". Code that splits on that character needs
         ' neither box to contain it.
-        n = get_SearchTextBox.Text & "∞" & get_FilterTextBox.Text
+        n = SearchTextBox.Text & "∞" & FilterTextBox.Text
         chpwan = DBNull.Value.ToString
-        Dim yr As String = CStr(GetDatePicker.Value.Year)
-        Dim mo As String = CStr(GetDatePicker.Value.Month)
-        Dim dy As String = CStr(GetDatePicker.Value.Day)
+        Dim yr As String = CStr(DatePicker.Value.Year)
+        Dim mo As String = CStr(DatePicker.Value.Month)
+        Dim dy As String = CStr(DatePicker.Value.Day)
         Dim pat As String = "∞"
         ' Month and day are not zero-padded, so single-digit months and days add one character
         ' each to NoClient.
@@ -105,31 +105,31 @@ Partial Public NotInheritable Class DataEntryForm
         ' Only blankness is checked above, so text such as "abc" makes CDbl throw
         ' InvalidCastException. This line sits outside the Try, so that exception reaches the
         ' caller and no row is written. Parsing follows the current culture's decimal separator.
-        Dim amount As Double = CDbl(GetQuantityTextBox.Text)
+        Dim amount As Double = CDbl(QuantityTextBox.Text)
         ' Keeps exactly two decimals and rounds, e.g. 1234.5 becomes "1234.50" and 0.456 becomes
         ' "0.46".
         Dim valamt As String = Format(amount, "#0.00")
         ' The checks run in sequence, so a later checked mode overrides an earlier one. Mode B is
-        ' tested last and stores the typed name from GetNameTextBox2.
-        If GetModeRadioE.Checked Then
+        ' tested last and stores the typed name from NameTextBox2.
+        If ModeRadioE.Checked Then
             class1 = "JE"
         End If
-        If GetModeRadioD.Checked Then
+        If ModeRadioD.Checked Then
             class1 = "SI"
         End If
-        If GetModeRadioC.Checked Then
+        If ModeRadioC.Checked Then
             class1 = "SE"
         End If
-        If GetModeRadioA.Checked Then
+        If ModeRadioA.Checked Then
             class1 = "OT"
         End If
-        If GetModeRadioB.Checked Then
-            class1 = GetNameTextBox2.Text
+        If ModeRadioB.Checked Then
+            class1 = NameTextBox2.Text
         End If
         conn.ConnectionString = "Server=" & _
             App.Controls.LoginForm._lastServerBox.Text & _
             ";Database=" & App.Controls.LoginForm._lastUserBox.Text & _
-            ";Uid=root;Pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+            ";Uid=" & App.Controls.LoginForm._lastUserBox.Text & ";Pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         cmd.Connection = conn
         Try
@@ -250,39 +250,39 @@ Partial Public NotInheritable Class DataEntryForm
                 "∞" & _
                 ExcludeBox.Text & _
                 "∞" & _
-                GetSearchTextBox2.Text
+                SearchTextBox2.Text
 
-            cmd.Parameters.Add("@idfileall", GetTextBox3.Text)
-            cmd.Parameters.Add("@IdDepartment", GetTextBox4.Text)
+            cmd.Parameters.Add("@idfileall", TextBox3.Text)
+            cmd.Parameters.Add("@IdDepartment", TextBox4.Text)
             cmd.Parameters.Add("@NoClient", noclient)
-            cmd.Parameters.Add("@DateSys", GetDatePicker.Text)
+            cmd.Parameters.Add("@DateSys", DatePicker.Text)
             cmd.Parameters.Add("@Month", mo)
             cmd.Parameters.Add("@Year", yr)
-            cmd.Parameters.Add("@IdClient", GetCommentTextBox.Text)
+            cmd.Parameters.Add("@IdClient", CommentTextBox.Text)
             cmd.Parameters.Add("@Client", n)
-            cmd.Parameters.Add("@Account", GetTextBox5.Text)
-            cmd.Parameters.Add("@Branch", GetTextBox6.Text)
-            cmd.Parameters.Add("@Method", GetTextBox9.Text)
-            cmd.Parameters.Add("@Sender", GetTextBox12.Text)
+            cmd.Parameters.Add("@Account", TextBox5.Text)
+            cmd.Parameters.Add("@Branch", TextBox6.Text)
+            cmd.Parameters.Add("@Method", TextBox9.Text)
+            cmd.Parameters.Add("@Sender", TextBox12.Text)
             cmd.Parameters.Add("@Branches", branch)
             cmd.Parameters.Add("@NoAccount", noaccount)
-            cmd.Parameters.Add("@Obs", GetTextBox13.Text)
-            cmd.Parameters.Add("@Coin", GetTextBox14.Text)
-            cmd.Parameters.Add("@Lote", GetTextBox15.Text)
+            cmd.Parameters.Add("@Obs", TextBox13.Text)
+            cmd.Parameters.Add("@Coin", TextBox14.Text)
+            cmd.Parameters.Add("@Lote", TextBox15.Text)
             cmd.Parameters.Add("@Dstate", accntState)
-            cmd.Parameters.Add("@City", GetAddressTextBox.Text)
-            cmd.Parameters.Add("@Zip", GetEmailTextBox.Text)
-            cmd.Parameters.Add("@Phone", GetCodeTextBox2.Text)
-            cmd.Parameters.Add("@Email", GetSearchTextBox2.Text)
-            cmd.Parameters.Add("@Fax", get_NotesTextBox.Text)
-            cmd.Parameters.Add("@WebSite", get_ZipTextBox.Text)
-            cmd.Parameters.Add("@Cellular", get_AddressTextBox.Text)
-            cmd.Parameters.Add("@Contact", get_EmailTextBox.Text)
-            cmd.Parameters.Add("@ConPhone", get_NameTextBox.Text)
-            cmd.Parameters.Add("@ConEmail", GetSelectionTextBox.Text)
-            cmd.Parameters.Add("@cAccount", GetLimitTextBox.Text)
-            cmd.Parameters.Add("@cAddress", GetReferenceTextBox.Text)
-            cmd.Parameters.Add("@cState", GetPriceTextBox.Text)
+            cmd.Parameters.Add("@City", AddressTextBox.Text)
+            cmd.Parameters.Add("@Zip", EmailTextBox.Text)
+            cmd.Parameters.Add("@Phone", CodeTextBox2.Text)
+            cmd.Parameters.Add("@Email", SearchTextBox2.Text)
+            cmd.Parameters.Add("@Fax", NotesTextBox.Text)
+            cmd.Parameters.Add("@WebSite", ZipTextBox.Text)
+            cmd.Parameters.Add("@Cellular", AddressTextBox.Text)
+            cmd.Parameters.Add("@Contact", EmailTextBox.Text)
+            cmd.Parameters.Add("@ConPhone", NameTextBox.Text)
+            cmd.Parameters.Add("@ConEmail", SelectionTextBox.Text)
+            cmd.Parameters.Add("@cAccount", LimitTextBox.Text)
+            cmd.Parameters.Add("@cAddress", ReferenceTextBox.Text)
+            cmd.Parameters.Add("@cState", PriceTextBox.Text)
             ' All pay and check columns below receive the same chpwan value.
             cmd.Parameters.Add("@PayDay", chpwan)
             cmd.Parameters.Add("@PayMonth", chpwan)
@@ -295,18 +295,18 @@ Partial Public NotInheritable Class DataEntryForm
             cmd.Parameters.Add("@Amount", valamt)
             ' cDistrict and cCity both get the raw quantity text, while Amount gets the formatted
             ' value.
-            cmd.Parameters.Add("@cDistrict", GetQuantityTextBox.Text)
-            cmd.Parameters.Add("@cCity", GetQuantityTextBox.Text)
+            cmd.Parameters.Add("@cDistrict", QuantityTextBox.Text)
+            cmd.Parameters.Add("@cCity", QuantityTextBox.Text)
             cmd.Parameters.Add("@Class", class1)
-            cmd.Parameters.Add("@IdUser", GetTextBox22.Text)
-            cmd.Parameters.Add("@User", GetTextBox26.Text)
-            cmd.Parameters.Add("@Notas", GetTextBox27.Text)
-            cmd.Parameters.Add("@Status", GetTextBox28.Text)
-            cmd.Parameters.Add("@cZip", GetTextBox29.Text)
-            cmd.Parameters.Add("@cBank", GetTextBox30.Text)
+            cmd.Parameters.Add("@IdUser", TextBox22.Text)
+            cmd.Parameters.Add("@User", TextBox26.Text)
+            cmd.Parameters.Add("@Notas", TextBox27.Text)
+            cmd.Parameters.Add("@Status", TextBox28.Text)
+            cmd.Parameters.Add("@cZip", TextBox29.Text)
+            cmd.Parameters.Add("@cBank", TextBox30.Text)
             cmd.Parameters.Add("@Chk", chpwan)
             cmd.Parameters.Add("@ChkDate", chpwan)
-            cmd.Parameters.Add("@cLocation", GetLabel31.Text)
+            cmd.Parameters.Add("@cLocation", Label31.Text)
             cmd.Parameters.Add("@ChkObs", chpwan)
             cmd.ExecuteNonQuery()
         Catch myerror As MySqlException
@@ -335,7 +335,7 @@ Partial Public NotInheritable Class DataEntryForm
         ' first makes Fill replace the previous rows instead of adding to them.
         DebtTable.Clear()
         conn.ConnectionString = "Data Source=" & App.Controls.LoginForm._lastServerBox.Text & ";Database=" & _
-                                App.Controls.LoginForm._lastUserBox.Text & ";User Id=root;Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";CHARSET=utf8"
+                                App.Controls.LoginForm._lastUserBox.Text & ";User Id=" & App.Controls.LoginForm._lastUserBox.Text & ";Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";CHARSET=utf8"
         Dim join As String = ".Coins where FileAll.Coin=Coins.id and FileAll.Status='New' "
         Dim sql As String = "Select FileAll.* from FileAll,"
         ' The schema name comes from the search input and is wrapped in backticks, with inner
@@ -345,7 +345,7 @@ Partial Public NotInheritable Class DataEntryForm
         ' matches an id in that schema's Coins table and whose Status is 'New' are returned.
         sql = sql & schema & join
 
-        conn.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";Database=" & App.Controls.LoginForm._lastUserBox.Text & ";Uid=root;Pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+        conn.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";Database=" & App.Controls.LoginForm._lastUserBox.Text & ";Uid=" & App.Controls.LoginForm._lastUserBox.Text & ";Pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
         Try
             conn.Open()
             ' The inner Try reports failures of the query. The outer Catch reports failures from
@@ -368,18 +368,18 @@ Partial Public NotInheritable Class DataEntryForm
     End Sub
 
     ''' <summary>
-    ''' Marks the batch given in GetTextBox3 as ready, then clears EnableCheck.
+    ''' Marks the batch given in TextBox3 as ready, then clears EnableCheck.
     ''' </summary>
     Private Sub DeleteRecord()
         Dim conn As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim da As New MySqlDataAdapter
-        conn.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";Database=" & App.Controls.LoginForm._lastUserBox.Text & ";Uid=root;Pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";CHARSET=utf8"
+        conn.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";Database=" & App.Controls.LoginForm._lastUserBox.Text & ";Uid=" & App.Controls.LoginForm._lastUserBox.Text & ";Pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";CHARSET=utf8"
         cmd.Connection = conn
-        ' Rows are not removed. Every FileAll row whose Lote equals the text of GetTextBox3 gets
+        ' Rows are not removed. Every FileAll row whose Lote equals the text of TextBox3 gets
         ' Status 'Ready', and that is the same box SaveRecord3 stores as idfileall.
         cmd.CommandText = "UPDATE FileAll set FileAll.Status='Ready'  where FileAll.Lote=@lote"
-        cmd.Parameters.Add("@lote", GetTextBox3.Text)
+        cmd.Parameters.Add("@lote", TextBox3.Text)
         cmd.Parameters.Add("@lot", UnitCombo.SelectedValue)
         Try
             conn.Open()

@@ -33,20 +33,20 @@ Partial Public NotInheritable Class DataEntryForm
             Me.FilterBox.Focus()
             Exit Sub
         End If
-        If GetTextBox25.Text.Trim = "" Then
+        If TextBox25.Text.Trim = "" Then
             MessageBox.Show("Calle de Domicilio vacio", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox25.Focus()
+            TextBox25.Focus()
             Exit Sub
         End If
-        If GetTextBox23.Text.Trim = "" Then
+        If TextBox23.Text.Trim = "" Then
             MessageBox.Show("Numero de referencia vacio", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox23.Focus()
+            TextBox23.Focus()
             Exit Sub
         End If
 
         If Me.PrefixMatchOption.Checked = True And Me.SearchBox.Text.Trim = "" Then
             MessageBox.Show("Arrendado Desde campo vacio", "Alerta", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.GetNameTextBox2.Focus()
+            Me.NameTextBox2.Focus()
             Exit Sub
         End If
         Dim DbCon As New MySqlConnection
@@ -56,7 +56,7 @@ Partial Public NotInheritable Class DataEntryForm
         Dim hora As String = DateTime.Now.ToShortTimeString
         Dim fecha As String = DateTime.Now.ToShortDateString
         Dim repo As String = "No"
-        Dim EspecialCase As String = get_SearchTextBox.Text & " " & get_FilterTextBox.Text
+        Dim EspecialCase As String = SearchTextBox.Text & " " & FilterTextBox.Text
         Dim DBNullVariable As String = DBNull.Value.ToString
         Dim entregaYear As String = CStr(StartDatePicker.Value.Year)
         Dim entregaMonth As String = CStr(StartDatePicker.Value.Month)
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class DataEntryForm
         ' The format pads to at least three integer digits and exactly two decimals: 5 gives
         ' "005.00" and 1234.5 gives "1234.50".
         Dim cantidadFinal As String = Format((cantidad), "000.00")
-        Dim DebtorAddress As String = GetTextBox25.Text & " " & GetTextBox23.Text
+        Dim DebtorAddress As String = TextBox25.Text & " " & TextBox23.Text
         ' These checks run in order and each one overwrites iso, so the last checked option wins.
         ' If none is checked, iso stays Nothing.
         If WholeWordOption.Checked = True Then
@@ -102,23 +102,23 @@ Partial Public NotInheritable Class DataEntryForm
 
             DbCmd.CommandText = ""
             DbCmd.Prepare()
-            DbCmd.Parameters.Add("@no_case", GetTextBox3.Text)
-            DbCmd.Parameters.Add("", GetTextBox4.Text)
+            DbCmd.Parameters.Add("@no_case", TextBox3.Text)
+            DbCmd.Parameters.Add("", TextBox4.Text)
             DbCmd.Parameters.Add("", entregaday)
             DbCmd.Parameters.Add("", StartDatePicker.Text)
             DbCmd.Parameters.Add("", entregaMonth)
             DbCmd.Parameters.Add("", entregaYear)
             DbCmd.Parameters.Add("", ExtraBox.Text)
             DbCmd.Parameters.Add("", EspecialCase)
-            DbCmd.Parameters.Add("", GetTextBox5.Text)
-            DbCmd.Parameters.Add("", GetTextBox6.Text)
-            DbCmd.Parameters.Add("", GetTextBox9.Text)
-            DbCmd.Parameters.Add("", GetTextBox12.Text)
+            DbCmd.Parameters.Add("", TextBox5.Text)
+            DbCmd.Parameters.Add("", TextBox6.Text)
+            DbCmd.Parameters.Add("", TextBox9.Text)
+            DbCmd.Parameters.Add("", TextBox12.Text)
             DbCmd.Parameters.Add("", codeudor)
             DbCmd.Parameters.Add("", extraValue)
-            DbCmd.Parameters.Add("", GetTextBox13.Text)
-            DbCmd.Parameters.Add("", GetTextBox14.Text)
-            DbCmd.Parameters.Add("", GetTextBox15.Text)
+            DbCmd.Parameters.Add("", TextBox13.Text)
+            DbCmd.Parameters.Add("", TextBox14.Text)
+            DbCmd.Parameters.Add("", TextBox15.Text)
             DbCmd.Parameters.Add("", payDate)
             DbCmd.Parameters.Add("", DBNullVariable)
             DbCmd.Parameters.Add("", DBNullVariable)
@@ -138,19 +138,19 @@ Partial Public NotInheritable Class DataEntryForm
             DbCmd.Parameters.Add("", NotesBox.Text)
             DbCmd.Parameters.Add("", Me.ExcludeBox.Text)
             DbCmd.Parameters.Add("", Me.FilterBox.Text)
-            DbCmd.Parameters.Add("", GetTextBox25.Text)
-            DbCmd.Parameters.Add("", GetTextBox23.Text)
+            DbCmd.Parameters.Add("", TextBox25.Text)
+            DbCmd.Parameters.Add("", TextBox23.Text)
             DbCmd.Parameters.Add("", DebtorAddress)
             DbCmd.Parameters.Add("", cantidadFinal)
             DbCmd.Parameters.Add("", Me.QueryBox.Text)
             DbCmd.Parameters.Add("", Me.QueryBox.Text)
             DbCmd.Parameters.Add("", iso)
-            DbCmd.Parameters.Add("", GetTextBox22.Text)
-            DbCmd.Parameters.Add("", GetTextBox26.Text)
-            DbCmd.Parameters.Add("", GetTextBox27.Text)
-            DbCmd.Parameters.Add("", GetTextBox28.Text)
-            DbCmd.Parameters.Add("", GetTextBox29.Text)
-            DbCmd.Parameters.Add("", GetTextBox30.Text)
+            DbCmd.Parameters.Add("", TextBox22.Text)
+            DbCmd.Parameters.Add("", TextBox26.Text)
+            DbCmd.Parameters.Add("", TextBox27.Text)
+            DbCmd.Parameters.Add("", TextBox28.Text)
+            DbCmd.Parameters.Add("", TextBox29.Text)
+            DbCmd.Parameters.Add("", TextBox30.Text)
             DbCmd.Parameters.Add("", DBNullVariable)
             DbCmd.Parameters.Add("", DBNullVariable)
             DbCmd.Parameters.Add("", DBNullVariable)
@@ -211,27 +211,27 @@ Partial Public NotInheritable Class DataEntryForm
     Private Shared Function QuoteIdentifier(ByVal name As String) As String
         Return "`" & name.Trim().Replace("`", "``") & "`"
     End Function
-    Private Sub HandleLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleLoad(ByVal sender As Object, ByVal e As EventArgs) Handles Button11.Click
         Call DeleteRecord()
         Call LoadRecords()
     End Sub
-    Private Sub ToggleDependentField(ByVal sender As Object, ByVal e As EventArgs)
-        If get_OptionTwoRadio.Checked = True Then
-            Me.get_ReferenceTextBox.Enabled = True
+    Private Sub ToggleDependentField(ByVal sender As Object, ByVal e As EventArgs) Handles OptionTwoRadio.CheckedChanged
+        If OptionTwoRadio.Checked = True Then
+            Me.ReferenceTextBox.Enabled = True
         Else
-            Me.get_ReferenceTextBox.Enabled = False
+            Me.ReferenceTextBox.Enabled = False
         End If
     End Sub
 
-    Private Sub ToggleOptionTwoEnabled(ByVal sender As Object, ByVal e As EventArgs)
-        If Me.GetModeRadioB.Checked = True Then
-            Me.GetNameTextBox2.Enabled = True
+    Private Sub ToggleOptionTwoEnabled(ByVal sender As Object, ByVal e As EventArgs) Handles ModeRadioB.CheckedChanged
+        If Me.ModeRadioB.Checked = True Then
+            Me.NameTextBox2.Enabled = True
         Else
-            Me.GetNameTextBox2.Enabled = False
+            Me.NameTextBox2.Enabled = False
         End If
     End Sub
 
-    Private Sub ToggleOptionOneEnabled(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleOptionOneEnabled(ByVal sender As Object, ByVal e As EventArgs) Handles PrefixMatchOption.CheckedChanged
         If PrefixMatchOption.Checked = True Then
             Me.SearchBox.Enabled = True
         Else
@@ -239,9 +239,9 @@ Partial Public NotInheritable Class DataEntryForm
         End If
     End Sub
 
-    Private Sub ConfirmDelete(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ConfirmDelete(ByVal sender As Object, ByVal e As EventArgs) Handles button6.Click
         ' A case number of "Cobrador" only shows a message, and no update is made.
-        If GetTextBox17.Text = "Cobrador" Then
+        If TextBox17.Text = "Cobrador" Then
             MessageBox.Show("Seguro que desea hacer el caso", "Agregar CASO", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             ' The update runs only after the user answers Yes.
@@ -265,7 +265,7 @@ Partial Public NotInheritable Class DataEntryForm
         ' teron is blanked.
         DbCmd.CommandText = "UPDATE CaseDeb SET casestatus='FUSIONADO', acctdeb='0%',arrears='0%',teron='' WHERE casenum = (@cas)"
         ' The case number from the textbox is sent as a parameter, not joined into the SQL text.
-        DbCmd.Parameters.Add("@cas", GetTextBox17.Text)
+        DbCmd.Parameters.Add("@cas", TextBox17.Text)
         Try
             DbCon.Open()
 
@@ -282,17 +282,17 @@ Partial Public NotInheritable Class DataEntryForm
         StatusMessage = "Fusion"
     End Sub
 
-    Private Sub CopyFieldsToLabels(ByVal sender As Object, ByVal e As EventArgs)
-        GetCommentTextBox.Text = get_SearchTextBox.Text & " " & get_FilterTextBox.Text
-        GetAddressTextBox.Text = GetTextBox18.Text
-        GetEmailTextBox.Text = GetTextBox19.Text
-        GetCodeTextBox2.Text = GetTextBox20.Text
-        GetSearchTextBox2.Text = GetTextBox21.Text
+    Private Sub CopyFieldsToLabels(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton.Click
+        CommentTextBox.Text = SearchTextBox.Text & " " & FilterTextBox.Text
+        AddressTextBox.Text = TextBox18.Text
+        EmailTextBox.Text = TextBox19.Text
+        CodeTextBox2.Text = TextBox20.Text
+        SearchTextBox2.Text = TextBox21.Text
     End Sub
-    Private Sub BuildTitleText(ByVal sender As Object, ByVal e As EventArgs)
-        GetTextBox7.Text = get_SearchTextBox.Text & "   " & get_FilterTextBox.Text
+    Private Sub BuildTitleText(ByVal sender As Object, ByVal e As EventArgs) Handles SearchTextBox.TextChanged, FilterTextBox.TextChanged
+        TextBox7.Text = SearchTextBox.Text & "   " & FilterTextBox.Text
     End Sub
-    Private Sub ValidateCardNumber(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ValidateCardNumber(ByVal sender As Object, ByVal e As EventArgs) Handles SubmitButton.Click
 
         Dim counter As Integer
         Dim totallen As Integer
@@ -334,40 +334,40 @@ Partial Public NotInheritable Class DataEntryForm
             MessageBox.Show("Numero de seguro social invalido", "Seguro Invalido", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End If
     End Sub
-    Private Sub OpenPrimaryPicker(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OpenPrimaryPicker(ByVal sender As Object, ByVal e As EventArgs) Handles SelectionTextBox.DoubleClick
         Dim oSOItem As Global.Reporting.DataEntryForm
         ' The target textbox is stored in the shared field before ShowDialog, so it is already in
         ' place while the modal dialog runs.
-        PrimaryPicker = GetSelectionTextBox
+        PrimaryPicker = SelectionTextBox
         oSOItem = New Global.Reporting.DataEntryForm
         oSOItem.ShowInTaskbar = False
         ' ShowDialog blocks until the picker closes.
         oSOItem.ShowDialog()
     End Sub
-    Private Sub OpenSecondaryPicker(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OpenSecondaryPicker(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox3.DoubleClick
         Dim oSOItem As Global.App.Controls.LogViewerForm2
-        SecondaryPicker = GetTextBox3
+        SecondaryPicker = TextBox3
         oSOItem = New Global.App.Controls.LogViewerForm2
         oSOItem.ShowInTaskbar = False
         oSOItem.ShowDialog()
     End Sub
-    Private Sub AutoFillYear(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AutoFillYear(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox25.TextChanged
         ' This fires only when the length is exactly 2. It then writes the current year into the
         ' reference box and moves focus there, replacing anything typed in it.
-        If Len(GetTextBox25.Text) = 2 Then
+        If Len(TextBox25.Text) = 2 Then
             SetYearToCurrent()
         End If
 
     End Sub
     Private Sub SetYearToCurrent()
-        GetTextBox23.Text = DateTime.Now.Year.ToString
-        GetTextBox23.Focus()
+        TextBox23.Text = DateTime.Now.Year.ToString
+        TextBox23.Focus()
     End Sub
-    Private Sub UpdateFormattedField(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub UpdateFormattedField(ByVal sender As Object, ByVal e As EventArgs) Handles QuantityTextBox.TextChanged
         ' An empty box leaves the label unchanged.
-        If GetQuantityTextBox.Text = "" Then
+        If QuantityTextBox.Text = "" Then
         Else
-            GetLabel31.Text = Me.ConvertToWords(GetQuantityTextBox.Text)
+            Label31.Text = Me.ConvertToWords(QuantityTextBox.Text)
         End If
     End Sub
 End Class

@@ -13,149 +13,149 @@ Partial Public NotInheritable Class DataEntryForm
         Dim newAmount1, newAmount2, newAmount3, newAmount4, newAmount5, newAmount6, newAmount7, newAmount8, newAmount9, newAmount10, newAmount11, newAmount12, newAmount13 As Decimal
         ' Only the exact marker text, after trimming, reads as zero. Any other text must parse as
         ' a Decimal or CDec throws, and nothing here catches it.
-        If GetMobileTextBox.Text.Trim = "s" Then
+        If MobileTextBox.Text.Trim = "s" Then
             oldAmount1 = 0
         Else
-            oldAmount1 = CDec(GetMobileTextBox.Text)
+            oldAmount1 = CDec(MobileTextBox.Text)
         End If
-        If GetFaxTextBox.Text.Trim = "Received" Then
+        If FaxTextBox.Text.Trim = "Received" Then
             oldAmount2 = 0
         Else
-            oldAmount2 = CDec(GetFaxTextBox.Text)
+            oldAmount2 = CDec(FaxTextBox.Text)
         End If
-        If GetNotesTextBox.Text.Trim = "Other" Then
+        If NotesTextBox.Text.Trim = "Other" Then
             oldAmount3 = 0
         Else
-            oldAmount3 = CDec(GetNotesTextBox.Text)
+            oldAmount3 = CDec(NotesTextBox.Text)
         End If
-        If GetCompanyTextBox.Text.Trim = "s" Then
+        If CompanyTextBox.Text.Trim = "s" Then
             oldAmount4 = 0
         Else
-            oldAmount4 = CDec(GetCompanyTextBox.Text)
+            oldAmount4 = CDec(CompanyTextBox.Text)
         End If
-        If GetStateTextBox.Text.Trim = "Dental Saving" Then
+        If StateTextBox.Text.Trim = "Dental Saving" Then
             oldAmount5 = 0
         Else
-            oldAmount5 = CDec(GetStateTextBox.Text)
+            oldAmount5 = CDec(StateTextBox.Text)
         End If
-        If GetPhoneTextBox.Text.Trim = "u" Then
+        If PhoneTextBox.Text.Trim = "u" Then
             oldAmount6 = 0
         Else
-            oldAmount6 = CDec(GetPhoneTextBox.Text)
+            oldAmount6 = CDec(PhoneTextBox.Text)
         End If
-        If GetCountryTextBox.Text.Trim = "s" Then
+        If CountryTextBox.Text.Trim = "s" Then
             oldAmount7 = 0
         Else
-            oldAmount7 = CDec(GetCountryTextBox.Text)
+            oldAmount7 = CDec(CountryTextBox.Text)
         End If
-        If GetZipTextBox.Text.Trim = "s" Then
+        If ZipTextBox.Text.Trim = "s" Then
             oldAmount8 = 0
         Else
-            oldAmount8 = CDec(GetZipTextBox.Text)
+            oldAmount8 = CDec(ZipTextBox.Text)
         End If
-        If GetCityTextBox.Text.Trim = "a" Then
+        If CityTextBox.Text.Trim = "a" Then
             oldAmount9 = 0
         Else
-            oldAmount9 = CDec(GetCityTextBox.Text)
+            oldAmount9 = CDec(CityTextBox.Text)
         End If
-        If GetAddressTextBox2.Text.Trim = "Received" Then
+        If AddressTextBox2.Text.Trim = "Received" Then
             oldAmount10 = 0
         Else
-            oldAmount10 = CDec(GetAddressTextBox2.Text)
+            oldAmount10 = CDec(AddressTextBox2.Text)
         End If
-        If GetEmailTextBox2.Text.Trim = "Other" Then
+        If EmailTextBox2.Text.Trim = "Other" Then
             oldAmount11 = 0
         Else
-            oldAmount11 = CDec(GetEmailTextBox2.Text)
+            oldAmount11 = CDec(EmailTextBox2.Text)
         End If
-        If GetNameTextBox.Text.Trim = "t" Then
+        If NameTextBox.Text.Trim = "t" Then
             oldAmount12 = 0
         Else
-            oldAmount12 = CDec(GetNameTextBox.Text)
+            oldAmount12 = CDec(NameTextBox.Text)
         End If
-        If GetWebsiteTextBox.Text.Trim = "a" Then
+        If WebsiteTextBox.Text.Trim = "a" Then
             oldAmount13 = 0
         Else
-            oldAmount13 = CDec(GetWebsiteTextBox.Text)
+            oldAmount13 = CDec(WebsiteTextBox.Text)
         End If
-        If GetReplyTextBox.Text.Trim = "Received" Then
+        If ReplyTextBox.Text.Trim = "Received" Then
             newAmount1 = 0
         Else
-            newAmount1 = CDec(GetReplyTextBox.Text)
+            newAmount1 = CDec(ReplyTextBox.Text)
         End If
-        If GetRegionTextBox.Text.Trim = "Dental Saving" Then
+        If RegionTextBox.Text.Trim = "Dental Saving" Then
             newAmount2 = 0
         Else
-            newAmount2 = CDec(GetRegionTextBox.Text)
+            newAmount2 = CDec(RegionTextBox.Text)
         End If
-        If GetGroupTextBox.Text.Trim = "u" Then
+        If GroupTextBox.Text.Trim = "u" Then
             newAmount3 = 0
         Else
-            newAmount3 = CDec(GetGroupTextBox.Text)
+            newAmount3 = CDec(GroupTextBox.Text)
         End If
-        If GetSortTextBox.Text.Trim = "s" Then
+        If SortTextBox.Text.Trim = "s" Then
             newAmount4 = 0
         Else
-            newAmount4 = CDec(GetSortTextBox.Text)
+            newAmount4 = CDec(SortTextBox.Text)
         End If
-        If GetFilterTextBox.Text.Trim = "s" Then
+        If FilterTextBox.Text.Trim = "s" Then
             newAmount5 = 0
         Else
-            newAmount5 = CDec(GetFilterTextBox.Text)
+            newAmount5 = CDec(FilterTextBox.Text)
         End If
-        If GetSearchTextBox.Text.Trim = "a" Then
+        If SearchTextBox.Text.Trim = "a" Then
             newAmount6 = 0
         Else
-            newAmount6 = CDec(GetSearchTextBox.Text)
+            newAmount6 = CDec(SearchTextBox.Text)
         End If
-        If GetConfirmTextBox.Text.Trim = "Received" Then
+        If ConfirmTextBox.Text.Trim = "Received" Then
             newAmount7 = 0
         Else
-            newAmount7 = CDec(GetConfirmTextBox.Text)
+            newAmount7 = CDec(ConfirmTextBox.Text)
         End If
-        If GetPasswordTextBox.Text.Trim = "Other" Then
+        If PasswordTextBox.Text.Trim = "Other" Then
             newAmount8 = 0
         Else
-            newAmount8 = CDec(GetPasswordTextBox.Text)
+            newAmount8 = CDec(PasswordTextBox.Text)
         End If
-        If GetUserTextBox.Text.Trim = "t" Then
+        If UserTextBox.Text.Trim = "t" Then
             newAmount9 = 0
         Else
-            newAmount9 = CDec(GetUserTextBox.Text)
+            newAmount9 = CDec(UserTextBox.Text)
         End If
-        If GetTagTextBox.Text.Trim = "a" Then
+        If TagTextBox.Text.Trim = "a" Then
             newAmount10 = 0
         Else
-            newAmount10 = CDec(GetTagTextBox.Text)
+            newAmount10 = CDec(TagTextBox.Text)
         End If
-        If GetCodeTextBox.Text.Trim = "Received" Then
+        If CodeTextBox.Text.Trim = "Received" Then
             newAmount11 = 0
         Else
-            newAmount11 = CDec(GetCodeTextBox.Text)
+            newAmount11 = CDec(CodeTextBox.Text)
         End If
-        If GetReferenceTextBox2.Text.Trim = "Dental Saving" Then
+        If ReferenceTextBox2.Text.Trim = "Dental Saving" Then
             newAmount12 = 0
         Else
-            newAmount12 = CDec(GetReferenceTextBox2.Text)
+            newAmount12 = CDec(ReferenceTextBox2.Text)
         End If
-        If GetAdjustmentsBox.Text.Trim = "u" Then
+        If AdjustmentsBox.Text.Trim = "u" Then
             newAmount13 = 0
         Else
-            newAmount13 = CDec(GetAdjustmentsBox.Text)
+            newAmount13 = CDec(AdjustmentsBox.Text)
         End If
         ' Every term takes part in the total, so the pairing of old and new boxes affects only
         ' which value is carried forward on save, not this balance.
         Dim oldTotal As Decimal = oldAmount1 + oldAmount2 + oldAmount3 + oldAmount4 + oldAmount5 + oldAmount6 + oldAmount7 + oldAmount8 + oldAmount9 + oldAmount10 + oldAmount11 + oldAmount12 + oldAmount13
         Dim newTotal As Decimal = newAmount1 + newAmount2 + newAmount3 + newAmount4 + newAmount5 + newAmount6 + newAmount7 + newAmount8 + newAmount9 + newAmount10 + newAmount11 + newAmount12 + newAmount13
-        Dim currentBalance As Decimal = CDec(GetCurrentBalanceBox.Text)
+        Dim currentBalance As Decimal = CDec(CurrentBalanceBox.Text)
         Dim balanceLessOld As Decimal = currentBalance - oldTotal
         Dim newBalance As Decimal = balanceLessOld + newTotal
-        GetNewCurrentBalanceBox.Text = newBalance.ToString
+        NewCurrentBalanceBox.Text = newBalance.ToString
     End Sub
-    Private Sub SaveButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitButton2.Click
         ' Recalculation runs only while the new balance box holds the marker. Otherwise its
         ' current text is saved as it stands.
-        If GetNewCurrentBalanceBox.Text.Trim = "Received" Then
+        If NewCurrentBalanceBox.Text.Trim = "Received" Then
             RecalculateTotals()
         End If
         Dim conn As New MySql.Data.MySqlClient.MySqlConnection
@@ -168,20 +168,20 @@ Partial Public NotInheritable Class DataEntryForm
         cmd.Connection = conn
         cmd.CommandText = "call " + "updatepayroll"
         ' All values are sent as text taken straight from the boxes.
-        cmd.Parameters.Add("@date", GetTextBox3.Text)
-        cmd.Parameters.Add("@earnings", GetNewCurrentBalanceBox.Text)
-        cmd.Parameters.Add("@Salary", GetRegionTextBox.Text)
-        cmd.Parameters.Add("@Hourly", GetReplyTextBox.Text)
-        cmd.Parameters.Add("@Comission", GetGroupTextBox.Text)
-        cmd.Parameters.Add("@Adjustments", GetSortTextBox.Text)
-        cmd.Parameters.Add("@Bonus", GetFilterTextBox.Text)
-        cmd.Parameters.Add("@NextPlease", GetConfirmTextBox.Text)
-        cmd.Parameters.Add("@NavelOrange", GetPasswordTextBox.Text)
-        cmd.Parameters.Add("@Mandarin", GetUserTextBox.Text)
-        cmd.Parameters.Add("@Tangira", GetTagTextBox.Text)
-        cmd.Parameters.Add("@Tangalo", GetSearchTextBox.Text)
-        cmd.Parameters.Add("@Satsuma", GetCodeTextBox.Text)
-        cmd.Parameters.Add("@Clementine", GetReferenceTextBox2.Text)
+        cmd.Parameters.Add("@date", TextBox3.Text)
+        cmd.Parameters.Add("@earnings", NewCurrentBalanceBox.Text)
+        cmd.Parameters.Add("@Salary", RegionTextBox.Text)
+        cmd.Parameters.Add("@Hourly", ReplyTextBox.Text)
+        cmd.Parameters.Add("@Comission", GroupTextBox.Text)
+        cmd.Parameters.Add("@Adjustments", SortTextBox.Text)
+        cmd.Parameters.Add("@Bonus", FilterTextBox.Text)
+        cmd.Parameters.Add("@NextPlease", ConfirmTextBox.Text)
+        cmd.Parameters.Add("@NavelOrange", PasswordTextBox.Text)
+        cmd.Parameters.Add("@Mandarin", UserTextBox.Text)
+        cmd.Parameters.Add("@Tangira", TagTextBox.Text)
+        cmd.Parameters.Add("@Tangalo", SearchTextBox.Text)
+        cmd.Parameters.Add("@Satsuma", CodeTextBox.Text)
+        cmd.Parameters.Add("@Clementine", ReferenceTextBox2.Text)
         Try
             conn.Open()
             cmd.ExecuteNonQuery()
@@ -196,47 +196,47 @@ Partial Public NotInheritable Class DataEntryForm
         ' This carry-forward runs even when the save failed, because the catch only reports the
         ' error. Each old box takes the value of its paired new box, so the next recalculation
         ' subtracts exactly what is being added now.
-        GetMobileTextBox.Text = GetReplyTextBox.Text
-        GetFaxTextBox.Text = GetRegionTextBox.Text
-        GetNotesTextBox.Text = GetGroupTextBox.Text
-        GetCompanyTextBox.Text = GetSortTextBox.Text
-        GetStateTextBox.Text = GetFilterTextBox.Text
-        GetPhoneTextBox.Text = GetSearchTextBox.Text
-        GetCountryTextBox.Text = GetConfirmTextBox.Text
-        GetZipTextBox.Text = GetPasswordTextBox.Text
-        GetCityTextBox.Text = GetUserTextBox.Text
-        GetAddressTextBox2.Text = GetTagTextBox.Text
-        GetEmailTextBox2.Text = GetCodeTextBox.Text
-        GetNameTextBox.Text = GetReferenceTextBox2.Text
-        GetWebsiteTextBox.Text = GetAdjustmentsBox.Text
+        MobileTextBox.Text = ReplyTextBox.Text
+        FaxTextBox.Text = RegionTextBox.Text
+        NotesTextBox.Text = GroupTextBox.Text
+        CompanyTextBox.Text = SortTextBox.Text
+        StateTextBox.Text = FilterTextBox.Text
+        PhoneTextBox.Text = SearchTextBox.Text
+        CountryTextBox.Text = ConfirmTextBox.Text
+        ZipTextBox.Text = PasswordTextBox.Text
+        CityTextBox.Text = UserTextBox.Text
+        AddressTextBox2.Text = TagTextBox.Text
+        EmailTextBox2.Text = CodeTextBox.Text
+        NameTextBox.Text = ReferenceTextBox2.Text
+        WebsiteTextBox.Text = AdjustmentsBox.Text
         ' While the query box holds the marker, it is left as is and the label shows text instead
         ' of a number. Otherwise the label shows the balance to two places, so 1150.5 becomes
         ' "1150.50".
-        If get_QueryTextBox.Text.Trim = "a" Then
-            get_AmountLabel.Text = "Received"
+        If QueryTextBox.Text.Trim = "a" Then
+            AmountLabel.Text = "Received"
         Else
-            get_QueryTextBox.Text = GetNewCurrentBalanceBox.Text
-            Dim amount As Double = CDbl(get_QueryTextBox.Text)
-            get_AmountLabel.Text = Format(amount, "0.00")
+            QueryTextBox.Text = NewCurrentBalanceBox.Text
+            Dim amount As Double = CDbl(QueryTextBox.Text)
+            AmountLabel.Text = Format(amount, "0.00")
         End If
         ' The new balance becomes the current one, matching the old boxes just overwritten, so the
         ' next recalculation starts from it.
-        GetCurrentBalanceBox.Text = GetNewCurrentBalanceBox.Text
-        GetOptionCheckBox.Checked = False
+        CurrentBalanceBox.Text = NewCurrentBalanceBox.Text
+        OptionCheckBox.Checked = False
         ' The label stays visible until the first timer tick.
-        GetLabel59.Visible = True
-        GetTimer1.Start()
+        Label59.Visible = True
+        Timer1.Start()
     End Sub
 
-    Private Sub HideProgressOnTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HideProgressOnTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Stopping here makes the timer fire once per save.
-        GetTimer1.Stop()
-        GetLabel59.Visible = False
+        Timer1.Stop()
+        Label59.Visible = False
     End Sub
 
-    Private Sub ShowSelectedTab(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowSelectedTab(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton22.CheckedChanged
         ' Only checking the button switches tabs. Unchecking it leaves the selection where it is.
-        If GetRadioButton22.Checked Then
+        If RadioButton22.Checked Then
             MainTabs.SelectedTab = ThirdTab
         End If
     End Sub

@@ -24,7 +24,7 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents _typeOfDebtBox As System.Windows.Forms.TextBox
     Friend WithEvents _label16 As System.Windows.Forms.Label
     Friend WithEvents _label17 As System.Windows.Forms.Label
-    Friend WithEvents _textBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox5 As System.Windows.Forms.TextBox
     Friend WithEvents _label18 As System.Windows.Forms.Label
     Friend WithEvents _label19 As System.Windows.Forms.Label
     Friend WithEvents _dateTimePicker3 As System.Windows.Forms.DateTimePicker
@@ -71,33 +71,33 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents _label26 As System.Windows.Forms.Label
     Friend WithEvents _oleDbSelectCommand3 As System.Data.OleDb.OleDbCommand
     Friend WithEvents _label48 As System.Windows.Forms.Label
-    Friend WithEvents _textBox7 As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox6 As System.Windows.Forms.TextBox
     Friend WithEvents _label27 As System.Windows.Forms.Label
     Friend WithEvents _textBox8 As System.Windows.Forms.TextBox
     Friend WithEvents _label28 As System.Windows.Forms.Label
-    Friend WithEvents _textBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox9 As System.Windows.Forms.TextBox
     Friend WithEvents _textBox16 As System.Windows.Forms.TextBox
     Friend WithEvents _textBox10 As System.Windows.Forms.TextBox
     Friend WithEvents _label29 As System.Windows.Forms.Label
     Friend WithEvents _radioButton16 As System.Windows.Forms.RadioButton
     Friend WithEvents _textBox11 As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox12 As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox13 As System.Windows.Forms.TextBox
     Friend WithEvents _label30 As System.Windows.Forms.Label
-    Friend WithEvents _textBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox14 As System.Windows.Forms.TextBox
     Friend WithEvents _radioButton15 As System.Windows.Forms.RadioButton
-    Friend WithEvents _label31 As System.Windows.Forms.Label
-    Friend WithEvents _textBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents label31 As System.Windows.Forms.Label
+    Friend WithEvents textBox15 As System.Windows.Forms.TextBox
     Friend WithEvents _label32 As System.Windows.Forms.Label
-    Friend WithEvents _textBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox17 As System.Windows.Forms.TextBox
     Friend WithEvents _label33 As System.Windows.Forms.Label
     Friend WithEvents _radioButton14 As System.Windows.Forms.RadioButton
     Friend WithEvents _radioButton13 As System.Windows.Forms.RadioButton
     Friend WithEvents _radioButton12 As System.Windows.Forms.RadioButton
-    Friend WithEvents _textBox4 As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox3 As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox18 As System.Windows.Forms.TextBox
     Friend WithEvents _comboBox2 As System.Windows.Forms.ComboBox
     Friend WithEvents _radioButton11 As System.Windows.Forms.RadioButton
     Friend WithEvents _radioButton10 As System.Windows.Forms.RadioButton
@@ -106,19 +106,19 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents _radioButton8 As System.Windows.Forms.RadioButton
     Friend WithEvents _radioButton7 As System.Windows.Forms.RadioButton
     Friend WithEvents _textBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox19 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox19 As System.Windows.Forms.TextBox
     Friend WithEvents _label34 As System.Windows.Forms.Label
-    Friend WithEvents _textBox20 As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox21 As System.Windows.Forms.TextBox
     Friend WithEvents _label35 As System.Windows.Forms.Label
-    Friend WithEvents _textBox22 As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox23 As System.Windows.Forms.TextBox
     Friend WithEvents _label36 As System.Windows.Forms.Label
     Friend WithEvents _textBox24 As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox25 As System.Windows.Forms.TextBox
     Friend WithEvents _radioButton17 As System.Windows.Forms.RadioButton
     Friend WithEvents _label37 As System.Windows.Forms.Label
-    Friend WithEvents _textBox26 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox26 As System.Windows.Forms.TextBox
     Friend WithEvents _radioButton18 As System.Windows.Forms.RadioButton
     Friend WithEvents _label38 As System.Windows.Forms.Label
     Friend WithEvents _radioButton19 As System.Windows.Forms.RadioButton
@@ -126,7 +126,7 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents _label39 As System.Windows.Forms.Label
     Friend WithEvents _radioButton21 As System.Windows.Forms.RadioButton
     Friend WithEvents _label1 As System.Windows.Forms.Label
-    Friend WithEvents _textBox27 As System.Windows.Forms.TextBox
+    Friend WithEvents textBox27 As System.Windows.Forms.TextBox
     Friend WithEvents _button1 As System.Windows.Forms.Button
     Friend WithEvents _label40 As System.Windows.Forms.Label
     Friend WithEvents _groupBox10 As System.Windows.Forms.GroupBox
@@ -151,8 +151,8 @@ Partial Public NotInheritable Class DataEntryForm
     Friend WithEvents _label43 As System.Windows.Forms.Label
     Friend WithEvents _groupBox4 As System.Windows.Forms.GroupBox
     Friend WithEvents _label44 As System.Windows.Forms.Label
-    Friend WithEvents _radioButton1 As System.Windows.Forms.RadioButton
-    Friend WithEvents _radioButton2 As System.Windows.Forms.RadioButton
+    Friend WithEvents radioButton1 As System.Windows.Forms.RadioButton
+    Friend WithEvents radioButton2 As System.Windows.Forms.RadioButton
     Friend WithEvents _label45 As System.Windows.Forms.Label
     Friend WithEvents _payableToNameBox As System.Windows.Forms.TextBox
     Friend WithEvents _label46 As System.Windows.Forms.Label

@@ -90,17 +90,17 @@ Partial Public NotInheritable Class ExportForm
         Dim query As String
 
         MainTable.Clear()
-        DatabaseConnection.ConnectionString = "server='" + LoginForm.Server.Text + "';" & _
-                                   "user id ='" + LoginForm.Database.Text + "';" & _
-                                   "password='" + LoginForm.DatabaseBox.Text + "';" & _
+        DatabaseConnection.ConnectionString = "server='" + App.Controls.LoginForm._lastServerBox.Text + "';" & _
+                                   "user id ='" + App.Controls.LoginForm._lastUserBox.Text + "';" & _
+                                   "password='" + App.Controls.LoginForm._lastPasswordBox.Text + "';" & _
                                    "Convert Zero Datetime=yes"
         Dim fnm As String = "SELECT distinct dpa.ID, dpa.Name, dpa.SSN, dpa.DOB, dpa.ACHNumber, dpa.Reference, dpa.Address1, dpa.Address2, dpa.City, dpa.State, dpa.Zip FROM detailpaymenttbl dpa, leadstbl lds, clientstbl cls, paymenttbl pts WHERE "
         query = fnm & "cls.businessname = @BusinessName AND cls.businessnumber = @BusinessNumber AND dpa.LeadID = lds.ID AND lds.ClientNumber = cls.ClientNumber AND pts.PaymentReceivingACHaccount = dpa.ACHNumber AND pts.PaymentReceivingRoutingnumber = dpa.Reference ORDER BY State"
         DatabaseCommand.Parameters.AddWithValue("@BusinessName", ClientBox.Text)
         DatabaseCommand.Parameters.AddWithValue("@BusinessNumber", PortfolioBox.Text)
-        DatabaseConnection.ConnectionString = "Server=" & LoginForm.Server.Text & "; " & _
-                                        "User Id=" & LoginForm.Database.Text & "; " & _
-                                        "Password=" & LoginForm.DatabaseBox.Text & ";" & _
+        DatabaseConnection.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & "; " & _
+                                        "User Id=" & App.Controls.LoginForm._lastUserBox.Text & "; " & _
+                                        "Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & _
                                         "Convert Zero Datetime=yes"
         Try
             DatabaseConnection.Open()
@@ -158,9 +158,9 @@ Partial Public NotInheritable Class ExportForm
             filter = filter & "AND cls.state = @State"
             DatabaseCommand.Parameters.AddWithValue("@State", FilterTextBox.Text)
         End If
-        DatabaseConnection.ConnectionString = "server='" + LoginForm.Server.Text + "';" & _
-                                  "user id ='" + LoginForm.Database.Text + "';" & _
-                                  "password='" + LoginForm.DatabaseBox.Text + "';" & _
+        DatabaseConnection.ConnectionString = "server='" + App.Controls.LoginForm._lastServerBox.Text + "';" & _
+                                  "user id ='" + App.Controls.LoginForm._lastUserBox.Text + "';" & _
+                                  "password='" + App.Controls.LoginForm._lastPasswordBox.Text + "';" & _
                                   "Convert Zero Datetime=yes"
         Try
             DatabaseConnection.Open()
@@ -269,9 +269,9 @@ Partial Public NotInheritable Class ExportForm
             DatabaseCommand.Parameters.AddWithValue("@State", FilterTextBox.Text)
         End If
 
-        DatabaseConnection.ConnectionString = "server='" + LoginForm.Server.Text + "';" & _
-                                  "user id ='" + LoginForm.Database.Text + "';" & _
-                                  "password='" + LoginForm.DatabaseBox.Text + "';" & _
+        DatabaseConnection.ConnectionString = "server='" + App.Controls.LoginForm._lastServerBox.Text + "';" & _
+                                  "user id ='" + App.Controls.LoginForm._lastUserBox.Text + "';" & _
+                                  "password='" + App.Controls.LoginForm._lastPasswordBox.Text + "';" & _
                                   "Convert Zero Datetime=yes"
         Try
             DatabaseConnection.Open()

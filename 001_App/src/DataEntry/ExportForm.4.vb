@@ -400,9 +400,9 @@ brk:    MoveToNextRecord()
       Dim year1 As String = "Reconstructing 100 years old records of" & MAILTOCITYBOX.Text & " due to deletion of >5 years old records." & MAILTOSTATEBOX.Text
       ' The connection details are read from the login form's boxes as they were last entered. The
       ' timeout, in seconds, applies to opening the connection.
-      connection.ConnectionString = "user id=" & Config.LoginForm._lastServerBox.Text & ";" _
-      & "password=" & Config.LoginForm._lastUserBox.Text & ";" _
-      & "server=" & Config.LoginForm._lastPasswordBox.Text & ";Trusted_Connection=no;" _
+      connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+      & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+      & "server=" & App.Controls.LoginForm._lastPasswordBox.Text & ";Trusted_Connection=no;" _
       & "database=QUANOVANACCOUNTS; " _
       & "connection timeout=30"
       command.Connection = connection
@@ -450,9 +450,9 @@ brk:    MoveToNextRecord()
       ' record that is current at that moment.
       Dim year1 As String = "SSN number is modified for " & MAILTO1ADDRESSBOX.Text & " with " & MAILTO2ADDRESSBOX.Text & " by the user"
 
-      connection.ConnectionString = "user id=" & Config.LoginForm._lastServerBox.Text & ";" _
-   & "password=" & Config.LoginForm._lastUserBox.Text & ";" _
-   & "server=" & Config.LoginForm._lastPasswordBox.Text & ";Trusted_Connection=no;" _
+      connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+   & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+   & "server=" & App.Controls.LoginForm._lastPasswordBox.Text & ";Trusted_Connection=no;" _
    & "database=QUANOVANACCOUNTS; " _
    & "connection timeout=30"
       command.Connection = connection

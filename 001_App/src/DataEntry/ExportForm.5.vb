@@ -31,9 +31,9 @@ Partial Public NotInheritable Class ExportForm
         ' Reads the login form's controls each time the method runs, so they must be filled before
         ' any save is called.
         DBConnection.ConnectionString =
-        "" & LoginForm.Server.Text &
-        "" & LoginForm.Database.Text &
-        "" & LoginForm.DatabaseBox.Text &
+        "" & App.Controls.LoginForm._lastServerBox.Text &
+        "" & App.Controls.LoginForm._lastUserBox.Text &
+        "" & App.Controls.LoginForm._lastPasswordBox.Text &
         ""
 
         DBCommand.Connection = DBConnection
@@ -79,9 +79,9 @@ Partial Public NotInheritable Class ExportForm
         Dim Details As String = ""
 
         DBConnection.ConnectionString =
-        "" & LoginForm.Server.Text &
-        "" & LoginForm.Database.Text &
-        "" & LoginForm.DatabaseBox.Text &
+        "" & App.Controls.LoginForm._lastServerBox.Text &
+        "" & App.Controls.LoginForm._lastUserBox.Text &
+        "" & App.Controls.LoginForm._lastPasswordBox.Text &
         ""
 
         DBCommand.Connection = DBConnection
@@ -114,9 +114,9 @@ Partial Public NotInheritable Class ExportForm
         Dim StatusValue As String = ""
 
         DBConnection.ConnectionString =
-        "" & LoginForm.Server.Text &
-        "" & LoginForm.Database.Text &
-        "" & LoginForm.DatabaseBox.Text &
+        "" & App.Controls.LoginForm._lastServerBox.Text &
+        "" & App.Controls.LoginForm._lastUserBox.Text &
+        "" & App.Controls.LoginForm._lastPasswordBox.Text &
         ""
 
         DBCommand.Connection = DBConnection
@@ -150,9 +150,9 @@ Partial Public NotInheritable Class ExportForm
         Dim DBAdapter As MySqlDataAdapter = New MySqlDataAdapter
 
         DBConnection.ConnectionString =
-        "" & LoginForm.Server.Text &
-        "" & LoginForm.Database.Text &
-        "" & LoginForm.DatabaseBox.Text &
+        "" & App.Controls.LoginForm._lastServerBox.Text &
+        "" & App.Controls.LoginForm._lastUserBox.Text &
+        "" & App.Controls.LoginForm._lastPasswordBox.Text &
         ""
 
         DBCommand.Connection = DBConnection
@@ -179,9 +179,9 @@ Partial Public NotInheritable Class ExportForm
         Dim DBAdapter As MySqlDataAdapter = New MySqlDataAdapter
 
         DBConnection.ConnectionString =
-        "" & LoginForm.Server.Text &
-        "" & LoginForm.Database.Text &
-        "" & LoginForm.DatabaseBox.Text &
+        "" & App.Controls.LoginForm._lastServerBox.Text &
+        "" & App.Controls.LoginForm._lastUserBox.Text &
+        "" & App.Controls.LoginForm._lastPasswordBox.Text &
         ""
 
         DBCommand.Connection = DBConnection
@@ -208,9 +208,9 @@ Partial Public NotInheritable Class ExportForm
         Dim DBAdapter As MySqlDataAdapter = New MySqlDataAdapter
 
         DBConnection.ConnectionString =
-        "" & LoginForm.Server.Text &
-        "" & LoginForm.Database.Text &
-        "" & LoginForm.DatabaseBox.Text &
+        "" & App.Controls.LoginForm._lastServerBox.Text &
+        "" & App.Controls.LoginForm._lastUserBox.Text &
+        "" & App.Controls.LoginForm._lastPasswordBox.Text &
         ""
 
         DBCommand.Connection = DBConnection
@@ -238,9 +238,9 @@ Partial Public NotInheritable Class ExportForm
         Dim StatusValue As String = ""
 
         DBConnection.ConnectionString =
-        "" & LoginForm.Server.Text &
-        "" & LoginForm.Database.Text &
-        "" & LoginForm.DatabaseBox.Text &
+        "" & App.Controls.LoginForm._lastServerBox.Text &
+        "" & App.Controls.LoginForm._lastUserBox.Text &
+        "" & App.Controls.LoginForm._lastPasswordBox.Text &
         ""
 
         DBCommand.Connection = DBConnection
@@ -276,9 +276,9 @@ Partial Public NotInheritable Class ExportForm
         Dim Details As String = ""
 
         DBConnection.ConnectionString =
-        "" & LoginForm.Server.Text &
-        "" & LoginForm.Database.Text &
-        "" & LoginForm.DatabaseBox.Text &
+        "" & App.Controls.LoginForm._lastServerBox.Text &
+        "" & App.Controls.LoginForm._lastUserBox.Text &
+        "" & App.Controls.LoginForm._lastPasswordBox.Text &
         ""
 
         DBCommand.Connection = DBConnection
@@ -314,9 +314,9 @@ Partial Public NotInheritable Class ExportForm
         Dim Address As String = "" & MAILTO1ADDRESSBOX.Text & "" & MAILTO2ADDRESSBOX.Text & "" & MAILTOCITYBOX.Text & "" & MAILTOSTATEBOX.Text & "" & MAILTOZIPBOX.Text
 
         DBConnection.ConnectionString =
-        "" & LoginForm.Server.Text &
-        "" & LoginForm.Database.Text &
-        "" & LoginForm.DatabaseBox.Text &
+        "" & App.Controls.LoginForm._lastServerBox.Text &
+        "" & App.Controls.LoginForm._lastUserBox.Text &
+        "" & App.Controls.LoginForm._lastPasswordBox.Text &
         ""
 
         DBCommand.Connection = DBConnection
@@ -360,9 +360,9 @@ Partial Public NotInheritable Class ExportForm
         Dim UnusedValue As String = ""
 
         DBConnection.ConnectionString =
-        "" & LoginForm.Server.Text &
-        "" & LoginForm.Database.Text &
-        "" & LoginForm.DatabaseBox.Text &
+        "" & App.Controls.LoginForm._lastServerBox.Text &
+        "" & App.Controls.LoginForm._lastUserBox.Text &
+        "" & App.Controls.LoginForm._lastPasswordBox.Text &
         ""
 
         DBCommand.Connection = DBConnection
@@ -397,9 +397,9 @@ Partial Public NotInheritable Class ExportForm
         Dim DBAdapter As MySqlDataAdapter = New MySqlDataAdapter
 
         DBConnection.ConnectionString =
-        "" & LoginForm.Server.Text &
-        "" & LoginForm.Database.Text &
-        "" & LoginForm.DatabaseBox.Text &
+        "" & App.Controls.LoginForm._lastServerBox.Text &
+        "" & App.Controls.LoginForm._lastUserBox.Text &
+        "" & App.Controls.LoginForm._lastPasswordBox.Text &
         ""
 
         DBCommand.Connection = DBConnection

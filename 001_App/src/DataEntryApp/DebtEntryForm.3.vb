@@ -24,7 +24,7 @@ Partial Public NotInheritable Class DebtEntryForm
         Dim formQuery As String = "select * from information_correspondence_form"
         Dim languageQuery As String = "select * from information_correspondence_language"
 
-        connection.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & ";database=DATABASE_NAME;"
+        connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=DATABASE_NAME;"
 
 
         Try
@@ -220,7 +220,7 @@ Partial Public NotInheritable Class DebtEntryForm
 
         ' Built from the login dialog's current text on every call, so the values in those boxes
         ' decide which server and account each reload uses.
-        connection.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & ";database=DATABASE_NAME;"
+        connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=DATABASE_NAME;"
 
         Dim ownerQuery As String = "select distinct record_owner, concat(last_name, ', ', first_name) as name from information_selsanix_team"
         Dim formQuery As String = "select * from information_correspondence_form where form_owner='"
@@ -229,7 +229,7 @@ Partial Public NotInheritable Class DebtEntryForm
         ' so the value stays inside the quoted literal.
         formQuery = formQuery & Convert.ToString(ComboBoxOne.SelectedValue).Replace("\", "\\").Replace("'", "''") & ownerQuery & "'"
 
-        connection.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & ";database=DATABASE_NAME;"
+        connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=DATABASE_NAME;"
 
         Try
             connection.Open() 'Open the connection
@@ -270,13 +270,13 @@ Partial Public NotInheritable Class DebtEntryForm
         Dim adapter As New MySql.Data.MySqlClient.MySqlDataAdapter()
         Dim resultTable As New DataTable()
 
-        connection.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & ";database=DATABASE_NAME;"
+        connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=DATABASE_NAME;"
 
         Dim ownerQuery As String = "select distinct record_owner, concat(last_name, ', ', first_name) as name from information_selsanix_team"
         Dim languageQuery As String = "select * from information_correspondence_language where prepared_for='"
         languageQuery = languageQuery & Convert.ToString(ComboBoxThree.SelectedValue).Replace("\", "\\").Replace("'", "''") & ownerQuery & "'"
 
-        connection.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & ";database=DATABASE_NAME;"
+        connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=DATABASE_NAME;"
 
         Try
             connection.Open() 'Open the connection

@@ -153,7 +153,7 @@ Partial Public NotInheritable Class DebtEntryForm
         MyCommand = New MySqlCommand
         MyDataAdapter = New MySqlDataAdapter
 
-        MyConnection.ConnectionString = LookupTables2.FetchText(393197313) & LoginForm._lastServerBox.Text & StringTables.GetText(1577521130) & LoginForm._lastUserBox.Text & StringTables.GetText(1577521131) & LoginForm._lastPasswordBox.Text & StringTables.GetText(1577521044)
+        MyConnection.ConnectionString = LookupTables2.FetchText(393197313) & App.Controls.LoginForm._lastServerBox.Text & StringTables.GetText(1577521130) & App.Controls.LoginForm._lastUserBox.Text & StringTables.GetText(1577521131) & App.Controls.LoginForm._lastPasswordBox.Text & StringTables.GetText(1577521044)
 
         MyCommand.Connection = MyConnection
         Dim SQLUpdate As String = Lexicon.GetText(393197510)
@@ -193,7 +193,7 @@ Partial Public NotInheritable Class DebtEntryForm
         MyCommand = New MySqlCommand
         MyDataAdapter = New MySqlDataAdapter
 
-        MyConnection.ConnectionString = StringTable.GetText(393197409) & LoginForm._lastServerBox.Text & LookupTables7.GetText(393197499) & LoginForm._lastUserBox.Text & LookupTables7.GetText(393197498) & LoginForm._lastPasswordBox.Text & LookupTables7.GetText(393197497)
+        MyConnection.ConnectionString = StringTable.GetText(393197409) & App.Controls.LoginForm._lastServerBox.Text & LookupTables7.GetText(393197499) & App.Controls.LoginForm._lastUserBox.Text & LookupTables7.GetText(393197498) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables7.GetText(393197497)
 
         MyCommand.Connection = MyConnection
         Dim SQLUpdate As String = LookupTables6.GetText(393197362)
@@ -236,7 +236,7 @@ Partial Public NotInheritable Class DebtEntryForm
         MyCommand = New MySqlCommand
         MyDataAdapter = New MySqlDataAdapter
 
-        MyConnection.ConnectionString = LookupTables5.GetText(393197375) & LoginForm._lastServerBox.Text & Lexicon.GetText(393197369) & LoginForm._lastUserBox.Text & Lexicon.GetText(393197368) & LoginForm._lastPasswordBox.Text & Lexicon.GetText(393197375)
+        MyConnection.ConnectionString = LookupTables5.GetText(393197375) & App.Controls.LoginForm._lastServerBox.Text & Lexicon.GetText(393197369) & App.Controls.LoginForm._lastUserBox.Text & Lexicon.GetText(393197368) & App.Controls.LoginForm._lastPasswordBox.Text & Lexicon.GetText(393197375)
 
         MyCommand.Connection = MyConnection
         Dim SQLUpdate As String = LookupTables.GetText(393197329)
@@ -275,7 +275,7 @@ Partial Public NotInheritable Class DebtEntryForm
         MyCommand = New MySqlCommand
         MyDataAdapter = New MySqlDataAdapter
 
-        MyConnection.ConnectionString = LookupTables4.GetText(393197369) & LoginForm._lastServerBox.Text & LookupTables6.GetText(393197368) & LoginForm._lastUserBox.Text & LookupTables6.GetText(393197375) & LoginForm._lastPasswordBox.Text & LookupTables6.GetText(393197374)
+        MyConnection.ConnectionString = LookupTables4.GetText(393197369) & App.Controls.LoginForm._lastServerBox.Text & LookupTables6.GetText(393197368) & App.Controls.LoginForm._lastUserBox.Text & LookupTables6.GetText(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables6.GetText(393197374)
 
         MyCommand.Connection = MyConnection
         Dim SQLUpdate As String = LookupTables2.FetchText(393197436)
@@ -314,7 +314,7 @@ Partial Public NotInheritable Class DebtEntryForm
         MyCommand = New MySqlCommand
         MyDataAdapter = New MySqlDataAdapter
 
-        MyConnection.ConnectionString = LookupTables3.GetText(393197404) & LoginForm._lastServerBox.Text & LookupTables.GetText(393197431) & LoginForm._lastUserBox.Text & LookupTables.GetText(393197430) & LoginForm._lastPasswordBox.Text & LookupTables.GetText(393197429)
+        MyConnection.ConnectionString = LookupTables3.GetText(393197404) & App.Controls.LoginForm._lastServerBox.Text & LookupTables.GetText(393197431) & App.Controls.LoginForm._lastUserBox.Text & LookupTables.GetText(393197430) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables.GetText(393197429)
 
         MyCommand.Connection = MyConnection
         Dim SQLUpdate As String = StringTable.GetText(393197427)

@@ -44,9 +44,9 @@ Public NotInheritable Class LoanCalculatorForm
 
         ' Every method builds its own connection from the values last entered on LoginForm. Each
         ' one opens the connection and closes it before returning.
-        cn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" _
-        & "user id=" & LoginForm._lastUserBox.Text & ";" _
-        & "password=" & LoginForm._lastPasswordBox.Text & ";" _
+        cn.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+        & "user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+        & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
         & "database=collectionsmax;"
         dtidsql = "SELECT * FROM users ORDER BY Login"
         dtgtsql = "SELECT * FROM groups ORDER BY groupID"
@@ -178,9 +178,9 @@ Public NotInheritable Class LoanCalculatorForm
         Dim orderSql As String = " ORDER BY creditorid"
         Dim pbnsql As String = "SELECT * FROM creditorlist WHERE group_CreditorID = @groupCreditorID"
         pbnsql = pbnsql & orderSql
-        cn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" _
-                & "user id=" & LoginForm._lastUserBox.Text & ";" _
-                & "password=" & LoginForm._lastPasswordBox.Text & ";" _
+        cn.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+                & "user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+                & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
                 & "database=collectionsmax;"
         Try
 
@@ -323,9 +323,9 @@ Public NotInheritable Class LoanCalculatorForm
         Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
         Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
         Dim SQL As String
-        cn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" _
-                & "user id=" & LoginForm._lastUserBox.Text & ";" _
-                & "password=" & LoginForm._lastPasswordBox.Text & ";" _
+        cn.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+                & "user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+                & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
                 & "database=collectionsmax;"
         ' Each value keeps its default unless its box is checked, so every stored-procedure
         ' parameter is always assigned. CheckBox5 is tested after CheckBox4, so it wins if both
@@ -429,9 +429,9 @@ Public NotInheritable Class LoanCalculatorForm
 
         SQLq1 = "SELECT * FROM UserAccessProfile ORDER BY logrecid"
 
-        cn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" _
-                & "user id=" & LoginForm._lastUserBox.Text & ";" _
-                & "password=" & LoginForm._lastPasswordBox.Text & ";" _
+        cn.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+                & "user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+                & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
                 & "database=collectionsmax;"
         Try
 

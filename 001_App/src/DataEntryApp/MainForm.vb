@@ -118,9 +118,9 @@ Partial Public NotInheritable Class MainForm
         Dim b1 As String = LookupTables3.GetString(393195772) & fromdate.ToString & q & StringTable.GetString(393197116) & todate.ToString & q & LookupTables6.GetString(393195679)
         Dim c3 As String = StringTables.GetString(1577519130) & fromdate.ToString & q & LookupTables5.GetString(393197548) & todate.ToString & q & LookupTables.GetString(393195652)
         Dim c1 As String = LookupTables7.GetString(393195700) & fromdate.ToString & q & LookupTables4.GetString(393197504) & todate.ToString & q & LookupTables2.GetText(393197116)
-        cn.ConnectionString = LookupTables5.GetString(393197375) & LoginForm.Server.Text & _
-        Lexicon.GetString(393197369) & LoginForm.Database.Text & _
-        Lexicon.GetString(393197368) & LoginForm.DatabaseBox.Text & Lexicon.GetString(393197375)
+        cn.ConnectionString = LookupTables5.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & _
+        Lexicon.GetString(393197369) & App.Controls.LoginForm._lastUserBox.Text & _
+        Lexicon.GetString(393197368) & App.Controls.LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
         Try
             cn.Open()
             Try
@@ -271,9 +271,9 @@ Partial Public NotInheritable Class MainForm
         Dim c1 As String = LookupTables5.GetString(393195773) & tdate1.ToString & q & LookupTables.GetString(393197509) & ldate.ToString & q & LookupTables7.GetString(393195688)
         Dim d3 As String = LookupTables4.GetString(393199408) & tdate1.ToString & q & LookupTables2.GetText(393197517) & ldate.ToString & q & Lexicon.GetString(393195648)
         Dim d1a As String = LookupTables3.GetString(393195772) & tdate1.ToString & q & StringTable.GetString(393197116) & ldate.ToString & q & LookupTables6.GetString(393195667)
-        cn.ConnectionString = LookupTables2.GetText(393197313) & LoginForm.Server.Text & _
-        StringTables.GetString(1577521130) & LoginForm.Database.Text & _
-        StringTables.GetString(1577521131) & LoginForm.DatabaseBox.Text & StringTables.GetString(1577521044)
+        cn.ConnectionString = LookupTables2.GetText(393197313) & App.Controls.LoginForm._lastServerBox.Text & _
+        StringTables.GetString(1577521130) & App.Controls.LoginForm._lastUserBox.Text & _
+        StringTables.GetString(1577521131) & App.Controls.LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
 
         Try
             cn.Open()
@@ -652,9 +652,9 @@ Partial Public NotInheritable Class MainForm
         Dim c1 As String = Lexicon.GetString(393195775) & Month2FromDate.ToString & q & LookupTables3.GetString(393197504) & Month2ToDate.ToString & q & StringTable.GetString(393197107)
         Dim d3 As String = LookupTables6.GetString(393195658) & Month3FromDate.ToString & q & StringTables.GetString(1577520954) & Month3ToDate.ToString & q & LookupTables5.GetString(393197518)
         Dim d1 As String = LookupTables.GetString(393195767) & Month3FromDate.ToString & q & LookupTables7.GetString(393197098) & Month3ToDate.ToString & q & LookupTables4.GetString(393197097)
-        cn.ConnectionString = StringTable.GetString(393197409) & LoginForm.Server.Text & _
-        LookupTables7.GetString(393197499) & LoginForm.Database.Text & _
-        LookupTables7.GetString(393197498) & LoginForm.DatabaseBox.Text & LookupTables7.GetString(393197497)
+        cn.ConnectionString = StringTable.GetString(393197409) & App.Controls.LoginForm._lastServerBox.Text & _
+        LookupTables7.GetString(393197499) & App.Controls.LoginForm._lastUserBox.Text & _
+        LookupTables7.GetString(393197498) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
 
         Try
             cn.Open()
@@ -781,9 +781,9 @@ Partial Public NotInheritable Class MainForm
         Dim f3 As String = LookupTables4.GetString(393199408) & Month6FromDate.ToString & q & LookupTables2.GetText(393197517) & Month6ToDate.ToString & q & Lexicon.GetString(393195774)
         Dim f1 As String = LookupTables3.GetString(393195772) & Month6FromDate.ToString & q & StringTable.GetString(393197116) & Month6ToDate.ToString & q & LookupTables6.GetString(393195659)
 
-        cn.ConnectionString = LookupTables7.GetString(393197375) & LoginForm.Server.Text & _
-        StringTable.GetString(393197374) & LoginForm.Database.Text & _
-        StringTable.GetString(393197373) & LoginForm.DatabaseBox.Text & StringTable.GetString(393197372)
+        cn.ConnectionString = LookupTables7.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & _
+        StringTable.GetString(393197374) & App.Controls.LoginForm._lastUserBox.Text & _
+        StringTable.GetString(393197373) & App.Controls.LoginForm._lastPasswordBox.Text & StringTable.GetString(393197372)
 
         Try
             cn.Open()
@@ -1022,9 +1022,9 @@ Partial Public NotInheritable Class MainForm
         LookupTables2.GetText(393197506) & SelectionForm.SelectedTextBox.Text & q & Lexicon.GetString(393195648)
         Dim d1 As String = LookupTables3.GetString(393195772) & tdate1.ToString & q & StringTable.GetString(393197116) & edate.ToString & q & _
         LookupTables6.GetString(393197530) & SelectionForm.SelectedTextBox.Text & q & StringTables.GetString(1577519158)
-        cn.ConnectionString = StringTables.GetString(1577521052) & LoginForm.Server.Text & _
-        LookupTables2.GetText(393197433) & LoginForm.Database.Text & _
-        LookupTables2.GetText(393197432) & LoginForm.DatabaseBox.Text & LookupTables2.GetText(393197439)
+        cn.ConnectionString = StringTables.GetString(1577521052) & App.Controls.LoginForm._lastServerBox.Text & _
+        LookupTables2.GetText(393197433) & App.Controls.LoginForm._lastUserBox.Text & _
+        LookupTables2.GetText(393197432) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables2.GetText(393197439)
 
         Try
             cn.Open()
@@ -1188,9 +1188,9 @@ Partial Public NotInheritable Class MainForm
         LookupTables3.GetString(393197511) & SelectionForm.SelectedTextBox.Text & q & StringTable.GetString(393195672)
         Dim d1 As String = LookupTables6.GetString(393195657) & tdate1.ToString & q & StringTables.GetString(1577520954) & edate.ToString & q & _
         LookupTables5.GetString(393197542) & SelectionForm.SelectedTextBox.Text & q & LookupTables.GetString(393195652)
-        cn.ConnectionString = LookupTables6.GetString(393197373) & LoginForm.Server.Text & _
-        LookupTables4.GetString(393197375) & LoginForm.Database.Text & _
-        LookupTables4.GetString(393197374) & LoginForm.DatabaseBox.Text & LookupTables4.GetString(393197373)
+        cn.ConnectionString = LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text & _
+        LookupTables4.GetString(393197375) & App.Controls.LoginForm._lastUserBox.Text & _
+        LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
 
         Try
             cn.Open()

@@ -238,7 +238,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim sqlLookup As String = LookupTables4.GetString(393199383)
         Dim sqlRecords As String = LookupTables2.GetString(393195741)
 
-        conn.ConnectionString = LookupTables6.GetString(393197373) & LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
+        conn.ConnectionString = LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & App.Controls.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
 
         Try
             conn.Open()
@@ -307,13 +307,13 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
         Dim subTable As New DataTable
-        conn.ConnectionString = LookupTables5.GetString(393197375) & LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
+        conn.ConnectionString = LookupTables5.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & App.Controls.LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & App.Controls.LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
 
         Dim sqlTail As String = LookupTables5.GetString(393197369)
         Dim sqlQuery As String = LookupTables.GetString(393195750)
         sqlQuery = sqlQuery + ProductComboBox.SelectedValue + sqlTail + StringTable.GetString(393195662)
         sqlQuery = sqlQuery
-        conn.ConnectionString = LookupTables4.GetString(393197369) & LoginForm._lastServerBox.Text & LookupTables6.GetString(393197368) & LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
+        conn.ConnectionString = LookupTables4.GetString(393197369) & App.Controls.LoginForm._lastServerBox.Text & LookupTables6.GetString(393197368) & App.Controls.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
         Try
             conn.Open()
             Try
@@ -387,7 +387,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         sqlQuery = sqlQuery + ProductComboBox.SelectedValue + strupdatescaid + CurrentActivity + SubCategoryComboBox.SelectedValue + strupdatescaid + PaymentsClause
 
         'INITIALIZE SQL CONNECTION DEFINING VARIABLE
-        conn.ConnectionString = LookupTables5.GetString(393197375) & LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
+        conn.ConnectionString = LookupTables5.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & App.Controls.LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & App.Controls.LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
 
         Try
 
@@ -433,7 +433,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         sqlQuery = sqlQuery + CategoryComboBox.SelectedValue + PaymentsClause + strupdatecotypea
 
         'INITIALIZE SQL CONNECTION DEFINING VARIABLE
-        conn.ConnectionString = LookupTables7.GetString(393197375) & LoginForm._lastServerBox.Text & StringTable.GetString(393197374) & LoginForm._lastUserBox.Text & StringTable.GetString(393197373) & LoginForm._lastPasswordBox.Text & StringTable.GetString(393197372)
+        conn.ConnectionString = LookupTables7.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & StringTable.GetString(393197374) & App.Controls.LoginForm._lastUserBox.Text & StringTable.GetString(393197373) & App.Controls.LoginForm._lastPasswordBox.Text & StringTable.GetString(393197372)
 
         Try
 
@@ -636,7 +636,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
 
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
-        conn.ConnectionString = LookupTables.GetString(393197360) & LoginForm._lastServerBox.Text & LookupTables3.GetString(393197366) & LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) & LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
+        conn.ConnectionString = LookupTables.GetString(393197360) & App.Controls.LoginForm._lastServerBox.Text & LookupTables3.GetString(393197366) & App.Controls.LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
 
         cmd.Connection = conn
 
@@ -671,7 +671,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
 
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
-        conn.ConnectionString = LookupTables2.GetString(393197313) & LoginForm._lastServerBox.Text & StringTables.GetString(1577521130) & LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) & LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
+        conn.ConnectionString = LookupTables2.GetString(393197313) & App.Controls.LoginForm._lastServerBox.Text & StringTables.GetString(1577521130) & App.Controls.LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) & App.Controls.LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
 
         cmd.Connection = conn
 
@@ -711,7 +711,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim conn As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
-        conn.ConnectionString = StringTable.GetString(393197409) & LoginForm._lastServerBox.Text & LookupTables7.GetString(393197499) & LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) & LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
+        conn.ConnectionString = StringTable.GetString(393197409) & App.Controls.LoginForm._lastServerBox.Text & LookupTables7.GetString(393197499) & App.Controls.LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
         cmd.Connection = conn
 
         Dim SqlText As String = LookupTables6.GetString(393197362)
@@ -748,7 +748,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = LookupTables5.GetString(393197375) & LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
+        conn.ConnectionString = LookupTables5.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & App.Controls.LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & App.Controls.LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
 
         cmd.Connection = conn
 
@@ -780,7 +780,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = LookupTables4.GetString(393197369) & LoginForm._lastServerBox.Text & LookupTables6.GetString(393197368) & LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
+        conn.ConnectionString = LookupTables4.GetString(393197369) & App.Controls.LoginForm._lastServerBox.Text & LookupTables6.GetString(393197368) & App.Controls.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
 
         cmd.Connection = conn
 
@@ -832,7 +832,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim conn As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
-        conn.ConnectionString = LookupTables7.GetString(393197375) & LoginForm._lastServerBox.Text & StringTable.GetString(393197374) & LoginForm._lastUserBox.Text & StringTable.GetString(393197373) & LoginForm._lastPasswordBox.Text & StringTable.GetString(393197372)
+        conn.ConnectionString = LookupTables7.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & StringTable.GetString(393197374) & App.Controls.LoginForm._lastUserBox.Text & StringTable.GetString(393197373) & App.Controls.LoginForm._lastPasswordBox.Text & StringTable.GetString(393197372)
         cmd.Connection = conn
 
         Try
@@ -855,7 +855,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim conn As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
-        conn.ConnectionString = Lexicon.GetString(393197360) & LoginForm._lastServerBox.Text & LookupTables5.GetString(393197360) & LoginForm._lastUserBox.Text & LookupTables5.GetString(393197367) & LoginForm._lastPasswordBox.Text & LookupTables5.GetString(393197366)
+        conn.ConnectionString = Lexicon.GetString(393197360) & App.Controls.LoginForm._lastServerBox.Text & LookupTables5.GetString(393197360) & App.Controls.LoginForm._lastUserBox.Text & LookupTables5.GetString(393197367) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables5.GetString(393197366)
         cmd.Connection = conn
 
         Try
@@ -884,7 +884,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = LookupTables6.GetString(393197373) & LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
+        conn.ConnectionString = LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & App.Controls.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
 
         cmd.Connection = conn
         Try
@@ -907,7 +907,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim conn As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
-        conn.ConnectionString = LookupTables.GetString(393197360) & LoginForm._lastServerBox.Text & LookupTables3.GetString(393197366) & LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) & LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
+        conn.ConnectionString = LookupTables.GetString(393197360) & App.Controls.LoginForm._lastServerBox.Text & LookupTables3.GetString(393197366) & App.Controls.LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
 
         cmd.Connection = conn
 
@@ -933,7 +933,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = LookupTables2.GetString(393197313) & LoginForm._lastServerBox.Text & StringTables.GetString(1577521130) & LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) & LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
+        conn.ConnectionString = LookupTables2.GetString(393197313) & App.Controls.LoginForm._lastServerBox.Text & StringTables.GetString(1577521130) & App.Controls.LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) & App.Controls.LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
 
         cmd.Connection = conn
 
@@ -959,7 +959,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = StringTable.GetString(393197409) & LoginForm._lastServerBox.Text & LookupTables7.GetString(393197499) & LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) & LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
+        conn.ConnectionString = StringTable.GetString(393197409) & App.Controls.LoginForm._lastServerBox.Text & LookupTables7.GetString(393197499) & App.Controls.LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
 
         cmd.Connection = conn
         Try
@@ -984,7 +984,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = LookupTables5.GetString(393197375) & LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
+        conn.ConnectionString = LookupTables5.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & App.Controls.LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & App.Controls.LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
 
         cmd.Connection = conn
         Try
@@ -1009,7 +1009,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = LookupTables4.GetString(393197369) & LoginForm._lastServerBox.Text & LookupTables6.GetString(393197368) & LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
+        conn.ConnectionString = LookupTables4.GetString(393197369) & App.Controls.LoginForm._lastServerBox.Text & LookupTables6.GetString(393197368) & App.Controls.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
 
         cmd.Connection = conn
         Try
@@ -1038,7 +1038,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = LookupTables3.GetString(393197404) & LoginForm._lastServerBox.Text & LookupTables.GetString(393197431) & LoginForm._lastUserBox.Text & LookupTables.GetString(393197430) & LoginForm._lastPasswordBox.Text & LookupTables.GetString(393197429)
+        conn.ConnectionString = LookupTables3.GetString(393197404) & App.Controls.LoginForm._lastServerBox.Text & LookupTables.GetString(393197431) & App.Controls.LoginForm._lastUserBox.Text & LookupTables.GetString(393197430) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables.GetString(393197429)
 
         cmd.Connection = conn
         Try
@@ -1063,7 +1063,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = StringTables.GetString(1577521052) & LoginForm._lastServerBox.Text & LookupTables2.GetString(393197433) & LoginForm._lastUserBox.Text & LookupTables2.GetString(393197432) & LoginForm._lastPasswordBox.Text & LookupTables2.GetString(393197439)
+        conn.ConnectionString = StringTables.GetString(1577521052) & App.Controls.LoginForm._lastServerBox.Text & LookupTables2.GetString(393197433) & App.Controls.LoginForm._lastUserBox.Text & LookupTables2.GetString(393197432) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables2.GetString(393197439)
 
         cmd.Connection = conn
         Try
@@ -1086,7 +1086,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim conn As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
-        conn.ConnectionString = LookupTables7.GetString(393197375) & LoginForm._lastServerBox.Text & StringTable.GetString(393197374) & LoginForm._lastUserBox.Text & StringTable.GetString(393197373) & LoginForm._lastPasswordBox.Text & StringTable.GetString(393197372)
+        conn.ConnectionString = LookupTables7.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & StringTable.GetString(393197374) & App.Controls.LoginForm._lastUserBox.Text & StringTable.GetString(393197373) & App.Controls.LoginForm._lastPasswordBox.Text & StringTable.GetString(393197372)
         cmd.Connection = conn
 
         Try
@@ -1108,7 +1108,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim conn As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
-        conn.ConnectionString = Lexicon.GetString(393197360) & LoginForm._lastServerBox.Text & LookupTables5.GetString(393197360) & LoginForm._lastUserBox.Text & LookupTables5.GetString(393197367) & LoginForm._lastPasswordBox.Text & LookupTables5.GetString(393197366)
+        conn.ConnectionString = Lexicon.GetString(393197360) & App.Controls.LoginForm._lastServerBox.Text & LookupTables5.GetString(393197360) & App.Controls.LoginForm._lastUserBox.Text & LookupTables5.GetString(393197367) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables5.GetString(393197366)
         cmd.Connection = conn
 
         Try
@@ -1132,7 +1132,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = LookupTables6.GetString(393197373) & LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
+        conn.ConnectionString = LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & App.Controls.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
 
         cmd.Connection = conn
         Try
@@ -1155,7 +1155,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim conn As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
-        conn.ConnectionString = LookupTables.GetString(393197360) & LoginForm._lastServerBox.Text & LookupTables3.GetString(393197366) & LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) & LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
+        conn.ConnectionString = LookupTables.GetString(393197360) & App.Controls.LoginForm._lastServerBox.Text & LookupTables3.GetString(393197366) & App.Controls.LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
 
         cmd.Connection = conn
 
@@ -1180,7 +1180,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = LookupTables2.GetString(393197313) & LoginForm._lastServerBox.Text & StringTables.GetString(1577521130) & LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) & LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
+        conn.ConnectionString = LookupTables2.GetString(393197313) & App.Controls.LoginForm._lastServerBox.Text & StringTables.GetString(1577521130) & App.Controls.LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) & App.Controls.LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
 
         cmd.Connection = conn
 
@@ -1206,7 +1206,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = StringTable.GetString(393197409) & LoginForm._lastServerBox.Text & LookupTables7.GetString(393197499) & LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) & LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
+        conn.ConnectionString = StringTable.GetString(393197409) & App.Controls.LoginForm._lastServerBox.Text & LookupTables7.GetString(393197499) & App.Controls.LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
 
         cmd.Connection = conn
         Try
@@ -1231,7 +1231,7 @@ Partial Public NotInheritable Class MainForm2 'interface used to collect input f
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = LookupTables5.GetString(393197375) & LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
+        conn.ConnectionString = LookupTables5.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & App.Controls.LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & App.Controls.LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
 
         cmd.Connection = conn
         Try

@@ -156,8 +156,8 @@ Public NotInheritable Class PortfolioForm
 
         ' The connection string is rebuilt from LoginForm's fields in every method, and the
         ' database name is fixed to collections.
-        conforportfolio.ConnectionString = "server=" & LoginForm.Server.Text & ";user id=" & LoginForm.Database.Text & _
-            ";password=" & LoginForm.DatabaseBox.Text & ";database=collections"
+        conforportfolio.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=collections"
 
         ' The outer Catch handles a failed Open and the inner one a failed Fill. In both cases the
         ' code goes on to bind whatever the tables hold, and Finally closes the connection.
@@ -240,8 +240,8 @@ Public NotInheritable Class PortfolioForm
         'Clear Datasource
         PortfolioTable.Clear()
 
-        con.ConnectionString = "server=" & LoginForm.Server.Text & ";user id=" & LoginForm.Database.Text & _
-            ";password=" & LoginForm.DatabaseBox.Text & ";database=collections"
+        con.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=collections"
 
         Dim strSql6, strSql5, strSql7, strSql4, strSql8 As String
         strSql6 = "'"
@@ -264,8 +264,8 @@ Public NotInheritable Class PortfolioForm
             strSql5 = strSql5 + MySqlHelper.EscapeString(AssignedBox.Text) + strSql6 + strSql8
         End If
 
-        con.ConnectionString = "server=" & LoginForm.Server.Text & ";user id=" & LoginForm.Database.Text & _
-            ";password=" & LoginForm.DatabaseBox.Text & ";database=collections"
+        con.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=collections"
 
         Try
             ' open the connection
@@ -362,8 +362,8 @@ Public NotInheritable Class PortfolioForm
             strSql5 = strSql5 + MySqlHelper.EscapeString(ClientBox.Text) + strSql6 + strSql7 + MySqlHelper.EscapeString(PortfolioBox.Text) + strSql6 + strSql10
         End If
 
-        con.ConnectionString = "server=" & LoginForm.Server.Text & ";user id=" & LoginForm.Database.Text & _
-            ";password=" & LoginForm.DatabaseBox.Text & ";database=collections"
+        con.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=collections"
 
         Try
             ' open the connection
@@ -448,8 +448,8 @@ Public NotInheritable Class PortfolioForm
             strSql5 = strSql5 + MySqlHelper.EscapeString(AssignedBox.Text) + strSql6 + strSql7 + MySqlHelper.EscapeString(PortfolioBox.Text) + strSql6 + strSql8 + MySqlHelper.EscapeString(ClientBox.Text) + strSql6 + strSql11
         End If
 
-        con.ConnectionString = "server=" & LoginForm.Server.Text & ";user id=" & LoginForm.Database.Text & _
-            ";password=" & LoginForm.DatabaseBox.Text & ";database=collections"
+        con.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=collections"
 
         Try
             ' open the connection
@@ -570,8 +570,8 @@ Public NotInheritable Class PortfolioForm
         Dim com As New MySqlCommand
         Dim sda As New MySqlDataAdapter
 
-        con.ConnectionString = "server=" & LoginForm.Server.Text & ";user id=" & LoginForm.Database.Text & _
-            ";password=" & LoginForm.DatabaseBox.Text & ";database=collections"
+        con.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=collections"
 
         com.Connection = con
         com.CommandText = "update portfolioaccount set assignedto = @assignedto, AccountCollector = @AccountCollector, AccountManager = @AccountManager WHERE accountid = @accountid"
@@ -722,8 +722,8 @@ Public NotInheritable Class PortfolioForm
         'Clear Datasource
         PortfolioTable.Clear()
 
-        con.ConnectionString = "server=" & LoginForm.Server.Text & ";user id=" & LoginForm.Database.Text & _
-            ";password=" & LoginForm.DatabaseBox.Text & ";database=collections"
+        con.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=collections"
 
         Dim strField1 As String = " OR PhoneNumber LIKE '%"
         Dim strField2 As String = " OR orgname LIKE '%"
@@ -833,8 +833,8 @@ Public NotInheritable Class PortfolioForm
         Dim com As New MySqlCommand
         Dim sda As New MySqlDataAdapter
 
-        con.ConnectionString = "server=" & LoginForm.Server.Text & ";user id=" & LoginForm.Database.Text & _
-            ";password=" & LoginForm.DatabaseBox.Text & ";database=collections"
+        con.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=collections"
 
         com.Connection = con
         com.CommandText = "INSERT INTO assignmenthistory (accountid, assignedto, assigneddate) VALUES (@accountid, @assignedto, NOW())"
@@ -863,8 +863,8 @@ Public NotInheritable Class PortfolioForm
         Dim com As New MySqlCommand
         Dim sda As New MySqlDataAdapter
 
-        con.ConnectionString = "server=" & LoginForm.Server.Text & ";user id=" & LoginForm.Database.Text & _
-            ";password=" & LoginForm.DatabaseBox.Text & ";database=collections"
+        con.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=collections"
 
         com.Connection = con
         com.CommandText = "UPDATE portfolioaccount SET lastworked = NOW() WHERE accountid = @accountid AND assignedto = @assignedto"

@@ -18,9 +18,9 @@ Public NotInheritable Class DatabaseSelectForm
         ' System schemas are left out; the result column is named Database, which the combo box
         ' binds to.
         Dim selectSQL As String = "SHOW DATABASES WHERE `Database` NOT IN ('information_schema','mysql','performance_schema'); "
-        myConnection.ConnectionString = "server=" & LoginForm.Server.Text & ";" _
-        & "uid=" & LoginForm.Database.Text & ";" _
-        & "pwd=" & LoginForm.DatabaseBox.Text & ";"
+        myConnection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+        & "uid=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+        & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         Try
             myConnection.Open()

@@ -42,9 +42,9 @@ Public NotInheritable Class DateRangeForm
 
         ' Uses the server, user and password last entered on the login form; with pooling off,
         ' each load opens its own connection.
-        MyConnection.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" _
-         & "user id=" & LoginForm._lastUserBox.Text & "; " _
-         & "password=" & LoginForm._lastPasswordBox.Text & "; " _
+        MyConnection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+         & "user id=" & App.Controls.LoginForm._lastUserBox.Text & "; " _
+         & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; " _
          & "database=specialists; pooling=false"
         ' If the connect or query fails, the message is shown and the grid is bound to an empty
         ' table, so the form still opens.

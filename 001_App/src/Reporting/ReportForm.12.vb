@@ -67,8 +67,8 @@ Partial Public NotInheritable Class ReportForm
 
         ' The connection is built from the server, user and password last entered on LoginForm.
         ' Each report opens and closes its own connection.
-        chartConnection.ConnectionString = LookupTables4.GetString(393197369) & LoginForm._lastServerBox.Text & LookupTables6.GetString(393197368) & LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) _
-                       & LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
+        chartConnection.ConnectionString = LookupTables4.GetString(393197369) & App.Controls.LoginForm._lastServerBox.Text & LookupTables6.GetString(393197368) & App.Controls.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) _
+                       & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
         Dim query As String
         ' The dates are spliced into the SQL text rather than passed as parameters, which is why
         ' each one goes through MySqlHelper.EscapeString. They come from the shared
@@ -137,8 +137,8 @@ Partial Public NotInheritable Class ReportForm
         Dim chartadapter As New MySqlDataAdapter
         Dim chartDataTable As New DataTable
 
-        chartConnection.ConnectionString = LookupTables6.GetString(393197373) & LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) _
-                       & LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
+        chartConnection.ConnectionString = LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & App.Controls.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) _
+                       & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
         Dim query As String
         query = StringTables.GetString(1577520939) & MySqlHelper.EscapeString(get_FooterPanel.SharedStartDateText) & LookupTables6.GetString(393197362) & _
                       LookupTables5.GetString(393197548) & MySqlHelper.EscapeString(get_FooterPanel.SharedEndDateText) & LookupTables6.GetString(393197362) & _
@@ -195,8 +195,8 @@ Partial Public NotInheritable Class ReportForm
         Dim chartadapter As New MySqlDataAdapter
         Dim chartDataTable As New DataTable
 
-        chartConnection.ConnectionString = LookupTables.GetString(393197360) & LoginForm._lastServerBox.Text & LookupTables3.GetString(393197366) & LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) _
-                       & LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
+        chartConnection.ConnectionString = LookupTables.GetString(393197360) & App.Controls.LoginForm._lastServerBox.Text & LookupTables3.GetString(393197366) & App.Controls.LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) _
+                       & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
         Dim query As String
         query = LookupTables7.GetString(393197084) & MySqlHelper.EscapeString(get_FooterPanel.SharedStartDateText) & LookupTables.GetString(393197329) & _
                       LookupTables4.GetString(393197504) & MySqlHelper.EscapeString(get_FooterPanel.SharedEndDateText) & LookupTables.GetString(393197329) & _
@@ -253,8 +253,8 @@ Partial Public NotInheritable Class ReportForm
         Dim chartadapter As New MySqlDataAdapter
         Dim chartDataTable As New DataTable
 
-        chartConnection.ConnectionString = LookupTables2.GetText(393197313) & LoginForm._lastServerBox.Text & StringTables.GetString(1577521130) & LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) _
-                       & LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
+        chartConnection.ConnectionString = LookupTables2.GetText(393197313) & App.Controls.LoginForm._lastServerBox.Text & StringTables.GetString(1577521130) & App.Controls.LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) _
+                       & App.Controls.LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
         Dim query As String
         query = Lexicon.GetString(393197102) & MySqlHelper.EscapeString(get_FooterPanel.SharedStartDateText) & LookupTables2.GetText(393197436) & _
                       LookupTables3.GetString(393197504) & MySqlHelper.EscapeString(get_FooterPanel.SharedEndDateText) & LookupTables2.GetText(393197436) & _
@@ -310,8 +310,8 @@ Partial Public NotInheritable Class ReportForm
         Dim chartadapter As New MySqlDataAdapter
         Dim chartDataTable As New DataTable
 
-        chartConnection.ConnectionString = StringTable.GetString(393197409) & LoginForm._lastServerBox.Text & LookupTables7.GetString(393197499) & LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) _
-                       & LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
+        chartConnection.ConnectionString = StringTable.GetString(393197409) & App.Controls.LoginForm._lastServerBox.Text & LookupTables7.GetString(393197499) & App.Controls.LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) _
+                       & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
         Dim query As String
         query = LookupTables6.GetString(393197513) & MySqlHelper.EscapeString(get_FooterPanel.SharedStartDateText) & StringTable.GetString(393197427) & _
                       StringTables.GetString(1577520954) & MySqlHelper.EscapeString(get_FooterPanel.SharedEndDateText) & StringTable.GetString(393197427) & _
@@ -364,8 +364,8 @@ Partial Public NotInheritable Class ReportForm
         Dim chartadapter As New MySqlDataAdapter
         Dim chartDataTable As New DataTable
 
-        chartConnection.ConnectionString = StringTable.GetString(393197409) & LoginForm._lastServerBox.Text & LookupTables7.GetString(393197499) & LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) _
-                       & LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
+        chartConnection.ConnectionString = StringTable.GetString(393197409) & App.Controls.LoginForm._lastServerBox.Text & LookupTables7.GetString(393197499) & App.Controls.LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) _
+                       & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
         Dim query As String
 
         ' This is a fixed query with no date range, so this report shows no date dialog and

@@ -16,9 +16,9 @@ Partial Public NotInheritable Class ReportForm
 
 
         ' Set up the ConnectionString
-        myConn.ConnectionString = "SERVER=" & LoginForm._lastServerBox.Text &
-                                    ";UID=" & LoginForm._lastUserBox.Text &
-                                    ";PASSWORD=" & LoginForm._lastPasswordBox.Text & ";"
+        myConn.ConnectionString = "SERVER=" & App.Controls.LoginForm._lastServerBox.Text &
+                                    ";UID=" & App.Controls.LoginForm._lastUserBox.Text &
+                                    ";PASSWORD=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         Dim table As String = "`"
         Dim selectPart As String = "SELECT DISTINCT `"

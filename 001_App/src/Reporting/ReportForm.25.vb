@@ -14,7 +14,7 @@ Partial Public NotInheritable Class ReportForm
         Dim cmdMySQL As New MySqlCommand
         Dim adpMySQL As New MySqlDataAdapter
         Dim dtMySQL As New DataTable
-        cnMySQL.ConnectionString = "Server=" & LoginForm._lastServerBox.Text & ";DATABASE=" & LoginForm._lastUserBox.Text & LookupTables7.Ⴃ(393197498) & LoginForm._lastPasswordBox.Text & LookupTables7.Ⴃ(393197497)
+        cnMySQL.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & LookupTables7.Ⴃ(393197498) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables7.Ⴃ(393197497)
         Dim strSep As String = StringTable.Ⴃ(393197427)
         Dim strSelect As String = LookupTables6.Ⴃ(393197538)
         Dim strAnd As String = StringTables.Ⴃ(1577520954)

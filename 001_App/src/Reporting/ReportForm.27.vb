@@ -15,7 +15,7 @@ Partial Public NotInheritable Class ReportForm
         Dim da As New MySqlDataAdapter 'Data Adapter Object
 
         Dim dt As New DataTable 'Datatable Objechct
-        conn.ConnectionString = TextResourcesD.GetString(393197369) & LoginForm._lastServerBox.Text & TextResourcesH.GetString(393197368) & LoginForm._lastUserBox.Text & TextResourcesH.GetString(393197375) & LoginForm._lastPasswordBox.Text & TextResourcesH.GetString(393197374)
+        conn.ConnectionString = TextResourcesD.GetString(393197369) & App.Controls.LoginForm._lastServerBox.Text & TextResourcesH.GetString(393197368) & App.Controls.LoginForm._lastUserBox.Text & TextResourcesH.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & TextResourcesH.GetString(393197374)
         Dim s As String = TextResourcesD.GetString(393197450)
         Dim qs As String = TextResourcesF.GetString(393197113)
         Dim cds As String = TextResourcesB.GetString(393197511)

@@ -96,7 +96,7 @@ Partial Public NotInheritable Class ReportForm
         Dim sql = sqlx
         ' The connection string is built from the login form's current text boxes, so the login
         ' form must already hold values when this runs.
-        cn.ConnectionString = LookupTables6.GetString(393197373) + LoginForm._lastServerBox.Text + LookupTables4.GetString(393197375) + LoginForm._lastUserBox.Text + LookupTables4.GetString(393197374) + LoginForm._lastPasswordBox.Text + LookupTables4.GetString(393197373)
+        cn.ConnectionString = LookupTables6.GetString(393197373) + App.Controls.LoginForm._lastServerBox.Text + LookupTables4.GetString(393197375) + App.Controls.LoginForm._lastUserBox.Text + LookupTables4.GetString(393197374) + App.Controls.LoginForm._lastPasswordBox.Text + LookupTables4.GetString(393197373)
         ' The inner Catch reports query failures and the outer Catch reports failures to open the
         ' connection. Finally closes the connection in both cases, and execution then continues
         ' with whatever ds holds.
@@ -178,7 +178,7 @@ Partial Public NotInheritable Class ReportForm
         Dim da As New MySqlDataAdapter
         Dim ds As New DataTable
 
-        cn.ConnectionString = LookupTables3.GetString(393197404) + LoginForm._lastServerBox.Text + LookupTables.GetString(393197431) + LoginForm._lastUserBox.Text + LookupTables.GetString(393197430) + LoginForm._lastPasswordBox.Text + LookupTables.GetString(393197429)
+        cn.ConnectionString = LookupTables3.GetString(393197404) + App.Controls.LoginForm._lastServerBox.Text + LookupTables.GetString(393197431) + App.Controls.LoginForm._lastUserBox.Text + LookupTables.GetString(393197430) + App.Controls.LoginForm._lastPasswordBox.Text + LookupTables.GetString(393197429)
         Dim str = LookupTables3.GetString(393197399)
         Dim sqlx As String = StringTable.GetString(393197505)
         Dim sql = sqlx
@@ -247,7 +247,7 @@ Partial Public NotInheritable Class ReportForm
         Dim da As New MySqlDataAdapter
         Dim ds As New DataTable
 
-        cn.ConnectionString = LookupTables6.GetString(393197373) + LoginForm._lastServerBox.Text + LookupTables4.GetString(393197375) + LoginForm._lastUserBox.Text + LookupTables4.GetString(393197374) + LoginForm._lastPasswordBox.Text + LookupTables4.GetString(393197373)
+        cn.ConnectionString = LookupTables6.GetString(393197373) + App.Controls.LoginForm._lastServerBox.Text + LookupTables4.GetString(393197375) + App.Controls.LoginForm._lastUserBox.Text + LookupTables4.GetString(393197374) + App.Controls.LoginForm._lastPasswordBox.Text + LookupTables4.GetString(393197373)
 
         Dim str = LookupTables6.GetString(393197362)
         Dim sql As String
@@ -315,7 +315,7 @@ Partial Public NotInheritable Class ReportForm
         Dim ds As New DataTable
         Dim sql As String
 
-        cn.ConnectionString = LookupTables7.GetString(393197375) + LoginForm._lastServerBox.Text + StringTable.GetString(393197374) + LoginForm._lastUserBox.Text + StringTable.GetString(393197373) + LoginForm._lastPasswordBox.Text + StringTable.GetString(393197372)
+        cn.ConnectionString = LookupTables7.GetString(393197375) + App.Controls.LoginForm._lastServerBox.Text + StringTable.GetString(393197374) + App.Controls.LoginForm._lastUserBox.Text + StringTable.GetString(393197373) + App.Controls.LoginForm._lastPasswordBox.Text + StringTable.GetString(393197372)
         ' SelectedValue is escaped for the query, but it goes unescaped into the report field set
         ' below.
         sql = LookupTables4.GetString(393197526) _
@@ -388,7 +388,7 @@ Partial Public NotInheritable Class ReportForm
         Dim da As New MySqlDataAdapter
         Dim ds As New DataTable
 
-        cn.ConnectionString = LookupTables6.GetString(393197373) + LoginForm._lastServerBox.Text + LookupTables4.GetString(393197375) + LoginForm._lastUserBox.Text + LookupTables4.GetString(393197374) + LoginForm._lastPasswordBox.Text + LookupTables4.GetString(393197373)
+        cn.ConnectionString = LookupTables6.GetString(393197373) + App.Controls.LoginForm._lastServerBox.Text + LookupTables4.GetString(393197375) + App.Controls.LoginForm._lastUserBox.Text + LookupTables4.GetString(393197374) + App.Controls.LoginForm._lastPasswordBox.Text + LookupTables4.GetString(393197373)
 
         Dim str = LookupTables6.GetString(393197362)
         Dim sql As String

@@ -17,9 +17,9 @@ Namespace Reporting
             Dim adapter As New MySqlDataAdapter
             Dim table As New System.Data.DataTable
             connection.ConnectionString = _
-            "SERVER=" & LoginForm._lastServerBox.Text & _
-            ";DATABASE=" & LoginForm._lastUserBox.Text & _
-            ";USER=" & LoginForm._lastPasswordBox.Text & ";"
+            "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
+            ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";USER=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
             Dim separator As String = LookupTables5.GetString(393197369)
             Dim queryStart As String = LookupTables.GetString(393197511)
             Dim queryMiddle As String = LookupTables7.GetString(393197098)
@@ -76,9 +76,9 @@ Namespace Reporting
             Dim adapter As New MySqlDataAdapter
             Dim table As New System.Data.DataTable
             connection.ConnectionString = _
-            "SERVER=" & LoginForm._lastServerBox.Text & _
-            ";DATABASE=" & LoginForm._lastUserBox.Text & _
-            ";USER=" & LoginForm._lastPasswordBox.Text & ";"
+            "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
+            ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";USER=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
             Dim separator As String = LookupTables4.GetString(393197450)
             Dim queryStart As String = LookupTables2.GetString(393197519)
             Dim queryMiddle As String = Lexicon.GetString(393197113)
@@ -135,9 +135,9 @@ Namespace Reporting
             Dim adapter As New MySqlDataAdapter
             Dim table As New System.Data.DataTable
             connection.ConnectionString = _
-            "SERVER=" & LoginForm._lastServerBox.Text & _
-            ";DATABASE=" & LoginForm._lastUserBox.Text & _
-            ";USER=" & LoginForm._lastPasswordBox.Text & ";"
+            "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
+            ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";USER=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
             Dim separator As String = LookupTables3.GetString(393197399)
             Dim queryStart As String = StringTable.GetString(393197113)
             Dim queryMiddle As String = LookupTables6.GetString(393197536)
@@ -194,9 +194,9 @@ Namespace Reporting
             Dim adapter As New MySqlDataAdapter
             Dim table As New System.Data.DataTable
             connection.ConnectionString = _
-            "SERVER=" & LoginForm._lastServerBox.Text & _
-            ";DATABASE=" & LoginForm._lastUserBox.Text & _
-            ";USER=" & LoginForm._lastPasswordBox.Text & ";"
+            "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
+            ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";USER=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
             Dim separator As String = StringTables.GetString(1577521026)
             Dim queryStart As String = LookupTables5.GetString(393197530)
             Dim queryMiddle As String = LookupTables.GetString(393197509)
@@ -253,9 +253,9 @@ Namespace Reporting
             Dim adapter As New MySqlDataAdapter
             Dim table As New System.Data.DataTable
             connection.ConnectionString = _
-            "SERVER=" & LoginForm._lastServerBox.Text & _
-            ";DATABASE=" & LoginForm._lastUserBox.Text & _
-            ";USER=" & LoginForm._lastPasswordBox.Text & ";"
+            "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
+            ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";USER=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
             Dim separator As String = LookupTables7.GetString(393197511)
             Dim queryStart As String = LookupTables4.GetString(393197506)
             Dim queryMiddle As String = LookupTables2.GetString(393197517)
@@ -348,9 +348,9 @@ Namespace Reporting
             Dim adapter As New MySqlDataAdapter
             Dim table As New System.Data.DataTable
             connection.ConnectionString = _
-            "SERVER=" & LoginForm._lastServerBox.Text & _
-            ";DATABASE=" & LoginForm._lastUserBox.Text & _
-            ";USER=" & LoginForm._lastPasswordBox.Text & ";"
+            "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
+            ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";USER=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
             Dim separator As String = LookupTables6.GetString(393197362)
             Dim queryStart As String = StringTables.GetString(1577520956)
             Dim queryEnd As String = LookupTables5.GetString(393197529)

@@ -19,7 +19,7 @@ Partial Public NotInheritable Class ReportForm
         Dim adpFiscal As New MySqlDataAdapter
         Dim dtbFiscal As New DataTable
 
-        cnFiscal.ConnectionString = LookupTables.GetString(393197360) + LoginForm._lastServerBox.Text + LookupTables3.GetString(393197366) + LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) & LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
+        cnFiscal.ConnectionString = LookupTables.GetString(393197360) + App.Controls.LoginForm._lastServerBox.Text + LookupTables3.GetString(393197366) + App.Controls.LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
         Dim strSelect As String
         strSelect = LookupTables.GetString(393197329)
         Dim strSelFiscal As String = LookupTables7.GetString(393197102) + LookupTables4.GetString(393197505) + FormValues.Period + strSelect
@@ -74,7 +74,7 @@ Partial Public NotInheritable Class ReportForm
         Dim adpFiscal As New MySqlDataAdapter
         Dim dtbFiscal As New DataTable
 
-        cnFiscal.ConnectionString = LookupTables2.GetText(393197313) + LoginForm._lastServerBox.Text + StringTables.GetString(1577521130) + LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) & LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
+        cnFiscal.ConnectionString = LookupTables2.GetText(393197313) + App.Controls.LoginForm._lastServerBox.Text + StringTables.GetString(1577521130) + App.Controls.LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) & App.Controls.LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
         Dim strSelect As String
         strSelect = LookupTables2.GetText(393197436)
         Dim strFrom As String = Lexicon.GetString(393197118)
@@ -131,7 +131,7 @@ Partial Public NotInheritable Class ReportForm
         Dim adpFiscal As New MySqlDataAdapter
         Dim dtbFiscal As New DataTable
 
-        cnFiscal.ConnectionString = StringTable.GetString(393197409) + LoginForm._lastServerBox.Text + LookupTables7.GetString(393197499) + LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) & LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
+        cnFiscal.ConnectionString = StringTable.GetString(393197409) + App.Controls.LoginForm._lastServerBox.Text + LookupTables7.GetString(393197499) + App.Controls.LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
         Dim strSelect As String
         strSelect = StringTable.GetString(393197427)
         Dim strFrom As String = LookupTables6.GetString(393197538)
@@ -189,7 +189,7 @@ Partial Public NotInheritable Class ReportForm
         Dim adpFiscal As New MySqlDataAdapter
         Dim dtbFiscal As New DataTable
 
-        cnFiscal.ConnectionString = LookupTables5.GetString(393197375) + LoginForm._lastServerBox.Text + Lexicon.GetString(393197369) + LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
+        cnFiscal.ConnectionString = LookupTables5.GetString(393197375) + App.Controls.LoginForm._lastServerBox.Text + Lexicon.GetString(393197369) + App.Controls.LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & App.Controls.LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
         Dim strSelect As String
         strSelect = LookupTables5.GetString(393197369)
         Dim strFrom As String = LookupTables.GetString(393197511)
@@ -248,7 +248,7 @@ Partial Public NotInheritable Class ReportForm
         Dim adpBalance As New MySqlDataAdapter
         Dim dtbBalance As New DataTable
 
-        cnBalance.ConnectionString = LookupTables4.GetString(393197369) + LoginForm._lastServerBox.Text + LookupTables6.GetString(393197368) + LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
+        cnBalance.ConnectionString = LookupTables4.GetString(393197369) + App.Controls.LoginForm._lastServerBox.Text + LookupTables6.GetString(393197368) + App.Controls.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
         Dim strSelect As String
         strSelect = LookupTables4.GetString(393197450)
         Dim strFrom As String = LookupTables2.GetText(393197519)
