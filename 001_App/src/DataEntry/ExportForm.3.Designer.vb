@@ -5,7 +5,7 @@ Namespace DataEntry
 Partial Class ExportForm
     Inherits System.Windows.Forms.Form
 
-    Public Shared DetailTable As DataTable
+    Public Shared DetailTable As New DataTable
 
 #Region " Export To Pricipal Working Excel  "
 
@@ -64,20 +64,22 @@ Partial Class ExportForm
     End Sub
 #End Region
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        DataGrid1.DataSource = MainTable
+        ResultsGrid.DataSource = DetailTable
     End Sub
 
-    Private Sub OnStartClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnStartClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer4.Tick, Button6.Click
         Timer4.Stop()
         ExportToExcel()
     End Sub
 
-    Private Sub OnExportClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnExportClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer5.Tick
         Timer5.Stop()
         ExportToExcel2()
     End Sub
 
-    Private Sub OnLinkLabelClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+    Private Sub OnLinkLabelClicked(ByVal sender As Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
         System.Diagnostics.Process.Start(StringTables.GetString(1577520411))
     End Sub
 End Class

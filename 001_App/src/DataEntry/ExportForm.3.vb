@@ -62,7 +62,7 @@ Partial Public NotInheritable Class ExportForm
 
         RefreshTimer.Start()
     End Sub
-    Private Sub RunComConversion(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RunComConversion(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
         RefreshTimer.Stop()
         Dim Excelfile As String
         Excelfile = Application.StartupPath + "\export.xls"
@@ -81,7 +81,7 @@ Partial Public NotInheritable Class ExportForm
         ProgressBar1.Value = 0
         Kill(Excelfile)
     End Sub
-    Private Sub LoadSourceData(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LoadSourceData(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
         Button6.Enabled = True
         ActionButton.Enabled = True
         Dim DatabaseConnection As MySqlConnection = New MySqlConnection
@@ -93,7 +93,7 @@ Partial Public NotInheritable Class ExportForm
         DatabaseConnection.ConnectionString = "server='" + App.Controls.LoginForm._lastServerBox.Text + "';" & _
                                    "user id ='" + App.Controls.LoginForm._lastUserBox.Text + "';" & _
                                    "password='" + App.Controls.LoginForm._lastPasswordBox.Text + "';" & _
-                                   "Convert Zero Datetime=yes"
+                                   "database=QUANOVANACCOUNTS;Convert Zero Datetime=yes"
         Dim fnm As String = "SELECT distinct dpa.ID, dpa.Name, dpa.SSN, dpa.DOB, dpa.ACHNumber, dpa.Reference, dpa.Address1, dpa.Address2, dpa.City, dpa.State, dpa.Zip FROM detailpaymenttbl dpa, leadstbl lds, clientstbl cls, paymenttbl pts WHERE "
         query = fnm & "cls.businessname = @BusinessName AND cls.businessnumber = @BusinessNumber AND dpa.LeadID = lds.ID AND lds.ClientNumber = cls.ClientNumber AND pts.PaymentReceivingACHaccount = dpa.ACHNumber AND pts.PaymentReceivingRoutingnumber = dpa.Reference ORDER BY State"
         DatabaseCommand.Parameters.AddWithValue("@BusinessName", ClientBox.Text)
@@ -101,7 +101,7 @@ Partial Public NotInheritable Class ExportForm
         DatabaseConnection.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & "; " & _
                                         "User Id=" & App.Controls.LoginForm._lastUserBox.Text & "; " & _
                                         "Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & _
-                                        "Convert Zero Datetime=yes"
+                                        "database=QUANOVANACCOUNTS;Convert Zero Datetime=yes"
         Try
             DatabaseConnection.Open()
             Try
@@ -129,9 +129,9 @@ Partial Public NotInheritable Class ExportForm
         End If
         UpdateRecordCount2()
     End Sub
-    Private Sub OnUnusedClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnUnusedClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton.Click
     End Sub
-    Private Sub LoadReportData(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LoadReportData(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpButton.Click
         CancelButton.Enabled = True
         ResetButton.Enabled = True
         If ShowHiddenCheckBox.Checked And FilterTextBox.Text.Trim = "Select Name" Then
@@ -161,7 +161,7 @@ Partial Public NotInheritable Class ExportForm
         DatabaseConnection.ConnectionString = "server='" + App.Controls.LoginForm._lastServerBox.Text + "';" & _
                                   "user id ='" + App.Controls.LoginForm._lastUserBox.Text + "';" & _
                                   "password='" + App.Controls.LoginForm._lastPasswordBox.Text + "';" & _
-                                  "Convert Zero Datetime=yes"
+                                  "database=QUANOVANACCOUNTS;Convert Zero Datetime=yes"
         Try
             DatabaseConnection.Open()
             Try
@@ -192,7 +192,10 @@ Partial Public NotInheritable Class ExportForm
     Public Sub UpdateRecordCount()
         StatusLabel.Text = Me.BindingContext(DetailTable).Count & " Records Found"
     End Sub
-    Private Sub SelectSaveFile(ByVal sender As Object, ByVal e As System.EventArgs)
+    Public Sub UpdateRecordCount2()
+        CounterLabel.Text = Me.BindingContext(MainTable).Count & " Records Found"
+    End Sub
+    Private Sub SelectSaveFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResetButton.Click
         Select Case AppState.ExportType
             Case ""
                 MessageBox.Show("Please Select An Export Type (Excel or Word) To Export Data", _
@@ -202,10 +205,10 @@ Partial Public NotInheritable Class ExportForm
                 Dim strt As New SaveFileDialog
                 If Not strt.ShowDialog() = Windows.Forms.DialogResult.OK Then Return
                 ExportFilePath = strt.FileName
-                get_Timer5.Start()
+                Timer5.Start()
         End Select
     End Sub
-    Private Sub ProcessSavedFile(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ProcessSavedFile(ByVal sender As Object, ByVal e As System.EventArgs) Handles IdleTimer.Tick
         IdleTimer.Stop()
         Dim Excelfile As String
         Excelfile = Application.StartupPath + "\export.xls"
@@ -224,7 +227,7 @@ Partial Public NotInheritable Class ExportForm
         SecondaryProgress.Value = 0
         Kill(Excelfile)
     End Sub
-    Private Sub RemoveSelectedRow(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RemoveSelectedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles CancelButton.Click
         If Me.BindingContext(DetailTable).Count > 0 Then
             Dim currentCell As DataGridCell = ResultsGrid.CurrentCell
             Dim rowIdx As Integer = currentCell.RowNumber ''gets the current index of the datarow based on the current cell.
@@ -232,7 +235,7 @@ Partial Public NotInheritable Class ExportForm
         End If
         UpdateRecordCount()
     End Sub
-    Private Sub UpdateControlStates(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateControlStates(ByVal sender As Object, ByVal e As System.EventArgs) Handles EnableCheckBox.CheckedChanged
         If EnableCheckBox.Checked Then
             PasswordTextBox.Enabled = True
             LogTextBox.Enabled = True
@@ -272,7 +275,7 @@ Partial Public NotInheritable Class ExportForm
         DatabaseConnection.ConnectionString = "server='" + App.Controls.LoginForm._lastServerBox.Text + "';" & _
                                   "user id ='" + App.Controls.LoginForm._lastUserBox.Text + "';" & _
                                   "password='" + App.Controls.LoginForm._lastPasswordBox.Text + "';" & _
-                                  "Convert Zero Datetime=yes"
+                                  "database=QUANOVANACCOUNTS;Convert Zero Datetime=yes"
         Try
             DatabaseConnection.Open()
             Try

@@ -5,14 +5,14 @@ Namespace DataEntry
   Partial Public NotInheritable Class ExportForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnEnableCheckChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnEnableCheckChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles ShowHiddenCheckBox.CheckedChanged
       If ShowHiddenCheckBox.Checked = True Then
         FilterTextBox.Enabled = True
       Else
         FilterTextBox.Enabled = False
       End If
     End Sub
-    Private Sub OnBrowseClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnBrowseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
       FileDialog.Filter = "All Files (*.*)|*.*"
       ' ShowDialog runs first because And evaluates both sides in order. The file name is checked
       ' only for blank text.
@@ -253,12 +253,12 @@ Namespace DataEntry
 
     End Function
 
-    Private Sub OnProgressComplete(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnProgressComplete(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer3.Tick
       ' The timer is stopped before loading so that the tick loads the file only once.
       Timer3.Stop()
       BindImportedData()
     End Sub
-    Private Sub OnRunClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnRunClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExecuteRouteButton.Click
       DetailGrid.CurrentRowIndex = 0
       DetailGrid.Select(0)
       ' ImportedData is set only after a file is loaded, so Run depends on a completed load.
@@ -400,9 +400,9 @@ brk:    MoveToNextRecord()
       Dim year1 As String = "Reconstructing 100 years old records of" & MAILTOCITYBOX.Text & " due to deletion of >5 years old records." & MAILTOSTATEBOX.Text
       ' The connection details are read from the login form's boxes as they were last entered. The
       ' timeout, in seconds, applies to opening the connection.
-      connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
-      & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-      & "server=" & App.Controls.LoginForm._lastPasswordBox.Text & ";Trusted_Connection=no;" _
+      connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+      & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
+      & "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
       & "database=QUANOVANACCOUNTS; " _
       & "connection timeout=30"
       command.Connection = connection
@@ -450,9 +450,9 @@ brk:    MoveToNextRecord()
       ' record that is current at that moment.
       Dim year1 As String = "SSN number is modified for " & MAILTO1ADDRESSBOX.Text & " with " & MAILTO2ADDRESSBOX.Text & " by the user"
 
-      connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
-   & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-   & "server=" & App.Controls.LoginForm._lastPasswordBox.Text & ";Trusted_Connection=no;" _
+      connection.ConnectionString = "user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+   & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
+   & "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
    & "database=QUANOVANACCOUNTS; " _
    & "connection timeout=30"
       command.Connection = connection

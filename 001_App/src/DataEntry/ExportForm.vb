@@ -64,6 +64,8 @@ Partial Public NotInheritable Class ExportForm
     Friend WithEvents PortfolioBox As TextBox
     Friend WithEvents TabPage2 As TabPage
     Friend WithEvents TabControl1 As TabControl
+    Friend WithEvents GroupBox7 As GroupBox
+    Friend WithEvents ExecuteRouteButton As Button
 
     ''' <summary>
     ''' Shared fields keep one copy for the whole application, not one per form. Every ExportForm
@@ -72,7 +74,7 @@ Partial Public NotInheritable Class ExportForm
     ''' </summary>
     Public Shared ParentTable As DataTable
     Public Shared ImportedData As DataTable
-    Public Shared MainTable As DataTable
+    Public Shared MainTable As New DataTable
     ''' <summary>
     ''' This path is also shared, so a value set by one instance stays visible to any later instance
     ''' until it is reassigned.

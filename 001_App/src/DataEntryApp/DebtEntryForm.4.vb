@@ -78,13 +78,13 @@ Partial Public NotInheritable Class DebtEntryForm
     End Sub
     Private Sub ProcessSelections()
         If CheckBoxThree.Checked = True Then
-            RunUpdateWithReferenceCommand()
+            InsertEPayment()
         End If
         If CheckBoxFour.Checked = True Then
-            RunUpdateWithNoteCommand()
+            InsertMemberPayment()
         End If
         If CheckBoxFive.Checked = True Then
-            RunUpdateWithTextCommand()
+            InsertEPaymentInterest()
         End If
         If CheckBoxSix.Checked = True Then
             RunUpdateWithDescriptionCommand()
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class DebtEntryForm
             RunInsertSteps()
         End If
         If CheckBoxOne.Checked = True Then
-            RunUpdateWithLabelCommand()
+            InsertVendorPayment()
         End If
         If MainForm2.ActiveMode = LookupTables5.GetText(393197333) Then
             MainForm2.ActiveButton.PerformClick()

@@ -1,0 +1,7 @@
+' Written for issue 8 from its caller (DataEntry/DataEntryForm.7.vb:348-352, the secondary picker),
+' which only creates it and shows it as a dialog; no file held it and what it shows is unclear.
+Namespace App.Controls
+Public Class LogViewerForm2
+    Inherits System.Windows.Forms.Form
+End Class
+End Namespace

@@ -1,0 +1,15 @@
+' Written for issue 8 from its callers (ClientManagement/ClientEntryForm.vb, ClientEntryForm2.vb,
+' DebtEntryForm.vb, DebtEntryForm2.vb): the tables and boxes those forms share. No file held it.
+Namespace DataEntryApp
+Public NotInheritable Class DataCache
+
+    Public Shared ClientDataSet As New DataTable
+    Public Shared UsersTable As New DataTable
+    Public Shared DebtTable As New DataTable
+    Public Shared NextIdTable As New DataTable
+
+    Public Shared PortfolioInput As New TextBox
+    Public Shared SelectedClientBox As New TextBox
+
+End Class
+End Namespace

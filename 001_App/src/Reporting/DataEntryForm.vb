@@ -1,0 +1,8 @@
+' Written for issues 8 and 13 from its caller (DataEntry/DataEntryForm.7.vb:338-344, the primary
+' picker), which only creates it and shows it as a dialog; no Reporting form matches it and what it
+' shows is unclear.
+Namespace Reporting
+Public Class DataEntryForm
+    Inherits System.Windows.Forms.Form
+End Class
+End Namespace
