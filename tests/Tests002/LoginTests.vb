@@ -1,0 +1,42 @@
+' The login path of program 002: Dialer.LoginForm's checks, the connection and the two special codes.
+<Collection("ui")>
+Public Class LoginTests
+
+    Private Shared Function Login(ByVal server As String, ByVal user As String, ByVal password As String) As Dialer.LoginForm
+        Dim form As New Dialer.LoginForm
+        form.ServerTextBox.Text = server
+        form.UsernameTextBox.Text = user
+        form.PasswordTextBox.Text = password
+        Ui.Invoke(form, "savecon")
+        Return form
+    End Function
+
+    <Fact>
+    Public Sub LoginChecksTheBoxesAndTheServer()
+        Assert.Equal("Wrong IP Address format", Login("server.example", Ui.User, Ui.Password).StatusLabel.Text)
+        Assert.Equal("Please enter a username", Login(Ui.Server, "", Ui.Password).StatusLabel.Text)
+        Assert.Equal("Please enter a password", Login(Ui.Server, Ui.User, "").StatusLabel.Text)
+        Assert.Equal("Host System Actively Refusing", Login("127.0.0.2", Ui.User, Ui.Password).StatusLabel.Text)
+        Assert.StartsWith("Error Please Contact Administrator", Login(Ui.Server, Ui.User, "wrong").StatusLabel.Text)
+    End Sub
+
+    <Fact>
+    Public Sub LoginConnectsAndOpensTheMainWindow()
+        Dim form As Dialer.LoginForm = Login(Ui.Server, Ui.User, Ui.Password)
+        Assert.Equal("Connection Successful", form.StatusLabel.Text)
+        Assert.Same(form.ServerTextBox, Dialer.LoginForm.SavedServerBox)
+        Dim seen = Ui.Run(Sub() Ui.Invoke(form, "OpenMainTimer_Tick", Nothing, EventArgs.Empty), Function(s) Ui.Opened(s, "Dialer.MainForm"), 30000)
+        Assert.True(Ui.Opened(seen, "Dialer.MainForm"))
+    End Sub
+
+    <Fact>
+    Public Sub SpecialCodesOpenStartupAndActivation()
+        Dim form As New Dialer.LoginForm
+        form.UsernameTextBox.Text = "setup_code_placeholder"
+        form.PasswordTextBox.Text = "SETUP_CODE_PLACEHOLDER"
+        Assert.True(Ui.Opened(Ui.Run(Sub() Ui.Invoke(form, "LoginButton_Click"), Function(s) s.Count > 0), "Dialer.StartupForm"))
+        form.UsernameTextBox.Text = "ACTIVATION_CODE_PLACEHOLDER"
+        form.PasswordTextBox.Text = "activation_code_placeholder"
+        Assert.True(Ui.Opened(Ui.Run(Sub() Ui.Invoke(form, "LoginButton_Click"), Function(s) s.Count > 0), "Dialer.ActivationForm"))
+    End Sub
+End Class
