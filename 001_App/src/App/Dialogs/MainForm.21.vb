@@ -117,7 +117,7 @@ Partial Public NotInheritable Class MainForm
 
         Catch ex As Exception
             ' The export stops before any data row is written.
-            MessageBox.Show(LookupTables4.GetString(393195590) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(LookupTables4.GetString(393195590) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End Try
         ' Places the grid on row 0 before the loop, so the passes start from the first record. The
@@ -224,7 +224,7 @@ Partial Public NotInheritable Class MainForm
                     writer.WriteLine()
                 Catch ex As Exception
                     ' Exit Sub ends the whole export at this record, not just this row.
-                    MessageBox.Show(LookupTables6.GetString(393195581) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(LookupTables6.GetString(393195581) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End Try
             End If
@@ -306,7 +306,7 @@ Partial Public NotInheritable Class MainForm
                 Try
                     writer.WriteLine()
                 Catch ex As Exception
-                    MessageBox.Show(LookupTables7.GetString(393195577) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(LookupTables7.GetString(393195577) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End Try
             End If
@@ -388,7 +388,7 @@ Partial Public NotInheritable Class MainForm
                 Try
                     writer.WriteLine()
                 Catch ex As Exception
-                    MessageBox.Show(LookupTables3.GetString(393195861) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(LookupTables3.GetString(393195861) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End Try
             End If
@@ -470,7 +470,7 @@ Partial Public NotInheritable Class MainForm
                 Try
                     writer.WriteLine()
                 Catch ex As Exception
-                    MessageBox.Show(LookupTables5.GetString(393195577) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(LookupTables5.GetString(393195577) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End Try
             End If
@@ -563,7 +563,7 @@ Partial Public NotInheritable Class MainForm
                 Try
                     writer.WriteLine()
                 Catch ex As Exception
-                    MessageBox.Show(LookupTables7.GetString(393195577) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(LookupTables7.GetString(393195577) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End Try
             End If
@@ -653,7 +653,7 @@ Partial Public NotInheritable Class MainForm
                 Try
                     writer.WriteLine()
                 Catch ex As Exception
-                    MessageBox.Show(LookupTables2.GetString(393195547) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(LookupTables2.GetString(393195547) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End Try
             End If
@@ -742,7 +742,7 @@ Partial Public NotInheritable Class MainForm
                 Try
                     writer.WriteLine()
                 Catch ex As Exception
-                    MessageBox.Show(LookupTables3.GetString(393195861) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(LookupTables3.GetString(393195861) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End Try
             End If
@@ -832,7 +832,7 @@ Partial Public NotInheritable Class MainForm
                 Try
                     writer.WriteLine()
                 Catch ex As Exception
-                    MessageBox.Show(LookupTables6.GetString(393195581) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(LookupTables6.GetString(393195581) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End Try
             End If
@@ -925,7 +925,7 @@ Partial Public NotInheritable Class MainForm
                 Try
                     writer.WriteLine()
                 Catch ex As Exception
-                    MessageBox.Show(LookupTables6.GetString(393195581) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(LookupTables6.GetString(393195581) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End Try
             End If
@@ -1017,7 +1017,7 @@ Partial Public NotInheritable Class MainForm
                 Try
                     writer.WriteLine()
                 Catch ex As Exception
-                    MessageBox.Show(LookupTables6.GetString(393195581) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                    MessageBox.Show(LookupTables6.GetString(393195581) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                     Exit Sub
                 End Try
             End If
@@ -1255,7 +1255,7 @@ Partial Public NotInheritable Class MainForm
                     Try
                         writer.WriteLine()
                     Catch ex As Exception
-                        MessageBox.Show(LookupTables2.GetString(393195547) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        MessageBox.Show(LookupTables2.GetString(393195547) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Exit Sub
                     End Try
                 End If
@@ -1479,7 +1479,7 @@ Partial Public NotInheritable Class MainForm
                     Try
                         writer.WriteLine()
                     Catch ex As Exception
-                        MessageBox.Show(LookupTables5.GetString(393195577) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        MessageBox.Show(LookupTables5.GetString(393195577) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Exit Sub
                     End Try
                 End If
@@ -1699,7 +1699,7 @@ Partial Public NotInheritable Class MainForm
                     Try
                         writer.WriteLine()
                     Catch ex As Exception
-                        MessageBox.Show(LookupTables3.GetString(393195861) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        MessageBox.Show(LookupTables3.GetString(393195861) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Exit Sub
                     End Try
                 End If
@@ -1919,7 +1919,7 @@ Partial Public NotInheritable Class MainForm
                     Try
                         writer.WriteLine()
                     Catch ex As Exception
-                        MessageBox.Show(LookupTables7.GetString(393195577) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        MessageBox.Show(LookupTables7.GetString(393195577) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                         Exit Sub
                     End Try
                 End If
@@ -1938,7 +1938,7 @@ Partial Public NotInheritable Class MainForm
             ' completion message.
             writer.Close()
         Catch ex As Exception
-            MessageBox.Show(LookupTables5.GetString(393195578) & ex.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(LookupTables5.GetString(393195578) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End Try
         ' Returns the grid to the first row after the loop has stepped through every record.

@@ -340,7 +340,7 @@ Partial Public NotInheritable Class OptionsForm
         Catch Except As Exception
             ' Any failure while opening the file or writing headers ends the export here, so no
             ' rows are written.
-            MessageBox.Show(LookupTables2.GetText(393195939) + Except.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(LookupTables2.GetText(393195939) + Except.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
         End Try
 
@@ -649,7 +649,7 @@ Partial Public NotInheritable Class OptionsForm
             Try
                 oWriter.WriteLine()
             Catch Except As Exception
-                MessageBox.Show(LookupTables.GetString(393195977) + Except.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+                MessageBox.Show(LookupTables.GetString(393195977) + Except.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Exit Sub
             End Try
 
@@ -660,7 +660,7 @@ Partial Public NotInheritable Class OptionsForm
             ' be missing.
             oWriter.Close()
         Catch Except As Exception
-            MessageBox.Show(StringTable.GetString(393196029) + Except.Message, 0, MessageBoxButtons.OK, MessageBoxIcon.Information)
+            MessageBox.Show(StringTable.GetString(393196029) + Except.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End Try
 
     End Sub
