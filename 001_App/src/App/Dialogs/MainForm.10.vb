@@ -7,7 +7,7 @@ Namespace App.Dialogs
 Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub LoadRecords(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub LoadRecords(ByVal sender As Object, ByVal e As System.EventArgs) Handles ResetButton2.Click
 
         CurrentFilter = Lexicon.GetString(393196894)
         EditButton.Enabled = True
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub DeleteSelectedRow(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DeleteSelectedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button22.Click
 
 
         ' If the selected cell is part of the data, set the position of
@@ -72,7 +72,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OpenAddDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenAddDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveButton.Click
 
         ResultLabel = CountLabel
 
@@ -83,7 +83,7 @@ Partial Public NotInheritable Class MainForm
         ul.ShowDialog()
 
     End Sub
-    Private Sub OpenFilterDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenFilterDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles ApplyButton.Click
 
         FilterBox = FilterTextBox
         Dim ul As New OptionsForm2()

@@ -12,19 +12,19 @@ Partial Public NotInheritable Class MainForm
     ''' Stopping first means no later tick repeats the work. The search then runs once more with the
     ''' current box values.
     ''' </summary>
-    Private Sub OnStopTimerClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnStopTimerClick(ByVal sender As Object, ByVal e As EventArgs) Handles AutoSearchTimer.Tick
         AutoSearchTimer.Stop()
         PerformAutoSearch()
     End Sub
 
-    Private Sub OnClearClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnClearClick(ByVal sender As Object, ByVal e As EventArgs) Handles ClearButton.Click
         ' Clear removes the rows but keeps the columns, so a later Fill loads into the same
         ' schema.
         ResultTable.Clear()
         RefreshRowCount()
     End Sub
 
-    Private Sub OnSearchClick2(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSearchClick2(ByVal sender As Object, ByVal e As EventArgs) Handles SubmitButton.Click
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' The steps are the same as in the name search, and only the looked-up query pieces differ.
     ''' </summary>
-    Private Sub OnSearchByCodeClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSearchByCodeClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnAR.Click
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
@@ -109,7 +109,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' The steps are the same as in the name search, and only the looked-up query pieces differ.
     ''' </summary>
-    Private Sub OnFilterClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFilterClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnLoads.Click
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
@@ -142,7 +142,7 @@ Partial Public NotInheritable Class MainForm
         RefreshRowCount()
     End Sub
 
-    Private Sub OnMenuActionClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnMenuActionClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem1.Click
         ' Only the typed user name is uppercased, so the looked-up value it is compared with must
         ' itself be upper case to ever match.
         If LoginForm._lastUserBox.Text.ToUpper = LookupTables.GetString(393195550) Then
@@ -386,7 +386,7 @@ Partial Public NotInheritable Class MainForm
     ''' This uses the same user check and name guard as the remove action, but it only starts a
     ''' timer.
     ''' </summary>
-    Private Sub OnNavigateClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnNavigateClick(ByVal sender As Object, ByVal e As EventArgs) Handles MenuItem2.Click
         If LoginForm._lastUserBox.Text.ToUpper = LookupTables.GetString(393195550) Then
             If EntityNameBox.Text = LookupTables6.GetString(393197354) Then
                 MessageBox.Show(StringTables.GetString(1577519332), LookupTables2.GetString(393197366), MessageBoxButtons.OK, MessageBoxIcon.Hand)

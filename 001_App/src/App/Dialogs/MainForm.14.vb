@@ -61,17 +61,17 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnStartButtonClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnStartButtonClick(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshTimer.Tick
         RefreshTimer.Stop()
         LoadAllRecords()
     End Sub
 
-    Private Sub OnStopButtonClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnStopButtonClick(ByVal sender As Object, ByVal e As EventArgs) Handles AutoSaveTimer.Tick
         AutoSaveTimer.Stop()
         ProcessPendingRecords()
     End Sub
 
-    Private Sub RunSelectedQueries(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub RunSelectedQueries(ByVal sender As Object, ByVal e As EventArgs) Handles Button21.Click
         If (OptionTwoRadio.Checked And VisibleCheckBox.Checked) Then
             LoadFilteredRecords()
         ElseIf (OptionTwoRadio.Checked And EnableCheckBox.Checked) Then

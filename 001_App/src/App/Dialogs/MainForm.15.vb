@@ -85,7 +85,7 @@ Partial Public NotInheritable Class MainForm
         UpdateRecordCount()
     End Sub
 
-    Private Sub ToggleDependentControls(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ToggleDependentControls(ByVal sender As Object, ByVal e As EventArgs) Handles VisibleCheckBox.CheckedChanged
 
         ' The two checkboxes exclude each other. Checking this one unchecks EnableCheckBox, whose
         ' handler then disables the sort and filter lists.
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnFilterToggled(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnFilterToggled(ByVal sender As Object, ByVal e As EventArgs) Handles EnableCheckBox.CheckedChanged
         ' Checking this one unchecks VisibleCheckBox, whose handler then disables
         ' CategoryComboBox.
         If Me.EnableCheckBox.Checked = True Then
@@ -111,12 +111,12 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OnTimerStartClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnTimerStartClick(ByVal sender As Object, ByVal e As EventArgs) Handles btn_recurring_templates.Click
         Me.RefreshTimer2.Start()
 
     End Sub
 
-    Private Sub OnTimerStopClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnTimerStopClick(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshTimer2.Tick
         Me.RefreshTimer2.Stop()
         ' The manager list is reloaded for the branch selected in SortComboBox each time the timer
         ' is stopped.
@@ -170,7 +170,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub DeleteSelectedRow2(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub DeleteSelectedRow2(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton.Click
         Dim intRow As Integer
         Dim dt_cel As DataGridCell
         Dim rowIndex As Integer
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnExportClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnExportClick(ByVal sender As Object, ByVal e As EventArgs) Handles ExportButton.Click
         Me.ExportFileDialog.Filter = "All files (*.*)|*.*"
         If Me.ExportFileDialog.ShowDialog() = DialogResult.OK And Me.ExportFileDialog.FileName.Trim <> "" Then
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OnExportTimerTick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnExportTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles PollTimer.Tick
         ' Stopping first makes each start of the timer give exactly one export.
         Me.PollTimer.Stop()
         ExportToExcel2()
@@ -306,7 +306,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnShowPanelChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnShowPanelChanged(ByVal sender As Object, ByVal e As EventArgs) Handles HideFooterCheckBox.CheckedChanged
         ' The footer is hidden exactly while the box is checked.
         If Me.HideFooterCheckBox.Checked = True Then
             Me.FooterPanel.Visible = False
@@ -316,11 +316,11 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub HideForm()
+    Private Sub HideForm() Handles ibClose.Click
         Me.Hide()
     End Sub
 
-    Private Sub OnRefreshClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnRefreshClick(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton.Click
         Me.UsersTimer.Start()
     End Sub
 
@@ -365,14 +365,14 @@ Partial Public NotInheritable Class MainForm
         End Try
     End Sub
 
-    Private Sub OnSecondaryStopClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSecondaryStopClick(ByVal sender As Object, ByVal e As EventArgs) Handles UsersTimer.Tick
         ' The user list is reloaded for the branch in BranchComboBox each time the timer is
         ' stopped.
         Me.UsersTimer.Stop()
         LoadSecondaryComboItems()
     End Sub
 
-    Private Sub OnSecondaryCheckChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSecondaryCheckChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PrefixMatchRadio.CheckedChanged
         If Me.PrefixMatchRadio.Checked = True Then
             Me.FilterCombo.Enabled = True
         Else

@@ -7,7 +7,7 @@ Partial Public NotInheritable Class MainForm
 
 #Region "toggle CheckBox on-Off with RadioButtons"
 
-    Private Sub OnSourceCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSourceCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowAllRadio.CheckedChanged
         If ShowAllRadio.Checked = True Then
             SortCombo.Enabled = True
             ChkAllSite.Enabled = False
@@ -17,7 +17,7 @@ Partial Public NotInheritable Class MainForm
             ChkAllSite.Enabled = True
         End If
     End Sub
-    Private Sub OnFilterCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnFilterCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ShowActiveRadio.CheckedChanged
         If ShowActiveRadio.Checked = True Then
             SearchBox.Enabled = True
             NotesBox.Enabled = True
@@ -26,7 +26,7 @@ Partial Public NotInheritable Class MainForm
             NotesBox.Enabled = False
         End If
     End Sub
-    Private Sub OnHighlightCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnHighlightCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ChkAllSite.CheckedChanged
         If ChkAllSite.Checked = True Then
             CmbSiteOpt.Enabled = True
         Else
@@ -76,13 +76,13 @@ Partial Public NotInheritable Class MainForm
 #End Region
 #Region "toggle Radio Buttons on-Off"
 
-    Private Sub OnExtraCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnExtraCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DetailRadio.CheckedChanged
         If DetailRadio.Checked = True Then
             GroupCombo.Enabled = True
         Else : GroupCombo.Enabled = False
         End If
     End Sub
-    Private Sub OnRangeCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRangeCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SummaryRadio.CheckedChanged
         If SummaryRadio.Checked = True Then
             pnTotalPays.Enabled = True
             pnPaidAmt.Enabled = True
@@ -91,7 +91,7 @@ Partial Public NotInheritable Class MainForm
             pnPaidAmt.Enabled = False
         End If
     End Sub
-    Private Sub OnGroupCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnGroupCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkDateRng1.CheckedChanged
         If chkDateRng1.Checked = True Then
             cmbPaysRng2.Enabled = True
             txtPaysValue2.Enabled = True
@@ -100,7 +100,7 @@ Partial Public NotInheritable Class MainForm
             txtPaysValue2.Enabled = False
         End If
     End Sub
-    Private Sub OnRowColorCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRowColorCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles chkLoanType.CheckedChanged
         If chkLoanType.Checked = True Then
             lblLoanType.BackColor = Color.LightSteelBlue
         Else : lblLoanType.BackColor = Color.Transparent
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class MainForm
 #End Region
 #Region "Display SELECTED Datasets"
 
-    Private Sub OnSearchClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSearchClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchButton.Click
         If ExactMatchRadio.Checked And rdbseserAll.Checked Then
             LoadQueryThree()
         ElseIf PrefixMatchRadio.Checked And rdbseserAll.Checked Then

@@ -117,7 +117,7 @@ Partial Public NotInheritable Class MainForm
         RecordCountLabel.Text = Me.BindingContext(CType(ResultTable3, System.Data.DataTable)).Count.ToString & LookupTables3.GetString(393195964)
     End Sub
 
-    Private Sub DeleteCurrentRow(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteCurrentRow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         Dim rowCount As Integer = Me.BindingContext(CType(ResultTable3, System.Data.DataTable)).Count
         If rowCount > 0 Then
             Dim currentCell As Windows.Forms.DataGridCell
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class MainForm
         UpdateRecordCount2()
     End Sub
 
-    Private Sub OpenEditor(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenEditor(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditButton.Click
 
         If Me.BindingContext(CType(ResultTable3, System.Data.DataTable)).Count >= 1 Then
             ExportPathBox = ExportTypeBox
@@ -142,7 +142,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub HandleOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleOpenClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelButton2.Click
         If ExportTypeBox.Text = LookupTables4.GetString(393195592) Then
             ExportFileDialog.Filter = LookupTables7.GetString(393197161)
             If ExportFileDialog.ShowDialog = DialogResult.OK And ExportFileDialog.FileName.Trim <> LookupTables7.GetString(393197369) Then
@@ -165,7 +165,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OnExportTimerTick2(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnExportTimerTick2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CsvExportTimer.Tick
         CsvExportTimer.Stop()
         ExportToFileAndNotify()
     End Sub
@@ -225,7 +225,7 @@ Partial Public NotInheritable Class MainForm
         End Try
     End Sub
 
-    Private Sub OnImportTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnImportTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ExcelExportTimer.Tick
         ExcelExportTimer.Stop()
         ExportToExcel3()
     End Sub

@@ -8,7 +8,7 @@ Namespace App.Dialogs
         ''' Clears ResultTable before the fill so rows from an earlier year or store do not remain
         ''' mixed with the new ones.
         ''' </summary>
-        Private Sub LoadDataFromDatabase(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub LoadDataFromDatabase(ByVal sender As Object, ByVal e As EventArgs) Handles btnCarryOverDriverPay.Click
             Dim conn As New MySql.Data.MySqlClient.MySqlConnection
             Dim MyCommand As New MySql.Data.MySqlClient.MySqlCommand
             Dim MyDA As New MySql.Data.MySqlClient.MySqlDataAdapter
@@ -45,11 +45,11 @@ Namespace App.Dialogs
             Call RefreshRowCount()
         End Sub
 
-        Private Sub OpenHomepageLink(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Private Sub OpenHomepageLink(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles HelpLink.LinkClicked
             System.Diagnostics.Process.Start(dc("2083ec24861533e477f32205250bd71a17e08cb8"))
         End Sub
 
-        Private Sub ExportDataToFile(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub ExportDataToFile(ByVal sender As Object, ByVal e As EventArgs) Handles btnSaveCosts.Click
             ' The body always exits, so this works as a single check. With no rows bound to
             ' ResultTable3, it shows an error and opens no dialog.
             While Me.BindingContext(ResultTable3).Count < 1
@@ -66,11 +66,11 @@ Namespace App.Dialogs
 
         End Sub
 
-        Private Sub OpenSupportLink(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs)
+        Private Sub OpenSupportLink(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles StatusLink.LinkClicked
             System.Diagnostics.Process.Start(dc("a954d8974eba61b6c1d60ff4719689eb4d456a9e"))
         End Sub
 
-        Private Sub ExportAllData(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub ExportAllData(ByVal sender As Object, ByVal e As EventArgs) Handles btnCreateFuelInvoices.Click
 
             ' The body ends with Exit Sub, so it runs at most once. The error message below is
             ' reached only when ResultTable3 has no rows.
@@ -93,7 +93,7 @@ Namespace App.Dialogs
 
         End Sub
 
-        Private Sub WaitForExportProgress(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub WaitForExportProgress(ByVal sender As Object, ByVal e As EventArgs) Handles NameBox.TextChanged
             ' The timer starts only on a matching NameBox text. NameBox is cleared either way, so
             ' the next call needs the text entered again.
             If Me.NameBox.Text = dtc("5b41fcc4674d98dd5061d92685b0a4cea4c02c44") Then
@@ -105,7 +105,7 @@ Namespace App.Dialogs
 
         End Sub
 
-        Private Sub FinishExport(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub FinishExport(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PollTimer2.Tick
             ' Stop the timer before exporting so a later tick cannot start a second export. This
             ' needs ExportSaveDialog to have been set by an export handler.
             Call PollTimer2.Stop()

@@ -6,7 +6,7 @@ Namespace App.Dialogs
 Partial Public NotInheritable Class MainForm2
     Inherits System.Windows.Forms.Form
 
-    Private Sub HideForm()
+    Private Sub HideForm() Handles ImageButton2.Click
         Me.Hide()
     End Sub
 
