@@ -264,7 +264,7 @@ Partial Public NotInheritable Class MainForm
         RecordGrid.TableStyles.Add(tableStyle)
     End Sub
 
-    Private Sub OnOpenClick(ByVal sender As System.Object, ByVal e As EventArgs)
+    Private Sub OnOpenClick(ByVal sender As System.Object, ByVal e As EventArgs) Handles FileMenuItem.Click
         ' The dialog lists only files with the .xls extension, so .xlsx files are not offered.
         FileDialog.Filter = "Excel files|*.xls"
 

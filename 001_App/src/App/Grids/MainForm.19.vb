@@ -5,7 +5,7 @@ Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub HandleExportClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleExportClick(ByVal sender As Object, ByVal e As EventArgs) Handles ExportButton.Click
         If AppState.UserGroup = "Collections" Then
             MessageBox.Show("Not Enough Permissions - (Level 4)", "Insufficient Permissions", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub

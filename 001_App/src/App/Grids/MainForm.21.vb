@@ -17,7 +17,7 @@ Partial Public NotInheritable Class MainForm
     ''' Assigning the DateTime back to Text rewrites the entry in the current culture's short date
     ''' format. Any other text falls through to the blank "  /  /    " mask.
     ''' </summary>
-    Private Sub FormatDateOnChange(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatDateOnChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitleBox.Leave
         Do While TitleBox.Text <> "  "
             Dim jc As DateTime = CDate(TitleBox.Text)
             TitleBox.Text = jc
@@ -26,7 +26,7 @@ Partial Public NotInheritable Class MainForm
         TitleBox.Text = "  /  /    "
     End Sub
 
-    Private Sub FormatDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ZipBox.Leave
         Do While ZipBox.Text <> ""
             Dim jc As DateTime = CDate(ZipBox.Text)
             ZipBox.Text = jc
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class MainForm
         ZipBox.Text = ""
     End Sub
 
-    Private Sub FormatAmountOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatAmountOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReferenceBox.Leave
         Dim I As Double
         Dim Q As String
         ' A bare "0" becomes a single space. Anything else is parsed as a number and shown with
@@ -50,7 +50,7 @@ Partial Public NotInheritable Class MainForm
         ReferenceBox.Text = Q
     End Sub
 
-    Private Sub FormatQuantityOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatQuantityOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusBox.Leave
         Dim Q As String
         ' Blank leaves "0.00" instead of an empty box.
         Do While StatusBox.Text.Trim <> ""
@@ -63,7 +63,7 @@ Partial Public NotInheritable Class MainForm
         StatusBox.Text = Q
     End Sub
 
-    Private Sub FormatRateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatRateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CityBox.Leave
         Dim Q As String
         ' Same numeric rule as the amount fields with a "$" prefix: 1234.5 becomes "$1,234.50". A
         ' bare "0" clears the box.
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class MainForm
         CityBox.Text = ""
     End Sub
 
-    Private Sub FormatTotalOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatTotalOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CountryBox.Leave
         Dim Q As String
         Do While CountryBox.Text.Trim <> "0"
             Dim i As Double = CDbl(CountryBox.Text)
@@ -87,7 +87,7 @@ Partial Public NotInheritable Class MainForm
         CountryBox.Text = ""
     End Sub
 
-    Private Sub FormatStartDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatStartDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfirmBox.Leave
         ' A bare "0" is replaced with two spaces. Any other text is reparsed as a date.
         Do While ConfirmBox.Text <> "0"
             Dim jc As DateTime = CDate(ConfirmBox.Text)
@@ -97,7 +97,7 @@ Partial Public NotInheritable Class MainForm
         ConfirmBox.Text = "  "
     End Sub
 
-    Private Sub FormatEndDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatEndDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot34.Leave
         Do While Slot34.Text <> "  "
             Dim jc As DateTime = CDate(Slot34.Text)
             Slot34.Text = jc
@@ -106,7 +106,7 @@ Partial Public NotInheritable Class MainForm
         Slot34.Text = "  /  /    "
     End Sub
 
-    Private Sub FormatShortDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatShortDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox12.Leave
         Dim Q As DateTime
         ' Text of 8 characters or fewer is left exactly as typed. Only longer entries are reparsed
         ' and rewritten day-first as dd/MM/yyyy.
@@ -117,7 +117,7 @@ Partial Public NotInheritable Class MainForm
         Loop
     End Sub
 
-    Private Sub ValidateDueDate(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateDueDate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox16.Leave
         Do While InputBox16.Text <> "  "
             Dim jc As DateTime = CDate(InputBox16.Text)
             InputBox16.Text = jc
@@ -126,7 +126,7 @@ Partial Public NotInheritable Class MainForm
         InputBox16.Text = "  /  /    "
     End Sub
 
-    Private Sub ValidateReceivedDate(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateReceivedDate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox17.Leave
         Do While InputBox17.Text <> "  "
             Dim jc As DateTime = CDate(InputBox17.Text)
             InputBox17.Text = jc
@@ -135,7 +135,7 @@ Partial Public NotInheritable Class MainForm
         InputBox17.Text = "  /  /    "
     End Sub
 
-    Private Sub FormatBalanceOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatBalanceOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox19.Leave
         Dim Q As String
         Do While InputBox19.Text.Trim <> "0"
             Dim i As Double = CDbl(InputBox19.Text)
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class MainForm
         InputBox19.Text = Q
     End Sub
 
-    Private Sub FormatDiscountOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatDiscountOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox20.Leave
         Dim I As Double
         Dim Q As String
         Do While InputBox20.Text.Trim = "0"
@@ -160,7 +160,7 @@ Partial Public NotInheritable Class MainForm
         InputBox20.Text = Q
     End Sub
 
-    Private Sub FormatTaxOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatTaxOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox22.Leave
         Dim Q As String
         Do While InputBox22.Text.Trim <> ""
             Dim i As Double = CDbl(InputBox22.Text)
@@ -173,7 +173,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub FormatFeeOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatFeeOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox23.Leave
         Dim Q As String
         Do While InputBox23.Text.Trim <> "0"
             Dim i As Double = CDbl(InputBox23.Text)
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub FormatFreightOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatFreightOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox24.Leave
         Dim Q As String
         Do While InputBox24.Text.Trim <> "0"
             Dim i As Double = CDbl(InputBox24.Text)
@@ -196,7 +196,7 @@ Partial Public NotInheritable Class MainForm
         InputBox24.Text = ""
     End Sub
 
-    Private Sub FormatSubtotalOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatSubtotalOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox25.Leave
         Dim Q As String
         Do While InputBox25.Text.Trim <> ""
             Dim i As Double = CDbl(InputBox25.Text)
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class MainForm
         InputBox25.Text = Q
     End Sub
 
-    Private Sub FormatWeightOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatWeightOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox26.Leave
         Dim Q As String
         Do While InputBox26.Text.Trim <> ""
             Dim i As Double = CDbl(InputBox26.Text)
@@ -223,7 +223,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub FormatVolumeOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatVolumeOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox27.Leave
         Dim Q As String
         Do While InputBox27.Text.Trim <> ""
             Dim i As Double = CDbl(InputBox27.Text)
@@ -234,7 +234,7 @@ Partial Public NotInheritable Class MainForm
         Q = ""
         InputBox27.Text = Q
     End Sub
-    Private Sub FormatLengthOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatLengthOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox28.Leave
         Dim Q As String
         Do While InputBox28.Text.Trim <> ""
             Dim i As Double = CDbl(InputBox28.Text)
@@ -247,7 +247,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub FormatWidthOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatWidthOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox29.Leave
         Dim Q As String
         Do While InputBox29.Text.Trim <> "  "
             Dim i As Double = CDbl(InputBox29.Text)
@@ -259,7 +259,7 @@ Partial Public NotInheritable Class MainForm
         InputBox29.Text = Q
     End Sub
 
-    Private Sub FormatCreatedOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub FormatCreatedOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox30.Leave
         Dim Q As DateTime
         Do While InputBox30.Text.Length > 8
             Q = CDate(InputBox30.Text)
@@ -268,7 +268,7 @@ Partial Public NotInheritable Class MainForm
         Loop
     End Sub
 
-    Private Sub OnRunButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRunButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitButton.Click
         QueryRowCount()
         Call ProcessRecords()
     End Sub

@@ -10,7 +10,7 @@ Partial Public NotInheritable Class MainForm
 	''' pass. Any failed check selects the current row, shows a message and leaves the whole method.
 	''' That also skips the filter reset and the reload or save at the end.
 	''' </summary>
-	Private Sub ShowCellMessages()
+	Private Sub ShowCellMessages() Handles ToolButton2.Click
 		' Row 0 is selected before the current cell is read, so oldrow holds the starting row.
 		RecordGrid.CurrentRowIndex = 0
 		RecordGrid.Select(0)

@@ -9,7 +9,7 @@ Partial Public NotInheritable Class MainForm
     ''' Copies the name and filter editors into the bound fields of every record, one record per
     ''' step. The later fill handlers follow the same pattern.
     ''' </summary>
-    Private Sub ProcessAllRows(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ProcessAllRows(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot32.DoubleClick
 
         ' The pass must start at the first record, because each step writes to the current record
         ' and then moves on.
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Fills three fields per record from the email, address and city editors in a single pass.
     ''' </summary>
-    Private Sub CopyRowFieldsToEditors(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyRowFieldsToEditors(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot35.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -101,7 +101,7 @@ Partial Public NotInheritable Class MainForm
     ''' editor and writes nothing. The grid has already been moved to the first record at that
     ''' point.
     ''' </summary>
-    Private Sub ValidateRequiredField(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateRequiredField(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot38.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -144,7 +144,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Turns on the save, reset and entry controls used by the fill handlers.
     ''' </summary>
-    Private Sub EnableEditButtons(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EnableEditButtons(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstMenuItem.Click
 
         SaveButton.Enabled = True
         CategoryBox.Enabled = True
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Every record gets the combo's SelectedValue converted with CStr, not its displayed text.
     ''' </summary>
-    Private Sub CopySelectedValue(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopySelectedValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox01.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Same check-then-fill shape as ValidateRequiredField, using NameBox2.
     ''' </summary>
-    Private Sub ValidateSelectedField(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateSelectedField(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox02.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -233,7 +233,7 @@ Partial Public NotInheritable Class MainForm
     ''' Has no check on the source value, so whatever TypeBox holds, including nothing, is written
     ''' to every record.
     ''' </summary>
-    Private Sub CopyLinkedField(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyLinkedField(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox13.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -270,7 +270,7 @@ Partial Public NotInheritable Class MainForm
     ''' text. With "A" and "B" the field gets A, the separator, then B. Both parts are read again on
     ''' every step.
     ''' </summary>
-    Private Sub ConcatenateFields(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConcatenateFields(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox14.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -311,7 +311,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Refuses the fill when FilterBox2 matches the looked-up value.
     ''' </summary>
-    Private Sub ValidateOptionalField(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateOptionalField(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox03.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -352,7 +352,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Refuses the fill when PhoneBox2 matches the looked-up value.
     ''' </summary>
-    Private Sub VerifyFieldValue(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VerifyFieldValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox04.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -393,7 +393,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Rebuilds the table style only; it does not reread the records.
     ''' </summary>
-    Private Sub ReloadData(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReloadData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton3.Click
 
         InitializeTableStyle()
 
@@ -402,7 +402,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Fills every record from EmailBox2 after the same kind of value check.
     ''' </summary>
-    Private Sub SyncFieldsFromRows(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncFieldsFromRows(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox05.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -443,7 +443,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Fills every record from UserBox2 after the same kind of value check.
     ''' </summary>
-    Private Sub CheckSelectedEntry(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckSelectedEntry(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox06.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -485,7 +485,7 @@ Partial Public NotInheritable Class MainForm
     ''' Fills every record from SortBox. The refused value comes from a different table than the
     ''' other checks use.
     ''' </summary>
-    Private Sub CheckEntryLength(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckEntryLength(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox07.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -526,28 +526,28 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' The layout buttons below each rebuild one grid style and do not move through the records.
     ''' </summary>
-    Private Sub ResetView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResetView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton1.Click
 
         CreateMainGridStyle()
     End Sub
 
-    Private Sub SaveView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton2.Click
 
         CreateSummaryGridStyle()
 
     End Sub
 
-    Private Sub ExportView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton3.Click
 
         BuildFirstTableStyle()
     End Sub
 
-    Private Sub PrintView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton4.Click
 
         BuildSecondTableStyle()
     End Sub
 
-    Private Sub ClearForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearMenuItem.Click
 
         SearchRows()
 

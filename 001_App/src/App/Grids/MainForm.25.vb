@@ -66,7 +66,7 @@ Namespace App.Grids
             Next
         End Sub
 
-        Private Sub OnSearchClick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnSearchClick(ByVal sender As Object, ByVal e As EventArgs) Handles SearchButton.Click
             Me.InitializeTableStyle()
         End Sub
 
@@ -74,7 +74,7 @@ Namespace App.Grids
         ''' Copies the CountryBox value into the same field on every record, then leaves the grid on
         ''' the first row.
         ''' </summary>
-        Private Sub OnResetGridClick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnResetGridClick(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton.Click
             Me.RecordGrid.CurrentRowIndex = 0
             Me.RecordGrid.Select(0)
             Dim recordCount As Integer = Me.BindingContext(Records).Count
@@ -99,7 +99,7 @@ Namespace App.Grids
         ''' Nothing runs if neither radio is checked. If both are checked, the totals run first and
         ''' the category pass then reads the totals they produced.
         ''' </summary>
-        Private Sub OnApplyFiltersClick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnApplyFiltersClick(ByVal sender As Object, ByVal e As EventArgs) Handles ConfirmButton.Click
             If Me.FirstRadio.Checked Then
                 Call Me.ComputeTotals()
             End If
@@ -342,7 +342,7 @@ Namespace App.Grids
         ''' Each click builds and adds a new style, so it is subject to the duplicate-MappingName
         ''' rule noted on the first layout.
         ''' </summary>
-        Private Sub OnLayoutClick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnLayoutClick(ByVal sender As Object, ByVal e As EventArgs) Handles EditButton.Click
             Call Me.BuildTableStyleTwo()
         End Sub
 
@@ -432,7 +432,7 @@ Namespace App.Grids
         ''' this form's boxes. Since they are shared, a later assignment from another instance
         ''' replaces them.
         ''' </summary>
-        Private Sub OnShowAboutClick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnShowAboutClick(ByVal sender As Object, ByVal e As EventArgs) Handles ToolsMenuItem.Click
             FirstInput = Me.FilterBox2
             SecondInput = Me.PhoneBox2
             SharedTextBox3 = Me.EmailBox2

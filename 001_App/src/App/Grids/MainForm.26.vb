@@ -4,11 +4,11 @@ Namespace App.Grids
 Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub HandleRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton2.Click
         Call BuildTableStyleOne()
     End Sub
 
-    Private Sub CheckFirstInputField(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckFirstInputField(ByVal sender As Object, ByVal e As System.EventArgs) Handles AmountTextBox.Leave
         ' Empty text is allowed. Any other non-numeric entry is cleared and focus is returned so
         ' it can be retyped.
         If IsNumeric(AmountTextBox.Text) = False And AmountTextBox.Text <> "" Then
@@ -19,7 +19,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub CheckSecondInputField(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub CheckSecondInputField(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommentTextBox.Leave
         If IsNumeric(CommentTextBox.Text) = False And CommentTextBox.Text <> "" Then
             MessageBox.Show("Cannot Convert Caracter to Amount", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             CommentTextBox.Clear()
@@ -33,7 +33,7 @@ Partial Public NotInheritable Class MainForm
     ''' each one. SizeBox is read again on each pass but not changed here, so every record gets the
     ''' same parts. With zero records the loop body never runs.
     ''' </summary>
-    Private Sub PopulateFieldsFromRow(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PopulateFieldsFromRow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TotalBox.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         Dim record_count As Integer = Me.BindingContext(Records).Count
@@ -100,7 +100,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
 
-    Private Sub CopyFieldAndAdvance(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyFieldAndAdvance(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox21.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         Dim record_count As Integer = Me.BindingContext(Records).Count
@@ -125,7 +125,7 @@ Partial Public NotInheritable Class MainForm
         Me.RecordGrid.Select(0)
     End Sub
 
-    Private Sub CopyOtherFieldAndAdvance(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyOtherFieldAndAdvance(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NameTextBox.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         Dim record_count As Integer = Me.BindingContext(Records).Count
@@ -149,7 +149,7 @@ Partial Public NotInheritable Class MainForm
         Me.RecordGrid.Select(0)
     End Sub
 
-    Private Sub StopFirstTimer(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StopFirstTimer(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
         ' The timer is stopped before the work starts, so each tick runs the export only once and
         ' cannot fire again while it is running.
         RefreshTimer.Stop()
@@ -162,7 +162,7 @@ Partial Public NotInheritable Class MainForm
         Call RunPollTask()
     End Sub
 
-    Private Sub ReloadGridRows(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReloadGridRows(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot24.DoubleClick
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
         Dim record_count As Integer = Me.BindingContext(Records).Count
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
 
-    Private Sub PopulateSecondFieldsFromRow(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PopulateSecondFieldsFromRow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot15.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         Dim record_count As Integer = Me.BindingContext(Records).Count

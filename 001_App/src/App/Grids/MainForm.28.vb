@@ -3,7 +3,7 @@ Namespace App.Grids
         Inherits Form
 
 #Region "Procedures and functions associated with this form"
-        Private Sub HandleTimerTick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub HandleTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles AutoSaveTimer.Tick
 
             ' Stops the timer before exporting so a slow export is not entered again by the next
             ' tick. Nothing here restarts it, so it fires once per start.
@@ -14,7 +14,7 @@ Namespace App.Grids
         End Sub
         Private Sub HandleBlankEvent(ByVal sender As Object, ByVal e As System.EventArgs)
         End Sub
-        Private Sub HandleNextRowClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub HandleNextRowClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommandButton7.Click
 
             Me.RecordGrid.CurrentRowIndex = 0
             Me.RecordGrid.Select(0)
@@ -131,7 +131,7 @@ Namespace App.Grids
 
         End Sub
 
-        Private Sub HandleAboutClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub HandleAboutClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClockTimer.Tick
             ' The clock timer is stopped here and is not restarted in this handler.
             ClockTimer.Stop()
             ErrorLabel.BackColor = Color.WhiteSmoke
@@ -143,7 +143,7 @@ Namespace App.Grids
             intakeForm.ShowDialog()
 
         End Sub
-        Private Sub HandleScrollRows(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub HandleScrollRows(ByVal sender As Object, ByVal e As System.EventArgs) Handles UserTextBox.DoubleClick
 
             Me.RecordGrid.CurrentRowIndex = 0
             Me.RecordGrid.Select(0)
@@ -166,7 +166,7 @@ Namespace App.Grids
 
         End Sub
 
-        Private Sub NormalizeTextFields(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub NormalizeTextFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles NoteBox.DoubleClick
 
             Me.RecordGrid.CurrentRowIndex = 0
             Me.RecordGrid.Select(0)
@@ -203,7 +203,7 @@ Namespace App.Grids
             Me.RecordGrid.Select(0)
         End Sub
 
-        Private Sub HandleSumClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub HandleSumClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CountryBox.DoubleClick
 
             Me.RecordGrid.CurrentRowIndex = 0
             Me.RecordGrid.Select(0)
@@ -233,7 +233,7 @@ Namespace App.Grids
         End Sub
 
 
-        Private Sub HandleValidateClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub HandleValidateClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommandButton8.Click
 
             Me.RecordGrid.CurrentRowIndex = 0
             Me.RecordGrid.Select(0)
@@ -280,7 +280,7 @@ Namespace App.Grids
 
         End Sub
 
-        Private Sub HandleResetClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub HandleResetClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles KeywordBox.DoubleClick
 
             Me.RecordGrid.CurrentRowIndex = 0
             Me.RecordGrid.Select(0)
@@ -307,7 +307,7 @@ Namespace App.Grids
             MessageBox.Show("NO NULL DATE WAS FOUND", "NULL DATE", MessageBoxButtons.OK, MessageBoxIcon.None)
 
         End Sub
-        Private Sub HandleCheckRowClick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub HandleCheckRowClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolButton1.Click
 
             Me.RecordGrid.CurrentRowIndex = 0
             Me.RecordGrid.Select(0)

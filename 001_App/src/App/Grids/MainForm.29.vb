@@ -5,7 +5,7 @@ Namespace App.Grids
 Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnCalculateClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCalculateClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton.Click
 
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
@@ -115,7 +115,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnValidateClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnValidateClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton2.Click
 
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
@@ -209,25 +209,25 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnRecalculateClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRecalculateClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton3.Click
 
         ApplyReplacements()
 
     End Sub
 
-    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshButton.Click
 
         Me.InitializeGridStyle()
 
     End Sub
 
-    Private Sub OnReloadClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnReloadClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshButton2.Click
 
         Me.InitializeTableStyle()
 
     End Sub
 
-    Private Sub OnDateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnDateChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DueDatePicker.ValueChanged
 
         Dim transDate As Date
         Dim recordCount As Integer = Me.BindingContext(Records).Count
@@ -258,7 +258,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnOpenFileClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnOpenFileClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RecentMenuItem.Click
         FileDialog.Filter = "Excel Files (*.xls)|*.xls|Csv Files (*.csv)|*.csv"
         If FileDialog.ShowDialog = System.Windows.Forms.DialogResult.OK And FileDialog.FileName.Trim <> "" Then
             Me.Cursor = Cursors.WaitCursor

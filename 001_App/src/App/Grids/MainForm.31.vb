@@ -3,7 +3,7 @@ Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
 #Region "Mehtods Timer8"
-    Private Sub HandleLoadTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleLoadTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer8.Tick
         ' Stopped before loading so the tick acts once, as a delay; a repeating tick would reload
         ' every interval.
         RefreshTimer.Stop()
@@ -227,7 +227,7 @@ Partial Public NotInheritable Class MainForm
         UpdateRowCountLabel()
         Me.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
-    Private Sub HandleCompareTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub HandleCompareTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PollTimer.Tick
         ' Stopped first for the same reason as the other timer: LoadFileIntoGrid must not run
         ' twice.
         PollTimer.Stop()
@@ -238,7 +238,7 @@ Partial Public NotInheritable Class MainForm
     ''' the value in CountryBox minus the value in UserTextBox into InputBox19. For example,
     ''' 150.5 and 40 give "110.5".
     ''' </summary>
-    Private Sub ComputeDifference(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComputeDifference(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox19.DoubleClick
         Dim m As Integer
         ' This is the number of records in the shared table, which is also the number of steps.
         m = CInt(Me.BindingContext(Records).Count.ToString())

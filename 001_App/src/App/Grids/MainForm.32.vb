@@ -11,7 +11,7 @@ Namespace App.Grids
 Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub ShowSelectedRow(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ShowSelectedRow(ByVal sender As Object, ByVal e As System.EventArgs) Handles TextBox01.DoubleClick
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
         Dim upperBound As Integer
@@ -75,20 +75,20 @@ Partial Public NotInheritable Class MainForm
         RecordGrid.Select(0)
 
     End Sub
-    Private Sub OnStopTimerClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnStopTimerClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer01.Tick
 
         Timer01.Stop()
         ConfigureControls()
 
     End Sub
-    Private Sub OnPauseClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnPauseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer02.Tick
 
         Timer02.Stop()
 
         ProcessPendingStep()
 
     End Sub
-    Private Sub OnResumeClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnResumeClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer03.Tick
         Timer03.Stop()
         Timer02.Start()
 
@@ -129,7 +129,7 @@ Partial Public NotInheritable Class MainForm
         Return System.Text.RegularExpressions.Regex.Replace(name, "[^a-zA-Z0-9.-/’ ]", " ")  'removes invalid chars
     End Function
 
-    Private Sub OnBrowseClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnBrowseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
         SaveDialog01.Filter = "Excel Files|*.xls"
         SaveDialog01.OverwritePrompt = False
         If SaveDialog01.ShowDialog = System.Windows.Forms.DialogResult.OK Then
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OnExportClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnExportClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer04.Tick
         Timer04.Stop()
         ExportToCsv(SaveDialog01.FileName, Records, -1)
         Me.Cursor = System.Windows.Forms.Cursors.Default
@@ -205,7 +205,7 @@ Partial Public NotInheritable Class MainForm
         End Try
 
     End Sub
-    Private Sub OnAboutClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnAboutClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles FifteenthMenuItem.Click
         CurrentStatus = LookupTables6.Ⴃ(393195879)
         With New DataSourceForm
             .ShowInTaskbar = False
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class MainForm
         End With
     End Sub
 
-    Private Sub OnExitClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnExitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
         InitializeGridColumns()
     End Sub
 End Class

@@ -27,7 +27,7 @@ Partial Public NotInheritable Class MainForm
     ''' Writes a running number into FilterBox for every record, starting at the first row. Each
     ''' write lands on the current record, and MoveToNextRecord then advances to the next one.
     ''' </summary>
-    Private Sub RunNumberedSequence(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RunNumberedSequence(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterBox.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         Dim LookupCount As Integer
@@ -87,7 +87,7 @@ Partial Public NotInheritable Class MainForm
     ''' The loop bound is the number typed in SequenceStartBox, not the record count. Each pass
     ''' copies the first name, last name and company fields of the current record.
     ''' </summary>
-    Private Sub RunSequenceWithPrefix(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RunSequenceWithPrefix(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NameBox.DoubleClick
         If (SequenceStartBox.Text = StringTables.GetString(1577521140)) Then
             MessageBox.Show(LookupTables5.GetString(393195794), Lexicon.GetString(393197323), MessageBoxButtons.OK, MessageBoxIcon.Information)
             SequenceStartBox.Focus()
@@ -126,7 +126,7 @@ Partial Public NotInheritable Class MainForm
     ''' Builds SizeBox from NoteBox and TotalBox. PriceTextBox goes between them only when it
     ''' differs from the compared value.
     ''' </summary>
-    Private Sub BuildDetailMessage(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BuildDetailMessage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SizeBox.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
 
@@ -184,7 +184,7 @@ Partial Public NotInheritable Class MainForm
     ''' Puts the same RepeatValueBox text into TitleBox on every record. The text is read once
     ''' before the loop, so edits made during the run are not picked up.
     ''' </summary>
-    Private Sub CopyTextToNumbers(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyTextToNumbers(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitleBox.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         Dim LookupCount As Integer
@@ -214,7 +214,7 @@ Partial Public NotInheritable Class MainForm
         Me.RecordGrid.Select(0)
     End Sub
 
-    Private Sub ReadRowNumberInput(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReadRowNumberInput(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RegionBox.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         Dim LookupCount As Integer
@@ -263,7 +263,7 @@ Partial Public NotInheritable Class MainForm
         ErrorLabel.Text = Me.BindingContext(Records).Count.ToString + LookupTables4.GetString(393197022)
     End Sub
 
-    Private Sub ValidateAndCopyField(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateAndCopyField(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmailBox.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
 
@@ -306,7 +306,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub CopyFieldValue(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyFieldValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusBox.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         Dim LookupCount As Integer
@@ -341,7 +341,7 @@ Partial Public NotInheritable Class MainForm
     ''' Parses the value once with CDbl, which uses the current culture, and writes the same
     ''' formatted number to CityBox on every record.
     ''' </summary>
-    Private Sub ComputeDoubleValue(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComputeDoubleValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CityBox.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         Dim LookupCount As Integer
@@ -377,7 +377,7 @@ Partial Public NotInheritable Class MainForm
     ''' Joins Slot14 and Slot15, with EmailTextBox between them only when it differs from
     ''' the compared value. Each record's own field values are read on its pass.
     ''' </summary>
-    Private Sub ConcatenateThreeFields(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConcatenateThreeFields(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot16.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
 
@@ -428,7 +428,7 @@ Partial Public NotInheritable Class MainForm
     ''' Same join pattern as ConcatenateThreeFields, but for Slot23, TagsTextBox and Slot24
     ''' into Slot25.
     ''' </summary>
-    Private Sub ComposeSummaryLine(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComposeSummaryLine(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot25.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
 
@@ -483,7 +483,7 @@ Partial Public NotInheritable Class MainForm
     ''' StartDatePicker.Text is the picker's formatted display text, so records get the date as text
     ''' in that format.
     ''' </summary>
-    Private Sub CopyIntoField(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyIntoField(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot34.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         Dim LookupCount As Integer
@@ -519,7 +519,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Copies the end date's display text into InputBox17 on every record.
     ''' </summary>
-    Private Sub TransferFieldText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TransferFieldText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox17.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         Dim LookupCount As Integer
@@ -553,7 +553,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Copies the due date's display text into InputBox12 on every record.
     ''' </summary>
-    Private Sub TransferNextText(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub TransferNextText(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox12.DoubleClick
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         Dim LookupCount As Integer
@@ -588,11 +588,11 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Only updates the label; no record is visited or changed.
     ''' </summary>
-    Private Sub SetCombinedLabelWithComma(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SetCombinedLabelWithComma(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton5.Click
         StatusLabel.Text = NameTextBox.Text + LookupTables3.GetString(393197309) + FilterTextBox.Text
     End Sub
 
-    Private Sub SetCombinedLabelWithSpace(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SetCombinedLabelWithSpace(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton6.Click
         StatusLabel.Text = NameTextBox.Text + StringTables.GetString(1577520895) + FilterTextBox.Text
     End Sub
 
