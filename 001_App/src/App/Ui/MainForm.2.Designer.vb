@@ -154,7 +154,7 @@ Partial Public NotInheritable Class MainForm
 		End If
 	End Sub
 
-	Private Sub RestrictToDigits(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub RestrictToDigits(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles ZipTextBox.KeyPress
 		If Asc(e.KeyChar) > 47 And Asc(e.KeyChar) < 58 Or Asc(e.KeyChar) = 8 Or Asc(e.KeyChar) = 46 Then
 			e.Handled = False
 		Else
@@ -163,13 +163,13 @@ Partial Public NotInheritable Class MainForm
 		End If
 	End Sub
 
-	Private Sub FormatTextOnChange(sender As Object, e As System.EventArgs)
+	Private Sub FormatTextOnChange(sender As Object, e As System.EventArgs) Handles ZipTextBox.TextChanged
 		If ZipTextBox.Text <> MessageTexts.SharedErrorTexts.GetText(393197357) Then
 			Label6.Text = ConvertAmount(ZipTextBox.Text)
 		End If
 	End Sub
 
-	Private Sub AcceptDigitsOnly(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub AcceptDigitsOnly(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles SearchTextBox.KeyPress
 		Dim val As Integer
 		val = 1
 
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class MainForm
 		Loop
 	End Sub
 
-	Private Sub ValidateKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs)
+	Private Sub ValidateKeyPress(sender As Object, e As System.Windows.Forms.KeyPressEventArgs) Handles PaymentAmountPositiveBox.KeyPress
 		Dim val As Integer
 		val = 1
 
@@ -205,13 +205,13 @@ Partial Public NotInheritable Class MainForm
 		Loop
 	End Sub
 
-	Private Sub FormatTextLoop(sender As Object, e As System.EventArgs)
+	Private Sub FormatTextLoop(sender As Object, e As System.EventArgs) Handles SearchTextBox.TextChanged
 		If SearchTextBox.Text <> MessageTexts.SeventhErrorTexts.GetString(393197363) Then
 			Label7.Text = ConvertAmount(SearchTextBox.Text)
 		End If
 	End Sub
 
-	Private Sub UpdateFormattedText(sender As Object, e As System.EventArgs)
+	Private Sub UpdateFormattedText(sender As Object, e As System.EventArgs) Handles FilterTextBox2.TextChanged
 		Dim val As Integer
 		val = 0
 
@@ -234,7 +234,7 @@ Partial Public NotInheritable Class MainForm
 
 	End Sub
 
-	Private Sub LoadDefaultValues(sender As Object, e As System.EventArgs)
+	Private Sub LoadDefaultValues(sender As Object, e As System.EventArgs) Handles CheckNameBox.DoubleClick
 		CheckNameBox.Text = Global.Billing.MainForm.EntryTextBox07.Text
 		CheckAddressBox.Text = Global.Billing.MainForm.DescriptionBox.Text
 		CheckCityBox.Text = Global.Billing.MainForm.CategoryBox.Text
@@ -242,7 +242,7 @@ Partial Public NotInheritable Class MainForm
 		CheckZipBox.Text = Global.Billing.MainForm.AddressBox.Text
 	End Sub
 
-	Private Sub ValidateLuhnNumber(sender As Object, e As System.EventArgs)
+	Private Sub ValidateLuhnNumber(sender As Object, e As System.EventArgs) Handles CardNumberBox.Leave
 
 		If CardNumberBox.Text.Trim = "" Then
 			MessageBox.Show(MessageTexts.FirstErrorTexts.GetString(393197151), MessageTexts.SecondErrorTexts.GetString(393197379), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -285,15 +285,15 @@ Partial Public NotInheritable Class MainForm
 		End If
 	End Sub
 
-	Private Sub ResetFirstField(sender As Object, e As System.EventArgs)
+	Private Sub ResetFirstField(sender As Object, e As System.EventArgs) Handles OtherNameBox.DoubleClick
 		OtherNameBox.Text = Global.Billing.MainForm.EntryTextBox07.Text
 	End Sub
 
-	Private Sub CloseForm()
+	Private Sub CloseForm() Handles ImageButton2.Click
 		Me.Hide()
 	End Sub
 
-	Private Sub RunAllChecks()
+	Private Sub RunAllChecks() Handles SaveButton.Click
 		Dim varSelect As Integer
 		varSelect = 0
 

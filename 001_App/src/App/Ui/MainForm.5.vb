@@ -244,31 +244,31 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OnDailySelected(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnDailySelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         If Me.RadioButton1.Checked Then
             TabControl1.SelectedTab = TabPage1
         End If
     End Sub
 
-    Private Sub OnWeeklySelected(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnWeeklySelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
         If Me.RadioButton2.Checked Then
             TabControl1.SelectedTab = TabPage2
         End If
     End Sub
 
-    Private Sub OnYearlySelected(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnYearlySelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
         If Me.RadioButton3.Checked Then
             TabControl1.SelectedTab = TabPage3
         End If
     End Sub
 
-    Private Sub OnHalfYearlySelected(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnHalfYearlySelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton4.CheckedChanged
         If Me.RadioButton4.Checked Then
             TabControl1.SelectedTab = TabPage3
         End If
     End Sub
 
-    Private Sub OnQuarterlySelected(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnQuarterlySelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton5.CheckedChanged
         If Me.RadioButton5.Checked Then
             TabControl1.SelectedTab = TabPage3
         End If
@@ -278,7 +278,7 @@ Partial Public NotInheritable Class MainForm
     ''' The else branch disables PhoneTextBox whenever RadioButton6 is not checked, so the box
     ''' follows the option in both directions.
     ''' </summary>
-    Private Sub OnMonthlySelected(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMonthlySelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton6.CheckedChanged
         If Me.RadioButton6.Checked Then
             TabControl1.SelectedTab = TabPage3
             PhoneTextBox.Enabled = True
@@ -287,7 +287,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub SyncOptionsFromMode(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncOptionsFromMode(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EmailTextBox.TextChanged
         If EmailTextBox.Text = "" Then
             RadioButton2.Checked = True
         ElseIf EmailTextBox.Text = "" Then
@@ -308,13 +308,13 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OnCustomSelected(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCustomSelected(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton22.CheckedChanged
         If Me.RadioButton22.Checked Then
             TabControl1.SelectedTab = TabPage3
         End If
     End Sub
 
-    Private Sub SyncCheckboxesFromPeriod(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncCheckboxesFromPeriod(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AddressTextBox.TextChanged
         If AddressTextBox.Text = "" Then
             OptionDefaultRadio.Checked = True
             OptionMixedRadio.Checked = True
@@ -345,7 +345,7 @@ Partial Public NotInheritable Class MainForm
     ''' The same pattern applies to the options below: each text box is editable only while its
     ''' option is checked.
     ''' </summary>
-    Private Sub OnWeeklyCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnWeeklyCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionPagesRadio.CheckedChanged
         If OptionPagesRadio.Checked Then
             SearchTextBox2.Enabled = True
         Else
@@ -353,7 +353,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OnMonthlyCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnMonthlyCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OptionCustomRadio.CheckedChanged
         If OptionCustomRadio.Checked Then
             FilterTextBox.Enabled = True
         Else
@@ -361,7 +361,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OnYearlyCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnYearlyCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles NoOption.CheckedChanged
         If NoOption.Checked Then
             NameTextBox.Enabled = True
         Else

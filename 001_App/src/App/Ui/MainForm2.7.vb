@@ -530,7 +530,7 @@ Finish:
 
     End Sub
 
-    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshTimer.Tick
         ' The timer is stopped first so that it does not tick again while RunSaveSequence runs.
         ' Each Start therefore yields one save.
         RefreshTimer.Stop()
@@ -540,7 +540,7 @@ Finish:
     ''' <summary>
     ''' Copies StatusLabel2 into PasswordBox only when it is strictly below the entry amount.
     ''' </summary>
-    Private Sub OnValueChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles StatusLabel2.Click
 
         Dim labelAmount, entryAmount As Decimal
 

@@ -6,7 +6,7 @@ Partial Public NotInheritable Class MainForm2
     Public Shared SharedNote As String
 
 
-    Private Sub CheckMaximumAmount(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckMaximumAmount(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FooterLabel.Click
         ' The amount is copied only when strictly lower than the total owed, so an equal amount
         ' also gets the error. CDec throws if either text is empty or not numeric.
         If CDec(FooterLabel.Text) < CDec(Global.Billing.MainForm.EntryTextBox78.Text) Then
@@ -17,7 +17,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ApplyEditableState(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ApplyEditableState(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox4.CheckedChanged
         ' Enabled and ReadOnly always change together.
         If CheckBox4.Checked Then
             PortTextBox.Enabled = True
@@ -28,7 +28,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub FilterNumericKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub FilterNumericKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PasswordBox.KeyPress
         ' Only digits 0-9, backspace (8) and the period (46) get through; any other key is
         ' swallowed and an error box is shown.
         If (Asc(e.KeyChar) >= 48 And Asc(e.KeyChar) <= 57 Or e.KeyChar = ChrW(8) Or e.KeyChar = ChrW(46)) = False Then
@@ -53,12 +53,12 @@ Partial Public NotInheritable Class MainForm2
         Me.Hide()
     End Sub
 
-    Private Sub OnStopButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnStopButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnimationTimer.Tick
         AnimationTimer.Stop()
         ValidateEntries()
     End Sub
 
-    Private Sub OnStopAllButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnStopAllButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoSaveTimer.Tick
         AutoSaveTimer.Stop()
         InsertNote()
         SaveSubscription()

@@ -165,7 +165,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnToggleLockChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnToggleLockChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox2.CheckedChanged
         If CheckBox2.Checked = True Then
             NameTextBox.Enabled = True
             NameTextBox.ReadOnly = False
@@ -179,7 +179,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnAmountChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnAmountChanged(ByVal sender As Object, ByVal e As EventArgs) Handles Label5.Click
         Dim entered As Decimal = CDec(Label5.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If entered >= limit Then
@@ -190,7 +190,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnFirstFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub OnFirstFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles NameTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -199,7 +199,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnSecondFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub OnSecondFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles UserTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnThirdFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub OnThirdFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles PasswordTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -217,7 +217,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnFourthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub OnFourthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles EmailTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -226,7 +226,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnFifthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub OnFifthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles PhoneTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -235,7 +235,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnSixthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub OnSixthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles AddressTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -244,7 +244,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnSeventhFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub OnSeventhFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles CityTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -253,7 +253,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnEighthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub OnEighthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles ZipTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -262,7 +262,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnNinthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs)
+    Private Sub OnNinthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles CityBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -271,7 +271,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub EnableInputFields(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub EnableInputFields(ByVal sender As Object, ByVal e As EventArgs) Handles CheckBox3.CheckedChanged
         If CheckBox3.Checked = True Then
             UserTextBox.Enabled = True
             UserTextBox.ReadOnly = False
@@ -349,7 +349,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateFirstField(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ValidateFirstField(ByVal sender As Object, ByVal e As EventArgs) Handles Label7.Click
         Dim entered As Decimal = CDec(Label7.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If entered >= limit Then
@@ -360,7 +360,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateSecondField(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub ValidateSecondField(ByVal sender As Object, ByVal e As EventArgs) Handles Label15.Click
         Dim entered As Decimal = CDec(Label15.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If entered >= limit Then
