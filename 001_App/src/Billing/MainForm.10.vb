@@ -274,7 +274,7 @@ Partial Public NotInheritable Class MainForm
         End Try
     End Sub
 
-    Private Sub OnOpenRecordClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnOpenRecordClick(ByVal sender As Object, ByVal e As EventArgs) Handles SubmitButton.Click
         ' The fee dialog opens only when EmailTextBox differs from the compared value. Otherwise
         ' an error is shown and no controls are published.
         If EmailTextBox.Text.Trim <> LookupTables4.GetString(393197363) Then
@@ -308,7 +308,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnResetClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnResetClick(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton.Click
         ' FilterBox's text acts as a request code, and each match triggers one action. The box is
         ' cleared at the end so the same request is not handled again on the next click.
         If FilterBox.Text = LookupTables.GetString(393197487) Then
@@ -360,7 +360,7 @@ Partial Public NotInheritable Class MainForm
         Me.ResultsGrid.Select(SelectedRowIndex)
     End Sub
 
-    Private Sub OnSelectItemClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnSelectItemClick(ByVal sender As Object, ByVal e As EventArgs) Handles SubmitButton3.Click
 
         ' FilterBox, the box OnResetClick reads, is published before the search dialog opens.
         EntryTextBox31 = FilterBox
@@ -371,7 +371,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnDeleteClick2(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnDeleteClick2(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton.Click
 
         ' The checks run in order and stop at the first one that fails. The confirmation is asked
         ' only when both earlier checks pass.

@@ -14,7 +14,7 @@ Partial Public NotInheritable Class MainForm
 #End Region
 
 
-	Private Sub CalculateDifference(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub CalculateDifference(ByVal sender As Object, ByVal e As EventArgs) Handles PaymentAmountPositiveBox.TextChanged
 		If PaymentAmountPositiveBox.Text.Trim() = "" Then
 			UnitLabel.Text = "Empty Entry"
 		Else
@@ -51,7 +51,7 @@ Partial Public NotInheritable Class MainForm
 	''' <summary>
 	''' Only a Yes answer shows the panel and starts navigation.
 	''' </summary>
-	Private Sub ConfirmAndShowPanel(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub ConfirmAndShowPanel(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton2.Click
 		Dim resp As DialogResult
 		resp = MessageBox.Show(Lexicon.GetString(393196801), LookupTables5.GetString(393196812), MessageBoxButtons.YesNo, MessageBoxIcon.Question)
 		If resp = DialogResult.Yes Then
@@ -61,7 +61,7 @@ Partial Public NotInheritable Class MainForm
 
 	End Sub
 
-	Private Sub LoadRecords(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub LoadRecords(ByVal sender As Object, ByVal e As EventArgs) Handles PrintButton.Click
 		' When the activation file is missing, only the activation dialog opens and no record is
 		' loaded.
 		Dim strImage As String = Application.StartupPath & LookupTables4.GetString(393197442)
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class MainForm
 		ResultsGrid.Select(rowIndex)
 	End Sub
 
-	Private Sub FillRecordsFromDatabase(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub FillRecordsFromDatabase(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton2.Click
 		Dim strSQL As String = Nothing
 		Dim strImage As String = Application.StartupPath & LookupTables3.GetString(393196820)
 		If Not System.IO.File.Exists(strImage) Then
@@ -402,7 +402,7 @@ Partial Public NotInheritable Class MainForm
 		ResetButton.PerformClick()
 	End Sub
 
-	Private Sub OnRefreshClicked(ByVal sender As Object, ByVal e As EventArgs)
+	Private Sub OnRefreshClicked(ByVal sender As Object, ByVal e As EventArgs) Handles Button68.Click
 		RefreshStatusIndicator()
 	End Sub
 

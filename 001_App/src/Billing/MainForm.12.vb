@@ -7,7 +7,7 @@ Partial Public NotInheritable Class MainForm
     ''' ReverseBox's caption is the only state this handler keeps. Each branch matches an exact
     ''' caption string, so renaming one means changing every comparison.
     ''' </summary>
-    Private Sub ToggleStatusClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleStatusClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReverseBox.Click
 
         If ReverseBox.Text = "Exclude MIS Charge" Then
 

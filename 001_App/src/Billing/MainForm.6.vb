@@ -144,7 +144,7 @@ Namespace Billing
         ''' Each loader is called before ActiveFilter changes. The loaders already call
         ''' UpdateControlStates, so it runs twice per switch.
         ''' </summary>
-        Private Sub OnModeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub OnModeChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged, RadioButton2.CheckedChanged
             If RadioButton1.Checked = True Then
                 LoadDataForDay()
                 ActiveFilter = "1"
@@ -267,7 +267,7 @@ Namespace Billing
         ''' Checks run in order and the first match shows its message and stops. Only the final Else
         ''' branch saves anything.
         ''' </summary>
-        Private Sub HandleSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub HandleSaveClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitButton2.Click
             If EmailTextBox.Text.Trim = "" Then
                 MessageBox.Show("Transaction Code", "Entry Office", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             ElseIf EmailTextBox.Text.Trim = "None" Then

@@ -187,7 +187,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
 
-    Private Sub OnAmountLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnAmountLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchTextBox.Leave
         ' Blank input shows *** in the label; any other text must convert with CDbl, so 1500 shows
         ' as $1,500.00 under en-US settings and non-numeric text throws.
         Select Case SearchTextBox.Text.Trim
@@ -201,7 +201,7 @@ Partial Public NotInheritable Class MainForm
         End Select
     End Sub
 
-    Private Sub OnDeleteClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnDeleteClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton.Click
         ' Only a Yes answer inserts a row; No leaves the database and the grid untouched.
         If MessageBox.Show("Create New Request Order?", "Request Form", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
@@ -216,7 +216,7 @@ Partial Public NotInheritable Class MainForm
     ''' Inserts a row that sets only Order_account from SubjectTextBox, then reloads DetailTable2
     ''' through RefreshGrid.
     ''' </summary>
-    Private Sub LoadRecords()
+    Private Sub LoadRecords() Handles PrintButton.Click
         Dim cnnComm As New MySqlConnection
         Dim cmdComm As New MySqlCommand
         Dim sdaComm As New MySqlDataAdapter
@@ -297,7 +297,7 @@ Partial Public NotInheritable Class MainForm
 
 #Region "Control Buttons"
 
-    Private Sub OnNewClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnNewClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
         ' Opening is blocked while any of these trimmed boxes reads Save or Hold.
         If PathBox.Text.Trim = "Save" Or UserBox.Text.Trim = "Save" Or EmailBox3.Text.Trim = "Hold" Or PasswordBox.Text.Trim = "Hold" Then
             MessageBox.Show("Please save the current item before proceeding to another transaction...", LookupTables4.GetString(393197361), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -342,7 +342,7 @@ Partial Public NotInheritable Class MainForm
 #End Region
 
 #Region "Control Buttons"
-    Private Sub OnTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
         ' The timer is stopped before loading, so each start of RefreshTimer gives at most one
         ' report load, and nothing here starts it again.
         RefreshTimer.Stop()
@@ -406,7 +406,7 @@ Partial Public NotInheritable Class MainForm
     ''' The checks run in order and the first match shows its message; only text equal to the third
     ''' lookup value gets past the third check.
     ''' </summary>
-    Private Sub OnEditClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnEditClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton2.Click
         If EmailTextBox.Text = LookupTables3.GetString(393197233) Then
             MessageBox.Show(StringTable.GetString(393196834), LookupTables7.GetString(393197363), MessageBoxButtons.OK, MessageBoxIcon.Error)
         ElseIf EmailTextBox.Text.Trim = Lexicon.GetString(393196830) Then
