@@ -30,9 +30,11 @@ namespace SKYPE4COMLib
     public virtual extern void Shutdown();
 
     /// <summary>
-    /// DispId 4 is never used in this class, so numbering jumps from 3 to 5; the ids must match the
-    /// type library, not run in sequence.
+    /// Whether the Skype client program runs.
     /// </summary>
+    [DispId(4)]
+    public virtual extern bool IsRunning { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime)] [DispId(4)] get; }
+
     [DispId(5)]
     [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType = MethodCodeType.Runtime)]
     public virtual extern void OpenProfileDialog();

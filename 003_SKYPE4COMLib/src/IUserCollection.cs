@@ -22,6 +22,13 @@ namespace SKYPE4COMLib
         void Remove([In] int Index);
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(4)]
         void RemoveAll();
+        [DispId(1)]
+        int Count { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(1)] get; }
+        /// <summary>
+        /// The user at a position, counted from 1 to Count.
+        /// </summary>
+        [DispId(0)]
+        User this[[In] int Index] { [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(0)] [return: MarshalAs(UnmanagedType.Interface)] get; }
         /// <summary>
         /// DispId -4 marks the COM enumerator; the marshaler adapts IEnumVARIANT to IEnumerator for
         /// foreach.

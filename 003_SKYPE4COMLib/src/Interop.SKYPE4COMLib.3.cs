@@ -35,13 +35,13 @@ namespace SKYPE4COMLib
     /// subscribe. Each must keep the exact parameter types and marshaling of the interface method
     /// it mirrors, or events wired through it will not line up.
     /// </summary>
-    [System.Runtime.InteropServices.ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [System.Runtime.InteropServices.ComVisible(false)]
     public delegate void _ICallChannelManagerEvents_ChannelsEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.CallChannelManager pManager, [In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.CallChannelCollection pChannels);
 
-    [System.Runtime.InteropServices.ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [System.Runtime.InteropServices.ComVisible(false)]
     public delegate void _ICallChannelManagerEvents_CreatedEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _ICallChannelManagerEvents_MessageEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.CallChannelManager pManager, [In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.CallChannel pChannel, [In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.CallChannelMessage pMessage);
 
     /// <summary>
@@ -201,66 +201,66 @@ namespace SKYPE4COMLib
     /// This delegate mirrors the ApplicationConnecting method at DispId 0x10. Its parameter types
     /// and marshaling must stay identical to that method.
     /// </summary>
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_ApplicationConnectingEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.Application pApp, [In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.UserCollection pUsers);
 
     /// <summary>
     /// The Text argument is marshaled from a BSTR. The stream it arrived on is passed alongside it.
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_ApplicationDatagramEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.Application pApp, [In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.ApplicationStream pStream, [In, MarshalAs(UnmanagedType.BStr)] string Text);
 
-    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_ApplicationReceivingEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.Application pApp, [In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.ApplicationStreamCollection pStreams);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_ApplicationSendingEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.Application pApp, [In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.ApplicationStreamCollection pStreams);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_ApplicationStreamsEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.Application pApp, [In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.ApplicationStreamCollection pStreams);
 
     /// <summary>
     /// This delegate keeps the Cookie-then-users order of AsyncSearchUsersFinished (DispId 30).
     /// </summary>
-    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_AsyncSearchUsersFinishedEventHandler([In] int Cookie, [In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.UserCollection pUsers);
 
-    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_AttachmentStatusEventHandler([In] SKYPE4COMLib.TAttachmentStatus Status);
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_AutoAwayEventHandler([In] bool Automatic);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_CallDtmfReceivedEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.Call pCall, [In, MarshalAs(UnmanagedType.BStr)] string code);
 
     /// <summary>
     /// The delegate takes no arguments, matching CallHistory (DispId 9).
     /// </summary>
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_CallHistoryEventHandler();
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_CallInputStatusChangedEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.Call pCall, [In] bool Status);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_CallSeenStatusChangedEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.Call pCall, bool Status);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_CallStatusEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.Call pCall, [In] SKYPE4COMLib.TCallStatus Status);
 
-    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_CallTransferStatusChangedEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.Call pCall, [In] SKYPE4COMLib.TCallStatus Status);
 
     /// <summary>
     /// This delegate mirrors CallVideoReceiveStatusChanged (DispId 0x29), including its
     /// TCallVideoSendStatus parameter type.
     /// </summary>
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_CallVideoReceiveStatusChangedEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.Call pCall, [In] SKYPE4COMLib.TCallVideoSendStatus Status);
 
-    [TypeLibType(TypeLibTypeFlags.FHidden), ComVisible(false)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_CallVideoSendStatusChangedEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.Call pCall, [In] SKYPE4COMLib.TCallVideoSendStatus Status);
 
-    [ComVisible(false), TypeLibType(TypeLibTypeFlags.FHidden)]
+    [ComVisible(false)]
     public delegate void _ISkypeEvents_CallVideoStatusChangedEventHandler([In, MarshalAs(UnmanagedType.Interface)] SKYPE4COMLib.Call pCall, [In] SKYPE4COMLib.TCallVideoStatus Status);
 }

@@ -466,6 +466,21 @@ namespace SKYPE4COMLib
     [System.Runtime.InteropServices.TypeLibTypeAttribute(System.Runtime.InteropServices.TypeLibTypeFlags.FDual | System.Runtime.InteropServices.TypeLibTypeFlags.FNonExtensible | System.Runtime.InteropServices.TypeLibTypeFlags.FDispatchable)]
     public interface ICall
     {
+        [System.Runtime.InteropServices.DispIdAttribute(1)]
+        int Id { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [System.Runtime.InteropServices.DispIdAttribute(1)] get; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(4)]
+        SKYPE4COMLib.TCallType Type { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [System.Runtime.InteropServices.DispIdAttribute(4)] get; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(5)]
+        SKYPE4COMLib.TCallStatus Status { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [System.Runtime.InteropServices.DispIdAttribute(5)] get; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(7)]
+        string PartnerHandle { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [System.Runtime.InteropServices.DispIdAttribute(7)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
+
+        [System.Runtime.InteropServices.DispIdAttribute(9)]
+        string PstnNumber { [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)] [System.Runtime.InteropServices.DispIdAttribute(9)] [return: System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] get; }
+
         /// <summary>
         /// Hold and Resume are separate DispIds, 14 and 15. Each is a one-way request, and neither
         /// reports the resulting call state.
@@ -579,8 +594,7 @@ namespace SKYPE4COMLib
         /// [in] </param>
         [System.Runtime.InteropServices.DispIdAttribute(40)]
         [System.Runtime.CompilerServices.MethodImpl(System.Runtime.CompilerServices.MethodImplOptions.InternalCall)]
-        [System.Runtime.CompilerServices.SpecialName]
-        bool get_CanTransfer([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Target);
+        bool CanTransfer([System.Runtime.InteropServices.In()] [System.Runtime.InteropServices.MarshalAs(System.Runtime.InteropServices.UnmanagedType.BStr)] string Target);
 
         /// <param name='Target'>
         /// [in] </param>

@@ -588,6 +588,12 @@ namespace SKYPE4COMLib {
         [DispId(4)]
         public extern virtual void RemoveAll();
 
+        [DispId(1)]
+        public extern virtual int Count { [DispId(1)] get; }
+
+        [DispId(0)]
+        public extern virtual User this[[In()] int Index] { [DispId(0)] [return: MarshalAs(UnmanagedType.Interface)] get; }
+
         /// <summary>
         /// Same enumerator pattern: DispId -4 plus the marshaler lets foreach walk the users.
         /// </summary>

@@ -3227,13 +3227,13 @@ namespace SKYPE4COMLib
             m_ConnectionPointContainer = (System.Runtime.InteropServices.UCOMIConnectionPointContainer)container;
         }
         /// <summary>
-        /// This runs Finalize directly and then tells the garbage collector not to run it a second
-        /// time, so that logic executes once on this path.
+        /// This runs the finalizer's work (ReleaseSinks) directly and then tells the garbage
+        /// collector not to run the finalizer, so that logic executes once on this path.
         /// </summary>
         public void Dispose()
         {
-            this.Finalize();
-            // Without this, the finalizer thread would run Finalize again after Dispose had
+            this.ReleaseSinks();
+            // Without this, the finalizer thread would run ReleaseSinks again after Dispose had
             // already run it.
             GC.SuppressFinalize(this);
         }
