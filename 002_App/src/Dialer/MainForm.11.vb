@@ -433,7 +433,7 @@ Partial Friend NotInheritable Class MainForm
         LoadCallCountsAndCheck()
 
         ' StartupPath carries no trailing separator, so the appended name must begin with one.
-        Dim settingsPath As String = Application.StartupPath & LookupTables.Decode(41961710)
+        Dim settingsPath As String = System.Windows.Forms.Application.StartupPath & LookupTables.Decode(41961710)
         Dim settingsExist As Boolean = File.Exists(settingsPath)
         If Not settingsExist Then
             ' With no settings file, all sixteen values take the same default from one lookup

@@ -3,7 +3,7 @@ Namespace Dialer
 Partial NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnCallStatusChanged(ByVal incomingCall As SKYPE4COMLib.Call, ByVal status As SKYPE4COMLib.TCallStatus)
+    Private Sub OnCallStatusChanged(ByVal incomingCall As SKYPE4COMLib.Call, ByVal status As SKYPE4COMLib.TCallStatus) Handles SkypeApi.CallStatus
         ' In this mode every Skype call status change is ignored, so no prompt opens for any call.
         If CurrentMode = App.Text.StringDecoder2.GetString(41961883) Then
             Return
@@ -390,7 +390,7 @@ Partial NotInheritable Class MainForm
     ''' Three routes: TAPI with the plain number, TAPI with a prefix, or Skype. The route depends on
     ''' Mode, and for the first route also on SplashForm.StatusMessage.
     ''' </summary>
-    Private Sub CallButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CallButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CallButton.Click
         ' An empty number box stops here before any dialing.
         If TextSlot02.Text.Trim = App.Text.LookupTables4.Decode(41961805) Then
             MessageBox.Show(App.Text.StringDecoder.GetString(41961633), App.Text.LookupTables.Decode(41961716), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -455,7 +455,7 @@ Partial NotInheritable Class MainForm
     ''' Same flow as CallButton_Click, but for the number in NameBox2 and with its own mode values,
     ''' prefixes and messages.
     ''' </summary>
-    Private Sub SendButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SendButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SendButton.Click
         If NameBox2.Text.Trim = App.Text.StringDecryptor.DecryptString(41961799) Then
             MessageBox.Show(App.Text.LookupTables2.Decode(41961709), App.Text.StringDecoder3.DecodeString(41961627), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return

@@ -189,7 +189,7 @@ Partial Friend NotInheritable Class MainForm
         End If
 
     End Sub
-    Private Sub HangUpAllCalls()
+    Private Sub HangUpAllCalls() Handles HangupButton.Click
         Dim skypeApp As New SKYPE4COMLib.Skype
         If skypeApp.AttachmentStatus = SKYPE4COMLib.TAttachmentStatus.apiAttachNotAvailable Then
             MessageBox.Show("Skype not running")
@@ -212,7 +212,7 @@ Partial Friend NotInheritable Class MainForm
         End If
 
     End Sub
-    Private Sub CheckSkypeAttached()
+    Private Sub CheckSkypeAttached() Handles SkypeButton2.Click
 
         Dim skypeApp As New SKYPE4COMLib.Skype
         If skypeApp.AttachmentStatus = SKYPE4COMLib.TAttachmentStatus.apiAttachNotAvailable Then
@@ -226,14 +226,14 @@ Partial Friend NotInheritable Class MainForm
         End If
 
         If (skypeApp.ActiveCalls.Count > 0) Then
-            Dim launcher As New App.Accounts.SkypeLauncherForm
+            Dim launcher As New AttorneyDialer.CallPromptForm
             launcher.ShowInTaskbar = False
             launcher.ShowDialog()
         End If
 
     End Sub
 
-    Private Sub ControlActiveCall()
+    Private Sub ControlActiveCall() Handles SkypeButton3.Click
         Dim skypeApp As New SKYPE4COMLib.Skype
         If skypeApp.AttachmentStatus = SKYPE4COMLib.TAttachmentStatus.apiAttachNotAvailable Then
             MessageBox.Show(StringDecoder2.GetString(41962309))
@@ -258,7 +258,7 @@ Partial Friend NotInheritable Class MainForm
             ActiveCall.Resume()
         End If
     End Sub
-    Private Sub ShowSkypeStatus()
+    Private Sub ShowSkypeStatus() Handles SkypeButton4.Click
         Dim skypeApp As New SKYPE4COMLib.Skype
         If skypeApp.AttachmentStatus = SKYPE4COMLib.TAttachmentStatus.apiAttachNotAvailable Then
             MessageBox.Show("Skype not running")
@@ -280,8 +280,8 @@ Partial Friend NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnStopTimer(ByVal sender As Object, ByVal e As System.EventArgs)
-        DialTimer.Stop()
+    Private Sub OnStopTimer(ByVal sender As Object, ByVal e As System.EventArgs) Handles CallTimer.Tick
+        CallTimer.Stop()
         CurrentMode = "sub_mw"
     End Sub
 
@@ -297,7 +297,7 @@ Partial Friend NotInheritable Class MainForm
 
 
 
-    Private Sub OnPlaceCall(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnPlaceCall(ByVal sender As Object, ByVal e As System.EventArgs) Handles SkypeCallButton.Click
         If NumberBox.Text.Trim = "No Record found. Please search again" Then
             MessageBox.Show("No record to display", "MySQL", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Exit Sub
