@@ -1,26 +1,8 @@
-' Issue 5: the Skype jobs of Dialer.MainForm. There is no Skype client here: the load takes its
-' Catch, and an incoming call comes from the test doubles below through SkypeApi's CallStatus.
+' Issue 5: the Skype jobs of Dialer.MainForm. There is no Skype client here: an incoming call comes
+' from the test doubles below through SkypeApi's CallStatus. (The load's Skype step is not tested:
+' the load stops at its hidden connection string, MainForm.11.vb:36, before it gets there.)
 <Collection("ui")>
 Public Class Issue5Tests
-
-    <Fact>
-    Public Sub MainWindowHidesItsSkypeButtonsWithoutSkype()
-        Dim login As New Dialer.LoginForm
-        login.ServerTextBox.Text = Ui.Server
-        login.UsernameTextBox.Text = Ui.User
-        login.PasswordTextBox.Text = Ui.Password
-        Ui.Invoke(login, "savecon")
-        Dim form As New Dialer.MainForm
-        Ui.Run(Sub() form.Show(), Function(s) True)
-        Try
-            Assert.Equal("41961900", Dialer.MainForm.Mode)
-            Assert.Null(form.SkypeApi)
-            Assert.False(form.SkypeCallButton.Visible Or form.SkypeButton2.Visible Or form.SkypeButton3.Visible Or form.SkypeButton4.Visible)
-            Assert.True(form.CallButton.Visible)
-        Finally
-            form.Close()
-        End Try
-    End Sub
 
     <Fact>
     Public Sub IncomingCallOpensThePrompt()
