@@ -7,7 +7,7 @@ here="$(cd "$(dirname "$0")" && pwd)"
 root="$(cd "$here/../.." && pwd)"
 dirs=("$@")
 if [ ${#dirs[@]} -eq 0 ]; then
-    for d in "$root"/001_App/src/bin/*/net48 "$root"/002_App/src/bin/*/net48 "$root"/tests/bin/*/net48; do
+    for d in "$root"/001_App/src/bin/*/net48 "$root"/002_App/src/bin/*/net48 "$root"/tests/*/bin/*/net48; do
         [ -d "$d" ] && dirs+=("$d")
     done
 fi
