@@ -209,6 +209,7 @@ Namespace C1.Win.C1PrintPreview
 
         Public Sub New()
             _outline.Dock = DockStyle.Fill
+            _outline.Visible = False
             _thumbnails.Dock = DockStyle.Fill
             _thumbnails.View = View.List
             _thumbnails.MultiSelect = False
@@ -351,7 +352,7 @@ Namespace C1.Win.C1PrintPreview
             Dim ppp As Single = PointsPerPixel()
             Dim page As SizeF = _document.PageSize
             Dim across As Integer = Math.Min(_across, Math.Max(1, PageCount - _start))
-            Dim availW As Single = ClientSize.Width * ppp - Gap * (across + 1)
+            Dim availW As Single = (ClientSize.Width - SystemInformation.VerticalScrollBarWidth) * ppp - Gap * (across + 1)
             Dim availH As Single = ClientSize.Height * ppp - Gap * 2
             If _mode = ZoomModeEnum.PageWidth AndAlso availW > 0 Then
                 _zoom = availW / (page.Width * across)
@@ -373,19 +374,17 @@ Namespace C1.Win.C1PrintPreview
             MyBase.OnPaint(e)
             If _document Is Nothing OrElse PageCount = 0 Then Return
             Dim g As Graphics = e.Graphics
-            Dim ppp As Single = 72.0F / g.DpiX
+            Dim scale As Single = _zoom * g.DpiX / 72.0F
             Dim page As SizeF = _document.PageSize
+            Dim gapPx As Single = Gap * g.DpiX / 72.0F
             For n As Integer = 0 To _across - 1
                 Dim index As Integer = _start + n
                 If index >= PageCount Then Exit For
-                Dim state As Drawing2D.GraphicsState = g.Save()
-                g.PageUnit = GraphicsUnit.Point
-                g.TranslateTransform(AutoScrollPosition.X * ppp + Gap + n * (page.Width * _zoom + Gap), AutoScrollPosition.Y * ppp + Gap)
-                g.ScaleTransform(_zoom, _zoom)
-                g.FillRectangle(Brushes.White, 0, 0, page.Width, page.Height)
-                g.DrawRectangle(Pens.Black, 0, 0, page.Width, page.Height)
-                _document.DrawPage(g, index)
-                g.Restore(state)
+                Dim x As Single = AutoScrollPosition.X + gapPx + n * (page.Width * scale + gapPx)
+                Dim y As Single = AutoScrollPosition.Y + gapPx
+                g.FillRectangle(Brushes.White, x, y, page.Width * scale, page.Height * scale)
+                g.DrawRectangle(Pens.Black, x, y, page.Width * scale, page.Height * scale)
+                _document.DrawPage(g, index, x, y, scale)
             Next
         End Sub
     End Class

@@ -180,22 +180,20 @@ Namespace C1.Win.C1Report
             End Get
         End Property
 
-        ''' <summary>Draws page index (from 0) in points from the graphics' origin.</summary>
-        Public Sub DrawPage(ByVal g As Graphics, ByVal index As Integer)
-            Dim state = g.Save()
-            g.PageUnit = GraphicsUnit.Point
+        ''' <summary>Draws page index (from 0) on a graphics measured in pixels, the page's top left
+        ''' corner at (x, y), scale pixels to a point.</summary>
+        Public Sub DrawPage(ByVal g As Graphics, ByVal index As Integer, ByVal x As Single, ByVal y As Single, ByVal scale As Single)
             For Each it As ReportItem In _pages(index).Items
                 Dim style As FontStyle = FontStyle.Regular
                 If it.Bold Then style = style Or FontStyle.Bold
                 If it.Italic Then style = style Or FontStyle.Italic
                 If it.Underline Then style = style Or FontStyle.Underline
-                Using f As New System.Drawing.Font(it.FontName, it.Size, style, GraphicsUnit.Point),
+                Using f As New System.Drawing.Font(it.FontName, it.Size * scale, style, GraphicsUnit.Pixel),
                       sf As New StringFormat(StringFormatFlags.NoWrap)
                     sf.Trimming = StringTrimming.Character
-                    g.DrawString(it.Text, f, Brushes.Black, New RectangleF(it.X, it.Y, it.Width, it.Size * 1.5F), sf)
+                    g.DrawString(it.Text, f, Brushes.Black, New RectangleF(x + it.X * scale, y + it.Y * scale, it.Width * scale, it.Size * 2 * scale), sf)
                 End Using
             Next
-            g.Restore(state)
         End Sub
 
         Protected Overrides Sub OnBeginPrint(ByVal e As PrintEventArgs)
@@ -205,7 +203,10 @@ Namespace C1.Win.C1Report
 
         Protected Overrides Sub OnPrintPage(ByVal e As PrintPageEventArgs)
             MyBase.OnPrintPage(e)
-            If _next < _pages.Count Then DrawPage(e.Graphics, _next)
+            If _next < _pages.Count Then
+                e.Graphics.PageUnit = GraphicsUnit.Pixel
+                DrawPage(e.Graphics, _next, 0, 0, e.Graphics.DpiX / 72.0F)
+            End If
             _next += 1
             e.HasMorePages = _next < _pages.Count
         End Sub

@@ -27,7 +27,7 @@ Namespace C1.Win.C1Report
                             If it.Bold Then style = style Or XFontStyleEx.Bold
                             If it.Italic Then style = style Or XFontStyleEx.Italic
                             If it.Underline Then style = style Or XFontStyleEx.Underline
-                            Dim font As New XFont(If(String.IsNullOrEmpty(it.FontName), "Arial", it.FontName), it.Size, style)
+                            Dim font As New XFont(If(String.IsNullOrEmpty(it.FontName), "Arial", it.FontName), it.Size, style, New XPdfFontOptions(PdfFontEncoding.Unicode))
                             Dim rect As New XRect(it.X, it.Y, it.Width, it.Size * 1.5)
                             Dim state As XGraphicsState = gfx.Save()
                             gfx.IntersectClip(rect)

@@ -159,7 +159,7 @@ Namespace Microsoft.Office.Interop.Excel
         Public Shared Sub WriteText(ByVal book As Workbook, ByVal path As String, ByVal separator As Char)
             Dim sheet As Worksheet = book.Worksheets.List(0)
             Dim lastRow As Integer = 0, lastCol As Integer = 0
-            For Each key As Long In sheet.Cells.Keys
+            For Each key As Long In sheet.Cells.Where(Function(kv) kv.Value.Value IsNot Nothing).Select(Function(kv) kv.Key)
                 lastRow = Math.Max(lastRow, CInt(key \ 1000))
                 lastCol = Math.Max(lastCol, CInt(key Mod 1000))
             Next
