@@ -137,6 +137,18 @@ Namespace C1.Win.C1PrintPreview
             End Get
         End Property
 
+        ''' <summary>The designers' button images are not to be had: a button with neither text nor
+        ''' image shows its action's name instead.</summary>
+        Protected Overrides Sub OnHandleCreated(ByVal e As EventArgs)
+            MyBase.OnHandleCreated(e)
+            For Each b As ToolBarButton In _toolBar.Buttons
+                Dim button As PreviewToolBarButton = TryCast(b, PreviewToolBarButton)
+                If button Is Nothing OrElse button.Action = ToolBarButtonActionEnum.None OrElse button.Text <> "" Then Continue For
+                If _toolBar.ImageList IsNot Nothing AndAlso button.ImageIndex >= 0 Then Continue For
+                button.Text = System.Text.RegularExpressions.Regex.Replace(button.Action.ToString(), "(?<=[a-z])(?=[A-Z])", " ")
+            Next
+        End Sub
+
         Private Sub OnToolBarButtonClick(ByVal sender As Object, ByVal e As ToolBarButtonClickEventArgs)
             Dim button As PreviewToolBarButton = TryCast(e.Button, PreviewToolBarButton)
             If button Is Nothing Then Return
