@@ -279,7 +279,7 @@ Namespace Microsoft.Office.Interop.Excel
             Dim format As String = cell.NumberFormat
             If format Is Nothing AndAlso Sheet.ColumnStyles.TryGetValue(Col1, style) Then format = style.NumberFormat
             Dim n As Double
-            If format <> "@" AndAlso Double.TryParse(CStr(v), Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowThousands, Globalization.CultureInfo.CurrentCulture, n) Then Return n
+            If format <> "@" AndAlso Double.TryParse(CStr(v), Globalization.NumberStyles.Float Or Globalization.NumberStyles.AllowThousands, Globalization.CultureInfo.CurrentCulture, n) AndAlso Not Double.IsNaN(n) AndAlso Not Double.IsInfinity(n) Then Return n
             Return v
         End Function
 
