@@ -103,7 +103,7 @@ Public Class MainMenuForm
         TenthMenuButton.BackColor = Color.WhiteSmoke
 
         ' This opens the Accounts module.
-        Dim dialog As New AppState
+        Dim dialog As New App.Grids.MainForm
 
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
@@ -163,7 +163,7 @@ Public Class MainMenuForm
         TenthMenuButton.BackColor = Color.WhiteSmoke
 
         ' This opens the Biz Partners module.
-        Dim dialog As New Reporting.UpdateForm
+        Dim dialog As New App.Forms2.MainForm2
 
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()

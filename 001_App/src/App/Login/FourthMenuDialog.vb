@@ -1,0 +1,35 @@
+Namespace App.Login
+''' <summary>
+''' The daily run module of the main window (its fourth button). Written for issue 3: it only
+''' opens its windows, the letters generation library and the daily entry screens of App.Login.
+''' </summary>
+Public NotInheritable Class FourthMenuDialog
+
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
+    Private Sub LettersButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LettersButton.Click
+        Dim dialog As New Reporting.ReportForm
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
+    Private Sub BilledEventsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BilledEventsButton.Click
+        Dim dialog As New MainMenuForm
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
+    Private Sub InvestigatorButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvestigatorButton.Click
+        Dim dialog As New SalesEntryForm
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
+    Private Sub CloseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CloseButton.Click
+        Me.Hide()
+    End Sub
+
+End Class
+End Namespace
