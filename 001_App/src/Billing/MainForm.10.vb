@@ -364,7 +364,7 @@ Partial Public NotInheritable Class MainForm
 
         ' FilterBox, the box OnResetClick reads, is published before the search dialog opens.
         EntryTextBox31 = FilterBox
-        Dim mb As New CustomerSearchForm
+        Dim mb As New Global.Activation.SelectionForm
 
         mb.ShowInTaskbar = False
         mb.ShowDialog()

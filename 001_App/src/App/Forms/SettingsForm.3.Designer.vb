@@ -137,7 +137,7 @@ Partial Public NotInheritable Class SettingsForm
         Dim licensePath As String = Application.StartupPath & Global.ResourceStrings.Lexicon.GetString(393197552)
         Dim licenseExists As Boolean = File.Exists(licensePath)
         If licenseExists Then
-            Dim main As New MainForm()
+            Dim main As New Global.Billing.MainForm()
             main.ShowInTaskbar = False
             main.ShowDialog()
         Else

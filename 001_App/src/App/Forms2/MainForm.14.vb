@@ -1564,9 +1564,8 @@ Partial Public NotInheritable Class MainForm
         ' compares equal to this one. Moving blocks, or changing which call a block assigns to
         ' stib, therefore changes when the dialog appears.
         If stib = LookupTables.Ⴃ(393197322) Then
-            ' The Global.App.Login prefix is needed because a bare MainForm inside this namespace
-            ' would bind to this App.Forms2.MainForm class instead of the form in App.Login.
-            Dim CLA As New Global.App.Login.MainForm
+            ' The data file check, which lists each rejected field by this form's ChoiceBox captions.
+            Dim CLA As New MainForm3
             ' Keeps the dialog from getting its own taskbar button alongside this form's.
             CLA.ShowInTaskbar = False
             ' ShowDialog is modal, so ValidateFile does not return until this dialog is closed.

@@ -12,6 +12,8 @@ Partial Class NinthMenuDialog
     Friend WithEvents UserManagerButton As System.Windows.Forms.Button
     Friend WithEvents LogoButton As System.Windows.Forms.Button
     Friend WithEvents WebsitesButton As System.Windows.Forms.Button
+    Friend WithEvents SuperAdminButton As System.Windows.Forms.Button
+    Friend WithEvents AgreementsButton As System.Windows.Forms.Button
     Friend WithEvents CloseButton As System.Windows.Forms.Button
 
     Private Sub InitializeComponent()
@@ -25,6 +27,8 @@ Partial Class NinthMenuDialog
         Me.UserManagerButton = New System.Windows.Forms.Button
         Me.LogoButton = New System.Windows.Forms.Button
         Me.WebsitesButton = New System.Windows.Forms.Button
+        Me.SuperAdminButton = New System.Windows.Forms.Button
+        Me.AgreementsButton = New System.Windows.Forms.Button
         Me.CloseButton = New System.Windows.Forms.Button
         Me.BlendBackgroundPanel.SuspendLayout()
         Me.SuspendLayout()
@@ -41,6 +45,8 @@ Partial Class NinthMenuDialog
         Me.BlendBackgroundPanel.Controls.Add(Me.UserManagerButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.LogoButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.WebsitesButton)
+        Me.BlendBackgroundPanel.Controls.Add(Me.SuperAdminButton)
+        Me.BlendBackgroundPanel.Controls.Add(Me.AgreementsButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.CloseButton)
         Me.BlendBackgroundPanel.Location = New System.Drawing.Point(0, 0)
         Me.BlendBackgroundPanel.Name = "BlendBackgroundPanel"
@@ -122,6 +128,20 @@ Partial Class NinthMenuDialog
         Me.WebsitesButton.Name = "WebsitesButton"
         Me.WebsitesButton.Size = New System.Drawing.Size(160, 40)
         Me.WebsitesButton.Text = "Websites"
+        '
+        'SuperAdminButton
+        '
+        Me.SuperAdminButton.Location = New System.Drawing.Point(632, 616)
+        Me.SuperAdminButton.Name = "SuperAdminButton"
+        Me.SuperAdminButton.Size = New System.Drawing.Size(160, 40)
+        Me.SuperAdminButton.Text = "Super Admin"
+        '
+        'AgreementsButton
+        '
+        Me.AgreementsButton.Location = New System.Drawing.Point(632, 680)
+        Me.AgreementsButton.Name = "AgreementsButton"
+        Me.AgreementsButton.Size = New System.Drawing.Size(160, 40)
+        Me.AgreementsButton.Text = "Agreements"
         '
         'CloseButton
         '

@@ -5,7 +5,8 @@ Namespace App.LinkEditor
 ''' <summary>
 ''' The shortcuts module of the main window (its ninth button): users, logos and web links.
 ''' Written for issue 3 from its children, PasswordForm and LoginForm (the user manager), and
-''' LinkEditorForm and EMAIL_CON, which read and refill the lists below and AppState's.
+''' LinkEditorForm and EMAIL_CON, which read and refill the lists below and AppState's; it also
+''' opens the super admin lookup tables and the co-debtor/attorney agreements.
 ''' </summary>
 Public NotInheritable Class NinthMenuDialog
 
@@ -86,6 +87,18 @@ Public NotInheritable Class NinthMenuDialog
     Private Sub WebsitesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebsitesButton.Click
         AppState.CurrentIdent = ChosenValue(LockersGrid, AppState.LockerTable, "IDENT_CONTROL")
         Dim dialog As New EMAIL_CON
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
+    Private Sub SuperAdminButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuperAdminButton.Click
+        Dim dialog As New App.Dialogs.MainForm
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
+    Private Sub AgreementsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AgreementsButton.Click
+        Dim dialog As New App.Controls.CodebtorAttorneyForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub

@@ -7,6 +7,8 @@ Partial Class FourthMenuDialog
     Friend WithEvents LettersButton As System.Windows.Forms.Button
     Friend WithEvents BilledEventsButton As System.Windows.Forms.Button
     Friend WithEvents InvestigatorButton As System.Windows.Forms.Button
+    Friend WithEvents ReportsButton As System.Windows.Forms.Button
+    Friend WithEvents PortfoliosButton As System.Windows.Forms.Button
     Friend WithEvents CloseButton As System.Windows.Forms.Button
 
     Private Sub InitializeComponent()
@@ -15,6 +17,8 @@ Partial Class FourthMenuDialog
         Me.LettersButton = New System.Windows.Forms.Button
         Me.BilledEventsButton = New System.Windows.Forms.Button
         Me.InvestigatorButton = New System.Windows.Forms.Button
+        Me.ReportsButton = New System.Windows.Forms.Button
+        Me.PortfoliosButton = New System.Windows.Forms.Button
         Me.CloseButton = New System.Windows.Forms.Button
         Me.BlendBackgroundPanel.SuspendLayout()
         Me.SuspendLayout()
@@ -26,6 +30,8 @@ Partial Class FourthMenuDialog
         Me.BlendBackgroundPanel.Controls.Add(Me.LettersButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.BilledEventsButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.InvestigatorButton)
+        Me.BlendBackgroundPanel.Controls.Add(Me.ReportsButton)
+        Me.BlendBackgroundPanel.Controls.Add(Me.PortfoliosButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.CloseButton)
         Me.BlendBackgroundPanel.Location = New System.Drawing.Point(0, 0)
         Me.BlendBackgroundPanel.Name = "BlendBackgroundPanel"
@@ -60,6 +66,20 @@ Partial Class FourthMenuDialog
         Me.InvestigatorButton.Name = "InvestigatorButton"
         Me.InvestigatorButton.Size = New System.Drawing.Size(160, 40)
         Me.InvestigatorButton.Text = "Investigator"
+        '
+        'ReportsButton
+        '
+        Me.ReportsButton.Location = New System.Drawing.Point(632, 264)
+        Me.ReportsButton.Name = "ReportsButton"
+        Me.ReportsButton.Size = New System.Drawing.Size(160, 40)
+        Me.ReportsButton.Text = "Collections Reports"
+        '
+        'PortfoliosButton
+        '
+        Me.PortfoliosButton.Location = New System.Drawing.Point(632, 328)
+        Me.PortfoliosButton.Name = "PortfoliosButton"
+        Me.PortfoliosButton.Size = New System.Drawing.Size(160, 40)
+        Me.PortfoliosButton.Text = "Portfolios"
         '
         'CloseButton
         '

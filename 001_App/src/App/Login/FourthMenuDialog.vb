@@ -1,7 +1,8 @@
 Namespace App.Login
 ''' <summary>
 ''' The daily run module of the main window (its fourth button). Written for issue 3: it only
-''' opens its windows, the letters generation library and the daily entry screens of App.Login.
+''' opens its windows: the letters generation library, the daily entry screens of App.Login,
+''' the collections reports and the portfolios.
 ''' </summary>
 Public NotInheritable Class FourthMenuDialog
 
@@ -23,6 +24,18 @@ Public NotInheritable Class FourthMenuDialog
 
     Private Sub InvestigatorButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InvestigatorButton.Click
         Dim dialog As New SalesEntryForm
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
+    Private Sub ReportsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReportsButton.Click
+        Dim dialog As New DataEntryApp.MainForm
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
+    Private Sub PortfoliosButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PortfoliosButton.Click
+        Dim dialog As New PortfolioApp.PortfolioForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
