@@ -10,6 +10,7 @@ Partial Class NinthMenuDialog
     Friend WithEvents LockersGrid As System.Windows.Forms.DataGrid
     Friend WithEvents EditUserButton As System.Windows.Forms.Button
     Friend WithEvents UserManagerButton As System.Windows.Forms.Button
+    Friend WithEvents CreateUserButton As System.Windows.Forms.Button
     Friend WithEvents LogoButton As System.Windows.Forms.Button
     Friend WithEvents WebsitesButton As System.Windows.Forms.Button
     Friend WithEvents SuperAdminButton As System.Windows.Forms.Button
@@ -25,6 +26,7 @@ Partial Class NinthMenuDialog
         Me.LockersGrid = New System.Windows.Forms.DataGrid
         Me.EditUserButton = New System.Windows.Forms.Button
         Me.UserManagerButton = New System.Windows.Forms.Button
+        Me.CreateUserButton = New System.Windows.Forms.Button
         Me.LogoButton = New System.Windows.Forms.Button
         Me.WebsitesButton = New System.Windows.Forms.Button
         Me.SuperAdminButton = New System.Windows.Forms.Button
@@ -43,6 +45,7 @@ Partial Class NinthMenuDialog
         Me.BlendBackgroundPanel.Controls.Add(Me.LockersGrid)
         Me.BlendBackgroundPanel.Controls.Add(Me.EditUserButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.UserManagerButton)
+        Me.BlendBackgroundPanel.Controls.Add(Me.CreateUserButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.LogoButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.WebsitesButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.SuperAdminButton)
@@ -142,6 +145,13 @@ Partial Class NinthMenuDialog
         Me.AgreementsButton.Name = "AgreementsButton"
         Me.AgreementsButton.Size = New System.Drawing.Size(160, 40)
         Me.AgreementsButton.Text = "Agreements"
+        '
+        'CreateUserButton
+        '
+        Me.CreateUserButton.Location = New System.Drawing.Point(632, 200)
+        Me.CreateUserButton.Name = "CreateUserButton"
+        Me.CreateUserButton.Size = New System.Drawing.Size(160, 40)
+        Me.CreateUserButton.Text = "Create User"
         '
         'CloseButton
         '

@@ -6,7 +6,7 @@ Namespace App.LinkEditor
 ''' The shortcuts module of the main window (its ninth button): users, logos and web links.
 ''' Written for issue 3 from its children, PasswordForm and LoginForm (the user manager), and
 ''' LinkEditorForm and EMAIL_CON, which read and refill the lists below and AppState's; it also
-''' opens the super admin lookup tables and the co-debtor/attorney agreements.
+''' opens the user creation, the super admin lookup tables and the co-debtor/attorney agreements.
 ''' </summary>
 Public NotInheritable Class NinthMenuDialog
 
@@ -74,6 +74,12 @@ Public NotInheritable Class NinthMenuDialog
 
     Private Sub UserManagerButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserManagerButton.Click
         Dim dialog As New LoginForm
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
+    Private Sub CreateUserButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateUserButton.Click
+        Dim dialog As New App.Controls.AddressForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub

@@ -9,6 +9,7 @@ Partial Class FourthMenuDialog
     Friend WithEvents InvestigatorButton As System.Windows.Forms.Button
     Friend WithEvents ReportsButton As System.Windows.Forms.Button
     Friend WithEvents PortfoliosButton As System.Windows.Forms.Button
+    Friend WithEvents ContactsButton As System.Windows.Forms.Button
     Friend WithEvents CloseButton As System.Windows.Forms.Button
 
     Private Sub InitializeComponent()
@@ -19,6 +20,7 @@ Partial Class FourthMenuDialog
         Me.InvestigatorButton = New System.Windows.Forms.Button
         Me.ReportsButton = New System.Windows.Forms.Button
         Me.PortfoliosButton = New System.Windows.Forms.Button
+        Me.ContactsButton = New System.Windows.Forms.Button
         Me.CloseButton = New System.Windows.Forms.Button
         Me.BlendBackgroundPanel.SuspendLayout()
         Me.SuspendLayout()
@@ -32,6 +34,7 @@ Partial Class FourthMenuDialog
         Me.BlendBackgroundPanel.Controls.Add(Me.InvestigatorButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.ReportsButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.PortfoliosButton)
+        Me.BlendBackgroundPanel.Controls.Add(Me.ContactsButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.CloseButton)
         Me.BlendBackgroundPanel.Location = New System.Drawing.Point(0, 0)
         Me.BlendBackgroundPanel.Name = "BlendBackgroundPanel"
@@ -80,6 +83,13 @@ Partial Class FourthMenuDialog
         Me.PortfoliosButton.Name = "PortfoliosButton"
         Me.PortfoliosButton.Size = New System.Drawing.Size(160, 40)
         Me.PortfoliosButton.Text = "Portfolios"
+        '
+        'ContactsButton
+        '
+        Me.ContactsButton.Location = New System.Drawing.Point(632, 392)
+        Me.ContactsButton.Name = "ContactsButton"
+        Me.ContactsButton.Size = New System.Drawing.Size(160, 40)
+        Me.ContactsButton.Text = "Contact Calls"
         '
         'CloseButton
         '
