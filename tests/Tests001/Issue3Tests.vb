@@ -86,6 +86,23 @@ Public Class Issue3Tests
     End Sub
 
     <Fact>
+    Public Sub LettersModuleListsNewestFirstAndNamesTheChosenLetter()
+        Ui.Sql("INSERT INTO bkgletters (letttert_name) VALUES ('ISSUE3 OLDER'), ('ISSUE3 NEWER')", "maxadmin")
+        SignIn(Ui.User)
+        Dim letters As New App.Export.FirstMenuDialog
+        Try
+            Ui.Run(Sub() letters.Show(), Function(s) s.Count > 0)
+            Assert.Equal("ISSUE3 NEWER", App.Export.FirstMenuDialog.svr.Text)
+            App.Export.FirstMenuDialog.lettgrid.CurrentRowIndex = 1
+            Assert.Equal("ISSUE3 OLDER", App.Export.FirstMenuDialog.svr.Text)
+            Assert.Equal(1, App.Export.FirstMenuDialog.rowindex)
+        Finally
+            letters.Close()
+            Ui.Sql("DELETE FROM bkgletters WHERE letttert_name LIKE 'ISSUE3 %'", "maxadmin")
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub StatusModuleHandsTheChosenRowAndListToStatusEdit()
         SignIn(Ui.User)
         Dim statuses As New SecondMenuDialog
