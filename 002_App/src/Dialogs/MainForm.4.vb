@@ -26,43 +26,43 @@ Partial Friend NotInheritable Class MainForm
 
         Dim emptyValue As String = DBNull.Value.ToString
 
-        Dim yearText As String = GetDatePicker().Value.Year.ToString
-        Dim monthText As String = GetDatePicker().Value.Month.ToString
-        Dim dayText As String = GetDatePicker().Value.Day.ToString
+        Dim yearText As String = _datePicker.Value.Year.ToString
+        Dim monthText As String = _datePicker.Value.Month.ToString
+        Dim dayText As String = _datePicker.Value.Day.ToString
         Dim separator As String = LookupTables2.Decode(41961833)
         Dim dueDate As String = yearText & separator & monthText & separator & dayText
         Dim statusValue As String = LookupTables.Decode(41961596)
         Dim noneText As String = LookupTables3.DecodeString(41961497)
         Dim frequency As String = StringTable.Decode(41961539)
-        Dim amount As Double = GetInputBox().Text
+        Dim amount As Double = InputBox.Text
         Dim amountText As String = Format((amount), LookupTables2.Decode(41961982))
 
 
-        If GetFullRadio().Checked = True Then
+        If FullRadio.Checked = True Then
             paymentMethod = StringTable.Decode(41961478)
         End If
 
-        If GetSlowRadio().Checked = True Then
+        If SlowRadio.Checked = True Then
             paymentMethod = LookupTables3.DecodeString(41961498)
         End If
 
-        If GetFastRadio().Checked = True Then
+        If FastRadio.Checked = True Then
             paymentMethod = LookupTables.Decode(41961597)
         End If
 
 
-        If GetCompactRadio().Checked = True Then
+        If CompactRadio.Checked = True Then
             paymentMethod = StringDecoder2.GetString(41961585)
         End If
 
-        If GetModeRadio().Checked = True Then
-            paymentMethod = GetPathBox().Text
+        If ModeRadio.Checked = True Then
+            paymentMethod = PathBox.Text
         End If
 
 
         Dim notesText As String = StringDecryptor.DecryptString(41961591)
 
-        Dim expiration As String = GetInputTextBox().Text & LookupTables3.DecodeString(41961903) & GetSecondaryTextBox().Text
+        Dim expiration As String = InputTextBox.Text & LookupTables3.DecodeString(41961903) & SecondaryTextBox.Text
 
         connection.ConnectionString = StringDecoder3.DecodeString(41961792) & Dialer.LoginForm.SavedServerBox.Text _
         & LookupTables2.Decode(41961793) & Dialer.LoginForm.SavedUsernameBox.Text _
@@ -77,14 +77,14 @@ Partial Friend NotInheritable Class MainForm
             command.CommandText = StringDecoder.GetString(41961598)
 
             command.Prepare()
-            Dim address As String = GetTextBox5().Text & LookupTables3.DecodeString(41961744) & GetTextBox4().Text & StringDecoder3.DecodeString(41961854) & GetTextBox3().Text
+            Dim address As String = TextBox5.Text & LookupTables3.DecodeString(41961744) & TextBox4.Text & StringDecoder3.DecodeString(41961854) & TextBox3.Text
             command.Parameters.Add(LookupTables3.DecodeString(41961885), Dialer.MainForm.StatusText.ToString)
             command.Parameters.Add(StringTable.Decode(41961970), Dialer.MainForm.CodeBox.Text)
             command.Parameters.Add(StringDecoder3.DecodeString(41961592), dueDate)
-            command.Parameters.Add(LookupTables.Decode(41961598), GetDatePicker().Text)
+            command.Parameters.Add(LookupTables.Decode(41961598), _datePicker.Text)
             command.Parameters.Add(LookupTables4.Decode(41961592), monthText)
             command.Parameters.Add(LookupTables3.DecodeString(41961499), yearText)
-            command.Parameters.Add(LookupTables2.Decode(41961578), GetTextBox2().Text)
+            command.Parameters.Add(LookupTables2.Decode(41961578), TextBox2.Text)
             command.Parameters.Add(StringTable.Decode(41961479), location)
             command.Parameters.Add(StringDecoder2.GetString(41961586), Dialer.MainForm.SharedTextBox26.Text)
             command.Parameters.Add(LookupTables.Decode(41961872), Dialer.MainForm.NinthBox.Text)
@@ -109,17 +109,17 @@ Partial Friend NotInheritable Class MainForm
             command.Parameters.Add(StringDecryptor.DecryptString(41961585), emptyValue)
             command.Parameters.Add(LookupTables4.Decode(41961594), emptyValue)
             command.Parameters.Add(LookupTables3.DecodeString(41961510), emptyValue)
-            command.Parameters.Add(LookupTables2.Decode(41961589), GetCardTypeCombo().SelectedValue)
-            command.Parameters.Add(StringDecryptor.DecryptString(41961586), GetTextBox1().Text)
-            command.Parameters.Add(LookupTables3.DecodeString(41961511), GetTextBox3().Text)
-            command.Parameters.Add(StringDecoder.GetString(41961592), GetTextBox4().Text)
-            command.Parameters.Add(StringDecoder2.GetString(41961597), GetTextBox5().Text)
-            command.Parameters.Add(StringDecoder3.DecodeString(41961594), GetInputTextBox().Text)
-            command.Parameters.Add(StringDecryptor.DecryptString(41961587), GetSecondaryTextBox().Text)
+            command.Parameters.Add(LookupTables2.Decode(41961589), _cardTypeCombo.SelectedValue)
+            command.Parameters.Add(StringDecryptor.DecryptString(41961586), TextBox1.Text)
+            command.Parameters.Add(LookupTables3.DecodeString(41961511), TextBox3.Text)
+            command.Parameters.Add(StringDecoder.GetString(41961592), TextBox4.Text)
+            command.Parameters.Add(StringDecoder2.GetString(41961597), TextBox5.Text)
+            command.Parameters.Add(StringDecoder3.DecodeString(41961594), InputTextBox.Text)
+            command.Parameters.Add(StringDecryptor.DecryptString(41961587), SecondaryTextBox.Text)
             command.Parameters.Add(LookupTables3.DecodeString(41961504), expiration)
             command.Parameters.Add(LookupTables2.Decode(41961590), amountText)
-            command.Parameters.Add(StringDecoder.GetString(41961593), GetInputBox().Text)
-            command.Parameters.Add(StringDecoder2.GetString(41961598), GetInputBox().Text)
+            command.Parameters.Add(StringDecoder.GetString(41961593), InputBox.Text)
+            command.Parameters.Add(StringDecoder2.GetString(41961598), InputBox.Text)
             command.Parameters.Add(StringDecoder3.DecodeString(41961595), paymentMethod)
             command.Parameters.Add(LookupTables.Decode(41961593), Dialer.MainForm.SharedTextBox31.Text)
             command.Parameters.Add(LookupTables3.DecodeString(41961505), Dialer.MainForm.SharedTextBox71.Text)
@@ -146,23 +146,23 @@ Partial Friend NotInheritable Class MainForm
 
 
     End Sub
-    Private Sub OnStatusTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        GetPrimaryTimer().Stop()
-        GetQuaternaryTextBox().Text = ResponseText
-        GetSecondaryTimer().Start()
+    Private Sub OnStatusTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PrimaryTimer.Tick
+        PrimaryTimer.Stop()
+        QuaternaryTextBox.Text = ResponseText
+        SecondaryTimer.Start()
     End Sub
 
 
-    Private Sub OnPollTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnPollTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryTimer.Tick
 
-        GetSecondaryTimer().Stop()
+        SecondaryTimer.Stop()
         Call ShowValidationResult()
 
     End Sub
 
-    Private Sub OnStartupTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnStartupTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TertiaryTimer.Tick, _cancelButton.Click
 
-        GetTertiaryTimer().Stop()
+        TertiaryTimer.Stop()
         Dim filePath As String = Application.StartupPath & LookupTables3.DecodeString(41961506)
         Dim fileExists As Boolean = File.Exists(filePath)
         If fileExists Then
@@ -175,81 +175,81 @@ Partial Friend NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnFieldTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnFieldTextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SeptenaryTextBox.TextChanged
 
 
-        If GetSeptenaryTextBox().Text.Trim = LookupTables4.Decode(41961476) Then
-            GetTertiaryButton().Visible = True
+        If SeptenaryTextBox.Text.Trim = LookupTables4.Decode(41961476) Then
+            TertiaryButton.Visible = True
         Else
-            GetTertiaryButton().Visible = False
+            TertiaryButton.Visible = False
         End If
 
 
     End Sub
     Private Sub ValidateFormInputs()
 
-        If GetTextBox1().Text.Trim = StringDecryptor.DecryptString(41961799) Then
+        If TextBox1.Text.Trim = StringDecryptor.DecryptString(41961799) Then
             MessageBox.Show(LookupTables2.Decode(41961591), StringDecoder3.DecodeString(41961833), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox1().Focus()
+            TextBox1.Focus()
             Exit Sub
         End If
 
-        If GetTextBox2().Text.Trim = StringTable.Decode(41961797) Then
+        If TextBox2.Text.Trim = StringTable.Decode(41961797) Then
             MessageBox.Show(StringDecoder3.DecodeString(41961478), LookupTables2.Decode(41961844), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.GetTextBox2().Focus()
+            Me.TextBox2.Focus()
             Exit Sub
         End If
 
-        If GetTextBox4().Text.Trim = StringDecryptor.DecryptString(41961799) Then
+        If TextBox4.Text.Trim = StringDecryptor.DecryptString(41961799) Then
             MessageBox.Show(LookupTables2.Decode(41961584), StringDecoder3.DecodeString(41961833), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox4().Focus()
+            TextBox4.Focus()
             Exit Sub
         End If
 
-        If GetInputBox().Text.Trim = StringTable.Decode(41961797) Then
+        If InputBox.Text.Trim = StringTable.Decode(41961797) Then
             MessageBox.Show(StringDecoder3.DecodeString(41961479), LookupTables2.Decode(41961844), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetInputBox().Focus()
+            InputBox.Focus()
             Exit Sub
         End If
 
 
-        If GetTextBox5().Text.Trim = StringDecryptor.DecryptString(41961799) Then
+        If TextBox5.Text.Trim = StringDecryptor.DecryptString(41961799) Then
             MessageBox.Show(LookupTables2.Decode(41961585), StringDecoder3.DecodeString(41961833), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox5().Focus()
+            TextBox5.Focus()
             Exit Sub
         End If
 
-        If GetModeRadio().Checked = True And GetPathBox().Text.Trim = StringDecoder.GetString(41961796) Then
+        If ModeRadio.Checked = True And PathBox.Text.Trim = StringDecoder.GetString(41961796) Then
             MessageBox.Show(StringDecoder.GetString(41961595), LookupTables.Decode(41961921), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetPathBox().Focus()
+            PathBox.Focus()
             Exit Sub
         End If
 
-        If GetInputTextBox().Text.Trim = StringDecoder2.GetString(41961792) Then
+        If InputTextBox.Text.Trim = StringDecoder2.GetString(41961792) Then
             MessageBox.Show(LookupTables.Decode(41961595), StringDecoder.GetString(41961831), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetInputTextBox().Focus()
+            InputTextBox.Focus()
             Exit Sub
         End If
 
-        If GetSecondaryTextBox().Text.Trim = LookupTables4.Decode(41961805) Then
+        If SecondaryTextBox.Text.Trim = LookupTables4.Decode(41961805) Then
             MessageBox.Show(StringDecoder.GetString(41961476), LookupTables.Decode(41961921), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetSecondaryTextBox().Focus()
+            SecondaryTextBox.Focus()
             Exit Sub
         End If
 
-        If Len(GetInputTextBox().Text) <> 2 Then
+        If Len(InputTextBox.Text) <> 2 Then
             MessageBox.Show(StringDecryptor.DecryptString(41961597), StringTable.Decode(41961927), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetInputTextBox().Focus()
+            InputTextBox.Focus()
             Exit Sub
         End If
 
-        GetSecondaryPanel().BackColor = Color.White
-        GetQuaternaryLabel().ForeColor = Color.Black
-        GetQuinaryLabel().ForeColor = Color.Black
-        GetQuinaryLabel().Text = StringDecoder.GetString(41961796)
-        GetTertiaryLabel().Text = StringDecoder3.DecodeString(41961823)
-        GetQuaternaryLabel().Text = LookupTables3.DecodeString(41961507)
-        GetQuaternaryTimer().Start()
+        SecondaryPanel.BackColor = Color.White
+        QuaternaryLabel.ForeColor = Color.Black
+        QuinaryLabel.ForeColor = Color.Black
+        QuinaryLabel.Text = StringDecoder.GetString(41961796)
+        TertiaryLabel.Text = StringDecoder3.DecodeString(41961823)
+        QuaternaryLabel.Text = LookupTables3.DecodeString(41961507)
+        QuaternaryTimer.Start()
 
 
     End Sub
@@ -291,10 +291,10 @@ Partial Friend NotInheritable Class MainForm
             pin = cipher.Decrypt(encryptedPin)
         End If
 
-        Dim expiryDate As Date = New Date(CInt(GetSecondaryTextBox().Text), 1, 28)
+        Dim expiryDate As Date = New Date(CInt(SecondaryTextBox.Text), 1, 28)
 
         Dim yearPart As String = expiryDate.ToString(LookupTables2.Decode(41961586))
-        Dim cardExpiry As String = GetInputTextBox().Text & yearPart
+        Dim cardExpiry As String = InputTextBox.Text & yearPart
 
 
         Dim gateway As USAePay
@@ -302,43 +302,43 @@ Partial Friend NotInheritable Class MainForm
 
         gateway.SourceKey = sourceKey
         gateway.Pin = pin
-        gateway.Amount = GetInputBox().Text
+        gateway.Amount = InputBox.Text
         gateway.Description = (LookupTables4.Decode(41961477))
-        gateway.CardHolder = (GetTextBox2().Text)
-        gateway.CardNumber = (GetTextBox1().Text)
+        gateway.CardHolder = (TextBox2.Text)
+        gateway.CardNumber = (TextBox1.Text)
         gateway.CardExp = (cardExpiry)
         gateway.IgnoreDupe = True
-        gateway.Cvv2 = (GetTextBox3().Text)
+        gateway.Cvv2 = (TextBox3.Text)
         gateway.Invoice = (Dialer.MainForm.CodeBox.Text)
-        gateway.AvsStreet = (GetTextBox4().Text)
-        gateway.AvsZip = (GetTextBox5().Text)
+        gateway.AvsStreet = (TextBox4.Text)
+        gateway.AvsZip = (TextBox5.Text)
 
         gateway.GatewayURL = (StringTable.Decode(41961475))
         Try
             gateway.Sale()
 
             If (gateway.ResultCode = (StringDecryptor.DecryptString(41961599))) Then
-                GetSecondaryPanel().BackColor = (Color.Green)
-                GetQuaternaryLabel().ForeColor = (Color.White)
-                GetQuinaryLabel().ForeColor = (Color.White)
-                GetQuaternaryLabel().Text = (LookupTables.Decode(41961476))
-                GetQuinaryLabel().Text = (LookupTables2.Decode(41961587) & gateway.ResultRefNum)
+                SecondaryPanel.BackColor = (Color.Green)
+                QuaternaryLabel.ForeColor = (Color.White)
+                QuinaryLabel.ForeColor = (Color.White)
+                QuaternaryLabel.Text = (LookupTables.Decode(41961476))
+                QuinaryLabel.Text = (LookupTables2.Decode(41961587) & gateway.ResultRefNum)
                 Call SaveTransaction()
 
                 SaveTotal()
 
             ElseIf (gateway.ResultCode = (StringDecryptor2.GetString(41961487))) Then
-                GetSecondaryPanel().BackColor = (Color.Red)
-                GetQuaternaryLabel().ForeColor = (Color.White)
-                GetQuinaryLabel().ForeColor = (Color.White)
-                GetQuaternaryLabel().Text = (StringDecoder2.GetString(41961599))
-                GetQuinaryLabel().Text = (StringDecryptor.DecryptString(41961592) & gateway.ErrorMesg)
+                SecondaryPanel.BackColor = (Color.Red)
+                QuaternaryLabel.ForeColor = (Color.White)
+                QuinaryLabel.ForeColor = (Color.White)
+                QuaternaryLabel.Text = (StringDecoder2.GetString(41961599))
+                QuinaryLabel.Text = (StringDecryptor.DecryptString(41961592) & gateway.ErrorMesg)
             Else
-                GetSecondaryPanel().BackColor = (Color.Red)
-                GetQuaternaryLabel().ForeColor = (Color.White)
-                GetQuinaryLabel().ForeColor = (Color.White)
-                GetQuaternaryLabel().Text = (LookupTables.Decode(41961587))
-                GetQuinaryLabel().Text = (LookupTables2.Decode(41961596) & gateway.ErrorMesg)
+                SecondaryPanel.BackColor = (Color.Red)
+                QuaternaryLabel.ForeColor = (Color.White)
+                QuinaryLabel.ForeColor = (Color.White)
+                QuaternaryLabel.Text = (LookupTables.Decode(41961587))
+                QuinaryLabel.Text = (LookupTables2.Decode(41961596) & gateway.ErrorMesg)
             End If
 
 
@@ -347,9 +347,9 @@ Partial Friend NotInheritable Class MainForm
         End Try
 
     End Sub
-    Private Sub OnPaymentTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnPaymentTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuaternaryTimer.Tick
 
-        GetQuaternaryTimer().Stop()
+        QuaternaryTimer.Stop()
         Call ProcessCardPayment()
     End Sub
     Private Sub LogTransaction()
@@ -359,7 +359,7 @@ Partial Friend NotInheritable Class MainForm
         Dim timeNow As String = DateTime.Now.ToShortTimeString
         Dim dateNow As String = DateTime.Now.ToShortDateString
         Dim paymentLabel As String = StringTable.Decode(41961788)
-        Dim amount As Double = GetInputBox().Text
+        Dim amount As Double = InputBox.Text
         Dim amountText As String = Format((amount), LookupTables2.Decode(41961982))
 
         connection.ConnectionString = StringDecryptor.DecryptString(41961795) + Dialer.LoginForm.SavedServerBox.Text _
@@ -369,7 +369,7 @@ Partial Friend NotInheritable Class MainForm
         + StringTable.Decode(41961803)
 
         command.Connection = connection
-        Dim description As String = LookupTables2.Decode(41961597) + amountText + StringDecoder2.GetString(41961592) + GetDatePicker().Text
+        Dim description As String = LookupTables2.Decode(41961597) + amountText + StringDecoder2.GetString(41961592) + _datePicker.Text
 
         Try
             connection.Open()
@@ -390,6 +390,24 @@ Partial Friend NotInheritable Class MainForm
             End If
         End Try
 
+    End Sub
+
+    ''' <summary>
+    ''' No part held a body for this or ValidateFields; both are written from their callers. The
+    ''' status tick has put the gateway's response in QuaternaryTextBox: the result panel shows it.
+    ''' </summary>
+    Private Sub ShowValidationResult()
+        QuaternaryLabel.Text = QuaternaryTextBox.Text
+    End Sub
+
+    ''' <summary>
+    ''' Reached when the key file is missing: without it no card can go to the gateway, so the
+    ''' result panel says so and nothing is sent.
+    ''' </summary>
+    Private Sub ValidateFields()
+        SecondaryPanel.BackColor = Color.Red
+        QuaternaryLabel.Text = "No key file"
+        QuinaryLabel.Text = Application.StartupPath
     End Sub
 
 End Class

@@ -16,7 +16,7 @@ Partial Friend NotInheritable Class MainForm
         connection.ConnectionString = App.Text.StringDecoder2.GetString(41961794) & Dialer.LoginForm.SavedServerBox.Text & App.Text.LookupTables4.Decode(41961798) _
                             & Dialer.LoginForm.SavedUsernameBox.Text & App.Text.LookupTables4.Decode(41961799) & Dialer.LoginForm.SavedPasswordBox.Text & App.Text.LookupTables4.Decode(41961792)
         command.Connection = connection
-        Dim description As String = App.Text.LookupTables.Decode(41961477) & GetDeviceBox.Text & App.Text.LookupTables2.Decode(41961598) & GetPortBox.Text
+        Dim description As String = App.Text.LookupTables.Decode(41961477) & DeviceBox.Text & App.Text.LookupTables2.Decode(41961598) & PortBox.Text
         Try
             connection.Open()
             command.CommandText = App.Text.LookupTables2.Decode(41961805)
@@ -39,49 +39,49 @@ Partial Friend NotInheritable Class MainForm
 
     ''' <summary>
     ''' Fields are checked in order, and only the first one that fails is reported and focused.
-    ''' GetPathBox is checked only while GetModeRadio is selected.
+    ''' PathBox is checked only while ModeRadio is selected.
     ''' </summary>
-    Private Sub OnSubmitClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If GetTextBox1.Text.Trim = App.Text.StringTable.Decode(41961797) Then
+    Private Sub OnSubmitClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _payButton.Click
+        If TextBox1.Text.Trim = App.Text.StringTable.Decode(41961797) Then
             MessageBox.Show(App.Text.StringDecoder3.DecodeString(41961473), App.Text.LookupTables2.Decode(41961844), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox1.Focus()
+            TextBox1.Focus()
             Exit Sub
-        ElseIf Me.GetTextBox2.Text.Trim = App.Text.StringDecryptor.DecryptString(41961799) Then
+        ElseIf Me.TextBox2.Text.Trim = App.Text.StringDecryptor.DecryptString(41961799) Then
             MessageBox.Show(App.Text.LookupTables2.Decode(41961599), App.Text.StringDecoder3.DecodeString(41961833), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.GetTextBox2.Focus()
+            Me.TextBox2.Focus()
             Exit Sub
-        ElseIf GetTextBox4.Text.Trim = App.Text.StringTable.Decode(41961797) Then
+        ElseIf TextBox4.Text.Trim = App.Text.StringTable.Decode(41961797) Then
             MessageBox.Show(App.Text.StringDecoder3.DecodeString(41961474), App.Text.LookupTables2.Decode(41961844), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox4.Focus()
+            TextBox4.Focus()
             Exit Sub
-        ElseIf GetInputBox.Text.Trim = App.Text.StringDecryptor.DecryptString(41961799) Then
+        ElseIf InputBox.Text.Trim = App.Text.StringDecryptor.DecryptString(41961799) Then
             MessageBox.Show(App.Text.LookupTables2.Decode(41961592), App.Text.StringDecoder3.DecodeString(41961833), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetInputBox.Focus()
+            InputBox.Focus()
             Exit Sub
-        ElseIf GetTextBox5.Text.Trim = App.Text.StringTable.Decode(41961797) Then
+        ElseIf TextBox5.Text.Trim = App.Text.StringTable.Decode(41961797) Then
             MessageBox.Show(App.Text.StringDecoder3.DecodeString(41961475), App.Text.LookupTables2.Decode(41961844), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox5.Focus()
+            TextBox5.Focus()
             Exit Sub
-        ElseIf GetModeRadio.Checked And GetPathBox.Text.Trim = App.Text.LookupTables.Decode(41961839) Then
+        ElseIf ModeRadio.Checked And PathBox.Text.Trim = App.Text.LookupTables.Decode(41961839) Then
             MessageBox.Show(App.Text.LookupTables.Decode(41961478), App.Text.StringDecoder.GetString(41961831), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetPathBox.Focus()
+            PathBox.Focus()
             Exit Sub
-        ElseIf GetInputTextBox.Text.Trim = App.Text.LookupTables4.Decode(41961805) Then
+        ElseIf InputTextBox.Text.Trim = App.Text.LookupTables4.Decode(41961805) Then
             MessageBox.Show(App.Text.StringDecoder.GetString(41961477), App.Text.LookupTables.Decode(41961921), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetInputTextBox.Focus()
+            InputTextBox.Focus()
             Exit Sub
-        ElseIf GetSecondaryTextBox.Text.Trim = App.Text.StringDecoder2.GetString(41961792) Then
+        ElseIf SecondaryTextBox.Text.Trim = App.Text.StringDecoder2.GetString(41961792) Then
             MessageBox.Show(App.Text.LookupTables.Decode(41961479), App.Text.StringDecoder.GetString(41961831), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetSecondaryTextBox.Focus()
+            SecondaryTextBox.Focus()
             Exit Sub
-        ElseIf GetTextBox3.Text.Trim = App.Text.LookupTables4.Decode(41961805) Then
+        ElseIf TextBox3.Text.Trim = App.Text.LookupTables4.Decode(41961805) Then
             MessageBox.Show(App.Text.StringDecoder.GetString(41961478), App.Text.LookupTables.Decode(41961921), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetTextBox3.Focus()
+            TextBox3.Focus()
             Exit Sub
         Else
-            DatePicker = GetDatePicker
-            NoteBox = GetInputBox
-            CommentBox = GetDenaryTextBox
+            DatePicker = _datePicker
+            NoteBox = InputBox
+            CommentBox = DenaryTextBox
             Dim scheduleForm As New PaymentScheduleForm
             scheduleForm.ShowInTaskbar = False
             ' ShowDialog blocks until the schedule form closes.
@@ -89,12 +89,12 @@ Partial Friend NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OnProgressTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If GetDenaryTextBox.Text = App.Text.LookupTables.Decode(41961983) Then
-            GetQuinaryPanel.Visible = True
+    Private Sub OnProgressTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QuinaryTimer.Tick
+        If DenaryTextBox.Text = App.Text.LookupTables.Decode(41961983) Then
+            QuinaryPanel.Visible = True
             ' Lets the panel paint before the timer starts.
             Application.DoEvents()
-            GetQuinaryTimer.Start()
+            QuinaryTimer.Start()
         End If
     End Sub
 
@@ -102,13 +102,13 @@ Partial Friend NotInheritable Class MainForm
     ''' The timer is stopped before any payments are entered so it can't tick again while they are
     ''' entered.
     ''' </summary>
-    Private Sub OnStopClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        GetQuinaryTimer.Stop()
+    Private Sub OnStopClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TertiaryButton.Click
+        QuinaryTimer.Stop()
         ApplyPeriodSelection()
     End Sub
 
     ''' <summary>
-    ''' Enters PaymentNumber payments through the Click handler of GetCancelButton. The first uses
+    ''' Enters PaymentNumber payments through the Click handler of _cancelButton. The first uses
     ''' the date and amount already on the form, each middle one moves the date and uses
     ''' RecurringAmount, and the last moves the date and uses LastAmount. For N = 5 that is 1 + 3 +
     ''' 1 = 5 clicks. With N of 1 or 0 the loop is skipped but the closing click still runs, so two
@@ -116,8 +116,8 @@ Partial Friend NotInheritable Class MainForm
     ''' </summary>
     Private Sub ApplyPeriodSelection()
         Dim count As Integer = PaymentScheduleForm.PaymentNumber
-        GetFullRadio.Checked = True
-        GetCancelButton.PerformClick()
+        FullRadio.Checked = True
+        _cancelButton.PerformClick()
         count -= 1
         ' The upper bound is read once, from count after the first entry. The loop stops when
         ' count - 1 reaches 0, which leaves exactly one entry for the closing block.
@@ -127,35 +127,35 @@ Partial Friend NotInheritable Class MainForm
             ' stays clamped: 31 Jan, then 28 Feb, then 28 Mar. A Frequency that matches none of
             ' the three values leaves the date unchanged.
             If PaymentScheduleForm.Frequency = App.Text.StringDecryptor.DecryptString(41961593) Then
-                GetDatePicker.Value = GetDatePicker.Value.AddMonths(1)
+                _datePicker.Value = _datePicker.Value.AddMonths(1)
             End If
             If PaymentScheduleForm.Frequency = App.Text.StringDecoder2.GetString(41961593) Then
-                GetDatePicker.Value = GetDatePicker.Value.AddDays(7)
+                _datePicker.Value = _datePicker.Value.AddDays(7)
             End If
             If PaymentScheduleForm.Frequency = App.Text.StringDecoder.GetString(41961479) Then
-                GetDatePicker.Value = GetDatePicker.Value.AddDays(14)
+                _datePicker.Value = _datePicker.Value.AddDays(14)
             End If
-            GetInputBox.Text = PaymentScheduleForm.RecurringAmount
-            GetFullRadio.Checked = True
-            GetCancelButton.PerformClick()
+            InputBox.Text = PaymentScheduleForm.RecurringAmount
+            FullRadio.Checked = True
+            _cancelButton.PerformClick()
             count -= 1
         Next
         If PaymentScheduleForm.Frequency = App.Text.StringDecoder3.DecodeString(41961484) Then
-            GetDatePicker.Value = GetDatePicker.Value.AddMonths(1)
+            _datePicker.Value = _datePicker.Value.AddMonths(1)
         End If
         If PaymentScheduleForm.Frequency = App.Text.StringDecoder.GetString(41961556) Then
-            GetDatePicker.Value = GetDatePicker.Value.AddDays(7)
+            _datePicker.Value = _datePicker.Value.AddDays(7)
         End If
         If PaymentScheduleForm.Frequency = App.Text.LookupTables3.DecodeString(41961891) Then
-            GetDatePicker.Value = GetDatePicker.Value.AddDays(14)
+            _datePicker.Value = _datePicker.Value.AddDays(14)
         End If
-        GetInputBox.Text = PaymentScheduleForm.LastAmount
-        ' Only the last payment can switch to GetCompactRadio. The earlier ones always go in with
-        ' GetFullRadio.
+        InputBox.Text = PaymentScheduleForm.LastAmount
+        ' Only the last payment can switch to CompactRadio. The earlier ones always go in with
+        ' FullRadio.
         If PaymentScheduleForm.RecurrenceSummary = App.Text.StringDecoder.GetString(41961876) Then
-            GetCompactRadio.Checked = True
+            CompactRadio.Checked = True
         End If
-        GetCancelButton.PerformClick()
+        _cancelButton.PerformClick()
         ' The shared schedule state is cleared here so the next dialog starts from nothing and a
         ' later call can't replay these values.
         PaymentScheduleForm.PaymentNumber = 0
@@ -164,8 +164,8 @@ Partial Friend NotInheritable Class MainForm
         PaymentScheduleForm.FirstAmount = Nothing
         PaymentScheduleForm.RecurringAmount = Nothing
         PaymentScheduleForm.LastAmount = Nothing
-        GetDenaryTextBox.Text = App.Text.StringDecoder2.GetString(41961792)
-        GetQuinaryPanel.Visible = False
+        DenaryTextBox.Text = App.Text.StringDecoder2.GetString(41961792)
+        QuinaryPanel.Visible = False
     End Sub
 
     ''' <summary>
@@ -181,7 +181,7 @@ Partial Friend NotInheritable Class MainForm
         Dim separator As String = App.Text.LookupTables.Decode(41961742)
         ' CDbl throws on text that isn't numeric. That happens before the connection is created,
         ' and nothing in this method catches it.
-        Dim amount As Double = CDbl(GetInputBox.Text)
+        Dim amount As Double = CDbl(InputBox.Text)
         Dim amountText As String = Format(amount, App.Text.StringDecryptor2.GetString(41961786))
         connection.ConnectionString = App.Text.StringDecoder.GetString(41961792) & Dialer.LoginForm.SavedServerBox.Text & App.Text.LookupTables.Decode(41961798) _
                             & Dialer.LoginForm.SavedUsernameBox.Text & App.Text.LookupTables.Decode(41961799) & Dialer.LoginForm.SavedPasswordBox.Text & App.Text.LookupTables.Decode(41961792)

@@ -6,7 +6,7 @@ Partial Friend NotInheritable Class MainForm
     ''' Shared fields hold one value for every instance of the form. This is how other screens read
     ''' them without a form reference.
     ''' </summary>
-    Public Shared OrdersTable As DataTable
+    Public Shared OrdersTable As New DataTable
     Public Shared ReceiptBox As System.Windows.Forms.TextBox
     Public Shared ApprovalCodeBox As System.Windows.Forms.TextBox
     Public Shared TaxBox As System.Windows.Forms.TextBox
@@ -71,7 +71,7 @@ Partial Friend NotInheritable Class MainForm
 
         Dim en_p3 As String = ThreeDigitsToWords(dollarsp3)
 
-        cents_decimals = ThreeDigitsToWords(cents_decimals)
+        cents_decimals = ThreeDigitsToWords(Val(cents_decimals))
 
         ' Groups that read "zero" are left out, so a zero group in the middle adds no word.
         Dim converted As String = IIf(en_p1.Trim = "zero", "", en_p1 & " ")
@@ -151,7 +151,7 @@ final_join:
         Select Case group
             Case 0
 
-                result = _tensWords(Math.Floor(text / 10))
+                result = _tensWords(Math.Floor(text / 10) - 2)
                 ' Keeps only the units digit. For 34, the index is 3 and text becomes 4.
                 text = text - Math.Floor(text / 10) * 10
             Case 2
@@ -167,10 +167,11 @@ final_join:
         Return result
     End Function
 
-    Dim _unitWordsText As String = "SELECT * FROM MAIN"
+    Dim _unitWordsText As String = "zero,one,two,three,four,five,six,seven,eight,nine,ten,eleven,twelve," & _
+       "thirteen,fourteen,fifteen,sixteen,seventeen,eighteen,nineteen"
 
     Dim _unitWords() As String = _unitWordsText.Split(",")
-    Dim _tensWordsText As String = "NN"
+    Dim _tensWordsText As String = "twenty,thirty,forty,fifty,sixty,seventy,eighty,ninety"
     Dim _tensWords() As String = _tensWordsText.Split(",")
 
 

@@ -1,14 +1,12 @@
 Imports MySql.Data.MySqlClient
 
-Namespace LoanCalculator
+Namespace Dialogs
 Partial Friend NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Public Shared OrdersTable As DataTable
-    Public Shared DefaultCode As String
 
 #Region "Add"
-    Private Sub OnBackClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnBackClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _closeButton.Click
 
         ' The flag is set to "Disabled" only after a save attempt. Resetting it here means the
         ' message appears once per save, not on every Back click.
@@ -30,45 +28,45 @@ Partial Friend NotInheritable Class MainForm
     ''' Required fields are checked in a fixed order. Only the first empty one is reported and
     ''' focused, and the handler exits before any database work.
     ''' </summary>
-    Private Sub OnSaveClicked(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnSaveClicked(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles _saveButton.Click
 
         ' Trim makes whitespace-only input count as empty.
-        If Me.GetTextBox1().Text.Trim = "" Then
+        If Me.TextBox1.Text.Trim = "" Then
             MessageBox.Show("Please Enter Customer First Name", "First Name", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.GetTextBox1().Focus()
+            Me.TextBox1.Focus()
             Exit Sub
-        ElseIf Me.GetTextBox2().Text.Trim = "" Then
+        ElseIf Me.TextBox2.Text.Trim = "" Then
             MessageBox.Show("Please Enter Customer Last Name", "Last Name", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.GetTextBox2().Focus()
+            Me.TextBox2.Focus()
             Exit Sub
-        ElseIf Me.GetTextBox4().Text.Trim = "" Then
+        ElseIf Me.TextBox4.Text.Trim = "" Then
             MessageBox.Show("Please Enter Contact Number", "First Name", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.GetTextBox4().Focus()
+            Me.TextBox4.Focus()
             Exit Sub
-        ElseIf Me.GetInputBox().Text.Trim = "" Then
+        ElseIf Me.InputBox.Text.Trim = "" Then
             MessageBox.Show("Please Enter Contact Number", "Last Name", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.GetInputBox().Focus()
+            Me.InputBox.Focus()
             Exit Sub
-        ElseIf Me.GetTextBox5().Text.Trim = "" Then
+        ElseIf Me.TextBox5.Text.Trim = "" Then
             MessageBox.Show("Please Enter First Name of Company", "First Name", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.GetTextBox5().Focus()
+            Me.TextBox5.Focus()
             Exit Sub
-        ElseIf Me.GetModeRadio().Checked = True And Me.GetPathBox().Text.Trim = "" Then
+        ElseIf Me.ModeRadio.Checked = True And Me.PathBox.Text.Trim = "" Then
             MessageBox.Show("Please Enter Province", "Province", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.GetPathBox().Focus()
+            Me.PathBox.Focus()
             Exit Sub
-        ElseIf Me.GetInputTextBox().Text.Trim = "" Then
+        ElseIf Me.InputTextBox.Text.Trim = "" Then
             MessageBox.Show("Please Enter Fax Number", "Fax Number", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.GetInputTextBox().Focus()
+            Me.InputTextBox.Focus()
             Exit Sub
-        ElseIf Me.GetSecondaryTextBox().Text.Trim = "" Then
+        ElseIf Me.SecondaryTextBox.Text.Trim = "" Then
             MessageBox.Show("Please Enter Last Name of Company", "Province", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.GetSecondaryTextBox().Focus()
+            Me.SecondaryTextBox.Focus()
             Exit Sub
 
-        ElseIf Me.GetTextBox3().Text.Trim = "" Then
+        ElseIf Me.TextBox3.Text.Trim = "" Then
             MessageBox.Show("Please Enter Business Name", "Fax Number", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Me.GetTextBox3().Focus()
+            Me.TextBox3.Focus()
             Exit Sub
         Else
             Dim myConn As New MySqlConnection
@@ -86,9 +84,9 @@ Partial Friend NotInheritable Class MainForm
             ' DBNull.Value.ToString returns String.Empty, so every column bound to fax stores
             ' empty text rather than NULL.
             Dim fax As String = DBNull.Value.ToString
-            Dim yr As String = Me.GetDatePicker().Value.Year.ToString
-            Dim mnth As String = Me.GetDatePicker().Value.Month.ToString
-            Dim dy As String = Me.GetDatePicker().Value.Day.ToString
+            Dim yr As String = Me._datePicker.Value.Year.ToString
+            Dim mnth As String = Me._datePicker.Value.Month.ToString
+            Dim dy As String = Me._datePicker.Value.Day.ToString
             Dim sep As String = "-"
             ' Month and day are not zero-padded, so single-digit values stay one character wide in
             ' this string.
@@ -98,7 +96,7 @@ Partial Friend NotInheritable Class MainForm
             Dim misc As String = "NONE"
             ' CDbl uses the current culture. Non-numeric text raises InvalidCastException here,
             ' before the Try, so the MySqlException handler does not catch it.
-            Dim [double] As Double = CDbl(Me.GetInputBox().Text)
+            Dim [double] As Double = CDbl(Me.InputBox.Text)
             ' Digits before the decimal point are optional and two decimals are forced. For
             ' example, 1234567.891 gives "1,234,567.89" and 0.5 gives ".50". Separators follow the
             ' current culture.
@@ -106,22 +104,22 @@ Partial Friend NotInheritable Class MainForm
             Dim st As String
             ' The radio checks are independent, so a later checked radio overrides an earlier one.
             ' If none is checked, st stays Nothing.
-            If Me.GetFullRadio().Checked = True Then
+            If Me.FullRadio.Checked = True Then
                 st = "Temporary Lodging"
             End If
-            If Me.GetSlowRadio().Checked = True Then
+            If Me.SlowRadio.Checked = True Then
                 st = "Married"
             End If
-            If Me.GetFastRadio().Checked = True Then
+            If Me.FastRadio.Checked = True Then
                 st = "Widowedx"
             End If
-            If Me.GetCompactRadio().Checked = True Then
+            If Me.CompactRadio.Checked = True Then
                 st = "Single"
             End If
-            If Me.GetModeRadio().Checked = True Then
-                st = Me.GetPathBox().Text
+            If Me.ModeRadio.Checked = True Then
+                st = Me.PathBox.Text
             End If
-            Dim bn As String = Me.GetInputTextBox().Text & " Badge#: " & Me.GetSecondaryTextBox().Text
+            Dim bn As String = Me.InputTextBox.Text & " Badge#: " & Me.SecondaryTextBox.Text
 
             myConn.ConnectionString = "server=" & Dialer.LoginForm.Server.Text + ";userid=" & Dialer.LoginForm.Database.Text + ";password=" & Dialer.LoginForm.Password.Text + ";database=" & "collectionsmaxstorescustomer" & ";Allow User Variables=True"
 
@@ -135,16 +133,16 @@ Partial Friend NotInheritable Class MainForm
                 myCmd.CommandText = "INSERT INTO customerrecords(CustomerNum,FirstName,MiddleName,LastName,UnitPrice,ImagePassport,Email,Occupation,HomeAddress,BirthFormat,DtePurchase,GuranRelationship,GuranName,GuranLastName,GuranAddress,GuranContact,GuranImage,PicturePing,NumRoom,PicturePong,PictureMang,DtebrthdyMonth,PictureKia,ContactNum,DtebrthdyDay,Age,Nationality,ServiceName,CustomerLevel,DtebrthdyYr,CustomerStat,GoodConductMarker,Remarks,Others,CivilStat,TotalValue,ContactTwo,LandLordName,LandLordContactNum,CompGroupName) values (?CustomerNum,?FirstName,?MiddleName,?LastName,?UnitPrice,?ImagePassport,?Email,?Occupation,?HomeAddress,?BirthFormat,?DtePurchase,?GuranRelationship,?GuranName,?GuranLastName,?GuranAddress,?GuranContact,?GuranImage,?PicturePing,?NumRoom,?PicturePong,?PictureMang,?DtebrthdyMonth,?PictureKia,?ContactNum,?DtebrthdyDay,?Age,?Nationality,?ServiceName,?CustomerLevel,?DtebrthdyYr,?CustomerStat,?GoodConductMarker,?Remarks,?Others,?CivilStat,?TotalValue,?ContactTwo,?LandLordName,?LandLordContactNum,?CompGroupName)"
                 myCmd.Prepare()
 
-                Dim gurname As String = Me.GetTextBox5().Text & " " & Me.GetTextBox4().Text & " " & Me.GetTextBox3().Text
+                Dim gurname As String = Me.TextBox5.Text & " " & Me.TextBox4.Text & " " & Me.TextBox3.Text
                 ' Parameters bind by name, so the order of these Add calls does not need to match
                 ' the column list.
                 myCmd.Parameters.Add("?CustomerNum", Dialer.MainForm.CurrentUserId.ToString)
                 myCmd.Parameters.Add("?NumRoom", Dialer.MainForm.CodeBox.Text)
                 myCmd.Parameters.Add("?BirthFormat", dtebrthdy)
-                myCmd.Parameters.Add("?CustomerBdate", Me.GetDatePicker().Text)
+                myCmd.Parameters.Add("?CustomerBdate", Me._datePicker.Text)
                 myCmd.Parameters.Add("?DtebrthdyMonth", mnth)
                 myCmd.Parameters.Add("?DtebrthdyYr", yr)
-                myCmd.Parameters.Add("?LastName", Me.GetTextBox2().Text)
+                myCmd.Parameters.Add("?LastName", Me.TextBox2.Text)
                 myCmd.Parameters.Add("?HomeAddress", addr)
                 myCmd.Parameters.Add("?GuranName", Dialer.MainForm.SharedTextBox26.Text)
                 myCmd.Parameters.Add("?GuranLastName", Dialer.MainForm.NinthBox.Text)
@@ -171,17 +169,17 @@ Partial Friend NotInheritable Class MainForm
                 myCmd.Parameters.Add("?LicenseEye", fax)
                 ' SelectedValue is passed as an Object, so its type depends on how the combo is
                 ' bound.
-                myCmd.Parameters.Add("?CustomerStat", Me.GetCardTypeCombo().SelectedValue)
-                myCmd.Parameters.Add("?FirstName", Me.GetTextBox1().Text)
-                myCmd.Parameters.Add("?MiddleName", Me.GetTextBox3().Text)
-                myCmd.Parameters.Add("?ContactNum", Me.GetTextBox4().Text)
-                myCmd.Parameters.Add("?ContactTwo", Me.GetTextBox5().Text)
-                myCmd.Parameters.Add("?LandLordName", Me.GetInputTextBox().Text)
-                myCmd.Parameters.Add("?LandLordContactNum", Me.GetSecondaryTextBox().Text)
+                myCmd.Parameters.Add("?CustomerStat", Me._cardTypeCombo.SelectedValue)
+                myCmd.Parameters.Add("?FirstName", Me.TextBox1.Text)
+                myCmd.Parameters.Add("?MiddleName", Me.TextBox3.Text)
+                myCmd.Parameters.Add("?ContactNum", Me.TextBox4.Text)
+                myCmd.Parameters.Add("?ContactTwo", Me.TextBox5.Text)
+                myCmd.Parameters.Add("?LandLordName", Me.InputTextBox.Text)
+                myCmd.Parameters.Add("?LandLordContactNum", Me.SecondaryTextBox.Text)
                 myCmd.Parameters.Add("?GoodConductMarker", bn)
                 myCmd.Parameters.Add("?UnitPrice", f)
-                myCmd.Parameters.Add("?TotalValue", Me.GetInputBox().Text)
-                myCmd.Parameters.Add("?Email", Me.GetInputBox().Text)
+                myCmd.Parameters.Add("?TotalValue", Me.InputBox.Text)
+                myCmd.Parameters.Add("?Email", Me.InputBox.Text)
                 myCmd.Parameters.Add("?CustomerLevel", st)
                 myCmd.Parameters.Add("?CompGroupName", Dialer.MainForm.SharedTextBox31.Text)
                 myCmd.Parameters.Add("?Occupation", Dialer.MainForm.SharedTextBox71.Text)

@@ -151,7 +151,7 @@ Partial Friend NotInheritable Class MainForm
 
         Else
 
-            words = _tensWords(Int(number / 10))
+            words = _tensWords(Int(number / 10) - 2)
 
             ' Only the units digit is kept; for 45 it becomes 5, and FIVE follows the tens word.
             number = number - (Int(number / 10) * 10)
