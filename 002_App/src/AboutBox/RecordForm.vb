@@ -20,12 +20,12 @@ Friend NotInheritable Class RecordForm
         Dim timestr As String = "Ult Modifica  "
         cn.ConnectionString =
                     "userid=" _
-                  + Dialer.LoginForm.SavedServerBox.Text _
-                  + ";password=" _
                   + Dialer.LoginForm.SavedUsernameBox.Text _
-                  + ";database=" _
+                  + ";password=" _
                   + Dialer.LoginForm.SavedPasswordBox.Text _
-                  + ";server=localhost" _
+                  + ";database=" _
+                  + Dialer.LoginForm.SavedUsernameBox.Text _
+                  + ";server=" + Dialer.LoginForm.SavedServerBox.Text _
                   + ";Connect Timeout=30"
         cmd.Connection = cn
         Dim obs As String
@@ -77,12 +77,12 @@ Friend NotInheritable Class RecordForm
 
         cn.ConnectionString =
                     "userid=" _
-                  + Dialer.LoginForm.SavedServerBox.Text _
-                  + ";password=" _
                   + Dialer.LoginForm.SavedUsernameBox.Text _
-                  + ";database=" _
+                  + ";password=" _
                   + Dialer.LoginForm.SavedPasswordBox.Text _
-                  + ";server=localhost" _
+                  + ";database=" _
+                  + Dialer.LoginForm.SavedUsernameBox.Text _
+                  + ";server=" + Dialer.LoginForm.SavedServerBox.Text _
                   + ";Connect Timeout=30"
         Try
             cn.Open()
@@ -112,10 +112,10 @@ Friend NotInheritable Class RecordForm
         Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
         Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
 
-        cn.ConnectionString = "data source=localhost" & _
-                      ";userid=" & Dialer.LoginForm.SavedServerBox.Text & _
-                    ";password=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-                    ";database=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+        cn.ConnectionString = "data source=" & Dialer.LoginForm.SavedServerBox.Text & _
+                      ";userid=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+                    ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+                    ";database=" & Dialer.LoginForm.SavedUsernameBox.Text & _
                     ";Connect Timeout=30"
         cmd.Connection = cn
         cmd.CommandText = "update usuarios SET Password =?pass where Usu =?usu"

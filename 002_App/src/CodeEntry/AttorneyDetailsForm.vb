@@ -49,6 +49,9 @@ Friend NotInheritable Class AttorneyDetailsForm
     ''' </summary>
     Private Sub PhoneButton_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles PhoneButton.Click
         PhoneEditorTextBox = PhoneTextBox
+        ' DateEntryForm fills AttorneyInfoForm.SelectedCellBox: pointed here, the number lands in
+        ' this form's phone box.
+        AttorneyInfoForm.SelectedCellBox = PhoneTextBox
         Dim ACCOUNT As New DateEntryForm
         ACCOUNT.ShowInTaskbar = False
         ACCOUNT.ShowDialog()

@@ -29,21 +29,21 @@ Namespace CodeEntry2
             Dim SQLString As String
             Dim SQLEnd As String
 
-            MyCon.ConnectionString = "DRIVER={MySQL ODBC 3.51 Driver};" _
+            MyCon.ConnectionString = "" _
            & "SERVER=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
            & "UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
            & "PWD=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
-           & "DATABASE=mysql; OPTION=3;"
+           & "DATABASE=mysql;"
 
             SQLEnd = ""
             SQLString = "Select * from dataappdemort where idnumber = "
             SQLString = SQLString & "@idnumber" & SQLEnd
 
-            MyCon.ConnectionString = "DRIVER={MySQL ODBC 3.51 Driver};" _
+            MyCon.ConnectionString = "" _
             & "SERVER=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
             & "UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "PWD=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
-            & "DATABASE=mysql; OPTION=3;"
+            & "DATABASE=mysql;"
 
             'Try the database connection.
             Try
@@ -127,21 +127,21 @@ Namespace CodeEntry2
             'we must clear the record set because it is updated from the last pull
             PatientData.Clear()
             'Now we make another pull to get the current database copy
-            MyCon.ConnectionString = "DRIVER={MySQL ODBC 3.51 Driver};" _
+            MyCon.ConnectionString = "" _
            & "SERVER=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
            & "UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
            & "PWD=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
-           & "DATABASE=mysql; OPTION=3;"
+           & "DATABASE=mysql;"
 
             SQLEnd = ""
             SQLString = "Select * from dataappdemort where idnumber = "
             SQLString = SQLString & "@idnumber" & SQLEnd
 
-            MyCon.ConnectionString = "DRIVER={MySQL ODBC 3.51 Driver};" _
+            MyCon.ConnectionString = "" _
             & "SERVER=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
             & "UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "PWD=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
-            & "DATABASE=mysql; OPTION=3;"
+            & "DATABASE=mysql;"
 
             'Try the database connection.
             Try

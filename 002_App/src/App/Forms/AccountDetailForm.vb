@@ -20,18 +20,18 @@ Friend Class AccountDetailForm
         Dim da As New MySqlDataAdapter
         Dim dt As New System.Data.DataTable
 
-        cn.ConnectionString = "Database=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
-                            & "Data Source=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-                            & "User Id=root;" _
+        cn.ConnectionString = "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
+                            & "Data Source=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+                            & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
                             & "Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
 
         Dim strQuery As String = "Select * from ez_lm"
         Dim Query As String = "Select ENTRY_DATE from ez_lm where # = "
         Query = Query + Dialer.MainForm.StatusText.ToString + strQuery
 
-        cn.ConnectionString = "Database=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
-                              & "Data Source= " & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-                              & "User Id=root;" _
+        cn.ConnectionString = "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
+                              & "Data Source= " & Dialer.LoginForm.SavedServerBox.Text & ";" _
+                              & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
                               & "Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
 
         Try

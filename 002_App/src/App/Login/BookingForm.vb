@@ -26,8 +26,8 @@ Friend NotInheritable Class BookingForm
         Dim comment As String = "Принято по ордеру"
         Dim operacionname As String = "Приход"
 
-        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedServerBox.Text & ";Password=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Host=localhost; Protocol=TCP;Port=3306;database=" & _
-        Dialer.LoginForm.SavedPasswordBox.Text & ";Allow zero datetime=True;Character Set=utf8"
+        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Host=" & Dialer.LoginForm.SavedServerBox.Text & "; Protocol=TCP;Port=3306;database=" & _
+        Dialer.LoginForm.SavedUsernameBox.Text & ";Allow zero datetime=True;Character Set=utf8"
 
         myCommand.Connection = myConnection
 
@@ -67,8 +67,8 @@ Friend NotInheritable Class BookingForm
         Dim type As String = "Перемещение"
 
 
-        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedServerBox.Text & ";Password=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Host=localhost; Protocol=TCP;Port=3306;database=" & _
-        Dialer.LoginForm.SavedPasswordBox.Text & ";Allow zero datetime=True;Character Set=utf8"
+        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Host=" & Dialer.LoginForm.SavedServerBox.Text & "; Protocol=TCP;Port=3306;database=" & _
+        Dialer.LoginForm.SavedUsernameBox.Text & ";Allow zero datetime=True;Character Set=utf8"
 
         Dim slash As String = "/"
         Dim docnumber As String = PrefixBox.Text & slash & CheckDigitsBox.Text & slash & YearBox.Text
@@ -129,8 +129,8 @@ Friend NotInheritable Class BookingForm
         ' the row just added.
         str1 = "select * from TR_CashMoneyList where Ttid = ?Ttid order by Tid desc limit 1"
 
-        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedServerBox.Text & ";Password=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Host=localhost;" _
-              & "Protocol=TCP;Port=3306;database=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Allow zero datetime=True;Character Set=utf8"
+        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Host=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+              & "Protocol=TCP;Port=3306;database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Allow zero datetime=True;Character Set=utf8"
 
         Try
             myConnection.Open()
@@ -224,8 +224,8 @@ Friend NotInheritable Class BookingForm
         ' Only this exact combination of box values replaces the three-part number with the single
         ' word.
         If PrefixBox.Text.Trim = "####" And CheckDigitsBox.Text.Trim = "####" And YearBox.Text.Trim = "сентябрь" Then newstring = "сентябрь"
-        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedServerBox.Text & ";Password=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Host=localhost; Protocol=TCP;Port=3306;database=" & _
-        Dialer.LoginForm.SavedPasswordBox.Text & ";Allow zero datetime=True;Character Set=utf8"
+        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Host=" & Dialer.LoginForm.SavedServerBox.Text & "; Protocol=TCP;Port=3306;database=" & _
+        Dialer.LoginForm.SavedUsernameBox.Text & ";Allow zero datetime=True;Character Set=utf8"
 
         myCommand.Connection = myConnection
         ' Every row whose Ttid equals MainForm.StatusText gets the new number, not just one row.

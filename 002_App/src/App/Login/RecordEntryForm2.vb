@@ -36,7 +36,7 @@ Friend NotInheritable Class RecordEntryForm2
 
         Try
             conn.Open()
-            cmd.CommandText = "INSERT INTO notes(case_id,casenumber,noteid,date,time,user,note) VALUES (@pid,@case,@noteid,@time," + "@date,@followup,@time,@note)"
+            cmd.CommandText = "INSERT INTO notes(case_id,casenumber,noteid,date,time,user,note) VALUES (@pid,@case,@noteid,@date," + "@time,@case,@followup)"
             cmd.Prepare()
             cmd.Parameters.Add("@pid", Dialer.MainForm.StatusText.ToString)
             cmd.Parameters.Add("@case", Dialer.LoginForm.SavedUsernameBox.Text)

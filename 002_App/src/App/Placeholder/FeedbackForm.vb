@@ -29,7 +29,7 @@ Friend Class FeedbackForm
         PHONE = Dialer.MainForm.CountryBox.Text + " - " + Dialer.MainForm.QuantityBox.Text
         CONN.ConnectionString = "Server=" + Dialer.LoginForm.Server.Text + ";" + _
                                        "Database=" + Dialer.LoginForm.Database.Text + ";" + _
-                                       "User Id=YOUR_DB_USER;" + _
+                                       "User Id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";" + _
                                        "Password=" + Dialer.LoginForm.Password.Text + ";"
 
         CMND.Connection = CONN
