@@ -26,7 +26,7 @@ Friend NotInheritable Class StockEntryForm
         aConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
                                        ";userid=" & LoginForm.SavedUsernameBox.Text & _
                                        ";password=" & LoginForm.SavedPasswordBox.Text & _
-                                       ";database="
+                                       ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         aCommand.Connection = aConnection
 
@@ -81,7 +81,7 @@ Friend NotInheritable Class StockEntryForm
         aConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
                                        ";userid=" & LoginForm.SavedUsernameBox.Text & _
                                        ";password=" & LoginForm.SavedPasswordBox.Text & _
-                                       ";database="
+                                       ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try
             aConnection.Open()
@@ -131,7 +131,7 @@ Friend NotInheritable Class StockEntryForm
             aConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
                                        ";userid=" & LoginForm.SavedUsernameBox.Text & _
                                        ";password=" & LoginForm.SavedPasswordBox.Text & _
-                                       ";database="
+                                       ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
             aCommand.Connection = aConnection
 
             aCommand.CommandText = "UPDATE patient_telephone SET pref = @1 where pt_id = @2"

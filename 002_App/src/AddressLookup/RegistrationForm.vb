@@ -23,7 +23,7 @@ Friend Class RegistrationForm
         mySQLCONNECTION.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
                                              & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
                                              & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
-                                             & "Convert Zero DateTime=True"
+                                             & "Convert Zero DateTime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         Dim dBNAMEstring As String = App.Text.StringDecoder3.DecodeString(41961793)
 
         Dim sqlSELECT As String = "SELECT * from CSTSCHEME WHERE CLIENT_NUMBER LIKE '"
@@ -33,7 +33,7 @@ Friend Class RegistrationForm
         mySQLCONNECTION.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
                                    & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
                                    & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
-                                 & "Convert Zero DateTime=True"
+                                 & "Convert Zero DateTime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         ' The inner Catch reports command and Fill errors. The outer one only sees a failed Open.
         ' Finally closes the connection in both cases.
         Try
@@ -101,7 +101,7 @@ Friend Class RegistrationForm
         mySQLCONNECTION.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
                                      & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
                                      & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
-                                   & "Convert Zero DateTime=True"
+                                   & "Convert Zero DateTime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         mySQLCOMMAND.Connection = mySQLCONNECTION
         ' The three parts are joined as first-second/third. With all fields full (MaxLength 4, 3,
         ' 4) this gives e.g. "1234-567/8901".
@@ -257,7 +257,7 @@ Friend Class RegistrationForm
         mySQLCONNECTION.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
                                      & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
                                      & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
-                                   & "Convert Zero DateTime=True"
+                                   & "Convert Zero DateTime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         mySQLCOMMAND.Connection = mySQLCONNECTION
 
         Dim CARDTEXT As String = (TextBox5.Text & "-" & TextBox4.Text & "/" & TextBox3.Text)

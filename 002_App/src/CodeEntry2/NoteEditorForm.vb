@@ -28,14 +28,14 @@ Friend NotInheritable Class NoteEditorForm
         NoteData.dtNOTES.Clear()
 
         MysqlConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & "; user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
-        "; database="
+        "; database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Dim SQLEnd As String = ""
         Dim SQLCommand As String = "SELECT * FROM ""CHECKNOTES"" "
         SQLCommand = SQLCommand & QuoteIdentifier(Dialer.LoginForm.SavedUsernameBox.Text) & SQLEnd
 
         MysqlConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & "; user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
-        "; database="
+        "; database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
 
         Try
@@ -93,7 +93,7 @@ Friend NotInheritable Class NoteEditorForm
         Dim US As String = "TO DO LIST"
 
         MysqlConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & "; user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
-        "; database="
+        "; database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
 
         myCommand.Connection = MysqlConn

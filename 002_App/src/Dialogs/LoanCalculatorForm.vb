@@ -18,7 +18,7 @@ Friend Class LoanCalculatorForm
       "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
       & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
       & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
-      & "persistsecurityinfo=True;"
+      & "persistsecurityinfo=True;" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try
             mysqlconn.Open()
@@ -328,7 +328,7 @@ Friend Class LoanCalculatorForm
            "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
            & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
            & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
-           & "persistsecurityinfo=True;"
+           & "persistsecurityinfo=True;" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try
             mysqlconn.Open()

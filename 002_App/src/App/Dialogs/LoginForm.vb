@@ -14,7 +14,7 @@ Friend Class LoginForm
 
         conn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & _
                                             "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & _
-                                            "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
+                                            "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         cmd.Connection = conn
         cmd.CommandText = "UPDATE setup_table SET User_Password = @Password WHERE User_Name = @Name"
@@ -52,7 +52,7 @@ Friend Class LoginForm
 
         conn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & _
                                            "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & _
-                                           "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
+                                           "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         cmd.Connection = conn
 
         Dim PasswordMask As String = "********"
@@ -103,7 +103,7 @@ Friend Class LoginForm
 
         conn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & _
                                        "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & _
-                                       "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
+                                       "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try
             conn.Open()
@@ -144,7 +144,7 @@ Friend Class LoginForm
 
         conn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & _
                                          "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & _
-                                         "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
+                                         "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try
 

@@ -30,7 +30,7 @@ Namespace App.Records
             connection.ConnectionString = "server=" & Dialer.LoginForm.Server.Text & _
                                   ";user id=" & Dialer.LoginForm.Database.Text & _
                                   ";password=" & Dialer.LoginForm.Password.Text & _
-                                  ";database="
+                                  ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
             Try
                 connection.Open()
                 Try
@@ -147,7 +147,7 @@ Namespace App.Records
             connection.ConnectionString = "server=" & Dialer.LoginForm.Server.Text & _
                                   ";user id=" & Dialer.LoginForm.Database.Text & _
                                   ";password=" & Dialer.LoginForm.Password.Text & _
-                                  ";database="
+                                  ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
             ' Single quotes are removed and the cleaned text is written back, so the box shows
             ' what gets stored.
             Dim cleanText As String = SKIPBOX.Text.Replace("'", "")
@@ -233,13 +233,13 @@ Namespace App.Records
             connection.ConnectionString = "server=" & Dialer.LoginForm.Server.Text & _
                                  ";user id=" & Dialer.LoginForm.Database.Text & _
                                  ";password=" & Dialer.LoginForm.Password.Text & _
-                                 ";database="
+                                 ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
             Dim query As String = "SELECT * from cust_returnint where EmployeeID=@empid"
 
             connection.ConnectionString = "server=" & Dialer.LoginForm.Server.Text & _
                                 ";user id=" & Dialer.LoginForm.Database.Text & _
                                 ";password=" & Dialer.LoginForm.Password.Text & _
-                                ";database="
+                                ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
 
             Try
