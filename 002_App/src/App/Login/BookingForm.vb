@@ -95,9 +95,14 @@ Friend NotInheritable Class BookingForm
             myCommand.Parameters.Add("?PID", MainForm.StatusText.ToString)
             myCommand.Parameters.Add("?TrName", Dialer.LoginForm.SavedUsernameBox.Text)
             myCommand.Parameters.Add("?TrTime", DateTime.Now.ToShortTimeString)
-            myCommand.Parameters.Add("?TimeOfDay", data & type & time)
+            myCommand.Parameters.Add("?TimeOperacion", data & type & time)
             myCommand.Parameters.Add("?TrDate", data.ToString)
             myCommand.Parameters.Add("?ReportDate", comment)
+            ' The insert names these four too; the form holds no amounts for them, so they stay empty.
+            myCommand.Parameters.Add("?Summka", DBNull.Value)
+            myCommand.Parameters.Add("?Summka2", DBNull.Value)
+            myCommand.Parameters.Add("?CashIN", DBNull.Value)
+            myCommand.Parameters.Add("?CashOut", DBNull.Value)
             myCommand.ExecuteNonQuery()
         Catch myerror As MySqlException
             MsgBox("Ошибка при записи расходной операции в сальдо : " & myerror.Message)
