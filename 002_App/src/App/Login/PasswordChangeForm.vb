@@ -42,7 +42,7 @@ objCommand.Parameters.Add("?Userid", Dialer.LoginForm.SavedUsernameBox.Text)
 objCommand.Parameters.Add("?Timemsg", DateTime.Now.ToShortTimeString)
 ' Holds the date, six spaces, then the time as one value.
 objCommand.Parameters.Add("?Datemsg", myDate & concatinate & myTime)
-objCommand.Parameters.Add("?Datemsg1", myDate.ToString)
+objCommand.Parameters.Add("?Body", myDate.ToString)
 objCommand.Parameters.Add("?title", title)
 objCommand.ExecuteNonQuery()
 Catch myerror As MySqlException
