@@ -35,8 +35,8 @@ Partial Friend NotInheritable Class FORMPTPDATE
 		Dim NEWVALUE4 As String = LookupTables.Decode(41961857)
 		Dim NEWVALUE5 As String = LookupTables3.DecodeString(41961797)
 
-		GetConnect.ConnectionString = StringDecoder.GetString(41961792) & Dialer.LoginForm.Server.Text & LookupTables.Decode(41961798) & Dialer.LoginForm.Database.Text & _
-		LookupTables.Decode(41961799) & Dialer.LoginForm.Password.Text & LookupTables.Decode(41961792)
+		GetConnect.ConnectionString = StringDecoder.GetString(41961792) & Dialer.LoginForm.SavedServerBox.Text & LookupTables.Decode(41961798) & Dialer.LoginForm.SavedUsernameBox.Text & _
+		LookupTables.Decode(41961799) & Dialer.LoginForm.SavedPasswordBox.Text & LookupTables.Decode(41961792)
 
 		GetCommand.Connection = GetConnect
 		GetCommand.CommandText = StringDecoder2.GetString(41961858)
@@ -80,8 +80,8 @@ Partial Friend NotInheritable Class FORMPTPDATE
         Dim PROMISEAMOUNTCONVERTED As String = Format(PROMISEAMOUNTFORMAT, "0.00")
 
 
-        GetConnect.ConnectionString = LookupTables2.Decode(41961806) & Dialer.LoginForm.Server.Text & StringDecoder3.DecodeString(41961805) & Dialer.LoginForm.Database.Text & _
-                                    StringDecoder3.DecodeString(41961806) & Dialer.LoginForm.Password.Text & StringDecoder3.DecodeString(41961807)
+        GetConnect.ConnectionString = LookupTables2.Decode(41961806) & Dialer.LoginForm.SavedServerBox.Text & StringDecoder3.DecodeString(41961805) & Dialer.LoginForm.SavedUsernameBox.Text & _
+                                    StringDecoder3.DecodeString(41961806) & Dialer.LoginForm.SavedPasswordBox.Text & StringDecoder3.DecodeString(41961807)
 
         GetCommand.Connection = GetConnect
 
@@ -91,7 +91,7 @@ Partial Friend NotInheritable Class FORMPTPDATE
             GetCommand.CommandText = StringDecoder.GetString(41961750)
             GetCommand.Prepare()
             GetCommand.Parameters.Add(LookupTables3.DecodeString(41961771), Dialer.MainForm.CurrentUserId.ToString)
-            GetCommand.Parameters.Add(StringTable.Decode(41961750), Dialer.LoginForm.Database.Text)
+            GetCommand.Parameters.Add(StringTable.Decode(41961750), Dialer.LoginForm.SavedUsernameBox.Text)
             GetCommand.Parameters.Add(StringDecoder3.DecodeString(41961744), System.DateTime.Now.ToShortTimeString)
             ' Date and time are taken from two separate reads of Now, so they can straddle a
             ' minute change.
@@ -121,16 +121,16 @@ Partial Friend NotInheritable Class FORMPTPDATE
         Dim ProfileDataTb7 As New System.Data.DataTable
 
         DateRangeStore.PERSONALDETAILSDATASOURCE7.Clear()
-        GetConnect.ConnectionString = StringDecryptor.DecryptString(41961795) & Dialer.LoginForm.Server.Text & StringTable.Decode(41961801) & Dialer.LoginForm.Database.Text & _
-        StringTable.Decode(41961802) & Dialer.LoginForm.Password.Text & StringTable.Decode(41961803)
+        GetConnect.ConnectionString = StringDecryptor.DecryptString(41961795) & Dialer.LoginForm.SavedServerBox.Text & StringTable.Decode(41961801) & Dialer.LoginForm.SavedUsernameBox.Text & _
+        StringTable.Decode(41961802) & Dialer.LoginForm.SavedPasswordBox.Text & StringTable.Decode(41961803)
         Dim GetWhere As String = StringDecryptor.DecryptString(41961788)
         Dim GsetSortSTRING As String = LookupTables2.Decode(41961972)
 
         ' The query text is the decoded prefix, then the current user id, then the decoded suffix.
         GsetSortSTRING = GsetSortSTRING & Dialer.MainForm.CurrentUserId.ToString & GetWhere
 
-        GetConnect.ConnectionString = StringDecoder.GetString(41961792) & Dialer.LoginForm.Server.Text & LookupTables.Decode(41961798) & Dialer.LoginForm.Database.Text & _
-        LookupTables.Decode(41961799) & Dialer.LoginForm.Password.Text & LookupTables.Decode(41961792)
+        GetConnect.ConnectionString = StringDecoder.GetString(41961792) & Dialer.LoginForm.SavedServerBox.Text & LookupTables.Decode(41961798) & Dialer.LoginForm.SavedUsernameBox.Text & _
+        LookupTables.Decode(41961799) & Dialer.LoginForm.SavedPasswordBox.Text & LookupTables.Decode(41961792)
 
         Try
             GetConnect.Open()
@@ -202,8 +202,8 @@ Partial Friend NotInheritable Class FORMPTPDATE
         Dim CODEADD2 As String = "undone"
         Dim ALLSHORTSCUT As String = Dialer.MainForm.CountryBox.Text & StringDecoder.GetString(41961745) & Dialer.MainForm.QuantityBox.Text
 
-        GetConnect.ConnectionString = StringDecryptor.DecryptString(41961795) & Dialer.LoginForm.Server.Text & StringTable.Decode(41961801) & Dialer.LoginForm.Database.Text & _
-        StringTable.Decode(41961802) & Dialer.LoginForm.Password.Text & StringTable.Decode(41961803)
+        GetConnect.ConnectionString = StringDecryptor.DecryptString(41961795) & Dialer.LoginForm.SavedServerBox.Text & StringTable.Decode(41961801) & Dialer.LoginForm.SavedUsernameBox.Text & _
+        StringTable.Decode(41961802) & Dialer.LoginForm.SavedPasswordBox.Text & StringTable.Decode(41961803)
 
         GetCommand.Connection = GetConnect
 

@@ -86,15 +86,15 @@ Friend NotInheritable Class OrderForm
         ' entries. If the query fails, the table stays empty.
         MainForm.HISTORIKK_kunder.Clear()
         Dim KUNDEN_ID As String = Dialer.MainForm.CurrentUserId
-        sqlConnection1.ConnectionString = App.Text.StringDecryptor2.GetString(41961829) & Dialer.LoginForm.Server.Text & App.Text.LookupTables3.DecodeString(41961818) & Dialer.LoginForm.Database.Text & App.Text.LookupTables3.DecodeString(41961819) _
-        & Dialer.LoginForm.Password.Text & App.Text.LookupTables3.DecodeString(41961828)
+        sqlConnection1.ConnectionString = App.Text.StringDecryptor2.GetString(41961829) & Dialer.LoginForm.SavedServerBox.Text & App.Text.LookupTables3.DecodeString(41961818) & Dialer.LoginForm.SavedUsernameBox.Text & App.Text.LookupTables3.DecodeString(41961819) _
+        & Dialer.LoginForm.SavedPasswordBox.Text & App.Text.LookupTables3.DecodeString(41961828)
 
         Dim sql As String = App.Text.StringDecryptor2.GetString(41961838)
         Dim sql_selected As String = App.Text.StringDecryptor.DecryptString(41961869)
         sql_selected &= Dialer.MainForm.CurrentUserId.ToString & sql
 
-        sqlConnection1.ConnectionString = App.Text.StringDecryptor.DecryptString(41961795) & Dialer.LoginForm.Server.Text & App.Text.StringTable.Decode(41961801) & Dialer.LoginForm.Database.Text & App.Text.StringTable.Decode(41961802) _
-        & Dialer.LoginForm.Password.Text & App.Text.StringTable.Decode(41961803)
+        sqlConnection1.ConnectionString = App.Text.StringDecryptor.DecryptString(41961795) & Dialer.LoginForm.SavedServerBox.Text & App.Text.StringTable.Decode(41961801) & Dialer.LoginForm.SavedUsernameBox.Text & App.Text.StringTable.Decode(41961802) _
+        & Dialer.LoginForm.SavedPasswordBox.Text & App.Text.StringTable.Decode(41961803)
         Try
             sqlConnection1.Open()
             Try
@@ -213,8 +213,8 @@ Friend NotInheritable Class OrderForm
         Dim DbAdapter1 As New MySql.Data.MySqlClient.MySqlDataAdapter
 
         sqlConnection1.ConnectionString = _
-        App.Text.StringDecoder2.GetString(41961794) & Dialer.LoginForm.Server.Text & App.Text.LookupTables4.Decode(41961798) & Dialer.LoginForm.Database.Text & App.Text.LookupTables4.Decode(41961799) _
-        & Dialer.LoginForm.Password.Text & App.Text.LookupTables4.Decode(41961792)
+        App.Text.StringDecoder2.GetString(41961794) & Dialer.LoginForm.SavedServerBox.Text & App.Text.LookupTables4.Decode(41961798) & Dialer.LoginForm.SavedUsernameBox.Text & App.Text.LookupTables4.Decode(41961799) _
+        & Dialer.LoginForm.SavedPasswordBox.Text & App.Text.LookupTables4.Decode(41961792)
 
         sqlCommand1.Connection = sqlConnection1
         sqlCommand1.CommandText = App.Text.StringDecoder2.GetString(41961886)

@@ -46,19 +46,19 @@ Friend NotInheritable Class AttorneyContactForm
         Dim DataAdapter As New MySqlDataAdapter()
         Dim MyDataTable As New DataTable()
 
-        dbConnection.ConnectionString = "data source=" & Dialer.LoginForm.Server.Text & ";" & _
-                                          "database=" & Dialer.LoginForm.Database.Text & ";" & _
+        dbConnection.ConnectionString = "data source=" & Dialer.LoginForm.SavedServerBox.Text & ";" & _
+                                          "database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & _
                                           "userid=COLLECTION MAX" & ";" & _
-                                          "password=" & Dialer.LoginForm.Password.Text & ";"
+                                          "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
 
         ' The ID goes in as a parameter rather than being joined into the SQL text.
         Dim mysql As String = "SELECT * FROM tblattorneys " & _
                         "WHERE ATTORNEYID = @ATTORNEYID"
 
-        dbConnection.ConnectionString() = "data source=" & Dialer.LoginForm.Server.Text & ";" & _
-                                         "database=" & Dialer.LoginForm.Database.Text & ";" & _
+        dbConnection.ConnectionString() = "data source=" & Dialer.LoginForm.SavedServerBox.Text & ";" & _
+                                         "database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & _
                                          "userid=COLLECTION MAX" & ";" & _
-                                         "password=" & Dialer.LoginForm.Password.Text & ";"
+                                         "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
 
         ' The outer Try catches a failed Open. The inner Try catches a failed query, so Finally
         ' still closes the connection either way.

@@ -26,7 +26,7 @@ Friend NotInheritable Class TimeClockForm
         Dim table As New DataTable
         Dim quote As String = "'"
         Dim query As String = StringDecryptor.DecryptString(41962085) & Dialer.MainForm.CurrentUserId
-        conn.ConnectionString = (LookupTables3.DecodeString(41961792) & Dialer.LoginForm.Server.Text & StringDecryptor2.GetString(41961793) & Dialer.LoginForm.Database.Text & StringDecryptor2.GetString(41961794) & Dialer.LoginForm.Password.Text & StringDecryptor2.GetString(41961795))
+        conn.ConnectionString = (LookupTables3.DecodeString(41961792) & Dialer.LoginForm.SavedServerBox.Text & StringDecryptor2.GetString(41961793) & Dialer.LoginForm.SavedUsernameBox.Text & StringDecryptor2.GetString(41961794) & Dialer.LoginForm.SavedPasswordBox.Text & StringDecryptor2.GetString(41961795))
         Try
             conn.Open()
             ' Fill errors get their own message. An Open failure skips the fill and leaves the
@@ -59,7 +59,7 @@ Friend NotInheritable Class TimeClockForm
         Dim conn As New MySqlConnection
         Dim comm As New MySqlCommand
         Dim adptr As New MySqlDataAdapter
-        conn.ConnectionString = (LookupTables4.Decode(41961793) & Dialer.LoginForm.Server.Text & StringDecoder2.GetString(41961804) & Dialer.LoginForm.Database.Text & StringDecoder2.GetString(41961805) & Dialer.LoginForm.Password.Text & StringDecoder2.GetString(41961806))
+        conn.ConnectionString = (LookupTables4.Decode(41961793) & Dialer.LoginForm.SavedServerBox.Text & StringDecoder2.GetString(41961804) & Dialer.LoginForm.SavedUsernameBox.Text & StringDecoder2.GetString(41961805) & Dialer.LoginForm.SavedPasswordBox.Text & StringDecoder2.GetString(41961806))
         comm.Connection = conn
         comm.CommandText = LookupTables2.Decode(41962404)
         comm.Parameters.Add(StringDecryptor2.GetString(41961483), Dialer.MainForm.CurrentUserId.ToString)
@@ -104,7 +104,7 @@ Friend NotInheritable Class TimeClockForm
         Dim adptr As New MySqlDataAdapter
         ' The reset path stores this fixed value and never the text typed in StatusBox.
         Dim statusData As String = StringDecryptor.DecryptString(41961799)
-        conn.ConnectionString = ("server=" & Dialer.LoginForm.Server.Text & ";user id=" & Dialer.LoginForm.Database.Text & ";password=" & Dialer.LoginForm.Password.Text & ";database=ChargeBacks;")
+        conn.ConnectionString = ("server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";database=ChargeBacks;")
         comm.Connection = conn
         comm.CommandText = StringTable.Decode(41962419)
         comm.Parameters.Add(LookupTables.Decode(41961851), Dialer.MainForm.CurrentUserId.ToString)
@@ -156,7 +156,7 @@ Friend NotInheritable Class TimeClockForm
         Dim time1 As String = DateTime.Now.ToShortTimeString
         Dim Date1 As String = DateTime.Now.ToShortDateString
         Dim separator As String = StringDecoder2.GetString(41961777)
-        conn.ConnectionString = ("server=" & Dialer.LoginForm.Server.Text & ";user id=" & Dialer.LoginForm.Database.Text & ";password=" & Dialer.LoginForm.Password.Text & ";database=sales;")
+        conn.ConnectionString = ("server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";database=sales;")
         ' Single quotes are stripped from the note, e.g. "can't pay" becomes "cant pay".
         Dim STATUSData As String = Replace(StatusBox.Text, "'", "")
         comm.Connection = conn
@@ -166,7 +166,7 @@ Friend NotInheritable Class TimeClockForm
             comm.CommandText = "Update " & "CustomerAccounts SET " & "CreditCardStatus = @CreditCardStatus, Suspend = @Suspend, LastSusOrDisDate = @LastSusOrDisDate WHERE MEMBER_ACCOUNT = @MEMBER_ACCOUNT"
             comm.Prepare()
             comm.Parameters.Add("@MEMBER_ACCOUNT", Dialer.MainForm.CurrentUserId.ToString)
-            comm.Parameters.Add("@Suspend", Dialer.LoginForm.Database.Text)
+            comm.Parameters.Add("@Suspend", Dialer.LoginForm.SavedUsernameBox.Text)
             comm.Parameters.Add("@LastSusOrDisDate", DateTime.Now.ToShortTimeString)
             comm.Parameters.Add("@LastSusOrDisReason", Date1 & separator & time1)
             comm.Parameters.Add("@ServeageSusOrDis", Date1.ToString)
@@ -192,7 +192,7 @@ Friend NotInheritable Class TimeClockForm
         Dim time1 As String = DateTime.Now.ToShortTimeString
         Dim Date1 As String = DateTime.Now.ToShortDateString
         Dim separator As String = StringTable.Decode(41961788)
-        conn.ConnectionString = (StringDecryptor2.GetString(41961829) & Dialer.LoginForm.Server.Text & LookupTables3.DecodeString(41961818) & Dialer.LoginForm.Database.Text & LookupTables3.DecodeString(41961819) & Dialer.LoginForm.Password.Text & LookupTables3.DecodeString(41961828))
+        conn.ConnectionString = (StringDecryptor2.GetString(41961829) & Dialer.LoginForm.SavedServerBox.Text & LookupTables3.DecodeString(41961818) & Dialer.LoginForm.SavedUsernameBox.Text & LookupTables3.DecodeString(41961819) & Dialer.LoginForm.SavedPasswordBox.Text & LookupTables3.DecodeString(41961828))
         comm.Connection = conn
         Dim creditCardStatus As String = StringDecryptor.DecryptString(41962080)
         Try
@@ -200,7 +200,7 @@ Friend NotInheritable Class TimeClockForm
             comm.CommandText = StringDecoder2.GetString(41961812)
             comm.Prepare()
             comm.Parameters.Add(StringDecoder.GetString(41961806), Dialer.MainForm.CurrentUserId.ToString)
-            comm.Parameters.Add(StringDecryptor2.GetString(41961813), Dialer.LoginForm.Database.Text)
+            comm.Parameters.Add(StringDecryptor2.GetString(41961813), Dialer.LoginForm.SavedUsernameBox.Text)
             comm.Parameters.Add(StringDecryptor.DecryptString(41961804), DateTime.Now.ToShortTimeString)
             comm.Parameters.Add(StringDecryptor.DecryptString(41961805), Date1 & separator & time1)
             comm.Parameters.Add(LookupTables3.DecodeString(41961801), Date1.ToString)

@@ -601,7 +601,7 @@ Namespace Dialer
             SearchTrigger = Button1
             SubtitleLabel = Label2
 
-            Dim SUP As New App.Forms.LoginForm2
+            Dim SUP As New App.Forms.LoginForm
             SUP.ShowInTaskbar = False
 
             SUP.ShowDialog()

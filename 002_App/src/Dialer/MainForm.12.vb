@@ -314,7 +314,7 @@ Partial NotInheritable Class MainForm
             SecondaryBox = StatusInput
             StatusText = ZipTextBox.Text
             ActiveFormName = App.Text.StringDecryptor2.GetString(41961505)
-            Dim editor As New App.Forms.LoginForm2
+            Dim editor As New App.Forms.LoginForm
             editor.ShowInTaskbar = False
             editor.ShowDialog()
         ElseIf ErrorInput.Text = App.Text.StringTable.Decode(41961600) Then
@@ -324,7 +324,7 @@ Partial NotInheritable Class MainForm
             SecondaryBox = StatusInput
             StatusText = ZipTextBox.Text
             ActiveFormName = App.Text.LookupTables2.Decode(41961698)
-            Dim editor As New App.Forms.LoginForm2
+            Dim editor As New App.Forms.LoginForm
             editor.ShowInTaskbar = False
             editor.ShowDialog()
         ElseIf ErrorInput.Text = App.Text.LookupTables4.Decode(41961705) Then
@@ -334,7 +334,7 @@ Partial NotInheritable Class MainForm
             SecondaryBox = StatusInput
             StatusText = ZipTextBox.Text
             ActiveFormName = App.Text.LookupTables.Decode(41961499)
-            Dim editor As New App.Forms.LoginForm2
+            Dim editor As New App.Forms.LoginForm
             editor.ShowInTaskbar = False
             editor.ShowDialog()
         ElseIf ErrorInput.Text = App.Text.StringDecryptor2.GetString(41961705) Then
@@ -344,7 +344,7 @@ Partial NotInheritable Class MainForm
             SecondaryBox = StatusInput
             StatusText = ZipTextBox.Text
             ActiveFormName = App.Text.StringTable.Decode(41961515)
-            Dim editor As New App.Forms.LoginForm2
+            Dim editor As New App.Forms.LoginForm
             editor.ShowInTaskbar = False
             editor.ShowDialog()
         ElseIf ErrorInput.Text = App.Text.LookupTables2.Decode(41961575) Then
@@ -354,7 +354,7 @@ Partial NotInheritable Class MainForm
             SecondaryBox = StatusInput
             StatusText = ZipTextBox.Text
             ActiveFormName = App.Text.LookupTables4.Decode(41961508)
-            Dim editor As New App.Forms.LoginForm2
+            Dim editor As New App.Forms.LoginForm
             editor.ShowInTaskbar = False
             editor.ShowDialog()
         Else
@@ -388,7 +388,7 @@ Partial NotInheritable Class MainForm
     End Sub
     ''' <summary>
     ''' Three routes: TAPI with the plain number, TAPI with a prefix, or Skype. The route depends on
-    ''' Mode, and for the first route also on SplashForm.StatusMessage.
+    ''' Mode, and for the first route also on Dialogs.MainForm.StatusMessage.
     ''' </summary>
     Private Sub CallButton_Click(ByVal sender As Object, ByVal e As EventArgs)
         ' An empty number box stops here before any dialing.
@@ -397,7 +397,7 @@ Partial NotInheritable Class MainForm
             Return
         End If
         ' Only this TAPI route also requires the splash status to match.
-        If Mode = App.Text.LookupTables.Decode(41961711) And App.Records.SplashForm.StatusMessage = App.Text.StringDecryptor.DecryptString(41961918) Then
+        If Mode = App.Text.LookupTables.Decode(41961711) And Dialogs.MainForm.StatusMessage = App.Text.StringDecryptor.DecryptString(41961918) Then
             Dim number As String = TextSlot02.Text
             number = TextSlot02.Text
             Dim appName As String = App.Text.StringDecoder.GetString(41961634)
@@ -461,7 +461,7 @@ Partial NotInheritable Class MainForm
             Return
         End If
         ' Only this TAPI route also requires the splash status to match.
-        If Mode = App.Text.StringDecoder3.DecodeString(41961491) And App.Records.SplashForm.StatusMessage = App.Text.LookupTables.Decode(41961913) Then
+        If Mode = App.Text.StringDecoder3.DecodeString(41961491) And Dialogs.MainForm.StatusMessage = App.Text.LookupTables.Decode(41961913) Then
             Dim number As String = NameBox2.Text
             number = NameBox2.Text
             Dim appName As String = App.Text.LookupTables2.Decode(41961710)

@@ -25,23 +25,23 @@ Partial Friend NotInheritable Class MainForm
         ' through ActiveFormName.
         If ErrorInput.Text = StringDecryptor2.GetString(41961717) Then
             ActiveFormName = StringDecryptor.DecryptString(41961630)
-            Dim f As New App.Forms.LoginForm2
+            Dim f As New App.Forms.LoginForm
             f.ShowInTaskbar = False
             ' ShowDialog is modal, so this handler does not return until the dialog closes.
             f.ShowDialog()
         ElseIf ErrorInput.Text = StringDecoder3.DecodeString(41961638) Then
             ActiveFormName = LookupTables4.Decode(41961724)
-            Dim f As New App.Forms.LoginForm2
+            Dim f As New App.Forms.LoginForm
             f.ShowInTaskbar = False
             f.ShowDialog()
         ElseIf ErrorInput.Text = LookupTables.Decode(41961713) Then
             ActiveFormName = LookupTables3.DecodeString(41962316)
-            Dim f As New App.Forms.LoginForm2
+            Dim f As New App.Forms.LoginForm
             f.ShowInTaskbar = False
             f.ShowDialog()
         ElseIf ErrorInput.Text = StringDecryptor.DecryptString(41961628) Then
             ActiveFormName = LookupTables2.Decode(41961716)
-            Dim f As New App.Forms.LoginForm2
+            Dim f As New App.Forms.LoginForm
             f.ShowInTaskbar = False
             f.ShowDialog()
         Else
@@ -63,22 +63,22 @@ Partial Friend NotInheritable Class MainForm
         ContextBox = SearchInput
         If ErrorInput.Text = LookupTables3.DecodeString(41962305) Then
             ActiveFormName = StringTable.Decode(41961608)
-            Dim f As New App.Forms.LoginForm2
+            Dim f As New App.Forms.LoginForm
             f.ShowInTaskbar = False
             f.ShowDialog()
         ElseIf ErrorInput.Text = LookupTables2.Decode(41961706) Then
             ActiveFormName = StringDecoder2.GetString(41961509)
-            Dim f As New App.Forms.LoginForm2
+            Dim f As New App.Forms.LoginForm
             f.ShowInTaskbar = False
             f.ShowDialog()
         ElseIf ErrorInput.Text = StringDecoder.GetString(41961640) Then
             ActiveFormName = StringDecryptor2.GetString(41961714)
-            Dim f As New App.Forms.LoginForm2
+            Dim f As New App.Forms.LoginForm
             f.ShowInTaskbar = False
             f.ShowDialog()
         ElseIf ErrorInput.Text = StringTable.Decode(41961615) Then
             ActiveFormName = StringDecoder3.DecodeString(41961635)
-            Dim f As New App.Forms.LoginForm2
+            Dim f As New App.Forms.LoginForm
             f.ShowInTaskbar = False
             f.ShowDialog()
         Else
@@ -106,22 +106,22 @@ Partial Friend NotInheritable Class MainForm
 
         If ErrorInput.Text = StringTable.Decode(41961613) Then
             ActiveFormName = StringDecoder3.DecodeString(41961644)
-            Dim f As New App.Forms.LoginForm2
+            Dim f As New App.Forms.LoginForm
             f.ShowInTaskbar = False
             f.ShowDialog()
         ElseIf ErrorInput.Text = StringDecoder2.GetString(41961503) Then
             ActiveFormName = LookupTables.Decode(41961726)
-            Dim f As New App.Forms.LoginForm2
+            Dim f As New App.Forms.LoginForm
             f.ShowInTaskbar = False
             f.ShowDialog()
         ElseIf ErrorInput.Text = StringDecryptor2.GetString(41961718) Then
             ActiveFormName = StringDecryptor.DecryptString(41961502)
-            Dim f As New App.Forms.LoginForm2
+            Dim f As New App.Forms.LoginForm
             f.ShowInTaskbar = False
             f.ShowDialog()
         ElseIf ErrorInput.Text = StringDecoder3.DecodeString(41961510) Then
             ActiveFormName = LookupTables4.Decode(41961725)
-            Dim f As New App.Forms.LoginForm2
+            Dim f As New App.Forms.LoginForm
             f.ShowInTaskbar = False
             f.ShowDialog()
         Else

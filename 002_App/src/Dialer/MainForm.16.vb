@@ -206,7 +206,7 @@ Namespace Dialer
             SharedTextBox68 = SearchBox2
 
 
-            Dim summary As New App.Accounts.SummaryDialog
+            Dim summary As New App.Accounts.EntryForm
             summary.ShowInTaskbar = False
             summary.ShowDialog()
 
@@ -228,7 +228,7 @@ Namespace Dialer
 
             SharedButton3 = ButtonSlot02
 
-            Dim filterDialog As New CodeEntry2.FilterDialog
+            Dim filterDialog As New CodeEntry2.NoteEditorForm
             filterDialog.ShowInTaskbar = False
             filterDialog.ShowDialog()
         End Sub
@@ -477,28 +477,28 @@ Namespace Dialer
             Select Case ErrorInput.Text
                 Case LookupTables2.Decode(41961726)
                     ActiveFormName = StringDecoder2.GetString(41961640)
-                    Dim firstDialog As New App.Forms.LoginForm2
+                    Dim firstDialog As New App.Forms.LoginForm
                     firstDialog.ShowInTaskbar = False
 
                     firstDialog.ShowDialog()
                     Exit Sub
                 Case StringDecoder.GetString(41961661)
                     ActiveFormName = StringDecryptor2.GetString(41961719)
-                    Dim secondDialog As New App.Forms.LoginForm2
+                    Dim secondDialog As New App.Forms.LoginForm
                     secondDialog.ShowInTaskbar = False
 
                     secondDialog.ShowDialog()
                     Exit Sub
                 Case StringTable.Decode(41961629)
                     ActiveFormName = StringDecoder3.DecodeString(41961632)
-                    Dim thirdDialog As New App.Forms.LoginForm2
+                    Dim thirdDialog As New App.Forms.LoginForm
                     thirdDialog.ShowInTaskbar = False
 
                     thirdDialog.ShowDialog()
                     Exit Sub
                 Case StringDecoder2.GetString(41961641)
                     ActiveFormName = LookupTables.Decode(41961714)
-                    Dim fourthDialog As New App.Forms.LoginForm2
+                    Dim fourthDialog As New App.Forms.LoginForm
                     fourthDialog.ShowInTaskbar = False
 
                     fourthDialog.ShowDialog()

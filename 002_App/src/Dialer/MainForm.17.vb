@@ -116,8 +116,8 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox26 = TextSlot03
         ContextBox = SearchInput
         SharedLabel1 = StatusLabel6
-        Dim dialog As Dialogs.ResultsForm
-        dialog = New Dialogs.ResultsForm()
+        Dim dialog As App.Accounts.AccountForm
+        dialog = New App.Accounts.AccountForm()
         ' Keeps the modal dialog from getting its own taskbar button.
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
@@ -139,8 +139,8 @@ Partial Friend NotInheritable Class MainForm
         ' The assignments must come before ShowDialog, because ShowDialog blocks until the dialog
         ' closes.
         ActiveFormName = App.Text.LookupTables2.Decode(41961723)
-        Dim dialog As App.Forms.LoginForm2
-        dialog = New App.Forms.LoginForm2()
+        Dim dialog As App.Forms.LoginForm
+        dialog = New App.Forms.LoginForm()
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
@@ -149,8 +149,8 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox26 = TextSlot03
         ActiveFormName = App.Text.StringTable.Decode(41961624)
         ContextBox = SearchInput
-        Dim dialog As App.Forms.LoginForm2
-        dialog = New App.Forms.LoginForm2()
+        Dim dialog As App.Forms.LoginForm
+        dialog = New App.Forms.LoginForm()
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
@@ -159,8 +159,8 @@ Partial Friend NotInheritable Class MainForm
         AddressBox2 = TextSlot06
         ActiveFormName = App.Text.StringDecoder.GetString(41961663)
         ContextBox = SearchInput
-        Dim dialog As App.Forms.LoginForm2
-        dialog = New App.Forms.LoginForm2()
+        Dim dialog As App.Forms.LoginForm
+        dialog = New App.Forms.LoginForm()
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
@@ -169,8 +169,8 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox28 = TextSlot08
         ActiveFormName = App.Text.LookupTables2.Decode(41961880)
         ContextBox = SearchInput
-        Dim dialog As App.Forms.LoginForm2
-        dialog = New App.Forms.LoginForm2()
+        Dim dialog As App.Forms.LoginForm
+        dialog = New App.Forms.LoginForm()
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
@@ -179,8 +179,8 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox31 = EmailBox3
         ActiveFormName = App.Text.LookupTables3.DecodeString(41962326)
         ContextBox = SearchInput
-        Dim dialog As App.Forms.LoginForm2
-        dialog = New App.Forms.LoginForm2()
+        Dim dialog As App.Forms.LoginForm
+        dialog = New App.Forms.LoginForm()
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
 
@@ -190,8 +190,8 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox29 = EmailTextBox
         ActiveFormName = App.Text.LookupTables4.Decode(41961605)
         ContextBox = SearchInput
-        Dim dialog As App.Forms.LoginForm2
-        dialog = New App.Forms.LoginForm2()
+        Dim dialog As App.Forms.LoginForm
+        dialog = New App.Forms.LoginForm()
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
@@ -200,8 +200,8 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox32 = PhoneTextBox
         ActiveFormName = App.Text.StringDecryptor.DecryptString(41961645)
         ContextBox = SearchInput
-        Dim dialog As App.Forms.LoginForm2
-        dialog = New App.Forms.LoginForm2()
+        Dim dialog As App.Forms.LoginForm
+        dialog = New App.Forms.LoginForm()
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
@@ -210,8 +210,8 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox34 = SearchBox
         ActiveFormName = App.Text.LookupTables.Decode(41961612)
         ContextBox = SearchInput
-        Dim dialog As App.Forms.LoginForm2
-        dialog = New App.Forms.LoginForm2()
+        Dim dialog As App.Forms.LoginForm
+        dialog = New App.Forms.LoginForm()
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
@@ -220,8 +220,8 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox53 = AddressTextBox
         ActiveFormName = App.Text.StringDecoder3.DecodeString(41961650)
         ContextBox = SearchInput
-        Dim dialog As App.Forms.LoginForm2
-        dialog = New App.Forms.LoginForm2()
+        Dim dialog As App.Forms.LoginForm
+        dialog = New App.Forms.LoginForm()
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
@@ -230,8 +230,8 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox35 = NameTextBox
         ActiveFormName = App.Text.StringDecryptor2.GetString(41961606)
         ContextBox = SearchInput
-        Dim dialog As App.Forms.LoginForm2
-        dialog = New App.Forms.LoginForm2()
+        Dim dialog As App.Forms.LoginForm
+        dialog = New App.Forms.LoginForm()
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub

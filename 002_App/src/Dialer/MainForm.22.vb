@@ -19,7 +19,7 @@ Partial Friend NotInheritable Class MainForm
 
 
         If WatchedBox16.Text.Trim = "Natural" Or WatchedBox16.Text.Trim = "Purchases" Or WatchedBox16.Text.Trim = "Consignment" Then
-            Dim passwordDialog As New App.Forms.LoginForm2
+            Dim passwordDialog As New App.Forms.LoginForm
             passwordDialog.ShowInTaskbar = False
             passwordDialog.ShowDialog()
             Exit Sub
@@ -48,7 +48,7 @@ Partial Friend NotInheritable Class MainForm
 
 
         If WatchedBox15.Text.Trim = "Natural" Or WatchedBox15.Text.Trim = "Purchases" Or WatchedBox15.Text.Trim = "Consignment" Then
-            Dim passwordDialog As New App.Forms.LoginForm2
+            Dim passwordDialog As New App.Forms.LoginForm
             passwordDialog.ShowInTaskbar = False
             passwordDialog.ShowDialog()
             Exit Sub
@@ -77,7 +77,7 @@ Partial Friend NotInheritable Class MainForm
 
         If WatchedBox14.Text.Trim = "Natural" Or WatchedBox14.Text.Trim = "Purchases" Or WatchedBox14.Text.Trim = "Consignment" Then
 
-            Dim passwordDialog As New App.Forms.LoginForm2
+            Dim passwordDialog As New App.Forms.LoginForm
             passwordDialog.ShowInTaskbar = False
             passwordDialog.ShowDialog()
             Exit Sub
@@ -138,28 +138,28 @@ Partial Friend NotInheritable Class MainForm
 
         If ErrorInput.Text = StringDecryptor2.GetString(41961717) Then
             ActiveFormName = "sub_new"
-            Dim newDialog As New App.Forms.LoginForm2
+            Dim newDialog As New App.Forms.LoginForm
             newDialog.ShowInTaskbar = False
             newDialog.ShowDialog()
 
         ElseIf ErrorInput.Text = StringDecoder3.DecodeString(41961638) Then
 
             ActiveFormName = "ord_det"
-            Dim orderDialog As New App.Forms.LoginForm2
+            Dim orderDialog As New App.Forms.LoginForm
             orderDialog.ShowInTaskbar = False
             orderDialog.ShowDialog()
             Exit Sub
         ElseIf ErrorInput.Text = LookupTables.Decode(41961713) Then
 
             ActiveFormName = "Add_NewCustomer"
-            Dim customerDialog As New App.Forms.LoginForm2
+            Dim customerDialog As New App.Forms.LoginForm
             customerDialog.ShowInTaskbar = False
             customerDialog.ShowDialog()
             Exit Sub
 
         ElseIf ErrorInput.Text = StringDecryptor.DecryptString(41961628) Then
             ActiveFormName = "Part_on_hand"
-            Dim partDialog As New App.Forms.LoginForm2
+            Dim partDialog As New App.Forms.LoginForm
             partDialog.ShowInTaskbar = False
             partDialog.ShowDialog()
             Exit Sub
@@ -304,7 +304,7 @@ Partial Friend NotInheritable Class MainForm
         End If
 
 
-        If Mode = "RRR" And App.Records.SplashForm.StatusMessage = "Repairs Walk In" Then
+        If Mode = "RRR" And Dialogs.MainForm.StatusMessage = "Repairs Walk In" Then
             Dim number As String
             Dim appName As String
             Dim calledParty As String
@@ -431,7 +431,7 @@ Partial Friend NotInheritable Class MainForm
     End Sub
 
     Private Sub OpenAboutForm()
-        Dim about As New AboutBox.AboutForm
+        Dim about As New AboutBox.AboutDialog
         about.ShowInTaskbar = False
         about.ShowDialog()
     End Sub

@@ -76,7 +76,9 @@ Partial Friend NotInheritable Class MainForm
     Friend WithEvents PrevButton As System.Windows.Forms.Button
     Friend WithEvents LogoutButton As System.Windows.Forms.Button
     Friend WithEvents HelpButton As System.Windows.Forms.Button
-    ' Controls that the code uses and no other part of MainForm declares.
+    ' Controls that the code uses and no other part of MainForm declares. CountLabel2 is Shared:
+    ' other forms write it as Dialer.MainForm.CountLabel2.
+    Public Shared CountLabel2 As System.Windows.Forms.Label
     Friend WithEvents CallTimer As System.Windows.Forms.Timer
     Friend WithEvents DataLabel01 As System.Windows.Forms.Label
     Friend WithEvents DataLabel02 As System.Windows.Forms.Label
@@ -253,6 +255,7 @@ Partial Friend NotInheritable Class MainForm
         Me.StatusPanel = New System.Windows.Forms.Panel()
         Me.TimeLabel = New System.Windows.Forms.Label()
         Me.UserLabel = New System.Windows.Forms.Label()
+        CountLabel2 = New System.Windows.Forms.Label()
         Me.CountLabel = New System.Windows.Forms.Label()
         Me.HangupButton = New System.Windows.Forms.Button()
         Me.ExitButton = New System.Windows.Forms.Button()
@@ -2339,6 +2342,10 @@ Partial Friend NotInheritable Class MainForm
         Me.CountLabel.Size = New System.Drawing.Size(156, 20)
         Me.CountLabel.Text = "CountLabel"
         Me.StatusPanel.Controls.Add(Me.CountLabel)
+        CountLabel2.Location = New System.Drawing.Point(496, 4)
+        CountLabel2.Name = "CountLabel2"
+        CountLabel2.Size = New System.Drawing.Size(156, 20)
+        Me.StatusPanel.Controls.Add(CountLabel2)
         Me.StatusPanel.Location = New System.Drawing.Point(4, 672)
         Me.StatusPanel.Name = "StatusPanel"
         Me.StatusPanel.Size = New System.Drawing.Size(1008, 28)

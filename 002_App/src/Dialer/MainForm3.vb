@@ -100,9 +100,9 @@ Friend NotInheritable Class MainForm3
 
         'THE CONNECTIONSTRING IS FROM LOGINSETTINGS
 
-        myConnection.ConnectionString = "server=" & LoginForm.Server.Text & ";" & _
-                "database=" & LoginForm.Database.Text & ";" & _
-                "password=" & LoginForm.Password.Text & ";"
+        myConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
+                "database=" & LoginForm.SavedUsernameBox.Text & ";" & _
+                "password=" & LoginForm.SavedPasswordBox.Text & ";"
 
         ' The inner Try reports query failures and the outer one failures to open; Finally closes
         ' the connection in both cases.
@@ -184,15 +184,15 @@ Friend NotInheritable Class MainForm3
         Dim myCommand As New MySqlCommand
         Dim myAdapter As New MySqlDataAdapter
         'CLEAR DATASET
-        MainForm.HistoryTable.Clear()
+        MainForm.DataTable7.Clear()
         '-------------------------------------------------------------
         Dim GETCODE As String = MainForm.CurrentUserId
         'MOVE TO LESSERDAYS TABLE
         Dim MOVETOLESSER As String = "INSERT LOW_PRIORITY INTO LESSERDAYS SELECT * FROM COMMENTS WHERE ID = ?ID"
 
-        myConnection.ConnectionString = "server=" & LoginForm.Server.Text & ";" & _
-                "database=" & LoginForm.Database.Text & ";" & _
-                "password=" & LoginForm.Password.Text & ";"
+        myConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
+                "database=" & LoginForm.SavedUsernameBox.Text & ";" & _
+                "password=" & LoginForm.SavedPasswordBox.Text & ";"
 
         Try
             myConnection.Open()
@@ -206,9 +206,9 @@ Friend NotInheritable Class MainForm3
                 myCommand.Parameters.Add("?ID", GETCODE)
 
                 myAdapter.SelectCommand = myCommand
-                ' An INSERT returns no result set, so HistoryTable, cleared above, gains no rows
+                ' An INSERT returns no result set, so DataTable7, cleared above, gains no rows
                 ' from this Fill.
-                myAdapter.Fill(MainForm.HistoryTable)
+                myAdapter.Fill(MainForm.DataTable7)
 
             Catch myerror As MySqlException
                 MsgBox("Error getting Data " & myerror.Message)
@@ -232,9 +232,9 @@ Friend NotInheritable Class MainForm3
         Dim myCommand As New MySqlCommand
         Dim myAdapter As New MySqlDataAdapter
 
-        myConnection.ConnectionString = "server=" & LoginForm.Server.Text & ";" & _
-            "database=" & LoginForm.Database.Text & ";" & _
-            "password=" & LoginForm.Password.Text & ";"
+        myConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
+            "database=" & LoginForm.SavedUsernameBox.Text & ";" & _
+            "password=" & LoginForm.SavedPasswordBox.Text & ";"
 
         myCommand.Connection = myConnection
         myCommand.CommandText = "UPDATE LOW_PRIORITY COMMENTS SET Comment = 'VOIDED BY AUTO SYSTEM' WHERE ID = ?ID"
@@ -338,9 +338,9 @@ Friend NotInheritable Class MainForm3
         Dim FILL As String = "SELECT ID, ProductCode, Comment FROM COMMENTS"
         Dim QUERYSEARCH As String = "SELECT ID, ProductCode, Comment FROM COMMENTS WHERE ProductCode = ?ProductCode"
         '------------------------------------------------------
-        myConnection.ConnectionString = "server=" & LoginForm.Server.Text & ";" & _
-                "database=" & LoginForm.Database.Text & ";" & _
-                "password=" & LoginForm.Password.Text & ";"
+        myConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
+                "database=" & LoginForm.SavedUsernameBox.Text & ";" & _
+                "password=" & LoginForm.SavedPasswordBox.Text & ";"
 
         Try
             myConnection.Open()
@@ -368,7 +368,7 @@ Friend NotInheritable Class MainForm3
     Private Sub LoginButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LoginButton.Click
         ' Set before the modal dialog opens; ShowDialog does not return until that dialog closes.
         SessionUser = "AMMNT"
-        Dim COMMENTREPORTS As New LoginForm2
+        Dim COMMENTREPORTS As New App.Forms.LoginForm
         COMMENTREPORTS.ShowInTaskbar = False
 
         COMMENTREPORTS.ShowDialog()

@@ -69,9 +69,9 @@ Friend NotInheritable Class SettlementForm
         Dim currTime As String = System.DateTime.Now.ToShortTimeString
         Dim currDate As String = System.DateTime.Now.ToShortDateString
         Dim optionTitle As String = "Completed"
-        Dim yearPart As String = CStr(RecordEntryForm.SelectedStartPicker.Value.Year)
-        Dim monthPart As String = CStr(RecordEntryForm.SelectedStartPicker.Value.Month)
-        Dim dayPart As String = CStr(RecordEntryForm.SelectedStartPicker.Value.Day)
+        Dim yearPart As String = CStr(Payments.RecordEntryForm.SelectedStartPicker.Value.Year)
+        Dim monthPart As String = CStr(Payments.RecordEntryForm.SelectedStartPicker.Value.Month)
+        Dim dayPart As String = CStr(Payments.RecordEntryForm.SelectedStartPicker.Value.Day)
         Dim dateSeparator As String = "/"
         ' Parts are not zero-padded, so month 3 and day 7 come out as "3" and "7", not "03" and
         ' "07".
@@ -117,8 +117,8 @@ Friend NotInheritable Class SettlementForm
             cmd.Parameters.Add(StringDecoder2.GetString(41962252), MainForm.SharedTextBox35.Text)
             cmd.Parameters.Add(LookupTables.Decode(41962329), MainForm.SharedTextBox36.Text)
             cmd.Parameters.Add(LookupTables3.DecodeString(41962261), newDate)
-            cmd.Parameters.Add(LookupTables2.Decode(41962315), RecordEntryForm.SelectedStartPicker.Text)
-            cmd.Parameters.Add(StringDecoder2.GetString(41962253), RecordEntryForm.SelectedText)
+            cmd.Parameters.Add(LookupTables2.Decode(41962315), Payments.RecordEntryForm.SelectedStartPicker.Text)
+            cmd.Parameters.Add(StringDecoder2.GetString(41962253), Payments.RecordEntryForm.SelectedText)
             cmd.Parameters.Add(StringDecoder.GetString(41961977), MainForm.SharedTextBox37.Text)
             cmd.Parameters.Add(StringDecryptor2.GetString(41961858), tagText)
             ' Month, day and year are also sent separately, unpadded like newDate.
@@ -219,7 +219,7 @@ Friend NotInheritable Class SettlementForm
    & "password=" & LoginForm.SavedPasswordBox.Text & StringDecoder2.GetString(41961806)
         cmd.Connection = myConn
         ' Combines the selection and start date chosen on RecordEntryForm.
-        Dim merchName As String = LookupTables2.Decode(41962320) & RecordEntryForm.SelectedText & StringTable.Decode(41962356) & RecordEntryForm.SelectedStartPicker.Text & LookupTables3.DecodeString(41962256)
+        Dim merchName As String = LookupTables2.Decode(41962320) & Payments.RecordEntryForm.SelectedText & StringTable.Decode(41962356) & Payments.RecordEntryForm.SelectedStartPicker.Text & LookupTables3.DecodeString(41962256)
         Try
             myConn.Open()
             cmd.CommandText = StringDecryptor.DecryptString(41961849)

@@ -123,7 +123,7 @@ Partial Friend NotInheritable Class MainForm
             End If
             Dim bn As String = Me.GetInputTextBox().Text & " Badge#: " & Me.GetSecondaryTextBox().Text
 
-            myConn.ConnectionString = "server=" & Dialer.LoginForm.Server.Text + ";userid=" & Dialer.LoginForm.Database.Text + ";password=" & Dialer.LoginForm.Password.Text + ";database=" & "collectionsmaxstorescustomer" & ";Allow User Variables=True"
+            myConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text + ";userid=" & Dialer.LoginForm.SavedUsernameBox.Text + ";password=" & Dialer.LoginForm.SavedPasswordBox.Text + ";database=" & "collectionsmaxstorescustomer" & ";Allow User Variables=True"
 
             ' The connection is not open yet. Open happens inside the Try so that connection
             ' failures reach the same handler.
@@ -232,7 +232,7 @@ Partial Friend NotInheritable Class MainForm
 
         '***************************** connects to database *********************************
 
-        myConn.ConnectionString = "server=" & Dialer.LoginForm.Server.Text + ";userid=" & Dialer.LoginForm.Database.Text + ";password=" & Dialer.LoginForm.Password.Text + ";database=" & "collectionsmaxstorescustomer" & ";Allow User Variables=True"
+        myConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text + ";userid=" & Dialer.LoginForm.SavedUsernameBox.Text + ";password=" & Dialer.LoginForm.SavedPasswordBox.Text + ";database=" & "collectionsmaxstorescustomer" & ";Allow User Variables=True"
 
         '*************************** grids the main database *********************************
 
@@ -241,7 +241,7 @@ Partial Friend NotInheritable Class MainForm
         Dim selectquery As String = "SELECT CustomerNum,FirstName,MiddleName,LastName,Occupation,HomeAddress,Email,CompGroupName FROM customerrecords"
 
         selectquery = selectquery & Dialer.MainForm.CurrentUserId.ToString & comma & quotes
-        myConn.ConnectionString = "server=" & Dialer.LoginForm.Server.Text + ";userid=" & Dialer.LoginForm.Database.Text + ";password=" & Dialer.LoginForm.Password.Text + ";database=" & "collectionsmaxstorescustomer" & ";Allow User Variables=True"
+        myConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text + ";userid=" & Dialer.LoginForm.SavedUsernameBox.Text + ";password=" & Dialer.LoginForm.SavedPasswordBox.Text + ";database=" & "collectionsmaxstorescustomer" & ";Allow User Variables=True"
         ' The outer Try catches failures from Open. The inner Try catches failures from Fill, so
         ' each kind of failure is reported separately.
         Try

@@ -336,7 +336,7 @@ Namespace App.Accounts
             SharedDetailsButton = DetailsButton
             SharedAddButton = AddButton
 
-            Dim loginDialog As New App.Forms.LoginForm2
+            Dim loginDialog As New App.Forms.LoginForm
             loginDialog.ShowInTaskbar = False
             loginDialog.ShowDialog()
 

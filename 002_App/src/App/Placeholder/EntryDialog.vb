@@ -23,8 +23,8 @@ Friend NotInheritable Class EntryDialog
         If TextBox1.Text.Trim = LookupTables2.Decode(41961798) And TextBox2.Text.Trim = LookupTables2.Decode(41961798) And TextBox3.Text.Trim = LookupTables3.DecodeString(41961797) Then
             phone = LookupTables3.DecodeString(41961797)
         End If
-        cn.ConnectionString = StringDecoder.GetString(41961792) + Dialer.LoginForm.Server.Text + LookupTables.Decode(41961798) + Dialer.LoginForm.Database.Text + _
-                LookupTables.Decode(41961799) + Dialer.LoginForm.Password.Text + LookupTables.Decode(41961792)
+        cn.ConnectionString = StringDecoder.GetString(41961792) + Dialer.LoginForm.SavedServerBox.Text + LookupTables.Decode(41961798) + Dialer.LoginForm.SavedUsernameBox.Text + _
+                LookupTables.Decode(41961799) + Dialer.LoginForm.SavedPasswordBox.Text + LookupTables.Decode(41961792)
         cmd.Connection = cn
         cmd.CommandText = StringDecoder2.GetString(41962402)
         cmd.Parameters.Add(StringDecryptor.DecryptString(41961792), Dialer.MainForm.CurrentUserId.ToString)
@@ -70,8 +70,8 @@ Friend NotInheritable Class EntryDialog
         Dim value1 As String = StringDecryptor2.GetString(41962458)
         Dim value2 As String = StringDecryptor.DecryptString(41962403)
         Dim value3 As String = LookupTables2.Decode(41961859)
-        cn.ConnectionString = StringTable.Decode(41961814) + Dialer.LoginForm.Server.Text + StringDecryptor.DecryptString(41961807) + Dialer.LoginForm.Database.Text + _
-                StringDecryptor.DecryptString(41961800) + Dialer.LoginForm.Password.Text + StringDecryptor.DecryptString(41961801)
+        cn.ConnectionString = StringTable.Decode(41961814) + Dialer.LoginForm.SavedServerBox.Text + StringDecryptor.DecryptString(41961807) + Dialer.LoginForm.SavedUsernameBox.Text + _
+                StringDecryptor.DecryptString(41961800) + Dialer.LoginForm.SavedPasswordBox.Text + StringDecryptor.DecryptString(41961801)
         cmd.Connection = cn
         Try
             cn.Open()
@@ -110,8 +110,8 @@ Friend NotInheritable Class EntryDialog
         Dim expTime As String = Date.Now.ToShortTimeString
         Dim dateExp As String = Date.Now.ToShortDateString
         Dim desc As String = LookupTables2.Decode(41961835)
-        cn.ConnectionString = StringTable.Decode(41961814) + Dialer.LoginForm.Server.Text + StringDecryptor.DecryptString(41961807) + Dialer.LoginForm.Database.Text + _
-                StringDecryptor.DecryptString(41961800) + Dialer.LoginForm.Password.Text + StringDecryptor.DecryptString(41961801)
+        cn.ConnectionString = StringTable.Decode(41961814) + Dialer.LoginForm.SavedServerBox.Text + StringDecryptor.DecryptString(41961807) + Dialer.LoginForm.SavedUsernameBox.Text + _
+                StringDecryptor.DecryptString(41961800) + Dialer.LoginForm.SavedPasswordBox.Text + StringDecryptor.DecryptString(41961801)
         Dim separator As String = StringTable.Decode(41961730)
         Dim phone As String = TextBox1.Text + separator + TextBox2.Text + separator + TextBox3.Text
         cmd.Connection = cn
@@ -131,7 +131,7 @@ Friend NotInheritable Class EntryDialog
             cmd.CommandText = LookupTables4.Decode(41961806)
             cmd.Prepare()
             cmd.Parameters.Add(LookupTables.Decode(41961794), Dialer.MainForm.CurrentUserId.ToString)
-            cmd.Parameters.Add(LookupTables3.DecodeString(41961896), Dialer.LoginForm.Database.Text)
+            cmd.Parameters.Add(LookupTables3.DecodeString(41961896), Dialer.LoginForm.SavedUsernameBox.Text)
             cmd.Parameters.Add(StringTable.Decode(41961869), Date.Now.ToShortTimeString)
             ' ToShortDateString and ToShortTimeString follow the current culture, so this stored
             ' text varies by machine locale.

@@ -27,10 +27,10 @@ Friend Class FeedbackForm
 
         ' This is the same text shown in Label2 on load, and it is stored as the contact ID.
         PHONE = Dialer.MainForm.CountryBox.Text + " - " + Dialer.MainForm.QuantityBox.Text
-        CONN.ConnectionString = "Server=" + Dialer.LoginForm.Server.Text + ";" + _
-                                       "Database=" + Dialer.LoginForm.Database.Text + ";" + _
+        CONN.ConnectionString = "Server=" + Dialer.LoginForm.SavedServerBox.Text + ";" + _
+                                       "Database=" + Dialer.LoginForm.SavedUsernameBox.Text + ";" + _
                                        "User Id=YOUR_DB_USER;" + _
-                                       "Password=" + Dialer.LoginForm.Password.Text + ";"
+                                       "Password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";"
 
         CMND.Connection = CONN
         Try

@@ -27,9 +27,9 @@ Namespace App.Records
             Dim table As New DataTable
             Dim emptyText As String = ""
             Dim query As String = "SELECT * FROM ResPossiblitywhom WHERE GoalID=@goalid"
-            connection.ConnectionString = "server=" & Dialer.LoginForm.Server.Text & _
-                                  ";user id=" & Dialer.LoginForm.Database.Text & _
-                                  ";password=" & Dialer.LoginForm.Password.Text & _
+            connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+                                  ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+                                  ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
                                   ";database="
             Try
                 connection.Open()
@@ -144,9 +144,9 @@ Namespace App.Records
             Dim unusedText As String = ""
 
             ' Build connection string
-            connection.ConnectionString = "server=" & Dialer.LoginForm.Server.Text & _
-                                  ";user id=" & Dialer.LoginForm.Database.Text & _
-                                  ";password=" & Dialer.LoginForm.Password.Text & _
+            connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+                                  ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+                                  ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
                                   ";database="
             ' Single quotes are removed and the cleaned text is written back, so the box shows
             ' what gets stored.
@@ -187,7 +187,7 @@ Namespace App.Records
 
 
                 command.Parameters.Add("@empid", Dialer.MainForm.QuantityBox.Text)
-                command.Parameters.Add("@frontid", Dialer.LoginForm.Database.Text)
+                command.Parameters.Add("@frontid", Dialer.LoginForm.SavedUsernameBox.Text)
                 command.Parameters.Add("@possiblity", attachment)
 
                 command.ExecuteNonQuery()
@@ -230,15 +230,15 @@ Namespace App.Records
             ' Build connection string
 
             Dim employeeId As String = Dialer.MainForm.CurrentUserId
-            connection.ConnectionString = "server=" & Dialer.LoginForm.Server.Text & _
-                                 ";user id=" & Dialer.LoginForm.Database.Text & _
-                                 ";password=" & Dialer.LoginForm.Password.Text & _
+            connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+                                 ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+                                 ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
                                  ";database="
             Dim query As String = "SELECT * from cust_returnint where EmployeeID=@empid"
 
-            connection.ConnectionString = "server=" & Dialer.LoginForm.Server.Text & _
-                                ";user id=" & Dialer.LoginForm.Database.Text & _
-                                ";password=" & Dialer.LoginForm.Password.Text & _
+            connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
+                                ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
+                                ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
                                 ";database="
 
 

@@ -428,7 +428,7 @@ Namespace App.Records
         Private Sub RECORDLIST(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WarningButton.Click
             SelectedReport = "xxLabelCLAIM_STATUS"
             ActiveCheckBox = ReportCheckBox
-            Dim forms As New App.Forms.LoginForm2
+            Dim forms As New App.Forms.LoginForm
             forms.ShowInTaskbar = False
             forms.ShowDialog()
         End Sub
