@@ -235,13 +235,13 @@ Partial NotInheritable Class MainForm
     ''' <summary>
     ''' End stops the whole process when this form closes, including any other open forms.
     ''' </summary>
-    Private Sub ExitButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Closed
+    Private Sub ExitButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Closed, ExitButton.Click
         End
     End Sub
     ''' <summary>
     ''' A click on any cell moves the current cell there and selects the whole row.
     ''' </summary>
-    Private Sub GridMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub GridMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ResultGrid2.MouseDown
         Dim clickPoint As New Point(e.X, e.Y)
         Dim hitInfo As DataGrid.HitTestInfo
         hitInfo = ResultGrid2.HitTest(clickPoint)
@@ -258,7 +258,7 @@ Partial NotInheritable Class MainForm
         StatusLabel6.Text = (Me.BindingContext(ArchiveTable).Position + 1).ToString & App.Text.StringDecoder3.DecodeString(41961626) & Me.BindingContext(ArchiveTable).Count.ToString
     End Sub
 
-    Private Sub FormatAmountA_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatAmountA_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles NameTextBox.Leave
         If NameTextBox.Text.Trim = App.Text.StringDecoder3.DecodeString(41961823) Then
             CodeBox2.Text = App.Text.StringTable.Decode(41961797)
         Else
@@ -268,7 +268,7 @@ Partial NotInheritable Class MainForm
             CodeBox2.Text = Format(amount, App.Text.LookupTables4.Decode(41961763))
         End If
     End Sub
-    Private Sub FormatAmountB_Changed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatAmountB_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles EmailTextBox.TextChanged
         ' Runs on every text change, so a partly typed number that does not parse throws during
         ' typing.
         If EmailTextBox.Text.Trim <> App.Text.StringDecryptor2.GetString(41961846) Then
@@ -279,7 +279,7 @@ Partial NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub FormatAmountC_Changed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatAmountC_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles PhoneTextBox.TextChanged
         If PhoneTextBox.Text.Trim <> App.Text.StringDecoder2.GetString(41961792) Then
             Dim amount As Double = PhoneTextBox.Text
             ReferenceBox.Text = Format(amount, App.Text.LookupTables.Decode(41961751))
@@ -288,7 +288,7 @@ Partial NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub FormatAmountD_Changed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatAmountD_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles AddressTextBox.TextChanged
         Dim amount As Double
         If AddressTextBox.Text.Trim <> App.Text.StringTable.Decode(41961797) Then
             ' This implicit conversion throws on text that is not a number, just like the other
@@ -304,7 +304,7 @@ Partial NotInheritable Class MainForm
     ''' ErrorInput is compared with five values in order. Each match opens LoginForm2 with its own
     ''' ActiveFormName, and any other value opens ClaimStatusForm.
     ''' </summary>
-    Private Sub OpenEditorForSelection(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenEditorForSelection(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
         If ErrorInput.Text = App.Text.LookupTables.Decode(41961707) Then
             ' The shared fields are set before each dialog opens, so the dialog sees the current
             ' boxes.
@@ -369,14 +369,14 @@ Partial NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub CopyTextToLabel(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CopyTextToLabel(ByVal sender As Object, ByVal e As EventArgs) Handles CityTextBox.TextChanged
         TimeLabel.Text = CityTextBox.Text
     End Sub
     ''' <summary>
     ''' The shared references are set before MainForm2 opens. The Load event then blocks until that
     ''' dialog closes.
     ''' </summary>
-    Private Sub OnMainFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnMainFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         StatusText = ZipTextBox.Text
         ResultGrid = ResultGrid2
         FourthBox = FilterBox

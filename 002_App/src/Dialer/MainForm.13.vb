@@ -9,7 +9,7 @@ Partial Friend NotInheritable Class MainForm
     ''' Publishes the shared fields before any dialog opens, so these assignments must stay above
     ''' ShowDialog. EmailBox2 is set here but not by the other two section handlers.
     ''' </summary>
-    Private Sub HandleFirstAction(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleFirstAction(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         CodeBox = TextSlot01
         StatusText = ZipTextBox.Text
         EmailBox2 = EmailTextBox
@@ -55,7 +55,7 @@ Partial Friend NotInheritable Class MainForm
     ''' Publishes a smaller set of fields than the other section handlers. PhoneBox is assigned only
     ''' here, and fields not set here keep whatever an earlier handler left.
     ''' </summary>
-    Private Sub HandleSecondAction(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleSecondAction(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         CodeBox = TextSlot01
         StatusText = ZipTextBox.Text
         PhoneBox = PhoneTextBox
@@ -91,7 +91,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' NoteBox2 is assigned only in this handler.
     ''' </summary>
-    Private Sub HandleThirdAction(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleThirdAction(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
         CodeBox = TextSlot01
         StatusText = ZipTextBox.Text
         NoteBox2 = AddressBox3
@@ -136,7 +136,7 @@ Partial Friend NotInheritable Class MainForm
     ''' unlike the exact comparisons in the section handlers. The record methods rewrite these
     ''' boxes, which changes the branch taken on the next click.
     ''' </summary>
-    Private Sub RunActionSequence(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RunActionSequence(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonSlot08.Click
         If RemarksTextBox.Text.Trim = StringDecoder.GetString(41961876) Then
             ConfirmDeleteRecord()
         ElseIf CodeTextBox.Text.Trim = StringDecoder.GetString(41961796) Then
@@ -289,7 +289,7 @@ Partial Friend NotInheritable Class MainForm
     ''' Compares CodeTextBox exactly, without trimming, unlike the Trim used in RunActionSequence
     ''' and HandleEditAction.
     ''' </summary>
-    Private Sub ToggleEditMode(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ToggleEditMode(ByVal sender As Object, ByVal e As System.EventArgs) Handles CodeTextBox.TextChanged
         If CodeTextBox.Text = LookupTables3.DecodeString(41961900) Then
             CountLabel.Text = LookupTables.Decode(41961721)
             ButtonSlot07.Text = LookupTables2.Decode(41961718)
@@ -302,7 +302,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same pattern as ToggleEditMode, but driven by RemarksTextBox.
     ''' </summary>
-    Private Sub UpdateLabels(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateLabels(ByVal sender As Object, ByVal e As System.EventArgs) Handles RemarksTextBox.TextChanged
         If RemarksTextBox.Text = LookupTables4.Decode(41961476) Then
             UserLabel.Text = StringDecoder3.DecodeString(41961646)
             ButtonSlot08.Text = LookupTables3.DecodeString(41962318)
@@ -316,7 +316,7 @@ Partial Friend NotInheritable Class MainForm
     ''' The CodeTextBox test runs first. ArchiveRecord writes the lookup tested here into
     ''' RemarksTextBox, and SaveRecord passes it as its second parameter.
     ''' </summary>
-    Private Sub HandleEditAction(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub HandleEditAction(ByVal sender As Object, ByVal e As System.EventArgs) Handles ButtonSlot07.Click
         If CodeTextBox.Text.Trim = StringTable.Decode(41961975) Then
             ConfirmSaveRecord()
         ElseIf RemarksTextBox.Text.Trim = StringTable.Decode(41961797) Then
@@ -447,7 +447,7 @@ Partial Friend NotInheritable Class MainForm
     ''' Sets only part of the shared fields. CodeBox, DescriptionBox, EmailBox2, NoteBox2 and
     ''' PhoneBox keep their earlier values, or Nothing if no section handler has run yet.
     ''' </summary>
-    Private Sub OpenOrderDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenOrderDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click
         StatusText = ZipTextBox.Text
         SharedTextBox30 = Me.QueryBox
         AddressBox2 = TextSlot06
@@ -464,7 +464,7 @@ Partial Friend NotInheritable Class MainForm
     ''' Only StatusText is refreshed before this dialog opens. Every other shared field holds what
     ''' the last handler left.
     ''' </summary>
-    Private Sub OpenCustomerDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenCustomerDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
         StatusText = ZipTextBox.Text
         Dim f As New AddressLookup.CustomerDialog
         f.ShowInTaskbar = False

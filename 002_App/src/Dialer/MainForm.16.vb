@@ -4,7 +4,7 @@ Namespace Dialer
     Partial Friend NotInheritable Class MainForm
         Inherits System.Windows.Forms.Form
 
-        Private Sub OnNavigateClick3(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub OnNavigateClick3(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button28.Click
 
             ' Navigation happens only when ImportInput holds the expected value. Both boxes are
             ' reset afterwards in every case.
@@ -17,7 +17,7 @@ Namespace Dialer
 
         End Sub
 
-        Private Sub OnOpenDetailClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub OnOpenDetailClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button7.Click
 
 
             ' StatusText is a copy of the text at click time. The box fields below hold references
@@ -58,7 +58,7 @@ Namespace Dialer
 
         End Sub
 
-        Private Sub OnStopClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub OnStopClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer2.Tick
             ' The timer is stopped before the hang-up. PerformClick raises the button's Click only
             ' when the button is visible and enabled.
             RefreshTimer2.Stop()
@@ -66,7 +66,7 @@ Namespace Dialer
         End Sub
 
 
-        Private Sub OnHighlightClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub OnHighlightClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusInput.TextChanged
             ' Cases are tested in order and the first match wins. An unmatched or empty status
             ' clears the panel to transparent.
             Select Case StatusInput.Text
@@ -100,7 +100,7 @@ Namespace Dialer
             End Select
         End Sub
 
-        Private Sub OnOpenTabbedDialogClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub OnOpenTabbedDialogClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
 
             StatusText = ZipTextBox.Text
 
@@ -127,14 +127,14 @@ Namespace Dialer
         End Sub
 
 
-        Private Sub OnStopAndRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub OnStopAndRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepeatTimer.Tick
             ' RepeatTimer is stopped first so that no further ticks follow the manual reload.
             RepeatTimer.Stop()
             LoadRecordsGrid()
 
         End Sub
 
-        Private Sub OnRunDailyQueryClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub OnRunDailyQueryClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
             Dim connection As New MySqlConnection
 
             Dim command As New MySqlCommand
@@ -190,7 +190,7 @@ Namespace Dialer
 
         End Sub
 
-        Private Sub OnOpenSummaryClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub OnOpenSummaryClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogoutButton.Click
 
 
             StatusText = ZipTextBox.Text
@@ -213,7 +213,7 @@ Namespace Dialer
 
         End Sub
 
-        Private Sub OnOpenEntryClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub OnOpenEntryClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSlot02.Click
 
             StatusText = ZipTextBox.Text
 
@@ -234,7 +234,7 @@ Namespace Dialer
         End Sub
 
 
-        Private Sub UpdateDaysLeft(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub UpdateDaysLeft(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterBox.TextChanged
             If FilterBox.Text = LookupTables3.DecodeString(41961797) Then
                 StatusLabel5.Text = LookupTables.Decode(41961839)
                 Exit Sub
@@ -274,7 +274,7 @@ Namespace Dialer
         End Sub
 
 
-        Private Sub OnGoBackClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub OnGoBackClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button29.Click
             ' Any failure from GoBack is shown as an error box rather than left to propagate.
             Try
                 Browser.GoBack()
@@ -287,7 +287,7 @@ Namespace Dialer
             End Try
         End Sub
 
-        Private Sub LoadNextPage()
+        Private Sub LoadNextPage() Handles NextButton.Click
             ' The table is cleared and the grid detached before the position moves, so the grid
             ' never shows the previous account's rows against the new record.
             DataTable7.Clear()
@@ -333,7 +333,7 @@ Namespace Dialer
         End Sub
 
 
-        Private Sub LoadPreviousPage()
+        Private Sub LoadPreviousPage() Handles PrevButton.Click
             ' Here the position moves before the table is cleared, the reverse of LoadNextPage.
             Me.BindingContext(ArchiveTable).Position -= 1
             UpdateRecordPosition()
@@ -374,7 +374,7 @@ Namespace Dialer
             ResultGrid2.Select(0)
         End Sub
 
-        Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshButton.Click
             ' The reload happens only for this one FilterBox2 value. Any other value leaves the
             ' grid as it is.
             Select Case FilterBox2.Text
@@ -462,7 +462,7 @@ Namespace Dialer
 
         End Sub
 
-        Private Sub OnOpenSelectedFormClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+        Private Sub OnOpenSelectedFormClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
             CodeBox = TextSlot01
             StatusText = ZipTextBox.Text
             CompanyBox = TextSlot04

@@ -45,7 +45,7 @@ Partial Friend NotInheritable Class MainForm
     ''' Stops RefreshTimer first so the search does not fire again while it is running. Nothing in
     ''' this method starts the timer again.
     ''' </summary>
-    Private Sub RunSearch(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub RunSearch(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick, SearchButton.Click
         RefreshTimer.Stop()
         ' Uses its own connection, command, adapter and table, so it does not touch DbConnection
         ' or DataTable6 used by FillDataTable.
@@ -112,7 +112,7 @@ Partial Friend NotInheritable Class MainForm
     ''' The shared fields are assigned before ShowDialog so they are already set when the modal
     ''' dialog opens.
     ''' </summary>
-    Private Sub OpenOptionsDialog()
+    Private Sub OpenOptionsDialog() Handles Button30.Click
         SharedTextBox26 = TextSlot03
         ContextBox = SearchInput
         SharedLabel1 = StatusLabel6
@@ -128,7 +128,7 @@ Partial Friend NotInheritable Class MainForm
     ''' SearchInput, then opens a new modal LoginForm2. They differ only in the box assigned and the
     ''' ActiveFormName value.
     ''' </summary>
-    Private Sub OpenReportDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenReportDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button11.Click
         ' Besides the usual fields, this handler also assigns EighthBox, NinthBox and
         ' SharedTextBox77.
         StatusText = ZipTextBox.Text
@@ -144,7 +144,7 @@ Partial Friend NotInheritable Class MainForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
-    Private Sub OpenPrintDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenPrintDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button12.Click
         StatusText = ZipTextBox.Text
         SharedTextBox26 = TextSlot03
         ActiveFormName = App.Text.StringTable.Decode(41961624)
@@ -154,7 +154,7 @@ Partial Friend NotInheritable Class MainForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
-    Private Sub OpenExportDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenExportDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button13.Click
         StatusText = ZipTextBox.Text
         AddressBox2 = TextSlot06
         ActiveFormName = App.Text.StringDecoder.GetString(41961663)
@@ -164,7 +164,7 @@ Partial Friend NotInheritable Class MainForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
-    Private Sub OpenImportDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenImportDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button14.Click
         StatusText = ZipTextBox.Text
         SharedTextBox28 = TextSlot08
         ActiveFormName = App.Text.LookupTables2.Decode(41961880)
@@ -174,7 +174,7 @@ Partial Friend NotInheritable Class MainForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
-    Private Sub OpenArchiveDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenArchiveDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button15.Click
         StatusText = ZipTextBox.Text
         SharedTextBox31 = EmailBox3
         ActiveFormName = App.Text.LookupTables3.DecodeString(41962326)
@@ -185,7 +185,7 @@ Partial Friend NotInheritable Class MainForm
         dialog.ShowDialog()
 
     End Sub
-    Private Sub OpenBackupDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenBackupDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button16.Click
         StatusText = ZipTextBox.Text
         SharedTextBox29 = EmailTextBox
         ActiveFormName = App.Text.LookupTables4.Decode(41961605)
@@ -195,7 +195,7 @@ Partial Friend NotInheritable Class MainForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
-    Private Sub OpenRestoreDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenRestoreDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button17.Click
         StatusText = ZipTextBox.Text
         SharedTextBox32 = PhoneTextBox
         ActiveFormName = App.Text.StringDecryptor.DecryptString(41961645)
@@ -205,7 +205,7 @@ Partial Friend NotInheritable Class MainForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
-    Private Sub OpenAuditDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenAuditDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button18.Click
         StatusText = ZipTextBox.Text
         SharedTextBox34 = SearchBox
         ActiveFormName = App.Text.LookupTables.Decode(41961612)
@@ -215,7 +215,7 @@ Partial Friend NotInheritable Class MainForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
-    Private Sub OpenUserDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenUserDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button19.Click
         StatusText = ZipTextBox.Text
         SharedTextBox53 = AddressTextBox
         ActiveFormName = App.Text.StringDecoder3.DecodeString(41961650)
@@ -225,7 +225,7 @@ Partial Friend NotInheritable Class MainForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
-    Private Sub OpenRoleDialog(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenRoleDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button20.Click
         StatusText = ZipTextBox.Text
         SharedTextBox35 = NameTextBox
         ActiveFormName = App.Text.StringDecryptor2.GetString(41961606)
@@ -241,7 +241,7 @@ Partial Friend NotInheritable Class MainForm
     ''' and shows the label and its box. If nothing matches, colour and visibility are left as they
     ''' were and are not hidden, so an earlier highlight remains after the code is cleared.
     ''' </summary>
-    Private Sub UpdateHighlightOne(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateHighlightOne(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox1.TextChanged
         ' Or does not short-circuit, so every Trim and decode in the condition runs even when the
         ' first comparison already matches.
         If StatusCodeBox1.Text.Trim = App.Text.StringDecryptor2.GetString(41961728) Or StatusCodeBox1.Text.Trim = App.Text.StringDecryptor2.GetString(41961607) Or StatusCodeBox1.Text.Trim = App.Text.StringDecoder2.GetString(41961653) Then
@@ -261,7 +261,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same rule as UpdateHighlightOne, applied to StatusCodeBox2, SubtitleLabel and EleventhBox2.
     ''' </summary>
-    Private Sub UpdateHighlightTwo(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateHighlightTwo(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox2.TextChanged
         If StatusCodeBox2.Text.Trim = App.Text.StringDecoder2.GetString(41961654) Or StatusCodeBox2.Text.Trim = App.Text.StringDecoder2.GetString(41961655) Or StatusCodeBox2.Text.Trim = App.Text.StringTable.Decode(41961627) Then
             SubtitleLabel.BackColor = Color.WhiteSmoke
             SubtitleLabel.Visible = True
@@ -279,7 +279,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same rule, applied to StatusCodeBox3, StatusLabel2 and TenthBox.
     ''' </summary>
-    Private Sub UpdateHighlightThree(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateHighlightThree(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox3.TextChanged
         If StatusCodeBox3.Text.Trim = App.Text.StringTable.Decode(41961636) Or StatusCodeBox3.Text.Trim = App.Text.StringTable.Decode(41961637) Or StatusCodeBox3.Text.Trim = App.Text.StringDecoder.GetString(41961659) Then
             StatusLabel2.BackColor = Color.WhiteSmoke
             StatusLabel2.Visible = True
@@ -297,7 +297,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same rule, applied to StatusCodeBox4, HintLabel and NinthBox2.
     ''' </summary>
-    Private Sub UpdateHighlightFour(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateHighlightFour(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox4.TextChanged
         If StatusCodeBox4.Text.Trim = App.Text.StringDecoder.GetString(41962308) Or StatusCodeBox4.Text.Trim = App.Text.StringDecoder.GetString(41962309) Or StatusCodeBox4.Text.Trim = App.Text.LookupTables2.Decode(41961601) Then
             HintLabel.BackColor = Color.WhiteSmoke
             HintLabel.Visible = True
@@ -315,7 +315,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same rule, applied to StatusCodeBox5, FooterLabel and EighthBox2.
     ''' </summary>
-    Private Sub UpdateHighlightFive(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateHighlightFive(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox5.TextChanged
         If StatusCodeBox5.Text.Trim = App.Text.LookupTables2.Decode(41961602) Or StatusCodeBox5.Text.Trim = App.Text.LookupTables2.Decode(41961603) Or StatusCodeBox5.Text.Trim = App.Text.LookupTables3.DecodeString(41962332) Then
             FooterLabel.BackColor = Color.WhiteSmoke
             FooterLabel.Visible = True
@@ -333,7 +333,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same rule, applied to StatusCodeBox6, ErrorLabel and FourteenthTextBox.
     ''' </summary>
-    Private Sub UpdateHighlightSix(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateHighlightSix(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox6.TextChanged
         If StatusCodeBox6.Text.Trim = App.Text.LookupTables3.DecodeString(41962333) Or StatusCodeBox6.Text.Trim = App.Text.LookupTables3.DecodeString(41961855) Or StatusCodeBox6.Text.Trim = App.Text.LookupTables4.Decode(41961612) Then
             ErrorLabel.BackColor = Color.WhiteSmoke
             ErrorLabel.Visible = True
@@ -351,7 +351,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same rule, applied to StatusCodeBox7, WarningLabel and ThirteenthTextBox.
     ''' </summary>
-    Private Sub UpdateHighlightSeven(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub UpdateHighlightSeven(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox7.TextChanged
         If StatusCodeBox7.Text.Trim = App.Text.LookupTables4.Decode(41961613) Or StatusCodeBox7.Text.Trim = App.Text.LookupTables4.Decode(41961614) Or StatusCodeBox7.Text.Trim = App.Text.StringDecryptor.DecryptString(41961652) Then
             WarningLabel.BackColor = Color.WhiteSmoke
             WarningLabel.Visible = True

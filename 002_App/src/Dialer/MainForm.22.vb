@@ -5,7 +5,7 @@ Namespace Dialer
 Partial Friend NotInheritable Class MainForm
     Inherits Form
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button21.Click
         CommandText = WatchedBox16.Text
 
         OutputBox = TextBox02
@@ -37,7 +37,7 @@ Partial Friend NotInheritable Class MainForm
         paymentDialog.ShowDialog()
 
     End Sub
-    Private Sub OnRouteClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnRouteClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button22.Click
         CommandText = WatchedBox15.Text
         OutputBox = TextBox01
         DialPrefix = "Customers"
@@ -66,7 +66,7 @@ Partial Friend NotInheritable Class MainForm
         paymentDialog.ShowInTaskbar = False
         paymentDialog.ShowDialog()
     End Sub
-    Private Sub OnNavigateClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnNavigateClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button23.Click
         CommandText = WatchedBox14.Text
         OutputBox = TextBox03
         DialPrefix = "AccountStatus"
@@ -99,7 +99,7 @@ Partial Friend NotInheritable Class MainForm
 
 
     End Sub
-    Private Sub OnDaysRemainingCheck(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDaysRemainingCheck(ByVal sender As Object, ByVal e As System.EventArgs) Handles SeventeenthWatchedBox.TextChanged
         Dim currentDate As DateTime = DateTime.Now()
         Dim currentDateText As String = currentDate.ToShortDateString()
 
@@ -119,11 +119,11 @@ Partial Friend NotInheritable Class MainForm
         End Try
 
     End Sub
-    Private Sub SelectDefaultTab()
+    Private Sub SelectDefaultTab() Handles Button37.Click
 
         MainTabs.SelectedTab = DetailsTab
     End Sub
-    Private Sub OnModeSelect(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnModeSelect(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button24.Click
 
         CodeBox = TextSlot01
         StatusText = ZipTextBox.Text
@@ -171,7 +171,7 @@ Partial Friend NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveButton.Click
 
         StatusText = ZipTextBox.Text
 
@@ -285,7 +285,7 @@ Partial Friend NotInheritable Class MainForm
         CurrentMode = "sub_mw"
     End Sub
 
-    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartupTimer.Tick
         ActiveIndex = ActiveIndex + 1
         If ActiveIndex = 10 Then
             Hide()
@@ -394,7 +394,7 @@ Partial Friend NotInheritable Class MainForm
         End Try
     End Sub
 
-    Private Sub OnOpenHelp(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnOpenHelp(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpButton.Click
         If LinkBox.Text = LookupTables.Decode(41961839) Then
             MessageBox.Show(LookupTables3.DecodeString(41962340), StringDecryptor2.GetString(41961979), MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -413,7 +413,7 @@ Partial Friend NotInheritable Class MainForm
     End Sub
 
 
-    Private Sub OpenSearchForm()
+    Private Sub OpenSearchForm() Handles Button31.Click
         CodeBox = TextSlot01
         StatusText = ZipTextBox.Text
         ContextBox = SearchInput
@@ -423,14 +423,14 @@ Partial Friend NotInheritable Class MainForm
         clockIn.ShowInTaskbar = False
         clockIn.ShowDialog()
     End Sub
-    Private Sub OpenReportForm()
+    Private Sub OpenReportForm() Handles Button32.Click
         ContextBox = SearchInput
         Dim dateFilter As New AboutBox.DateFilterForm
         dateFilter.ShowInTaskbar = False
         dateFilter.ShowDialog()
     End Sub
 
-    Private Sub OpenAboutForm()
+    Private Sub OpenAboutForm() Handles Button33.Click
         Dim about As New AboutBox.AboutDialog
         about.ShowInTaskbar = False
         about.ShowDialog()

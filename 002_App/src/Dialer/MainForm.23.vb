@@ -8,7 +8,7 @@ Partial Friend NotInheritable Class MainForm
     ''' This mapping must stay identical to CaptureFormValues so both handlers publish the same
     ''' values. The number order does not follow the control order.
     ''' </summary>
-    Private Sub SaveFormValues(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveFormValues(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button25.Click
         'Apply Details
         FieldValue1 = SourceBox.Text.Trim
         FieldValue2 = CountryTextBox.Text.Trim
@@ -50,7 +50,7 @@ Partial Friend NotInheritable Class MainForm
     ''' These shared values are set before the modal dialog opens, so they hold this form's controls
     ''' while it is shown.
     ''' </summary>
-    Private Sub OpenSelectionDialog()
+    Private Sub OpenSelectionDialog() Handles Button34.Click
         StatusText = ZipTextBox.Text
         ActiveBox = EntryBox
         SelectedBox = FilterBox2
@@ -59,7 +59,7 @@ Partial Friend NotInheritable Class MainForm
         timeClock.ShowDialog()
     End Sub
 
-    Private Sub ValidateAndOpenDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateAndOpenDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EntryBox.Leave
 
         If EntryBox.Text <> App.Text.LookupTables3.DecodeString(41961797) Then
             Dim entryText As String
@@ -79,7 +79,7 @@ Partial Friend NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub StartTimerClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StartTimerClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button27.Click
 
         ProcessTimer.Start()
 
@@ -127,7 +127,7 @@ Partial Friend NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub ProcessTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ProcessTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProcessTimer.Tick
         ' Stopping first makes each StartTimerClick yield at most one tick, and a tick that exits
         ' early does not restart the timer.
         ProcessTimer.Stop()
@@ -142,7 +142,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' This mapping must stay identical to SaveFormValues; change both together.
     ''' </summary>
-    Private Sub CaptureFormValues(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CaptureFormValues(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button26.Click
 
         'Apply Details
         FieldValue1 = SourceBox.Text.Trim
@@ -181,7 +181,7 @@ Partial Friend NotInheritable Class MainForm
         FieldValue33 = TextSlot11.Text.Trim
     End Sub
 
-    Private Sub OpenSecondaryForm()
+    Private Sub OpenSecondaryForm() Handles Button35.Click
         ' For the matching mode only an information message is shown and no shared boxes are set.
         If ModeText <> App.Text.LookupTables2.Decode(41961619) Then
             ContextBox = SearchInput
@@ -195,7 +195,7 @@ Partial Friend NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OpenReportForm2()
+    Private Sub OpenReportForm2() Handles Button36.Click
         ' ActiveFormName is set before the login dialog opens, so it is already in place while
         ' that dialog is shown.
         ActiveFormName = App.Text.StringDecryptor2.GetString(41961624)
@@ -205,7 +205,7 @@ Partial Friend NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub CheckStatusTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckStatusTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScrollTimer.Tick
 
         ' This handler never stops itself, so it may call Start on a timer that is already
         ' running, which leaves it running.
@@ -214,7 +214,7 @@ Partial Friend NotInheritable Class MainForm
         GetTimer3.Start()
     End Sub
 
-    Private Sub StopTimerClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StopTimerClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetTimer3.Tick
 
         ' GetTimer3 is stopped before ApplyScheduleRules, so the rules run with the timer halted.
         GetTimer3.Stop()

@@ -255,7 +255,6 @@ Partial Friend NotInheritable Class MainForm
         Me.StatusPanel = New System.Windows.Forms.Panel()
         Me.TimeLabel = New System.Windows.Forms.Label()
         Me.UserLabel = New System.Windows.Forms.Label()
-        CountLabel2 = New System.Windows.Forms.Label()
         Me.CountLabel = New System.Windows.Forms.Label()
         Me.HangupButton = New System.Windows.Forms.Button()
         Me.ExitButton = New System.Windows.Forms.Button()
@@ -269,8 +268,14 @@ Partial Friend NotInheritable Class MainForm
         Me.SkypeButton2 = New VbPowerPack.ImageButton()
         Me.SkypeButton3 = New VbPowerPack.ImageButton()
         Me.SkypeButton4 = New VbPowerPack.ImageButton()
-        Me.ButtonSlot07 = New System.Windows.Forms.Button()
+        Me.Button4 = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Button2 = New System.Windows.Forms.Button()
+        Me.Button3 = New System.Windows.Forms.Button()
         Me.ButtonSlot08 = New System.Windows.Forms.Button()
+        Me.ButtonSlot07 = New System.Windows.Forms.Button()
+        Me.Button5 = New System.Windows.Forms.Button()
+        Me.Button6 = New System.Windows.Forms.Button()
         Me.ButtonSlot04 = New System.Windows.Forms.Button()
         Me.CancelButton = New System.Windows.Forms.Button()
         Me.DeleteButton = New System.Windows.Forms.Button()
@@ -284,6 +289,42 @@ Partial Friend NotInheritable Class MainForm
         Me.WatchedImageButton = New VbPowerPack.ImageButton()
         Me.ButtonSlot02 = New System.Windows.Forms.Button()
         Me.LogoutButton = New System.Windows.Forms.Button()
+        Me.Button28 = New System.Windows.Forms.Button()
+        Me.Button7 = New System.Windows.Forms.Button()
+        Me.Button8 = New System.Windows.Forms.Button()
+        Me.Button9 = New System.Windows.Forms.Button()
+        Me.Button29 = New System.Windows.Forms.Button()
+        Me.NextButton = New System.Windows.Forms.Button()
+        Me.PrevButton = New System.Windows.Forms.Button()
+        Me.Button10 = New System.Windows.Forms.Button()
+        Me.Button30 = New System.Windows.Forms.Button()
+        Me.Button11 = New System.Windows.Forms.Button()
+        Me.Button12 = New System.Windows.Forms.Button()
+        Me.Button13 = New System.Windows.Forms.Button()
+        Me.Button14 = New System.Windows.Forms.Button()
+        Me.Button15 = New System.Windows.Forms.Button()
+        Me.Button16 = New System.Windows.Forms.Button()
+        Me.Button17 = New System.Windows.Forms.Button()
+        Me.Button18 = New System.Windows.Forms.Button()
+        Me.Button19 = New System.Windows.Forms.Button()
+        Me.Button20 = New System.Windows.Forms.Button()
+        Me.Button21 = New System.Windows.Forms.Button()
+        Me.Button22 = New System.Windows.Forms.Button()
+        Me.Button23 = New System.Windows.Forms.Button()
+        Me.Button37 = New System.Windows.Forms.Button()
+        Me.Button24 = New System.Windows.Forms.Button()
+        Me.HelpButton = New System.Windows.Forms.Button()
+        Me.Button31 = New System.Windows.Forms.Button()
+        Me.Button32 = New System.Windows.Forms.Button()
+        Me.Button33 = New System.Windows.Forms.Button()
+        Me.Button25 = New System.Windows.Forms.Button()
+        Me.Button34 = New System.Windows.Forms.Button()
+        Me.Button27 = New System.Windows.Forms.Button()
+        Me.Button26 = New System.Windows.Forms.Button()
+        Me.Button35 = New System.Windows.Forms.Button()
+        Me.Button36 = New System.Windows.Forms.Button()
+        Me.Button38 = New System.Windows.Forms.Button()
+        Me.ZipTextBox = New System.Windows.Forms.TextBox()
         Me.TextSlot01 = New System.Windows.Forms.TextBox()
         Me.CountryTextBox = New System.Windows.Forms.TextBox()
         Me.SeventhBox = New System.Windows.Forms.TextBox()
@@ -422,7 +463,6 @@ Partial Friend NotInheritable Class MainForm
         Me.TextBox03 = New System.Windows.Forms.TextBox()
         Me.TextBox02 = New System.Windows.Forms.TextBox()
         Me.TextBox01 = New System.Windows.Forms.TextBox()
-        Me.ZipTextBox = New System.Windows.Forms.TextBox()
         Me.RecordBox4 = New System.Windows.Forms.TextBox()
         Me.RecordBox5 = New System.Windows.Forms.TextBox()
         Me.SeventeenthWatchedBox = New System.Windows.Forms.TextBox()
@@ -652,6 +692,7 @@ Partial Friend NotInheritable Class MainForm
         Me.DialTimer = New System.Windows.Forms.Timer(Me._components)
         Me.ProcessTimer = New System.Windows.Forms.Timer(Me._components)
         Me.GetTimer3 = New System.Windows.Forms.Timer(Me._components)
+        CountLabel2 = New System.Windows.Forms.Label()
         Me.MainTabs.SuspendLayout()
         Me.StatusPanel.SuspendLayout()
         Me.SuspendLayout()
@@ -715,645 +756,850 @@ Partial Friend NotInheritable Class MainForm
         Me.SkypeButton4.Size = New System.Drawing.Size(80, 24)
         Me.SkypeButton4.Text = "SkypeButton4"
         Me.Controls.Add(Me.SkypeButton4)
-        Me.ButtonSlot07.Location = New System.Drawing.Point(4, 32)
-        Me.ButtonSlot07.Name = "ButtonSlot07"
-        Me.ButtonSlot07.Size = New System.Drawing.Size(80, 24)
-        Me.ButtonSlot07.Text = "ButtonSlot07"
-        Me.Controls.Add(Me.ButtonSlot07)
-        Me.ButtonSlot08.Location = New System.Drawing.Point(88, 32)
+        Me.Button4.Location = New System.Drawing.Point(4, 32)
+        Me.Button4.Name = "Button4"
+        Me.Button4.Size = New System.Drawing.Size(80, 24)
+        Me.Button4.Text = "OpenEditorForSelection"
+        Me.Controls.Add(Me.Button4)
+        Me.Button1.Location = New System.Drawing.Point(88, 32)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(80, 24)
+        Me.Button1.Text = "HandleFirstAction"
+        Me.Controls.Add(Me.Button1)
+        Me.Button2.Location = New System.Drawing.Point(172, 32)
+        Me.Button2.Name = "Button2"
+        Me.Button2.Size = New System.Drawing.Size(80, 24)
+        Me.Button2.Text = "HandleSecondAction"
+        Me.Controls.Add(Me.Button2)
+        Me.Button3.Location = New System.Drawing.Point(256, 32)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(80, 24)
+        Me.Button3.Text = "HandleThirdAction"
+        Me.Controls.Add(Me.Button3)
+        Me.ButtonSlot08.Location = New System.Drawing.Point(340, 32)
         Me.ButtonSlot08.Name = "ButtonSlot08"
         Me.ButtonSlot08.Size = New System.Drawing.Size(80, 24)
         Me.ButtonSlot08.Text = "ButtonSlot08"
         Me.Controls.Add(Me.ButtonSlot08)
-        Me.ButtonSlot04.Location = New System.Drawing.Point(172, 32)
+        Me.ButtonSlot07.Location = New System.Drawing.Point(424, 32)
+        Me.ButtonSlot07.Name = "ButtonSlot07"
+        Me.ButtonSlot07.Size = New System.Drawing.Size(80, 24)
+        Me.ButtonSlot07.Text = "ButtonSlot07"
+        Me.Controls.Add(Me.ButtonSlot07)
+        Me.Button5.Location = New System.Drawing.Point(508, 32)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(80, 24)
+        Me.Button5.Text = "OpenOrderDialog"
+        Me.Controls.Add(Me.Button5)
+        Me.Button6.Location = New System.Drawing.Point(592, 32)
+        Me.Button6.Name = "Button6"
+        Me.Button6.Size = New System.Drawing.Size(80, 24)
+        Me.Button6.Text = "OpenCustomerDialog"
+        Me.Controls.Add(Me.Button6)
+        Me.ButtonSlot04.Location = New System.Drawing.Point(676, 32)
         Me.ButtonSlot04.Name = "ButtonSlot04"
         Me.ButtonSlot04.Size = New System.Drawing.Size(80, 24)
         Me.ButtonSlot04.Text = "ButtonSlot04"
         Me.Controls.Add(Me.ButtonSlot04)
-        Me.CancelButton.Location = New System.Drawing.Point(256, 32)
+        Me.CancelButton.Location = New System.Drawing.Point(760, 32)
         Me.CancelButton.Name = "CancelButton"
         Me.CancelButton.Size = New System.Drawing.Size(80, 24)
         Me.CancelButton.Text = "Cancel"
         Me.Controls.Add(Me.CancelButton)
-        Me.DeleteButton.Location = New System.Drawing.Point(340, 32)
+        Me.DeleteButton.Location = New System.Drawing.Point(844, 32)
         Me.DeleteButton.Name = "DeleteButton"
         Me.DeleteButton.Size = New System.Drawing.Size(80, 24)
         Me.DeleteButton.Text = "Delete"
         Me.Controls.Add(Me.DeleteButton)
-        Me.ButtonSlot06.Location = New System.Drawing.Point(424, 32)
+        Me.ButtonSlot06.Location = New System.Drawing.Point(928, 32)
         Me.ButtonSlot06.Name = "ButtonSlot06"
         Me.ButtonSlot06.Size = New System.Drawing.Size(80, 24)
         Me.ButtonSlot06.Text = "ButtonSlot06"
         Me.Controls.Add(Me.ButtonSlot06)
-        Me.ButtonSlot03.Location = New System.Drawing.Point(508, 32)
+        Me.ButtonSlot03.Location = New System.Drawing.Point(4, 60)
         Me.ButtonSlot03.Name = "ButtonSlot03"
         Me.ButtonSlot03.Size = New System.Drawing.Size(80, 24)
         Me.ButtonSlot03.Text = "ButtonSlot03"
         Me.Controls.Add(Me.ButtonSlot03)
-        Me.SubmitButton2.Location = New System.Drawing.Point(592, 32)
+        Me.SubmitButton2.Location = New System.Drawing.Point(88, 60)
         Me.SubmitButton2.Name = "SubmitButton2"
         Me.SubmitButton2.Size = New System.Drawing.Size(80, 24)
         Me.SubmitButton2.Text = "SubmitButton2"
         Me.Controls.Add(Me.SubmitButton2)
-        Me.EditButton.Location = New System.Drawing.Point(676, 32)
+        Me.EditButton.Location = New System.Drawing.Point(172, 60)
         Me.EditButton.Name = "EditButton"
         Me.EditButton.Size = New System.Drawing.Size(80, 24)
         Me.EditButton.Text = "Edit"
         Me.Controls.Add(Me.EditButton)
-        Me.ActionButton.Location = New System.Drawing.Point(760, 32)
+        Me.ActionButton.Location = New System.Drawing.Point(256, 60)
         Me.ActionButton.Name = "ActionButton"
         Me.ActionButton.Size = New System.Drawing.Size(80, 24)
         Me.ActionButton.Text = "Action"
         Me.Controls.Add(Me.ActionButton)
-        Me.SaveButton.Location = New System.Drawing.Point(844, 32)
+        Me.SaveButton.Location = New System.Drawing.Point(340, 60)
         Me.SaveButton.Name = "SaveButton"
         Me.SaveButton.Size = New System.Drawing.Size(80, 24)
         Me.SaveButton.Text = "Save"
         Me.Controls.Add(Me.SaveButton)
-        Me.WatchedButton.Location = New System.Drawing.Point(928, 32)
+        Me.WatchedButton.Location = New System.Drawing.Point(424, 60)
         Me.WatchedButton.Name = "WatchedButton"
         Me.WatchedButton.Size = New System.Drawing.Size(80, 24)
         Me.WatchedButton.Text = "Watched"
         Me.Controls.Add(Me.WatchedButton)
-        Me.WatchedImageButton.Location = New System.Drawing.Point(4, 60)
+        Me.WatchedImageButton.Location = New System.Drawing.Point(508, 60)
         Me.WatchedImageButton.Name = "WatchedImageButton"
         Me.WatchedImageButton.Size = New System.Drawing.Size(80, 24)
         Me.WatchedImageButton.Text = "WatchedImage"
         Me.Controls.Add(Me.WatchedImageButton)
-        Me.ButtonSlot02.Location = New System.Drawing.Point(88, 60)
+        Me.ButtonSlot02.Location = New System.Drawing.Point(592, 60)
         Me.ButtonSlot02.Name = "ButtonSlot02"
         Me.ButtonSlot02.Size = New System.Drawing.Size(80, 24)
         Me.ButtonSlot02.Text = "ButtonSlot02"
         Me.Controls.Add(Me.ButtonSlot02)
-        Me.LogoutButton.Location = New System.Drawing.Point(172, 60)
+        Me.LogoutButton.Location = New System.Drawing.Point(676, 60)
         Me.LogoutButton.Name = "LogoutButton"
         Me.LogoutButton.Size = New System.Drawing.Size(80, 24)
         Me.LogoutButton.Text = "Logout"
         Me.Controls.Add(Me.LogoutButton)
+        Me.Button28.Location = New System.Drawing.Point(760, 60)
+        Me.Button28.Name = "Button28"
+        Me.Button28.Size = New System.Drawing.Size(80, 24)
+        Me.Button28.Text = "OnNavigateClick3"
+        Me.Controls.Add(Me.Button28)
+        Me.Button7.Location = New System.Drawing.Point(844, 60)
+        Me.Button7.Name = "Button7"
+        Me.Button7.Size = New System.Drawing.Size(80, 24)
+        Me.Button7.Text = "OnOpenDetailClick"
+        Me.Controls.Add(Me.Button7)
+        Me.Button8.Location = New System.Drawing.Point(928, 60)
+        Me.Button8.Name = "Button8"
+        Me.Button8.Size = New System.Drawing.Size(80, 24)
+        Me.Button8.Text = "OnOpenTabbedDialogClick"
+        Me.Controls.Add(Me.Button8)
+        Me.Button9.Location = New System.Drawing.Point(4, 88)
+        Me.Button9.Name = "Button9"
+        Me.Button9.Size = New System.Drawing.Size(80, 24)
+        Me.Button9.Text = "OnRunDailyQueryClick"
+        Me.Controls.Add(Me.Button9)
+        Me.Button29.Location = New System.Drawing.Point(88, 88)
+        Me.Button29.Name = "Button29"
+        Me.Button29.Size = New System.Drawing.Size(80, 24)
+        Me.Button29.Text = "OnGoBackClick"
+        Me.Controls.Add(Me.Button29)
+        Me.NextButton.Location = New System.Drawing.Point(172, 88)
+        Me.NextButton.Name = "NextButton"
+        Me.NextButton.Size = New System.Drawing.Size(80, 24)
+        Me.NextButton.Text = "Next"
+        Me.Controls.Add(Me.NextButton)
+        Me.PrevButton.Location = New System.Drawing.Point(256, 88)
+        Me.PrevButton.Name = "PrevButton"
+        Me.PrevButton.Size = New System.Drawing.Size(80, 24)
+        Me.PrevButton.Text = "Prev"
+        Me.Controls.Add(Me.PrevButton)
+        Me.Button10.Location = New System.Drawing.Point(340, 88)
+        Me.Button10.Name = "Button10"
+        Me.Button10.Size = New System.Drawing.Size(80, 24)
+        Me.Button10.Text = "OnOpenSelectedFormClick"
+        Me.Controls.Add(Me.Button10)
+        Me.Button30.Location = New System.Drawing.Point(424, 88)
+        Me.Button30.Name = "Button30"
+        Me.Button30.Size = New System.Drawing.Size(80, 24)
+        Me.Button30.Text = "OpenOptionsDialog"
+        Me.Controls.Add(Me.Button30)
+        Me.Button11.Location = New System.Drawing.Point(508, 88)
+        Me.Button11.Name = "Button11"
+        Me.Button11.Size = New System.Drawing.Size(80, 24)
+        Me.Button11.Text = "OpenReportDialog"
+        Me.Controls.Add(Me.Button11)
+        Me.Button12.Location = New System.Drawing.Point(592, 88)
+        Me.Button12.Name = "Button12"
+        Me.Button12.Size = New System.Drawing.Size(80, 24)
+        Me.Button12.Text = "OpenPrintDialog"
+        Me.Controls.Add(Me.Button12)
+        Me.Button13.Location = New System.Drawing.Point(676, 88)
+        Me.Button13.Name = "Button13"
+        Me.Button13.Size = New System.Drawing.Size(80, 24)
+        Me.Button13.Text = "OpenExportDialog"
+        Me.Controls.Add(Me.Button13)
+        Me.Button14.Location = New System.Drawing.Point(760, 88)
+        Me.Button14.Name = "Button14"
+        Me.Button14.Size = New System.Drawing.Size(80, 24)
+        Me.Button14.Text = "OpenImportDialog"
+        Me.Controls.Add(Me.Button14)
+        Me.Button15.Location = New System.Drawing.Point(844, 88)
+        Me.Button15.Name = "Button15"
+        Me.Button15.Size = New System.Drawing.Size(80, 24)
+        Me.Button15.Text = "OpenArchiveDialog"
+        Me.Controls.Add(Me.Button15)
+        Me.Button16.Location = New System.Drawing.Point(928, 88)
+        Me.Button16.Name = "Button16"
+        Me.Button16.Size = New System.Drawing.Size(80, 24)
+        Me.Button16.Text = "OpenBackupDialog"
+        Me.Controls.Add(Me.Button16)
+        Me.Button17.Location = New System.Drawing.Point(4, 116)
+        Me.Button17.Name = "Button17"
+        Me.Button17.Size = New System.Drawing.Size(80, 24)
+        Me.Button17.Text = "OpenRestoreDialog"
+        Me.Controls.Add(Me.Button17)
+        Me.Button18.Location = New System.Drawing.Point(88, 116)
+        Me.Button18.Name = "Button18"
+        Me.Button18.Size = New System.Drawing.Size(80, 24)
+        Me.Button18.Text = "OpenAuditDialog"
+        Me.Controls.Add(Me.Button18)
+        Me.Button19.Location = New System.Drawing.Point(172, 116)
+        Me.Button19.Name = "Button19"
+        Me.Button19.Size = New System.Drawing.Size(80, 24)
+        Me.Button19.Text = "OpenUserDialog"
+        Me.Controls.Add(Me.Button19)
+        Me.Button20.Location = New System.Drawing.Point(256, 116)
+        Me.Button20.Name = "Button20"
+        Me.Button20.Size = New System.Drawing.Size(80, 24)
+        Me.Button20.Text = "OpenRoleDialog"
+        Me.Controls.Add(Me.Button20)
+        Me.Button21.Location = New System.Drawing.Point(340, 116)
+        Me.Button21.Name = "Button21"
+        Me.Button21.Size = New System.Drawing.Size(80, 24)
+        Me.Button21.Text = "OnFormLoad"
+        Me.Controls.Add(Me.Button21)
+        Me.Button22.Location = New System.Drawing.Point(424, 116)
+        Me.Button22.Name = "Button22"
+        Me.Button22.Size = New System.Drawing.Size(80, 24)
+        Me.Button22.Text = "OnRouteClick"
+        Me.Controls.Add(Me.Button22)
+        Me.Button23.Location = New System.Drawing.Point(508, 116)
+        Me.Button23.Name = "Button23"
+        Me.Button23.Size = New System.Drawing.Size(80, 24)
+        Me.Button23.Text = "OnNavigateClick"
+        Me.Controls.Add(Me.Button23)
+        Me.Button37.Location = New System.Drawing.Point(592, 116)
+        Me.Button37.Name = "Button37"
+        Me.Button37.Size = New System.Drawing.Size(80, 24)
+        Me.Button37.Text = "SelectDefaultTab"
+        Me.Controls.Add(Me.Button37)
+        Me.Button24.Location = New System.Drawing.Point(676, 116)
+        Me.Button24.Name = "Button24"
+        Me.Button24.Size = New System.Drawing.Size(80, 24)
+        Me.Button24.Text = "OnModeSelect"
+        Me.Controls.Add(Me.Button24)
+        Me.HelpButton.Location = New System.Drawing.Point(760, 116)
+        Me.HelpButton.Name = "HelpButton"
+        Me.HelpButton.Size = New System.Drawing.Size(80, 24)
+        Me.HelpButton.Text = "Help"
+        Me.Controls.Add(Me.HelpButton)
+        Me.Button31.Location = New System.Drawing.Point(844, 116)
+        Me.Button31.Name = "Button31"
+        Me.Button31.Size = New System.Drawing.Size(80, 24)
+        Me.Button31.Text = "OpenSearchForm"
+        Me.Controls.Add(Me.Button31)
+        Me.Button32.Location = New System.Drawing.Point(928, 116)
+        Me.Button32.Name = "Button32"
+        Me.Button32.Size = New System.Drawing.Size(80, 24)
+        Me.Button32.Text = "OpenReportForm"
+        Me.Controls.Add(Me.Button32)
+        Me.Button33.Location = New System.Drawing.Point(4, 144)
+        Me.Button33.Name = "Button33"
+        Me.Button33.Size = New System.Drawing.Size(80, 24)
+        Me.Button33.Text = "OpenAboutForm"
+        Me.Controls.Add(Me.Button33)
+        Me.Button25.Location = New System.Drawing.Point(88, 144)
+        Me.Button25.Name = "Button25"
+        Me.Button25.Size = New System.Drawing.Size(80, 24)
+        Me.Button25.Text = "SaveFormValues"
+        Me.Controls.Add(Me.Button25)
+        Me.Button34.Location = New System.Drawing.Point(172, 144)
+        Me.Button34.Name = "Button34"
+        Me.Button34.Size = New System.Drawing.Size(80, 24)
+        Me.Button34.Text = "OpenSelectionDialog"
+        Me.Controls.Add(Me.Button34)
+        Me.Button27.Location = New System.Drawing.Point(256, 144)
+        Me.Button27.Name = "Button27"
+        Me.Button27.Size = New System.Drawing.Size(80, 24)
+        Me.Button27.Text = "StartTimerClick"
+        Me.Controls.Add(Me.Button27)
+        Me.Button26.Location = New System.Drawing.Point(340, 144)
+        Me.Button26.Name = "Button26"
+        Me.Button26.Size = New System.Drawing.Size(80, 24)
+        Me.Button26.Text = "CaptureFormValues"
+        Me.Controls.Add(Me.Button26)
+        Me.Button35.Location = New System.Drawing.Point(424, 144)
+        Me.Button35.Name = "Button35"
+        Me.Button35.Size = New System.Drawing.Size(80, 24)
+        Me.Button35.Text = "OpenSecondaryForm"
+        Me.Controls.Add(Me.Button35)
+        Me.Button36.Location = New System.Drawing.Point(508, 144)
+        Me.Button36.Name = "Button36"
+        Me.Button36.Size = New System.Drawing.Size(80, 24)
+        Me.Button36.Text = "OpenReportForm2"
+        Me.Controls.Add(Me.Button36)
+        Me.Button38.Location = New System.Drawing.Point(592, 144)
+        Me.Button38.Name = "Button38"
+        Me.Button38.Size = New System.Drawing.Size(80, 24)
+        Me.Button38.Text = "HideForm"
+        Me.Controls.Add(Me.Button38)
         Me.CallsTab.Name = "CallsTab"
         Me.CallsTab.Text = "CallsTab"
         Me.CallsTab.AutoScroll = True
         Me.MainTabs.Controls.Add(Me.CallsTab)
-        Me.TextSlot01.Location = New System.Drawing.Point(4, 4)
+        Me.ZipTextBox.Location = New System.Drawing.Point(4, 4)
+        Me.ZipTextBox.Name = "ZipTextBox"
+        Me.ZipTextBox.Size = New System.Drawing.Size(156, 20)
+        Me.CallsTab.Controls.Add(Me.ZipTextBox)
+        Me.TextSlot01.Location = New System.Drawing.Point(168, 4)
         Me.TextSlot01.Name = "TextSlot01"
         Me.TextSlot01.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextSlot01)
-        Me.CountryTextBox.Location = New System.Drawing.Point(168, 4)
+        Me.CountryTextBox.Location = New System.Drawing.Point(332, 4)
         Me.CountryTextBox.Name = "CountryTextBox"
         Me.CountryTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.CountryTextBox)
-        Me.SeventhBox.Location = New System.Drawing.Point(332, 4)
+        Me.SeventhBox.Location = New System.Drawing.Point(496, 4)
         Me.SeventhBox.Name = "SeventhBox"
         Me.SeventhBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.SeventhBox)
-        Me.ModeBox.Location = New System.Drawing.Point(496, 4)
+        Me.ModeBox.Location = New System.Drawing.Point(660, 4)
         Me.ModeBox.Name = "ModeBox"
         Me.ModeBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ModeBox)
-        Me.NotesTextBox.Location = New System.Drawing.Point(660, 4)
+        Me.NotesTextBox.Location = New System.Drawing.Point(824, 4)
         Me.NotesTextBox.Name = "NotesTextBox"
         Me.NotesTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.NotesTextBox)
-        Me.SourceBox.Location = New System.Drawing.Point(824, 4)
+        Me.SourceBox.Location = New System.Drawing.Point(4, 28)
         Me.SourceBox.Name = "SourceBox"
         Me.SourceBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.SourceBox)
-        Me.TextSlot04.Location = New System.Drawing.Point(4, 28)
+        Me.TextSlot04.Location = New System.Drawing.Point(168, 28)
         Me.TextSlot04.Name = "TextSlot04"
         Me.TextSlot04.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextSlot04)
-        Me.ValueBox.Location = New System.Drawing.Point(168, 28)
+        Me.ValueBox.Location = New System.Drawing.Point(332, 28)
         Me.ValueBox.Name = "ValueBox"
         Me.ValueBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ValueBox)
-        Me.TextSlot09.Location = New System.Drawing.Point(332, 28)
+        Me.TextSlot09.Location = New System.Drawing.Point(496, 28)
         Me.TextSlot09.Name = "TextSlot09"
         Me.TextSlot09.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextSlot09)
-        Me.PasswordBox.Location = New System.Drawing.Point(496, 28)
+        Me.PasswordBox.Location = New System.Drawing.Point(660, 28)
         Me.PasswordBox.Name = "PasswordBox"
         Me.PasswordBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.PasswordBox)
-        Me.PhoneBox2.Location = New System.Drawing.Point(660, 28)
+        Me.PhoneBox2.Location = New System.Drawing.Point(824, 28)
         Me.PhoneBox2.Name = "PhoneBox2"
         Me.PhoneBox2.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.PhoneBox2)
-        Me.TextSlot02.Location = New System.Drawing.Point(824, 28)
+        Me.TextSlot02.Location = New System.Drawing.Point(4, 52)
         Me.TextSlot02.Name = "TextSlot02"
         Me.TextSlot02.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextSlot02)
-        Me.TextSlot05.Location = New System.Drawing.Point(4, 52)
+        Me.TextSlot05.Location = New System.Drawing.Point(168, 52)
         Me.TextSlot05.Name = "TextSlot05"
         Me.TextSlot05.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextSlot05)
-        Me.TextSlot07.Location = New System.Drawing.Point(168, 52)
+        Me.TextSlot07.Location = New System.Drawing.Point(332, 52)
         Me.TextSlot07.Name = "TextSlot07"
         Me.TextSlot07.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextSlot07)
-        Me.NameBox2.Location = New System.Drawing.Point(332, 52)
+        Me.NameBox2.Location = New System.Drawing.Point(496, 52)
         Me.NameBox2.Name = "NameBox2"
         Me.NameBox2.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.NameBox2)
-        Me.RecordBox1.Location = New System.Drawing.Point(496, 52)
+        Me.RecordBox1.Location = New System.Drawing.Point(660, 52)
         Me.RecordBox1.Name = "RecordBox1"
         Me.RecordBox1.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.RecordBox1)
-        Me.SearchTextBox.Location = New System.Drawing.Point(660, 52)
+        Me.SearchTextBox.Location = New System.Drawing.Point(824, 52)
         Me.SearchTextBox.Name = "SearchTextBox"
         Me.SearchTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.SearchTextBox)
-        Me.NotesBox.Location = New System.Drawing.Point(824, 52)
+        Me.NotesBox.Location = New System.Drawing.Point(4, 76)
         Me.NotesBox.Name = "NotesBox"
         Me.NotesBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.NotesBox)
-        Me.AddressBox3.Location = New System.Drawing.Point(4, 76)
+        Me.AddressBox3.Location = New System.Drawing.Point(168, 76)
         Me.AddressBox3.Name = "AddressBox3"
         Me.AddressBox3.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.AddressBox3)
-        Me.FilterBox.Location = New System.Drawing.Point(168, 76)
+        Me.FilterBox.Location = New System.Drawing.Point(332, 76)
         Me.FilterBox.Name = "FilterBox"
         Me.FilterBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.FilterBox)
-        Me.DetailBox.Location = New System.Drawing.Point(332, 76)
+        Me.DetailBox.Location = New System.Drawing.Point(496, 76)
         Me.DetailBox.Name = "DetailBox"
         Me.DetailBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.DetailBox)
-        Me.RecordBox2.Location = New System.Drawing.Point(496, 76)
+        Me.RecordBox2.Location = New System.Drawing.Point(660, 76)
         Me.RecordBox2.Name = "RecordBox2"
         Me.RecordBox2.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.RecordBox2)
-        Me.TextSlot03.Location = New System.Drawing.Point(660, 76)
+        Me.TextSlot03.Location = New System.Drawing.Point(824, 76)
         Me.TextSlot03.Name = "TextSlot03"
         Me.TextSlot03.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextSlot03)
-        Me.TextSlot06.Location = New System.Drawing.Point(824, 76)
+        Me.TextSlot06.Location = New System.Drawing.Point(4, 100)
         Me.TextSlot06.Name = "TextSlot06"
         Me.TextSlot06.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextSlot06)
-        Me.TextSlot08.Location = New System.Drawing.Point(4, 100)
+        Me.TextSlot08.Location = New System.Drawing.Point(168, 100)
         Me.TextSlot08.Name = "TextSlot08"
         Me.TextSlot08.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextSlot08)
-        Me.EmailBox3.Location = New System.Drawing.Point(168, 100)
+        Me.EmailBox3.Location = New System.Drawing.Point(332, 100)
         Me.EmailBox3.Name = "EmailBox3"
         Me.EmailBox3.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.EmailBox3)
-        Me.EmailTextBox.Location = New System.Drawing.Point(332, 100)
+        Me.EmailTextBox.Location = New System.Drawing.Point(496, 100)
         Me.EmailTextBox.Name = "EmailTextBox"
         Me.EmailTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.EmailTextBox)
-        Me.PhoneTextBox.Location = New System.Drawing.Point(496, 100)
+        Me.PhoneTextBox.Location = New System.Drawing.Point(660, 100)
         Me.PhoneTextBox.Name = "PhoneTextBox"
         Me.PhoneTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.PhoneTextBox)
-        Me.SearchBox.Location = New System.Drawing.Point(660, 100)
+        Me.SearchBox.Location = New System.Drawing.Point(824, 100)
         Me.SearchBox.Name = "SearchBox"
         Me.SearchBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.SearchBox)
-        Me.AddressTextBox.Location = New System.Drawing.Point(824, 100)
+        Me.AddressTextBox.Location = New System.Drawing.Point(4, 124)
         Me.AddressTextBox.Name = "AddressTextBox"
         Me.AddressTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.AddressTextBox)
-        Me.NameTextBox.Location = New System.Drawing.Point(4, 124)
+        Me.NameTextBox.Location = New System.Drawing.Point(168, 124)
         Me.NameTextBox.Name = "NameTextBox"
         Me.NameTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.NameTextBox)
-        Me.CityTextBox.Location = New System.Drawing.Point(168, 124)
+        Me.CityTextBox.Location = New System.Drawing.Point(332, 124)
         Me.CityTextBox.Name = "CityTextBox"
         Me.CityTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.CityTextBox)
-        Me.ErrorInput.Location = New System.Drawing.Point(332, 124)
+        Me.ErrorInput.Location = New System.Drawing.Point(496, 124)
         Me.ErrorInput.Name = "ErrorInput"
         Me.ErrorInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ErrorInput)
-        Me.StatusInput.Location = New System.Drawing.Point(496, 124)
+        Me.StatusInput.Location = New System.Drawing.Point(660, 124)
         Me.StatusInput.Name = "StatusInput"
         Me.StatusInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.StatusInput)
-        Me.ThirdBox.Location = New System.Drawing.Point(660, 124)
+        Me.ThirdBox.Location = New System.Drawing.Point(824, 124)
         Me.ThirdBox.Name = "ThirdBox"
         Me.ThirdBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ThirdBox)
-        Me.EighteenthWatchedBox.Location = New System.Drawing.Point(824, 124)
+        Me.EighteenthWatchedBox.Location = New System.Drawing.Point(4, 148)
         Me.EighteenthWatchedBox.Name = "EighteenthWatchedBox"
         Me.EighteenthWatchedBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.EighteenthWatchedBox)
-        Me.CodeTextBox.Location = New System.Drawing.Point(4, 148)
+        Me.CodeTextBox.Location = New System.Drawing.Point(168, 148)
         Me.CodeTextBox.Name = "CodeTextBox"
         Me.CodeTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.CodeTextBox)
-        Me.RemarksTextBox.Location = New System.Drawing.Point(168, 148)
+        Me.RemarksTextBox.Location = New System.Drawing.Point(332, 148)
         Me.RemarksTextBox.Name = "RemarksTextBox"
         Me.RemarksTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.RemarksTextBox)
-        Me.FirstInput.Location = New System.Drawing.Point(332, 148)
+        Me.FirstInput.Location = New System.Drawing.Point(496, 148)
         Me.FirstInput.Name = "FirstInput"
         Me.FirstInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.FirstInput)
-        Me.ThirdInput.Location = New System.Drawing.Point(496, 148)
+        Me.ThirdInput.Location = New System.Drawing.Point(660, 148)
         Me.ThirdInput.Name = "ThirdInput"
         Me.ThirdInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ThirdInput)
-        Me.FourthInput.Location = New System.Drawing.Point(660, 148)
+        Me.FourthInput.Location = New System.Drawing.Point(824, 148)
         Me.FourthInput.Name = "FourthInput"
         Me.FourthInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.FourthInput)
-        Me.NineteenthWatchedBox.Location = New System.Drawing.Point(824, 148)
+        Me.NineteenthWatchedBox.Location = New System.Drawing.Point(4, 172)
         Me.NineteenthWatchedBox.Name = "NineteenthWatchedBox"
         Me.NineteenthWatchedBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.NineteenthWatchedBox)
-        Me.RecordBox3.Location = New System.Drawing.Point(4, 172)
+        Me.RecordBox3.Location = New System.Drawing.Point(168, 172)
         Me.RecordBox3.Name = "RecordBox3"
         Me.RecordBox3.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.RecordBox3)
-        Me.TitleInput.Location = New System.Drawing.Point(168, 172)
+        Me.TitleInput.Location = New System.Drawing.Point(332, 172)
         Me.TitleInput.Name = "TitleInput"
         Me.TitleInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TitleInput)
-        Me.NoteInput.Location = New System.Drawing.Point(332, 172)
+        Me.NoteInput.Location = New System.Drawing.Point(496, 172)
         Me.NoteInput.Name = "NoteInput"
         Me.NoteInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.NoteInput)
-        Me.CodeInput.Location = New System.Drawing.Point(496, 172)
+        Me.CodeInput.Location = New System.Drawing.Point(660, 172)
         Me.CodeInput.Name = "CodeInput"
         Me.CodeInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.CodeInput)
-        Me.PathInput.Location = New System.Drawing.Point(660, 172)
+        Me.PathInput.Location = New System.Drawing.Point(824, 172)
         Me.PathInput.Name = "PathInput"
         Me.PathInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.PathInput)
-        Me.ModeInput.Location = New System.Drawing.Point(824, 172)
+        Me.ModeInput.Location = New System.Drawing.Point(4, 196)
         Me.ModeInput.Name = "ModeInput"
         Me.ModeInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ModeInput)
-        Me.LabelInput.Location = New System.Drawing.Point(4, 196)
+        Me.LabelInput.Location = New System.Drawing.Point(168, 196)
         Me.LabelInput.Name = "LabelInput"
         Me.LabelInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.LabelInput)
-        Me.RangeInput.Location = New System.Drawing.Point(168, 196)
+        Me.RangeInput.Location = New System.Drawing.Point(332, 196)
         Me.RangeInput.Name = "RangeInput"
         Me.RangeInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.RangeInput)
-        Me.OwnerInput.Location = New System.Drawing.Point(332, 196)
+        Me.OwnerInput.Location = New System.Drawing.Point(496, 196)
         Me.OwnerInput.Name = "OwnerInput"
         Me.OwnerInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.OwnerInput)
-        Me.ContactInput.Location = New System.Drawing.Point(496, 196)
+        Me.ContactInput.Location = New System.Drawing.Point(660, 196)
         Me.ContactInput.Name = "ContactInput"
         Me.ContactInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ContactInput)
-        Me.EmailInput.Location = New System.Drawing.Point(660, 196)
+        Me.EmailInput.Location = New System.Drawing.Point(824, 196)
         Me.EmailInput.Name = "EmailInput"
         Me.EmailInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.EmailInput)
-        Me.PhoneInput.Location = New System.Drawing.Point(824, 196)
+        Me.PhoneInput.Location = New System.Drawing.Point(4, 220)
         Me.PhoneInput.Name = "PhoneInput"
         Me.PhoneInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.PhoneInput)
-        Me.AddressInput.Location = New System.Drawing.Point(4, 220)
+        Me.AddressInput.Location = New System.Drawing.Point(168, 220)
         Me.AddressInput.Name = "AddressInput"
         Me.AddressInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.AddressInput)
-        Me.CommentBox.Location = New System.Drawing.Point(168, 220)
+        Me.CommentBox.Location = New System.Drawing.Point(332, 220)
         Me.CommentBox.Name = "CommentBox"
         Me.CommentBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.CommentBox)
-        Me.RatingBox.Location = New System.Drawing.Point(332, 220)
+        Me.RatingBox.Location = New System.Drawing.Point(496, 220)
         Me.RatingBox.Name = "RatingBox"
         Me.RatingBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.RatingBox)
-        Me.LyricsBox.Location = New System.Drawing.Point(496, 220)
+        Me.LyricsBox.Location = New System.Drawing.Point(660, 220)
         Me.LyricsBox.Name = "LyricsBox"
         Me.LyricsBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.LyricsBox)
-        Me.QueueBox.Location = New System.Drawing.Point(660, 220)
+        Me.QueueBox.Location = New System.Drawing.Point(824, 220)
         Me.QueueBox.Name = "QueueBox"
         Me.QueueBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.QueueBox)
-        Me.SecondBox.Location = New System.Drawing.Point(824, 220)
+        Me.SecondBox.Location = New System.Drawing.Point(4, 244)
         Me.SecondBox.Name = "SecondBox"
         Me.SecondBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.SecondBox)
-        Me.VolumeBox.Location = New System.Drawing.Point(4, 244)
+        Me.VolumeBox.Location = New System.Drawing.Point(168, 244)
         Me.VolumeBox.Name = "VolumeBox"
         Me.VolumeBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.VolumeBox)
-        Me.CityInput.Location = New System.Drawing.Point(168, 244)
+        Me.CityInput.Location = New System.Drawing.Point(332, 244)
         Me.CityInput.Name = "CityInput"
         Me.CityInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.CityInput)
-        Me.ZipInput.Location = New System.Drawing.Point(332, 244)
+        Me.ZipInput.Location = New System.Drawing.Point(496, 244)
         Me.ZipInput.Name = "ZipInput"
         Me.ZipInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ZipInput)
-        Me.RegionInput.Location = New System.Drawing.Point(496, 244)
+        Me.RegionInput.Location = New System.Drawing.Point(660, 244)
         Me.RegionInput.Name = "RegionInput"
         Me.RegionInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.RegionInput)
-        Me.CountryInput.Location = New System.Drawing.Point(660, 244)
+        Me.CountryInput.Location = New System.Drawing.Point(824, 244)
         Me.CountryInput.Name = "CountryInput"
         Me.CountryInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.CountryInput)
-        Me.ProfileInput.Location = New System.Drawing.Point(824, 244)
+        Me.ProfileInput.Location = New System.Drawing.Point(4, 268)
         Me.ProfileInput.Name = "ProfileInput"
         Me.ProfileInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ProfileInput)
-        Me.ArchiveInput.Location = New System.Drawing.Point(4, 268)
+        Me.ArchiveInput.Location = New System.Drawing.Point(168, 268)
         Me.ArchiveInput.Name = "ArchiveInput"
         Me.ArchiveInput.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ArchiveInput)
-        Me.NameBox3.Location = New System.Drawing.Point(168, 268)
+        Me.NameBox3.Location = New System.Drawing.Point(332, 268)
         Me.NameBox3.Name = "NameBox3"
         Me.NameBox3.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.NameBox3)
-        Me.TitleBox.Location = New System.Drawing.Point(332, 268)
+        Me.TitleBox.Location = New System.Drawing.Point(496, 268)
         Me.TitleBox.Name = "TitleBox"
         Me.TitleBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TitleBox)
-        Me.PathBox.Location = New System.Drawing.Point(496, 268)
+        Me.PathBox.Location = New System.Drawing.Point(660, 268)
         Me.PathBox.Name = "PathBox"
         Me.PathBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.PathBox)
-        Me.SearchBox2.Location = New System.Drawing.Point(660, 268)
+        Me.SearchBox2.Location = New System.Drawing.Point(824, 268)
         Me.SearchBox2.Name = "SearchBox2"
         Me.SearchBox2.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.SearchBox2)
-        Me.CountBox.Location = New System.Drawing.Point(824, 268)
+        Me.CountBox.Location = New System.Drawing.Point(4, 292)
         Me.CountBox.Name = "CountBox"
         Me.CountBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.CountBox)
-        Me.NoteBox3.Location = New System.Drawing.Point(4, 292)
+        Me.NoteBox3.Location = New System.Drawing.Point(168, 292)
         Me.NoteBox3.Name = "NoteBox3"
         Me.NoteBox3.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.NoteBox3)
-        Me.ExtraBox.Location = New System.Drawing.Point(168, 292)
+        Me.ExtraBox.Location = New System.Drawing.Point(332, 292)
         Me.ExtraBox.Name = "ExtraBox"
         Me.ExtraBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ExtraBox)
-        Me.LeftBox.Location = New System.Drawing.Point(332, 292)
+        Me.LeftBox.Location = New System.Drawing.Point(496, 292)
         Me.LeftBox.Name = "LeftBox"
         Me.LeftBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.LeftBox)
-        Me.RightBox.Location = New System.Drawing.Point(496, 292)
+        Me.RightBox.Location = New System.Drawing.Point(660, 292)
         Me.RightBox.Name = "RightBox"
         Me.RightBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.RightBox)
-        Me.TopBox.Location = New System.Drawing.Point(660, 292)
+        Me.TopBox.Location = New System.Drawing.Point(824, 292)
         Me.TopBox.Name = "TopBox"
         Me.TopBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TopBox)
-        Me.BottomBox.Location = New System.Drawing.Point(824, 292)
+        Me.BottomBox.Location = New System.Drawing.Point(4, 316)
         Me.BottomBox.Name = "BottomBox"
         Me.BottomBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.BottomBox)
-        Me.ExtraTextBox11.Location = New System.Drawing.Point(4, 316)
+        Me.ExtraTextBox11.Location = New System.Drawing.Point(168, 316)
         Me.ExtraTextBox11.Name = "ExtraTextBox11"
         Me.ExtraTextBox11.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ExtraTextBox11)
-        Me.TwelfthBox.Location = New System.Drawing.Point(168, 316)
+        Me.TwelfthBox.Location = New System.Drawing.Point(332, 316)
         Me.TwelfthBox.Name = "TwelfthBox"
         Me.TwelfthBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TwelfthBox)
-        Me.EleventhBox2.Location = New System.Drawing.Point(332, 316)
+        Me.EleventhBox2.Location = New System.Drawing.Point(496, 316)
         Me.EleventhBox2.Name = "EleventhBox2"
         Me.EleventhBox2.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.EleventhBox2)
-        Me.TenthBox.Location = New System.Drawing.Point(496, 316)
+        Me.TenthBox.Location = New System.Drawing.Point(660, 316)
         Me.TenthBox.Name = "TenthBox"
         Me.TenthBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TenthBox)
-        Me.NinthBox2.Location = New System.Drawing.Point(660, 316)
+        Me.NinthBox2.Location = New System.Drawing.Point(824, 316)
         Me.NinthBox2.Name = "NinthBox2"
         Me.NinthBox2.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.NinthBox2)
-        Me.EighthBox2.Location = New System.Drawing.Point(824, 316)
+        Me.EighthBox2.Location = New System.Drawing.Point(4, 340)
         Me.EighthBox2.Name = "EighthBox2"
         Me.EighthBox2.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.EighthBox2)
-        Me.FourteenthTextBox.Location = New System.Drawing.Point(4, 340)
+        Me.FourteenthTextBox.Location = New System.Drawing.Point(168, 340)
         Me.FourteenthTextBox.Name = "FourteenthTextBox"
         Me.FourteenthTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.FourteenthTextBox)
-        Me.ThirteenthTextBox.Location = New System.Drawing.Point(168, 340)
+        Me.ThirteenthTextBox.Location = New System.Drawing.Point(332, 340)
         Me.ThirteenthTextBox.Name = "ThirteenthTextBox"
         Me.ThirteenthTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ThirteenthTextBox)
-        Me.TwelfthTextBox.Location = New System.Drawing.Point(332, 340)
+        Me.TwelfthTextBox.Location = New System.Drawing.Point(496, 340)
         Me.TwelfthTextBox.Name = "TwelfthTextBox"
         Me.TwelfthTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TwelfthTextBox)
-        Me.EleventhTextBox.Location = New System.Drawing.Point(496, 340)
+        Me.EleventhTextBox.Location = New System.Drawing.Point(660, 340)
         Me.EleventhTextBox.Name = "EleventhTextBox"
         Me.EleventhTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.EleventhTextBox)
-        Me.TenthTextBox.Location = New System.Drawing.Point(660, 340)
+        Me.TenthTextBox.Location = New System.Drawing.Point(824, 340)
         Me.TenthTextBox.Name = "TenthTextBox"
         Me.TenthTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TenthTextBox)
-        Me.NinthTextBox.Location = New System.Drawing.Point(824, 340)
+        Me.NinthTextBox.Location = New System.Drawing.Point(4, 364)
         Me.NinthTextBox.Name = "NinthTextBox"
         Me.NinthTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.NinthTextBox)
-        Me.EighthTextBox.Location = New System.Drawing.Point(4, 364)
+        Me.EighthTextBox.Location = New System.Drawing.Point(168, 364)
         Me.EighthTextBox.Name = "EighthTextBox"
         Me.EighthTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.EighthTextBox)
-        Me.SeventhTextBox.Location = New System.Drawing.Point(168, 364)
+        Me.SeventhTextBox.Location = New System.Drawing.Point(332, 364)
         Me.SeventhTextBox.Name = "SeventhTextBox"
         Me.SeventhTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.SeventhTextBox)
-        Me.SixthTextBox.Location = New System.Drawing.Point(332, 364)
+        Me.SixthTextBox.Location = New System.Drawing.Point(496, 364)
         Me.SixthTextBox.Name = "SixthTextBox"
         Me.SixthTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.SixthTextBox)
-        Me.FifthTextBox.Location = New System.Drawing.Point(496, 364)
+        Me.FifthTextBox.Location = New System.Drawing.Point(660, 364)
         Me.FifthTextBox.Name = "FifthTextBox"
         Me.FifthTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.FifthTextBox)
-        Me.FourthTextBox.Location = New System.Drawing.Point(660, 364)
+        Me.FourthTextBox.Location = New System.Drawing.Point(824, 364)
         Me.FourthTextBox.Name = "FourthTextBox"
         Me.FourthTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.FourthTextBox)
-        Me.ThirdTextBox.Location = New System.Drawing.Point(824, 364)
+        Me.ThirdTextBox.Location = New System.Drawing.Point(4, 388)
         Me.ThirdTextBox.Name = "ThirdTextBox"
         Me.ThirdTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ThirdTextBox)
-        Me.SecondTextBox.Location = New System.Drawing.Point(4, 388)
+        Me.SecondTextBox.Location = New System.Drawing.Point(168, 388)
         Me.SecondTextBox.Name = "SecondTextBox"
         Me.SecondTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.SecondTextBox)
-        Me.FirstTextBox.Location = New System.Drawing.Point(168, 388)
+        Me.FirstTextBox.Location = New System.Drawing.Point(332, 388)
         Me.FirstTextBox.Name = "FirstTextBox"
         Me.FirstTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.FirstTextBox)
-        Me.FifteenthTextBox.Location = New System.Drawing.Point(332, 388)
+        Me.FifteenthTextBox.Location = New System.Drawing.Point(496, 388)
         Me.FifteenthTextBox.Name = "FifteenthTextBox"
         Me.FifteenthTextBox.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.FifteenthTextBox)
-        Me.ExtraTextBox01.Location = New System.Drawing.Point(496, 388)
+        Me.ExtraTextBox01.Location = New System.Drawing.Point(660, 388)
         Me.ExtraTextBox01.Name = "ExtraTextBox01"
         Me.ExtraTextBox01.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ExtraTextBox01)
-        Me.ExtraTextBox02.Location = New System.Drawing.Point(660, 388)
+        Me.ExtraTextBox02.Location = New System.Drawing.Point(824, 388)
         Me.ExtraTextBox02.Name = "ExtraTextBox02"
         Me.ExtraTextBox02.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ExtraTextBox02)
-        Me.ExtraTextBox03.Location = New System.Drawing.Point(824, 388)
+        Me.ExtraTextBox03.Location = New System.Drawing.Point(4, 412)
         Me.ExtraTextBox03.Name = "ExtraTextBox03"
         Me.ExtraTextBox03.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ExtraTextBox03)
-        Me.ExtraTextBox04.Location = New System.Drawing.Point(4, 412)
+        Me.ExtraTextBox04.Location = New System.Drawing.Point(168, 412)
         Me.ExtraTextBox04.Name = "ExtraTextBox04"
         Me.ExtraTextBox04.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ExtraTextBox04)
-        Me.ExtraTextBox05.Location = New System.Drawing.Point(168, 412)
+        Me.ExtraTextBox05.Location = New System.Drawing.Point(332, 412)
         Me.ExtraTextBox05.Name = "ExtraTextBox05"
         Me.ExtraTextBox05.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ExtraTextBox05)
-        Me.ExtraTextBox06.Location = New System.Drawing.Point(332, 412)
+        Me.ExtraTextBox06.Location = New System.Drawing.Point(496, 412)
         Me.ExtraTextBox06.Name = "ExtraTextBox06"
         Me.ExtraTextBox06.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ExtraTextBox06)
-        Me.ExtraTextBox07.Location = New System.Drawing.Point(496, 412)
+        Me.ExtraTextBox07.Location = New System.Drawing.Point(660, 412)
         Me.ExtraTextBox07.Name = "ExtraTextBox07"
         Me.ExtraTextBox07.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ExtraTextBox07)
-        Me.ExtraTextBox08.Location = New System.Drawing.Point(660, 412)
+        Me.ExtraTextBox08.Location = New System.Drawing.Point(824, 412)
         Me.ExtraTextBox08.Name = "ExtraTextBox08"
         Me.ExtraTextBox08.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ExtraTextBox08)
-        Me.ExtraTextBox09.Location = New System.Drawing.Point(824, 412)
+        Me.ExtraTextBox09.Location = New System.Drawing.Point(4, 436)
         Me.ExtraTextBox09.Name = "ExtraTextBox09"
         Me.ExtraTextBox09.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.ExtraTextBox09)
-        Me.TextBox29.Location = New System.Drawing.Point(4, 436)
+        Me.TextBox29.Location = New System.Drawing.Point(168, 436)
         Me.TextBox29.Name = "TextBox29"
         Me.TextBox29.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextBox29)
-        Me.TextBox28.Location = New System.Drawing.Point(168, 436)
+        Me.TextBox28.Location = New System.Drawing.Point(332, 436)
         Me.TextBox28.Name = "TextBox28"
         Me.TextBox28.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextBox28)
-        Me.TextBox27.Location = New System.Drawing.Point(332, 436)
+        Me.TextBox27.Location = New System.Drawing.Point(496, 436)
         Me.TextBox27.Name = "TextBox27"
         Me.TextBox27.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextBox27)
-        Me.TextBox26.Location = New System.Drawing.Point(496, 436)
+        Me.TextBox26.Location = New System.Drawing.Point(660, 436)
         Me.TextBox26.Name = "TextBox26"
         Me.TextBox26.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextBox26)
-        Me.TextBox25.Location = New System.Drawing.Point(660, 436)
+        Me.TextBox25.Location = New System.Drawing.Point(824, 436)
         Me.TextBox25.Name = "TextBox25"
         Me.TextBox25.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextBox25)
-        Me.TextBox24.Location = New System.Drawing.Point(824, 436)
+        Me.TextBox24.Location = New System.Drawing.Point(4, 460)
         Me.TextBox24.Name = "TextBox24"
         Me.TextBox24.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextBox24)
-        Me.TextBox23.Location = New System.Drawing.Point(4, 460)
+        Me.TextBox23.Location = New System.Drawing.Point(168, 460)
         Me.TextBox23.Name = "TextBox23"
         Me.TextBox23.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextBox23)
-        Me.TextBox22.Location = New System.Drawing.Point(168, 460)
+        Me.TextBox22.Location = New System.Drawing.Point(332, 460)
         Me.TextBox22.Name = "TextBox22"
         Me.TextBox22.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextBox22)
-        Me.TextBox21.Location = New System.Drawing.Point(332, 460)
+        Me.TextBox21.Location = New System.Drawing.Point(496, 460)
         Me.TextBox21.Name = "TextBox21"
         Me.TextBox21.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextBox21)
-        Me.TextBox20.Location = New System.Drawing.Point(496, 460)
+        Me.TextBox20.Location = New System.Drawing.Point(660, 460)
         Me.TextBox20.Name = "TextBox20"
         Me.TextBox20.Size = New System.Drawing.Size(156, 20)
         Me.CallsTab.Controls.Add(Me.TextBox20)
-        Me.ExtraTextBox10.Location = New System.Drawing.Point(660, 460)
-        Me.ExtraTextBox10.Name = "ExtraTextBox10"
-        Me.ExtraTextBox10.Size = New System.Drawing.Size(156, 20)
-        Me.CallsTab.Controls.Add(Me.ExtraTextBox10)
         Me.DetailsTab.Name = "DetailsTab"
         Me.DetailsTab.Text = "DetailsTab"
         Me.DetailsTab.AutoScroll = True
         Me.MainTabs.Controls.Add(Me.DetailsTab)
-        Me.TextBox19.Location = New System.Drawing.Point(4, 4)
+        Me.ExtraTextBox10.Location = New System.Drawing.Point(4, 4)
+        Me.ExtraTextBox10.Name = "ExtraTextBox10"
+        Me.ExtraTextBox10.Size = New System.Drawing.Size(156, 20)
+        Me.DetailsTab.Controls.Add(Me.ExtraTextBox10)
+        Me.TextBox19.Location = New System.Drawing.Point(168, 4)
         Me.TextBox19.Name = "TextBox19"
         Me.TextBox19.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox19)
-        Me.TextBox18.Location = New System.Drawing.Point(168, 4)
+        Me.TextBox18.Location = New System.Drawing.Point(332, 4)
         Me.TextBox18.Name = "TextBox18"
         Me.TextBox18.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox18)
-        Me.TextBox17.Location = New System.Drawing.Point(332, 4)
+        Me.TextBox17.Location = New System.Drawing.Point(496, 4)
         Me.TextBox17.Name = "TextBox17"
         Me.TextBox17.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox17)
-        Me.TextBox16.Location = New System.Drawing.Point(496, 4)
+        Me.TextBox16.Location = New System.Drawing.Point(660, 4)
         Me.TextBox16.Name = "TextBox16"
         Me.TextBox16.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox16)
-        Me.TextBox15.Location = New System.Drawing.Point(660, 4)
+        Me.TextBox15.Location = New System.Drawing.Point(824, 4)
         Me.TextBox15.Name = "TextBox15"
         Me.TextBox15.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox15)
-        Me.TextBox14.Location = New System.Drawing.Point(824, 4)
+        Me.TextBox14.Location = New System.Drawing.Point(4, 28)
         Me.TextBox14.Name = "TextBox14"
         Me.TextBox14.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox14)
-        Me.TextBox13.Location = New System.Drawing.Point(4, 28)
+        Me.TextBox13.Location = New System.Drawing.Point(168, 28)
         Me.TextBox13.Name = "TextBox13"
         Me.TextBox13.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox13)
-        Me.TextBox12.Location = New System.Drawing.Point(168, 28)
+        Me.TextBox12.Location = New System.Drawing.Point(332, 28)
         Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox12)
-        Me.TextBox11.Location = New System.Drawing.Point(332, 28)
+        Me.TextBox11.Location = New System.Drawing.Point(496, 28)
         Me.TextBox11.Name = "TextBox11"
         Me.TextBox11.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox11)
-        Me.TextBox10.Location = New System.Drawing.Point(496, 28)
+        Me.TextBox10.Location = New System.Drawing.Point(660, 28)
         Me.TextBox10.Name = "TextBox10"
         Me.TextBox10.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox10)
-        Me.TextBox09.Location = New System.Drawing.Point(660, 28)
+        Me.TextBox09.Location = New System.Drawing.Point(824, 28)
         Me.TextBox09.Name = "TextBox09"
         Me.TextBox09.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox09)
-        Me.TextBox08.Location = New System.Drawing.Point(824, 28)
+        Me.TextBox08.Location = New System.Drawing.Point(4, 52)
         Me.TextBox08.Name = "TextBox08"
         Me.TextBox08.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox08)
-        Me.TextBox07.Location = New System.Drawing.Point(4, 52)
+        Me.TextBox07.Location = New System.Drawing.Point(168, 52)
         Me.TextBox07.Name = "TextBox07"
         Me.TextBox07.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox07)
-        Me.TextBox06.Location = New System.Drawing.Point(168, 52)
+        Me.TextBox06.Location = New System.Drawing.Point(332, 52)
         Me.TextBox06.Name = "TextBox06"
         Me.TextBox06.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox06)
-        Me.TextBox05.Location = New System.Drawing.Point(332, 52)
+        Me.TextBox05.Location = New System.Drawing.Point(496, 52)
         Me.TextBox05.Name = "TextBox05"
         Me.TextBox05.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox05)
-        Me.TextBox04.Location = New System.Drawing.Point(496, 52)
+        Me.TextBox04.Location = New System.Drawing.Point(660, 52)
         Me.TextBox04.Name = "TextBox04"
         Me.TextBox04.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox04)
-        Me.TextBox03.Location = New System.Drawing.Point(660, 52)
+        Me.TextBox03.Location = New System.Drawing.Point(824, 52)
         Me.TextBox03.Name = "TextBox03"
         Me.TextBox03.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox03)
-        Me.TextBox02.Location = New System.Drawing.Point(824, 52)
+        Me.TextBox02.Location = New System.Drawing.Point(4, 76)
         Me.TextBox02.Name = "TextBox02"
         Me.TextBox02.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox02)
-        Me.TextBox01.Location = New System.Drawing.Point(4, 76)
+        Me.TextBox01.Location = New System.Drawing.Point(168, 76)
         Me.TextBox01.Name = "TextBox01"
         Me.TextBox01.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.TextBox01)
-        Me.ZipTextBox.Location = New System.Drawing.Point(168, 76)
-        Me.ZipTextBox.Name = "ZipTextBox"
-        Me.ZipTextBox.Size = New System.Drawing.Size(156, 20)
-        Me.DetailsTab.Controls.Add(Me.ZipTextBox)
         Me.RecordBox4.Location = New System.Drawing.Point(332, 76)
         Me.RecordBox4.Name = "RecordBox4"
         Me.RecordBox4.Size = New System.Drawing.Size(156, 20)
@@ -2322,7 +2568,7 @@ Partial Friend NotInheritable Class MainForm
         Me.Browser.Name = "Browser"
         Me.Browser.Size = New System.Drawing.Size(320, 200)
         Me.DetailsTab2.Controls.Add(Me.Browser)
-        Me.MainTabs.Location = New System.Drawing.Point(4, 88)
+        Me.MainTabs.Location = New System.Drawing.Point(4, 172)
         Me.MainTabs.Name = "MainTabs"
         Me.MainTabs.SelectedIndex = 0
         Me.MainTabs.Size = New System.Drawing.Size(1008, 580)
@@ -2346,12 +2592,12 @@ Partial Friend NotInheritable Class MainForm
         CountLabel2.Name = "CountLabel2"
         CountLabel2.Size = New System.Drawing.Size(156, 20)
         Me.StatusPanel.Controls.Add(CountLabel2)
-        Me.StatusPanel.Location = New System.Drawing.Point(4, 672)
+        Me.StatusPanel.Location = New System.Drawing.Point(4, 756)
         Me.StatusPanel.Name = "StatusPanel"
         Me.StatusPanel.Size = New System.Drawing.Size(1008, 28)
         Me.Controls.Add(Me.StatusPanel)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
-        Me.ClientSize = New System.Drawing.Size(1016, 704)
+        Me.ClientSize = New System.Drawing.Size(1016, 788)
         Me.Name = "MainForm"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.MainTabs.ResumeLayout(False)
