@@ -153,7 +153,7 @@ Namespace Dialer
 
             ' Credentials are read from LoginForm's boxes at each query, so every method here
             ' connects as whatever those boxes hold at that moment.
-            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
             Try
                 Cnx.Open()
                 Try
@@ -481,7 +481,7 @@ Namespace Dialer
 
                 Dim DIS As String = "select * from errors WHERE BY_ID = @byId"
 
-                Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+                Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
                 Try
                     Cnx.Open()
                     Try
@@ -554,7 +554,7 @@ Namespace Dialer
             ResultTable.Clear()
 
             ''''PRINTS CHART'''
-            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
 
             Dim histo As String = "_Log"
             Dim vt As String = "SELECT * FROM "
@@ -562,7 +562,7 @@ Namespace Dialer
             ' cannot end it.
             vt = vt & QuoteIdentifier(Convert.ToString(ComboBox2.SelectedValue) & histo)
 
-            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
 
             Try
                 Cnx.Open()
@@ -1127,7 +1127,7 @@ Namespace Dialer
 
             End If
 
-            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
             Try
                 Cnx.Open()
                 Try

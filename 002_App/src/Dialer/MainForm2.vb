@@ -34,7 +34,7 @@ Friend NotInheritable Class MainForm2
 
         objConnection.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
  & ";uid=" & LoginForm.SavedUsernameBox.Text _
-& ";pwd=" & LoginForm.SavedPasswordBox.Text & ";"
+& ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
 
         Try
             objConnection.Open()
@@ -97,7 +97,7 @@ Friend NotInheritable Class MainForm2
 
         objConnection.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
  & ";uid=" & LoginForm.SavedUsernameBox.Text _
-& ";pwd=" & LoginForm.SavedPasswordBox.Text & ";"
+& ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
 
 
         Try
@@ -173,7 +173,7 @@ Friend NotInheritable Class MainForm2
 
         oCONNN.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
   & ";uid=" & LoginForm.SavedUsernameBox.Text _
-& ";pwd=" & LoginForm.SavedPasswordBox.Text & ";"
+& ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
 
         xCMM.Connection = oCONNN
         xCMM.CommandText = "INSERT INTO report (REPORTNUMBER,idrecordEEE,RECORDID) VALUES (?REPORTNUMBER,?idrecordEEE,?RECORDID)"
@@ -223,7 +223,7 @@ Friend NotInheritable Class MainForm2
 
         oCONNN.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
   & ";uid=" & LoginForm.SavedUsernameBox.Text _
-& ";pwd=" & LoginForm.SavedPasswordBox.Text & ";"
+& ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
 
         Try
             oCONNN.Open()
@@ -269,7 +269,7 @@ Friend NotInheritable Class MainForm2
 
         oCONNN.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
       & ";uid=" & LoginForm.SavedUsernameBox.Text _
-     & ";pwd=" & LoginForm.SavedPasswordBox.Text & ";"
+     & ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
 
         oCMD.Connection = oCONNN
 
@@ -367,7 +367,7 @@ Friend NotInheritable Class MainForm2
 
         oCONNN.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
         & ";uid=" & LoginForm.SavedUsernameBox.Text _
-       & ";pwd=" & LoginForm.SavedPasswordBox.Text & ";"
+       & ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
         oCMD.Connection = oCONNN
 
         ' Removes every occurrence of "EMPLOYEE INFO BAR" from the log text before prefixing it.
@@ -412,7 +412,7 @@ Friend NotInheritable Class MainForm2
 
         oCONNN.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
         & ";uid=" & LoginForm.SavedUsernameBox.Text _
-       & ";pwd=" & LoginForm.SavedPasswordBox.Text & ";"
+       & ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
         oCMD.Connection = oCONNN
         oCMD.CommandText = "INSERT INTO report (idrecordEEE,ADDRESSLOGS) VALUES (?idrecordEEE,?ADDRESSLOGS)"
         oCMD.Parameters.Add("?idrecordEEE", MainForm.StatusText.ToString)
@@ -470,7 +470,7 @@ Friend NotInheritable Class MainForm2
 
         oCONZZN.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
         & ";uid=" & LoginForm.SavedUsernameBox.Text _
-      & ";pwd=" & LoginForm.SavedPasswordBox.Text & ";"
+      & ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
 
         oCMDC.Connection = oCONZZN
         oCMDC.CommandText = "INSERT INTO report (REPORTNUMBER,idrecordREG,RECORDID) VALUES (?REPORTNUMBER,?idrecordREG,?RECORDID)"
