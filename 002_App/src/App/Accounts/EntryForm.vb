@@ -19,27 +19,27 @@ Friend NotInheritable Class EntryForm
         SubtypeComboBox.SelectedIndex = 0
         ' "No Terms" is what SaveButton_Click writes to these labels when there is no date, so
         ' only a real date is copied into the picker. Otherwise the picker keeps its default.
-        If SummaryDialog.ResponseLabel.Text <> "No Terms" Then
-            StartDatePicker.Text = SummaryDialog.ResponseLabel.Text
+        If Dialer.MainForm.SharedTextBox65.Text <> "No Terms" Then
+            StartDatePicker.Text = Dialer.MainForm.SharedTextBox65.Text
         End If
-        If SummaryDialog.SubstatusLabel.Text = "* Without Descr" Then
+        If Dialer.MainForm.SharedTextBox67.Text = "* Without Descr" Then
             ' Index 1 is "* Without Descr". Setting it raises SelectedIndexChanged, which enables
             ' the terms date and status controls.
             TypeComboBox.SelectedIndex = 1
         End If
-        If SummaryDialog.TermsLabel.Text <> "No Terms" Then
-            EndDatePicker.Text = SummaryDialog.TermsLabel.Text
+        If Dialer.MainForm.SharedTextBox66.Text <> "No Terms" Then
+            EndDatePicker.Text = Dialer.MainForm.SharedTextBox66.Text
         End If
-        If SummaryDialog.StatusLabel.Text = "Refused" Then
+        If Dialer.MainForm.SharedTextBox68.Text = "Refused" Then
             SubtypeComboBox.SelectedIndex = 0
         End If
-        If SummaryDialog.StatusLabel.Text = "Relocated" Then
+        If Dialer.MainForm.SharedTextBox68.Text = "Relocated" Then
             SubtypeComboBox.SelectedIndex = 1
         End If
-        If SummaryDialog.StatusLabel.Text = "Not Qualified" Then
+        If Dialer.MainForm.SharedTextBox68.Text = "Not Qualified" Then
             SubtypeComboBox.SelectedIndex = 2
         End If
-        If SummaryDialog.StatusLabel.Text = "Other" Then
+        If Dialer.MainForm.SharedTextBox68.Text = "Other" Then
             SubtypeComboBox.SelectedIndex = 3
         End If
     End Sub
@@ -226,10 +226,10 @@ Friend NotInheritable Class EntryForm
         ' The summary labels and main form boxes are updated even when the database update failed,
         ' because the Catch only shows a message. The Load handler reads these labels back the
         ' next time the form opens.
-        SummaryDialog.ResponseLabel.Text = Response
-        SummaryDialog.SubstatusLabel.Text = Substatus
-        SummaryDialog.TermsLabel.Text = Terms
-        SummaryDialog.StatusLabel.Text = Notes
+        Dialer.MainForm.SharedTextBox65.Text = Response
+        Dialer.MainForm.SharedTextBox67.Text = Substatus
+        Dialer.MainForm.SharedTextBox66.Text = Terms
+        Dialer.MainForm.SharedTextBox68.Text = Notes
 
         'sets main form to this entry
         Dialer.MainForm.SharedTextBox65.Text = Response
