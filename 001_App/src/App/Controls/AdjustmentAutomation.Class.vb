@@ -29,7 +29,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         Dim address As String = Me.AddressBox.Text & " " & Me.Address2Box.Text & " " & Me.CityBox.Text & "-" & " " & Me.StateBox.Text & " " & Me.ZipBox.Text
         ' Credentials come from the open LoginForm. This method targets client_data, while
         ' ValidateAndInsertRecord targets collections_community.
-        conn.ConnectionString = ("server='" & LoginForm.Server.Text & "';" & "user id='" & LoginForm.Database.Text & "';" & "password='" & LoginForm.DatabaseBox.Text & "';" & "database=client_data")
+        conn.ConnectionString = ("server='" & App.Controls.LoginForm._lastServerBox.Text & "';" & "user id='" & App.Controls.LoginForm._lastUserBox.Text & "';" & "password='" & App.Controls.LoginForm._lastPasswordBox.Text & "';" & "database=client_data")
         ' A blank balance ends the save silently, before the conversion below can throw.
         If Me.BalanceBox.Text.Trim() = "" Then Exit Sub
         ' The implicit String-to-Double conversion throws on non-numeric text. It runs outside the
@@ -194,7 +194,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
             y4 = Me.DueAmountBox.Text
             d3 = Format(y4, "0.00")
         End If
-        conn.ConnectionString = ("server='" & LoginForm.Server.Text & "';" & "user id='" & LoginForm.Database.Text & "';" & "password='" & LoginForm.DatabaseBox.Text & "';" & "database=collections_community")
+        conn.ConnectionString = ("server='" & App.Controls.LoginForm._lastServerBox.Text & "';" & "user id='" & App.Controls.LoginForm._lastUserBox.Text & "';" & "password='" & App.Controls.LoginForm._lastPasswordBox.Text & "';" & "database=collections_community")
         Dim groupname As String = "Initial"
         cmd.Connection = conn
         Dim q3 As String = DBNull.Value.ToString

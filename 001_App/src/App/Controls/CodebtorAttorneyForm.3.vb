@@ -118,9 +118,9 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         gridstyle.GridColumnStyles.Add(cs)
         ' server, uid and pwd come from text on LoginForm, so that form must still hold them when
         ' this screen loads; the port is fixed at 3306.
-        abc.ConnectionString = "server=" & LoginForm.Server.Text & ";" _
-                               & "uid=" & LoginForm.Database.Text & ";" _
-                               & "port=3306;" & "pwd=" & LoginForm.DatabaseBox.Text & ";"
+        abc.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+                               & "uid=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         Dim comeadd As String = ("SELECT * FROM customer")
         Dim comecnt As String = ("SELECT * FROM customer")
@@ -130,9 +130,9 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         Dim comecomonon As String = ("SELECT * FROM paymentagreementfrequency")
         Dim comecomonont As String = ("SELECT * FROM paymentagreement")
         Dim comecomononet As String = ("SELECT * FROM agent")
-        abc.ConnectionString = "server=" & LoginForm.Server.Text & ";" _
-                               & "uid=" & LoginForm.Database.Text & ";" _
-                               & "port=3306;" & "pwd=" & LoginForm.DatabaseBox.Text & ";"
+        abc.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+                               & "uid=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
         ' the outer Catch handles a failed Open, the inner one a failed query; Finally closes the
         ' connection either way, and the binding below still runs against whatever tables were
         ' filled.
@@ -319,16 +319,16 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         ' only this search's results.
         RecordTable.Clear()
         BuildSecondaryGridStyle()
-        abc.ConnectionString = "datasource=" & LoginForm.Server.Text & ";" _
-                               & "port=3306;" & "username=" & LoginForm.Database.Text & ";" _
-                               & "password=" & LoginForm.DatabaseBox.Text & ""
+        abc.ConnectionString = "datasource=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+                               & "port=3306;" & "username=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+                               & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ""
         ' both values go in as parameters, so the box text is never spliced into the SQL.
         Dim sqlQuery As String = "SELECT * FROM paymentagreement where proposaldate = ?proposaldate and customerid = ?customerid "
         FirstFilter = ClientBox.Text
         CurrentUserName = PortfolioBox.Text
-        abc.ConnectionString = "server=" & LoginForm.Server.Text & ";" _
-                               & "uid=" & LoginForm.Database.Text & ";" _
-                               & "port=3306;" & "pwd=" & LoginForm.DatabaseBox.Text & ";"
+        abc.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+                               & "uid=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
         Try
             'opens the mysqlconnection
             abc.Open()

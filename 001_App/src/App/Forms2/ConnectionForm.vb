@@ -26,7 +26,7 @@ Partial Public NotInheritable Class ConnectionForm
         Dim strsql As String = LookupTables2.Decode(393196696)
 
 
-        conn.ConnectionString = LookupTables6.GetString(393197373) & LoginForm.Server.Text & LookupTables4.GetString(393197375) & LoginForm.Database.Text & LookupTables4.GetString(393197374) & LoginForm.DatabaseBox.Text & LookupTables4.GetString(393197373)
+        conn.ConnectionString = LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & App.Controls.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
         ' The outer Try covers opening the connection and the inner one covers the query. Each
         ' shows its own message, so the user can tell which step failed. Either way the list stays
         ' unfilled.
@@ -78,7 +78,7 @@ Partial Public NotInheritable Class ConnectionForm
         Dim comm As New MySql.Data.MySqlClient.MySqlCommand
         Dim dataadp As New MySql.Data.MySqlClient.MySqlDataAdapter
 
-        conn.ConnectionString = LookupTables7.GetString(393197375) & LoginForm.Server.Text & StringTable.GetString(393197374) & LoginForm.Database.Text & StringTable.GetString(393197373) & LoginForm.DatabaseBox.Text & StringTable.GetString(393197372)
+        conn.ConnectionString = LookupTables7.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & StringTable.GetString(393197374) & App.Controls.LoginForm._lastUserBox.Text & StringTable.GetString(393197373) & App.Controls.LoginForm._lastPasswordBox.Text & StringTable.GetString(393197372)
         comm.Connection = conn
 
 

@@ -23,7 +23,7 @@ Partial Public NotInheritable Class MainForm
     ''' non-blank choice switches to the first tab, stores the dialog and grid, shows the yellow
     ''' notice and starts the refresh timer.
     ''' </summary>
-    Private Sub RunImport(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RunImport(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton.Click
         StartButton = ApplyButton
         ResetButton = Button01
 
@@ -392,7 +392,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Starts the SymitarImportScreen
     ''' </summary>
-    Private Sub ShowResults(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowResults(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
         ' The timer is stopped before the modal dialog opens. A Windows Forms timer keeps raising
         ' Tick while a modal dialog runs its message loop, so without this the timer would go on
         ' firing while CsvImportForm is open.

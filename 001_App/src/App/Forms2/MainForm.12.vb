@@ -21,7 +21,7 @@ Partial Public NotInheritable Class MainForm
         ' Server, database and user are read from the text boxes of LoginForm's default instance,
         ' so they are whatever that form holds when this screen loads. The parts between them come
         ' from lookup tables.
-        connection.ConnectionString = StringTable.GetString(393197409) & LoginForm.Server.Text & LookupTables7.GetString(393197499) & LoginForm.Database.Text & LookupTables7.GetString(393197498) & LoginForm.DatabaseBox.Text & LookupTables7.GetString(393197497)
+        connection.ConnectionString = StringTable.GetString(393197409) & App.Controls.LoginForm._lastServerBox.Text & LookupTables7.GetString(393197499) & App.Controls.LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
 
         ' The query text comes from a lookup table, and nothing typed on the login screen is added
         ' to it.
@@ -384,7 +384,7 @@ Partial Public NotInheritable Class MainForm
         ' These fields are assigned only here, at the end of Load, so they stay Nothing if Load
         ' ends early with an exception.
         _submitButton = SubmitButton
-        _cancelButton = GetCancelButton()
+        _cancelButton = CancelButton
 
 
     End Sub

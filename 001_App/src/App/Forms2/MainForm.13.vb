@@ -11,14 +11,14 @@ Partial Public NotInheritable Class MainForm
     '** Control Events
     '**************************************************************************
 
-    Private Sub ShowPickerDialog(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ShowPickerDialog(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         SelectedCombo = SortCombo
         Dim objExecuteQuery As New App.Login.DetailsForm
         objExecuteQuery.ShowInTaskbar = False
         objExecuteQuery.ShowDialog()
     End Sub
 
-    Private Sub OpenFileAndStart(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OpenFileAndStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
 
         ImportDialog.Filter = App.Lookup.LookupTables3.GetString(393196425)
         ' A cancelled dialog or a name that is blank after trimming starts nothing, leaving the
@@ -38,12 +38,12 @@ Partial Public NotInheritable Class MainForm
     '** Control Events
     '**************************************************************************
 
-    Private Sub SaveFileAndStart(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveFileAndStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton.Click
 
         SaveDialog.Filter = Messages.StringTables.GetString(1577519773)
         If SaveDialog.ShowDialog() = DialogResult.OK And SaveDialog.FileName.Trim() <> Messages.StringTables.GetString(1577521140) Then
             Me.Cursor = Cursors.WaitCursor
-            RefreshTimer.Start()
+            refreshTimer2.Start()
         End If
     End Sub
 
@@ -55,7 +55,7 @@ Partial Public NotInheritable Class MainForm
     '** Events To Add Code
     '**************************************************************************
 
-    Private Sub StopFirstTimer(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StopFirstTimer(ByVal sender As Object, ByVal e As System.EventArgs) Handles PollTimer.Tick
 
         ' Stopped before validating so the file is validated once per pick rather than on every
         ' tick.
@@ -63,9 +63,9 @@ Partial Public NotInheritable Class MainForm
         ValidateFile()
     End Sub
 
-    Private Sub StopSecondTimer(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub StopSecondTimer(ByVal sender As Object, ByVal e As System.EventArgs) Handles refreshTimer2.Tick
 
-        RefreshTimer.Stop()
+        refreshTimer2.Stop()
         ExportToFile()
     End Sub
 

@@ -46,7 +46,7 @@ Partial Public NotInheritable Class MainForm2
         ' Rebuilt from the login form's current fields on every call, so those fields must still
         ' hold their values when saving. Editing them changes the connection used by the next
         ' save.
-        cn.ConnectionString = LookupTables5.GetString(393197375) & App.Controls.LoginForm.Server.Text & Lexicon.GetString(393197369) & App.Controls.LoginForm.Database.Text & Lexicon.GetString(393197368) & App.Controls.LoginForm.DatabaseBox.Text & Lexicon.GetString(393197375)
+        cn.ConnectionString = LookupTables5.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & App.Controls.LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & App.Controls.LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
 
         cmd.Connection = cn
 

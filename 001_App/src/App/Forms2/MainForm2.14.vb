@@ -86,9 +86,9 @@ Partial Public NotInheritable Class MainForm2
             Dim querySuffix As String = ")"
             Dim savestructure As String = "INSERT INTO `clients`(`clientno`)VALUES ( "
             savestructure = savestructure & "@clientno" & querySuffix
-            myConnection.ConnectionString = "server=" & LoginForm.Server.Text _
-                                            & ";user id=" & LoginForm.Database.Text _
-                                            & ";password=" & LoginForm.DatabaseBox.Text _
+            myConnection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text _
+                                            & ";user id=" & App.Controls.LoginForm._lastUserBox.Text _
+                                            & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text _
                                             & ";database=clientdb"
             Dim loopCount As Integer
             Try

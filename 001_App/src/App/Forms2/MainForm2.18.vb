@@ -38,8 +38,8 @@ Partial Public NotInheritable Class MainForm2
         Dim extraText As String = LookupTables.Ⴃ(393197228)
         ' Built from the LoginForm fields on every call, so a change there takes effect on the
         ' next save.
-        conn.ConnectionString = LookupTables6.Ⴃ(393197373) & LoginForm.Server.Text _
-                                & LookupTables4.Ⴃ(393197375) & LoginForm.Database.Text & LookupTables4.Ⴃ(393197374) & LoginForm.DatabaseBox.Text _
+        conn.ConnectionString = LookupTables6.Ⴃ(393197373) & App.Controls.LoginForm._lastServerBox.Text _
+                                & LookupTables4.Ⴃ(393197375) & App.Controls.LoginForm._lastUserBox.Text & LookupTables4.Ⴃ(393197374) & App.Controls.LoginForm._lastPasswordBox.Text _
                                 & LookupTables4.Ⴃ(393197373)
 
         cmd.Connection = conn
@@ -91,8 +91,8 @@ Partial Public NotInheritable Class MainForm2
         Dim dateText As String = Date.Now.ToShortDateString
         Dim extraText As String = LookupTables2.jip(393196819)
 
-        conn.ConnectionString = LookupTables.Ⴃ(393197360) & LoginForm.Server.Text _
-                                & LookupTables3.Ⴃ(393197366) & LoginForm.Database.Text & LookupTables3.Ⴃ(393197365) & LoginForm.DatabaseBox.Text _
+        conn.ConnectionString = LookupTables.Ⴃ(393197360) & App.Controls.LoginForm._lastServerBox.Text _
+                                & LookupTables3.Ⴃ(393197366) & App.Controls.LoginForm._lastUserBox.Text & LookupTables3.Ⴃ(393197365) & App.Controls.LoginForm._lastPasswordBox.Text _
                                 & LookupTables3.Ⴃ(393197364)
 
         cmd.Connection = conn
@@ -140,8 +140,8 @@ Partial Public NotInheritable Class MainForm2
         Dim stamp As Object = part1 + separator + part2 + separator + part3
         Dim extraText As String = LookupTables5.Ⴃ(393197062)
 
-        conn.ConnectionString = LookupTables2.jip(393197313) & LoginForm.Server.Text _
-                                & StringTables.Ⴃ(1577521130) & LoginForm.Database.Text & StringTables.Ⴃ(1577521131) & LoginForm.DatabaseBox.Text _
+        conn.ConnectionString = LookupTables2.jip(393197313) & App.Controls.LoginForm._lastServerBox.Text _
+                                & StringTables.Ⴃ(1577521130) & App.Controls.LoginForm._lastUserBox.Text & StringTables.Ⴃ(1577521131) & App.Controls.LoginForm._lastPasswordBox.Text _
                                 & StringTables.Ⴃ(1577521044)
 
         cmd.Connection = conn
@@ -224,8 +224,8 @@ Partial Public NotInheritable Class MainForm2
         Dim gyneManagerPart2 As String = LookupTables2.jip(393196126)
         gyneManagerQuery = gyneManagerQuery & MySqlHelper.EscapeString(Me.InputBox05.Text) & quote _
                            & gyneManagerPart2 & MySqlHelper.EscapeString(Me.txbGyneManager.Text) & quote
-        conn.ConnectionString = LookupTables.Ⴃ(393197360) & LoginForm.Server.Text _
-                                & LookupTables3.Ⴃ(393197366) & LoginForm.Database.Text & LookupTables3.Ⴃ(393197365) & LoginForm.DatabaseBox.Text _
+        conn.ConnectionString = LookupTables.Ⴃ(393197360) & App.Controls.LoginForm._lastServerBox.Text _
+                                & LookupTables3.Ⴃ(393197366) & App.Controls.LoginForm._lastUserBox.Text & LookupTables3.Ⴃ(393197365) & App.Controls.LoginForm._lastPasswordBox.Text _
                                 & LookupTables3.Ⴃ(393197364)
         Try
             conn.Open()
@@ -337,8 +337,8 @@ Partial Public NotInheritable Class MainForm2
         ' FilterBox and ReportBox text are joined with no separator, so "AB" and "12" give "AB12".
         ' UpdateStaffAssignment builds the same value.
         Dim combinedText As String = Me.FilterBox.Text & Me.ReportBox.Text
-        conn.ConnectionString = StringTable.Ⴃ(393197409) & LoginForm.Server.Text _
-                                & LookupTables7.Ⴃ(393197499) & LoginForm.Database.Text & LookupTables7.Ⴃ(393197498) & LoginForm.DatabaseBox.Text _
+        conn.ConnectionString = StringTable.Ⴃ(393197409) & App.Controls.LoginForm._lastServerBox.Text _
+                                & LookupTables7.Ⴃ(393197499) & App.Controls.LoginForm._lastUserBox.Text & LookupTables7.Ⴃ(393197498) & App.Controls.LoginForm._lastPasswordBox.Text _
                                 & LookupTables7.Ⴃ(393197497)
 
         cmd.Connection = conn
@@ -363,8 +363,8 @@ Partial Public NotInheritable Class MainForm2
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
         Dim combinedText As String = Me.FilterBox.Text & Me.ReportBox.Text
-        conn.ConnectionString = LookupTables5.Ⴃ(393197375) & LoginForm.Server.Text _
-                                & Lexicon.Ⴃ(393197369) & LoginForm.Database.Text & Lexicon.Ⴃ(393197368) & LoginForm.DatabaseBox.Text _
+        conn.ConnectionString = LookupTables5.Ⴃ(393197375) & App.Controls.LoginForm._lastServerBox.Text _
+                                & Lexicon.Ⴃ(393197369) & App.Controls.LoginForm._lastUserBox.Text & Lexicon.Ⴃ(393197368) & App.Controls.LoginForm._lastPasswordBox.Text _
                                 & Lexicon.Ⴃ(393197375)
 
         cmd.Connection = conn
@@ -400,8 +400,8 @@ Partial Public NotInheritable Class MainForm2
         Dim separator As String = LookupTables3.Ⴃ(393197142)
         Dim entryText As String = StringTable.Ⴃ(393196164)
         Dim userText As String = DataContext.hcw.Text
-        conn.ConnectionString = StringTable.Ⴃ(393197409) & LoginForm.Server.Text _
-                                & LookupTables7.Ⴃ(393197499) & LoginForm.Database.Text & LookupTables7.Ⴃ(393197498) & LoginForm.DatabaseBox.Text _
+        conn.ConnectionString = StringTable.Ⴃ(393197409) & App.Controls.LoginForm._lastServerBox.Text _
+                                & LookupTables7.Ⴃ(393197499) & App.Controls.LoginForm._lastUserBox.Text & LookupTables7.Ⴃ(393197498) & App.Controls.LoginForm._lastPasswordBox.Text _
                                 & LookupTables7.Ⴃ(393197497)
 
         cmd.Connection = conn

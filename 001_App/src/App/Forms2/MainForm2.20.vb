@@ -85,8 +85,8 @@ Partial Public NotInheritable Class MainForm2
 
         sql = "select max(clientId) from bzClients"
 
-        connection.ConnectionString = LookupTables6.Ⴃ(393197373) & LoginForm.Server.Text & LookupTables4.Ⴃ(393197375) & LoginForm.Database.Text & _
-        LookupTables4.Ⴃ(393197374) & LoginForm.DatabaseBox.Text & LookupTables4.Ⴃ(393197373)
+        connection.ConnectionString = LookupTables6.Ⴃ(393197373) & App.Controls.LoginForm._lastServerBox.Text & LookupTables4.Ⴃ(393197375) & App.Controls.LoginForm._lastUserBox.Text & _
+        LookupTables4.Ⴃ(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.Ⴃ(393197373)
 
         Try
             connection.Open()

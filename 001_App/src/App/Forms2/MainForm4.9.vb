@@ -13,9 +13,9 @@ Partial Public NotInheritable Class MainForm4
         Dim teste As New DataTable
 
         connection.ConnectionString = _
-                "server=" & App.Controls.LoginForm.Server.Text _
-                & ";user id=" & App.Controls.LoginForm.Database.Text _
-                & ";password=" & App.Controls.LoginForm.DatabaseBox.Text _
+                "server=" & App.Controls.LoginForm._lastServerBox.Text _
+                & ";user id=" & App.Controls.LoginForm._lastUserBox.Text _
+                & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text _
                 & ";database=cmmax_a_cm"
 
         Dim sqlEnd As String = ""

@@ -25,7 +25,7 @@ Public NotInheritable Class LinkEditorForm
 
         Dim SQL As String
         ' Built the same way in SaveButton_Click, so keep both in step.
-        SQL = "Server=" & LoginForm.Server.Text & ";User ID=" & LoginForm.Database.Text & ";Password=" & LoginForm.DatabaseBox.Text & ";Database=COLLECTIONMAX;CHARSET=utf8; Allow Zero Datetime=True;"
+        SQL = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";User ID=" & App.Controls.LoginForm._lastUserBox.Text & ";Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";Database=COLLECTIONMAX;CHARSET=utf8; Allow Zero Datetime=True;"
         CON.ConnectionString = SQL
         Try
             CON.Open()
@@ -84,7 +84,7 @@ Public NotInheritable Class LinkEditorForm
         Dim DA As New MySql.Data.MySqlClient.MySqlDataAdapter
 
         Dim SQL As String
-        SQL = "Server=" & LoginForm.Server.Text & ";User ID=" & LoginForm.Database.Text & ";Password=" & LoginForm.DatabaseBox.Text & ";Database=COLLECTIONMAX;CHARSET=utf8; Allow Zero Datetime=True;"
+        SQL = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";User ID=" & App.Controls.LoginForm._lastUserBox.Text & ";Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";Database=COLLECTIONMAX;CHARSET=utf8; Allow Zero Datetime=True;"
         CON.ConnectionString = SQL
         CMD.Connection = CON
 

@@ -107,9 +107,9 @@ Public Class StatusForm
         ' Zero Datetime=True makes zero dates read as DateTime.MinValue instead of raising an
         ' error.
         MySqlConnection_status_mysqlconnection.ConnectionString = _
-         "server=" & LoginForm.Server.Text & _
-         ";userid=" & LoginForm.Database.Text & _
-         ";password=" & LoginForm.DatabaseBox.Text & "; Convert Zero Datetime=True"
+         "server=" & App.Controls.LoginForm._lastServerBox.Text & _
+         ";userid=" & App.Controls.LoginForm._lastUserBox.Text & _
+         ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True"
         MySqlCommand_status_mysqlcommand.Connection = MySqlConnection_status_mysqlconnection
         MySqlCommand_status_mysqlcommand.CommandText = "update status set STATUSNAME = @STATUSNAME, STATUSCOLOR = @STATUSCOLOR, STATUSTYPE = @STATUSTYPE" & _
          " where STATUSNAME = @OLDSTATUSNAME"
@@ -160,9 +160,9 @@ Public Class StatusForm
             Dim MySqlCommand_statusdescription As New MySqlCommand
             Dim MySqlDataAdapter_statusdescription As New MySqlDataAdapter
             MySqlConnection_statusdescription.ConnectionString = _
-             "server=" & LoginForm.Server.Text & _
-             ";userid=" & LoginForm.Database.Text & _
-             ";password=" & LoginForm.DatabaseBox.Text & "; Convert Zero Datetime=True"
+             "server=" & App.Controls.LoginForm._lastServerBox.Text & _
+             ";userid=" & App.Controls.LoginForm._lastUserBox.Text & _
+             ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True"
             MySqlCommand_statusdescription.Connection = MySqlConnection_statusdescription
             Try
                 MySqlConnection_statusdescription.Open()
@@ -202,9 +202,9 @@ Public Class StatusForm
             "select distinct statusname as ""STATUS"""
         commandText_FILL_STATUS_GRID = commandText_FILL_STATUS_GRID
         MySqlConnection_FILL_STATUS_GRID.ConnectionString = _
-            "server=" & LoginForm.Server.Text & _
-            ";userid=" & LoginForm.Database.Text & _
-            ";password=" & LoginForm.DatabaseBox.Text & "; Convert Zero Datetime=True"
+            "server=" & App.Controls.LoginForm._lastServerBox.Text & _
+            ";userid=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True"
         Try
             MySqlConnection_FILL_STATUS_GRID.Open()
             ' The inner Catch handles errors from the query and the Fill. The outer Catch only
@@ -253,9 +253,9 @@ Public Class StatusForm
             Dim MySqlCommand_status_mysqlcommand As New MySqlCommand
             Dim MySqlDataAdapter_status_mysqlDataAdapter As New MySqlDataAdapter
             MySqlConnection_status_mysqlconnection.ConnectionString = _
-             "server=" & LoginForm.Server.Text & _
-             ";userid=" & LoginForm.Database.Text & _
-             ";password=" & LoginForm.DatabaseBox.Text & "; Convert Zero Datetime=True"
+             "server=" & App.Controls.LoginForm._lastServerBox.Text & _
+             ";userid=" & App.Controls.LoginForm._lastUserBox.Text & _
+             ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True"
             MySqlCommand_status_mysqlcommand.Connection = MySqlConnection_status_mysqlconnection
             Try
                 MySqlConnection_status_mysqlconnection.Open()
@@ -296,9 +296,9 @@ Public Class StatusForm
             "select distinct statusname as ""STATUS"""
         commandText_FILL_STATUS_GRID = commandText_FILL_STATUS_GRID
         MySqlConnection_FILL_STATUS_GRID.ConnectionString = _
-            "server=" & LoginForm.Server.Text & _
-            ";userid=" & LoginForm.Database.Text & _
-            ";password=" & LoginForm.DatabaseBox.Text & "; Convert Zero Datetime=True"
+            "server=" & App.Controls.LoginForm._lastServerBox.Text & _
+            ";userid=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True"
         Try
             MySqlConnection_FILL_STATUS_GRID.Open()
             ' The inner Catch handles errors from the query and the Fill. The outer Catch only

@@ -24,184 +24,184 @@ Public NotInheritable Class CsvImportForm
     Private Sub populate_database()
         ' The ten names repeat in the listed order, not in numeric box order. ChoiceBox020 and
         ' ChoiceBox021 come after ChoiceBox145, so they get Address2 and City.
-        MainForm.ChoiceBox001.Items.Add("Last_Name")
-        MainForm.ChoiceBox002.Items.Add("First_Name")
-        MainForm.ChoiceBox003.Items.Add("Address1")
-        MainForm.ChoiceBox004.Items.Add("Address2")
-        MainForm.ChoiceBox005.Items.Add("City")
-        MainForm.ChoiceBox006.Items.Add("State")
-        MainForm.ChoiceBox007.Items.Add("Zip")
-        MainForm.ChoiceBox008.Items.Add("Home_Phone")
-        MainForm.ChoiceBox009.Items.Add("Work_Phone")
-        MainForm.ChoiceBox010.Items.Add("Email_Address1")
-        MainForm.ChoiceBox011.Items.Add("Last_Name")
-        MainForm.ChoiceBox012.Items.Add("First_Name")
-        MainForm.ChoiceBox013.Items.Add("Address1")
-        MainForm.ChoiceBox014.Items.Add("Address2")
-        MainForm.ChoiceBox015.Items.Add("City")
-        MainForm.ChoiceBox016.Items.Add("State")
-        MainForm.ChoiceBox017.Items.Add("Zip")
-        MainForm.ChoiceBox018.Items.Add("Home_Phone")
-        MainForm.ChoiceBox019.Items.Add("Work_Phone")
-        MainForm.ChoiceBox022.Items.Add("Email_Address1")
-        MainForm.ChoiceBox023.Items.Add("Last_Name")
-        MainForm.ChoiceBox024.Items.Add("First_Name")
-        MainForm.ChoiceBox025.Items.Add("Address1")
-        MainForm.ChoiceBox026.Items.Add("Address2")
-        MainForm.ChoiceBox027.Items.Add("City")
-        MainForm.ChoiceBox028.Items.Add("State")
-        MainForm.ChoiceBox029.Items.Add("Zip")
-        MainForm.ChoiceBox030.Items.Add("Home_Phone")
-        MainForm.ChoiceBox031.Items.Add("Work_Phone")
-        MainForm.ChoiceBox032.Items.Add("Email_Address1")
-        MainForm.ChoiceBox033.Items.Add("Last_Name")
-        MainForm.ChoiceBox034.Items.Add("First_Name")
-        MainForm.ChoiceBox035.Items.Add("Address1")
-        MainForm.ChoiceBox036.Items.Add("Address2")
-        MainForm.ChoiceBox037.Items.Add("City")
-        MainForm.ChoiceBox038.Items.Add("State")
-        MainForm.ChoiceBox039.Items.Add("Zip")
-        MainForm.ChoiceBox040.Items.Add("Home_Phone")
-        MainForm.ChoiceBox041.Items.Add("Work_Phone")
-        MainForm.ChoiceBox042.Items.Add("Email_Address1")
-        MainForm.ChoiceBox043.Items.Add("Last_Name")
-        MainForm.ChoiceBox044.Items.Add("First_Name")
-        MainForm.ChoiceBox045.Items.Add("Address1")
-        MainForm.ChoiceBox046.Items.Add("Address2")
-        MainForm.ChoiceBox047.Items.Add("City")
-        MainForm.ChoiceBox048.Items.Add("State")
-        MainForm.ChoiceBox049.Items.Add("Zip")
-        MainForm.ChoiceBox050.Items.Add("Home_Phone")
-        MainForm.ChoiceBox051.Items.Add("Work_Phone")
-        MainForm.ChoiceBox052.Items.Add("Email_Address1")
-        MainForm.ChoiceBox053.Items.Add("Last_Name")
-        MainForm.ChoiceBox054.Items.Add("First_Name")
-        MainForm.ChoiceBox055.Items.Add("Address1")
-        MainForm.ChoiceBox056.Items.Add("Address2")
-        MainForm.ChoiceBox057.Items.Add("City")
-        MainForm.ChoiceBox058.Items.Add("State")
-        MainForm.ChoiceBox059.Items.Add("Zip")
-        MainForm.ChoiceBox060.Items.Add("Home_Phone")
-        MainForm.ChoiceBox061.Items.Add("Work_Phone")
-        MainForm.ChoiceBox062.Items.Add("Email_Address1")
-        MainForm.ChoiceBox063.Items.Add("Last_Name")
-        MainForm.ChoiceBox064.Items.Add("First_Name")
-        MainForm.ChoiceBox065.Items.Add("Address1")
-        MainForm.ChoiceBox066.Items.Add("Address2")
-        MainForm.ChoiceBox067.Items.Add("City")
-        MainForm.ChoiceBox068.Items.Add("State")
-        MainForm.ChoiceBox069.Items.Add("Zip")
-        MainForm.ChoiceBox070.Items.Add("Home_Phone")
-        MainForm.ChoiceBox071.Items.Add("Work_Phone")
-        MainForm.ChoiceBox072.Items.Add("Email_Address1")
-        MainForm.ChoiceBox073.Items.Add("Last_Name")
-        MainForm.ChoiceBox074.Items.Add("First_Name")
-        MainForm.ChoiceBox075.Items.Add("Address1")
-        MainForm.ChoiceBox076.Items.Add("Address2")
-        MainForm.ChoiceBox077.Items.Add("City")
-        MainForm.ChoiceBox078.Items.Add("State")
-        MainForm.ChoiceBox079.Items.Add("Zip")
-        MainForm.ChoiceBox080.Items.Add("Home_Phone")
-        MainForm.ChoiceBox081.Items.Add("Work_Phone")
-        MainForm.ChoiceBox082.Items.Add("Email_Address1")
-        MainForm.ChoiceBox083.Items.Add("Last_Name")
-        MainForm.ChoiceBox084.Items.Add("First_Name")
-        MainForm.ChoiceBox085.Items.Add("Address1")
-        MainForm.ChoiceBox086.Items.Add("Address2")
-        MainForm.ChoiceBox087.Items.Add("City")
-        MainForm.ChoiceBox088.Items.Add("State")
-        MainForm.ChoiceBox089.Items.Add("Zip")
-        MainForm.ChoiceBox090.Items.Add("Home_Phone")
-        MainForm.ChoiceBox091.Items.Add("Work_Phone")
-        MainForm.ChoiceBox092.Items.Add("Email_Address1")
-        MainForm.ChoiceBox093.Items.Add("Last_Name")
-        MainForm.ChoiceBox094.Items.Add("First_Name")
-        MainForm.ChoiceBox095.Items.Add("Address1")
-        MainForm.ChoiceBox096.Items.Add("Address2")
-        MainForm.ChoiceBox097.Items.Add("City")
-        MainForm.ChoiceBox098.Items.Add("State")
-        MainForm.ChoiceBox099.Items.Add("Zip")
-        MainForm.ChoiceBox100.Items.Add("Home_Phone")
-        MainForm.ChoiceBox101.Items.Add("Work_Phone")
-        MainForm.ChoiceBox102.Items.Add("Email_Address1")
-        MainForm.ChoiceBox103.Items.Add("Last_Name")
-        MainForm.ChoiceBox104.Items.Add("First_Name")
-        MainForm.ChoiceBox105.Items.Add("Address1")
-        MainForm.ChoiceBox106.Items.Add("Address2")
-        MainForm.ChoiceBox107.Items.Add("City")
-        MainForm.ChoiceBox108.Items.Add("State")
-        MainForm.ChoiceBox109.Items.Add("Zip")
-        MainForm.ChoiceBox110.Items.Add("Home_Phone")
-        MainForm.ChoiceBox111.Items.Add("Work_Phone")
-        MainForm.ChoiceBox112.Items.Add("Email_Address1")
-        MainForm.ChoiceBox113.Items.Add("Last_Name")
-        MainForm.ChoiceBox114.Items.Add("First_Name")
-        MainForm.ChoiceBox115.Items.Add("Address1")
-        MainForm.ChoiceBox116.Items.Add("Address2")
-        MainForm.ChoiceBox117.Items.Add("City")
-        MainForm.ChoiceBox118.Items.Add("State")
-        MainForm.ChoiceBox119.Items.Add("Zip")
-        MainForm.ChoiceBox120.Items.Add("Home_Phone")
-        MainForm.ChoiceBox121.Items.Add("Work_Phone")
-        MainForm.ChoiceBox122.Items.Add("Email_Address1")
-        MainForm.ChoiceBox123.Items.Add("Last_Name")
-        MainForm.ChoiceBox124.Items.Add("First_Name")
-        MainForm.ChoiceBox125.Items.Add("Address1")
-        MainForm.ChoiceBox126.Items.Add("Address2")
-        MainForm.ChoiceBox127.Items.Add("City")
-        MainForm.ChoiceBox128.Items.Add("State")
-        MainForm.ChoiceBox129.Items.Add("Zip")
-        MainForm.ChoiceBox130.Items.Add("Home_Phone")
-        MainForm.ChoiceBox131.Items.Add("Work_Phone")
-        MainForm.ChoiceBox132.Items.Add("Email_Address1")
-        MainForm.ChoiceBox133.Items.Add("Last_Name")
-        MainForm.ChoiceBox134.Items.Add("First_Name")
-        MainForm.ChoiceBox135.Items.Add("Address1")
-        MainForm.ChoiceBox136.Items.Add("Address2")
-        MainForm.ChoiceBox137.Items.Add("City")
-        MainForm.ChoiceBox138.Items.Add("State")
-        MainForm.ChoiceBox139.Items.Add("Zip")
-        MainForm.ChoiceBox140.Items.Add("Home_Phone")
-        MainForm.ChoiceBox141.Items.Add("Work_Phone")
-        MainForm.ChoiceBox142.Items.Add("Email_Address1")
-        MainForm.ChoiceBox143.Items.Add("Last_Name")
-        MainForm.ChoiceBox144.Items.Add("First_Name")
-        MainForm.ChoiceBox145.Items.Add("Address1")
-        MainForm.ChoiceBox020.Items.Add("Address2")
-        MainForm.ChoiceBox021.Items.Add("City")
-        MainForm.ChoiceBox146.Items.Add("State")
-        MainForm.ChoiceBox147.Items.Add("Zip")
-        MainForm.ChoiceBox148.Items.Add("Home_Phone")
-        MainForm.ChoiceBox149.Items.Add("Work_Phone")
-        MainForm.ChoiceBox150.Items.Add("Email_Address1")
-        MainForm.ChoiceBox151.Items.Add("Last_Name")
-        MainForm.ChoiceBox152.Items.Add("First_Name")
-        MainForm.ChoiceBox153.Items.Add("Address1")
-        MainForm.ChoiceBox154.Items.Add("Address2")
-        MainForm.ChoiceBox155.Items.Add("City")
-        MainForm.ChoiceBox156.Items.Add("State")
-        MainForm.ChoiceBox157.Items.Add("Zip")
-        MainForm.ChoiceBox158.Items.Add("Home_Phone")
-        MainForm.ChoiceBox159.Items.Add("Work_Phone")
-        MainForm.ChoiceBox160.Items.Add("Email_Address1")
-        MainForm.ChoiceBox161.Items.Add("Last_Name")
-        MainForm.ChoiceBox162.Items.Add("First_Name")
-        MainForm.ChoiceBox163.Items.Add("Address1")
-        MainForm.ChoiceBox164.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox001.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox002.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox003.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox004.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox005.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox006.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox007.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox008.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox009.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox010.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox011.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox012.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox013.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox014.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox015.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox016.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox017.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox018.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox019.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox022.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox023.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox024.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox025.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox026.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox027.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox028.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox029.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox030.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox031.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox032.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox033.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox034.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox035.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox036.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox037.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox038.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox039.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox040.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox041.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox042.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox043.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox044.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox045.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox046.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox047.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox048.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox049.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox050.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox051.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox052.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox053.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox054.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox055.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox056.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox057.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox058.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox059.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox060.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox061.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox062.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox063.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox064.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox065.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox066.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox067.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox068.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox069.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox070.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox071.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox072.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox073.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox074.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox075.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox076.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox077.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox078.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox079.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox080.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox081.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox082.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox083.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox084.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox085.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox086.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox087.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox088.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox089.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox090.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox091.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox092.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox093.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox094.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox095.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox096.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox097.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox098.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox099.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox100.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox101.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox102.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox103.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox104.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox105.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox106.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox107.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox108.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox109.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox110.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox111.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox112.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox113.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox114.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox115.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox116.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox117.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox118.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox119.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox120.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox121.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox122.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox123.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox124.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox125.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox126.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox127.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox128.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox129.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox130.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox131.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox132.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox133.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox134.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox135.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox136.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox137.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox138.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox139.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox140.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox141.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox142.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox143.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox144.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox145.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox020.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox021.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox146.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox147.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox148.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox149.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox150.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox151.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox152.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox153.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox154.Items.Add("Address2")
+        App.Forms2.MainForm.ChoiceBox155.Items.Add("City")
+        App.Forms2.MainForm.ChoiceBox156.Items.Add("State")
+        App.Forms2.MainForm.ChoiceBox157.Items.Add("Zip")
+        App.Forms2.MainForm.ChoiceBox158.Items.Add("Home_Phone")
+        App.Forms2.MainForm.ChoiceBox159.Items.Add("Work_Phone")
+        App.Forms2.MainForm.ChoiceBox160.Items.Add("Email_Address1")
+        App.Forms2.MainForm.ChoiceBox161.Items.Add("Last_Name")
+        App.Forms2.MainForm.ChoiceBox162.Items.Add("First_Name")
+        App.Forms2.MainForm.ChoiceBox163.Items.Add("Address1")
+        App.Forms2.MainForm.ChoiceBox164.Items.Add("Address2")
 
         ' HasColumnNames makes the first row the source of GetColumnName, not a data row.
         Dim csv As New Csv()
         csv.HasColumnNames = True
         ' On failure the boxes already hold their standard names, so get_userfields can still
         ' select index 0. No schema is written in that case.
-        Dim success As Boolean = csv.LoadFile(MainForm.FileOpenDialog.FileName)
+        Dim success As Boolean = csv.LoadFile(App.Forms2.MainForm.FileOpenDialog.FileName)
         If Not success Then
             MsgBox(csv.LastErrorText)
             Exit Sub
         End If
 
-        Dim folder As String = System.IO.Path.GetDirectoryName(MainForm.FileOpenDialog.FileName)
-        Dim csvFile As String = System.IO.Path.GetFileName(MainForm.FileOpenDialog.FileName)
+        Dim folder As String = System.IO.Path.GetDirectoryName(App.Forms2.MainForm.FileOpenDialog.FileName)
+        Dim csvFile As String = System.IO.Path.GetFileName(App.Forms2.MainForm.FileOpenDialog.FileName)
         ' The schema file lives in the CSV's own folder, because the ODBC text driver reads that
         ' folder as DBQ in LoadTableFromFolder.
         Dim schemaPath As String = folder + LookupTables4.GetString(393197064)
@@ -242,170 +242,170 @@ Public NotInheritable Class CsvImportForm
             If colName.ToString() <> "Not Completed" Then
                 writer.WriteLine(colLine)
             End If
-            MainForm.ChoiceBox001.Items.Add(colName.ToString())
-            MainForm.ChoiceBox002.Items.Add(colName.ToString())
-            MainForm.ChoiceBox003.Items.Add(colName.ToString())
-            MainForm.ChoiceBox004.Items.Add(colName.ToString())
-            MainForm.ChoiceBox005.Items.Add(colName.ToString())
-            MainForm.ChoiceBox006.Items.Add(colName.ToString())
-            MainForm.ChoiceBox007.Items.Add(colName.ToString())
-            MainForm.ChoiceBox008.Items.Add(colName.ToString())
-            MainForm.ChoiceBox009.Items.Add(colName.ToString())
-            MainForm.ChoiceBox010.Items.Add(colName.ToString())
-            MainForm.ChoiceBox011.Items.Add(colName.ToString())
-            MainForm.ChoiceBox012.Items.Add(colName.ToString())
-            MainForm.ChoiceBox013.Items.Add(colName.ToString())
-            MainForm.ChoiceBox014.Items.Add(colName.ToString())
-            MainForm.ChoiceBox015.Items.Add(colName.ToString())
-            MainForm.ChoiceBox016.Items.Add(colName.ToString())
-            MainForm.ChoiceBox017.Items.Add(colName.ToString())
-            MainForm.ChoiceBox018.Items.Add(colName.ToString())
-            MainForm.ChoiceBox019.Items.Add(colName.ToString())
-            MainForm.ChoiceBox022.Items.Add(colName.ToString())
-            MainForm.ChoiceBox023.Items.Add(colName.ToString())
-            MainForm.ChoiceBox024.Items.Add(colName.ToString())
-            MainForm.ChoiceBox025.Items.Add(colName.ToString())
-            MainForm.ChoiceBox026.Items.Add(colName.ToString())
-            MainForm.ChoiceBox027.Items.Add(colName.ToString())
-            MainForm.ChoiceBox028.Items.Add(colName.ToString())
-            MainForm.ChoiceBox029.Items.Add(colName.ToString())
-            MainForm.ChoiceBox030.Items.Add(colName.ToString())
-            MainForm.ChoiceBox031.Items.Add(colName.ToString())
-            MainForm.ChoiceBox032.Items.Add(colName.ToString())
-            MainForm.ChoiceBox033.Items.Add(colName.ToString())
-            MainForm.ChoiceBox034.Items.Add(colName.ToString())
-            MainForm.ChoiceBox035.Items.Add(colName.ToString())
-            MainForm.ChoiceBox036.Items.Add(colName.ToString())
-            MainForm.ChoiceBox037.Items.Add(colName.ToString())
-            MainForm.ChoiceBox038.Items.Add(colName.ToString())
-            MainForm.ChoiceBox039.Items.Add(colName.ToString())
-            MainForm.ChoiceBox040.Items.Add(colName.ToString())
-            MainForm.ChoiceBox041.Items.Add(colName.ToString())
-            MainForm.ChoiceBox042.Items.Add(colName.ToString())
-            MainForm.ChoiceBox043.Items.Add(colName.ToString())
-            MainForm.ChoiceBox044.Items.Add(colName.ToString())
-            MainForm.ChoiceBox045.Items.Add(colName.ToString())
-            MainForm.ChoiceBox046.Items.Add(colName.ToString())
-            MainForm.ChoiceBox047.Items.Add(colName.ToString())
-            MainForm.ChoiceBox048.Items.Add(colName.ToString())
-            MainForm.ChoiceBox049.Items.Add(colName.ToString())
-            MainForm.ChoiceBox050.Items.Add(colName.ToString())
-            MainForm.ChoiceBox051.Items.Add(colName.ToString())
-            MainForm.ChoiceBox052.Items.Add(colName.ToString())
-            MainForm.ChoiceBox053.Items.Add(colName.ToString())
-            MainForm.ChoiceBox054.Items.Add(colName.ToString())
-            MainForm.ChoiceBox055.Items.Add(colName.ToString())
-            MainForm.ChoiceBox056.Items.Add(colName.ToString())
-            MainForm.ChoiceBox057.Items.Add(colName.ToString())
-            MainForm.ChoiceBox058.Items.Add(colName.ToString())
-            MainForm.ChoiceBox059.Items.Add(colName.ToString())
-            MainForm.ChoiceBox060.Items.Add(colName.ToString())
-            MainForm.ChoiceBox061.Items.Add(colName.ToString())
-            MainForm.ChoiceBox062.Items.Add(colName.ToString())
-            MainForm.ChoiceBox063.Items.Add(colName.ToString())
-            MainForm.ChoiceBox064.Items.Add(colName.ToString())
-            MainForm.ChoiceBox065.Items.Add(colName.ToString())
-            MainForm.ChoiceBox066.Items.Add(colName.ToString())
-            MainForm.ChoiceBox067.Items.Add(colName.ToString())
-            MainForm.ChoiceBox068.Items.Add(colName.ToString())
-            MainForm.ChoiceBox069.Items.Add(colName.ToString())
-            MainForm.ChoiceBox070.Items.Add(colName.ToString())
-            MainForm.ChoiceBox071.Items.Add(colName.ToString())
-            MainForm.ChoiceBox072.Items.Add(colName.ToString())
-            MainForm.ChoiceBox073.Items.Add(colName.ToString())
-            MainForm.ChoiceBox074.Items.Add(colName.ToString())
-            MainForm.ChoiceBox075.Items.Add(colName.ToString())
-            MainForm.ChoiceBox076.Items.Add(colName.ToString())
-            MainForm.ChoiceBox077.Items.Add(colName.ToString())
-            MainForm.ChoiceBox078.Items.Add(colName.ToString())
-            MainForm.ChoiceBox079.Items.Add(colName.ToString())
-            MainForm.ChoiceBox080.Items.Add(colName.ToString())
-            MainForm.ChoiceBox081.Items.Add(colName.ToString())
-            MainForm.ChoiceBox082.Items.Add(colName.ToString())
-            MainForm.ChoiceBox083.Items.Add(colName.ToString())
-            MainForm.ChoiceBox084.Items.Add(colName.ToString())
-            MainForm.ChoiceBox085.Items.Add(colName.ToString())
-            MainForm.ChoiceBox086.Items.Add(colName.ToString())
-            MainForm.ChoiceBox087.Items.Add(colName.ToString())
-            MainForm.ChoiceBox088.Items.Add(colName.ToString())
-            MainForm.ChoiceBox089.Items.Add(colName.ToString())
-            MainForm.ChoiceBox090.Items.Add(colName.ToString())
-            MainForm.ChoiceBox091.Items.Add(colName.ToString())
-            MainForm.ChoiceBox092.Items.Add(colName.ToString())
-            MainForm.ChoiceBox093.Items.Add(colName.ToString())
-            MainForm.ChoiceBox094.Items.Add(colName.ToString())
-            MainForm.ChoiceBox095.Items.Add(colName.ToString())
-            MainForm.ChoiceBox096.Items.Add(colName.ToString())
-            MainForm.ChoiceBox097.Items.Add(colName.ToString())
-            MainForm.ChoiceBox098.Items.Add(colName.ToString())
-            MainForm.ChoiceBox099.Items.Add(colName.ToString())
-            MainForm.ChoiceBox100.Items.Add(colName.ToString())
-            MainForm.ChoiceBox101.Items.Add(colName.ToString())
-            MainForm.ChoiceBox102.Items.Add(colName.ToString())
-            MainForm.ChoiceBox103.Items.Add(colName.ToString())
-            MainForm.ChoiceBox104.Items.Add(colName.ToString())
-            MainForm.ChoiceBox105.Items.Add(colName.ToString())
-            MainForm.ChoiceBox106.Items.Add(colName.ToString())
-            MainForm.ChoiceBox107.Items.Add(colName.ToString())
-            MainForm.ChoiceBox108.Items.Add(colName.ToString())
-            MainForm.ChoiceBox109.Items.Add(colName.ToString())
-            MainForm.ChoiceBox110.Items.Add(colName.ToString())
-            MainForm.ChoiceBox111.Items.Add(colName.ToString())
-            MainForm.ChoiceBox112.Items.Add(colName.ToString())
-            MainForm.ChoiceBox113.Items.Add(colName.ToString())
-            MainForm.ChoiceBox114.Items.Add(colName.ToString())
-            MainForm.ChoiceBox115.Items.Add(colName.ToString())
-            MainForm.ChoiceBox116.Items.Add(colName.ToString())
-            MainForm.ChoiceBox117.Items.Add(colName.ToString())
-            MainForm.ChoiceBox118.Items.Add(colName.ToString())
-            MainForm.ChoiceBox119.Items.Add(colName.ToString())
-            MainForm.ChoiceBox120.Items.Add(colName.ToString())
-            MainForm.ChoiceBox121.Items.Add(colName.ToString())
-            MainForm.ChoiceBox122.Items.Add(colName.ToString())
-            MainForm.ChoiceBox123.Items.Add(colName.ToString())
-            MainForm.ChoiceBox124.Items.Add(colName.ToString())
-            MainForm.ChoiceBox125.Items.Add(colName.ToString())
-            MainForm.ChoiceBox126.Items.Add(colName.ToString())
-            MainForm.ChoiceBox127.Items.Add(colName.ToString())
-            MainForm.ChoiceBox128.Items.Add(colName.ToString())
-            MainForm.ChoiceBox129.Items.Add(colName.ToString())
-            MainForm.ChoiceBox130.Items.Add(colName.ToString())
-            MainForm.ChoiceBox131.Items.Add(colName.ToString())
-            MainForm.ChoiceBox132.Items.Add(colName.ToString())
-            MainForm.ChoiceBox133.Items.Add(colName.ToString())
-            MainForm.ChoiceBox134.Items.Add(colName.ToString())
-            MainForm.ChoiceBox135.Items.Add(colName.ToString())
-            MainForm.ChoiceBox136.Items.Add(colName.ToString())
-            MainForm.ChoiceBox137.Items.Add(colName.ToString())
-            MainForm.ChoiceBox138.Items.Add(colName.ToString())
-            MainForm.ChoiceBox139.Items.Add(colName.ToString())
-            MainForm.ChoiceBox140.Items.Add(colName.ToString())
-            MainForm.ChoiceBox141.Items.Add(colName.ToString())
-            MainForm.ChoiceBox142.Items.Add(colName.ToString())
-            MainForm.ChoiceBox143.Items.Add(colName.ToString())
-            MainForm.ChoiceBox144.Items.Add(colName.ToString())
-            MainForm.ChoiceBox145.Items.Add(colName.ToString())
-            MainForm.ChoiceBox020.Items.Add(colName.ToString())
-            MainForm.ChoiceBox021.Items.Add(colName.ToString())
-            MainForm.ChoiceBox146.Items.Add(colName.ToString())
-            MainForm.ChoiceBox147.Items.Add(colName.ToString())
-            MainForm.ChoiceBox148.Items.Add(colName.ToString())
-            MainForm.ChoiceBox149.Items.Add(colName.ToString())
-            MainForm.ChoiceBox150.Items.Add(colName.ToString())
-            MainForm.ChoiceBox151.Items.Add(colName.ToString())
-            MainForm.ChoiceBox152.Items.Add(colName.ToString())
-            MainForm.ChoiceBox153.Items.Add(colName.ToString())
-            MainForm.ChoiceBox154.Items.Add(colName.ToString())
-            MainForm.ChoiceBox155.Items.Add(colName.ToString())
-            MainForm.ChoiceBox156.Items.Add(colName.ToString())
-            MainForm.ChoiceBox157.Items.Add(colName.ToString())
-            MainForm.ChoiceBox158.Items.Add(colName.ToString())
-            MainForm.ChoiceBox159.Items.Add(colName.ToString())
-            MainForm.ChoiceBox160.Items.Add(colName.ToString())
-            MainForm.ChoiceBox161.Items.Add(colName.ToString())
-            MainForm.ChoiceBox162.Items.Add(colName.ToString())
-            MainForm.ChoiceBox163.Items.Add(colName.ToString())
-            MainForm.ChoiceBox164.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox001.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox002.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox003.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox004.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox005.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox006.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox007.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox008.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox009.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox010.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox011.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox012.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox013.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox014.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox015.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox016.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox017.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox018.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox019.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox022.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox023.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox024.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox025.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox026.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox027.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox028.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox029.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox030.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox031.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox032.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox033.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox034.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox035.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox036.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox037.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox038.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox039.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox040.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox041.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox042.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox043.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox044.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox045.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox046.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox047.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox048.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox049.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox050.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox051.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox052.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox053.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox054.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox055.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox056.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox057.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox058.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox059.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox060.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox061.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox062.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox063.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox064.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox065.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox066.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox067.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox068.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox069.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox070.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox071.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox072.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox073.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox074.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox075.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox076.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox077.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox078.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox079.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox080.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox081.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox082.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox083.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox084.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox085.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox086.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox087.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox088.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox089.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox090.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox091.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox092.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox093.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox094.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox095.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox096.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox097.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox098.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox099.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox100.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox101.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox102.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox103.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox104.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox105.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox106.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox107.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox108.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox109.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox110.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox111.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox112.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox113.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox114.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox115.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox116.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox117.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox118.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox119.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox120.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox121.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox122.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox123.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox124.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox125.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox126.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox127.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox128.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox129.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox130.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox131.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox132.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox133.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox134.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox135.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox136.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox137.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox138.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox139.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox140.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox141.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox142.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox143.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox144.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox145.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox020.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox021.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox146.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox147.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox148.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox149.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox150.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox151.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox152.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox153.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox154.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox155.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox156.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox157.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox158.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox159.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox160.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox161.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox162.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox163.Items.Add(colName.ToString())
+            App.Forms2.MainForm.ChoiceBox164.Items.Add(colName.ToString())
             colNumber = colNumber + 1
         Next
         ' Closing flushes the schema to disk. This has to happen before LoadTableFromFolder asks
@@ -422,181 +422,181 @@ Public NotInheritable Class CsvImportForm
         populate_database()
         ' Index 0 is the standard field name added first in populate_database. Every box has at
         ' least that item, so this never selects past the end of an empty list.
-        MainForm.ChoiceBox001.SelectedIndex = 0
-        MainForm.ChoiceBox002.SelectedIndex = 0
-        MainForm.ChoiceBox003.SelectedIndex = 0
-        MainForm.ChoiceBox004.SelectedIndex = 0
-        MainForm.ChoiceBox005.SelectedIndex = 0
-        MainForm.ChoiceBox006.SelectedIndex = 0
-        MainForm.ChoiceBox007.SelectedIndex = 0
-        MainForm.ChoiceBox008.SelectedIndex = 0
-        MainForm.ChoiceBox009.SelectedIndex = 0
-        MainForm.ChoiceBox010.SelectedIndex = 0
-        MainForm.ChoiceBox011.SelectedIndex = 0
-        MainForm.ChoiceBox012.SelectedIndex = 0
-        MainForm.ChoiceBox013.SelectedIndex = 0
-        MainForm.ChoiceBox014.SelectedIndex = 0
-        MainForm.ChoiceBox015.SelectedIndex = 0
-        MainForm.ChoiceBox016.SelectedIndex = 0
-        MainForm.ChoiceBox017.SelectedIndex = 0
-        MainForm.ChoiceBox018.SelectedIndex = 0
-        MainForm.ChoiceBox019.SelectedIndex = 0
-        MainForm.ChoiceBox022.SelectedIndex = 0
-        MainForm.ChoiceBox023.SelectedIndex = 0
-        MainForm.ChoiceBox024.SelectedIndex = 0
-        MainForm.ChoiceBox025.SelectedIndex = 0
-        MainForm.ChoiceBox026.SelectedIndex = 0
-        MainForm.ChoiceBox027.SelectedIndex = 0
-        MainForm.ChoiceBox028.SelectedIndex = 0
-        MainForm.ChoiceBox029.SelectedIndex = 0
-        MainForm.ChoiceBox030.SelectedIndex = 0
-        MainForm.ChoiceBox031.SelectedIndex = 0
-        MainForm.ChoiceBox032.SelectedIndex = 0
-        MainForm.ChoiceBox033.SelectedIndex = 0
-        MainForm.ChoiceBox034.SelectedIndex = 0
-        MainForm.ChoiceBox035.SelectedIndex = 0
-        MainForm.ChoiceBox036.SelectedIndex = 0
-        MainForm.ChoiceBox037.SelectedIndex = 0
-        MainForm.ChoiceBox038.SelectedIndex = 0
-        MainForm.ChoiceBox039.SelectedIndex = 0
-        MainForm.ChoiceBox040.SelectedIndex = 0
-        MainForm.ChoiceBox041.SelectedIndex = 0
-        MainForm.ChoiceBox042.SelectedIndex = 0
-        MainForm.ChoiceBox043.SelectedIndex = 0
-        MainForm.ChoiceBox044.SelectedIndex = 0
-        MainForm.ChoiceBox045.SelectedIndex = 0
-        MainForm.ChoiceBox046.SelectedIndex = 0
-        MainForm.ChoiceBox047.SelectedIndex = 0
-        MainForm.ChoiceBox048.SelectedIndex = 0
-        MainForm.ChoiceBox049.SelectedIndex = 0
-        MainForm.ChoiceBox050.SelectedIndex = 0
-        MainForm.ChoiceBox051.SelectedIndex = 0
-        MainForm.ChoiceBox052.SelectedIndex = 0
-        MainForm.ChoiceBox053.SelectedIndex = 0
-        MainForm.ChoiceBox054.SelectedIndex = 0
-        MainForm.ChoiceBox055.SelectedIndex = 0
-        MainForm.ChoiceBox056.SelectedIndex = 0
-        MainForm.ChoiceBox057.SelectedIndex = 0
-        MainForm.ChoiceBox058.SelectedIndex = 0
-        MainForm.ChoiceBox059.SelectedIndex = 0
-        MainForm.ChoiceBox060.SelectedIndex = 0
-        MainForm.ChoiceBox061.SelectedIndex = 0
-        MainForm.ChoiceBox062.SelectedIndex = 0
-        MainForm.ChoiceBox063.SelectedIndex = 0
-        MainForm.ChoiceBox064.SelectedIndex = 0
-        MainForm.ChoiceBox065.SelectedIndex = 0
-        MainForm.ChoiceBox066.SelectedIndex = 0
-        MainForm.ChoiceBox067.SelectedIndex = 0
-        MainForm.ChoiceBox068.SelectedIndex = 0
-        MainForm.ChoiceBox069.SelectedIndex = 0
-        MainForm.ChoiceBox070.SelectedIndex = 0
-        MainForm.ChoiceBox071.SelectedIndex = 0
-        MainForm.ChoiceBox072.SelectedIndex = 0
-        MainForm.ChoiceBox073.SelectedIndex = 0
-        MainForm.ChoiceBox074.SelectedIndex = 0
-        MainForm.ChoiceBox075.SelectedIndex = 0
-        MainForm.ChoiceBox076.SelectedIndex = 0
-        MainForm.ChoiceBox077.SelectedIndex = 0
-        MainForm.ChoiceBox078.SelectedIndex = 0
-        MainForm.ChoiceBox079.SelectedIndex = 0
-        MainForm.ChoiceBox080.SelectedIndex = 0
-        MainForm.ChoiceBox081.SelectedIndex = 0
-        MainForm.ChoiceBox082.SelectedIndex = 0
-        MainForm.ChoiceBox083.SelectedIndex = 0
-        MainForm.ChoiceBox084.SelectedIndex = 0
-        MainForm.ChoiceBox085.SelectedIndex = 0
-        MainForm.ChoiceBox086.SelectedIndex = 0
-        MainForm.ChoiceBox087.SelectedIndex = 0
-        MainForm.ChoiceBox088.SelectedIndex = 0
-        MainForm.ChoiceBox089.SelectedIndex = 0
-        MainForm.ChoiceBox090.SelectedIndex = 0
-        MainForm.ChoiceBox091.SelectedIndex = 0
-        MainForm.ChoiceBox092.SelectedIndex = 0
-        MainForm.ChoiceBox093.SelectedIndex = 0
-        MainForm.ChoiceBox094.SelectedIndex = 0
-        MainForm.ChoiceBox095.SelectedIndex = 0
-        MainForm.ChoiceBox096.SelectedIndex = 0
-        MainForm.ChoiceBox097.SelectedIndex = 0
-        MainForm.ChoiceBox098.SelectedIndex = 0
-        MainForm.ChoiceBox099.SelectedIndex = 0
-        MainForm.ChoiceBox100.SelectedIndex = 0
-        MainForm.ChoiceBox101.SelectedIndex = 0
-        MainForm.ChoiceBox102.SelectedIndex = 0
-        MainForm.ChoiceBox103.SelectedIndex = 0
-        MainForm.ChoiceBox104.SelectedIndex = 0
-        MainForm.ChoiceBox105.SelectedIndex = 0
-        MainForm.ChoiceBox106.SelectedIndex = 0
-        MainForm.ChoiceBox107.SelectedIndex = 0
-        MainForm.ChoiceBox108.SelectedIndex = 0
-        MainForm.ChoiceBox109.SelectedIndex = 0
-        MainForm.ChoiceBox110.SelectedIndex = 0
-        MainForm.ChoiceBox111.SelectedIndex = 0
-        MainForm.ChoiceBox112.SelectedIndex = 0
-        MainForm.ChoiceBox113.SelectedIndex = 0
-        MainForm.ChoiceBox114.SelectedIndex = 0
-        MainForm.ChoiceBox115.SelectedIndex = 0
-        MainForm.ChoiceBox116.SelectedIndex = 0
-        MainForm.ChoiceBox117.SelectedIndex = 0
-        MainForm.ChoiceBox118.SelectedIndex = 0
-        MainForm.ChoiceBox119.SelectedIndex = 0
-        MainForm.ChoiceBox120.SelectedIndex = 0
-        MainForm.ChoiceBox121.SelectedIndex = 0
-        MainForm.ChoiceBox122.SelectedIndex = 0
-        MainForm.ChoiceBox123.SelectedIndex = 0
-        MainForm.ChoiceBox124.SelectedIndex = 0
-        MainForm.ChoiceBox125.SelectedIndex = 0
-        MainForm.ChoiceBox126.SelectedIndex = 0
-        MainForm.ChoiceBox127.SelectedIndex = 0
-        MainForm.ChoiceBox128.SelectedIndex = 0
-        MainForm.ChoiceBox129.SelectedIndex = 0
-        MainForm.ChoiceBox130.SelectedIndex = 0
-        MainForm.ChoiceBox131.SelectedIndex = 0
-        MainForm.ChoiceBox132.SelectedIndex = 0
-        MainForm.ChoiceBox133.SelectedIndex = 0
-        MainForm.ChoiceBox134.SelectedIndex = 0
-        MainForm.ChoiceBox135.SelectedIndex = 0
-        MainForm.ChoiceBox136.SelectedIndex = 0
-        MainForm.ChoiceBox137.SelectedIndex = 0
-        MainForm.ChoiceBox138.SelectedIndex = 0
-        MainForm.ChoiceBox139.SelectedIndex = 0
-        MainForm.ChoiceBox140.SelectedIndex = 0
-        MainForm.ChoiceBox141.SelectedIndex = 0
-        MainForm.ChoiceBox142.SelectedIndex = 0
-        MainForm.ChoiceBox143.SelectedIndex = 0
-        MainForm.ChoiceBox144.SelectedIndex = 0
-        MainForm.ChoiceBox145.SelectedIndex = 0
-        MainForm.ChoiceBox020.SelectedIndex = 0
-        MainForm.ChoiceBox021.SelectedIndex = 0
-        MainForm.ChoiceBox146.SelectedIndex = 0
-        MainForm.ChoiceBox147.SelectedIndex = 0
-        MainForm.ChoiceBox148.SelectedIndex = 0
-        MainForm.ChoiceBox149.SelectedIndex = 0
-        MainForm.ChoiceBox150.SelectedIndex = 0
-        MainForm.ChoiceBox151.SelectedIndex = 0
-        MainForm.ChoiceBox152.SelectedIndex = 0
-        MainForm.ChoiceBox153.SelectedIndex = 0
-        MainForm.ChoiceBox154.SelectedIndex = 0
-        MainForm.ChoiceBox155.SelectedIndex = 0
-        MainForm.ChoiceBox156.SelectedIndex = 0
-        MainForm.ChoiceBox157.SelectedIndex = 0
-        MainForm.ChoiceBox158.SelectedIndex = 0
-        MainForm.ChoiceBox159.SelectedIndex = 0
-        MainForm.ChoiceBox160.SelectedIndex = 0
-        MainForm.ChoiceBox161.SelectedIndex = 0
-        MainForm.ChoiceBox162.SelectedIndex = 0
-        MainForm.ChoiceBox163.SelectedIndex = 0
-        MainForm.ChoiceBox164.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox001.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox002.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox003.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox004.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox005.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox006.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox007.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox008.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox009.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox010.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox011.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox012.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox013.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox014.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox015.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox016.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox017.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox018.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox019.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox022.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox023.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox024.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox025.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox026.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox027.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox028.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox029.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox030.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox031.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox032.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox033.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox034.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox035.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox036.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox037.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox038.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox039.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox040.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox041.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox042.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox043.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox044.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox045.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox046.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox047.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox048.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox049.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox050.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox051.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox052.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox053.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox054.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox055.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox056.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox057.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox058.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox059.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox060.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox061.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox062.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox063.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox064.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox065.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox066.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox067.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox068.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox069.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox070.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox071.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox072.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox073.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox074.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox075.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox076.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox077.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox078.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox079.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox080.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox081.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox082.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox083.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox084.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox085.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox086.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox087.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox088.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox089.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox090.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox091.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox092.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox093.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox094.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox095.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox096.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox097.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox098.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox099.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox100.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox101.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox102.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox103.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox104.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox105.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox106.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox107.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox108.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox109.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox110.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox111.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox112.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox113.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox114.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox115.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox116.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox117.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox118.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox119.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox120.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox121.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox122.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox123.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox124.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox125.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox126.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox127.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox128.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox129.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox130.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox131.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox132.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox133.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox134.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox135.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox136.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox137.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox138.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox139.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox140.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox141.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox142.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox143.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox144.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox145.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox020.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox021.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox146.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox147.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox148.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox149.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox150.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox151.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox152.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox153.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox154.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox155.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox156.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox157.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox158.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox159.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox160.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox161.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox162.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox163.SelectedIndex = 0
+        App.Forms2.MainForm.ChoiceBox164.SelectedIndex = 0
 
         ' The text driver takes the folder as the data source and the file name as the table.
-        Dim FullPath As String = System.IO.Path.GetDirectoryName(MainForm.FileOpenDialog.FileName)
-        Dim FileName As String = System.IO.Path.GetFileName(MainForm.FileOpenDialog.FileName)
+        Dim FullPath As String = System.IO.Path.GetDirectoryName(App.Forms2.MainForm.FileOpenDialog.FileName)
+        Dim FileName As String = System.IO.Path.GetFileName(App.Forms2.MainForm.FileOpenDialog.FileName)
         Dim data_table As DataTable
         ' LoadTableFromFolder catches query errors itself and returns the table as filled,
         ' possibly empty. This handler sees only errors that escape it, such as building the
         ' connection or binding the grid.
         Try
             data_table = LoadTableFromFolder(FullPath, FileName)
-            MainForm.ResultGrid.DataSource = data_table
+            App.Forms2.MainForm.ResultGrid.DataSource = data_table
         Catch
             MessageBox.Show("Error importing database because your file is open! Please save and close your csv file and try again.")
             ' On this path LoadedTable, the wait cursor, the status text and the Reset/Continue
@@ -606,12 +606,12 @@ Public NotInheritable Class CsvImportForm
         ' Assigned only after the table is bound to the grid.
         LoadedTable = data_table
         ' Reset and Continue are shown only on the success path.
-        MainForm.ResetButton.Visible = True
+        App.Forms2.MainForm.ResetButton.Visible = True
         ' The wait cursor set in StartButton_Click is restored only here.
         Me.Cursor = Cursors.Default
-        MainForm.StatusLabel.Text = "The database has been synchronized with the server, however, if the program continues to lock, please exit and run the program again."
-        MainForm.StatusLabel.BackColor = Color.Transparent
-        MainForm.ContinueButton.Visible = True
+        App.Forms2.MainForm.StatusLabel.Text = "The database has been synchronized with the server, however, if the program continues to lock, please exit and run the program again."
+        App.Forms2.MainForm.StatusLabel.BackColor = Color.Transparent
+        App.Forms2.MainForm.ContinueButton.Visible = True
     End Sub
 
     ''' <summary>
@@ -659,8 +659,8 @@ Public NotInheritable Class CsvImportForm
     ''' </summary>
     Private Sub CancelButton_Click() Handles CancelButton.Click
         Me.Hide()
-        MainForm.StatusLabel.Text = "Not Completed"
-        MainForm.StatusLabel.BackColor = Color.Transparent
+        App.Forms2.MainForm.StatusLabel.Text = "Not Completed"
+        App.Forms2.MainForm.StatusLabel.BackColor = Color.Transparent
     End Sub
 
     ''' <summary>
@@ -678,11 +678,11 @@ Public NotInheritable Class CsvImportForm
     ''' </summary>
     Private Sub StartButton_Click() Handles StartButton.Click
         Me.Cursor = Cursors.WaitCursor
-        MainForm.StatusLabel.BackColor = Color.LightSteelBlue
+        App.Forms2.MainForm.StatusLabel.BackColor = Color.LightSteelBlue
         Me.Hide()
         ' Disabled so a second import cannot begin while this one is pending. Nothing shown here
         ' enables it again.
-        MainForm.StartButton.Enabled = False
+        App.Forms2.MainForm.StartButton.Enabled = False
         Me.LoadTimer.Start()
     End Sub
 

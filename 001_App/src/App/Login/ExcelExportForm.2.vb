@@ -812,272 +812,272 @@ Partial Public NotInheritable Class ExcelExportForm
                     ' First column. When this combo shows the lookup value, the generated receipt
                     ' number is written. Otherwise the record's own mapped column is used. The two
                     ' branches write to ranges taken from different lookups.
-                    If MainForm.SelectedCombo.Text = StringTable.GetString(393196684) Then
+                    If App.Forms2.MainForm.SelectedCombo.Text = StringTable.GetString(393196684) Then
                         .Range(LookupTables2.GetText(393196931) & rwInstallment.ToString).Value = v_receiptNo
                     Else
-                        .Range(LookupTables7.GetString(393196696) & rwInstallment.ToString).Value = row(MainForm.SelectedCombo.Text)
+                        .Range(LookupTables7.GetString(393196696) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.SelectedCombo.Text)
                     End If
                     ' Each combo holds either the name of an imported column or a sentinel value
                     ' meaning unmapped. An unmapped cell is left empty. row(name) looks the column
                     ' up by name and throws ArgumentException for a name the table does not have.
                     ' The sentinels come from several lookups in turn, and each check must keep
                     ' the one it has.
-                    If MainForm.ChoiceBox002.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393197196) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox002.Text)
+                    If App.Forms2.MainForm.ChoiceBox002.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393197196) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox002.Text)
                     End If
-                    If MainForm.ChoiceBox003.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196707) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox003.Text)
+                    If App.Forms2.MainForm.ChoiceBox003.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196707) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox003.Text)
                     End If
-                    If MainForm.ChoiceBox004.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393197306) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox004.Text)
+                    If App.Forms2.MainForm.ChoiceBox004.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393197306) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox004.Text)
                     End If
-                    If MainForm.ChoiceBox005.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393197202) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox005.Text)
+                    If App.Forms2.MainForm.ChoiceBox005.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393197202) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox005.Text)
                     End If
-                    If MainForm.ChoiceBox006.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393197299) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox006.Text)
+                    If App.Forms2.MainForm.ChoiceBox006.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393197299) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox006.Text)
                     End If
-                    If MainForm.ChoiceBox007.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196691) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox007.Text)
+                    If App.Forms2.MainForm.ChoiceBox007.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196691) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox007.Text)
                     End If
-                    If MainForm.ChoiceBox008.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196706) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox008.Text)
+                    If App.Forms2.MainForm.ChoiceBox008.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196706) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox008.Text)
                     End If
-                    If MainForm.ChoiceBox009.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393197219) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox009.Text)
+                    If App.Forms2.MainForm.ChoiceBox009.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393197219) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox009.Text)
                     End If
-                    If MainForm.ChoiceBox010.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196620) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox010.Text)
+                    If App.Forms2.MainForm.ChoiceBox010.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196620) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox010.Text)
                     End If
-                    If MainForm.ChoiceBox011.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196703) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox011.Text)
+                    If App.Forms2.MainForm.ChoiceBox011.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196703) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox011.Text)
                     End If
-                    If MainForm.ChoiceBox019.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393197184) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox019.Text)
+                    If App.Forms2.MainForm.ChoiceBox019.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393197184) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox019.Text)
                     End If
-                    If MainForm.ChoiceBox022.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196705) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox022.Text)
+                    If App.Forms2.MainForm.ChoiceBox022.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196705) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox022.Text)
                     End If
-                    If MainForm.ChoiceBox023.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196733) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox023.Text)
+                    If App.Forms2.MainForm.ChoiceBox023.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196733) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox023.Text)
                     End If
-                    If MainForm.ChoiceBox024.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196611) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox024.Text)
+                    If App.Forms2.MainForm.ChoiceBox024.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196611) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox024.Text)
                     End If
                     ' This check runs the other way round from its neighbours. When unmapped, the
                     ' value typed in TextInputK is written to its own range. When mapped, the
                     ' record's column goes to a different range.
-                    If MainForm.ChoiceBox025.Text = Lexicon.GetString(393196771) Then
+                    If App.Forms2.MainForm.ChoiceBox025.Text = Lexicon.GetString(393196771) Then
                         .Range(LookupTables7.GetString(393197297) & rwInstallment.ToString).Value = SessionState.TextInputK.Text
                     Else
-                        .Range(LookupTables2.GetText(393196732) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox025.Text)
+                        .Range(LookupTables2.GetText(393196732) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox025.Text)
                     End If
-                    If MainForm.ChoiceBox026.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196610) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox026.Text)
+                    If App.Forms2.MainForm.ChoiceBox026.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196610) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox026.Text)
                     End If
-                    If MainForm.ChoiceBox027.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393197189) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox027.Text)
+                    If App.Forms2.MainForm.ChoiceBox027.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393197189) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox027.Text)
                     End If
-                    If MainForm.ChoiceBox029.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196690) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox029.Text)
+                    If App.Forms2.MainForm.ChoiceBox029.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196690) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox029.Text)
                     End If
-                    If MainForm.ChoiceBox030.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196704) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox030.Text)
+                    If App.Forms2.MainForm.ChoiceBox030.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196704) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox030.Text)
                     End If
-                    If MainForm.ChoiceBox020.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393197216) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox020.Text)
+                    If App.Forms2.MainForm.ChoiceBox020.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393197216) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox020.Text)
                     End If
-                    If MainForm.ChoiceBox021.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196609) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox021.Text)
+                    If App.Forms2.MainForm.ChoiceBox021.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196609) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox021.Text)
                     End If
-                    If MainForm.ChoiceBox012.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196702) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox012.Text)
+                    If App.Forms2.MainForm.ChoiceBox012.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196702) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox012.Text)
                     End If
-                    If MainForm.ChoiceBox013.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196689) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox013.Text)
+                    If App.Forms2.MainForm.ChoiceBox013.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196689) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox013.Text)
                     End If
-                    If MainForm.ChoiceBox014.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196711) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox014.Text)
+                    If App.Forms2.MainForm.ChoiceBox014.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196711) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox014.Text)
                     End If
-                    If MainForm.ChoiceBox015.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196723) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox015.Text)
+                    If App.Forms2.MainForm.ChoiceBox015.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196723) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox015.Text)
                     End If
-                    If MainForm.ChoiceBox016.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393197199) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox016.Text)
+                    If App.Forms2.MainForm.ChoiceBox016.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393197199) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox016.Text)
                     End If
-                    If MainForm.ChoiceBox017.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196701) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox017.Text)
+                    If App.Forms2.MainForm.ChoiceBox017.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196701) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox017.Text)
                     End If
-                    If MainForm.ChoiceBox018.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196688) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox018.Text)
+                    If App.Forms2.MainForm.ChoiceBox018.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196688) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox018.Text)
                     End If
-                    If MainForm.ChoiceBox032.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196710) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox032.Text)
+                    If App.Forms2.MainForm.ChoiceBox032.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196710) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox032.Text)
                     End If
-                    If MainForm.ChoiceBox033.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196722) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox033.Text)
+                    If App.Forms2.MainForm.ChoiceBox033.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196722) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox033.Text)
                     End If
-                    If MainForm.ChoiceBox034.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196608) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox034.Text)
+                    If App.Forms2.MainForm.ChoiceBox034.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196608) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox034.Text)
                     End If
-                    If MainForm.ChoiceBox035.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196700) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox035.Text)
+                    If App.Forms2.MainForm.ChoiceBox035.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196700) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox035.Text)
                     End If
-                    If MainForm.ChoiceBox036.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196695) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox036.Text)
+                    If App.Forms2.MainForm.ChoiceBox036.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196695) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox036.Text)
                     End If
-                    If MainForm.ChoiceBox037.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196838) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox037.Text)
+                    If App.Forms2.MainForm.ChoiceBox037.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196838) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox037.Text)
                     End If
-                    If MainForm.ChoiceBox038.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196721) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox038.Text)
+                    If App.Forms2.MainForm.ChoiceBox038.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196721) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox038.Text)
                     End If
-                    If MainForm.ChoiceBox039.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196615) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox039.Text)
+                    If App.Forms2.MainForm.ChoiceBox039.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196615) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox039.Text)
                     End If
-                    If MainForm.ChoiceBox040.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196691) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox040.Text)
+                    If App.Forms2.MainForm.ChoiceBox040.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196691) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox040.Text)
                     End If
-                    If MainForm.ChoiceBox041.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196694) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox041.Text)
+                    If App.Forms2.MainForm.ChoiceBox041.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196694) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox041.Text)
                     End If
-                    If MainForm.ChoiceBox042.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196709) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox042.Text)
+                    If App.Forms2.MainForm.ChoiceBox042.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196709) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox042.Text)
                     End If
-                    If MainForm.ChoiceBox043.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196720) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox043.Text)
+                    If App.Forms2.MainForm.ChoiceBox043.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196720) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox043.Text)
                     End If
-                    If MainForm.ChoiceBox044.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196832) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox044.Text)
+                    If App.Forms2.MainForm.ChoiceBox044.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196832) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox044.Text)
                     End If
-                    If MainForm.ChoiceBox045.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196690) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox045.Text)
+                    If App.Forms2.MainForm.ChoiceBox045.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196690) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox045.Text)
                     End If
-                    If MainForm.ChoiceBox147.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196693) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox147.Text)
+                    If App.Forms2.MainForm.ChoiceBox147.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196693) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox147.Text)
                     End If
-                    If MainForm.ChoiceBox148.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196708) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox148.Text)
+                    If App.Forms2.MainForm.ChoiceBox148.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196708) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox148.Text)
                     End If
-                    If MainForm.ChoiceBox149.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196727) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox149.Text)
+                    If App.Forms2.MainForm.ChoiceBox149.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196727) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox149.Text)
                     End If
-                    If MainForm.ChoiceBox150.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196614) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox150.Text)
+                    If App.Forms2.MainForm.ChoiceBox150.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196614) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox150.Text)
                     End If
-                    If MainForm.ChoiceBox151.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196689) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox151.Text)
+                    If App.Forms2.MainForm.ChoiceBox151.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196689) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox151.Text)
                     End If
-                    If MainForm.ChoiceBox152.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196692) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox152.Text)
+                    If App.Forms2.MainForm.ChoiceBox152.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196692) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox152.Text)
                     End If
-                    If MainForm.ChoiceBox153.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196699) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox153.Text)
+                    If App.Forms2.MainForm.ChoiceBox153.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196699) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox153.Text)
                     End If
-                    If MainForm.ChoiceBox154.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196726) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox154.Text)
+                    If App.Forms2.MainForm.ChoiceBox154.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196726) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox154.Text)
                     End If
-                    If MainForm.ChoiceBox155.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196613) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox155.Text)
+                    If App.Forms2.MainForm.ChoiceBox155.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196613) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox155.Text)
                     End If
-                    If MainForm.ChoiceBox156.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196688) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox156.Text)
+                    If App.Forms2.MainForm.ChoiceBox156.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196688) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox156.Text)
                     End If
-                    If MainForm.ChoiceBox157.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196683) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox157.Text)
+                    If App.Forms2.MainForm.ChoiceBox157.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196683) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox157.Text)
                     End If
-                    If MainForm.ChoiceBox158.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196698) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox158.Text)
+                    If App.Forms2.MainForm.ChoiceBox158.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196698) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox158.Text)
                     End If
-                    If MainForm.ChoiceBox159.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196725) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox159.Text)
+                    If App.Forms2.MainForm.ChoiceBox159.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196725) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox159.Text)
                     End If
-                    If MainForm.ChoiceBox160.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196612) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox160.Text)
+                    If App.Forms2.MainForm.ChoiceBox160.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196612) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox160.Text)
                     End If
-                    If MainForm.ChoiceBox161.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196695) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox161.Text)
+                    If App.Forms2.MainForm.ChoiceBox161.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196695) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox161.Text)
                     End If
-                    If MainForm.ChoiceBox162.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196682) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox162.Text)
+                    If App.Forms2.MainForm.ChoiceBox162.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196682) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox162.Text)
                     End If
-                    If MainForm.ChoiceBox163.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196697) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox163.Text)
+                    If App.Forms2.MainForm.ChoiceBox163.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196697) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox163.Text)
                     End If
-                    If MainForm.ChoiceBox164.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196724) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox164.Text)
+                    If App.Forms2.MainForm.ChoiceBox164.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196724) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox164.Text)
                     End If
-                    If MainForm.ChoiceBox046.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196731) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox046.Text)
+                    If App.Forms2.MainForm.ChoiceBox046.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196731) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox046.Text)
                     End If
-                    If MainForm.ChoiceBox047.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196694) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox047.Text)
+                    If App.Forms2.MainForm.ChoiceBox047.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196694) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox047.Text)
                     End If
-                    If MainForm.ChoiceBox048.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196681) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox048.Text)
+                    If App.Forms2.MainForm.ChoiceBox048.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196681) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox048.Text)
                     End If
-                    If MainForm.ChoiceBox049.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196696) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox049.Text)
+                    If App.Forms2.MainForm.ChoiceBox049.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196696) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox049.Text)
                     End If
-                    If MainForm.ChoiceBox050.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196715) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox050.Text)
+                    If App.Forms2.MainForm.ChoiceBox050.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196715) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox050.Text)
                     End If
-                    If MainForm.ChoiceBox051.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196730) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox051.Text)
+                    If App.Forms2.MainForm.ChoiceBox051.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196730) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox051.Text)
                     End If
-                    If MainForm.ChoiceBox052.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196693) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox052.Text)
+                    If App.Forms2.MainForm.ChoiceBox052.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196693) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox052.Text)
                     End If
-                    If MainForm.ChoiceBox053.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196680) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox053.Text)
+                    If App.Forms2.MainForm.ChoiceBox053.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196680) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox053.Text)
                     End If
-                    If MainForm.ChoiceBox054.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196703) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox054.Text)
+                    If App.Forms2.MainForm.ChoiceBox054.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196703) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox054.Text)
                     End If
-                    If MainForm.ChoiceBox055.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196714) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox055.Text)
+                    If App.Forms2.MainForm.ChoiceBox055.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196714) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox055.Text)
                     End If
-                    If MainForm.ChoiceBox056.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196729) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox056.Text)
+                    If App.Forms2.MainForm.ChoiceBox056.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196729) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox056.Text)
                     End If
-                    If MainForm.ChoiceBox057.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196692) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox057.Text)
+                    If App.Forms2.MainForm.ChoiceBox057.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196692) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox057.Text)
                     End If
-                    If MainForm.ChoiceBox058.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196687) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox058.Text)
+                    If App.Forms2.MainForm.ChoiceBox058.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196687) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox058.Text)
                     End If
-                    If MainForm.ChoiceBox059.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196702) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox059.Text)
+                    If App.Forms2.MainForm.ChoiceBox059.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196702) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox059.Text)
                     End If
-                    If MainForm.ChoiceBox060.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196713) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox060.Text)
+                    If App.Forms2.MainForm.ChoiceBox060.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196713) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox060.Text)
                     End If
-                    If MainForm.ChoiceBox061.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196728) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox061.Text)
+                    If App.Forms2.MainForm.ChoiceBox061.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196728) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox061.Text)
                     End If
-                    If MainForm.ChoiceBox062.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196683) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox062.Text)
+                    If App.Forms2.MainForm.ChoiceBox062.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196683) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox062.Text)
                     End If
-                    If MainForm.ChoiceBox063.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196686) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox063.Text)
+                    If App.Forms2.MainForm.ChoiceBox063.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196686) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox063.Text)
                     End If
-                    If MainForm.ChoiceBox064.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196701) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox064.Text)
+                    If App.Forms2.MainForm.ChoiceBox064.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196701) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox064.Text)
                     End If
-                    If MainForm.ChoiceBox065.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196712) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox065.Text)
+                    If App.Forms2.MainForm.ChoiceBox065.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196712) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox065.Text)
                     End If
-                    If MainForm.ChoiceBox066.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196735) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox066.Text)
+                    If App.Forms2.MainForm.ChoiceBox066.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196735) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox066.Text)
                     End If
-                    If MainForm.ChoiceBox067.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196682) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox067.Text)
+                    If App.Forms2.MainForm.ChoiceBox067.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196682) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox067.Text)
                     End If
-                    If MainForm.ChoiceBox068.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196685) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox068.Text)
+                    If App.Forms2.MainForm.ChoiceBox068.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196685) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox068.Text)
                     End If
-                    If MainForm.ChoiceBox069.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196700) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox069.Text)
+                    If App.Forms2.MainForm.ChoiceBox069.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196700) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox069.Text)
                     End If
                     ' These cells come from fields filled in once for the whole export, so every
                     ' row repeats the same values.
@@ -1096,60 +1096,60 @@ Partial Public NotInheritable Class ExcelExportForm
                     .Range(LookupTables5.GetString(393196690) & rwInstallment.ToString).Value = SessionState.TextInputVC.Text
                     .Range(StringTable.GetString(393196658) & rwInstallment.ToString).Value = SessionState.TextInputVD.Text
                     .Range(LookupTables2.GetText(393196717) & rwInstallment.ToString).Value = SessionState.TextInputVE.Text
-                    If MainForm.ChoiceBox145.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196680) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox145.Text)
+                    If App.Forms2.MainForm.ChoiceBox145.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196680) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox145.Text)
                     End If
-                    If MainForm.ChoiceBox142.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196675) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox142.Text)
+                    If App.Forms2.MainForm.ChoiceBox142.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196675) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox142.Text)
                     End If
-                    If MainForm.ChoiceBox141.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196689) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox141.Text)
+                    If App.Forms2.MainForm.ChoiceBox141.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196689) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox141.Text)
                     End If
                     ' This writes the date text exactly as typed. The cell written from AdDate
                     ' further down holds the same date in the format chosen when AdDate was built.
                     .Range(LookupTables4.GetString(393196779) & rwInstallment.ToString).Value = SessionState.DateInput.Text
-                    If MainForm.ChoiceBox031.Text <> LookupTables2.GetText(393196716) Then
-                        .Range(LookupTables.GetString(393196774) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox031.Text)
+                    If App.Forms2.MainForm.ChoiceBox031.Text <> LookupTables2.GetText(393196716) Then
+                        .Range(LookupTables.GetString(393196774) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox031.Text)
                     End If
                     .Range(LookupTables2.GetText(393196707) & rwInstallment.ToString).Value = SessionState.TextInputVF.Text
-                    If MainForm.ChoiceBox130.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196687) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox130.Text)
+                    If App.Forms2.MainForm.ChoiceBox130.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196687) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox130.Text)
                     End If
-                    If MainForm.ChoiceBox131.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196674) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox131.Text)
+                    If App.Forms2.MainForm.ChoiceBox131.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196674) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox131.Text)
                     End If
-                    If MainForm.ChoiceBox132.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196688) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox132.Text)
+                    If App.Forms2.MainForm.ChoiceBox132.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196688) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox132.Text)
                     End If
-                    If MainForm.ChoiceBox133.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196706) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox133.Text)
+                    If App.Forms2.MainForm.ChoiceBox133.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196706) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox133.Text)
                     End If
-                    If MainForm.ChoiceBox134.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196733) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox134.Text)
+                    If App.Forms2.MainForm.ChoiceBox134.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196733) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox134.Text)
                     End If
-                    If MainForm.ChoiceBox135.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196686) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox135.Text)
+                    If App.Forms2.MainForm.ChoiceBox135.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196686) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox135.Text)
                     End If
-                    If MainForm.ChoiceBox136.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196673) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox136.Text)
+                    If App.Forms2.MainForm.ChoiceBox136.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196673) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox136.Text)
                     End If
-                    If MainForm.ChoiceBox137.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196695) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox137.Text)
+                    If App.Forms2.MainForm.ChoiceBox137.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196695) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox137.Text)
                     End If
-                    If MainForm.ChoiceBox138.Text <> StringTable.GetString(393196684) Then
-                        .Range(LookupTables2.GetText(393196705) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox138.Text)
+                    If App.Forms2.MainForm.ChoiceBox138.Text <> StringTable.GetString(393196684) Then
+                        .Range(LookupTables2.GetText(393196705) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox138.Text)
                     End If
-                    If MainForm.ChoiceBox139.Text <> LookupTables.GetString(393196768) Then
-                        .Range(LookupTables6.GetString(393196732) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox139.Text)
+                    If App.Forms2.MainForm.ChoiceBox139.Text <> LookupTables.GetString(393196768) Then
+                        .Range(LookupTables6.GetString(393196732) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox139.Text)
                     End If
-                    If MainForm.ChoiceBox140.Text <> Lexicon.GetString(393196771) Then
-                        .Range(LookupTables7.GetString(393196685) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox140.Text)
+                    If App.Forms2.MainForm.ChoiceBox140.Text <> Lexicon.GetString(393196771) Then
+                        .Range(LookupTables7.GetString(393196685) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox140.Text)
                     End If
-                    If MainForm.ChoiceBox028.Text <> StringTables.GetString(1577520129) Then
-                        .Range(LookupTables3.GetString(393196672) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox028.Text)
+                    If App.Forms2.MainForm.ChoiceBox028.Text <> StringTables.GetString(1577520129) Then
+                        .Range(LookupTables3.GetString(393196672) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox028.Text)
                     End If
-                    If MainForm.ChoiceBox144.Text <> LookupTables4.GetString(393196790) Then
-                        .Range(LookupTables5.GetString(393196694) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox144.Text)
+                    If App.Forms2.MainForm.ChoiceBox144.Text <> LookupTables4.GetString(393196790) Then
+                        .Range(LookupTables5.GetString(393196694) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox144.Text)
                     End If
                     .Range(LookupTables4.GetString(393196778) & rwInstallment.ToString).Value = AdDate
                     ' When the choice equals this lookup value, the stored agent fee is written.
@@ -1161,188 +1161,188 @@ Partial Public NotInheritable Class ExcelExportForm
                     End If
                     ' From here the checks use a different set of sentinel lookups. Each check
                     ' must keep its own.
-                    If MainForm.ChoiceBox146.Text <> LookupTables3.GetString(393196679) Then
-                        .Range(LookupTables4.GetString(393196777) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox146.Text)
+                    If App.Forms2.MainForm.ChoiceBox146.Text <> LookupTables3.GetString(393196679) Then
+                        .Range(LookupTables4.GetString(393196777) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox146.Text)
                     End If
-                    If MainForm.ChoiceBox070.Text <> LookupTables5.GetString(393196692) Then
-                        .Range(StringTable.GetString(393196674) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox070.Text)
+                    If App.Forms2.MainForm.ChoiceBox070.Text <> LookupTables5.GetString(393196692) Then
+                        .Range(StringTable.GetString(393196674) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox070.Text)
                     End If
-                    If MainForm.ChoiceBox071.Text <> LookupTables2.GetText(393196716) Then
-                        .Range(LookupTables.GetString(393196773) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox071.Text)
+                    If App.Forms2.MainForm.ChoiceBox071.Text <> LookupTables2.GetText(393196716) Then
+                        .Range(LookupTables.GetString(393196773) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox071.Text)
                     End If
-                    If MainForm.ChoiceBox072.Text <> LookupTables6.GetString(393196723) Then
-                        .Range(Lexicon.GetString(393196768) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox072.Text)
+                    If App.Forms2.MainForm.ChoiceBox072.Text <> LookupTables6.GetString(393196723) Then
+                        .Range(Lexicon.GetString(393196768) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox072.Text)
                     End If
-                    If MainForm.ChoiceBox073.Text <> LookupTables7.GetString(393196684) Then
-                        .Range(StringTables.GetString(1577520130) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox073.Text)
+                    If App.Forms2.MainForm.ChoiceBox073.Text <> LookupTables7.GetString(393196684) Then
+                        .Range(StringTables.GetString(1577520130) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox073.Text)
                     End If
-                    If MainForm.ChoiceBox074.Text <> LookupTables3.GetString(393196679) Then
-                        .Range(LookupTables4.GetString(393196776) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox074.Text)
+                    If App.Forms2.MainForm.ChoiceBox074.Text <> LookupTables3.GetString(393196679) Then
+                        .Range(LookupTables4.GetString(393196776) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox074.Text)
                     End If
-                    If MainForm.ChoiceBox075.Text <> LookupTables5.GetString(393196692) Then
-                        .Range(StringTable.GetString(393196673) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox075.Text)
+                    If App.Forms2.MainForm.ChoiceBox075.Text <> LookupTables5.GetString(393196692) Then
+                        .Range(StringTable.GetString(393196673) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox075.Text)
                     End If
-                    If MainForm.ChoiceBox076.Text <> LookupTables2.GetText(393196716) Then
-                        .Range(LookupTables.GetString(393196772) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox076.Text)
+                    If App.Forms2.MainForm.ChoiceBox076.Text <> LookupTables2.GetText(393196716) Then
+                        .Range(LookupTables.GetString(393196772) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox076.Text)
                     End If
-                    If MainForm.ChoiceBox077.Text <> LookupTables6.GetString(393196723) Then
-                        .Range(Lexicon.GetString(393196775) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox077.Text)
+                    If App.Forms2.MainForm.ChoiceBox077.Text <> LookupTables6.GetString(393196723) Then
+                        .Range(Lexicon.GetString(393196775) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox077.Text)
                     End If
-                    If MainForm.ChoiceBox078.Text <> LookupTables7.GetString(393196684) Then
-                        .Range(StringTables.GetString(1577520131) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox078.Text)
+                    If App.Forms2.MainForm.ChoiceBox078.Text <> LookupTables7.GetString(393196684) Then
+                        .Range(StringTables.GetString(1577520131) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox078.Text)
                     End If
-                    If MainForm.ChoiceBox079.Text <> LookupTables3.GetString(393196679) Then
-                        .Range(LookupTables4.GetString(393196783) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox079.Text)
+                    If App.Forms2.MainForm.ChoiceBox079.Text <> LookupTables3.GetString(393196679) Then
+                        .Range(LookupTables4.GetString(393196783) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox079.Text)
                     End If
-                    If MainForm.ChoiceBox080.Text <> LookupTables5.GetString(393196692) Then
-                        .Range(StringTable.GetString(393196672) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox080.Text)
+                    If App.Forms2.MainForm.ChoiceBox080.Text <> LookupTables5.GetString(393196692) Then
+                        .Range(StringTable.GetString(393196672) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox080.Text)
                     End If
-                    If MainForm.ChoiceBox081.Text <> LookupTables2.GetText(393196716) Then
-                        .Range(LookupTables.GetString(393196763) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox081.Text)
+                    If App.Forms2.MainForm.ChoiceBox081.Text <> LookupTables2.GetText(393196716) Then
+                        .Range(LookupTables.GetString(393196763) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox081.Text)
                     End If
-                    If MainForm.ChoiceBox082.Text <> LookupTables6.GetString(393196723) Then
-                        .Range(Lexicon.GetString(393196774) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox082.Text)
+                    If App.Forms2.MainForm.ChoiceBox082.Text <> LookupTables6.GetString(393196723) Then
+                        .Range(Lexicon.GetString(393196774) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox082.Text)
                     End If
-                    If MainForm.ChoiceBox083.Text <> LookupTables7.GetString(393196684) Then
-                        .Range(StringTables.GetString(1577520140) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox083.Text)
+                    If App.Forms2.MainForm.ChoiceBox083.Text <> LookupTables7.GetString(393196684) Then
+                        .Range(StringTables.GetString(1577520140) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox083.Text)
                     End If
-                    If MainForm.ChoiceBox084.Text <> LookupTables3.GetString(393196679) Then
-                        .Range(LookupTables4.GetString(393196782) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox084.Text)
+                    If App.Forms2.MainForm.ChoiceBox084.Text <> LookupTables3.GetString(393196679) Then
+                        .Range(LookupTables4.GetString(393196782) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox084.Text)
                     End If
-                    If MainForm.ChoiceBox085.Text <> LookupTables5.GetString(393196692) Then
-                        .Range(StringTable.GetString(393196679) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox085.Text)
+                    If App.Forms2.MainForm.ChoiceBox085.Text <> LookupTables5.GetString(393196692) Then
+                        .Range(StringTable.GetString(393196679) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox085.Text)
                     End If
-                    If MainForm.ChoiceBox086.Text <> LookupTables2.GetText(393196716) Then
-                        .Range(LookupTables.GetString(393196762) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox086.Text)
+                    If App.Forms2.MainForm.ChoiceBox086.Text <> LookupTables2.GetText(393196716) Then
+                        .Range(LookupTables.GetString(393196762) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox086.Text)
                     End If
-                    If MainForm.ChoiceBox087.Text <> LookupTables6.GetString(393196723) Then
-                        .Range(Lexicon.GetString(393196773) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox087.Text)
+                    If App.Forms2.MainForm.ChoiceBox087.Text <> LookupTables6.GetString(393196723) Then
+                        .Range(Lexicon.GetString(393196773) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox087.Text)
                     End If
-                    If MainForm.ChoiceBox088.Text <> LookupTables7.GetString(393196684) Then
-                        .Range(StringTables.GetString(1577520141) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox088.Text)
+                    If App.Forms2.MainForm.ChoiceBox088.Text <> LookupTables7.GetString(393196684) Then
+                        .Range(StringTables.GetString(1577520141) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox088.Text)
                     End If
-                    If MainForm.ChoiceBox089.Text <> LookupTables3.GetString(393196679) Then
-                        .Range(LookupTables4.GetString(393196781) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox089.Text)
+                    If App.Forms2.MainForm.ChoiceBox089.Text <> LookupTables3.GetString(393196679) Then
+                        .Range(LookupTables4.GetString(393196781) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox089.Text)
                     End If
-                    If MainForm.ChoiceBox090.Text <> LookupTables5.GetString(393196692) Then
-                        .Range(StringTable.GetString(393196678) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox090.Text)
+                    If App.Forms2.MainForm.ChoiceBox090.Text <> LookupTables5.GetString(393196692) Then
+                        .Range(StringTable.GetString(393196678) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox090.Text)
                     End If
-                    If MainForm.ChoiceBox091.Text <> LookupTables2.GetText(393196716) Then
-                        .Range(LookupTables.GetString(393196761) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox091.Text)
+                    If App.Forms2.MainForm.ChoiceBox091.Text <> LookupTables2.GetText(393196716) Then
+                        .Range(LookupTables.GetString(393196761) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox091.Text)
                     End If
-                    If MainForm.ChoiceBox092.Text <> LookupTables6.GetString(393196723) Then
-                        .Range(Lexicon.GetString(393196772) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox092.Text)
+                    If App.Forms2.MainForm.ChoiceBox092.Text <> LookupTables6.GetString(393196723) Then
+                        .Range(Lexicon.GetString(393196772) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox092.Text)
                     End If
-                    If MainForm.ChoiceBox093.Text <> LookupTables7.GetString(393196684) Then
-                        .Range(StringTables.GetString(1577520142) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox093.Text)
+                    If App.Forms2.MainForm.ChoiceBox093.Text <> LookupTables7.GetString(393196684) Then
+                        .Range(StringTables.GetString(1577520142) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox093.Text)
                     End If
-                    If MainForm.ChoiceBox094.Text <> LookupTables3.GetString(393196679) Then
-                        .Range(LookupTables4.GetString(393196780) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox094.Text)
+                    If App.Forms2.MainForm.ChoiceBox094.Text <> LookupTables3.GetString(393196679) Then
+                        .Range(LookupTables4.GetString(393196780) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox094.Text)
                     End If
-                    If MainForm.ChoiceBox095.Text <> LookupTables5.GetString(393196692) Then
-                        .Range(StringTable.GetString(393196677) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox095.Text)
+                    If App.Forms2.MainForm.ChoiceBox095.Text <> LookupTables5.GetString(393196692) Then
+                        .Range(StringTable.GetString(393196677) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox095.Text)
                     End If
-                    If MainForm.ChoiceBox096.Text <> LookupTables2.GetText(393196716) Then
-                        .Range(LookupTables.GetString(393196760) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox096.Text)
+                    If App.Forms2.MainForm.ChoiceBox096.Text <> LookupTables2.GetText(393196716) Then
+                        .Range(LookupTables.GetString(393196760) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox096.Text)
                     End If
-                    If MainForm.ChoiceBox097.Text <> LookupTables6.GetString(393196723) Then
-                        .Range(Lexicon.GetString(393196763) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox097.Text)
+                    If App.Forms2.MainForm.ChoiceBox097.Text <> LookupTables6.GetString(393196723) Then
+                        .Range(Lexicon.GetString(393196763) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox097.Text)
                     End If
-                    If MainForm.ChoiceBox098.Text <> LookupTables7.GetString(393196684) Then
-                        .Range(StringTables.GetString(1577520143) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox098.Text)
+                    If App.Forms2.MainForm.ChoiceBox098.Text <> LookupTables7.GetString(393196684) Then
+                        .Range(StringTables.GetString(1577520143) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox098.Text)
                     End If
-                    If MainForm.ChoiceBox099.Text <> LookupTables3.GetString(393196679) Then
-                        .Range(LookupTables4.GetString(393196771) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox099.Text)
+                    If App.Forms2.MainForm.ChoiceBox099.Text <> LookupTables3.GetString(393196679) Then
+                        .Range(LookupTables4.GetString(393196771) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox099.Text)
                     End If
-                    If MainForm.ChoiceBox100.Text <> LookupTables5.GetString(393196692) Then
-                        .Range(StringTable.GetString(393196676) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox100.Text)
+                    If App.Forms2.MainForm.ChoiceBox100.Text <> LookupTables5.GetString(393196692) Then
+                        .Range(StringTable.GetString(393196676) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox100.Text)
                     End If
-                    If MainForm.ChoiceBox101.Text <> LookupTables2.GetText(393196716) Then
-                        .Range(LookupTables.GetString(393196767) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox101.Text)
+                    If App.Forms2.MainForm.ChoiceBox101.Text <> LookupTables2.GetText(393196716) Then
+                        .Range(LookupTables.GetString(393196767) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox101.Text)
                     End If
-                    If MainForm.ChoiceBox102.Text <> LookupTables6.GetString(393196723) Then
-                        .Range(Lexicon.GetString(393196762) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox102.Text)
+                    If App.Forms2.MainForm.ChoiceBox102.Text <> LookupTables6.GetString(393196723) Then
+                        .Range(Lexicon.GetString(393196762) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox102.Text)
                     End If
-                    If MainForm.ChoiceBox103.Text <> LookupTables7.GetString(393196684) Then
-                        .Range(StringTables.GetString(1577520136) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox103.Text)
+                    If App.Forms2.MainForm.ChoiceBox103.Text <> LookupTables7.GetString(393196684) Then
+                        .Range(StringTables.GetString(1577520136) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox103.Text)
                     End If
-                    If MainForm.ChoiceBox104.Text <> LookupTables3.GetString(393196679) Then
-                        .Range(LookupTables4.GetString(393196770) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox104.Text)
+                    If App.Forms2.MainForm.ChoiceBox104.Text <> LookupTables3.GetString(393196679) Then
+                        .Range(LookupTables4.GetString(393196770) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox104.Text)
                     End If
-                    If MainForm.ChoiceBox105.Text <> LookupTables5.GetString(393196692) Then
-                        .Range(StringTable.GetString(393196795) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox105.Text)
+                    If App.Forms2.MainForm.ChoiceBox105.Text <> LookupTables5.GetString(393196692) Then
+                        .Range(StringTable.GetString(393196795) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox105.Text)
                     End If
-                    If MainForm.ChoiceBox106.Text <> LookupTables2.GetText(393196716) Then
-                        .Range(LookupTables.GetString(393196766) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox106.Text)
+                    If App.Forms2.MainForm.ChoiceBox106.Text <> LookupTables2.GetText(393196716) Then
+                        .Range(LookupTables.GetString(393196766) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox106.Text)
                     End If
-                    If MainForm.ChoiceBox107.Text <> LookupTables6.GetString(393196723) Then
-                        .Range(Lexicon.GetString(393196761) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox107.Text)
+                    If App.Forms2.MainForm.ChoiceBox107.Text <> LookupTables6.GetString(393196723) Then
+                        .Range(Lexicon.GetString(393196761) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox107.Text)
                     End If
-                    If MainForm.ChoiceBox108.Text <> LookupTables7.GetString(393196684) Then
-                        .Range(StringTables.GetString(1577520137) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox108.Text)
+                    If App.Forms2.MainForm.ChoiceBox108.Text <> LookupTables7.GetString(393196684) Then
+                        .Range(StringTables.GetString(1577520137) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox108.Text)
                     End If
-                    If MainForm.ChoiceBox109.Text <> LookupTables3.GetString(393196679) Then
-                        .Range(LookupTables4.GetString(393196769) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox109.Text)
+                    If App.Forms2.MainForm.ChoiceBox109.Text <> LookupTables3.GetString(393196679) Then
+                        .Range(LookupTables4.GetString(393196769) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox109.Text)
                     End If
-                    If MainForm.ChoiceBox110.Text <> LookupTables5.GetString(393196692) Then
-                        .Range(StringTable.GetString(393196794) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox110.Text)
+                    If App.Forms2.MainForm.ChoiceBox110.Text <> LookupTables5.GetString(393196692) Then
+                        .Range(StringTable.GetString(393196794) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox110.Text)
                     End If
-                    If MainForm.ChoiceBox111.Text <> LookupTables2.GetText(393196716) Then
-                        .Range(LookupTables.GetString(393196765) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox111.Text)
+                    If App.Forms2.MainForm.ChoiceBox111.Text <> LookupTables2.GetText(393196716) Then
+                        .Range(LookupTables.GetString(393196765) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox111.Text)
                     End If
-                    If MainForm.ChoiceBox112.Text <> LookupTables6.GetString(393196723) Then
-                        .Range(Lexicon.GetString(393196760) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox112.Text)
+                    If App.Forms2.MainForm.ChoiceBox112.Text <> LookupTables6.GetString(393196723) Then
+                        .Range(Lexicon.GetString(393196760) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox112.Text)
                     End If
-                    If MainForm.ChoiceBox113.Text <> LookupTables7.GetString(393196684) Then
-                        .Range(StringTables.GetString(1577520138) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox113.Text)
+                    If App.Forms2.MainForm.ChoiceBox113.Text <> LookupTables7.GetString(393196684) Then
+                        .Range(StringTables.GetString(1577520138) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox113.Text)
                     End If
-                    If MainForm.ChoiceBox114.Text <> LookupTables3.GetString(393196679) Then
-                        .Range(LookupTables4.GetString(393196768) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox114.Text)
+                    If App.Forms2.MainForm.ChoiceBox114.Text <> LookupTables3.GetString(393196679) Then
+                        .Range(LookupTables4.GetString(393196768) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox114.Text)
                     End If
-                    If MainForm.ChoiceBox115.Text <> LookupTables5.GetString(393196692) Then
-                        .Range(StringTable.GetString(393196793) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox115.Text)
+                    If App.Forms2.MainForm.ChoiceBox115.Text <> LookupTables5.GetString(393196692) Then
+                        .Range(StringTable.GetString(393196793) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox115.Text)
                     End If
-                    If MainForm.ChoiceBox116.Text <> LookupTables2.GetText(393196716) Then
-                        .Range(LookupTables.GetString(393196764) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox116.Text)
+                    If App.Forms2.MainForm.ChoiceBox116.Text <> LookupTables2.GetText(393196716) Then
+                        .Range(LookupTables.GetString(393196764) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox116.Text)
                     End If
-                    If MainForm.ChoiceBox117.Text <> LookupTables6.GetString(393196723) Then
-                        .Range(Lexicon.GetString(393196767) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox117.Text)
+                    If App.Forms2.MainForm.ChoiceBox117.Text <> LookupTables6.GetString(393196723) Then
+                        .Range(Lexicon.GetString(393196767) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox117.Text)
                     End If
-                    If MainForm.ChoiceBox118.Text <> LookupTables7.GetString(393196684) Then
-                        .Range(StringTables.GetString(1577520139) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox118.Text)
+                    If App.Forms2.MainForm.ChoiceBox118.Text <> LookupTables7.GetString(393196684) Then
+                        .Range(StringTables.GetString(1577520139) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox118.Text)
                     End If
-                    If MainForm.ChoiceBox119.Text <> LookupTables3.GetString(393196679) Then
-                        .Range(LookupTables4.GetString(393196775) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox119.Text)
+                    If App.Forms2.MainForm.ChoiceBox119.Text <> LookupTables3.GetString(393196679) Then
+                        .Range(LookupTables4.GetString(393196775) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox119.Text)
                     End If
-                    If MainForm.ChoiceBox120.Text <> LookupTables5.GetString(393196692) Then
-                        .Range(StringTable.GetString(393196792) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox120.Text)
+                    If App.Forms2.MainForm.ChoiceBox120.Text <> LookupTables5.GetString(393196692) Then
+                        .Range(StringTable.GetString(393196792) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox120.Text)
                     End If
-                    If MainForm.ChoiceBox121.Text <> LookupTables2.GetText(393196716) Then
-                        .Range(LookupTables.GetString(393196755) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox121.Text)
+                    If App.Forms2.MainForm.ChoiceBox121.Text <> LookupTables2.GetText(393196716) Then
+                        .Range(LookupTables.GetString(393196755) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox121.Text)
                     End If
-                    If MainForm.ChoiceBox122.Text <> LookupTables6.GetString(393196723) Then
-                        .Range(Lexicon.GetString(393196766) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox122.Text)
+                    If App.Forms2.MainForm.ChoiceBox122.Text <> LookupTables6.GetString(393196723) Then
+                        .Range(Lexicon.GetString(393196766) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox122.Text)
                     End If
-                    If MainForm.ChoiceBox123.Text <> LookupTables7.GetString(393196684) Then
-                        .Range(StringTables.GetString(1577520180) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox123.Text)
+                    If App.Forms2.MainForm.ChoiceBox123.Text <> LookupTables7.GetString(393196684) Then
+                        .Range(StringTables.GetString(1577520180) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox123.Text)
                     End If
-                    If MainForm.ChoiceBox124.Text <> LookupTables3.GetString(393196679) Then
-                        .Range(LookupTables4.GetString(393196774) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox124.Text)
+                    If App.Forms2.MainForm.ChoiceBox124.Text <> LookupTables3.GetString(393196679) Then
+                        .Range(LookupTables4.GetString(393196774) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox124.Text)
                     End If
-                    If MainForm.ChoiceBox125.Text <> LookupTables5.GetString(393196692) Then
-                        .Range(StringTable.GetString(393196799) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox125.Text)
+                    If App.Forms2.MainForm.ChoiceBox125.Text <> LookupTables5.GetString(393196692) Then
+                        .Range(StringTable.GetString(393196799) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox125.Text)
                     End If
-                    If MainForm.ChoiceBox126.Text <> LookupTables2.GetText(393196716) Then
-                        .Range(LookupTables.GetString(393196754) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox126.Text)
+                    If App.Forms2.MainForm.ChoiceBox126.Text <> LookupTables2.GetText(393196716) Then
+                        .Range(LookupTables.GetString(393196754) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox126.Text)
                     End If
-                    If MainForm.ChoiceBox127.Text <> LookupTables6.GetString(393196723) Then
-                        .Range(Lexicon.GetString(393196765) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox127.Text)
+                    If App.Forms2.MainForm.ChoiceBox127.Text <> LookupTables6.GetString(393196723) Then
+                        .Range(Lexicon.GetString(393196765) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox127.Text)
                     End If
-                    If MainForm.ChoiceBox128.Text <> LookupTables7.GetString(393196684) Then
-                        .Range(StringTables.GetString(1577520181) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox128.Text)
+                    If App.Forms2.MainForm.ChoiceBox128.Text <> LookupTables7.GetString(393196684) Then
+                        .Range(StringTables.GetString(1577520181) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox128.Text)
                     End If
-                    If MainForm.ChoiceBox129.Text <> LookupTables3.GetString(393196679) Then
-                        .Range(LookupTables4.GetString(393196773) & rwInstallment.ToString).Value = row(MainForm.ChoiceBox129.Text)
+                    If App.Forms2.MainForm.ChoiceBox129.Text <> LookupTables3.GetString(393196679) Then
+                        .Range(LookupTables4.GetString(393196773) & rwInstallment.ToString).Value = row(App.Forms2.MainForm.ChoiceBox129.Text)
                     End If
                     ' The same admin fee is written on every row.
                     .Range(LookupTables3.GetString(393196678) & rwInstallment.ToString).Value = v_adminFee
