@@ -110,7 +110,7 @@ Partial Public NotInheritable Class SettingsForm
         InputBox04 = ValueBox
         InputBox05 = CodeBox
         InputBox06 = promisesBox
-        InputBox07 = GetSendPromisesLettersBox
+        InputBox07 = SendPromisesLettersBox
         InputBox08 = promisesLetterNameBox
         InputBox09 = paymentReminderBox
         InputBox10 = paymentReminderLetterNameBox

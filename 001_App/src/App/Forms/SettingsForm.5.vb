@@ -93,7 +93,7 @@ Partial Public NotInheritable Class SettingsForm
         ValueBox.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197540)))
         CodeBox.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197462)))
         promisesBox.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197560)))
-        GetSendPromisesLettersBox().DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197469)))
+        SendPromisesLettersBox.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197469)))
         promisesLetterNameBox.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197553)))
         paymentReminderBox.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197531)))
         paymentReminderDaysBox.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197461)))
@@ -343,14 +343,14 @@ Partial Public NotInheritable Class SettingsForm
             RowLabel.Text = StringTables.GetString(1577520999)
         End If
         If promisesBox.Text = LookupTables7.GetString(393197412) Then
-            GetReminderTitleLabel().Text = LookupTables.GetString(393197563)
+            ReminderTitleLabel.Text = LookupTables.GetString(393197563)
         Else
-            GetReminderTitleLabel().Text = LookupTables2.Decode(393197554)
+            ReminderTitleLabel.Text = LookupTables2.Decode(393197554)
         End If
-        If GetSendPromisesLettersBox().Text = StringTable.GetString(393197437) Then
-            GetReminderDaysLabel().Text = LookupTables3.GetString(393197545)
+        If SendPromisesLettersBox.Text = StringTable.GetString(393197437) Then
+            ReminderDaysLabel.Text = LookupTables3.GetString(393197545)
         Else
-            GetReminderDaysLabel().Text = StringTables.GetString(1577520992)
+            ReminderDaysLabel.Text = StringTables.GetString(1577520992)
         End If
         ' The letter name is appended only when both conditions hold. In every other case the
         ' fixed text is shown.
@@ -372,37 +372,37 @@ Partial Public NotInheritable Class SettingsForm
             backupLabel.Text = LookupTables6.GetString(393197354)
         End If
         If paymentReminderBox.Text = LookupTables.GetString(393197322) And Not (paymentReminderLetterNameBox.Text = LookupTables3.GetString(393197369)) Then
-            GetPromisesLetterLabel().Text = LookupTables4.GetString(393197461) + paymentReminderLetterNameBox.Text
+            PromisesLetterLabel.Text = LookupTables4.GetString(393197461) + paymentReminderLetterNameBox.Text
         Else
-            GetPromisesLetterLabel().Text = LookupTables2.Decode(393197552)
+            PromisesLetterLabel.Text = LookupTables2.Decode(393197552)
         End If
         ' Each branch sets the date label and the note label together, so the two always describe
         ' the same schedule. The first branch uses the day box, the second uses the day-of-week
         ' box, and the others ignore both.
         If calculateInterestBox.Text.Trim = LookupTables7.GetString(393197534) Then
-            GetPromisesDateLabel().Text = LookupTables.GetString(393197562)
-            GetPromisesNoteLabel().Text = StringTables.GetString(1577520993) + calculateInterestDayBox.Text + StringTable.GetString(393197567)
+            PromisesDateLabel.Text = LookupTables.GetString(393197562)
+            PromisesNoteLabel.Text = StringTables.GetString(1577520993) + calculateInterestDayBox.Text + StringTable.GetString(393197567)
         ElseIf calculateInterestBox.Text.Trim = Lexicon.GetString(393197494) Then
-            GetPromisesDateLabel().Text = LookupTables2.Decode(393197559)
-            GetPromisesNoteLabel().Text = LookupTables7.GetString(393197533) + calculateInterestDayOfWeekBox.Text + LookupTables5.GetString(393197462)
+            PromisesDateLabel.Text = LookupTables2.Decode(393197559)
+            PromisesNoteLabel.Text = LookupTables7.GetString(393197533) + calculateInterestDayOfWeekBox.Text + LookupTables5.GetString(393197462)
         ElseIf calculateInterestBox.Text.Trim = LookupTables6.GetString(393197453) Then
-            GetPromisesDateLabel().Text = StringTable.GetString(393197566)
-            GetPromisesNoteLabel().Text = Lexicon.GetString(393197374)
+            PromisesDateLabel.Text = StringTable.GetString(393197566)
+            PromisesNoteLabel.Text = Lexicon.GetString(393197374)
         Else
-            GetPromisesDateLabel().Text = LookupTables6.GetString(393197452)
-            GetPromisesNoteLabel().Text = LookupTables3.GetString(393197369)
+            PromisesDateLabel.Text = LookupTables6.GetString(393197452)
+            PromisesNoteLabel.Text = LookupTables3.GetString(393197369)
         End If
         If backupBox.Text.Trim = LookupTables2.Decode(393197337) Then
-            GetPromisesHeadingLabel().Text = LookupTables4.GetString(393197460)
+            PromisesHeadingLabel.Text = LookupTables4.GetString(393197460)
         Else
-            GetPromisesHeadingLabel().Text = LookupTables3.GetString(393197544)
+            PromisesHeadingLabel.Text = LookupTables3.GetString(393197544)
         End If
         ' This is compared after Trim, so a location made only of spaces is treated the same as
         ' the tested value.
         If backupLocationBox.Text.Trim <> LookupTables2.Decode(393197357) Then
-            GetPromisesAmountLabel().Text = LookupTables4.GetString(393197451) + backupLocationBox.Text
+            PromisesAmountLabel.Text = LookupTables4.GetString(393197451) + backupLocationBox.Text
         Else
-            GetPromisesAmountLabel().Text = LookupTables2.Decode(393197357)
+            PromisesAmountLabel.Text = LookupTables2.Decode(393197357)
         End If
         ' The table is stored only after all the preview code has run. An exception above, for
         ' example from CInt or Font, leaves ResultTable unchanged.

@@ -315,15 +315,15 @@ Namespace App.Forms
             End If
 
             If promisesBox.Text = LookupTables2.GetText(393197337) Then
-                GetReminderTitleLabel.Text = LookupTables4.GetString(393197452)
+                ReminderTitleLabel.Text = LookupTables4.GetString(393197452)
             Else
-                GetReminderTitleLabel.Text = LookupTables3.GetString(393197550)
+                ReminderTitleLabel.Text = LookupTables3.GetString(393197550)
             End If
 
-            If GetSendPromisesLettersBox.Text = StringTables.GetString(1577521144) Then
-                GetReminderDaysLabel.Text = LookupTables6.GetString(393197441)
+            If SendPromisesLettersBox.Text = StringTables.GetString(1577521144) Then
+                ReminderDaysLabel.Text = LookupTables6.GetString(393197441)
             Else
-                GetReminderDaysLabel.Text = LookupTables.GetString(393197565)
+                ReminderDaysLabel.Text = LookupTables.GetString(393197565)
             End If
 
             ' The letter name is shown only when ValueBox matches and a name other than the lookup
@@ -349,40 +349,40 @@ Namespace App.Forms
             End If
 
             If paymentReminderBox.Text = LookupTables4.GetString(393197418) And Not paymentReminderLetterNameBox.Text = LookupTables6.GetString(393197354) Then
-                GetPromisesLetterLabel.Text = Lexicon.GetString(393197564) & paymentReminderLetterNameBox.Text
+                PromisesLetterLabel.Text = Lexicon.GetString(393197564) & paymentReminderLetterNameBox.Text
             Else
-                GetPromisesLetterLabel.Text = LookupTables3.GetString(393197548)
+                PromisesLetterLabel.Text = LookupTables3.GetString(393197548)
             End If
 
             ' Three calculation modes are recognised. The first reads the day-of-month box, the
             ' second reads the day-of-week box, and the third has no day note. Any other value
             ' uses the fallback pair.
             If calculateInterestBox.Text.Trim = LookupTables2.GetText(393197556) Then
-                GetPromisesDateLabel.Text = LookupTables4.GetString(393197443)
-                GetPromisesNoteLabel.Text = LookupTables.GetString(393197564) & calculateInterestDayBox.Text & StringTables.GetString(1577521004)
+                PromisesDateLabel.Text = LookupTables4.GetString(393197443)
+                PromisesNoteLabel.Text = LookupTables.GetString(393197564) & calculateInterestDayBox.Text & StringTables.GetString(1577521004)
             ElseIf calculateInterestBox.Text.Trim = StringTable.GetString(393197554) Then
-                GetPromisesDateLabel.Text = LookupTables3.GetString(393197539)
-                GetPromisesNoteLabel.Text = LookupTables2.GetText(393197547) & calculateInterestDayOfWeekBox.Text & LookupTables7.GetString(393197524)
+                PromisesDateLabel.Text = LookupTables3.GetString(393197539)
+                PromisesNoteLabel.Text = LookupTables2.GetText(393197547) & calculateInterestDayOfWeekBox.Text & LookupTables7.GetString(393197524)
             ElseIf calculateInterestBox.Text.Trim = LookupTables5.GetString(393197449) Then
-                GetPromisesDateLabel.Text = StringTables.GetString(1577521005)
-                GetPromisesNoteLabel.Text = StringTable.GetString(393197363)
+                PromisesDateLabel.Text = StringTables.GetString(1577521005)
+                PromisesNoteLabel.Text = StringTable.GetString(393197363)
             Else
-                GetPromisesDateLabel.Text = LookupTables5.GetString(393197448)
-                GetPromisesNoteLabel.Text = LookupTables6.GetString(393197354)
+                PromisesDateLabel.Text = LookupTables5.GetString(393197448)
+                PromisesNoteLabel.Text = LookupTables6.GetString(393197354)
             End If
 
             If backupBox.Text.Trim = LookupTables3.GetString(393197334) Then
-                GetPromisesHeadingLabel.Text = Lexicon.GetString(393197555)
+                PromisesHeadingLabel.Text = Lexicon.GetString(393197555)
             Else
-                GetPromisesHeadingLabel.Text = LookupTables6.GetString(393197440)
+                PromisesHeadingLabel.Text = LookupTables6.GetString(393197440)
             End If
 
             ' The backup location is shown only when it is not equal to the lookup value after
             ' trimming.
             If backupLocationBox.Text.Trim <> LookupTables3.GetString(393197369) Then
-                GetPromisesAmountLabel.Text = Lexicon.GetString(393197554) & backupLocationBox.Text
+                PromisesAmountLabel.Text = Lexicon.GetString(393197554) & backupLocationBox.Text
             Else
-                GetPromisesAmountLabel.Text = LookupTables3.GetString(393197369)
+                PromisesAmountLabel.Text = LookupTables3.GetString(393197369)
             End If
 
         End Sub

@@ -461,7 +461,7 @@ Partial Public Class MainForm2
         ' These two assignments are reached only if every binding above was added without an
         ' exception.
         SharedLabel = StatusLabel
-        SharedTextBox = GetQueryBox
+        SharedTextBox = QueryBox
 
 
     End Sub

@@ -12,14 +12,14 @@ Partial Public NotInheritable Class MainForm2
 
         ' This uses And, not AndAlso, so both boxes are always read. The account counts as blank
         ' only when both are empty.
-        If (GetFilterBox().Text = "" And GetReportBox().Text = "") Then
+        If (FilterBox.Text = "" And ReportBox.Text = "") Then
             MessageBox.Show("Account No. cannot be blank.")
-            GetReportBox().Focus()
+            ReportBox.Focus()
             Exit Sub
         End If
-        If RadioButton1.Checked AndAlso (GetPaymentTypeBox().Text = "" And get_InputBox06().Text = "ဒုံးယမုန်းထ်" And get_InputBox05().Text = "") Then
+        If RadioButton1.Checked AndAlso (PaymentTypeBox.Text = "" And InputBox06.Text = "ဒုံးယမုန်းထ်" And InputBox05.Text = "") Then
             MessageBox.Show("Please Select Payment Type")
-            GetPaymentTypeBox().Focus()
+            PaymentTypeBox.Focus()
             Exit Sub
         End If
         If RadioButton2.Checked AndAlso FullNameBox.Text = "" Then
@@ -27,22 +27,22 @@ Partial Public NotInheritable Class MainForm2
             FullNameBox.Focus()
             Exit Sub
         End If
-        If GetAmountBox().Text = "" Then
+        If AmountBox.Text = "" Then
             MessageBox.Show("Please enter Amount.")
-            GetAmountBox().Focus()
+            AmountBox.Focus()
             Exit Sub
         End If
         ' When this box holds the fixed marker text, only the confirmation runs: no balance
         ' checks, lookup or dialog. Answering Yes appends an arrow, so the next call takes the
         ' Else branch.
-        If GetOverpaymentBox().Text = "ဒုံးယမုန်းထ်" Then
+        If OverpaymentBox.Text = "ဒုံးယမုန်းထ်" Then
             If MessageBox.Show("Overpayment?", "Yes or No", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = DialogResult.Yes Then
-                GetOverpaymentBox().Text = "ဒုံးယမုန်းထ်↿"
+                OverpaymentBox.Text = "ဒုံးယမုန်းထ်↿"
             End If
         Else
-            If GetLoanBalanceBox().Text = "ဒုံးယမုန်းထ်" Then
+            If LoanBalanceBox.Text = "ဒုံးယမုန်းထ်" Then
                 MessageBox.Show("Enter Loan Balance.")
-                GetLoanBalanceBox().Focus()
+                LoanBalanceBox.Focus()
                 Exit Sub
             End If
             If PrincipalBox.Text = "ဒုံးယမုန်းထ်" Then
@@ -50,34 +50,34 @@ Partial Public NotInheritable Class MainForm2
                 PrincipalBox.Focus()
                 Exit Sub
             End If
-            If GetInterestBox().Text = "" Then
+            If InterestBox.Text = "" Then
                 MessageBox.Show("Enter Interest Amount.")
-                GetInterestBox().Focus()
+                InterestBox.Focus()
                 Exit Sub
             End If
-            If GetCashBalanceBox().Text = "" Then
+            If CashBalanceBox.Text = "" Then
                 MessageBox.Show("Enter Cash on Hand Balance.")
-                GetCashBalanceBox().Focus()
+                CashBalanceBox.Focus()
                 Exit Sub
             End If
-            If GetLastBalanceBox().Text = "ဒုံးယမုန်းထ်↿" Then
+            If LastBalanceBox.Text = "ဒုံးယမုန်းထ်↿" Then
                 MessageBox.Show("Enter Last Balance Amount.")
-                GetLastBalanceBox().Focus()
+                LastBalanceBox.Focus()
                 Exit Sub
             End If
-            If GetGlCollectionBox().Text = "ဒုံးယမုန်းထ်" Then
+            If GlCollectionBox.Text = "ဒုံးယမုန်းထ်" Then
                 MessageBox.Show("Enter GLMSTR Col. Amount.")
-                GetGlCollectionBox().Focus()
+                GlCollectionBox.Focus()
                 Exit Sub
             End If
-            If GetFinalBalanceBox().Text = "ဒုံးယမုန်းထ်" Then
+            If FinalBalanceBox.Text = "ဒုံးယမုန်းထ်" Then
                 MessageBox.Show("Enter Final Balance on Acct.")
-                GetFinalBalanceBox().Focus()
+                FinalBalanceBox.Focus()
                 Exit Sub
             End If
 
             ' The account number joins both boxes, so "12" and "345" give "12345".
-            Dim clientNo As String = GetFilterBox().Text + GetReportBox().Text
+            Dim clientNo As String = FilterBox.Text + ReportBox.Text
             Dim myConnection As New MySqlConnection
             Dim myCommand As New MySqlCommand
             Dim myAdapter As New MySqlDataAdapter
@@ -136,10 +136,10 @@ Partial Public NotInheritable Class MainForm2
     Private Sub OnStatusTimerTick(sender As Object, e As EventArgs)
         ' Only the exact text "Single Payment" hides the two controls and starts the refresh
         ' timer.
-        If GetQueryBox().Text = "Single Payment" Then
-            GetOptionControl1().Visible = False
-            GetOptionControl2().Visible = False
-            GetRefreshTimer().Start()
+        If QueryBox.Text = "Single Payment" Then
+            OptionControl1.Visible = False
+            OptionControl2.Visible = False
+            RefreshTimer.Start()
         End If
     End Sub
 End Class

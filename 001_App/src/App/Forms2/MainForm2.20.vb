@@ -11,10 +11,10 @@ Partial Public NotInheritable Class MainForm2
 
         ' Copies only when the value is exactly "Self Managed"; any other value leaves the three
         ' fields unchanged.
-        If ႳႰႰ().Text = "Self Managed" Then
-            ႳႰႨ().Text = ႳႰႰ().Text
-            ႳႰႤ().Text = ႳႰႰ().Text
-            ႳႰႼ().Text = ႳႰႰ().Text
+        If ManagedByBox.Text = "Self Managed" Then
+            ManagedByBox1.Text = ManagedByBox.Text
+            ManagedByBox2.Text = ManagedByBox.Text
+            ManagedByBox3.Text = ManagedByBox.Text
 
         End If
 
@@ -24,23 +24,23 @@ Partial Public NotInheritable Class MainForm2
 
         If RadioButton1.Checked Then
 
-            Ⴅ().Visible = True
+            FirstPanel.Visible = True
             InputBox06.Visible = True
             InputBox05.Visible = True
             FullNameBox.Visible = False
-            Me.Ⴃ().Text = "Credit-Card Processing information for "
-            ႳႰႳ().Clear()
-            ႳႨႷ().Clear()
+            Me.CaptionLabel.Text = "Credit-Card Processing information for "
+            UserBox.Clear()
+            PasswordBox.Clear()
 
         Else
 
-            Ⴅ().Visible = False
+            FirstPanel.Visible = False
             InputBox06.Visible = False
             InputBox05.Visible = False
             FullNameBox.Visible = True
-            Me.Ⴃ().Text = "Administration Login information"
-            ႳႰႳ().Text = "GatewayOperator"
-            ႳႨႷ().Text = "<admin-password>"
+            Me.CaptionLabel.Text = "Administration Login information"
+            UserBox.Text = "GatewayOperator"
+            PasswordBox.Text = "<admin-password>"
         End If
     End Sub
 
@@ -62,13 +62,13 @@ Partial Public NotInheritable Class MainForm2
 
         ' IsNumeric is False for empty text, so a blank Client ID also shows the error and clears
         ' the box.
-        If IsNumeric(GetFilterBox().Text) Then
+        If IsNumeric(FilterBox.Text) Then
 
 
         Else
             MessageBox.Show("Valid Client ID required !", "û", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            GetFilterBox().Clear()
-            GetFilterBox().Focus()
+            FilterBox.Clear()
+            FilterBox.Focus()
         End If
 
     End Sub
@@ -130,10 +130,10 @@ Partial Public NotInheritable Class MainForm2
         ' cases propose "USA01". Otherwise the highest ID plus one is proposed, e.g. 41 gives
         ' "42".
         If nextId = 0 Then
-            GetReportBox().Text = "USA01"
+            ReportBox.Text = "USA01"
         Else
             nextId = nextId + 1
-            GetReportBox().Text = nextId.ToString
+            ReportBox.Text = nextId.ToString
         End If
 
     End Sub

@@ -21,7 +21,7 @@ Partial Public NotInheritable Class MainForm4
         Tabs.SelectedTab = SecondPage
         Tabs.SelectedTab = ThirdPage
         Tabs.SelectedTab = FifthPage
-        Tabs.SelectedTab = GetEditor37
+        Tabs.SelectedTab = Editor37
         Tabs.SelectedTab = SixthPage
         Tabs.SelectedTab = FourthPage
         Tabs.SelectedTab = SeventhPage
@@ -91,7 +91,7 @@ Partial Public NotInheritable Class MainForm4
         End If
 
 
-        Dim stu3 As String = GetEditor27.Text
+        Dim stu3 As String = Editor27.Text
         Dim sts As String
         Dim sts1 As String
         Dim sts3 As String
@@ -103,7 +103,7 @@ Partial Public NotInheritable Class MainForm4
 
         Else
 
-            sts = Replace(GetEditor27.Text, LookupTables6.GetString(393197544), LookupTables4.GetString(393197363))
+            sts = Replace(Editor27.Text, LookupTables6.GetString(393197544), LookupTables4.GetString(393197363))
             sts1 = Replace(sts, LookupTables2.Lookup(393197074), StringTables.GetString(1577521140))
             sts3 = Replace(sts1, LookupTables5.GetString(393196067), Lexicon.GetString(393197374))
             sts2 = New StringBuilder(sts3)
@@ -195,12 +195,12 @@ Partial Public NotInheritable Class MainForm4
         ' Same pattern for GetEditor26, GetEditor25 and GetEditor24, which are also sent
         ' separately.
         Dim stu23 As String
-        If Not (GetEditor25.Text = LookupTables3.GetString(393197369)) Then
+        If Not (Editor25.Text = LookupTables3.GetString(393197369)) Then
 
-            stu23 = GetEditor26.Text & Lexicon.GetString(393197078) & GetEditor25.Text & StringTable.GetString(393197120) & GetEditor24.Text
+            stu23 = Editor26.Text & Lexicon.GetString(393197078) & Editor25.Text & StringTable.GetString(393197120) & Editor24.Text
         Else
 
-            stu23 = GetEditor26.Text & Lexicon.GetString(393197078) & GetEditor24.Text
+            stu23 = Editor26.Text & Lexicon.GetString(393197078) & Editor24.Text
         End If
 
         ' Same pattern for TenthTextBox, NinthTextBox and EighthTextBox, which are also sent
@@ -236,7 +236,7 @@ Partial Public NotInheritable Class MainForm4
             coms.Parameters.Add(LookupTables7.GetString(393196839), SanitizeText(TextSlot03.Text))
             coms.Parameters.Add(LookupTables2.Lookup(393196943), SanitizeText(TextSlot02.Text))
             coms.Parameters.Add(LookupTables3.GetString(393196826), SanitizeText(TextSlot01.Text))
-            coms.Parameters.Add(LookupTables6.GetString(393196971), SanitizeText(GetEditor28.Text))
+            coms.Parameters.Add(LookupTables6.GetString(393196971), SanitizeText(Editor28.Text))
             coms.Parameters.Add(LookupTables5.GetString(393196834), SanitizeText(MiddleNameBox.Text))
             coms.Parameters.Add(LookupTables7.GetString(393196816), SanitizeText(TitleBox.Text))
             coms.Parameters.Add(LookupTables2.Lookup(393196961), SanitizeText(RegionBox.Text))
@@ -248,11 +248,11 @@ Partial Public NotInheritable Class MainForm4
             coms.Parameters.Add(LookupTables6.GetString(393196501), SanitizeText(AddressBox.Text))
             ' stu2 is the formatted last name. LastNameBox itself is never sent.
             coms.Parameters.Add(LookupTables5.GetString(393196817), SanitizeText(stu2))
-            coms.Parameters.Add(Lexicon.GetString(393196222), SanitizeText(GetEditor32.Text))
-            coms.Parameters.Add(StringTable.GetString(393196033), SanitizeText(GetEditor31.Text))
+            coms.Parameters.Add(Lexicon.GetString(393196222), SanitizeText(Editor32.Text))
+            coms.Parameters.Add(StringTable.GetString(393196033), SanitizeText(Editor31.Text))
             coms.Parameters.Add(StringTables.GetString(1577520497), SanitizeText(FaxBox.Text))
-            coms.Parameters.Add(LookupTables.GetString(393196124), SanitizeText(GetEditor29.Text))
-            coms.Parameters.Add(LookupTables4.GetString(393196214), SanitizeText(GetEditor30.Text))
+            coms.Parameters.Add(LookupTables.GetString(393196124), SanitizeText(Editor29.Text))
+            coms.Parameters.Add(LookupTables4.GetString(393196214), SanitizeText(Editor30.Text))
             coms.Parameters.Add(Lexicon.GetString(393196221), WebBox.Text)
             coms.Parameters.Add(StringTables.GetString(1577519686), SanitizeText(NinthInputBox.Text))
             coms.Parameters.Add(LookupTables.GetString(393196115), SanitizeText(EighthInputBox.Text))
@@ -265,8 +265,8 @@ Partial Public NotInheritable Class MainForm4
             coms.Parameters.Add(LookupTables6.GetString(393196500), SanitizeText(SecondInputBox2.Text))
             ' stu8 carries TenthInputBox in its formatted form, not the raw box text.
             coms.Parameters.Add(LookupTables5.GetString(393196065), SanitizeText(stu8))
-            coms.Parameters.Add(Lexicon.GetString(393196211), SanitizeText(GetEditor36.Text))
-            coms.Parameters.Add(StringTable.GetString(393196032), SanitizeText(GetEditor35.Text))
+            coms.Parameters.Add(Lexicon.GetString(393196211), SanitizeText(Editor36.Text))
+            coms.Parameters.Add(StringTable.GetString(393196032), SanitizeText(Editor35.Text))
             coms.Parameters.Add(StringTables.GetString(1577519687), FirstInputBox2.Text)
             coms.Parameters.Add(LookupTables4.GetString(393196212), SanitizeText(PanelTextBox20.Text))
             coms.Parameters.Add(Lexicon.GetString(393196210), SanitizeText(PanelTextBox19.Text))
@@ -280,18 +280,18 @@ Partial Public NotInheritable Class MainForm4
             coms.Parameters.Add(LookupTables.GetString(393196113), SanitizeText(SeventhValueBox.Text))
             coms.Parameters.Add(LookupTables4.GetString(393196202), SanitizeText(SixthValueBox.Text))
             coms.Parameters.Add(Lexicon.GetString(393196208), SanitizeText(FifthValueBox.Text))
-            coms.Parameters.Add(StringTable.GetString(393196037), SanitizeText(SetEditor33.Text))
-            coms.Parameters.Add(StringTables.GetString(1577519682), SanitizeText(GetEditor26.Text))
-            coms.Parameters.Add(LookupTables.GetString(393196112), SanitizeText(GetEditor25.Text))
-            coms.Parameters.Add(LookupTables4.GetString(393196201), SanitizeText(GetEditor24.Text))
+            coms.Parameters.Add(StringTable.GetString(393196037), SanitizeText(Editor33.Text))
+            coms.Parameters.Add(StringTables.GetString(1577519682), SanitizeText(Editor26.Text))
+            coms.Parameters.Add(LookupTables.GetString(393196112), SanitizeText(Editor25.Text))
+            coms.Parameters.Add(LookupTables4.GetString(393196201), SanitizeText(Editor24.Text))
             coms.Parameters.Add(Lexicon.GetString(393196215), SanitizeText(stu23))
-            coms.Parameters.Add(LookupTables5.GetString(393196064), SanitizeText(GetEditor23.Text))
-            coms.Parameters.Add(LookupTables7.GetString(393196491), SanitizeText(GetEditor22.Text))
-            coms.Parameters.Add(LookupTables2.Lookup(393196088), SanitizeText(GetEditor21.Text))
-            coms.Parameters.Add(LookupTables3.GetString(393196486), SanitizeText(GetEditor20.Text))
-            coms.Parameters.Add(LookupTables6.GetString(393196491), SanitizeText(GetEditor19.Text))
-            coms.Parameters.Add(LookupTables5.GetString(393196071), SanitizeText(GetEditor18.Text))
-            coms.Parameters.Add(LookupTables7.GetString(393196490), SanitizeText(GetEditor17.Text))
+            coms.Parameters.Add(LookupTables5.GetString(393196064), SanitizeText(Editor23.Text))
+            coms.Parameters.Add(LookupTables7.GetString(393196491), SanitizeText(Editor22.Text))
+            coms.Parameters.Add(LookupTables2.Lookup(393196088), SanitizeText(Editor21.Text))
+            coms.Parameters.Add(LookupTables3.GetString(393196486), SanitizeText(Editor20.Text))
+            coms.Parameters.Add(LookupTables6.GetString(393196491), SanitizeText(Editor19.Text))
+            coms.Parameters.Add(LookupTables5.GetString(393196071), SanitizeText(Editor18.Text))
+            coms.Parameters.Add(LookupTables7.GetString(393196490), SanitizeText(Editor17.Text))
             coms.Parameters.Add(LookupTables2.Lookup(393196095), SanitizeText(TenthTextBox.Text))
             coms.Parameters.Add(LookupTables3.GetString(393196485), SanitizeText(NinthTextBox.Text))
             coms.Parameters.Add(LookupTables6.GetString(393196490), SanitizeText(EighthTextBox.Text))
@@ -301,8 +301,8 @@ Partial Public NotInheritable Class MainForm4
             coms.Parameters.Add(StringTables.GetString(1577519683), SanitizeText(FourthTextBox.Text))
             coms.Parameters.Add(LookupTables.GetString(393196119), SanitizeText(ThirdTextBox.Text))
             coms.Parameters.Add(LookupTables4.GetString(393196200), SanitizeText(SecondTextBox.Text))
-            coms.Parameters.Add(Lexicon.GetString(393196213), SanitizeText(GetEditor39.Text))
-            coms.Parameters.Add(StringTable.GetString(393196155), SanitizeText(GetEditor38.Text))
+            coms.Parameters.Add(Lexicon.GetString(393196213), SanitizeText(Editor39.Text))
+            coms.Parameters.Add(StringTable.GetString(393196155), SanitizeText(Editor38.Text))
             coms.Parameters.Add(StringTables.GetString(1577519692), StartDatePicker.Text)
             coms.Parameters.Add(LookupTables4.GetString(393196207), SanitizeText(HostBox.Text))
             coms.Parameters.Add(Lexicon.GetString(393196212), SanitizeText(SALESMANPERCENTAGEBOX.Text))
@@ -327,9 +327,9 @@ Partial Public NotInheritable Class MainForm4
             coms.Parameters.Add(Lexicon.GetString(393196201), FourthTextBox.Text)
             coms.Parameters.Add(StringTables.GetString(1577519688), EndDatePicker.Text)
             coms.Parameters.Add(LookupTables4.GetString(393196204), SanitizeText(ZipBox.Text))
-            coms.Parameters.Add(Lexicon.GetString(393196200), SanitizeText(GetSixteenthTextBox.Text))
+            coms.Parameters.Add(Lexicon.GetString(393196200), SanitizeText(SixteenthTextBox.Text))
             coms.Parameters.Add(StringTable.GetString(393196159), SanitizeText(PhoneBox.Text))
-            coms.Parameters.Add(StringTables.GetString(1577519689), SanitizeText(GetFifteenthTextBox.Text))
+            coms.Parameters.Add(StringTables.GetString(1577519689), SanitizeText(FifteenthTextBox.Text))
             coms.Parameters.Add(LookupTables.GetString(393196116), SanitizeText(FourteenthTextBox.Text))
             coms.Parameters.Add(LookupTables4.GetString(393197274), SanitizeText(ThirteenthTextBox.Text))
             coms.Parameters.Add(Lexicon.GetString(393196207), SanitizeText(TwelfthTextBox.Text))
@@ -340,7 +340,7 @@ Partial Public NotInheritable Class MainForm4
             coms.Parameters.Add(Lexicon.GetString(393196206), SanitizeText(SeventhTextBox.Text))
             coms.Parameters.Add(StringTable.GetString(393196157), SanitizeText(SixthTextBox.Text))
             coms.Parameters.Add(StringTables.GetString(1577519691), SanitizeText(NotesBox.Text))
-            coms.Parameters.Add(LookupTables.GetString(393196106), GetEditor34.Text)
+            coms.Parameters.Add(LookupTables.GetString(393196106), Editor34.Text)
             coms.Parameters.Add(Lexicon.GetString(393196205), FifthTextBox.Text)
             coms.Parameters.Add(StringTables.GetString(1577520675), SanitizeText(EleventhTextBox.Text))
             coms.Parameters.Add(LookupTables.GetString(393196105), SanitizeText(ThirtiethTextBox.Text))

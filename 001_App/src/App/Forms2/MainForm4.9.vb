@@ -49,21 +49,21 @@ Partial Public NotInheritable Class MainForm4
             If connection.State <> ConnectionState.Closed Then connection.Close()
         End Try
 
-        GetEditor15().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
-        GetEditor14().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
-        GetEditor13().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
-        GetEditor12().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetEditor11().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetEditor10().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
-        GetEditor09().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
-        GetEditor08().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
-        GetEditor07().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
-        GetEditor06().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetEditor04().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
-        GetEditor01().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
-        GetEditor02().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
-        GetEditor03().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
-        GetEditor05().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
+        Editor15.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
+        Editor14.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
+        Editor13.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
+        Editor12.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        Editor11.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        Editor10.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
+        Editor09.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
+        Editor08.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
+        Editor07.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
+        Editor06.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        Editor04.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
+        Editor01.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
+        Editor02.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "pro"))
+        Editor03.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "prioridade2"))
+        Editor05.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissoestotal"))
         InputBox36.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
         InputBox33.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
         InputBox34.DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
@@ -110,64 +110,64 @@ Partial Public NotInheritable Class MainForm4
         EmailBox2().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "margdesc"))
         LogBox().DataBindings.Add(New System.Windows.Forms.Binding("text", table, "comissaopadrao"))
 
-        If GetEditor15().Text.Trim <> "" Then
-            Label09().Text = GetEditor15().Text
+        If Editor15.Text.Trim <> "" Then
+            Label09().Text = Editor15.Text
             Label09().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor14().Text.Trim <> "" Then
-            Label08().Text = GetEditor14().Text
+        If Editor14.Text.Trim <> "" Then
+            Label08().Text = Editor14.Text
             Label08().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor13().Text.Trim <> "" Then
-            Label07().Text = GetEditor13().Text
+        If Editor13.Text.Trim <> "" Then
+            Label07().Text = Editor13.Text
             Label07().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor12().Text.Trim <> "" Then
-            Label06().Text = GetEditor12().Text
+        If Editor12.Text.Trim <> "" Then
+            Label06().Text = Editor12.Text
             Label06().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor11().Text.Trim <> "" Then
-            Label05().Text = GetEditor11().Text
+        If Editor11.Text.Trim <> "" Then
+            Label05().Text = Editor11.Text
             Label05().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor10().Text.Trim <> "" Then
-            Label04().Text = GetEditor10().Text
+        If Editor10.Text.Trim <> "" Then
+            Label04().Text = Editor10.Text
             Label04().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor09().Text.Trim <> "" Then
-            Label03().Text = GetEditor09().Text
+        If Editor09.Text.Trim <> "" Then
+            Label03().Text = Editor09.Text
             Label03().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor08().Text.Trim <> "" Then
-            Label02().Text = GetEditor08().Text
+        If Editor08.Text.Trim <> "" Then
+            Label02().Text = Editor08.Text
             Label02().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor07().Text.Trim <> "" Then
-            Label01().Text = GetEditor07().Text
+        If Editor07.Text.Trim <> "" Then
+            Label01().Text = Editor07.Text
             Label01().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor06().Text.Trim <> "" Then
-            ThirtyFirstLabel().Text = GetEditor06().Text
+        If Editor06.Text.Trim <> "" Then
+            ThirtyFirstLabel().Text = Editor06.Text
             ThirtyFirstLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor04().Text.Trim <> "" Then
-            TwentiethLabel().Text = GetEditor04().Text
+        If Editor04.Text.Trim <> "" Then
+            TwentiethLabel().Text = Editor04.Text
             TwentiethLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor01().Text.Trim <> "" Then
-            NovendenaryLabel().Text = GetEditor01().Text
+        If Editor01.Text.Trim <> "" Then
+            NovendenaryLabel().Text = Editor01.Text
             NovendenaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor02().Text.Trim <> "" Then
-            OctodenaryLabel().Text = GetEditor02().Text
+        If Editor02.Text.Trim <> "" Then
+            OctodenaryLabel().Text = Editor02.Text
             OctodenaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor03().Text.Trim <> "" Then
-            SeptendenaryLabel().Text = GetEditor03().Text
+        If Editor03.Text.Trim <> "" Then
+            SeptendenaryLabel().Text = Editor03.Text
             SeptendenaryLabel().BackColor = Color.LightSteelBlue
         End If
-        If GetEditor05().Text.Trim <> "" Then
-            SexdenaryLabel().Text = GetEditor05().Text
+        If Editor05.Text.Trim <> "" Then
+            SexdenaryLabel().Text = Editor05.Text
             SexdenaryLabel().BackColor = Color.LightSteelBlue
         End If
         If InputBox36.Text.Trim <> "" Then
@@ -357,7 +357,7 @@ Partial Public NotInheritable Class MainForm4
         SALESMANPERCENTAGEBOX.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao"))
         TwelfthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade2"))
         EleventhTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao1"))
-        GetEditor28().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade3"))
+        Editor28.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade3"))
         TextSlot08().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade2"))
         NameBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao1"))
         TextSlot07().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade3"))
@@ -368,19 +368,19 @@ Partial Public NotInheritable Class MainForm4
         TextSlot03().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade2"))
         TextSlot02().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao2"))
         TextSlot01().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade3"))
-        GetEditor32().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "operacao"))
-        GetEditor30().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade2"))
-        GetEditor29().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao"))
+        Editor32.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "operacao"))
+        Editor30.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade2"))
+        Editor29.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao"))
         FaxBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade3"))
         ZipBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao"))
         EmailBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade2"))
         NotesBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade3"))
         WebBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao1"))
         EleventhValueBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade2"))
-        GetEditor31().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao1"))
+        Editor31.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao1"))
         SixthValueBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade3"))
         FifthValueBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "margemextra"))
-        GetEditor33().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao2"))
+        Editor33.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao2"))
         LastNameBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade2"))
         FirstNameBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "percentualcomissao2"))
         RegionBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "prioridade3"))
@@ -403,25 +403,25 @@ Partial Public NotInheritable Class MainForm4
         FourthInputBox2().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd1"))
         ThirdInputBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd2"))
         SecondInputBox2().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd3"))
-        GetEditor36().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd4"))
-        GetEditor35().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd5"))
+        Editor36.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd4"))
+        Editor35.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd5"))
         FirstInputBox2().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd6"))
         PanelTextBox20().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd7"))
         PanelTextBox19().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd8"))
         PanelTextBox18().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd9"))
         PanelTextBox17().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd10"))
         PanelTextBox16().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd11"))
-        GetEditor26().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd12"))
-        GetEditor25().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc1"))
-        GetEditor24().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc2"))
-        GetEditor27().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc3"))
-        GetEditor23().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc4"))
-        GetEditor22().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc5"))
-        GetEditor21().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc6"))
-        GetEditor20().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc7"))
-        GetEditor19().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc8"))
-        GetEditor18().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc9"))
-        GetEditor17().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "meta1"))
+        Editor26.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd12"))
+        Editor25.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc1"))
+        Editor24.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc2"))
+        Editor27.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc3"))
+        Editor23.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc4"))
+        Editor22.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc5"))
+        Editor21.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc6"))
+        Editor20.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc7"))
+        Editor19.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc8"))
+        Editor18.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "Perc9"))
+        Editor17.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "meta1"))
         TenthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "meta2"))
         NinthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "meta3"))
         EighthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "meta4"))
@@ -431,8 +431,8 @@ Partial Public NotInheritable Class MainForm4
         FourthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "meta8"))
         ThirdTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "meta9"))
         SecondTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd1"))
-        GetEditor39().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd2"))
-        GetEditor38().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd3"))
+        Editor39.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd2"))
+        Editor38.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd3"))
         ThirteenthValueBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd4"))
         TenthValueBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd5"))
         TwelfthValueBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd6"))
@@ -509,9 +509,9 @@ Partial Public NotInheritable Class MainForm4
         TextBox03().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd17"))
         TextBox02().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd18"))
         TextBox01().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd19"))
-        GetEditor34().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd20"))
-        GetSixteenthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd21"))
-        GetFifteenthTextBox().DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd22"))
+        Editor34.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd20"))
+        SixteenthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd21"))
+        FifteenthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd22"))
         FourteenthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd23"))
         ThirteenthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd24"))
         TwelfthTextBox.DataBindings.Add(New System.Windows.Forms.Binding("text", teste, "pvd25"))
