@@ -37,7 +37,7 @@ Namespace App.Forms2
             connection.Dispose()
         End Function
 
-        Private Sub OnRefreshTimerTick(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub OnRefreshTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshTimer2.Tick
             RefreshTimer2.Stop()
             LoadAndBindData()
             RefreshTimer.Start()

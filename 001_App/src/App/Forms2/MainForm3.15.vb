@@ -2,7 +2,7 @@ Namespace App.Forms2
     Partial Public NotInheritable Class MainForm3
         Inherits Form
 
-        Private Sub OnSwitchViewTick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnSwitchViewTick(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshTimer.Tick
             ' Stop first so this runs once; a Forms timer keeps ticking until stopped.
             RefreshTimer.Stop()
             NormalizeFields()
@@ -14,7 +14,7 @@ Namespace App.Forms2
             Me.Hide()
         End Sub
 
-        Private Sub OnSecondTimerTick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnSecondTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles AutoSaveTimer.Tick
             ' Same one-shot pattern: one scheduled run per timer start.
             AutoSaveTimer.Stop()
             RunScheduledTask()

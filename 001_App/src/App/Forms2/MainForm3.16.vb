@@ -4,13 +4,13 @@ Partial Public NotInheritable Class MainForm3
 
 #Region "Event Handlers"
 
-    Private Sub ResetView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResetView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ItemsList.Items.Clear()
         HintLabel.Visible = False
         NormalizeFields()
     End Sub
 
-    Private Sub BrowseFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub BrowseFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SubmitButton.Click
         ExportDialog.Filter = App.Lookup.LookupTables5.GetString(393196354)
         ' Choosing an existing file asks for no confirmation.
         ExportDialog.OverwritePrompt = False
@@ -22,7 +22,7 @@ Partial Public NotInheritable Class MainForm3
         PollTimer.Start()
     End Sub
 
-    Private Sub ImportFile(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ImportFile(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PollTimer.Tick
         ' Stopping the timer first makes each Start in BrowseFile lead to one export run, even
         ' when the export outlasts the interval.
         PollTimer.Stop()

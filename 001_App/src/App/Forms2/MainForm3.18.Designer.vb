@@ -120,9 +120,9 @@ Partial Public NotInheritable Class MainForm3
     Friend WithEvents PhoneBox3 As System.Windows.Forms.TextBox
     Friend WithEvents PhoneBox4 As System.Windows.Forms.TextBox
     Friend WithEvents PhoneBox5 As System.Windows.Forms.TextBox
-    Friend WithEvents RefreshTimer2 As System.Windows.Forms.Timer
     Friend WithEvents StatusMessageLabel As System.Windows.Forms.Label
     Friend WithEvents StartDate As System.Windows.Forms.TextBox
+    Friend WithEvents RefreshTimer2 As System.Windows.Forms.Timer
 
     Private Sub InitializeComponent()
         Me.Address = New TextBox()
@@ -209,6 +209,7 @@ Partial Public NotInheritable Class MainForm3
         Me.BoundBox66 = New System.Windows.Forms.TextBox()
         Me.BoundBox67 = New System.Windows.Forms.TextBox()
         Me.BoundBox68 = New System.Windows.Forms.TextBox()
+        Me.Button1 = New System.Windows.Forms.Button()
         Me.Caption = New TextBox()
         Me.City = New TextBox()
         Me.CITYBOX = New System.Windows.Forms.TextBox()
@@ -379,6 +380,7 @@ Partial Public NotInheritable Class MainForm3
         Me.Zip = New TextBox()
         Me.ZIPBOX = New System.Windows.Forms.TextBox()
         Me.ZipBox2 = New TextBox()
+        Me.RefreshTimer2.Enabled = True
         Me.SuspendLayout()
         Me.Address.Name = "Address"
         Me.Address.Location = New System.Drawing.Point(10, 10)
@@ -712,668 +714,672 @@ Partial Public NotInheritable Class MainForm3
         Me.BoundBox68.Location = New System.Drawing.Point(520, 290)
         Me.BoundBox68.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.BoundBox68)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Location = New System.Drawing.Point(520, 318)
+        Me.Button1.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.Button1)
         Me.Caption.Name = "Caption"
-        Me.Caption.Location = New System.Drawing.Point(520, 318)
+        Me.Caption.Location = New System.Drawing.Point(520, 346)
         Me.Caption.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Caption)
         Me.City.Name = "City"
-        Me.City.Location = New System.Drawing.Point(520, 346)
+        Me.City.Location = New System.Drawing.Point(520, 374)
         Me.City.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.City)
         Me.CITYBOX.Name = "CITYBOX"
-        Me.CITYBOX.Location = New System.Drawing.Point(520, 374)
+        Me.CITYBOX.Location = New System.Drawing.Point(520, 402)
         Me.CITYBOX.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.CITYBOX)
         Me.CityBox2.Name = "CityBox2"
-        Me.CityBox2.Location = New System.Drawing.Point(520, 402)
+        Me.CityBox2.Location = New System.Drawing.Point(520, 430)
         Me.CityBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.CityBox2)
         Me.Code.Name = "Code"
-        Me.Code.Location = New System.Drawing.Point(520, 430)
+        Me.Code.Location = New System.Drawing.Point(520, 458)
         Me.Code.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Code)
         Me.CodeBox.Name = "CodeBox"
-        Me.CodeBox.Location = New System.Drawing.Point(520, 458)
+        Me.CodeBox.Location = New System.Drawing.Point(520, 486)
         Me.CodeBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.CodeBox)
         Me.CodeBox2.Name = "CodeBox2"
-        Me.CodeBox2.Location = New System.Drawing.Point(520, 486)
+        Me.CodeBox2.Location = New System.Drawing.Point(520, 514)
         Me.CodeBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.CodeBox2)
         Me.CombinedBox2.Name = "CombinedBox2"
-        Me.CombinedBox2.Location = New System.Drawing.Point(520, 514)
+        Me.CombinedBox2.Location = New System.Drawing.Point(520, 542)
         Me.CombinedBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.CombinedBox2)
         Me.CombinedBox3.Name = "CombinedBox3"
-        Me.CombinedBox3.Location = New System.Drawing.Point(520, 542)
+        Me.CombinedBox3.Location = New System.Drawing.Point(520, 570)
         Me.CombinedBox3.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.CombinedBox3)
         Me.CommentBox.Name = "CommentBox"
-        Me.CommentBox.Location = New System.Drawing.Point(520, 570)
+        Me.CommentBox.Location = New System.Drawing.Point(520, 598)
         Me.CommentBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.CommentBox)
         Me.Comments.Name = "Comments"
-        Me.Comments.Location = New System.Drawing.Point(520, 598)
+        Me.Comments.Location = New System.Drawing.Point(520, 626)
         Me.Comments.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Comments)
         Me.ContactBox.Name = "ContactBox"
-        Me.ContactBox.Location = New System.Drawing.Point(520, 626)
+        Me.ContactBox.Location = New System.Drawing.Point(520, 654)
         Me.ContactBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ContactBox)
         Me.ContactBox2.Name = "ContactBox2"
-        Me.ContactBox2.Location = New System.Drawing.Point(520, 654)
+        Me.ContactBox2.Location = New System.Drawing.Point(690, 10)
         Me.ContactBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ContactBox2)
         Me.CountLabel.Name = "CountLabel"
-        Me.CountLabel.Location = New System.Drawing.Point(690, 10)
+        Me.CountLabel.Location = New System.Drawing.Point(690, 38)
         Me.CountLabel.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.CountLabel)
         Me.Country.Name = "Country"
-        Me.Country.Location = New System.Drawing.Point(690, 38)
+        Me.Country.Location = New System.Drawing.Point(690, 66)
         Me.Country.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Country)
         Me.CountryBox.Name = "CountryBox"
-        Me.CountryBox.Location = New System.Drawing.Point(690, 66)
+        Me.CountryBox.Location = New System.Drawing.Point(690, 94)
         Me.CountryBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.CountryBox)
         Me.CountryBox2.Name = "CountryBox2"
-        Me.CountryBox2.Location = New System.Drawing.Point(690, 94)
+        Me.CountryBox2.Location = New System.Drawing.Point(690, 122)
         Me.CountryBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.CountryBox2)
         Me.DateBox1.Name = "DateBox1"
-        Me.DateBox1.Location = New System.Drawing.Point(690, 122)
+        Me.DateBox1.Location = New System.Drawing.Point(690, 150)
         Me.DateBox1.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.DateBox1)
         Me.DateBox2.Name = "DateBox2"
-        Me.DateBox2.Location = New System.Drawing.Point(690, 150)
+        Me.DateBox2.Location = New System.Drawing.Point(690, 178)
         Me.DateBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.DateBox2)
         Me.DateBox3.Name = "DateBox3"
-        Me.DateBox3.Location = New System.Drawing.Point(690, 178)
+        Me.DateBox3.Location = New System.Drawing.Point(690, 206)
         Me.DateBox3.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.DateBox3)
         Me.DateBox4.Name = "DateBox4"
-        Me.DateBox4.Location = New System.Drawing.Point(690, 206)
+        Me.DateBox4.Location = New System.Drawing.Point(690, 234)
         Me.DateBox4.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.DateBox4)
         Me.DateBox5.Name = "DateBox5"
-        Me.DateBox5.Location = New System.Drawing.Point(690, 234)
+        Me.DateBox5.Location = New System.Drawing.Point(690, 262)
         Me.DateBox5.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.DateBox5)
         Me.DateBox6.Name = "DateBox6"
-        Me.DateBox6.Location = New System.Drawing.Point(690, 262)
+        Me.DateBox6.Location = New System.Drawing.Point(690, 290)
         Me.DateBox6.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.DateBox6)
         Me.DescriptionBox.Name = "DescriptionBox"
-        Me.DescriptionBox.Location = New System.Drawing.Point(690, 290)
+        Me.DescriptionBox.Location = New System.Drawing.Point(690, 318)
         Me.DescriptionBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.DescriptionBox)
         Me.Details.Name = "Details"
-        Me.Details.Location = New System.Drawing.Point(690, 318)
+        Me.Details.Location = New System.Drawing.Point(690, 346)
         Me.Details.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Details)
         Me.Email.Name = "Email"
-        Me.Email.Location = New System.Drawing.Point(690, 346)
+        Me.Email.Location = New System.Drawing.Point(690, 374)
         Me.Email.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Email)
         Me.EmailBox.Name = "EmailBox"
-        Me.EmailBox.Location = New System.Drawing.Point(690, 374)
+        Me.EmailBox.Location = New System.Drawing.Point(690, 402)
         Me.EmailBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.EmailBox)
         Me.EmailBox2.Name = "EmailBox2"
-        Me.EmailBox2.Location = New System.Drawing.Point(690, 402)
+        Me.EmailBox2.Location = New System.Drawing.Point(690, 430)
         Me.EmailBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.EmailBox2)
         Me.EndDate.Name = "EndDate"
-        Me.EndDate.Location = New System.Drawing.Point(690, 430)
+        Me.EndDate.Location = New System.Drawing.Point(690, 458)
         Me.EndDate.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.EndDate)
         Me.EntryDateBox.Name = "EntryDateBox"
-        Me.EntryDateBox.Location = New System.Drawing.Point(690, 458)
+        Me.EntryDateBox.Location = New System.Drawing.Point(690, 486)
         Me.EntryDateBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.EntryDateBox)
         Me.ErrorBox.Name = "ErrorBox"
-        Me.ErrorBox.Location = New System.Drawing.Point(690, 486)
+        Me.ErrorBox.Location = New System.Drawing.Point(690, 514)
         Me.ErrorBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ErrorBox)
         Me.ExpiryDate.Name = "ExpiryDate"
-        Me.ExpiryDate.Location = New System.Drawing.Point(690, 514)
+        Me.ExpiryDate.Location = New System.Drawing.Point(690, 542)
         Me.ExpiryDate.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ExpiryDate)
         Me.FaxBox.Name = "FaxBox"
-        Me.FaxBox.Location = New System.Drawing.Point(690, 542)
+        Me.FaxBox.Location = New System.Drawing.Point(690, 570)
         Me.FaxBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FaxBox)
         Me.FieldBox1.Name = "FieldBox1"
-        Me.FieldBox1.Location = New System.Drawing.Point(690, 570)
+        Me.FieldBox1.Location = New System.Drawing.Point(690, 598)
         Me.FieldBox1.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FieldBox1)
         Me.FieldBox2.Name = "FieldBox2"
-        Me.FieldBox2.Location = New System.Drawing.Point(690, 598)
+        Me.FieldBox2.Location = New System.Drawing.Point(690, 626)
         Me.FieldBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FieldBox2)
         Me.FieldBox3.Name = "FieldBox3"
-        Me.FieldBox3.Location = New System.Drawing.Point(690, 626)
+        Me.FieldBox3.Location = New System.Drawing.Point(690, 654)
         Me.FieldBox3.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FieldBox3)
         Me.FieldBox4.Name = "FieldBox4"
-        Me.FieldBox4.Location = New System.Drawing.Point(690, 654)
+        Me.FieldBox4.Location = New System.Drawing.Point(860, 10)
         Me.FieldBox4.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FieldBox4)
         Me.FieldBox5.Name = "FieldBox5"
-        Me.FieldBox5.Location = New System.Drawing.Point(860, 10)
+        Me.FieldBox5.Location = New System.Drawing.Point(860, 38)
         Me.FieldBox5.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FieldBox5)
         Me.Filter.Name = "Filter"
-        Me.Filter.Location = New System.Drawing.Point(860, 38)
+        Me.Filter.Location = New System.Drawing.Point(860, 66)
         Me.Filter.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Filter)
         Me.FilterBox.Name = "FilterBox"
-        Me.FilterBox.Location = New System.Drawing.Point(860, 66)
+        Me.FilterBox.Location = New System.Drawing.Point(860, 94)
         Me.FilterBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FilterBox)
         Me.FilterBox1.Name = "FilterBox1"
-        Me.FilterBox1.Location = New System.Drawing.Point(860, 94)
+        Me.FilterBox1.Location = New System.Drawing.Point(860, 122)
         Me.FilterBox1.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FilterBox1)
         Me.FilterBox2.Name = "FilterBox2"
-        Me.FilterBox2.Location = New System.Drawing.Point(860, 122)
+        Me.FilterBox2.Location = New System.Drawing.Point(860, 150)
         Me.FilterBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FilterBox2)
         Me.FilterBox3.Name = "FilterBox3"
-        Me.FilterBox3.Location = New System.Drawing.Point(860, 150)
+        Me.FilterBox3.Location = New System.Drawing.Point(860, 178)
         Me.FilterBox3.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FilterBox3)
         Me.FilterBox4.Name = "FilterBox4"
-        Me.FilterBox4.Location = New System.Drawing.Point(860, 178)
+        Me.FilterBox4.Location = New System.Drawing.Point(860, 206)
         Me.FilterBox4.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FilterBox4)
         Me.FilterBox5.Name = "FilterBox5"
-        Me.FilterBox5.Location = New System.Drawing.Point(860, 206)
+        Me.FilterBox5.Location = New System.Drawing.Point(860, 234)
         Me.FilterBox5.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FilterBox5)
         Me.FilterBox6.Name = "FilterBox6"
-        Me.FilterBox6.Location = New System.Drawing.Point(860, 234)
+        Me.FilterBox6.Location = New System.Drawing.Point(860, 262)
         Me.FilterBox6.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FilterBox6)
         Me.FIRSTNAMEBOX.Name = "FIRSTNAMEBOX"
-        Me.FIRSTNAMEBOX.Location = New System.Drawing.Point(860, 262)
+        Me.FIRSTNAMEBOX.Location = New System.Drawing.Point(860, 290)
         Me.FIRSTNAMEBOX.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FIRSTNAMEBOX)
         Me.FirstPartBox2.Name = "FirstPartBox2"
-        Me.FirstPartBox2.Location = New System.Drawing.Point(860, 290)
+        Me.FirstPartBox2.Location = New System.Drawing.Point(860, 318)
         Me.FirstPartBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FirstPartBox2)
         Me.FirstPartBox3.Name = "FirstPartBox3"
-        Me.FirstPartBox3.Location = New System.Drawing.Point(860, 318)
+        Me.FirstPartBox3.Location = New System.Drawing.Point(860, 346)
         Me.FirstPartBox3.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FirstPartBox3)
         Me.Footer.Name = "Footer"
-        Me.Footer.Location = New System.Drawing.Point(860, 346)
+        Me.Footer.Location = New System.Drawing.Point(860, 374)
         Me.Footer.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Footer)
         Me.FormattedDateBox.Name = "FormattedDateBox"
-        Me.FormattedDateBox.Location = New System.Drawing.Point(860, 374)
+        Me.FormattedDateBox.Location = New System.Drawing.Point(860, 402)
         Me.FormattedDateBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.FormattedDateBox)
         Me.GatewayBox.Name = "GatewayBox"
-        Me.GatewayBox.Location = New System.Drawing.Point(860, 402)
+        Me.GatewayBox.Location = New System.Drawing.Point(860, 430)
         Me.GatewayBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.GatewayBox)
         Me.Greeting.Name = "Greeting"
-        Me.Greeting.Location = New System.Drawing.Point(860, 430)
+        Me.Greeting.Location = New System.Drawing.Point(860, 458)
         Me.Greeting.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Greeting)
         Me.Header.Name = "Header"
-        Me.Header.Location = New System.Drawing.Point(860, 458)
+        Me.Header.Location = New System.Drawing.Point(860, 486)
         Me.Header.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Header)
         Me.Hint.Name = "Hint"
-        Me.Hint.Location = New System.Drawing.Point(860, 486)
+        Me.Hint.Location = New System.Drawing.Point(860, 514)
         Me.Hint.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Hint)
         Me.HintBox.Name = "HintBox"
-        Me.HintBox.Location = New System.Drawing.Point(860, 514)
+        Me.HintBox.Location = New System.Drawing.Point(860, 542)
         Me.HintBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.HintBox)
         Me.HintLabel.Name = "HintLabel"
-        Me.HintLabel.Location = New System.Drawing.Point(860, 542)
+        Me.HintLabel.Location = New System.Drawing.Point(860, 570)
         Me.HintLabel.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.HintLabel)
         Me.InputBox01.Name = "InputBox01"
-        Me.InputBox01.Location = New System.Drawing.Point(860, 570)
+        Me.InputBox01.Location = New System.Drawing.Point(860, 598)
         Me.InputBox01.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox01)
         Me.InputBox03.Name = "InputBox03"
-        Me.InputBox03.Location = New System.Drawing.Point(860, 598)
+        Me.InputBox03.Location = New System.Drawing.Point(860, 626)
         Me.InputBox03.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox03)
         Me.InputBox04.Name = "InputBox04"
-        Me.InputBox04.Location = New System.Drawing.Point(860, 626)
+        Me.InputBox04.Location = New System.Drawing.Point(860, 654)
         Me.InputBox04.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox04)
         Me.InputBox05.Name = "InputBox05"
-        Me.InputBox05.Location = New System.Drawing.Point(860, 654)
+        Me.InputBox05.Location = New System.Drawing.Point(1030, 10)
         Me.InputBox05.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox05)
         Me.InputBox06.Name = "InputBox06"
-        Me.InputBox06.Location = New System.Drawing.Point(1030, 10)
+        Me.InputBox06.Location = New System.Drawing.Point(1030, 38)
         Me.InputBox06.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox06)
         Me.InputBox07.Name = "InputBox07"
-        Me.InputBox07.Location = New System.Drawing.Point(1030, 38)
+        Me.InputBox07.Location = New System.Drawing.Point(1030, 66)
         Me.InputBox07.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox07)
         Me.InputBox08.Name = "InputBox08"
-        Me.InputBox08.Location = New System.Drawing.Point(1030, 66)
+        Me.InputBox08.Location = New System.Drawing.Point(1030, 94)
         Me.InputBox08.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox08)
         Me.InputBox09.Name = "InputBox09"
-        Me.InputBox09.Location = New System.Drawing.Point(1030, 94)
+        Me.InputBox09.Location = New System.Drawing.Point(1030, 122)
         Me.InputBox09.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox09)
         Me.InputBox10.Name = "InputBox10"
-        Me.InputBox10.Location = New System.Drawing.Point(1030, 122)
+        Me.InputBox10.Location = New System.Drawing.Point(1030, 150)
         Me.InputBox10.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox10)
         Me.InputBox11.Name = "InputBox11"
-        Me.InputBox11.Location = New System.Drawing.Point(1030, 150)
+        Me.InputBox11.Location = New System.Drawing.Point(1030, 178)
         Me.InputBox11.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox11)
         Me.InputBox12.Name = "InputBox12"
-        Me.InputBox12.Location = New System.Drawing.Point(1030, 178)
+        Me.InputBox12.Location = New System.Drawing.Point(1030, 206)
         Me.InputBox12.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox12)
         Me.InputBox13.Name = "InputBox13"
-        Me.InputBox13.Location = New System.Drawing.Point(1030, 206)
+        Me.InputBox13.Location = New System.Drawing.Point(1030, 234)
         Me.InputBox13.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox13)
         Me.InputBox14.Name = "InputBox14"
-        Me.InputBox14.Location = New System.Drawing.Point(1030, 234)
+        Me.InputBox14.Location = New System.Drawing.Point(1030, 262)
         Me.InputBox14.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox14)
         Me.InputBox15.Name = "InputBox15"
-        Me.InputBox15.Location = New System.Drawing.Point(1030, 262)
+        Me.InputBox15.Location = New System.Drawing.Point(1030, 290)
         Me.InputBox15.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox15)
         Me.InputBox16.Name = "InputBox16"
-        Me.InputBox16.Location = New System.Drawing.Point(1030, 290)
+        Me.InputBox16.Location = New System.Drawing.Point(1030, 318)
         Me.InputBox16.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox16)
         Me.InputBox17.Name = "InputBox17"
-        Me.InputBox17.Location = New System.Drawing.Point(1030, 318)
+        Me.InputBox17.Location = New System.Drawing.Point(1030, 346)
         Me.InputBox17.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox17)
         Me.InputBox18.Name = "InputBox18"
-        Me.InputBox18.Location = New System.Drawing.Point(1030, 346)
+        Me.InputBox18.Location = New System.Drawing.Point(1030, 374)
         Me.InputBox18.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox18)
         Me.InputBox19.Name = "InputBox19"
-        Me.InputBox19.Location = New System.Drawing.Point(1030, 374)
+        Me.InputBox19.Location = New System.Drawing.Point(1030, 402)
         Me.InputBox19.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox19)
         Me.InputBox20.Name = "InputBox20"
-        Me.InputBox20.Location = New System.Drawing.Point(1030, 402)
+        Me.InputBox20.Location = New System.Drawing.Point(1030, 430)
         Me.InputBox20.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox20)
         Me.InputBox21.Name = "InputBox21"
-        Me.InputBox21.Location = New System.Drawing.Point(1030, 430)
+        Me.InputBox21.Location = New System.Drawing.Point(1030, 458)
         Me.InputBox21.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox21)
         Me.InputBox22.Name = "InputBox22"
-        Me.InputBox22.Location = New System.Drawing.Point(1030, 458)
+        Me.InputBox22.Location = New System.Drawing.Point(1030, 486)
         Me.InputBox22.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox22)
         Me.InputBox23.Name = "InputBox23"
-        Me.InputBox23.Location = New System.Drawing.Point(1030, 486)
+        Me.InputBox23.Location = New System.Drawing.Point(1030, 514)
         Me.InputBox23.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox23)
         Me.InputBox24.Name = "InputBox24"
-        Me.InputBox24.Location = New System.Drawing.Point(1030, 514)
+        Me.InputBox24.Location = New System.Drawing.Point(1030, 542)
         Me.InputBox24.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox24)
         Me.InputBox25.Name = "InputBox25"
-        Me.InputBox25.Location = New System.Drawing.Point(1030, 542)
+        Me.InputBox25.Location = New System.Drawing.Point(1030, 570)
         Me.InputBox25.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox25)
         Me.InputBox26.Name = "InputBox26"
-        Me.InputBox26.Location = New System.Drawing.Point(1030, 570)
+        Me.InputBox26.Location = New System.Drawing.Point(1030, 598)
         Me.InputBox26.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox26)
         Me.InputBox27.Name = "InputBox27"
-        Me.InputBox27.Location = New System.Drawing.Point(1030, 598)
+        Me.InputBox27.Location = New System.Drawing.Point(1030, 626)
         Me.InputBox27.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox27)
         Me.InputBox28.Name = "InputBox28"
-        Me.InputBox28.Location = New System.Drawing.Point(1030, 626)
+        Me.InputBox28.Location = New System.Drawing.Point(1030, 654)
         Me.InputBox28.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox28)
         Me.InputBox29.Name = "InputBox29"
-        Me.InputBox29.Location = New System.Drawing.Point(1030, 654)
+        Me.InputBox29.Location = New System.Drawing.Point(1200, 10)
         Me.InputBox29.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox29)
         Me.InputBox30.Name = "InputBox30"
-        Me.InputBox30.Location = New System.Drawing.Point(1200, 10)
+        Me.InputBox30.Location = New System.Drawing.Point(1200, 38)
         Me.InputBox30.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox30)
         Me.InputBox31.Name = "InputBox31"
-        Me.InputBox31.Location = New System.Drawing.Point(1200, 38)
+        Me.InputBox31.Location = New System.Drawing.Point(1200, 66)
         Me.InputBox31.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox31)
         Me.InputBox32.Name = "InputBox32"
-        Me.InputBox32.Location = New System.Drawing.Point(1200, 66)
+        Me.InputBox32.Location = New System.Drawing.Point(1200, 94)
         Me.InputBox32.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox32)
         Me.InputBox33.Name = "InputBox33"
-        Me.InputBox33.Location = New System.Drawing.Point(1200, 94)
+        Me.InputBox33.Location = New System.Drawing.Point(1200, 122)
         Me.InputBox33.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox33)
         Me.InputBox34.Name = "InputBox34"
-        Me.InputBox34.Location = New System.Drawing.Point(1200, 122)
+        Me.InputBox34.Location = New System.Drawing.Point(1200, 150)
         Me.InputBox34.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox34)
         Me.InputBox35.Name = "InputBox35"
-        Me.InputBox35.Location = New System.Drawing.Point(1200, 150)
+        Me.InputBox35.Location = New System.Drawing.Point(1200, 178)
         Me.InputBox35.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox35)
         Me.InputBox36.Name = "InputBox36"
-        Me.InputBox36.Location = New System.Drawing.Point(1200, 178)
+        Me.InputBox36.Location = New System.Drawing.Point(1200, 206)
         Me.InputBox36.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.InputBox36)
         Me.ItemsList.Name = "ItemsList"
-        Me.ItemsList.Location = New System.Drawing.Point(1200, 206)
+        Me.ItemsList.Location = New System.Drawing.Point(1200, 234)
         Me.ItemsList.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ItemsList)
         Me.KeyBox.Name = "KeyBox"
-        Me.KeyBox.Location = New System.Drawing.Point(1200, 234)
+        Me.KeyBox.Location = New System.Drawing.Point(1200, 262)
         Me.KeyBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.KeyBox)
         Me.LASTNAMEBOX.Name = "LASTNAMEBOX"
-        Me.LASTNAMEBOX.Location = New System.Drawing.Point(1200, 262)
+        Me.LASTNAMEBOX.Location = New System.Drawing.Point(1200, 290)
         Me.LASTNAMEBOX.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.LASTNAMEBOX)
         Me.LastPartBox2.Name = "LastPartBox2"
-        Me.LastPartBox2.Location = New System.Drawing.Point(1200, 290)
+        Me.LastPartBox2.Location = New System.Drawing.Point(1200, 318)
         Me.LastPartBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.LastPartBox2)
         Me.LastPartBox3.Name = "LastPartBox3"
-        Me.LastPartBox3.Location = New System.Drawing.Point(1200, 318)
+        Me.LastPartBox3.Location = New System.Drawing.Point(1200, 346)
         Me.LastPartBox3.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.LastPartBox3)
         Me.LoadProgress.Name = "LoadProgress"
-        Me.LoadProgress.Location = New System.Drawing.Point(1200, 346)
+        Me.LoadProgress.Location = New System.Drawing.Point(1200, 374)
         Me.LoadProgress.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.LoadProgress)
         Me.LocationBox.Name = "LocationBox"
-        Me.LocationBox.Location = New System.Drawing.Point(1200, 374)
+        Me.LocationBox.Location = New System.Drawing.Point(1200, 402)
         Me.LocationBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.LocationBox)
         Me.Message.Name = "Message"
-        Me.Message.Location = New System.Drawing.Point(1200, 402)
+        Me.Message.Location = New System.Drawing.Point(1200, 430)
         Me.Message.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Message)
         Me.MIDDLENAMEBOX.Name = "MIDDLENAMEBOX"
-        Me.MIDDLENAMEBOX.Location = New System.Drawing.Point(1200, 430)
+        Me.MIDDLENAMEBOX.Location = New System.Drawing.Point(1200, 458)
         Me.MIDDLENAMEBOX.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.MIDDLENAMEBOX)
         Me.MiddlePartBox.Name = "MiddlePartBox"
-        Me.MiddlePartBox.Location = New System.Drawing.Point(1200, 458)
+        Me.MiddlePartBox.Location = New System.Drawing.Point(1200, 486)
         Me.MiddlePartBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.MiddlePartBox)
         Me.MiddlePartBox2.Name = "MiddlePartBox2"
-        Me.MiddlePartBox2.Location = New System.Drawing.Point(1200, 486)
+        Me.MiddlePartBox2.Location = New System.Drawing.Point(1200, 514)
         Me.MiddlePartBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.MiddlePartBox2)
         Me.MiddlePartBox3.Name = "MiddlePartBox3"
-        Me.MiddlePartBox3.Location = New System.Drawing.Point(1200, 514)
+        Me.MiddlePartBox3.Location = New System.Drawing.Point(1200, 542)
         Me.MiddlePartBox3.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.MiddlePartBox3)
         Me.ModeRadio.Name = "ModeRadio"
-        Me.ModeRadio.Location = New System.Drawing.Point(1200, 542)
+        Me.ModeRadio.Location = New System.Drawing.Point(1200, 570)
         Me.ModeRadio.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ModeRadio)
         Me.NameBox.Name = "NameBox"
-        Me.NameBox.Location = New System.Drawing.Point(1200, 570)
+        Me.NameBox.Location = New System.Drawing.Point(1200, 598)
         Me.NameBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.NameBox)
         Me.NicknameBox.Name = "NicknameBox"
-        Me.NicknameBox.Location = New System.Drawing.Point(1200, 598)
+        Me.NicknameBox.Location = New System.Drawing.Point(1200, 626)
         Me.NicknameBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.NicknameBox)
         Me.NoteBox.Name = "NoteBox"
-        Me.NoteBox.Location = New System.Drawing.Point(1200, 626)
+        Me.NoteBox.Location = New System.Drawing.Point(1200, 654)
         Me.NoteBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.NoteBox)
         Me.NotesBox.Name = "NotesBox"
-        Me.NotesBox.Location = New System.Drawing.Point(1200, 654)
+        Me.NotesBox.Location = New System.Drawing.Point(1370, 10)
         Me.NotesBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.NotesBox)
         Me.NumberBox1.Name = "NumberBox1"
-        Me.NumberBox1.Location = New System.Drawing.Point(1370, 10)
+        Me.NumberBox1.Location = New System.Drawing.Point(1370, 38)
         Me.NumberBox1.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.NumberBox1)
         Me.NumberBox2.Name = "NumberBox2"
-        Me.NumberBox2.Location = New System.Drawing.Point(1370, 38)
+        Me.NumberBox2.Location = New System.Drawing.Point(1370, 66)
         Me.NumberBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.NumberBox2)
         Me.Owner.Name = "Owner"
-        Me.Owner.Location = New System.Drawing.Point(1370, 66)
+        Me.Owner.Location = New System.Drawing.Point(1370, 94)
         Me.Owner.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Owner)
         Me.Password.Name = "Password"
-        Me.Password.Location = New System.Drawing.Point(1370, 94)
+        Me.Password.Location = New System.Drawing.Point(1370, 122)
         Me.Password.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Password)
         Me.PasswordBox.Name = "PasswordBox"
-        Me.PasswordBox.Location = New System.Drawing.Point(1370, 122)
+        Me.PasswordBox.Location = New System.Drawing.Point(1370, 150)
         Me.PasswordBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.PasswordBox)
         Me.PasswordBox2.Name = "PasswordBox2"
-        Me.PasswordBox2.Location = New System.Drawing.Point(1370, 150)
+        Me.PasswordBox2.Location = New System.Drawing.Point(1370, 178)
         Me.PasswordBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.PasswordBox2)
         Me.Phone.Name = "Phone"
-        Me.Phone.Location = New System.Drawing.Point(1370, 178)
+        Me.Phone.Location = New System.Drawing.Point(1370, 206)
         Me.Phone.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Phone)
         Me.PhoneBox.Name = "PhoneBox"
-        Me.PhoneBox.Location = New System.Drawing.Point(1370, 206)
+        Me.PhoneBox.Location = New System.Drawing.Point(1370, 234)
         Me.PhoneBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.PhoneBox)
         Me.PhoneBox1.Name = "PhoneBox1"
-        Me.PhoneBox1.Location = New System.Drawing.Point(1370, 234)
+        Me.PhoneBox1.Location = New System.Drawing.Point(1370, 262)
         Me.PhoneBox1.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.PhoneBox1)
         Me.PhoneBox2.Name = "PhoneBox2"
-        Me.PhoneBox2.Location = New System.Drawing.Point(1370, 262)
+        Me.PhoneBox2.Location = New System.Drawing.Point(1370, 290)
         Me.PhoneBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.PhoneBox2)
         Me.PhoneBox3.Name = "PhoneBox3"
-        Me.PhoneBox3.Location = New System.Drawing.Point(1370, 290)
+        Me.PhoneBox3.Location = New System.Drawing.Point(1370, 318)
         Me.PhoneBox3.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.PhoneBox3)
         Me.PhoneBox4.Name = "PhoneBox4"
-        Me.PhoneBox4.Location = New System.Drawing.Point(1370, 318)
+        Me.PhoneBox4.Location = New System.Drawing.Point(1370, 346)
         Me.PhoneBox4.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.PhoneBox4)
         Me.PhoneBox5.Name = "PhoneBox5"
-        Me.PhoneBox5.Location = New System.Drawing.Point(1370, 346)
+        Me.PhoneBox5.Location = New System.Drawing.Point(1370, 374)
         Me.PhoneBox5.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.PhoneBox5)
         Me.PriceBox.Name = "PriceBox"
-        Me.PriceBox.Location = New System.Drawing.Point(1370, 374)
+        Me.PriceBox.Location = New System.Drawing.Point(1370, 402)
         Me.PriceBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.PriceBox)
         Me.Primary.Name = "Primary"
-        Me.Primary.Location = New System.Drawing.Point(1370, 402)
+        Me.Primary.Location = New System.Drawing.Point(1370, 430)
         Me.Primary.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Primary)
         Me.QuantityBox.Name = "QuantityBox"
-        Me.QuantityBox.Location = New System.Drawing.Point(1370, 430)
+        Me.QuantityBox.Location = New System.Drawing.Point(1370, 458)
         Me.QuantityBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.QuantityBox)
         Me.Query.Name = "Query"
-        Me.Query.Location = New System.Drawing.Point(1370, 458)
+        Me.Query.Location = New System.Drawing.Point(1370, 486)
         Me.Query.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Query)
         Me.RecipientBox.Name = "RecipientBox"
-        Me.RecipientBox.Location = New System.Drawing.Point(1370, 486)
+        Me.RecipientBox.Location = New System.Drawing.Point(1370, 514)
         Me.RecipientBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.RecipientBox)
         Me.ReferenceBox.Name = "ReferenceBox"
-        Me.ReferenceBox.Location = New System.Drawing.Point(1370, 514)
+        Me.ReferenceBox.Location = New System.Drawing.Point(1370, 542)
         Me.ReferenceBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ReferenceBox)
         Me.Region.Name = "Region"
-        Me.Region.Location = New System.Drawing.Point(1370, 542)
+        Me.Region.Location = New System.Drawing.Point(1370, 570)
         Me.Region.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Region)
         Me.RegionBox.Name = "RegionBox"
-        Me.RegionBox.Location = New System.Drawing.Point(1370, 570)
+        Me.RegionBox.Location = New System.Drawing.Point(1370, 598)
         Me.RegionBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.RegionBox)
         Me.Remark.Name = "Remark"
-        Me.Remark.Location = New System.Drawing.Point(1370, 598)
+        Me.Remark.Location = New System.Drawing.Point(1370, 626)
         Me.Remark.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Remark)
         Me.Reply.Name = "Reply"
-        Me.Reply.Location = New System.Drawing.Point(1370, 626)
+        Me.Reply.Location = New System.Drawing.Point(1370, 654)
         Me.Reply.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Reply)
         Me.ResultsGrid.Name = "ResultsGrid"
-        Me.ResultsGrid.Location = New System.Drawing.Point(1370, 654)
+        Me.ResultsGrid.Location = New System.Drawing.Point(1540, 10)
         Me.ResultsGrid.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ResultsGrid)
         Me.Search.Name = "Search"
-        Me.Search.Location = New System.Drawing.Point(1540, 10)
+        Me.Search.Location = New System.Drawing.Point(1540, 38)
         Me.Search.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Search)
         Me.SearchBox.Name = "SearchBox"
-        Me.SearchBox.Location = New System.Drawing.Point(1540, 38)
+        Me.SearchBox.Location = New System.Drawing.Point(1540, 66)
         Me.SearchBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.SearchBox)
         Me.SearchTermBox.Name = "SearchTermBox"
-        Me.SearchTermBox.Location = New System.Drawing.Point(1540, 66)
+        Me.SearchTermBox.Location = New System.Drawing.Point(1540, 94)
         Me.SearchTermBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.SearchTermBox)
         Me.Secondary.Name = "Secondary"
-        Me.Secondary.Location = New System.Drawing.Point(1540, 94)
+        Me.Secondary.Location = New System.Drawing.Point(1540, 122)
         Me.Secondary.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Secondary)
         Me.SecretBox.Name = "SecretBox"
-        Me.SecretBox.Location = New System.Drawing.Point(1540, 122)
+        Me.SecretBox.Location = New System.Drawing.Point(1540, 150)
         Me.SecretBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.SecretBox)
         Me.Sidebar.Name = "Sidebar"
-        Me.Sidebar.Location = New System.Drawing.Point(1540, 150)
+        Me.Sidebar.Location = New System.Drawing.Point(1540, 178)
         Me.Sidebar.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Sidebar)
         Me.Sort.Name = "Sort"
-        Me.Sort.Location = New System.Drawing.Point(1540, 178)
+        Me.Sort.Location = New System.Drawing.Point(1540, 206)
         Me.Sort.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Sort)
         Me.StartDate.Name = "StartDate"
-        Me.StartDate.Location = New System.Drawing.Point(1540, 206)
+        Me.StartDate.Location = New System.Drawing.Point(1540, 234)
         Me.StartDate.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.StartDate)
         Me.STATEBOX.Name = "STATEBOX"
-        Me.STATEBOX.Location = New System.Drawing.Point(1540, 234)
+        Me.STATEBOX.Location = New System.Drawing.Point(1540, 262)
         Me.STATEBOX.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.STATEBOX)
         Me.StatusBox.Name = "StatusBox"
-        Me.StatusBox.Location = New System.Drawing.Point(1540, 262)
+        Me.StatusBox.Location = New System.Drawing.Point(1540, 290)
         Me.StatusBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.StatusBox)
         Me.StatusLabel.Name = "StatusLabel"
-        Me.StatusLabel.Location = New System.Drawing.Point(1540, 290)
+        Me.StatusLabel.Location = New System.Drawing.Point(1540, 318)
         Me.StatusLabel.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.StatusLabel)
         Me.StatusMessageLabel.Name = "StatusMessageLabel"
-        Me.StatusMessageLabel.Location = New System.Drawing.Point(1540, 318)
+        Me.StatusMessageLabel.Location = New System.Drawing.Point(1540, 346)
         Me.StatusMessageLabel.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.StatusMessageLabel)
         Me.Street.Name = "Street"
-        Me.Street.Location = New System.Drawing.Point(1540, 346)
+        Me.Street.Location = New System.Drawing.Point(1540, 374)
         Me.Street.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Street)
         Me.StreetBox.Name = "StreetBox"
-        Me.StreetBox.Location = New System.Drawing.Point(1540, 374)
+        Me.StreetBox.Location = New System.Drawing.Point(1540, 402)
         Me.StreetBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.StreetBox)
         Me.SubjectBox.Name = "SubjectBox"
-        Me.SubjectBox.Location = New System.Drawing.Point(1540, 402)
+        Me.SubjectBox.Location = New System.Drawing.Point(1540, 430)
         Me.SubjectBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.SubjectBox)
         Me.SubmitButton.Name = "SubmitButton"
-        Me.SubmitButton.Location = New System.Drawing.Point(1540, 430)
+        Me.SubmitButton.Location = New System.Drawing.Point(1540, 458)
         Me.SubmitButton.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.SubmitButton)
         Me.Subtitle.Name = "Subtitle"
-        Me.Subtitle.Location = New System.Drawing.Point(1540, 458)
+        Me.Subtitle.Location = New System.Drawing.Point(1540, 486)
         Me.Subtitle.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Subtitle)
         Me.Tag.Name = "Tag"
-        Me.Tag.Location = New System.Drawing.Point(1540, 486)
+        Me.Tag.Location = New System.Drawing.Point(1540, 514)
         Me.Tag.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Tag)
         Me.TagBox.Name = "TagBox"
-        Me.TagBox.Location = New System.Drawing.Point(1540, 514)
+        Me.TagBox.Location = New System.Drawing.Point(1540, 542)
         Me.TagBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.TagBox)
         Me.Title.Name = "Title"
-        Me.Title.Location = New System.Drawing.Point(1540, 542)
+        Me.Title.Location = New System.Drawing.Point(1540, 570)
         Me.Title.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Title)
         Me.TITLEBOX.Name = "TITLEBOX"
-        Me.TITLEBOX.Location = New System.Drawing.Point(1540, 570)
+        Me.TITLEBOX.Location = New System.Drawing.Point(1540, 598)
         Me.TITLEBOX.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.TITLEBOX)
         Me.TitleBox2.Name = "TitleBox2"
-        Me.TitleBox2.Location = New System.Drawing.Point(1540, 598)
+        Me.TitleBox2.Location = New System.Drawing.Point(1540, 626)
         Me.TitleBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.TitleBox2)
         Me.TitleLabel.Name = "TitleLabel"
-        Me.TitleLabel.Location = New System.Drawing.Point(1540, 626)
+        Me.TitleLabel.Location = New System.Drawing.Point(1540, 654)
         Me.TitleLabel.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.TitleLabel)
         Me.TokenBox.Name = "TokenBox"
-        Me.TokenBox.Location = New System.Drawing.Point(1540, 654)
+        Me.TokenBox.Location = New System.Drawing.Point(1710, 10)
         Me.TokenBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.TokenBox)
         Me.TotalBox.Name = "TotalBox"
-        Me.TotalBox.Location = New System.Drawing.Point(1710, 10)
+        Me.TotalBox.Location = New System.Drawing.Point(1710, 38)
         Me.TotalBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.TotalBox)
         Me.UrlBox.Name = "UrlBox"
-        Me.UrlBox.Location = New System.Drawing.Point(1710, 38)
+        Me.UrlBox.Location = New System.Drawing.Point(1710, 66)
         Me.UrlBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.UrlBox)
         Me.UserBox.Name = "UserBox"
-        Me.UserBox.Location = New System.Drawing.Point(1710, 66)
+        Me.UserBox.Location = New System.Drawing.Point(1710, 94)
         Me.UserBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.UserBox)
         Me.Username.Name = "Username"
-        Me.Username.Location = New System.Drawing.Point(1710, 94)
+        Me.Username.Location = New System.Drawing.Point(1710, 122)
         Me.Username.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Username)
         Me.UserNameBox.Name = "UserNameBox"
-        Me.UserNameBox.Location = New System.Drawing.Point(1710, 122)
+        Me.UserNameBox.Location = New System.Drawing.Point(1710, 150)
         Me.UserNameBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.UserNameBox)
         Me.ViewRadio.Name = "ViewRadio"
-        Me.ViewRadio.Location = New System.Drawing.Point(1710, 150)
+        Me.ViewRadio.Location = New System.Drawing.Point(1710, 178)
         Me.ViewRadio.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ViewRadio)
         Me.Zip.Name = "Zip"
-        Me.Zip.Location = New System.Drawing.Point(1710, 178)
+        Me.Zip.Location = New System.Drawing.Point(1710, 206)
         Me.Zip.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Zip)
         Me.ZIPBOX.Name = "ZIPBOX"
-        Me.ZIPBOX.Location = New System.Drawing.Point(1710, 206)
+        Me.ZIPBOX.Location = New System.Drawing.Point(1710, 234)
         Me.ZIPBOX.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ZIPBOX)
         Me.ZipBox2.Name = "ZipBox2"
-        Me.ZipBox2.Location = New System.Drawing.Point(1710, 234)
+        Me.ZipBox2.Location = New System.Drawing.Point(1710, 262)
         Me.ZipBox2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ZipBox2)
         Me.AutoScroll = True
