@@ -13,7 +13,7 @@ Partial Public NotInheritable Class MainForm4
     ''' the form and repositions the record list. The list is moved even when the insert fails,
     ''' because a MySqlException is only reported.
     ''' </summary>
-    Private Sub SaveRecord()
+    Private Sub SaveRecord() Handles ApplyButton.Click
         ' Every page is selected once before any value is read, because Windows Forms creates a
         ' tab page's controls only when that page is first shown. MainTab goes last, so it is the
         ' page left showing.

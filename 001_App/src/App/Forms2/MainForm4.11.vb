@@ -4,7 +4,7 @@ Namespace App.Forms2
 Partial Public NotInheritable Class MainForm4
     Inherits System.Windows.Forms.Form
 
-    Private Sub BeginProgress()
+    Private Sub BeginProgress() Handles Button2.Click
         NineteenthLabel.Visible = True
         NineteenthLabel.Text = "Loading Client Account Information, This could take a moment ..."
         SecondaryButton2.Visible = False
@@ -14,14 +14,14 @@ Partial Public NotInheritable Class MainForm4
         UpdateTimer.Start()
     End Sub
 
-    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles UpdateTimer.Tick
         ' Stopped first so LoadAccounts runs once per BeginProgress.
         UpdateTimer.Stop()
         Call LoadAccounts()
 
     End Sub
 
-    Private Sub OnFirstButtonClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFirstButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrimaryButton2.Click
         FirstInput = CLIENTBOX
         SecondInput = PORTFOLIOBOX
         'ShowDialog stops the program until the modal form is closed
@@ -32,7 +32,7 @@ Partial Public NotInheritable Class MainForm4
     End Sub
 
 
-    Private Sub OnSecondButtonClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSecondButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton2.Click
         SharedEntryBox8 = ThirteenthTextBox
         'ShowDialog stops the program until the modal form is closed
         Dim dialog As New ConnectionForm
@@ -41,7 +41,7 @@ Partial Public NotInheritable Class MainForm4
 
     End Sub
 
-    Private Sub OnOptionChanged(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnOptionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
         ' Checked shows the three specific-setting boxes, and unchecked shows only GetFullNameBox.
         If RadioButton1.Checked Then
             TextSlot08.Visible = True
