@@ -607,6 +607,47 @@ Partial Public NotInheritable Class ExportForm
 		Me.Controls.Add(Me.DateTimePicker19)
 		Me.Controls.Add(Me.RadioButton14)
 		Me.Controls.Add(Me.DataGrid1)
+		Me.ModuleNameBox = New System.Windows.Forms.TextBox
+		Me.KeywordOption = New System.Windows.Forms.RadioButton
+		Me.DateRangeOption = New System.Windows.Forms.RadioButton
+		Me.KeywordBox = New System.Windows.Forms.TextBox
+		Me.FromDatePicker = New System.Windows.Forms.DateTimePicker
+		Me.ToDatePicker = New System.Windows.Forms.DateTimePicker
+		Me.ResultGrid = New System.Windows.Forms.DataGrid
+		Me._deleteButton = New System.Windows.Forms.Button
+		Me._clearButton = New System.Windows.Forms.Button
+		Me.ModuleNameBox.Location = New System.Drawing.Point(700, 470)
+		Me.ModuleNameBox.Name = "ModuleNameBox"
+		Me.KeywordOption.Location = New System.Drawing.Point(700, 500)
+		Me.KeywordOption.Name = "KeywordOption"
+		Me.KeywordOption.Text = "Keyword"
+		Me.KeywordBox.Location = New System.Drawing.Point(810, 500)
+		Me.KeywordBox.Name = "KeywordBox"
+		Me.DateRangeOption.Location = New System.Drawing.Point(700, 530)
+		Me.DateRangeOption.Name = "DateRangeOption"
+		Me.DateRangeOption.Text = "Date"
+		Me.FromDatePicker.Location = New System.Drawing.Point(700, 560)
+		Me.FromDatePicker.Name = "FromDatePicker"
+		Me.ToDatePicker.Location = New System.Drawing.Point(700, 590)
+		Me.ToDatePicker.Name = "ToDatePicker"
+		Me.ResultGrid.Location = New System.Drawing.Point(700, 620)
+		Me.ResultGrid.Name = "ResultGrid"
+		Me.ResultGrid.Size = New System.Drawing.Size(300, 80)
+		Me._deleteButton.Location = New System.Drawing.Point(810, 470)
+		Me._deleteButton.Name = "_deleteButton"
+		Me._deleteButton.Text = "Delete"
+		Me._clearButton.Location = New System.Drawing.Point(900, 470)
+		Me._clearButton.Name = "_clearButton"
+		Me._clearButton.Text = "Delete All"
+		Me.Controls.Add(Me.ModuleNameBox)
+		Me.Controls.Add(Me.KeywordOption)
+		Me.Controls.Add(Me.KeywordBox)
+		Me.Controls.Add(Me.DateRangeOption)
+		Me.Controls.Add(Me.FromDatePicker)
+		Me.Controls.Add(Me.ToDatePicker)
+		Me.Controls.Add(Me.ResultGrid)
+		Me.Controls.Add(Me._deleteButton)
+		Me.Controls.Add(Me._clearButton)
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
 		Me.MaximumSize = New System.Drawing.Size(1024, 768)
 		Me.Menu = Me.MainMenu

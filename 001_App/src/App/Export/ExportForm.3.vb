@@ -560,7 +560,7 @@ Partial Public NotInheritable Class ExportForm
         ' completed before this method is called. AccessMode xlNoChange keeps the workbook's
         ' current access mode. A COM error raised here leaves the method before the workbooks are
         ' closed and before Excel is asked to quit.
-        oBook.SaveAs(Me.SFDExcelFile.FileName, AccessMode:=Excel.XlSaveAsAccessMode.xlNoChange)
+        oBook.SaveAs(Me.SaveFileDialog1.FileName, AccessMode:=Excel.XlSaveAsAccessMode.xlNoChange)
         ' This closes every workbook of this Excel instance. It runs right after the save, so
         ' there are no unsaved changes left to prompt about.
         oExcel.Workbooks.Close()

@@ -37,17 +37,17 @@ Namespace App.Export
             ' If neither option is checked no list is refreshed; if both are, both refreshes run
             ' in this order.
             If KeywordOption.Checked = True Then
-                RefreshServerModules()
+                LoadByKeyword()
             End If
 
             If DateRangeOption.Checked = True Then
 
-                RefreshAccountModules()
+                LoadByDateRange()
 
             End If
         End Sub
 
-        Private Sub ConfirmSave(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub ConfirmSave(ByVal sender As Object, ByVal e As System.EventArgs) Handles _deleteButton.Click
             ' Every branch inside exits the sub, so this acts as a single check; a blank or
             ' whitespace-only name falls through to the error message.
             While ModuleNameBox.Text.Trim <> ""
@@ -63,7 +63,7 @@ Namespace App.Export
             MessageBox.Show("Please select a module name to delete", "Delete Module Name", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Sub
 
-        Private Sub ConfirmReload(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub ConfirmReload(ByVal sender As Object, ByVal e As System.EventArgs) Handles _clearButton.Click
             ' State 1 shows the prompt, 2 runs the bulk delete, and 0 leaves; the loop always ends
             ' after one prompt.
             Dim state As Integer = 1
@@ -152,8 +152,6 @@ Namespace App.Export
 
             Dim query As String = "select TABLE_CATALOG, TABLE_SCHEMA, TABLE_NAME from TABLES where table_name = @TableName"
             command.Parameters.AddWithValue("@TableName", KeywordBox.Text)
-
-            connection.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";user id=" + LoginForm._lastUserBox.Text + ";pwd=" + LoginForm._lastPasswordBox.Text + ";" + "database=collections"
 
             Try
                 connection.Open()

@@ -21,6 +21,14 @@ Partial Public NotInheritable Class ExportForm
 
     Friend WithEvents _titleLabel As System.Windows.Forms.Label
     Public Shared ResultTable As DataTable
+    ' Module deletion (ExportForm.4.vb): the name to delete, how the list reloads, and the list.
+    Friend WithEvents ModuleNameBox As System.Windows.Forms.TextBox
+    Friend WithEvents KeywordOption As System.Windows.Forms.RadioButton
+    Friend WithEvents DateRangeOption As System.Windows.Forms.RadioButton
+    Friend WithEvents KeywordBox As System.Windows.Forms.TextBox
+    Friend WithEvents FromDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ToDatePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents ResultGrid As System.Windows.Forms.DataGrid
 
     Public Shared ExportPath As String
     Public Shared PrimaryTextBox As TextBox
@@ -46,7 +54,6 @@ Partial Public NotInheritable Class ExportForm
     Friend WithEvents _fourthRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents _thirdRadioButton As System.Windows.Forms.RadioButton
     Friend WithEvents _resetButton As System.Windows.Forms.Button
-    Friend WithEvents _resultGrid As System.Windows.Forms.DataGrid
     Friend WithEvents _deleteButton As System.Windows.Forms.Button
     Friend WithEvents _applyButton As System.Windows.Forms.Button
     Friend WithEvents _countTimer As System.Windows.Forms.Timer
