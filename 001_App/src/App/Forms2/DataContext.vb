@@ -321,7 +321,7 @@ Public NotInheritable Class DataContext
 
     Private Sub Button11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button11.Click
         EntryOption = LookupTables6.GetString(393197430)
-        Dim frm As New SelectionForm
+        Dim frm As New DataEntryApp.SelectionForm
         frm.ShowInTaskbar = False
         frm.ShowDialog()
     End Sub
