@@ -156,7 +156,7 @@ Public NotInheritable Class FormValues
         Dim day As String = D1.ToShortDateString
         Dim week As String = CStr(DateToWeek(CDate(day)))
 
-        Dim EDITSTRING4 As String = Format(D2, "MM/dd/yyyy/" & week & "/yyyy")
+        Dim EDITSTRING4 As String = Format(D2, "MM/dd/yyyy")
         Me.DateTimePicker2.Text = EDITSTRING4
 
     End Sub

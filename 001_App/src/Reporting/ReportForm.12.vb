@@ -11,7 +11,7 @@ Partial Public NotInheritable Class ReportForm
     ''' The branches are separate Ifs, but only one can match because SelectedIndex holds a single
     ''' value. With no selection (-1), nothing runs and the cursor is left unchanged.
     ''' </summary>
-    Private Sub OnReportSelectionChanged(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnReportSelectionChanged(ByVal sender As Object, ByVal e As EventArgs) Handles FileList.SelectedIndexChanged
         If FileList.SelectedIndex = 0 Then
             Cursor = Cursors.WaitCursor
             ShowAlternateReportFromDatabase()
@@ -99,7 +99,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
 
         'fill report with DB info
-        AppendixReport.Fields(LookupTables2.GetText(393197106)).Text = LookupTables2.GetText(393197105) & frm.StartDateBox.Text & LookupTables7.GetString(393197099) & frm.EndDateBox.Text
+        AppendixReport.Fields(LookupTables2.GetText(393197106)).Text = LookupTables2.GetText(393197105) & get_FooterPanel.SharedStartDateText & LookupTables7.GetString(393197099) & get_FooterPanel.SharedEndDateText
         ' This is bound even when the query failed. The table then has no rows and the report
         ' prints empty.
         AppendixReport.DataSource.Recordset = chartDataTable
@@ -164,7 +164,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
 
         'fill report with DB info
-        Collector8.Fields(LookupTables6.GetString(393197524)).Text = LookupTables6.GetString(393197515) & frm.StartDateBox.Text & LookupTables3.GetString(393197105) & frm.EndDateBox.Text
+        Collector8.Fields(LookupTables6.GetString(393197524)).Text = LookupTables6.GetString(393197515) & get_FooterPanel.SharedStartDateText & LookupTables3.GetString(393197105) & get_FooterPanel.SharedEndDateText
         Collector8.DataSource.Recordset = chartDataTable
 
         ' No report is previewed while another in the list is still generating. Collector8 already
@@ -222,7 +222,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
 
         'fill report with DB info
-        Collector7.Fields(LookupTables5.GetString(393197512)).Text = LookupTables5.GetString(393197519) & frm.StartDateBox.Text & LookupTables6.GetString(393197537) & frm.EndDateBox.Text
+        Collector7.Fields(LookupTables5.GetString(393197512)).Text = LookupTables5.GetString(393197519) & get_FooterPanel.SharedStartDateText & LookupTables6.GetString(393197537) & get_FooterPanel.SharedEndDateText
         Collector7.DataSource.Recordset = chartDataTable
 
         ' No report is previewed while another in the list is still generating. Collector7 already
@@ -280,7 +280,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
 
         'fill report with DB info
-        Collector6.Fields(LookupTables4.GetString(393197104)).Text = LookupTables4.GetString(393197111) & frm3.StartDateBox.Text & LookupTables.GetString(393197510) & frm3.EndDateBox.Text
+        Collector6.Fields(LookupTables4.GetString(393197104)).Text = LookupTables4.GetString(393197111) & get_FooterPanel.SharedStartDateText & LookupTables.GetString(393197510) & get_FooterPanel.SharedEndDateText
         Collector6.DataSource.Recordset = chartDataTable
 
         ' No report is previewed while another in the list is still generating. Collector6 already
@@ -337,7 +337,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
 
         'fill report with DB info
-        Collector5.Fields(LookupTables3.GetString(393197104)).Text = LookupTables3.GetString(393197111) & frm2.StartDateBox.Text & LookupTables2.GetText(393197518) & frm2.EndDateBox.Text
+        Collector5.Fields(LookupTables3.GetString(393197104)).Text = LookupTables3.GetString(393197111) & get_FooterPanel.SharedStartDateText & LookupTables2.GetText(393197518) & get_FooterPanel.SharedEndDateText
         Collector5.DataSource.Recordset = chartDataTable
 
         ' No report is previewed while another in the list is still generating. Collector5 already

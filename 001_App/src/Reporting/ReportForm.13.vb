@@ -53,7 +53,7 @@ Partial Public NotInheritable Class ReportForm
                 connection.Close()
             End If
         End Try
-        ReviewReport.Fields("GROUP").Text = "GROUP 1 " & dateDialog.StartDateTextBox.Text & "       thru       " & dateDialog.EndDateTextBox.Text
+        ReviewReport.Fields("GROUP").Text = "GROUP 1 " & get_FooterPanel.SharedStartDateText & "       thru       " & get_FooterPanel.SharedEndDateText
         ReviewReport.DataSource.Recordset = table
         ' This check runs after the recordset is bound, so a busy report still gets the new data
         ' but is not previewed.
@@ -111,7 +111,7 @@ Partial Public NotInheritable Class ReportForm
                 connection.Close()
             End If
         End Try
-        HistoryReport.Fields("GROUP").Text = "GROUP 2 " & dateDialog.StartDateTextBox.Text & " thru " & dateDialog.EndDateTextBox.Text
+        HistoryReport.Fields("GROUP").Text = "GROUP 2 " & get_FooterPanel.SharedStartDateText & " thru " & get_FooterPanel.SharedEndDateText
         HistoryReport.DataSource.Recordset = table
         For Each rpt As C1.Win.C1Report.C1Report In _quaternaryReports
             If rpt.IsBusy Then

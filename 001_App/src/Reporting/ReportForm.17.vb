@@ -9,18 +9,18 @@ Partial Public NotInheritable Class ReportForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Only the exact, case-sensitive text "General" shows the status label and starts the timer;
+    ''' Only the exact, case-sensitive text "WORKING...", which the settings dialog's OK writes, shows the status label and starts the timer;
     ''' any other text leaves both as they are.
     ''' </summary>
-    Private Sub OnTextMatchCheck(ByVal sender As System.Object, ByVal e As System.EventArgs)
-        If SearchBox.Text = "General" Then
+    Private Sub OnTextMatchCheck(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchBox.TextChanged
+        If SearchBox.Text = "WORKING..." Then
             StatusLabel2.Visible = True
             RefreshTimer.Start()
         End If
     End Sub
 
     ''' <summary>
-    ''' Runs the checked reports once per case, then calls NextCase so the next pass reads the
+    ''' Runs the checked reports once per case, then calls MoveToNextRecord so the next pass reads the
     ''' following case from PathBox and FilterBox.
     ''' </summary>
     Private Sub RunReportBatch()
@@ -43,56 +43,56 @@ Partial Public NotInheritable Class ReportForm
         LoadProgress.Value = 0
         For index As Integer = 1 To numberOfCases
 
-            ' Rebuilt on every pass because FilterBox.Text changes as NextCase moves through the
+            ' Rebuilt on every pass because FilterBox.Text changes as MoveToNextRecord moves through the
             ' list.
-            Dim documentsFolder As String = ReportSettings.CaseFolder & "\ORIGINAL DOCUMENTS\" & FilterBox.Text
+            Dim documentsFolder As String = ReportSettings.SELECTED_PATH & "\ORIGINAL DOCUMENTS\" & FilterBox.Text
             If Not Directory.Exists(documentsFolder) Then
                 Directory.CreateDirectory(documentsFolder)
             End If
 
-            If ReportSettings.ReportCheck1.Checked = True Then
+            If ReportSettings.SHOW_CELL_COLORS.Checked = True Then
                 ' Each Render method picks its report by SelectedIndex, so the index must be set
                 ' before the call.
                 ItemList2.SelectedIndex = 0
                 GenerateReport()
             End If
 
-            If ReportSettings.ReportCheck2.Checked = True Then
+            If ReportSettings.SHOW_CUSTOMER_ID.Checked = True Then
                 ItemList2.SelectedIndex = 1
                 RunReport()
             End If
 
-            If ReportSettings.ReportCheck3.Checked = True Then
+            If ReportSettings.SHOW_CUSTOMER_NAME.Checked = True Then
                 ItemList2.SelectedIndex = 2
                 ExportReports()
             End If
 
-            If ReportSettings.ReportCheck4.Checked = True Then
+            If ReportSettings.SHOW_SUMMARY.Checked = True Then
                 ItemList2.SelectedIndex = 3
                 LoadAndPrintReports()
             End If
 
-            If ReportSettings.ReportCheck5.Checked = True Then
+            If ReportSettings.SHOW_PAYMENTS.Checked = True Then
                 ItemList2.SelectedIndex = 4
                 PrintReports()
             End If
 
-            If ReportSettings.ReportCheck6.Checked = True Then
+            If ReportSettings.SHOW_UNCOLLECTIBLE.Checked = True Then
                 ItemList2.SelectedIndex = 5
                 RenderDetailReport()
             End If
 
-            If ReportSettings.ReportCheck7.Checked = True Then
+            If ReportSettings.SHOW_ADVANCE_PAID.Checked = True Then
                 ItemList2.SelectedIndex = 6
                 RenderSummaryReport()
             End If
 
-            If ReportSettings.ReportCheck8.Checked = True Then
+            If ReportSettings.SHOW_CONTRACTOR.Checked = True Then
                 ItemList2.SelectedIndex = 7
                 RenderListReport()
             End If
             ' Must come after all report steps, or the reports would read the next case's fields.
-            NextCase()
+            MoveToNextRecord()
 
             LoadProgress.Value += 1
         Next
@@ -110,10 +110,9 @@ Partial Public NotInheritable Class ReportForm
         Dim myAdapter As New MySql.Data.MySqlClient.MySqlDataAdapter
         Dim myData As New System.Data.DataTable
         myConnection.ConnectionString = _
-          "user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" & _
-          "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" & _
-          "server=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & _
-          "Trusted_Connection=yes;" & _
+          "user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" & _
+          "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & _
+          "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & _
           "database=Customers; " & _
           "connection timeout=30"
         ' The queries share one command, and the single @CaseFileNumber parameter added below
@@ -191,14 +190,14 @@ Partial Public NotInheritable Class ReportForm
         ' that was filled.
         Dim selectedReport As C1.Win.C1Report.C1Report = _reports.Item(ItemList2.SelectedIndex)
         ' Printing happens before the PDF is written; both use the same report document.
-        If ReportSettings.PrintCheck.Checked = True Then
+        If ReportSettings.SHOW_DISCONNECTED.Checked = True Then
             Me.PrintPreview.Document = selectedReport.Document
             PrintPreview.PrintDocument.Print()
         End If
 
         ' Writes FilterBox.Text plus ".PDF" directly into ORIGINAL DOCUMENTS, beside the folder
         ' that RunReportBatch creates for the case.
-        selectedReport.RenderToFile(ReportSettings.CaseFolder & _
+        selectedReport.RenderToFile(ReportSettings.SELECTED_PATH & _
                            "\ORIGINAL DOCUMENTS\" & _
                            FilterBox.Text & _
                            ".PDF", _
@@ -211,10 +210,9 @@ Partial Public NotInheritable Class ReportForm
         Dim myAdapter As New MySql.Data.MySqlClient.MySqlDataAdapter
         Dim myData As New System.Data.DataTable
         myConnection.ConnectionString = _
-          "user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" & _
-          "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" & _
-          "server=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & _
-          "Trusted_Connection=yes;" & _
+          "user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" & _
+          "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & _
+          "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & _
           "database=Customers; " & _
           "connection timeout=30"
         Dim selectPart As String = "select CaseDescription, "
@@ -256,14 +254,14 @@ Partial Public NotInheritable Class ReportForm
         Next
 
         Dim selectedReport As C1.Win.C1Report.C1Report = _reports.Item(ItemList2.SelectedIndex)
-        If ReportSettings.PrintCheck.Checked = True Then
+        If ReportSettings.SHOW_DISCONNECTED.Checked = True Then
             Me.PrintPreview.Document = selectedReport.Document
             PrintPreview.PrintDocument.Print()
         End If
 
         ' RunReportBatch does not create ACCOUNT STATEMENT, so this folder must already exist
         ' under CaseFolder.
-        selectedReport.RenderToFile(ReportSettings.CaseFolder & _
+        selectedReport.RenderToFile(ReportSettings.SELECTED_PATH & _
                            "\ACCOUNT STATEMENT\" & _
                            FilterBox.Text & _
                            ".PDF", _
@@ -277,10 +275,9 @@ Partial Public NotInheritable Class ReportForm
         Dim myAdapter As New MySql.Data.MySqlClient.MySqlDataAdapter
         Dim myData As New System.Data.DataTable
         myConnection.ConnectionString = _
-          "user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" & _
-          "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" & _
-          "server=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & _
-          "Trusted_Connection=yes;" & _
+          "user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" & _
+          "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & _
+          "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & _
           "database=Customers; " & _
           "connection timeout=30"
         Dim selectPart As String = "SELECT *                        " & _
@@ -323,14 +320,14 @@ Partial Public NotInheritable Class ReportForm
         Next
 
         Dim selectedReport As C1.Win.C1Report.C1Report = _reports.Item(ItemList2.SelectedIndex)
-        If ReportSettings.PrintCheck.Checked = True Then
+        If ReportSettings.SHOW_DISCONNECTED.Checked = True Then
             Me.PrintPreview.Document = selectedReport.Document
             PrintPreview.PrintDocument.Print()
         End If
 
         ' RunReportBatch does not create COLLECTION REPORTS, so this folder must already exist
         ' under CaseFolder.
-        selectedReport.RenderToFile(ReportSettings.CaseFolder & _
+        selectedReport.RenderToFile(ReportSettings.SELECTED_PATH & _
                            "\COLLECTION REPORTS\" & _
                            FilterBox.Text & _
                            ".PDF", _

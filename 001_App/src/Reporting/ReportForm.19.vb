@@ -66,12 +66,12 @@ Partial Public NotInheritable Class ReportForm
             End If
         Next
         Dim selectedReport As C1.Win.C1Report.C1Report = _reports(ItemList2().SelectedIndex)
-        If ReportSettings.PrintCopyCheckBox.Checked = True Then
+        If ReportSettings.SHOW_DISCONNECTED.Checked = True Then
             PrintPreview().Document = selectedReport.Document
             PrintPreview().PrintDocument.Print()
         End If
         ' The file is written even when no copy was printed.
-        selectedReport.RenderToFile(ReportSettings.ExportFolder & "\" & FilterBox().Text & ". ADMIN COLLECTIONS REPORT.pdf", C1.Win.C1Report.FileFormatEnum.Text)
+        selectedReport.RenderToFile(ReportSettings.SELECTED_PATH & "\" & FilterBox().Text & ". ADMIN COLLECTIONS REPORT.pdf", C1.Win.C1Report.FileFormatEnum.Text)
 
     End Sub
 

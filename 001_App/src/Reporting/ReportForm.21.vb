@@ -23,10 +23,10 @@ Partial Public NotInheritable Class ReportForm
         Dim str As String
 
         str = queryStart & _
-              ReportSettings.FromDateText & _
+              ReportSettings.START_REVIEW_DATE & _
               separator & _
               queryMiddle & _
-              ReportSettings.ToDateText & _
+              ReportSettings.END_REVIEW_DATE & _
               separator & _
               queryPath & _
               PathBox.Text & _
@@ -51,8 +51,8 @@ Partial Public NotInheritable Class ReportForm
             End If
         End Try
 
-        Me.PrepareDraftReport()
-        Me.DraftReport.Fields("FromAsOf").Text = "For the " & ReportSettings.PeriodBox.Text & " ending " & ReportSettings.EndingDateBox.Text
+        Me.ApplyReportStyles()
+        Me.DraftReport.Fields("FromAsOf").Text = "For the " & ReportSettings.DateTimePicker7_VALUE.Text & " ending " & ReportSettings.DateTimePicker8_VALUE.Text
         Me.DraftReport.DataSource.Recordset = dt
 
 
@@ -65,12 +65,12 @@ Partial Public NotInheritable Class ReportForm
 
         Dim f As C1.Win.C1Report.C1Report = _reports(Me.ItemList2.SelectedIndex)
 
-        If ReportSettings.PrintCheckBox.Checked Then
+        If ReportSettings.SHOW_DISCONNECTED.Checked Then
             Me.PrintPreview.Document = f.Document
             Me.PrintPreview.PrintDocument.Print()
         End If
 
-        f.RenderToFile(ReportSettings.OutputFolder & "\" & Me.FilterBox.Text & ".pdf", 4)
+        f.RenderToFile(ReportSettings.SELECTED_PATH & "\" & Me.FilterBox.Text & ".pdf", 4)
 
     End Sub
 

@@ -29,7 +29,7 @@ Partial Public NotInheritable Class ReportForm
         ' Builds e.g. SELECT DISTINCT `ProductCol`, `CompanyCol`, `field` FROM investors.
         ' Backticks in the typed field are doubled so the name stays inside its quoted identifier.
         Dim sql As String =
-                        selectPart & ReportSettings.ProductColumn & table & separator & ReportSettings.CompanyColumn & table &
+                        selectPart & ReportSettings.HeaderText & table & separator & ReportSettings.SubtitleText & table &
                         valuePart & PathBox.Text.Replace("`", "``") & table & fromPart
 
         ' A failed connect or query only shows a message. The method then carries on with an empty
@@ -57,7 +57,7 @@ Partial Public NotInheritable Class ReportForm
         UpdateFieldFormats()
 
         ExportReport2.Fields.Item("investor").Text = PathBox.Text
-        ExportReport2.Fields.Item("title").Text = ReportSettings.ProductTitle.Text & " for " & ReportSettings.FifteenthColumn.Text
+        ExportReport2.Fields.Item("title").Text = ReportSettings.HeaderText & " for " & ReportSettings.SubtitleText
         ExportReport2.DataSource.Recordset = Dtatable
 
         ' If any report is still rendering, the method exits before printing or saving.
@@ -73,12 +73,12 @@ Partial Public NotInheritable Class ReportForm
         ' ItemList2 entries must be in the same order as _reports.
         report = _reports(ItemList2.SelectedIndex)
 
-        If ReportSettings.PrintCheck.Checked Then
+        If ReportSettings.SHOW_DISCONNECTED.Checked Then
             PrintPreview.Document = report.Document
             PrintPreview.PrintDocument.Print()
         End If
         ' E.g. OutputDirectory "C:\Out" and filter "Q1" give C:\Out\Q1.pdf.
-        report.RenderToFile(ReportSettings.OutputDirectory & "\" & FilterBox.Text & ".pdf", FileFormatEnum.PDF)
+        report.RenderToFile(ReportSettings.SELECTED_PATH & "\" & FilterBox.Text & ".pdf", FileFormatEnum.PDF)
 
     End Sub
 End Class

@@ -20,7 +20,7 @@ Partial Public NotInheritable Class ReportForm
         Dim strAnd As String = StringTables.Ⴃ(1577520954)
         Dim strWhere As String = LookupTables5.Ⴃ(393197542)
         Dim strTail As String = LookupTables.Ⴃ(393197090)
-        Dim strXFees As String = strSelect & ReportSettings.jfb & strSep & strAnd & ReportSettings.jfc & strSep & strWhere & MySqlHelper.EscapeString(PathBox.Text) & strSep & strTail
+        Dim strXFees As String = strSelect & ReportSettings.START_DATE & strSep & strAnd & ReportSettings.END_DATE & strSep & strWhere & MySqlHelper.EscapeString(PathBox.Text) & strSep & strTail
         Dim errSQL, errConn As MySqlException
         Try
             cnMySQL.Open()
@@ -42,18 +42,18 @@ Partial Public NotInheritable Class ReportForm
         Dim xDate As Date = xToday.Date
         ApplyFieldStyles2()
         PrintReport2.Fields(LookupTables5.Ⴃ(393197533)).Text = PathBox.Text
-        PrintReport2.Fields("Facility").Text = ReportSettings.jfj.Text & " - " & ReportSettings.jfk.Text
+        PrintReport2.Fields("Facility").Text = ReportSettings.DateTimePicker3_VALUE.Text & " - " & ReportSettings.DateTimePicker4_VALUE.Text
         PrintReport2.DataSource.Recordset = dtMySQL
         For Each rpt As C1Report In _reports
             If rpt.IsBusy Then MsgBox("Processing request" & rpt.ReportName & "; please try again later.") : Exit Sub
         Next
         Dim report As C1Report = _reports(ItemList2.SelectedIndex)
 
-        If ReportSettings.jgv.Checked Then
+        If ReportSettings.SHOW_DISCONNECTED.Checked Then
             PrintPreview.Document = report.Document
             PrintPreview.PrintDocument.Print()
         End If
-        report.RenderToFile(ReportSettings.jgo & "\" & FilterBox.Text & ".pdf", FileFormatEnum.PDFEmbedFonts)
+        report.RenderToFile(ReportSettings.SELECTED_PATH & "\" & FilterBox.Text & ".pdf", FileFormatEnum.PDFEmbedFonts)
     End Sub
 #End Region
 

@@ -2,6 +2,18 @@ Namespace Reporting
 Partial Public NotInheritable Class ReportForm
     Inherits System.Windows.Forms.Form
 
+    ' Declared for issue 13: the values the style pieces compare ReportSettings with. A blank
+    ' setting keeps the layout; SectionKey "DEFAULT" is what the settings dialog writes.
+    Private Const gsDefault As String = ""
+    Private Const gsGrid As String = "GRID"
+    Private Const gsLetter As String = "DEFAULT"
+    Private Const gsBold As String = "BOLD"
+    Private Const gsItalic As String = "ITALIC"
+    Private Const gsUnderline As String = "UNDERLINE"
+    Private Const gsBoldItalic As String = "BOLD ITALIC"
+    Private Const gsBoldUnderline As String = "BOLD UNDERLINE"
+    Private Const gsBoldItalicUnderline As String = "BOLD ITALIC UNDERLINE"
+
     ''' <summary>
     ''' Copies six saved overrides onto PrintReport2's fields. An override applies only when its
     ''' text, font name and font size all differ from gsDefault and SectionKey matches. If any one

@@ -20,31 +20,31 @@ Partial Public NotInheritable Class ReportForm
         Dim qs As String = TextResourcesF.GetString(393197113)
         Dim cds As String = TextResourcesB.GetString(393197511)
         Dim ds As String = StringTable.GetString(393197117)
-        Dim QueryString As String = TextResourcesE.GetText(393197519) & ReportSettings.FromDate & s & qs & ReportSettings.ToDate & s & cds & PathBox.Text & s & ds
-        Dim ACHQueryString As String = TextResourcesG.GetString(393197508) & ReportSettings.FromDate & s & TextResourcesA.GetString(393197509) & ReportSettings.ToDate & s & TextResourcesC.GetString(393197111) & PathBox.Text & s & TextResourcesD.GetString(393197511)
+        Dim QueryString As String = TextResourcesE.GetText(393197519) & ReportSettings.START_CUSTOMER & s & qs & ReportSettings.END_CUSTOMER & s & cds & PathBox.Text & s & ds
+        Dim ACHQueryString As String = TextResourcesG.GetString(393197508) & ReportSettings.START_CUSTOMER & s & TextResourcesA.GetString(393197509) & ReportSettings.END_CUSTOMER & s & TextResourcesC.GetString(393197111) & PathBox.Text & s & TextResourcesD.GetString(393197511)
 
         Dim ds1 As String = TextResourcesB.GetString(393197510)
         Dim qs1 As String = StringTable.GetString(393197116)
         Dim cds1 As String = TextResourcesH.GetString(393197530)
         Dim ds11 As String = TextResourcesI.GetString(1577520862)
-        Dim OCCountQuery As String = ds1 & ReportSettings.FromDate & s & qs1 & ReportSettings.ToDate & s & cds1 & PathBox.Text & s & ds11
+        Dim OCCountQuery As String = ds1 & ReportSettings.START_CUSTOMER & s & qs1 & ReportSettings.END_CUSTOMER & s & cds1 & PathBox.Text & s & ds11
         Dim ds2 As String = TextResourcesC.GetString(393197091)
         Dim qs2 As String = TextResourcesD.GetString(393197504)
         Dim cds2 As String = TextResourcesE.GetText(393197506)
         Dim ds21 As String = TextResourcesF.GetString(393197080)
-        Dim subQuery1 As String = ds2 & ReportSettings.FromDate & s & qs2 & ReportSettings.ToDate & s & cds2 & PathBox.Text & s & ds21
+        Dim subQuery1 As String = ds2 & ReportSettings.START_CUSTOMER & s & qs2 & ReportSettings.END_CUSTOMER & s & cds2 & PathBox.Text & s & ds21
 
         Dim ds3 As String = TextResourcesH.GetString(393197509)
         Dim qs3 As String = TextResourcesI.GetString(1577520954)
         Dim cds3 As String = TextResourcesG.GetString(393197542)
         Dim ds31 As String = TextResourcesA.GetString(393197114)
-        Dim subQuery2 As String = ds3 & ReportSettings.FromDate & s & qs3 & ReportSettings.ToDate & s & cds3 & PathBox.Text & s & ds31
+        Dim subQuery2 As String = ds3 & ReportSettings.START_CUSTOMER & s & qs3 & ReportSettings.END_CUSTOMER & s & cds3 & PathBox.Text & s & ds31
 
         Dim ds4 As String = TextResourcesE.GetText(393197505)
         Dim qs4 As String = TextResourcesF.GetString(393197113)
         Dim cds4 As String = TextResourcesB.GetString(393197511)
         Dim ds41 As String = StringTable.GetString(393197107)
-        Dim subQuery3 As String = ds4 & ReportSettings.FromDate & s & qs4 & ReportSettings.ToDate & s & cds4 & PathBox.Text & s & ds41
+        Dim subQuery3 As String = ds4 & ReportSettings.START_CUSTOMER & s & qs4 & ReportSettings.END_CUSTOMER & s & cds4 & PathBox.Text & s & ds41
 
 
         Try
@@ -138,11 +138,11 @@ Partial Public NotInheritable Class ReportForm
         Dim d As Date = Now()
         Dim today As Date = d.Date
         ' format the column and row splits on the grid
-        FormatDataGrid()
+        ApplyReportSettings()
 
 
         PreviewReport2.Fields(TextResourcesB.GetString(393197517)).Text = PathBox.Text
-        PreviewReport2.Fields(StringTable.GetString(393197094)).Text = ReportSettings.FromDatePicker.Text & StringTable.GetString(393197112) & ReportSettings.ToDatePicker.Text
+        PreviewReport2.Fields(StringTable.GetString(393197094)).Text = ReportSettings.DateTimePicker1_VALUE.Text & StringTable.GetString(393197112) & ReportSettings.DateTimePicker2_VALUE.Text
 
 
         PreviewReport2.DataSource.Recordset = dt
@@ -159,13 +159,13 @@ Partial Public NotInheritable Class ReportForm
         ' select report
         Dim rpt As C1Report = CType(_reports(ItemList2.SelectedIndex), C1Report)
 
-        If ReportSettings.PrintCheckBox.Checked = True Then
+        If ReportSettings.SHOW_DISCONNECTED.Checked = True Then
             PrintPreview.Document = rpt.Document
             PrintPreview.PrintDocument.Print()
 
         End If
 
-        rpt.RenderToFile(ReportSettings.ExportFolder & TextResourcesC.GetString(393197078) & FilterBox.Text & TextResourcesG.GetString(393197115), FileFormatEnum.PDF)
+        rpt.RenderToFile(ReportSettings.SELECTED_PATH & TextResourcesC.GetString(393197078) & FilterBox.Text & TextResourcesG.GetString(393197115), FileFormatEnum.PDF)
 
 
     End Sub

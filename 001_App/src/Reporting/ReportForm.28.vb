@@ -203,7 +203,7 @@ Namespace Reporting
             Me.BindingContext(RecordTable).Position += 1
         End Sub
 
-        Private Sub OnRefreshTimerTick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnRefreshTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshTimer.Tick
             ' Stopping first makes each tick a one-shot: the batch runs once per Start. If
             ' RunReportBatch throws, the timer stays stopped and does not run the batch again on
             ' the next interval.

@@ -216,7 +216,7 @@ Partial Public NotInheritable Class ReportForm
     ''' Hide only makes the form invisible. It does not close or dispose it, so the form keeps its
     ''' state and can be shown again.
     ''' </summary>
-    Private Sub DismissForm()
+    Private Sub DismissForm() Handles ImageButton2.Click
         Me.Hide()
     End Sub
 End Class

@@ -8,7 +8,7 @@ Imports Messages
 Namespace Reporting
 Partial Public NotInheritable Class ReportForm
     Inherits System.Windows.Forms.Form
-    Private Sub OnButtonClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RunButton.Click
     End Sub
     Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         '//MAP RPT TO ARRAY LIST AUTOMATICALLY
@@ -132,12 +132,12 @@ Partial Public NotInheritable Class ReportForm
         RecordTable = ds
 
     End Sub
-    Private Sub OnExitClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnExitClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseButton.Click
 
     End Sub
-    Private Sub OnHelpClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnHelpClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles OkButton.Click
     End Sub
-    Private Sub OnReportSelected(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnReportSelected(ByVal sender As Object, ByVal e As System.EventArgs) Handles ItemList.SelectedIndexChanged
         ' Indices 0, 5 and 7 show the wait cursor and status label before the call. The called
         ' method is what puts them back, so it must reach its last lines.
         If ItemList.SelectedIndex = 0 Then
@@ -319,7 +319,7 @@ Partial Public NotInheritable Class ReportForm
         ' SelectedValue is escaped for the query, but it goes unescaped into the report field set
         ' below.
         sql = LookupTables4.GetString(393197526) _
-              & EscapeSqlValue(FormValues.SelectedValue) _
+              & EscapeSqlValue(FormValues.CLIENTNAME) _
               & LookupTables7.GetString(393197511) _
              & LookupTables2.GetText(393197524) _
              & Lexicon.GetString(393197516)
@@ -358,7 +358,7 @@ Partial Public NotInheritable Class ReportForm
         ApplyFieldFormatting()
 
 
-        NoticeReport.Fields(Lexicon.GetString(393197507)).Text = FormValues.SelectedValue
+        NoticeReport.Fields(Lexicon.GetString(393197507)).Text = FormValues.CLIENTNAME
         NoticeReport.Fields(LookupTables6.GetString(393197547)).Text = Now.ToShortDateString
         NoticeReport.DataSource.Recordset = ds
 

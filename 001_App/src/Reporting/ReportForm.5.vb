@@ -307,7 +307,7 @@ Partial Public NotInheritable Class ReportForm
     ''' The If blocks are independent, but the index matches at most one; -1 runs nothing, and
     ''' reordering SelectionList changes which report each position runs.
     ''' </summary>
-    Private Sub DispatchReportSelection(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub DispatchReportSelection(ByVal sender As Object, ByVal e As System.EventArgs) Handles SelectionList.SelectedIndexChanged
         If Me.SelectionList.SelectedIndex = 0 Then
             PreviewDetailReport()
         End If
@@ -373,7 +373,7 @@ Partial Public NotInheritable Class ReportForm
                 sqlcmd21.CommandText = sqlstring
                 ' Read from the shared FormValues member after the dialog closes, so it is the
                 ' same value printed in SupervisorName below.
-                sqlcmd21.Parameters.AddWithValue("@assignedRep", FormValues.SelectedSupervisor)
+                sqlcmd21.Parameters.AddWithValue("@assignedRep", FormValues.CLIENTNAME)
                 sqlda21.SelectCommand = sqlcmd21
                 sqlda21.Fill(dtb21)
             Catch myerror As MySqlException
@@ -394,7 +394,7 @@ Partial Public NotInheritable Class ReportForm
         ' at midnight, and CStr below prints it in that same culture.
         skrn = CDate(clrn.ToShortDateString())
         ApplyFormatting()
-        MiscStatusOpen.Fields("SupervisorName").Text = FormValues.SelectedSupervisor
+        MiscStatusOpen.Fields("SupervisorName").Text = FormValues.CLIENTNAME
         MiscStatusOpen.Fields("reportRunDate").Text = CStr(skrn)
         MiscStatusOpen.DataSource.Recordset = dtb21
 

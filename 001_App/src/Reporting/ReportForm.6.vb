@@ -7,7 +7,7 @@ Partial Public NotInheritable Class ReportForm
 
     ''' <summary>
     ''' Asks for an agency, loads its tblaccounts rows, writes them and today's date into
-    ''' get_MiscStatusClosed, then previews the report chosen in SelectionList.
+    ''' MiscStatusClosed, then previews the report chosen in SelectionList.
     ''' </summary>
     Private Sub PreviewPrimaryReport()
     Dim f As New FormValues With {
@@ -41,7 +41,7 @@ Partial Public NotInheritable Class ReportForm
                 With sqlCommand1
                     .Connection = sqlConnection1
                     .CommandText = dbCommandString
-                    .Parameters.AddWithValue("@CreditAgency", FormValues.SelectedAgency)
+                    .Parameters.AddWithValue("@CreditAgency", FormValues.CLIENTNAME)
 
                 End With
 
@@ -71,11 +71,11 @@ Partial Public NotInheritable Class ReportForm
 
         ApplyFieldFormatting3()
 
-        get_MiscStatusClosed.Fields("CreditAgency").Text = FormValues.SelectedAgency
-        get_MiscStatusClosed.Fields("datefield").Text = earlier
+        MiscStatusClosed.Fields("CreditAgency").Text = FormValues.CLIENTNAME
+        MiscStatusClosed.Fields("datefield").Text = earlier
         ' Data and header fields are bound before the busy check. A busy return leaves the new
         ' recordset on the report but not in the preview.
-        get_MiscStatusClosed.DataSource.Recordset = dbDataSet
+        MiscStatusClosed.DataSource.Recordset = dbDataSet
 
         Dim rpt As C1Report
 
@@ -221,7 +221,7 @@ Partial Public NotInheritable Class ReportForm
                 With sqlCommand1
                     .Connection = sqlConnection1
                     .CommandText = dbCommandString
-                    .Parameters.AddWithValue("@CreditAgency", FormValues.SelectedAgency)
+                    .Parameters.AddWithValue("@CreditAgency", FormValues.CLIENTNAME)
 
                 End With
 
@@ -250,7 +250,7 @@ Partial Public NotInheritable Class ReportForm
         Dim pr As C1.Win.C1Report.C1Report
 
         ApplyFontStyles()
-        OverviewReport.Fields("CreditAgency").Text = FormValues.SelectedAgency
+        OverviewReport.Fields("CreditAgency").Text = FormValues.CLIENTNAME
         OverviewReport.Fields("datefield").Text = earlier
         OverviewReport.DataSource.Recordset = dbDataSet
 

@@ -18,8 +18,8 @@ Namespace Reporting
             Dim table As New System.Data.DataTable
             connection.ConnectionString = _
             "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
-            ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & _
-            ";USER=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+            ";USER=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";PASSWORD=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
             Dim separator As String = LookupTables5.GetString(393197369)
             Dim queryStart As String = LookupTables.GetString(393197511)
             Dim queryMiddle As String = LookupTables7.GetString(393197098)
@@ -77,8 +77,8 @@ Namespace Reporting
             Dim table As New System.Data.DataTable
             connection.ConnectionString = _
             "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
-            ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & _
-            ";USER=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+            ";USER=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";PASSWORD=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
             Dim separator As String = LookupTables4.GetString(393197450)
             Dim queryStart As String = LookupTables2.GetString(393197519)
             Dim queryMiddle As String = Lexicon.GetString(393197113)
@@ -136,8 +136,8 @@ Namespace Reporting
             Dim table As New System.Data.DataTable
             connection.ConnectionString = _
             "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
-            ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & _
-            ";USER=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+            ";USER=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";PASSWORD=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
             Dim separator As String = LookupTables3.GetString(393197399)
             Dim queryStart As String = StringTable.GetString(393197113)
             Dim queryMiddle As String = LookupTables6.GetString(393197536)
@@ -195,8 +195,8 @@ Namespace Reporting
             Dim table As New System.Data.DataTable
             connection.ConnectionString = _
             "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
-            ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & _
-            ";USER=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+            ";USER=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";PASSWORD=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
             Dim separator As String = StringTables.GetString(1577521026)
             Dim queryStart As String = LookupTables5.GetString(393197530)
             Dim queryMiddle As String = LookupTables.GetString(393197509)
@@ -254,8 +254,8 @@ Namespace Reporting
             Dim table As New System.Data.DataTable
             connection.ConnectionString = _
             "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
-            ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & _
-            ";USER=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+            ";USER=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";PASSWORD=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
             Dim separator As String = LookupTables7.GetString(393197511)
             Dim queryStart As String = LookupTables4.GetString(393197506)
             Dim queryMiddle As String = LookupTables2.GetString(393197517)
@@ -303,7 +303,7 @@ Namespace Reporting
         End Sub
 
         Private Sub ReportTypeChanged(ByVal sender As System.Object, _
-        ByVal e As System.EventArgs)
+        ByVal e As System.EventArgs) Handles ItemList2.SelectedIndexChanged
             If ItemList2.SelectedIndex = 0 Then
                 CurrentReportName = "ServiceAnnual"
                 PreviewMarginReport()
@@ -349,12 +349,12 @@ Namespace Reporting
             Dim table As New System.Data.DataTable
             connection.ConnectionString = _
             "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
-            ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & _
-            ";USER=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+            ";USER=" & App.Controls.LoginForm._lastUserBox.Text & _
+            ";PASSWORD=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
             Dim separator As String = LookupTables6.GetString(393197362)
             Dim queryStart As String = StringTables.GetString(1577520956)
             Dim queryEnd As String = LookupTables5.GetString(393197529)
-            Dim query As String = queryStart & FormValues.SelectedValue & separator & queryEnd
+            Dim query As String = queryStart & FormValues.CLIENTNAME & separator & queryEnd
 
             Try
                 connection.Open()
@@ -377,7 +377,7 @@ Namespace Reporting
             Dim today As Date = current.Date
             Dim reportDate As Date = CDate(today.ToShortDateString)
             ApplyFieldStates()
-            ListingReport.Fields(LookupTables3.GetString(393197517)).Text = FormValues.SelectedValue
+            ListingReport.Fields(LookupTables3.GetString(393197517)).Text = FormValues.CLIENTNAME
             ListingReport.Fields(StringTables.GetString(1577520934)).Text = CStr(reportDate)
             ListingReport.DataSource.Recordset = table
 

@@ -22,7 +22,7 @@ Partial Public NotInheritable Class ReportForm
         cnFiscal.ConnectionString = LookupTables.GetString(393197360) + App.Controls.LoginForm._lastServerBox.Text + LookupTables3.GetString(393197366) + App.Controls.LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
         Dim strSelect As String
         strSelect = LookupTables.GetString(393197329)
-        Dim strSelFiscal As String = LookupTables7.GetString(393197102) + LookupTables4.GetString(393197505) + FormValues.Period + strSelect
+        Dim strSelFiscal As String = LookupTables7.GetString(393197102) + LookupTables4.GetString(393197505) + FormValues.REPORTTYPE + strSelect
         Try
             cnFiscal.Open()
             Try
@@ -44,7 +44,7 @@ Partial Public NotInheritable Class ReportForm
 
         Dim Fiscal As Date = Now.Date
         ApplyFieldStyles()
-        SignatureReport.Fields(StringTable.GetString(393197509)).Text = FormValues.Period
+        SignatureReport.Fields(StringTable.GetString(393197509)).Text = FormValues.REPORTTYPE
         SignatureReport.Fields(LookupTables5.GetString(393197528)).Text = Now.Date.ToShortDateString
         SignatureReport.DataSource.Recordset = dtbFiscal
 
@@ -81,7 +81,7 @@ Partial Public NotInheritable Class ReportForm
         Dim strWhereYear As String = LookupTables3.GetString(393197504)
         Dim strWherePeriod As String = StringTable.GetString(393197118)
         Dim strYearTo As String = LookupTables6.GetString(393197542)
-        Dim strSelFiscal As String = strFrom + FormValues.StartYear + strSelect + strWhereYear + FormValues.EndYear + strSelect + strWherePeriod + FormValues.Period + strSelect + strYearTo
+        Dim strSelFiscal As String = strFrom + FormValues.DATEFROM + strSelect + strWhereYear + FormValues.DATETO + strSelect + strWherePeriod + FormValues.REPORTTYPE + strSelect + strYearTo
         Try
             cnFiscal.Open()
             Try
@@ -101,7 +101,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
         Dim Fiscal As Date = Now.Date
         ApplyFontStates()
-        DraftReport.Fields(LookupTables7.GetString(393197101)).Text = LookupTables7.GetString(393197100) & FormValues.StartYearBox.Text & StringTable.GetString(393197112) & FormValues.EndYearBox.Text
+        DraftReport.Fields(LookupTables7.GetString(393197101)).Text = LookupTables7.GetString(393197100) & FormValues.PICK1.Text & StringTable.GetString(393197112) & FormValues.PICK2.Text
         DraftReport.DataSource.Recordset = dtbFiscal
 
         For Each rpt As C1.Win.C1Report.C1Report In _reports
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class ReportForm
         Dim strWhereYear As String = StringTables.GetString(1577520954)
         Dim strWherePeriod As String = LookupTables5.GetString(393197542)
         Dim strYearTo As String = LookupTables.GetString(393197508)
-        Dim strSelFiscal As String = strFrom + FormValues.StartYear + strSelect + strWhereYear + FormValues.EndYear + strSelect + strWherePeriod + FormValues.Period + strSelect + strYearTo
+        Dim strSelFiscal As String = strFrom + FormValues.DATEFROM + strSelect + strWhereYear + FormValues.DATETO + strSelect + strWherePeriod + FormValues.REPORTTYPE + strSelect + strYearTo
         Try
             cnFiscal.Open()
             Try
@@ -159,8 +159,8 @@ Partial Public NotInheritable Class ReportForm
         End Try
         Dim Fiscal As Date = Now.Date
         ApplyFieldFormatting3()
-        ExportReport2.Fields(Lexicon.GetString(393197507)).Text = FormValues.Period
-        ExportReport2.Fields(LookupTables6.GetString(393197541)).Text = FormValues.StartYearBox.Text & LookupTables6.GetString(393197537) & FormValues.EndYearBox.Text
+        ExportReport2.Fields(Lexicon.GetString(393197507)).Text = FormValues.REPORTTYPE
+        ExportReport2.Fields(LookupTables6.GetString(393197541)).Text = FormValues.PICK1.Text & LookupTables6.GetString(393197537) & FormValues.PICK2.Text
         ExportReport2.DataSource.Recordset = dtbFiscal
 
         For Each rpt As C1.Win.C1Report.C1Report In _reports
@@ -196,7 +196,7 @@ Partial Public NotInheritable Class ReportForm
         Dim strWhereYear As String = LookupTables7.GetString(393197098)
         Dim strWherePeriod As String = LookupTables4.GetString(393197505)
         Dim strYearTo As String = LookupTables2.GetText(393197507)
-        Dim strSelFiscal As String = strFrom + FormValues.StartYear + strSelect + strWhereYear + FormValues.EndYear + strSelect + strWherePeriod + FormValues.Period + strSelect + strYearTo
+        Dim strSelFiscal As String = strFrom + FormValues.DATEFROM + strSelect + strWhereYear + FormValues.DATETO + strSelect + strWherePeriod + FormValues.REPORTTYPE + strSelect + strYearTo
         Try
             cnFiscal.Open()
             Try
@@ -217,8 +217,8 @@ Partial Public NotInheritable Class ReportForm
         End Try
         Dim Fiscal As Date = Now.Date
         ApplyFieldFormatting4()
-        PrintReport2.Fields(LookupTables6.GetString(393197540)).Text = FormValues.Period
-        PrintReport2.Fields(LookupTables.GetString(393197115)).Text = FormValues.StartYearBox.Text & LookupTables.GetString(393197510) & FormValues.EndYearBox.Text
+        PrintReport2.Fields(LookupTables6.GetString(393197540)).Text = FormValues.REPORTTYPE
+        PrintReport2.Fields(LookupTables.GetString(393197115)).Text = FormValues.PICK1.Text & LookupTables.GetString(393197510) & FormValues.PICK2.Text
         PrintReport2.DataSource.Recordset = dtbFiscal
 
         For Each rpt As C1.Win.C1Report.C1Report In _reports
@@ -255,32 +255,32 @@ Partial Public NotInheritable Class ReportForm
         Dim strWhereYear As String = Lexicon.GetString(393197113)
         Dim strWherePeriod As String = LookupTables3.GetString(393197511)
         Dim strYearTo As String = StringTable.GetString(393197117)
-        Dim strSelBalance As String = strFrom + FormValues.StartYear + strSelect + strWhereYear + FormValues.EndYear + strSelect + strWherePeriod + FormValues.Period + strSelect + strYearTo
+        Dim strSelBalance As String = strFrom + FormValues.DATEFROM + strSelect + strWhereYear + FormValues.DATETO + strSelect + strWherePeriod + FormValues.REPORTTYPE + strSelect + strYearTo
         Dim strSelect1 As String = LookupTables7.GetString(393197091)
         Dim strWhereYear1 As String = LookupTables4.GetString(393197504)
         Dim strWherePeriod1 As String = LookupTables2.GetText(393197506)
         Dim strYearTo1 As String = Lexicon.GetString(393197117)
-        Dim strSelBalance1 As String = strSelect1 & FormValues.StartYear & strSelect & strWhereYear1 & FormValues.EndYear & strSelect & strWherePeriod1 & FormValues.Period & strSelect & strYearTo1
+        Dim strSelBalance1 As String = strSelect1 & FormValues.DATEFROM & strSelect & strWhereYear1 & FormValues.DATETO & strSelect & strWherePeriod1 & FormValues.REPORTTYPE & strSelect & strYearTo1
         Dim strSelect2 As String = LookupTables5.GetString(393197535)
         Dim strWhereYear2 As String = LookupTables.GetString(393197509)
         Dim strWherePeriod2 As String = LookupTables7.GetString(393197111)
         Dim strYearTo2 As String = LookupTables4.GetString(393197511)
-        Dim strSelBalance2 As String = strSelect2 & FormValues.StartYear & strSelect & strWhereYear2 & FormValues.EndYear & strSelect & strWherePeriod2 & FormValues.Period & strSelect & strYearTo2
+        Dim strSelBalance2 As String = strSelect2 & FormValues.DATEFROM & strSelect & strWhereYear2 & FormValues.DATETO & strSelect & strWherePeriod2 & FormValues.REPORTTYPE & strSelect & strYearTo2
         Dim strSelect3 As String = LookupTables6.GetString(393197531)
         Dim strWhereYear3 As String = StringTables.GetString(1577520954)
         Dim strWherePeriod3 As String = LookupTables5.GetString(393197542)
         Dim strYearTo3 As String = LookupTables.GetString(393197114)
-        Dim strSelBalance3 As String = strSelect3 + FormValues.StartYear + strSelect + strWhereYear3 + FormValues.EndYear + strSelect + strWherePeriod3 + FormValues.Period + strSelect + strYearTo3
+        Dim strSelBalance3 As String = strSelect3 + FormValues.DATEFROM + strSelect + strWhereYear3 + FormValues.DATETO + strSelect + strWherePeriod3 + FormValues.REPORTTYPE + strSelect + strYearTo3
         Dim strSelect4 As String = LookupTables3.GetString(393197510)
         Dim strWhereYear4 As String = StringTable.GetString(393197116)
         Dim strWherePeriod4 As String = LookupTables6.GetString(393197530)
         Dim strYearTo4 As String = StringTables.GetString(1577520935)
-        Dim strSelBalance4 As String = strSelect4 + FormValues.StartYear + strSelect + strWhereYear4 + FormValues.EndYear + strSelect + strWherePeriod4 + FormValues.Period + strSelect + strYearTo4
+        Dim strSelBalance4 As String = strSelect4 + FormValues.DATEFROM + strSelect + strWhereYear4 + FormValues.DATETO + strSelect + strWherePeriod4 + FormValues.REPORTTYPE + strSelect + strYearTo4
         Dim strSelect5 As String = LookupTables2.GetText(393197505)
         Dim strWhereYear5 As String = Lexicon.GetString(393197113)
         Dim strWherePeriod5 As String = LookupTables3.GetString(393197511)
         Dim strYearTo5 As String = StringTable.GetString(393197107)
-        Dim strSelBalance5 As String = strSelect5 + FormValues.StartYear + strSelect + strWhereYear5 + FormValues.EndYear + strSelect + strWherePeriod5 + FormValues.Period + strSelect + strYearTo5
+        Dim strSelBalance5 As String = strSelect5 + FormValues.DATEFROM + strSelect + strWhereYear5 + FormValues.DATETO + strSelect + strWherePeriod5 + FormValues.REPORTTYPE + strSelect + strYearTo5
         Try
             cnBalance.Open()
             Try
@@ -351,8 +351,8 @@ Partial Public NotInheritable Class ReportForm
         Dim Fiscal As Date = Now.Date
         ApplyFieldStyles5()
 
-        PreviewReport2.Fields(LookupTables5.GetString(393197533)).Text = FormValues.Period
-        PreviewReport2.Fields(LookupTables4.GetString(393197509)).Text = FormValues.StartYearBox.Text & LookupTables4.GetString(393197399) & FormValues.EndYearBox.Text
+        PreviewReport2.Fields(LookupTables5.GetString(393197533)).Text = FormValues.REPORTTYPE
+        PreviewReport2.Fields(LookupTables4.GetString(393197509)).Text = FormValues.PICK1.Text & LookupTables4.GetString(393197399) & FormValues.PICK2.Text
         PreviewReport2.DataSource.Recordset = dtbBalance
         For Each rpt As C1.Win.C1Report.C1Report In _reports
             If rpt.IsBusy Then

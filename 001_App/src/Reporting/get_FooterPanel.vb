@@ -22,7 +22,7 @@ Public NotInheritable Class get_FooterPanel
         Dim ju As Byte = calcWeek(CDate(QW1))
         Dim AS1 As String
         AS1 = ju
-        Dim selectstatement As String = Format(ta, "yyyy-" & "'W'" & AS1 & "-E")
+        Dim selectstatement As String = Format(ta, "yyyy-MM-dd")
         DateTimePicker2.Text = selectstatement
     End Sub
 
