@@ -49,15 +49,15 @@ Public NotInheritable Class ClientEntryForm
 
         'BIND CONTENTS TO CONTROLS
         NameBox.DataBindings.Add(New Binding("Text", table, "clientname_txt"))
-        AddressBox.DataBindings.Add(New Binding("Text", table, "clientaddress1_txt"))
-        CityBox.DataBindings.Add(New Binding("Text", table, "clientstreet_txt"))
+        AddressBox.DataBindings.Add(New Binding("Text", table, "clientstreet_txt"))
+        CityBox.DataBindings.Add(New Binding("Text", table, "clientcity_txt"))
         StateBox.DataBindings.Add(New Binding("Text", table, "clientstate_txt"))
-        ZipBox.DataBindings.Add(New Binding("Text", table, "username_txt"))
-        PhoneBox.DataBindings.Add(New Binding("Text", table, "clientname_txt"))
-        ContactPersonBox.DataBindings.Add(New Binding("Text", table, "clientphone_txt"))
+        ZipBox.DataBindings.Add(New Binding("Text", table, "clientzip_txt"))
+        PhoneBox.DataBindings.Add(New Binding("Text", table, "clientphone_txt"))
+        ContactPersonBox.DataBindings.Add(New Binding("Text", table, "clientcontactperson_txt"))
         NotesBox.DataBindings.Add(New Binding("Text", table, "clientaddress1_txt"))
         PasswordBox.DataBindings.Add(New Binding("Text", table, "clientzip_txt"))
-        NicknameBox.DataBindings.Add(New Binding("Text", table, "clientcontactperson_txt"))
+        NicknameBox.DataBindings.Add(New Binding("Text", table, "clientname_txt"))
 
     End Sub
 
@@ -123,12 +123,12 @@ Public NotInheritable Class ClientEntryForm
         cmd.Parameters.Add("@user", DataEntryApp.DataCache.SelectedClientBox.Text)
         cmd.Parameters.Add("@name", clientName)
         cmd.Parameters.Add("@street", AddressBox.Text)
-        cmd.Parameters.Add("@address", CityBox.Text)
-        cmd.Parameters.Add("@city", StateBox.Text)
-        cmd.Parameters.Add("@state", ZipBox.Text)
-        cmd.Parameters.Add("@zip", PhoneBox.Text)
-        cmd.Parameters.Add("@phone", ContactPersonBox.Text)
-        cmd.Parameters.Add("@conperson", NotesBox.Text)
+        cmd.Parameters.Add("@address", NotesBox.Text)
+        cmd.Parameters.Add("@city", CityBox.Text)
+        cmd.Parameters.Add("@state", StateBox.Text)
+        cmd.Parameters.Add("@zip", ZipBox.Text)
+        cmd.Parameters.Add("@phone", PhoneBox.Text)
+        cmd.Parameters.Add("@conperson", ContactPersonBox.Text)
         cmd.Parameters.Add("@notes", PasswordBox.Text)
         cmd.Parameters.Add("@clientname", NicknameBox.Text)
         Try

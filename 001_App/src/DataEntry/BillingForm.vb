@@ -65,7 +65,7 @@ Public Class BillingForm
 
             Abonostotal = Math.Round(Abonostotal, 2)
 
-            cn.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";password=" + ":" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
+            cn.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";database=customers;"
 
             cm.Connection = cn
             cm.CommandText = "UPDATE ven SET CobranzaCapital = @abono, SaldoCapital=@total WHERE Factura = @factura"

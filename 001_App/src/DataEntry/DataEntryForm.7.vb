@@ -189,7 +189,7 @@ Partial Public NotInheritable Class DataEntryForm
             ' from Open.
             Try
                 DbCmd.Connection = DbCon
-                DbCmd.CommandText = Query
+                DbCmd.CommandText = sqlQuery
                 DbDataAdp.SelectCommand = DbCmd
                 DbDataAdp.Fill(ClientTable)
             Catch myerror As MySql.Data.MySqlClient.MySqlException

@@ -166,7 +166,7 @@ Partial Public NotInheritable Class DataEntryForm
         + ";password=" + App.Controls.LoginForm._lastPasswordBox.Text _
         + ";database=Collections"
         cmd.Connection = conn
-        cmd.CommandText = "call " + "updatepayroll"
+        cmd.CommandText = "call " + "updatepayroll(@date, @earnings, @Salary, @Hourly, @Comission, @Adjustments, @Bonus, @NextPlease, @NavelOrange, @Mandarin, @Tangira, @Tangalo, @Satsuma, @Clementine)"
         ' All values are sent as text taken straight from the boxes.
         cmd.Parameters.Add("@date", TextBox3.Text)
         cmd.Parameters.Add("@earnings", NewCurrentBalanceBox.Text)

@@ -66,6 +66,7 @@ Public Class PaymentForm
         cnx.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & App.Lookup.LookupTables5.GetString(393197360) & App.Controls.LoginForm._lastUserBox.Text & App.Lookup.LookupTables5.GetString(393197367) & App.Controls.LoginForm._lastPasswordBox.Text & App.Lookup.LookupTables5.GetString(393197366)
         cmd.Connection = cnx
         cmd.CommandText = "sp_UpdateClientCounterNew"
+        cmd.CommandType = CommandType.StoredProcedure
 
         cmd.Parameters.Add("codigoC", Billing.MainForm.CodeBox.Text)
         cmd.Parameters.Add("amount", AmountBox.Text)

@@ -4,7 +4,7 @@ Namespace DataEntryApp
 Partial Public NotInheritable Class DebtEntryForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub HideForm()
+    Private Sub HideForm() Handles ImageButtonTwo.Click
         Me.Hide()
     End Sub
     ''' <summary>
@@ -87,7 +87,7 @@ Partial Public NotInheritable Class DebtEntryForm
     ''' RadioButtonTwo also selects the ProcessSelections path in ValidateAllInputs, so these two
     ''' lists are only usable in that mode.
     ''' </summary>
-    Private Sub UpdateComboBoxesEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateComboBoxesEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButtonTwo.CheckedChanged
         If Me.RadioButtonTwo.Checked = True Then
             ComboBoxOne.Enabled = True
             ComboBoxTwo.Enabled = True
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class DebtEntryForm
     End Sub
 
 
-    Private Sub UpdateSecondaryBoxesOnCheck(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateSecondaryBoxesOnCheck(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxOne.CheckedChanged
         If CheckBoxOne.Checked = True Then
             ComboBoxThree.Enabled = True
             ComboBoxFour.Enabled = True
@@ -110,7 +110,7 @@ Partial Public NotInheritable Class DebtEntryForm
     ''' <summary>
     ''' Focus moves into the box as soon as it is enabled, so the user can type without clicking.
     ''' </summary>
-    Private Sub UpdateTextBoxEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateTextBoxEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxThree.CheckedChanged
         If Me.CheckBoxThree.Checked = True Then
             InterestPercentageBox.Enabled = True
             InterestPercentageBox.Focus()
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class DebtEntryForm
         End If
     End Sub
 
-    Private Sub UpdateTextBoxFocus(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateTextBoxFocus(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxFour.CheckedChanged
         If CheckBoxFour.Checked = True Then
             ContingencyAmountBox.Enabled = True
             ContingencyAmountBox.Focus()
@@ -130,7 +130,7 @@ Partial Public NotInheritable Class DebtEntryForm
         End If
     End Sub
 
-    Private Sub UpdateLookupEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateLookupEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxFive.CheckedChanged
         If CheckBoxFive.Checked = True Then
             DateAccountOpenedPicker.Enabled = True
         Else
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class DebtEntryForm
             Exit Sub
         End If
     End Sub
-    Private Sub UpdateLookupEnabledAlt(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateLookupEnabledAlt(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxSix.CheckedChanged
         If CheckBoxSix.Checked = True Then
             DateChargedOffPicker.Enabled = True
         Else
@@ -147,7 +147,7 @@ Partial Public NotInheritable Class DebtEntryForm
         End If
     End Sub
 
-    Private Sub UpdateMaskEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateMaskEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxSeven.CheckedChanged
         If CheckBoxSeven.Checked = True Then
             DatePlacedPicker.Enabled = True
         Else
@@ -156,7 +156,7 @@ Partial Public NotInheritable Class DebtEntryForm
         End If
     End Sub
 
-    Private Sub UpdateIndicatorEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateIndicatorEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxEight.CheckedChanged
         If CheckBoxEight.Checked = True Then
             SoldDatePicker.Enabled = True
         Else
@@ -165,7 +165,7 @@ Partial Public NotInheritable Class DebtEntryForm
         End If
     End Sub
 
-    Private Sub UpdateAllFieldsEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateAllFieldsEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxNine.CheckedChanged
         If CheckBoxNine.Checked = True Then
             MakePayableToNameBox.Enabled = True
             MakePayableToAddressBox.Enabled = True
@@ -182,7 +182,7 @@ Partial Public NotInheritable Class DebtEntryForm
             Exit Sub
         End If
     End Sub
-    Private Sub UpdateFooterEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateFooterEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxTen.CheckedChanged
         If CheckBoxTen.Checked = True Then
             ComboBoxFive.Enabled = True
         Else
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class DebtEntryForm
         End If
     End Sub
 
-    Private Sub UpdateHeaderEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UpdateHeaderEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxEleven.CheckedChanged
         If CheckBoxEleven.Checked = True Then
             SalesmanPercentageBox.Enabled = True
         Else
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class DebtEntryForm
     ''' Only starts the timer. The reload happens in StopTimerAndReload when the timer ticks, so
     ''' several quick starts give one reload per tick.
     ''' </summary>
-    Private Sub StartRefreshTimer(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StartRefreshTimer(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxOne.SelectedIndexChanged
         Me.FirstTimer.Start()
     End Sub
 
@@ -312,7 +312,7 @@ Partial Public NotInheritable Class DebtEntryForm
     ''' The timer is stopped before the query runs. A message box shown on failure pumps messages,
     ''' and a running timer could otherwise tick again and start a second reload.
     ''' </summary>
-    Private Sub StopTimerAndReload(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StopTimerAndReload(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstTimer.Tick
         Me.FirstTimer.Stop()
 
         ReloadPrimaryList()
@@ -321,10 +321,10 @@ Partial Public NotInheritable Class DebtEntryForm
     End Sub
 
 
-    Private Sub StartSecondaryTimer(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StartSecondaryTimer(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxThree.SelectedIndexChanged
         Me.SecondTimer.Start()
     End Sub
-    Private Sub StopSecondaryTimerAndReload(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub StopSecondaryTimerAndReload(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondTimer.Tick
         Me.SecondTimer.Stop()
 
         ReloadSecondaryList()
@@ -335,7 +335,7 @@ Partial Public NotInheritable Class DebtEntryForm
     ''' The exact text "Past Due" passes unchecked. Any other text that IsNumeric rejects, including
     ''' an empty box, shows the error and clears the box.
     ''' </summary>
-    Private Sub ValidateFirstInput(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateFirstInput(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InterestPercentageBox.Leave
         If InterestPercentageBox.Text <> "Past Due" Then
             If IsNumeric(InterestPercentageBox.Text) = False Then
                 MessageBox.Show("Must be a number", "Past Due Balance", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -348,7 +348,7 @@ Partial Public NotInheritable Class DebtEntryForm
     ''' <summary>
     ''' Same rule as ValidateFirstInput, with "Current Balance" as the text that passes.
     ''' </summary>
-    Private Sub ValidateSecondInput(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateSecondInput(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContingencyAmountBox.Leave
         If ContingencyAmountBox.Text <> "Current Balance" Then
             If IsNumeric(ContingencyAmountBox.Text) = False Then
                 MessageBox.Show("Must be a number", "Invalid Entry", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -361,7 +361,7 @@ Partial Public NotInheritable Class DebtEntryForm
     ''' <summary>
     ''' Same rule, with "Original Due Date" as the text that passes.
     ''' </summary>
-    Private Sub ValidateThirdInput(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateThirdInput(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesmanPercentageBox.Leave
         If SalesmanPercentageBox.Text <> "Original Due Date" Then
             If IsNumeric(SalesmanPercentageBox.Text) = False Then
                 MessageBox.Show("Must be a number", "Invalid Entry", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -377,7 +377,7 @@ Partial Public NotInheritable Class DebtEntryForm
     ''' whitespace-only text, each check compares the trimmed text exactly, case included, against
     ''' one fixed string. Any other text passes.
     ''' </summary>
-    Private Sub ValidateAllInputs()
+    Private Sub ValidateAllInputs() Handles ImageButtonOne.Click
 
         If Me.CheckBoxThree.Checked = True And InterestPercentageBox.Text.Trim = "" Then
             MessageBox.Show("Enter an amount", "Past Due Balance", MessageBoxButtons.OK, MessageBoxIcon.Warning)

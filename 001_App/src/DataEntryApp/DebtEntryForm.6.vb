@@ -121,7 +121,7 @@ Partial Public NotInheritable Class DebtEntryForm
         End Try
     End Sub
 
-    Private Sub ToggleTypeOfDebtBox(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleTypeOfDebtBox(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxTwelve.CheckedChanged
         If CheckBoxTwelve.Checked Then
             TypeOfDebtBox.Enabled = True
             ' Focus must follow enabling, because a disabled control cannot take focus.
@@ -132,7 +132,7 @@ Partial Public NotInheritable Class DebtEntryForm
         End If
     End Sub
 
-    Private Sub ToggleOriginalCreditorBox(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleOriginalCreditorBox(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxThirteen.CheckedChanged
         If CheckBoxThirteen.Checked Then
             OriginalCreditorBox.Enabled = True
             OriginalCreditorBox.Focus()
@@ -141,13 +141,13 @@ Partial Public NotInheritable Class DebtEntryForm
         End If
     End Sub
 
-    Private Sub UncheckFourteenOnTwo(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub UncheckFourteenOnTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxTwo.CheckedChanged
         If CheckBoxTwo.Checked Then
             CheckBoxFourteen.Checked = False
         End If
     End Sub
 
-    Private Sub ToggleFourteenFields(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToggleFourteenFields(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxFourteen.CheckedChanged
         If CheckBoxFourteen.Checked Then
             ComboBoxSix.Enabled = True
             DateTimePickerOne.Enabled = True

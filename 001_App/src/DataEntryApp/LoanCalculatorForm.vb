@@ -64,7 +64,7 @@ Public NotInheritable Class LoanCalculatorForm
                 da.Fill(dt)
 
                 cmd.Connection = cn
-                cmd.CommandText = dtidsql
+                cmd.CommandText = dtgtsql
                 da.SelectCommand = cmd
                 da.Fill(dtgt)
 
@@ -74,7 +74,7 @@ Public NotInheritable Class LoanCalculatorForm
                 da.Fill(dti)
 
                 cmd.Connection = cn
-                cmd.CommandText = dtisql
+                cmd.CommandText = dtcsql
                 da.SelectCommand = cmd
                 da.Fill(dtc)
 

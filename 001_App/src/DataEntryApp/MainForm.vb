@@ -944,7 +944,7 @@ Partial Public NotInheritable Class MainForm
         mybox.ShowDialog()
 
 
-        If SelectionForm.SelectedValue = "NoSelection" Then
+        If SelectionForm.SelectedValue = "Cancel" Then
             Exit Sub
         End If
 
@@ -1117,7 +1117,7 @@ Partial Public NotInheritable Class MainForm
         mybox.ShowDialog()
 
 
-        If SelectionForm.SelectedValue = "NoSelection" Then
+        If SelectionForm.SelectedValue = "Cancel" Then
             Exit Sub
         End If
 

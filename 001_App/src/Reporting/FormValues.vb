@@ -76,8 +76,8 @@ Public NotInheritable Class FormValues
         DataGrid1.TableStyles.Add(ts)
 
         Dim sql As String = ""
-        Dim sqlheader As String = ""
-        Dim sqlheader2 As String = ""
+        Dim sqlheader As String = "SELECT clients_name FROM clients"
+        Dim sqlheader2 As String = "SELECT * FROM headers"
 
         sqlheader = "" & sqlheader & ""
         conn.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";Uid=" & App.Controls.LoginForm._lastUserBox.Text & ";Pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=billdata"

@@ -71,7 +71,7 @@ Partial Public NotInheritable Class ReportForm
             PrintPreview().PrintDocument.Print()
         End If
         ' The file is written even when no copy was printed.
-        selectedReport.RenderToFile(ReportSettings.SELECTED_PATH & "\" & FilterBox().Text & ". ADMIN COLLECTIONS REPORT.pdf", C1.Win.C1Report.FileFormatEnum.Text)
+        selectedReport.RenderToFile(ReportSettings.SELECTED_PATH & "\" & FilterBox().Text & ". ADMIN COLLECTIONS REPORT.pdf", C1.Win.C1Report.FileFormatEnum.PDF)
 
     End Sub
 

@@ -103,14 +103,14 @@ Public NotInheritable Class ReportSettings
         Dim adapter As New MySqlDataAdapter
         Dim Table As New DataTable
         Dim sql1 As String = "FIELDS"
-        Dim sql2 As String = "CUSTOMER_TABLE"
+        Dim sql2 As String = "SELECT FONT, HEADER1, STYLE, COUNT(STYLE) FROM CUSTOMER_TABLE"
         ' The login form's last server, user and password boxes must be filled before this dialog
         ' loads.
         connection.ConnectionString _
                 = "server=" & App.Controls.LoginForm._lastServerBox.Text & _
                  ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
                  "; password=" & App.Controls.LoginForm._lastPasswordBox.Text & _
-                 "; database="
+                 "; database=billdata"
         ' The inner Catch reports fill errors and the outer one reports open errors. Either way
         ' the Finally closes the connection.
         Try
