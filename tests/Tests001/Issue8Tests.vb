@@ -1,0 +1,109 @@
+' Issue 8: the jobs of DataEntry, DataEntryApp, ClientManagement and PortfolioApp.
+
+<Collection("ui")>
+Public Class Issue8Tests
+
+    ' The program's server login fills the shared login boxes that every job's connection reads.
+    Private Shared Sub SignIn()
+        Dim login As New App.Controls.LoginForm
+        login.ServerTextBox.Text = Ui.Server
+        login.UserNameBox.Text = Ui.User
+        login.PasswordBox.Text = Ui.Password
+        Ui.Invoke(login, "AttemptLogin")
+    End Sub
+
+    Private Shared Function Count(ByVal table As String, ByVal database As String, Optional ByVal where As String = "1") As Integer
+        Return CInt(Ui.Sql("SELECT COUNT(*) FROM " & table & " WHERE " & where, database))
+    End Function
+
+    <Fact>
+    Public Sub AdminRecordEntrySaveInsertsOneRowPerTickedBox()
+        SignIn()
+        Ui.Sql("DELETE FROM information_correspondence_form", "DATABASE_NAME")
+        Ui.Sql("INSERT INTO information_correspondence_form (form_id, form_name, record_owner, name) VALUES ('F1', 'Form one', 'OWN', 'Owner, One')", "DATABASE_NAME")
+        Ui.Sql("DELETE FROM ePayments", "collectionsdb")
+        Ui.Sql("DELETE FROM cxpPagoSocios", "collectionsdb")
+
+        Dim entry As New DataEntryApp.DebtEntryForm
+        Ui.Run(Sub() entry.Show(), Function(s) True)
+        Assert.Equal("Owner, One", CStr(entry.ComboBoxOne.SelectedValue))
+
+        entry.RadioButtonTwo.Checked = True
+        entry.CheckBoxThree.Checked = True
+        entry.InterestPercentageBox.Text = "12"
+        entry.CheckBoxFour.Checked = True
+        entry.ContingencyAmountBox.Text = "300"
+        Dim seen = Ui.Run(Sub() entry.ImageButtonOne.PerformClick(), Function(s) s.Count > 0)
+
+        Assert.Equal(1, Count("ePayments", "collectionsdb", "PaymentNum = 'Owner, One'"))
+        Assert.Equal(1, Count("cxpPagoSocios", "collectionsdb", "Aprobacion = '300'"))
+        Assert.False(entry.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub AdminRecordEntryStopsAtTheFirstEmptyTickedBox()
+        SignIn()
+        Ui.Sql("DELETE FROM ePayments", "collectionsdb")
+        Dim entry As New DataEntryApp.DebtEntryForm
+        Ui.Run(Sub() entry.Show(), Function(s) True)
+        entry.RadioButtonTwo.Checked = True
+        entry.CheckBoxThree.Checked = True
+        entry.InterestPercentageBox.Text = " "
+        Dim seen = Ui.Run(Sub() entry.ImageButtonOne.PerformClick(), Function(s) s.Count > 0)
+        Assert.Equal("Past Due Balance", seen.Single().Caption)
+        Assert.Equal(0, Count("ePayments", "collectionsdb"))
+        entry.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PortfolioReassignsTheAccountAndLogsTheAssignment()
+        SignIn()
+        Ui.Sql("DELETE FROM collection", "collections")
+        Ui.Sql("DELETE FROM portfolioaccount", "collections")
+        Ui.Sql("DELETE FROM assignmenthistory", "collections")
+        Ui.Sql("INSERT INTO collection (assignedto, CollectionName, manager) VALUES ('bob', 'North', 'ann')", "collections")
+        Ui.Sql("INSERT INTO portfolioaccount (accountid, AccountNumber, assignedto) VALUES ('A1', '1001', 'old')", "collections")
+
+        Dim portfolio As New PortfolioApp.PortfolioForm
+        Ui.Run(Sub() portfolio.Show(), Function(s) True)
+        Assert.Equal("A1", portfolio.AccountIdBox.Text)
+        portfolio.ActiveCheck.Checked = True
+        portfolio.StatusCombo.SelectedIndex = 0
+        Ui.Run(Sub() portfolio.SearchButton.PerformClick(), Function(s) True)
+
+        Assert.Equal("bob", CStr(Ui.Sql("SELECT assignedto FROM portfolioaccount WHERE accountid = 'A1'", "collections")))
+        Assert.Equal("North", CStr(Ui.Sql("SELECT AccountCollector FROM portfolioaccount WHERE accountid = 'A1'", "collections")))
+        Assert.Equal(1, Count("assignmenthistory", "collections", "accountid = 'A1' AND assignedto = 'bob'"))
+        portfolio.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UserAccessProfileListsGroupsAndCreditorsInTheirOwnBoxes()
+        SignIn()
+        Ui.Sql("DELETE FROM groups", "collectionsmax")
+        Ui.Sql("DELETE FROM creditorlist", "collectionsmax")
+        Ui.Sql("INSERT INTO groups (groupID, GroupName, LogRecID) VALUES ('1', 'Legal', '7')", "collectionsmax")
+        Ui.Sql("INSERT INTO creditorlist (creditorid, CreditorName) VALUES ('9', 'Acme Bank')", "collectionsmax")
+        Dim profile As New DataEntryApp.LoanCalculatorForm
+        Ui.Run(Sub() profile.Show(), Function(s) True)
+        Assert.Equal("Legal", profile.ComboBox5.Text)
+        Assert.Equal("Acme Bank", profile.ComboBox6.Text)
+        profile.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ClientEditorSavesEachBoxToItsOwnColumn()
+        SignIn()
+        Ui.Sql("DELETE FROM client_tbl", "collections")
+        Ui.Sql("INSERT INTO client_tbl (username_txt, clientname_txt, clientstreet_txt, clientcity_txt, clientcontactperson_txt) VALUES ('u', 'Acme', '1 Main St', 'Springfield', 'Joe')", "collections")
+        DataEntryApp.DataCache.SelectedClientBox.Text = "Acme"
+        Dim editor As New ClientManagement.ClientEntryForm
+        Ui.Run(Sub() editor.Show(), Function(s) True)
+        Assert.Equal("Springfield", editor.CityBox.Text)
+        editor.CityBox.Text = "Shelbyville"
+        Ui.Run(Sub() editor.SaveButton.PerformClick(), Function(s) True)
+        Assert.Equal("Shelbyville", CStr(Ui.Sql("SELECT clientcity_txt FROM client_tbl WHERE clientname_txt = 'Acme'", "collections")))
+        Assert.Equal("1 Main St", CStr(Ui.Sql("SELECT clientstreet_txt FROM client_tbl WHERE clientname_txt = 'Acme'", "collections")))
+    End Sub
+
+End Class
