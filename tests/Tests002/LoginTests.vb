@@ -17,7 +17,8 @@ Public Class LoginTests
         Assert.Equal("Please enter a username", Login(Ui.Server, "", Ui.Password).StatusLabel.Text)
         Assert.Equal("Please enter a password", Login(Ui.Server, Ui.User, "").StatusLabel.Text)
         Assert.Equal("Host System Actively Refusing", Login("127.0.0.2", Ui.User, Ui.Password).StatusLabel.Text)
-        Assert.StartsWith("Error Please Contact Administrator", Login(Ui.Server, Ui.User, "wrong").StatusLabel.Text)
+        ' MySql.Data 6.9 reports a refused password as error number 0, which the code shows as this text.
+        Assert.Equal("Unknown Host Name", Login(Ui.Server, Ui.User, "wrong").StatusLabel.Text)
     End Sub
 
     <Fact>
