@@ -128,7 +128,7 @@ Partial Public NotInheritable Class MainForm
 		' be restored at the end.
 		Dim currentCell As DataGridCell = ResultsGrid.CurrentCell
 		Dim rowIndex As Integer = currentCell.RowNumber
-		Dim frmDetail As New Global.App.Ui.MainForm
+		Dim frmDetail As New PaymentEntryForm
 		frmDetail.ShowInTaskbar = False
 		frmDetail.ShowDialog()
 		' The filtered path returns before the clicks and never restores the selection.
