@@ -86,6 +86,20 @@ Public Class Issue3Tests
     End Sub
 
     <Fact>
+    Public Sub ShortcutsShowTheLicenceAgreementAsUserInitiated()
+        SignIn(Ui.User)
+        Dim shortcuts As New NinthMenuDialog
+        Try
+            Ui.Run(Sub() shortcuts.Show(), Function(s) Ui.Opened(s, "App.LinkEditor.NinthMenuDialog"))
+            Dim seen = Ui.Run(Sub() Ui.Invoke(shortcuts, "LicenseButton_Click", shortcuts, EventArgs.Empty), Function(s) Ui.Opened(s, "DataEntry.SplashForm"))
+            Dim splash = CType(seen.Single(Function(o) o.TypeName = "DataEntry.SplashForm").Form, DataEntry.SplashForm)
+            Assert.Equal("User Initiated", splash.TitleLabel.Text)
+        Finally
+            shortcuts.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub LettersModuleListsNewestFirstAndNamesTheChosenLetter()
         Ui.Sql("INSERT INTO bkgletters (letttert_name) VALUES ('ISSUE3 OLDER'), ('ISSUE3 NEWER')", "maxadmin")
         SignIn(Ui.User)

@@ -56,6 +56,7 @@ Partial Class FirstMenuDialog
         lettgrid.Name = "lettgrid"
         lettgrid.ReadOnly = True
         lettgrid.Size = New System.Drawing.Size(528, 400)
+        lettgrid.TabIndex = 21
         '
         'LettersGrid
         '
@@ -65,6 +66,7 @@ Partial Class FirstMenuDialog
         Me.LettersGrid.Name = "LettersGrid"
         Me.LettersGrid.ReadOnly = True
         Me.LettersGrid.Size = New System.Drawing.Size(528, 208)
+        Me.LettersGrid.TabIndex = 22
         '
         'svr
         '

@@ -11,6 +11,8 @@ Partial Class NinthMenuDialog
     Friend WithEvents EditUserButton As System.Windows.Forms.Button
     Friend WithEvents UserManagerButton As System.Windows.Forms.Button
     Friend WithEvents CreateUserButton As System.Windows.Forms.Button
+    Friend WithEvents ProfilesButton As System.Windows.Forms.Button
+    Friend WithEvents LicenseButton As System.Windows.Forms.Button
     Friend WithEvents LogoButton As System.Windows.Forms.Button
     Friend WithEvents WebsitesButton As System.Windows.Forms.Button
     Friend WithEvents SuperAdminButton As System.Windows.Forms.Button
@@ -27,6 +29,8 @@ Partial Class NinthMenuDialog
         Me.EditUserButton = New System.Windows.Forms.Button
         Me.UserManagerButton = New System.Windows.Forms.Button
         Me.CreateUserButton = New System.Windows.Forms.Button
+        Me.ProfilesButton = New System.Windows.Forms.Button
+        Me.LicenseButton = New System.Windows.Forms.Button
         Me.LogoButton = New System.Windows.Forms.Button
         Me.WebsitesButton = New System.Windows.Forms.Button
         Me.SuperAdminButton = New System.Windows.Forms.Button
@@ -46,6 +50,8 @@ Partial Class NinthMenuDialog
         Me.BlendBackgroundPanel.Controls.Add(Me.EditUserButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.UserManagerButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.CreateUserButton)
+        Me.BlendBackgroundPanel.Controls.Add(Me.ProfilesButton)
+        Me.BlendBackgroundPanel.Controls.Add(Me.LicenseButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.LogoButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.WebsitesButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.SuperAdminButton)
@@ -73,6 +79,7 @@ Partial Class NinthMenuDialog
         Me.UsersGrid.Name = "UsersGrid"
         Me.UsersGrid.ReadOnly = True
         Me.UsersGrid.Size = New System.Drawing.Size(528, 144)
+        Me.UsersGrid.TabIndex = 21
         '
         'AccountsGrid
         '
@@ -83,6 +90,7 @@ Partial Class NinthMenuDialog
         Me.AccountsGrid.Name = "AccountsGrid"
         Me.AccountsGrid.ReadOnly = True
         Me.AccountsGrid.Size = New System.Drawing.Size(528, 144)
+        Me.AccountsGrid.TabIndex = 22
         '
         'LinksGrid
         '
@@ -93,6 +101,7 @@ Partial Class NinthMenuDialog
         Me.LinksGrid.Name = "LinksGrid"
         Me.LinksGrid.ReadOnly = True
         Me.LinksGrid.Size = New System.Drawing.Size(528, 144)
+        Me.LinksGrid.TabIndex = 23
         '
         'LockersGrid
         '
@@ -103,6 +112,7 @@ Partial Class NinthMenuDialog
         Me.LockersGrid.Name = "LockersGrid"
         Me.LockersGrid.ReadOnly = True
         Me.LockersGrid.Size = New System.Drawing.Size(528, 144)
+        Me.LockersGrid.TabIndex = 24
         '
         'EditUserButton
         '
@@ -152,6 +162,20 @@ Partial Class NinthMenuDialog
         Me.CreateUserButton.Name = "CreateUserButton"
         Me.CreateUserButton.Size = New System.Drawing.Size(160, 40)
         Me.CreateUserButton.Text = "Create User"
+        '
+        'ProfilesButton
+        '
+        Me.ProfilesButton.Location = New System.Drawing.Point(632, 264)
+        Me.ProfilesButton.Name = "ProfilesButton"
+        Me.ProfilesButton.Size = New System.Drawing.Size(160, 40)
+        Me.ProfilesButton.Text = "Access Profiles"
+        '
+        'LicenseButton
+        '
+        Me.LicenseButton.Location = New System.Drawing.Point(632, 328)
+        Me.LicenseButton.Name = "LicenseButton"
+        Me.LicenseButton.Size = New System.Drawing.Size(160, 40)
+        Me.LicenseButton.Text = "License Agreement"
         '
         'CloseButton
         '

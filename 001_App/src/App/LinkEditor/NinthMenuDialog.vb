@@ -6,7 +6,8 @@ Namespace App.LinkEditor
 ''' The shortcuts module of the main window (its ninth button): users, logos and web links.
 ''' Written for issue 3 from its children, PasswordForm and LoginForm (the user manager), and
 ''' LinkEditorForm and EMAIL_CON, which read and refill the lists below and AppState's; it also
-''' opens the user creation, the super admin lookup tables and the co-debtor/attorney agreements.
+''' opens the user creation and access profiles, the licence agreement, the super admin lookup
+''' tables and the co-debtor/attorney agreements.
 ''' </summary>
 Public NotInheritable Class NinthMenuDialog
 
@@ -80,6 +81,20 @@ Public NotInheritable Class NinthMenuDialog
 
     Private Sub CreateUserButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateUserButton.Click
         Dim dialog As New App.Controls.AddressForm
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
+    Private Sub ProfilesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ProfilesButton.Click
+        Dim dialog As New DataEntryApp.LoanCalculatorForm
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
+    Private Sub LicenseButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LicenseButton.Click
+        ' Shown on request: the agreement says it was opened by the user.
+        AppState.manualEULA = "True"
+        Dim dialog As New DataEntry.SplashForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub

@@ -64,6 +64,7 @@ Partial Class SecondMenuDialog
         Me.StatusGrid.Name = "StatusGrid"
         Me.StatusGrid.ReadOnly = True
         Me.StatusGrid.Size = New System.Drawing.Size(528, 304)
+        Me.StatusGrid.TabIndex = 21
         '
         'NamesGrid
         '
@@ -74,6 +75,7 @@ Partial Class SecondMenuDialog
         Me.NamesGrid.Name = "NamesGrid"
         Me.NamesGrid.ReadOnly = True
         Me.NamesGrid.Size = New System.Drawing.Size(528, 304)
+        Me.NamesGrid.TabIndex = 22
         '
         'StatusGroup
         '

@@ -10,6 +10,7 @@ Partial Class FourthMenuDialog
     Friend WithEvents ReportsButton As System.Windows.Forms.Button
     Friend WithEvents PortfoliosButton As System.Windows.Forms.Button
     Friend WithEvents ContactsButton As System.Windows.Forms.Button
+    Friend WithEvents DocketsButton As System.Windows.Forms.Button
     Friend WithEvents CloseButton As System.Windows.Forms.Button
 
     Private Sub InitializeComponent()
@@ -21,6 +22,7 @@ Partial Class FourthMenuDialog
         Me.ReportsButton = New System.Windows.Forms.Button
         Me.PortfoliosButton = New System.Windows.Forms.Button
         Me.ContactsButton = New System.Windows.Forms.Button
+        Me.DocketsButton = New System.Windows.Forms.Button
         Me.CloseButton = New System.Windows.Forms.Button
         Me.BlendBackgroundPanel.SuspendLayout()
         Me.SuspendLayout()
@@ -35,6 +37,7 @@ Partial Class FourthMenuDialog
         Me.BlendBackgroundPanel.Controls.Add(Me.ReportsButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.PortfoliosButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.ContactsButton)
+        Me.BlendBackgroundPanel.Controls.Add(Me.DocketsButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.CloseButton)
         Me.BlendBackgroundPanel.Location = New System.Drawing.Point(0, 0)
         Me.BlendBackgroundPanel.Name = "BlendBackgroundPanel"
@@ -90,6 +93,13 @@ Partial Class FourthMenuDialog
         Me.ContactsButton.Name = "ContactsButton"
         Me.ContactsButton.Size = New System.Drawing.Size(160, 40)
         Me.ContactsButton.Text = "Contact Calls"
+        '
+        'DocketsButton
+        '
+        Me.DocketsButton.Location = New System.Drawing.Point(632, 456)
+        Me.DocketsButton.Name = "DocketsButton"
+        Me.DocketsButton.Size = New System.Drawing.Size(160, 40)
+        Me.DocketsButton.Text = "Dockets"
         '
         'CloseButton
         '

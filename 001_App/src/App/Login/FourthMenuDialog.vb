@@ -2,7 +2,7 @@ Namespace App.Login
 ''' <summary>
 ''' The daily run module of the main window (its fourth button). Written for issue 3: it only
 ''' opens its windows: the letters generation library, the daily entry screens of App.Login,
-''' the collections reports, the portfolios and the contact calls.
+''' the collections reports, the portfolios, the contact calls and the dockets.
 ''' </summary>
 Public NotInheritable Class FourthMenuDialog
 
@@ -42,6 +42,12 @@ Public NotInheritable Class FourthMenuDialog
 
     Private Sub ContactsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContactsButton.Click
         Dim dialog As New App.Dialogs.cv
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
+    Private Sub DocketsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocketsButton.Click
+        Dim dialog As New DataEntry.DataEntryForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
