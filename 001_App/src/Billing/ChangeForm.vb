@@ -62,7 +62,7 @@ Public NotInheritable Class ChangeForm
         myconnect.ConnectionString = "SERVER=" & App.Controls.LoginForm._lastServerBox.Text _
     & ";USER ID=" & App.Controls.LoginForm._lastUserBox.Text _
     & ";PASSWORD=" & App.Controls.LoginForm._lastPasswordBox.Text _
-    & ";DATABASE=" & App.Controls.AppState.ActiveDatabase & ";"
+    & ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & ";"
 
         mycommand.Connection = myconnect
         mycommand.CommandText = "UPDATE `cms_customer_pay` " _

@@ -60,7 +60,7 @@ Partial Public NotInheritable Class EntryDialog
         Dim difference As Double = total - oldFees
         Dim balance As Double = difference + newFees
         balance = Math.Round(balance, 2)
-        conn.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.AppState.ActiveDatabase & ";"
+        conn.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.LoginForm._lastUserBox.Text & ";"
         cmd.Connection = conn
         cmd.CommandText = "UPDATE accounts SET courtfees = ?courtfees, balance = ?balance WHERE accountno = ?accountno"
         cmd.Parameters.Add("?accountno", MainForm.CodeBox.Text)

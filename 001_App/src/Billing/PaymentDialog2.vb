@@ -47,7 +47,7 @@ Public NotInheritable Class PaymentDialog2
 
         connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & _
                                                 ";Uid=" & App.Controls.LoginForm._lastUserBox.Text & _
-                                                ";Database=" & App.Controls.AppState.ActiveDatabase & _
+                                                ";Database=" & App.Controls.LoginForm._lastUserBox.Text & _
                                                 ";Pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
 

@@ -58,7 +58,7 @@ Public NotInheritable Class PaymentForm
         dblamount = dblbalance + dblnewamount
         dblamount = Math.Round(dblamount, 2)
 
-        objConnection.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";database=" & App.Controls.AppState.ActiveDatabase & ";uid=" & App.Controls.LoginForm._lastUserBox.Text & ";pwd=" & App.Controls.LoginForm._lastPasswordBox.Text
+        objConnection.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";database=" & App.Controls.LoginForm._lastUserBox.Text & ";uid=" & App.Controls.LoginForm._lastUserBox.Text & ";pwd=" & App.Controls.LoginForm._lastPasswordBox.Text
         objCommand.Connection = objConnection
         strSQL = "update work_approve set new_top_Amount=@NewAmount,final_remark=@FinalRemark where Docnumber=@docnumber"
         objCommand.CommandText = strSQL

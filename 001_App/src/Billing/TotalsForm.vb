@@ -67,7 +67,7 @@ Public NotInheritable Class TotalsForm
         mpn = Math.Round(mpn, 2)
 
         Dim CONEXIOn As String
-        CONEXIOn = "Data Source=" + LoginForm._lastServerBox.Text + ";Persist Security Info=yes;username=" + LoginForm._lastUserBox.Text + ";password=" + LoginForm._lastPasswordBox.Text + ";database=" + App.Controls.AppState.ActiveDatabase + ";"
+        CONEXIOn = "Data Source=" + LoginForm._lastServerBox.Text + ";Persist Security Info=yes;username=" + LoginForm._lastUserBox.Text + ";password=" + LoginForm._lastPasswordBox.Text + ";database=" + App.Controls.LoginForm._lastUserBox.Text + ";"
 
         micon.ConnectionString = CONEXIOn
         micommand.Connection = micon

@@ -57,7 +57,7 @@ Partial Public NotInheritable Class MainForm
 
 		' set the connection string to access the database
 		sconn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text &
-				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.AppState.ActiveDatabase
+				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
 
 		' The outer catch covers failures from Open, and the inner one covers errors from running
@@ -123,7 +123,7 @@ Partial Public NotInheritable Class MainForm
 
 		' set the connection string to access the database
 		sconn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text &
-				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.AppState.ActiveDatabase
+				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
 
 		Try
@@ -187,7 +187,7 @@ Partial Public NotInheritable Class MainForm
 
 		' set the connection string to access the database
 		sconn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text &
-				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.AppState.ActiveDatabase
+				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
 
 		Try
@@ -247,7 +247,7 @@ Partial Public NotInheritable Class MainForm
 
 		' set the connection string to access the database
 		sconn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text &
-				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.AppState.ActiveDatabase
+				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
 
 		Try
@@ -307,7 +307,7 @@ Partial Public NotInheritable Class MainForm
 
 		' set the connection string to access the database
 		sconn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text &
-				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.AppState.ActiveDatabase
+				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
 
 		Try
@@ -366,7 +366,7 @@ Partial Public NotInheritable Class MainForm
 
 		' set the connection string to access the database
 		sconn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text &
-				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.AppState.ActiveDatabase
+				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
 
 		Try
@@ -427,7 +427,7 @@ Partial Public NotInheritable Class MainForm
 
 		' set the connection string to access the database
 		sconn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text &
-				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.AppState.ActiveDatabase
+				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
 
 		Try
@@ -487,7 +487,7 @@ Partial Public NotInheritable Class MainForm
 
 		' set the connection string to access the database
 		sconn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text &
-				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.AppState.ActiveDatabase
+				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
 
 		Try
@@ -539,7 +539,7 @@ Partial Public NotInheritable Class MainForm
 
 		' set the connection string to access the database
 		sconn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text &
-				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.AppState.ActiveDatabase
+				";password=" & LoginForm._lastPasswordBox.Text & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
 
 		Try

@@ -62,7 +62,7 @@ Partial Public NotInheritable Class TaskSearchForm
         '//////////////////////////////////////////////////////////////////
         Dim strSQLCommand As String = "SELECT * FROM ADMINLOGINS"
         '///////////////////////////////////////////////////////////////////////        
-        conConnection.ConnectionString = "SERVER=" & LoginForm._lastServerBox.Text & ";UID=" & LoginForm._lastUserBox.Text & ";PWD=" & LoginForm._lastPasswordBox.Text & ";DATABASE=" & App.Controls.AppState.ActiveDatabase & ";"
+        conConnection.ConnectionString = "SERVER=" & LoginForm._lastServerBox.Text & ";UID=" & LoginForm._lastUserBox.Text & ";PWD=" & LoginForm._lastPasswordBox.Text & ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & ";"
         '////////////////////////////////////////////////////////////////////////
         Try
             conConnection.Open()
@@ -113,7 +113,7 @@ Partial Public NotInheritable Class TaskSearchForm
 
         '///////////////////////////////////////////////////////////////////////////////
 
-        conConnection.ConnectionString = "SERVER=" & LoginForm._lastServerBox.Text & ";UID=" & LoginForm._lastUserBox.Text & ";PWD=" & LoginForm._lastPasswordBox.Text & ";DATABASE=" & App.Controls.AppState.ActiveDatabase & ";"
+        conConnection.ConnectionString = "SERVER=" & LoginForm._lastServerBox.Text & ";UID=" & LoginForm._lastUserBox.Text & ";PWD=" & LoginForm._lastPasswordBox.Text & ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & ";"
         '////////////////////////////////////////////////////////////////////////
         Try
             conConnection.Open()

@@ -286,7 +286,7 @@ Partial Public NotInheritable Class MainForm
 
         connection.ConnectionString = _
         "Server=" & LoginForm._lastServerBox.Text & _
-        ";Database=" & App.Controls.AppState.ActiveDatabase & _
+        ";Database=" & App.Controls.LoginForm._lastUserBox.Text & _
         ";User ID=" & LoginForm._lastUserBox.Text & _
         ";Password=" & LoginForm._lastPasswordBox.Text & ";"
         Try
@@ -332,7 +332,7 @@ Partial Public NotInheritable Class MainForm
         Dim sql As String
         connection.ConnectionString = _
         "Server=" & LoginForm._lastServerBox.Text & _
-        ";Database=" & App.Controls.AppState.ActiveDatabase & _
+        ";Database=" & App.Controls.LoginForm._lastUserBox.Text & _
         ";User = '" & LoginForm._lastUserBox.Text & _
         "';PASSWORD = '" & LoginForm._lastPasswordBox.Text & "'" & _
         ";"

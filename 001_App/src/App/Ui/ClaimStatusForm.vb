@@ -58,7 +58,7 @@ Public NotInheritable Class ClaimStatusForm
         Dim statusTable As New DataTable
         Dim fifthTable As New DataTable
 
-        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ""
+        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.LoginForm._lastUserBox.Text + ""
 
         Dim stateQuery As String = "SELECT stateID,name FROM states"
         ' Both queries filter on master = 'sub': the id/name pair feeds the combo box, and the
@@ -67,7 +67,7 @@ Public NotInheritable Class ClaimStatusForm
         Dim statusQuery As String = "SELECT * FROM  status_type_master WHERE master = 'sub'"
 
         'create MySqlConnection object 
-        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ""
+        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.LoginForm._lastUserBox.Text + ""
 
         ' The inner Try reports query failures, the outer one reports failures to connect, and
         ' Finally closes the connection in either case.
@@ -223,7 +223,7 @@ Public NotInheritable Class ClaimStatusForm
             Dim noteText As String = Me.LOGBOX.Text
 
             'create MySqlConnection object 
-            conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ";convert zero datetime=True"
+            conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.LoginForm._lastUserBox.Text + ";convert zero datetime=True"
 
             'set command connection
             cmd.Connection = conn
@@ -264,7 +264,7 @@ Public NotInheritable Class ClaimStatusForm
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ";convert zero datetime=True"
+        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.LoginForm._lastUserBox.Text + ";convert zero datetime=True"
 
         'create command with bind parameters
         cmd.Connection = conn
@@ -300,7 +300,7 @@ Public NotInheritable Class ClaimStatusForm
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
 
-        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ";convert zero datetime=True"
+        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.LoginForm._lastUserBox.Text + ";convert zero datetime=True"
 
         'create command with bind parameters
         cmd.Connection = conn
@@ -336,7 +336,7 @@ Public NotInheritable Class ClaimStatusForm
         Dim blankValue As String = " "
 
 
-        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ";convert zero datetime=True"
+        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.LoginForm._lastUserBox.Text + ";convert zero datetime=True"
 
         'create command with bind parameters
         cmd.Connection = conn
@@ -392,7 +392,7 @@ Public NotInheritable Class ClaimStatusForm
             Dim feeText As String = Format(feeAmount, "Currency")
             Dim noteText As String = "WithwithWithwithWithwithWithwithWithwith" & feeText & "                                       "
             'create MySqlConnection object 
-            conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ";convert zero datetime=True"
+            conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.LoginForm._lastUserBox.Text + ";convert zero datetime=True"
 
             'set command connection
             cmd.Connection = conn
@@ -446,7 +446,7 @@ Public NotInheritable Class ClaimStatusForm
             closeDate = ""
         End If
 
-        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ""
+        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.LoginForm._lastUserBox.Text + ""
 
         'create command with bind parameters
         cmd.Connection = conn
@@ -500,7 +500,7 @@ Public NotInheritable Class ClaimStatusForm
         Dim balance As Double = Billing.MainForm.EntryTextBox28.Text
         Dim newExpected As Double = balance - feeAmount
 
-        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ""
+        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.LoginForm._lastUserBox.Text + ""
 
         'set command connection
         cmd.Connection = conn
@@ -582,7 +582,7 @@ Public NotInheritable Class ClaimStatusForm
         ' Clearing keeps the bound table instance; Fill then adds only the row for the selected
         ' statusID.
         ClaimsTable.Clear()
-        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ""
+        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.LoginForm._lastUserBox.Text + ""
 
         Dim closingText As String = ")"
         Dim sql As String = "SELECT * FROM  status_type_master  WHERE (status_type_master.master='sub' AND status_type_master.statusID="
@@ -593,7 +593,7 @@ Public NotInheritable Class ClaimStatusForm
         cmd.Parameters.AddWithValue("@statusID", Me.ComboBox1.SelectedValue)
 
         'create MySqlConnection object 
-        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ";convert zero datetime=True"
+        conn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";Database=" + App.Controls.LoginForm._lastUserBox.Text + ";convert zero datetime=True"
 
         Try
             'Open the database 

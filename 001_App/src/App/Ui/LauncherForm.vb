@@ -20,11 +20,11 @@ Public NotInheritable Class LauncherForm
         Dim tbl3 As New DataTable
 
 
-        strSQLCompanyName.ConnectionString = "Data Source=" + LoginForm._lastServerBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ";password=" + LoginForm._lastPasswordBox.Text + ";username=" + LoginForm._lastUserBox.Text
+        strSQLCompanyName.ConnectionString = "Data Source=" + LoginForm._lastServerBox.Text + ";Database=" + App.Controls.LoginForm._lastUserBox.Text + ";password=" + LoginForm._lastPasswordBox.Text + ";username=" + LoginForm._lastUserBox.Text
         Dim strCompanyName As String = "SELECT CompanyName FROM tblcompany_info"
         Dim stsql As String = "SELECT max(CompanyCode) FROM tblcompany_info"
 
-        strSQLCompanyName.ConnectionString = "Data Source=" + LoginForm._lastServerBox.Text + ";Database=" + App.Controls.AppState.ActiveDatabase + ";password=" + LoginForm._lastPasswordBox.Text + ";username=" + LoginForm._lastUserBox.Text
+        strSQLCompanyName.ConnectionString = "Data Source=" + LoginForm._lastServerBox.Text + ";Database=" + App.Controls.LoginForm._lastUserBox.Text + ";password=" + LoginForm._lastPasswordBox.Text + ";username=" + LoginForm._lastUserBox.Text
         Try
 
             strSQLCompanyName.Open()
