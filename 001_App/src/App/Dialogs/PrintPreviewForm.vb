@@ -30,7 +30,7 @@ Public NotInheritable Class PrintPreviewForm
         Dim adp As New MySql.Data.MySqlClient.MySqlDataAdapter
         Dim dt As New DataTable
         Dim ntext As String
-        ntext = "exec REPORTFORCOLLECTIONS"
+        ntext = "CALL REPORTFORCOLLECTIONS"
 
         conn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";UserName=" & LoginForm._lastUserBox.Text & ";Password=" & LoginForm._lastPasswordBox.Text & ";Database=MTHREADS"
 

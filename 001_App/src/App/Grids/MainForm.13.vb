@@ -132,8 +132,8 @@ Partial Public NotInheritable Class MainForm
                    & ";userid=" & App.Controls.LoginForm._lastUserBox.Text _
                    & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text _
                    & ";database=cytania"
-        Dim Myrecords2 As String = ""
-        Dim MyRecords3 As String = ""
+        Dim Myrecords2 As String = "SELECT * FROM REFERENCEDATA"
+        Dim MyRecords3 As String = "SELECT * FROM REFERENCEDATA"
         Dim MyRecords5 As String = "SELECT REGNO,PERSONID,CHARGESTYPE,ACCOUNTOFFICERNAME,ACCOUNTOFFICERJOBFUNCTION,PHYSICALADDRESS,PERIODSELECTED,REMITTANCEREFNO,REMITTANCEID,CASHCOLLECTED, TRANSFERTYPE,PAYMENTDATE,BANKBRANCH,COMMENTS,EMPLOYERMANDATECODE,CREATEDDATE,EMPLOYERNAME,EMPLOYERCODE,CUSTOMERNAME,CUSTOMERCODE,EQUIPMENTDELIVERYORDERNO,CHARGESOUTSTANDING FROM REFERENCEDATA WHERE TRANSFERTYPE='2'"
         Dim MyRecords6 As String = "SELECT ORGCODE,COLLECTIONS_EXPENSESCODE FROM COLLECTIONS_EXPENSES"
         'Setting the output of the filled details in the datagrids
