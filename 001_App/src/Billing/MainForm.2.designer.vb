@@ -10,6 +10,57 @@ Partial Public NotInheritable Class MainForm
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
+        Me.RecordPanel = New System.Windows.Forms.Panel
+        Me.TransactionTypeBox = New System.Windows.Forms.TextBox
+        Me.StatusIndicatorBox = New System.Windows.Forms.TextBox
+        Me.StatusIndicatorLabel = New System.Windows.Forms.Label
+        Me.StatusBox = New System.Windows.Forms.TextBox
+        Me.PhoneBox2 = New System.Windows.Forms.TextBox
+        Me.PayerEmailBox = New System.Windows.Forms.TextBox
+        Me.InsurerPhoneBox = New System.Windows.Forms.TextBox
+        Me.EntryBox = New System.Windows.Forms.TextBox
+        Me.DetailBox = New System.Windows.Forms.TextBox
+        Me.TypeIdBox = New System.Windows.Forms.TextBox
+        Me.TransferToBox = New System.Windows.Forms.TextBox
+        Me.SystemIdBox = New System.Windows.Forms.TextBox
+        Me.SpouseBox = New System.Windows.Forms.TextBox
+        Me.SecurityTokenBox = New System.Windows.Forms.TextBox
+        Me.SaveStatusLabel = New System.Windows.Forms.Label
+        Me.PublicCaseBox = New System.Windows.Forms.TextBox
+        Me.PromptBox = New System.Windows.Forms.TextBox
+        Me.PhclidBox = New System.Windows.Forms.TextBox
+        Me.PacketTypeBox = New System.Windows.Forms.TextBox
+        Me.OrderLinkBox = New System.Windows.Forms.TextBox
+        Me.OrderCategoryBox = New System.Windows.Forms.TextBox
+        Me.OptionBox = New System.Windows.Forms.TextBox
+        Me.NameBox2 = New System.Windows.Forms.TextBox
+        Me.ModifiedByBox = New System.Windows.Forms.TextBox
+        Me.ModeTextBox = New System.Windows.Forms.TextBox
+        Me.MiddleInitialBox = New System.Windows.Forms.TextBox
+        Me.LeadRepBox = New System.Windows.Forms.TextBox
+        Me.InqStatusBox = New System.Windows.Forms.TextBox
+        Me.InfoTextBox3 = New System.Windows.Forms.TextBox
+        Me.InfoTextBox2 = New System.Windows.Forms.TextBox
+        Me.InfoTextBox1 = New System.Windows.Forms.TextBox
+        Me.FirstComFromBox = New System.Windows.Forms.TextBox
+        Me.FaxBox = New System.Windows.Forms.TextBox
+        Me.ExtraBox = New System.Windows.Forms.TextBox
+        Me.EntryTypeBox = New System.Windows.Forms.TextBox
+        Me.EmployerBox = New System.Windows.Forms.TextBox
+        Me.EmployeeIdBox = New System.Windows.Forms.TextBox
+        Me.DeceasedIdBox = New System.Windows.Forms.TextBox
+        Me.DateClosedBox = New System.Windows.Forms.TextBox
+        Me.CustomerLastNameBox = New System.Windows.Forms.TextBox
+        Me.CustomerIdBox = New System.Windows.Forms.TextBox
+        Me.CustomerFirstNameBox = New System.Windows.Forms.TextBox
+        Me.CustomerEmailBox = New System.Windows.Forms.TextBox
+        Me.CreatedByBox = New System.Windows.Forms.TextBox
+        Me.ClosedBox = New System.Windows.Forms.TextBox
+        Me.CellPhoneBox = New System.Windows.Forms.TextBox
+        Me.CaseLinkBox = New System.Windows.Forms.TextBox
+        Me.CaseFromBox = New System.Windows.Forms.TextBox
+        Me.CaseCreatedByBox = New System.Windows.Forms.TextBox
+        Me.AmtBox = New System.Windows.Forms.TextBox
         Me._components = New System.ComponentModel.Container
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(MainForm))
         Me.RadioButton1 = New System.Windows.Forms.RadioButton
@@ -1731,57 +1782,6 @@ Partial Public NotInheritable Class MainForm
         Me.Controls.Add(Me.StartDatePicker)
         Me.Controls.Add(Me.RadioButton2)
         Me.Controls.Add(Me.DateTimePicker1)
-        Me.RecordPanel = New System.Windows.Forms.Panel
-        Me.TransactionTypeBox = New System.Windows.Forms.TextBox
-        Me.StatusIndicatorBox = New System.Windows.Forms.TextBox
-        Me.StatusIndicatorLabel = New System.Windows.Forms.Label
-        Me.StatusBox = New System.Windows.Forms.TextBox
-        Me.PhoneBox2 = New System.Windows.Forms.TextBox
-        Me.PayerEmailBox = New System.Windows.Forms.TextBox
-        Me.InsurerPhoneBox = New System.Windows.Forms.TextBox
-        Me.EntryBox = New System.Windows.Forms.TextBox
-        Me.DetailBox = New System.Windows.Forms.TextBox
-        Me.TypeIdBox = New System.Windows.Forms.TextBox
-        Me.TransferToBox = New System.Windows.Forms.TextBox
-        Me.SystemIdBox = New System.Windows.Forms.TextBox
-        Me.SpouseBox = New System.Windows.Forms.TextBox
-        Me.SecurityTokenBox = New System.Windows.Forms.TextBox
-        Me.SaveStatusLabel = New System.Windows.Forms.Label
-        Me.PublicCaseBox = New System.Windows.Forms.TextBox
-        Me.PromptBox = New System.Windows.Forms.TextBox
-        Me.PhclidBox = New System.Windows.Forms.TextBox
-        Me.PacketTypeBox = New System.Windows.Forms.TextBox
-        Me.OrderLinkBox = New System.Windows.Forms.TextBox
-        Me.OrderCategoryBox = New System.Windows.Forms.TextBox
-        Me.OptionBox = New System.Windows.Forms.TextBox
-        Me.NameBox2 = New System.Windows.Forms.TextBox
-        Me.ModifiedByBox = New System.Windows.Forms.TextBox
-        Me.ModeTextBox = New System.Windows.Forms.TextBox
-        Me.MiddleInitialBox = New System.Windows.Forms.TextBox
-        Me.LeadRepBox = New System.Windows.Forms.TextBox
-        Me.InqStatusBox = New System.Windows.Forms.TextBox
-        Me.InfoTextBox3 = New System.Windows.Forms.TextBox
-        Me.InfoTextBox2 = New System.Windows.Forms.TextBox
-        Me.InfoTextBox1 = New System.Windows.Forms.TextBox
-        Me.FirstComFromBox = New System.Windows.Forms.TextBox
-        Me.FaxBox = New System.Windows.Forms.TextBox
-        Me.ExtraBox = New System.Windows.Forms.TextBox
-        Me.EntryTypeBox = New System.Windows.Forms.TextBox
-        Me.EmployerBox = New System.Windows.Forms.TextBox
-        Me.EmployeeIdBox = New System.Windows.Forms.TextBox
-        Me.DeceasedIdBox = New System.Windows.Forms.TextBox
-        Me.DateClosedBox = New System.Windows.Forms.TextBox
-        Me.CustomerLastNameBox = New System.Windows.Forms.TextBox
-        Me.CustomerIdBox = New System.Windows.Forms.TextBox
-        Me.CustomerFirstNameBox = New System.Windows.Forms.TextBox
-        Me.CustomerEmailBox = New System.Windows.Forms.TextBox
-        Me.CreatedByBox = New System.Windows.Forms.TextBox
-        Me.ClosedBox = New System.Windows.Forms.TextBox
-        Me.CellPhoneBox = New System.Windows.Forms.TextBox
-        Me.CaseLinkBox = New System.Windows.Forms.TextBox
-        Me.CaseFromBox = New System.Windows.Forms.TextBox
-        Me.CaseCreatedByBox = New System.Windows.Forms.TextBox
-        Me.AmtBox = New System.Windows.Forms.TextBox
         '
         'TransactionTypeBox
         '

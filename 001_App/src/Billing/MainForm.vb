@@ -180,7 +180,7 @@ Partial Public NotInheritable Class MainForm
     ''' clear them, so anything stored here stays referenced after the form is gone. Reference
     ''' fields start as Nothing and must be assigned before use.
     ''' </summary>
-    Public Shared MainTable As DataTable
+    Public Shared MainTable As New DataTable
     Public Shared DetailTable As DataTable
     Public Shared DetailTable2 As DataTable
     Public Shared StatusLabel As Label

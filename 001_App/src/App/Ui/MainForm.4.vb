@@ -6,6 +6,7 @@ Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
+        Me.FilterTextBox2 = New System.Windows.Forms.TextBox
         Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(MainForm))
         Me.GroupBox1 = New System.Windows.Forms.GroupBox
         Me.RadioButton22 = New System.Windows.Forms.RadioButton
@@ -1388,7 +1389,6 @@ Partial Public NotInheritable Class MainForm
         '
         'FilterTextBox2
         '
-        Me.FilterTextBox2 = New System.Windows.Forms.TextBox
         Me.FilterTextBox2.Location = New System.Drawing.Point(8, 8)
         Me.FilterTextBox2.Name = "FilterTextBox2"
         Me.FilterTextBox2.Size = New System.Drawing.Size(100, 20)
