@@ -50,4 +50,25 @@ Public Class Issue12Tests
         billingForm.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub LateFeeRecomputesTheBalanceAndWritesItToVascua()
+        Ui.Sql("DELETE FROM vascua", "collectionsmax")
+        Ui.Sql("INSERT INTO vascua (VEDOCCON, VEREC1MT, VEREC2MT, VEREC3MT, VESALDGRD) VALUES ('ACC1', 0, 0, 0, 0), ('ACC2', 0, 0, 0, 0)", "collectionsmax")
+        Dim billingForm As Billing.MainForm = OpenBilling()
+        billingForm.NameTextBox.Text = "ACC1"
+        billingForm.SearchTextBox.Text = "1000"
+        billingForm.TotalBox.Text = "30"
+        Dim seen = Ui.Run(Sub() Ui.Invoke(billingForm, "OnOpenRecordClick", billingForm.SubmitButton, EventArgs.Empty), Function(s) Ui.Opened(s, "Billing.FeeSummaryForm"))
+        Dim summary = seen.Single(Function(o) o.TypeName = "Billing.FeeSummaryForm").Form
+        seen = Ui.Run(Sub() Ui.Invoke(summary, "ActionButton6_Click", Nothing, EventArgs.Empty), Function(s) Ui.Opened(s, "Billing.CalculatorForm"))
+        Dim lateFee = CType(seen.Single(Function(o) o.TypeName = "Billing.CalculatorForm").Form, Billing.CalculatorForm)
+        lateFee.TextBox1.Text = "50"
+        Ui.Run(Sub() Ui.Invoke(lateFee, "ImageButton1_Click"))
+        Assert.Equal("1,020.00", Billing.FeeSummaryForm.SharedCurrentBalance.Text)
+        Assert.Equal("1020", billingForm.SearchTextBox.Text)
+        Assert.Equal(1020D, CDec(Ui.Sql("SELECT VEREC1MT FROM vascua WHERE VEDOCCON = 'ACC1' AND VEREC2MT = 1020 AND VEREC3MT = 1020 AND VESALDGRD = 50", "collectionsmax")))
+        Assert.Equal(0D, CDec(Ui.Sql("SELECT VEREC1MT FROM vascua WHERE VEDOCCON = 'ACC2'", "collectionsmax")))
+        billingForm.Dispose()
+    End Sub
+
 End Class
