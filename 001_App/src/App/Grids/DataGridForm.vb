@@ -47,8 +47,8 @@ Public NotInheritable Class DataGridForm
         grid.GridColumnStyles.Add(col2)
         ' The aliases must match the column MappingNames and the binding member names below.
         Dim strSQL As String = "SELECT cis_name as 'company_name',acg_name as 'account_name' FROM tbsis_profile, tbacg_profile WHERE tbsis_profile.COMPANY_ID=tbacg_profile.ACG_ACCTOWNER"
-        ' A timeout of 0 waits without limit, both when connecting and for each command.
-        conn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" & "user id=" & LoginForm._lastUserBox.Text & ";" & "password=" & LoginForm._lastPasswordBox.Text & ";Connect Timeout=0;Command Timeout=0;database=" & App.Controls.LoginForm._lastUserBox.Text
+        ' A command timeout of 0 waits without limit.
+        conn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" & "user id=" & LoginForm._lastUserBox.Text & ";" & "password=" & LoginForm._lastPasswordBox.Text & ";Command Timeout=0;database=" & App.Controls.LoginForm._lastUserBox.Text
         Try
             conn.Open()
             Try

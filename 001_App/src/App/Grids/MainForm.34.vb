@@ -3,10 +3,11 @@ Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Reloads the reference grids, as the form's Load does.
+    ''' Reloads the chosen file into the grid, as the import does (LoadGridData runs once per form:
+    ''' a second run would add its grid styles twice).
     ''' </summary>
     Private Sub LoadData()
-        LoadGridData(Me, EventArgs.Empty)
+        LoadFileIntoGrid()
     End Sub
 
     ''' <summary>

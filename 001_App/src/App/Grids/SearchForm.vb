@@ -9,7 +9,7 @@ Public Class SearchForm
         Dim myMySqlDataAdapter As New MySqlDataAdapter
         Dim myDataTable As New DataTable
         Dim mysqlquery As String
-        mysqlquery = "SELECT 'all'" & vbCrLf & _
+        mysqlquery = "SELECT 'all' AS colcode" & vbCrLf & _
                      "UNION ALL" & vbCrLf & _
                      "SELECT DISTINCT colcode FROM colcode ORDER BY colcode"
         mysqlquery = mysqlquery
