@@ -149,6 +149,8 @@ Namespace App.Dialogs
         <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
             Me._components = New System.ComponentModel.Container
             Me.RecordsTab = New System.Windows.Forms.TabPage
+            Me.SummaryRadio = New System.Windows.Forms.RadioButton
+            Me.InputBox38 = New System.Windows.Forms.TextBox
             Me.FilterTextBox = New System.Windows.Forms.TextBox
             Me.CodesGrid = New System.Windows.Forms.DataGrid
             Me.GroupsGrid = New System.Windows.Forms.DataGrid
@@ -2941,6 +2943,20 @@ Namespace App.Dialogs
             '
             'RecordsTab
             '
+            '
+            'SummaryRadio
+            '
+            Me.SummaryRadio.Location = New System.Drawing.Point(8, 400)
+            Me.SummaryRadio.Name = "SummaryRadio"
+            Me.SummaryRadio.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.SummaryRadio)
+            '
+            'InputBox38
+            '
+            Me.InputBox38.Location = New System.Drawing.Point(173, 400)
+            Me.InputBox38.Name = "InputBox38"
+            Me.InputBox38.Size = New System.Drawing.Size(157, 22)
+            Me.RecordsTab.Controls.Add(Me.InputBox38)
             Me.RecordsTab.Name = "RecordsTab"
             Me.MainTabs.Controls.Add(Me.RecordsTab)
             '

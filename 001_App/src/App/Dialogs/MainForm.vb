@@ -57,14 +57,14 @@ Partial Public NotInheritable Class MainForm
     Friend WithEvents _thirdTabPage As System.Windows.Forms.TabPage
     ''' <summary>
     ''' Shared, so every MainForm in the process uses this one table, and Public, so any code can
-    ''' replace or change it. It is Nothing until some code assigns it. A DataTable can take reads
+    ''' replace or change it. It starts as an empty table until LoadGridData assigns it. A DataTable can take reads
     ''' from several threads at once, but any write from a background thread needs locking.
     ''' </summary>
-    Public Shared ResultTable As DataTable
+    Public Shared ResultTable As New DataTable
     ''' <summary>
     ''' Shared and Public like ResultTable, so the same rules apply.
     ''' </summary>
-    Public Shared ResultTable2 As DataTable
+    Public Shared ResultTable2 As New DataTable
     Friend WithEvents _eighteenthButton As System.Windows.Forms.Button
     Friend WithEvents _secondGroupBox As System.Windows.Forms.GroupBox
     Friend WithEvents _seventhComboBox As System.Windows.Forms.ComboBox
@@ -88,7 +88,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Shared and Public like ResultTable, so the same rules apply.
     ''' </summary>
-    Public Shared ResultTable3 As DataTable
+    Public Shared ResultTable3 As New DataTable
     Friend WithEvents _radioThirteen As System.Windows.Forms.RadioButton
     Friend WithEvents _imageButton As VbPowerPack.ImageButton
     Friend WithEvents _radioFive As System.Windows.Forms.RadioButton
