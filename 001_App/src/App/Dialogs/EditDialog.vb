@@ -337,7 +337,7 @@ Public NotInheritable Class EditDialog
         ep1.ConnectionString = _
                "Data Source=" & LoginForm._lastServerBox.Text & _
                ";User Id=" & LoginForm._lastUserBox.Text & _
-               ";Password=" & LoginForm._lastPasswordBox.Text & ";Allow Zero Datetime=true;TreatTinyAsBoolean=false"
+               ";Password=" & LoginForm._lastPasswordBox.Text & ";Database=" & LoginForm._lastUserBox.Text & ";Allow Zero Datetime=true;TreatTinyAsBoolean=false"
 
         Dim stt1 As String
         Dim stt2 As String
@@ -350,7 +350,7 @@ Public NotInheritable Class EditDialog
         ep1.ConnectionString = _
               "Data Source=" & LoginForm._lastServerBox.Text & _
               ";User Id=" & LoginForm._lastUserBox.Text & _
-              ";Password=" & LoginForm._lastPasswordBox.Text & ";Allow Zero Datetime=true;TreatTinyAsBoolean=false"
+              ";Password=" & LoginForm._lastPasswordBox.Text & ";Database=" & LoginForm._lastUserBox.Text & ";Allow Zero Datetime=true;TreatTinyAsBoolean=false"
         ' Open failures and query failures are caught separately, so the message names the step
         ' that failed. Either way, dt1 keeps whatever was loaded (nothing, if the fill failed) and
         ' the handler goes on to the binding step. Only MySqlException is caught; any other
@@ -654,7 +654,7 @@ Public NotInheritable Class EditDialog
             ep.ConnectionString = _
            "Data Source=" & LoginForm._lastServerBox.Text & _
            ";User Id=" & LoginForm._lastUserBox.Text & _
-           ";Password=" & LoginForm._lastPasswordBox.Text & ";Allow Zero Datetime=true;TreatTinyAsBoolean=false"
+           ";Password=" & LoginForm._lastPasswordBox.Text & ";Database=" & LoginForm._lastUserBox.Text & ";Allow Zero Datetime=true;TreatTinyAsBoolean=false"
 
             ecom.Connection = ep
 
@@ -1146,7 +1146,7 @@ Public NotInheritable Class EditDialog
         ep.ConnectionString = _
         "Data Source=" & LoginForm._lastServerBox.Text & _
         ";User Id=" & LoginForm._lastUserBox.Text & _
-        ";Password=" & LoginForm._lastPasswordBox.Text & ";Allow Zero Datetime=true;TreatTinyAsBoolean=false"
+        ";Password=" & LoginForm._lastPasswordBox.Text & ";Database=" & LoginForm._lastUserBox.Text & ";Allow Zero Datetime=true;TreatTinyAsBoolean=false"
 
         ecom.Connection = ep
         ' The same literal goes to TYPERFIELD in the database and to PrimaryTextBox at the end.

@@ -51,7 +51,7 @@ Partial Public NotInheritable Class MainForm
         conn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & _
             ";user id=" & LoginForm._lastUserBox.Text & _
             ";password=" & LoginForm._lastPasswordBox.Text & _
-            ";Pooling=false"
+            ";Pooling=false;database=" & LoginForm._lastUserBox.Text
         Try
             conn.Open()
             Try
@@ -132,7 +132,7 @@ Partial Public NotInheritable Class MainForm
         conn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & _
             ";user id=" & LoginForm._lastUserBox.Text & _
             ";password=" & LoginForm._lastPasswordBox.Text & _
-            ";Pooling=false"
+            ";Pooling=false;database=" & LoginForm._lastUserBox.Text
         Dim ByAdd As String = " ORDER BY userid"
         Dim strSQL As String = "select * FROM users WHERE mgrname IS NOT NULL and branch = "
         strSQL = strSQL & "@branch" & ByAdd
@@ -333,7 +333,7 @@ Partial Public NotInheritable Class MainForm
         conn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & _
             ";user id=" & LoginForm._lastUserBox.Text & _
             ";password=" & LoginForm._lastPasswordBox.Text & _
-            ";Pooling=false"
+            ";Pooling=false;database=" & LoginForm._lastUserBox.Text
         Dim ByAdd As String = " ORDER BY userid"
         Dim strSQL As String = "select * FROM users WHERE mgrname IS NOT NULL and branch = "
         strSQL = strSQL & "@branch" & ByAdd

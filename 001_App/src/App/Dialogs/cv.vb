@@ -429,7 +429,7 @@ Public NotInheritable Class cv
 
 
         ' With pooling off, each logged row opens its own physical connection.
-        session.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";Uid=" & App.Controls.LoginForm._lastUserBox.Text & ";Pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";pooling=false;"
+        session.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";Uid=" & App.Controls.LoginForm._lastUserBox.Text & ";Pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";pooling=false;Database=" & App.Controls.LoginForm._lastUserBox.Text & ";"
 
         command.Connection = session
 
@@ -445,6 +445,12 @@ Public NotInheritable Class cv
             command.Parameters.Add("@calldatetime", Date_ & time_ & timetime)
             command.Parameters.Add("@calldate", Date_.ToString)
             command.Parameters.Add("@tbluserIDfield", ultracustomertable____)
+            command.Parameters.Add("@tblconsentphone_number", PHONEBOX.Text)
+            command.Parameters.Add("@tbltype_descriptionfield", PHONETYPEBOX.Text)
+            command.Parameters.Add("@tblstatus_descriptionfield", STATUSBOX.Text)
+            command.Parameters.Add("@tblstatus_descriptionfield2", LASTNOTEBOX.Text)
+            command.Parameters.Add("@tbldispoField", DISPODATEBOX.Text)
+            command.Parameters.Add("@calldirectiontable", Calldir)
             command.ExecuteNonQuery()
 
         Catch ex As MySql.Data.MySqlClient.MySqlException
