@@ -66,7 +66,7 @@ Namespace App.Records
 
             ' Lists only claims with a charge and nothing paid, ordered by CLAIM_STATUS_DATE from
             ' earliest to latest.
-            Dim SQL As String = "SELECT PATIENT_NAME,CLAIM_STATUS FROM ALL_MY_PATIENTS WHERE CHARGE > 0 AND AMOUNT_PAID = 0.00 ORDER BY CLAIM_STATUS_DATE"
+            Dim SQL As String = "SELECT PATIENT_NAME,CLAIM_STATUS,ID,FINE_STATUS_CODE,FILE_NUMBER FROM ALL_MY_PATIENTS WHERE CHARGE > 0 AND AMOUNT_PAID = 0.00 ORDER BY CLAIM_STATUS_DATE"
 
             Dim codeStatus As String = "SELECT * FROM CLAIM_STATUS_CODES WHERE STATUS_GROUP = ?group"
 
@@ -104,6 +104,7 @@ Namespace App.Records
                     conn.Close()
                 End If
             End Try
+            ' The claims query lists the three columns these boxes bind to besides the grid's two.
             ' These bindings are added even if the queries failed. Because they share
             ' dtCLAIMS_PRINT with the grid, they share its position and follow the selected row.
             DetailLabel.DataBindings.Add(New Binding("Text", dtCLAIMS_PRINT, "PATIENT_NAME"))
@@ -145,6 +146,8 @@ Namespace App.Records
                 cmd.Parameters.Add("?usercode", (datentime + login + timer))
                 cmd.Parameters.Add("?notedate", datentime.ToString)
                 cmd.Parameters.Add("?note", f)
+                ' The insert names the practice group too; nothing here holds it, so it stays empty.
+                cmd.Parameters.Add("?practicegroup", DBNull.Value)
                 cmd.ExecuteNonQuery()
 
             Catch ex As MySqlException
@@ -307,6 +310,8 @@ Namespace App.Records
                 cmd.Parameters.Add("?usercode", (datentime + login + timer))
                 cmd.Parameters.Add("?notedate", datentime.ToString)
                 cmd.Parameters.Add("?note", f)
+                ' The insert names the practice group too; nothing here holds it, so it stays empty.
+                cmd.Parameters.Add("?practicegroup", DBNull.Value)
                 cmd.ExecuteNonQuery()
 
             Catch ex As MySqlException

@@ -1,0 +1,215 @@
+' Jobs of the App folders of program 002 (issue 14), run from the main window or the supervisor gate.
+Imports System.Reflection
+
+<Collection("ui")>
+Public Class Issue14Tests
+
+    ' Logs in as the program does, so every connection reads the login window's boxes.
+    Friend Shared Sub Login()
+        Dim form As New Dialer.LoginForm
+        form.ServerTextBox.Text = Ui.Server
+        form.UsernameTextBox.Text = Ui.User
+        form.PasswordTextBox.Text = Ui.Password
+        Ui.Invoke(form, "savecon")
+        ' The login window would open the main window next; these jobs open their own.
+        form.OpenMainTimer.Stop()
+    End Sub
+
+    ' Runs the action; each window that shows is handed once to the step named by its type (if any),
+    ' every other one (message boxes too) is recorded and closed, as Ui.Run does.
+    Friend Shared Function Drive(ByVal action As Action, ByVal steps As Dictionary(Of String, Action(Of Form))) As List(Of OpenedForm)
+        Dim seen As New List(Of OpenedForm)
+        Dim before As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If before.Contains(f) OrElse Not f.Visible Then Continue For
+                                       before.Add(f)
+                                       Dim o As New OpenedForm With {.TypeName = f.GetType().FullName, .Caption = f.Text, .Form = f}
+                                       Dim msg As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                       If msg IsNot Nothing Then o.Message = CStr(msg.GetValue(f))
+                                       seen.Add(o)
+                                       If steps IsNot Nothing AndAlso steps.ContainsKey(o.TypeName) Then
+                                           Dim stepFn As Action(Of Form) = steps(o.TypeName)
+                                           f.BeginInvoke(New MethodInvoker(Sub() stepFn(f)))
+                                       ElseIf f.Modal Then
+                                           f.DialogResult = DialogResult.Cancel
+                                       Else
+                                           f.Hide()
+                                       End If
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+            For i As Integer = 1 To 20
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            Next
+        Finally
+            timer.Stop()
+            timer.Dispose()
+        End Try
+        Return seen
+    End Function
+
+    Friend Shared Function Steps(ByVal typeName As String, ByVal stepFn As Action(Of Form)) As Dictionary(Of String, Action(Of Form))
+        Return New Dictionary(Of String, Action(Of Form)) From {{typeName, stepFn}}
+    End Function
+
+    Friend Shared Function Count(ByVal sql As String, Optional ByVal database As String = "root") As Integer
+        Return CInt(Ui.Sql(sql, database))
+    End Function
+
+    <Fact>
+    Public Sub CashReceiptWritesTheTwoRowsAndTheDocNumber()
+        Login()
+        Dim id As String = "T" & Now.Ticks.ToString()
+        Dim main As New Dialer.MainForm
+        main.ZipTextBox.Text = id
+        Dim seen = Drive(Sub() Ui.Invoke(main, "HandleFirstAction", Nothing, EventArgs.Empty),
+                         Steps("App.Login.BookingForm", Sub(f)
+                                                           Dim b = CType(f, App.Login.BookingForm)
+                                                           b.PrefixBox.Text = "12" : b.CheckDigitsBox.Text = "345" : b.YearBox.Text = "2011"
+                                                           b.SaveButton.PerformClick()
+                                                       End Sub))
+        Assert.True(Ui.Opened(seen, "App.Login.BookingForm"))
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM TR_CashMoneyList WHERE Ttid = '" & id & "'"))
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM allbalances WHERE PID = '" & id & "'"))
+        Assert.Equal("12/345/2011", Dialer.MainForm.EmailBox2.Text)
+    End Sub
+
+    <Fact>
+    Public Sub RoutingCheckDigitUsesWeights371()
+        Dim form As New App.Forms.MainForm
+        Assert.True(form.ValidateCheckDigit("011000015"))
+        Assert.False(form.ValidateCheckDigit("011000016"))
+    End Sub
+
+    <Fact>
+    Public Sub AmountInWordsTakesAPlainAmount()
+        Dim form As New App.Forms.MainForm
+        Assert.StartsWith("FIVE", form.AmountToWords("5"))
+        Assert.StartsWith("FORTY FIVE", form.AmountToWords("45"))
+    End Sub
+    <Fact>
+    Public Sub ReassignWritesTheAssigneeAndTheMailNote()
+        Login()
+        Dim id As String = "R" & Now.Ticks.ToString()
+        Ui.Sql("INSERT INTO accts_assignedto (account_no, assigned_to_txt) VALUES ('" & id & "', 'Ann')")
+        Dim main As New Dialer.MainForm
+        main.ZipTextBox.Text = id
+        main.PhoneTextBox.Text = "42"
+        Dim seen = Drive(Sub() Ui.Invoke(main, "HandleSecondAction", Nothing, EventArgs.Empty),
+                         Steps("App.Login.PasswordChangeForm", Sub(f)
+                                                                   Dim p = CType(f, App.Login.PasswordChangeForm)
+                                                                   p.InputTextBox.Text = "Bob"
+                                                                   p.CancelButton.PerformClick()
+                                                               End Sub))
+        Assert.Equal("Bob", CStr(Ui.Sql("SELECT assigned_to_txt FROM accts_assignedto WHERE account_no = '" & id & "'")))
+        Assert.Equal("To: 42 - Bob", CStr(Ui.Sql("SELECT note_mall_subject FROM notes_mail_message WHERE account_no = '" & id & "'")))
+        Assert.Equal("Bob", Dialer.MainForm.PhoneBox.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ClaimsListsAnUnpaidClaimAndSavesStatusAndNote()
+        Login()
+        Dim id As String = "C" & Now.Ticks.ToString()
+        Ui.Sql("INSERT INTO ALL_MY_PATIENTS (ID, PATIENT_NAME, CLAIM_STATUS, CHARGE, AMOUNT_PAID) VALUES ('" & id & "', 'Pat " & id & "', '1', 10, 0)", "claims_max")
+        Dim main As New Dialer.MainForm
+        main.ZipTextBox.Text = id
+        main.ErrorInput.Text = ""
+        Dim rows As Integer
+        Dim seen = Drive(Sub() Ui.Invoke(main, "OpenEditorForSelection", Nothing, EventArgs.Empty),
+                         Steps("App.Records.ClaimStatusForm", Sub(f)
+                                                                  Dim c = CType(f, App.Records.ClaimStatusForm)
+                                                                  rows = CType(c.ClaimsGrid.DataSource, DataTable).Rows.Count
+                                                                  c.ClaimStatusBox.Text = "4"
+                                                                  c.SaveButton.PerformClick()
+                                                              End Sub))
+        Assert.True(rows >= 1)
+        Assert.Equal("4", CStr(Ui.Sql("SELECT CLAIM_STATUS FROM ALL_MY_PATIENTS WHERE ID = '" & id & "'", "claims_max")))
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM NOTES_DETAIL WHERE ID = '" & id & "'", "masterdata"))
+        Assert.False(seen.Any(Function(o) o.Message IsNot Nothing))
+    End Sub
+
+    <Fact>
+    Public Sub CountdownCountsDownFromSixty()
+        Dim form As New App.Records.CountdownForm
+        App.Records.CountdownForm.CountdownSeconds = 60
+        Ui.Invoke(form, "CountdownTimer_Tick", Nothing, EventArgs.Empty)
+        Ui.Invoke(form, "CountdownTimer_Tick", Nothing, EventArgs.Empty)
+        Assert.Equal("58", form.CountdownLabel.Text)
+        Assert.Equal(58, App.Records.CountdownForm.CountdownSeconds)
+    End Sub
+
+    <Fact>
+    Public Sub PopupShowsTheMainWindowBoxes()
+        Dim main As New Dialer.MainForm
+        main.CountryTextBox.Text = "555"
+        main.NotesTextBox.Text = "1234"
+        Dim seen = Drive(Sub() Ui.Invoke(main, "OnOpenDetailClick", Nothing, EventArgs.Empty),
+                         Steps("App.Accounts.PopupForm", Sub(f)
+                                                             Dim p = CType(f, App.Accounts.PopupForm)
+                                                             Assert.Equal("555" & "41961783" & "1234", p.Value1.Text)
+                                                             p.OkButton.PerformClick()
+                                                         End Sub))
+        Assert.True(Ui.Opened(seen, "App.Accounts.PopupForm"))
+    End Sub
+
+    <Fact>
+    Public Sub TodaysVerificationsListTheLoginUsersRowAndLoadIt()
+        Login()
+        Dim id As String = "V" & Now.Ticks.ToString()
+        Ui.Sql("INSERT INTO dbverimergercopy (VERIFICATIONSTRING, CUSTOMERNAME, MAINDATABASEID, DESCRIPTION, ZAP_CCDATE, USERNAME) VALUES ('v', 'Cust', '" & id & "', 'd', '" & Date.Now.ToShortDateString() & "', '" & Ui.User & "')")
+        Dim form As New App.Placeholder.ResultsForm
+        Drive(Sub() form.Show(), Nothing)
+        Dim table = CType(form.DataGrid1.DataSource, DataTable)
+        Assert.Contains(table.Rows.Cast(Of DataRow)(), Function(r) CStr(r("MAINDATABASEID")) = id)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub GateStopsAtItsEmptyKeyBeforeTheHiddenQuery()
+        Login()
+        Dim main As New Dialer.MainForm
+        main.ErrorInput.Text = "41961717"
+        Dim failure As Exception = Nothing
+        Dim seen = Drive(Sub() Ui.Invoke(main, "HandleFirstAction", Nothing, EventArgs.Empty),
+                         Steps("App.Forms.LoginForm", Sub(f)
+                                                          Dim g = CType(f, App.Forms.LoginForm)
+                                                          g.TextBox1.Text = "secret"
+                                                          Try
+                                                              Ui.Invoke(g, "ImageButton1_Click")
+                                                          Catch ex As Reflection.TargetInvocationException
+                                                              failure = ex.InnerException
+                                                          End Try
+                                                          g.Hide()
+                                                      End Sub))
+        Assert.IsType(Of Security.Cryptography.CryptographicException)(failure)
+        Assert.DoesNotContain(seen, Function(o) o.TypeName = "App.Forms.LauncherForm")
+    End Sub
+
+    <Fact>
+    Public Sub FollowUpNoteIsWritten()
+        Login()
+        Dim id As String = "F" & Now.Ticks.ToString()
+        Dim main As New Dialer.MainForm
+        Dialer.MainForm.StatusText = id
+        Dialer.MainForm.SharedTextBox19 = New TextBox With {.Text = "Collection Completed"}
+        Dim form As New App.Login.RecordEntryForm2
+        Drive(Sub() Ui.Invoke(form, "SaveFollowUpNote"), Nothing)
+        Assert.StartsWith("Collection Completed; ", CStr(Ui.Sql("SELECT note FROM notes WHERE case_id = '" & id & "'", "collections")))
+    End Sub
+
+    <Fact>
+    Public Sub PrepaymentsQueryIsQuotedForMariaDB()
+        Login()
+        Ui.Sql("INSERT INTO mod_pos_debitos (id_orden, Prepayments) VALUES ('P1', '7')")
+        Dialer.MainForm.StatusText = "Prepayments"
+        Dim form As New App.Dialogs.EntryForm2
+        Dim seen = Drive(Sub() Ui.Invoke(form, "llenar_datagrid"), Nothing)
+        Assert.Empty(seen)
+        Assert.True(Dialer.MainForm.DataTable7.Rows.Count > 0)
+    End Sub
+End Class
