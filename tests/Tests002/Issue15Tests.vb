@@ -1,0 +1,139 @@
+' Jobs of program 002's other folders (issue 15): from the main window, or opened as the supervisor
+' gate's dispatch opens them (the gate itself stops first, see Issue14Tests).
+<Collection("ui")>
+Public Class Issue15Tests
+
+    Private Shared Sub Login()
+        Issue14Tests.Login()
+    End Sub
+
+    Private Shared Function Drive(ByVal action As Action, ByVal typeName As String, ByVal stepFn As Action(Of Form)) As List(Of OpenedForm)
+        Return Issue14Tests.Drive(action, Issue14Tests.Steps(typeName, stepFn))
+    End Function
+
+    <Fact>
+    Public Sub NoticeBlinksAndHides()
+        Dim form As New CodeEntry.SplashForm
+        Dim seen = Drive(Sub() form.ShowDialog(), "CodeEntry.SplashForm",
+                         Sub(f)
+                             Dim until As Date = Now.AddSeconds(5)
+                             While form.TitleLabel.ForeColor <> Drawing.Color.Red AndAlso Now < until
+                                 Application.DoEvents()
+                             End While
+                             Assert.Equal(Drawing.Color.Red, form.TitleLabel.ForeColor)
+                             form.ConfirmButton.PerformClick()
+                         End Sub)
+        Assert.False(form.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub CreditLookupFindsTheUsersCredit()
+        Login()
+        Dim form As New AboutBox.DateFilterForm
+        form.DatePicker.Value = New Date(2020, 1, 2)
+        Ui.Sql("INSERT INTO credito (codigo, idcliente) VALUES ('" & form.DatePicker.Text & "', '" & Ui.User & "')", "sam")
+        Dim seen = Issue14Tests.Drive(Sub() Ui.Invoke(form, "QueryButton_Click"), Nothing)
+        Assert.Empty(seen)
+        Assert.True(Dialer.MainForm.ArchiveTable.Rows.Count > 0)
+    End Sub
+
+    <Fact>
+    Public Sub PaymentAuthorizationEditsThePayment()
+        Login()
+        Dim id As String = "P" & Now.Ticks.ToString()
+        Ui.Sql("INSERT INTO Payments (Pay_No, Ref_no) VALUES ('" & id & "', 'old')", "collectionsmax")
+        Dim main As New Dialer.MainForm
+        main.ZipTextBox.Text = id
+        main.AddressBox3.Text = "Visa"
+        Dim seen = Drive(Sub() Ui.Invoke(main, "HandleThirdAction", Nothing, EventArgs.Empty), "AboutBox.RecordEntryForm",
+                         Sub(f)
+                             Dim r = CType(f, AboutBox.RecordEntryForm)
+                             r.ActiveCheckBox2.Checked = False
+                             r.DayTextBox2.Text = "12" : r.MonthTextBox2.Text = "05" : r.YearTextBox2.Text = "2030"
+                             r.SaveButton2.PerformClick()
+                         End Sub)
+        Assert.Equal(Ui.User, CStr(Ui.Sql("SELECT Cust_ID FROM Payments WHERE Pay_No = '" & id & "'", "collectionsmax")))
+        Assert.Equal("Payment for Visa     Exp Date:12/05/2030", CStr(Ui.Sql("SELECT Ref_no FROM Payments WHERE Pay_No = '" & id & "'", "collectionsmax")))
+        Assert.Equal("12/05/2030", Dialer.MainForm.NoteBox2.Text)
+    End Sub
+
+    Private Shared Function Calculator(ByVal frequency As Integer) As Dialogs.LoanCalculatorForm
+        For Each n As String In {"SharedTextBox26", "SharedTextBox27", "SharedTextBox35", "SharedTextBox36", "SharedTextBox76"}
+            GetType(Dialer.MainForm).GetField(n).SetValue(Nothing, New TextBox)
+        Next
+        Login()
+        Dim calc As Dialogs.LoanCalculatorForm = Nothing
+        Dim main As New App.Forms.MainForm
+        Drive(Sub() Ui.Invoke(main, "ShowHistoryDialog"), "Dialogs.LoanCalculatorForm",
+              Sub(f)
+                  calc = CType(f, Dialogs.LoanCalculatorForm)
+                  calc.PaymentFrequencyBox.SelectedIndex = frequency
+                  calc.PrincipalBox.Text = "1200" : calc.InterestRateBox.Text = "10"
+                  calc.NumberOfPaymentsBox.Text = "12" : calc.FirstPaymentBox.Text = "100"
+                  calc.StartDatePicker.Value = New Date(2030, 1, 1)
+                  calc.CalculateButton.PerformClick()
+                  calc.DialogResult = DialogResult.Cancel
+              End Sub)
+        Return calc
+    End Function
+
+    <Fact>
+    Public Sub LoanCalculatorMonthlySchedule()
+        Dim calc = Calculator(0)
+        Assert.Equal("1320.00", calc.TotalPaymentLabel.Text)
+        Assert.Equal("110.91", calc.MonthlyPaymentBox.Text)
+        Assert.Equal("SECOND PAYMENT:" & New Date(2030, 12, 1).ToShortDateString(), calc.ResultDateLabel.Text)
+    End Sub
+
+    <Fact>
+    Public Sub LoanCalculatorWeeklySchedule()
+        Dim calc = Calculator(1)
+        Assert.Equal("1227.69", calc.TotalPaymentLabel.Text)
+        Assert.Equal("112.77", calc.MonthlyPaymentBox.Text)
+        Assert.Equal("FIRST PAYMENT:" & New Date(2030, 1, 1).AddDays(77).ToShortDateString(), calc.ResultDateLabel.Text)
+    End Sub
+
+    <Fact>
+    Public Sub CardPaymentAmountInWords()
+        Dim form As New Dialogs.MainForm
+        Assert.Equal("forty five dollars and zero cents cents", form.AmountToWords("45"))
+        Assert.Equal("one hundred and twelve dollars and zero cents cents", form.AmountToWords("112"))
+    End Sub
+
+    <Fact>
+    Public Sub SkypeOrEmailPreferenceIsSaved()
+        Login()
+        Dim id As String = "S" & Now.Ticks.ToString()
+        Ui.Sql("INSERT INTO patient_telephone (pt_id, telephone_type, pref) VALUES ('" & id & "', 'Skype', 'Email')")
+        Dialer.MainForm.StatusText = id
+        Dialer.MainForm.SharedTextBox22 = New TextBox With {.Text = "555"}
+        Dim form As New AboutBox.StockEntryForm
+        Dim seen = Drive(Sub() form.ShowDialog(), "AboutBox.StockEntryForm",
+                         Sub(f)
+                             form.EntryTextBox.Text = "SELECT"
+                             form.SaveButton.PerformClick()
+                             form.EntryTextBox.Text = "Skype"
+                             form.SaveButton.PerformClick()
+                             form.Hide()
+                         End Sub)
+        Assert.Contains(seen, Function(o) o.Message = "PLEASE SELECT A VALUE")
+        Assert.Equal("Skype", CStr(Ui.Sql("SELECT pref FROM patient_telephone WHERE pt_id = '" & id & "'")))
+        Assert.Equal(1, Issue14Tests.Count("SELECT COUNT(*) FROM activity_log_2 WHERE user_id = '" & id & "'"))
+    End Sub
+
+    <Fact>
+    Public Sub ApplicantRecordLoadsTheApplicant()
+        Login()
+        Dim id As String = "A" & Now.Ticks.ToString()
+        Ui.Sql("INSERT INTO dataappdemort (idnumber, first_name, last_name) VALUES ('" & id & "', 'Ann', 'Lee')", "mysql")
+        Dim main As New Dialer.MainForm
+        main.ZipTextBox.Text = id
+        Dim first As String = Nothing
+        Dim seen = Drive(Sub() Ui.Invoke(main, "OnSaveClick", Nothing, EventArgs.Empty), "CodeEntry2.RegistrationForm",
+                         Sub(f)
+                             first = CType(f, CodeEntry2.RegistrationForm).FirstNameBox.Text
+                             f.Hide()
+                         End Sub)
+        Assert.Equal("Ann", first)
+    End Sub
+End Class
