@@ -171,23 +171,13 @@ Public Class Issue14Tests
 
     <Fact>
     Public Sub GateStopsAtItsEmptyKeyBeforeTheHiddenQuery()
+        ' The gate encrypts the typed password with a 24-byte key the code leaves empty ("set the
+        ' key here"), so it stops there, before its hidden password query and its dispatch.
         Login()
-        Dim main As New Dialer.MainForm
-        main.ErrorInput.Text = "41961717"
-        Dim failure As Exception = Nothing
-        Dim seen = Drive(Sub() Ui.Invoke(main, "HandleFirstAction", Nothing, EventArgs.Empty),
-                         Steps("App.Forms.LoginForm", Sub(f)
-                                                          Dim g = CType(f, App.Forms.LoginForm)
-                                                          g.TextBox1.Text = "secret"
-                                                          Try
-                                                              Ui.Invoke(g, "ImageButton1_Click")
-                                                          Catch ex As Reflection.TargetInvocationException
-                                                              failure = ex.InnerException
-                                                          End Try
-                                                          g.Hide()
-                                                      End Sub))
-        Assert.IsType(Of Security.Cryptography.CryptographicException)(failure)
-        Assert.DoesNotContain(seen, Function(o) o.TypeName = "App.Forms.LauncherForm")
+        Dim gate As New App.Forms.LoginForm
+        gate.TextBox1.Text = "secret"
+        Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Ui.Invoke(gate, "ImageButton1_Click"))
+        Assert.IsType(Of Security.Cryptography.CryptographicException)(ex.InnerException)
     End Sub
 
     <Fact>

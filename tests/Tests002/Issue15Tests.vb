@@ -136,4 +136,31 @@ Public Class Issue15Tests
                          End Sub)
         Assert.Equal("Ann", first)
     End Sub
+    <Fact>
+    Public Sub ChargebackScreenStopsAtItsHiddenConnectionString()
+        ' Load builds its connection string from hidden strings, which MySql.Data cannot parse, so
+        ' the screen stops there (the main window opens it with OpenSelectionDialog).
+        Login()
+        Dim form As New AttorneyDialer.TimeClockForm
+        Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Ui.Invoke(form, "TimeClockForm_Load", Nothing, EventArgs.Empty))
+        Assert.IsType(Of ArgumentException)(ex.InnerException)
+    End Sub
+
+    <Fact>
+    Public Sub CardPaymentOpensFromTheLauncherAndStopsWithoutTheKeyFile()
+        Login()
+        Dim launcher As New App.Forms.LauncherForm
+        Dim status As String = Nothing
+        Drive(Sub() Ui.Invoke(launcher, "Button1_Click", Nothing, EventArgs.Empty), "Dialogs.MainForm",
+              Sub(f)
+                  Dim card = CType(f, Dialogs.MainForm)
+                  Dim until As Date = Now.AddSeconds(5)
+                  While card.QuaternaryLabel.Text = "" AndAlso Now < until
+                      Application.DoEvents()
+                  End While
+                  status = card.QuaternaryLabel.Text
+                  f.DialogResult = DialogResult.Cancel
+              End Sub)
+        Assert.Equal("No key file", status)
+    End Sub
 End Class
