@@ -388,6 +388,8 @@ Partial Friend NotInheritable Class MainForm
 
         SharedTextBox63 = TagInput
         SharedTextBox64 = ImportInput
+        ' The address lookup and the options dialog navigate through this window's browser.
+        SharedWebBrowser = Browser
         Dim historyQuery As String = StringDecoder.GetString(41961638)
         ' The history load rebuilds the connection string from the same saved login boxes, with
         ' different pieces around them. This assignment is accepted only because the earlier
