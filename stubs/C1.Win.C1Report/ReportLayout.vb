@@ -38,15 +38,17 @@ Namespace C1.Win.C1Report
             For Each f As ReportField In fields.All
                 If String.IsNullOrEmpty(f.Text) Then Continue For
                 Dim size As Single = If(f.Font.Size > 0, f.Font.Size, 10)
-                If y + size * 1.5F > PageHeight - Margin Then
-                    page = New ReportPage()
-                    result.Add(page)
-                    y = Margin
-                End If
-                page.Items.Add(New ReportItem With {.Text = f.Text, .FontName = f.Font.Name, .Size = size,
-                    .Bold = f.Font.Bold, .Italic = f.Font.Italic, .Underline = f.Font.Underline,
-                    .X = Margin, .Y = y, .Width = width})
-                y += size * 1.5F
+                For Each line As String In Lines(f.Text)
+                    If y + size * 1.5F > PageHeight - Margin Then
+                        page = New ReportPage()
+                        result.Add(page)
+                        y = Margin
+                    End If
+                    page.Items.Add(New ReportItem With {.Text = line, .FontName = f.Font.Name, .Size = size,
+                        .Bold = f.Font.Bold, .Italic = f.Font.Italic, .Underline = f.Font.Underline,
+                        .X = Margin, .Y = y, .Width = width})
+                    y += size * 1.5F
+                Next
             Next
 
             If table Is Nothing OrElse table.Columns.Count = 0 Then Return result
@@ -76,7 +78,7 @@ Namespace C1.Win.C1Report
         Public Shared Function TextLines(ByVal fields As ReportFieldCollection, ByVal table As DataTable) As List(Of String)
             Dim lines As New List(Of String)
             For Each f As ReportField In fields.All
-                If Not String.IsNullOrEmpty(f.Text) Then lines.Add(f.Text)
+                If Not String.IsNullOrEmpty(f.Text) Then lines.AddRange(ReportLayout.Lines(f.Text))
             Next
             If table IsNot Nothing AndAlso table.Columns.Count > 0 Then
                 lines.Add(String.Join(vbTab, table.Columns.Cast(Of DataColumn).Select(Function(c) c.ColumnName)))
@@ -87,9 +89,14 @@ Namespace C1.Win.C1Report
             Return lines
         End Function
 
+        ''' <summary>A text's lines: a field's text may hold line breaks (Chr(10)).</summary>
+        Private Shared Function Lines(ByVal text As String) As String()
+            Return text.Replace(vbCrLf, vbLf).Replace(vbCr, vbLf).Split(ChrW(10))
+        End Function
+
         Private Shared Function CellText(ByVal value As Object) As String
             If value Is Nothing OrElse IsDBNull(value) Then Return ""
-            Return Convert.ToString(value)
+            Return Convert.ToString(value).Replace(vbCrLf, " ").Replace(vbCr, " ").Replace(vbLf, " ")
         End Function
     End Class
 
