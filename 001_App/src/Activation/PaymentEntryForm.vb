@@ -138,14 +138,14 @@ Public NotInheritable Class PaymentEntryForm
         Dim activefilter As String = " and active_status = 'Active'"
         ' EscapeString escapes quotes in the code text so it stays inside the quoted literal. Only
         ' rows with active_status 'Active' are loaded.
-        sqlcommand = sqlcommand & MySqlHelper.EscapeString(MainForm.CodeBox.Text) & quote & activefilter
+        sqlcommand = sqlcommand & MySqlHelper.EscapeString(Billing.MainForm.CodeBox.Text) & quote & activefilter
 
         ' Implicit join on Client_ID. Every payment row of the client whose Key_Field matches
         ' yields one row; the bound boxes show the current row.
         Dim sqlcommand2 As String = "SELECT m.*, pi.File_Number FROM main_client_info m, payment_information pi where m.Client_ID = pi.Client_ID and m.Key_Field ='"
-        sqlcommand2 = sqlcommand2 & MySqlHelper.EscapeString(MainForm.CodeBox.Text) & quote
+        sqlcommand2 = sqlcommand2 & MySqlHelper.EscapeString(Billing.MainForm.CodeBox.Text) & quote
 
-        conndata.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";userid=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
+        conndata.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";userid=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
 
         Try
             conndata.Open()
@@ -212,7 +212,7 @@ Public NotInheritable Class PaymentEntryForm
         ' Shared, so it holds the table of the most recently loaded form. LoadNewData calls Clear
         ' on it, which would fail if Load had not run yet.
         PaymentTable = datatabledata
-        RecipientLabel.Text = MainForm.EntryTextBox07.Text
+        RecipientLabel.Text = Billing.MainForm.EntryTextBox07.Text
 
         ' trans "Admin" selects the EditForm values. Any other value falls back to Defaults. The
         ' same test is repeated in InsertDataToTable.
@@ -300,7 +300,7 @@ Public NotInheritable Class PaymentEntryForm
 
         End If
 
-        conndata.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";userid=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
+        conndata.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";userid=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
         commanddata.Connection = conndata
 
         Try
@@ -312,7 +312,7 @@ Public NotInheritable Class PaymentEntryForm
             commanddata.Prepare()
             ' Each parameter name must match a placeholder in the command text; the values come
             ' from the bound hidden boxes.
-            commanddata.Parameters.Add(Lexicon.GetString(393197163), MainForm.CodeBox.Text)
+            commanddata.Parameters.Add(Lexicon.GetString(393197163), Billing.MainForm.CodeBox.Text)
             commanddata.Parameters.Add(LookupTables3.GetString(393197171), FileNumberBox.Text)
             commanddata.Parameters.Add(LookupTables5.GetString(393197060), newdate)
             commanddata.Parameters.Add(StringTable.GetString(393197172), DueDatePicker.Text)
@@ -413,17 +413,17 @@ Public NotInheritable Class PaymentEntryForm
         ' stale.
         PaymentTable.Clear()
 
-        conndata.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";userid=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & StringTable.GetString(393197372)
+        conndata.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";userid=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & StringTable.GetString(393197372)
 
         Dim quote As String = "'"
         Dim commandsuffix As String = LookupTables5.GetString(393197183)
         Dim commandstring As String = "SELECT * FROM main_client_info WHERE File_number = '"
 
-        commandstring = commandstring & MySqlHelper.EscapeString(MainForm.CodeBox.Text) & quote & commandsuffix
+        commandstring = commandstring & MySqlHelper.EscapeString(Billing.MainForm.CodeBox.Text) & quote & commandsuffix
 
         ' This second assignment replaces the one above, so only this connection string is in
         ' effect when Open runs.
-        conndata.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";userid=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
+        conndata.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";userid=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
 
         Try
             'Here we attempt to open to SQL database
@@ -464,7 +464,7 @@ Public NotInheritable Class PaymentEntryForm
         ' Stays 0 if the open or the query fails, so RemovePaymentRecord is skipped on error.
         Dim recordcount As Integer
 
-        conndata.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";userid=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
+        conndata.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";userid=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
 
         Dim sqlsuffix As String = LookupTables6.GetString(393197362)
         Dim sqlcommand As String = LookupTables3.GetString(393197174)
@@ -511,7 +511,7 @@ Public NotInheritable Class PaymentEntryForm
         Dim commanddata As MySqlCommand = New MySqlCommand
         Dim dataadapterdata As MySqlDataAdapter = New MySqlDataAdapter
 
-        conndata.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";userid=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
+        conndata.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";userid=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
         commanddata.Connection = conndata
         commanddata.CommandText = Lexicon.GetString(393197164)
         ' IdBox.Text is passed as a parameter, not concatenated into the command.
@@ -541,7 +541,7 @@ Public NotInheritable Class PaymentEntryForm
         Dim commanddata As MySqlCommand = New MySqlCommand
         Dim dataadapterdata As MySqlDataAdapter = New MySqlDataAdapter
 
-        conndata.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";userid=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
+        conndata.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";userid=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
         commanddata.Connection = conndata
         commanddata.CommandText = LookupTables6.GetString(393197080)
         commanddata.Parameters.Add(LookupTables3.GetString(393197322), IdBox.Text)

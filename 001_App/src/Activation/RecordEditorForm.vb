@@ -80,7 +80,7 @@ Namespace Activation
             DataGridTableStyle1.GridColumnStyles.Add(sqlcol5)
 
             'QUERY
-            sqlConnection1.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";User Id=" + LoginForm._lastUserBox.Text + ";Password=" + LoginForm._lastPasswordBox.Text + ";"
+            sqlConnection1.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
             ' Only rows with ActivePRIVATE = 'YES' are listed. None of the statuses the button
             ' writes equal 'YES', so an updated account drops off the grid on the next reload.
             Dim myString As String = ".EXTRAINFO WHERE ActivePRIVATE = 'YES' ORDER BY PRIVATEEmployee, ACCOUNTREF"
@@ -88,8 +88,8 @@ Namespace Activation
             Dim SQLStatement As String = "SELECT CID, ACCOUNTREF, ActivePRIVATE, PRIVATEEmployee, PrivateCOMMENTS FROM "
             ' The schema name comes from MainForm.CodeBox inside backticks; doubling any backtick
             ' keeps it inside the quoted name, e.g. a`b becomes `a``b`.
-            SQLStatement = SQLStatement + "`" + MainForm.CodeBox.Text.Replace("`", "``") + "`" + myString
-            sqlConnection1.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";User Id=" + LoginForm._lastUserBox.Text + ";Password=" + LoginForm._lastPasswordBox.Text + ";"
+            SQLStatement = SQLStatement + "`" + Billing.MainForm.CodeBox.Text.Replace("`", "``") + "`" + myString
+            sqlConnection1.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
             ' The outer Catch handles a failed Open and the inner one a failed query. Errors are
             ' only shown, so the form still opens with an empty table.
             Try
@@ -152,7 +152,7 @@ Namespace Activation
                 SELECTEDSTATUS = ("DEAD STAFF")
             End If
             'PERFORM QUERY
-            sqlConnection1.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";User Id=" + LoginForm._lastUserBox.Text + ";Password=" + LoginForm._lastPasswordBox.Text + ";"
+            sqlConnection1.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
             sqlCommand1.Connection = sqlConnection1
             sqlCommand1.CommandText = "UPDATE DEBTWIN.EXTRAINFO SET ActivePRIVATE = @value2 WHERE ACCOUNTREF = @value1"
             ' IDBOX starts as "0" and only holds a real account once a row is bound.
@@ -191,8 +191,8 @@ Namespace Activation
             'STATEMENT
             Dim myString As String = ".EXTRAINFO WHERE ActivePRIVATE = 'YES' ORDER BY PRIVATEEmployee, ACCOUNTREF"
             Dim SQLStatement As String = "SELECT CID, ACCOUNTREF, ActivePRIVATE, PRIVATEEmployee, PrivateCOMMENTS FROM "
-            SQLStatement = SQLStatement + "`" + MainForm.CodeBox.Text.Replace("`", "``") + "`" + myString
-            sqlConnection1.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";User Id=" + LoginForm._lastUserBox.Text + ";Password=" + LoginForm._lastPasswordBox.Text + ";"
+            SQLStatement = SQLStatement + "`" + Billing.MainForm.CodeBox.Text.Replace("`", "``") + "`" + myString
+            sqlConnection1.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";Password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
             Try
                 sqlConnection1.Open()
                 Try

@@ -100,18 +100,18 @@ Partial Public NotInheritable Class RecordLookupForm
         MethodTableStyle.GridColumnStyles.Add(CreatedByCol)
 
         myConnection.ConnectionString = _
-      "Persist Security Info=True;user id=" & LoginForm._lastServerBox.Text & ";" _
-      & "password=" & LoginForm._lastUserBox.Text & ";" _
-     & "database=" & LoginForm._lastPasswordBox.Text & ";" _
+      "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+      & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+     & "database=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
      & "server="
         Dim sparklystring As String
         sparklystring = "Persist Security Info=True;user id="
         Dim myMainSelectQuery As String
         myMainSelectQuery = "SELECT `BillingDesignationNo` AS designation,`DateAdded`,`MICR`,`Method`,`Bank`,`CreatedBy` FROM `ProcessCodes`"
         myConnection.ConnectionString = _
-      "Persist Security Info=True;user id=" & LoginForm._lastServerBox.Text & ";" _
-      & "password=" & LoginForm._lastUserBox.Text & ";" _
-     & "database=" & LoginForm._lastPasswordBox.Text & ";" _
+      "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+      & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+     & "database=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
      & "server="
         Try
             myConnection.Open()
@@ -187,9 +187,9 @@ Partial Public NotInheritable Class RecordLookupForm
         End If
 
         ItemsUsedConnection.ConnectionString = _
-       "Persist Security Info=True;user id=" & LoginForm._lastServerBox.Text & ";" _
-       & "password=" & LoginForm._lastUserBox.Text & ";" _
-      & "database=" & LoginForm._lastPasswordBox.Text & ";" _
+       "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+       & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+      & "database=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
       & "server="
 
 
@@ -280,9 +280,9 @@ Partial Public NotInheritable Class RecordLookupForm
         Dim EnteredBy As String = "N/A"
 
         PricerInsertConnection.ConnectionString = _
-        "Persist Security Info=True;user id=" & LoginForm._lastServerBox.Text & ";" _
-        & "password=" & LoginForm._lastUserBox.Text & ";" _
-        & "database=" & LoginForm._lastPasswordBox.Text & ";" _
+        "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+        & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+        & "database=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
         & "server="
 
         PricerInsertCommand.Connection = PricerInsertConnection
@@ -334,9 +334,9 @@ Partial Public NotInheritable Class RecordLookupForm
         Dim EnteredBy As String = "N/A"
 
         PricerInsertConnection.ConnectionString = _
-        "Persist Security Info=True;user id=" & LoginForm._lastServerBox.Text & ";" _
-        & "password=" & LoginForm._lastUserBox.Text & ";" _
-        & "database=" & LoginForm._lastPasswordBox.Text & ";" _
+        "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
+        & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+        & "database=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
         & "server="
 
         PricerInsertCommand.Connection = PricerInsertConnection

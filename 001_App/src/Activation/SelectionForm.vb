@@ -161,10 +161,10 @@ Public NotInheritable Class SelectionForm
 
     ' The main table is cleared before connecting, so a failed connection or query leaves it
     ' empty. Fill adds rows to whatever the table already holds.
-    MainForm.MainTable.Clear()
+    Billing.MainForm.MainTable.Clear()
 
-    ObjConn.ConnectionString = "Server=" + LoginForm._lastServerBox.Text + ";Uid=" + LoginForm._lastUserBox.Text + _
-      ";Pwd=" + LoginForm._lastPasswordBox.Text + ";"
+    ObjConn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";Uid=" + App.Controls.LoginForm._lastUserBox.Text + _
+      ";Pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
     Dim ordenar As String = " ORDER BY SIS ASC"
 
     Dim SQLstr As String = "SELECT RAZON_SOCIAL,ruc,id_cliente,DOMICILIOOP,CIUDADOP,TELEFONO1 ,telefono2, " + _
@@ -184,7 +184,7 @@ Public NotInheritable Class SelectionForm
         End With
         With ObjDtAdp
           .SelectCommand = ObjCmd
-          .Fill(MainForm.MainTable)
+          .Fill(Billing.MainForm.MainTable)
 
         End With
       Catch exc As MySql.Data.MySqlClient.MySqlException
@@ -205,7 +205,7 @@ Public NotInheritable Class SelectionForm
 
     End Try
     ' The filter is set even when loading failed.
-    MainForm.ActiveFilter = "CLIENTE"
+    Billing.MainForm.ActiveFilter = "CLIENTE"
 
   End Sub
 
@@ -214,10 +214,10 @@ Public NotInheritable Class SelectionForm
     Dim ObjCmd As New MySql.Data.MySqlClient.MySqlCommand
     Dim ObjDtAdp As New MySql.Data.MySqlClient.MySqlDataAdapter
 
-    MainForm.MainTable.Clear()
+    Billing.MainForm.MainTable.Clear()
 
-    ObjConn.ConnectionString = "Server=" + LoginForm._lastServerBox.Text + ";Uid=" + LoginForm._lastUserBox.Text + _
-      ";Pwd=" + LoginForm._lastPasswordBox.Text + ";"
+    ObjConn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";Uid=" + App.Controls.LoginForm._lastUserBox.Text + _
+      ";Pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
     Dim estado As String = " and estado='1'"
     Dim SQLstr As String = "SELECT apellido_banco from clienbanco where   id_cliente = "
 
@@ -232,7 +232,7 @@ Public NotInheritable Class SelectionForm
         End With
         With ObjDtAdp
           .SelectCommand = ObjCmd
-          .Fill(MainForm.MainTable)
+          .Fill(Billing.MainForm.MainTable)
 
         End With
       Catch exc As MySql.Data.MySqlClient.MySqlException
@@ -250,7 +250,7 @@ Public NotInheritable Class SelectionForm
       End If
 
     End Try
-    MainForm.ActiveFilter = ""
+    Billing.MainForm.ActiveFilter = ""
 
   End Sub
   Private Sub cargaabogados()
@@ -259,8 +259,8 @@ Public NotInheritable Class SelectionForm
     Dim ObjDtAdp As New MySql.Data.MySqlClient.MySqlDataAdapter
     Dim ObjTable As New DataTable
 
-    ObjConn.ConnectionString = "Server=" + LoginForm._lastServerBox.Text + ";Uid=" + LoginForm._lastUserBox.Text + _
-      ";Pwd=" + LoginForm._lastPasswordBox.Text + ";"
+    ObjConn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";Uid=" + App.Controls.LoginForm._lastUserBox.Text + _
+      ";Pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
     Dim SQLstr As String = "SELECT RAZON_SOCIAL ,id_cliente from clientes1 where  activo='2' ORDER BY SIS ASC"
 
     SQLstr += ""
@@ -308,8 +308,8 @@ Public NotInheritable Class SelectionForm
     Dim SQLstr As String = "SELECT usuario,id from sistemausarios"
 
     SQLstr += ""
-    ObjConn.ConnectionString = "Server=" + LoginForm._lastServerBox.Text + ";Uid=" + LoginForm._lastUserBox.Text + _
-      ";Pwd=" + LoginForm._lastPasswordBox.Text + ";"
+    ObjConn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";Uid=" + App.Controls.LoginForm._lastUserBox.Text + _
+      ";Pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
 
     Try
       ObjConn.Open()
@@ -364,7 +364,7 @@ Public NotInheritable Class SelectionForm
       cargauno()
     End If
 
-    MainForm.EntryTextBox31.Text = "CLIENTE BUSCADO POR AGENTE DE COBRO"
+    Billing.MainForm.EntryTextBox31.Text = "CLIENTE BUSCADO POR AGENTE DE COBRO"
 
     ' Hiding instead of closing keeps this instance and its loaded lists for the next time it is
     ' shown.

@@ -164,7 +164,7 @@ Namespace App.Controls
             End If
             ' Built from the login form's current fields, with a new connection opened for every
             ' record.
-            connection.ConnectionString = LookupTables3.GetString(393197404) + LoginForm._lastServerBox.Text + LookupTables.GetString(393197431) + LoginForm._lastUserBox.Text & LookupTables.GetString(393197430) & LoginForm._lastPasswordBox.Text & LookupTables.GetString(393197429)
+            connection.ConnectionString = LookupTables3.GetString(393197404) + App.Controls.LoginForm._lastServerBox.Text + LookupTables.GetString(393197431) + App.Controls.LoginForm._lastUserBox.Text & LookupTables.GetString(393197430) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables.GetString(393197429)
             Dim defaultValue As String = LookupTables3.GetString(393197028)
             command.Connection = connection
             ' DBNull.Value.ToString returns an empty string, so these parameters send empty text

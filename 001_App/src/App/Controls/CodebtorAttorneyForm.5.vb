@@ -60,7 +60,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         '> Building the connection
 
 
-        connection.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & ";database='ausm'"
+        connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database='ausm'"
         ' Every record inserted here is written with the ACTIVE detail value.
         det = "ACTIVE"
 
@@ -203,7 +203,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         '> Building the connection
 
 
-        connection.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & ";database='ausm'"
+        connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database='ausm'"
         det = "ACTIVE"
 
 

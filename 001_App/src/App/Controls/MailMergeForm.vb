@@ -69,8 +69,8 @@ Public NotInheritable Class MailMergeForm
         End With
         DataGridStyle.GridColumnStyles.Add(EmailColumn)
         Me.DataGrid1.TableStyles.Add(DataGridStyle)
-        objConnection.ConnectionString = "server= " & LoginForm._lastServerBox.Text & "; user id=" & LoginForm._lastUserBox.Text & _
-        "; password=" & LoginForm._lastPasswordBox.Text & "; database="
+        objConnection.ConnectionString = "server= " & App.Controls.LoginForm._lastServerBox.Text & "; user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+        "; password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; database="
 
         ' MAX picks the latest payment, so AGE is the number of days since it. For example, a last
         ' payment 30 days ago gives 30. Clients with no payments get a null AGE, which the grid

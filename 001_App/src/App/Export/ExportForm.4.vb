@@ -11,7 +11,7 @@ Namespace App.Export
             Dim connection As MySqlConnection = New MySqlConnection
             Dim command As MySqlCommand = New MySqlCommand
             Dim adapter As MySqlDataAdapter = New MySqlDataAdapter
-            connection.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";user id=" + LoginForm._lastUserBox.Text + ";pwd=" + LoginForm._lastPasswordBox.Text + ";" + "database=collections"
+            connection.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" + "database=collections"
 
             command.Connection = connection
             command.CommandText = "DELETE from servermodules where Name = @MyName"
@@ -91,7 +91,7 @@ Namespace App.Export
             Dim adapter As MySqlDataAdapter = New MySqlDataAdapter
 
 
-            connection.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";user id=" + LoginForm._lastUserBox.Text + ";pwd=" + LoginForm._lastPasswordBox.Text + ";" + "database=collections"
+            connection.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" + "database=collections"
 
 
             command.Connection = connection
@@ -147,7 +147,7 @@ Namespace App.Export
             Dim command As MySqlCommand = New MySqlCommand
             Dim adapter As MySqlDataAdapter = New MySqlDataAdapter
             ResultTable.Clear()
-            connection.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";user id=" + LoginForm._lastUserBox.Text + ";pwd=" + LoginForm._lastPasswordBox.Text + ";" + "database=information_schema"
+            connection.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" + "database=information_schema"
 
 
             Dim query As String = "select TABLE_CATALOG, TABLE_SCHEMA, TABLE_NAME from TABLES where table_name = @TableName"
@@ -181,7 +181,7 @@ Namespace App.Export
             ' ResultTable is Shared and must already be assigned, or Clear throws; clearing first
             ' stops Fill from appending to the previous result.
             ResultTable.Clear()
-            connection.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";user id=" + LoginForm._lastUserBox.Text + ";pwd=" + LoginForm._lastPasswordBox.Text + ";" + "database=collections"
+            connection.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" + "database=collections"
 
             ''build first date string
             Dim fromDate As String = CStr(FromDatePicker.Value.Year) + "-" + CStr(FromDatePicker.Value.Month) + "-" + CStr(FromDatePicker.Value.Day)
@@ -190,7 +190,7 @@ Namespace App.Export
             command.Parameters.AddWithValue("@FromDate", fromDate)
             command.Parameters.AddWithValue("@ToDate", toDate)
 
-            connection.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";user id=" + LoginForm._lastUserBox.Text + ";pwd=" + LoginForm._lastPasswordBox.Text + ";" + "database=collections"
+            connection.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" + "database=collections"
 
             Try
                 connection.Open()

@@ -29,9 +29,9 @@ Public NotInheritable Class ItemEditForm
         Dim objgdsda As New MySqlDataAdapter
         Dim objgdsdt As New DataTable
 
-        objgdscon.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" & _
-                                "user id=" & LoginForm._lastUserBox.Text & "; " & _
-                                "password=" & LoginForm._lastPasswordBox.Text & "; database=maxadmin; pooling=false"
+        objgdscon.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & _
+                                "user id=" & App.Controls.LoginForm._lastUserBox.Text & "; " & _
+                                "password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; database=maxadmin; pooling=false"
 
         ' Keeps a space after the placeholder in case more SQL is appended.
         Dim strgdsend As String = " "
@@ -41,9 +41,9 @@ Public NotInheritable Class ItemEditForm
 
         ' pooling=false means each Open makes a fresh server connection, closed again in the
         ' Finally block.
-        objgdscon.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" & _
-                                "user id=" & LoginForm._lastUserBox.Text & "; " & _
-                                "password=" & LoginForm._lastPasswordBox.Text & "; database=maxadmin; pooling=false"
+        objgdscon.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & _
+                                "user id=" & App.Controls.LoginForm._lastUserBox.Text & "; " & _
+                                "password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; database=maxadmin; pooling=false"
 
         Try
             objgdscon.Open()
@@ -124,9 +124,9 @@ Public NotInheritable Class ItemEditForm
         ' Newest letters come first because of the descending id order.
         strgdssql = "Select * From maxadmin.bkgletters order by maxadmin.bkgletters.id desc "
 
-        objgdscon.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" & _
-                                     "user id=" & LoginForm._lastUserBox.Text & "; " & _
-                                     "password=" & LoginForm._lastPasswordBox.Text & "; database=maxadmin; pooling=false"
+        objgdscon.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & _
+                                     "user id=" & App.Controls.LoginForm._lastUserBox.Text & "; " & _
+                                     "password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; database=maxadmin; pooling=false"
         Try
             objgdscon.Open()
             Try
@@ -222,9 +222,9 @@ Public NotInheritable Class ItemEditForm
             If ModeNine.Checked Then
                 Desc = "EFT"
             End If
-            gdsCon.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";" & _
-                                      "user id=" & LoginForm._lastUserBox.Text & "; " & _
-                                      "password=" & LoginForm._lastPasswordBox.Text & "; database=maxadmin; pooling=false"
+            gdsCon.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & _
+                                      "user id=" & App.Controls.LoginForm._lastUserBox.Text & "; " & _
+                                      "password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; database=maxadmin; pooling=false"
 
 
             gdsCmd.Connection = gdsCon

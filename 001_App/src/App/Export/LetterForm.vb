@@ -31,7 +31,7 @@ Public NotInheritable Class LetterForm
         FirstMenuDialog.LettersTable.Clear()
         Dim sql As String = LookupTables6.GetString(393196560)
         sql = sql
-        conn.ConnectionString = Lexicon.GetString(393197360) & LoginForm._lastServerBox.Text & LookupTables5.GetString(393197360) & LoginForm._lastUserBox.Text & LookupTables5.GetString(393197367) & LoginForm._lastPasswordBox.Text & LookupTables5.GetString(393197366)
+        conn.ConnectionString = Lexicon.GetString(393197360) & App.Controls.LoginForm._lastServerBox.Text & LookupTables5.GetString(393197360) & App.Controls.LoginForm._lastUserBox.Text & LookupTables5.GetString(393197367) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables5.GetString(393197366)
         ' The outer catch reports failures to open the connection and the inner catch reports
         ' query failures, each with its own message prefix. Finally closes the connection in both
         ' cases.
@@ -100,7 +100,7 @@ Public NotInheritable Class LetterForm
         Dim conn As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
-        conn.ConnectionString = LookupTables6.GetString(393197373) & LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
+        conn.ConnectionString = LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & App.Controls.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
         cmd.Connection = conn
 
         ' Radio buttons in one group box are exclusive, and the designer checks InsertModeRadio

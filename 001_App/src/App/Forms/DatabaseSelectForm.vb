@@ -27,7 +27,7 @@ Public NotInheritable Class DatabaseSelectForm
         Dim sql As String = LookupTables6.Ⴃ(393197488)
         sql = sql
 
-        conn.ConnectionString = LookupTables2.jip(393197313) & LoginForm._lastServerBox.Text & StringTables.Ⴃ(1577521130) & LoginForm._lastUserBox.Text & StringTables.Ⴃ(1577521131) & LoginForm._lastPasswordBox.Text & StringTables.Ⴃ(1577521044)
+        conn.ConnectionString = LookupTables2.jip(393197313) & App.Controls.LoginForm._lastServerBox.Text & StringTables.Ⴃ(1577521130) & App.Controls.LoginForm._lastUserBox.Text & StringTables.Ⴃ(1577521131) & App.Controls.LoginForm._lastPasswordBox.Text & StringTables.Ⴃ(1577521044)
 
         Try
             conn.Open()

@@ -145,7 +145,7 @@ Public Class LetterRateForm
         Dim CMD As New MySqlCommand
         Dim MYADAP As New MySqlDataAdapter
 
-        CONN.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";userid=" & LoginForm._lastUserBox.Text & ";password=" & LoginForm._lastPasswordBox.Text & ";database=collect"
+        CONN.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";userid=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=collect"
         CMD.Connection = CONN
 
         Dim USERATE As String

@@ -22,8 +22,8 @@ Namespace App.Forms
             ' returns.
             Dim SQL As String = "SELECT * FROM tblCustomer LIMIT 50"
 
-            Conn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text & _
-                ";password=" & LoginForm._lastPasswordBox.Text & ";database=COLLECTIONS"
+            Conn.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+                ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=COLLECTIONS"
 
             Try
 

@@ -294,9 +294,9 @@ Public NotInheritable Class ReminderForm
         Dim MyConnection As New MySqlConnection
         Dim MyCommand As New MySqlCommand
         Dim MyAdapter As New MySqlDataAdapter
-        MyConnection.ConnectionString = "server=" & LoginForm._lastServerBox.Text & _
-                                        ";userid=" & LoginForm._lastUserBox.Text & _
-                                        ";password=" & LoginForm._lastPasswordBox.Text & _
+        MyConnection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & _
+                                        ";userid=" & App.Controls.LoginForm._lastUserBox.Text & _
+                                        ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & _
                                         ";database=collectors"
         MyCommand.Connection = MyConnection
 

@@ -30,7 +30,7 @@ Partial Public NotInheritable Class SettingsForm
         Dim countQuery As String = "Select Count(*) from configuration"
 
         ' SeedDefaultData builds the same string from the same login fields. Keep the two in step.
-        conn.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";database=DATABASE_NAME;User Id=" + LoginForm._lastUserBox.Text + ";password=" + LoginForm._lastPasswordBox.Text + ";"
+        conn.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";database=DATABASE_NAME;User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
 
         Try
             conn.Open()
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class SettingsForm
         ' Every parameter below is bound to this one value, so the seeded row holds the same value
         ' in every column.
         Dim rocketShare As String = DBNull.Value.ToString
-        conn.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";database=DATABASE_NAME;User Id=" + LoginForm._lastUserBox.Text + ";password=" + LoginForm._lastPasswordBox.Text + ";"
+        conn.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";database=DATABASE_NAME;User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
 
         cmdQuery.Connection = conn
         Try

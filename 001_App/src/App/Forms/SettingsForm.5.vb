@@ -18,7 +18,7 @@ Partial Public NotInheritable Class SettingsForm
         Dim dt As New DataTable
         ' The connection string is built from the server, user and password last entered on
         ' LoginForm, so those boxes must already hold values when this runs.
-        oConn.ConnectionString = LookupTables6.GetString(393197373) & LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
+        oConn.ConnectionString = LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & App.Controls.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
         Dim sSQL As String = StringTables.GetString(1577521019)
         ' The outer Try covers opening the connection and the inner Try covers the query, so each
         ' failure gets its own message prefix. Neither catch rethrows, so after an error the

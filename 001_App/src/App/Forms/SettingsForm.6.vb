@@ -25,7 +25,7 @@ Namespace App.Forms
 
             ' The connection uses the server, user and password last entered on LoginForm, so that
             ' form's boxes must still hold them.
-            Connection.ConnectionString = LookupTables4.GetString(393197369) & LoginForm._lastServerBox.Text & LookupTables6.GetString(393197368) & LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
+            Connection.ConnectionString = LookupTables4.GetString(393197369) & App.Controls.LoginForm._lastServerBox.Text & LookupTables6.GetString(393197368) & App.Controls.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables6.GetString(393197374)
             Dim Query As String = LookupTables.GetString(393197561)
 
             ' The outer Try reports a failure to open the connection. The inner Try reports a

@@ -26,8 +26,8 @@ Partial Public Class MainForm2
         ' this form loads, so the login form must have been filled in before this form is opened.
         ' The values are inserted between fixed key fragments exactly as typed.
         MyConnection.ConnectionString = _
-        LookupTables6.GetString(393197373) & LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & _
-        LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
+        LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & _
+        App.Controls.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
 
         Dim MyDbConn As String = LookupTables6.GetString(393197362)
 

@@ -299,7 +299,7 @@ Partial Public NotInheritable Class MainForm2
         Sqlquery = StringTables.GetString(1577520178)
         ' A new connection string is built on every call from the server, user and password boxes
         ' on LoginForm. Those boxes must still hold values while this form saves.
-        connection.ConnectionString = LookupTables5.GetString(393197375) & LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
+        connection.ConnectionString = LookupTables5.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & App.Controls.LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & App.Controls.LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
         Try
             connection.Open()
             Try
@@ -368,7 +368,7 @@ Partial Public NotInheritable Class MainForm2
         End If
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
-        connection.ConnectionString = LookupTables6.GetString(393197373) & LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
+        connection.ConnectionString = LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & App.Controls.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
         command.Connection = connection
         Try
             connection.Open()
@@ -412,7 +412,7 @@ Partial Public NotInheritable Class MainForm2
         End If
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
-        connection.ConnectionString = LookupTables.GetString(393197360) & LoginForm._lastServerBox.Text & LookupTables3.GetString(393197366) & LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) & LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
+        connection.ConnectionString = LookupTables.GetString(393197360) & App.Controls.LoginForm._lastServerBox.Text & LookupTables3.GetString(393197366) & App.Controls.LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
         command.Connection = connection
         Try
             connection.Open()
@@ -451,7 +451,7 @@ Partial Public NotInheritable Class MainForm2
         Dim separator As String = LookupTables2.GetText(393196819)
         Dim actionText As String = Lexicon.GetString(393196831)
         Dim statusText As String = LookupTables3.GetString(393196131)
-        connection.ConnectionString = LookupTables5.GetString(393197375) & LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
+        connection.ConnectionString = LookupTables5.GetString(393197375) & App.Controls.LoginForm._lastServerBox.Text & Lexicon.GetString(393197369) & App.Controls.LoginForm._lastUserBox.Text & Lexicon.GetString(393197368) & App.Controls.LoginForm._lastPasswordBox.Text & Lexicon.GetString(393197375)
         command.Connection = connection
         Try
             connection.Open()
@@ -530,7 +530,7 @@ Partial Public NotInheritable Class MainForm2
         End If
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
-        connection.ConnectionString = StringTables.GetString(1577521052) & LoginForm._lastServerBox.Text & LookupTables2.GetText(393197433) & LoginForm._lastUserBox.Text & LookupTables2.GetText(393197432) & LoginForm._lastPasswordBox.Text & LookupTables2.GetText(393197439)
+        connection.ConnectionString = StringTables.GetString(1577521052) & App.Controls.LoginForm._lastServerBox.Text & LookupTables2.GetText(393197433) & App.Controls.LoginForm._lastUserBox.Text & LookupTables2.GetText(393197432) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables2.GetText(393197439)
         command.Connection = connection
         Try
             connection.Open()

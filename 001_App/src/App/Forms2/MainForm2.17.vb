@@ -50,7 +50,7 @@ Partial Public NotInheritable Class MainForm2
 
         ' Connection settings are read from the login form's fields at each save, so that form
         ' must keep its last entered values while this screen is in use.
-        credit_sql2.ConnectionString = "" + LoginForm._lastServerBox.Text + "database=" + LoginForm._lastUserBox.Text + "pwd=" + LoginForm._lastPasswordBox.Text + ""
+        credit_sql2.ConnectionString = "" + App.Controls.LoginForm._lastServerBox.Text + "database=" + App.Controls.LoginForm._lastUserBox.Text + "pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ""
         credit_cmd2.Connection = credit_sql2
 
         ' Finally runs on success, on a database error and after the Exit Sub in the Catch, so the
@@ -120,7 +120,7 @@ Partial Public NotInheritable Class MainForm2
         Dim Value_sql As String
         Value_sql = "SELECT * FROM client"
 
-        credit_sql2.ConnectionString = "" + LoginForm._lastServerBox.Text + "database=" + LoginForm._lastUserBox.Text + "pwd=" + LoginForm._lastPasswordBox.Text + ""
+        credit_sql2.ConnectionString = "" + App.Controls.LoginForm._lastServerBox.Text + "database=" + App.Controls.LoginForm._lastUserBox.Text + "pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ""
         credit_cmd2.Connection = credit_sql2
 
         Try
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class MainForm2
         Dim Value_sql As String
         Value_sql = "SELECT * FROM client"
 
-        credit_sql2.ConnectionString = "" + LoginForm._lastServerBox.Text + "database=" + LoginForm._lastUserBox.Text + "pwd=" + LoginForm._lastPasswordBox.Text + ""
+        credit_sql2.ConnectionString = "" + App.Controls.LoginForm._lastServerBox.Text + "database=" + App.Controls.LoginForm._lastUserBox.Text + "pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ""
         credit_cmd2.Connection = credit_sql2
 
         Try
@@ -346,7 +346,7 @@ Partial Public NotInheritable Class MainForm2
         Dim Value_sql As String
         Value_sql = "SELECT * FROM client"
 
-        credit_sql2.ConnectionString = "" + LoginForm._lastServerBox.Text + "database=" + LoginForm._lastUserBox.Text + "pwd=" + LoginForm._lastPasswordBox.Text + ""
+        credit_sql2.ConnectionString = "" + App.Controls.LoginForm._lastServerBox.Text + "database=" + App.Controls.LoginForm._lastUserBox.Text + "pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ""
         credit_cmd2.Connection = credit_sql2
 
         Try
@@ -412,7 +412,7 @@ Partial Public NotInheritable Class MainForm2
         Dim Value_sql As String
         Value_sql = "SELECT * FROM client"
 
-        credit_sql2.ConnectionString = "" + LoginForm._lastServerBox.Text + "database=" + LoginForm._lastUserBox.Text + "pwd=" + LoginForm._lastPasswordBox.Text + ""
+        credit_sql2.ConnectionString = "" + App.Controls.LoginForm._lastServerBox.Text + "database=" + App.Controls.LoginForm._lastUserBox.Text + "pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ""
         credit_cmd2.Connection = credit_sql2
 
         Try
@@ -477,7 +477,7 @@ Partial Public NotInheritable Class MainForm2
         Dim Value_sql As String
         Value_sql = "SELECT * FROM client"
 
-        credit_sql2.ConnectionString = "" + LoginForm._lastServerBox.Text + "database=" + LoginForm._lastUserBox.Text + "pwd=" + LoginForm._lastPasswordBox.Text + ""
+        credit_sql2.ConnectionString = "" + App.Controls.LoginForm._lastServerBox.Text + "database=" + App.Controls.LoginForm._lastUserBox.Text + "pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ""
         credit_cmd2.Connection = credit_sql2
 
         Try

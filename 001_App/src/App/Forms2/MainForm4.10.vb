@@ -38,7 +38,7 @@ Partial Public NotInheritable Class MainForm4
 
         ' Server, user and password come from the login form's last-used boxes, so that form must
         ' still exist and hold them when this runs.
-        cn.ConnectionString = Lexicon.GetString(393197360) & LoginForm._lastServerBox.Text & LookupTables5.GetString(393197360) & LoginForm._lastUserBox.Text & LookupTables5.GetString(393197367) & LoginForm._lastPasswordBox.Text & LookupTables5.GetString(393197366)
+        cn.ConnectionString = Lexicon.GetString(393197360) & App.Controls.LoginForm._lastServerBox.Text & LookupTables5.GetString(393197360) & App.Controls.LoginForm._lastUserBox.Text & LookupTables5.GetString(393197367) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables5.GetString(393197366)
         coms.Connection = cn
 
         ' These pieces are joined in this order into one statement, so reordering or dropping one

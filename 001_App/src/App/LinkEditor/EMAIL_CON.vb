@@ -18,9 +18,9 @@ Public NotInheritable Class EMAIL_CON
         Dim mkstring As String = ("SELECT * FROM dbase.custom_websites WHERE IDENT_CONTROL = '")
         mkstring = mkstring & AppState.CurrentIdent & DInfo
 
-        conn.ConnectionString = "Database=dbase;Data Source=" & LoginForm._lastServerBox.Text & ";User Id=" & LoginForm._lastUserBox.Text & _
+        conn.ConnectionString = "Database=dbase;Data Source=" & App.Controls.LoginForm._lastServerBox.Text & ";User Id=" & App.Controls.LoginForm._lastUserBox.Text & _
                                     ";Password=" _
-                            & LoginForm._lastPasswordBox.Text & ";"
+                            & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         Try
             conn.Open()
@@ -54,9 +54,9 @@ Public NotInheritable Class EMAIL_CON
         Dim conn As MySqlConnection = New MySqlConnection
         Dim comm As MySqlCommand = New MySqlCommand
         Dim da As MySqlDataAdapter = New MySqlDataAdapter
-        conn.ConnectionString = "Database=dbase;Data Source=" & LoginForm._lastServerBox.Text & ";User Id=" & LoginForm._lastUserBox.Text & _
+        conn.ConnectionString = "Database=dbase;Data Source=" & App.Controls.LoginForm._lastServerBox.Text & ";User Id=" & App.Controls.LoginForm._lastUserBox.Text & _
                                     ";Password=" _
-                            & LoginForm._lastPasswordBox.Text & ";"
+                            & App.Controls.LoginForm._lastPasswordBox.Text & ";"
         comm.Connection = conn
         Try
 
@@ -104,9 +104,9 @@ Public NotInheritable Class EMAIL_CON
 
 
 
-        conn.ConnectionString = "Database=icicle;Data Source=" & LoginForm._lastServerBox.Text & ";User Id=" & LoginForm._lastUserBox.Text & _
+        conn.ConnectionString = "Database=icicle;Data Source=" & App.Controls.LoginForm._lastServerBox.Text & ";User Id=" & App.Controls.LoginForm._lastUserBox.Text & _
                                     ";Password=" _
-                            & LoginForm._lastPasswordBox.Text & ";"
+                            & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         Try
             conn.Open()

@@ -54,9 +54,9 @@ Public NotInheritable Class StatusEditForm
         ' The key is escaped because it is concatenated into the SQL text rather than passed as a
         ' parameter.
         thethings = thethings & MySqlHelper.EscapeString(SecondMenuDialog.jmq) & selection
-        searchconnection.ConnectionString = LookupTables2.jip(393197313) & LoginForm._lastServerBox.Text & _
-                                            StringTables.Ⴃ(1577521130) & LoginForm._lastUserBox.Text & _
-                                            StringTables.Ⴃ(1577521131) & LoginForm._lastPasswordBox.Text & _
+        searchconnection.ConnectionString = LookupTables2.jip(393197313) & App.Controls.LoginForm._lastServerBox.Text & _
+                                            StringTables.Ⴃ(1577521130) & App.Controls.LoginForm._lastUserBox.Text & _
+                                            StringTables.Ⴃ(1577521131) & App.Controls.LoginForm._lastPasswordBox.Text & _
                                             StringTables.Ⴃ(1577521044)
 
         ' The outer Try reports a failed Open and the inner Try reports a failed Fill. Neither
@@ -203,9 +203,9 @@ Public NotInheritable Class StatusEditForm
 
         ' Escaped for the same reason: the key is concatenated into the query text.
         thethings = thethings & MySqlHelper.EscapeString(SecondMenuDialog.jmr) & selection
-        searchconnection.ConnectionString = StringTable.Ⴃ(393197409) & LoginForm._lastServerBox.Text & _
-                                            LookupTables7.Ⴃ(393197499) & LoginForm._lastUserBox.Text & _
-                                            LookupTables7.Ⴃ(393197498) & LoginForm._lastPasswordBox.Text & _
+        searchconnection.ConnectionString = StringTable.Ⴃ(393197409) & App.Controls.LoginForm._lastServerBox.Text & _
+                                            LookupTables7.Ⴃ(393197499) & App.Controls.LoginForm._lastUserBox.Text & _
+                                            LookupTables7.Ⴃ(393197498) & App.Controls.LoginForm._lastPasswordBox.Text & _
                                             LookupTables7.Ⴃ(393197497)
 
         Try
@@ -581,9 +581,9 @@ Public NotInheritable Class StatusEditForm
             thevalue = StringTables.Ⴃ(1577521078)
         End If
 
-        addconnection.ConnectionString = LookupTables5.Ⴃ(393197375) & LoginForm._lastServerBox.Text & _
-                                         Lexicon.Ⴃ(393197369) & LoginForm._lastUserBox.Text & _
-                                         Lexicon.Ⴃ(393197368) & LoginForm._lastPasswordBox.Text & _
+        addconnection.ConnectionString = LookupTables5.Ⴃ(393197375) & App.Controls.LoginForm._lastServerBox.Text & _
+                                         Lexicon.Ⴃ(393197369) & App.Controls.LoginForm._lastUserBox.Text & _
+                                         Lexicon.Ⴃ(393197368) & App.Controls.LoginForm._lastPasswordBox.Text & _
                                          Lexicon.Ⴃ(393197375)
         addcommand.Connection = addconnection
         addcommand.CommandText = LookupTables2.jip(393197404)
@@ -635,9 +635,9 @@ Public NotInheritable Class StatusEditForm
         Dim addcommand As New MySqlCommand
         Dim addadapter As New MySqlDataAdapter
 
-        addconnection.ConnectionString = LookupTables.Ⴃ(393197360) & LoginForm._lastServerBox.Text & _
-                                         LookupTables3.Ⴃ(393197366) & LoginForm._lastUserBox.Text & _
-                                         LookupTables3.Ⴃ(393197365) & LoginForm._lastPasswordBox.Text & _
+        addconnection.ConnectionString = LookupTables.Ⴃ(393197360) & App.Controls.LoginForm._lastServerBox.Text & _
+                                         LookupTables3.Ⴃ(393197366) & App.Controls.LoginForm._lastUserBox.Text & _
+                                         LookupTables3.Ⴃ(393197365) & App.Controls.LoginForm._lastPasswordBox.Text & _
                                          LookupTables3.Ⴃ(393197364)
         addcommand.Connection = addconnection
         Dim thevalue As String
@@ -700,9 +700,9 @@ Public NotInheritable Class StatusEditForm
         Dim addcommand As New MySqlCommand
         Dim addadapter As New MySqlDataAdapter
 
-        addconnection.ConnectionString = LookupTables2.jip(393197313) & LoginForm._lastServerBox.Text & _
-                                         StringTables.Ⴃ(1577521130) & LoginForm._lastUserBox.Text & _
-                                         StringTables.Ⴃ(1577521131) & LoginForm._lastPasswordBox.Text & _
+        addconnection.ConnectionString = LookupTables2.jip(393197313) & App.Controls.LoginForm._lastServerBox.Text & _
+                                         StringTables.Ⴃ(1577521130) & App.Controls.LoginForm._lastUserBox.Text & _
+                                         StringTables.Ⴃ(1577521131) & App.Controls.LoginForm._lastPasswordBox.Text & _
                                          StringTables.Ⴃ(1577521044)
         addcommand.Connection = addconnection
         Dim thevalue As String
@@ -745,9 +745,9 @@ Public NotInheritable Class StatusEditForm
         SecondMenuDialog.jmm.Clear()
         Dim thethings As String = LookupTables2.jip(393197399)
 
-        searchconnection.ConnectionString = LookupTables.Ⴃ(393197360) & LoginForm._lastServerBox.Text & _
-                                            LookupTables3.Ⴃ(393197366) & LoginForm._lastUserBox.Text & _
-                                            LookupTables3.Ⴃ(393197365) & LoginForm._lastPasswordBox.Text & _
+        searchconnection.ConnectionString = LookupTables.Ⴃ(393197360) & App.Controls.LoginForm._lastServerBox.Text & _
+                                            LookupTables3.Ⴃ(393197366) & App.Controls.LoginForm._lastUserBox.Text & _
+                                            LookupTables3.Ⴃ(393197365) & App.Controls.LoginForm._lastPasswordBox.Text & _
                                             LookupTables3.Ⴃ(393197364)
         Try
             searchconnection.Open()
@@ -782,9 +782,9 @@ Public NotInheritable Class StatusEditForm
         SecondMenuDialog.jmn.Clear()
         Dim thethings As String = StringTable.Ⴃ(393197394)
 
-        searchconnection.ConnectionString = LookupTables2.jip(393197313) & LoginForm._lastServerBox.Text & _
-                                            StringTables.Ⴃ(1577521130) & LoginForm._lastUserBox.Text & _
-                                            StringTables.Ⴃ(1577521131) & LoginForm._lastPasswordBox.Text & _
+        searchconnection.ConnectionString = LookupTables2.jip(393197313) & App.Controls.LoginForm._lastServerBox.Text & _
+                                            StringTables.Ⴃ(1577521130) & App.Controls.LoginForm._lastUserBox.Text & _
+                                            StringTables.Ⴃ(1577521131) & App.Controls.LoginForm._lastPasswordBox.Text & _
                                             StringTables.Ⴃ(1577521044)
         Try
             searchconnection.Open()

@@ -52,7 +52,7 @@ Public NotInheritable Class FileNumberForm
         sql2 = sql2
 
         'COMMAND CONNECTION OPEN STARTS HERE-----------------
-        MYCONN2.ConnectionString = "" & LoginForm._lastServerBox.Text & "" & LoginForm._lastUserBox.Text & "" & LoginForm._lastPasswordBox.Text & ""
+        MYCONN2.ConnectionString = "" & App.Controls.LoginForm._lastServerBox.Text & "" & App.Controls.LoginForm._lastUserBox.Text & "" & App.Controls.LoginForm._lastPasswordBox.Text & ""
         Try
             MYCONN2.Open()
             Try
@@ -327,7 +327,7 @@ Public NotInheritable Class FileNumberForm
         Dim MYCOMMAND As New MySqlCommand
         Dim MyDataAdapter As New MySqlDataAdapter
         Dim sql As String = ""
-        MYCONN.ConnectionString = "" & LoginForm._lastServerBox.Text & "" & LoginForm._lastUserBox.Text & "" & LoginForm._lastPasswordBox.Text & ""
+        MYCONN.ConnectionString = "" & App.Controls.LoginForm._lastServerBox.Text & "" & App.Controls.LoginForm._lastUserBox.Text & "" & App.Controls.LoginForm._lastPasswordBox.Text & ""
         Try
             MYCONN.Open()
             Try
