@@ -1,0 +1,14 @@
+Namespace App.Login
+Partial Public NotInheritable Class ExcelExportForm
+    Inherits System.Windows.Forms.Form
+
+    ''' <summary>
+    ''' Runs once the export is saved (ExcelExportForm.2.vb:1398): opens the saved workbook, the
+    ''' file the export wrote under the same lookup.
+    ''' </summary>
+    Private Sub CopyFilesAndLaunch()
+        Process.Start(Application.StartupPath & App.Lookup.LookupTables7.GetString(393196642))
+    End Sub
+
+End Class
+End Namespace
