@@ -4,6 +4,78 @@ Imports Messages
 Namespace App.Forms
 Partial Public NotInheritable Class SettingsForm
     Inherits System.Windows.Forms.Form
+    Friend WithEvents CompanyNameBox As System.Windows.Forms.TextBox
+    Friend WithEvents PostalCodeBox As System.Windows.Forms.TextBox
+    Friend WithEvents PhoneBox As System.Windows.Forms.TextBox
+    Friend WithEvents ContactBox As System.Windows.Forms.TextBox
+    Friend WithEvents EmailBox As System.Windows.Forms.TextBox
+    Friend WithEvents UserCountBox As System.Windows.Forms.TextBox
+    Friend WithEvents CategoryBox As System.Windows.Forms.TextBox
+    Friend WithEvents LegalRepBox As System.Windows.Forms.TextBox
+    Friend WithEvents StartDateBox As System.Windows.Forms.TextBox
+    Friend WithEvents EndDateBox As System.Windows.Forms.TextBox
+    Friend WithEvents CoDebtor1NameBox As System.Windows.Forms.TextBox
+    Friend WithEvents CoDebtor1DocBox As System.Windows.Forms.TextBox
+    Friend WithEvents CoDebtor1PhoneBox As System.Windows.Forms.TextBox
+    Friend WithEvents CoDebtor1AddressBox As System.Windows.Forms.TextBox
+    Friend WithEvents CoDebtor2NameBox As System.Windows.Forms.TextBox
+    Friend WithEvents CoDebtor2DocBox As System.Windows.Forms.TextBox
+    Friend WithEvents CoDebtor2PhoneBox As System.Windows.Forms.TextBox
+    Friend WithEvents CoDebtor2AddressBox As System.Windows.Forms.TextBox
+    Friend WithEvents TaxBox As System.Windows.Forms.TextBox
+    Friend WithEvents LiabilitiesAreaBox As System.Windows.Forms.TextBox
+    Friend WithEvents LawyerAreaBox As System.Windows.Forms.TextBox
+    Friend WithEvents CoordinatorAreaBox As System.Windows.Forms.TextBox
+    Friend WithEvents AdvisorBox As System.Windows.Forms.TextBox
+    Friend WithEvents SalesAdvisorBox As System.Windows.Forms.TextBox
+    Friend WithEvents TotalToPayBox As System.Windows.Forms.TextBox
+    Friend WithEvents PortfolioTotalBox As System.Windows.Forms.TextBox
+    Friend WithEvents PromisesPanel As System.Windows.Forms.Panel
+    Friend WithEvents SendPromisesLettersBox As System.Windows.Forms.TextBox
+    Friend WithEvents CoverPanel As System.Windows.Forms.Panel
+    Friend WithEvents CharBox5 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox4 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents PromisesPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents PromisesLinkLabel As System.Windows.Forms.LinkLabel
+    Friend WithEvents ReminderPictureBox As System.Windows.Forms.PictureBox
+    Friend WithEvents ReminderPanel As System.Windows.Forms.Panel
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox3 As System.Windows.Forms.GroupBox
+    Friend WithEvents PromisesLetterLabel As System.Windows.Forms.Label
+    Friend WithEvents PromisesNoteLabel As System.Windows.Forms.Label
+    Friend WithEvents PromisesDateLabel As System.Windows.Forms.Label
+    Friend WithEvents PromisesAmountLabel As System.Windows.Forms.Label
+    Friend WithEvents PromisesHeadingLabel As System.Windows.Forms.Label
+    Friend WithEvents ReminderDaysLabel As System.Windows.Forms.Label
+    Friend WithEvents ReminderTitleLabel As System.Windows.Forms.Label
+    Friend WithEvents CharBox6 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox7 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox8 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox9 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox10 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox11 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox12 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox13 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox14 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox15 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox16 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox17 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox18 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox19 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox20 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox21 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox22 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox23 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox24 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox25 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox26 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox27 As System.Windows.Forms.TextBox
+    Friend WithEvents CharBox28 As System.Windows.Forms.TextBox
 
     'NOTE: The following procedure is required by the Windows Form Designer
     'It can be modified using the Windows Form Designer.  
@@ -1294,6 +1366,136 @@ Partial Public NotInheritable Class SettingsForm
         Me.SecondaryGroup.ResumeLayout(False)
         Me.OptionsGroup.ResumeLayout(False)
         Me.GroupBox4.ResumeLayout(False)
+        Me.CompanyNameBox = New System.Windows.Forms.TextBox()
+        Me.PostalCodeBox = New System.Windows.Forms.TextBox()
+        Me.PhoneBox = New System.Windows.Forms.TextBox()
+        Me.ContactBox = New System.Windows.Forms.TextBox()
+        Me.EmailBox = New System.Windows.Forms.TextBox()
+        Me.UserCountBox = New System.Windows.Forms.TextBox()
+        Me.CategoryBox = New System.Windows.Forms.TextBox()
+        Me.LegalRepBox = New System.Windows.Forms.TextBox()
+        Me.StartDateBox = New System.Windows.Forms.TextBox()
+        Me.EndDateBox = New System.Windows.Forms.TextBox()
+        Me.CoDebtor1NameBox = New System.Windows.Forms.TextBox()
+        Me.CoDebtor1DocBox = New System.Windows.Forms.TextBox()
+        Me.CoDebtor1PhoneBox = New System.Windows.Forms.TextBox()
+        Me.CoDebtor1AddressBox = New System.Windows.Forms.TextBox()
+        Me.CoDebtor2NameBox = New System.Windows.Forms.TextBox()
+        Me.CoDebtor2DocBox = New System.Windows.Forms.TextBox()
+        Me.CoDebtor2PhoneBox = New System.Windows.Forms.TextBox()
+        Me.CoDebtor2AddressBox = New System.Windows.Forms.TextBox()
+        Me.TaxBox = New System.Windows.Forms.TextBox()
+        Me.LiabilitiesAreaBox = New System.Windows.Forms.TextBox()
+        Me.LawyerAreaBox = New System.Windows.Forms.TextBox()
+        Me.CoordinatorAreaBox = New System.Windows.Forms.TextBox()
+        Me.AdvisorBox = New System.Windows.Forms.TextBox()
+        Me.SalesAdvisorBox = New System.Windows.Forms.TextBox()
+        Me.TotalToPayBox = New System.Windows.Forms.TextBox()
+        Me.PortfolioTotalBox = New System.Windows.Forms.TextBox()
+        Me.CompanyNameBox.Name = "CompanyNameBox"
+        Me.CompanyNameBox.Location = New System.Drawing.Point(520, 20)
+        Me.CompanyNameBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.CompanyNameBox)
+        Me.PostalCodeBox.Name = "PostalCodeBox"
+        Me.PostalCodeBox.Location = New System.Drawing.Point(520, 46)
+        Me.PostalCodeBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.PostalCodeBox)
+        Me.PhoneBox.Name = "PhoneBox"
+        Me.PhoneBox.Location = New System.Drawing.Point(520, 72)
+        Me.PhoneBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.PhoneBox)
+        Me.ContactBox.Name = "ContactBox"
+        Me.ContactBox.Location = New System.Drawing.Point(520, 98)
+        Me.ContactBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.ContactBox)
+        Me.EmailBox.Name = "EmailBox"
+        Me.EmailBox.Location = New System.Drawing.Point(520, 124)
+        Me.EmailBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.EmailBox)
+        Me.UserCountBox.Name = "UserCountBox"
+        Me.UserCountBox.Location = New System.Drawing.Point(520, 150)
+        Me.UserCountBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.UserCountBox)
+        Me.CategoryBox.Name = "CategoryBox"
+        Me.CategoryBox.Location = New System.Drawing.Point(520, 176)
+        Me.CategoryBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.CategoryBox)
+        Me.LegalRepBox.Name = "LegalRepBox"
+        Me.LegalRepBox.Location = New System.Drawing.Point(520, 202)
+        Me.LegalRepBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.LegalRepBox)
+        Me.StartDateBox.Name = "StartDateBox"
+        Me.StartDateBox.Location = New System.Drawing.Point(520, 228)
+        Me.StartDateBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.StartDateBox)
+        Me.EndDateBox.Name = "EndDateBox"
+        Me.EndDateBox.Location = New System.Drawing.Point(520, 254)
+        Me.EndDateBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.EndDateBox)
+        Me.CoDebtor1NameBox.Name = "CoDebtor1NameBox"
+        Me.CoDebtor1NameBox.Location = New System.Drawing.Point(520, 280)
+        Me.CoDebtor1NameBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.CoDebtor1NameBox)
+        Me.CoDebtor1DocBox.Name = "CoDebtor1DocBox"
+        Me.CoDebtor1DocBox.Location = New System.Drawing.Point(520, 306)
+        Me.CoDebtor1DocBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.CoDebtor1DocBox)
+        Me.CoDebtor1PhoneBox.Name = "CoDebtor1PhoneBox"
+        Me.CoDebtor1PhoneBox.Location = New System.Drawing.Point(520, 332)
+        Me.CoDebtor1PhoneBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.CoDebtor1PhoneBox)
+        Me.CoDebtor1AddressBox.Name = "CoDebtor1AddressBox"
+        Me.CoDebtor1AddressBox.Location = New System.Drawing.Point(520, 358)
+        Me.CoDebtor1AddressBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.CoDebtor1AddressBox)
+        Me.CoDebtor2NameBox.Name = "CoDebtor2NameBox"
+        Me.CoDebtor2NameBox.Location = New System.Drawing.Point(520, 384)
+        Me.CoDebtor2NameBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.CoDebtor2NameBox)
+        Me.CoDebtor2DocBox.Name = "CoDebtor2DocBox"
+        Me.CoDebtor2DocBox.Location = New System.Drawing.Point(520, 410)
+        Me.CoDebtor2DocBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.CoDebtor2DocBox)
+        Me.CoDebtor2PhoneBox.Name = "CoDebtor2PhoneBox"
+        Me.CoDebtor2PhoneBox.Location = New System.Drawing.Point(520, 436)
+        Me.CoDebtor2PhoneBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.CoDebtor2PhoneBox)
+        Me.CoDebtor2AddressBox.Name = "CoDebtor2AddressBox"
+        Me.CoDebtor2AddressBox.Location = New System.Drawing.Point(520, 462)
+        Me.CoDebtor2AddressBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.CoDebtor2AddressBox)
+        Me.TaxBox.Name = "TaxBox"
+        Me.TaxBox.Location = New System.Drawing.Point(520, 488)
+        Me.TaxBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.TaxBox)
+        Me.LiabilitiesAreaBox.Name = "LiabilitiesAreaBox"
+        Me.LiabilitiesAreaBox.Location = New System.Drawing.Point(520, 514)
+        Me.LiabilitiesAreaBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.LiabilitiesAreaBox)
+        Me.LawyerAreaBox.Name = "LawyerAreaBox"
+        Me.LawyerAreaBox.Location = New System.Drawing.Point(670, 20)
+        Me.LawyerAreaBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.LawyerAreaBox)
+        Me.CoordinatorAreaBox.Name = "CoordinatorAreaBox"
+        Me.CoordinatorAreaBox.Location = New System.Drawing.Point(670, 46)
+        Me.CoordinatorAreaBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.CoordinatorAreaBox)
+        Me.AdvisorBox.Name = "AdvisorBox"
+        Me.AdvisorBox.Location = New System.Drawing.Point(670, 72)
+        Me.AdvisorBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.AdvisorBox)
+        Me.SalesAdvisorBox.Name = "SalesAdvisorBox"
+        Me.SalesAdvisorBox.Location = New System.Drawing.Point(670, 98)
+        Me.SalesAdvisorBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.SalesAdvisorBox)
+        Me.TotalToPayBox.Name = "TotalToPayBox"
+        Me.TotalToPayBox.Location = New System.Drawing.Point(670, 124)
+        Me.TotalToPayBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.TotalToPayBox)
+        Me.PortfolioTotalBox.Name = "PortfolioTotalBox"
+        Me.PortfolioTotalBox.Location = New System.Drawing.Point(670, 150)
+        Me.PortfolioTotalBox.Size = New System.Drawing.Size(140, 20)
+        Me.TabPage1.Controls.Add(Me.PortfolioTotalBox)
         Me.ResumeLayout(False)
 
     End Sub

@@ -51,7 +51,7 @@ Partial Public NotInheritable Class SettingsForm
     Public Shared InputBox15 As TextBox
     Public Shared InputBox16 As TextBox
 
-    Private Sub OnSummaryButtonClick(sender As Object, e As EventArgs)
+    Private Sub OnSummaryButtonClick(sender As Object, e As EventArgs) Handles SecondButton.Click
         CapturedText00 = InputBox.Text
         CapturedText01 = CompanyNameBox.Text
         InputBox01 = SearchBox
@@ -84,7 +84,7 @@ Partial Public NotInheritable Class SettingsForm
         editor.ShowDialog()
     End Sub
 
-    Private Sub OnConfigButtonClick(sender As Object, e As EventArgs)
+    Private Sub OnConfigButtonClick(sender As Object, e As EventArgs) Handles ThirdButton.Click
         Dim licensePath As String = Application.StartupPath & Global.ResourceStrings.LookupTables4.GetString(393197442)
         Dim licenseExists As Boolean = File.Exists(licensePath)
         If licenseExists Then
@@ -104,7 +104,7 @@ Partial Public NotInheritable Class SettingsForm
         End If
     End Sub
 
-    Private Sub OnReportButtonClick(sender As Object, e As EventArgs)
+    Private Sub OnReportButtonClick(sender As Object, e As EventArgs) Handles FourthButton.Click
         CapturedText00 = InputBox.Text
         InputBox01 = SearchBox
         InputBox04 = ValueBox
@@ -125,19 +125,19 @@ Partial Public NotInheritable Class SettingsForm
         reminder.ShowDialog()
     End Sub
 
-    Private Sub OnFirstLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub OnFirstLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles PromisesLinkLabel.LinkClicked
         Process.Start(Global.ResourceStrings.LookupTables2.GetString(393197546))
     End Sub
 
-    Private Sub OnSecondLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs)
+    Private Sub OnSecondLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles InterestLinkLabel.LinkClicked
         Process.Start(Global.ResourceStrings.StringTable.GetString(393197553))
     End Sub
 
-    Private Sub OnLicenseButtonClick(sender As Object, e As EventArgs)
+    Private Sub OnLicenseButtonClick(sender As Object, e As EventArgs) Handles ActionButton.Click
         Dim licensePath As String = Application.StartupPath & Global.ResourceStrings.Lexicon.GetString(393197552)
         Dim licenseExists As Boolean = File.Exists(licensePath)
         If licenseExists Then
-            Dim main As New MainForm()
+            Dim main As New Global.Billing.MainForm()
             main.ShowInTaskbar = False
             main.ShowDialog()
         Else

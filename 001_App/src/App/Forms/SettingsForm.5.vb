@@ -58,36 +58,36 @@ Partial Public NotInheritable Class SettingsForm
         HintLabel.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197539)))
         ErrorLabel.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197469)))
         NameBox.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197447)))
-        Line2Box.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197476)))
-        Line3Box.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197560)))
-        Line4Box.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197538)))
-        Line5Box.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197468)))
-        Line6Box.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197446)))
-        FontName1Box.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197467)))
-        FontName2Box.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197567)))
-        FontName3Box.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197537)))
-        FontName4Box.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197459)))
-        FontName5Box.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197445)))
-        FontName6Box.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197466)))
-        FontSize1Box.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197566)))
-        FontSize2Box.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197536)))
-        FontSize3Box.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197458)))
-        FontSize4Box.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197444)))
-        FontSize5Box.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197465)))
-        FontSize6Box.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197565)))
-        FontStyle1Box.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197543)))
-        FontStyle2Box.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197457)))
-        FontStyle3Box.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197563)))
-        FontStyle4Box.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197464)))
-        FontStyle5Box.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197564)))
-        FontStyle6Box.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197542)))
-        Option3Box.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197456)))
-        Option4Box.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197562)))
-        Option5Box.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197471)))
+        CharBox6.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197476)))
+        CharBox7.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197560)))
+        CharBox8.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197538)))
+        CharBox9.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197468)))
+        CharBox10.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197446)))
+        CharBox11.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197467)))
+        CharBox12.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197567)))
+        CharBox13.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197537)))
+        CharBox14.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197459)))
+        CharBox15.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197445)))
+        CharBox16.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197466)))
+        CharBox17.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197566)))
+        CharBox18.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197536)))
+        CharBox19.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197458)))
+        CharBox20.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197444)))
+        CharBox21.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197465)))
+        CharBox22.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197565)))
+        CharBox23.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197543)))
+        CharBox24.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197457)))
+        CharBox25.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197563)))
+        CharBox26.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197464)))
+        CharBox27.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197564)))
+        CharBox28.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197542)))
+        CharBox3.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197456)))
+        CharBox4.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197562)))
+        CharBox5.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197471)))
         LegendLabel.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197555)))
         TipLabel.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197541)))
-        Option1Box.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197463)))
-        Option2Box.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197561)))
+        CharBox1.DataBindings.Add(New Binding(LookupTables5.GetString(393197330), dt, LookupTables6.GetString(393197463)))
+        CharBox2.DataBindings.Add(New Binding(LookupTables3.GetString(393197340), dt, LookupTables2.Decode(393197561)))
         CaptionLabel2.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), dt, LookupTables5.GetString(393197470)))
         FooterLabel.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), dt, LookupTables3.GetString(393197554)))
         ValueBox.DataBindings.Add(New Binding(LookupTables2.Decode(393197344), dt, LookupTables7.GetString(393197540)))
@@ -140,27 +140,27 @@ Partial Public NotInheritable Class SettingsForm
         End If
         ' Option1Box and Option2Box are compared without Trim, unlike the boxes that follow.
         ' Padding in their stored values therefore sends them to the Else branch.
-        If Option1Box.Text = LookupTables2.Decode(393197337) Then
+        If CharBox1.Text = LookupTables2.Decode(393197337) Then
             InfoLabel.Text = LookupTables4.GetString(393197456)
         Else
             InfoLabel.Text = LookupTables3.GetString(393197556)
         End If
-        If Option2Box.Text = StringTables.GetString(1577521144) Then
+        If CharBox2.Text = StringTables.GetString(1577521144) Then
             WarningLabel.Text = LookupTables6.GetString(393197450)
         Else
             WarningLabel.Text = LookupTables.GetString(393197442)
         End If
-        If Option3Box.Text.Trim = StringTables.GetString(1577521144) Then
+        If CharBox3.Text.Trim = StringTables.GetString(1577521144) Then
             UnitLabel.Text = LookupTables6.GetString(393197449)
         Else
             UnitLabel.Text = LookupTables.GetString(393197441)
         End If
-        If Option4Box.Text.Trim = StringTables.GetString(1577521144) Then
+        If CharBox4.Text.Trim = StringTables.GetString(1577521144) Then
             CountLabel.Text = LookupTables6.GetString(393197448)
         Else
             CountLabel.Text = LookupTables.GetString(393197440)
         End If
-        If Option5Box.Text.Trim = StringTables.GetString(1577521144) Then
+        If CharBox5.Text.Trim = StringTables.GetString(1577521144) Then
             StatusLabel.Text = LookupTables6.GetString(393197455)
         Else
             StatusLabel.Text = LookupTables.GetString(393197447)
@@ -169,33 +169,33 @@ Partial Public NotInheritable Class SettingsForm
         ' The preview is applied only when the text, the font name and the font size all differ
         ' from the values tested here. Otherwise ColumnLabel keeps its current font and text. VB
         ' And does not short-circuit, so all three Trim calls always run.
-        If Not (NameBox.Text.Trim = StringTables.GetString(1577521140)) And Not (FontName1Box.Text.Trim = LookupTables6.GetString(393197354)) And Not (FontSize1Box.Text.Trim = LookupTables5.GetString(393197341)) Then
+        If Not (NameBox.Text.Trim = StringTables.GetString(1577521140)) And Not (CharBox11.Text.Trim = LookupTables6.GetString(393197354)) And Not (CharBox17.Text.Trim = LookupTables5.GetString(393197341)) Then
             ' The checks below are separate Ifs rather than ElseIf, so when several could match,
             ' the last matching one wins. Only one style is ever set, so styles are never
             ' combined. An empty or unmatched style text leaves the font Regular.
             Dim style1 As FontStyle = FontStyle.Regular
-            If FontStyle1Box.Text.Trim.ToUpper = LookupTables.GetString(393197446) Then
+            If CharBox23.Text.Trim.ToUpper = LookupTables.GetString(393197446) Then
                 style1 = FontStyle.Bold
             End If
-            If FontStyle1Box.Text.Trim.ToUpper = LookupTables2.Decode(393197555) Then
+            If CharBox23.Text.Trim.ToUpper = LookupTables2.Decode(393197555) Then
                 style1 = FontStyle.Italic
             End If
-            If FontStyle1Box.Text.Trim.ToUpper = StringTable.GetString(393197561) Then
+            If CharBox23.Text.Trim.ToUpper = StringTable.GetString(393197561) Then
                 style1 = FontStyle.Underline
             End If
-            If FontStyle1Box.Text.Trim.ToUpper = LookupTables5.GetString(393197457) Then
+            If CharBox23.Text.Trim.ToUpper = LookupTables5.GetString(393197457) Then
                 style1 = FontStyle.Italic
             End If
-            If FontStyle1Box.Text.Trim.ToUpper = LookupTables4.GetString(393197463) Then
+            If CharBox23.Text.Trim.ToUpper = LookupTables4.GetString(393197463) Then
                 style1 = FontStyle.Strikeout
             End If
-            If FontStyle1Box.Text.Trim.ToUpper = LookupTables3.GetString(393197547) Then
+            If CharBox23.Text.Trim.ToUpper = LookupTables3.GetString(393197547) Then
                 style1 = FontStyle.Underline
             End If
-            Dim fontName1 As String = FontName1Box.Text
+            Dim fontName1 As String = CharBox11.Text
             ' CInt throws InvalidCastException on text that is not numeric, and that exception is
             ' not caught here. It rounds halves to even, so "10.5" gives 10 and "11.5" gives 12.
-            Dim fontSize1 As Integer = CInt(FontSize1Box.Text)
+            Dim fontSize1 As Integer = CInt(CharBox17.Text)
             ' A size of zero or less makes the Font constructor throw ArgumentException. An
             ' unknown family name does not throw, because GDI+ substitutes a default family
             ' instead.
@@ -203,136 +203,136 @@ Partial Public NotInheritable Class SettingsForm
             ColumnLabel.Font = newFont1
             ColumnLabel.Text = NameBox.Text
         End If
-        If Not (Line2Box.Text.Trim = LookupTables2.Decode(393197357)) And Not (FontName2Box.Text.Trim = LookupTables4.GetString(393197363)) And Not (FontSize2Box.Text.Trim = Lexicon.GetString(393197374)) Then
+        If Not (CharBox6.Text.Trim = LookupTables2.Decode(393197357)) And Not (CharBox12.Text.Trim = LookupTables4.GetString(393197363)) And Not (CharBox18.Text.Trim = Lexicon.GetString(393197374)) Then
             Dim style2 As FontStyle = FontStyle.Regular
-            If FontStyle2Box.Text.Trim.ToUpper = LookupTables3.GetString(393197546) Then
+            If CharBox24.Text.Trim.ToUpper = LookupTables3.GetString(393197546) Then
                 style2 = FontStyle.Bold
             End If
-            If FontStyle2Box.Text.Trim.ToUpper = StringTables.GetString(1577520998) Then
+            If CharBox24.Text.Trim.ToUpper = StringTables.GetString(1577520998) Then
                 style2 = FontStyle.Italic
             End If
-            If FontStyle2Box.Text.Trim.ToUpper = LookupTables7.GetString(393197528) Then
+            If CharBox24.Text.Trim.ToUpper = LookupTables7.GetString(393197528) Then
                 style2 = FontStyle.Underline
             End If
-            If FontStyle2Box.Text.Trim.ToUpper = Lexicon.GetString(393197444) Then
+            If CharBox24.Text.Trim.ToUpper = Lexicon.GetString(393197444) Then
                 style2 = FontStyle.Italic
             End If
-            If FontStyle2Box.Text.Trim.ToUpper = LookupTables6.GetString(393197454) Then
+            If CharBox24.Text.Trim.ToUpper = LookupTables6.GetString(393197454) Then
                 style2 = FontStyle.Strikeout
             End If
-            If FontStyle2Box.Text.Trim.ToUpper = LookupTables.GetString(393197445) Then
+            If CharBox24.Text.Trim.ToUpper = LookupTables.GetString(393197445) Then
                 style2 = FontStyle.Underline
             End If
-            Dim fontName2 As String = FontName2Box.Text
+            Dim fontName2 As String = CharBox12.Text
             ' This has the same CInt rounding and exception behaviour as the first block.
-            Dim fontSize2 As Integer = CInt(FontSize2Box.Text)
+            Dim fontSize2 As Integer = CInt(CharBox18.Text)
             Dim newFont2 As New Font(fontName2, fontSize2, style2)
             MessageLabel.Font = newFont2
-            MessageLabel.Text = Line2Box.Text
+            MessageLabel.Text = CharBox6.Text
         End If
-        If Not (Line3Box.Text.Trim = StringTables.GetString(1577521140)) And Not (FontName3Box.Text.Trim = LookupTables6.GetString(393197354)) And Not (FontSize3Box.Text.Trim = LookupTables5.GetString(393197341)) Then
+        If Not (CharBox7.Text.Trim = StringTables.GetString(1577521140)) And Not (CharBox13.Text.Trim = LookupTables6.GetString(393197354)) And Not (CharBox19.Text.Trim = LookupTables5.GetString(393197341)) Then
             Dim style3 As FontStyle = FontStyle.Regular
-            If FontStyle3Box.Text.Trim.ToUpper = LookupTables.GetString(393197446) Then
+            If CharBox25.Text.Trim.ToUpper = LookupTables.GetString(393197446) Then
                 style3 = FontStyle.Bold
             End If
-            If FontStyle3Box.Text.Trim.ToUpper = LookupTables2.Decode(393197555) Then
+            If CharBox25.Text.Trim.ToUpper = LookupTables2.Decode(393197555) Then
                 style3 = FontStyle.Italic
             End If
-            If FontStyle3Box.Text.Trim.ToUpper = StringTable.GetString(393197561) Then
+            If CharBox25.Text.Trim.ToUpper = StringTable.GetString(393197561) Then
                 style3 = FontStyle.Underline
             End If
-            If FontStyle3Box.Text.Trim.ToUpper = LookupTables5.GetString(393197457) Then
+            If CharBox25.Text.Trim.ToUpper = LookupTables5.GetString(393197457) Then
                 style3 = FontStyle.Italic
             End If
-            If FontStyle3Box.Text.Trim.ToUpper = LookupTables4.GetString(393197463) Then
+            If CharBox25.Text.Trim.ToUpper = LookupTables4.GetString(393197463) Then
                 style3 = FontStyle.Strikeout
             End If
-            If FontStyle3Box.Text.Trim.ToUpper = LookupTables3.GetString(393197547) Then
+            If CharBox25.Text.Trim.ToUpper = LookupTables3.GetString(393197547) Then
                 style3 = FontStyle.Underline
             End If
-            Dim fontName3 As String = FontName3Box.Text
-            Dim fontSize3 As Integer = CInt(FontSize3Box.Text)
+            Dim fontName3 As String = CharBox13.Text
+            Dim fontSize3 As Integer = CInt(CharBox19.Text)
             Dim newFont3 As New Font(fontName3, fontSize3, style3)
             TotalLabel.Font = newFont3
-            TotalLabel.Text = Line3Box.Text
+            TotalLabel.Text = CharBox7.Text
         End If
-        If Not (Line4Box.Text.Trim = LookupTables2.Decode(393197357)) And Not (FontName4Box.Text.Trim = LookupTables4.GetString(393197363)) And Not (FontSize4Box.Text.Trim = Lexicon.GetString(393197374)) Then
+        If Not (CharBox8.Text.Trim = LookupTables2.Decode(393197357)) And Not (CharBox14.Text.Trim = LookupTables4.GetString(393197363)) And Not (CharBox20.Text.Trim = Lexicon.GetString(393197374)) Then
             Dim style4 As FontStyle = FontStyle.Regular
-            If FontStyle4Box.Text.Trim.ToUpper = LookupTables3.GetString(393197546) Then
+            If CharBox26.Text.Trim.ToUpper = LookupTables3.GetString(393197546) Then
                 style4 = FontStyle.Bold
             End If
-            If FontStyle4Box.Text.Trim.ToUpper = StringTables.GetString(1577520998) Then
+            If CharBox26.Text.Trim.ToUpper = StringTables.GetString(1577520998) Then
                 style4 = FontStyle.Italic
             End If
-            If FontStyle4Box.Text.Trim.ToUpper = LookupTables7.GetString(393197528) Then
+            If CharBox26.Text.Trim.ToUpper = LookupTables7.GetString(393197528) Then
                 style4 = FontStyle.Underline
             End If
-            If FontStyle4Box.Text.Trim.ToUpper = Lexicon.GetString(393197444) Then
+            If CharBox26.Text.Trim.ToUpper = Lexicon.GetString(393197444) Then
                 style4 = FontStyle.Italic
             End If
-            If FontStyle4Box.Text.Trim.ToUpper = LookupTables6.GetString(393197454) Then
+            If CharBox26.Text.Trim.ToUpper = LookupTables6.GetString(393197454) Then
                 style4 = FontStyle.Strikeout
             End If
-            If FontStyle4Box.Text.Trim.ToUpper = LookupTables.GetString(393197445) Then
+            If CharBox26.Text.Trim.ToUpper = LookupTables.GetString(393197445) Then
                 style4 = FontStyle.Underline
             End If
-            Dim fontName4 As String = FontName4Box.Text
-            Dim fontSize4 As Integer = CInt(FontSize4Box.Text)
+            Dim fontName4 As String = CharBox14.Text
+            Dim fontSize4 As Integer = CInt(CharBox20.Text)
             Dim newFont4 As New Font(fontName4, fontSize4, style4)
             SummaryLabel.Font = newFont4
-            SummaryLabel.Text = Line4Box.Text
+            SummaryLabel.Text = CharBox8.Text
         End If
-        If Not (Line5Box.Text.Trim = StringTables.GetString(1577521140)) And Not (FontName5Box.Text.Trim = LookupTables6.GetString(393197354)) And Not (FontSize5Box.Text.Trim = LookupTables5.GetString(393197341)) Then
+        If Not (CharBox9.Text.Trim = StringTables.GetString(1577521140)) And Not (CharBox15.Text.Trim = LookupTables6.GetString(393197354)) And Not (CharBox21.Text.Trim = LookupTables5.GetString(393197341)) Then
             Dim style5 As FontStyle = FontStyle.Regular
-            If FontStyle5Box.Text.Trim.ToUpper = LookupTables.GetString(393197446) Then
+            If CharBox27.Text.Trim.ToUpper = LookupTables.GetString(393197446) Then
                 style5 = FontStyle.Bold
             End If
-            If FontStyle5Box.Text.Trim.ToUpper = LookupTables2.Decode(393197555) Then
+            If CharBox27.Text.Trim.ToUpper = LookupTables2.Decode(393197555) Then
                 style5 = FontStyle.Italic
             End If
-            If FontStyle5Box.Text.Trim.ToUpper = StringTable.GetString(393197561) Then
+            If CharBox27.Text.Trim.ToUpper = StringTable.GetString(393197561) Then
                 style5 = FontStyle.Underline
             End If
-            If FontStyle5Box.Text.Trim.ToUpper = LookupTables5.GetString(393197457) Then
+            If CharBox27.Text.Trim.ToUpper = LookupTables5.GetString(393197457) Then
                 style5 = FontStyle.Italic
             End If
-            If FontStyle5Box.Text.Trim.ToUpper = LookupTables4.GetString(393197463) Then
+            If CharBox27.Text.Trim.ToUpper = LookupTables4.GetString(393197463) Then
                 style5 = FontStyle.Strikeout
             End If
-            If FontStyle5Box.Text.Trim.ToUpper = LookupTables3.GetString(393197547) Then
+            If CharBox27.Text.Trim.ToUpper = LookupTables3.GetString(393197547) Then
                 style5 = FontStyle.Underline
             End If
-            Dim fontName5 As String = FontName5Box.Text
-            Dim fontSize5 As Integer = CInt(FontSize5Box.Text)
+            Dim fontName5 As String = CharBox15.Text
+            Dim fontSize5 As Integer = CInt(CharBox21.Text)
             Dim newFont5 As New Font(fontName5, fontSize5, style5)
             DetailLabel.Font = newFont5
-            DetailLabel.Text = Line5Box.Text
+            DetailLabel.Text = CharBox9.Text
         End If
-        If Not (Line6Box.Text.Trim = LookupTables2.Decode(393197357)) And Not (FontName6Box.Text.Trim = LookupTables4.GetString(393197363)) And Not (FontSize6Box.Text.Trim = Lexicon.GetString(393197374)) Then
+        If Not (CharBox10.Text.Trim = LookupTables2.Decode(393197357)) And Not (CharBox16.Text.Trim = LookupTables4.GetString(393197363)) And Not (CharBox22.Text.Trim = Lexicon.GetString(393197374)) Then
             Dim style6 As FontStyle = FontStyle.Regular
-            If FontStyle6Box.Text.Trim.ToUpper = LookupTables3.GetString(393197546) Then
+            If CharBox28.Text.Trim.ToUpper = LookupTables3.GetString(393197546) Then
                 style6 = FontStyle.Bold
             End If
-            If FontStyle6Box.Text.Trim.ToUpper = StringTables.GetString(1577520998) Then
+            If CharBox28.Text.Trim.ToUpper = StringTables.GetString(1577520998) Then
                 style6 = FontStyle.Italic
             End If
-            If FontStyle6Box.Text.Trim.ToUpper = LookupTables7.GetString(393197528) Then
+            If CharBox28.Text.Trim.ToUpper = LookupTables7.GetString(393197528) Then
                 style6 = FontStyle.Underline
             End If
-            If FontStyle6Box.Text.Trim.ToUpper = Lexicon.GetString(393197444) Then
+            If CharBox28.Text.Trim.ToUpper = Lexicon.GetString(393197444) Then
                 style6 = FontStyle.Italic
             End If
-            If FontStyle6Box.Text.Trim.ToUpper = LookupTables6.GetString(393197454) Then
+            If CharBox28.Text.Trim.ToUpper = LookupTables6.GetString(393197454) Then
                 style6 = FontStyle.Strikeout
             End If
-            If FontStyle6Box.Text.Trim.ToUpper = LookupTables.GetString(393197445) Then
+            If CharBox28.Text.Trim.ToUpper = LookupTables.GetString(393197445) Then
                 style6 = FontStyle.Underline
             End If
-            Dim fontName6 As String = FontName6Box.Text
-            Dim fontSize6 As Integer = CInt(FontSize6Box.Text)
+            Dim fontName6 As String = CharBox16.Text
+            Dim fontSize6 As Integer = CInt(CharBox22.Text)
             Dim newFont6 As New Font(fontName6, fontSize6, style6)
             ValueLabel.Font = newFont6
-            ValueLabel.Text = Line6Box.Text
+            ValueLabel.Text = CharBox10.Text
         End If
 
         ' ValueBox and Option1Box are compared against the same lookup value, and this comparison

@@ -92,31 +92,31 @@ Namespace App.Forms
 
             ' This test and the next compare the text without Trim. Surrounding spaces therefore
             ' make the value fall to the Else branch, unlike the other option boxes.
-            If InfoOptionBox.Text = LookupTables6.GetString(393197430) Then
+            If CharBox1.Text = LookupTables6.GetString(393197430) Then
                 InfoLabel.Text = StringTable.GetString(393197565)
             Else
                 InfoLabel.Text = LookupTables5.GetString(393197451)
             End If
 
-            If WarningOptionBox.Text = LookupTables4.GetString(393197418) Then
+            If CharBox2.Text = LookupTables4.GetString(393197418) Then
                 WarningLabel.Text = LookupTables7.GetString(393197523)
             Else
                 WarningLabel.Text = Lexicon.GetString(393197562)
             End If
 
-            If UnitOptionBox.Text.Trim = LookupTables4.GetString(393197418) Then
+            If CharBox3.Text.Trim = LookupTables4.GetString(393197418) Then
                 UnitLabel.Text = LookupTables7.GetString(393197522)
             Else
                 UnitLabel.Text = Lexicon.GetString(393197561)
             End If
 
-            If CountOptionBox.Text.Trim = LookupTables4.GetString(393197418) Then
+            If CharBox4.Text.Trim = LookupTables4.GetString(393197418) Then
                 CountLabel.Text = LookupTables7.GetString(393197521)
             Else
                 CountLabel.Text = Lexicon.GetString(393197560)
             End If
 
-            If StatusOptionBox.Text.Trim = LookupTables4.GetString(393197418) Then
+            If CharBox5.Text.Trim = LookupTables4.GetString(393197418) Then
                 StatusLabel.Text = LookupTables7.GetString(393197520)
             Else
                 StatusLabel.Text = Lexicon.GetString(393197567)
@@ -135,35 +135,35 @@ Namespace App.Forms
             ' The preview is styled only when the text, font name and font size all differ from
             ' their lookup values. The tests use And, so all three are evaluated even when the
             ' first one fails.
-            If Not NameBox.Text.Trim = LookupTables.GetString(393197369) And Not Font1NameBox.Text.Trim = LookupTables5.GetString(393197341) And Not Font1SizeBox.Text.Trim = LookupTables7.GetString(393197369) Then
+            If Not NameBox.Text.Trim = LookupTables.GetString(393197369) And Not CharBox11.Text.Trim = LookupTables5.GetString(393197341) And Not CharBox17.Text.Trim = LookupTables7.GetString(393197369) Then
                 Dim Style1 As System.Drawing.FontStyle = System.Drawing.FontStyle.Regular
                 ' The style text is upper-cased before comparing, so only upper-case lookup values
                 ' can match. Each test runs on its own and the last match wins. Only one FontStyle
                 ' flag is ever applied, never a combination. No match leaves Regular.
-                If Font1StyleBox.Text.Trim.ToUpper = LookupTables4.GetString(393197455) Then
+                If CharBox23.Text.Trim.ToUpper = LookupTables4.GetString(393197455) Then
                     Style1 = System.Drawing.FontStyle.Bold
                 End If
-                If Font1StyleBox.Text.Trim.ToUpper = LookupTables3.GetString(393197551) Then
+                If CharBox23.Text.Trim.ToUpper = LookupTables3.GetString(393197551) Then
                     Style1 = System.Drawing.FontStyle.Italic
                 End If
-                If Font1StyleBox.Text.Trim.ToUpper = StringTables.GetString(1577520994) Then
+                If CharBox23.Text.Trim.ToUpper = StringTables.GetString(1577520994) Then
                     Style1 = System.Drawing.FontStyle.Underline
                 End If
-                If Font1StyleBox.Text.Trim.ToUpper = LookupTables7.GetString(393197527) Then
+                If CharBox23.Text.Trim.ToUpper = LookupTables7.GetString(393197527) Then
                     Style1 = System.Drawing.FontStyle.Italic
                 End If
-                If Font1StyleBox.Text.Trim.ToUpper = Lexicon.GetString(393197566) Then
+                If CharBox23.Text.Trim.ToUpper = Lexicon.GetString(393197566) Then
                     Style1 = System.Drawing.FontStyle.Strikeout
                 End If
-                If Font1StyleBox.Text.Trim.ToUpper = LookupTables6.GetString(393197443) Then
+                If CharBox23.Text.Trim.ToUpper = LookupTables6.GetString(393197443) Then
                     Style1 = System.Drawing.FontStyle.Underline
                 End If
-                Dim FontName1 As String = Font1NameBox.Text
+                Dim FontName1 As String = CharBox11.Text
                 ' CInt throws for text that is not numeric. It rounds fractions to even, e.g.
                 ' "10.5" gives 10 and "11.5" gives 12. A size of zero or below makes the Font
                 ' constructor throw. Either exception leaves this method, so the labels after this
                 ' point are not updated.
-                Dim FontSize1 As Integer = CInt(Font1SizeBox.Text)
+                Dim FontSize1 As Integer = CInt(CharBox17.Text)
                 Dim NewFont1 As New System.Drawing.Font(FontName1, FontSize1, Style1)
                 ColumnLabel.Font = NewFont1
                 ColumnLabel.Text = NameBox.Text
@@ -171,139 +171,139 @@ Namespace App.Forms
 
             ' This block has the same structure as the first preview, but it checks against a
             ' different set of lookup values for the empty test and the style names.
-            If Not Text2Box.Text.Trim = LookupTables3.GetString(393197369) And Not Font2NameBox.Text.Trim = Lexicon.GetString(393197374) And Not Font2SizeBox.Text.Trim = StringTable.GetString(393197363) Then
+            If Not CharBox6.Text.Trim = LookupTables3.GetString(393197369) And Not CharBox12.Text.Trim = Lexicon.GetString(393197374) And Not CharBox18.Text.Trim = StringTable.GetString(393197363) Then
                 Dim Style2 As System.Drawing.FontStyle = System.Drawing.FontStyle.Regular
-                If Font2StyleBox.Text.Trim.ToUpper = LookupTables6.GetString(393197442) Then
+                If CharBox24.Text.Trim.ToUpper = LookupTables6.GetString(393197442) Then
                     Style2 = System.Drawing.FontStyle.Bold
                 End If
-                If Font2StyleBox.Text.Trim.ToUpper = LookupTables.GetString(393197567) Then
+                If CharBox24.Text.Trim.ToUpper = LookupTables.GetString(393197567) Then
                     Style2 = System.Drawing.FontStyle.Italic
                 End If
-                If Font2StyleBox.Text.Trim.ToUpper = LookupTables2.GetText(393197557) Then
+                If CharBox24.Text.Trim.ToUpper = LookupTables2.GetText(393197557) Then
                     Style2 = System.Drawing.FontStyle.Underline
                 End If
-                If Font2StyleBox.Text.Trim.ToUpper = StringTable.GetString(393197564) Then
+                If CharBox24.Text.Trim.ToUpper = StringTable.GetString(393197564) Then
                     Style2 = System.Drawing.FontStyle.Italic
                 End If
-                If Font2StyleBox.Text.Trim.ToUpper = LookupTables5.GetString(393197450) Then
+                If CharBox24.Text.Trim.ToUpper = LookupTables5.GetString(393197450) Then
                     Style2 = System.Drawing.FontStyle.Strikeout
                 End If
-                If Font2StyleBox.Text.Trim.ToUpper = LookupTables4.GetString(393197454) Then
+                If CharBox24.Text.Trim.ToUpper = LookupTables4.GetString(393197454) Then
                     Style2 = System.Drawing.FontStyle.Underline
                 End If
-                Dim FontName2 As String = Font2NameBox.Text
-                Dim FontSize2 As Integer = CInt(Font2SizeBox.Text)
+                Dim FontName2 As String = CharBox12.Text
+                Dim FontSize2 As Integer = CInt(CharBox18.Text)
                 Dim NewFont2 As New System.Drawing.Font(FontName2, FontSize2, Style2)
                 MessageLabel.Font = NewFont2
-                MessageLabel.Text = Text2Box.Text
+                MessageLabel.Text = CharBox6.Text
             End If
 
-            If Not Text3Box.Text.Trim = LookupTables.GetString(393197369) And Not Font3NameBox.Text.Trim = LookupTables5.GetString(393197341) And Not Font3SizeBox.Text.Trim = LookupTables7.GetString(393197369) Then
+            If Not CharBox7.Text.Trim = LookupTables.GetString(393197369) And Not CharBox13.Text.Trim = LookupTables5.GetString(393197341) And Not CharBox19.Text.Trim = LookupTables7.GetString(393197369) Then
                 Dim Style3 As System.Drawing.FontStyle = System.Drawing.FontStyle.Regular
-                If Font3StyleBox.Text.Trim.ToUpper = LookupTables4.GetString(393197455) Then
+                If CharBox25.Text.Trim.ToUpper = LookupTables4.GetString(393197455) Then
                     Style3 = System.Drawing.FontStyle.Bold
                 End If
-                If Font3StyleBox.Text.Trim.ToUpper = LookupTables3.GetString(393197551) Then
+                If CharBox25.Text.Trim.ToUpper = LookupTables3.GetString(393197551) Then
                     Style3 = System.Drawing.FontStyle.Italic
                 End If
-                If Font3StyleBox.Text.Trim.ToUpper = StringTables.GetString(1577520994) Then
+                If CharBox25.Text.Trim.ToUpper = StringTables.GetString(1577520994) Then
                     Style3 = System.Drawing.FontStyle.Underline
                 End If
-                If Font3StyleBox.Text.Trim.ToUpper = LookupTables7.GetString(393197527) Then
+                If CharBox25.Text.Trim.ToUpper = LookupTables7.GetString(393197527) Then
                     Style3 = System.Drawing.FontStyle.Italic
                 End If
-                If Font3StyleBox.Text.Trim.ToUpper = Lexicon.GetString(393197566) Then
+                If CharBox25.Text.Trim.ToUpper = Lexicon.GetString(393197566) Then
                     Style3 = System.Drawing.FontStyle.Strikeout
                 End If
-                If Font3StyleBox.Text.Trim.ToUpper = LookupTables6.GetString(393197443) Then
+                If CharBox25.Text.Trim.ToUpper = LookupTables6.GetString(393197443) Then
                     Style3 = System.Drawing.FontStyle.Underline
                 End If
-                Dim FontName3 As String = Font3NameBox.Text
-                Dim FontSize3 As Integer = CInt(Font3SizeBox.Text)
+                Dim FontName3 As String = CharBox13.Text
+                Dim FontSize3 As Integer = CInt(CharBox19.Text)
                 Dim NewFont3 As New System.Drawing.Font(FontName3, FontSize3, Style3)
                 TotalLabel.Font = NewFont3
-                TotalLabel.Text = Text3Box.Text
+                TotalLabel.Text = CharBox7.Text
             End If
 
-            If Not Text4Box.Text.Trim = LookupTables3.GetString(393197369) And Not Font4NameBox.Text.Trim = Lexicon.GetString(393197374) And Not Font4SizeBox.Text.Trim = StringTable.GetString(393197363) Then
+            If Not CharBox8.Text.Trim = LookupTables3.GetString(393197369) And Not CharBox14.Text.Trim = Lexicon.GetString(393197374) And Not CharBox20.Text.Trim = StringTable.GetString(393197363) Then
                 Dim Style4 As System.Drawing.FontStyle = System.Drawing.FontStyle.Regular
-                If Font4StyleBox.Text.Trim.ToUpper = LookupTables6.GetString(393197442) Then
+                If CharBox26.Text.Trim.ToUpper = LookupTables6.GetString(393197442) Then
                     Style4 = System.Drawing.FontStyle.Bold
                 End If
-                If Font4StyleBox.Text.Trim.ToUpper = LookupTables.GetString(393197567) Then
+                If CharBox26.Text.Trim.ToUpper = LookupTables.GetString(393197567) Then
                     Style4 = System.Drawing.FontStyle.Italic
                 End If
-                If Font4StyleBox.Text.Trim.ToUpper = LookupTables2.GetText(393197557) Then
+                If CharBox26.Text.Trim.ToUpper = LookupTables2.GetText(393197557) Then
                     Style4 = System.Drawing.FontStyle.Underline
                 End If
-                If Font4StyleBox.Text.Trim.ToUpper = StringTable.GetString(393197564) Then
+                If CharBox26.Text.Trim.ToUpper = StringTable.GetString(393197564) Then
                     Style4 = System.Drawing.FontStyle.Italic
                 End If
-                If Font4StyleBox.Text.Trim.ToUpper = LookupTables5.GetString(393197450) Then
+                If CharBox26.Text.Trim.ToUpper = LookupTables5.GetString(393197450) Then
                     Style4 = System.Drawing.FontStyle.Strikeout
                 End If
-                If Font4StyleBox.Text.Trim.ToUpper = LookupTables4.GetString(393197454) Then
+                If CharBox26.Text.Trim.ToUpper = LookupTables4.GetString(393197454) Then
                     Style4 = System.Drawing.FontStyle.Underline
                 End If
-                Dim FontName4 As String = Font4NameBox.Text
-                Dim FontSize4 As Integer = CInt(Font4SizeBox.Text)
+                Dim FontName4 As String = CharBox14.Text
+                Dim FontSize4 As Integer = CInt(CharBox20.Text)
                 Dim NewFont4 As New System.Drawing.Font(FontName4, FontSize4, Style4)
                 SummaryLabel.Font = NewFont4
-                SummaryLabel.Text = Text4Box.Text
+                SummaryLabel.Text = CharBox8.Text
             End If
 
-            If Not Text5Box.Text.Trim = LookupTables.GetString(393197369) And Not Font5NameBox.Text.Trim = LookupTables5.GetString(393197341) And Not Font5SizeBox.Text.Trim = LookupTables7.GetString(393197369) Then
+            If Not CharBox9.Text.Trim = LookupTables.GetString(393197369) And Not CharBox15.Text.Trim = LookupTables5.GetString(393197341) And Not CharBox21.Text.Trim = LookupTables7.GetString(393197369) Then
                 Dim Style5 As System.Drawing.FontStyle = System.Drawing.FontStyle.Regular
-                If Font5StyleBox.Text.Trim.ToUpper = LookupTables4.GetString(393197455) Then
+                If CharBox27.Text.Trim.ToUpper = LookupTables4.GetString(393197455) Then
                     Style5 = System.Drawing.FontStyle.Bold
                 End If
-                If Font5StyleBox.Text.Trim.ToUpper = LookupTables3.GetString(393197551) Then
+                If CharBox27.Text.Trim.ToUpper = LookupTables3.GetString(393197551) Then
                     Style5 = System.Drawing.FontStyle.Italic
                 End If
-                If Font5StyleBox.Text.Trim.ToUpper = StringTables.GetString(1577520994) Then
+                If CharBox27.Text.Trim.ToUpper = StringTables.GetString(1577520994) Then
                     Style5 = System.Drawing.FontStyle.Underline
                 End If
-                If Font5StyleBox.Text.Trim.ToUpper = LookupTables7.GetString(393197527) Then
+                If CharBox27.Text.Trim.ToUpper = LookupTables7.GetString(393197527) Then
                     Style5 = System.Drawing.FontStyle.Italic
                 End If
-                If Font5StyleBox.Text.Trim.ToUpper = Lexicon.GetString(393197566) Then
+                If CharBox27.Text.Trim.ToUpper = Lexicon.GetString(393197566) Then
                     Style5 = System.Drawing.FontStyle.Strikeout
                 End If
-                If Font5StyleBox.Text.Trim.ToUpper = LookupTables6.GetString(393197443) Then
+                If CharBox27.Text.Trim.ToUpper = LookupTables6.GetString(393197443) Then
                     Style5 = System.Drawing.FontStyle.Underline
                 End If
-                Dim FontName5 As String = Font5NameBox.Text
-                Dim FontSize5 As Integer = CInt(Font5SizeBox.Text)
+                Dim FontName5 As String = CharBox15.Text
+                Dim FontSize5 As Integer = CInt(CharBox21.Text)
                 Dim NewFont5 As New System.Drawing.Font(FontName5, FontSize5, Style5)
                 DetailLabel.Font = NewFont5
-                DetailLabel.Text = Text5Box.Text
+                DetailLabel.Text = CharBox9.Text
             End If
 
-            If Not Text6Box.Text.Trim = LookupTables3.GetString(393197369) And Not Font6NameBox.Text.Trim = Lexicon.GetString(393197374) And Not Font6SizeBox.Text.Trim = StringTable.GetString(393197363) Then
+            If Not CharBox10.Text.Trim = LookupTables3.GetString(393197369) And Not CharBox16.Text.Trim = Lexicon.GetString(393197374) And Not CharBox22.Text.Trim = StringTable.GetString(393197363) Then
                 Dim Style6 As System.Drawing.FontStyle = System.Drawing.FontStyle.Regular
-                If Font6StyleBox.Text.Trim.ToUpper = LookupTables6.GetString(393197442) Then
+                If CharBox28.Text.Trim.ToUpper = LookupTables6.GetString(393197442) Then
                     Style6 = System.Drawing.FontStyle.Bold
                 End If
-                If Font6StyleBox.Text.Trim.ToUpper = LookupTables.GetString(393197567) Then
+                If CharBox28.Text.Trim.ToUpper = LookupTables.GetString(393197567) Then
                     Style6 = System.Drawing.FontStyle.Italic
                 End If
-                If Font6StyleBox.Text.Trim.ToUpper = LookupTables2.GetText(393197557) Then
+                If CharBox28.Text.Trim.ToUpper = LookupTables2.GetText(393197557) Then
                     Style6 = System.Drawing.FontStyle.Underline
                 End If
-                If Font6StyleBox.Text.Trim.ToUpper = StringTable.GetString(393197564) Then
+                If CharBox28.Text.Trim.ToUpper = StringTable.GetString(393197564) Then
                     Style6 = System.Drawing.FontStyle.Italic
                 End If
-                If Font6StyleBox.Text.Trim.ToUpper = LookupTables5.GetString(393197450) Then
+                If CharBox28.Text.Trim.ToUpper = LookupTables5.GetString(393197450) Then
                     Style6 = System.Drawing.FontStyle.Strikeout
                 End If
-                If Font6StyleBox.Text.Trim.ToUpper = LookupTables4.GetString(393197454) Then
+                If CharBox28.Text.Trim.ToUpper = LookupTables4.GetString(393197454) Then
                     Style6 = System.Drawing.FontStyle.Underline
                 End If
-                Dim FontName6 As String = Font6NameBox.Text
-                Dim FontSize6 As Integer = CInt(Font6SizeBox.Text)
+                Dim FontName6 As String = CharBox16.Text
+                Dim FontSize6 As Integer = CInt(CharBox22.Text)
                 Dim NewFont6 As New System.Drawing.Font(FontName6, FontSize6, Style6)
                 ValueLabel.Font = NewFont6
-                ValueLabel.Text = Text6Box.Text
+                ValueLabel.Text = CharBox10.Text
             End If
 
             ' The row summary embeds CodeBox text between two fixed parts, but only when ValueBox
@@ -392,7 +392,7 @@ Namespace App.Forms
         ''' LetterRateForm writes through them appears on this form at once. All of them must be
         ''' assigned before ShowDialog, because the dialog may read them as soon as it opens.
         ''' </summary>
-        Private Sub OpenDetailDialog(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OpenDetailDialog(ByVal sender As Object, ByVal e As EventArgs) Handles FirstButton.Click
             CapturedText00 = InputBox.Text
             ' CaptionLabel is the shared field and is set from HeadingLabel. CaptionLabel2 is a
             ' separate control, passed on as StatusLabel5.
@@ -403,8 +403,8 @@ Namespace App.Forms
             SearchTextBox = paymentDisbursementEnabledBox2
             FilterTextBox = rateFirstBox2
             CodeTextBox = rateSecondBox2
-            FirstValueBox = InfoOptionBox
-            SecondValueBox = WarningOptionBox
+            FirstValueBox = CharBox1
+            SecondValueBox = CharBox2
             StatusLabel5 = CaptionLabel2
             NoteLabel = FooterLabel
             InputBox01 = SearchBox
@@ -420,7 +420,7 @@ Namespace App.Forms
         ''' This reloads only when SearchBox holds the trigger value. It then replaces that value,
         ''' so later events do nothing until the trigger is set again.
         ''' </summary>
-        Private Sub RefreshOnLoad(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub RefreshOnLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
             If SearchBox.Text = Lexicon.GetString(393197553) Then
                 LoadDataAndFormat()
