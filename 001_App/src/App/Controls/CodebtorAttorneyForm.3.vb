@@ -288,7 +288,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
     ''' Removes the grid's current row from RecordTable in memory only; nothing here sends a DELETE
     ''' to the database.
     ''' </summary>
-    Private Sub DeleteCurrentRow(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteCurrentRow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim i As Integer = Me.BindingContext(RecordTable).Count
         Select Case i
             ' on an empty table the removal is skipped and only the count label is refreshed.
@@ -307,7 +307,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
     ''' equal the text in ClientBox and PortfolioBox; those boxes are bound to the first grid, so by
     ''' default the search uses its current row.
     ''' </summary>
-    Private Sub RunSearch(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RunSearch(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Button2.Enabled = True
         SaveButton.Enabled = True
         Button6.Enabled = True

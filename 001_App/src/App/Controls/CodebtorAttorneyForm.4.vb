@@ -8,7 +8,7 @@ Namespace App.Controls
     Partial Public NotInheritable Class CodebtorAttorneyForm
         Inherits System.Windows.Forms.Form
 
-        Private Sub OnSyncClick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnSyncClick(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click
             ' Only the first failing check in this ElseIf chain is reported. Each check pairs a
             ' ticked option with its selection box left at a fixed value.
             If (SourceCheck1.Checked And ComboBox1.Text.Trim = LookupTables6.GetString(393197354)) Then
@@ -246,12 +246,12 @@ Namespace App.Controls
         Private Sub CountBlankFields()
             ' Only a first codebtor with every field filled in is inserted. Gaps in the first
             ' codebtor are not counted.
-            If Not (Codebtor1FirstName.Text.Trim = LookupTables2.GetText(393197357) Or Codebtor1LastName.Text.Trim = LookupTables2.GetText(393197357) Or Codebtor1Address.Text.Trim = StringTable.GetString(393197363) Or Codebtor1City.Text.Trim = LookupTables5.GetString(393197341) Or Codebtor1State.Text.Trim = LookupTables4.GetString(393197363) Or Codebtor1Zip.Text.Trim = LookupTables3.GetString(393197369)) Then
+            If Not (Codebtor1FirstNameBox.Text.Trim = LookupTables2.GetText(393197357) Or Codebtor1LastNameBox.Text.Trim = LookupTables2.GetText(393197357) Or Codebtor1AddressBox.Text.Trim = StringTable.GetString(393197363) Or Codebtor1CityBox.Text.Trim = LookupTables5.GetString(393197341) Or Codebtor1StateBox.Text.Trim = LookupTables4.GetString(393197363) Or Codebtor1ZipBox.Text.Trim = LookupTables3.GetString(393197369)) Then
                 InsertRecord()
             End If
             ' A second codebtor with any blank field adds one to MissingCount. Nothing is saved
             ' for the second codebtor here.
-            If (Codebtor2FirstName.Text.Trim = LookupTables7.GetString(393197369) Or Codebtor2LastName.Text.Trim = LookupTables7.GetString(393197369) Or Codebtor2Address.Text.Trim = Lexicon.GetString(393197374) Or Codebtor2City.Text.Trim = LookupTables6.GetString(393197354) Or Codebtor2State.Text.Trim = LookupTables.GetString(393197369) Or Codebtor2Zip.Text.Trim = LookupTables2.GetText(393197357)) Then
+            If (Codebtor2FirstNameBox.Text.Trim = LookupTables7.GetString(393197369) Or Codebtor2LastNameBox.Text.Trim = LookupTables7.GetString(393197369) Or Codebtor2AddressBox.Text.Trim = Lexicon.GetString(393197374) Or Codebtor2CityBox.Text.Trim = LookupTables6.GetString(393197354) Or Codebtor2StateBox.Text.Trim = LookupTables.GetString(393197369) Or Codebtor2ZipBox.Text.Trim = LookupTables2.GetText(393197357)) Then
                 MissingCount = MissingCount + 1
             End If
         End Sub

@@ -295,7 +295,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
     ''' <summary>
     ''' Whenever the checkbox changes, the combo's Enabled state follows its Checked state.
     ''' </summary>
-    Private Sub SyncFirstControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncFirstControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableComboCheckBox.CheckedChanged
         If EnableComboCheckBox.Checked Then
             ComboBox1.Enabled = True
         Else
@@ -303,7 +303,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         End If
     End Sub
 
-    Private Sub SyncSecondControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncSecondControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableOption2CheckBox.CheckedChanged
         If EnableOption2CheckBox.Checked Then
             OptionBox2.Enabled = True
         Else
@@ -311,7 +311,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         End If
     End Sub
 
-    Private Sub SyncThirdControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncThirdControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableOption3CheckBox.CheckedChanged
         If EnableOption3CheckBox.Checked Then
             OptionBox3.Enabled = True
         Else
@@ -319,7 +319,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         End If
     End Sub
 
-    Private Sub SyncFourthControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncFourthControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableCategoryCheckBox.CheckedChanged
         If EnableCategoryCheckBox.Checked Then
             CategoryCombo.Enabled = True
         Else
@@ -327,7 +327,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         End If
     End Sub
 
-    Private Sub SyncFifthControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncFifthControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableTypeCheckBox.CheckedChanged
         If Me.EnableTypeCheckBox.Checked Then
             TypeCombo.Enabled = True
         Else
@@ -339,7 +339,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
     ''' A status of TBA is refused with a warning. Otherwise rows are removed only after the user
     ''' answers Yes.
     ''' </summary>
-    Private Sub DeleteRecord(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteRecord(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
         If StatusName.Text.Trim = "TBA" Then
             MessageBox.Show(LookupTables6.GetString(393197002), LookupTables4.GetString(393197361), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Exit Sub

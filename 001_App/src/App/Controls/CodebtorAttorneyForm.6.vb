@@ -4,7 +4,7 @@ Namespace App.Controls
 Partial Public NotInheritable Class CodebtorAttorneyForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub LoadRecords(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadRecords(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         If DescriptionBox.Text.Trim = "" Then
             MessageBox.Show("No se pueden dejar espacios en blanco.")
             DescriptionBox.Focus()
