@@ -3,20 +3,7 @@ Namespace Dialer
 Partial NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    ''' <summary>
-    ''' Passes a number to the Windows TAPI call manager, which places the call through whatever
-    ''' dialer application is registered for it.
-    ''' </summary>
-    Private Declare Function TapiRequestMakeCall Lib "tapi32" _
-        Alias "tapiRequestMakeCall" _
-        ( _
-            ByVal destAddress As String, _
-            ByVal appName As String, _
-            ByVal calledParty As String, _
-            ByVal comment As String _
-        ) As Long
-
-    Private Sub OnCallStatusChanged(ByVal incomingCall As SKYPE4COMLib.Call, ByVal status As SKYPE4COMLib.TCallStatus)
+    Private Sub OnCallStatusChanged(ByVal incomingCall As SKYPE4COMLib.Call, ByVal status As SKYPE4COMLib.TCallStatus) Handles SkypeApi.CallStatus
         ' In this mode every Skype call status change is ignored, so no prompt opens for any call.
         If CurrentMode = App.Text.StringDecoder2.GetString(41961883) Then
             Return
@@ -248,13 +235,13 @@ Partial NotInheritable Class MainForm
     ''' <summary>
     ''' End stops the whole process when this form closes, including any other open forms.
     ''' </summary>
-    Private Sub ExitButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Closed
+    Private Sub ExitButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Closed, ExitButton.Click
         End
     End Sub
     ''' <summary>
     ''' A click on any cell moves the current cell there and selects the whole row.
     ''' </summary>
-    Private Sub GridMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs)
+    Private Sub GridMouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles ResultGrid2.MouseDown
         Dim clickPoint As New Point(e.X, e.Y)
         Dim hitInfo As DataGrid.HitTestInfo
         hitInfo = ResultGrid2.HitTest(clickPoint)
@@ -271,7 +258,7 @@ Partial NotInheritable Class MainForm
         StatusLabel6.Text = (Me.BindingContext(ArchiveTable).Position + 1).ToString & App.Text.StringDecoder3.DecodeString(41961626) & Me.BindingContext(ArchiveTable).Count.ToString
     End Sub
 
-    Private Sub FormatAmountA_Leave(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatAmountA_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles NameTextBox.Leave
         If NameTextBox.Text.Trim = App.Text.StringDecoder3.DecodeString(41961823) Then
             CodeBox2.Text = App.Text.StringTable.Decode(41961797)
         Else
@@ -281,7 +268,7 @@ Partial NotInheritable Class MainForm
             CodeBox2.Text = Format(amount, App.Text.LookupTables4.Decode(41961763))
         End If
     End Sub
-    Private Sub FormatAmountB_Changed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatAmountB_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles EmailTextBox.TextChanged
         ' Runs on every text change, so a partly typed number that does not parse throws during
         ' typing.
         If EmailTextBox.Text.Trim <> App.Text.StringDecryptor2.GetString(41961846) Then
@@ -292,7 +279,7 @@ Partial NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub FormatAmountC_Changed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatAmountC_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles PhoneTextBox.TextChanged
         If PhoneTextBox.Text.Trim <> App.Text.StringDecoder2.GetString(41961792) Then
             Dim amount As Double = PhoneTextBox.Text
             ReferenceBox.Text = Format(amount, App.Text.LookupTables.Decode(41961751))
@@ -301,7 +288,7 @@ Partial NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub FormatAmountD_Changed(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub FormatAmountD_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles AddressTextBox.TextChanged
         Dim amount As Double
         If AddressTextBox.Text.Trim <> App.Text.StringTable.Decode(41961797) Then
             ' This implicit conversion throws on text that is not a number, just like the other
@@ -317,7 +304,7 @@ Partial NotInheritable Class MainForm
     ''' ErrorInput is compared with five values in order. Each match opens LoginForm2 with its own
     ''' ActiveFormName, and any other value opens ClaimStatusForm.
     ''' </summary>
-    Private Sub OpenEditorForSelection(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OpenEditorForSelection(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button4.Click
         If ErrorInput.Text = App.Text.LookupTables.Decode(41961707) Then
             ' The shared fields are set before each dialog opens, so the dialog sees the current
             ' boxes.
@@ -327,7 +314,7 @@ Partial NotInheritable Class MainForm
             SecondaryBox = StatusInput
             StatusText = ZipTextBox.Text
             ActiveFormName = App.Text.StringDecryptor2.GetString(41961505)
-            Dim editor As New App.Forms.LoginForm2
+            Dim editor As New App.Forms.LoginForm
             editor.ShowInTaskbar = False
             editor.ShowDialog()
         ElseIf ErrorInput.Text = App.Text.StringTable.Decode(41961600) Then
@@ -337,7 +324,7 @@ Partial NotInheritable Class MainForm
             SecondaryBox = StatusInput
             StatusText = ZipTextBox.Text
             ActiveFormName = App.Text.LookupTables2.Decode(41961698)
-            Dim editor As New App.Forms.LoginForm2
+            Dim editor As New App.Forms.LoginForm
             editor.ShowInTaskbar = False
             editor.ShowDialog()
         ElseIf ErrorInput.Text = App.Text.LookupTables4.Decode(41961705) Then
@@ -347,7 +334,7 @@ Partial NotInheritable Class MainForm
             SecondaryBox = StatusInput
             StatusText = ZipTextBox.Text
             ActiveFormName = App.Text.LookupTables.Decode(41961499)
-            Dim editor As New App.Forms.LoginForm2
+            Dim editor As New App.Forms.LoginForm
             editor.ShowInTaskbar = False
             editor.ShowDialog()
         ElseIf ErrorInput.Text = App.Text.StringDecryptor2.GetString(41961705) Then
@@ -357,7 +344,7 @@ Partial NotInheritable Class MainForm
             SecondaryBox = StatusInput
             StatusText = ZipTextBox.Text
             ActiveFormName = App.Text.StringTable.Decode(41961515)
-            Dim editor As New App.Forms.LoginForm2
+            Dim editor As New App.Forms.LoginForm
             editor.ShowInTaskbar = False
             editor.ShowDialog()
         ElseIf ErrorInput.Text = App.Text.LookupTables2.Decode(41961575) Then
@@ -367,7 +354,7 @@ Partial NotInheritable Class MainForm
             SecondaryBox = StatusInput
             StatusText = ZipTextBox.Text
             ActiveFormName = App.Text.LookupTables4.Decode(41961508)
-            Dim editor As New App.Forms.LoginForm2
+            Dim editor As New App.Forms.LoginForm
             editor.ShowInTaskbar = False
             editor.ShowDialog()
         Else
@@ -382,14 +369,14 @@ Partial NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub CopyTextToLabel(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CopyTextToLabel(ByVal sender As Object, ByVal e As EventArgs) Handles CityTextBox.TextChanged
         TimeLabel.Text = CityTextBox.Text
     End Sub
     ''' <summary>
     ''' The shared references are set before MainForm2 opens. The Load event then blocks until that
     ''' dialog closes.
     ''' </summary>
-    Private Sub OnMainFormLoad(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub OnMainFormLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
         StatusText = ZipTextBox.Text
         ResultGrid = ResultGrid2
         FourthBox = FilterBox
@@ -401,16 +388,16 @@ Partial NotInheritable Class MainForm
     End Sub
     ''' <summary>
     ''' Three routes: TAPI with the plain number, TAPI with a prefix, or Skype. The route depends on
-    ''' Mode, and for the first route also on SplashForm.StatusMessage.
+    ''' Mode, and for the first route also on Dialogs.MainForm.StatusMessage.
     ''' </summary>
-    Private Sub CallButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub CallButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CallButton.Click
         ' An empty number box stops here before any dialing.
         If TextSlot02.Text.Trim = App.Text.LookupTables4.Decode(41961805) Then
             MessageBox.Show(App.Text.StringDecoder.GetString(41961633), App.Text.LookupTables.Decode(41961716), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End If
         ' Only this TAPI route also requires the splash status to match.
-        If Mode = App.Text.LookupTables.Decode(41961711) And App.Records.SplashForm.StatusMessage = App.Text.StringDecryptor.DecryptString(41961918) Then
+        If Mode = App.Text.LookupTables.Decode(41961711) And Dialogs.MainForm.StatusMessage = App.Text.StringDecryptor.DecryptString(41961918) Then
             Dim number As String = TextSlot02.Text
             number = TextSlot02.Text
             Dim appName As String = App.Text.StringDecoder.GetString(41961634)
@@ -468,13 +455,13 @@ Partial NotInheritable Class MainForm
     ''' Same flow as CallButton_Click, but for the number in NameBox2 and with its own mode values,
     ''' prefixes and messages.
     ''' </summary>
-    Private Sub SendButton_Click(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub SendButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SendButton.Click
         If NameBox2.Text.Trim = App.Text.StringDecryptor.DecryptString(41961799) Then
             MessageBox.Show(App.Text.LookupTables2.Decode(41961709), App.Text.StringDecoder3.DecodeString(41961627), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Return
         End If
         ' Only this TAPI route also requires the splash status to match.
-        If Mode = App.Text.StringDecoder3.DecodeString(41961491) And App.Records.SplashForm.StatusMessage = App.Text.LookupTables.Decode(41961913) Then
+        If Mode = App.Text.StringDecoder3.DecodeString(41961491) And Dialogs.MainForm.StatusMessage = App.Text.LookupTables.Decode(41961913) Then
             Dim number As String = NameBox2.Text
             number = NameBox2.Text
             Dim appName As String = App.Text.LookupTables2.Decode(41961710)

@@ -4,7 +4,6 @@ Namespace App.Grids
 Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function GetInputState Lib "user32" Alias "GetInputState" () As Int32
     ''' <summary>
     ''' Runs once per form instance: styles three grids, fills four tables over one connection, then
     ''' binds controls. A second run would fail, because adding a binding to a Text property that is
@@ -220,7 +219,7 @@ Partial Public NotInheritable Class MainForm
         Me.ItemsGrid.DataSource = COMMENTSREG
         ' Like the lists at the top, this needs at least one item or SelectedIndex 0 throws.
         Me.ModeComboBox2.SelectedIndex = 0
-        Me.GetCategoryComboBox.SelectedIndex = 0
+        Me.CategoryComboBox.SelectedIndex = 0
 
     End Sub
 End Class

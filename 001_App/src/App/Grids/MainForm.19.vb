@@ -4,7 +4,6 @@ Namespace App.Grids
 Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Private Declare Function GetInputState Lib "user32" Alias "GetInputState" () As Integer
 
     Private Sub HandleExportClick(ByVal sender As Object, ByVal e As EventArgs)
         If AppState.UserGroup = "Collections" Then
@@ -21,7 +20,7 @@ Partial Public NotInheritable Class MainForm
             RefreshButton2.BackColor = Color.Yellow
             RefreshButton2.Text = "Busy..."
             ' The file is written by the timed work, so the busy marker is set before it starts.
-            GetRefreshTimer().Start()
+            RefreshTimer.Start()
         End If
     End Sub
 

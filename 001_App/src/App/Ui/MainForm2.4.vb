@@ -21,16 +21,16 @@ Partial Public NotInheritable Class MainForm2
             End If
         End If
 
-        ' At least one of GetCheckBox2 and GetCheckBox3 must be checked, because RunSaveSequence
+        ' At least one of CheckBox2 and CheckBox3 must be checked, because RunSaveSequence
         ' has no save branch for both unchecked.
-        If (GetCheckBox2.Checked = False And GetCheckBox3.Checked = False) Then
+        If (CheckBox2.Checked = False And CheckBox3.Checked = False) Then
             MessageBox.Show(MessageTexts.SharedErrorTexts.GetString(393197287), CaptionTexts.ErrorCaptions.GetText(1577521069), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
 
-        ' With GetCheckBox4 checked, the trimmed PortTextBox text must differ from this resource
+        ' With CheckBox4 checked, the trimmed PortTextBox text must differ from this resource
         ' text. SaveDescription writes the box untrimmed.
-        If (GetCheckBox4.Checked = True And PortTextBox.Text.Trim = MessageTexts.SixthErrorTexts.GetText(393197374)) Then
+        If (CheckBox4.Checked = True And PortTextBox.Text.Trim = MessageTexts.SixthErrorTexts.GetText(393197374)) Then
             MessageBox.Show(MessageTexts.SixthErrorTexts.GetText(393197274), MessageTexts.FifthErrorTexts.GetText(393197355), MessageBoxButtons.OK, MessageBoxIcon.Error)
             PortTextBox.Focus()
             Exit Sub
@@ -53,16 +53,16 @@ Partial Public NotInheritable Class MainForm2
     Private Sub RunSaveSequence()
         ' These three tests are mutually exclusive, so at most one of SaveHeader, SaveSummary and
         ' SaveFullDetails runs.
-        If (GetCheckBox2.Checked = True And GetCheckBox3.Checked = False) Then
+        If (CheckBox2.Checked = True And CheckBox3.Checked = False) Then
             SaveHeader()
         End If
-        If (GetCheckBox2.Checked = False And GetCheckBox3.Checked = True) Then
+        If (CheckBox2.Checked = False And CheckBox3.Checked = True) Then
             SaveSummary()
         End If
-        If (GetCheckBox2.Checked = True And GetCheckBox3.Checked = True) Then
+        If (CheckBox2.Checked = True And CheckBox3.Checked = True) Then
             SaveFullDetails()
         End If
-        If (GetCheckBox4.Checked = True) Then
+        If (CheckBox4.Checked = True) Then
             SaveDescription()
         End If
         If (AgreeCheckBox.Checked = True) Then
@@ -90,7 +90,7 @@ Partial Public NotInheritable Class MainForm2
         Dim da As New MySqlDataAdapter
         ' Server, user and password come from the last values in LoginForm, and every save method
         ' builds this string anew.
-        con.ConnectionString = (MessageTexts.SecondErrorTexts.GetText(393197404) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.FirstErrorTexts.GetText(393197431) & Global.Config.LoginForm._lastUserBox.Text) & MessageTexts.FirstErrorTexts.GetText(393197430) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.FirstErrorTexts.GetText(393197429)
+        con.ConnectionString = (MessageTexts.SecondErrorTexts.GetText(393197404) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.FirstErrorTexts.GetText(393197431) & Global.App.Controls.LoginForm._lastUserBox.Text) & MessageTexts.FirstErrorTexts.GetText(393197430) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.FirstErrorTexts.GetText(393197429)
         cmd.Connection = con
         cmd.CommandText = MessageTexts.FifthErrorTexts.GetText(393197277)
 
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class MainForm2
         Dim con As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim da As New MySqlDataAdapter
-        con.ConnectionString = MessageTexts.ThirdErrorTexts.GetText(393197409) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.FourthErrorTexts.GetText(393197499) & Global.Config.LoginForm._lastUserBox.Text & MessageTexts.FourthErrorTexts.GetText(393197498) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.FourthErrorTexts.GetText(393197497)
+        con.ConnectionString = MessageTexts.ThirdErrorTexts.GetText(393197409) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.FourthErrorTexts.GetText(393197499) & Global.App.Controls.LoginForm._lastUserBox.Text & MessageTexts.FourthErrorTexts.GetText(393197498) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.FourthErrorTexts.GetText(393197497)
         cmd.Connection = con
         cmd.CommandText = MessageTexts.FirstErrorTexts.GetText(393197286)
 
@@ -148,7 +148,7 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     ''' <summary>
-    ''' Runs when both GetCheckBox2 and GetCheckBox3 are checked. It writes the SaveSummary fields
+    ''' Runs when both CheckBox2 and CheckBox3 are checked. It writes the SaveSummary fields
     ''' plus LogTextBox.
     ''' </summary>
     Private Sub SaveFullDetails()
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class MainForm2
         Dim da As New MySqlDataAdapter
 
 
-        con.ConnectionString = MessageTexts.FifthErrorTexts.GetText(393197375) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.SixthErrorTexts.GetText(393197369) & Global.Config.LoginForm._lastUserBox.Text & MessageTexts.SixthErrorTexts.GetText(393197368) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.SixthErrorTexts.GetText(393197375)
+        con.ConnectionString = MessageTexts.FifthErrorTexts.GetText(393197375) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.SixthErrorTexts.GetText(393197369) & Global.App.Controls.LoginForm._lastUserBox.Text & MessageTexts.SixthErrorTexts.GetText(393197368) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.SixthErrorTexts.GetText(393197375)
         cmd.Connection = con
         cmd.CommandText = MessageTexts.SharedErrorTexts.GetString(393197286)
 
@@ -210,7 +210,7 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     ''' <summary>
-    ''' Runs when only GetCheckBox3 is checked. It writes the same fields as SaveFullDetails minus
+    ''' Runs when only CheckBox3 is checked. It writes the same fields as SaveFullDetails minus
     ''' LogTextBox.
     ''' </summary>
     Private Sub SaveSummary()
@@ -219,7 +219,7 @@ Partial Public NotInheritable Class MainForm2
         Dim da As New MySqlDataAdapter
 
 
-        con.ConnectionString = MessageTexts.SeventhErrorTexts.GetText(393197369) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.EighthErrorTexts.GetText(393197368) & Global.Config.LoginForm._lastUserBox.Text & MessageTexts.EighthErrorTexts.GetText(393197375) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.EighthErrorTexts.GetText(393197374)
+        con.ConnectionString = MessageTexts.SeventhErrorTexts.GetText(393197369) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.EighthErrorTexts.GetText(393197368) & Global.App.Controls.LoginForm._lastUserBox.Text & MessageTexts.EighthErrorTexts.GetText(393197375) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.EighthErrorTexts.GetText(393197374)
         cmd.Connection = con
 
         cmd.CommandText = MessageTexts.ThirdErrorTexts.GetText(393197286)
@@ -285,7 +285,7 @@ Partial Public NotInheritable Class MainForm2
         Dim ref As String = year & dash & month & dash & day
         Dim recurring As String = Global.Billing.MainForm.EntryTextBox47.Text
 
-        con.ConnectionString = MessageTexts.SixthErrorTexts.GetText(393197360) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.FifthErrorTexts.GetText(393197360) & Global.Config.LoginForm._lastUserBox.Text & MessageTexts.FifthErrorTexts.GetText(393197367) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.FifthErrorTexts.GetText(393197366)
+        con.ConnectionString = MessageTexts.SixthErrorTexts.GetText(393197360) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.FifthErrorTexts.GetText(393197360) & Global.App.Controls.LoginForm._lastUserBox.Text & MessageTexts.FifthErrorTexts.GetText(393197367) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.FifthErrorTexts.GetText(393197366)
         Dim description As String = recurring & MessageTexts.FirstErrorTexts.GetText(393197275)
         cmd.Connection = con
 
@@ -304,7 +304,7 @@ Partial Public NotInheritable Class MainForm2
         Dim amchh As Decimal
         ' When unchecked, fixed resource amounts are used. The pairs amcha/amchf, amchb/amchg and
         ' amchc/amchh read the same keys, so each pair is equal.
-        If GetCheckBox3.Checked = False Then
+        If CheckBox3.Checked = False Then
             amcha = CDec(MessageTexts.FirstErrorTexts.GetText(393197112))
             amchb = CDec(MessageTexts.ThirdErrorTexts.GetText(393197307))
             amchc = CDec(MessageTexts.SeventhErrorTexts.GetText(393197102))
@@ -389,7 +389,7 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     ''' <summary>
-    ''' Runs when only GetCheckBox2 is checked. It writes CodeBox, SearchTextBox and LogTextBox
+    ''' Runs when only CheckBox2 is checked. It writes CodeBox, SearchTextBox and LogTextBox
     ''' only.
     ''' </summary>
     Private Sub SaveHeader()
@@ -398,7 +398,7 @@ Partial Public NotInheritable Class MainForm2
         Dim da As New MySqlDataAdapter
 
 
-        con.ConnectionString = CaptionTexts.ErrorCaptions.GetText(1577521052) & Global.Config.LoginForm._lastServerBox.Text & MessageTexts.SharedErrorTexts.GetString(393197433) & Global.Config.LoginForm._lastUserBox.Text & MessageTexts.SharedErrorTexts.GetString(393197432) & Global.Config.LoginForm._lastPasswordBox.Text & MessageTexts.SharedErrorTexts.GetString(393197439)
+        con.ConnectionString = CaptionTexts.ErrorCaptions.GetText(1577521052) & Global.App.Controls.LoginForm._lastServerBox.Text & MessageTexts.SharedErrorTexts.GetString(393197433) & Global.App.Controls.LoginForm._lastUserBox.Text & MessageTexts.SharedErrorTexts.GetString(393197432) & Global.App.Controls.LoginForm._lastPasswordBox.Text & MessageTexts.SharedErrorTexts.GetString(393197439)
         cmd.Connection = con
         cmd.CommandText = MessageTexts.SeventhErrorTexts.GetText(393197277)
 

@@ -2,92 +2,16 @@ Namespace App.Forms
 Partial Friend NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
-    Friend WithEvents _label14 As System.Windows.Forms.Label
-    Friend WithEvents _button10 As System.Windows.Forms.Button
-    Friend WithEvents _bankZipBox As System.Windows.Forms.TextBox
-    Friend WithEvents _button9 As System.Windows.Forms.Button
-    Friend WithEvents _bankStateBox As System.Windows.Forms.TextBox
-    Friend WithEvents _groupBox3 As System.Windows.Forms.GroupBox
-    Friend WithEvents _bankCityBox As System.Windows.Forms.TextBox
-    Friend WithEvents _label17 As System.Windows.Forms.Label
-    Friend WithEvents _label18 As System.Windows.Forms.Label
-    Friend WithEvents _button7 As System.Windows.Forms.Button
-    Friend WithEvents _panel3 As System.Windows.Forms.Panel
-    Friend WithEvents _label13 As System.Windows.Forms.Label
-    Friend WithEvents _accountNumberBox As System.Windows.Forms.TextBox
-    Friend WithEvents _label16 As System.Windows.Forms.Label
-    Friend WithEvents _bankAddressBox As System.Windows.Forms.TextBox
-    Friend WithEvents _bankNameBox As System.Windows.Forms.TextBox
-    Friend WithEvents _label2 As System.Windows.Forms.Label
-    Friend WithEvents _button8 As System.Windows.Forms.Button
-    Friend WithEvents _label9 As System.Windows.Forms.Label
-    Friend WithEvents _label6 As System.Windows.Forms.Label
-    Friend WithEvents _fireBox As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox4 As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox3 As System.Windows.Forms.TextBox
-    Friend WithEvents _button11 As System.Windows.Forms.Button
-    Friend WithEvents _paymentMethodBox As System.Windows.Forms.TextBox
-    Friend WithEvents _radioButton2 As System.Windows.Forms.RadioButton
-    Friend WithEvents _textBox9 As System.Windows.Forms.TextBox
-    Friend WithEvents _timer1 As System.Windows.Forms.Timer
-    Friend WithEvents _textBox8 As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox7 As System.Windows.Forms.TextBox
-    Friend WithEvents _button6 As System.Windows.Forms.Button
-    Friend WithEvents _textBox6 As System.Windows.Forms.TextBox
-    Friend WithEvents _button4 As System.Windows.Forms.Button
-    Friend WithEvents _button3 As System.Windows.Forms.Button
-    Friend WithEvents _radioButton1 As System.Windows.Forms.RadioButton
-    Friend WithEvents _label8 As System.Windows.Forms.Label
-    Friend WithEvents _routingBankStateBox As System.Windows.Forms.TextBox
-    Friend WithEvents _dataGrid1 As System.Windows.Forms.DataGrid
-    Friend WithEvents _textBox5 As System.Windows.Forms.TextBox
-    Friend WithEvents _button5 As System.Windows.Forms.Button
-    Friend WithEvents _checkZipBox As System.Windows.Forms.TextBox
-    Friend WithEvents _label5 As System.Windows.Forms.Label
-    Friend WithEvents _idBox As System.Windows.Forms.TextBox
-    Friend WithEvents _routingBankCityBox As System.Windows.Forms.TextBox
-    Friend WithEvents _label15 As System.Windows.Forms.Label
-    Friend WithEvents _button2 As System.Windows.Forms.Button
-    Friend WithEvents _label4 As System.Windows.Forms.Label
-    Friend WithEvents _imageButton1 As VbPowerPack.ImageButton
-    Friend WithEvents _panel1 As System.Windows.Forms.Panel
-    Friend WithEvents _label10 As System.Windows.Forms.Label
-    Friend WithEvents _textBox11 As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox12 As System.Windows.Forms.TextBox
-    Friend WithEvents _groupBox2 As System.Windows.Forms.GroupBox
-    Friend WithEvents _label7 As System.Windows.Forms.Label
-    Friend WithEvents _textBox2 As System.Windows.Forms.TextBox
-    Friend WithEvents _routingBankNameBox As System.Windows.Forms.TextBox
-    Friend WithEvents _button1 As System.Windows.Forms.Button
-    Friend WithEvents _panel5 As System.Windows.Forms.Panel
-    Friend WithEvents _textBox1 As System.Windows.Forms.TextBox
-    Friend WithEvents _paymentStatusBox As System.Windows.Forms.TextBox
-    Friend WithEvents _textBox14 As System.Windows.Forms.TextBox
-    Friend WithEvents _pictureBox3 As System.Windows.Forms.PictureBox
-    Friend WithEvents _label11 As System.Windows.Forms.Label
-    Friend WithEvents _groupBox4 As System.Windows.Forms.GroupBox
-    Friend WithEvents _label1 As System.Windows.Forms.Label
-    Friend WithEvents _panel4 As System.Windows.Forms.Panel
-    Friend WithEvents _bankPhoneBox As System.Windows.Forms.TextBox
-    Friend WithEvents _radioButton4 As System.Windows.Forms.RadioButton
-    Friend WithEvents _textBox16 As System.Windows.Forms.TextBox
-    Friend WithEvents _label12 As System.Windows.Forms.Label
-    Friend WithEvents _radioButton5 As System.Windows.Forms.RadioButton
-    Friend WithEvents _radioButton3 As System.Windows.Forms.RadioButton
-    Friend WithEvents _textBox15 As System.Windows.Forms.TextBox
-    Friend WithEvents _transactionDateBox As System.Windows.Forms.TextBox
-    Friend WithEvents _checkNumberBox As System.Windows.Forms.TextBox
-    Friend WithEvents _label3 As System.Windows.Forms.Label
-    Friend WithEvents _routingNumberBox As System.Windows.Forms.TextBox
-    Friend WithEvents _amountBox As System.Windows.Forms.TextBox
-    Friend WithEvents _nameOnCheckBox As System.Windows.Forms.TextBox
-    Friend WithEvents _groupBox1 As System.Windows.Forms.GroupBox
-    Friend WithEvents _checkAddressBox As System.Windows.Forms.TextBox
-    Friend WithEvents _checkCityBox As System.Windows.Forms.TextBox
-    Friend WithEvents _checkStateBox As System.Windows.Forms.TextBox
-    Friend WithEvents _dateTimePicker1 As System.Windows.Forms.DateTimePicker
-    Friend WithEvents _panel2 As System.Windows.Forms.Panel
-    Friend WithEvents _paymentCodeBox As System.Windows.Forms.TextBox
+    Friend WithEvents Label2 As System.Windows.Forms.Label
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox2 As System.Windows.Forms.GroupBox
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents GroupBox1 As System.Windows.Forms.GroupBox
+    Friend WithEvents DateTimePicker1 As System.Windows.Forms.DateTimePicker
 
     Public Shared CheckRecords As DataTable
     Public Shared BankRecords As DataTable
@@ -165,7 +89,7 @@ Partial Friend NotInheritable Class MainForm
         secondText = HundredsToWords(secondGroup)
         thirdGroup = CInt(wholePart.Substring(6, 3))
         thirdText = HundredsToWords(thirdGroup)
-        cents = CInt(centsPart)
+        cents = CInt(Val(centsPart))
         centsPart = HundredsToWords(cents)
         ' A group whose words are exactly "ZERO" is left out, so only groups with a value appear
         ' in the text.
@@ -227,7 +151,7 @@ Partial Friend NotInheritable Class MainForm
 
         Else
 
-            words = _tensWords(Int(number / 10))
+            words = _tensWords(Int(number / 10) - 2)
 
             ' Only the units digit is kept; for 45 it becomes 5, and FIVE follows the tens word.
             number = number - (Int(number / 10) * 10)
