@@ -100,19 +100,19 @@ Partial Public NotInheritable Class RecordLookupForm
         MethodTableStyle.GridColumnStyles.Add(CreatedByCol)
 
         myConnection.ConnectionString = _
-      "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
-      & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-     & "database=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
-     & "server="
+      "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+      & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
+     & "database=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+     & "server=" & App.Controls.LoginForm._lastServerBox.Text
         Dim sparklystring As String
         sparklystring = "Persist Security Info=True;user id="
         Dim myMainSelectQuery As String
         myMainSelectQuery = "SELECT `BillingDesignationNo` AS designation,`DateAdded`,`MICR`,`Method`,`Bank`,`CreatedBy` FROM `ProcessCodes`"
         myConnection.ConnectionString = _
-      "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
-      & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-     & "database=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
-     & "server="
+      "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+      & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
+     & "database=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+     & "server=" & App.Controls.LoginForm._lastServerBox.Text
         Try
             myConnection.Open()
             ' Query errors get their own message, separate from connection errors; the Finally
@@ -187,10 +187,10 @@ Partial Public NotInheritable Class RecordLookupForm
         End If
 
         ItemsUsedConnection.ConnectionString = _
-       "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
-       & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-      & "database=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
-      & "server="
+       "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+       & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
+      & "database=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+      & "server=" & App.Controls.LoginForm._lastServerBox.Text
 
 
         Try
@@ -280,10 +280,10 @@ Partial Public NotInheritable Class RecordLookupForm
         Dim EnteredBy As String = "N/A"
 
         PricerInsertConnection.ConnectionString = _
-        "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
-        & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-        & "database=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
-        & "server="
+        "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+        & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
+        & "database=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+        & "server=" & App.Controls.LoginForm._lastServerBox.Text
 
         PricerInsertCommand.Connection = PricerInsertConnection
         PricerInsertCommand.CommandText = "INSERT INTO `MethodRates` ( `Code` , `Rate1` , `Rate2` , `Rate3` , `Rate4` , `Rate5` , `Rate6` , `Rate7` , `Rate8` , `Rate9` , `Rate10` , `Rate11` , `Rate12` , `Rate13` , `Rate14` , `CreatedBy` )" & "VALUES (" & _
@@ -334,10 +334,10 @@ Partial Public NotInheritable Class RecordLookupForm
         Dim EnteredBy As String = "N/A"
 
         PricerInsertConnection.ConnectionString = _
-        "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
-        & "password=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-        & "database=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
-        & "server="
+        "Persist Security Info=True;user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+        & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
+        & "database=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
+        & "server=" & App.Controls.LoginForm._lastServerBox.Text
 
         PricerInsertCommand.Connection = PricerInsertConnection
         PricerInsertCommand.CommandText = "INSERT INTO `MethodCharges` ( `Code` , `Charge1` , `Charge2` , `Charge3` , `Charge4` , `Charge5` , `Charge6` , `Charge7` , `Charge8` , `CreatedBy` )" & "VALUES (" & _
