@@ -76,15 +76,15 @@ Namespace App.Forms
         ''' </summary>
         Private Sub ChooseButton_Click() Handles ChooseButton.Click
 
-            'IF DATASOURCE IS EMPTY FILL IT
-            If LetterRateForm.SelectedTarget = "" Then
+            'FILL THE BOX OF THE CALLER THAT ASKED
+            If LetterRateForm.SelectedTarget <> "" And LetterRateForm.SelectedTarget <> "tb1JobBin" Then
 
                 LetterRateForm.SelectedBox.Text = Me.SourceCombo.Text
                 LetterRateForm.SelectedTarget = "tb1JobBin"
 
             End If
 
-            If ReminderForm.ActiveLetterName = "" Then
+            If ReminderForm.ActiveLetterName <> "" And ReminderForm.ActiveLetterName <> "tblActionPlans" Then
 
                 ReminderForm.ActiveReminderBox.Text = Me.SourceCombo.Text
                 ReminderForm.ActiveLetterName = "tblActionPlans"
