@@ -903,8 +903,8 @@ CREATE TABLE IF NOT EXISTS `root`.`MethodCharges` (
   `Charge8` VARCHAR(255) NULL,
   `CreatedBy` VARCHAR(255) NULL
 ) CHARACTER SET utf8mb4;
--- App.Controls.LogViewerForm notes
-CREATE TABLE IF NOT EXISTS `root`.`Logs` (
+-- App.Controls.LogViewerForm notes (database collections: `root` holds another `logs`)
+CREATE TABLE IF NOT EXISTS `collections`.`Logs` (
   `LogID` INT NOT NULL AUTO_INCREMENT,
   `GUID_Client` VARCHAR(255) NULL,
   `Log_Entry` VARCHAR(255) NULL,

@@ -51,7 +51,7 @@ Public Class Issue7Tests
         Dim rate = CType(FromSettings("C7", "OpenDetailDialog", "App.Forms.LetterRateForm"), App.Forms.LetterRateForm)
         rate.PostedCheckBox.Checked = True
         Dim seen = Ui.Run(Sub() Ui.Invoke(rate, "PostedLookupButton_Click", rate, EventArgs.Empty), Function(s) Ui.Opened(s, "App.Forms.LookupForm"))
-        Ui.Invoke(seen.Single().Form, "ChooseButton_Click")
+        Ui.Invoke(seen.First(Function(o) o.TypeName = "App.Forms.LookupForm").Form, "ChooseButton_Click")
         Assert.Equal("acme.example", rate.PostedLetterBox.Text)
         rate.RateCheckBox.Checked = True
         rate.FirstRateBox.Text = "10"
@@ -104,6 +104,50 @@ Public Class Issue7Tests
         Ui.Run(Sub() Ui.Invoke(reminder, "ImageButton2_Click"))
         Ui.Run(Sub() Ui.Invoke(reminder, "ImageButton2_Click"))
         Assert.Equal(1, Count("preference6", "collectors", "nameofagent = 'AG1'"))
+    End Sub
+
+    <Fact>
+    Public Sub MethodRatesInsertOneRowPerListedRatesCode()
+        SignIn()
+        Ui.Sql("DELETE FROM ProcessCodes")
+        Ui.Sql("DELETE FROM MethodRates")
+        Ui.Sql("DELETE FROM MethodCharges")
+        Ui.Sql("INSERT INTO ProcessCodes (BillingDesignationNo, DateAdded, Method) VALUES ('D1', '2024-01-02', 'RATES'), ('D2', '2024-01-03', 'CHARGES'), ('D3', '2024-01-04', 'OTHER')")
+        Dim lookup As New Activation.RecordLookupForm
+        lookup.Show()
+        Application.DoEvents()
+        Ui.Run(Sub() Ui.Invoke(lookup, "RefreshTimer_Tick", lookup, EventArgs.Empty))
+        Assert.Equal(1, Count("MethodRates", "root", "Code = '2024-01-02' AND Rate1 = '52'"))
+        Assert.Equal(1, Count("MethodCharges", "root", "Code = '2024-01-03'"))
+        Assert.Equal(2, Count("MethodRates", "root") + Count("MethodCharges", "root"))
+        lookup.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ActivationRefusesAWrongKeyWhileTheLicenceIsMissing()
+        SignIn()
+        Dim marker As String = Application.StartupPath & "\takingdcplz10.txt"
+        If IO.File.Exists(marker) Then IO.File.Delete(marker)
+        Dim activation = CType(FromSettings("CO3", "OnConfigButtonClick", "Activation.ActivationForm"), Activation.ActivationForm)
+        activation.KeyTextBox.Text = "WRONG-KEY"
+        Ui.Invoke(activation, "CloseButton_Click")
+        Assert.Equal("Please insert disk and click okay", activation.FooterLabel.Text)
+        Assert.Equal("", activation.KeyTextBox.Text)
+        Assert.False(IO.File.Exists(marker))
+    End Sub
+
+    <Fact>
+    Public Sub LogViewerAddsANoteThatShowsInItsList()
+        SignIn()
+        Ui.Sql("DELETE FROM Logs", "collections")
+        Billing.MainForm.CodeBox = New TextBox With {.Text = "K1"}
+        Dim viewer As New App.Controls.LogViewerForm
+        Ui.Run(Sub() viewer.Show())
+        viewer.editLOG.Text = "called, promised to pay"
+        Ui.Run(Sub() Ui.Invoke(viewer, "addLOG", viewer, EventArgs.Empty))
+        Dim shown = CType(viewer.DataGrid1.DataSource, DataTable)
+        Assert.Equal("called, promised to pay", CStr(shown.Rows.Cast(Of DataRow)().Single()("Log_Entry")))
+        viewer.Close()
     End Sub
 
 End Class

@@ -246,7 +246,7 @@ Partial Public NotInheritable Class RecordLookupForm
         Me.ResultsGrid.CaptionFont = New System.Drawing.Font("Verdana", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ResultsGrid.CaptionForeColor = System.Drawing.Color.Yellow
         Me.ResultsGrid.CaptionText = "DateAddedHistory"
-        Me.ResultsGrid.DataMember = "DateAddedHistory"
+        Me.ResultsGrid.DataMember = ""
         Me.ResultsGrid.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.ResultsGrid.Location = New System.Drawing.Point(24, 80)
         Me.ResultsGrid.Name = "DataGrid1"

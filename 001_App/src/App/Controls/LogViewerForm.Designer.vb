@@ -62,7 +62,7 @@ Partial Class LogViewerForm
         Me.DataGrid1.CaptionBackColor = System.Drawing.Color.Gainsboro
         Me.DataGrid1.CaptionForeColor = System.Drawing.SystemColors.ControlText
         Me.DataGrid1.CaptionVisible = False
-        Me.DataGrid1.DataMember = "Logs"
+        Me.DataGrid1.DataMember = ""
         Me.DataGrid1.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DataGrid1.ForeColor = System.Drawing.SystemColors.ControlText
         Me.DataGrid1.HeaderFont = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))

@@ -75,7 +75,7 @@ Partial Public NotInheritable Class LogViewerForm
 
         ' These options let rows with zero dates load instead of raising an error on Fill. The
         ' insert and delete connections read no dates and leave them out.
-        con.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";User ID=" & App.Controls.LoginForm._lastUserBox.Text & ";Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";Allow Zero Datetime=True;Convert Zero Datetime=True"
+        con.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";User ID=" & App.Controls.LoginForm._lastUserBox.Text & ";Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";Database=collections;Allow Zero Datetime=True;Convert Zero Datetime=True"
         ' The inner Catch reports query errors and the outer one reports connection errors.
         ' Finally closes the connection either way.
         Try
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class LogViewerForm
         Dim date1 As String = DateTime.Now.ToShortDateString
         Dim composite As String = "/"
         Dim space As String = " "
-        conn.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "User ID=" & App.Controls.LoginForm._lastUserBox.Text & ";" & "Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+        conn.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "User ID=" & App.Controls.LoginForm._lastUserBox.Text & ";" & "Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & "Database=collections"
         cmd.Connection = conn
 
         Try
@@ -130,14 +130,14 @@ Partial Public NotInheritable Class LogViewerForm
 
             cmd.Prepare()
             cmd.Parameters.Add("?id", Billing.MainForm.CodeBox.Text)
-            cmd.Parameters.Add("?li", space)
+            cmd.Parameters.Add("?li", editLOG.Text)
 
             ' Parameters bind by name, not by order. The Date column gets the short time, and
             ' TimeStamp gets the short date and time joined by "/".
             cmd.Parameters.Add("?timer1", DateTime.Now.ToShortTimeString)
             cmd.Parameters.Add("?date1", date1 & composite & timer1)
             cmd.Parameters.Add("?date0", date1.ToString)
-            cmd.Parameters.Add("?newname", editLOG.Text)
+            cmd.Parameters.Add("?newname", space)
             cmd.ExecuteNonQuery()
         Catch ex As MySqlException
             MsgBox("An error has occurred in submitting the information to the database. The error says: " & ex.Message, MsgBoxStyle.OkOnly)
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class LogViewerForm
 
         SQL = "Select LogID, Log_Entry, Date from Logs where GUID_Client = ?client"
 
-        con.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";User ID=" & App.Controls.LoginForm._lastUserBox.Text & ";Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";Allow Zero Datetime=True;Convert Zero Datetime=True"
+        con.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text & ";User ID=" & App.Controls.LoginForm._lastUserBox.Text & ";Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";Database=collections;Allow Zero Datetime=True;Convert Zero Datetime=True"
         Try
             con.Open()
             Try
@@ -207,7 +207,7 @@ Partial Public NotInheritable Class LogViewerForm
         Dim cmd6 As New MySqlCommand
         Dim da6 As New MySqlDataAdapter
 
-        conn6.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "User ID=" & App.Controls.LoginForm._lastUserBox.Text & ";" & "Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+        conn6.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "User ID=" & App.Controls.LoginForm._lastUserBox.Text & ";" & "Password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & "Database=collections"
 
         cmd6.Connection = conn6
 
