@@ -22,8 +22,8 @@ Namespace App.Forms
             ' returns.
             Dim SQL As String = "SELECT * FROM tblCustomer LIMIT 50"
 
-            Conn.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";user id=" & LoginForm._lastUserBox.Text & _
-                ";password=" & LoginForm._lastPasswordBox.Text & ";database=COLLECTIONS"
+            Conn.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
+                ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=COLLECTIONS"
 
             Try
 
@@ -76,15 +76,15 @@ Namespace App.Forms
         ''' </summary>
         Private Sub ChooseButton_Click() Handles ChooseButton.Click
 
-            'IF DATASOURCE IS EMPTY FILL IT
-            If LetterRateForm.SelectedTarget = "" Then
+            'FILL THE BOX OF THE CALLER THAT ASKED
+            If LetterRateForm.SelectedTarget <> "" And LetterRateForm.SelectedTarget <> "tb1JobBin" Then
 
                 LetterRateForm.SelectedBox.Text = Me.SourceCombo.Text
                 LetterRateForm.SelectedTarget = "tb1JobBin"
 
             End If
 
-            If ReminderForm.ActiveLetterName = "" Then
+            If ReminderForm.ActiveLetterName <> "" And ReminderForm.ActiveLetterName <> "tblActionPlans" Then
 
                 ReminderForm.ActiveReminderBox.Text = Me.SourceCombo.Text
                 ReminderForm.ActiveLetterName = "tblActionPlans"
