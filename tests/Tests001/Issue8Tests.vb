@@ -10,6 +10,8 @@ Public Class Issue8Tests
         login.UserNameBox.Text = Ui.User
         login.PasswordBox.Text = Ui.Password
         Ui.Invoke(login, "AttemptLogin")
+        ' Only the boxes are needed; the login's own timers would go on to the sign-in.
+        login.ErrorTimer.Stop() : login.LoginTimer.Stop() : login.ServerTimer.Stop() : login.PasswordTimer.Stop()
     End Sub
 
     Private Shared Function Count(ByVal table As String, ByVal database As String, Optional ByVal where As String = "1") As Integer
