@@ -108,4 +108,54 @@ Public Class Issue8Tests
         Assert.Equal("1 Main St", CStr(Ui.Sql("SELECT clientstreet_txt FROM client_tbl WHERE clientname_txt = 'Acme'", "collections")))
     End Sub
 
+    Private Shared Function OpenPayments() As DataEntry.ExportForm
+        Ui.Sql("DELETE FROM clientstbl", "QUANOVANACCOUNTS")
+        Ui.Sql("DELETE FROM leadstbl", "QUANOVANACCOUNTS")
+        Ui.Sql("DELETE FROM detailpaymenttbl", "QUANOVANACCOUNTS")
+        Ui.Sql("DELETE FROM paymenttbl", "QUANOVANACCOUNTS")
+        Ui.Sql("INSERT INTO clientstbl (ClientNumber, businessname, businessnumber, State) VALUES ('C1', 'Biz', '77', 'TX'), ('C2', 'Other', '88', 'TX')", "QUANOVANACCOUNTS")
+        Ui.Sql("INSERT INTO leadstbl (ID, ClientNumber, BusinessLocation) VALUES (1, 'C1', 'TX'), (2, 'C2', 'TX')", "QUANOVANACCOUNTS")
+        Ui.Sql("INSERT INTO detailpaymenttbl (Name, ACHNumber, Reference, LeadID, State) VALUES ('Ann', '111', '222', 1, 'TX'), ('Bo', '333', '444', 2, 'TX')", "QUANOVANACCOUNTS")
+        Ui.Sql("INSERT INTO paymenttbl VALUES ('111', '222'), ('333', '444')", "QUANOVANACCOUNTS")
+        Dim payments As New DataEntry.ExportForm
+        payments.Show()
+        Return payments
+    End Function
+
+    <Fact>
+    Public Sub PaymentsListsAClientsRowsAndExportsThemToExcel()
+        SignIn()
+        Dim payments = OpenPayments()
+        payments.ClientBox.Text = "Biz"
+        payments.PortfolioBox.Text = "77"
+        Ui.Run(Sub() Ui.Invoke(payments, "LoadSourceData", Nothing, EventArgs.Empty), Function(s) True)
+        Assert.Equal({"Ann"}, DataEntry.ExportForm.MainTable.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Name"))))
+        Assert.Same(DataEntry.ExportForm.MainTable, payments.DataGrid1.DataSource)
+        Assert.Equal("1 Records Found", payments.CounterLabel.Text)
+
+        Dim saved As String = IO.Path.Combine(IO.Path.GetTempPath(), "payments-export.xls")
+        IO.File.Delete(saved)
+        DataEntry.ExportForm.ExportFilePath = saved
+        Dim seen = Ui.Run(Sub() Ui.Invoke(payments, "OnStartClick", Nothing, EventArgs.Empty), Function(s) s.Count > 0)
+        Assert.Equal("Export to Excel is Complete", seen.Single().Message)
+        Assert.True(IO.File.Exists(saved))
+        payments.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PaymentsImportStopsAtTheEmptyConnectionOfThePosting()
+        SignIn()
+        Dim payments = OpenPayments()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "payments-import.txt")
+        IO.File.WriteAllText(file, "DonorID" & vbTab & "First_Name" & vbTab & "Last_Name" & vbTab & "SSN" & vbTab & "Sex" & vbLf & "9" & vbTab & "MISSING" & vbTab & "Lee" & vbTab & "123" & vbTab & "F" & vbLf)
+        payments.TabControl1.SelectedTab = payments.TabPage2
+        payments.FileDialog.FileName = file
+        Ui.Invoke(payments, "OnProgressComplete", Nothing, EventArgs.Empty)
+        Assert.Equal("MISSING", payments.NEWADDRESSFLAGBOX.Text)
+        Dim stopped = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Ui.Invoke(payments, "OnRunClick", Nothing, EventArgs.Empty))
+        Assert.IsType(Of ArgumentException)(stopped.InnerException)
+        Assert.Contains("SaveRecordWithFields", stopped.InnerException.StackTrace)
+        payments.Close()
+    End Sub
+
 End Class
