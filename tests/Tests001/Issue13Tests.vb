@@ -78,8 +78,8 @@ Public Class Issue13Tests
         Dim seen = RunCatching(Sub() Ui.Invoke(reports, "OnSettingsClick", Nothing, EventArgs.Empty), Function(s) Ui.Opened(s, "Reporting.ReportSettings"))
         Assert.Null(LoadError)
         Dim settings = CType(seen.First(Function(o) o.TypeName = "Reporting.ReportSettings").Form, Reporting.ReportSettings)
-        seen = Ui.Run(Sub() Ui.Invoke(settings, "ImageButton1_Click"), Function(s) s.Count > 0)
-        Assert.Equal("Please define report path.", seen.Single().Message)
+        seen = Ui.Run(Sub() Ui.Invoke(settings, "ImageButton1_Click"), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
+        Assert.Equal("Please define report path.", seen.Single(Function(o) o.Message IsNot Nothing).Message)
 
         settings.TextBox1.Text = "/tmp/reports"
         Ui.Invoke(settings, "ImageButton1_Click")

@@ -35,7 +35,7 @@ Public Class Issue8Tests
         entry.InterestPercentageBox.Text = "12"
         entry.CheckBoxFour.Checked = True
         entry.ContingencyAmountBox.Text = "300"
-        Dim seen = Ui.Run(Sub() entry.ImageButtonOne.PerformClick(), Function(s) s.Count > 0)
+        Dim seen = Ui.Run(Sub() entry.ImageButtonOne.PerformClick(), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
 
         Assert.Equal(1, Count("ePayments", "collectionsdb", "PaymentNum = 'Owner, One'"))
         Assert.Equal(1, Count("cxpPagoSocios", "collectionsdb", "Aprobacion = '300'"))
@@ -51,8 +51,8 @@ Public Class Issue8Tests
         entry.RadioButtonTwo.Checked = True
         entry.CheckBoxThree.Checked = True
         entry.InterestPercentageBox.Text = " "
-        Dim seen = Ui.Run(Sub() entry.ImageButtonOne.PerformClick(), Function(s) s.Count > 0)
-        Assert.Equal("Past Due Balance", seen.Single().Caption)
+        Dim seen = Ui.Run(Sub() entry.ImageButtonOne.PerformClick(), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
+        Assert.Equal("Past Due Balance", seen.Single(Function(o) o.Message IsNot Nothing).Caption)
         Assert.Equal(0, Count("ePayments", "collectionsdb"))
         entry.Close()
     End Sub
@@ -136,8 +136,8 @@ Public Class Issue8Tests
         Dim saved As String = IO.Path.Combine(IO.Path.GetTempPath(), "payments-export.xls")
         IO.File.Delete(saved)
         DataEntry.ExportForm.ExportFilePath = saved
-        Dim seen = Ui.Run(Sub() Ui.Invoke(payments, "OnStartClick", Nothing, EventArgs.Empty), Function(s) s.Count > 0)
-        Assert.Equal("Export to Excel is Complete", seen.Single().Message)
+        Dim seen = Ui.Run(Sub() Ui.Invoke(payments, "OnStartClick", Nothing, EventArgs.Empty), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
+        Assert.Equal("Export to Excel is Complete", seen.Single(Function(o) o.Message IsNot Nothing).Message)
         Assert.True(IO.File.Exists(saved))
         payments.Close()
     End Sub
