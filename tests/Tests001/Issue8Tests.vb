@@ -158,4 +158,29 @@ Public Class Issue8Tests
         payments.Close()
     End Sub
 
+    <Fact>
+    Public Sub AdminReceiptsStopAtTheHiddenConnectionOfTheirLoad()
+        SignIn()
+        Dim loadError As Exception = Nothing
+        Dim handler As System.Threading.ThreadExceptionEventHandler = Sub(o, a) loadError = a.Exception
+        AddHandler Application.ThreadException, handler
+        Try
+            Dim receipts As New DataEntryApp.MainForm2
+            Ui.Run(Sub() receipts.Show(), Function(s) True)
+        Finally
+            RemoveHandler Application.ThreadException, handler
+        End Try
+        Assert.IsType(Of ArgumentException)(loadError)
+        Assert.Contains("MainForm2_Load", loadError.StackTrace)
+    End Sub
+
+    <Fact>
+    Public Sub StartupInfoShowsTheActiveDatabase()
+        App.Controls.AppState.ActiveDatabase = "collections"
+        Dim info As New ClientManagement.StartupForm
+        Ui.Run(Sub() info.Show(), Function(s) True)
+        Assert.Equal("collections", info.SubtitleLabel.Text)
+        info.Close()
+    End Sub
+
 End Class
