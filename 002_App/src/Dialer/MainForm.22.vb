@@ -5,7 +5,7 @@ Namespace Dialer
 Partial Friend NotInheritable Class MainForm
     Inherits Form
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button21.Click
         CommandText = WatchedBox16.Text
 
         OutputBox = TextBox02
@@ -19,7 +19,7 @@ Partial Friend NotInheritable Class MainForm
 
 
         If WatchedBox16.Text.Trim = "Natural" Or WatchedBox16.Text.Trim = "Purchases" Or WatchedBox16.Text.Trim = "Consignment" Then
-            Dim passwordDialog As New App.Forms.LoginForm2
+            Dim passwordDialog As New App.Forms.LoginForm
             passwordDialog.ShowInTaskbar = False
             passwordDialog.ShowDialog()
             Exit Sub
@@ -37,7 +37,7 @@ Partial Friend NotInheritable Class MainForm
         paymentDialog.ShowDialog()
 
     End Sub
-    Private Sub OnRouteClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnRouteClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button22.Click
         CommandText = WatchedBox15.Text
         OutputBox = TextBox01
         DialPrefix = "Customers"
@@ -48,7 +48,7 @@ Partial Friend NotInheritable Class MainForm
 
 
         If WatchedBox15.Text.Trim = "Natural" Or WatchedBox15.Text.Trim = "Purchases" Or WatchedBox15.Text.Trim = "Consignment" Then
-            Dim passwordDialog As New App.Forms.LoginForm2
+            Dim passwordDialog As New App.Forms.LoginForm
             passwordDialog.ShowInTaskbar = False
             passwordDialog.ShowDialog()
             Exit Sub
@@ -66,7 +66,7 @@ Partial Friend NotInheritable Class MainForm
         paymentDialog.ShowInTaskbar = False
         paymentDialog.ShowDialog()
     End Sub
-    Private Sub OnNavigateClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnNavigateClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button23.Click
         CommandText = WatchedBox14.Text
         OutputBox = TextBox03
         DialPrefix = "AccountStatus"
@@ -77,7 +77,7 @@ Partial Friend NotInheritable Class MainForm
 
         If WatchedBox14.Text.Trim = "Natural" Or WatchedBox14.Text.Trim = "Purchases" Or WatchedBox14.Text.Trim = "Consignment" Then
 
-            Dim passwordDialog As New App.Forms.LoginForm2
+            Dim passwordDialog As New App.Forms.LoginForm
             passwordDialog.ShowInTaskbar = False
             passwordDialog.ShowDialog()
             Exit Sub
@@ -99,7 +99,7 @@ Partial Friend NotInheritable Class MainForm
 
 
     End Sub
-    Private Sub OnDaysRemainingCheck(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnDaysRemainingCheck(ByVal sender As Object, ByVal e As System.EventArgs) Handles SeventeenthWatchedBox.TextChanged
         Dim currentDate As DateTime = DateTime.Now()
         Dim currentDateText As String = currentDate.ToShortDateString()
 
@@ -119,11 +119,11 @@ Partial Friend NotInheritable Class MainForm
         End Try
 
     End Sub
-    Private Sub SelectDefaultTab()
+    Private Sub SelectDefaultTab() Handles Button37.Click
 
         MainTabs.SelectedTab = DetailsTab
     End Sub
-    Private Sub OnModeSelect(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnModeSelect(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button24.Click
 
         CodeBox = TextSlot01
         StatusText = ZipTextBox.Text
@@ -138,28 +138,28 @@ Partial Friend NotInheritable Class MainForm
 
         If ErrorInput.Text = StringDecryptor2.GetString(41961717) Then
             ActiveFormName = "sub_new"
-            Dim newDialog As New App.Forms.LoginForm2
+            Dim newDialog As New App.Forms.LoginForm
             newDialog.ShowInTaskbar = False
             newDialog.ShowDialog()
 
         ElseIf ErrorInput.Text = StringDecoder3.DecodeString(41961638) Then
 
             ActiveFormName = "ord_det"
-            Dim orderDialog As New App.Forms.LoginForm2
+            Dim orderDialog As New App.Forms.LoginForm
             orderDialog.ShowInTaskbar = False
             orderDialog.ShowDialog()
             Exit Sub
         ElseIf ErrorInput.Text = LookupTables.Decode(41961713) Then
 
             ActiveFormName = "Add_NewCustomer"
-            Dim customerDialog As New App.Forms.LoginForm2
+            Dim customerDialog As New App.Forms.LoginForm
             customerDialog.ShowInTaskbar = False
             customerDialog.ShowDialog()
             Exit Sub
 
         ElseIf ErrorInput.Text = StringDecryptor.DecryptString(41961628) Then
             ActiveFormName = "Part_on_hand"
-            Dim partDialog As New App.Forms.LoginForm2
+            Dim partDialog As New App.Forms.LoginForm
             partDialog.ShowInTaskbar = False
             partDialog.ShowDialog()
             Exit Sub
@@ -171,7 +171,7 @@ Partial Friend NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SaveButton.Click
 
         StatusText = ZipTextBox.Text
 
@@ -189,7 +189,7 @@ Partial Friend NotInheritable Class MainForm
         End If
 
     End Sub
-    Private Sub HangUpAllCalls()
+    Private Sub HangUpAllCalls() Handles HangupButton.Click
         Dim skypeApp As New SKYPE4COMLib.Skype
         If skypeApp.AttachmentStatus = SKYPE4COMLib.TAttachmentStatus.apiAttachNotAvailable Then
             MessageBox.Show("Skype not running")
@@ -212,7 +212,7 @@ Partial Friend NotInheritable Class MainForm
         End If
 
     End Sub
-    Private Sub CheckSkypeAttached()
+    Private Sub CheckSkypeAttached() Handles SkypeButton2.Click
 
         Dim skypeApp As New SKYPE4COMLib.Skype
         If skypeApp.AttachmentStatus = SKYPE4COMLib.TAttachmentStatus.apiAttachNotAvailable Then
@@ -226,14 +226,14 @@ Partial Friend NotInheritable Class MainForm
         End If
 
         If (skypeApp.ActiveCalls.Count > 0) Then
-            Dim launcher As New App.Accounts.SkypeLauncherForm
+            Dim launcher As New AttorneyDialer.CallPromptForm
             launcher.ShowInTaskbar = False
             launcher.ShowDialog()
         End If
 
     End Sub
 
-    Private Sub ControlActiveCall()
+    Private Sub ControlActiveCall() Handles SkypeButton3.Click
         Dim skypeApp As New SKYPE4COMLib.Skype
         If skypeApp.AttachmentStatus = SKYPE4COMLib.TAttachmentStatus.apiAttachNotAvailable Then
             MessageBox.Show(StringDecoder2.GetString(41962309))
@@ -258,7 +258,7 @@ Partial Friend NotInheritable Class MainForm
             ActiveCall.Resume()
         End If
     End Sub
-    Private Sub ShowSkypeStatus()
+    Private Sub ShowSkypeStatus() Handles SkypeButton4.Click
         Dim skypeApp As New SKYPE4COMLib.Skype
         If skypeApp.AttachmentStatus = SKYPE4COMLib.TAttachmentStatus.apiAttachNotAvailable Then
             MessageBox.Show("Skype not running")
@@ -280,12 +280,12 @@ Partial Friend NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnStopTimer(ByVal sender As Object, ByVal e As System.EventArgs)
-        DialTimer.Stop()
+    Private Sub OnStopTimer(ByVal sender As Object, ByVal e As System.EventArgs) Handles CallTimer.Tick
+        CallTimer.Stop()
         CurrentMode = "sub_mw"
     End Sub
 
-    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartupTimer.Tick
         ActiveIndex = ActiveIndex + 1
         If ActiveIndex = 10 Then
             Hide()
@@ -297,14 +297,14 @@ Partial Friend NotInheritable Class MainForm
 
 
 
-    Private Sub OnPlaceCall(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnPlaceCall(ByVal sender As Object, ByVal e As System.EventArgs) Handles SkypeCallButton.Click
         If NumberBox.Text.Trim = "No Record found. Please search again" Then
             MessageBox.Show("No record to display", "MySQL", MessageBoxButtons.OK, MessageBoxIcon.Stop)
             Exit Sub
         End If
 
 
-        If Mode = "RRR" And App.Records.SplashForm.StatusMessage = "Repairs Walk In" Then
+        If Mode = "RRR" And Dialogs.MainForm.StatusMessage = "Repairs Walk In" Then
             Dim number As String
             Dim appName As String
             Dim calledParty As String
@@ -394,7 +394,7 @@ Partial Friend NotInheritable Class MainForm
         End Try
     End Sub
 
-    Private Sub OnOpenHelp(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub OnOpenHelp(ByVal sender As Object, ByVal e As System.EventArgs) Handles HelpButton.Click
         If LinkBox.Text = LookupTables.Decode(41961839) Then
             MessageBox.Show(LookupTables3.DecodeString(41962340), StringDecryptor2.GetString(41961979), MessageBoxButtons.OK, MessageBoxIcon.Information)
             Exit Sub
@@ -413,7 +413,7 @@ Partial Friend NotInheritable Class MainForm
     End Sub
 
 
-    Private Sub OpenSearchForm()
+    Private Sub OpenSearchForm() Handles Button31.Click
         CodeBox = TextSlot01
         StatusText = ZipTextBox.Text
         ContextBox = SearchInput
@@ -423,15 +423,15 @@ Partial Friend NotInheritable Class MainForm
         clockIn.ShowInTaskbar = False
         clockIn.ShowDialog()
     End Sub
-    Private Sub OpenReportForm()
+    Private Sub OpenReportForm() Handles Button32.Click
         ContextBox = SearchInput
         Dim dateFilter As New AboutBox.DateFilterForm
         dateFilter.ShowInTaskbar = False
         dateFilter.ShowDialog()
     End Sub
 
-    Private Sub OpenAboutForm()
-        Dim about As New AboutBox.AboutForm
+    Private Sub OpenAboutForm() Handles Button33.Click
+        Dim about As New AboutBox.AboutDialog
         about.ShowInTaskbar = False
         about.ShowDialog()
     End Sub

@@ -24,7 +24,7 @@ Dim myTime As String = DateTime.Now.ToShortTimeString
 Dim myDate As String = DateTime.Now.ToShortDateString
 Dim concatinate As String = "      "
 Dim title As String
-objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True"
+objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 objCommand.Connection = objConnection
 ' For example, PhoneBox "Ann" with input "Bob" gives "To: Ann - Bob"; when PhoneBox is "USA" it is
 ' left out of the title.
@@ -42,7 +42,7 @@ objCommand.Parameters.Add("?Userid", Dialer.LoginForm.SavedUsernameBox.Text)
 objCommand.Parameters.Add("?Timemsg", DateTime.Now.ToShortTimeString)
 ' Holds the date, six spaces, then the time as one value.
 objCommand.Parameters.Add("?Datemsg", myDate & concatinate & myTime)
-objCommand.Parameters.Add("?Datemsg1", myDate.ToString)
+objCommand.Parameters.Add("?Body", myDate.ToString)
 objCommand.Parameters.Add("?title", title)
 objCommand.ExecuteNonQuery()
 Catch myerror As MySqlException
@@ -65,7 +65,7 @@ MainForm.DataTable7.Clear()
 Dim accountNo As String = MainForm.StatusText
 sql = "SELECT accts_assignedto.assigned_to_txt FROM accts_assignedto where account_no = ?account_no"
 
-objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True"
+objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
 Try
 objConnection.Open()
@@ -97,7 +97,7 @@ Dim objConnection As New MySqlConnection
 Dim objCommand As New MySqlCommand
 Dim objDataAdapter As New MySqlDataAdapter
 
-objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True"
+objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 objCommand.Connection = objConnection
 objCommand.CommandText = "UPDATE accts_assignedto SET assigned_to_txt=?assigned_to_txt WHERE account_no = ?account_no"
 objCommand.Parameters.Add("?account_no", MainForm.StatusText.ToString)
