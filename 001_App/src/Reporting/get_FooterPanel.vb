@@ -13,7 +13,7 @@ Public NotInheritable Class get_FooterPanel
     Private Sub Calender_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim da As Date = Date.Now
         Dim ta As Date = CDate(da.ToString())
-        Dim selectstatement6 As String = Format(ta, "yyyy-MM-dd")
+        Dim selectstatement6 As String = Format(ta, "MM/dd/yyyy")
         DateTimePicker1.Text = selectstatement6
 
         Dim da1 As Date = Date.Now
@@ -22,7 +22,7 @@ Public NotInheritable Class get_FooterPanel
         Dim ju As Byte = calcWeek(CDate(QW1))
         Dim AS1 As String
         AS1 = ju
-        Dim selectstatement As String = Format(ta, "yyyy-MM-dd")
+        Dim selectstatement As String = Format(ta, "MM/dd/yyyy")
         DateTimePicker2.Text = selectstatement
     End Sub
 
