@@ -143,6 +143,56 @@ Namespace App.Lookup
             Return CStr(id)
         End Function
     End Class
+    Partial Friend NotInheritable Class TextResources
+        Friend Shared Function GetString(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+    End Class
+    Partial Friend NotInheritable Class TextResourcesA
+        Friend Shared Function GetString(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+    End Class
+    Partial Friend NotInheritable Class TextResourcesB
+        Friend Shared Function GetString(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+    End Class
+    Partial Friend NotInheritable Class TextResourcesC
+        Friend Shared Function GetString(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+    End Class
+    Partial Friend NotInheritable Class TextResourcesD
+        Friend Shared Function GetString(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+    End Class
+    Partial Friend NotInheritable Class TextResourcesE
+        Friend Shared Function GetText(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+    End Class
+    Partial Friend NotInheritable Class TextResourcesF
+        Friend Shared Function GetString(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+    End Class
+    Partial Friend NotInheritable Class TextResourcesG
+        Friend Shared Function GetString(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+    End Class
+    Partial Friend NotInheritable Class TextResourcesH
+        Friend Shared Function GetString(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+    End Class
+    Partial Friend NotInheritable Class TextResourcesI
+        Friend Shared Function GetString(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+    End Class
     Partial Friend NotInheritable Class TitleTexts
         Friend Shared Function GetString(ByVal id As Integer) As String
             Return CStr(id)
@@ -277,6 +327,9 @@ Namespace MessageStrings
         Friend Shared Function GetString(ByVal id As Integer) As String
             Return CStr(id)
         End Function
+        Friend Shared Function Ⴃ(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
     End Class
 End Namespace
 Namespace Messages
@@ -297,9 +350,15 @@ Namespace ResourceStrings
         Friend Shared Function GetString(ByVal id As Integer) As String
             Return CStr(id)
         End Function
+        Friend Shared Function Ⴃ(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
     End Class
     Partial Friend NotInheritable Class LookupTables
         Friend Shared Function GetString(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+        Friend Shared Function Ⴃ(ByVal id As Integer) As String
             Return CStr(id)
         End Function
     End Class
@@ -307,7 +366,13 @@ Namespace ResourceStrings
         Friend Shared Function GetString(ByVal id As Integer) As String
             Return CStr(id)
         End Function
+        Friend Shared Function GetText(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
         Friend Shared Function Lookup(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+        Friend Shared Function jip(ByVal id As Integer) As String
             Return CStr(id)
         End Function
     End Class
@@ -315,9 +380,15 @@ Namespace ResourceStrings
         Friend Shared Function GetString(ByVal id As Integer) As String
             Return CStr(id)
         End Function
+        Friend Shared Function Ⴃ(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
     End Class
     Partial Friend NotInheritable Class LookupTables4
         Friend Shared Function GetString(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+        Friend Shared Function Ⴃ(ByVal id As Integer) As String
             Return CStr(id)
         End Function
     End Class
@@ -325,9 +396,15 @@ Namespace ResourceStrings
         Friend Shared Function GetString(ByVal id As Integer) As String
             Return CStr(id)
         End Function
+        Friend Shared Function Ⴃ(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
     End Class
     Partial Friend NotInheritable Class LookupTables6
         Friend Shared Function GetString(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+        Friend Shared Function Ⴃ(ByVal id As Integer) As String
             Return CStr(id)
         End Function
     End Class
@@ -335,9 +412,15 @@ Namespace ResourceStrings
         Friend Shared Function GetString(ByVal id As Integer) As String
             Return CStr(id)
         End Function
+        Friend Shared Function Ⴃ(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
     End Class
     Partial Friend NotInheritable Class StringTable
         Friend Shared Function GetString(ByVal id As Integer) As String
+            Return CStr(id)
+        End Function
+        Friend Shared Function Ⴃ(ByVal id As Integer) As String
             Return CStr(id)
         End Function
     End Class
