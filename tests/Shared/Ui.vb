@@ -22,9 +22,24 @@ Public Module Ui
         Return m.Invoke(If(TypeOf target Is Type, Nothing, target), args)
     End Function
 
-    ' Runs the action, then pumps messages until done() or the timeout; each new window is recorded and hidden.
+    Private _reported As New List(Of Exception)
+    Private _handling As Boolean
+
+    ' As the programs' starts do, an exception a window does not handle is reported (here: recorded)
+    ' and the window goes on; without a handler Mono would dispose the window.
+    Private Sub Report(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
+        _reported.Add(e.Exception)
+    End Sub
+
+    ' Runs the action, then pumps messages until done() or the timeout; each new window is recorded and hidden (a modal one returns Cancel without closing),
+    ' and each exception reported on the way is recorded as a "report" with its message.
     Public Function Run(ByVal action As Action, Optional ByVal done As Func(Of List(Of OpenedForm), Boolean) = Nothing,
                         Optional ByVal timeoutMs As Integer = 10000) As List(Of OpenedForm)
+        If Not _handling Then
+            AddHandler Application.ThreadException, AddressOf Report
+            _handling = True
+        End If
+        _reported.Clear()
         Dim before As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
         Dim seen As New List(Of OpenedForm)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
@@ -47,15 +62,22 @@ Public Module Ui
     End Function
 
     Private Sub Sweep(ByVal before As HashSet(Of Form), ByVal seen As List(Of OpenedForm))
-        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-            If before.Contains(f) OrElse Not f.Visible Then Continue For
-            before.Add(f)
-            Dim o As New OpenedForm With {.TypeName = f.GetType().FullName, .Caption = f.Text, .Form = f}
-            Dim msg As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-            If msg IsNot Nothing Then o.Message = CStr(msg.GetValue(f))
-            seen.Add(o)
-            If f.Modal Then f.DialogResult = DialogResult.Cancel Else f.Hide()
+        For Each ex As Exception In _reported
+            seen.Add(New OpenedForm With {.TypeName = "report", .Message = ex.Message})
         Next
+        _reported.Clear()
+        Dim newest As Form = Nothing
+        For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+            If Not f.Visible OrElse (before.Contains(f) AndAlso Not seen.Any(Function(o) o.Form Is f)) Then Continue For
+            newest = f
+            If seen.Any(Function(o) o.Form Is f) Then Continue For
+            Dim opened As New OpenedForm With {.TypeName = f.GetType().FullName, .Caption = f.Text, .Form = f}
+            Dim msg As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+            If msg IsNot Nothing Then opened.Message = CStr(msg.GetValue(f))
+            seen.Add(opened)
+        Next
+        ' Only the newest window is hidden each time: one below it may still be in its Load.
+        If newest IsNot Nothing Then newest.Hide()
     End Sub
 
     Public Function Opened(ByVal seen As List(Of OpenedForm), ByVal typeName As String) As Boolean

@@ -18,7 +18,14 @@ Public NotInheritable Class UpdaterForm
 
     <STAThread()> _
     Public Shared Sub Main()
+        ' As on .NET, an exception that a window leaves unhandled is reported in the exception
+        ' dialog and the window goes on (Mono would dispose the window instead).
+        AddHandler Application.ThreadException, AddressOf ReportException
         Application.Run(New UpdaterForm)
+    End Sub
+
+    Private Shared Sub ReportException(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
+        If New ThreadExceptionDialog(e.Exception).ShowDialog() = DialogResult.Abort Then End
     End Sub
 
     Public Shared DownloadUrl As String
