@@ -148,7 +148,9 @@ Namespace Dialer
             Dim dt1 As New DataTable
             Dim dt0 As New DataTable
             Dim Quer As String = "select * from reps"
-            Dim chart As String = "select * from "
+            ' The grid's first fill named no table; errors is the table with the ASSIGNED_TO column
+            ' that IDBOX binds below.
+            Dim chart As String = "select * from errors"
             Dim ASS As String = "select ID from reps"
 
             ' Credentials are read from LoginForm's boxes at each query, so every method here
