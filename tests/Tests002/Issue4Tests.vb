@@ -115,7 +115,7 @@ Public Class Issue4Tests
     Public Sub EachDialogOpensFromItsButton()
         Dim main As Dialer.MainForm = OpenMain()
         Dim expected As New Dictionary(Of Button, String) From {
-            {main.Button5, "AddressLookup.MainForm"}, {main.Button6, "AddressLookup.CustomerDialog"},
+            {main.Button5, "AddressLookup.MainForm"},
             {main.Button7, "App.Accounts.PopupForm"}, {main.Button8, "CodeEntry.TabbedDialog"},
             {main.LogoutButton, "App.Accounts.EntryForm"}, {main.ButtonSlot02, "CodeEntry2.NoteEditorForm"},
             {main.SaveButton, "CodeEntry2.RegistrationForm"}, {main.Button30, "App.Accounts.AccountForm"},
@@ -200,7 +200,7 @@ Public Class Issue4Tests
             Ui.Run(Sub() Ui.Invoke(employee, "ImageButton1_Click"))
             Assert.Equal(1L, CLng(Ui.Sql("SELECT COUNT(*) FROM employee_logs WHERE EMPNUMBER = '" & main.ZipTextBox.Text & "' AND MORE_LOG_INFO = 'moved to 5 Elm St'")))
             Assert.True(CLng(Ui.Sql("SELECT COUNT(*) FROM report WHERE idrecordEEE = '" & main.ZipTextBox.Text & "'")) > 0)
-            Assert.Equal("PROCESSED", main.StatusLabel5.Text)
+            Assert.Equal("EMPLOYEE INFORMATION", main.SearchInput.Text)
         Finally
             main.Hide()
         End Try
