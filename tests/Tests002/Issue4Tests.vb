@@ -58,8 +58,8 @@ Public Class Issue4Tests
         Dim onError As ThreadExceptionEventHandler = Sub(s, e) report = e.Exception
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 200}
         AddHandler timer.Tick, Sub()
-                                   main = Application.OpenForms.OfType(Of Dialer.MainForm)().FirstOrDefault()
-                                   If main IsNot Nothing AndAlso main.Visible Then
+                                   main = Application.OpenForms.OfType(Of Dialer.MainForm)().FirstOrDefault(Function(m) m.Visible)
+                                   If main IsNot Nothing Then
                                        timer.Stop()
                                        main.Hide()
                                    End If
