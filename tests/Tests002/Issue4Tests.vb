@@ -229,4 +229,27 @@ Public Class Issue4Tests
             form.Hide()
         End Try
     End Sub
+    <Fact>
+    Public Sub UsageCountsStopAtTheirHiddenSqlAndStartTheStartupTimer()
+        Dim main As Dialer.MainForm = OpenMain()
+        Try
+            Dim seen = Ui.Run(Sub() Ui.Invoke(main, "LoadCallCountsAndCheck"), Function(s) s.Count > 0)
+            Assert.StartsWith(App.Text.StringTable.Decode(41961789), seen.Single().Message)
+            Assert.True(main.StartupTimer.Enabled)
+        Finally
+            main.StartupTimer.Stop()
+            main.Hide()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub SupervisorGateCancelResetsTheSelectorsAndOkStopsAtItsPlaceholderKey()
+        Dialer.MainForm.ActiveFormName = "LID"
+        Dim gate As New App.Forms.LoginForm
+        Ui.Invoke(gate, "ImageButton2_Click")
+        Assert.Equal(App.Text.StringDecryptor.DecryptString(41961799), Dialer.MainForm.ActiveFormName)
+        gate.TextBox1.Text = "secret"
+        Dim err = Assert.Throws(Of System.Reflection.TargetInvocationException)(Sub() Ui.Invoke(gate, "ImageButton1_Click"))
+        Assert.IsType(Of System.Security.Cryptography.CryptographicException)(err.InnerException)
+    End Sub
 End Class

@@ -285,7 +285,7 @@ Partial Friend NotInheritable Class MainForm
         CurrentMode = "sub_mw"
     End Sub
 
-    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles StartupTimer.Tick
+    Private Sub OnTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ScrollTimer.Tick
         ActiveIndex = ActiveIndex + 1
         If ActiveIndex = 10 Then
             Hide()

@@ -205,7 +205,7 @@ Partial Friend NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub CheckStatusTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ScrollTimer.Tick
+    Private Sub CheckStatusTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StartupTimer.Tick
 
         ' This handler never stops itself, so it may call Start on a timer that is already
         ' running, which leaves it running.
