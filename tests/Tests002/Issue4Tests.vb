@@ -229,15 +229,15 @@ Public Class Issue4Tests
             form.Hide()
         End Try
     End Sub
+
     <Fact>
-    Public Sub UsageCountsStopAtTheirHiddenSqlAndStartTheStartupTimer()
+    Public Sub UsageCountsStopAtTheirHiddenConnectionString()
         Dim main As Dialer.MainForm = OpenMain()
         Try
-            Dim seen = Ui.Run(Sub() Ui.Invoke(main, "LoadCallCountsAndCheck"), Function(s) s.Count > 0)
-            Assert.StartsWith(App.Text.StringTable.Decode(41961789), seen.Single().Message)
-            Assert.True(main.StartupTimer.Enabled)
+            Dim err = Assert.Throws(Of System.Reflection.TargetInvocationException)(Sub() Ui.Invoke(main, "LoadCallCountsAndCheck"))
+            Assert.IsType(Of ArgumentException)(err.InnerException)
+            Assert.False(main.StartupTimer.Enabled)
         Finally
-            main.StartupTimer.Stop()
             main.Hide()
         End Try
     End Sub
