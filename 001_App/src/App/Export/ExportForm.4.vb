@@ -11,7 +11,7 @@ Namespace App.Export
             Dim connection As MySqlConnection = New MySqlConnection
             Dim command As MySqlCommand = New MySqlCommand
             Dim adapter As MySqlDataAdapter = New MySqlDataAdapter
-            connection.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";user id=" + LoginForm._lastUserBox.Text + ";pwd=" + LoginForm._lastPasswordBox.Text + ";" + "database=collections"
+            connection.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" + "database=collections"
 
             command.Connection = connection
             command.CommandText = "DELETE from servermodules where Name = @MyName"
@@ -37,17 +37,17 @@ Namespace App.Export
             ' If neither option is checked no list is refreshed; if both are, both refreshes run
             ' in this order.
             If KeywordOption.Checked = True Then
-                RefreshServerModules()
+                LoadByKeyword()
             End If
 
             If DateRangeOption.Checked = True Then
 
-                RefreshAccountModules()
+                LoadByDateRange()
 
             End If
         End Sub
 
-        Private Sub ConfirmSave(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub ConfirmSave(ByVal sender As Object, ByVal e As System.EventArgs) Handles _deleteButton.Click
             ' Every branch inside exits the sub, so this acts as a single check; a blank or
             ' whitespace-only name falls through to the error message.
             While ModuleNameBox.Text.Trim <> ""
@@ -63,7 +63,7 @@ Namespace App.Export
             MessageBox.Show("Please select a module name to delete", "Delete Module Name", MessageBoxButtons.OK, MessageBoxIcon.Error)
         End Sub
 
-        Private Sub ConfirmReload(ByVal sender As Object, ByVal e As System.EventArgs)
+        Private Sub ConfirmReload(ByVal sender As Object, ByVal e As System.EventArgs) Handles _clearButton.Click
             ' State 1 shows the prompt, 2 runs the bulk delete, and 0 leaves; the loop always ends
             ' after one prompt.
             Dim state As Integer = 1
@@ -91,7 +91,7 @@ Namespace App.Export
             Dim adapter As MySqlDataAdapter = New MySqlDataAdapter
 
 
-            connection.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";user id=" + LoginForm._lastUserBox.Text + ";pwd=" + LoginForm._lastPasswordBox.Text + ";" + "database=collections"
+            connection.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" + "database=collections"
 
 
             command.Connection = connection
@@ -147,13 +147,11 @@ Namespace App.Export
             Dim command As MySqlCommand = New MySqlCommand
             Dim adapter As MySqlDataAdapter = New MySqlDataAdapter
             ResultTable.Clear()
-            connection.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";user id=" + LoginForm._lastUserBox.Text + ";pwd=" + LoginForm._lastPasswordBox.Text + ";" + "database=information_schema"
+            connection.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" + "database=information_schema"
 
 
             Dim query As String = "select TABLE_CATALOG, TABLE_SCHEMA, TABLE_NAME from TABLES where table_name = @TableName"
             command.Parameters.AddWithValue("@TableName", KeywordBox.Text)
-
-            connection.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";user id=" + LoginForm._lastUserBox.Text + ";pwd=" + LoginForm._lastPasswordBox.Text + ";" + "database=collections"
 
             Try
                 connection.Open()
@@ -183,7 +181,7 @@ Namespace App.Export
             ' ResultTable is Shared and must already be assigned, or Clear throws; clearing first
             ' stops Fill from appending to the previous result.
             ResultTable.Clear()
-            connection.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";user id=" + LoginForm._lastUserBox.Text + ";pwd=" + LoginForm._lastPasswordBox.Text + ";" + "database=collections"
+            connection.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" + "database=collections"
 
             ''build first date string
             Dim fromDate As String = CStr(FromDatePicker.Value.Year) + "-" + CStr(FromDatePicker.Value.Month) + "-" + CStr(FromDatePicker.Value.Day)
@@ -192,7 +190,7 @@ Namespace App.Export
             command.Parameters.AddWithValue("@FromDate", fromDate)
             command.Parameters.AddWithValue("@ToDate", toDate)
 
-            connection.ConnectionString = "server=" + LoginForm._lastServerBox.Text + ";user id=" + LoginForm._lastUserBox.Text + ";pwd=" + LoginForm._lastPasswordBox.Text + ";" + "database=collections"
+            connection.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" + "database=collections"
 
             Try
                 connection.Open()

@@ -5,7 +5,7 @@ Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
 
-    Private Sub HandleExportClick(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub HandleExportClick(ByVal sender As Object, ByVal e As EventArgs) Handles ExportButton.Click
         If AppState.UserGroup = "Collections" Then
             MessageBox.Show("Not Enough Permissions - (Level 4)", "Insufficient Permissions", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Exit Sub
@@ -20,7 +20,7 @@ Partial Public NotInheritable Class MainForm
             RefreshButton2.BackColor = Color.Yellow
             RefreshButton2.Text = "Busy..."
             ' The file is written by the timed work, so the busy marker is set before it starts.
-            GetRefreshTimer().Start()
+            RefreshTimer.Start()
         End If
     End Sub
 

@@ -9,7 +9,7 @@ Partial Public NotInheritable Class MainForm
     ''' Copies the name and filter editors into the bound fields of every record, one record per
     ''' step. The later fill handlers follow the same pattern.
     ''' </summary>
-    Private Sub ProcessAllRows(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ProcessAllRows(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot32.DoubleClick
 
         ' The pass must start at the first record, because each step writes to the current record
         ' and then moves on.
@@ -30,8 +30,8 @@ Partial Public NotInheritable Class MainForm
 
             ' The source text is read again on every step. Because DoEvents can run inside the
             ' loop, an edit made during the pass reaches only the later records.
-            GetSlot32.Text = get_NameTextBox.Text
-            GetSlot33.Text = get_FilterTextBox.Text
+            Slot32.Text = NameTextBox.Text
+            Slot33.Text = FilterTextBox.Text
 
             ' The write must come before the move, or the first record would be skipped and the
             ' move past the last record would carry the value.
@@ -45,7 +45,7 @@ Partial Public NotInheritable Class MainForm
 
             ' While this option is checked, messages are pumped on every record, whatever
             ' GetInputState reports.
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -60,7 +60,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Fills three fields per record from the email, address and city editors in a single pass.
     ''' </summary>
-    Private Sub CopyRowFieldsToEditors(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyRowFieldsToEditors(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot35.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -75,9 +75,9 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartCount To intTotal
 
-            GetSlot35.Text = get_EmailTextBox.Text
-            GetSlot37.Text = get_AddressTextBox.Text
-            GetSlot36.Text = get_CityTextBox.Text
+            Slot35.Text = EmailTextBox.Text
+            Slot37.Text = AddressTextBox.Text
+            Slot36.Text = CityTextBox.Text
 
             MoveToNextRecord()
 
@@ -85,7 +85,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -101,7 +101,7 @@ Partial Public NotInheritable Class MainForm
     ''' editor and writes nothing. The grid has already been moved to the first record at that
     ''' point.
     ''' </summary>
-    Private Sub ValidateRequiredField(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateRequiredField(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot38.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -113,9 +113,9 @@ Partial Public NotInheritable Class MainForm
 
         ' Compared with the string from the lookup table, not with a literal. Changing that entry
         ' changes which input is refused.
-        If get_CommentTextBox.Text = LookupTables4.GetString(393197363) Then
+        If CommentTextBox.Text = LookupTables4.GetString(393197363) Then
             MessageBox.Show(LookupTables2.Lookup(393195809), StringTables.GetString(1577521116), MessageBoxButtons.OK, MessageBoxIcon.Information)
-            get_CommentTextBox.Focus()
+            CommentTextBox.Focus()
             Exit Sub
         End If
 
@@ -123,14 +123,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartCount To intTotal
 
-            GetSlot38.Text = get_CommentTextBox.Text
+            Slot38.Text = CommentTextBox.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -144,7 +144,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Turns on the save, reset and entry controls used by the fill handlers.
     ''' </summary>
-    Private Sub EnableEditButtons(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub EnableEditButtons(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstMenuItem.Click
 
         SaveButton.Enabled = True
         CategoryBox.Enabled = True
@@ -155,7 +155,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Every record gets the combo's SelectedValue converted with CStr, not its displayed text.
     ''' </summary>
-    Private Sub CopySelectedValue(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopySelectedValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox01.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -170,14 +170,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartCount To intTotal
 
-            GetInputBox01.Text = CStr(CategoryBox.SelectedValue)
+            InputBox01.Text = CStr(CategoryBox.SelectedValue)
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -191,7 +191,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Same check-then-fill shape as ValidateRequiredField, using NameBox2.
     ''' </summary>
-    Private Sub ValidateSelectedField(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateSelectedField(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox02.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -211,14 +211,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartaaCount To intaaTotal2
 
-            GetInputBox02.Text = NameBox2.Text
+            InputBox02.Text = NameBox2.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -233,7 +233,7 @@ Partial Public NotInheritable Class MainForm
     ''' Has no check on the source value, so whatever TypeBox holds, including nothing, is written
     ''' to every record.
     ''' </summary>
-    Private Sub CopyLinkedField(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CopyLinkedField(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox13.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -247,14 +247,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartaaCount To intaaTotal2
 
-            GetInputBox13.Text = TypeBox.Text
+            InputBox13.Text = TypeBox.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -270,7 +270,7 @@ Partial Public NotInheritable Class MainForm
     ''' text. With "A" and "B" the field gets A, the separator, then B. Both parts are read again on
     ''' every step.
     ''' </summary>
-    Private Sub ConcatenateFields(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ConcatenateFields(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox14.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -289,7 +289,7 @@ Partial Public NotInheritable Class MainForm
             firstPart = NoteBox.Text
             secondPart = TotalBox.Text
 
-            GetInputBox14.Text = firstPart + StringTable.GetString(393197120) + secondPart
+            InputBox14.Text = firstPart + StringTable.GetString(393197120) + secondPart
 
             MoveToNextRecord()
 
@@ -297,7 +297,7 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -311,7 +311,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Refuses the fill when FilterBox2 matches the looked-up value.
     ''' </summary>
-    Private Sub ValidateOptionalField(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ValidateOptionalField(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox03.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -331,14 +331,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartaaCount To intaaTotal2
 
-            GetInputBox03.Text = FilterBox2.Text
+            InputBox03.Text = FilterBox2.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -352,7 +352,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Refuses the fill when PhoneBox2 matches the looked-up value.
     ''' </summary>
-    Private Sub VerifyFieldValue(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub VerifyFieldValue(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox04.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -372,14 +372,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartaaCount To intaaTotal2
 
-            GetInputBox04.Text = PhoneBox2.Text
+            InputBox04.Text = PhoneBox2.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -393,7 +393,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Rebuilds the table style only; it does not reread the records.
     ''' </summary>
-    Private Sub ReloadData(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ReloadData(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ResetButton3.Click
 
         InitializeTableStyle()
 
@@ -402,7 +402,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Fills every record from EmailBox2 after the same kind of value check.
     ''' </summary>
-    Private Sub SyncFieldsFromRows(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SyncFieldsFromRows(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox05.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -422,14 +422,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartCount To intTotal
 
-            GetInputBox05.Text = EmailBox2.Text
+            InputBox05.Text = EmailBox2.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -443,7 +443,7 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Fills every record from UserBox2 after the same kind of value check.
     ''' </summary>
-    Private Sub CheckSelectedEntry(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckSelectedEntry(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox06.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -463,14 +463,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartaaCount To intaaTotal2
 
-            GetInputBox06.Text = UserBox2.Text
+            InputBox06.Text = UserBox2.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -485,7 +485,7 @@ Partial Public NotInheritable Class MainForm
     ''' Fills every record from SortBox. The refused value comes from a different table than the
     ''' other checks use.
     ''' </summary>
-    Private Sub CheckEntryLength(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub CheckEntryLength(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox07.DoubleClick
 
         RecordGrid.CurrentRowIndex = 0
         RecordGrid.Select(0)
@@ -505,14 +505,14 @@ Partial Public NotInheritable Class MainForm
 
         For J = StartaaCount To intaaTotal2
 
-            GetInputBox07.Text = SortBox.Text
+            InputBox07.Text = SortBox.Text
             MoveToNextRecord()
 
             If GetInputState() <> 0 Then
                 Application.DoEvents()
             End If
 
-            If GetRadioButton02.Checked Then
+            If RadioButton02.Checked Then
                 Application.DoEvents()
             End If
 
@@ -526,28 +526,28 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' The layout buttons below each rebuild one grid style and do not move through the records.
     ''' </summary>
-    Private Sub ResetView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ResetView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton1.Click
 
         CreateMainGridStyle()
     End Sub
 
-    Private Sub SaveView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub SaveView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton2.Click
 
         CreateSummaryGridStyle()
 
     End Sub
 
-    Private Sub ExportView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ExportView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton3.Click
 
         BuildFirstTableStyle()
     End Sub
 
-    Private Sub PrintView(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub PrintView(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CommandButton4.Click
 
         BuildSecondTableStyle()
     End Sub
 
-    Private Sub ClearForm(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ClearForm(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClearMenuItem.Click
 
         SearchRows()
 

@@ -29,7 +29,7 @@ Friend Class FeedbackForm
         PHONE = Dialer.MainForm.CountryBox.Text + " - " + Dialer.MainForm.QuantityBox.Text
         CONN.ConnectionString = "Server=" + Dialer.LoginForm.SavedServerBox.Text + ";" + _
                                        "Database=" + Dialer.LoginForm.SavedUsernameBox.Text + ";" + _
-                                       "User Id=YOUR_DB_USER;" + _
+                                       "User Id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";" + _
                                        "Password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";"
 
         CMND.Connection = CONN

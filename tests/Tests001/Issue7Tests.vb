@@ -1,0 +1,153 @@
+' Issue 7: the jobs of App/Forms, App/Controls, App/Login, App/LinkEditor and Activation.
+
+<Collection("ui")>
+Public Class Issue7Tests
+
+    ' The program's server login fills the shared login boxes that every job's connection reads.
+    Private Shared Sub SignIn()
+        Dim login As New App.Controls.LoginForm
+        login.ServerTextBox.Text = Ui.Server
+        login.UserNameBox.Text = Ui.User
+        login.PasswordBox.Text = Ui.Password
+        Ui.Invoke(login, "AttemptLogin")
+    End Sub
+
+    Private Shared Function Count(ByVal table As String, ByVal database As String, Optional ByVal where As String = "1") As Integer
+        Return CInt(Ui.Sql("SELECT COUNT(*) FROM " & table & " WHERE " & where, database))
+    End Function
+
+    <Fact>
+    Public Sub SettingsSeedsOneConfigurationRowThenStopsAtTheHiddenBindings()
+        SignIn()
+        Ui.Sql("DELETE FROM configuration", "DATABASE_NAME")
+        Dim settings As New App.Forms.SettingsForm
+        Dim seen = Ui.Run(Sub() settings.Show())
+        Assert.Equal(1, Count("configuration", "DATABASE_NAME"))
+        ' With the row in place Load binds the settings, whose column names are hidden.
+        Dim again As New App.Forms.SettingsForm
+        Dim shown = Ui.Run(Sub() again.Show(), Function(s) s.Count > 0)
+        Assert.NotEmpty(shown)
+        Assert.Equal(1, Count("configuration", "DATABASE_NAME"))
+        settings.Close() : again.Close()
+    End Sub
+
+    ' Opens SettingsForm as the hub does and runs one of its handlers; returns the window it opened.
+    Private Shared Function FromSettings(ByVal code As String, ByVal handler As String, ByVal typeName As String) As Form
+        Dim settings As New App.Forms.SettingsForm
+        Ui.Run(Sub() settings.Show())
+        settings.InputBox.Text = code
+        Dim seen = Ui.Run(Sub() Ui.Invoke(settings, handler, settings, EventArgs.Empty), Function(s) Ui.Opened(s, typeName))
+        settings.Close()
+        Return seen.First(Function(o) o.TypeName = typeName).Form
+    End Function
+
+    <Fact>
+    Public Sub LetterRatesSendUpdatesTheClientsLetterSettingWithTheLookupPick()
+        SignIn()
+        Ui.Sql("DELETE FROM tblCustomer", "COLLECTIONS")
+        Ui.Sql("INSERT INTO tblCustomer VALUES ('acme.example')", "COLLECTIONS")
+        Ui.Sql("DELETE FROM lettersetting", "collect")
+        Ui.Sql("INSERT INTO lettersetting (CLID) VALUES ('C7')", "collect")
+        Dim rate = CType(FromSettings("C7", "OpenDetailDialog", "App.Forms.LetterRateForm"), App.Forms.LetterRateForm)
+        rate.PostedCheckBox.Checked = True
+        Dim seen = Ui.Run(Sub() Ui.Invoke(rate, "PostedLookupButton_Click", rate, EventArgs.Empty), Function(s) Ui.Opened(s, "App.Forms.LookupForm"))
+        Ui.Invoke(seen.First(Function(o) o.TypeName = "App.Forms.LookupForm").Form, "ChooseButton_Click")
+        Assert.Equal("acme.example", rate.PostedLetterBox.Text)
+        rate.RateCheckBox.Checked = True
+        rate.FirstRateBox.Text = "10"
+        rate.SecondRateBox.Text = "20"
+        Ui.Run(Sub() Ui.Invoke(rate, "ImageButton2_Click"))
+        Assert.Equal(1, Count("lettersetting", "collect", "CLID = 'C7' AND USEPOSTED = '1' AND POSTEDLETTER = 'acme.example' AND FIRSTRATE = '10' AND SECONDRATE = '20'"))
+    End Sub
+
+    <Fact>
+    Public Sub LetterRatesRefuseATickedRateWithoutItsValue()
+        SignIn()
+        Ui.Sql("DELETE FROM lettersetting", "collect")
+        Ui.Sql("INSERT INTO lettersetting (CLID) VALUES ('C8')", "collect")
+        Dim rate = CType(FromSettings("C8", "OpenDetailDialog", "App.Forms.LetterRateForm"), App.Forms.LetterRateForm)
+        rate.RateCheckBox.Checked = True
+        rate.FirstRateBox.Text = ""
+        Dim seen = Ui.Run(Sub() Ui.Invoke(rate, "ImageButton2_Click"), Function(s) s.Count > 0)
+        Assert.Equal("SETUP ERROR", seen.Single().Caption)
+        Assert.Equal(0, Count("lettersetting", "collect", "USERATE = '1'"))
+    End Sub
+
+    <Fact>
+    Public Sub LetterHeadSaveInsertsTheNormalForm()
+        SignIn()
+        Ui.Sql("DELETE FROM normal_form", "collectionsmax2")
+        Dim editor = CType(FromSettings("CO1", "OnSummaryButtonClick", "App.Forms.ProductEditorForm"), App.Forms.ProductEditorForm)
+        editor.HEADER1.Text = "ACME"
+        editor.FONT1.Text = "Arial Black"
+        Ui.Run(Sub() Ui.Invoke(editor, "ImageButton2_Click"))
+        Assert.Equal(1, Count("normal_form", "collectionsmax2", "Companycode = 'CO1' AND HEADER1 = 'ACME' AND FONT1 = 'Arial Black'"))
+    End Sub
+
+    <Fact>
+    Public Sub LetterHeadRefusesArialForTheCompanyName()
+        SignIn()
+        Ui.Sql("DELETE FROM normal_form", "collectionsmax2")
+        Dim editor = CType(FromSettings("CO2", "OnSummaryButtonClick", "App.Forms.ProductEditorForm"), App.Forms.ProductEditorForm)
+        editor.HEADER1.Text = "ACME"
+        editor.FONT1.Text = "Arial"
+        Dim seen = Ui.Run(Sub() Ui.Invoke(editor, "ImageButton2_Click"), Function(s) s.Count > 0)
+        Assert.Equal("Fuente Diferente", seen.Single().Caption)
+        Assert.Equal(0, Count("normal_form", "collectionsmax2"))
+    End Sub
+
+    <Fact>
+    Public Sub RemindersSaveReplacesTheAgentsPreferences()
+        SignIn()
+        Ui.Sql("DELETE FROM preference6", "collectors")
+        Dim reminder = CType(FromSettings("AG1", "OnReportButtonClick", "App.Forms.ReminderForm"), App.Forms.ReminderForm)
+        Ui.Run(Sub() Ui.Invoke(reminder, "ImageButton2_Click"))
+        Ui.Run(Sub() Ui.Invoke(reminder, "ImageButton2_Click"))
+        Assert.Equal(1, Count("preference6", "collectors", "nameofagent = 'AG1'"))
+    End Sub
+
+    <Fact>
+    Public Sub MethodRatesInsertOneRowPerListedRatesCode()
+        SignIn()
+        Ui.Sql("DELETE FROM ProcessCodes")
+        Ui.Sql("DELETE FROM MethodRates")
+        Ui.Sql("DELETE FROM MethodCharges")
+        Ui.Sql("INSERT INTO ProcessCodes (BillingDesignationNo, DateAdded, Method) VALUES ('D1', '2024-01-02', 'RATES'), ('D2', '2024-01-03', 'CHARGES'), ('D3', '2024-01-04', 'OTHER')")
+        Dim lookup As New Activation.RecordLookupForm
+        lookup.Show()
+        Application.DoEvents()
+        Ui.Run(Sub() Ui.Invoke(lookup, "RefreshTimer_Tick", lookup, EventArgs.Empty))
+        Assert.Equal(1, Count("MethodRates", "root", "Code = '2024-01-02' AND Rate1 = '52'"))
+        Assert.Equal(1, Count("MethodCharges", "root", "Code = '2024-01-03'"))
+        Assert.Equal(2, Count("MethodRates", "root") + Count("MethodCharges", "root"))
+        lookup.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ActivationRefusesAWrongKeyWhileTheLicenceIsMissing()
+        SignIn()
+        Dim marker As String = Application.StartupPath & "\takingdcplz10.txt"
+        If IO.File.Exists(marker) Then IO.File.Delete(marker)
+        Dim activation = CType(FromSettings("CO3", "OnConfigButtonClick", "Activation.ActivationForm"), Activation.ActivationForm)
+        activation.KeyTextBox.Text = "WRONG-KEY"
+        Ui.Invoke(activation, "CloseButton_Click")
+        Assert.Equal("Please insert disk and click okay", activation.FooterLabel.Text)
+        Assert.Equal("", activation.KeyTextBox.Text)
+        Assert.False(IO.File.Exists(marker))
+    End Sub
+
+    <Fact>
+    Public Sub LogViewerAddsANoteThatShowsInItsList()
+        SignIn()
+        Ui.Sql("DELETE FROM Logs", "collections")
+        Billing.MainForm.CodeBox = New TextBox With {.Text = "K1"}
+        Dim viewer As New App.Controls.LogViewerForm
+        Ui.Run(Sub() viewer.Show())
+        viewer.editLOG.Text = "called, promised to pay"
+        Ui.Run(Sub() Ui.Invoke(viewer, "addLOG", viewer, EventArgs.Empty))
+        Dim shown = CType(viewer.DataGrid1.DataSource, DataTable)
+        Assert.Equal("called, promised to pay", CStr(shown.Rows.Cast(Of DataRow)().Single()("Log_Entry")))
+        viewer.Close()
+    End Sub
+
+End Class
