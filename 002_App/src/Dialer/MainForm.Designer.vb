@@ -107,7 +107,6 @@ Partial Friend NotInheritable Class MainForm
     Friend WithEvents DataLabel25 As System.Windows.Forms.Label
     Friend WithEvents DataLabel26 As System.Windows.Forms.Label
     Friend WithEvents DataLabel27 As System.Windows.Forms.Label
-    Friend WithEvents DialTimer As System.Windows.Forms.Timer
     Friend WithEvents EighteenthWatchedBox As System.Windows.Forms.TextBox
     Friend WithEvents EighthStatusInput As System.Windows.Forms.TextBox
     Friend WithEvents EighthWatchedBox As System.Windows.Forms.TextBox
@@ -689,7 +688,6 @@ Partial Friend NotInheritable Class MainForm
         Me.CallTimer = New System.Windows.Forms.Timer(Me._components)
         Me.StartupTimer = New System.Windows.Forms.Timer(Me._components)
         Me.Notifier = New VbPowerPack.NotificationWindow()
-        Me.DialTimer = New System.Windows.Forms.Timer(Me._components)
         Me.ProcessTimer = New System.Windows.Forms.Timer(Me._components)
         Me.GetTimer3 = New System.Windows.Forms.Timer(Me._components)
         CountLabel2 = New System.Windows.Forms.Label()
