@@ -913,3 +913,208 @@ CREATE TABLE IF NOT EXISTS `collections`.`Logs` (
   `Entered_by` VARCHAR(255) NULL,
   PRIMARY KEY (`LogID`)
 ) CHARACTER SET utf8mb4;
+
+-- issue 9: App/Forms2, App/Export
+CREATE DATABASE IF NOT EXISTS `viewdb` CHARACTER SET utf8mb4;
+CREATE DATABASE IF NOT EXISTS `weltevia_autos` CHARACTER SET utf8mb4;
+CREATE DATABASE IF NOT EXISTS `cmmax_a_cm` CHARACTER SET utf8mb4;
+CREATE DATABASE IF NOT EXISTS `maxdb2011` CHARACTER SET utf8mb4;
+CREATE DATABASE IF NOT EXISTS `clientdb` CHARACTER SET utf8mb4;
+-- Forms2.DataSourceForm: brands and years, then the credit row (PDI, Brand, Year)
+CREATE TABLE IF NOT EXISTS `viewdb`.`Make` (
+  `Brand` VARCHAR(255) NULL,
+  `Year_start` VARCHAR(255) NULL
+) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `weltevia_autos`.`credit` (
+  `PDI` VARCHAR(255) NULL,
+  `Brand` VARCHAR(255) NULL,
+  `Year` VARCHAR(255) NULL
+) CHARACTER SET utf8mb4;
+-- Forms2.MainForm4 (commission settings)
+CREATE TABLE IF NOT EXISTS `cmmax_a_cm`.`cm_config` (
+  `codificacao` VARCHAR(100) NULL,
+  `Perc1` VARCHAR(100) NULL,
+  `Perc2` VARCHAR(100) NULL,
+  `Perc3` VARCHAR(100) NULL,
+  `Perc4` VARCHAR(100) NULL,
+  `Perc5` VARCHAR(100) NULL,
+  `Perc6` VARCHAR(100) NULL,
+  `Perc7` VARCHAR(100) NULL,
+  `Perc8` VARCHAR(100) NULL,
+  `Perc9` VARCHAR(100) NULL,
+  `analista` VARCHAR(100) NULL,
+  `analista1` VARCHAR(100) NULL,
+  `analista2` VARCHAR(100) NULL,
+  `cod_user` VARCHAR(100) NULL,
+  `margemextra` VARCHAR(100) NULL,
+  `mes1` VARCHAR(100) NULL,
+  `mes2` VARCHAR(100) NULL,
+  `mes3` VARCHAR(100) NULL,
+  `mes4` VARCHAR(100) NULL,
+  `mes5` VARCHAR(100) NULL,
+  `mes6` VARCHAR(100) NULL,
+  `mes7` VARCHAR(100) NULL,
+  `mes8` VARCHAR(100) NULL,
+  `mes9` VARCHAR(100) NULL,
+  `mes10` VARCHAR(100) NULL,
+  `mes11` VARCHAR(100) NULL,
+  `mes12` VARCHAR(100) NULL,
+  `meta1` VARCHAR(100) NULL,
+  `meta2` VARCHAR(100) NULL,
+  `meta3` VARCHAR(100) NULL,
+  `meta4` VARCHAR(100) NULL,
+  `meta5` VARCHAR(100) NULL,
+  `meta6` VARCHAR(100) NULL,
+  `meta7` VARCHAR(100) NULL,
+  `meta8` VARCHAR(100) NULL,
+  `meta9` VARCHAR(100) NULL,
+  `operacao` VARCHAR(100) NULL,
+  `percentualcomissao` VARCHAR(100) NULL,
+  `percentualcomissao1` VARCHAR(100) NULL,
+  `percentualcomissao2` VARCHAR(100) NULL,
+  `prioridade2` VARCHAR(100) NULL,
+  `prioridade3` VARCHAR(100) NULL,
+  `pvd1` VARCHAR(100) NULL,
+  `pvd2` VARCHAR(100) NULL,
+  `pvd3` VARCHAR(100) NULL,
+  `pvd4` VARCHAR(100) NULL,
+  `pvd5` VARCHAR(100) NULL,
+  `pvd6` VARCHAR(100) NULL,
+  `pvd7` VARCHAR(100) NULL,
+  `pvd8` VARCHAR(100) NULL,
+  `pvd9` VARCHAR(100) NULL,
+  `pvd10` VARCHAR(100) NULL,
+  `pvd11` VARCHAR(100) NULL,
+  `pvd12` VARCHAR(100) NULL,
+  `pvd13` VARCHAR(100) NULL,
+  `pvd14` VARCHAR(100) NULL,
+  `pvd15` VARCHAR(100) NULL,
+  `pvd16` VARCHAR(100) NULL,
+  `pvd17` VARCHAR(100) NULL,
+  `pvd18` VARCHAR(100) NULL,
+  `pvd19` VARCHAR(100) NULL,
+  `pvd20` VARCHAR(100) NULL,
+  `pvd21` VARCHAR(100) NULL,
+  `pvd22` VARCHAR(100) NULL,
+  `pvd23` VARCHAR(100) NULL,
+  `pvd24` VARCHAR(100) NULL,
+  `pvd25` VARCHAR(100) NULL,
+  `pvd26` VARCHAR(100) NULL,
+  `pvd27` VARCHAR(100) NULL,
+  `pvd28` VARCHAR(100) NULL,
+  `pvd29` VARCHAR(100) NULL,
+  `pvd30` VARCHAR(100) NULL,
+  `pvd31` VARCHAR(100) NULL,
+  `pvd32` VARCHAR(100) NULL,
+  `pvd33` VARCHAR(100) NULL,
+  `pvd34` VARCHAR(100) NULL,
+  `pvd35` VARCHAR(100) NULL,
+  `pvd36` VARCHAR(100) NULL,
+  `pvd37` VARCHAR(100) NULL,
+  `pvd38` VARCHAR(100) NULL,
+  `pvd39` VARCHAR(100) NULL,
+  `pvd40` VARCHAR(100) NULL,
+  `pvd41` VARCHAR(100) NULL,
+  `pvd42` VARCHAR(100) NULL,
+  `pvd43` VARCHAR(100) NULL,
+  `pvd44` VARCHAR(100) NULL,
+  `pvd45` VARCHAR(100) NULL,
+  `pvd46` VARCHAR(100) NULL,
+  `pvd47` VARCHAR(100) NULL,
+  `pvd48` VARCHAR(100) NULL,
+  `pvd49` VARCHAR(100) NULL,
+  `pvd50` VARCHAR(100) NULL,
+  `pvd51` VARCHAR(100) NULL,
+  `pvd52` VARCHAR(100) NULL,
+  `pvd53` VARCHAR(100) NULL,
+  `pvd54` VARCHAR(100) NULL,
+  `pvd55` VARCHAR(100) NULL,
+  `pvd56` VARCHAR(100) NULL,
+  `pvd57` VARCHAR(100) NULL,
+  `pvd58` VARCHAR(100) NULL,
+  `pvd59` VARCHAR(100) NULL,
+  `pvd60` VARCHAR(100) NULL
+) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `cmmax_a_cm`.`commax` (
+  `pro` VARCHAR(255) NULL,
+  `prioridade2` VARCHAR(255) NULL,
+  `comissoestotal` VARCHAR(255) NULL,
+  `margdesc` VARCHAR(255) NULL,
+  `comissaopadrao` VARCHAR(255) NULL
+) CHARACTER SET utf8mb4;
+-- Forms2.MainForm2: the client number ValidateAndRegister inserts
+CREATE TABLE IF NOT EXISTS `clientdb`.`clients` (
+  `clientno` VARCHAR(255) NULL
+) CHARACTER SET utf8mb4;
+-- Export.EntryForm (ticket texts)
+CREATE TABLE IF NOT EXISTS `maxdb2011`.`tmaxtextos` (
+  `Texto` VARCHAR(255) NULL,
+  `Importe` VARCHAR(255) NULL,
+  `Tipo` VARCHAR(255) NULL
+) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `maxdb2011`.`maxtextos` (
+  `Texto` VARCHAR(255) NULL,
+  `Fecha` VARCHAR(255) NULL,
+  `Importe` VARCHAR(255) NULL,
+  `idTicket` VARCHAR(255) NULL,
+  `Ayo` VARCHAR(255) NULL,
+  `Mes` VARCHAR(255) NULL,
+  `Estatus` VARCHAR(255) NULL
+) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `maxdb2011`.`taco` (
+  `txDescripcion` VARCHAR(255) NULL,
+  `BH` VARCHAR(255) NULL,
+  `idTicket` VARCHAR(255) NULL
+) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `maxdb2011`.`sTickets` (
+  `sTicket` VARCHAR(255) NULL,
+  `Método` VARCHAR(255) NULL,
+  `txDescripcion` VARCHAR(255) NULL,
+  `Compañía` VARCHAR(255) NULL,
+  `Documento` VARCHAR(255) NULL,
+  `Comentario` VARCHAR(255) NULL,
+  `Vendedor` VARCHAR(255) NULL,
+  `Canal` VARCHAR(255) NULL,
+  `Opened` VARCHAR(255) NULL,
+  `Closed` VARCHAR(255) NULL,
+  `Letra` VARCHAR(255) NULL,
+  `CanalMT` VARCHAR(255) NULL,
+  `sVendedor` VARCHAR(255) NULL,
+  `Monto` VARCHAR(255) NULL,
+  `Semana` VARCHAR(255) NULL,
+  `BH` VARCHAR(255) NULL,
+  `idTicketOrigen` VARCHAR(255) NULL,
+  `idTicketPTs` VARCHAR(255) NULL,
+  `idFactura` VARCHAR(255) NULL,
+  `FacturasPTs` VARCHAR(255) NULL,
+  `Firma` VARCHAR(255) NULL,
+  `idReporte` VARCHAR(255) NULL,
+  `sti` VARCHAR(255) NULL,
+  `ban` VARCHAR(255) NULL,
+  `idTRA` VARCHAR(255) NULL,
+  `Fecha_Sent` VARCHAR(255) NULL,
+  `Razon` VARCHAR(255) NULL,
+  `Fecha_Pag` VARCHAR(255) NULL,
+  `Referencia` VARCHAR(255) NULL,
+  `idFacturap` VARCHAR(255) NULL,
+  `idRevision` VARCHAR(255) NULL
+) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `maxdb2011`.`tComentarios` (
+  `sTicket` VARCHAR(255) NULL,
+  `Departamento` VARCHAR(255) NULL,
+  `Comentario` VARCHAR(255) NULL,
+  `LastMod` VARCHAR(255) NULL,
+  `FechaEvento` VARCHAR(255) NULL,
+  `HoraEvento` VARCHAR(255) NULL,
+  `HoraRecordatorio` VARCHAR(255) NULL
+) CHARACTER SET utf8mb4;
+-- Export.ExportForm (module deletion)
+CREATE TABLE IF NOT EXISTS `collections`.`servermodules` (
+  `Name` VARCHAR(255) NULL
+) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `collections`.`accessmodules` (
+  `Name` VARCHAR(255) NULL,
+  `ModuleName` VARCHAR(255) NULL,
+  `DBHeader` VARCHAR(255) NULL,
+  `lastaccessed` DATE NULL
+) CHARACTER SET utf8mb4;

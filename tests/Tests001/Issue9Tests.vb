@@ -1,0 +1,121 @@
+' Issue 9: the jobs of App/Forms2 and App/Export.
+Imports System.Threading
+
+<Collection("ui")>
+Public Class Issue9Tests
+
+    ' The program's server login fills the shared login boxes that every job's connection reads.
+    Private Shared Sub SignIn()
+        Dim login As New App.Controls.LoginForm
+        login.ServerTextBox.Text = Ui.Server
+        login.UserNameBox.Text = Ui.User
+        login.PasswordBox.Text = Ui.Password
+        Ui.Invoke(login, "AttemptLogin")
+    End Sub
+
+    Private Shared Function Count(ByVal table As String, ByVal database As String, Optional ByVal where As String = "1") As Integer
+        Return CInt(Ui.Sql("SELECT COUNT(*) FROM " & table & " WHERE " & where, database))
+    End Function
+
+    ' Runs the action and answers every question box it asks with the given button.
+    Private Shared Function Answer(ByVal action As Action, ByVal reply As DialogResult) As List(Of String)
+        Dim asked As New List(Of String)
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If f.Modal AndAlso f.Visible Then asked.Add(f.Text) : f.DialogResult = reply
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+        End Try
+        Return asked
+    End Function
+
+    <Fact>
+    Public Sub ModuleDeletionRemovesTheNamedServerModule()
+        SignIn()
+        Ui.Sql("DELETE FROM servermodules", "collections")
+        Ui.Sql("INSERT INTO servermodules (Name) VALUES ('billing'), ('letters')", "collections")
+        Dim export As New App.Export.ExportForm
+        export.Show()
+        export.ModuleNameBox.Text = "billing"
+        Dim asked = Answer(Sub() Ui.Invoke(export, "ConfirmSave", export, EventArgs.Empty), DialogResult.Yes)
+        Assert.Equal({"Delete Parameter"}, asked.ToArray())
+        Assert.Equal(0, Count("servermodules", "collections", "Name = 'billing'"))
+        Assert.Equal(1, Count("servermodules", "collections"))
+        export.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ModuleDeletionAnsweredNoKeepsTheModule()
+        SignIn()
+        Ui.Sql("DELETE FROM servermodules", "collections")
+        Ui.Sql("INSERT INTO servermodules (Name) VALUES ('billing')", "collections")
+        Dim export As New App.Export.ExportForm
+        export.Show()
+        export.ModuleNameBox.Text = "billing"
+        Answer(Sub() Ui.Invoke(export, "ConfirmSave", export, EventArgs.Empty), DialogResult.No)
+        Assert.Equal(1, Count("servermodules", "collections"))
+        export.Close()
+    End Sub
+
+    <Fact>
+    Public Sub BrandAndYearSaveACreditRowAndFillTheCommissionForm()
+        SignIn()
+        Ui.Sql("DELETE FROM Make", "viewdb")
+        Ui.Sql("INSERT INTO Make (Brand, Year_start) VALUES ('Ford', '2001'), ('Ford', '2003'), ('Kia', '2010')", "viewdb")
+        Ui.Sql("DELETE FROM credit", "weltevia_autos")
+        Dim commission As New App.Forms2.MainForm4
+        Dim seen = Ui.Run(Sub() Ui.Invoke(commission, "OnFirstButtonClick", commission, EventArgs.Empty), Function(s) Ui.Opened(s, "App.Forms2.DataSourceForm"))
+        Dim source = CType(seen.First(Function(o) o.TypeName = "App.Forms2.DataSourceForm").Form, App.Forms2.DataSourceForm)
+        source.Show()
+        source.databaseComboBox2.SelectedIndex = 0
+        Ui.Run(Sub() source.databaseComboBox2.SelectedValue = "Ford", Function(s) source.tableComboBox2.Items.Count > 0)
+        source.tableComboBox2.SelectedIndex = 0
+        Ui.Run(Sub() Ui.Invoke(source, "confirmButton2_Click"))
+        Assert.Equal(1, Count("credit", "weltevia_autos", "Brand = 'Ford' AND Year = '2001'"))
+        Assert.Equal("Ford", App.Forms2.MainForm4.FirstInput.Text)
+        Assert.Equal("2001", App.Forms2.MainForm4.SecondInput.Text)
+    End Sub
+
+    <Fact>
+    Public Sub LetterTemplateAddsALibraryRow()
+        SignIn()
+        Ui.Sql("DELETE FROM library_template", "maxadmin")
+        Ui.Sql("DELETE FROM bkgletters", "maxadmin")
+        Ui.Sql("INSERT INTO bkgletters (letttert_name, name) VALUES ('SRC1', 'Reminder')", "maxadmin")
+        Dim menu As New App.Export.FirstMenuDialog
+        menu.Show()
+        App.Export.FirstMenuDialog.svr.Text = "SRC1"
+        Dim seen = Ui.Run(Sub() Ui.Invoke(menu, "TemplateButton_Click", menu, EventArgs.Empty), Function(s) Ui.Opened(s, "App.Export.ItemEditForm"))
+        Dim editor = CType(seen.First(Function(o) o.TypeName = "App.Export.ItemEditForm").Form, App.Export.ItemEditForm)
+        editor.LetterNameBox.Text = "Reminder"
+        editor.DescriptionBox.Text = "reminder.doc"
+        editor.PathBox.Text = "C:\letters"
+        editor.OptionTwo.Checked = True
+        editor.ModeFive.Checked = True
+        Try
+            Ui.Run(Sub() Ui.Invoke(editor, "CancelImageButton_Click"))
+        Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is IndexOutOfRangeException
+            ' After the save, Mono's DataGrid fails to reselect the row in the refilled letter list.
+        End Try
+        Assert.Equal(1, Count("library_template", "maxadmin", "sourcedata = 'SRC1' AND name = 'Reminder' AND category = 'Regular' AND description = 'Check'"))
+        menu.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LetterTemplateRefusesAnEmptyName()
+        SignIn()
+        Ui.Sql("DELETE FROM library_template", "maxadmin")
+        Dim editor As New App.Export.ItemEditForm
+        editor.LetterNameBox.Text = " "
+        Dim seen = Ui.Run(Sub() Ui.Invoke(editor, "CancelImageButton_Click"), Function(s) s.Count > 0)
+        Assert.Equal("Library Wizard", seen.Single().Caption)
+        Assert.Equal(0, Count("library_template", "maxadmin"))
+    End Sub
+
+End Class
