@@ -118,4 +118,32 @@ Public Class Issue9Tests
         Assert.Equal(0, Count("library_template", "maxadmin"))
     End Sub
 
+    <Fact>
+    Public Sub SavedMappingHoldsTheHeaderAndOneLinePerDropdown()
+        Dim tools As New App.Forms2.MainForm
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "i9-mapping.txt")
+        If IO.File.Exists(file) Then IO.File.Delete(file)
+        tools.SortCombo.Text = "Account"
+        tools.SaveDialog.FileName = file
+        ' SaveFileAndStart stops at its hidden filter; the timer it starts runs the export.
+        Dim seen = Ui.Run(Sub() tools.refreshTimer2.Start(), Function(s) s.Count > 0)
+        Dim lines = IO.File.ReadAllLines(file)
+        Assert.Equal(165, lines.Length)
+        Assert.Equal("393196445", lines(0))
+        Assert.Equal("Account", lines(1))
+        Assert.False(tools.refreshTimer2.Enabled)
+    End Sub
+
+    <Fact>
+    Public Sub CsvImportStartPublishesTheDropdownsThenStopsAtTheHiddenFilter()
+        Dim tools As New App.Forms2.MainForm
+        tools.SortCombo.Items.Add("old")
+        Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Ui.Invoke(tools, "RunImport", tools, EventArgs.Empty))
+        Assert.IsType(Of ArgumentException)(ex.InnerException)
+        Assert.Same(tools.SortCombo, App.Forms2.MainForm.ChoiceBox001)
+        Assert.Same(tools.StyleComboBox, App.Forms2.MainForm.ChoiceBox164)
+        Assert.Same(tools.CountLabel, App.Forms2.MainForm.StatusLabel)
+        Assert.Empty(tools.SortCombo.Items)
+    End Sub
+
 End Class
