@@ -146,4 +146,37 @@ Public Class Issue9Tests
         Assert.Empty(tools.SortCombo.Items)
     End Sub
 
+    ' Billing.MainForm publishes its boxes through shared fields when it opens the ticket texts;
+    ' here they are given plain boxes holding the ticket's values.
+    Private Shared Sub PublishTicket(ByVal ticket As String)
+        For Each f In GetType(Billing.MainForm).GetFields(Reflection.BindingFlags.Public Or Reflection.BindingFlags.Static)
+            If f.FieldType Is GetType(TextBox) Then f.SetValue(Nothing, New TextBox)
+            If f.FieldType Is GetType(DataTable) AndAlso f.GetValue(Nothing) Is Nothing Then f.SetValue(Nothing, New DataTable)
+        Next
+        Billing.MainForm.CodeBox.Text = ticket
+        Billing.MainForm.EntryTextBox02.Text = "Transfer"
+        Billing.MainForm.EntryTextBox22.Text = "150"
+    End Sub
+
+    <Fact>
+    Public Sub TicketTextSaveUpdatesTheTicketAndLogsAComment()
+        SignIn()
+        Ui.Sql("DELETE FROM sTickets", "maxdb2011")
+        Ui.Sql("DELETE FROM tComentarios", "maxdb2011")
+        Ui.Sql("DELETE FROM tmaxtextos", "maxdb2011")
+        Ui.Sql("INSERT INTO sTickets (sTicket) VALUES ('T1'), ('T2')", "maxdb2011")
+        Ui.Sql("INSERT INTO tmaxtextos (Texto, Importe, Tipo) VALUES ('Cuota', '10', 'OB'), ('Otro', '5', 'XX')", "maxdb2011")
+        PublishTicket("T1")
+        Dim entry As New App.Export.EntryForm
+        entry.Show()
+        Assert.Equal(1, CType(entry.DataGrid1.DataSource, DataTable).Rows.Count)
+        entry.RadioButton1.Checked = True
+        Dim seen = Ui.Run(Sub() Ui.Invoke(entry, "ImageButton1_Click"))
+        Assert.Empty(seen)
+        Assert.Equal(1, Count("sTickets", "maxdb2011", "sTicket = 'T1' AND Razon = 'Lote Es' AND `Método` = 'Transfer' AND idTRA = 'Cuota'"))
+        Assert.Equal(0, Count("sTickets", "maxdb2011", "sTicket = 'T2' AND Razon IS NOT NULL"))
+        Assert.Equal(1, Count("tComentarios", "maxdb2011", "sTicket = 'T1' AND Departamento = 'Compuesto'"))
+        Assert.False(entry.Visible)
+    End Sub
+
 End Class

@@ -354,6 +354,8 @@ Public Class EntryForm
             cmd.Parameters.Add("@FechaHora", dateText & separator & timeText)
             cmd.Parameters.Add("@FechaEvento", dateText.ToString)
             cmd.Parameters.Add("@Comentario", comment)
+            cmd.Parameters.Add("@Hora", "")
+            cmd.Parameters.Add("@HoraRecordatorio", timeText)
             cmd.ExecuteNonQuery()
         Catch ex As MySqlException
             MsgBox("Ocurrio el sig. error" & ex.Message)
