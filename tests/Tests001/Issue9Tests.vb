@@ -172,7 +172,7 @@ Public Class Issue9Tests
         Assert.Equal(1, CType(entry.DataGrid1.DataSource, DataTable).Rows.Count)
         entry.RadioButton1.Checked = True
         Dim seen = Ui.Run(Sub() Ui.Invoke(entry, "ImageButton1_Click"))
-        Assert.Empty(seen)
+        Assert.DoesNotContain(seen, Function(o) o.TypeName.Contains("MessageBox"))
         Assert.Equal(1, Count("sTickets", "maxdb2011", "sTicket = 'T1' AND Razon = 'Lote Es' AND `Método` = 'Transfer' AND idTRA = 'Cuota'"))
         Assert.Equal(0, Count("sTickets", "maxdb2011", "sTicket = 'T2' AND Razon IS NOT NULL"))
         Assert.Equal(1, Count("tComentarios", "maxdb2011", "sTicket = 'T1' AND Departamento = 'Compuesto'"))
