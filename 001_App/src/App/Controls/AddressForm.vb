@@ -21,7 +21,7 @@ Public Class AddressForm
 
         aSQL = "SELECT * FROM USERS ORDER BY USERNAME ASC"
 
-        msconnect.ConnectionString = "Data Source=" & App.Controls.LoginForm._lastServerBox.Text & ";Initial Catalog=" & App.Controls.LoginForm._lastUserBox.Text & ";Persist Security Info=True;User ID=" & App.Controls.LoginForm._lastPasswordBox.Text & ";Password="
+        msconnect.ConnectionString = "Data Source=" & App.Controls.LoginForm._lastServerBox.Text & ";Initial Catalog=DATABASE_NAME;Persist Security Info=True;User ID=" & App.Controls.LoginForm._lastUserBox.Text & ";Password=" & App.Controls.LoginForm._lastPasswordBox.Text
 
         Try
             msconnect.Open()
@@ -64,7 +64,7 @@ Public Class AddressForm
         Dim mscommand As New MySql.Data.MySqlClient.MySqlCommand
         Dim thatdataadapter As New MySql.Data.MySqlClient.MySqlDataAdapter
 
-        msconnect.ConnectionString = "Data Source=" & App.Controls.LoginForm._lastServerBox.Text & ";Initial Catalog=" & App.Controls.LoginForm._lastUserBox.Text & ";Persist Security Info=True;User ID=" & App.Controls.LoginForm._lastPasswordBox.Text & ";Password="
+        msconnect.ConnectionString = "Data Source=" & App.Controls.LoginForm._lastServerBox.Text & ";Initial Catalog=DATABASE_NAME;Persist Security Info=True;User ID=" & App.Controls.LoginForm._lastUserBox.Text & ";Password=" & App.Controls.LoginForm._lastPasswordBox.Text
 
         mscommand.Connection = msconnect
         Try

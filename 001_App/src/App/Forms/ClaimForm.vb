@@ -116,6 +116,8 @@ Public Class ClaimForm
             mycommand.Prepare()
             mycommand.Parameters.Add("@user", Billing.MainForm.CodeBox.Text)
             mycommand.Parameters.Add("@Pass", UserPrivileges)
+            mycommand.Parameters.Add("@privilege", UserPrivileges)
+            mycommand.Parameters.Add("@entrytype", TypeString)
             mycommand.Parameters.Add("@time", DateTime.Now().ToShortTimeString)
             ' Date, "TASKS" and time are joined with no separator, in the current culture's short
             ' formats.

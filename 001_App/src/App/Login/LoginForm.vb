@@ -22,7 +22,7 @@ Public NotInheritable Class LoginForm
         End If
 
         cn = New MySqlConnection
-        cn.ConnectionString = "Persist Security Info=False;Database=" + App.Controls.LoginForm._lastServerBox.Text + ";server=localhost;user id=root" & _
+        cn.ConnectionString = "Persist Security Info=False;Database=maxadmin;server=localhost;user id=root" & _
                 ";pwd=" + TextBox1.Text + ";"
 
         Try
@@ -64,7 +64,7 @@ Public NotInheritable Class LoginForm
         Dim da As New MySqlDataAdapter
         cmd.Connection = cn
         cmd.CommandText = "INSERT INTO users(UserID,Nombres,Pass,Nivel,Estado) VALUES ('Administrador','Administrador Maxadmin','1','Administrador','1')"
-        cn.ConnectionString = "Persist Security Info=False;Database=" + App.Controls.LoginForm._lastServerBox.Text + ";server=localhost;user id=root" & _
+        cn.ConnectionString = "Persist Security Info=False;Database=maxadmin;server=localhost;user id=root" & _
                 ";pwd=" + TextBox1.Text + ";"
 
         Try

@@ -61,6 +61,7 @@ Public Class SalesEntryForm
             icmd.Parameters.Add("?t6", CellPhoneBox.Text)
 
             icmd.Parameters.Add("?t7", NotesBox.Text)
+            icmd.Parameters.Add("?t8", SalesmanNameBox.Text)
 
             icmd.ExecuteNonQuery()
 
