@@ -8,7 +8,7 @@ Partial Public NotInheritable Class MainForm2
     ''' <summary>
     ''' Each check stops at its first failure and focuses that box, so later fields go unchecked.
     ''' </summary>
-    Private Sub ValidateAndRegister()
+    Private Sub ValidateAndRegister() Handles ImageButton1.Click
 
         ' This uses And, not AndAlso, so both boxes are always read. The account counts as blank
         ' only when both are empty.
@@ -133,7 +133,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
     
-    Private Sub OnStatusTimerTick(sender As Object, e As EventArgs)
+    Private Sub OnStatusTimerTick(sender As Object, e As EventArgs) Handles StartTimer.Tick
         ' Only the exact text "Single Payment" hides the two controls and starts the refresh
         ' timer.
         If QueryBox.Text = "Single Payment" Then

@@ -433,7 +433,7 @@ Partial Public NotInheritable Class MainForm2
     ''' and it is cleared so the user retypes the value. Text equal to the comparison value is let
     ''' through without the numeric check.
     ''' </summary>
-    Private Sub ValidateReportBox(sender As Object, e As EventArgs)
+    Private Sub ValidateReportBox(sender As Object, e As EventArgs) Handles ReportBox.Leave
         If Me.ReportBox.Text = LookupTables6.Ⴃ(393197354) Then
             Exit Sub
         End If

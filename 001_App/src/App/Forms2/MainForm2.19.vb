@@ -10,7 +10,7 @@ Partial Public NotInheritable Class MainForm2
     ''' it gets its own line here. No step depends on another, so the order of the lines does not
     ''' matter.
     ''' </summary>
-    Private Sub ResetAllFields(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ResetAllFields(ByVal sender As Object, ByVal e As System.EventArgs) Handles ImageButton2.Click
         ' Clear leaves each box empty, not holding the default text the validators compare
         ' against. A validator that runs on a reset numeric box judges the empty text by the same
         ' two checks as typed input.
@@ -205,7 +205,7 @@ Partial Public NotInheritable Class MainForm2
     ''' else is warned about, refocused and cleared. The next nineteen validators repeat this
     ''' pattern, one box each, differing only in the box and the lookup keys.
     ''' </summary>
-    Private Sub ValidateFirstEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateFirstEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxA1.Leave
         ' The default-text check runs before IsNumeric so the box's default text is accepted
         ' whether or not it parses as a number. Without it, an untouched box would raise the
         ' warning and be emptied. The match is exact, so the default text with added spaces falls
@@ -231,7 +231,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateSecondEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateSecondEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxA2.Leave
         ' Same pattern as ValidateFirstEntry, for NumericBoxA2.
         If NumericBoxA2.Text = StringTable.Ⴃ(393197363) Then
             Exit Sub
@@ -245,7 +245,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateThirdEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateThirdEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxA3.Leave
         If NumericBoxA3.Text = LookupTables5.Ⴃ(393197341) Then
             Exit Sub
         End If
@@ -258,7 +258,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateFourthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateFourthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxA4.Leave
         If NumericBoxA4.Text = LookupTables4.Ⴃ(393197363) Then
             Exit Sub
         End If
@@ -271,7 +271,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateFifthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateFifthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxA5.Leave
         If NumericBoxA5.Text = LookupTables3.Ⴃ(393197369) Then
             Exit Sub
         End If
@@ -284,7 +284,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateSixthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateSixthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxA6.Leave
         If NumericBoxA6.Text = StringTables.Ⴃ(1577521140) Then
             Exit Sub
         End If
@@ -297,7 +297,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateSeventhEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateSeventhEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxA7.Leave
         If NumericBoxA7.Text = LookupTables7.Ⴃ(393197369) Then
             Exit Sub
         End If
@@ -310,7 +310,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateEighthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateEighthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxA8.Leave
         If NumericBoxA8.Text = Lexicon.Ⴃ(393197374) Then
             Exit Sub
         End If
@@ -323,7 +323,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateNinthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateNinthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxA9.Leave
         If NumericBoxA9.Text = LookupTables6.Ⴃ(393197354) Then
             Exit Sub
         End If
@@ -336,7 +336,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateTenthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateTenthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxA10.Leave
         If NumericBoxA10.Text = LookupTables.Ⴃ(393197369) Then
             Exit Sub
         End If
@@ -355,7 +355,7 @@ Partial Public NotInheritable Class MainForm2
     ''' B10 validators pair with A1 to A10 this way, and a key changed on one side is not changed on
     ''' the other.
     ''' </summary>
-    Private Sub ValidateEleventhEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateEleventhEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxB1.Leave
         If NumericBoxB1.Text = LookupTables2.jip(393197357) Then
             Exit Sub
         End If
@@ -368,7 +368,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateTwelfthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateTwelfthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxB2.Leave
         ' Same keys as ValidateSecondEntry, applied to NumericBoxB2.
         If NumericBoxB2.Text = StringTable.Ⴃ(393197363) Then
             Exit Sub
@@ -382,7 +382,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateThirteenthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateThirteenthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxB3.Leave
         If NumericBoxB3.Text = LookupTables5.Ⴃ(393197341) Then
             Exit Sub
         End If
@@ -395,7 +395,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateFourteenthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateFourteenthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxB4.Leave
         If NumericBoxB4.Text = LookupTables4.Ⴃ(393197363) Then
             Exit Sub
         End If
@@ -408,7 +408,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateFifteenthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateFifteenthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxB5.Leave
         If NumericBoxB5.Text = LookupTables3.Ⴃ(393197369) Then
             Exit Sub
         End If
@@ -421,7 +421,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateSixteenthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateSixteenthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxB6.Leave
         If NumericBoxB6.Text = StringTables.Ⴃ(1577521140) Then
             Exit Sub
         End If
@@ -434,7 +434,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateSeventeenthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateSeventeenthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxB7.Leave
         If NumericBoxB7.Text = LookupTables7.Ⴃ(393197369) Then
             Exit Sub
         End If
@@ -447,7 +447,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateEighteenthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateEighteenthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxB8.Leave
         If NumericBoxB8.Text = Lexicon.Ⴃ(393197374) Then
             Exit Sub
         End If
@@ -460,7 +460,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateNineteenthEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateNineteenthEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxB9.Leave
         If NumericBoxB9.Text = LookupTables6.Ⴃ(393197354) Then
             Exit Sub
         End If
@@ -473,7 +473,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateTwentiethEntry(ByVal sender As Object, ByVal e As System.EventArgs)
+    Private Sub ValidateTwentiethEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles NumericBoxB10.Leave
         ' Same keys as ValidateTenthEntry. NumericBoxB10 is also the last box cleared in
         ' ResetAllFields.
         If NumericBoxB10.Text = LookupTables.Ⴃ(393197369) Then

@@ -7,7 +7,7 @@ Namespace App.Forms2
 Partial Public NotInheritable Class MainForm2
     Inherits System.Windows.Forms.Form
 
-    Private Sub OnCopyClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnCopyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
 
         ' Copies only when the value is exactly "Self Managed"; any other value leaves the three
         ' fields unchanged.
@@ -20,7 +20,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub OnModeCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnModeCheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
 
         If RadioButton1.Checked Then
 
@@ -58,7 +58,7 @@ Partial Public NotInheritable Class MainForm2
     End Function
 
 
-    Private Sub OnValueValidate(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnValueValidate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FilterBox.Leave
 
         ' IsNumeric is False for empty text, so a blank Client ID also shows the error and clears
         ' the box.
@@ -139,7 +139,7 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
 
-    Private Sub OnFilterKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnFilterKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FilterBox.KeyPress
 
 
         Dim keyChar As Char
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub OnFilterKeyPressAlternate(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnFilterKeyPressAlternate(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ReportBox.KeyPress
 
 
         Dim keyChar As Char
@@ -176,7 +176,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         UpdateVisitCount()
 
