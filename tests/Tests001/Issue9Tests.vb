@@ -179,4 +179,31 @@ Public Class Issue9Tests
         Assert.False(entry.Visible)
     End Sub
 
+    <Fact>
+    Public Sub MemberRecordRegistersTheClientNumberThenOpensClientSettings()
+        SignIn()
+        Ui.Sql("DELETE FROM clients", "clientdb")
+        Dim member As New App.Forms2.MainForm2
+        For Each box In {member.AmountBox, member.InterestBox, member.CashBalanceBox, member.LastBalanceBox, member.GlCollectionBox, member.FinalBalanceBox, member.LoanBalanceBox, member.PrincipalBox}
+            box.Text = "1"
+        Next
+        member.FilterBox.Text = "US"
+        member.ReportBox.Text = "123"
+        ' Client settings (DataContext) open next and stop at their hidden connection string: their
+        ' Load throws, and ShowDialog finds the window disposed.
+        Dim ex = Record.Exception(Sub() Ui.Run(Sub() Ui.Invoke(member, "ValidateAndRegister")))
+        Assert.IsType(Of ObjectDisposedException)(ex.InnerException)
+        Assert.Equal(1, Count("clients", "clientdb", "clientno = 'US123'"))
+    End Sub
+
+    <Fact>
+    Public Sub MemberRecordRefusesABlankAccountNumber()
+        SignIn()
+        Ui.Sql("DELETE FROM clients", "clientdb")
+        Dim member As New App.Forms2.MainForm2
+        Dim seen = Ui.Run(Sub() Ui.Invoke(member, "ValidateAndRegister"), Function(s) s.Count > 0)
+        Assert.Contains(seen, Function(o) o.Message = "Account No. cannot be blank.")
+        Assert.Equal(0, Count("clients", "clientdb"))
+    End Sub
+
 End Class
