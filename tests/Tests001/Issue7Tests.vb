@@ -150,4 +150,38 @@ Public Class Issue7Tests
         viewer.Close()
     End Sub
 
+    <Fact>
+    Public Sub AdminUserIsRegisteredWithTheTypedRootPassword()
+        SignIn()
+        Ui.Sql("DELETE FROM users", "maxadmin")
+        Dim admin As New App.Login.LoginForm
+        admin.TextBox1.Text = Ui.Password
+        Dim seen = Ui.Run(Sub() Ui.Invoke(admin, "ImageButton1_Click"), Function(s) s.Count > 0)
+        Assert.Equal("Informacion", seen.Last().Caption)
+        Assert.Equal(1, Count("users", "maxadmin", "UserID = 'Administrador' AND Nivel = 'Administrador'"))
+    End Sub
+
+    <Fact>
+    Public Sub SalesEntryInsertsTheCollectionsInfoUnderThePhoneDigits()
+        SignIn()
+        Ui.Sql("DELETE FROM collectionsinfo", "collections")
+        Dim sales As New App.Login.SalesEntryForm
+        sales.SalesmanNameBox.Text = "555-0101"
+        sales.AddressBox.Text = "1 Main St"
+        sales.NotesBox.Text = "call after 5"
+        Ui.Run(Sub() Ui.Invoke(sales, "SubmitSelected"))
+        Assert.Equal(1, Count("collectionsinfo", "collections", "phone = '5550101' AND t1 = '1 Main St' AND t7 = 'call after 5' AND t8 = '555-0101'"))
+    End Sub
+
+    <Fact>
+    Public Sub LinkEditorSavesTheLogo()
+        SignIn()
+        Ui.Sql("DELETE FROM themes", "COLLECTIONMAX")
+        Dim links As New App.LinkEditor.LinkEditorForm
+        links.UrlBox.Text = "C:\logos\acme.png"
+        links.DescriptionBox.Text = "Acme logo"
+        Ui.Run(Sub() Ui.Invoke(links, "SaveButton_Click"))
+        Assert.Equal(1, Count("themes", "COLLECTIONMAX", "DESCRIPTION = 'Acme logo' AND PATH = 'C:\\logos\\acme.png'"))
+    End Sub
+
 End Class
