@@ -184,4 +184,23 @@ Public Class Issue7Tests
         Assert.Equal(1, Count("themes", "COLLECTIONMAX", "DESCRIPTION = 'Acme logo' AND PATH = 'C:\\logos\\acme.png'"))
     End Sub
 
+    <Fact>
+    Public Sub CsvImportFillsTheMappingDropdownsWithTheFilesColumns()
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "i7-csv")
+        IO.Directory.CreateDirectory(folder)
+        Dim file As String = IO.Path.Combine(folder, "accounts.csv")
+        IO.File.WriteAllText(file, "Acct,Debtor Name" & vbLf & "1001,Ann Lee" & vbLf)
+        ' The tools window publishes its dropdowns, then stops at its hidden file filter.
+        Dim tools As New App.Forms2.MainForm
+        Record.Exception(Sub() Ui.Invoke(tools, "RunImport", tools, EventArgs.Empty))
+        tools.ImportDialog.FileName = file
+        App.Forms2.MainForm.FileOpenDialog = tools.ImportDialog
+        App.Forms2.MainForm.StartButton = tools.ApplyButton
+        Dim import As New App.Login.CsvImportForm
+        Record.Exception(Sub() Ui.Run(Sub() Ui.Invoke(import, "StartButton_Click"), Function(s) tools.SortCombo.Items.Contains("Debtor Name")))
+        Assert.Equal("Last_Name", CStr(tools.SortCombo.Items(0)))
+        Assert.Contains("Acct", tools.SortCombo.Items.Cast(Of Object)().Select(Function(o) CStr(o)))
+        Assert.Contains("Debtor Name", tools.StyleComboBox.Items.Cast(Of Object)().Select(Function(o) CStr(o)))
+    End Sub
+
 End Class
