@@ -203,4 +203,24 @@ Public Class Issue7Tests
         Assert.Contains("Debtor Name", tools.StyleComboBox.Items.Cast(Of Object)().Select(Function(o) CStr(o)))
     End Sub
 
+    <Fact>
+    Public Sub PrivateFlagUpdatesTheAccountAndDropsItFromTheList()
+        SignIn()
+        Ui.Sql("DELETE FROM EXTRAINFO", "DEBTWIN")
+        Ui.Sql("INSERT INTO EXTRAINFO (CID, ACCOUNTREF, ActivePRIVATE, PRIVATEEmployee) VALUES ('1', 'A-100', 'YES', 'ann'), ('2', 'A-200', 'YES', 'bob'), ('3', 'A-300', 'NO', 'bob')", "DEBTWIN")
+        Billing.MainForm.CodeBox = New TextBox With {.Text = "DEBTWIN"}
+        Dim editor As New Activation.RecordEditorForm
+        editor.Show()
+        Assert.Equal("A-100", editor.IDBOX.Text)
+        editor.ComboBox1.SelectedIndex = 1
+        Try
+            Ui.Run(Sub() Ui.Invoke(editor, "changedStatement", editor, EventArgs.Empty))
+        Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is IndexOutOfRangeException
+            ' After the reload, Mono's DataGrid fails to move to the first row of the refilled list.
+        End Try
+        Assert.Equal(1, Count("EXTRAINFO", "DEBTWIN", "ACCOUNTREF = 'A-100' AND ActivePRIVATE = 'REUNITED'"))
+        Assert.Equal("A-200", CStr(Activation.RecordEditorForm.Records.Rows.Cast(Of DataRow)().Single()("ACCOUNTREF")))
+        editor.Close()
+    End Sub
+
 End Class
