@@ -223,4 +223,20 @@ Public Class Issue7Tests
         editor.Close()
     End Sub
 
+    <Fact>
+    Public Sub ClaimSaveUpdatesTheTaskAndLogsIt()
+        SignIn()
+        Ui.Sql("DELETE FROM claimsmaxx1", "teltavan")
+        Ui.Sql("DELETE FROM Log", "teltavan")
+        Ui.Sql("INSERT INTO claimsmaxx1 (TASKNAME, TASKTYPEID, TASKTYPENAME, TASKTYPECOLOR) VALUES ('K9', 'T1', 'Call', 'Red')", "teltavan")
+        Billing.MainForm.CodeBox = New TextBox With {.Text = "K9"}
+        Billing.MainForm.StatusLabel = New Label With {.Text = "Open"}
+        Dim claim As New App.Forms.ClaimForm
+        claim.Show()
+        Ui.Run(Sub() Ui.Invoke(claim, "SaveButton_Click"))
+        Assert.Equal(1, Count("claimsmaxx1", "teltavan", "TASKNAME = 'K9' AND TASKTYPE = 'Call' AND TASKDONEBY = 'T1'"))
+        Assert.Equal(1, Count("Log", "teltavan", "ID = 'K9' AND Privileges = 'NORMAL' AND entrytype = 'TASKS'"))
+        claim.Close()
+    End Sub
+
 End Class
