@@ -206,4 +206,17 @@ Public Class Issue9Tests
         Assert.Equal(0, Count("clients", "clientdb"))
     End Sub
 
+    <Fact>
+    Public Sub CommissionSettingsLoadTheCntConfigurationIntoTheBoxes()
+        SignIn()
+        Ui.Sql("DELETE FROM cm_config", "cmmax_a_cm")
+        Ui.Sql("DELETE FROM commax", "cmmax_a_cm")
+        Ui.Sql("INSERT INTO cm_config (codificacao, mes5) VALUES ('CNT', 'maio'), ('XYZ', 'jan')", "cmmax_a_cm")
+        Ui.Sql("INSERT INTO commax (pro, comissaopadrao) VALUES ('P1', '3')", "cmmax_a_cm")
+        Dim commission As New App.Forms2.MainForm4
+        Record.Exception(Sub() Ui.Invoke(commission, "LoadData", commission, EventArgs.Empty))
+        Assert.Equal("P1", commission.Editor15.Text)
+        Assert.Equal("maio", commission.SecondTextBox.Text)
+    End Sub
+
 End Class
