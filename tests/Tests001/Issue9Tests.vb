@@ -219,4 +219,13 @@ Public Class Issue9Tests
         Assert.Equal("maio", commission.SecondTextBox.Text)
     End Sub
 
+    <Fact>
+    Public Sub ToolsSettingsStopAtTheirHiddenConnectionString()
+        SignIn()
+        Dim tools As New App.Forms2.MainForm
+        Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Ui.Invoke(tools, "OnFormLoad", tools, EventArgs.Empty))
+        Assert.IsType(Of ArgumentException)(ex.InnerException)
+        Assert.Contains("initialization string", ex.InnerException.Message)
+    End Sub
+
 End Class
