@@ -228,4 +228,18 @@ Public Class Issue9Tests
         Assert.Contains("initialization string", ex.InnerException.Message)
     End Sub
 
+    <Fact>
+    Public Sub MemberReceiptIsLoggedWithItsType()
+        SignIn()
+        Ui.Sql("DELETE FROM Import_PD_Log", "clientdb")
+        Dim member As New App.Forms2.MainForm2
+        App.Forms2.MainForm2.RecordKey = "US123"
+        App.Forms2.DataContext.MemberNumber = "M-9"
+        member.ReceiptAmountBox.Text = "25.00"
+        member.CheckAmountBox.Text = "25"
+        Ui.Run(Sub() Ui.Invoke(member, "SaveRecordOne"))
+        Assert.Equal(1, Count("Import_PD_Log", "clientdb", "Client_Name = 'US123' AND Member_No = 'M-9' AND Rcpt_Type = 'Maintenance Charge' AND Rcpt_Amt = '25.00'"))
+        Assert.Equal("25.00", member.CheckAmountBox.Text)
+    End Sub
+
 End Class

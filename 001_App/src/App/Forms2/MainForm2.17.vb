@@ -50,7 +50,7 @@ Partial Public NotInheritable Class MainForm2
 
         ' Connection settings are read from the login form's fields at each save, so that form
         ' must keep its last entered values while this screen is in use.
-        credit_sql2.ConnectionString = "" + App.Controls.LoginForm._lastServerBox.Text + "database=" + App.Controls.LoginForm._lastUserBox.Text + "pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ""
+        credit_sql2.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";database=clientdb"
         credit_cmd2.Connection = credit_sql2
 
         ' Finally runs on success, on a database error and after the Exit Sub in the Catch, so the
@@ -64,8 +64,6 @@ Partial Public NotInheritable Class MainForm2
             credit_cmd2.Parameters.Add("@Client_Name", RecordKey)
             credit_cmd2.Parameters.Add("@TimeStamp", ReferenceCode)
             credit_cmd2.Parameters.Add("@Member_No", DataContext.MemberNumber)
-            credit_cmd2.Parameters.Add("@Client_Name", Client_Name)
-            credit_cmd2.Parameters.Add("@TimeStamp", Processed)
             credit_cmd2.Parameters.Add("@Rcpt_Type", Recp_Type)
             credit_cmd2.Parameters.Add("@Rcpt_Amt", ReceiptAmountBox.Text)
             credit_cmd2.Parameters.Add("@Check_Date", InputBox05.Text)
@@ -120,7 +118,7 @@ Partial Public NotInheritable Class MainForm2
         Dim Value_sql As String
         Value_sql = "SELECT * FROM client"
 
-        credit_sql2.ConnectionString = "" + App.Controls.LoginForm._lastServerBox.Text + "database=" + App.Controls.LoginForm._lastUserBox.Text + "pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ""
+        credit_sql2.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";database=clientdb"
         credit_cmd2.Connection = credit_sql2
 
         Try
@@ -132,8 +130,6 @@ Partial Public NotInheritable Class MainForm2
             credit_cmd2.Parameters.Add("@Client_Name", RecordKey)
             credit_cmd2.Parameters.Add("@TimeStamp", FirstCategory)
             credit_cmd2.Parameters.Add("@Member_No", DataContext.MemberNumber)
-            credit_cmd2.Parameters.Add("@Client_Name", Client_Name)
-            credit_cmd2.Parameters.Add("@TimeStamp", Processed)
             credit_cmd2.Parameters.Add("@Rcpt_Type", Recp_Type)
             credit_cmd2.Parameters.Add("@Rcpt_Amt", ReceiptAmountBox.Text)
             credit_cmd2.Parameters.Add("@Check_Date", InputBox05.Text)
@@ -185,7 +181,7 @@ Partial Public NotInheritable Class MainForm2
         Dim Value_sql As String
         Value_sql = "SELECT * FROM client"
 
-        credit_sql2.ConnectionString = "" + App.Controls.LoginForm._lastServerBox.Text + "database=" + App.Controls.LoginForm._lastUserBox.Text + "pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ""
+        credit_sql2.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";database=clientdb"
         credit_cmd2.Connection = credit_sql2
 
         Try
@@ -197,8 +193,6 @@ Partial Public NotInheritable Class MainForm2
             credit_cmd2.Parameters.Add("@Client_Name", RecordKey)
             credit_cmd2.Parameters.Add("@TimeStamp", NoteText)
             credit_cmd2.Parameters.Add("@Member_No", DataContext.MemberNumber)
-            credit_cmd2.Parameters.Add("@Client_Name", Client_Name)
-            credit_cmd2.Parameters.Add("@TimeStamp", Processed)
             credit_cmd2.Parameters.Add("@Rcpt_Type", Recp_Type)
             credit_cmd2.Parameters.Add("@Rcpt_Amt", ReceiptAmountBox.Text)
             credit_cmd2.Parameters.Add("@Check_Date", InputBox05.Text)
@@ -346,7 +340,7 @@ Partial Public NotInheritable Class MainForm2
         Dim Value_sql As String
         Value_sql = "SELECT * FROM client"
 
-        credit_sql2.ConnectionString = "" + App.Controls.LoginForm._lastServerBox.Text + "database=" + App.Controls.LoginForm._lastUserBox.Text + "pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ""
+        credit_sql2.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";database=clientdb"
         credit_cmd2.Connection = credit_sql2
 
         Try
@@ -358,8 +352,6 @@ Partial Public NotInheritable Class MainForm2
             credit_cmd2.Parameters.Add("@Client_Name", RecordKey)
             credit_cmd2.Parameters.Add("@TimeStamp", ActiveRegion)
             credit_cmd2.Parameters.Add("@Member_No", DataContext.MemberNumber)
-            credit_cmd2.Parameters.Add("@Client_Name", Client_Name)
-            credit_cmd2.Parameters.Add("@TimeStamp", Processed)
             credit_cmd2.Parameters.Add("@Rcpt_Type", Recp_Type)
             credit_cmd2.Parameters.Add("@Rcpt_Amt", ReceiptAmountBox.Text)
             credit_cmd2.Parameters.Add("@Check_Date", InputBox05.Text)
@@ -412,7 +404,7 @@ Partial Public NotInheritable Class MainForm2
         Dim Value_sql As String
         Value_sql = "SELECT * FROM client"
 
-        credit_sql2.ConnectionString = "" + App.Controls.LoginForm._lastServerBox.Text + "database=" + App.Controls.LoginForm._lastUserBox.Text + "pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ""
+        credit_sql2.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";database=clientdb"
         credit_cmd2.Connection = credit_sql2
 
         Try
@@ -424,8 +416,6 @@ Partial Public NotInheritable Class MainForm2
             credit_cmd2.Parameters.Add("@Client_Name", RecordKey)
             credit_cmd2.Parameters.Add("@TimeStamp", CurrentStep)
             credit_cmd2.Parameters.Add("@Member_No", DataContext.MemberNumber)
-            credit_cmd2.Parameters.Add("@Client_Name", Client_Name)
-            credit_cmd2.Parameters.Add("@TimeStamp", Processed)
             credit_cmd2.Parameters.Add("@Rcpt_Type", Recp_Type)
             credit_cmd2.Parameters.Add("@Rcpt_Amt", ReceiptAmountBox.Text)
             credit_cmd2.Parameters.Add("@Check_Date", InputBox05.Text)
@@ -477,7 +467,7 @@ Partial Public NotInheritable Class MainForm2
         Dim Value_sql As String
         Value_sql = "SELECT * FROM client"
 
-        credit_sql2.ConnectionString = "" + App.Controls.LoginForm._lastServerBox.Text + "database=" + App.Controls.LoginForm._lastUserBox.Text + "pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ""
+        credit_sql2.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";database=clientdb"
         credit_cmd2.Connection = credit_sql2
 
         Try
@@ -489,8 +479,6 @@ Partial Public NotInheritable Class MainForm2
             credit_cmd2.Parameters.Add("@Client_Name", RecordKey)
             credit_cmd2.Parameters.Add("@TimeStamp", PendingItem)
             credit_cmd2.Parameters.Add("@Member_No", DataContext.MemberNumber)
-            credit_cmd2.Parameters.Add("@Client_Name", Client_Name)
-            credit_cmd2.Parameters.Add("@TimeStamp", Processed)
             credit_cmd2.Parameters.Add("@Rcpt_Type", Recp_Type)
             credit_cmd2.Parameters.Add("@Rcpt_Amt", ReceiptAmountBox.Text)
             credit_cmd2.Parameters.Add("@Check_Date", InputBox05.Text)

@@ -20,7 +20,7 @@ Partial Public NotInheritable Class MainForm2
     End Sub
 
     Private Sub SaveReceipt(ByVal stamp As String, ByVal receiptType As String)
-        Dim connection As New MySqlConnection("server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text)
+        Dim connection As New MySqlConnection("server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=clientdb")
         Dim command As New MySqlCommand("INSERT INTO Import_PD_Log(Client_Name, Member_No, TimeStamp, Rcpt_Type, Rcpt_Amt) VALUES (@Client_Name, @Member_No, @TimeStamp, @Rcpt_Type, @Rcpt_Amt)", connection)
         command.Parameters.Add("@Client_Name", RecordKey)
         command.Parameters.Add("@Member_No", DataContext.MemberNumber)
