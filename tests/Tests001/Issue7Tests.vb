@@ -239,4 +239,27 @@ Public Class Issue7Tests
         claim.Close()
     End Sub
 
+    <Fact>
+    Public Sub AddressFormAddsAUserAndReloadsTheList()
+        SignIn()
+        Ui.Sql("DELETE FROM USERS", "DATABASE_NAME")
+        Dim users As New App.Controls.AddressForm
+        users.NAMEBOX.Text = "ann"
+        users.ADDRESSBOX.Text = "secret"
+        users.CITYBOX.Text = "2"
+        Ui.Run(Sub() Ui.Invoke(users, "ImageButton1_Click"))
+        Assert.Equal(1, Count("USERS", "DATABASE_NAME", "USERNAME = 'ann' AND PASSWORD = 'secret' AND LEVEL = '2'"))
+        Assert.Equal("ann", CStr(App.Controls.AddressStore.UsersTable.Rows.Cast(Of DataRow)().Single()("USERNAME")))
+    End Sub
+
+    <Fact>
+    Public Sub RoutingOpensTheSessionWindowForAPickedColumn()
+        Dim tools As New App.Forms2.MainForm
+        tools.SortCombo.Text = "Acct"
+        Dim seen = Ui.Run(Sub() Ui.Invoke(tools, "ShowPickerDialog", tools, EventArgs.Empty), Function(s) Ui.Opened(s, "App.Login.DetailsForm"))
+        Dim details = seen.First(Function(o) o.TypeName = "App.Login.DetailsForm").Form
+        Dim next1 = Ui.Run(Sub() Ui.Invoke(details, "Button1_Click", details, EventArgs.Empty), Function(s) s.Count > 0)
+        Assert.True(Ui.Opened(next1, "App.Login.SessionState"))
+    End Sub
+
 End Class
