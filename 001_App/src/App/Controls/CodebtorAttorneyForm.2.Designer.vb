@@ -930,6 +930,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(1018, 736)
+        Me.AutoScroll = True
         Me.ControlBox = False
         Me.Controls.Add(Me.GroupBox3)
         Me.Controls.Add(Me.CounterLabel)
@@ -1089,343 +1090,343 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         Me.UrlBox = New System.Windows.Forms.TextBox()
         Me.WorkPhoneBox = New System.Windows.Forms.TextBox()
         Me.Amount2Box.Name = "Amount2Box"
-        Me.Amount2Box.Location = New System.Drawing.Point(10, 10)
+        Me.Amount2Box.Location = New System.Drawing.Point(1040, 10)
         Me.Amount2Box.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.Amount2Box)
         Me.Amount3Box.Name = "Amount3Box"
-        Me.Amount3Box.Location = New System.Drawing.Point(10, 36)
+        Me.Amount3Box.Location = New System.Drawing.Point(1040, 36)
         Me.Amount3Box.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.Amount3Box)
         Me.AmountBox.Name = "AmountBox"
-        Me.AmountBox.Location = New System.Drawing.Point(10, 62)
+        Me.AmountBox.Location = New System.Drawing.Point(1040, 62)
         Me.AmountBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.AmountBox)
         Me.AssignedToCombo.Name = "AssignedToCombo"
-        Me.AssignedToCombo.Location = New System.Drawing.Point(10, 88)
+        Me.AssignedToCombo.Location = New System.Drawing.Point(1040, 88)
         Me.AssignedToCombo.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.AssignedToCombo)
         Me.BalanceBox.Name = "BalanceBox"
-        Me.BalanceBox.Location = New System.Drawing.Point(10, 114)
+        Me.BalanceBox.Location = New System.Drawing.Point(1040, 114)
         Me.BalanceBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.BalanceBox)
         Me.ButtonCmdCode.Name = "ButtonCmdCode"
-        Me.ButtonCmdCode.Location = New System.Drawing.Point(10, 140)
+        Me.ButtonCmdCode.Location = New System.Drawing.Point(1040, 140)
         Me.ButtonCmdCode.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.ButtonCmdCode)
         Me.CategoryCombo.Name = "CategoryCombo"
-        Me.CategoryCombo.Location = New System.Drawing.Point(10, 166)
+        Me.CategoryCombo.Location = New System.Drawing.Point(1040, 166)
         Me.CategoryCombo.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.CategoryCombo)
         Me.cmbCreatedDate.Name = "cmbCreatedDate"
-        Me.cmbCreatedDate.Location = New System.Drawing.Point(10, 192)
+        Me.cmbCreatedDate.Location = New System.Drawing.Point(1040, 192)
         Me.cmbCreatedDate.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.cmbCreatedDate)
         Me.CompanyBox.Name = "CompanyBox"
-        Me.CompanyBox.Location = New System.Drawing.Point(10, 218)
+        Me.CompanyBox.Location = New System.Drawing.Point(1040, 218)
         Me.CompanyBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.CompanyBox)
         Me.DebtorFirstNameBox.Name = "DebtorFirstNameBox"
-        Me.DebtorFirstNameBox.Location = New System.Drawing.Point(10, 244)
+        Me.DebtorFirstNameBox.Location = New System.Drawing.Point(1040, 244)
         Me.DebtorFirstNameBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.DebtorFirstNameBox)
         Me.DebtorLastNameBox.Name = "DebtorLastNameBox"
-        Me.DebtorLastNameBox.Location = New System.Drawing.Point(10, 270)
+        Me.DebtorLastNameBox.Location = New System.Drawing.Point(1040, 270)
         Me.DebtorLastNameBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.DebtorLastNameBox)
         Me.DetailBox1.Name = "DetailBox1"
-        Me.DetailBox1.Location = New System.Drawing.Point(10, 296)
+        Me.DetailBox1.Location = New System.Drawing.Point(1040, 296)
         Me.DetailBox1.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.DetailBox1)
         Me.DetailBox2.Name = "DetailBox2"
-        Me.DetailBox2.Location = New System.Drawing.Point(10, 322)
+        Me.DetailBox2.Location = New System.Drawing.Point(1040, 322)
         Me.DetailBox2.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.DetailBox2)
         Me.DetailBox3.Name = "DetailBox3"
-        Me.DetailBox3.Location = New System.Drawing.Point(10, 348)
+        Me.DetailBox3.Location = New System.Drawing.Point(1040, 348)
         Me.DetailBox3.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.DetailBox3)
         Me.DetailBox4.Name = "DetailBox4"
-        Me.DetailBox4.Location = New System.Drawing.Point(10, 374)
+        Me.DetailBox4.Location = New System.Drawing.Point(1040, 374)
         Me.DetailBox4.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.DetailBox4)
         Me.DetailBox5.Name = "DetailBox5"
-        Me.DetailBox5.Location = New System.Drawing.Point(10, 400)
+        Me.DetailBox5.Location = New System.Drawing.Point(1040, 400)
         Me.DetailBox5.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.DetailBox5)
         Me.DueAmountBox.Name = "DueAmountBox"
-        Me.DueAmountBox.Location = New System.Drawing.Point(10, 426)
+        Me.DueAmountBox.Location = New System.Drawing.Point(1040, 426)
         Me.DueAmountBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.DueAmountBox)
         Me.EmailBox.Name = "EmailBox"
-        Me.EmailBox.Location = New System.Drawing.Point(10, 452)
+        Me.EmailBox.Location = New System.Drawing.Point(1040, 452)
         Me.EmailBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.EmailBox)
         Me.EmployeeCombo.Name = "EmployeeCombo"
-        Me.EmployeeCombo.Location = New System.Drawing.Point(10, 478)
+        Me.EmployeeCombo.Location = New System.Drawing.Point(1040, 478)
         Me.EmployeeCombo.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.EmployeeCombo)
         Me.EmployeeIdBox.Name = "EmployeeIdBox"
-        Me.EmployeeIdBox.Location = New System.Drawing.Point(10, 504)
+        Me.EmployeeIdBox.Location = New System.Drawing.Point(1040, 504)
         Me.EmployeeIdBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.EmployeeIdBox)
         Me.EnableCategoryCheckBox.Name = "EnableCategoryCheckBox"
-        Me.EnableCategoryCheckBox.Location = New System.Drawing.Point(160, 10)
+        Me.EnableCategoryCheckBox.Location = New System.Drawing.Point(1190, 10)
         Me.EnableCategoryCheckBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.EnableCategoryCheckBox)
         Me.EnableComboCheckBox.Name = "EnableComboCheckBox"
-        Me.EnableComboCheckBox.Location = New System.Drawing.Point(160, 36)
+        Me.EnableComboCheckBox.Location = New System.Drawing.Point(1190, 36)
         Me.EnableComboCheckBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.EnableComboCheckBox)
         Me.EnableOption2CheckBox.Name = "EnableOption2CheckBox"
-        Me.EnableOption2CheckBox.Location = New System.Drawing.Point(160, 62)
+        Me.EnableOption2CheckBox.Location = New System.Drawing.Point(1190, 62)
         Me.EnableOption2CheckBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.EnableOption2CheckBox)
         Me.EnableOption3CheckBox.Name = "EnableOption3CheckBox"
-        Me.EnableOption3CheckBox.Location = New System.Drawing.Point(160, 88)
+        Me.EnableOption3CheckBox.Location = New System.Drawing.Point(1190, 88)
         Me.EnableOption3CheckBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.EnableOption3CheckBox)
         Me.EnableTypeCheckBox.Name = "EnableTypeCheckBox"
-        Me.EnableTypeCheckBox.Location = New System.Drawing.Point(160, 114)
+        Me.EnableTypeCheckBox.Location = New System.Drawing.Point(1190, 114)
         Me.EnableTypeCheckBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.EnableTypeCheckBox)
         Me.ExtensionBox.Name = "ExtensionBox"
-        Me.ExtensionBox.Location = New System.Drawing.Point(160, 140)
+        Me.ExtensionBox.Location = New System.Drawing.Point(1190, 140)
         Me.ExtensionBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.ExtensionBox)
         Me.FaxBox.Name = "FaxBox"
-        Me.FaxBox.Location = New System.Drawing.Point(160, 166)
+        Me.FaxBox.Location = New System.Drawing.Point(1190, 166)
         Me.FaxBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.FaxBox)
         Me.FaxZoneBox.Name = "FaxZoneBox"
-        Me.FaxZoneBox.Location = New System.Drawing.Point(160, 192)
+        Me.FaxZoneBox.Location = New System.Drawing.Point(1190, 192)
         Me.FaxZoneBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.FaxZoneBox)
         Me.HomePhoneBox.Name = "HomePhoneBox"
-        Me.HomePhoneBox.Location = New System.Drawing.Point(160, 218)
+        Me.HomePhoneBox.Location = New System.Drawing.Point(1190, 218)
         Me.HomePhoneBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.HomePhoneBox)
         Me.lstCitycontact.Name = "lstCitycontact"
-        Me.lstCitycontact.Location = New System.Drawing.Point(160, 244)
+        Me.lstCitycontact.Location = New System.Drawing.Point(1190, 244)
         Me.lstCitycontact.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.lstCitycontact)
         Me.lstCityname.Name = "lstCityname"
-        Me.lstCityname.Location = New System.Drawing.Point(160, 270)
+        Me.lstCityname.Location = New System.Drawing.Point(1190, 270)
         Me.lstCityname.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.lstCityname)
         Me.NameSuffixBox.Name = "NameSuffixBox"
-        Me.NameSuffixBox.Location = New System.Drawing.Point(160, 296)
+        Me.NameSuffixBox.Location = New System.Drawing.Point(1190, 296)
         Me.NameSuffixBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.NameSuffixBox)
         Me.NoteBox.Name = "NoteBox"
-        Me.NoteBox.Location = New System.Drawing.Point(160, 322)
+        Me.NoteBox.Location = New System.Drawing.Point(1190, 322)
         Me.NoteBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.NoteBox)
         Me.NotesBox.Name = "NotesBox"
-        Me.NotesBox.Location = New System.Drawing.Point(160, 348)
+        Me.NotesBox.Location = New System.Drawing.Point(1190, 348)
         Me.NotesBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.NotesBox)
         Me.NumberBox.Name = "NumberBox"
-        Me.NumberBox.Location = New System.Drawing.Point(160, 374)
+        Me.NumberBox.Location = New System.Drawing.Point(1190, 374)
         Me.NumberBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.NumberBox)
         Me.OptionBox2.Name = "OptionBox2"
-        Me.OptionBox2.Location = New System.Drawing.Point(160, 400)
+        Me.OptionBox2.Location = New System.Drawing.Point(1190, 400)
         Me.OptionBox2.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.OptionBox2)
         Me.OptionBox3.Name = "OptionBox3"
-        Me.OptionBox3.Location = New System.Drawing.Point(160, 426)
+        Me.OptionBox3.Location = New System.Drawing.Point(1190, 426)
         Me.OptionBox3.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.OptionBox3)
         Me.PaymentBox.Name = "PaymentBox"
-        Me.PaymentBox.Location = New System.Drawing.Point(160, 452)
+        Me.PaymentBox.Location = New System.Drawing.Point(1190, 452)
         Me.PaymentBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.PaymentBox)
         Me.PhoneBox.Name = "PhoneBox"
-        Me.PhoneBox.Location = New System.Drawing.Point(160, 478)
+        Me.PhoneBox.Location = New System.Drawing.Point(1190, 478)
         Me.PhoneBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.PhoneBox)
         Me.PhoneZoneBox.Name = "PhoneZoneBox"
-        Me.PhoneZoneBox.Location = New System.Drawing.Point(160, 504)
+        Me.PhoneZoneBox.Location = New System.Drawing.Point(1190, 504)
         Me.PhoneZoneBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.PhoneZoneBox)
         Me.ProcessProgressBar.Name = "ProcessProgressBar"
-        Me.ProcessProgressBar.Location = New System.Drawing.Point(310, 10)
+        Me.ProcessProgressBar.Location = New System.Drawing.Point(1340, 10)
         Me.ProcessProgressBar.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.ProcessProgressBar)
         Me.QuantityBox.Name = "QuantityBox"
-        Me.QuantityBox.Location = New System.Drawing.Point(310, 36)
+        Me.QuantityBox.Location = New System.Drawing.Point(1340, 36)
         Me.QuantityBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.QuantityBox)
         Me.ReceivedDateBox.Name = "ReceivedDateBox"
-        Me.ReceivedDateBox.Location = New System.Drawing.Point(310, 62)
+        Me.ReceivedDateBox.Location = New System.Drawing.Point(1340, 62)
         Me.ReceivedDateBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.ReceivedDateBox)
         Me.RecordTypeBox.Name = "RecordTypeBox"
-        Me.RecordTypeBox.Location = New System.Drawing.Point(310, 88)
+        Me.RecordTypeBox.Location = New System.Drawing.Point(1340, 88)
         Me.RecordTypeBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.RecordTypeBox)
         Me.ReferenceBox.Name = "ReferenceBox"
-        Me.ReferenceBox.Location = New System.Drawing.Point(310, 114)
+        Me.ReferenceBox.Location = New System.Drawing.Point(1340, 114)
         Me.ReferenceBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.ReferenceBox)
         Me.SelectionBox2.Name = "SelectionBox2"
-        Me.SelectionBox2.Location = New System.Drawing.Point(310, 140)
+        Me.SelectionBox2.Location = New System.Drawing.Point(1340, 140)
         Me.SelectionBox2.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.SelectionBox2)
         Me.SelectionBox3.Name = "SelectionBox3"
-        Me.SelectionBox3.Location = New System.Drawing.Point(310, 166)
+        Me.SelectionBox3.Location = New System.Drawing.Point(1340, 166)
         Me.SelectionBox3.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.SelectionBox3)
         Me.SelectionBox4.Name = "SelectionBox4"
-        Me.SelectionBox4.Location = New System.Drawing.Point(310, 192)
+        Me.SelectionBox4.Location = New System.Drawing.Point(1340, 192)
         Me.SelectionBox4.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.SelectionBox4)
         Me.SelectionBox5.Name = "SelectionBox5"
-        Me.SelectionBox5.Location = New System.Drawing.Point(310, 218)
+        Me.SelectionBox5.Location = New System.Drawing.Point(1340, 218)
         Me.SelectionBox5.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.SelectionBox5)
         Me.SelectionLabel.Name = "SelectionLabel"
-        Me.SelectionLabel.Location = New System.Drawing.Point(310, 244)
+        Me.SelectionLabel.Location = New System.Drawing.Point(1340, 244)
         Me.SelectionLabel.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.SelectionLabel)
         Me.SourceCheck1.Name = "SourceCheck1"
-        Me.SourceCheck1.Location = New System.Drawing.Point(310, 270)
+        Me.SourceCheck1.Location = New System.Drawing.Point(1340, 270)
         Me.SourceCheck1.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.SourceCheck1)
         Me.SourceCheck2.Name = "SourceCheck2"
-        Me.SourceCheck2.Location = New System.Drawing.Point(310, 296)
+        Me.SourceCheck2.Location = New System.Drawing.Point(1340, 296)
         Me.SourceCheck2.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.SourceCheck2)
         Me.SourceCheck3.Name = "SourceCheck3"
-        Me.SourceCheck3.Location = New System.Drawing.Point(310, 322)
+        Me.SourceCheck3.Location = New System.Drawing.Point(1340, 322)
         Me.SourceCheck3.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.SourceCheck3)
         Me.SourceCheck4.Name = "SourceCheck4"
-        Me.SourceCheck4.Location = New System.Drawing.Point(310, 348)
+        Me.SourceCheck4.Location = New System.Drawing.Point(1340, 348)
         Me.SourceCheck4.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.SourceCheck4)
         Me.SourceCheck5.Name = "SourceCheck5"
-        Me.SourceCheck5.Location = New System.Drawing.Point(310, 374)
+        Me.SourceCheck5.Location = New System.Drawing.Point(1340, 374)
         Me.SourceCheck5.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.SourceCheck5)
         Me.StatusBox.Name = "StatusBox"
-        Me.StatusBox.Location = New System.Drawing.Point(310, 400)
+        Me.StatusBox.Location = New System.Drawing.Point(1340, 400)
         Me.StatusBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.StatusBox)
         Me.TextBox1.Name = "TextBox1"
-        Me.TextBox1.Location = New System.Drawing.Point(310, 426)
+        Me.TextBox1.Location = New System.Drawing.Point(1340, 426)
         Me.TextBox1.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox1)
         Me.TextBox10.Name = "TextBox10"
-        Me.TextBox10.Location = New System.Drawing.Point(310, 452)
+        Me.TextBox10.Location = New System.Drawing.Point(1340, 452)
         Me.TextBox10.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox10)
         Me.TextBox11.Name = "TextBox11"
-        Me.TextBox11.Location = New System.Drawing.Point(310, 478)
+        Me.TextBox11.Location = New System.Drawing.Point(1340, 478)
         Me.TextBox11.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox11)
         Me.TextBox12.Name = "TextBox12"
-        Me.TextBox12.Location = New System.Drawing.Point(310, 504)
+        Me.TextBox12.Location = New System.Drawing.Point(1340, 504)
         Me.TextBox12.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox12)
         Me.TextBox13.Name = "TextBox13"
-        Me.TextBox13.Location = New System.Drawing.Point(460, 10)
+        Me.TextBox13.Location = New System.Drawing.Point(1490, 10)
         Me.TextBox13.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox13)
         Me.TextBox14.Name = "TextBox14"
-        Me.TextBox14.Location = New System.Drawing.Point(460, 36)
+        Me.TextBox14.Location = New System.Drawing.Point(1490, 36)
         Me.TextBox14.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox14)
         Me.TextBox15.Name = "TextBox15"
-        Me.TextBox15.Location = New System.Drawing.Point(460, 62)
+        Me.TextBox15.Location = New System.Drawing.Point(1490, 62)
         Me.TextBox15.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox15)
         Me.TextBox16.Name = "TextBox16"
-        Me.TextBox16.Location = New System.Drawing.Point(460, 88)
+        Me.TextBox16.Location = New System.Drawing.Point(1490, 88)
         Me.TextBox16.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox16)
         Me.TextBox17.Name = "TextBox17"
-        Me.TextBox17.Location = New System.Drawing.Point(460, 114)
+        Me.TextBox17.Location = New System.Drawing.Point(1490, 114)
         Me.TextBox17.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox17)
         Me.TextBox18.Name = "TextBox18"
-        Me.TextBox18.Location = New System.Drawing.Point(460, 140)
+        Me.TextBox18.Location = New System.Drawing.Point(1490, 140)
         Me.TextBox18.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox18)
         Me.TextBox19.Name = "TextBox19"
-        Me.TextBox19.Location = New System.Drawing.Point(460, 166)
+        Me.TextBox19.Location = New System.Drawing.Point(1490, 166)
         Me.TextBox19.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox19)
         Me.TextBox2.Name = "TextBox2"
-        Me.TextBox2.Location = New System.Drawing.Point(460, 192)
+        Me.TextBox2.Location = New System.Drawing.Point(1490, 192)
         Me.TextBox2.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox2)
         Me.TextBox20.Name = "TextBox20"
-        Me.TextBox20.Location = New System.Drawing.Point(460, 218)
+        Me.TextBox20.Location = New System.Drawing.Point(1490, 218)
         Me.TextBox20.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox20)
         Me.TextBox21.Name = "TextBox21"
-        Me.TextBox21.Location = New System.Drawing.Point(460, 244)
+        Me.TextBox21.Location = New System.Drawing.Point(1490, 244)
         Me.TextBox21.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox21)
         Me.TextBox22.Name = "TextBox22"
-        Me.TextBox22.Location = New System.Drawing.Point(460, 270)
+        Me.TextBox22.Location = New System.Drawing.Point(1490, 270)
         Me.TextBox22.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox22)
         Me.TextBox23.Name = "TextBox23"
-        Me.TextBox23.Location = New System.Drawing.Point(460, 296)
+        Me.TextBox23.Location = New System.Drawing.Point(1490, 296)
         Me.TextBox23.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox23)
         Me.TextBox24.Name = "TextBox24"
-        Me.TextBox24.Location = New System.Drawing.Point(460, 322)
+        Me.TextBox24.Location = New System.Drawing.Point(1490, 322)
         Me.TextBox24.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox24)
         Me.TextBox25.Name = "TextBox25"
-        Me.TextBox25.Location = New System.Drawing.Point(460, 348)
+        Me.TextBox25.Location = New System.Drawing.Point(1490, 348)
         Me.TextBox25.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox25)
         Me.TextBox26.Name = "TextBox26"
-        Me.TextBox26.Location = New System.Drawing.Point(460, 374)
+        Me.TextBox26.Location = New System.Drawing.Point(1490, 374)
         Me.TextBox26.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox26)
         Me.TextBox3.Name = "TextBox3"
-        Me.TextBox3.Location = New System.Drawing.Point(460, 400)
+        Me.TextBox3.Location = New System.Drawing.Point(1490, 400)
         Me.TextBox3.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox3)
         Me.TextBox4.Name = "TextBox4"
-        Me.TextBox4.Location = New System.Drawing.Point(460, 426)
+        Me.TextBox4.Location = New System.Drawing.Point(1490, 426)
         Me.TextBox4.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox4)
         Me.TextBox5.Name = "TextBox5"
-        Me.TextBox5.Location = New System.Drawing.Point(460, 452)
+        Me.TextBox5.Location = New System.Drawing.Point(1490, 452)
         Me.TextBox5.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox5)
         Me.TextBox6.Name = "TextBox6"
-        Me.TextBox6.Location = New System.Drawing.Point(460, 478)
+        Me.TextBox6.Location = New System.Drawing.Point(1490, 478)
         Me.TextBox6.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox6)
         Me.TextBox7.Name = "TextBox7"
-        Me.TextBox7.Location = New System.Drawing.Point(460, 504)
+        Me.TextBox7.Location = New System.Drawing.Point(1490, 504)
         Me.TextBox7.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox7)
         Me.TextBox8.Name = "TextBox8"
-        Me.TextBox8.Location = New System.Drawing.Point(610, 10)
+        Me.TextBox8.Location = New System.Drawing.Point(1640, 10)
         Me.TextBox8.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox8)
         Me.TextBox9.Name = "TextBox9"
-        Me.TextBox9.Location = New System.Drawing.Point(610, 36)
+        Me.TextBox9.Location = New System.Drawing.Point(1640, 36)
         Me.TextBox9.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TextBox9)
         Me.TypeCombo.Name = "TypeCombo"
-        Me.TypeCombo.Location = New System.Drawing.Point(610, 62)
+        Me.TypeCombo.Location = New System.Drawing.Point(1640, 62)
         Me.TypeCombo.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.TypeCombo)
         Me.UrlBox.Name = "UrlBox"
-        Me.UrlBox.Location = New System.Drawing.Point(610, 88)
+        Me.UrlBox.Location = New System.Drawing.Point(1640, 88)
         Me.UrlBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.UrlBox)
         Me.WorkPhoneBox.Name = "WorkPhoneBox"
-        Me.WorkPhoneBox.Location = New System.Drawing.Point(610, 114)
+        Me.WorkPhoneBox.Location = New System.Drawing.Point(1640, 114)
         Me.WorkPhoneBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.WorkPhoneBox)
         Me.Codebtor2FirstNameBox = New System.Windows.Forms.TextBox()
@@ -1434,23 +1435,23 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         Me.Codebtor2StateBox = New System.Windows.Forms.TextBox()
         Me.Codebtor2ZipBox = New System.Windows.Forms.TextBox()
         Me.Codebtor2FirstNameBox.Name = "Codebtor2FirstNameBox"
-        Me.Codebtor2FirstNameBox.Location = New System.Drawing.Point(760, 10)
+        Me.Codebtor2FirstNameBox.Location = New System.Drawing.Point(1790, 10)
         Me.Codebtor2FirstNameBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.Codebtor2FirstNameBox)
         Me.Codebtor2LastNameBox.Name = "Codebtor2LastNameBox"
-        Me.Codebtor2LastNameBox.Location = New System.Drawing.Point(760, 36)
+        Me.Codebtor2LastNameBox.Location = New System.Drawing.Point(1790, 36)
         Me.Codebtor2LastNameBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.Codebtor2LastNameBox)
         Me.Codebtor2CityBox.Name = "Codebtor2CityBox"
-        Me.Codebtor2CityBox.Location = New System.Drawing.Point(760, 62)
+        Me.Codebtor2CityBox.Location = New System.Drawing.Point(1790, 62)
         Me.Codebtor2CityBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.Codebtor2CityBox)
         Me.Codebtor2StateBox.Name = "Codebtor2StateBox"
-        Me.Codebtor2StateBox.Location = New System.Drawing.Point(760, 88)
+        Me.Codebtor2StateBox.Location = New System.Drawing.Point(1790, 88)
         Me.Codebtor2StateBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.Codebtor2StateBox)
         Me.Codebtor2ZipBox.Name = "Codebtor2ZipBox"
-        Me.Codebtor2ZipBox.Location = New System.Drawing.Point(760, 114)
+        Me.Codebtor2ZipBox.Location = New System.Drawing.Point(1790, 114)
         Me.Codebtor2ZipBox.Size = New System.Drawing.Size(140, 20)
         Me.Controls.Add(Me.Codebtor2ZipBox)
         Me.ResumeLayout(False)

@@ -1393,109 +1393,110 @@ Partial Public NotInheritable Class SettingsForm
         Me.TotalToPayBox = New System.Windows.Forms.TextBox()
         Me.PortfolioTotalBox = New System.Windows.Forms.TextBox()
         Me.CompanyNameBox.Name = "CompanyNameBox"
-        Me.CompanyNameBox.Location = New System.Drawing.Point(520, 20)
+        Me.CompanyNameBox.Location = New System.Drawing.Point(10, 560)
         Me.CompanyNameBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.CompanyNameBox)
         Me.PostalCodeBox.Name = "PostalCodeBox"
-        Me.PostalCodeBox.Location = New System.Drawing.Point(520, 46)
+        Me.PostalCodeBox.Location = New System.Drawing.Point(180, 560)
         Me.PostalCodeBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.PostalCodeBox)
         Me.PhoneBox.Name = "PhoneBox"
-        Me.PhoneBox.Location = New System.Drawing.Point(520, 72)
+        Me.PhoneBox.Location = New System.Drawing.Point(350, 560)
         Me.PhoneBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.PhoneBox)
         Me.ContactBox.Name = "ContactBox"
-        Me.ContactBox.Location = New System.Drawing.Point(520, 98)
+        Me.ContactBox.Location = New System.Drawing.Point(520, 560)
         Me.ContactBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.ContactBox)
         Me.EmailBox.Name = "EmailBox"
-        Me.EmailBox.Location = New System.Drawing.Point(520, 124)
+        Me.EmailBox.Location = New System.Drawing.Point(10, 586)
         Me.EmailBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.EmailBox)
         Me.UserCountBox.Name = "UserCountBox"
-        Me.UserCountBox.Location = New System.Drawing.Point(520, 150)
+        Me.UserCountBox.Location = New System.Drawing.Point(180, 586)
         Me.UserCountBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.UserCountBox)
         Me.CategoryBox.Name = "CategoryBox"
-        Me.CategoryBox.Location = New System.Drawing.Point(520, 176)
+        Me.CategoryBox.Location = New System.Drawing.Point(350, 586)
         Me.CategoryBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.CategoryBox)
         Me.LegalRepBox.Name = "LegalRepBox"
-        Me.LegalRepBox.Location = New System.Drawing.Point(520, 202)
+        Me.LegalRepBox.Location = New System.Drawing.Point(520, 586)
         Me.LegalRepBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.LegalRepBox)
         Me.StartDateBox.Name = "StartDateBox"
-        Me.StartDateBox.Location = New System.Drawing.Point(520, 228)
+        Me.StartDateBox.Location = New System.Drawing.Point(10, 612)
         Me.StartDateBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.StartDateBox)
         Me.EndDateBox.Name = "EndDateBox"
-        Me.EndDateBox.Location = New System.Drawing.Point(520, 254)
+        Me.EndDateBox.Location = New System.Drawing.Point(180, 612)
         Me.EndDateBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.EndDateBox)
         Me.CoDebtor1NameBox.Name = "CoDebtor1NameBox"
-        Me.CoDebtor1NameBox.Location = New System.Drawing.Point(520, 280)
+        Me.CoDebtor1NameBox.Location = New System.Drawing.Point(350, 612)
         Me.CoDebtor1NameBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.CoDebtor1NameBox)
         Me.CoDebtor1DocBox.Name = "CoDebtor1DocBox"
-        Me.CoDebtor1DocBox.Location = New System.Drawing.Point(520, 306)
+        Me.CoDebtor1DocBox.Location = New System.Drawing.Point(520, 612)
         Me.CoDebtor1DocBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.CoDebtor1DocBox)
         Me.CoDebtor1PhoneBox.Name = "CoDebtor1PhoneBox"
-        Me.CoDebtor1PhoneBox.Location = New System.Drawing.Point(520, 332)
+        Me.CoDebtor1PhoneBox.Location = New System.Drawing.Point(10, 638)
         Me.CoDebtor1PhoneBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.CoDebtor1PhoneBox)
         Me.CoDebtor1AddressBox.Name = "CoDebtor1AddressBox"
-        Me.CoDebtor1AddressBox.Location = New System.Drawing.Point(520, 358)
+        Me.CoDebtor1AddressBox.Location = New System.Drawing.Point(180, 638)
         Me.CoDebtor1AddressBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.CoDebtor1AddressBox)
         Me.CoDebtor2NameBox.Name = "CoDebtor2NameBox"
-        Me.CoDebtor2NameBox.Location = New System.Drawing.Point(520, 384)
+        Me.CoDebtor2NameBox.Location = New System.Drawing.Point(350, 638)
         Me.CoDebtor2NameBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.CoDebtor2NameBox)
         Me.CoDebtor2DocBox.Name = "CoDebtor2DocBox"
-        Me.CoDebtor2DocBox.Location = New System.Drawing.Point(520, 410)
+        Me.CoDebtor2DocBox.Location = New System.Drawing.Point(520, 638)
         Me.CoDebtor2DocBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.CoDebtor2DocBox)
         Me.CoDebtor2PhoneBox.Name = "CoDebtor2PhoneBox"
-        Me.CoDebtor2PhoneBox.Location = New System.Drawing.Point(520, 436)
+        Me.CoDebtor2PhoneBox.Location = New System.Drawing.Point(10, 664)
         Me.CoDebtor2PhoneBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.CoDebtor2PhoneBox)
         Me.CoDebtor2AddressBox.Name = "CoDebtor2AddressBox"
-        Me.CoDebtor2AddressBox.Location = New System.Drawing.Point(520, 462)
+        Me.CoDebtor2AddressBox.Location = New System.Drawing.Point(180, 664)
         Me.CoDebtor2AddressBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.CoDebtor2AddressBox)
         Me.TaxBox.Name = "TaxBox"
-        Me.TaxBox.Location = New System.Drawing.Point(520, 488)
+        Me.TaxBox.Location = New System.Drawing.Point(350, 664)
         Me.TaxBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.TaxBox)
         Me.LiabilitiesAreaBox.Name = "LiabilitiesAreaBox"
-        Me.LiabilitiesAreaBox.Location = New System.Drawing.Point(520, 514)
+        Me.LiabilitiesAreaBox.Location = New System.Drawing.Point(520, 664)
         Me.LiabilitiesAreaBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.LiabilitiesAreaBox)
         Me.LawyerAreaBox.Name = "LawyerAreaBox"
-        Me.LawyerAreaBox.Location = New System.Drawing.Point(670, 20)
+        Me.LawyerAreaBox.Location = New System.Drawing.Point(10, 690)
         Me.LawyerAreaBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.LawyerAreaBox)
         Me.CoordinatorAreaBox.Name = "CoordinatorAreaBox"
-        Me.CoordinatorAreaBox.Location = New System.Drawing.Point(670, 46)
+        Me.CoordinatorAreaBox.Location = New System.Drawing.Point(180, 690)
         Me.CoordinatorAreaBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.CoordinatorAreaBox)
         Me.AdvisorBox.Name = "AdvisorBox"
-        Me.AdvisorBox.Location = New System.Drawing.Point(670, 72)
+        Me.AdvisorBox.Location = New System.Drawing.Point(350, 690)
         Me.AdvisorBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.AdvisorBox)
         Me.SalesAdvisorBox.Name = "SalesAdvisorBox"
-        Me.SalesAdvisorBox.Location = New System.Drawing.Point(670, 98)
+        Me.SalesAdvisorBox.Location = New System.Drawing.Point(520, 690)
         Me.SalesAdvisorBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.SalesAdvisorBox)
         Me.TotalToPayBox.Name = "TotalToPayBox"
-        Me.TotalToPayBox.Location = New System.Drawing.Point(670, 124)
+        Me.TotalToPayBox.Location = New System.Drawing.Point(10, 716)
         Me.TotalToPayBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.TotalToPayBox)
         Me.PortfolioTotalBox.Name = "PortfolioTotalBox"
-        Me.PortfolioTotalBox.Location = New System.Drawing.Point(670, 150)
+        Me.PortfolioTotalBox.Location = New System.Drawing.Point(180, 716)
         Me.PortfolioTotalBox.Size = New System.Drawing.Size(140, 20)
         Me.TabPage1.Controls.Add(Me.PortfolioTotalBox)
+        Me.TabPage1.AutoScroll = True
         Me.ResumeLayout(False)
 
     End Sub
