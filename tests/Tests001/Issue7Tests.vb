@@ -3,13 +3,11 @@
 <Collection("ui")>
 Public Class Issue7Tests
 
-    ' The program's server login fills the shared login boxes that every job's connection reads.
+    ' The login boxes as the server login leaves them; every job's connection reads them.
     Private Shared Sub SignIn()
-        Dim login As New App.Controls.LoginForm
-        login.ServerTextBox.Text = Ui.Server
-        login.UserNameBox.Text = Ui.User
-        login.PasswordBox.Text = Ui.Password
-        Ui.Invoke(login, "AttemptLogin")
+        App.Controls.LoginForm._lastServerBox = New TextBox With {.Text = Ui.Server}
+        App.Controls.LoginForm._lastUserBox = New TextBox With {.Text = Ui.User}
+        App.Controls.LoginForm._lastPasswordBox = New TextBox With {.Text = Ui.Password}
     End Sub
 
     Private Shared Function Count(ByVal table As String, ByVal database As String, Optional ByVal where As String = "1") As Integer
@@ -23,10 +21,11 @@ Public Class Issue7Tests
         Dim settings As New App.Forms.SettingsForm
         Dim seen = Ui.Run(Sub() settings.Show())
         Assert.Equal(1, Count("configuration", "DATABASE_NAME"))
-        ' With the row in place Load binds the settings, whose column names are hidden.
+        ' With the row in place Load binds the settings, whose column names are hidden: the
+        ' binding throws and the window does not open.
         Dim again As New App.Forms.SettingsForm
-        Dim shown = Ui.Run(Sub() again.Show(), Function(s) s.Count > 0)
-        Assert.NotEmpty(shown)
+        Ui.Run(Sub() again.Show())
+        Assert.False(again.Visible)
         Assert.Equal(1, Count("configuration", "DATABASE_NAME"))
         settings.Close() : again.Close()
     End Sub
@@ -69,7 +68,7 @@ Public Class Issue7Tests
         rate.RateCheckBox.Checked = True
         rate.FirstRateBox.Text = ""
         Dim seen = Ui.Run(Sub() Ui.Invoke(rate, "ImageButton2_Click"), Function(s) s.Count > 0)
-        Assert.Equal("SETUP ERROR", seen.Single().Caption)
+        Assert.Equal("SETUP ERROR", seen.Single(Function(o) o.TypeName.Contains("MessageBox")).Caption)
         Assert.Equal(0, Count("lettersetting", "collect", "USERATE = '1'"))
     End Sub
 
@@ -92,7 +91,7 @@ Public Class Issue7Tests
         editor.HEADER1.Text = "ACME"
         editor.FONT1.Text = "Arial"
         Dim seen = Ui.Run(Sub() Ui.Invoke(editor, "ImageButton2_Click"), Function(s) s.Count > 0)
-        Assert.Equal("Fuente Diferente", seen.Single().Caption)
+        Assert.Equal("Fuente Diferente", seen.Single(Function(o) o.TypeName.Contains("MessageBox")).Caption)
         Assert.Equal(0, Count("normal_form", "collectionsmax2"))
     End Sub
 

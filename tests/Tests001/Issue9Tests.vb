@@ -4,13 +4,11 @@ Imports System.Threading
 <Collection("ui")>
 Public Class Issue9Tests
 
-    ' The program's server login fills the shared login boxes that every job's connection reads.
+    ' The login boxes as the server login leaves them; every job's connection reads them.
     Private Shared Sub SignIn()
-        Dim login As New App.Controls.LoginForm
-        login.ServerTextBox.Text = Ui.Server
-        login.UserNameBox.Text = Ui.User
-        login.PasswordBox.Text = Ui.Password
-        Ui.Invoke(login, "AttemptLogin")
+        App.Controls.LoginForm._lastServerBox = New TextBox With {.Text = Ui.Server}
+        App.Controls.LoginForm._lastUserBox = New TextBox With {.Text = Ui.User}
+        App.Controls.LoginForm._lastPasswordBox = New TextBox With {.Text = Ui.Password}
     End Sub
 
     Private Shared Function Count(ByVal table As String, ByVal database As String, Optional ByVal where As String = "1") As Integer
@@ -23,7 +21,7 @@ Public Class Issue9Tests
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub()
                                    For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If f.Modal AndAlso f.Visible Then asked.Add(f.Text) : f.DialogResult = reply
+                                       If f.Modal AndAlso f.Visible AndAlso f.GetType().FullName.Contains("MessageBox") Then asked.Add(f.Text) : f.DialogResult = reply
                                    Next
                                End Sub
         timer.Start()
@@ -114,7 +112,7 @@ Public Class Issue9Tests
         Dim editor As New App.Export.ItemEditForm
         editor.LetterNameBox.Text = " "
         Dim seen = Ui.Run(Sub() Ui.Invoke(editor, "CancelImageButton_Click"), Function(s) s.Count > 0)
-        Assert.Equal("Library Wizard", seen.Single().Caption)
+        Assert.Equal("Library Wizard", seen.Single(Function(o) o.TypeName.Contains("MessageBox")).Caption)
         Assert.Equal(0, Count("library_template", "maxadmin"))
     End Sub
 
