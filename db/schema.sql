@@ -1200,3 +1200,13 @@ CREATE TABLE IF NOT EXISTS `DEBTWIN`.`EXTRAINFO` (`CID` VARCHAR(255) NULL, `ACCO
 CREATE TABLE IF NOT EXISTS `dbase`.`custom_websites` (`IDENT_CONTROL` VARCHAR(255) NULL, `WEBSITE_TITLE` VARCHAR(255) NULL, `WEBSITE_BOX` VARCHAR(255) NULL) CHARACTER SET utf8mb4;
 -- Forms2.MainForm2 receipts (SaveRecordOne-Nine), in MainForm2's database clientdb
 CREATE TABLE IF NOT EXISTS `clientdb`.`Import_PD_Log` (`Client_Name` VARCHAR(255) NULL, `Member_No` VARCHAR(255) NULL, `TimeStamp` VARCHAR(255) NULL, `Rcpt_Type` VARCHAR(255) NULL, `Rcpt_Amt` VARCHAR(255) NULL) CHARACTER SET utf8mb4;
+-- issue 7: tables whose SQL names no database; their connections read the login user's database
+-- (`root`), as sign-in does (Activation.SelectionForm, Activation.MainForm, CodebtorAttorneyForm)
+CREATE TABLE IF NOT EXISTS `root`.`clientes1` (`id_cliente` VARCHAR(64) NULL, `RAZON_SOCIAL` VARCHAR(255) NULL, `activo` VARCHAR(16) NULL, `SIS` VARCHAR(64) NULL) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `root`.`clienbanco` (`id_cliente` VARCHAR(64) NULL, `apellido_banco` VARCHAR(255) NULL) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `root`.`sistemausarios` (`id` VARCHAR(64) NULL, `usuario` VARCHAR(255) NULL) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `root`.`tblcollections` (`ClientID` VARCHAR(64) NULL, `FirstName` VARCHAR(255) NULL, `Lastname` VARCHAR(255) NULL, `Phone1` VARCHAR(64) NULL, `InvoiceNumber` VARCHAR(64) NULL, `TransactionID` VARCHAR(64) NULL, `EndStatus` VARCHAR(64) NULL, `ActiveStatus` VARCHAR(64) NULL) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `root`.`agent` (`agentname` VARCHAR(255) NULL, `adjustfeeagentpercentage` VARCHAR(64) NULL) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `root`.`customer` (`customerid` VARCHAR(64) NULL) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `root`.`paymentagreementfrequency` (`paymentagreementfrequencyid` VARCHAR(64) NULL, `frequencyname` VARCHAR(255) NULL, `frequencynumber` VARCHAR(64) NULL) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `root`.`paymentagreement` (`proposaldate` DATE NULL, `customerid` VARCHAR(64) NULL, `paymentagreementamount` VARCHAR(64) NULL, `paymentagreementfrequencyid` VARCHAR(64) NULL, `startupfee` VARCHAR(64) NULL) CHARACTER SET utf8mb4;

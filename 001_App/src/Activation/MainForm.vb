@@ -405,7 +405,7 @@ Public NotInheritable Class MainForm
         "server=" & App.Controls.LoginForm._lastServerBox.Text & _
         ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
         ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & _
-        ";pooling=false"
+        ";pooling=false" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         Dim validatorstring As String = "'"
         Dim criteria As String
         ' FirstModeRadio and SecondModeRadio sit on the form, and ThirdModeRadio and
@@ -439,7 +439,7 @@ Public NotInheritable Class MainForm
         "server=" & App.Controls.LoginForm._lastServerBox.Text & _
         ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
         ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & _
-        ";pooling=false"
+        ";pooling=false" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         Try
             MySqlConnection3.Open()
             Try
@@ -494,7 +494,7 @@ Public NotInheritable Class MainForm
         "server=" & App.Controls.LoginForm._lastServerBox.Text & _
         ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
         ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & _
-        ";pooling=false"
+        ";pooling=false" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         Dim validatorstring As String = "'"
         Dim mysqlquery4 As String
         Dim criteria As String
@@ -512,7 +512,7 @@ Public NotInheritable Class MainForm
         "server=" & App.Controls.LoginForm._lastServerBox.Text & _
         ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
         ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & _
-        ";pooling=false"
+        ";pooling=false" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         Try
             MySqlConnection4.Open()
             Try
@@ -540,7 +540,7 @@ Public NotInheritable Class MainForm
         "server=" & App.Controls.LoginForm._lastServerBox.Text & _
         ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
         ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & _
-        ";pooling=false"
+        ";pooling=false" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         Dim validatorstring As String = "'"
         Dim mysqlquery6 As String
         Dim criteria As String
@@ -560,7 +560,7 @@ Public NotInheritable Class MainForm
         "server=" & App.Controls.LoginForm._lastServerBox.Text & _
         ";user id=" & App.Controls.LoginForm._lastUserBox.Text & _
         ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & _
-        ";pooling=false"
+        ";pooling=false" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         Try
             MySqlConnection6.Open()
             Try

@@ -164,7 +164,7 @@ Public NotInheritable Class SelectionForm
     Billing.MainForm.MainTable.Clear()
 
     ObjConn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";Uid=" + App.Controls.LoginForm._lastUserBox.Text + _
-      ";Pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
+      ";Pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
     Dim ordenar As String = " ORDER BY SIS ASC"
 
     Dim SQLstr As String = "SELECT RAZON_SOCIAL,ruc,id_cliente,DOMICILIOOP,CIUDADOP,TELEFONO1 ,telefono2, " + _
@@ -217,7 +217,7 @@ Public NotInheritable Class SelectionForm
     Billing.MainForm.MainTable.Clear()
 
     ObjConn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";Uid=" + App.Controls.LoginForm._lastUserBox.Text + _
-      ";Pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
+      ";Pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
     Dim estado As String = " and estado='1'"
     Dim SQLstr As String = "SELECT apellido_banco from clienbanco where   id_cliente = "
 
@@ -260,7 +260,7 @@ Public NotInheritable Class SelectionForm
     Dim ObjTable As New DataTable
 
     ObjConn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";Uid=" + App.Controls.LoginForm._lastUserBox.Text + _
-      ";Pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
+      ";Pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
     Dim SQLstr As String = "SELECT RAZON_SOCIAL ,id_cliente from clientes1 where  activo='2' ORDER BY SIS ASC"
 
     SQLstr += ""
@@ -309,7 +309,7 @@ Public NotInheritable Class SelectionForm
 
     SQLstr += ""
     ObjConn.ConnectionString = "Server=" + App.Controls.LoginForm._lastServerBox.Text + ";Uid=" + App.Controls.LoginForm._lastUserBox.Text + _
-      ";Pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
+      ";Pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
     Try
       ObjConn.Open()

@@ -120,7 +120,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         ' this screen loads; the port is fixed at 3306.
         abc.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
                                & "uid=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
         Dim comeadd As String = ("SELECT * FROM customer")
         Dim comecnt As String = ("SELECT * FROM customer")
@@ -132,7 +132,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         Dim comecomononet As String = ("SELECT * FROM agent")
         abc.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
                                & "uid=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         ' the outer Catch handles a failed Open, the inner one a failed query; Finally closes the
         ' connection either way, and the binding below still runs against whatever tables were
         ' filled.
@@ -321,14 +321,14 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         BuildSecondaryGridStyle()
         abc.ConnectionString = "datasource=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
                                & "port=3306;" & "username=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-                               & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ""
+                               & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & "" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         ' both values go in as parameters, so the box text is never spliced into the SQL.
         Dim sqlQuery As String = "SELECT * FROM paymentagreement where proposaldate = ?proposaldate and customerid = ?customerid "
         FirstFilter = ClientBox.Text
         CurrentUserName = PortfolioBox.Text
         abc.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
                                & "uid=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         Try
             'opens the mysqlconnection
             abc.Open()

@@ -16,7 +16,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         RecordTable.Clear()
 
         Call BuildPrimaryGridStyle()
-        conexion.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & "; password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";persistsecurityinfo=True"
+        conexion.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & "; password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";persistsecurityinfo=True" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
         Dim busqueda As String = DescriptionBox.Text.Replace("\", "\\").Replace("'", "''")
         Dim sql As String = "" & busqueda & "" & _

@@ -9,7 +9,7 @@ Public NotInheritable Class PasswordForm
         Dim DBS = ") AND (DBNAME='lorbedex_FOR_MAC'))"
         Dim SQL = "SELECT * FROM login WHERE ((ID="
         SQL = SQL & "@id" & DBS
-        CONN.ConnectionString = "SERVER='" & App.Controls.LoginForm._lastServerBox.Text & "';UID='" & App.Controls.LoginForm._lastUserBox.Text & "';PASSWORD='" & App.Controls.LoginForm._lastPasswordBox.Text & "';"
+        CONN.ConnectionString = "SERVER='" & App.Controls.LoginForm._lastServerBox.Text & "';UID='" & App.Controls.LoginForm._lastUserBox.Text & "';PASSWORD='" & App.Controls.LoginForm._lastPasswordBox.Text & "';" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         Try
             CONN.Open()
             Try
@@ -179,7 +179,7 @@ Public NotInheritable Class PasswordForm
         Dim DBS = "lorbedex_FOR_MAC"
         Dim SQL = "SELECT * FROM login where user='Representative'"
 
-        CONN.ConnectionString = "SERVER='" & App.Controls.LoginForm._lastServerBox.Text & "';UID='" & App.Controls.LoginForm._lastUserBox.Text & "';PASSWORD='" & App.Controls.LoginForm._lastPasswordBox.Text & "';"
+        CONN.ConnectionString = "SERVER='" & App.Controls.LoginForm._lastServerBox.Text & "';UID='" & App.Controls.LoginForm._lastUserBox.Text & "';PASSWORD='" & App.Controls.LoginForm._lastPasswordBox.Text & "';" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
         Try
             CONN.Open()
@@ -227,7 +227,7 @@ Public NotInheritable Class PasswordForm
         Dim enc As New App.Dialogs.TripleDesCipher(key, IV)
         Dim encrypted As String = enc.Encrypt(sTemp1)
 
-        CONN.ConnectionString = "SERVER='" & App.Controls.LoginForm._lastServerBox.Text & "';UID='" & App.Controls.LoginForm._lastUserBox.Text & "';PASSWORD='" & App.Controls.LoginForm._lastPasswordBox.Text & "';"
+        CONN.ConnectionString = "SERVER='" & App.Controls.LoginForm._lastServerBox.Text & "';UID='" & App.Controls.LoginForm._lastUserBox.Text & "';PASSWORD='" & App.Controls.LoginForm._lastPasswordBox.Text & "';" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         CMD.Connection = CONN
         'save to server
         Try

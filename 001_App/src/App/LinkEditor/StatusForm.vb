@@ -109,7 +109,7 @@ Public Class StatusForm
         MySqlConnection_status_mysqlconnection.ConnectionString = _
          "server=" & App.Controls.LoginForm._lastServerBox.Text & _
          ";userid=" & App.Controls.LoginForm._lastUserBox.Text & _
-         ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True"
+         ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         MySqlCommand_status_mysqlcommand.Connection = MySqlConnection_status_mysqlconnection
         MySqlCommand_status_mysqlcommand.CommandText = "update status set STATUSNAME = @STATUSNAME, STATUSCOLOR = @STATUSCOLOR, STATUSTYPE = @STATUSTYPE" & _
          " where STATUSNAME = @OLDSTATUSNAME"
@@ -162,7 +162,7 @@ Public Class StatusForm
             MySqlConnection_statusdescription.ConnectionString = _
              "server=" & App.Controls.LoginForm._lastServerBox.Text & _
              ";userid=" & App.Controls.LoginForm._lastUserBox.Text & _
-             ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True"
+             ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
             MySqlCommand_statusdescription.Connection = MySqlConnection_statusdescription
             Try
                 MySqlConnection_statusdescription.Open()
@@ -204,7 +204,7 @@ Public Class StatusForm
         MySqlConnection_FILL_STATUS_GRID.ConnectionString = _
             "server=" & App.Controls.LoginForm._lastServerBox.Text & _
             ";userid=" & App.Controls.LoginForm._lastUserBox.Text & _
-            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True"
+            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         Try
             MySqlConnection_FILL_STATUS_GRID.Open()
             ' The inner Catch handles errors from the query and the Fill. The outer Catch only
@@ -255,7 +255,7 @@ Public Class StatusForm
             MySqlConnection_status_mysqlconnection.ConnectionString = _
              "server=" & App.Controls.LoginForm._lastServerBox.Text & _
              ";userid=" & App.Controls.LoginForm._lastUserBox.Text & _
-             ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True"
+             ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
             MySqlCommand_status_mysqlcommand.Connection = MySqlConnection_status_mysqlconnection
             Try
                 MySqlConnection_status_mysqlconnection.Open()
@@ -298,7 +298,7 @@ Public Class StatusForm
         MySqlConnection_FILL_STATUS_GRID.ConnectionString = _
             "server=" & App.Controls.LoginForm._lastServerBox.Text & _
             ";userid=" & App.Controls.LoginForm._lastUserBox.Text & _
-            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True"
+            ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & "; Convert Zero Datetime=True" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         Try
             MySqlConnection_FILL_STATUS_GRID.Open()
             ' The inner Catch handles errors from the query and the Fill. The outer Catch only
