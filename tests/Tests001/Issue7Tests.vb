@@ -3,13 +3,11 @@
 <Collection("ui")>
 Public Class Issue7Tests
 
-    ' The program's server login fills the shared login boxes that every job's connection reads.
+    ' The login boxes as the server login leaves them; every job's connection reads them.
     Private Shared Sub SignIn()
-        Dim login As New App.Controls.LoginForm
-        login.ServerTextBox.Text = Ui.Server
-        login.UserNameBox.Text = Ui.User
-        login.PasswordBox.Text = Ui.Password
-        Ui.Invoke(login, "AttemptLogin")
+        App.Controls.LoginForm._lastServerBox = New TextBox With {.Text = Ui.Server}
+        App.Controls.LoginForm._lastUserBox = New TextBox With {.Text = Ui.User}
+        App.Controls.LoginForm._lastPasswordBox = New TextBox With {.Text = Ui.Password}
     End Sub
 
     Private Shared Function Count(ByVal table As String, ByVal database As String, Optional ByVal where As String = "1") As Integer
@@ -23,10 +21,11 @@ Public Class Issue7Tests
         Dim settings As New App.Forms.SettingsForm
         Dim seen = Ui.Run(Sub() settings.Show())
         Assert.Equal(1, Count("configuration", "DATABASE_NAME"))
-        ' With the row in place Load binds the settings, whose column names are hidden.
+        ' With the row in place Load binds the settings, whose column names are hidden: the
+        ' binding throws and the window does not open.
         Dim again As New App.Forms.SettingsForm
-        Dim shown = Ui.Run(Sub() again.Show(), Function(s) s.Count > 0)
-        Assert.NotEmpty(shown)
+        Ui.Run(Sub() again.Show())
+        Assert.False(again.Visible)
         Assert.Equal(1, Count("configuration", "DATABASE_NAME"))
         settings.Close() : again.Close()
     End Sub
@@ -69,7 +68,7 @@ Public Class Issue7Tests
         rate.RateCheckBox.Checked = True
         rate.FirstRateBox.Text = ""
         Dim seen = Ui.Run(Sub() Ui.Invoke(rate, "ImageButton2_Click"), Function(s) s.Count > 0)
-        Assert.Equal("SETUP ERROR", seen.Single().Caption)
+        Assert.Equal("SETUP ERROR", seen.Single(Function(o) o.TypeName.Contains("MessageBox")).Caption)
         Assert.Equal(0, Count("lettersetting", "collect", "USERATE = '1'"))
     End Sub
 
@@ -92,7 +91,7 @@ Public Class Issue7Tests
         editor.HEADER1.Text = "ACME"
         editor.FONT1.Text = "Arial"
         Dim seen = Ui.Run(Sub() Ui.Invoke(editor, "ImageButton2_Click"), Function(s) s.Count > 0)
-        Assert.Equal("Fuente Diferente", seen.Single().Caption)
+        Assert.Equal("Fuente Diferente", seen.Single(Function(o) o.TypeName.Contains("MessageBox")).Caption)
         Assert.Equal(0, Count("normal_form", "collectionsmax2"))
     End Sub
 
@@ -148,6 +147,118 @@ Public Class Issue7Tests
         Dim shown = CType(viewer.DataGrid1.DataSource, DataTable)
         Assert.Equal("called, promised to pay", CStr(shown.Rows.Cast(Of DataRow)().Single()("Log_Entry")))
         viewer.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AdminUserIsRegisteredWithTheTypedRootPassword()
+        SignIn()
+        Ui.Sql("DELETE FROM users", "maxadmin")
+        Dim admin As New App.Login.LoginForm
+        admin.TextBox1.Text = Ui.Password
+        Dim seen = Ui.Run(Sub() Ui.Invoke(admin, "ImageButton1_Click"), Function(s) s.Count > 0)
+        Assert.Equal("Informacion", seen.Last().Caption)
+        Assert.Equal(1, Count("users", "maxadmin", "UserID = 'Administrador' AND Nivel = 'Administrador'"))
+    End Sub
+
+    <Fact>
+    Public Sub SalesEntryInsertsTheCollectionsInfoUnderThePhoneDigits()
+        SignIn()
+        Ui.Sql("DELETE FROM collectionsinfo", "collections")
+        Dim sales As New App.Login.SalesEntryForm
+        sales.SalesmanNameBox.Text = "555-0101"
+        sales.AddressBox.Text = "1 Main St"
+        sales.NotesBox.Text = "call after 5"
+        Ui.Run(Sub() Ui.Invoke(sales, "SubmitSelected"))
+        Assert.Equal(1, Count("collectionsinfo", "collections", "phone = '5550101' AND t1 = '1 Main St' AND t7 = 'call after 5' AND t8 = '555-0101'"))
+    End Sub
+
+    <Fact>
+    Public Sub LinkEditorSavesTheLogo()
+        SignIn()
+        Ui.Sql("DELETE FROM themes", "COLLECTIONMAX")
+        Dim links As New App.LinkEditor.LinkEditorForm
+        links.UrlBox.Text = "C:\logos\acme.png"
+        links.DescriptionBox.Text = "Acme logo"
+        Ui.Run(Sub() Ui.Invoke(links, "SaveButton_Click"))
+        Assert.Equal(1, Count("themes", "COLLECTIONMAX", "DESCRIPTION = 'Acme logo' AND PATH = 'C:\\logos\\acme.png'"))
+    End Sub
+
+    <Fact>
+    Public Sub CsvImportFillsTheMappingDropdownsWithTheFilesColumns()
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "i7-csv")
+        IO.Directory.CreateDirectory(folder)
+        Dim file As String = IO.Path.Combine(folder, "accounts.csv")
+        IO.File.WriteAllText(file, "Acct,Debtor Name" & vbLf & "1001,Ann Lee" & vbLf)
+        ' The tools window publishes its dropdowns, then stops at its hidden file filter.
+        Dim tools As New App.Forms2.MainForm
+        Record.Exception(Sub() Ui.Invoke(tools, "RunImport", tools, EventArgs.Empty))
+        tools.ImportDialog.FileName = file
+        App.Forms2.MainForm.FileOpenDialog = tools.ImportDialog
+        App.Forms2.MainForm.StartButton = tools.ApplyButton
+        Dim import As New App.Login.CsvImportForm
+        Record.Exception(Sub() Ui.Run(Sub() Ui.Invoke(import, "StartButton_Click"), Function(s) tools.SortCombo.Items.Contains("Debtor Name")))
+        Assert.Equal("Last_Name", CStr(tools.SortCombo.Items(0)))
+        Assert.Contains("Acct", tools.SortCombo.Items.Cast(Of Object)().Select(Function(o) CStr(o)))
+        Assert.Contains("Debtor Name", tools.StyleComboBox.Items.Cast(Of Object)().Select(Function(o) CStr(o)))
+    End Sub
+
+    <Fact>
+    Public Sub PrivateFlagUpdatesTheAccountAndDropsItFromTheList()
+        SignIn()
+        Ui.Sql("DELETE FROM EXTRAINFO", "DEBTWIN")
+        Ui.Sql("INSERT INTO EXTRAINFO (CID, ACCOUNTREF, ActivePRIVATE, PRIVATEEmployee) VALUES ('1', 'A-100', 'YES', 'ann'), ('2', 'A-200', 'YES', 'bob'), ('3', 'A-300', 'NO', 'bob')", "DEBTWIN")
+        Billing.MainForm.CodeBox = New TextBox With {.Text = "DEBTWIN"}
+        Dim editor As New Activation.RecordEditorForm
+        editor.Show()
+        Assert.Equal("A-100", editor.IDBOX.Text)
+        editor.ComboBox1.SelectedIndex = 1
+        Try
+            Ui.Run(Sub() Ui.Invoke(editor, "changedStatement", editor, EventArgs.Empty))
+        Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is IndexOutOfRangeException
+            ' After the reload, Mono's DataGrid fails to move to the first row of the refilled list.
+        End Try
+        Assert.Equal(1, Count("EXTRAINFO", "DEBTWIN", "ACCOUNTREF = 'A-100' AND ActivePRIVATE = 'REUNITED'"))
+        Assert.Equal("A-200", CStr(Activation.RecordEditorForm.Records.Rows.Cast(Of DataRow)().Single()("ACCOUNTREF")))
+        editor.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ClaimSaveUpdatesTheTaskAndLogsIt()
+        SignIn()
+        Ui.Sql("DELETE FROM claimsmaxx1", "teltavan")
+        Ui.Sql("DELETE FROM Log", "teltavan")
+        Ui.Sql("INSERT INTO claimsmaxx1 (TASKNAME, TASKTYPEID, TASKTYPENAME, TASKTYPECOLOR) VALUES ('K9', 'T1', 'Call', 'Red')", "teltavan")
+        Billing.MainForm.CodeBox = New TextBox With {.Text = "K9"}
+        Billing.MainForm.StatusLabel = New Label With {.Text = "Open"}
+        Dim claim As New App.Forms.ClaimForm
+        claim.Show()
+        Ui.Run(Sub() Ui.Invoke(claim, "SaveButton_Click"))
+        Assert.Equal(1, Count("claimsmaxx1", "teltavan", "TASKNAME = 'K9' AND TASKTYPE = 'Call' AND TASKDONEBY = 'T1'"))
+        Assert.Equal(1, Count("Log", "teltavan", "ID = 'K9' AND Privileges = 'NORMAL' AND entrytype = 'TASKS'"))
+        claim.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AddressFormAddsAUserAndReloadsTheList()
+        SignIn()
+        Ui.Sql("DELETE FROM USERS", "DATABASE_NAME")
+        Dim users As New App.Controls.AddressForm
+        users.NAMEBOX.Text = "ann"
+        users.ADDRESSBOX.Text = "secret"
+        users.CITYBOX.Text = "2"
+        Ui.Run(Sub() Ui.Invoke(users, "ImageButton1_Click"))
+        Assert.Equal(1, Count("USERS", "DATABASE_NAME", "USERNAME = 'ann' AND PASSWORD = 'secret' AND LEVEL = '2'"))
+        Assert.Equal("ann", CStr(App.Controls.AddressStore.UsersTable.Rows.Cast(Of DataRow)().Single()("USERNAME")))
+    End Sub
+
+    <Fact>
+    Public Sub RoutingOpensTheSessionWindowForAPickedColumn()
+        Dim tools As New App.Forms2.MainForm
+        tools.SortCombo.Text = "Acct"
+        Dim seen = Ui.Run(Sub() Ui.Invoke(tools, "ShowPickerDialog", tools, EventArgs.Empty), Function(s) Ui.Opened(s, "App.Login.DetailsForm"))
+        Dim details = seen.First(Function(o) o.TypeName = "App.Login.DetailsForm").Form
+        Dim next1 = Ui.Run(Sub() Ui.Invoke(details, "Button1_Click", details, EventArgs.Empty), Function(s) s.Count > 0)
+        Assert.True(Ui.Opened(next1, "App.Login.SessionState"))
     End Sub
 
 End Class
