@@ -266,6 +266,10 @@ CREATE TABLE IF NOT EXISTS `tblLoginIds` (
   `LogInID` VARCHAR(255) NULL,
   `Name` VARCHAR(255) NULL
 ) CHARACTER SET utf8mb4;
+-- `<search input>`.Coins: the coins of the schema the customer search names (DataEntryForm.6.vb).
+CREATE TABLE IF NOT EXISTS `Coins` (
+  `id` VARCHAR(255) NULL
+) CHARACTER SET utf8mb4;
 CREATE TABLE IF NOT EXISTS `FileAll` (
   `idfileall` VARCHAR(255) NULL,
   `IdDepartment` VARCHAR(255) NULL,

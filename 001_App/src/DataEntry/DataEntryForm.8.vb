@@ -218,7 +218,7 @@ Partial Public NotInheritable Class DataEntryForm
     ''' <summary>
     ''' Totals are computed once on load so they show before any field is edited.
     ''' </summary>
-    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub OnFormLoad(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button112.Click
         Call RecalculateTotals()
     End Sub
 End Class
