@@ -33,7 +33,7 @@ Partial Public NotInheritable Class MainForm
         ' parameter and not spliced into the SQL.
         Dim Details As String = "'" & "Statues Changed to " & chargesTotalFormatted & "'"
 
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables.GetString(393197430) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables.GetString(393197430) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         cmdComm.Connection = cnnComm
 
@@ -82,7 +82,7 @@ Partial Public NotInheritable Class MainForm
 
         Dim strSelect As String = "Select * from request"
 
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables.GetString(393197430) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables.GetString(393197430) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         cmdComm.Connection = cnnComm
         cmdComm.CommandText = "Update request set order_account = ? where Order_account =? "
@@ -121,7 +121,7 @@ Partial Public NotInheritable Class MainForm
 
         Dim strOrderAdd As String = "Request Form"
 
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables5.GetString(393197367) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables5.GetString(393197367) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         cmdComm.Connection = cnnComm
 
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class MainForm
         Dim sdaComm As New MySqlDataAdapter
 
         Dim WorkingState As String = "CPPS Transfer"
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         cmdComm.Connection = cnnComm
 
@@ -187,7 +187,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
 
-    Private Sub OnAmountLeave(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnAmountLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchTextBox.Leave
         ' Blank input shows *** in the label; any other text must convert with CDbl, so 1500 shows
         ' as $1,500.00 under en-US settings and non-numeric text throws.
         Select Case SearchTextBox.Text.Trim
@@ -201,7 +201,7 @@ Partial Public NotInheritable Class MainForm
         End Select
     End Sub
 
-    Private Sub OnDeleteClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnDeleteClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton.Click
         ' Only a Yes answer inserts a row; No leaves the database and the grid untouched.
         If MessageBox.Show("Create New Request Order?", "Request Form", MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then
 
@@ -216,13 +216,13 @@ Partial Public NotInheritable Class MainForm
     ''' Inserts a row that sets only Order_account from SubjectTextBox, then reloads DetailTable2
     ''' through RefreshGrid.
     ''' </summary>
-    Private Sub LoadRecords()
+    Private Sub LoadRecords() Handles PrintButton.Click
         Dim cnnComm As New MySqlConnection
         Dim cmdComm As New MySqlCommand
         Dim sdaComm As New MySqlDataAdapter
         Dim datTransRegister As New DataTable
 
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         cmdComm.Connection = cnnComm
         cmdComm.CommandText = "insert into request (Order_account) values(?)"
@@ -258,7 +258,7 @@ Partial Public NotInheritable Class MainForm
         DetailTable2.Clear()
 
 
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         Dim strCriteria As String = " Where Order_account LIKE ?"
         Dim strSelection As String = "Select * from request Inner Join default_value on request.Company_state=default_value.Company_state"
@@ -266,7 +266,7 @@ Partial Public NotInheritable Class MainForm
 
         ' This assignment replaces the one above and is the string in force when the connection
         ' opens.
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         Try
             cnnComm.Open()
@@ -297,7 +297,7 @@ Partial Public NotInheritable Class MainForm
 
 #Region "Control Buttons"
 
-    Private Sub OnNewClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnNewClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BrowseButton.Click
         ' Opening is blocked while any of these trimmed boxes reads Save or Hold.
         If PathBox.Text.Trim = "Save" Or UserBox.Text.Trim = "Save" Or EmailBox3.Text.Trim = "Hold" Or PasswordBox.Text.Trim = "Hold" Then
             MessageBox.Show("Please save the current item before proceeding to another transaction...", LookupTables4.GetString(393197361), MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -342,7 +342,7 @@ Partial Public NotInheritable Class MainForm
 #End Region
 
 #Region "Control Buttons"
-    Private Sub OnTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnTimerTick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
         ' The timer is stopped before loading, so each start of RefreshTimer gives at most one
         ' report load, and nothing here starts it again.
         RefreshTimer.Stop()
@@ -363,7 +363,7 @@ Partial Public NotInheritable Class MainForm
         ' the text as -3-7.
         Dim strDate As String = DateTimePicker1.Value.Year & "-" & DateTimePicker1.Value.Month & "-" & DateTimePicker1.Value.Day
 
-        cnnComm.ConnectionString = "server=" & Config.LoginForm._lastServerBox.Text & ";" & "user = " & Config.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & Config.LoginForm._lastPasswordBox.Text & ";"
+        cnnComm.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "user = " & App.Controls.LoginForm._lastUserBox.Text & LookupTables6.GetString(393197375) & App.Controls.LoginForm._lastPasswordBox.Text & ";"
 
         Dim strCriteriaDate As String = LookupTables4.GetString(393197450)
 
@@ -406,7 +406,7 @@ Partial Public NotInheritable Class MainForm
     ''' The checks run in order and the first match shows its message; only text equal to the third
     ''' lookup value gets past the third check.
     ''' </summary>
-    Private Sub OnEditClick(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub OnEditClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SaveButton2.Click
         If EmailTextBox.Text = LookupTables3.GetString(393197233) Then
             MessageBox.Show(StringTable.GetString(393196834), LookupTables7.GetString(393197363), MessageBoxButtons.OK, MessageBoxIcon.Error)
         ElseIf EmailTextBox.Text.Trim = Lexicon.GetString(393196830) Then

@@ -148,12 +148,14 @@ Namespace Dialer
             Dim dt1 As New DataTable
             Dim dt0 As New DataTable
             Dim Quer As String = "select * from reps"
-            Dim chart As String = "select * from "
+            ' The grid's first fill named no table; errors is the table with the ASSIGNED_TO column
+            ' that IDBOX binds below.
+            Dim chart As String = "select * from errors"
             Dim ASS As String = "select ID from reps"
 
             ' Credentials are read from LoginForm's boxes at each query, so every method here
             ' connects as whatever those boxes hold at that moment.
-            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
             Try
                 Cnx.Open()
                 Try
@@ -481,7 +483,7 @@ Namespace Dialer
 
                 Dim DIS As String = "select * from errors WHERE BY_ID = @byId"
 
-                Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+                Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
                 Try
                     Cnx.Open()
                     Try
@@ -554,7 +556,7 @@ Namespace Dialer
             ResultTable.Clear()
 
             ''''PRINTS CHART'''
-            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
 
             Dim histo As String = "_Log"
             Dim vt As String = "SELECT * FROM "
@@ -562,7 +564,7 @@ Namespace Dialer
             ' cannot end it.
             vt = vt & QuoteIdentifier(Convert.ToString(ComboBox2.SelectedValue) & histo)
 
-            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
 
             Try
                 Cnx.Open()
@@ -601,7 +603,7 @@ Namespace Dialer
             SearchTrigger = Button1
             SubtitleLabel = Label2
 
-            Dim SUP As New App.Forms.LoginForm2
+            Dim SUP As New App.Forms.LoginForm
             SUP.ShowInTaskbar = False
 
             SUP.ShowDialog()
@@ -1127,7 +1129,7 @@ Namespace Dialer
 
             End If
 
-            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";"
+            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
             Try
                 Cnx.Open()
                 Try

@@ -388,6 +388,8 @@ Partial Friend NotInheritable Class MainForm
 
         SharedTextBox63 = TagInput
         SharedTextBox64 = ImportInput
+        ' The address lookup and the options dialog navigate through this window's browser.
+        SharedWebBrowser = Browser
         Dim historyQuery As String = StringDecoder.GetString(41961638)
         ' The history load rebuilds the connection string from the same saved login boxes, with
         ' different pieces around them. This assignment is accepted only because the earlier
@@ -433,7 +435,7 @@ Partial Friend NotInheritable Class MainForm
         LoadCallCountsAndCheck()
 
         ' StartupPath carries no trailing separator, so the appended name must begin with one.
-        Dim settingsPath As String = Application.StartupPath & LookupTables.Decode(41961710)
+        Dim settingsPath As String = System.Windows.Forms.Application.StartupPath & LookupTables.Decode(41961710)
         Dim settingsExist As Boolean = File.Exists(settingsPath)
         If Not settingsExist Then
             ' With no settings file, all sixteen values take the same default from one lookup

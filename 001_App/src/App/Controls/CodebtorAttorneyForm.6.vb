@@ -4,7 +4,7 @@ Namespace App.Controls
 Partial Public NotInheritable Class CodebtorAttorneyForm
     Inherits System.Windows.Forms.Form
 
-    Private Sub LoadRecords(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub LoadRecords(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         If DescriptionBox.Text.Trim = "" Then
             MessageBox.Show("No se pueden dejar espacios en blanco.")
             DescriptionBox.Focus()
@@ -16,7 +16,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         RecordTable.Clear()
 
         Call BuildPrimaryGridStyle()
-        conexion.ConnectionString = "server=" & LoginForm.Server.Text & ";user id=" & LoginForm.Database.Text & "; password=" & LoginForm.DatabaseBox.Text & ";persistsecurityinfo=True"
+        conexion.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & "; password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";persistsecurityinfo=True" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
         Dim busqueda As String = DescriptionBox.Text.Replace("\", "\\").Replace("'", "''")
         Dim sql As String = "" & busqueda & "" & _

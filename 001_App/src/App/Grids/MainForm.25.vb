@@ -29,7 +29,7 @@ Namespace App.Grids
                     MessageBox.Show(LookupTables.GetString(393195847), LookupTables3.GetString(393195818), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     Exit Sub
                 End If
-                If Me.GetInputBox16().Text = LookupTables2.Lookup(393197357) Then
+                If Me.InputBox16.Text = LookupTables2.Lookup(393197357) Then
                     MessageBox.Show(Lexicon.GetString(393195967), LookupTables5.GetString(393195792), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                     Exit Sub
                 End If
@@ -41,7 +41,7 @@ Namespace App.Grids
                 Me.MoveToNextRecord()
                 ' With this option checked, every row yields to the message loop so the grid
                 ' repaints as it moves.
-                If Me.GetRadioButton02().Checked Then
+                If Me.RadioButton02.Checked Then
                     Application.DoEvents()
                 End If
             Next
@@ -60,13 +60,13 @@ Namespace App.Grids
                     Application.DoEvents()
                 End If
                 Me.MoveToNextRecord()
-                If Me.GetRadioButton02().Checked Then
+                If Me.RadioButton02.Checked Then
                     Application.DoEvents()
                 End If
             Next
         End Sub
 
-        Private Sub OnSearchClick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnSearchClick(ByVal sender As Object, ByVal e As EventArgs) Handles SearchButton.Click
             Me.InitializeTableStyle()
         End Sub
 
@@ -74,7 +74,7 @@ Namespace App.Grids
         ''' Copies the CountryBox value into the same field on every record, then leaves the grid on
         ''' the first row.
         ''' </summary>
-        Private Sub OnResetGridClick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnResetGridClick(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton.Click
             Me.RecordGrid.CurrentRowIndex = 0
             Me.RecordGrid.Select(0)
             Dim recordCount As Integer = Me.BindingContext(Records).Count
@@ -82,12 +82,12 @@ Namespace App.Grids
             Dim rowCount As Integer = rowTotal
             Dim index As Integer
             For index = 1 To rowCount
-                Me.GetInputBox29().Text = Me.CountryBox.Text
+                Me.InputBox29.Text = Me.CountryBox.Text
                 Me.MoveToNextRecord()
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If Me.GetRadioButton02().Checked Then
+                If Me.RadioButton02.Checked Then
                     Application.DoEvents()
                 End If
             Next
@@ -99,7 +99,7 @@ Namespace App.Grids
         ''' Nothing runs if neither radio is checked. If both are checked, the totals run first and
         ''' the category pass then reads the totals they produced.
         ''' </summary>
-        Private Sub OnApplyFiltersClick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnApplyFiltersClick(ByVal sender As Object, ByVal e As EventArgs) Handles ConfirmButton.Click
             If Me.FirstRadio.Checked Then
                 Call Me.ComputeTotals()
             End If
@@ -139,21 +139,21 @@ Namespace App.Grids
                     ' Indexes 0 to 8 each map to one category field. Any other index, including -1
                     ' when nothing is selected, writes no field.
                     If Me.ModeComboBox.SelectedIndex = 0 Then
-                        Me.GetInputBox20().Text = amount.ToString
+                        Me.InputBox20.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 1 Then
-                        Me.GetInputBox22().Text = amount.ToString
+                        Me.InputBox22.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 2 Then
-                        Me.GetInputBox23().Text = amount.ToString
+                        Me.InputBox23.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 3 Then
-                        Me.GetLogTextBox().Text = amount.ToString
+                        Me.LogTextBox.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 4 Then
-                        Me.GetInputBox24().Text = amount.ToString
+                        Me.InputBox24.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 5 Then
-                        Me.GetInputBox25().Text = amount.ToString
+                        Me.InputBox25.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 6 Then
-                        Me.GetInputBox26().Text = amount.ToString
+                        Me.InputBox26.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 7 Then
-                        Me.GetInputBox27().Text = amount.ToString
+                        Me.InputBox27.Text = amount.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 8 Then
                         Me.PrimaryTextBox.Text = amount.ToString
                     End If
@@ -163,7 +163,7 @@ Namespace App.Grids
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If Me.GetRadioButton02().Checked Then
+                If Me.RadioButton02.Checked Then
                     Application.DoEvents()
                 End If
             Next
@@ -210,21 +210,21 @@ Namespace App.Grids
                 ' indexes 0 to 8 write a field.
                 If Not Me.EnableCheckBox.Checked Then
                     If Me.ModeComboBox.SelectedIndex = 0 Then
-                        Me.GetInputBox20().Text = share.ToString
+                        Me.InputBox20.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 1 Then
-                        Me.GetInputBox22().Text = share.ToString
+                        Me.InputBox22.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 2 Then
-                        Me.GetInputBox23().Text = share.ToString
+                        Me.InputBox23.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 3 Then
-                        Me.GetLogTextBox().Text = share.ToString
+                        Me.LogTextBox.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 4 Then
-                        Me.GetInputBox24().Text = share.ToString
+                        Me.InputBox24.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 5 Then
-                        Me.GetInputBox25().Text = share.ToString
+                        Me.InputBox25.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 6 Then
-                        Me.GetInputBox26().Text = share.ToString
+                        Me.InputBox26.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 7 Then
-                        Me.GetInputBox27().Text = share.ToString
+                        Me.InputBox27.Text = share.ToString
                     ElseIf Me.ModeComboBox.SelectedIndex = 8 Then
                         Me.PrimaryTextBox.Text = share.ToString
                     End If
@@ -234,7 +234,7 @@ Namespace App.Grids
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
-                If Me.GetRadioButton02().Checked Then
+                If Me.RadioButton02.Checked Then
                     Application.DoEvents()
                 End If
             Next
@@ -342,7 +342,7 @@ Namespace App.Grids
         ''' Each click builds and adds a new style, so it is subject to the duplicate-MappingName
         ''' rule noted on the first layout.
         ''' </summary>
-        Private Sub OnLayoutClick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnLayoutClick(ByVal sender As Object, ByVal e As EventArgs) Handles EditButton.Click
             Call Me.BuildTableStyleTwo()
         End Sub
 
@@ -432,7 +432,7 @@ Namespace App.Grids
         ''' this form's boxes. Since they are shared, a later assignment from another instance
         ''' replaces them.
         ''' </summary>
-        Private Sub OnShowAboutClick(ByVal sender As Object, ByVal e As EventArgs)
+        Private Sub OnShowAboutClick(ByVal sender As Object, ByVal e As EventArgs) Handles ToolsMenuItem.Click
             FirstInput = Me.FilterBox2
             SecondInput = Me.PhoneBox2
             SharedTextBox3 = Me.EmailBox2

@@ -1,0 +1,186 @@
+' Issue 8: the jobs of DataEntry, DataEntryApp, ClientManagement and PortfolioApp.
+
+<Collection("ui")>
+Public Class Issue8Tests
+
+    ' The program's server login fills the shared login boxes that every job's connection reads.
+    Private Shared Sub SignIn()
+        Dim login As New App.Controls.LoginForm
+        login.ServerTextBox.Text = Ui.Server
+        login.UserNameBox.Text = Ui.User
+        login.PasswordBox.Text = Ui.Password
+        Ui.Invoke(login, "AttemptLogin")
+        ' Only the boxes are needed; the login's own timers would go on to the sign-in.
+        login.ErrorTimer.Stop() : login.LoginTimer.Stop() : login.ServerTimer.Stop() : login.PasswordTimer.Stop()
+    End Sub
+
+    Private Shared Function Count(ByVal table As String, ByVal database As String, Optional ByVal where As String = "1") As Integer
+        Return CInt(Ui.Sql("SELECT COUNT(*) FROM " & table & " WHERE " & where, database))
+    End Function
+
+    <Fact>
+    Public Sub AdminRecordEntrySaveInsertsOneRowPerTickedBox()
+        SignIn()
+        Ui.Sql("DELETE FROM information_correspondence_form", "DATABASE_NAME")
+        Ui.Sql("INSERT INTO information_correspondence_form (form_id, form_name, record_owner, name) VALUES ('F1', 'Form one', 'OWN', 'Owner, One')", "DATABASE_NAME")
+        Ui.Sql("DELETE FROM ePayments", "collectionsdb")
+        Ui.Sql("DELETE FROM cxpPagoSocios", "collectionsdb")
+
+        Dim entry As New DataEntryApp.DebtEntryForm
+        Ui.Run(Sub() entry.Show(), Function(s) True)
+        Assert.Equal("Owner, One", CStr(entry.ComboBoxOne.SelectedValue))
+
+        entry.RadioButtonTwo.Checked = True
+        entry.CheckBoxThree.Checked = True
+        entry.InterestPercentageBox.Text = "12"
+        entry.CheckBoxFour.Checked = True
+        entry.ContingencyAmountBox.Text = "300"
+        Dim seen = Ui.Run(Sub() entry.ImageButtonOne.PerformClick(), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
+
+        Assert.Equal(1, Count("ePayments", "collectionsdb", "PaymentNum = 'Owner, One'"))
+        Assert.Equal(1, Count("cxpPagoSocios", "collectionsdb", "Aprobacion = '300'"))
+        Assert.False(entry.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub AdminRecordEntryStopsAtTheFirstEmptyTickedBox()
+        SignIn()
+        Ui.Sql("DELETE FROM ePayments", "collectionsdb")
+        Dim entry As New DataEntryApp.DebtEntryForm
+        Ui.Run(Sub() entry.Show(), Function(s) True)
+        entry.RadioButtonTwo.Checked = True
+        entry.CheckBoxThree.Checked = True
+        entry.InterestPercentageBox.Text = " "
+        Dim seen = Ui.Run(Sub() entry.ImageButtonOne.PerformClick(), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
+        Assert.Equal("Past Due Balance", seen.Single(Function(o) o.Message IsNot Nothing).Caption)
+        Assert.Equal(0, Count("ePayments", "collectionsdb"))
+        entry.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PortfolioReassignsTheAccountAndLogsTheAssignment()
+        SignIn()
+        Ui.Sql("DELETE FROM collection", "collections")
+        Ui.Sql("DELETE FROM portfolioaccount", "collections")
+        Ui.Sql("DELETE FROM assignmenthistory", "collections")
+        Ui.Sql("INSERT INTO collection (assignedto, CollectionName, manager) VALUES ('bob', 'North', 'ann')", "collections")
+        Ui.Sql("INSERT INTO portfolioaccount (accountid, AccountNumber, assignedto) VALUES ('A1', '1001', 'old')", "collections")
+
+        Dim portfolio As New PortfolioApp.PortfolioForm
+        Ui.Run(Sub() portfolio.Show(), Function(s) True)
+        Assert.Equal("A1", portfolio.AccountIdBox.Text)
+        portfolio.ActiveCheck.Checked = True
+        portfolio.StatusCombo.SelectedIndex = 0
+        Ui.Run(Sub() portfolio.SearchButton.PerformClick(), Function(s) True)
+
+        Assert.Equal("bob", CStr(Ui.Sql("SELECT assignedto FROM portfolioaccount WHERE accountid = 'A1'", "collections")))
+        Assert.Equal("North", CStr(Ui.Sql("SELECT AccountCollector FROM portfolioaccount WHERE accountid = 'A1'", "collections")))
+        Assert.Equal(1, Count("assignmenthistory", "collections", "accountid = 'A1' AND assignedto = 'bob'"))
+        portfolio.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UserAccessProfileListsGroupsAndCreditorsInTheirOwnBoxes()
+        SignIn()
+        Ui.Sql("DELETE FROM groups", "collectionsmax")
+        Ui.Sql("DELETE FROM creditorlist", "collectionsmax")
+        Ui.Sql("INSERT INTO groups (groupID, GroupName, LogRecID) VALUES ('1', 'Legal', '7')", "collectionsmax")
+        Ui.Sql("INSERT INTO creditorlist (creditorid, CreditorName) VALUES ('9', 'Acme Bank')", "collectionsmax")
+        Dim profile As New DataEntryApp.LoanCalculatorForm
+        Ui.Run(Sub() profile.Show(), Function(s) True)
+        Assert.Equal("Legal", profile.ComboBox5.Text)
+        Assert.Equal("Acme Bank", profile.ComboBox6.Text)
+        profile.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ClientEditorSavesEachBoxToItsOwnColumn()
+        SignIn()
+        Ui.Sql("DELETE FROM client_tbl", "collections")
+        Ui.Sql("INSERT INTO client_tbl (username_txt, clientname_txt, clientstreet_txt, clientcity_txt, clientcontactperson_txt) VALUES ('u', 'Acme', '1 Main St', 'Springfield', 'Joe')", "collections")
+        DataEntryApp.DataCache.SelectedClientBox.Text = "Acme"
+        Dim editor As New ClientManagement.ClientEntryForm
+        Ui.Run(Sub() editor.Show(), Function(s) True)
+        Assert.Equal("Springfield", editor.CityBox.Text)
+        editor.CityBox.Text = "Shelbyville"
+        Ui.Run(Sub() editor.SaveButton.PerformClick(), Function(s) True)
+        Assert.Equal("Shelbyville", CStr(Ui.Sql("SELECT clientcity_txt FROM client_tbl WHERE clientname_txt = 'Acme'", "collections")))
+        Assert.Equal("1 Main St", CStr(Ui.Sql("SELECT clientstreet_txt FROM client_tbl WHERE clientname_txt = 'Acme'", "collections")))
+    End Sub
+
+    Private Shared Function OpenPayments() As DataEntry.ExportForm
+        Ui.Sql("DELETE FROM clientstbl", "QUANOVANACCOUNTS")
+        Ui.Sql("DELETE FROM leadstbl", "QUANOVANACCOUNTS")
+        Ui.Sql("DELETE FROM detailpaymenttbl", "QUANOVANACCOUNTS")
+        Ui.Sql("DELETE FROM paymenttbl", "QUANOVANACCOUNTS")
+        Ui.Sql("INSERT INTO clientstbl (ClientNumber, businessname, businessnumber, State) VALUES ('C1', 'Biz', '77', 'TX'), ('C2', 'Other', '88', 'TX')", "QUANOVANACCOUNTS")
+        Ui.Sql("INSERT INTO leadstbl (ID, ClientNumber, BusinessLocation) VALUES (1, 'C1', 'TX'), (2, 'C2', 'TX')", "QUANOVANACCOUNTS")
+        Ui.Sql("INSERT INTO detailpaymenttbl (Name, ACHNumber, Reference, LeadID, State) VALUES ('Ann', '111', '222', 1, 'TX'), ('Bo', '333', '444', 2, 'TX')", "QUANOVANACCOUNTS")
+        Ui.Sql("INSERT INTO paymenttbl VALUES ('111', '222'), ('333', '444')", "QUANOVANACCOUNTS")
+        Dim payments As New DataEntry.ExportForm
+        payments.Show()
+        Return payments
+    End Function
+
+    <Fact>
+    Public Sub PaymentsListsAClientsRowsAndExportsThemToExcel()
+        SignIn()
+        Dim payments = OpenPayments()
+        payments.ClientBox.Text = "Biz"
+        payments.PortfolioBox.Text = "77"
+        Ui.Run(Sub() Ui.Invoke(payments, "LoadSourceData", Nothing, EventArgs.Empty), Function(s) True)
+        Assert.Equal({"Ann"}, DataEntry.ExportForm.MainTable.Rows.Cast(Of DataRow)().Select(Function(r) CStr(r("Name"))))
+        Assert.Same(DataEntry.ExportForm.MainTable, payments.DataGrid1.DataSource)
+        Assert.Equal("1 Records Found", payments.CounterLabel.Text)
+
+        Dim saved As String = IO.Path.Combine(IO.Path.GetTempPath(), "payments-export.xls")
+        IO.File.Delete(saved)
+        DataEntry.ExportForm.ExportFilePath = saved
+        Dim seen = Ui.Run(Sub() Ui.Invoke(payments, "OnStartClick", Nothing, EventArgs.Empty), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
+        Assert.Equal("Export to Excel is Complete", seen.Single(Function(o) o.Message IsNot Nothing).Message)
+        Assert.True(IO.File.Exists(saved))
+        payments.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PaymentsImportStopsAtTheEmptyConnectionOfThePosting()
+        SignIn()
+        Dim payments = OpenPayments()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "payments-import.txt")
+        IO.File.WriteAllText(file, "DonorID" & vbTab & "First_Name" & vbTab & "Last_Name" & vbTab & "SSN" & vbTab & "Sex" & vbLf & "9" & vbTab & "MISSING" & vbTab & "Lee" & vbTab & "123" & vbTab & "F" & vbLf)
+        payments.TabControl1.SelectedTab = payments.TabPage2
+        payments.FileDialog.FileName = file
+        Ui.Invoke(payments, "OnProgressComplete", Nothing, EventArgs.Empty)
+        Assert.Equal("MISSING", payments.NEWADDRESSFLAGBOX.Text)
+        Dim stopped = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Ui.Invoke(payments, "OnRunClick", Nothing, EventArgs.Empty))
+        Assert.IsType(Of ArgumentException)(stopped.InnerException)
+        Assert.Contains("SaveRecordWithFields", stopped.InnerException.StackTrace)
+        payments.Close()
+    End Sub
+
+    <Fact>
+    Public Sub AdminReceiptsStopAtTheHiddenConnectionOfTheirLoad()
+        SignIn()
+        Dim loadError As Exception = Nothing
+        Dim handler As System.Threading.ThreadExceptionEventHandler = Sub(o, a) loadError = a.Exception
+        AddHandler Application.ThreadException, handler
+        Try
+            Dim receipts As New DataEntryApp.MainForm2
+            Ui.Run(Sub() receipts.Show(), Function(s) True)
+        Finally
+            RemoveHandler Application.ThreadException, handler
+        End Try
+        Assert.IsType(Of ArgumentException)(loadError)
+        Assert.Contains("MainForm2_Load", loadError.StackTrace)
+    End Sub
+
+    <Fact>
+    Public Sub StartupInfoShowsTheActiveDatabase()
+        App.Controls.AppState.ActiveDatabase = "collections"
+        Dim info As New ClientManagement.StartupForm
+        Ui.Run(Sub() info.Show(), Function(s) True)
+        Assert.Equal("collections", info.SubtitleLabel.Text)
+        info.Close()
+    End Sub
+
+End Class
