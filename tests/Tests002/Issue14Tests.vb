@@ -202,4 +202,23 @@ Public Class Issue14Tests
         Assert.Empty(seen)
         Assert.True(Dialer.MainForm.DataTable7.Rows.Count > 0)
     End Sub
+    <Fact>
+    Public Sub TermsAndStatusAreSavedWithANote()
+        Login()
+        Dim id As String = "N" & Now.Ticks.ToString()
+        Ui.Sql("INSERT INTO collections (Number, Terms, Status, Substatus) VALUES ('" & id & "', 'old', 'old', 'old')", "phones")
+        Dim main As New Dialer.MainForm
+        main.ZipTextBox.Text = id
+        Dim seen = Drive(Sub() Ui.Invoke(main, "OnOpenSummaryClick", Nothing, EventArgs.Empty),
+                         Steps("App.Accounts.EntryForm", Sub(f)
+                                                             Dim en = CType(f, App.Accounts.EntryForm)
+                                                             en.TypeComboBox.SelectedIndex = 0
+                                                             en.DefaultCheckBox.Checked = True
+                                                             en.OverrideCheckBox.Checked = False
+                                                             en.SaveButton.PerformClick()
+                                                         End Sub))
+        Assert.Equal("No Terms", CStr(Ui.Sql("SELECT Terms FROM collections WHERE Number = '" & id & "'", "phones")))
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM collectionnotes WHERE Number = '" & id & "'", "phones"))
+        Assert.Equal("No Terms", Dialer.MainForm.SharedTextBox66.Text)
+    End Sub
 End Class
