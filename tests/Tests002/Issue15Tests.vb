@@ -122,20 +122,31 @@ Public Class Issue15Tests
     End Sub
 
     <Fact>
-    Public Sub ApplicantRecordLoadsTheApplicant()
+    Public Sub ApplicantRecordLoadsAndTheIntakeSavesTheDevsRow()
         Login()
         Dim id As String = "A" & Now.Ticks.ToString()
         Ui.Sql("INSERT INTO dataappdemort (idnumber, first_name, last_name) VALUES ('" & id & "', 'Ann', 'Lee')", "mysql")
+        Ui.Sql("INSERT INTO DEVS (ID, FIRSTNAME, LASTNAME) VALUES ('" & id & "', 'Ann', 'Lee')", "collectionsmaxmysql")
         Dim main As New Dialer.MainForm
         main.ZipTextBox.Text = id
         Dim first As String = Nothing
-        Dim seen = Drive(Sub() Ui.Invoke(main, "OnSaveClick", Nothing, EventArgs.Empty), "CodeEntry2.RegistrationForm",
-                         Sub(f)
-                             first = CType(f, CodeEntry2.RegistrationForm).FirstNameBox.Text
-                             f.Hide()
-                         End Sub)
+        Dim steps As New Dictionary(Of String, Action(Of Form)) From {
+            {"CodeEntry2.RegistrationForm", Sub(f)
+                                                Dim r = CType(f, CodeEntry2.RegistrationForm)
+                                                first = r.FirstNameBox.Text
+                                                r.CloseButton.PerformClick()
+                                                f.DialogResult = DialogResult.Cancel
+                                            End Sub},
+            {"CodeEntry2.PatientIntakeForm", Sub(f)
+                                                 Dim p = CType(f, CodeEntry2.PatientIntakeForm)
+                                                 p.FirstNameBox.Text = "Zed"
+                                                 p.ImageButton1.PerformClick()
+                                             End Sub}}
+        Issue14Tests.Drive(Sub() Ui.Invoke(main, "OnSaveClick", Nothing, EventArgs.Empty), steps)
         Assert.Equal("Ann", first)
+        Assert.Equal("Zed", CStr(Ui.Sql("SELECT FIRSTNAME FROM DEVS WHERE ID = '" & id & "'", "collectionsmaxmysql")))
     End Sub
+
     <Fact>
     Public Sub ChargebackScreenStopsAtItsHiddenConnectionString()
         ' Load builds its connection string from hidden strings, which MySql.Data cannot parse, so
