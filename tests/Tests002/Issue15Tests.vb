@@ -174,4 +174,22 @@ Public Class Issue15Tests
               End Sub)
         Assert.Equal("No key file", status)
     End Sub
+    <Fact>
+    Public Sub UserPasswordIsSavedThroughTheLoginBoxes()
+        Login()
+        Dim id As String = "U" & Now.Ticks.ToString()
+        Ui.Sql("INSERT INTO usuarios (Usu, Password) VALUES ('" & id & "', 'old')")
+        Dim main As New Dialer.MainForm
+        Dialer.MainForm.StatusText = id
+        Dialer.MainForm.AddressBox2 = main.TextSlot06
+        Dialer.MainForm.ContextBox = main.SearchInput
+        Dim form As New AboutBox.RecordForm
+        Dim seen = Drive(Sub() form.ShowDialog(), "AboutBox.RecordForm",
+                         Sub(f)
+                             form.InputBox.Text = "new"
+                             form.SaveButton.PerformClick()
+                         End Sub)
+        Assert.Equal("new", CStr(Ui.Sql("SELECT Password FROM usuarios WHERE Usu = '" & id & "'")))
+        Assert.Equal("new", Dialer.MainForm.AddressBox2.Text)
+    End Sub
 End Class
