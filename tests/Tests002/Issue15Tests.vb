@@ -192,4 +192,22 @@ Public Class Issue15Tests
         Assert.Equal("new", CStr(Ui.Sql("SELECT Password FROM usuarios WHERE Usu = '" & id & "'")))
         Assert.Equal("new", Dialer.MainForm.AddressBox2.Text)
     End Sub
+    <Fact>
+    Public Sub PayReportIsChosenByTheStatusText()
+        For Each n As String In {"DateBox", "CompanyBox", "CompanyBox2", "EmailBox", "AddressBox", "FaxBox", "SharedTextBox31", "CodeBox", "SharedTextBox28"}
+            GetType(Dialer.MainForm).GetField(n).SetValue(Nothing, New TextBox With {.Text = n})
+        Next
+        Dialogs.PrintPreviewForm.StatusText = "payadmin"
+        Dim main As New App.Forms.MainForm
+        main.ClearBox.Text = "41961906"
+        Dim preview As Dialogs.PrintPreviewForm = Nothing
+        Drive(Sub() Ui.Invoke(main, "ShowDetailsDialog", Nothing, EventArgs.Empty), "Dialogs.PrintPreviewForm",
+              Sub(f)
+                  preview = CType(f, Dialogs.PrintPreviewForm)
+                  f.DialogResult = DialogResult.Cancel
+              End Sub)
+        Assert.Equal("DateBox", preview.PayPlanReport.Fields("lbldate").Text)
+        Assert.Equal(preview.PayPlanReport.Document.DocumentName, preview.PrintPreview.Document.DocumentName)
+        Assert.Equal("payadmin", Dialogs.PrintPreviewForm.CurrentReportName)
+    End Sub
 End Class
