@@ -352,6 +352,7 @@ CREATE TABLE IF NOT EXISTS `information_correspondence_form` (
 ) CHARACTER SET utf8mb4;
 CREATE TABLE IF NOT EXISTS `information_correspondence_language` (
   `form_id` VARCHAR(255) NULL,
+  `language_recipient` VARCHAR(255) NULL,
   `form_name` VARCHAR(255) NULL,
   `prepared_for` VARCHAR(255) NULL,
   `record_owner` VARCHAR(255) NULL,

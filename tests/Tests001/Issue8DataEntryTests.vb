@@ -14,6 +14,7 @@ Public Class Issue8DataEntryTests
     End Sub
 
     Private Shared LoadError As Exception
+    Private Shared Opened As List(Of OpenedForm)
 
     Private Shared Function OpenDockets(ByVal creditor As String) As DataEntry.DataEntryForm
         Ui.Sql("DELETE FROM tblDocket")
@@ -26,8 +27,8 @@ Public Class Issue8DataEntryTests
         Dim handler As System.Threading.ThreadExceptionEventHandler = Sub(o, a) LoadError = a.Exception
         AddHandler Application.ThreadException, handler
         Try
+            Opened = Ui.Run(Sub() form.Show(), Function(s) True)
             form.Show()
-            Application.DoEvents()
         Finally
             RemoveHandler Application.ThreadException, handler
         End Try
@@ -39,6 +40,7 @@ Public Class Issue8DataEntryTests
         SignIn()
         Dim form = OpenDockets("Acme")
         Assert.Null(LoadError)
+        Assert.Empty(Opened)
         Assert.Equal(1, CType(form.ItemsGrid.DataSource, DataTable).Rows.Count)
         Assert.Equal("D1", form.TextBox3.Text)
         Assert.Equal("Ann", form.UnitCombo.Text)

@@ -22,13 +22,16 @@ Public Class Issue8Tests
     Public Sub AdminRecordEntrySaveInsertsOneRowPerTickedBox()
         SignIn()
         Ui.Sql("DELETE FROM information_correspondence_form", "DATABASE_NAME")
-        Ui.Sql("INSERT INTO information_correspondence_form (form_id, form_name, record_owner, name) VALUES ('F1', 'Form one', 'OWN', 'Owner, One')", "DATABASE_NAME")
+        Ui.Sql("INSERT INTO information_correspondence_form (form_id, form_name, form_owner, record_owner, name) VALUES ('F1', 'Form one', 'Owner, One', 'OWN', 'Owner, One')", "DATABASE_NAME")
         Ui.Sql("DELETE FROM ePayments", "collectionsdb")
         Ui.Sql("DELETE FROM cxpPagoSocios", "collectionsdb")
 
         Dim entry As New DataEntryApp.DebtEntryForm
         Ui.Run(Sub() entry.Show(), Function(s) True)
         Assert.Equal("Owner, One", CStr(entry.ComboBoxOne.SelectedValue))
+        ' The owner's timer refills the second list with that owner's forms.
+        Ui.Run(Sub() entry.ComboBoxOne.SelectedIndex = 0, Function(s) entry.ComboBoxTwo.Items.Count > 0)
+        Assert.Equal("Owner, One", CStr(entry.ComboBoxTwo.SelectedValue))
 
         entry.RadioButtonTwo.Checked = True
         entry.CheckBoxThree.Checked = True
@@ -37,9 +40,10 @@ Public Class Issue8Tests
         entry.ContingencyAmountBox.Text = "300"
         Dim seen = Ui.Run(Sub() entry.ImageButtonOne.PerformClick(), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
 
-        Assert.Equal(1, Count("ePayments", "collectionsdb", "PaymentNum = 'Owner, One'"))
+        Assert.Equal(1, Count("ePayments", "collectionsdb", "PaymentNum = 'Owner, One' AND TxNum = 'Owner, One'"))
         Assert.Equal(1, Count("cxpPagoSocios", "collectionsdb", "Aprobacion = '300'"))
         Assert.False(entry.Visible)
+        entry.Close()
     End Sub
 
     <Fact>
@@ -136,7 +140,17 @@ Public Class Issue8Tests
         Dim saved As String = IO.Path.Combine(IO.Path.GetTempPath(), "payments-export.xls")
         IO.File.Delete(saved)
         DataEntry.ExportForm.ExportFilePath = saved
-        Dim seen = Ui.Run(Sub() Ui.Invoke(payments, "OnStartClick", Nothing, EventArgs.Empty), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
+        ' The conversion runs on a timer tick; an error there goes to the thread-exception handling.
+        Dim tickError As Exception = Nothing
+        Dim handler As System.Threading.ThreadExceptionEventHandler = Sub(o, a) tickError = a.Exception
+        AddHandler Application.ThreadException, handler
+        Dim seen As List(Of OpenedForm)
+        Try
+            seen = Ui.Run(Sub() Ui.Invoke(payments, "OnStartClick", Nothing, EventArgs.Empty), Function(s) tickError IsNot Nothing OrElse s.Any(Function(o) o.Message IsNot Nothing))
+        Finally
+            RemoveHandler Application.ThreadException, handler
+        End Try
+        Assert.Null(tickError)
         Assert.Equal("Export to Excel is Complete", seen.Single(Function(o) o.Message IsNot Nothing).Message)
         Assert.True(IO.File.Exists(saved))
         payments.Close()

@@ -227,7 +227,7 @@ Partial Public NotInheritable Class DebtEntryForm
         ' Convert.ToString gives an empty string when nothing is selected. Backslashes are doubled
         ' because MySQL treats them as escapes in string literals, and single quotes are doubled
         ' so the value stays inside the quoted literal.
-        formQuery = formQuery & Convert.ToString(ComboBoxOne.SelectedValue).Replace("\", "\\").Replace("'", "''") & ownerQuery & "'"
+        formQuery = formQuery & Convert.ToString(ComboBoxOne.SelectedValue).Replace("\", "\\").Replace("'", "''") & "'"
 
         connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=DATABASE_NAME;"
 
@@ -274,7 +274,7 @@ Partial Public NotInheritable Class DebtEntryForm
 
         Dim ownerQuery As String = "select distinct record_owner, concat(last_name, ', ', first_name) as name from information_selsanix_team"
         Dim languageQuery As String = "select * from information_correspondence_language where prepared_for='"
-        languageQuery = languageQuery & Convert.ToString(ComboBoxThree.SelectedValue).Replace("\", "\\").Replace("'", "''") & ownerQuery & "'"
+        languageQuery = languageQuery & Convert.ToString(ComboBoxThree.SelectedValue).Replace("\", "\\").Replace("'", "''") & "'"
 
         connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & ";password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";database=DATABASE_NAME;"
 
