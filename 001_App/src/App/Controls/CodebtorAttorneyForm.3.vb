@@ -120,7 +120,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         ' this screen loads; the port is fixed at 3306.
         abc.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
                                & "uid=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
         Dim comeadd As String = ("SELECT * FROM customer")
         Dim comecnt As String = ("SELECT * FROM customer")
@@ -132,7 +132,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         Dim comecomononet As String = ("SELECT * FROM agent")
         abc.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
                                & "uid=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         ' the outer Catch handles a failed Open, the inner one a failed query; Finally closes the
         ' connection either way, and the binding below still runs against whatever tables were
         ' filled.
@@ -288,7 +288,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
     ''' Removes the grid's current row from RecordTable in memory only; nothing here sends a DELETE
     ''' to the database.
     ''' </summary>
-    Private Sub DeleteCurrentRow(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub DeleteCurrentRow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Dim i As Integer = Me.BindingContext(RecordTable).Count
         Select Case i
             ' on an empty table the removal is skipped and only the count label is refreshed.
@@ -307,7 +307,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
     ''' equal the text in ClientBox and PortfolioBox; those boxes are bound to the first grid, so by
     ''' default the search uses its current row.
     ''' </summary>
-    Private Sub RunSearch(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub RunSearch(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         Button2.Enabled = True
         SaveButton.Enabled = True
         Button6.Enabled = True
@@ -321,14 +321,14 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         BuildSecondaryGridStyle()
         abc.ConnectionString = "datasource=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
                                & "port=3306;" & "username=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-                               & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ""
+                               & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & "" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         ' both values go in as parameters, so the box text is never spliced into the SQL.
         Dim sqlQuery As String = "SELECT * FROM paymentagreement where proposaldate = ?proposaldate and customerid = ?customerid "
         FirstFilter = ClientBox.Text
         CurrentUserName = PortfolioBox.Text
         abc.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
                                & "uid=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
-                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";"
+                               & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         Try
             'opens the mysqlconnection
             abc.Open()
