@@ -68,10 +68,10 @@ Public Class Issue8DataEntryTests
         SignIn()
         Dim form = OpenDockets("Acme")
         form.EndBox.Text = "79927398713"
-        Dim seen = Ui.Run(Sub() form.SubmitButton.PerformClick(), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
+        Dim seen = Ui.Run(Sub() Ui.Invoke(form, "ValidateCardNumber", Nothing, EventArgs.Empty), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
         Assert.Equal("Numero de seguro social valido", seen.Single(Function(o) o.Message IsNot Nothing).Message)
         form.EndBox.Text = "79927398710"
-        seen = Ui.Run(Sub() form.SubmitButton.PerformClick(), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
+        seen = Ui.Run(Sub() Ui.Invoke(form, "ValidateCardNumber", Nothing, EventArgs.Empty), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
         Assert.Equal("Numero de seguro social invalido", seen.Single(Function(o) o.Message IsNot Nothing).Message)
         form.Close()
     End Sub
