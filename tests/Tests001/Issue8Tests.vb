@@ -197,4 +197,24 @@ Public Class Issue8Tests
         info.Close()
     End Sub
 
+    <Fact>
+    Public Sub FeePostingUpdatesTheInvoiceAndWritesTheTotalsBack()
+        SignIn()
+        Ui.Sql("DELETE FROM ven", "customers")
+        Ui.Sql("INSERT INTO ven (Factura, CobranzaCapital, SaldoCapital) VALUES ('F1', 0, 0)", "customers")
+        Billing.MainForm.CodeBox = New TextBox With {.Text = "F1"}
+        Billing.MainForm.EntryTextBox41 = New TextBox With {.Text = "100"}
+        Billing.MainForm.ContactBox2 = New TextBox With {.Text = "500"}
+        Billing.FeeSummaryForm.SharedAdvancedFees = New TextBox
+        Billing.FeeSummaryForm.SharedCurrentBalance = New TextBox
+        Dim posting As New DataEntry.BillingForm
+        Ui.Run(Sub() posting.Show(), Function(s) True)
+        posting.GetAmountBox.Text = "150"
+        Ui.Run(Sub() Ui.Invoke(posting, "ImageButton1_Click"), Function(s) True)
+        Assert.Equal(550D, CDec(Ui.Sql("SELECT CobranzaCapital FROM ven WHERE Factura = 'F1'", "customers")))
+        Assert.Equal(150D, CDec(Ui.Sql("SELECT SaldoCapital FROM ven WHERE Factura = 'F1'", "customers")))
+        Assert.Equal("550", Billing.MainForm.ContactBox2.Text)
+        posting.Close()
+    End Sub
+
 End Class
