@@ -84,16 +84,24 @@ Public Class Issue8Tests
     End Sub
 
     <Fact>
-    Public Sub UserAccessProfileListsGroupsAndCreditorsInTheirOwnBoxes()
+    Public Sub UserAccessProfileListsGroupsAndCreditorsAndSavesThroughTheProcedure()
         SignIn()
         Ui.Sql("DELETE FROM groups", "collectionsmax")
         Ui.Sql("DELETE FROM creditorlist", "collectionsmax")
+        Ui.Sql("DELETE FROM users", "collectionsmax")
+        Ui.Sql("INSERT INTO users (Login, LogRecID) VALUES ('amy', '7')", "collectionsmax")
         Ui.Sql("INSERT INTO groups (groupID, GroupName, LogRecID) VALUES ('1', 'Legal', '7')", "collectionsmax")
         Ui.Sql("INSERT INTO creditorlist (creditorid, CreditorName) VALUES ('9', 'Acme Bank')", "collectionsmax")
         Dim profile As New DataEntryApp.LoanCalculatorForm
         Ui.Run(Sub() profile.Show(), Function(s) True)
         Assert.Equal("Legal", profile.ComboBox5.Text)
         Assert.Equal("Acme Bank", profile.ComboBox6.Text)
+
+        ' Save calls UserAccessProfileSP for the chosen user, then reloads the profiles.
+        Ui.Sql("DELETE FROM UserAccessProfile", "collectionsmax")
+        Ui.Run(Sub() Ui.Invoke(profile, "ImageButton1_Click"), Function(s) True)
+        Assert.Equal(1, Count("UserAccessProfile", "collectionsmax", "LoginID = '" & CStr(profile.ComboBox1.SelectedValue) & "'"))
+        Assert.Equal(1, DataEntryApp.SourceControls.DataSet1.Tables(0).Rows.Count)
         profile.Close()
     End Sub
 
