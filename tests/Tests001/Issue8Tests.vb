@@ -225,4 +225,22 @@ Public Class Issue8Tests
         posting.Close()
     End Sub
 
+    <Fact>
+    Public Sub ClientSettingsUpdateTheClientAndReloadTheList()
+        SignIn()
+        Ui.Sql("DELETE FROM CMAD_ClientData", "CMSDB")
+        Ui.Sql("INSERT INTO CMAD_ClientData (CLIENTNUM, NICKNAME, compare_nickname, CITY) VALUES ('1', 'Old', 'acme', 'Dallas')", "CMSDB")
+        App.Login.SessionState.DialogBox1 = ""
+        App.Forms2.DataContext.DialogBox1 = ""
+        Dim editor As New ClientManagement.ClientEntryForm2
+        Ui.Run(Sub() editor.Show(), Function(s) True)
+        editor.ClientNameBox.Text = "acme"
+        editor.NicknameBox.Text = "Acme Co"
+        editor.ClientCityBox.Text = "Austin"
+        Ui.Run(Sub() Ui.Invoke(editor, "CancelButton_Click"), Function(s) True)
+        Assert.Equal("Austin", CStr(Ui.Sql("SELECT CITY FROM CMAD_ClientData WHERE compare_nickname = 'acme'", "CMSDB")))
+        Assert.Equal("Acme Co", CStr(DataEntryApp.DataCache.ClientDataSet.Rows(0)("NICKNAME")))
+        editor.Close()
+    End Sub
+
 End Class
