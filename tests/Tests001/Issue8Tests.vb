@@ -22,13 +22,16 @@ Public Class Issue8Tests
     Public Sub AdminRecordEntrySaveInsertsOneRowPerTickedBox()
         SignIn()
         Ui.Sql("DELETE FROM information_correspondence_form", "DATABASE_NAME")
-        Ui.Sql("INSERT INTO information_correspondence_form (form_id, form_name, record_owner, name) VALUES ('F1', 'Form one', 'OWN', 'Owner, One')", "DATABASE_NAME")
+        Ui.Sql("INSERT INTO information_correspondence_form (form_id, form_name, form_owner, record_owner, name) VALUES ('F1', 'Form one', 'Owner, One', 'OWN', 'Owner, One')", "DATABASE_NAME")
         Ui.Sql("DELETE FROM ePayments", "collectionsdb")
         Ui.Sql("DELETE FROM cxpPagoSocios", "collectionsdb")
 
         Dim entry As New DataEntryApp.DebtEntryForm
         Ui.Run(Sub() entry.Show(), Function(s) True)
         Assert.Equal("Owner, One", CStr(entry.ComboBoxOne.SelectedValue))
+        ' The owner's timer refills the second list with that owner's forms.
+        Ui.Run(Sub() entry.ComboBoxOne.SelectedIndex = 0, Function(s) entry.ComboBoxTwo.Items.Count > 0)
+        Assert.Equal("Owner, One", CStr(entry.ComboBoxTwo.SelectedValue))
 
         entry.RadioButtonTwo.Checked = True
         entry.CheckBoxThree.Checked = True
@@ -37,9 +40,10 @@ Public Class Issue8Tests
         entry.ContingencyAmountBox.Text = "300"
         Dim seen = Ui.Run(Sub() entry.ImageButtonOne.PerformClick(), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
 
-        Assert.Equal(1, Count("ePayments", "collectionsdb", "PaymentNum = 'Owner, One'"))
+        Assert.Equal(1, Count("ePayments", "collectionsdb", "PaymentNum = 'Owner, One' AND TxNum = 'Owner, One'"))
         Assert.Equal(1, Count("cxpPagoSocios", "collectionsdb", "Aprobacion = '300'"))
         Assert.False(entry.Visible)
+        entry.Close()
     End Sub
 
     <Fact>
@@ -80,16 +84,24 @@ Public Class Issue8Tests
     End Sub
 
     <Fact>
-    Public Sub UserAccessProfileListsGroupsAndCreditorsInTheirOwnBoxes()
+    Public Sub UserAccessProfileListsGroupsAndCreditorsAndSavesThroughTheProcedure()
         SignIn()
         Ui.Sql("DELETE FROM groups", "collectionsmax")
         Ui.Sql("DELETE FROM creditorlist", "collectionsmax")
+        Ui.Sql("DELETE FROM users", "collectionsmax")
+        Ui.Sql("INSERT INTO users (Login, LogRecID) VALUES ('amy', '7')", "collectionsmax")
         Ui.Sql("INSERT INTO groups (groupID, GroupName, LogRecID) VALUES ('1', 'Legal', '7')", "collectionsmax")
         Ui.Sql("INSERT INTO creditorlist (creditorid, CreditorName) VALUES ('9', 'Acme Bank')", "collectionsmax")
         Dim profile As New DataEntryApp.LoanCalculatorForm
         Ui.Run(Sub() profile.Show(), Function(s) True)
         Assert.Equal("Legal", profile.ComboBox5.Text)
         Assert.Equal("Acme Bank", profile.ComboBox6.Text)
+
+        ' Save calls UserAccessProfileSP for the chosen user, then reloads the profiles.
+        Ui.Sql("DELETE FROM UserAccessProfile", "collectionsmax")
+        Ui.Run(Sub() Ui.Invoke(profile, "ImageButton1_Click"), Function(s) True)
+        Assert.Equal(1, Count("UserAccessProfile", "collectionsmax", "LoginID = '" & CStr(profile.ComboBox1.SelectedValue) & "'"))
+        Assert.Equal(1, DataEntryApp.SourceControls.DataSet1.Tables(0).Rows.Count)
         profile.Close()
     End Sub
 
@@ -136,7 +148,17 @@ Public Class Issue8Tests
         Dim saved As String = IO.Path.Combine(IO.Path.GetTempPath(), "payments-export.xls")
         IO.File.Delete(saved)
         DataEntry.ExportForm.ExportFilePath = saved
-        Dim seen = Ui.Run(Sub() Ui.Invoke(payments, "OnStartClick", Nothing, EventArgs.Empty), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
+        ' The conversion runs on a timer tick; an error there goes to the thread-exception handling.
+        Dim tickError As Exception = Nothing
+        Dim handler As System.Threading.ThreadExceptionEventHandler = Sub(o, a) tickError = a.Exception
+        AddHandler Application.ThreadException, handler
+        Dim seen As List(Of OpenedForm)
+        Try
+            seen = Ui.Run(Sub() Ui.Invoke(payments, "OnStartClick", Nothing, EventArgs.Empty), Function(s) tickError IsNot Nothing OrElse s.Any(Function(o) o.Message IsNot Nothing))
+        Finally
+            RemoveHandler Application.ThreadException, handler
+        End Try
+        Assert.Null(tickError)
         Assert.Equal("Export to Excel is Complete", seen.Single(Function(o) o.Message IsNot Nothing).Message)
         Assert.True(IO.File.Exists(saved))
         payments.Close()
@@ -181,6 +203,44 @@ Public Class Issue8Tests
         Ui.Run(Sub() info.Show(), Function(s) True)
         Assert.Equal("collections", info.SubtitleLabel.Text)
         info.Close()
+    End Sub
+
+    <Fact>
+    Public Sub FeePostingUpdatesTheInvoiceAndWritesTheTotalsBack()
+        SignIn()
+        Ui.Sql("DELETE FROM ven", "customers")
+        Ui.Sql("INSERT INTO ven (Factura, CobranzaCapital, SaldoCapital) VALUES ('F1', 0, 0)", "customers")
+        Billing.MainForm.CodeBox = New TextBox With {.Text = "F1"}
+        Billing.MainForm.EntryTextBox41 = New TextBox With {.Text = "100"}
+        Billing.MainForm.ContactBox2 = New TextBox With {.Text = "500"}
+        Billing.FeeSummaryForm.SharedAdvancedFees = New TextBox
+        Billing.FeeSummaryForm.SharedCurrentBalance = New TextBox
+        Dim posting As New DataEntry.BillingForm
+        Ui.Run(Sub() posting.Show(), Function(s) True)
+        posting.GetAmountBox.Text = "150"
+        Ui.Run(Sub() Ui.Invoke(posting, "ImageButton1_Click"), Function(s) True)
+        Assert.Equal(550D, CDec(Ui.Sql("SELECT CobranzaCapital FROM ven WHERE Factura = 'F1'", "customers")))
+        Assert.Equal(150D, CDec(Ui.Sql("SELECT SaldoCapital FROM ven WHERE Factura = 'F1'", "customers")))
+        Assert.Equal("550", Billing.MainForm.ContactBox2.Text)
+        posting.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ClientSettingsUpdateTheClientAndReloadTheList()
+        SignIn()
+        Ui.Sql("DELETE FROM CMAD_ClientData", "CMSDB")
+        Ui.Sql("INSERT INTO CMAD_ClientData (CLIENTNUM, NICKNAME, compare_nickname, CITY) VALUES ('1', 'Old', 'acme', 'Dallas')", "CMSDB")
+        App.Login.SessionState.DialogBox1 = ""
+        App.Forms2.DataContext.DialogBox1 = ""
+        Dim editor As New ClientManagement.ClientEntryForm2
+        Ui.Run(Sub() editor.Show(), Function(s) True)
+        editor.ClientNameBox.Text = "acme"
+        editor.NicknameBox.Text = "Acme Co"
+        editor.ClientCityBox.Text = "Austin"
+        Ui.Run(Sub() Ui.Invoke(editor, "CancelButton_Click"), Function(s) True)
+        Assert.Equal("Austin", CStr(Ui.Sql("SELECT CITY FROM CMAD_ClientData WHERE compare_nickname = 'acme'", "CMSDB")))
+        Assert.Equal("Acme Co", CStr(DataEntryApp.DataCache.ClientDataSet.Rows(0)("NICKNAME")))
+        editor.Close()
     End Sub
 
 End Class
