@@ -41,6 +41,7 @@ Public Module Ui
         End If
         _reported.Clear()
         Dim before As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim enabled As List(Of Form) = before.Where(Function(f) f.Enabled).ToList()
         Dim seen As New List(Of OpenedForm)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub() Sweep(before, seen)
@@ -57,6 +58,10 @@ Public Module Ui
         Finally
             timer.Stop()
             timer.Dispose()
+            ' A modal window that is hidden rather than closed leaves Mono's other windows disabled.
+            For Each f As Form In enabled
+                f.Enabled = True
+            Next
         End Try
         Return seen
     End Function

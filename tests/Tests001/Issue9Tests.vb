@@ -188,9 +188,11 @@ Public Class Issue9Tests
         member.FilterBox.Text = "US"
         member.ReportBox.Text = "123"
         ' Client settings (DataContext) open next and stop at their hidden connection string: their
-        ' Load throws, and ShowDialog finds the window disposed.
-        Dim ex = Record.Exception(Sub() Ui.Run(Sub() Ui.Invoke(member, "ValidateAndRegister")))
-        Assert.IsType(Of ObjectDisposedException)(ex.InnerException)
+        ' Load throws, the exception is reported and the window goes on.
+        Dim seen = Ui.Run(Sub() Ui.Invoke(member, "ValidateAndRegister"), Function(s) Ui.Opened(s, "App.Forms2.DataContext"))
+        Assert.True(Ui.Opened(seen, "report"))
+        Assert.True(Ui.Opened(seen, "App.Forms2.DataContext"))
+        CType(seen.First(Function(o) o.TypeName = "App.Forms2.DataContext").Form, App.Forms2.DataContext).Timer1.Stop()
         Assert.Equal(1, Count("clients", "clientdb", "clientno = 'US123'"))
     End Sub
 

@@ -10,6 +10,7 @@ Public Class LoginTests
         login.UserNameBox.Text = user
         login.PasswordBox.Text = password
         Ui.Invoke(login, "AttemptLogin")
+        login.ErrorTimer.Stop()
         Return login
     End Function
 

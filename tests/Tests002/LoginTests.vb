@@ -8,6 +8,7 @@ Public Class LoginTests
         form.UsernameTextBox.Text = user
         form.PasswordTextBox.Text = password
         Ui.Invoke(form, "savecon")
+        form.OpenMainTimer.Stop()
         Return form
     End Function
 
@@ -38,6 +39,8 @@ Public Class LoginTests
         Assert.True(Ui.Opened(Ui.Run(Sub() Ui.Invoke(form, "LoginButton_Click"), Function(s) s.Count > 0), "Dialer.StartupForm"))
         form.UsernameTextBox.Text = "ACTIVATION_CODE_PLACEHOLDER"
         form.PasswordTextBox.Text = "activation_code_placeholder"
-        Assert.True(Ui.Opened(Ui.Run(Sub() Ui.Invoke(form, "LoginButton_Click"), Function(s) s.Count > 0), "Dialer.ActivationForm"))
+        Dim seen = Ui.Run(Sub() Ui.Invoke(form, "LoginButton_Click"), Function(s) s.Count > 0)
+        Dim activation = CType(seen.Single(Function(o) o.TypeName = "Dialer.ActivationForm").Form, Dialer.ActivationForm)
+        activation.DataLoadTimer.Stop()
     End Sub
 End Class
