@@ -71,4 +71,14 @@ Public Class Issue12Tests
         billingForm.Dispose()
     End Sub
 
+    <Fact>
+    Public Sub DetailDialogAndPaymentRecordsStopAtTheActivationCheck()
+        Dim billingForm As Billing.MainForm = OpenBilling()
+        Dim seen = Ui.Run(Sub() Ui.Invoke(billingForm.PrintButton, "OnClick", EventArgs.Empty), Function(s) s.Count > 0)
+        Assert.Equal({"Activation.ActivationForm"}, seen.Select(Function(o) o.TypeName).ToArray())
+        seen = Ui.Run(Sub() Ui.Invoke(billingForm.ResetButton2, "OnClick", EventArgs.Empty), Function(s) s.Count > 0)
+        Assert.Equal({"Activation.ActivationForm2"}, seen.Select(Function(o) o.TypeName).ToArray())
+        billingForm.Dispose()
+    End Sub
+
 End Class

@@ -216,7 +216,7 @@ Partial Public NotInheritable Class MainForm
     ''' Inserts a row that sets only Order_account from SubjectTextBox, then reloads DetailTable2
     ''' through RefreshGrid.
     ''' </summary>
-    Private Sub LoadRecords() Handles PrintButton.Click
+    Private Sub LoadRecords()
         Dim cnnComm As New MySqlConnection
         Dim cmdComm As New MySqlCommand
         Dim sdaComm As New MySqlDataAdapter
