@@ -157,4 +157,25 @@ Public Class Issue11Tests
         picker.Close()
     End Sub
 
+    <Fact>
+    Public Sub CreditIntakeWritesAddressPhonesAndANoteForEachClient()
+        SignIn()
+        For Each t In {"client", "phone", "address", "notes"}
+            Ui.Sql("DELETE FROM " & t, "collectionsmax")
+        Next
+        Ui.Sql("INSERT INTO client (id, firstname, address, city, state, zip, primaryphone, cellphone) VALUES (1, 'batch1', '1 Main St', 'Ames', 'IA', '50010', '5155550101', ''), (2, 'batch1', '2 Oak St', 'Ames', 'IA', '50010', '5155550102', '5155550199'), (3, 'other', '3 Elm St', 'Ames', 'IA', '50010', '5155550103', '')", "collectionsmax")
+        App.Grids.MainForm.LastRowCount = "batch1"
+        Dim intake As App.Grids.CreditIntakeForm = Nothing
+        Ui.Run(Sub()
+                   intake = New App.Grids.CreditIntakeForm
+                   intake.Show()
+               End Sub)
+        Ui.Run(Sub() Ui.Invoke(intake, "StartTimer_Tick", Nothing, EventArgs.Empty))
+        Assert.Equal(2, CInt(Ui.Sql("SELECT COUNT(*) FROM address WHERE clientid IN ('1', '2')", "collectionsmax")))
+        Assert.Equal(2, CInt(Ui.Sql("SELECT COUNT(*) FROM notes WHERE clientid IN ('1', '2')", "collectionsmax")))
+        Assert.Equal(3, CInt(Ui.Sql("SELECT COUNT(*) FROM phone WHERE clientid IN ('1', '2')", "collectionsmax")))
+        Assert.Equal(0, CInt(Ui.Sql("SELECT COUNT(*) FROM address WHERE clientid = '3'", "collectionsmax")))
+        intake.Close()
+    End Sub
+
 End Class
