@@ -41,6 +41,10 @@ Namespace VbPowerPack
         Private _hover As Boolean
         Private _pressed As Boolean
 
+        ' Kept as set, but a click does not close the form with it: the windows hide or stay open
+        ' themselves after a click (a failed login stays open for another try).
+        Public Shadows Property DialogResult As DialogResult
+
         Public Property NormalImage As Image
         Public Property HoverImage As Image
         Public Property PressedImage As Image
