@@ -178,4 +178,29 @@ Public Class Issue11Tests
         intake.Close()
     End Sub
 
+    <Fact>
+    Public Sub StatementMatchingReportsTheMatchedCount()
+        SignIn()
+        Dim cols As String = "(COLLECTIONS_DALNOBEX_HOMEADDRESS, COLLECTIONS_DALNOBEX_CURRENTADDRESS, COLLECTIONS_DALNOBEX_HOMECITY, COLLECTIONS_DALNOBEX_CURRENTSTATE, COLLECTIONS_DALNOBEX_firstname, COLLECTIONS_DALNOBEX_MiddleName, COLLECTIONS_DALNOBEX_LASTNAME, COLLECTIONS_DALNOBEX_SOCIALSECURITYNUMBER, COLLECTIONS_DALNOBEX_PRIMARYPHONE, COLLECTIONS_DALNOBEX_DATEOFBIRTH)"
+        Dim ann As String = "('1 Main', '1 Main', 'Ames', 'IA', 'Ann', 'B', 'Lee', '111', '555', '1970-01-01')"
+        For Each t In {"COLLECTIONS_DALNOBEX", "COLLECTIONS_DALNOBEX_PROCESSED_STATEMENTS", "COLLECTIONS_DALNOBEX_STATEMENT_SUMMARY"}
+            Ui.Sql("DELETE FROM " & t, "COLLECTIONS_DALNOBEX")
+        Next
+        Ui.Sql("INSERT INTO COLLECTIONS_DALNOBEX " & cols & " VALUES " & ann & ", " & ann, "COLLECTIONS_DALNOBEX")
+        Ui.Sql("INSERT INTO COLLECTIONS_DALNOBEX_STATEMENT_SUMMARY " & cols.Replace("(", "(COLLECTIONS_DALNOBEX_CREDITORACCTNUM, ") & " VALUES " & ann.Replace("(", "('A1', ") & ", ('B2', '9 Pine', '9 Pine', 'Ames', 'IA', 'Bo', 'C', 'Ray', '999', '777', '1980-01-01')", "COLLECTIONS_DALNOBEX")
+        App.Grids.MainForm.LastRowCount = ""
+        Dim matching As App.Grids.PatientIntakeForm = Nothing
+        Ui.Run(Sub()
+                   matching = New App.Grids.PatientIntakeForm
+                   matching.Show()
+               End Sub)
+        For Each box In {matching.ADDRESSPOINTSBOX, matching.DATEOFBIRTHPOINTSBOX, matching.EXACTNAMEPOINTSBOX, matching.LASTNAMEPOINTSBOX, matching.PHONENUMBERPOINTSBOX, matching.SOCIALSECURITYNUMBERPOINTSBOX, matching.MINIMUMPOINTSBOX}
+            box.Text = "1"
+        Next
+        Ui.Run(Sub() Ui.Invoke(matching, "STARTTIMER_Tick", Nothing, EventArgs.Empty))
+        Assert.Equal("1 accounts were moved according to header search", matching.Label13.Text)
+        Assert.Equal(2, CInt(Ui.Sql("SELECT COUNT(*) FROM COLLECTIONS_DALNOBEX_PROCESSED_STATEMENTS WHERE COLLECTIONS_DALNOBEX_CREDITORACCTNUM = 'A1'", "COLLECTIONS_DALNOBEX")))
+        matching.Close()
+    End Sub
+
 End Class
