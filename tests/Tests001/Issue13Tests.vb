@@ -3,35 +3,13 @@
 <Collection("ui")>
 Public Class Issue13Tests
 
-    Private Shared Sub SignIn()
-        Dim login As New App.Controls.LoginForm
-        login.ServerTextBox.Text = Ui.Server
-        login.UserNameBox.Text = Ui.User
-        login.PasswordBox.Text = Ui.Password
-        Ui.Invoke(login, "AttemptLogin")
-        ' Only the boxes are needed; the login's own timers would go on to the sign-in.
-        login.ErrorTimer.Stop() : login.LoginTimer.Stop() : login.ServerTimer.Stop() : login.PasswordTimer.Stop()
-    End Sub
-
     ' Opens the report window. Its Load stops at the hidden connection string of LoadReportData;
     ' the error goes to the program's thread-exception handling, recorded here.
     Private Shared LoadError As Exception
 
-    ' Runs the action like Ui.Run, recording an error that reaches the thread-exception handling.
-    Private Shared Function RunCatching(ByVal action As Action, ByVal done As Func(Of List(Of OpenedForm), Boolean)) As List(Of OpenedForm)
-        LoadError = Nothing
-        Dim handler As System.Threading.ThreadExceptionEventHandler = Sub(o, a) LoadError = a.Exception
-        AddHandler Application.ThreadException, handler
-        Try
-            Return Ui.Run(action, done)
-        Finally
-            RemoveHandler Application.ThreadException, handler
-        End Try
-    End Function
-
     Private Shared Function OpenReports() As Reporting.ReportForm
         Dim reports As New Reporting.ReportForm
-        RunCatching(Sub() reports.Show(), Function(s) True)
+        RunCatching(Sub() reports.Show(), Function(s) True, LoadError)
         Return reports
     End Function
 
@@ -41,7 +19,7 @@ Public Class Issue13Tests
 
     <Fact>
     Public Sub ReportListsShowTheReportNamesAndStopAtTheHiddenQuery()
-        SignIn()
+        ServerSignIn()
         Reporting.ReportForm.RecordTable = Nothing
         Dim reports = OpenReports()
         Assert.Equal(8, reports.ItemList.Items.Count)
@@ -56,7 +34,7 @@ Public Class Issue13Tests
 
     <Fact>
     Public Sub TodayAndAllRepsReportsCountClientsByState()
-        SignIn()
+        ServerSignIn()
         Ui.Sql("DELETE FROM client_main_info")
         Ui.Sql("INSERT INTO client_main_info (state, begin_active_date, assigned_rep) VALUES ('TX', CURDATE(), 'All'), ('TX', CURDATE(), 'bob'), ('CA', CURDATE(), 'All'), ('CA', '2001-01-01', 'All')")
         Dim reports = OpenReports()
@@ -73,9 +51,9 @@ Public Class Issue13Tests
 
     <Fact>
     Public Sub SettingsOkStoresThePathAndStartsTheCaseBatch()
-        SignIn()
+        ServerSignIn()
         Dim reports = OpenReports()
-        Dim seen = RunCatching(Sub() Ui.Invoke(reports, "OnSettingsClick", Nothing, EventArgs.Empty), Function(s) Ui.Opened(s, "Reporting.ReportSettings"))
+        Dim seen = RunCatching(Sub() Ui.Invoke(reports, "OnSettingsClick", Nothing, EventArgs.Empty), Function(s) Ui.Opened(s, "Reporting.ReportSettings"), LoadError)
         Assert.Null(LoadError)
         Dim settings = CType(seen.First(Function(o) o.TypeName = "Reporting.ReportSettings").Form, Reporting.ReportSettings)
         seen = Ui.Run(Sub() Ui.Invoke(settings, "ImageButton1_Click"), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
@@ -92,7 +70,7 @@ Public Class Issue13Tests
 
     <Fact>
     Public Sub PickerOkHandsOnTheChosenDates()
-        SignIn()
+        ServerSignIn()
         Dim reports = OpenReports()
         Dim picker As New Reporting.get_FooterPanel
         ' Load sets both pickers to today (it once set a week text that is no date).

@@ -6,13 +6,6 @@ Imports App.LinkEditor
 <Collection("ui")>
 Public Class Issue3Tests
 
-    ' The login boxes as the server login leaves them.
-    Private Shared Sub SignIn(ByVal user As String)
-        App.Controls.LoginForm._lastServerBox = New TextBox With {.Text = Ui.Server}
-        App.Controls.LoginForm._lastUserBox = New TextBox With {.Text = user}
-        App.Controls.LoginForm._lastPasswordBox = New TextBox With {.Text = Ui.Password}
-    End Sub
-
     ' The main window as sign-in shows it.
     Private Shared Function MainWindow(ByVal user As String) As MainMenuForm
         SignIn(user)

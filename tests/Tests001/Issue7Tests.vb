@@ -3,17 +3,6 @@
 <Collection("ui")>
 Public Class Issue7Tests
 
-    ' The login boxes as the server login leaves them; every job's connection reads them.
-    Private Shared Sub SignIn()
-        App.Controls.LoginForm._lastServerBox = New TextBox With {.Text = Ui.Server}
-        App.Controls.LoginForm._lastUserBox = New TextBox With {.Text = Ui.User}
-        App.Controls.LoginForm._lastPasswordBox = New TextBox With {.Text = Ui.Password}
-    End Sub
-
-    Private Shared Function Count(ByVal table As String, ByVal database As String, Optional ByVal where As String = "1") As Integer
-        Return CInt(Ui.Sql("SELECT COUNT(*) FROM " & table & " WHERE " & where, database))
-    End Function
-
     <Fact>
     Public Sub SettingsSeedsOneConfigurationRowThenStopsAtTheHiddenBindings()
         SignIn()

@@ -4,15 +4,6 @@
 <Collection("ui")>
 Public Class Issue8DataEntryTests
 
-    Private Shared Sub SignIn()
-        Dim login As New App.Controls.LoginForm
-        login.ServerTextBox.Text = Ui.Server
-        login.UserNameBox.Text = Ui.User
-        login.PasswordBox.Text = Ui.Password
-        Ui.Invoke(login, "AttemptLogin")
-        login.ErrorTimer.Stop() : login.LoginTimer.Stop() : login.ServerTimer.Stop() : login.PasswordTimer.Stop()
-    End Sub
-
     Private Shared LoadError As Exception
     Private Shared Opened As List(Of OpenedForm)
 
@@ -23,21 +14,14 @@ Public Class Issue8DataEntryTests
         Ui.Sql("INSERT INTO tblClient (ClientID, ClientName) VALUES ('1', 'Ann')")
         Billing.CustomerSearchForm._currentInput = New TextBox With {.Text = creditor}
         Dim form As New DataEntry.DataEntryForm
-        LoadError = Nothing
-        Dim handler As System.Threading.ThreadExceptionEventHandler = Sub(o, a) LoadError = a.Exception
-        AddHandler Application.ThreadException, handler
-        Try
-            Opened = Ui.Run(Sub() form.Show(), Function(s) True)
-            form.Show()
-        Finally
-            RemoveHandler Application.ThreadException, handler
-        End Try
+        Opened = RunCatching(Sub() form.Show(), Function(s) True, LoadError)
+        form.Show()
         Return form
     End Function
 
     <Fact>
     Public Sub DocketListShowsTheCreditorsDockets()
-        SignIn()
+        ServerSignIn()
         Dim form = OpenDockets("Acme")
         Assert.Null(LoadError)
         Assert.Empty(Opened)
@@ -49,7 +33,7 @@ Public Class Issue8DataEntryTests
 
     <Fact>
     Public Sub ReadyMarksTheBatchAndListsTheNewFilesLeft()
-        SignIn()
+        ServerSignIn()
         Ui.Sql("DELETE FROM FileAll")
         Ui.Sql("DELETE FROM Coins")
         Ui.Sql("INSERT INTO Coins (id) VALUES ('1')")
@@ -65,7 +49,7 @@ Public Class Issue8DataEntryTests
 
     <Fact>
     Public Sub SocialSecurityCheckTellsValidFromInvalidNumbers()
-        SignIn()
+        ServerSignIn()
         Dim form = OpenDockets("Acme")
         form.EndBox.Text = "79927398713"
         Dim seen = Ui.Run(Sub() Ui.Invoke(form, "ValidateCardNumber", Nothing, EventArgs.Empty), Function(s) s.Any(Function(o) o.Message IsNot Nothing))

@@ -3,24 +3,9 @@
 <Collection("ui")>
 Public Class Issue8Tests
 
-    ' The program's server login fills the shared login boxes that every job's connection reads.
-    Private Shared Sub SignIn()
-        Dim login As New App.Controls.LoginForm
-        login.ServerTextBox.Text = Ui.Server
-        login.UserNameBox.Text = Ui.User
-        login.PasswordBox.Text = Ui.Password
-        Ui.Invoke(login, "AttemptLogin")
-        ' Only the boxes are needed; the login's own timers would go on to the sign-in.
-        login.ErrorTimer.Stop() : login.LoginTimer.Stop() : login.ServerTimer.Stop() : login.PasswordTimer.Stop()
-    End Sub
-
-    Private Shared Function Count(ByVal table As String, ByVal database As String, Optional ByVal where As String = "1") As Integer
-        Return CInt(Ui.Sql("SELECT COUNT(*) FROM " & table & " WHERE " & where, database))
-    End Function
-
     <Fact>
     Public Sub AdminRecordEntrySaveInsertsOneRowPerTickedBox()
-        SignIn()
+        ServerSignIn()
         Ui.Sql("DELETE FROM information_correspondence_form", "DATABASE_NAME")
         Ui.Sql("INSERT INTO information_correspondence_form (form_id, form_name, form_owner, record_owner, name) VALUES ('F1', 'Form one', 'Owner, One', 'OWN', 'Owner, One')", "DATABASE_NAME")
         Ui.Sql("DELETE FROM ePayments", "collectionsdb")
@@ -48,7 +33,7 @@ Public Class Issue8Tests
 
     <Fact>
     Public Sub AdminRecordEntryStopsAtTheFirstEmptyTickedBox()
-        SignIn()
+        ServerSignIn()
         Ui.Sql("DELETE FROM ePayments", "collectionsdb")
         Dim entry As New DataEntryApp.DebtEntryForm
         Ui.Run(Sub() entry.Show(), Function(s) True)
@@ -63,7 +48,7 @@ Public Class Issue8Tests
 
     <Fact>
     Public Sub PortfolioReassignsTheAccountAndLogsTheAssignment()
-        SignIn()
+        ServerSignIn()
         Ui.Sql("DELETE FROM collection", "collections")
         Ui.Sql("DELETE FROM portfolioaccount", "collections")
         Ui.Sql("DELETE FROM assignmenthistory", "collections")
@@ -85,7 +70,7 @@ Public Class Issue8Tests
 
     <Fact>
     Public Sub UserAccessProfileListsGroupsAndCreditorsAndSavesThroughTheProcedure()
-        SignIn()
+        ServerSignIn()
         Ui.Sql("DELETE FROM groups", "collectionsmax")
         Ui.Sql("DELETE FROM creditorlist", "collectionsmax")
         Ui.Sql("DELETE FROM users", "collectionsmax")
@@ -107,7 +92,7 @@ Public Class Issue8Tests
 
     <Fact>
     Public Sub ClientEditorSavesEachBoxToItsOwnColumn()
-        SignIn()
+        ServerSignIn()
         Ui.Sql("DELETE FROM client_tbl", "collections")
         Ui.Sql("INSERT INTO client_tbl (username_txt, clientname_txt, clientstreet_txt, clientcity_txt, clientcontactperson_txt) VALUES ('u', 'Acme', '1 Main St', 'Springfield', 'Joe')", "collections")
         DataEntryApp.DataCache.SelectedClientBox.Text = "Acme"
@@ -136,7 +121,7 @@ Public Class Issue8Tests
 
     <Fact>
     Public Sub PaymentsListsAClientsRowsAndExportsThemToExcel()
-        SignIn()
+        ServerSignIn()
         Dim payments = OpenPayments()
         payments.ClientBox.Text = "Biz"
         payments.PortfolioBox.Text = "77"
@@ -166,7 +151,7 @@ Public Class Issue8Tests
 
     <Fact>
     Public Sub PaymentsImportStopsAtTheEmptyConnectionOfThePosting()
-        SignIn()
+        ServerSignIn()
         Dim payments = OpenPayments()
         Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "payments-import.txt")
         IO.File.WriteAllText(file, "DonorID" & vbTab & "First_Name" & vbTab & "Last_Name" & vbTab & "SSN" & vbTab & "Sex" & vbLf & "9" & vbTab & "MISSING" & vbTab & "Lee" & vbTab & "123" & vbTab & "F" & vbLf)
@@ -182,7 +167,7 @@ Public Class Issue8Tests
 
     <Fact>
     Public Sub AdminReceiptsStopAtTheHiddenConnectionOfTheirLoad()
-        SignIn()
+        ServerSignIn()
         Dim loadError As Exception = Nothing
         Dim handler As System.Threading.ThreadExceptionEventHandler = Sub(o, a) loadError = a.Exception
         AddHandler Application.ThreadException, handler
@@ -207,7 +192,7 @@ Public Class Issue8Tests
 
     <Fact>
     Public Sub FeePostingUpdatesTheInvoiceAndWritesTheTotalsBack()
-        SignIn()
+        ServerSignIn()
         Ui.Sql("DELETE FROM ven", "customers")
         Ui.Sql("INSERT INTO ven (Factura, CobranzaCapital, SaldoCapital) VALUES ('F1', 0, 0)", "customers")
         Billing.MainForm.CodeBox = New TextBox With {.Text = "F1"}
@@ -227,7 +212,7 @@ Public Class Issue8Tests
 
     <Fact>
     Public Sub ClientSettingsUpdateTheClientAndReloadTheList()
-        SignIn()
+        ServerSignIn()
         Ui.Sql("DELETE FROM CMAD_ClientData", "CMSDB")
         Ui.Sql("INSERT INTO CMAD_ClientData (CLIENTNUM, NICKNAME, compare_nickname, CITY) VALUES ('1', 'Old', 'acme', 'Dallas')", "CMSDB")
         App.Login.SessionState.DialogBox1 = ""

@@ -4,16 +4,6 @@ Imports System.IO
 <Collection("ui")>
 Public Class LoginTests
 
-    Private Shared Function ServerLogin(ByVal server As String, ByVal user As String, ByVal password As String) As App.Controls.LoginForm
-        Dim login As New App.Controls.LoginForm
-        login.ServerTextBox.Text = server
-        login.UserNameBox.Text = user
-        login.PasswordBox.Text = password
-        Ui.Invoke(login, "AttemptLogin")
-        login.ErrorTimer.Stop()
-        Return login
-    End Function
-
     <Fact>
     Public Sub ServerLoginFailuresShowTheirStatus()
         Assert.Equal("Invalid username.", ServerLogin(Ui.Server, "", Ui.Password).StatusLabel.Text)

@@ -1,65 +1,7 @@
 ' Jobs of the App folders of program 002 (issue 14), run from the main window or the supervisor gate.
-Imports System.Reflection
 
 <Collection("ui")>
 Public Class Issue14Tests
-
-    ' Logs in as the program does, so every connection reads the login window's boxes.
-    Friend Shared Sub Login()
-        Dim form As New Dialer.LoginForm
-        form.ServerTextBox.Text = Ui.Server
-        form.UsernameTextBox.Text = Ui.User
-        form.PasswordTextBox.Text = Ui.Password
-        Ui.Invoke(form, "savecon")
-        ' The login window would open the main window next; these jobs open their own.
-        form.OpenMainTimer.Stop()
-    End Sub
-
-    ' Runs the action; each window that shows is handed once to the step named by its type (if any),
-    ' every other one (message boxes too) is recorded and closed, as Ui.Run does.
-    Friend Shared Function Drive(ByVal action As Action, ByVal steps As Dictionary(Of String, Action(Of Form))) As List(Of OpenedForm)
-        Dim seen As New List(Of OpenedForm)
-        Dim before As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If before.Contains(f) OrElse Not f.Visible Then Continue For
-                                       before.Add(f)
-                                       Dim o As New OpenedForm With {.TypeName = f.GetType().FullName, .Caption = f.Text, .Form = f}
-                                       Dim msg As FieldInfo = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                       If msg IsNot Nothing Then o.Message = CStr(msg.GetValue(f))
-                                       seen.Add(o)
-                                       If steps IsNot Nothing AndAlso steps.ContainsKey(o.TypeName) Then
-                                           Dim stepFn As Action(Of Form) = steps(o.TypeName)
-                                           f.BeginInvoke(New MethodInvoker(Sub() stepFn(f)))
-                                       ElseIf f.Modal Then
-                                           f.DialogResult = DialogResult.Cancel
-                                       Else
-                                           f.Hide()
-                                       End If
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            action()
-            For i As Integer = 1 To 20
-                Application.DoEvents()
-                Threading.Thread.Sleep(10)
-            Next
-        Finally
-            timer.Stop()
-            timer.Dispose()
-        End Try
-        Return seen
-    End Function
-
-    Friend Shared Function Steps(ByVal typeName As String, ByVal stepFn As Action(Of Form)) As Dictionary(Of String, Action(Of Form))
-        Return New Dictionary(Of String, Action(Of Form)) From {{typeName, stepFn}}
-    End Function
-
-    Friend Shared Function Count(ByVal sql As String, Optional ByVal database As String = "root") As Integer
-        Return CInt(Ui.Sql(sql, database))
-    End Function
 
     <Fact>
     Public Sub CashReceiptWritesTheTwoRowsAndTheDocNumber()

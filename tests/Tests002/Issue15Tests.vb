@@ -3,14 +3,6 @@
 <Collection("ui")>
 Public Class Issue15Tests
 
-    Private Shared Sub Login()
-        Issue14Tests.Login()
-    End Sub
-
-    Private Shared Function Drive(ByVal action As Action, ByVal typeName As String, ByVal stepFn As Action(Of Form)) As List(Of OpenedForm)
-        Return Issue14Tests.Drive(action, Issue14Tests.Steps(typeName, stepFn))
-    End Function
-
     <Fact>
     Public Sub NoticeBlinksAndHides()
         Dim form As New CodeEntry.SplashForm
@@ -32,7 +24,7 @@ Public Class Issue15Tests
         Dim form As New AboutBox.DateFilterForm
         form.DatePicker.Value = New Date(2020, 1, 2)
         Ui.Sql("INSERT INTO credito (codigo, idcliente) VALUES ('" & form.DatePicker.Text & "', '" & Ui.User & "')", "sam")
-        Dim seen = Issue14Tests.Drive(Sub() Ui.Invoke(form, "QueryButton_Click"), Nothing)
+        Dim seen = Drive(Sub() Ui.Invoke(form, "QueryButton_Click"), Nothing)
         Assert.Empty(seen)
         Assert.True(Dialer.MainForm.ArchiveTable.Rows.Count > 0)
     End Sub
@@ -118,7 +110,7 @@ Public Class Issue15Tests
                          End Sub)
         Assert.Contains(seen, Function(o) o.Message = "PLEASE SELECT A VALUE")
         Assert.Equal("Skype", CStr(Ui.Sql("SELECT pref FROM patient_telephone WHERE pt_id = '" & id & "'")))
-        Assert.Equal(1, Issue14Tests.Count("SELECT COUNT(*) FROM activity_log_2 WHERE user_id = '" & id & "'"))
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM activity_log_2 WHERE user_id = '" & id & "'"))
     End Sub
 
     <Fact>
@@ -142,7 +134,7 @@ Public Class Issue15Tests
                                                  p.FirstNameBox.Text = "Zed"
                                                  p.ImageButton1.PerformClick()
                                              End Sub}}
-        Issue14Tests.Drive(Sub() Ui.Invoke(main, "OnSaveClick", Nothing, EventArgs.Empty), steps)
+        Drive(Sub() Ui.Invoke(main, "OnSaveClick", Nothing, EventArgs.Empty), steps)
         Assert.Equal("Ann", first)
         Assert.Equal("Zed", CStr(Ui.Sql("SELECT FIRSTNAME FROM DEVS WHERE ID = '" & id & "'", "collectionsmaxmysql")))
     End Sub

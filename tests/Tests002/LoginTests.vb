@@ -2,16 +2,6 @@
 <Collection("ui")>
 Public Class LoginTests
 
-    Private Shared Function Login(ByVal server As String, ByVal user As String, ByVal password As String) As Dialer.LoginForm
-        Dim form As New Dialer.LoginForm
-        form.ServerTextBox.Text = server
-        form.UsernameTextBox.Text = user
-        form.PasswordTextBox.Text = password
-        Ui.Invoke(form, "savecon")
-        form.OpenMainTimer.Stop()
-        Return form
-    End Function
-
     <Fact>
     Public Sub LoginChecksTheBoxesAndTheServer()
         Assert.Equal("Wrong IP Address format", Login("server.example", Ui.User, Ui.Password).StatusLabel.Text)
