@@ -1,40 +1,15 @@
 ' PhoneEntryForm: phone dialog written for this project from its caller (CodeEntry/AttorneyInfoForm.vb:54; sibling DateEntryForm2); no file held
-' it. It fills the box its caller points with the three typed parts, as its sibling does.
+' it. It fills the box its caller points with the three typed parts, as its sibling does (body: CodeEntry.PhonePartsForm).
 Namespace CodeEntry
 Friend NotInheritable Class PhoneEntryForm
-    Inherits System.Windows.Forms.Form
-
-    Friend WithEvents FirstPartBox As New System.Windows.Forms.TextBox
-    Friend WithEvents SecondPartBox As New System.Windows.Forms.TextBox
-    Friend WithEvents ThirdPartBox As New System.Windows.Forms.TextBox
-    Friend WithEvents ConfirmButton As New System.Windows.Forms.Button
-    Friend Shadows WithEvents CancelButton As New System.Windows.Forms.Button
+    Inherits PhonePartsForm
 
     Public Sub New()
-        MyBase.New()
-        FirstPartBox.SetBounds(16, 24, 40, 20) : FirstPartBox.MaxLength = 3
-        SecondPartBox.SetBounds(64, 24, 40, 20) : SecondPartBox.MaxLength = 3
-        ThirdPartBox.SetBounds(112, 24, 48, 20) : ThirdPartBox.MaxLength = 4
-        ConfirmButton.SetBounds(16, 64, 70, 26) : ConfirmButton.Text = "OK"
-        CancelButton.SetBounds(96, 64, 70, 26) : CancelButton.Text = "Cancel"
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {FirstPartBox, SecondPartBox, ThirdPartBox, ConfirmButton, CancelButton})
-        Me.ClientSize = New System.Drawing.Size(184, 104)
-        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
-        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
-        Me.Text = "Phone"
+        MyBase.New("Phone")
     End Sub
 
-    Private Sub CancelButton_Click() Handles CancelButton.Click
-        Me.Hide()
-    End Sub
-
-    Private Sub ConfirmButton_Click() Handles ConfirmButton.Click
-        If FirstPartBox.Text.Trim = "" Or SecondPartBox.Text.Trim = "" Or ThirdPartBox.Text.Trim = "" Then
-            MessageBox.Show("Phone Number Cannot Be Blank", "INCOMPLETE INFORMATION", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
+    Protected Overrides Sub Fill()
         AttorneyInfoForm.SelectedPhoneBox.Text = FirstPartBox.Text & "-" & SecondPartBox.Text & "-" & ThirdPartBox.Text
-        Me.Hide()
     End Sub
 End Class
 End Namespace
