@@ -33,7 +33,18 @@ Friend Module Jobs
                                        seen.Add(o)
                                        If steps IsNot Nothing AndAlso steps.ContainsKey(o.TypeName) Then
                                            Dim stepFn As Action(Of Form) = steps(o.TypeName)
-                                           f.BeginInvoke(New MethodInvoker(Sub() stepFn(f)))
+                                           ' The window's buttons don't close it (ImageButton keeps its DialogResult only): hide it after the step.
+                                           f.BeginInvoke(New MethodInvoker(Sub()
+                                                                               Try
+                                                                                   stepFn(f)
+                                                                               Finally
+                                                                                   If f.Modal Then
+                                                                                       f.DialogResult = DialogResult.Cancel
+                                                                                   ElseIf f.Visible Then
+                                                                                       f.Hide()
+                                                                                   End If
+                                                                               End Try
+                                                                           End Sub))
                                        ElseIf f.Modal Then
                                            f.DialogResult = DialogResult.Cancel
                                        Else
