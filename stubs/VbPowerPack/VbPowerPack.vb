@@ -206,17 +206,18 @@ Namespace VbPowerPack
     Public Class NotificationWindow
         Inherits System.ComponentModel.Component
 
-        Public Property Text As String = ""
-        Public Property Delay As Integer = 3000
+        Private Const ShowMilliseconds As Integer = 3000
 
-        ' Shows the text in a small borderless window at the bottom right of the screen for Delay ms.
+        Public Property Text As String = ""
+
+        ' Shows the text in a small borderless window at the bottom right of the screen for three seconds.
         Public Sub Notify()
             Dim popup As New Form With {.FormBorderStyle = FormBorderStyle.None, .ShowInTaskbar = False, .TopMost = True,
                                         .StartPosition = FormStartPosition.Manual, .Size = New Size(240, 80), .BackColor = SystemColors.Info}
             popup.Controls.Add(New Label With {.Text = Text, .Dock = DockStyle.Fill, .TextAlign = ContentAlignment.MiddleCenter})
             Dim area As Rectangle = Screen.PrimaryScreen.WorkingArea
             popup.Location = New Point(area.Right - popup.Width, area.Bottom - popup.Height)
-            Dim closer As New Timer With {.Interval = Delay}
+            Dim closer As New Timer With {.Interval = ShowMilliseconds}
             AddHandler closer.Tick, Sub()
                                         closer.Dispose()
                                         popup.Close()

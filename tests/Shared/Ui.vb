@@ -48,11 +48,11 @@ Public Module Ui
         timer.Start()
         Try
             action()
-            Dim until As Date = Now.AddMilliseconds(timeoutMs)
+            ' With nothing to wait for, a short pump lets the windows that the action opened show.
+            Dim until As Date = Now.AddMilliseconds(If(done Is Nothing, 300, timeoutMs))
             While Now < until AndAlso (done Is Nothing OrElse Not done(seen))
                 Application.DoEvents()
                 Sweep(before, seen)
-                If done Is Nothing AndAlso Now > until.AddMilliseconds(-timeoutMs + 300) Then Exit While
                 Thread.Sleep(10)
             End While
         Finally
