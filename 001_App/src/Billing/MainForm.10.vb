@@ -371,6 +371,53 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
+    ' The payment plan of the current account: it reads the boxes LoadRecords publishes.
+    Private Sub OnPaymentPlanClick(ByVal sender As Object, ByVal e As EventArgs) Handles HelpButton.Click
+        CodeBox = NameTextBox
+        EntryTextBox30 = NotesTextBox
+        EntryTextBox04 = TitleBox
+        EntryTextBox06 = NoteBox
+        EntryTextBox07 = InfoTextBox2
+        DescriptionBox = PathBox
+        CategoryBox = UserBox
+        DateBox = EmailBox3
+        AddressBox = PasswordBox
+        ContactBox2 = SearchTextBox
+        Dim mb As New Global.App.Ui.MainForm
+        mb.ShowInTaskbar = False
+        mb.ShowDialog()
+    End Sub
+
+    ' The account's log; LogViewerForm reads CodeBox.
+    Private Sub OnLogClick(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton3.Click
+        CodeBox = NameTextBox
+        Dim mb As New Global.App.Controls.LogViewerForm
+        mb.ShowInTaskbar = False
+        mb.ShowDialog()
+    End Sub
+
+    ' The windows that work on MainTable write their outcome into FilterBox, as the search does.
+    Private Sub OnUnpaidClick(ByVal sender As Object, ByVal e As EventArgs) Handles ReportMenuItem.Click
+        EntryTextBox31 = FilterBox
+        Dim mb As New Global.App.Ui.PaymentForm
+        mb.ShowInTaskbar = False
+        mb.ShowDialog()
+    End Sub
+
+    Private Sub OnCashImportClick(ByVal sender As Object, ByVal e As EventArgs) Handles HelpMenuItem.Click
+        EntryTextBox31 = FilterBox
+        Dim mb As New Global.App.Ui.PaymentReportForm
+        mb.ShowInTaskbar = False
+        mb.ShowDialog()
+    End Sub
+
+    Private Sub OnTransactionsClick(ByVal sender As Object, ByVal e As EventArgs) Handles ExportMenuItem.Click
+        EntryTextBox31 = FilterBox
+        Dim mb As New Global.Activation.MainForm
+        mb.ShowInTaskbar = False
+        mb.ShowDialog()
+    End Sub
+
     Private Sub OnDeleteClick2(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton.Click
 
         ' The checks run in order and stop at the first one that fails. The confirmation is asked

@@ -735,6 +735,8 @@ Partial Public NotInheritable Class MainForm2
         Me.SixthTextBox = New System.Windows.Forms.TextBox()
         Me.StartDateBox = New System.Windows.Forms.TextBox()
         Me.StartTimer = New System.Windows.Forms.Timer()
+        ' It watches QueryBox, which the client settings (DataContext) fill, and runs the receipt saves.
+        Me.StartTimer.Enabled = True
         Me.StatusLabel = New System.Windows.Forms.Label()
         Me.StatusLabel2 = New System.Windows.Forms.Label()
         Me.SubjectBox = New System.Windows.Forms.TextBox()

@@ -12,7 +12,7 @@ Partial Public NotInheritable Class MainForm3
     ''' report them. After the loop, one summary entry is added for each flag that was set, and a
     ''' dialog is shown when StatusText ends on one particular value.
     ''' </summary>
-    Private Sub RunFilter()
+    Private Sub RunFilter() Handles ConfirmButton.Click
         '///////////////////// PROCESO DE FILTRO //////////////////
         Dim rowCount As Integer
         Dim total As Integer

@@ -1314,6 +1314,12 @@ Partial Public NotInheritable Class MainForm3
         Me.SubmitButton.Location = New System.Drawing.Point(1540, 458)
         Me.SubmitButton.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.SubmitButton)
+        Me.ConfirmButton = New System.Windows.Forms.Button()
+        Me.ConfirmButton.Name = "ConfirmButton"
+        Me.ConfirmButton.Text = "Filter"
+        Me.ConfirmButton.Location = New System.Drawing.Point(1710, 458)
+        Me.ConfirmButton.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.ConfirmButton)
         Me.Subtitle.Name = "Subtitle"
         Me.Subtitle.Location = New System.Drawing.Point(1540, 486)
         Me.Subtitle.Size = New System.Drawing.Size(160, 24)
