@@ -119,6 +119,7 @@ Public Class Issue19aTests
                End Sub)
         Dim seen = Ui.Run(Sub() grids.ToolsMenuItem.PerformClick(), Function(s) Ui.Opened(s, "App.Controls.AboutDialog"))
         Dim about = OpenedForm(Of App.Controls.AboutDialog)(seen)
+        Assert.NotEqual("", about.TitleLabel.Text)
         Assert.Equal("About " & about.TitleLabel.Text, about.Text)
         Assert.StartsWith("Version ", about.VersionLabel.Text)
         grids.Close()

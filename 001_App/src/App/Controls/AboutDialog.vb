@@ -12,8 +12,11 @@ Public Class AboutDialog
     Friend WithEvents OkButton As New Button
 
     Public Sub New()
-        Me.Text = "About " & My.Application.Info.Title
-        TitleLabel.Text = My.Application.Info.Title
+        ' As Visual Basic's About box does: the assembly's name when it carries no title.
+        Dim title As String = My.Application.Info.Title
+        If title = "" Then title = System.IO.Path.GetFileNameWithoutExtension(My.Application.Info.AssemblyName)
+        Me.Text = "About " & title
+        TitleLabel.Text = title
         TitleLabel.Location = New Point(16, 16)
         TitleLabel.AutoSize = True
         VersionLabel.Text = "Version " & My.Application.Info.Version.ToString()
