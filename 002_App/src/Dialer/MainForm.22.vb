@@ -436,5 +436,62 @@ Partial Friend NotInheritable Class MainForm
         about.ShowDialog()
     End Sub
 
+    ' Issue 20: the entries' handlers. Each first points the shared fields its window reads at
+    ' this form's boxes, as the handlers above do.
+    Private Sub OpenAddressSearchForm() Handles AddressSearchEntry.Click
+        StatusText = ZipTextBox.Text
+        SharedWebBrowser = Browser
+        Dim addressSearch As New AddressLookup.AddressSearchForm
+        addressSearch.ShowInTaskbar = False
+        addressSearch.ShowDialog()
+    End Sub
+    Private Sub OpenAddressOptionsDialog() Handles OptionsEntry.Click
+        StatusText = ZipTextBox.Text
+        SharedWebBrowser = Browser
+        Dim options As New AddressLookup.OptionsDialog
+        options.ShowInTaskbar = False
+        options.ShowDialog()
+    End Sub
+    Private Sub OpenDateRangeForm() Handles DateRangeEntry.Click
+        Dim dateRange As New AddressLookup.DateRangeForm
+        dateRange.ShowInTaskbar = False
+        dateRange.ShowDialog()
+    End Sub
+    Private Sub OpenLookupForm() Handles LookupEntry.Click
+        ContextBox = SearchInput
+        Dim lookup As New AboutBox.LookupForm
+        lookup.ShowInTaskbar = False
+        lookup.ShowDialog()
+    End Sub
+    Private Sub OpenQueryResultsForm() Handles QueryResultsEntry.Click
+        SharedTextBox63 = TagInput
+        SharedTextBox64 = ImportInput
+        Dim queryResults As New AboutBox.QueryResultsForm
+        queryResults.ShowInTaskbar = False
+        queryResults.ShowDialog()
+    End Sub
+    Private Sub OpenImportForm() Handles ImportEntry.Click
+        StatusText = ZipTextBox.Text
+        Dim importForm As New App.Accounts.ImportForm
+        importForm.ShowInTaskbar = False
+        importForm.ShowDialog()
+    End Sub
+    Private Sub OpenAccountDetailForm() Handles LedgerEntry.Click
+        StatusText = ZipTextBox.Text
+        Dim ledger As New App.Forms.AccountDetailForm
+        ledger.ShowInTaskbar = False
+        ledger.ShowDialog()
+    End Sub
+    Private Sub OpenSplashForm() Handles SplashEntry.Click
+        Dim splash As New App.Login.SplashForm
+        splash.ShowInTaskbar = False
+        splash.ShowDialog()
+    End Sub
+    Private Sub OpenTransactionSummaryForm() Handles ConnectionEntry.Click
+        Dim summary As New App.Login.TransactionSummaryForm
+        summary.ShowInTaskbar = False
+        summary.ShowDialog()
+    End Sub
+
 End Class
 End Namespace

@@ -243,6 +243,18 @@ Partial Friend NotInheritable Class MainForm
     Friend WithEvents WatchedImageButton As VbPowerPack.ImageButton
     Friend WithEvents WatchedLabel As System.Windows.Forms.Label
 
+    ' Issue 20: entries for the windows whose shared fields this form holds and that no control
+    ' opened, each captioned with its window's title (handlers: MainForm.22.vb).
+    Friend WithEvents AddressSearchEntry As New System.Windows.Forms.MenuItem("Form1")
+    Friend WithEvents OptionsEntry As New System.Windows.Forms.MenuItem("COLLECTION MANAGER MAX")
+    Friend WithEvents DateRangeEntry As New System.Windows.Forms.MenuItem("Date Range")
+    Friend WithEvents LookupEntry As New System.Windows.Forms.MenuItem(App.Text.LookupTables3.DecodeString(41961817))
+    Friend WithEvents QueryResultsEntry As New System.Windows.Forms.MenuItem(App.Text.LookupTables3.DecodeString(41961749))
+    Friend WithEvents ImportEntry As New System.Windows.Forms.MenuItem("ADD DOCUMENTS")
+    Friend WithEvents LedgerEntry As New System.Windows.Forms.MenuItem("Ledger Balance")
+    Friend WithEvents SplashEntry As New System.Windows.Forms.MenuItem(App.Text.LookupTables4.Decode(41961752))
+    Friend WithEvents ConnectionEntry As New System.Windows.Forms.MenuItem("Edit Connection")
+
     ' Creates the controls that the code of this form uses and lays them out plainly: the buttons
     ' along the top, the fields in a grid on the three pages of MainTabs, the status panel below.
     <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponent()
@@ -2594,6 +2606,7 @@ Partial Friend NotInheritable Class MainForm
         Me.StatusPanel.Name = "StatusPanel"
         Me.StatusPanel.Size = New System.Drawing.Size(1008, 28)
         Me.Controls.Add(Me.StatusPanel)
+        Me.Menu = New System.Windows.Forms.MainMenu(New System.Windows.Forms.MenuItem() {Me.AddressSearchEntry, Me.OptionsEntry, Me.DateRangeEntry, Me.LookupEntry, Me.QueryResultsEntry, Me.ImportEntry, Me.LedgerEntry, Me.SplashEntry, Me.ConnectionEntry})
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.ClientSize = New System.Drawing.Size(1016, 788)
         Me.Name = "MainForm"

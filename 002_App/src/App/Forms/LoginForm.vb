@@ -23,7 +23,7 @@ Friend NotInheritable Class LoginForm
         Dim CmdStoreDir As New MySqlCommand
         Dim Dacount As New MySqlDataAdapter
         Dim extractedpassword As String = TextBox1.Text
-        Dim encoding(23) As Byte 'placeholder: set the 24-byte key here
+        Dim encoding() As Byte = {1, 2, 3, 4, 5, 6, 7, 8, 9, 10, 11, 12, 13, 14, 15, 16, 17, 18, 19, 20, 21, 22, 23, 24} 'the program's 24-byte 3DES key
         Dim decoding(7) As Byte : decoding(0) = 8 : decoding(1) = 7 : decoding(2) = 6 : decoding(3) = 5 : decoding(4) = 4 : decoding(5) = 3 : decoding(6) = 2 : decoding(7) = 1
         Dim encoder As New App.Accounts.StringCipher(encoding, decoding)
         extractedpassword = encoder.Encrypt(extractedpassword)

@@ -83,6 +83,31 @@ Partial Friend NotInheritable Class MainForm
         frm.ShowInTaskbar = False
         frm.ShowDialog()
     End Sub
+    ' Points the shared boxes RecordForm reads at this form's nineteen record boxes, in their order.
+    Private Sub ShowRecordDialog() Handles RecordButton.Click
+        SharedTextBox1 = DescriptionBox
+        SharedTextBox2 = PathBox
+        SharedTextBox3 = TitleBox
+        SharedTextBox4 = NotesBox2
+        SharedTextBox5 = SearchBox
+        SharedTextBox6 = ResultBox
+        SharedTextBox7 = ImportBox
+        SharedTextBox8 = ExportBox
+        SharedTextBox9 = BackupBox
+        SharedTextBox10 = LogBox
+        SharedTextBox11 = SaveBox
+        SharedTextBox12 = LoadBox
+        SharedTextBox13 = ModeBox
+        SharedTextBox14 = FilterBox
+        SharedTextBox15 = ShowBox
+        SharedTextBox16 = ApplyBox
+        SharedTextBox17 = CancelBox
+        SharedTextBox18 = ClearBox
+        SharedTextBox19 = PreviewBox
+        Dim frm As New RecordForm
+        frm.ShowInTaskbar = False
+        frm.ShowDialog()
+    End Sub
 #End Region
 
 #Region "TEXT EVENTS"
