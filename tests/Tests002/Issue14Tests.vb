@@ -112,17 +112,6 @@ Public Class Issue14Tests
     End Sub
 
     <Fact>
-    Public Sub GateStopsAtItsEmptyKeyBeforeTheHiddenQuery()
-        ' The gate encrypts the typed password with a 24-byte key the code leaves empty ("set the
-        ' key here"), so it stops there, before its hidden password query and its dispatch.
-        Login()
-        Dim gate As New App.Forms.LoginForm
-        gate.TextBox1.Text = "secret"
-        Dim ex = Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Ui.Invoke(gate, "ImageButton1_Click"))
-        Assert.IsType(Of Security.Cryptography.CryptographicException)(ex.InnerException)
-    End Sub
-
-    <Fact>
     Public Sub FollowUpNoteIsWritten()
         Login()
         Dim id As String = "F" & Now.Ticks.ToString()

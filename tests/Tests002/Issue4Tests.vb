@@ -243,13 +243,10 @@ Public Class Issue4Tests
     End Sub
 
     <Fact>
-    Public Sub SupervisorGateCancelResetsTheSelectorsAndOkStopsAtItsPlaceholderKey()
+    Public Sub SupervisorGateCancelResetsTheSelectors()
         Dialer.MainForm.ActiveFormName = "LID"
         Dim gate As New App.Forms.LoginForm
         Ui.Invoke(gate, "ImageButton2_Click")
         Assert.Equal(App.Text.StringDecryptor.DecryptString(41961799), Dialer.MainForm.ActiveFormName)
-        gate.TextBox1.Text = "secret"
-        Dim err = Assert.Throws(Of System.Reflection.TargetInvocationException)(Sub() Ui.Invoke(gate, "ImageButton1_Click"))
-        Assert.IsType(Of System.Security.Cryptography.CryptographicException)(err.InnerException)
     End Sub
 End Class

@@ -56,7 +56,7 @@ Partial Class OptionsDialog
 		Me.DataGrid1.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
 		Me.DataGrid1.CaptionFont = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.DataGrid1.CaptionVisible = False
-		Me.DataGrid1.DataMember = "NEW_MEMBERS"
+		Me.DataGrid1.DataMember = ""
 		Me.DataGrid1.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
 		Me.DataGrid1.HeaderForeColor = System.Drawing.SystemColors.ControlText
 		Me.DataGrid1.Location = New System.Drawing.Point(8, 16)
