@@ -116,7 +116,7 @@ Public Class Issue20aTests
     End Sub
 
     <Fact>
-    Public Sub AddressSearchEntryOpensTheAccountsAddresses()
+    Public Sub AddressSearchEntryOpensTheAddressSearch()
         Dim main As New Dialer.MainForm
         Login()
         Assert.True(Ui.Opened(Entry(main.AddressSearchEntry), "AddressLookup.AddressSearchForm"))

@@ -436,7 +436,7 @@ Partial Friend NotInheritable Class MainForm
         about.ShowDialog()
     End Sub
 
-    ' Issue 20: the entries' handlers. Each first points the shared fields its window reads at
+    ' The menu entries' handlers. Each first points the shared fields its window reads at
     ' this form's boxes, as the handlers above do.
     Private Sub OpenAddressSearchForm() Handles AddressSearchEntry.Click
         StatusText = ZipTextBox.Text

@@ -243,7 +243,7 @@ Partial Friend NotInheritable Class MainForm
     Friend WithEvents WatchedImageButton As VbPowerPack.ImageButton
     Friend WithEvents WatchedLabel As System.Windows.Forms.Label
 
-    ' Issue 20: entries for the windows whose shared fields this form holds and that no control
+    ' Entries for the windows whose shared fields this form holds and that no control
     ' opened, each captioned with its window's title (handlers: MainForm.22.vb).
     Friend WithEvents AddressSearchEntry As New System.Windows.Forms.MenuItem("Form1")
     Friend WithEvents OptionsEntry As New System.Windows.Forms.MenuItem("COLLECTION MANAGER MAX")

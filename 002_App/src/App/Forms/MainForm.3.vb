@@ -39,7 +39,7 @@ Partial Friend NotInheritable Class MainForm
     Friend WithEvents button10 As System.Windows.Forms.Button
     Friend WithEvents panel2 As System.Windows.Forms.Panel
     Friend WithEvents button11 As System.Windows.Forms.Button
-    ' Issue 20: opens RecordForm, which reads this form's shared boxes (RecordForm.vb:98-122).
+    ' Opens RecordForm, which reads this form's shared boxes (RecordForm.vb:98-122).
     Friend WithEvents RecordButton As New System.Windows.Forms.Button
 End Class
 End Namespace
