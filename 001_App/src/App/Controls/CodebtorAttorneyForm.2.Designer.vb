@@ -143,6 +143,8 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker
         Me.Button2 = New System.Windows.Forms.Button
         Me.Button6 = New System.Windows.Forms.Button
+        Me.Button3 = New System.Windows.Forms.Button
+        Me.Button5 = New System.Windows.Forms.Button
         Me.ClientBox = New System.Windows.Forms.TextBox
         Me.PortfolioBox = New System.Windows.Forms.TextBox
         Me.GroupBox2 = New System.Windows.Forms.GroupBox
@@ -329,6 +331,17 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         Me.Button6.Size = New System.Drawing.Size(184, 32)
         Me.Button6.TabIndex = 183
         Me.Button6.Text = LookupTables2.GetString(393197213)
+        '
+        'Button3, Button5
+        '
+        Me.Button3.Location = New System.Drawing.Point(720, 696)
+        Me.Button3.Name = "Button3"
+        Me.Button3.Size = New System.Drawing.Size(144, 32)
+        Me.Button3.Text = "Search"
+        Me.Button5.Location = New System.Drawing.Point(872, 696)
+        Me.Button5.Name = "Button5"
+        Me.Button5.Size = New System.Drawing.Size(144, 32)
+        Me.Button5.Text = "Load Records"
         '
         'ClientBox
         '
@@ -933,6 +946,8 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         Me.AutoScroll = True
         Me.ControlBox = False
         Me.Controls.Add(Me.GroupBox3)
+        Me.Controls.Add(Me.Button3)
+        Me.Controls.Add(Me.Button5)
         Me.Controls.Add(Me.CounterLabel)
         Me.Controls.Add(Me.GroupBox2)
         Me.Controls.Add(Me.PrintImageButton)

@@ -91,5 +91,31 @@ Partial Public NotInheritable Class MainForm
         ul.ShowDialog()
 
     End Sub
+
+    Private Sub OpenCriteriaDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnAddToAR.Click
+
+        ResultLabel = CountLabel
+
+        Dim ul As New TaskSearchForm()
+        ul.ShowInTaskbar = False
+        ul.ShowDialog()
+
+    End Sub
+
+    Private Sub OpenManagerDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click
+
+        Dim ul As New ManagerForm()
+        ul.ShowInTaskbar = False
+        ul.ShowDialog()
+
+    End Sub
+
+    Private Sub OpenCompanyDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button23.Click
+
+        Dim ul As New App.Grids.DataGridForm()
+        ul.ShowInTaskbar = False
+        ul.ShowDialog()
+
+    End Sub
 End Class
 End Namespace

@@ -42,7 +42,7 @@ Partial Public NotInheritable Class MainForm
 
 #Region "Textbox Input Value Control"
 
-    Private Sub OnAmountKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnAmountKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtPaysValue2.KeyPress
         If Not ((e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c) Then
             e.Handled = True
             MessageBox.Show("Melvazo - Enter numerics for Loan ID, Not Proceeding...", "Invalid Input Value", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -50,7 +50,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OnQuantityKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnQuantityKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtDailyYear.KeyPress
         If Not ((e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c) Then
             e.Handled = True
             MessageBox.Show("Melvazo - Enter numerics for the Year, Not Proceeding...", "Invalid Input Value", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -58,7 +58,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OnCodeKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
+    Private Sub OnCodeKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles CodeBox.KeyPress
         If Not ((e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c) Then
             e.Handled = True
             MessageBox.Show("Melvazo - Enter numerics for the Due Day!, Not Proceeding...", "Invalid Input Value", MessageBoxButtons.OK, MessageBoxIcon.Error)

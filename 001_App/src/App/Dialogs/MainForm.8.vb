@@ -263,6 +263,8 @@ Namespace App.Dialogs
             Me.DIALERCODEBTOR2FULLNAMEBOX = New System.Windows.Forms.TextBox
             Me.DIALERCODEBTOR1FULLNAMEBOX = New System.Windows.Forms.TextBox
             Me.Button23 = New System.Windows.Forms.Button
+            Me.SearchTextBox = New System.Windows.Forms.TextBox
+            Me.ReportTextBox = New System.Windows.Forms.TextBox
             Me.Label30 = New System.Windows.Forms.Label
             Me.HelpLink = New System.Windows.Forms.LinkLabel
             Me.Panel11 = New System.Windows.Forms.Panel
@@ -900,6 +902,8 @@ Namespace App.Dialogs
             Me.SettingsTab.Controls.Add(Me.DIALERCODEBTOR2FULLNAMEBOX)
             Me.SettingsTab.Controls.Add(Me.DIALERCODEBTOR1FULLNAMEBOX)
             Me.SettingsTab.Controls.Add(Me.Button23)
+            Me.SettingsTab.Controls.Add(Me.SearchTextBox)
+            Me.SettingsTab.Controls.Add(Me.ReportTextBox)
             Me.SettingsTab.Controls.Add(Me.Label30)
             Me.SettingsTab.Controls.Add(Me.HelpLink)
             Me.SettingsTab.Controls.Add(Me.Panel11)
@@ -1060,6 +1064,15 @@ Namespace App.Dialogs
             Me.Button23.Size = New System.Drawing.Size(184, 32)
             Me.Button23.TabIndex = 204
             Me.Button23.Text = "Button2"
+            '
+            'SearchTextBox, ReportTextBox: the account App.Grids.DataGridForm hands back
+            '
+            Me.SearchTextBox.Location = New System.Drawing.Point(400, 512)
+            Me.SearchTextBox.Name = "SearchTextBox"
+            Me.SearchTextBox.Size = New System.Drawing.Size(8, 20)
+            Me.ReportTextBox.Location = New System.Drawing.Point(408, 512)
+            Me.ReportTextBox.Name = "ReportTextBox"
+            Me.ReportTextBox.Size = New System.Drawing.Size(8, 20)
             '
             'Label30
             '
