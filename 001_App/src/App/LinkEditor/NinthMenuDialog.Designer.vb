@@ -18,6 +18,7 @@ Partial Class NinthMenuDialog
     Friend WithEvents SuperAdminButton As System.Windows.Forms.Button
     Friend WithEvents AgreementsButton As System.Windows.Forms.Button
     Friend WithEvents CloseButton As System.Windows.Forms.Button
+    Friend WithEvents UpdateButton As System.Windows.Forms.Button
 
     Private Sub InitializeComponent()
         Me.BlendBackgroundPanel = New VbPowerPack.BlendPanel
@@ -36,6 +37,7 @@ Partial Class NinthMenuDialog
         Me.SuperAdminButton = New System.Windows.Forms.Button
         Me.AgreementsButton = New System.Windows.Forms.Button
         Me.CloseButton = New System.Windows.Forms.Button
+        Me.UpdateButton = New System.Windows.Forms.Button
         Me.BlendBackgroundPanel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -57,6 +59,7 @@ Partial Class NinthMenuDialog
         Me.BlendBackgroundPanel.Controls.Add(Me.SuperAdminButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.AgreementsButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.CloseButton)
+        Me.BlendBackgroundPanel.Controls.Add(Me.UpdateButton)
         Me.BlendBackgroundPanel.Location = New System.Drawing.Point(0, 0)
         Me.BlendBackgroundPanel.Name = "BlendBackgroundPanel"
         Me.BlendBackgroundPanel.Size = New System.Drawing.Size(848, 752)
@@ -176,6 +179,13 @@ Partial Class NinthMenuDialog
         Me.LicenseButton.Name = "LicenseButton"
         Me.LicenseButton.Size = New System.Drawing.Size(160, 40)
         Me.LicenseButton.Text = "License Agreement"
+        '
+        'UpdateButton
+        '
+        Me.UpdateButton.Location = New System.Drawing.Point(632, 456)
+        Me.UpdateButton.Name = "UpdateButton"
+        Me.UpdateButton.Size = New System.Drawing.Size(160, 40)
+        Me.UpdateButton.Text = "Harbor Ridge Resources"
         '
         'CloseButton
         '

@@ -99,6 +99,12 @@ Public NotInheritable Class NinthMenuDialog
         dialog.ShowDialog()
     End Sub
 
+    Private Sub UpdateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateButton.Click
+        Dim dialog As New App.Ui.UpdaterForm
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
     Private Sub LogoButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LogoButton.Click
         Dim dialog As New LinkEditorForm
         dialog.ShowInTaskbar = False
