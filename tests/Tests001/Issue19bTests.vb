@@ -152,4 +152,22 @@ Public Class Issue19bTests
         shortcuts.Close()
     End Sub
 
+    <Fact>
+    Public Sub DailyRunOpensTheClientEditWindow()
+        Dim dailyRun As App.Login.FourthMenuDialog = Open(Function() New App.Login.FourthMenuDialog)
+        Dim client = Click(dailyRun.ClientButton, "ClientManagement.ClientEntryForm")
+        Assert.Equal("EDIT CLIENT INFORMATION", client.Caption)
+        dailyRun.Close()
+    End Sub
+
+    ' The debt edit window's Load stops at its hidden connection string, as the README says.
+    <Fact>
+    Public Sub DailyRunOpensTheDebtEditWindowWhichStopsAtItsConnection()
+        Dim dailyRun As App.Login.FourthMenuDialog = Open(Function() New App.Login.FourthMenuDialog)
+        Dim seen = Ui.Run(Sub() Ui.Invoke(dailyRun.DebtButton, "OnClick", EventArgs.Empty), Function(s) Ui.Opened(s, "ClientManagement.DebtEntryForm") AndAlso Ui.Opened(s, "report"))
+        Assert.True(Ui.Opened(seen, "ClientManagement.DebtEntryForm"))
+        Assert.StartsWith("Format of the initialization string", seen.First(Function(o) o.TypeName = "report").Message)
+        dailyRun.Close()
+    End Sub
+
 End Class

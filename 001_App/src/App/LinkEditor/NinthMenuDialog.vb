@@ -7,7 +7,7 @@ Namespace App.LinkEditor
 ''' Written for issue 3 from its children, PasswordForm and LoginForm (the user manager), and
 ''' LinkEditorForm and EMAIL_CON, which read and refill the lists below and AppState's; it also
 ''' opens the user creation and access profiles, the licence agreement, the super admin lookup
-''' tables and the co-debtor/attorney agreements.
+''' tables, the co-debtor/attorney agreements and the template update (App.Ui.UpdaterForm).
 ''' </summary>
 Public NotInheritable Class NinthMenuDialog
 
