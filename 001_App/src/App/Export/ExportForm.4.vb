@@ -178,7 +178,7 @@ Namespace App.Export
             Dim connection As MySqlConnection = New MySqlConnection
             Dim command As MySqlCommand = New MySqlCommand
             Dim adapter As MySqlDataAdapter = New MySqlDataAdapter
-            ' ResultTable is Shared and must already be assigned, or Clear throws; clearing first
+            ' ResultTable is Shared; clearing first
             ' stops Fill from appending to the previous result.
             ResultTable.Clear()
             connection.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" + "database=collections"
