@@ -7,7 +7,7 @@ Namespace App.LinkEditor
 ''' Written for issue 3 from its children, PasswordForm and LoginForm (the user manager), and
 ''' LinkEditorForm and EMAIL_CON, which read and refill the lists below and AppState's; it also
 ''' opens the user creation and access profiles, the licence agreement, the super admin lookup
-''' tables and the co-debtor/attorney agreements.
+''' tables, the co-debtor/attorney agreements and the template update (App.Ui.UpdaterForm).
 ''' </summary>
 Public NotInheritable Class NinthMenuDialog
 
@@ -95,6 +95,12 @@ Public NotInheritable Class NinthMenuDialog
         ' Shown on request: the agreement says it was opened by the user.
         AppState.manualEULA = "True"
         Dim dialog As New DataEntry.SplashForm
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
+    Private Sub UpdateButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UpdateButton.Click
+        Dim dialog As New App.Ui.UpdaterForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
