@@ -1,13 +1,13 @@
 Namespace Billing
 ''' <summary>
 ''' Written from its callers (Billing.MainForm, Reporting.ReportForm, DataEntry.DataEntryForm): a
-''' modal search box. _currentInput holds the typed text; _selectedValue is that text on OK and
-''' "Cancel" on cancel.
+''' modal search box. _currentInput holds the typed text (an empty box until one is made);
+''' _selectedValue is that text on OK and "Cancel" on cancel.
 ''' </summary>
 Public NotInheritable Class CustomerSearchForm
     Inherits System.Windows.Forms.Form
 
-    Public Shared _currentInput As System.Windows.Forms.TextBox
+    Public Shared _currentInput As New System.Windows.Forms.TextBox
     Public Shared _selectedValue As String
 
     Friend WithEvents InputBox As System.Windows.Forms.TextBox

@@ -236,8 +236,8 @@ Public NotInheritable Class ItemEditForm
                 ' The source value is the same FirstMenuDialog.svr.Text that OnLoading uses to
                 ' look rows up.
                 gdsCmd.Parameters.Add("?sourcedata", FirstMenuDialog.svr.Text)
-                gdsCmd.Parameters.Add("?name", LetterNameBox.Text)
-                gdsCmd.Parameters.Add("?letttert_name", DescriptionBox.Text)
+                gdsCmd.Parameters.Add("?name", DescriptionBox.Text)
+                gdsCmd.Parameters.Add("?letttert_name", LetterNameBox.Text)
                 gdsCmd.Parameters.Add("?path", PathBox.Text)
                 gdsCmd.Parameters.Add("?category", Cat)
                 gdsCmd.Parameters.Add("?description", Desc)

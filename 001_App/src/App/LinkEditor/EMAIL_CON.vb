@@ -4,7 +4,7 @@ Imports App.Controls
 Namespace App.LinkEditor
 Public NotInheritable Class EMAIL_CON
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         Me.Hide()
     End Sub
 
@@ -14,9 +14,8 @@ Public NotInheritable Class EMAIL_CON
         Dim comm As MySqlCommand = New MySqlCommand
         Dim da As MySqlDataAdapter = New MySqlDataAdapter
         Dim dt As DataTable = New DataTable
-        Dim DInfo As String = ("CharlesAffiliate")
         Dim mkstring As String = ("SELECT * FROM dbase.custom_websites WHERE IDENT_CONTROL = '")
-        mkstring = mkstring & AppState.CurrentIdent & DInfo
+        mkstring = mkstring & AppState.CurrentIdent & "'"
 
         conn.ConnectionString = "Database=dbase;Data Source=" & App.Controls.LoginForm._lastServerBox.Text & ";User Id=" & App.Controls.LoginForm._lastUserBox.Text & _
                                     ";Password=" _
@@ -49,7 +48,7 @@ Public NotInheritable Class EMAIL_CON
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
         Dim conn As MySqlConnection = New MySqlConnection
         Dim comm As MySqlCommand = New MySqlCommand

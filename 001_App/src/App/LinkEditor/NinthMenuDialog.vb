@@ -26,10 +26,16 @@ Public NotInheritable Class NinthMenuDialog
         FillTable(AccountingTable, "SELECT accountingID, Active FROM accountingdata", "collections")
         FillTable(AppState.LinksTable, "SELECT ID, DATE, DESCRIPTION, PATH from themes", "COLLECTIONMAX")
         FillTable(AppState.LockerTable, "SELECT * FROM icicle.storage_lockers", "icicle")
-        UsersGrid.DataSource = rep
-        AccountsGrid.DataSource = AccountingTable
-        LinksGrid.DataSource = AppState.LinksTable
-        LockersGrid.DataSource = AppState.LockerTable
+        ShowLists()
+    End Sub
+
+    ' Binds each grid to its list, again after a child refilled one: Mono's DataGrid keeps showing
+    ' no rows for a list emptied and refilled while its window was under a dialog.
+    Private Sub ShowLists()
+        UsersGrid.DataSource = Nothing : UsersGrid.DataSource = rep
+        AccountsGrid.DataSource = Nothing : AccountsGrid.DataSource = AccountingTable
+        LinksGrid.DataSource = Nothing : LinksGrid.DataSource = AppState.LinksTable
+        LockersGrid.DataSource = Nothing : LockersGrid.DataSource = AppState.LockerTable
     End Sub
 
     Private Sub FillTable(ByVal table As DataTable, ByVal sql As String, ByVal database As String)
@@ -71,12 +77,14 @@ Public NotInheritable Class NinthMenuDialog
         Dim dialog As New PasswordForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
+        ShowLists()
     End Sub
 
     Private Sub UserManagerButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles UserManagerButton.Click
         Dim dialog As New LoginForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
+        ShowLists()
     End Sub
 
     Private Sub CreateUserButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CreateUserButton.Click
@@ -103,6 +111,7 @@ Public NotInheritable Class NinthMenuDialog
         Dim dialog As New LinkEditorForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
+        ShowLists()
     End Sub
 
     Private Sub WebsitesButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WebsitesButton.Click
@@ -110,6 +119,7 @@ Public NotInheritable Class NinthMenuDialog
         Dim dialog As New EMAIL_CON
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
+        ShowLists()
     End Sub
 
     Private Sub SuperAdminButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SuperAdminButton.Click
