@@ -147,6 +147,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.PrimaryCheck.Location = New System.Drawing.Point(8, 8)
         Me.PrimaryCheck.Name = "PrimaryCheck"
+        Me.PrimaryCheck.Text = "PrimaryCheck"
         Me.PrimaryCheck.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.PrimaryCheck)
         '
@@ -154,6 +155,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.SecondaryCheck.Location = New System.Drawing.Point(158, 8)
         Me.SecondaryCheck.Name = "SecondaryCheck"
+        Me.SecondaryCheck.Text = "SecondaryCheck"
         Me.SecondaryCheck.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.SecondaryCheck)
         '
@@ -161,6 +163,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.TertiaryCheck.Location = New System.Drawing.Point(308, 8)
         Me.TertiaryCheck.Name = "TertiaryCheck"
+        Me.TertiaryCheck.Text = "TertiaryCheck"
         Me.TertiaryCheck.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.TertiaryCheck)
         '
@@ -189,6 +192,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.Column6Check.Location = New System.Drawing.Point(158, 36)
         Me.Column6Check.Name = "Column6Check"
+        Me.Column6Check.Text = "Column6Check"
         Me.Column6Check.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.Column6Check)
         '
@@ -196,6 +200,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.Column7Check.Location = New System.Drawing.Point(308, 36)
         Me.Column7Check.Name = "Column7Check"
+        Me.Column7Check.Text = "Column7Check"
         Me.Column7Check.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.Column7Check)
         '
@@ -203,6 +208,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.Column8Check.Location = New System.Drawing.Point(458, 36)
         Me.Column8Check.Name = "Column8Check"
+        Me.Column8Check.Text = "Column8Check"
         Me.Column8Check.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.Column8Check)
         '
@@ -210,6 +216,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.Column9Check.Location = New System.Drawing.Point(608, 36)
         Me.Column9Check.Name = "Column9Check"
+        Me.Column9Check.Text = "Column9Check"
         Me.Column9Check.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.Column9Check)
         '
@@ -217,6 +224,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.Column10Check.Location = New System.Drawing.Point(8, 64)
         Me.Column10Check.Name = "Column10Check"
+        Me.Column10Check.Text = "Column10Check"
         Me.Column10Check.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.Column10Check)
         '
@@ -224,6 +232,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.Column11Check.Location = New System.Drawing.Point(158, 64)
         Me.Column11Check.Name = "Column11Check"
+        Me.Column11Check.Text = "Column11Check"
         Me.Column11Check.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.Column11Check)
         '
@@ -231,6 +240,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.Column12Check.Location = New System.Drawing.Point(308, 64)
         Me.Column12Check.Name = "Column12Check"
+        Me.Column12Check.Text = "Column12Check"
         Me.Column12Check.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.Column12Check)
         '
@@ -238,6 +248,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.Column13Check.Location = New System.Drawing.Point(458, 64)
         Me.Column13Check.Name = "Column13Check"
+        Me.Column13Check.Text = "Column13Check"
         Me.Column13Check.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.Column13Check)
         '
@@ -245,6 +256,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.Column14Check.Location = New System.Drawing.Point(608, 64)
         Me.Column14Check.Name = "Column14Check"
+        Me.Column14Check.Text = "Column14Check"
         Me.Column14Check.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.Column14Check)
         '
@@ -252,6 +264,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.FirstComboCheck.Location = New System.Drawing.Point(8, 92)
         Me.FirstComboCheck.Name = "FirstComboCheck"
+        Me.FirstComboCheck.Text = "FirstComboCheck"
         Me.FirstComboCheck.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.FirstComboCheck)
         '
@@ -259,6 +272,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.SecondComboCheck.Location = New System.Drawing.Point(158, 92)
         Me.SecondComboCheck.Name = "SecondComboCheck"
+        Me.SecondComboCheck.Text = "SecondComboCheck"
         Me.SecondComboCheck.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.SecondComboCheck)
         '
@@ -266,6 +280,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.ThirdComboCheck.Location = New System.Drawing.Point(308, 92)
         Me.ThirdComboCheck.Name = "ThirdComboCheck"
+        Me.ThirdComboCheck.Text = "ThirdComboCheck"
         Me.ThirdComboCheck.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.ThirdComboCheck)
         '
@@ -273,6 +288,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.FourthComboCheck.Location = New System.Drawing.Point(458, 92)
         Me.FourthComboCheck.Name = "FourthComboCheck"
+        Me.FourthComboCheck.Text = "FourthComboCheck"
         Me.FourthComboCheck.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.FourthComboCheck)
         '
@@ -280,6 +296,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.FifthComboCheck.Location = New System.Drawing.Point(608, 92)
         Me.FifthComboCheck.Name = "FifthComboCheck"
+        Me.FifthComboCheck.Text = "FifthComboCheck"
         Me.FifthComboCheck.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.FifthComboCheck)
         '
@@ -287,6 +304,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.SixthComboCheck.Location = New System.Drawing.Point(8, 120)
         Me.SixthComboCheck.Name = "SixthComboCheck"
+        Me.SixthComboCheck.Text = "SixthComboCheck"
         Me.SixthComboCheck.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.SixthComboCheck)
         '
@@ -294,6 +312,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.SeventhComboCheck.Location = New System.Drawing.Point(158, 120)
         Me.SeventhComboCheck.Name = "SeventhComboCheck"
+        Me.SeventhComboCheck.Text = "SeventhComboCheck"
         Me.SeventhComboCheck.Size = New System.Drawing.Size(142, 22)
         Me.LayoutPanel.Controls.Add(Me.SeventhComboCheck)
         '

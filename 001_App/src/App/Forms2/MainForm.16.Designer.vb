@@ -548,6 +548,7 @@ Partial Public NotInheritable Class MainForm
         BusyMarker = New System.Windows.Forms.Label()
         Me.SuspendLayout()
         ContinueButton.Name = "ContinueButton"
+        ContinueButton.Text = "ContinueButton"
         ContinueButton.Visible = False
         ContinueButton.Location = New System.Drawing.Point(10, 690)
         Me.Controls.Add(ContinueButton)
@@ -560,6 +561,7 @@ Partial Public NotInheritable Class MainForm
         Me.alertLabel.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.alertLabel)
         Me.ApplyButton.Name = "ApplyButton"
+        Me.ApplyButton.Text = "ApplyButton"
         Me.ApplyButton.Location = New System.Drawing.Point(10, 38)
         Me.ApplyButton.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ApplyButton)
@@ -568,22 +570,27 @@ Partial Public NotInheritable Class MainForm
         Me.badgeLabel.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.badgeLabel)
         Me.Button01.Name = "Button01"
+        Me.Button01.Text = "Button01"
         Me.Button01.Location = New System.Drawing.Point(10, 94)
         Me.Button01.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Button01)
         Me.Button1.Name = "Button1"
+        Me.Button1.Text = "Button1"
         Me.Button1.Location = New System.Drawing.Point(10, 122)
         Me.Button1.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Button1)
         Me.Button2.Name = "Button2"
+        Me.Button2.Text = "Button2"
         Me.Button2.Location = New System.Drawing.Point(10, 150)
         Me.Button2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Button2)
         Me.CancelActionButton.Name = "CancelActionButton"
+        Me.CancelActionButton.Text = "CancelActionButton"
         Me.CancelActionButton.Location = New System.Drawing.Point(10, 178)
         Me.CancelActionButton.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.CancelActionButton)
         Me.CancelButton.Name = "CancelButton"
+        Me.CancelButton.Text = "CancelButton"
         Me.CancelButton.Location = New System.Drawing.Point(10, 206)
         Me.CancelButton.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.CancelButton)
@@ -1464,6 +1471,7 @@ Partial Public NotInheritable Class MainForm
         Me.RowLabel.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.RowLabel)
         Me.SaveButton.Name = "SaveButton"
+        Me.SaveButton.Text = "SaveButton"
         Me.SaveButton.Location = New System.Drawing.Point(1540, 318)
         Me.SaveButton.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.SaveButton)
@@ -1832,6 +1840,7 @@ Partial Public NotInheritable Class MainForm
         Me.StyleComboBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.StyleComboBox)
         Me.SubmitButton.Name = "SubmitButton"
+        Me.SubmitButton.Text = "SubmitButton"
         Me.SubmitButton.Location = New System.Drawing.Point(2220, 206)
         Me.SubmitButton.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.SubmitButton)

@@ -867,10 +867,12 @@ Partial Public NotInheritable Class MainForm2
         Me.AmountBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.AmountBox)
         Me.Button2.Name = "Button2"
+        Me.Button2.Text = "Button2"
         Me.Button2.Location = New System.Drawing.Point(10, 458)
         Me.Button2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Button2)
         Me.Button3.Name = "Button3"
+        Me.Button3.Text = "Button3"
         Me.Button3.Location = New System.Drawing.Point(10, 486)
         Me.Button3.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Button3)
@@ -1565,10 +1567,12 @@ Partial Public NotInheritable Class MainForm2
         Me.HintLabel.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.HintLabel)
         Me.ImageButton1.Name = "ImageButton1"
+        Me.ImageButton1.Text = "ImageButton1"
         Me.ImageButton1.Location = New System.Drawing.Point(1200, 626)
         Me.ImageButton1.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ImageButton1)
         Me.ImageButton2.Name = "ImageButton2"
+        Me.ImageButton2.Text = "ImageButton2"
         Me.ImageButton2.Location = New System.Drawing.Point(1200, 654)
         Me.ImageButton2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ImageButton2)
@@ -2227,10 +2231,12 @@ Partial Public NotInheritable Class MainForm2
         Me.QueryBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.QueryBox)
         Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.Text = "RadioButton1"
         Me.RadioButton1.Location = New System.Drawing.Point(2390, 542)
         Me.RadioButton1.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.RadioButton1)
         Me.RadioButton2.Name = "RadioButton2"
+        Me.RadioButton2.Text = "RadioButton2"
         Me.RadioButton2.Location = New System.Drawing.Point(2390, 570)
         Me.RadioButton2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.RadioButton2)

@@ -715,6 +715,7 @@ Partial Public NotInheritable Class MainForm3
         Me.BoundBox68.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.BoundBox68)
         Me.Button1.Name = "Button1"
+        Me.Button1.Text = "Button1"
         Me.Button1.Location = New System.Drawing.Point(520, 318)
         Me.Button1.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Button1)
@@ -1135,6 +1136,7 @@ Partial Public NotInheritable Class MainForm3
         Me.MiddlePartBox3.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.MiddlePartBox3)
         Me.ModeRadio.Name = "ModeRadio"
+        Me.ModeRadio.Text = "ModeRadio"
         Me.ModeRadio.Location = New System.Drawing.Point(1200, 570)
         Me.ModeRadio.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ModeRadio)
@@ -1311,6 +1313,7 @@ Partial Public NotInheritable Class MainForm3
         Me.SubjectBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.SubjectBox)
         Me.SubmitButton.Name = "SubmitButton"
+        Me.SubmitButton.Text = "SubmitButton"
         Me.SubmitButton.Location = New System.Drawing.Point(1540, 458)
         Me.SubmitButton.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.SubmitButton)
@@ -1367,6 +1370,7 @@ Partial Public NotInheritable Class MainForm3
         Me.UserNameBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.UserNameBox)
         Me.ViewRadio.Name = "ViewRadio"
+        Me.ViewRadio.Text = "ViewRadio"
         Me.ViewRadio.Location = New System.Drawing.Point(1710, 178)
         Me.ViewRadio.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ViewRadio)

@@ -354,10 +354,12 @@ Partial Public NotInheritable Class MainForm4
         Me.AliasBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.AliasBox)
         Me.ApplyButton.Name = "ApplyButton"
+        Me.ApplyButton.Text = "ApplyButton"
         Me.ApplyButton.Location = New System.Drawing.Point(10, 66)
         Me.ApplyButton.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ApplyButton)
         Me.Button2.Name = "Button2"
+        Me.Button2.Text = "Button2"
         Me.Button2.Location = New System.Drawing.Point(10, 94)
         Me.Button2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.Button2)
@@ -1124,6 +1126,7 @@ Partial Public NotInheritable Class MainForm4
         Me.PORTFOLIOBOX.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.PORTFOLIOBOX)
         Me.PrimaryButton2.Name = "PrimaryButton2"
+        Me.PrimaryButton2.Text = "PrimaryButton2"
         Me.PrimaryButton2.Location = New System.Drawing.Point(1370, 10)
         Me.PrimaryButton2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.PrimaryButton2)
@@ -1160,10 +1163,12 @@ Partial Public NotInheritable Class MainForm4
         Me.QuindenaryTextBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.QuindenaryTextBox)
         Me.RadioButton1.Name = "RadioButton1"
+        Me.RadioButton1.Text = "RadioButton1"
         Me.RadioButton1.Location = New System.Drawing.Point(1370, 262)
         Me.RadioButton1.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.RadioButton1)
         Me.RadioButton2.Name = "RadioButton2"
+        Me.RadioButton2.Text = "RadioButton2"
         Me.RadioButton2.Location = New System.Drawing.Point(1370, 290)
         Me.RadioButton2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.RadioButton2)
@@ -1180,6 +1185,7 @@ Partial Public NotInheritable Class MainForm4
         Me.SearchBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.SearchBox)
         Me.SecondaryButton2.Name = "SecondaryButton2"
+        Me.SecondaryButton2.Text = "SecondaryButton2"
         Me.SecondaryButton2.Location = New System.Drawing.Point(1370, 402)
         Me.SecondaryButton2.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.SecondaryButton2)

@@ -312,6 +312,7 @@ Partial Public NotInheritable Class MainForm
         Me.FirstMenuItem.Text = "FirstMenuItem"
         Me.FileMenuItem.Text = "FileMenuItem"
         Me.ClearMenuItem.Text = "ClearMenuItem"
+        Me.ClearMenuItem.Visible = False
         Me.FifteenthMenuItem.Text = "FifteenthMenuItem"
         Me.LayoutPanel = New System.Windows.Forms.Panel
         Me.RecordGrid = New System.Windows.Forms.DataGrid
@@ -657,6 +658,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ActionButton.Location = New System.Drawing.Point(8, 568)
         Me.ActionButton.Name = "ActionButton"
+        Me.ActionButton.Text = "ActionButton"
         Me.ActionButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ActionButton)
         '
@@ -664,6 +666,8 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ApplyButton2.Location = New System.Drawing.Point(173, 568)
         Me.ApplyButton2.Name = "ApplyButton2"
+        Me.ApplyButton2.Text = "ApplyButton2"
+        Me.ApplyButton2.Enabled = False
         Me.ApplyButton2.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ApplyButton2)
         '
@@ -671,6 +675,8 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ApplyButton3.Location = New System.Drawing.Point(338, 568)
         Me.ApplyButton3.Name = "ApplyButton3"
+        Me.ApplyButton3.Text = "ApplyButton3"
+        Me.ApplyButton3.Enabled = False
         Me.ApplyButton3.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ApplyButton3)
         '
@@ -678,6 +684,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.BrowseButton.Location = New System.Drawing.Point(503, 568)
         Me.BrowseButton.Name = "BrowseButton"
+        Me.BrowseButton.Text = "BrowseButton"
         Me.BrowseButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.BrowseButton)
         '
@@ -685,6 +692,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.CancelButton2.Location = New System.Drawing.Point(668, 568)
         Me.CancelButton2.Name = "CancelButton2"
+        Me.CancelButton2.Text = "CancelButton2"
         Me.CancelButton2.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.CancelButton2)
         '
@@ -692,6 +700,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.CommandButton1.Location = New System.Drawing.Point(833, 568)
         Me.CommandButton1.Name = "CommandButton1"
+        Me.CommandButton1.Text = "CommandButton1"
         Me.CommandButton1.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.CommandButton1)
         '
@@ -699,6 +708,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.CommandButton2.Location = New System.Drawing.Point(8, 596)
         Me.CommandButton2.Name = "CommandButton2"
+        Me.CommandButton2.Text = "CommandButton2"
         Me.CommandButton2.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.CommandButton2)
         '
@@ -706,6 +716,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.CommandButton3.Location = New System.Drawing.Point(173, 596)
         Me.CommandButton3.Name = "CommandButton3"
+        Me.CommandButton3.Text = "CommandButton3"
         Me.CommandButton3.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.CommandButton3)
         '
@@ -713,6 +724,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.CommandButton4.Location = New System.Drawing.Point(338, 596)
         Me.CommandButton4.Name = "CommandButton4"
+        Me.CommandButton4.Text = "CommandButton4"
         Me.CommandButton4.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.CommandButton4)
         '
@@ -720,6 +732,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.CommandButton5.Location = New System.Drawing.Point(503, 596)
         Me.CommandButton5.Name = "CommandButton5"
+        Me.CommandButton5.Text = "CommandButton5"
         Me.CommandButton5.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.CommandButton5)
         '
@@ -727,6 +740,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.CommandButton6.Location = New System.Drawing.Point(668, 596)
         Me.CommandButton6.Name = "CommandButton6"
+        Me.CommandButton6.Text = "CommandButton6"
         Me.CommandButton6.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.CommandButton6)
         '
@@ -734,6 +748,8 @@ Partial Public NotInheritable Class MainForm
         '
         Me.CommandButton7.Location = New System.Drawing.Point(833, 596)
         Me.CommandButton7.Name = "CommandButton7"
+        Me.CommandButton7.Text = "CommandButton7"
+        Me.CommandButton7.Enabled = False
         Me.CommandButton7.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.CommandButton7)
         '
@@ -741,6 +757,8 @@ Partial Public NotInheritable Class MainForm
         '
         Me.CommandButton8.Location = New System.Drawing.Point(8, 624)
         Me.CommandButton8.Name = "CommandButton8"
+        Me.CommandButton8.Text = "CommandButton8"
+        Me.CommandButton8.Enabled = False
         Me.CommandButton8.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.CommandButton8)
         '
@@ -748,6 +766,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ConfirmButton.Location = New System.Drawing.Point(173, 624)
         Me.ConfirmButton.Name = "ConfirmButton"
+        Me.ConfirmButton.Text = "ConfirmButton"
         Me.ConfirmButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ConfirmButton)
         '
@@ -755,6 +774,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.DeleteButton.Location = New System.Drawing.Point(338, 624)
         Me.DeleteButton.Name = "DeleteButton"
+        Me.DeleteButton.Text = "DeleteButton"
         Me.DeleteButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.DeleteButton)
         '
@@ -762,6 +782,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.EditButton.Location = New System.Drawing.Point(503, 624)
         Me.EditButton.Name = "EditButton"
+        Me.EditButton.Text = "EditButton"
         Me.EditButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.EditButton)
         '
@@ -769,6 +790,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.OkButton.Location = New System.Drawing.Point(668, 624)
         Me.OkButton.Name = "OkButton"
+        Me.OkButton.Text = "OkButton"
         Me.OkButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.OkButton)
         '
@@ -776,6 +798,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.PrimaryButton.Location = New System.Drawing.Point(833, 624)
         Me.PrimaryButton.Name = "PrimaryButton"
+        Me.PrimaryButton.Text = "PrimaryButton"
         Me.PrimaryButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.PrimaryButton)
         '
@@ -790,6 +813,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ResetButton2.Location = New System.Drawing.Point(173, 652)
         Me.ResetButton2.Name = "ResetButton2"
+        Me.ResetButton2.Text = "ResetButton2"
         Me.ResetButton2.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ResetButton2)
         '
@@ -797,6 +821,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ResetButton3.Location = New System.Drawing.Point(338, 652)
         Me.ResetButton3.Name = "ResetButton3"
+        Me.ResetButton3.Text = "ResetButton3"
         Me.ResetButton3.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ResetButton3)
         '
@@ -804,6 +829,8 @@ Partial Public NotInheritable Class MainForm
         '
         Me.SubmitButton.Location = New System.Drawing.Point(503, 652)
         Me.SubmitButton.Name = "SubmitButton"
+        Me.SubmitButton.Text = "SubmitButton"
+        Me.SubmitButton.Enabled = False
         Me.SubmitButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.SubmitButton)
         '
@@ -811,6 +838,8 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ToolButton1.Location = New System.Drawing.Point(668, 652)
         Me.ToolButton1.Name = "ToolButton1"
+        Me.ToolButton1.Text = "ToolButton1"
+        Me.ToolButton1.Enabled = False
         Me.ToolButton1.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ToolButton1)
         '
@@ -818,6 +847,8 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ToolButton2.Location = New System.Drawing.Point(833, 652)
         Me.ToolButton2.Name = "ToolButton2"
+        Me.ToolButton2.Text = "ToolButton2"
+        Me.ToolButton2.Enabled = False
         Me.ToolButton2.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ToolButton2)
         '
@@ -825,6 +856,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ToolButton3.Location = New System.Drawing.Point(8, 680)
         Me.ToolButton3.Name = "ToolButton3"
+        Me.ToolButton3.Text = "ToolButton3"
         Me.ToolButton3.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ToolButton3)
         '
@@ -832,6 +864,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ToolButton4.Location = New System.Drawing.Point(173, 680)
         Me.ToolButton4.Name = "ToolButton4"
+        Me.ToolButton4.Text = "ToolButton4"
         Me.ToolButton4.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ToolButton4)
         '
@@ -839,6 +872,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ToolButton5.Location = New System.Drawing.Point(338, 680)
         Me.ToolButton5.Name = "ToolButton5"
+        Me.ToolButton5.Text = "ToolButton5"
         Me.ToolButton5.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ToolButton5)
         '
@@ -846,6 +880,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ToolButton6.Location = New System.Drawing.Point(503, 680)
         Me.ToolButton6.Name = "ToolButton6"
+        Me.ToolButton6.Text = "ToolButton6"
         Me.ToolButton6.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ToolButton6)
         '
@@ -853,6 +888,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ToolButton7.Location = New System.Drawing.Point(668, 680)
         Me.ToolButton7.Name = "ToolButton7"
+        Me.ToolButton7.Text = "ToolButton7"
         Me.ToolButton7.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ToolButton7)
         '
@@ -860,6 +896,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ToolButton8.Location = New System.Drawing.Point(833, 680)
         Me.ToolButton8.Name = "ToolButton8"
+        Me.ToolButton8.Text = "ToolButton8"
         Me.ToolButton8.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ToolButton8)
         '
@@ -867,6 +904,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.AutoSaveCheck.Location = New System.Drawing.Point(8, 708)
         Me.AutoSaveCheck.Name = "AutoSaveCheck"
+        Me.AutoSaveCheck.Text = "AutoSaveCheck"
         Me.AutoSaveCheck.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.AutoSaveCheck)
         '
@@ -874,6 +912,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.CheckBox02.Location = New System.Drawing.Point(173, 708)
         Me.CheckBox02.Name = "CheckBox02"
+        Me.CheckBox02.Text = "CheckBox02"
         Me.CheckBox02.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.CheckBox02)
         '
@@ -881,6 +920,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.CompressCheck.Location = New System.Drawing.Point(338, 708)
         Me.CompressCheck.Name = "CompressCheck"
+        Me.CompressCheck.Text = "CompressCheck"
         Me.CompressCheck.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.CompressCheck)
         '
@@ -888,6 +928,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.EnableCheck.Location = New System.Drawing.Point(503, 708)
         Me.EnableCheck.Name = "EnableCheck"
+        Me.EnableCheck.Text = "EnableCheck"
         Me.EnableCheck.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.EnableCheck)
         '
@@ -895,6 +936,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.EnableCheckBox.Location = New System.Drawing.Point(668, 708)
         Me.EnableCheckBox.Name = "EnableCheckBox"
+        Me.EnableCheckBox.Text = "EnableCheckBox"
         Me.EnableCheckBox.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.EnableCheckBox)
         '
@@ -902,6 +944,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.LogCheck.Location = New System.Drawing.Point(833, 708)
         Me.LogCheck.Name = "LogCheck"
+        Me.LogCheck.Text = "LogCheck"
         Me.LogCheck.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.LogCheck)
         '
@@ -958,6 +1001,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.FirstRadio.Location = New System.Drawing.Point(173, 764)
         Me.FirstRadio.Name = "FirstRadio"
+        Me.FirstRadio.Text = "FirstRadio"
         Me.FirstRadio.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.FirstRadio)
         '
@@ -965,6 +1009,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.RadioButton02.Location = New System.Drawing.Point(338, 764)
         Me.RadioButton02.Name = "RadioButton02"
+        Me.RadioButton02.Text = "RadioButton02"
         Me.RadioButton02.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.RadioButton02)
         '
@@ -972,6 +1017,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.SecondRadio.Location = New System.Drawing.Point(503, 764)
         Me.SecondRadio.Name = "SecondRadio"
+        Me.SecondRadio.Text = "SecondRadio"
         Me.SecondRadio.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.SecondRadio)
         '
@@ -2617,6 +2663,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.SaveButton.Location = New System.Drawing.Point(668, 1856)
         Me.SaveButton.Name = "SaveButton"
+        Me.SaveButton.Text = "SaveButton"
         Me.SaveButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.SaveButton)
         '
@@ -2624,6 +2671,8 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ResetButton.Location = New System.Drawing.Point(833, 1856)
         Me.ResetButton.Name = "ResetButton"
+        Me.ResetButton.Text = "ResetButton"
+        Me.ResetButton.Enabled = False
         Me.ResetButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ResetButton)
         '
@@ -2645,6 +2694,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.SearchButton.Location = New System.Drawing.Point(338, 1884)
         Me.SearchButton.Name = "SearchButton"
+        Me.SearchButton.Text = "SearchButton"
         Me.SearchButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.SearchButton)
         '
@@ -2659,6 +2709,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.CloseButton.Location = New System.Drawing.Point(668, 1884)
         Me.CloseButton.Name = "CloseButton"
+        Me.CloseButton.Text = "CloseButton"
         Me.CloseButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.CloseButton)
         '
@@ -2666,6 +2717,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ExportButton.Location = New System.Drawing.Point(833, 1884)
         Me.ExportButton.Name = "ExportButton"
+        Me.ExportButton.Text = "ExportButton"
         Me.ExportButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ExportButton)
         '
@@ -2694,6 +2746,7 @@ Partial Public NotInheritable Class MainForm
         '
         Me.RefreshButton.Location = New System.Drawing.Point(503, 1912)
         Me.RefreshButton.Name = "RefreshButton"
+        Me.RefreshButton.Text = "RefreshButton"
         Me.RefreshButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.RefreshButton)
         '
@@ -2722,6 +2775,8 @@ Partial Public NotInheritable Class MainForm
         '
         Me.ApplyButton.Location = New System.Drawing.Point(173, 1940)
         Me.ApplyButton.Name = "ApplyButton"
+        Me.ApplyButton.Text = "ApplyButton"
+        Me.ApplyButton.Enabled = False
         Me.ApplyButton.Size = New System.Drawing.Size(157, 22)
         Me.LayoutPanel.Controls.Add(Me.ApplyButton)
         '
