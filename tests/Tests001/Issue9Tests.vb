@@ -90,7 +90,7 @@ Public Class Issue9Tests
         Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is IndexOutOfRangeException
             ' After the save, Mono's DataGrid fails to reselect the row in the refilled letter list.
         End Try
-        Assert.Equal(1, Count("library_template", "maxadmin", "sourcedata = 'SRC1' AND name = 'Reminder' AND category = 'Regular' AND description = 'Check'"))
+        Assert.Equal(1, Count("library_template", "maxadmin", "sourcedata = 'SRC1' AND letttert_name = 'Reminder' AND name = 'reminder.doc' AND category = 'Regular' AND description = 'Check'"))
         menu.Close()
     End Sub
 
