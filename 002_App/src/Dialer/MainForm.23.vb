@@ -221,6 +221,110 @@ Partial Friend NotInheritable Class MainForm
         ApplyScheduleRules()
     End Sub
 
+    ' The entries of the screens that nothing else opens (created with the boxes they write back
+    ' into at the end of the Details tab). Like the handlers above, each points the shared fields its
+    ' screen reads at this window's boxes before the modal screen opens.
+    Friend WithEvents CoBorrowerButton As System.Windows.Forms.Button
+    Friend WithEvents CustomerMessageButton As System.Windows.Forms.Button
+    Friend WithEvents AddContactButton As System.Windows.Forms.Button
+    Friend WithEvents AttorneyContactButton As System.Windows.Forms.Button
+    Friend WithEvents AttorneyLetterButton As System.Windows.Forms.Button
+    Friend WithEvents EmploymentButton As System.Windows.Forms.Button
+    Friend WithEvents AssignedCommentsButton As System.Windows.Forms.Button
+    Friend WithEvents RecordFormButton As System.Windows.Forms.Button
+    Friend WithEvents FirstLettersButton As System.Windows.Forms.Button
+
+    Private Sub OpenCoBorrowerForm() Handles CoBorrowerButton.Click
+        StatusText = ZipTextBox.Text
+        ContextBox = SearchInput
+        Dim coBorrower As New App.Placeholder.CoBorrowerForm
+        coBorrower.ShowInTaskbar = False
+        coBorrower.ShowDialog()
+    End Sub
+
+    Private Sub OpenCustomerMessage() Handles CustomerMessageButton.Click
+        StatusText = ZipTextBox.Text
+        CountryBox = CountryTextBox
+        QuantityBox = NotesTextBox
+        Dim message As New App.Records.CUSTOMERMESSAGE
+        message.ShowInTaskbar = False
+        message.ShowDialog()
+    End Sub
+
+    Private Sub OpenAddContactForm() Handles AddContactButton.Click
+        StatusText = ZipTextBox.Text
+        Dim addContact As New AppForms.ADDContactForm
+        addContact.ShowInTaskbar = False
+        addContact.ShowDialog()
+    End Sub
+
+    Private Sub OpenAttorneyContactForm() Handles AttorneyContactButton.Click
+        StatusText = ZipTextBox.Text
+        SharedTextBox47 = ATTORNEYNAMEBOX
+        SharedTextBox56 = ATTORNEYLETTERSBOX
+        Dim attorneyContact As New AttorneyDialer.AttorneyContactForm
+        attorneyContact.ShowInTaskbar = False
+        attorneyContact.ShowDialog()
+    End Sub
+
+    Private Sub OpenAttorneyLetterForm() Handles AttorneyLetterButton.Click
+        StatusText = ZipTextBox.Text
+        SharedTextBox57 = DOCKETNUMBERBOX
+        SharedTextBox58 = DATEFILEDBOX
+        SharedTextBox59 = COURTFILEDBOX
+        SharedTextBox60 = BANKRUPTCYTYPEBOX
+        SharedTextBox61 = BKVERIFICATIONSTATUSBOX
+        ContextBox = SearchInput
+        Dim attorneyLetter As New CodeEntry.AttorneyLetterForm
+        attorneyLetter.ShowInTaskbar = False
+        attorneyLetter.ShowDialog()
+    End Sub
+
+    Private Sub OpenEmploymentForm() Handles EmploymentButton.Click
+        StatusText = ZipTextBox.Text
+        SharedTextBox42 = OCCUPATIONBOX
+        SharedTextBox43 = EMPLOYERADDRESSBOX
+        SharedTextBox44 = CURRENTLYEMPLOYEDBOX
+        SharedTextBox45 = SPOUSEOCCUPATIONBOX
+        SharedTextBox46 = SPOUSEEMPLOYERADDRESSBOX
+        SharedTextBox21 = editWORKPHONE
+        NoteBox2 = editSPOUSEWORKPHONE
+        ContextBox = SearchInput
+        Dim employment As New CodeEntry2.EmploymentForm
+        employment.ShowInTaskbar = False
+        employment.ShowDialog()
+    End Sub
+
+    Private Sub OpenAssignedComments() Handles AssignedCommentsButton.Click
+        StatusText = ZipTextBox.Text
+        Dim comments As New MainForm3
+        comments.ShowInTaskbar = False
+        comments.ShowDialog()
+    End Sub
+
+    Private Sub OpenRecordForm() Handles RecordFormButton.Click
+        StatusText = ZipTextBox.Text
+        CountryBox = CountryTextBox
+        QuantityBox = NotesTextBox
+        Dim record As New Dialogs.RecordForm
+        record.ShowInTaskbar = False
+        record.ShowDialog()
+    End Sub
+
+    Private Sub OpenFirstLetters() Handles FirstLettersButton.Click
+        StatusText = ZipTextBox.Text
+        CompanyBox = TextSlot04
+        EmailBox = TextSlot09
+        AddressBox = PasswordBox
+        FaxBox = PhoneBox2
+        SharedTextBox56 = ATTORNEYLETTERSBOX
+        ContextBox = SearchInput
+        Dim letters As New Payments.LetterForm
+        letters.ShowInTaskbar = False
+        letters.ShowDialog()
+    End Sub
+
 End Class
+
 
 End Namespace

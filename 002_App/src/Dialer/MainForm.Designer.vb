@@ -2052,6 +2052,50 @@ Partial Friend NotInheritable Class MainForm
         Me.WatchedBox09.Name = "WatchedBox09"
         Me.WatchedBox09.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.WatchedBox09)
+        ' The entries of the screens nothing else opens (MainForm.23.vb), then the boxes those screens
+        ' write back into, in rows at the end of the Details tab.
+        Me.CoBorrowerButton = New System.Windows.Forms.Button()
+        Me.CoBorrowerButton.Text = "Co-Debtor Information"
+        Me.CustomerMessageButton = New System.Windows.Forms.Button()
+        Me.CustomerMessageButton.Text = "John Smith"
+        Me.AddContactButton = New System.Windows.Forms.Button()
+        Me.AddContactButton.Text = "Add Contact Form"
+        Me.AttorneyContactButton = New System.Windows.Forms.Button()
+        Me.AttorneyContactButton.Text = "Add/Edit Attorney Information"
+        Me.AttorneyLetterButton = New System.Windows.Forms.Button()
+        Me.AttorneyLetterButton.Text = "OpenAttorneyLetterForm"
+        Me.EmploymentButton = New System.Windows.Forms.Button()
+        Me.EmploymentButton.Text = "OpenEmploymentForm"
+        Me.AssignedCommentsButton = New System.Windows.Forms.Button()
+        Me.AssignedCommentsButton.Text = "ASSIGNED COMMENTS"
+        Me.RecordFormButton = New System.Windows.Forms.Button()
+        Me.RecordFormButton.Text = App.Text.StringDecoder3.DecodeString(41961562)
+        Me.FirstLettersButton = New System.Windows.Forms.Button()
+        Me.FirstLettersButton.Text = "First Letters"
+        Me.ATTORNEYNAMEBOX = New System.Windows.Forms.TextBox()
+        Me.ATTORNEYLETTERSBOX = New System.Windows.Forms.TextBox()
+        Me.DOCKETNUMBERBOX = New System.Windows.Forms.TextBox()
+        Me.DATEFILEDBOX = New System.Windows.Forms.TextBox()
+        Me.COURTFILEDBOX = New System.Windows.Forms.TextBox()
+        Me.BANKRUPTCYTYPEBOX = New System.Windows.Forms.TextBox()
+        Me.BKVERIFICATIONSTATUSBOX = New System.Windows.Forms.TextBox()
+        Me.OCCUPATIONBOX = New System.Windows.Forms.TextBox()
+        Me.EMPLOYERADDRESSBOX = New System.Windows.Forms.TextBox()
+        Me.CURRENTLYEMPLOYEDBOX = New System.Windows.Forms.TextBox()
+        Me.SPOUSEOCCUPATIONBOX = New System.Windows.Forms.TextBox()
+        Me.SPOUSEEMPLOYERADDRESSBOX = New System.Windows.Forms.TextBox()
+        Me.editWORKPHONE = New System.Windows.Forms.TextBox()
+        Me.editSPOUSEWORKPHONE = New System.Windows.Forms.TextBox()
+        Dim joinedControls() As System.Windows.Forms.Control = {Me.CoBorrowerButton, Me.CustomerMessageButton, Me.AddContactButton,
+            Me.AttorneyContactButton, Me.AttorneyLetterButton, Me.EmploymentButton, Me.AssignedCommentsButton, Me.RecordFormButton,
+            Me.FirstLettersButton, Me.ATTORNEYNAMEBOX, Me.ATTORNEYLETTERSBOX, Me.DOCKETNUMBERBOX, Me.DATEFILEDBOX, Me.COURTFILEDBOX,
+            Me.BANKRUPTCYTYPEBOX, Me.BKVERIFICATIONSTATUSBOX, Me.OCCUPATIONBOX, Me.EMPLOYERADDRESSBOX, Me.CURRENTLYEMPLOYEDBOX,
+            Me.SPOUSEOCCUPATIONBOX, Me.SPOUSEEMPLOYERADDRESSBOX, Me.editWORKPHONE, Me.editSPOUSEWORKPHONE}
+        For i As Integer = 0 To joinedControls.Length - 1
+            joinedControls(i).Location = New System.Drawing.Point(4 + 164 * (i Mod 6), 488 + 28 * (i \ 6))
+            joinedControls(i).Size = New System.Drawing.Size(156, 24)
+            Me.DetailsTab.Controls.Add(joinedControls(i))
+        Next
         Me.DetailsTab2.Name = "DetailsTab2"
         Me.DetailsTab2.Text = "DetailsTab2"
         Me.DetailsTab2.AutoScroll = True
