@@ -99,15 +99,19 @@ Public Class Issue20bTests
     End Sub
 
     <Fact>
-    Public Sub AttorneyLetterEntryWritesTheCaseBack()
-        Dim main = OpenMain(NewId("AL"))
+    Public Sub AttorneyLetterEntryShowsTheCaseAndWritesItBack()
+        Dim id As String = (Now.Ticks Mod 1000000000L).ToString()
+        Ui.Sql("INSERT INTO 41101docketnumberinfo (id, DOCKETNUMBER) VALUES (" & id & ", 'D-7')", "collectionsmax")
+        Dim main = OpenMain(id)
+        Dim shown As String = Nothing
         Dim seen = Click(main, main.AttorneyLetterButton, "CodeEntry.AttorneyLetterForm",
                          Sub(f)
                              Dim a = CType(f, CodeEntry.AttorneyLetterForm)
-                             a.DocketNumberBox.Text = "D-1"
+                             shown = a.DocketNumberBox.Text
                              a.SubmitButton.PerformClick()
                          End Sub)
-        Assert.Equal("D-1", main.DOCKETNUMBERBOX.Text)
+        Assert.Equal("D-7", shown)
+        Assert.Equal("D-7", main.DOCKETNUMBERBOX.Text)
         Assert.Equal("Y", main.SearchInput.Text)
     End Sub
 

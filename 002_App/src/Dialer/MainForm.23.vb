@@ -289,6 +289,9 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox46 = SPOUSEEMPLOYERADDRESSBOX
         SharedTextBox21 = editWORKPHONE
         NoteBox2 = editSPOUSEWORKPHONE
+        ' The employment intake it opens (CodeEntry2/IntakeForm.vb:141-144) writes these two back.
+        NoteBox = editEMPLOYER
+        SharedTextBox23 = editSPOUSEEMPLOYER
         ContextBox = SearchInput
         Dim employment As New CodeEntry2.EmploymentForm
         employment.ShowInTaskbar = False

@@ -2086,11 +2086,14 @@ Partial Friend NotInheritable Class MainForm
         Me.SPOUSEEMPLOYERADDRESSBOX = New System.Windows.Forms.TextBox()
         Me.editWORKPHONE = New System.Windows.Forms.TextBox()
         Me.editSPOUSEWORKPHONE = New System.Windows.Forms.TextBox()
+        Me.editEMPLOYER = New System.Windows.Forms.TextBox()
+        Me.editSPOUSEEMPLOYER = New System.Windows.Forms.TextBox()
         Dim joinedControls() As System.Windows.Forms.Control = {Me.CoBorrowerButton, Me.CustomerMessageButton, Me.AddContactButton,
             Me.AttorneyContactButton, Me.AttorneyLetterButton, Me.EmploymentButton, Me.AssignedCommentsButton, Me.RecordFormButton,
             Me.FirstLettersButton, Me.ATTORNEYNAMEBOX, Me.ATTORNEYLETTERSBOX, Me.DOCKETNUMBERBOX, Me.DATEFILEDBOX, Me.COURTFILEDBOX,
             Me.BANKRUPTCYTYPEBOX, Me.BKVERIFICATIONSTATUSBOX, Me.OCCUPATIONBOX, Me.EMPLOYERADDRESSBOX, Me.CURRENTLYEMPLOYEDBOX,
-            Me.SPOUSEOCCUPATIONBOX, Me.SPOUSEEMPLOYERADDRESSBOX, Me.editWORKPHONE, Me.editSPOUSEWORKPHONE}
+            Me.SPOUSEOCCUPATIONBOX, Me.SPOUSEEMPLOYERADDRESSBOX, Me.editWORKPHONE, Me.editSPOUSEWORKPHONE,
+            Me.editEMPLOYER, Me.editSPOUSEEMPLOYER}
         For i As Integer = 0 To joinedControls.Length - 1
             joinedControls(i).Location = New System.Drawing.Point(4 + 164 * (i Mod 6), 488 + 28 * (i \ 6))
             joinedControls(i).Size = New System.Drawing.Size(156, 24)
