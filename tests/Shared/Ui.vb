@@ -10,7 +10,7 @@ Public Class OpenedForm
     Public Form As Form
 End Class
 
-Public Module Ui
+Partial Public Module Ui
     Public Const Server As String = "127.0.0.1"
     Public Const User As String = "root"
     Public Const Password As String = "collect"
@@ -25,6 +25,10 @@ Public Module Ui
     Private _reported As New List(Of Exception)
     Private _handling As Boolean
 
+    ' What the program's start installs besides its exception handler (in each test project's Issue18Tests.vb).
+    Partial Private Sub ProgramStart()
+    End Sub
+
     ' As the programs' starts do, an exception a window does not handle is reported (here: recorded)
     ' and the window goes on; without a handler Mono would dispose the window.
     Private Sub Report(ByVal sender As Object, ByVal e As System.Threading.ThreadExceptionEventArgs)
@@ -37,11 +41,11 @@ Public Module Ui
                         Optional ByVal timeoutMs As Integer = 10000) As List(Of OpenedForm)
         If Not _handling Then
             AddHandler Application.ThreadException, AddressOf Report
+            ProgramStart()
             _handling = True
         End If
         _reported.Clear()
         Dim before As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
-        Dim enabled As List(Of Form) = before.Where(Function(f) f.Enabled).ToList()
         Dim seen As New List(Of OpenedForm)
         Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
         AddHandler timer.Tick, Sub() Sweep(before, seen)
@@ -58,10 +62,8 @@ Public Module Ui
         Finally
             timer.Stop()
             timer.Dispose()
-            ' A modal window that is hidden rather than closed leaves Mono's other windows disabled.
-            For Each f As Form In enabled
-                f.Enabled = True
-            Next
+            ' As the program's message loop does once nothing waits.
+            Application.RaiseIdle(EventArgs.Empty)
         End Try
         Return seen
     End Function
