@@ -50,7 +50,6 @@ Namespace App.Accounts
             secondColumn.Alignment = HorizontalAlignment.Left
             secondColumn.ReadOnly = True
             tableStyle.GridColumnStyles.Add(secondColumn)
-            AccountGrid.TableStyles.Add(tableStyle)
 
             Dim thirdColumn As New DataGridTextBoxColumn
             thirdColumn.MappingName = App.Text.StringTable.Decode(41961950)
