@@ -258,12 +258,17 @@ Public NotInheritable Class ItemEditForm
         End If
         ' Reached only after the insert branch. It runs even when the insert failed, because the
         ' MySqlException is caught above.
+        Dim row As Integer = FirstMenuDialog.rowindex
         LetterLoad()
         Me.Hide()
 
-        ' The refilled grid is reselected at the row index stored before this dialog opened.
-        FirstMenuDialog.lettgrid.CurrentRowIndex = FirstMenuDialog.rowindex
-        FirstMenuDialog.lettgrid.Select(FirstMenuDialog.rowindex)
+        ' The refilled grid is reselected at the row index stored before this dialog opened. It is
+        ' bound anew first (Mono's DataGrid keeps its old rows when the fill resets the table),
+        ' which moves the grid's current row: the index is kept aside before the fill.
+        FirstMenuDialog.lettgrid.DataSource = Nothing
+        FirstMenuDialog.lettgrid.DataSource = FirstMenuDialog.lettdt
+        FirstMenuDialog.lettgrid.CurrentRowIndex = row
+        FirstMenuDialog.lettgrid.Select(row)
 
     End Sub
 
