@@ -53,11 +53,7 @@ Public Class Issue21Tests
         wizard.LetterNameBox.Text = "TYPE-A"
         wizard.DescriptionBox.Text = "Letter One"
         wizard.PathBox.Text = "/tmp/letter-one.doc"
-        Try
-            Ui.Run(Sub() Ui.Invoke(wizard, "CancelImageButton_Click"))
-        Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is IndexOutOfRangeException
-            ' After the save, Mono's DataGrid fails to reselect the row in the refilled letter list.
-        End Try
+        Ui.Run(Sub() Ui.Invoke(wizard, "CancelImageButton_Click"))
         wizard = CType(OpenChild(letters, "TemplateButton_Click", "App.Export.ItemEditForm"), App.Export.ItemEditForm)
         Assert.Equal("TYPE-A", wizard.LetterNameBox.Text)
         Assert.Equal("Letter One", wizard.DescriptionBox.Text)

@@ -85,11 +85,7 @@ Public Class Issue9Tests
         editor.PathBox.Text = "C:\letters"
         editor.OptionTwo.Checked = True
         editor.ModeFive.Checked = True
-        Try
-            Ui.Run(Sub() Ui.Invoke(editor, "CancelImageButton_Click"))
-        Catch ex As Reflection.TargetInvocationException When TypeOf ex.InnerException Is IndexOutOfRangeException
-            ' After the save, Mono's DataGrid fails to reselect the row in the refilled letter list.
-        End Try
+        Ui.Run(Sub() Ui.Invoke(editor, "CancelImageButton_Click"))
         Assert.Equal(1, Count("library_template", "maxadmin", "sourcedata = 'SRC1' AND letttert_name = 'Reminder' AND name = 'reminder.doc' AND category = 'Regular' AND description = 'Check'"))
         menu.Close()
     End Sub
