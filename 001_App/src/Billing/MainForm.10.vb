@@ -396,6 +396,15 @@ Partial Public NotInheritable Class MainForm
         mb.ShowDialog()
     End Sub
 
+    ' The task type of the current account: ClaimForm reads StatusLabel and CodeBox.
+    Private Sub OnTaskTypeClick(ByVal sender As Object, ByVal e As EventArgs) Handles SaveButton.Click
+        CodeBox = NameTextBox
+        StatusLabel = TotalLabel2
+        Dim mb As New Global.App.Forms.ClaimForm
+        mb.ShowInTaskbar = False
+        mb.ShowDialog()
+    End Sub
+
     ' The windows that work on MainTable write their outcome into FilterBox, as the search does.
     Private Sub OnUnpaidClick(ByVal sender As Object, ByVal e As EventArgs) Handles ReportMenuItem.Click
         EntryTextBox31 = FilterBox

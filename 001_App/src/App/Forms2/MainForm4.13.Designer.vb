@@ -39,6 +39,18 @@ Partial Public NotInheritable Class MainForm4
     Friend WithEvents Editor39 As System.Windows.Forms.TextBox
     Friend WithEvents FifteenthTextBox As System.Windows.Forms.TextBox
     Friend WithEvents SixteenthTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetSecondTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetThirdTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetFourthTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetFifthTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetSixthTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetSeventhTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetEighthTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetNinthTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetTenthTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetEleventhTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetTwelfthTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents GetThirteenthTextBox As System.Windows.Forms.TextBox
     Friend WithEvents PrimaryButton2 As System.Windows.Forms.Button
     Friend WithEvents SecondaryButton2 As System.Windows.Forms.Button
     Friend WithEvents Editor37 As System.Windows.Forms.TabPage
@@ -344,6 +356,18 @@ Partial Public NotInheritable Class MainForm4
         Me.UserBox = New System.Windows.Forms.TextBox()
         Me.WebBox = New System.Windows.Forms.TextBox()
         Me.ZipBox = New System.Windows.Forms.TextBox()
+        Me.GetSecondTextBox = New System.Windows.Forms.TextBox()
+        Me.GetThirdTextBox = New System.Windows.Forms.TextBox()
+        Me.GetFourthTextBox = New System.Windows.Forms.TextBox()
+        Me.GetFifthTextBox = New System.Windows.Forms.TextBox()
+        Me.GetSixthTextBox = New System.Windows.Forms.TextBox()
+        Me.GetSeventhTextBox = New System.Windows.Forms.TextBox()
+        Me.GetEighthTextBox = New System.Windows.Forms.TextBox()
+        Me.GetNinthTextBox = New System.Windows.Forms.TextBox()
+        Me.GetTenthTextBox = New System.Windows.Forms.TextBox()
+        Me.GetEleventhTextBox = New System.Windows.Forms.TextBox()
+        Me.GetTwelfthTextBox = New System.Windows.Forms.TextBox()
+        Me.GetThirteenthTextBox = New System.Windows.Forms.TextBox()
         Me.SuspendLayout()
         Me.AddressBox.Name = "AddressBox"
         Me.AddressBox.Location = New System.Drawing.Point(10, 10)
@@ -1529,6 +1553,54 @@ Partial Public NotInheritable Class MainForm4
         Me.ZipBox.Location = New System.Drawing.Point(2050, 38)
         Me.ZipBox.Size = New System.Drawing.Size(160, 24)
         Me.Controls.Add(Me.ZipBox)
+        Me.GetSecondTextBox.Name = "GetSecondTextBox"
+        Me.GetSecondTextBox.Location = New System.Drawing.Point(2050, 66)
+        Me.GetSecondTextBox.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.GetSecondTextBox)
+        Me.GetThirdTextBox.Name = "GetThirdTextBox"
+        Me.GetThirdTextBox.Location = New System.Drawing.Point(2050, 94)
+        Me.GetThirdTextBox.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.GetThirdTextBox)
+        Me.GetFourthTextBox.Name = "GetFourthTextBox"
+        Me.GetFourthTextBox.Location = New System.Drawing.Point(2050, 122)
+        Me.GetFourthTextBox.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.GetFourthTextBox)
+        Me.GetFifthTextBox.Name = "GetFifthTextBox"
+        Me.GetFifthTextBox.Location = New System.Drawing.Point(2050, 150)
+        Me.GetFifthTextBox.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.GetFifthTextBox)
+        Me.GetSixthTextBox.Name = "GetSixthTextBox"
+        Me.GetSixthTextBox.Location = New System.Drawing.Point(2050, 178)
+        Me.GetSixthTextBox.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.GetSixthTextBox)
+        Me.GetSeventhTextBox.Name = "GetSeventhTextBox"
+        Me.GetSeventhTextBox.Location = New System.Drawing.Point(2050, 206)
+        Me.GetSeventhTextBox.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.GetSeventhTextBox)
+        Me.GetEighthTextBox.Name = "GetEighthTextBox"
+        Me.GetEighthTextBox.Location = New System.Drawing.Point(2050, 234)
+        Me.GetEighthTextBox.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.GetEighthTextBox)
+        Me.GetNinthTextBox.Name = "GetNinthTextBox"
+        Me.GetNinthTextBox.Location = New System.Drawing.Point(2050, 262)
+        Me.GetNinthTextBox.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.GetNinthTextBox)
+        Me.GetTenthTextBox.Name = "GetTenthTextBox"
+        Me.GetTenthTextBox.Location = New System.Drawing.Point(2050, 290)
+        Me.GetTenthTextBox.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.GetTenthTextBox)
+        Me.GetEleventhTextBox.Name = "GetEleventhTextBox"
+        Me.GetEleventhTextBox.Location = New System.Drawing.Point(2050, 318)
+        Me.GetEleventhTextBox.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.GetEleventhTextBox)
+        Me.GetTwelfthTextBox.Name = "GetTwelfthTextBox"
+        Me.GetTwelfthTextBox.Location = New System.Drawing.Point(2050, 346)
+        Me.GetTwelfthTextBox.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.GetTwelfthTextBox)
+        Me.GetThirteenthTextBox.Name = "GetThirteenthTextBox"
+        Me.GetThirteenthTextBox.Location = New System.Drawing.Point(2050, 374)
+        Me.GetThirteenthTextBox.Size = New System.Drawing.Size(160, 24)
+        Me.Controls.Add(Me.GetThirteenthTextBox)
         Me.AutoScroll = True
         Me.ClientSize = New System.Drawing.Size(1000, 700)
         Me.Name = "MainForm4"
