@@ -241,13 +241,17 @@ Public Class Issue7Tests
     End Sub
 
     <Fact>
-    Public Sub RoutingOpensTheSessionWindowForAPickedColumn()
+    Public Sub RoutingOpensTheExcelExportForAPickedColumn()
         Dim tools As New App.Forms2.MainForm
         tools.SortCombo.Text = "Acct"
         Dim seen = Ui.Run(Sub() Ui.Invoke(tools, "ShowPickerDialog", tools, EventArgs.Empty), Function(s) Ui.Opened(s, "App.Login.DetailsForm"))
         Dim details = seen.First(Function(o) o.TypeName = "App.Login.DetailsForm").Form
-        Dim next1 = Ui.Run(Sub() Ui.Invoke(details, "Button1_Click", details, EventArgs.Empty), Function(s) s.Count > 0)
-        Assert.True(Ui.Opened(next1, "App.Login.SessionState"))
+        ' The import's table as its load leaves it (the import itself stops at its hidden file filter).
+        App.Login.CsvImportForm.LoadedTable = New DataTable
+        Dim next1 = Ui.Run(Sub() Ui.Invoke(details, "Button1_Click", details, EventArgs.Empty), Function(s) Ui.Opened(s, "App.Login.ExcelExportForm") AndAlso Ui.Opened(s, "report"))
+        ' The export runs as its window opens and stops at its first hidden cell address.
+        Assert.True(Ui.Opened(next1, "App.Login.ExcelExportForm"))
+        Assert.Contains(next1, Function(o) o.TypeName = "report" AndAlso o.Message.Contains("0x800A03EC"))
     End Sub
 
 End Class

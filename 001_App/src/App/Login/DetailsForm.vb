@@ -29,13 +29,13 @@ Public NotInheritable Class DetailsForm
         Me.Hide()
 
         ' The follow-up depends on the combo's current text. Any text other than this constant
-        ' opens SessionState.
+        ' opens the Excel export.
         If App.Forms2.MainForm.SelectedCombo.Text = gsZZUpdateBillingStatusEventsOnCurrentPage Then
             Dim pp As New FileNumberForm()
             pp.ShowInTaskbar = False
             pp.ShowDialog()
         Else
-            Dim pp As New SessionState()
+            Dim pp As New ExcelExportForm()
             pp.ShowInTaskbar = False
             pp.ShowDialog()
         End If

@@ -2,6 +2,11 @@ Namespace App.Login
 Partial Public NotInheritable Class ExcelExportForm
     Inherits System.Windows.Forms.Form
 
+    ' The export runs as the window opens (DetailsForm or FileNumberForm opens it after the import).
+    Private Sub OnLoad(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+        ExportToExcel()
+    End Sub
+
     ''' <summary>
     ''' Runs once the export is saved (ExcelExportForm.2.vb:1398): opens the saved workbook, the
     ''' file the export wrote under the same lookup.

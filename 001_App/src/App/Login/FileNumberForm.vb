@@ -292,7 +292,7 @@ Public NotInheritable Class FileNumberForm
         ' Hidden rather than closed, so this instance and its Shared values remain. ShowDialog
         ' blocks until the next form closes.
         Me.Hide()
-        Dim nextform As New SessionState
+        Dim nextform As New ExcelExportForm
         nextform.ShowInTaskbar = False
         nextform.ShowDialog()
     End Sub

@@ -1,11 +1,9 @@
 Namespace App.Login
 ''' <summary>
-''' The window App.Login.DetailsForm and FileNumberForm open, and the values other windows share
-''' through it: the sales and client tables (SalesEntryForm, ClientManagement) and the entries
-''' ExcelExportForm writes into the sheet.
+''' The values windows share through it: the sales and client tables (SalesEntryForm,
+''' ClientManagement) and the entries ExcelExportForm writes into the sheet.
 ''' </summary>
 Public Class SessionState
-    Inherits Form
 
     Public Shared CollectionsTable As New DataTable
     Public Shared ClientSelectDataSet As New DataSet
