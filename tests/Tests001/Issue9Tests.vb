@@ -205,7 +205,7 @@ Public Class Issue9Tests
         Dim commission As New App.Forms2.MainForm4
         Record.Exception(Sub() Ui.Invoke(commission, "LoadData", commission, EventArgs.Empty))
         Assert.Equal("P1", commission.Editor15.Text)
-        Assert.Equal("maio", commission.SecondTextBox.Text)
+        Assert.Equal("maio", commission.GetSecondTextBox.Text)
     End Sub
 
     <Fact>
