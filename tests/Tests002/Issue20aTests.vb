@@ -6,22 +6,6 @@ Imports System.Threading
 <Collection("ui")>
 Public Class Issue20aTests
 
-    ' Logs in and shows the main window, as the login does; its Load stops at its hidden connection
-    ' string and the window stays.
-    Private Shared Function OpenMain() As Dialer.MainForm
-        Login()
-        Dim main As New Dialer.MainForm
-        Dim onError As ThreadExceptionEventHandler = Sub(s, e) Return
-        AddHandler Application.ThreadException, onError
-        Try
-            main.Show()
-            Application.DoEvents()
-        Finally
-            RemoveHandler Application.ThreadException, onError
-        End Try
-        Return main
-    End Function
-
     ' Drive, with the exception handler the program's start installs: a window whose Load stops is
     ' reported (as a "report") and stays.
     Private Shared Function Run(ByVal action As Action, ByVal steps As Dictionary(Of String, Action(Of Form))) As List(Of OpenedForm)

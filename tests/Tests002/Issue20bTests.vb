@@ -5,19 +5,10 @@ Imports System.Threading
 <Collection("ui")>
 Public Class Issue20bTests
 
-    ' Logs in, shows the main window (its Load stops at its hidden connection string) and brings its
-    ' Details tab forward, where the entries are.
+    ' Shows the main window (its Load stops at its hidden connection string) and brings its Details
+    ' tab forward, where the entries are.
     Private Shared Function OpenMain(ByVal account As String) As Dialer.MainForm
-        Login()
-        Dim main As New Dialer.MainForm
-        Dim onError As ThreadExceptionEventHandler = Sub(s, e) Return
-        AddHandler Application.ThreadException, onError
-        Try
-            main.Show()
-            Application.DoEvents()
-        Finally
-            RemoveHandler Application.ThreadException, onError
-        End Try
+        Dim main = Jobs.OpenMain()
         main.MainTabs.SelectedTab = main.DetailsTab
         main.ZipTextBox.Text = account
         Return main

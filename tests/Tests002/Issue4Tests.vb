@@ -4,29 +4,6 @@ Imports System.Threading
 <Collection("ui")>
 Public Class Issue4Tests
 
-    ' Closing the main window ends the program (MainForm.12.vb:238), so these tests only hide it.
-    Private Shared Function OpenMain(Optional ByRef report As Exception = Nothing) As Dialer.MainForm
-        Dim login As New Dialer.LoginForm
-        login.ServerTextBox.Text = Ui.Server
-        login.UsernameTextBox.Text = Ui.User
-        login.PasswordTextBox.Text = Ui.Password
-        Dialer.LoginForm.SavedServerBox = login.ServerTextBox
-        Dialer.LoginForm.SavedUsernameBox = login.UsernameTextBox
-        Dialer.LoginForm.SavedPasswordBox = login.PasswordTextBox
-        Dim main As New Dialer.MainForm
-        Dim seen As Exception = Nothing
-        Dim onError As ThreadExceptionEventHandler = Sub(s, e) seen = e.Exception
-        AddHandler Application.ThreadException, onError
-        Try
-            main.Show()
-            Application.DoEvents()
-        Finally
-            RemoveHandler Application.ThreadException, onError
-        End Try
-        report = seen
-        Return main
-    End Function
-
     ' Runs the action and returns the windows that opened; an error the opened form's Load reports
     ' is left to that form.
     Private Shared Function Opening(ByVal action As Action, Optional ByVal timeoutMs As Integer = 5000) As List(Of OpenedForm)

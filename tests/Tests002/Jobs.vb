@@ -17,6 +17,25 @@ Friend Module Jobs
         Return form
     End Function
 
+    ' Logs in and shows the main window, as the login does; its Load stops at its hidden connection
+    ' string (the error is handed back) and the window stays. Closing it ends the program
+    ' (MainForm.12.vb:238), so the tests only hide it.
+    Function OpenMain(Optional ByRef report As Exception = Nothing) As Dialer.MainForm
+        Login()
+        Dim main As New Dialer.MainForm
+        Dim seen As Exception = Nothing
+        Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) seen = e.Exception
+        AddHandler Application.ThreadException, onError
+        Try
+            main.Show()
+            Application.DoEvents()
+        Finally
+            RemoveHandler Application.ThreadException, onError
+        End Try
+        report = seen
+        Return main
+    End Function
+
     ' Runs the action; each window that shows is handed once to the step named by its type (if any),
     ' every other one (message boxes too) is recorded and closed, as Ui.Run does.
     Function Drive(ByVal action As Action, ByVal steps As Dictionary(Of String, Action(Of Form))) As List(Of OpenedForm)
