@@ -6,6 +6,17 @@ Partial Friend NotInheritable Class LookupForm
     Inherits System.Windows.Forms.Form
 
 
+    ''' <summary>
+    ''' The window's OK button, as in its AboutBox siblings (QueryResultsForm, DateFilterForm): it runs
+    ''' the search that reads the boxes beside the checked option (TextBox1/TextBox2, ComboBox2, or
+    ''' SecondFilterBox/ThirdFilterBox). Button1, beside RadioButton3's options, runs RunSearch.
+    ''' </summary>
+    Private Sub ImageButton1_Click() Handles ImageButton1.Click
+        If RadioButton2.Checked Then RunLookupQuery()
+        If RadioButton8.Checked Then RunCodeLookup()
+        If FirstOptionButton.Checked Then RunFilteredLookup()
+    End Sub
+
     Private Sub RunLookupQuery()
         Dim rptsqlCon As New MySqlConnection
         Dim rptsqlCom As New MySqlCommand

@@ -59,6 +59,7 @@ Friend NotInheritable Class LoginForm
 
         If countt > 0 Then
             Me.Hide()
+            EnableHandedButtons()
 
             If Dialer.MainForm.ActiveFormName = StringTable.Decode(41961515) Then
                 Dim frmClaimStatus As New App.Records.ClaimStatusForm
@@ -186,6 +187,17 @@ Friend NotInheritable Class LoginForm
             TextBox1.Focus()
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' AccountForm's ReportButton hands its Details and Add buttons to the gate before it opens it;
+    ''' the password's success enables them. A cancel clears ActiveReportName, so they stay off.
+    ''' </summary>
+    Private Sub EnableHandedButtons()
+        If App.Accounts.AccountForm.ActiveReportName = StringDecoder3.DecodeString(41962471) Then
+            App.Accounts.AccountForm.SharedDetailsButton.Enabled = True
+            App.Accounts.AccountForm.SharedAddButton.Enabled = True
+        End If
     End Sub
 
     Private Sub Button1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
