@@ -17,6 +17,11 @@ Partial Friend NotInheritable Class LookupForm
         If FirstOptionButton.Checked Then RunFilteredLookup()
     End Sub
 
+    ' Its cancel button hides the window, as in QueryResultsForm and DateFilterForm.
+    Private Sub ImageButton2_Click() Handles ImageButton2.Click
+        Me.Hide()
+    End Sub
+
     Private Sub RunLookupQuery()
         Dim rptsqlCon As New MySqlConnection
         Dim rptsqlCom As New MySqlCommand
