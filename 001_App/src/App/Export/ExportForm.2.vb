@@ -116,7 +116,7 @@ Partial Public NotInheritable Class ExportForm
 		Me.DataGrid1.Location = New System.Drawing.Point(0, 0)
 		Me.DataGrid1.Name = "DataGrid1"
 		Me.DataGrid1.ReadOnly = True
-		Me.DataGrid1.Size = New System.Drawing.Size(672, 704)
+		Me.DataGrid1.Size = New System.Drawing.Size(672, 584)
 		Me.DataGrid1.TabIndex = 22
 		'
 		'DateTimePicker2
@@ -616,28 +616,36 @@ Partial Public NotInheritable Class ExportForm
 		Me.ResultGrid = New System.Windows.Forms.DataGrid
 		Me._deleteButton = New System.Windows.Forms.Button
 		Me._clearButton = New System.Windows.Forms.Button
-		Me.ModuleNameBox.Location = New System.Drawing.Point(700, 470)
+		Me.ModuleNameBox.Location = New System.Drawing.Point(8, 592)
 		Me.ModuleNameBox.Name = "ModuleNameBox"
-		Me.KeywordOption.Location = New System.Drawing.Point(700, 500)
+		Me.ModuleNameBox.Size = New System.Drawing.Size(152, 20)
+		Me.KeywordOption.Location = New System.Drawing.Point(8, 624)
 		Me.KeywordOption.Name = "KeywordOption"
+		Me.KeywordOption.Size = New System.Drawing.Size(72, 24)
 		Me.KeywordOption.Text = "Keyword"
-		Me.KeywordBox.Location = New System.Drawing.Point(810, 500)
+		Me.KeywordBox.Location = New System.Drawing.Point(88, 624)
 		Me.KeywordBox.Name = "KeywordBox"
-		Me.DateRangeOption.Location = New System.Drawing.Point(700, 530)
+		Me.KeywordBox.Size = New System.Drawing.Size(104, 20)
+		Me.DateRangeOption.Location = New System.Drawing.Point(8, 656)
 		Me.DateRangeOption.Name = "DateRangeOption"
+		Me.DateRangeOption.Size = New System.Drawing.Size(72, 24)
 		Me.DateRangeOption.Text = "Date"
-		Me.FromDatePicker.Location = New System.Drawing.Point(700, 560)
+		Me.FromDatePicker.Location = New System.Drawing.Point(88, 656)
 		Me.FromDatePicker.Name = "FromDatePicker"
-		Me.ToDatePicker.Location = New System.Drawing.Point(700, 590)
+		Me.FromDatePicker.Size = New System.Drawing.Size(104, 23)
+		Me.ToDatePicker.Location = New System.Drawing.Point(200, 656)
 		Me.ToDatePicker.Name = "ToDatePicker"
-		Me.ResultGrid.Location = New System.Drawing.Point(700, 620)
+		Me.ToDatePicker.Size = New System.Drawing.Size(104, 23)
+		Me.ResultGrid.Location = New System.Drawing.Point(344, 592)
 		Me.ResultGrid.Name = "ResultGrid"
-		Me.ResultGrid.Size = New System.Drawing.Size(300, 80)
-		Me._deleteButton.Location = New System.Drawing.Point(810, 470)
+		Me.ResultGrid.Size = New System.Drawing.Size(320, 104)
+		Me._deleteButton.Location = New System.Drawing.Point(168, 590)
 		Me._deleteButton.Name = "_deleteButton"
+		Me._deleteButton.Size = New System.Drawing.Size(72, 24)
 		Me._deleteButton.Text = "Delete"
-		Me._clearButton.Location = New System.Drawing.Point(900, 470)
+		Me._clearButton.Location = New System.Drawing.Point(248, 590)
 		Me._clearButton.Name = "_clearButton"
+		Me._clearButton.Size = New System.Drawing.Size(72, 24)
 		Me._clearButton.Text = "Delete All"
 		Me.Controls.Add(Me.ModuleNameBox)
 		Me.Controls.Add(Me.KeywordOption)
