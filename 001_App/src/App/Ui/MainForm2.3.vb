@@ -8,6 +8,10 @@ Partial Public NotInheritable Class MainForm2
     'Required by the Windows Form Designer
     Private _components As System.ComponentModel.Container
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     ''' <summary>
     ''' Names and texts come from the lookup tables when the form is built.
     ''' </summary>
