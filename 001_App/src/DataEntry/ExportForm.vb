@@ -91,6 +91,11 @@ Partial Public NotInheritable Class ExportForm
         InitializeComponent()
     End Sub
 
+    'PRIVATE MODULE USED TO CLOSE THE SCREEN
+    Private Sub ImageButton1_Click() Handles ImageButton1.Click
+        Me.Hide()
+    End Sub
+
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         ' Owned components are released only on an explicit Dispose. On the finalizer path, where
         ' disposing is False, they are left alone.

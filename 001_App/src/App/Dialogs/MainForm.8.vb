@@ -2788,7 +2788,7 @@ Namespace App.Dialogs
             '
             'txtDailyYear
             '
-            Me.txtDailyYear.Location = New System.Drawing.Point(503, 652)
+            Me.txtDailyYear.Location = New System.Drawing.Point(503, 540)
             Me.txtDailyYear.Name = "txtDailyYear"
             Me.txtDailyYear.Size = New System.Drawing.Size(157, 22)
             Me.RecordsTab.Controls.Add(Me.txtDailyYear)
@@ -2802,7 +2802,7 @@ Namespace App.Dialogs
             '
             'txtPaysValue2
             '
-            Me.txtPaysValue2.Location = New System.Drawing.Point(833, 652)
+            Me.txtPaysValue2.Location = New System.Drawing.Point(668, 540)
             Me.txtPaysValue2.Name = "txtPaysValue2"
             Me.txtPaysValue2.Size = New System.Drawing.Size(157, 22)
             Me.RecordsTab.Controls.Add(Me.txtPaysValue2)
@@ -2886,21 +2886,21 @@ Namespace App.Dialogs
             '
             'SearchButton
             '
-            Me.SearchButton.Location = New System.Drawing.Point(833, 708)
+            Me.SearchButton.Location = New System.Drawing.Point(833, 540)
             Me.SearchButton.Name = "SearchButton"
             Me.SearchButton.Size = New System.Drawing.Size(157, 22)
             Me.RecordsTab.Controls.Add(Me.SearchButton)
             '
             'EditButton
             '
-            Me.EditButton.Location = New System.Drawing.Point(8, 736)
+            Me.EditButton.Location = New System.Drawing.Point(503, 512)
             Me.EditButton.Name = "EditButton"
             Me.EditButton.Size = New System.Drawing.Size(157, 22)
             Me.RecordsTab.Controls.Add(Me.EditButton)
             '
             'ExportButton
             '
-            Me.ExportButton.Location = New System.Drawing.Point(173, 736)
+            Me.ExportButton.Location = New System.Drawing.Point(668, 512)
             Me.ExportButton.Name = "ExportButton"
             Me.ExportButton.Size = New System.Drawing.Size(157, 22)
             Me.RecordsTab.Controls.Add(Me.ExportButton)
