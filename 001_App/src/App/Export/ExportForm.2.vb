@@ -630,9 +630,11 @@ Partial Public NotInheritable Class ExportForm
 		Me.DateRangeOption.Name = "DateRangeOption"
 		Me.DateRangeOption.Size = New System.Drawing.Size(72, 24)
 		Me.DateRangeOption.Text = "Date"
+		Me.FromDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
 		Me.FromDatePicker.Location = New System.Drawing.Point(88, 656)
 		Me.FromDatePicker.Name = "FromDatePicker"
 		Me.FromDatePicker.Size = New System.Drawing.Size(104, 23)
+		Me.ToDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
 		Me.ToDatePicker.Location = New System.Drawing.Point(200, 656)
 		Me.ToDatePicker.Name = "ToDatePicker"
 		Me.ToDatePicker.Size = New System.Drawing.Size(104, 23)
