@@ -36,7 +36,8 @@ Public Class Issue25aTests
         letters.Dispose()
     End Sub
 
-    ' Billing's save opens the payment dialog (the test answers it with the dialog's cancel, "0").
+    ' Billing opened as the licence gate's dispatch opens it (the gate stays in force); its save opens
+    ' the payment dialog, which the test answers with the dialog's cancel ("0").
     <Fact>
     Public Sub BillingsPaymentDialogIsBuiltAndItsHandlersRun()
         SignIn()
