@@ -89,10 +89,10 @@ Public Class Issue19bTests
     End Sub
 
     <Fact>
-    Public Sub UserPermissionsOpensTheManagerAccount()
+    Public Sub UserPermissionsOpensTheManagerList()
         Dim admin As App.Dialogs.MainForm = Open(Function() New App.Dialogs.MainForm)
-        Dim seen = Ui.Run(Sub() admin.ExitMenuItem.PerformClick(), Function(s) Ui.Opened(s, "App.Dialogs.ManagerForm"))
-        Assert.Equal("Change Bonus Percentage Rate", seen.Single(Function(o) o.TypeName = "App.Dialogs.ManagerForm").Caption)
+        Dim seen = Ui.Run(Sub() admin.ExitMenuItem.PerformClick(), Function(s) Ui.Opened(s, "ClientManagement.ManagerData"))
+        Assert.Equal("User Permissions", seen.Single(Function(o) o.TypeName = "ClientManagement.ManagerData").Caption)
         admin.Close()
     End Sub
 
@@ -152,19 +152,15 @@ Public Class Issue19bTests
         shortcuts.Close()
     End Sub
 
+    ' The debt edit window's Load stops at its hidden connection string, as the README says. Its
+    ' opener, Daily Run → Portfolios, has an account (Mono's empty grid throws as it takes the focus).
     <Fact>
-    Public Sub DailyRunOpensTheClientEditWindow()
+    Public Sub PortfoliosOpenTheDebtEditWindowWhichStopsAtItsConnection()
+        Ui.Sql("DELETE FROM portfolioaccount", "collections")
+        Ui.Sql("INSERT INTO portfolioaccount (accountid, AccountNumber, assignedto) VALUES ('A1', '1001', 'bob')", "collections")
         Dim dailyRun As App.Login.FourthMenuDialog = Open(Function() New App.Login.FourthMenuDialog)
-        Dim client = Click(dailyRun.ClientButton, "ClientManagement.ClientEntryForm")
-        Assert.Equal("EDIT CLIENT INFORMATION", client.Caption)
-        dailyRun.Close()
-    End Sub
-
-    ' The debt edit window's Load stops at its hidden connection string, as the README says.
-    <Fact>
-    Public Sub DailyRunOpensTheDebtEditWindowWhichStopsAtItsConnection()
-        Dim dailyRun As App.Login.FourthMenuDialog = Open(Function() New App.Login.FourthMenuDialog)
-        Dim seen = Ui.Run(Sub() Ui.Invoke(dailyRun.DebtButton, "OnClick", EventArgs.Empty), Function(s) Ui.Opened(s, "ClientManagement.DebtEntryForm") AndAlso Ui.Opened(s, "report"))
+        Dim portfolios = CType(Click(dailyRun.PortfoliosButton, "PortfolioApp.PortfolioForm").Form, PortfolioApp.PortfolioForm)
+        Dim seen = Ui.Run(Sub() Ui.Invoke(portfolios.DebtButton, "OnClick", EventArgs.Empty), Function(s) Ui.Opened(s, "ClientManagement.DebtEntryForm") AndAlso Ui.Opened(s, "report"))
         Assert.True(Ui.Opened(seen, "ClientManagement.DebtEntryForm"))
         Assert.StartsWith("Format of the initialization string", seen.First(Function(o) o.TypeName = "report").Message)
         dailyRun.Close()

@@ -60,6 +60,8 @@ Partial Class PortfolioForm
         Me.SearchTimer = New System.Windows.Forms.Timer(Me.components)
         Me.RefreshTimer = New System.Windows.Forms.Timer(Me.components)
         Me.AllRadio = New System.Windows.Forms.RadioButton
+        Me.ClientButton = New System.Windows.Forms.Button
+        Me.DebtButton = New System.Windows.Forms.Button
         CType(Me.MainGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.DetailGrid, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.ReportGrid, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -457,11 +459,27 @@ Partial Class PortfolioForm
         Me.AllRadio.TabIndex = 273
         Me.AllRadio.Text = "EXPORT"
         '
+        'ClientButton, DebtButton: the client and debt edit windows of ClientManagement, for the
+        'portfolio row chosen in DetailGrid (ClientBox, PortfolioBox)
+        '
+        Me.ClientButton.Location = New System.Drawing.Point(8, 708)
+        Me.ClientButton.Name = "ClientButton"
+        Me.ClientButton.Size = New System.Drawing.Size(184, 24)
+        Me.ClientButton.TabIndex = 274
+        Me.ClientButton.Text = "EDIT CLIENT INFORMATION"
+        Me.DebtButton.Location = New System.Drawing.Point(200, 708)
+        Me.DebtButton.Name = "DebtButton"
+        Me.DebtButton.Size = New System.Drawing.Size(184, 24)
+        Me.DebtButton.TabIndex = 275
+        Me.DebtButton.Text = App.Lookup.LookupTables6.GetString(393195701)
+        '
         'PortfolioForm
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(1018, 736)
         Me.ControlBox = False
+        Me.Controls.Add(Me.DebtButton)
+        Me.Controls.Add(Me.ClientButton)
         Me.Controls.Add(Me.AllRadio)
         Me.Controls.Add(Me.ResultPanel)
         Me.Controls.Add(Me.StatusCombo)
@@ -541,5 +559,7 @@ Partial Class PortfolioForm
     Friend WithEvents ViewButton As System.Windows.Forms.Button
     Friend WithEvents AccountIdBox As System.Windows.Forms.TextBox
     Friend WithEvents ManagerNameBox As System.Windows.Forms.TextBox
+    Friend WithEvents ClientButton As System.Windows.Forms.Button
+    Friend WithEvents DebtButton As System.Windows.Forms.Button
 End Class
 End Namespace

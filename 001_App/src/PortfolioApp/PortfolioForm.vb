@@ -703,6 +703,20 @@ Public NotInheritable Class PortfolioForm
         Me.Hide()
     End Sub
 
+    Private Sub ClientButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientButton.Click
+        DataEntryApp.DataCache.SelectedClientBox = ClientBox
+        Dim dialog As New ClientManagement.ClientEntryForm
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
+    Private Sub DebtButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DebtButton.Click
+        DataEntryApp.DataCache.PortfolioInput = PortfolioBox
+        Dim dialog As New ClientManagement.DebtEntryForm
+        dialog.ShowInTaskbar = False
+        dialog.ShowDialog()
+    End Sub
+
     ''' <summary>
     ''' FIND button: matches the term anywhere in any of 33 account columns. EscapeString handles
     ''' quotes, but % and _ in the term still act as LIKE wildcards.

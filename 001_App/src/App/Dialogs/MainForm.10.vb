@@ -104,7 +104,7 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub OpenManagerDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles ExitMenuItem.Click
 
-        Dim ul As New ManagerForm()
+        Dim ul As New ClientManagement.ManagerData()
         ul.ShowInTaskbar = False
         ul.ShowDialog()
 

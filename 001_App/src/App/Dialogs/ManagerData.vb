@@ -1,10 +1,90 @@
+Imports MySql.Data.MySqlClient
 Namespace ClientManagement
     ''' <summary>
-    ''' Written from its callers (App.Dialogs.ManagerForm): the manager list that ManagerForm
-    ''' refills after a save, and the login name whose row ManagerForm reads and updates.
+    ''' Written from its callers (App.Dialogs.ManagerForm): the list of managers (maumaudb.maumaurp)
+    ''' from which one is chosen. It shows ManagerTable, the list ManagerForm refills after a save;
+    ''' LogNameBox holds the chosen row's logname, whose row ManagerForm reads and updates. Super
+    ''' Admin's "User Permissions" opens it, and its button opens ManagerForm for that manager.
     ''' </summary>
     Public NotInheritable Class ManagerData
+        Inherits System.Windows.Forms.Form
+
         Public Shared ManagerTable As New DataTable
         Public Shared LogNameBox As New TextBox
+
+        Friend WithEvents ChangeButton As System.Windows.Forms.Button
+        Friend WithEvents LogNameField As System.Windows.Forms.TextBox
+        Friend WithEvents ManagerGrid As System.Windows.Forms.DataGrid
+
+        Public Sub New()
+            Me.ChangeButton = New System.Windows.Forms.Button
+            Me.LogNameField = New System.Windows.Forms.TextBox
+            Me.ManagerGrid = New System.Windows.Forms.DataGrid
+            Me.ChangeButton.Location = New System.Drawing.Point(16, 16)
+            Me.ChangeButton.Size = New System.Drawing.Size(200, 24)
+            Me.ChangeButton.Name = "ChangeButton"
+            Me.ChangeButton.TabIndex = 0
+            Me.ChangeButton.Text = "Change Bonus Percentage Rate"
+            Me.LogNameField.Location = New System.Drawing.Point(232, 18)
+            Me.LogNameField.Size = New System.Drawing.Size(160, 20)
+            Me.LogNameField.Name = "LogNameField"
+            Me.LogNameField.ReadOnly = True
+            Me.LogNameField.TabIndex = 1
+            Me.ManagerGrid.Location = New System.Drawing.Point(16, 56)
+            Me.ManagerGrid.Size = New System.Drawing.Size(560, 300)
+            Me.ManagerGrid.Name = "ManagerGrid"
+            Me.ManagerGrid.ReadOnly = True
+            Me.ManagerGrid.TabIndex = 2
+            Me.ClientSize = New System.Drawing.Size(592, 372)
+            Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.ChangeButton, Me.LogNameField, Me.ManagerGrid})
+            Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+            Me.MaximizeBox = False
+            Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+            Me.Name = "ManagerData"
+            Me.Text = "User Permissions"
+        End Sub
+
+        Private Sub ManagerData_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+            Dim sqlServerConnection As New MySqlConnection
+            Dim sqlServerCommand As New MySqlCommand
+            Dim sqlServerDataAdapter As New MySqlDataAdapter
+
+            ManagerTable.Clear()
+            sqlServerConnection.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text _
+                    + ";User Id = " & App.Controls.LoginForm._lastUserBox.Text _
+                    + ";Password = " & App.Controls.LoginForm._lastPasswordBox.Text _
+                    + ";Database = " & "maumaudb"
+            Try
+                sqlServerConnection.Open()
+                Try
+                    sqlServerCommand.Connection = sqlServerConnection
+                    sqlServerCommand.CommandText = "SELECT * FROM maumaurp"
+                    sqlServerDataAdapter.SelectCommand = sqlServerCommand
+                    sqlServerDataAdapter.Fill(ManagerTable)
+                Catch ex As MySqlException
+                    MsgBox("Error Retrieving Data: " + ex.Message)
+                End Try
+            Catch ex As MySqlException
+                MessageBox.Show("CONNECTION TO DATABASE NOT ESTABLISHED : " + ex.Message)
+            Finally
+                If sqlServerConnection.State <> ConnectionState.Closed Then
+                    sqlServerConnection.Close()
+                End If
+            End Try
+
+            ' The box shares the grid's current row, so choosing a row puts its logname there.
+            ManagerGrid.DataSource = ManagerTable
+            LogNameField.DataBindings.Add(New Binding("Text", ManagerTable, "logname"))
+            LogNameBox = LogNameField
+        End Sub
+
+        Private Sub ChangeButton_Click() Handles ChangeButton.Click
+            Dim ul As New App.Dialogs.ManagerForm()
+            ul.ShowInTaskbar = False
+            ul.ShowDialog()
+            ' ManagerForm refills ManagerTable after a save; Mono's grid shows a refill only when bound anew.
+            ManagerGrid.DataSource = Nothing
+            ManagerGrid.DataSource = ManagerTable
+        End Sub
     End Class
 End Namespace

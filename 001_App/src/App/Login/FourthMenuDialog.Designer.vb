@@ -12,8 +12,6 @@ Partial Class FourthMenuDialog
     Friend WithEvents ContactsButton As System.Windows.Forms.Button
     Friend WithEvents DocketsButton As System.Windows.Forms.Button
     Friend WithEvents CloseButton As System.Windows.Forms.Button
-    Friend WithEvents ClientButton As System.Windows.Forms.Button
-    Friend WithEvents DebtButton As System.Windows.Forms.Button
 
     Private Sub InitializeComponent()
         Me.BlendBackgroundPanel = New VbPowerPack.BlendPanel
@@ -26,8 +24,6 @@ Partial Class FourthMenuDialog
         Me.ContactsButton = New System.Windows.Forms.Button
         Me.DocketsButton = New System.Windows.Forms.Button
         Me.CloseButton = New System.Windows.Forms.Button
-        Me.ClientButton = New System.Windows.Forms.Button
-        Me.DebtButton = New System.Windows.Forms.Button
         Me.BlendBackgroundPanel.SuspendLayout()
         Me.SuspendLayout()
         '
@@ -43,8 +39,6 @@ Partial Class FourthMenuDialog
         Me.BlendBackgroundPanel.Controls.Add(Me.ContactsButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.DocketsButton)
         Me.BlendBackgroundPanel.Controls.Add(Me.CloseButton)
-        Me.BlendBackgroundPanel.Controls.Add(Me.ClientButton)
-        Me.BlendBackgroundPanel.Controls.Add(Me.DebtButton)
         Me.BlendBackgroundPanel.Location = New System.Drawing.Point(0, 0)
         Me.BlendBackgroundPanel.Name = "BlendBackgroundPanel"
         Me.BlendBackgroundPanel.Size = New System.Drawing.Size(848, 752)
@@ -106,17 +100,6 @@ Partial Class FourthMenuDialog
         Me.DocketsButton.Name = "DocketsButton"
         Me.DocketsButton.Size = New System.Drawing.Size(160, 40)
         Me.DocketsButton.Text = "Dockets"
-        '
-        'ClientButton, DebtButton: the client and debt edit windows of ClientManagement, by their titles
-        '
-        Me.ClientButton.Location = New System.Drawing.Point(632, 520)
-        Me.ClientButton.Name = "ClientButton"
-        Me.ClientButton.Size = New System.Drawing.Size(160, 40)
-        Me.ClientButton.Text = "EDIT CLIENT INFORMATION"
-        Me.DebtButton.Location = New System.Drawing.Point(632, 584)
-        Me.DebtButton.Name = "DebtButton"
-        Me.DebtButton.Size = New System.Drawing.Size(160, 40)
-        Me.DebtButton.Text = App.Lookup.LookupTables6.GetString(393195701)
         '
         'CloseButton
         '

@@ -2,8 +2,8 @@ Namespace App.Login
 ''' <summary>
 ''' The daily run module of the main window (its fourth button). Written for issue 3: it only
 ''' opens its windows: the letters generation library, the daily entry screens of App.Login,
-''' the collections reports, the portfolios, the contact calls, the dockets and the client and
-''' debt edit windows of ClientManagement.
+''' the collections reports, the portfolios (which open the client and debt edit windows of
+''' ClientManagement), the contact calls and the dockets.
 ''' </summary>
 Public NotInheritable Class FourthMenuDialog
 
@@ -49,18 +49,6 @@ Public NotInheritable Class FourthMenuDialog
 
     Private Sub DocketsButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocketsButton.Click
         Dim dialog As New DataEntry.DataEntryForm
-        dialog.ShowInTaskbar = False
-        dialog.ShowDialog()
-    End Sub
-
-    Private Sub ClientButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ClientButton.Click
-        Dim dialog As New ClientManagement.ClientEntryForm
-        dialog.ShowInTaskbar = False
-        dialog.ShowDialog()
-    End Sub
-
-    Private Sub DebtButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DebtButton.Click
-        Dim dialog As New ClientManagement.DebtEntryForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
     End Sub
