@@ -101,7 +101,7 @@ Partial Class PortfolioForm
         Me.DetailGrid.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.DetailGrid.Location = New System.Drawing.Point(8, 384)
         Me.DetailGrid.Name = "DetailGrid"
-        Me.DetailGrid.Size = New System.Drawing.Size(376, 320)
+        Me.DetailGrid.Size = New System.Drawing.Size(376, 288)
         Me.DetailGrid.TabIndex = 1
         Me.DetailGrid.TabStop = False
         '
@@ -460,14 +460,14 @@ Partial Class PortfolioForm
         Me.AllRadio.Text = "EXPORT"
         '
         'ClientButton, DebtButton: the client and debt edit windows of ClientManagement, for the
-        'portfolio row chosen in DetailGrid (ClientBox, PortfolioBox)
+        'portfolio row chosen in DetailGrid (ClientBox, PortfolioBox), under that grid
         '
-        Me.ClientButton.Location = New System.Drawing.Point(8, 708)
+        Me.ClientButton.Location = New System.Drawing.Point(8, 676)
         Me.ClientButton.Name = "ClientButton"
         Me.ClientButton.Size = New System.Drawing.Size(184, 24)
         Me.ClientButton.TabIndex = 274
         Me.ClientButton.Text = "EDIT CLIENT INFORMATION"
-        Me.DebtButton.Location = New System.Drawing.Point(200, 708)
+        Me.DebtButton.Location = New System.Drawing.Point(200, 676)
         Me.DebtButton.Name = "DebtButton"
         Me.DebtButton.Size = New System.Drawing.Size(184, 24)
         Me.DebtButton.TabIndex = 275

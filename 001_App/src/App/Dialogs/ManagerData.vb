@@ -82,9 +82,11 @@ Namespace ClientManagement
             Dim ul As New App.Dialogs.ManagerForm()
             ul.ShowInTaskbar = False
             ul.ShowDialog()
-            ' ManagerForm refills ManagerTable after a save; Mono's grid shows a refill only when bound anew.
+            ' ManagerForm refills ManagerTable after a save; Mono's grid and box follow a refill only when bound anew.
             ManagerGrid.DataSource = Nothing
             ManagerGrid.DataSource = ManagerTable
+            LogNameField.DataBindings.Clear()
+            LogNameField.DataBindings.Add(New Binding("Text", ManagerTable, "logname"))
         End Sub
     End Class
 End Namespace
