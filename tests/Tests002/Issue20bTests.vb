@@ -127,13 +127,6 @@ Public Class Issue20bTests
     End Sub
 
     <Fact>
-    Public Sub RecordEntryOpensTheRecordForm()
-        Dim main = OpenMain(NewId("RF"))
-        Dim seen = Opening(main, main.RecordFormButton, "Dialogs.RecordForm")
-        Assert.True(Ui.Opened(seen, "Dialogs.RecordForm"))
-    End Sub
-
-    <Fact>
     Public Sub FirstLettersEntryOpensTheLetters()
         Dim main = OpenMain(NewId("FL"))
         Dim seen = Opening(main, main.FirstLettersButton, "Payments.LetterForm")

@@ -231,12 +231,26 @@ Partial Friend NotInheritable Class MainForm
     Friend WithEvents AttorneyLetterButton As System.Windows.Forms.Button
     Friend WithEvents EmploymentButton As System.Windows.Forms.Button
     Friend WithEvents AssignedCommentsButton As System.Windows.Forms.Button
-    Friend WithEvents RecordFormButton As System.Windows.Forms.Button
     Friend WithEvents FirstLettersButton As System.Windows.Forms.Button
 
     Private Sub OpenCoBorrowerForm() Handles CoBorrowerButton.Click
         StatusText = ZipTextBox.Text
         ContextBox = SearchInput
+        CodeBox = TextSlot01
+        CountryBox = CountryTextBox
+        QuantityBox = NotesTextBox
+        AddressBox2 = TextSlot06
+        SharedTextBox28 = TextSlot08
+        SharedTextBox29 = EmailTextBox
+        SharedTextBox30 = QueryBox
+        SharedTextBox31 = EmailBox3
+        SharedTextBox32 = PhoneTextBox
+        SharedTextBox33 = ReferenceBox
+        SharedTextBox34 = SearchBox
+        SharedTextBox35 = NameTextBox
+        SharedTextBox36 = CodeBox2
+        SharedTextBox37 = SecondInput
+        NameBox = FirstInput
         Dim coBorrower As New App.Placeholder.CoBorrowerForm
         coBorrower.ShowInTaskbar = False
         coBorrower.ShowDialog()
@@ -305,15 +319,6 @@ Partial Friend NotInheritable Class MainForm
         comments.ShowDialog()
     End Sub
 
-    Private Sub OpenRecordForm() Handles RecordFormButton.Click
-        StatusText = ZipTextBox.Text
-        CountryBox = CountryTextBox
-        QuantityBox = NotesTextBox
-        Dim record As New Dialogs.RecordForm
-        record.ShowInTaskbar = False
-        record.ShowDialog()
-    End Sub
-
     Private Sub OpenFirstLetters() Handles FirstLettersButton.Click
         StatusText = ZipTextBox.Text
         CompanyBox = TextSlot04
@@ -322,6 +327,23 @@ Partial Friend NotInheritable Class MainForm
         FaxBox = PhoneBox2
         SharedTextBox56 = ATTORNEYLETTERSBOX
         ContextBox = SearchInput
+        CodeBox = TextSlot01
+        CountryBox = CountryTextBox
+        QuantityBox = NotesTextBox
+        AddressBox2 = TextSlot06
+        SharedTextBox28 = TextSlot08
+        SharedTextBox29 = EmailTextBox
+        SharedTextBox30 = QueryBox
+        SharedTextBox31 = EmailBox3
+        SharedTextBox32 = PhoneTextBox
+        SharedTextBox33 = ReferenceBox
+        SharedTextBox34 = SearchBox
+        SharedTextBox35 = NameTextBox
+        SharedTextBox36 = CodeBox2
+        SharedTextBox37 = SecondInput
+        CompanyBox2 = ValueBox
+        SharedTextBox26 = TextSlot03
+        SharedTextBox47 = ATTORNEYNAMEBOX
         Dim letters As New Payments.LetterForm
         letters.ShowInTaskbar = False
         letters.ShowDialog()

@@ -2080,8 +2080,6 @@ Partial Friend NotInheritable Class MainForm
         Me.EmploymentButton.Text = "OpenEmploymentForm"
         Me.AssignedCommentsButton = New System.Windows.Forms.Button()
         Me.AssignedCommentsButton.Text = "ASSIGNED COMMENTS"
-        Me.RecordFormButton = New System.Windows.Forms.Button()
-        Me.RecordFormButton.Text = App.Text.StringDecoder3.DecodeString(41961562)
         Me.FirstLettersButton = New System.Windows.Forms.Button()
         Me.FirstLettersButton.Text = "First Letters"
         Me.ATTORNEYNAMEBOX = New System.Windows.Forms.TextBox()
@@ -2101,7 +2099,7 @@ Partial Friend NotInheritable Class MainForm
         Me.editEMPLOYER = New System.Windows.Forms.TextBox()
         Me.editSPOUSEEMPLOYER = New System.Windows.Forms.TextBox()
         Dim joinedControls() As System.Windows.Forms.Control = {Me.CoBorrowerButton, Me.CustomerMessageButton, Me.AddContactButton,
-            Me.AttorneyContactButton, Me.AttorneyLetterButton, Me.EmploymentButton, Me.AssignedCommentsButton, Me.RecordFormButton,
+            Me.AttorneyContactButton, Me.AttorneyLetterButton, Me.EmploymentButton, Me.AssignedCommentsButton,
             Me.FirstLettersButton, Me.ATTORNEYNAMEBOX, Me.ATTORNEYLETTERSBOX, Me.DOCKETNUMBERBOX, Me.DATEFILEDBOX, Me.COURTFILEDBOX,
             Me.BANKRUPTCYTYPEBOX, Me.BKVERIFICATIONSTATUSBOX, Me.OCCUPATIONBOX, Me.EMPLOYERADDRESSBOX, Me.CURRENTLYEMPLOYEDBOX,
             Me.SPOUSEOCCUPATIONBOX, Me.SPOUSEEMPLOYERADDRESSBOX, Me.editWORKPHONE, Me.editSPOUSEWORKPHONE,

@@ -1,4 +1,4 @@
-' InitializeComponent and the 30 controls the code reaches are written for this project: no part of
+' InitializeComponent and the 32 controls the code reaches are written for this project: no part of
 ' Dialogs.MainForm held them. The layout is plain: the text boxes in a column, the options, the
 ' result panel and the buttons beside them.
 Namespace Dialogs
@@ -37,6 +37,8 @@ Partial Friend NotInheritable Class MainForm
     Friend WithEvents SecondaryPanel As System.Windows.Forms.Panel
     Friend WithEvents QuinaryPanel As System.Windows.Forms.Panel
     Friend WithEvents TertiaryButton As System.Windows.Forms.Button
+    ' Opens Dialogs.RecordForm, which reads this form's shared boxes (MainForm.3.vb).
+    Friend WithEvents RecordButton As System.Windows.Forms.Button
 
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
@@ -77,6 +79,8 @@ Partial Friend NotInheritable Class MainForm
         Me._closeButton = New System.Windows.Forms.Button
         Me._cardTypeCombo = New System.Windows.Forms.ComboBox
         Me._datePicker = New System.Windows.Forms.DateTimePicker
+        Me._transactionDateBox = New System.Windows.Forms.TextBox
+        Me.RecordButton = New System.Windows.Forms.Button
         Me.SuspendLayout()
         Me.TextBox1.SetBounds(8, 8, 200, 20)
         Me.TextBox1.Name = "TextBox1"
@@ -108,6 +112,7 @@ Partial Friend NotInheritable Class MainForm
         Me.SeptenaryTextBox.Name = "SeptenaryTextBox"
         Me._datePicker.SetBounds(8, 372, 200, 20)
         Me._cardTypeCombo.SetBounds(8, 398, 200, 21)
+        Me._transactionDateBox.SetBounds(8, 426, 200, 20)
         Me.FullRadio.SetBounds(224, 8, 120, 20)
         Me.FullRadio.Text = "Full"
         Me.CompactRadio.SetBounds(224, 32, 120, 20)
@@ -138,9 +143,11 @@ Partial Friend NotInheritable Class MainForm
         Me._saveButton.Text = "Save"
         Me._closeButton.SetBounds(224, 372, 110, 28)
         Me._closeButton.Text = "Back"
+        Me.RecordButton.SetBounds(344, 276, 120, 28)
+        Me.RecordButton.Text = App.Text.StringDecoder3.DecodeString(41961562)
         Me.TertiaryTimer.Enabled = True
-        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.TextBox1, Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.InputBox, Me.InputTextBox, Me.SecondaryTextBox, Me.PathBox, Me.DenaryTextBox, Me.DeviceBox, Me.PortBox, Me.QuaternaryTextBox, Me.SeptenaryTextBox, Me.FullRadio, Me.CompactRadio, Me.ModeRadio, Me.FastRadio, Me.SlowRadio, Me.SecondaryPanel, Me.TertiaryLabel, Me.QuinaryPanel, Me._cancelButton, Me._payButton, Me._saveButton, Me._closeButton, Me._cardTypeCombo, Me._datePicker})
-        Me.ClientSize = New System.Drawing.Size(480, 434)
+        Me.Controls.AddRange(New System.Windows.Forms.Control() {Me.TextBox1, Me.TextBox2, Me.TextBox3, Me.TextBox4, Me.TextBox5, Me.InputBox, Me.InputTextBox, Me.SecondaryTextBox, Me.PathBox, Me.DenaryTextBox, Me.DeviceBox, Me.PortBox, Me.QuaternaryTextBox, Me.SeptenaryTextBox, Me.FullRadio, Me.CompactRadio, Me.ModeRadio, Me.FastRadio, Me.SlowRadio, Me.SecondaryPanel, Me.TertiaryLabel, Me.QuinaryPanel, Me._cancelButton, Me._payButton, Me._saveButton, Me._closeButton, Me._cardTypeCombo, Me._datePicker, Me._transactionDateBox, Me.RecordButton})
+        Me.ClientSize = New System.Drawing.Size(480, 456)
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
         Me.Name = "MainForm"
         Me.Text = "Card Payment"

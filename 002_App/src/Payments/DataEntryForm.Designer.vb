@@ -95,7 +95,6 @@ Partial Class DataEntryForm
         Me.DataGrid.BackgroundColor = System.Drawing.SystemColors.ScrollBar
         Me.DataGrid.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.DataGrid.CaptionVisible = False
-        Me.DataGrid.DataMember = "ADDRESS_BOOK"
         Me.DataGrid.Font = New System.Drawing.Font("Times New Roman", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DataGrid.HeaderForeColor = System.Drawing.SystemColors.ControlText
         Me.DataGrid.Location = New System.Drawing.Point(0, 0)
