@@ -158,7 +158,7 @@ Partial Public NotInheritable Class ReportForm
             End If
         End Try
         Dim Fiscal As Date = Now.Date
-        ApplyFieldFormatting3()
+        ApplyReportFieldFormatting()
         ExportReport2.Fields(Lexicon.GetString(393197507)).Text = FormValues.REPORTTYPE
         ExportReport2.Fields(LookupTables6.GetString(393197541)).Text = FormValues.PICK1.Text & LookupTables6.GetString(393197537) & FormValues.PICK2.Text
         ExportReport2.DataSource.Recordset = dtbFiscal

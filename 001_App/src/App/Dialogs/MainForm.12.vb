@@ -9,6 +9,13 @@ Partial Public NotInheritable Class MainForm
     Inherits Form
 
 
+    ' Save (btnSaveAccounting, under the accounting grid whose heading StatusLabel is): ResultTable
+    ' to the workbook chosen in ExportSaveDialog, as the Save beside it exports ResultTable3.
+    Private Sub SaveAccountingClick(ByVal sender As Object, ByVal e As EventArgs) Handles btnSaveAccounting.Click
+        ExportSaveDialog = Me.GetFileName
+        If ExportSaveDialog.ShowDialog() = Windows.Forms.DialogResult.OK Then ExportToExcel()
+    End Sub
+
     ''' <summary>
     ''' Builds a new Excel workbook through COM interop. It writes a heading block of labels, bold
     ''' ranges, red ranges and whole-column number formats, then one sheet row per row of

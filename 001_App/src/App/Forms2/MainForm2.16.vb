@@ -52,7 +52,7 @@ Partial Public NotInheritable Class MainForm2
     Private Sub OnCheckpointTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DelayTimer.Tick
         DelayTimer.Stop()
         StatusLabel.Text = LookupTables2.GetText(393196129)
-        InsAudittrans()
+        SaveLogEntry()
         If DataContext.YearlyCheck.Checked Then
             StatusLabel.Text = Lexicon.GetString(393196228)
             ClockTimer.Start()

@@ -266,24 +266,24 @@ Partial Public NotInheritable Class MainForm2
     End Sub
     
     ''' <summary>
-    ''' Runs SaveRecordSeven once when ScanState is anything other than "Maintenance Charge",
+    ''' Runs SaveScanEntry once when ScanState is anything other than "Maintenance Charge",
     ''' including Nothing.
     ''' </summary>
     Private Sub WaitSaveLoopB()
 
         If MainForm2.ScanState <> "Maintenance Charge" Then
-            Call SaveRecordSeven()
+            Call SaveScanEntry()
         End If
 
     End Sub
     
     ''' <summary>
-    ''' Runs SaveRecordEight once when SharedValue2 is anything other than "Generic", including
+    ''' Runs SaveManagerEntry once when SharedValue2 is anything other than "Generic", including
     ''' Nothing.
     ''' </summary>
     Private Sub WaitSaveLoopA()
         If MainForm2.SharedValue2 <> "Generic" Then
-            Call SaveRecordEight()
+            Call SaveManagerEntry()
         End If
 
 
@@ -300,7 +300,7 @@ Partial Public NotInheritable Class MainForm2
         If FilteredInputBox04.Text.Trim = "" Or InputBox02.Text.Trim = "" Or InputBox01.Text.Trim = "" Or InputBox03.Text.Trim = "" Then
             Exit Sub
         Else
-            Call SaveRecordNine()
+            Call SaveContactEntry()
         End If
 
 
