@@ -258,14 +258,16 @@ Public NotInheritable Class ItemEditForm
         End If
         ' Reached only after the insert branch. It runs even when the insert failed, because the
         ' MySqlException is caught above.
+        ' The letters grid lets go of the table during the fill: Mono's DataGrid, moved by the
+        ' fill while it still shows the old rows, fails inside its CurrentCell and from then on
+        ' ignores every change of row (no CurrentCellChanged, so the chosen letter stays).
         Dim row As Integer = FirstMenuDialog.rowindex
+        FirstMenuDialog.lettgrid.DataSource = Nothing
         LetterLoad()
         Me.Hide()
 
-        ' The refilled grid is reselected at the row index stored before this dialog opened. It is
-        ' bound anew first (Mono's DataGrid keeps its old rows when the fill resets the table),
-        ' which moves the grid's current row: the index is kept aside before the fill.
-        FirstMenuDialog.lettgrid.DataSource = Nothing
+        ' The refilled grid is bound anew and reselected at the row index stored before this
+        ' dialog opened; binding moves the grid's current row, so the index was kept aside.
         FirstMenuDialog.lettgrid.DataSource = FirstMenuDialog.lettdt
         FirstMenuDialog.lettgrid.CurrentRowIndex = row
         FirstMenuDialog.lettgrid.Select(row)
