@@ -3,6 +3,27 @@
 <Collection("ui")>
 Public Class Issue24bTests
 
+    ' Accounts as the main window's Accounts button opens it; its file-load chain from the step
+    ' after the file dialog (RecentMenuItem starts Timer03 once a file is chosen).
+    <Fact>
+    Public Sub AccountsFileLoadGetsPastTheEftColumnsToItsHiddenColumnNames()
+        ServerSignIn()
+        Dim accounts As New App.Grids.MainForm
+        ' Mono's Form.Show throws in SetMenu for this form unless its handle exists first.
+        Dim handle As IntPtr = accounts.Handle
+        accounts.Show()
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "issue24b-" & Guid.NewGuid().ToString("N") & ".csv")
+        IO.File.WriteAllLines(file, {String.Join(",", Enumerable.Range(1, 106)), String.Join(",", Enumerable.Range(1, 106))})
+        App.Grids.MainForm.FileDialog.FileName = file
+        ' The load runs in PollTimer's tick; its stop leaves the tick, as Mono lets it.
+        Assert.Throws(Of ArgumentException)(Sub() Ui.Run(Sub() accounts.Timer03.Start(), Function(s) False, 3000))
+        Dim names = accounts.RecordGrid.TableStyles(0).GridColumnStyles.Cast(Of DataGridColumnStyle)().Select(Function(c) c.MappingName).ToList()
+        Assert.Contains("Eft_Id", names)
+        ' It stops at col194, whose hidden name reads col122's key (393196772) from another table.
+        Assert.Contains("393196772", names)
+        accounts.Close()
+    End Sub
+
     <Fact>
     Public Sub AfterALibraryWizardSaveTheChosenLetterFollowsTheGrid()
         SignIn(Ui.User)

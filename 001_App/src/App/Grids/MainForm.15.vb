@@ -163,13 +163,15 @@ Namespace App.Grids
             tableStyle.GridColumnStyles.Add(col17)
 
             Dim col18 As New DataGridTextBoxColumn()
-            col18.MappingName = "Eft_Id"
             col18.HeaderText = "eft_id"
             col18.Width = 130
             col18.NullText = "NULL"
             col18.Alignment = System.Windows.Forms.HorizontalAlignment.Left
             col18.ReadOnly = False
             tableStyle.GridColumnStyles.Add(col18)
+            ' Named after the Add: Mono's Add compares mapping names ignoring case and would refuse
+            ' "Eft_Id" beside col0's "Eft_id"; .NET compares them exactly, as a rename does.
+            col18.MappingName = "Eft_Id"
 
             Dim col19 As New DataGridTextBoxColumn()
             col19.MappingName = "gross_spread"
