@@ -170,7 +170,7 @@ Namespace App.Grids
             col18.ReadOnly = False
             tableStyle.GridColumnStyles.Add(col18)
             ' Named after the Add: Mono's Add compares mapping names ignoring case and would refuse
-            ' "Eft_Id" beside col0's "Eft_id"; .NET compares them exactly, as a rename does.
+            ' "Eft_Id" beside col0's "Eft_id"; .NET compares them exactly, in the Add and in a rename.
             col18.MappingName = "Eft_Id"
 
             Dim col19 As New DataGridTextBoxColumn()
