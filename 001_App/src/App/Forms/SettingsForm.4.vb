@@ -9,7 +9,7 @@ Partial Public NotInheritable Class SettingsForm
     ''' This hides the form rather than closing it, so the instance and its loaded data stay
     ''' available to show again.
     ''' </summary>
-    Private Sub Dismiss()
+    Private Sub Dismiss() Handles ImageButton1.Click
         Me.Hide()
     End Sub
 
