@@ -607,6 +607,7 @@ Partial Public NotInheritable Class ExportForm
 		Me.Controls.Add(Me.DateTimePicker19)
 		Me.Controls.Add(Me.RadioButton14)
 		Me.Controls.Add(Me.DataGrid1)
+		Me.ModulePanel = New System.Windows.Forms.Panel
 		Me.ModuleNameBox = New System.Windows.Forms.TextBox
 		Me.KeywordOption = New System.Windows.Forms.RadioButton
 		Me.DateRangeOption = New System.Windows.Forms.RadioButton
@@ -616,48 +617,44 @@ Partial Public NotInheritable Class ExportForm
 		Me.ResultGrid = New System.Windows.Forms.DataGrid
 		Me._deleteButton = New System.Windows.Forms.Button
 		Me._clearButton = New System.Windows.Forms.Button
-		Me.ModuleNameBox.Location = New System.Drawing.Point(8, 592)
+		Me.ModuleNameBox.Location = New System.Drawing.Point(8, 8)
 		Me.ModuleNameBox.Name = "ModuleNameBox"
 		Me.ModuleNameBox.Size = New System.Drawing.Size(152, 20)
-		Me.KeywordOption.Location = New System.Drawing.Point(8, 624)
+		Me.KeywordOption.Location = New System.Drawing.Point(8, 40)
 		Me.KeywordOption.Name = "KeywordOption"
 		Me.KeywordOption.Size = New System.Drawing.Size(72, 24)
 		Me.KeywordOption.Text = "Keyword"
-		Me.KeywordBox.Location = New System.Drawing.Point(88, 624)
+		Me.KeywordBox.Location = New System.Drawing.Point(88, 40)
 		Me.KeywordBox.Name = "KeywordBox"
 		Me.KeywordBox.Size = New System.Drawing.Size(104, 20)
-		Me.DateRangeOption.Location = New System.Drawing.Point(8, 656)
+		Me.DateRangeOption.Location = New System.Drawing.Point(8, 72)
 		Me.DateRangeOption.Name = "DateRangeOption"
 		Me.DateRangeOption.Size = New System.Drawing.Size(72, 24)
 		Me.DateRangeOption.Text = "Date"
 		Me.FromDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-		Me.FromDatePicker.Location = New System.Drawing.Point(88, 656)
+		Me.FromDatePicker.Location = New System.Drawing.Point(88, 72)
 		Me.FromDatePicker.Name = "FromDatePicker"
 		Me.FromDatePicker.Size = New System.Drawing.Size(104, 23)
 		Me.ToDatePicker.Format = System.Windows.Forms.DateTimePickerFormat.[Short]
-		Me.ToDatePicker.Location = New System.Drawing.Point(200, 656)
+		Me.ToDatePicker.Location = New System.Drawing.Point(200, 72)
 		Me.ToDatePicker.Name = "ToDatePicker"
 		Me.ToDatePicker.Size = New System.Drawing.Size(104, 23)
-		Me.ResultGrid.Location = New System.Drawing.Point(344, 592)
+		Me.ResultGrid.Location = New System.Drawing.Point(344, 8)
 		Me.ResultGrid.Name = "ResultGrid"
 		Me.ResultGrid.Size = New System.Drawing.Size(320, 104)
-		Me._deleteButton.Location = New System.Drawing.Point(168, 590)
+		Me._deleteButton.Location = New System.Drawing.Point(168, 6)
 		Me._deleteButton.Name = "_deleteButton"
 		Me._deleteButton.Size = New System.Drawing.Size(72, 24)
 		Me._deleteButton.Text = "Delete"
-		Me._clearButton.Location = New System.Drawing.Point(248, 590)
+		Me._clearButton.Location = New System.Drawing.Point(248, 6)
 		Me._clearButton.Name = "_clearButton"
 		Me._clearButton.Size = New System.Drawing.Size(72, 24)
 		Me._clearButton.Text = "Delete All"
-		Me.Controls.Add(Me.ModuleNameBox)
-		Me.Controls.Add(Me.KeywordOption)
-		Me.Controls.Add(Me.KeywordBox)
-		Me.Controls.Add(Me.DateRangeOption)
-		Me.Controls.Add(Me.FromDatePicker)
-		Me.Controls.Add(Me.ToDatePicker)
-		Me.Controls.Add(Me.ResultGrid)
-		Me.Controls.Add(Me._deleteButton)
-		Me.Controls.Add(Me._clearButton)
+		Me.ModulePanel.Location = New System.Drawing.Point(0, 584)
+		Me.ModulePanel.Name = "ModulePanel"
+		Me.ModulePanel.Size = New System.Drawing.Size(672, 120)
+		Me.ModulePanel.Controls.AddRange(New System.Windows.Forms.Control() {Me.ModuleNameBox, Me.KeywordOption, Me.KeywordBox, Me.DateRangeOption, Me.FromDatePicker, Me.ToDatePicker, Me.ResultGrid, Me._deleteButton, Me._clearButton})
+		Me.Controls.Add(Me.ModulePanel)
 		Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
 		Me.MaximumSize = New System.Drawing.Size(1024, 768)
 		Me.Menu = Me.MainMenu

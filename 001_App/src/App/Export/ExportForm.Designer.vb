@@ -29,6 +29,8 @@ Partial Public NotInheritable Class ExportForm
     Friend WithEvents FromDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents ToDatePicker As System.Windows.Forms.DateTimePicker
     Friend WithEvents ResultGrid As System.Windows.Forms.DataGrid
+    ' Holds the module controls, so KeywordOption/DateRangeOption exclude only each other, not RadioButton14/15.
+    Friend WithEvents ModulePanel As System.Windows.Forms.Panel
 
     Public Shared ExportPath As String
     Public Shared PrimaryTextBox As TextBox
