@@ -5,23 +5,6 @@ Imports System.Runtime.InteropServices
 <Collection("ui")>
 Public Class Issue19bTests
 
-    Private Shared Function Open(Of T As Form)(ByVal make As Func(Of T)) As T
-        Jobs.SignIn()
-        Dim f As T = Nothing
-        Ui.Run(Sub()
-                   f = make()
-                   ' Mono's Form.Show throws in SetMenu for a form with a menu unless its handle exists first.
-                   Dim handle As IntPtr = f.Handle
-                   f.Show()
-               End Sub)
-        Return f
-    End Function
-
-    Private Shared Function Click(ByVal control As Control, ByVal typeName As String) As OpenedForm
-        Dim seen = Ui.Run(Sub() Ui.Invoke(control, "OnClick", EventArgs.Empty), Function(s) Ui.Opened(s, typeName))
-        Return seen.Single(Function(o) o.TypeName = typeName)
-    End Function
-
     <Fact>
     Public Sub ScreenReportPreviewsTheReportTable()
         Dim reports As App.Export.ExportForm = Open(Function() New App.Export.ExportForm)

@@ -4,23 +4,6 @@
 <Collection("ui")>
 Public Class Issue25bTests
 
-    Private Shared Function Open(Of T As Form)(ByVal make As Func(Of T)) As T
-        Jobs.SignIn()
-        Dim f As T = Nothing
-        Ui.Run(Sub()
-                   f = make()
-                   ' Mono's Form.Show throws in SetMenu for a form with a menu unless its handle exists first.
-                   Dim handle As IntPtr = f.Handle
-                   f.Show()
-               End Sub)
-        Return f
-    End Function
-
-    Private Shared Function Click(ByVal control As Control, ByVal typeName As String) As Form
-        Dim seen = Ui.Run(Sub() Ui.Invoke(control, "OnClick", EventArgs.Empty), Function(s) Ui.Opened(s, typeName))
-        Return seen.Single(Function(o) o.TypeName = typeName).Form
-    End Function
-
     <Fact>
     Public Sub UserPermissionsListsTheManagersAndSavesTheChosenOne()
         Ui.Sql("DELETE FROM maumaurp", "maumaudb")
@@ -32,7 +15,7 @@ Public Class Issue25bTests
         managers.Show()
         managers.BindingContext(ClientManagement.ManagerData.ManagerTable).Position = 1
         Assert.Equal("mgr2", managers.LogNameField.Text)
-        Dim manager = CType(Click(managers.ChangeButton, "App.Dialogs.ManagerForm"), App.Dialogs.ManagerForm)
+        Dim manager = CType(Click(managers.ChangeButton, "App.Dialogs.ManagerForm").Form, App.Dialogs.ManagerForm)
         Assert.Equal("pw2", manager.MANAGERPASSWORDBOX.Text)
         manager.MANAGERPASSWORDBOX.Text = "newpw"
         Ui.Run(Sub() Ui.Invoke(manager, "ImageButton2_Click"))
@@ -52,11 +35,11 @@ Public Class Issue25bTests
         Ui.Sql("INSERT INTO portfolio (PortfolioID, PortfolioName, CollectionName, orgname) VALUES ('1', 'P1', 'North', 'Acme'), ('2', 'P2', 'South', 'Beta')", "collections")
         Ui.Sql("INSERT INTO client_tbl (username_txt, clientname_txt, clientcity_txt) VALUES ('u', 'Acme', 'Springfield'), ('u', 'Beta', 'Ogdenville')", "collections")
         Dim dailyRun As App.Login.FourthMenuDialog = Open(Function() New App.Login.FourthMenuDialog)
-        Dim portfolios = CType(Click(dailyRun.PortfoliosButton, "PortfolioApp.PortfolioForm"), PortfolioApp.PortfolioForm)
+        Dim portfolios = CType(Click(dailyRun.PortfoliosButton, "PortfolioApp.PortfolioForm").Form, PortfolioApp.PortfolioForm)
         ' The portfolios as the user sees them again (the helper hid them); a row chosen in the grid moves its position.
         portfolios.Show()
         portfolios.BindingContext(portfolios.DetailGrid.DataSource).Position = 1
-        Dim client = CType(Click(portfolios.ClientButton, "ClientManagement.ClientEntryForm"), ClientManagement.ClientEntryForm)
+        Dim client = CType(Click(portfolios.ClientButton, "ClientManagement.ClientEntryForm").Form, ClientManagement.ClientEntryForm)
         Assert.Equal("Ogdenville", client.CityBox.Text)
         client.CityBox.Text = "Shelbyville"
         Ui.Run(Sub() Ui.Invoke(client.SaveButton, "OnClick", EventArgs.Empty))

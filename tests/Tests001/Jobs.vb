@@ -44,4 +44,23 @@ Friend Module Jobs
             loadError = caught
         End Try
     End Function
+
+    ' Signs in, then shows the window as its opener does.
+    Function Open(Of T As Form)(ByVal make As Func(Of T)) As T
+        SignIn()
+        Dim f As T = Nothing
+        Ui.Run(Sub()
+                   f = make()
+                   ' Mono's Form.Show throws in SetMenu for a form with a menu unless its handle exists first.
+                   Dim handle As IntPtr = f.Handle
+                   f.Show()
+               End Sub)
+        Return f
+    End Function
+
+    ' Clicks the control and returns the window of that type that it opened.
+    Function Click(ByVal control As Control, ByVal typeName As String) As OpenedForm
+        Dim seen = Ui.Run(Sub() Ui.Invoke(control, "OnClick", EventArgs.Empty), Function(s) Ui.Opened(s, typeName))
+        Return seen.Single(Function(o) o.TypeName = typeName)
+    End Function
 End Module

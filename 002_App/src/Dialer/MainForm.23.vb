@@ -233,9 +233,8 @@ Partial Friend NotInheritable Class MainForm
     Friend WithEvents AssignedCommentsButton As System.Windows.Forms.Button
     Friend WithEvents FirstLettersButton As System.Windows.Forms.Button
 
-    Private Sub OpenCoBorrowerForm() Handles CoBorrowerButton.Click
-        StatusText = ZipTextBox.Text
-        ContextBox = SearchInput
+    ' The account boxes the co-debtor and letters windows read, pointed as the main window's other handlers point them.
+    Private Sub PointAccountBoxes()
         CodeBox = TextSlot01
         CountryBox = CountryTextBox
         QuantityBox = NotesTextBox
@@ -250,6 +249,12 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox35 = NameTextBox
         SharedTextBox36 = CodeBox2
         SharedTextBox37 = SecondInput
+    End Sub
+
+    Private Sub OpenCoBorrowerForm() Handles CoBorrowerButton.Click
+        StatusText = ZipTextBox.Text
+        ContextBox = SearchInput
+        PointAccountBoxes()
         NameBox = FirstInput
         Dim coBorrower As New App.Placeholder.CoBorrowerForm
         coBorrower.ShowInTaskbar = False
@@ -327,20 +332,7 @@ Partial Friend NotInheritable Class MainForm
         FaxBox = PhoneBox2
         SharedTextBox56 = ATTORNEYLETTERSBOX
         ContextBox = SearchInput
-        CodeBox = TextSlot01
-        CountryBox = CountryTextBox
-        QuantityBox = NotesTextBox
-        AddressBox2 = TextSlot06
-        SharedTextBox28 = TextSlot08
-        SharedTextBox29 = EmailTextBox
-        SharedTextBox30 = QueryBox
-        SharedTextBox31 = EmailBox3
-        SharedTextBox32 = PhoneTextBox
-        SharedTextBox33 = ReferenceBox
-        SharedTextBox34 = SearchBox
-        SharedTextBox35 = NameTextBox
-        SharedTextBox36 = CodeBox2
-        SharedTextBox37 = SecondInput
+        PointAccountBoxes()
         CompanyBox2 = ValueBox
         SharedTextBox26 = TextSlot03
         SharedTextBox47 = ATTORNEYNAMEBOX
