@@ -1,8 +1,7 @@
-Imports MySql.Data.MySqlClient
 Namespace ClientManagement
     ''' <summary>
     ''' Written from its callers (App.Dialogs.ManagerForm): the list of managers (maumaudb.maumaurp)
-    ''' from which one is chosen. It shows ManagerTable, the list ManagerForm refills after a save;
+    ''' from which one is chosen. It shows ManagerTable, filled as ManagerForm refills it after a save;
     ''' LogNameBox holds the chosen row's logname, whose row ManagerForm reads and updates. Super
     ''' Admin's "User Permissions" opens it, and its button opens ManagerForm for that manager.
     ''' </summary>
@@ -45,32 +44,7 @@ Namespace ClientManagement
         End Sub
 
         Private Sub ManagerData_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-            Dim sqlServerConnection As New MySqlConnection
-            Dim sqlServerCommand As New MySqlCommand
-            Dim sqlServerDataAdapter As New MySqlDataAdapter
-
-            ManagerTable.Clear()
-            sqlServerConnection.ConnectionString = "Server=" & App.Controls.LoginForm._lastServerBox.Text _
-                    + ";User Id = " & App.Controls.LoginForm._lastUserBox.Text _
-                    + ";Password = " & App.Controls.LoginForm._lastPasswordBox.Text _
-                    + ";Database = " & "maumaudb"
-            Try
-                sqlServerConnection.Open()
-                Try
-                    sqlServerCommand.Connection = sqlServerConnection
-                    sqlServerCommand.CommandText = "SELECT * FROM maumaurp"
-                    sqlServerDataAdapter.SelectCommand = sqlServerCommand
-                    sqlServerDataAdapter.Fill(ManagerTable)
-                Catch ex As MySqlException
-                    MsgBox("Error Retrieving Data: " + ex.Message)
-                End Try
-            Catch ex As MySqlException
-                MessageBox.Show("CONNECTION TO DATABASE NOT ESTABLISHED : " + ex.Message)
-            Finally
-                If sqlServerConnection.State <> ConnectionState.Closed Then
-                    sqlServerConnection.Close()
-                End If
-            End Try
+            App.Dialogs.ManagerForm.fulllist()
 
             ' The box shares the grid's current row, so choosing a row puts its logname there.
             ManagerGrid.DataSource = ManagerTable

@@ -8,7 +8,7 @@ Public Class ManagerForm
         InitializeComponent()
     End Sub
 
-    Private Sub fulllist()
+    Friend Shared Sub fulllist()
         Dim sqlServerConnection As New MySqlConnection
         Dim sqlServerCommand As New MySqlCommand
         Dim sqlServerDataAdapter As New MySqlDataAdapter
