@@ -45,22 +45,24 @@ Namespace ClientManagement
 
         Private Sub ManagerData_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
             App.Dialogs.ManagerForm.fulllist()
-
-            ' The box shares the grid's current row, so choosing a row puts its logname there.
-            ManagerGrid.DataSource = ManagerTable
-            LogNameField.DataBindings.Add(New Binding("Text", ManagerTable, "logname"))
             LogNameBox = LogNameField
+            ShowManagers()
+        End Sub
+
+        ' The box shares the grid's current row, so choosing a row puts its logname there. Bound anew
+        ' after ManagerForm's refill: Mono's grid and box follow a refilled table only then.
+        Private Sub ShowManagers()
+            ManagerGrid.DataSource = Nothing
+            ManagerGrid.DataSource = ManagerTable
+            LogNameField.DataBindings.Clear()
+            LogNameField.DataBindings.Add(New Binding("Text", ManagerTable, "logname"))
         End Sub
 
         Private Sub ChangeButton_Click() Handles ChangeButton.Click
             Dim ul As New App.Dialogs.ManagerForm()
             ul.ShowInTaskbar = False
             ul.ShowDialog()
-            ' ManagerForm refills ManagerTable after a save; Mono's grid and box follow a refill only when bound anew.
-            ManagerGrid.DataSource = Nothing
-            ManagerGrid.DataSource = ManagerTable
-            LogNameField.DataBindings.Clear()
-            LogNameField.DataBindings.Add(New Binding("Text", ManagerTable, "logname"))
+            ShowManagers()
         End Sub
     End Class
 End Namespace
