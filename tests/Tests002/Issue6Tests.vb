@@ -34,6 +34,8 @@ Public Class Issue6Tests
         form.InputTextBox.Text = "12"
         form.SecondaryTextBox.Text = "2030"
         Dialer.MainForm.CodeBox = New TextBox With {.Text = "1001"}
+        ' The window's start tick (no key file: "No key file") would also turn the panel red.
+        form.TertiaryTimer.Stop()
         Try
             Dim seen = Ui.Run(Sub() Ui.Invoke(form, "ValidateFormInputs"), Function(s) form.SecondaryPanel.BackColor = System.Drawing.Color.Red)
             Assert.Equal(System.Drawing.Color.Red, form.SecondaryPanel.BackColor)
