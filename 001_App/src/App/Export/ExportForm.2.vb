@@ -642,6 +642,7 @@ Partial Public NotInheritable Class ExportForm
 		Me.ResultGrid.Location = New System.Drawing.Point(344, 8)
 		Me.ResultGrid.Name = "ResultGrid"
 		Me.ResultGrid.Size = New System.Drawing.Size(320, 104)
+		Me.ResultGrid.DataSource = ResultTable
 		Me._deleteButton.Location = New System.Drawing.Point(168, 6)
 		Me._deleteButton.Name = "_deleteButton"
 		Me._deleteButton.Size = New System.Drawing.Size(72, 24)

@@ -122,9 +122,8 @@ Namespace App.Export
             ' not change it; with zero rows nothing is deleted, but the reload and the success
             ' message below still run.
             For row As Integer = 1 To CInt(count.ToString)
-                ' DeleteRecord reads ModuleNameBox on every pass, so the count only sets how many
-                ' passes run; which name each pass removes depends on what the box holds at that
-                ' moment.
+                ' DeleteRecord reads ModuleNameBox, which follows the list's current row
+                ' (the loads bind it); RefreshModuleList moves the list on to the next row.
                 DeleteRecord()
                 RefreshModuleList()
             Next
@@ -146,6 +145,9 @@ Namespace App.Export
             Dim connection As MySqlConnection = New MySqlConnection
             Dim command As MySqlCommand = New MySqlCommand
             Dim adapter As MySqlDataAdapter = New MySqlDataAdapter
+            ' The module list lets go of ResultTable during the refill and shows it again after, the
+            ' name box following its current row (Mono's DataGrid jams on a table refilled under it).
+            ResultGrid.DataSource = Nothing
             ResultTable.Clear()
             connection.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" + "database=information_schema"
 
@@ -162,6 +164,8 @@ Namespace App.Export
                     command.CommandText = query
                     adapter.SelectCommand = command
                     adapter.Fill(ResultTable)
+                    ModuleNameBox.DataBindings.Clear()
+                    ModuleNameBox.DataBindings.Add(New Binding("Text", ResultTable, "TABLE_NAME"))
                 Catch whatever As MySqlException
                     MsgBox("Error is " + whatever.Message)
                 End Try
@@ -171,6 +175,7 @@ Namespace App.Export
                 If connection.State <> ConnectionState.Closed Then connection.Close()
 
             End Try
+            ResultGrid.DataSource = ResultTable
         End Sub
 
 
@@ -180,6 +185,7 @@ Namespace App.Export
             Dim adapter As MySqlDataAdapter = New MySqlDataAdapter
             ' ResultTable is Shared; clearing first
             ' stops Fill from appending to the previous result.
+            ResultGrid.DataSource = Nothing
             ResultTable.Clear()
             connection.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";user id=" + App.Controls.LoginForm._lastUserBox.Text + ";pwd=" + App.Controls.LoginForm._lastPasswordBox.Text + ";" + "database=collections"
 
@@ -200,6 +206,8 @@ Namespace App.Export
                     command.CommandText = query
                     adapter.SelectCommand = command
                     adapter.Fill(ResultTable)
+                    ModuleNameBox.DataBindings.Clear()
+                    ModuleNameBox.DataBindings.Add(New Binding("Text", ResultTable, "ModuleName"))
 
                 Catch whatever As MySqlException
                     MsgBox("Error is " + whatever.Message)
@@ -210,6 +218,7 @@ Namespace App.Export
                 If connection.State <> ConnectionState.Closed Then connection.Close()
 
             End Try
+            ResultGrid.DataSource = ResultTable
         End Sub
 
         Public Sub UpdateCountLabel()
