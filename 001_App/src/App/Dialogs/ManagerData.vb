@@ -50,9 +50,8 @@ Namespace ClientManagement
         End Sub
 
         ' The box shares the grid's current row, so choosing a row puts its logname there. Bound anew
-        ' after ManagerForm's refill: Mono's grid and box follow a refilled table only then.
+        ' after ManagerForm, whose save refills the table.
         Private Sub ShowManagers()
-            ManagerGrid.DataSource = Nothing
             ManagerGrid.DataSource = ManagerTable
             LogNameField.DataBindings.Clear()
             LogNameField.DataBindings.Add(New Binding("Text", ManagerTable, "logname"))
@@ -61,6 +60,9 @@ Namespace ClientManagement
         Private Sub ChangeButton_Click() Handles ChangeButton.Click
             Dim ul As New App.Dialogs.ManagerForm()
             ul.ShowInTaskbar = False
+            ' The grid lets go of the table while ManagerForm may refill it: Mono's DataGrid, moved by the
+            ' fill, fails inside its CurrentCell and from then on ignores every change of row and the close.
+            ManagerGrid.DataSource = Nothing
             ul.ShowDialog()
             ShowManagers()
         End Sub
