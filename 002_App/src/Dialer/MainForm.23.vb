@@ -237,7 +237,10 @@ Partial Friend NotInheritable Class MainForm
     Private Sub PointAccountBoxes()
         CodeBox = TextSlot01
         CountryBox = CountryTextBox
+        RegionBox = SeventhBox
+        CityBox = ModeBox
         QuantityBox = NotesTextBox
+        DateBox = SourceBox
         AddressBox2 = TextSlot06
         SharedTextBox28 = TextSlot08
         SharedTextBox29 = EmailTextBox
