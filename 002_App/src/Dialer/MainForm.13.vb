@@ -17,7 +17,10 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox30 = Me.QueryBox
         AddressBox2 = TextSlot06
         CountryBox = CountryTextBox
+        RegionBox = SeventhBox
+        CityBox = ModeBox
         QuantityBox = NotesTextBox
+        DateBox = SourceBox
         NameBox = FirstInput
         ContextBox = SearchInput
         ' Exact comparison: case-sensitive and untrimmed. A value with a trailing space falls
@@ -99,7 +102,10 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox30 = Me.QueryBox
         AddressBox2 = TextSlot06
         CountryBox = CountryTextBox
+        RegionBox = SeventhBox
+        CityBox = ModeBox
         QuantityBox = NotesTextBox
+        DateBox = SourceBox
         NameBox = FirstInput
 
         ContextBox = SearchInput

@@ -465,6 +465,7 @@ Namespace Dialer
         Private Sub OnOpenSelectedFormClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button10.Click
             CodeBox = TextSlot01
             StatusText = ZipTextBox.Text
+            DateBox = SourceBox
             CompanyBox = TextSlot04
             CompanyBox2 = ValueBox
             EmailBox = TextSlot09

@@ -127,6 +127,7 @@ Partial Friend NotInheritable Class MainForm
 
         CodeBox = TextSlot01
         StatusText = ZipTextBox.Text
+        DateBox = SourceBox
         CompanyBox = TextSlot04
         CompanyBox2 = ValueBox
         EmailBox = TextSlot09
