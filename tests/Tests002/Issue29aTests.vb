@@ -1,0 +1,88 @@
+' Issue 29 (RegionBox, CityBox, DateBox): the co-debtor's "Automatic" and the letters window's
+' settlement save the main window's boxes in those fields' places, as their openers now point them.
+
+<Collection("ui")>
+Public Class Issue29aTests
+
+    ' The main window on the account, its Details tab forward, with the boxes bound in the order of
+    ' RegionBox, CityBox and DateBox (MainForm.11.vb) filled, each with the account in it.
+    Private Shared Function OpenMain(ByVal account As String) As Dialer.MainForm
+        Dim main = Jobs.OpenMain()
+        main.MainTabs.SelectedTab = main.DetailsTab
+        main.ZipTextBox.Text = account
+        main.SeventhBox.Text = account & "N" : main.ModeBox.Text = account & "S" : main.SourceBox.Text = account & "D"
+        Return main
+    End Function
+
+    ' Drive, with the start's exception handler: an exception is reported and the window goes on.
+    Private Shared Sub Run(ByVal main As Dialer.MainForm, ByVal button As Button, ByVal steps As Dictionary(Of String, Action(Of Form)))
+        Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
+        AddHandler Application.ThreadException, onError
+        Try
+            Drive(Sub() button.PerformClick(), steps)
+        Finally
+            RemoveHandler Application.ThreadException, onError
+            main.Hide()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub CreditBureauAutomaticWritesTheRegionAndCity()
+        Dim id As String = "A" & Now.Ticks.ToString()
+        Ui.Sql("INSERT INTO Accounts (Case_No, CODEBTOR1FIRSTNAME, CODEBTOR1LASTNAME, CODEBTOR1ADDRESS, CODEBTOR1CITY, CODEBTOR1STATE, CODEBTOR1ZIP) VALUES ('" & id & "', 'Ann', 'Lee', '1 Main St', 'Ogdenville', 'OR', '97000')")
+        Dim main = OpenMain(id)
+        Run(main, main.CoBorrowerButton, New Dictionary(Of String, Action(Of Form)) From {
+            {"App.Placeholder.CoBorrowerForm", Sub(f) CType(f, App.Placeholder.CoBorrowerForm).Button7.PerformClick()},
+            {"Payments.RecordEntryForm", Sub(f) CType(f, Payments.RecordEntryForm).AutomaticButton.PerformClick()},
+            {"Payments.LoanCalculatorForm", Sub(f)
+                                                Dim c = CType(f, Payments.LoanCalculatorForm)
+                                                c.PAYMENTNUMBERBOX.Text = "3" : c.PAYMENTAMOUNTBOX.Text = "23.50" : c.FIRSTPAYMENTAMOUNTBOX.Text = "23.50"
+                                                c.ImageButton1.PerformClick()
+                                            End Sub}})
+        Ui.Sql("DELETE FROM Accounts WHERE Case_No = '" & id & "'")
+        Assert.Equal(id & "N/" & id & "S", Ui.Sql("SELECT CONCAT(REGION, '/', CITY) FROM automaticpayments WHERE CUSTOMERID = '" & id & "'", "mimenia"))
+    End Sub
+
+    <Fact>
+    Public Sub FirstLettersSettlementWritesTheRegionCityAndDate()
+        Dim id As String = "S" & Now.Ticks.ToString()
+        Ui.Sql("INSERT INTO CUSTOMERS (name, COMPANY, PASSWORD) VALUES ('Ann', '" & id & "', 'MONITOR')", "brirorix")
+        Dim main = OpenMain(id)
+        main.TextSlot04.Text = "Acme" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
+        Run(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
+            {"Payments.LetterForm", Sub(f) CType(f, Payments.LetterForm).OpenButton.PerformClick()},
+            {"Payments.DataEntryForm", Sub(f)
+                                           ' The user picks the customer's row.
+                                           Dim d = CType(f, Payments.DataEntryForm)
+                                           d.DataGrid.CurrentRowIndex = CType(d.DataGrid.DataSource, DataTable).Rows.IndexOf(CType(d.DataGrid.DataSource, DataTable).Select("COMPANY = '" & id & "'")(0))
+                                           d.SaveButton.PerformClick()
+                                       End Sub},
+            {"Payments.SettlementForm2", Sub(f)
+                                             Dim s = CType(f, Payments.SettlementForm2)
+                                             s.SETTLEMENTAMOUNTBOX.Text = "40"
+                                             s.ImageButton1.PerformClick()
+                                         End Sub}})
+        Ui.Sql("DELETE FROM CUSTOMERS WHERE COMPANY = '" & id & "'", "brirorix")
+        Assert.Equal(id & "N/" & id & "S/" & id & "D", Ui.Sql("SELECT CONCAT(PNID, '/', NTXX, '/', TXXA) FROM payments WHERE LAM = '" & id & "'", "collectionsmax"))
+    End Sub
+
+    ' Behind the supervisor gate: the section button points the boxes, the gate (after its success)
+    ' opens the group window as its dispatch does, and its heading shows the region and city.
+    <Fact>
+    Public Sub GroupWindowBehindTheGateShowsTheRegionAndCity()
+        Dim id As String = "G" & Now.Ticks.ToString()
+        Dim main = OpenMain(id)
+        main.ErrorInput.Text = "41961717"
+        Dim header As String = Nothing
+        Run(main, main.Button1, New Dictionary(Of String, Action(Of Form)) From {
+            {"App.Forms.LoginForm", Sub(gate)
+                                        Dim frmLogin As New App.Login.LoginForm
+                                        frmLogin.ShowInTaskbar = False
+                                        frmLogin.ShowDialog()
+                                    End Sub},
+            {"App.Login.LoginForm", Sub(f) header = CType(f, App.Login.LoginForm).HeaderLabel.Text}})
+        Assert.StartsWith(id & "N", header)
+        Assert.Contains(id & "S", header)
+    End Sub
+
+End Class
