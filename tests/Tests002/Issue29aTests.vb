@@ -26,6 +26,14 @@ Public Class Issue29aTests
         End Try
     End Sub
 
+    ' In the letters window's customer list the user picks the account's customer and saves.
+    Private Shared Sub SaveCustomer(ByVal f As Form, ByVal company As String)
+        Dim d = CType(f, Payments.DataEntryForm)
+        Dim table = CType(d.DataGrid.DataSource, DataTable)
+        d.DataGrid.CurrentRowIndex = table.Rows.IndexOf(table.Select("COMPANY = '" & company & "'")(0))
+        d.SaveButton.PerformClick()
+    End Sub
+
     <Fact>
     Public Sub CreditBureauAutomaticWritesTheRegionAndCity()
         Dim id As String = "A" & Now.Ticks.ToString()
@@ -51,12 +59,7 @@ Public Class Issue29aTests
         main.TextSlot04.Text = "Acme" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
         Run(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
             {"Payments.LetterForm", Sub(f) CType(f, Payments.LetterForm).OpenButton.PerformClick()},
-            {"Payments.DataEntryForm", Sub(f)
-                                           ' The user picks the customer's row.
-                                           Dim d = CType(f, Payments.DataEntryForm)
-                                           d.DataGrid.CurrentRowIndex = CType(d.DataGrid.DataSource, DataTable).Rows.IndexOf(CType(d.DataGrid.DataSource, DataTable).Select("COMPANY = '" & id & "'")(0))
-                                           d.SaveButton.PerformClick()
-                                       End Sub},
+            {"Payments.DataEntryForm", Sub(f) SaveCustomer(f, id)},
             {"Payments.SettlementForm2", Sub(f)
                                              Dim s = CType(f, Payments.SettlementForm2)
                                              s.SETTLEMENTAMOUNTBOX.Text = "40"
@@ -64,6 +67,20 @@ Public Class Issue29aTests
                                          End Sub}})
         Ui.Sql("DELETE FROM CUSTOMERS WHERE COMPANY = '" & id & "'", "brirorix")
         Assert.Equal(id & "N/" & id & "S/" & id & "D", Ui.Sql("SELECT CONCAT(PNID, '/', NTXX, '/', TXXA) FROM payments WHERE LAM = '" & id & "'", "collectionsmax"))
+    End Sub
+
+    ' The letters window's own save (a customer neither PAY nor MONITOR) writes its payment method row.
+    <Fact>
+    Public Sub FirstLettersOwnSaveWritesTheRegionCityAndDate()
+        Dim id As String = "M" & Now.Ticks.ToString()
+        Ui.Sql("INSERT INTO CUSTOMERS (name, COMPANY, PASSWORD) VALUES ('Ann', '" & id & "', 'OTHER')", "brirorix")
+        Dim main = OpenMain(id)
+        main.TextSlot04.Text = "Acme" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
+        Run(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
+            {"Payments.LetterForm", Sub(f) CType(f, Payments.LetterForm).OpenButton.PerformClick()},
+            {"Payments.DataEntryForm", Sub(f) SaveCustomer(f, id)}})
+        Ui.Sql("DELETE FROM CUSTOMERS WHERE COMPANY = '" & id & "'", "brirorix")
+        Assert.Equal(id & "N/" & id & "S/" & id & "D", Ui.Sql("SELECT CONCAT(REGION, '/', CITY, '/', ITEM_DATE) FROM PAYMENT_METHODS WHERE USERNAME = '" & id & "'", "brirorix"))
     End Sub
 
     ' Behind the supervisor gate: the section button points the boxes, the gate (after its success)
