@@ -1,5 +1,6 @@
-' Issue 29 (RegionBox, CityBox, DateBox): the co-debtor's "Automatic" and the letters window's
-' settlement save the main window's boxes in those fields' places, as their openers now point them.
+' Issue 29 (RegionBox, CityBox, DateBox): the co-debtor's "Automatic", the letters window's settlement
+' and own save, and the group window behind the gate read the main window's boxes in those fields'
+' places, as their openers now point them.
 
 <Collection("ui")>
 Public Class Issue29aTests
