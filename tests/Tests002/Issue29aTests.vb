@@ -70,18 +70,21 @@ Public Class Issue29aTests
         Assert.Equal(id & "N/" & id & "S/" & id & "D", Ui.Sql("SELECT CONCAT(PNID, '/', NTXX, '/', TXXA) FROM payments WHERE LAM = '" & id & "'", "collectionsmax"))
     End Sub
 
-    ' The letters window's own save (a customer neither PAY nor MONITOR) writes its payment method row.
+    ' The letters window's own save (a customer neither PAY nor MONITOR) writes its payment method row, then its request row (IN_REQUEST_INFO, BRIRORIX as the save).
     <Fact>
     Public Sub FirstLettersOwnSaveWritesTheRegionCityAndDate()
         Dim id As String = "M" & Now.Ticks.ToString()
         Ui.Sql("INSERT INTO CUSTOMERS (name, COMPANY, PASSWORD) VALUES ('Ann', '" & id & "', 'OTHER')", "brirorix")
         Dim main = OpenMain(id)
+        ' The letters window's Load sets LetterTable after its message, which is still up when the step clicks Open.
+        Payments.LetterForm.LetterTable = New DataTable
         main.TextSlot04.Text = "Acme" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
         Run(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
             {"Payments.LetterForm", Sub(f) CType(f, Payments.LetterForm).OpenButton.PerformClick()},
             {"Payments.DataEntryForm", Sub(f) SaveCustomer(f, id)}})
         Ui.Sql("DELETE FROM CUSTOMERS WHERE COMPANY = '" & id & "'", "brirorix")
         Assert.Equal(id & "N/" & id & "S/" & id & "D", Ui.Sql("SELECT CONCAT(REGION, '/', CITY, '/', ITEM_DATE) FROM PAYMENT_METHODS WHERE USERNAME = '" & id & "'", "brirorix"))
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM IN_REQUEST_INFO WHERE FULLNAME = '" & id & "'", "brirorix"))
     End Sub
 
     ' Behind the supervisor gate: the section button points the boxes, the gate (after its success)

@@ -71,7 +71,7 @@ Friend Class DataEntryForm
         Dim mydate As DateTime = DateTime.Now
         Dim today As String = mydate.ToShortDateString
         Dim intay As String = " "
-        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & LoginForm.SavedPasswordBox.Text & ";" + "; Connection Timeout=30" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & LoginForm.SavedPasswordBox.Text & ";" + "; Connection Timeout=30"
         cmd.Connection = cn
         Dim strproc As String = "PAYMENT METHOD " & TitleLabel.Text & " SET FOR " & StartDatePicker.Text & "."
         Try
@@ -106,9 +106,9 @@ Friend Class DataEntryForm
         Dim da As New MySqlDataAdapter
         LetterForm.LetterTable.Clear()
         Dim h As String = MainForm.StatusText
-        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & LoginForm.SavedPasswordBox.Text & ";" + "; Connection Timeout=30" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & LoginForm.SavedPasswordBox.Text & ";" + "; Connection Timeout=30"
         Dim froper As String = "SELECT * FROM `DAYS` WHERE `USERNAME`=@USERNAME"
-        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & LoginForm.SavedPasswordBox.Text & ";" + "; Connection Timeout=30" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & LoginForm.SavedPasswordBox.Text & ";" + "; Connection Timeout=30"
         Try
             cn.Open()
             Try
