@@ -339,6 +339,12 @@ Partial Friend NotInheritable Class MainForm
         CompanyBox2 = ValueBox
         SharedTextBox26 = TextSlot03
         SharedTextBox47 = ATTORNEYNAMEBOX
+        ' ReservationForm, PaymentForm and SettlementForm save these where DataEntryForm, PaymentForm2 and SettlementForm2 save CompanyBox to FaxBox.
+        SharedTextBox48 = TextSlot04
+        SharedTextBox49 = ValueBox
+        SharedTextBox50 = TextSlot09
+        SharedTextBox51 = PasswordBox
+        SharedTextBox52 = PhoneBox2
         Dim letters As New Payments.LetterForm
         letters.ShowInTaskbar = False
         letters.ShowDialog()
