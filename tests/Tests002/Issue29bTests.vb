@@ -85,14 +85,15 @@ Public Class Issue29bTests
     <Fact>
     Public Sub PatientPaymentSavesTheMainWindowBoxes()
         Dim id As String = NewId("P")
-        Dim seen = OpenReservation(id, "Patient", "Payments.PaymentForm",
+        OpenReservation(id, "Patient", "Payments.PaymentForm",
                         Sub(f)
                             Dim p = CType(f, Payments.PaymentForm)
                             p.PAYMENTNUMBERBOX.Text = "12" : p.PAYMENTAMOUNTBOX.Text = "150" : p.FIRSTPAYMENTAMOUNTBOX.Text = "50"
                             p.ImageButton1.PerformClick()
                         End Sub)
-        Assert.Equal("Acme/555/Acme-Acme Two-a@b.c / 1 Main St-555",
-                     Ui.Sql("SELECT CONCAT_WS('/', UPDATER4, UPDATER8, UPDATER28) FROM accounts WHERE ID = '" & id & "'", "alphacorp"))
+        Dim saved = Ui.Sql("SELECT CONCAT_WS('/', UPDATER4, UPDATER8, UPDATER28) FROM accounts WHERE ID = '" & id & "'", "alphacorp")
+        Ui.Sql("DELETE FROM accounts WHERE ID = '" & id & "'; DELETE FROM autonotes WHERE ACCOUNTNUM = '" & id & "'; DELETE FROM convos.notes WHERE ACCOUNTNUM = '" & id & "'", "alphacorp")
+        Assert.Equal("Acme/555/Acme-Acme Two-a@b.c / 1 Main St-555", saved)
     End Sub
 
     <Fact>
@@ -106,7 +107,9 @@ Public Class Issue29bTests
                                    End Sub)
         ' Its IMPORTPAY insert names 37 columns and 38 values, so the server refuses it (left as written).
         Assert.Contains(seen, Function(o) o.Message IsNot Nothing AndAlso o.Message.Contains("Column count"))
-        Assert.Equal(1, Jobs.Count("SELECT COUNT(*) FROM AGENTSTATEMENT WHERE CASHWAVEID = '" & id & "'", "collectionsmax"))
+        Dim rows = Jobs.Count("SELECT COUNT(*) FROM AGENTSTATEMENT WHERE CASHWAVEID = '" & id & "'", "collectionsmax")
+        Ui.Sql("DELETE FROM AGENTSTATEMENT WHERE CASHWAVEID = '" & id & "'; DELETE FROM POLICYHOLDERSTATEMENT WHERE POLICYHOLDERID = '" & id & "'", "collectionsmax")
+        Assert.Equal(1, rows)
     End Sub
 
 End Class
