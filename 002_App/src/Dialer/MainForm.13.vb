@@ -62,6 +62,7 @@ Partial Friend NotInheritable Class MainForm
         CodeBox = TextSlot01
         StatusText = ZipTextBox.Text
         PhoneBox = PhoneTextBox
+        SharedTextBox22 = RecordBox1
 
         ContextBox = SearchInput
         If ErrorInput.Text = LookupTables3.DecodeString(41962305) Then
@@ -107,6 +108,21 @@ Partial Friend NotInheritable Class MainForm
         QuantityBox = NotesTextBox
         DateBox = SourceBox
         NameBox = FirstInput
+        ' The card payment and the check entry's loan calculator, behind the gate, read these too.
+        ' ArchiveTable binds ArchiveInput, RecordBox2 and ExtraBox-BottomBox where these fields are
+        ' declared; no box is bound where the calculator's rate (SharedTextBox76) is: a blank box.
+        PointAccountBoxes()
+        SharedTextBox26 = TextSlot03
+        EighthBox = ThirdInput
+        NinthBox = FourthInput
+        SharedTextBox27 = RecordBox2
+        SharedTextBox62 = ArchiveInput
+        SharedTextBox71 = ExtraBox
+        SharedTextBox72 = LeftBox
+        SharedTextBox73 = RightBox
+        SharedTextBox74 = TopBox
+        SharedTextBox75 = BottomBox
+        SharedTextBox76 = New TextBox
 
         ContextBox = SearchInput
 
