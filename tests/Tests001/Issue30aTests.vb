@@ -3,24 +3,6 @@
 <Collection("ui")>
 Public Class Issue30aTests
 
-    ' Runs the action and answers each message box it shows with Yes; gives the boxes' captions.
-    Private Shared Function AnswerYes(ByVal action As Action) As List(Of String)
-        Dim asked As New List(Of String)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If f.Modal AndAlso f.Visible AndAlso f.GetType().FullName.Contains("MessageBox") Then asked.Add(f.Text) : f.DialogResult = DialogResult.Yes
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Stop()
-        End Try
-        Return asked
-    End Function
-
     <Fact>
     Public Sub ReportsDateLoadListsTheModulesAndDeleteAllRemovesThem()
         SignIn()
@@ -37,13 +19,13 @@ Public Class Issue30aTests
         ' under Mono (no data source: README, Under Mono), and the window goes on.
         Try : reports._clearButton.Select() : Catch ex As NullReferenceException : End Try
         ' Delete All on the empty list deletes nothing, then runs the Date load.
-        AnswerYes(Sub() Ui.Invoke(reports, "ConfirmReload", reports, EventArgs.Empty))
+        Answer(Sub() Ui.Invoke(reports, "ConfirmReload", reports, EventArgs.Empty), DialogResult.Yes)
         Assert.Equal(4, Count("accessmodules", "collections"))
         Assert.Equal(3, reports.BindingContext(reports.ResultGrid.DataSource).Count)
         ' A row chosen in the list moves its position.
         reports.BindingContext(reports.ResultGrid.DataSource).Position = 1
         Assert.Equal("m2", reports.ModuleNameBox.Text)
-        Dim asked = AnswerYes(Sub() Ui.Invoke(reports, "ConfirmReload", reports, EventArgs.Empty))
+        Dim asked = Answer(Sub() Ui.Invoke(reports, "ConfirmReload", reports, EventArgs.Empty), DialogResult.Yes)
         Assert.Equal({"Delete All Module Name", "Delete Module Names"}, asked.ToArray())
         Assert.Equal(1, Count("accessmodules", "collections"))
         Assert.Equal(1, Count("accessmodules", "collections", "Name = 'old'"))

@@ -4,24 +4,6 @@ Imports System.Threading
 <Collection("ui")>
 Public Class Issue9Tests
 
-    ' Runs the action and answers every question box it asks with the given button.
-    Private Shared Function Answer(ByVal action As Action, ByVal reply As DialogResult) As List(Of String)
-        Dim asked As New List(Of String)
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
-                                       If f.Modal AndAlso f.Visible AndAlso f.GetType().FullName.Contains("MessageBox") Then asked.Add(f.Text) : f.DialogResult = reply
-                                   Next
-                               End Sub
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Stop()
-        End Try
-        Return asked
-    End Function
-
     <Fact>
     Public Sub ModuleDeletionRemovesTheNamedServerModule()
         SignIn()

@@ -63,4 +63,22 @@ Friend Module Jobs
         Dim seen = Ui.Run(Sub() Ui.Invoke(control, "OnClick", EventArgs.Empty), Function(s) Ui.Opened(s, typeName))
         Return seen.Single(Function(o) o.TypeName = typeName)
     End Function
+
+    ' Runs the action and answers every question box it asks with the given button.
+    Function Answer(ByVal action As Action, ByVal reply As DialogResult) As List(Of String)
+        Dim asked As New List(Of String)
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                       If f.Modal AndAlso f.Visible AndAlso f.GetType().FullName.Contains("MessageBox") Then asked.Add(f.Text) : f.DialogResult = reply
+                                   Next
+                               End Sub
+        timer.Start()
+        Try
+            action()
+        Finally
+            timer.Stop()
+        End Try
+        Return asked
+    End Function
 End Module

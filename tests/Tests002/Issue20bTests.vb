@@ -33,10 +33,6 @@ Public Class Issue20bTests
         End Try
     End Function
 
-    Private Shared Function NewId(ByVal prefix As String) As String
-        Return prefix & Now.Ticks.ToString()
-    End Function
-
     <Fact>
     Public Sub CoDebtorEntryShowsTheCasesCoDebtors()
         Dim id As String = NewId("CB")

@@ -4,10 +4,6 @@
 <Collection("ui")>
 Public Class Issue26bTests
 
-    Private Shared Function NewId(ByVal prefix As String) As String
-        Return prefix & Now.Ticks.ToString()
-    End Function
-
     ' Shows the main window with its Details tab forward, on the account.
     Private Shared Function OpenMain(ByVal account As String) As Dialer.MainForm
         Dim main = Jobs.OpenMain()

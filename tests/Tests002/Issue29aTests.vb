@@ -15,18 +15,6 @@ Public Class Issue29aTests
         Return main
     End Function
 
-    ' Drive, with the start's exception handler: an exception is reported and the window goes on.
-    Private Shared Sub Run(ByVal main As Dialer.MainForm, ByVal button As Button, ByVal steps As Dictionary(Of String, Action(Of Form)))
-        Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
-        AddHandler Application.ThreadException, onError
-        Try
-            Drive(Sub() button.PerformClick(), steps)
-        Finally
-            RemoveHandler Application.ThreadException, onError
-            main.Hide()
-        End Try
-    End Sub
-
     ' In the letters window's customer list the user picks the account's customer and saves.
     Private Shared Sub SaveCustomer(ByVal f As Form, ByVal company As String)
         Dim d = CType(f, Payments.DataEntryForm)
@@ -40,7 +28,7 @@ Public Class Issue29aTests
         Dim id As String = "A" & Now.Ticks.ToString()
         Ui.Sql("INSERT INTO Accounts (Case_No, CODEBTOR1FIRSTNAME, CODEBTOR1LASTNAME, CODEBTOR1ADDRESS, CODEBTOR1CITY, CODEBTOR1STATE, CODEBTOR1ZIP) VALUES ('" & id & "', 'Ann', 'Lee', '1 Main St', 'Ogdenville', 'OR', '97000')")
         Dim main = OpenMain(id)
-        Run(main, main.CoBorrowerButton, New Dictionary(Of String, Action(Of Form)) From {
+        Press(main, main.CoBorrowerButton, New Dictionary(Of String, Action(Of Form)) From {
             {"App.Placeholder.CoBorrowerForm", Sub(f) CType(f, App.Placeholder.CoBorrowerForm).Button7.PerformClick()},
             {"Payments.RecordEntryForm", Sub(f) CType(f, Payments.RecordEntryForm).AutomaticButton.PerformClick()},
             {"Payments.LoanCalculatorForm", Sub(f)
@@ -58,7 +46,7 @@ Public Class Issue29aTests
         Ui.Sql("INSERT INTO CUSTOMERS (name, COMPANY, PASSWORD) VALUES ('Ann', '" & id & "', 'MONITOR')", "brirorix")
         Dim main = OpenMain(id)
         main.TextSlot04.Text = "Acme" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
-        Run(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
+        Press(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
             {"Payments.LetterForm", Sub(f) CType(f, Payments.LetterForm).OpenButton.PerformClick()},
             {"Payments.DataEntryForm", Sub(f) SaveCustomer(f, id)},
             {"Payments.SettlementForm2", Sub(f)
@@ -79,7 +67,7 @@ Public Class Issue29aTests
         ' The letters window's Load sets LetterTable after its message, which is still up when the step clicks Open.
         Payments.LetterForm.LetterTable = New DataTable
         main.TextSlot04.Text = "Acme" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
-        Run(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
+        Press(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
             {"Payments.LetterForm", Sub(f) CType(f, Payments.LetterForm).OpenButton.PerformClick()},
             {"Payments.DataEntryForm", Sub(f) SaveCustomer(f, id)}})
         Ui.Sql("DELETE FROM CUSTOMERS WHERE COMPANY = '" & id & "'", "brirorix")
@@ -95,7 +83,7 @@ Public Class Issue29aTests
         Dim main = OpenMain(id)
         main.ErrorInput.Text = "41961717"
         Dim header As String = Nothing
-        Run(main, main.Button1, New Dictionary(Of String, Action(Of Form)) From {
+        Press(main, main.Button1, New Dictionary(Of String, Action(Of Form)) From {
             {"App.Forms.LoginForm", Sub(gate)
                                         Dim frmLogin As New App.Login.LoginForm
                                         frmLogin.ShowInTaskbar = False

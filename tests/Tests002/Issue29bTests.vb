@@ -71,10 +71,6 @@ Public Class Issue29bTests
         End Try
     End Function
 
-    Private Shared Function NewId(ByVal prefix As String) As String
-        Return prefix & Now.Ticks.ToString()
-    End Function
-
     <Fact>
     Public Sub ReservationSaveRunsToItsHiddenConnection()
         Dim seen = OpenReservation(NewId("R"), "Renewal", Nothing, Nothing)

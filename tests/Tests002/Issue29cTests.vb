@@ -13,18 +13,6 @@ Public Class Issue29cTests
         Return main
     End Function
 
-    ' Drive, with the start's exception handler: an exception is reported and the window goes on.
-    Private Shared Sub Run(ByVal main As Dialer.MainForm, ByVal button As Button, ByVal steps As Dictionary(Of String, Action(Of Form)))
-        Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
-        AddHandler Application.ThreadException, onError
-        Try
-            Drive(Sub() button.PerformClick(), steps)
-        Finally
-            RemoveHandler Application.ThreadException, onError
-            main.Hide()
-        End Try
-    End Sub
-
     ' The gate, after its success, opens the launcher as its dispatch does.
     Private Shared Sub OpenLauncher(ByVal gate As Form)
         Dim frmLauncher As New App.Forms.LauncherForm
@@ -39,7 +27,7 @@ Public Class Issue29cTests
         main.ArchiveInput.Text = "555-0100"
         main.ExtraBox.Text = "Clerk" : main.LeftBox.Text = "2030-01-02" : main.RightBox.Text = "41"
         main.TopBox.Text = "Norwegian" : main.BottomBox.Text = id
-        Run(main, main.Button3, New Dictionary(Of String, Action(Of Form)) From {
+        Press(main, main.Button3, New Dictionary(Of String, Action(Of Form)) From {
             {"App.Forms.LoginForm", AddressOf OpenLauncher},
             {"App.Forms.LauncherForm", Sub(f) CType(f, App.Forms.LauncherForm).Button1.PerformClick()},
             {"Dialogs.MainForm", Sub(f)
@@ -62,7 +50,7 @@ Public Class Issue29cTests
         main.RecordBox2.Text = "patient_telephone"
         main.NameTextBox.Text = "1200"
         Dim calc As Dialogs.LoanCalculatorForm = Nothing
-        Run(main, main.Button3, New Dictionary(Of String, Action(Of Form)) From {
+        Press(main, main.Button3, New Dictionary(Of String, Action(Of Form)) From {
             {"App.Forms.LoginForm", AddressOf OpenLauncher},
             {"App.Forms.LauncherForm", Sub(f) CType(f, App.Forms.LauncherForm).Button2.PerformClick()},
             {"App.Forms.MainForm", Sub(f) CType(f, App.Forms.MainForm).ResetButton.PerformClick()},
@@ -80,7 +68,7 @@ Public Class Issue29cTests
         Dim main = OpenMain(id, "41962305")
         main.RecordBox1.Text = "Email"
         Dim shown As String = Nothing
-        Run(main, main.Button2, New Dictionary(Of String, Action(Of Form)) From {
+        Press(main, main.Button2, New Dictionary(Of String, Action(Of Form)) From {
             {"App.Forms.LoginForm", Sub(gate)
                                         Dim frmStockEntry As New AboutBox.StockEntryForm
                                         frmStockEntry.ShowInTaskbar = False

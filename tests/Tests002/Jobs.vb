@@ -97,4 +97,22 @@ Friend Module Jobs
     Function Count(ByVal sql As String, Optional ByVal database As String = "root") As Integer
         Return CInt(Ui.Sql(sql, database))
     End Function
+
+    ' Presses a main-window button through Drive, with the start's exception handler: an exception is
+    ' reported and the window goes on.
+    Sub Press(ByVal main As Dialer.MainForm, ByVal button As Button, ByVal steps As Dictionary(Of String, Action(Of Form)))
+        Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
+        AddHandler Application.ThreadException, onError
+        Try
+            Drive(Sub() button.PerformClick(), steps)
+        Finally
+            RemoveHandler Application.ThreadException, onError
+            main.Hide()
+        End Try
+    End Sub
+
+    ' An account id no other run has used.
+    Function NewId(ByVal prefix As String) As String
+        Return prefix & Now.Ticks.ToString()
+    End Function
 End Module
