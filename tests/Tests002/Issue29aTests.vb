@@ -64,8 +64,6 @@ Public Class Issue29aTests
         Dim id As String = "M" & Now.Ticks.ToString()
         Ui.Sql("INSERT INTO CUSTOMERS (name, COMPANY, PASSWORD) VALUES ('Ann', '" & id & "', 'OTHER')", "brirorix")
         Dim main = OpenMain(id)
-        ' The letters window's Load sets LetterTable after its message, which is still up when the step clicks Open.
-        Payments.LetterForm.LetterTable = New DataTable
         main.TextSlot04.Text = "Acme" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
         Press(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
             {"Payments.LetterForm", Sub(f) CType(f, Payments.LetterForm).OpenButton.PerformClick()},

@@ -1,50 +1,7 @@
 ' Issue 29 (SharedTextBox48–52): First Letters → StartupForm → ReservationForm and the two saves it
 ' opens, past the boxes the letters opener now points.
-Imports System.Reflection
-
 <Collection("ui")>
 Public Class Issue29bTests
-
-    ' As Jobs.Drive, but a window that shows while a message box is open (LetterForm and
-    ' ReservationForm report in their Load) is handed to its step once the box is answered and the
-    ' Load has gone on to its end, as for a user.
-    Private Shared Function Answer(ByVal action As Action, ByVal steps As Dictionary(Of String, Action(Of Form))) As List(Of OpenedForm)
-        Dim seen As New List(Of OpenedForm)
-        Dim handed As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
-        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
-        AddHandler timer.Tick, Sub()
-                                   Dim shown = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not handed.Contains(f)).ToList()
-                                   Dim boxes = shown.Where(Function(f) f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance) IsNot Nothing).ToList()
-                                   If boxes.Count > 0 Then shown = boxes
-                                   For Each f As Form In shown
-                                       handed.Add(f)
-                                       Dim o As New OpenedForm With {.TypeName = f.GetType().FullName, .Caption = f.Text, .Form = f}
-                                       If boxes.Contains(f) Then o.Message = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
-                                       seen.Add(o)
-                                       Dim stepFn As Action(Of Form) = Nothing
-                                       steps.TryGetValue(o.TypeName, stepFn)
-                                       Dim target As Form = f
-                                       f.BeginInvoke(New MethodInvoker(Sub()
-                                                                           Try
-                                                                               If stepFn IsNot Nothing Then stepFn(target)
-                                                                           Finally
-                                                                               If target.Modal Then target.DialogResult = DialogResult.Cancel Else target.Hide()
-                                                                           End Try
-                                                                       End Sub))
-                                   Next
-                               End Sub
-        Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) seen.Add(New OpenedForm With {.TypeName = "report", .Message = e.Exception.Message})
-        AddHandler Application.ThreadException, onError
-        timer.Start()
-        Try
-            action()
-        Finally
-            timer.Stop()
-            timer.Dispose()
-            RemoveHandler Application.ThreadException, onError
-        End Try
-        Return seen
-    End Function
 
     ' From the main window's Details tab on a new account, with the attorney letters flag that sends
     ' First Letters' Open to StartupForm, through to ReservationForm's OK with the given type; the

@@ -98,15 +98,52 @@ Friend Module Jobs
         Return CInt(Ui.Sql(sql, database))
     End Function
 
-    ' Presses a main-window button through Drive, with the start's exception handler: an exception is
-    ' reported and the window goes on.
-    Sub Press(ByVal main As Dialer.MainForm, ByVal button As Button, ByVal steps As Dictionary(Of String, Action(Of Form)))
-        Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) Return
+    ' As Jobs.Drive, but a window that shows while a message box is open (LetterForm and
+    ' ReservationForm report in their Load) is handed to its step once the box is answered and the
+    ' Load has gone on to its end, as for a user.
+    Function Answer(ByVal action As Action, ByVal steps As Dictionary(Of String, Action(Of Form))) As List(Of OpenedForm)
+        Dim seen As New List(Of OpenedForm)
+        Dim handed As New HashSet(Of Form)(Application.OpenForms.Cast(Of Form)())
+        Dim timer As New System.Windows.Forms.Timer With {.Interval = 50}
+        AddHandler timer.Tick, Sub()
+                                   Dim shown = Application.OpenForms.Cast(Of Form)().Where(Function(f) f.Visible AndAlso Not handed.Contains(f)).ToList()
+                                   Dim boxes = shown.Where(Function(f) f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance) IsNot Nothing).ToList()
+                                   If boxes.Count > 0 Then shown = boxes
+                                   For Each f As Form In shown
+                                       handed.Add(f)
+                                       Dim o As New OpenedForm With {.TypeName = f.GetType().FullName, .Caption = f.Text, .Form = f}
+                                       If boxes.Contains(f) Then o.Message = CStr(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f))
+                                       seen.Add(o)
+                                       Dim stepFn As Action(Of Form) = Nothing
+                                       steps.TryGetValue(o.TypeName, stepFn)
+                                       Dim target As Form = f
+                                       f.BeginInvoke(New MethodInvoker(Sub()
+                                                                           Try
+                                                                               If stepFn IsNot Nothing Then stepFn(target)
+                                                                           Finally
+                                                                               If target.Modal Then target.DialogResult = DialogResult.Cancel Else target.Hide()
+                                                                           End Try
+                                                                       End Sub))
+                                   Next
+                               End Sub
+        Dim onError As Threading.ThreadExceptionEventHandler = Sub(s, e) seen.Add(New OpenedForm With {.TypeName = "report", .Message = e.Exception.Message})
         AddHandler Application.ThreadException, onError
+        timer.Start()
         Try
-            Drive(Sub() button.PerformClick(), steps)
+            action()
         Finally
+            timer.Stop()
+            timer.Dispose()
             RemoveHandler Application.ThreadException, onError
+        End Try
+        Return seen
+    End Function
+
+    ' Presses a main-window button through Answer: an exception is reported and the window goes on.
+    Sub Press(ByVal main As Dialer.MainForm, ByVal button As Button, ByVal steps As Dictionary(Of String, Action(Of Form)))
+        Try
+            Answer(Sub() button.PerformClick(), steps)
+        Finally
             main.Hide()
         End Try
     End Sub
