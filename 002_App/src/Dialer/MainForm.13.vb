@@ -103,14 +103,12 @@ Partial Friend NotInheritable Class MainForm
         SharedTextBox30 = Me.QueryBox
         AddressBox2 = TextSlot06
         CountryBox = CountryTextBox
-        RegionBox = SeventhBox
-        CityBox = ModeBox
         QuantityBox = NotesTextBox
-        DateBox = SourceBox
         NameBox = FirstInput
-        ' The card payment and the check entry's loan calculator, behind the gate, read these too.
-        ' ArchiveTable binds ArchiveInput, RecordBox2 and ExtraBox-BottomBox where these fields are
-        ' declared; no box is bound where the calculator's rate (SharedTextBox76) is: a blank box.
+        ' The card payment and the check entry's loan calculator, behind the gate, read these too
+        ' (PointAccountBoxes: RegionBox, CityBox, DateBox and the others). ArchiveTable binds
+        ' ArchiveInput, RecordBox2 and ExtraBox-BottomBox where these fields are declared; no box
+        ' is bound where the calculator's rate (SharedTextBox76) is: a blank box.
         PointAccountBoxes()
         SharedTextBox26 = TextSlot03
         EighthBox = ThirdInput
