@@ -13,18 +13,6 @@ Public Class Issue10Tests
         Ui.Invoke(login, "AttemptLogin")
     End Sub
 
-    Private Shared Function Open(Of T As Form)(ByVal make As Func(Of T)) As T
-        SignIn()
-        Dim f As T = Nothing
-        Ui.Run(Sub()
-                   f = make()
-                   ' Mono's Form.Show throws in SetMenu for a form with a menu unless its handle exists first.
-                   Dim handle As IntPtr = f.Handle
-                   f.Show()
-               End Sub)
-        Return f
-    End Function
-
     <Fact>
     Public Sub PaymentReportListsThePaymentsOfTheChosenTableAndFilter()
         Ui.Sql("DELETE FROM payments")

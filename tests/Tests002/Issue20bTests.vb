@@ -5,15 +5,6 @@ Imports System.Threading
 <Collection("ui")>
 Public Class Issue20bTests
 
-    ' Shows the main window (its Load stops at its hidden connection string) and brings its Details
-    ' tab forward, where the entries are.
-    Private Shared Function OpenMain(ByVal account As String) As Dialer.MainForm
-        Dim main = Jobs.OpenMain()
-        main.MainTabs.SelectedTab = main.DetailsTab
-        main.ZipTextBox.Text = account
-        Return main
-    End Function
-
     ' Clicks the entry and hands the screen that opens to the step.
     Private Shared Function Click(ByVal main As Dialer.MainForm, ByVal entry As Button, ByVal typeName As String,
                                   ByVal stepFn As Action(Of Form)) As List(Of OpenedForm)
@@ -37,7 +28,7 @@ Public Class Issue20bTests
     Public Sub CoDebtorEntryShowsTheCasesCoDebtors()
         Dim id As String = NewId("CB")
         Ui.Sql("INSERT INTO Accounts (Case_No, CODEBTOR1FIRSTNAME) VALUES ('" & id & "', 'Ann')")
-        Dim main = OpenMain(id)
+        Dim main = OpenDetails(id)
         Dim shown As String = Nothing
         Dim seen = Click(main, main.CoBorrowerButton, "App.Placeholder.CoBorrowerForm",
                          Sub(f) shown = CType(f, App.Placeholder.CoBorrowerForm).CoBorrower1FirstName.Text)
@@ -48,7 +39,7 @@ Public Class Issue20bTests
     <Fact>
     Public Sub MessageEntrySavesTheMessageUnderTheAccount()
         Dim id As String = NewId("CM")
-        Dim main = OpenMain(id)
+        Dim main = OpenDetails(id)
         Dim seen = Click(main, main.CustomerMessageButton, "App.Records.CUSTOMERMESSAGE",
                          Sub(f)
                              Dim m = CType(f, App.Records.CUSTOMERMESSAGE)
@@ -61,7 +52,7 @@ Public Class Issue20bTests
     <Fact>
     Public Sub AddContactEntrySavesTheContact()
         Dim id As String = NewId("AC")
-        Dim main = OpenMain(id)
+        Dim main = OpenDetails(id)
         Dim seen = Click(main, main.AddContactButton, "AppForms.ADDContactForm",
                          Sub(f)
                              Dim c = CType(f, AppForms.ADDContactForm)
@@ -74,7 +65,7 @@ Public Class Issue20bTests
 
     <Fact>
     Public Sub AttorneyContactEntryWritesTheAttorneyBack()
-        Dim main = OpenMain(NewId("AT"))
+        Dim main = OpenDetails(NewId("AT"))
         Dim seen = Click(main, main.AttorneyContactButton, "AttorneyDialer.AttorneyContactForm",
                          Sub(f)
                              Dim a = CType(f, AttorneyDialer.AttorneyContactForm)
@@ -89,7 +80,7 @@ Public Class Issue20bTests
     Public Sub AttorneyLetterEntryShowsTheCaseAndWritesItBack()
         Dim id As String = (Now.Ticks Mod 1000000000L).ToString()
         Ui.Sql("INSERT INTO 41101docketnumberinfo (id, DOCKETNUMBER) VALUES (" & id & ", 'D-7')", "collectionsmax")
-        Dim main = OpenMain(id)
+        Dim main = OpenDetails(id)
         Dim shown As String = Nothing
         Dim seen = Click(main, main.AttorneyLetterButton, "CodeEntry.AttorneyLetterForm",
                          Sub(f)
@@ -104,7 +95,7 @@ Public Class Issue20bTests
 
     <Fact>
     Public Sub EmploymentEntryWritesTheEmploymentBack()
-        Dim main = OpenMain(NewId("EM"))
+        Dim main = OpenDetails(NewId("EM"))
         Dim seen = Click(main, main.EmploymentButton, "CodeEntry2.EmploymentForm",
                          Sub(f)
                              Dim m = CType(f, CodeEntry2.EmploymentForm)
@@ -117,14 +108,14 @@ Public Class Issue20bTests
 
     <Fact>
     Public Sub AssignedCommentsEntryOpensTheComments()
-        Dim main = OpenMain(NewId("AS"))
+        Dim main = OpenDetails(NewId("AS"))
         Dim seen = Opening(main, main.AssignedCommentsButton, "Dialer.MainForm3")
         Assert.True(Ui.Opened(seen, "Dialer.MainForm3"))
     End Sub
 
     <Fact>
     Public Sub FirstLettersEntryOpensTheLetters()
-        Dim main = OpenMain(NewId("FL"))
+        Dim main = OpenDetails(NewId("FL"))
         Dim seen = Opening(main, main.FirstLettersButton, "Payments.LetterForm")
         Assert.True(Ui.Opened(seen, "Payments.LetterForm"))
     End Sub

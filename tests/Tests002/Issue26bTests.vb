@@ -4,14 +4,6 @@
 <Collection("ui")>
 Public Class Issue26bTests
 
-    ' Shows the main window with its Details tab forward, on the account.
-    Private Shared Function OpenMain(ByVal account As String) As Dialer.MainForm
-        Dim main = Jobs.OpenMain()
-        main.MainTabs.SelectedTab = main.DetailsTab
-        main.ZipTextBox.Text = account
-        Return main
-    End Function
-
     <Fact>
     Public Sub CardPaymentRecordShowsTheCardBoxes()
         Login()
@@ -32,7 +24,7 @@ Public Class Issue26bTests
     <Fact>
     Public Sub FirstLettersPaymentSaveRunsToTheDatabase()
         Ui.Sql("INSERT INTO CUSTOMERS (name, COMPANY, PASSWORD) VALUES ('Ann', 'Acme', 'PAY')", "brirorix")
-        Dim main = OpenMain(NewId("FL"))
+        Dim main = OpenDetails(NewId("FL"))
         main.TextSlot04.Text = "Acme" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
         Dim seen As List(Of OpenedForm)
         ' As the start does, an exception is reported and the window goes on (the letters window's
@@ -62,7 +54,7 @@ Public Class Issue26bTests
     Public Sub SecondCoDebtorSaveWritesItsColumns()
         Dim id As String = NewId("C2")
         Ui.Sql("INSERT INTO codebtor (USERID) VALUES ('" & id & "')", "sys")
-        Dim main = OpenMain(id)
+        Dim main = OpenDetails(id)
         Try
             Drive(Sub() main.CoBorrowerButton.PerformClick(), New Dictionary(Of String, Action(Of Form)) From {
                 {"App.Placeholder.CoBorrowerForm", Sub(f)

@@ -7,9 +7,7 @@ Public Class Issue29bTests
     ' First Letters' Open to StartupForm, through to ReservationForm's OK with the given type; the
     ' window of the given type name takes the given step.
     Private Shared Function OpenReservation(ByVal account As String, ByVal type As String, ByVal typeName As String, ByVal stepFn As Action(Of Form)) As List(Of OpenedForm)
-        Dim main = Jobs.OpenMain()
-        main.MainTabs.SelectedTab = main.DetailsTab
-        main.ZipTextBox.Text = account
+        Dim main = OpenDetails(account)
         main.ATTORNEYLETTERSBOX.Text = "1"
         main.TextSlot04.Text = "Acme" : main.ValueBox.Text = "Acme Two" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
         Dim steps As New Dictionary(Of String, Action(Of Form)) From {

@@ -36,6 +36,14 @@ Friend Module Jobs
         Return main
     End Function
 
+    ' Shows the main window with its Details tab forward, on the account.
+    Function OpenDetails(ByVal account As String) As Dialer.MainForm
+        Dim main = OpenMain()
+        main.MainTabs.SelectedTab = main.DetailsTab
+        main.ZipTextBox.Text = account
+        Return main
+    End Function
+
     ' Runs the action; each window that shows is handed once to the step named by its type (if any),
     ' every other one (message boxes too) is recorded and closed, as Ui.Run does.
     Function Drive(ByVal action As Action, ByVal steps As Dictionary(Of String, Action(Of Form))) As List(Of OpenedForm)
