@@ -44,8 +44,13 @@ Public Class Issue29aTests
         Ui.Sql("INSERT INTO CUSTOMERS (name, COMPANY, PASSWORD) VALUES ('Ann', '" & id & "', 'MONITOR')", "brirorix")
         Dim main = OpenMain(id)
         main.TextSlot04.Text = "Acme" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
+        Dim listed As Integer = -1
         Press(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
-            {"Payments.LetterForm", Sub(f) CType(f, Payments.LetterForm).OpenButton.PerformClick()},
+            {"Payments.LetterForm", Sub(f)
+                                        Dim letters = CType(f, Payments.LetterForm)
+                                        letters.OpenButton.PerformClick()
+                                        listed = letters.LetterGrid.VisibleRowCount
+                                    End Sub},
             {"Payments.DataEntryForm", Sub(f) SaveCustomer(f, id)},
             {"Payments.SettlementForm2", Sub(f)
                                              Dim s = CType(f, Payments.SettlementForm2)
@@ -54,6 +59,8 @@ Public Class Issue29aTests
                                          End Sub}})
         Ui.Sql("DELETE FROM CUSTOMERS WHERE COMPANY = '" & id & "'", "brirorix")
         Assert.Equal(id & "N/" & id & "S/" & id & "D", Ui.Sql("SELECT CONCAT(PNID, '/', NTXX, '/', TXXA) FROM payments WHERE LAM = '" & id & "'", "collectionsmax"))
+        ' Issue 33: the letters grid, bound anew, holds the transactions row the save reloaded into its table.
+        Assert.Equal(1, listed)
     End Sub
 
     ' The letters window's own save (a customer neither PAY nor MONITOR) writes its payment method row, then its request row (IN_REQUEST_INFO, BRIRORIX as the save).

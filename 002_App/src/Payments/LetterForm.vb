@@ -99,6 +99,8 @@ Friend NotInheritable Class LetterForm
         LetterDateBox.DataBindings.Add(New Binding("TEXT", Dt, "ENGDATE"))
     End Sub
     Private Sub OpenButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OpenButton.Click
+        ' The grid lets go of the table while a save behind these windows refills it (see the README, Under Mono).
+        Me.LetterGrid.DataSource = Nothing
         If Dialer.MainForm.SharedTextBox56.Text = "1" Then
             Dim StartForm As New StartupForm
             StartForm.ShowInTaskbar = False
@@ -110,6 +112,7 @@ Friend NotInheritable Class LetterForm
             EntryForm.ShowInTaskbar = False
             EntryForm.ShowDialog()
         End If
+        Me.LetterGrid.DataSource = LetterTable
     End Sub
     Private Sub DeleteButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
         If MessageBox.Show(Dialer.LoginForm.ACERASE.Text, Dialer.LoginForm.FIRSTLETTERS.Text, MessageBoxButtons.YesNo, MessageBoxIcon.Question) = Windows.Forms.DialogResult.Yes Then

@@ -50,9 +50,10 @@ Namespace ClientManagement
         End Sub
 
         ' The box shares the grid's current row, so choosing a row puts its logname there. Bound anew
-        ' after ManagerForm, whose save refills the table.
+        ' after ManagerForm, whose save refills the table; the grid marks the row the box holds.
         Private Sub ShowManagers()
             ManagerGrid.DataSource = ManagerTable
+            If ManagerTable.Rows.Count > 0 Then ManagerGrid.CurrentRowIndex = BindingContext(ManagerTable).Position
             LogNameField.DataBindings.Clear()
             LogNameField.DataBindings.Add(New Binding("Text", ManagerTable, "logname"))
         End Sub
