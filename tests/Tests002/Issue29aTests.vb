@@ -13,6 +13,15 @@ Public Class Issue29aTests
         Return main
     End Function
 
+    ' As OpenMain, with a letters customer of the given type for the account and the customer boxes
+    ' First Letters' Open asks for filled.
+    Private Shared Function OpenLetters(ByVal account As String, ByVal customerType As String) As Dialer.MainForm
+        Ui.Sql("INSERT INTO CUSTOMERS (name, COMPANY, PASSWORD) VALUES ('Ann', '" & account & "', '" & customerType & "')", "brirorix")
+        Dim main = OpenMain(account)
+        main.TextSlot04.Text = "Acme" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
+        Return main
+    End Function
+
     ' In the letters window's customer list the user picks the account's customer and saves.
     Private Shared Sub SaveCustomer(ByVal f As Form, ByVal company As String)
         Dim d = CType(f, Payments.DataEntryForm)
@@ -41,9 +50,7 @@ Public Class Issue29aTests
     <Fact>
     Public Sub FirstLettersSettlementWritesTheRegionCityAndDate()
         Dim id As String = "S" & Now.Ticks.ToString()
-        Ui.Sql("INSERT INTO CUSTOMERS (name, COMPANY, PASSWORD) VALUES ('Ann', '" & id & "', 'MONITOR')", "brirorix")
-        Dim main = OpenMain(id)
-        main.TextSlot04.Text = "Acme" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
+        Dim main = OpenLetters(id, "MONITOR")
         Dim listed As Integer = -1
         Press(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
             {"Payments.LetterForm", Sub(f)
@@ -67,9 +74,7 @@ Public Class Issue29aTests
     <Fact>
     Public Sub FirstLettersOwnSaveWritesTheRegionCityAndDate()
         Dim id As String = "M" & Now.Ticks.ToString()
-        Ui.Sql("INSERT INTO CUSTOMERS (name, COMPANY, PASSWORD) VALUES ('Ann', '" & id & "', 'OTHER')", "brirorix")
-        Dim main = OpenMain(id)
-        main.TextSlot04.Text = "Acme" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
+        Dim main = OpenLetters(id, "OTHER")
         Press(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
             {"Payments.LetterForm", Sub(f) CType(f, Payments.LetterForm).OpenButton.PerformClick()},
             {"Payments.DataEntryForm", Sub(f) SaveCustomer(f, id)}})
