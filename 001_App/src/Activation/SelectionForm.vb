@@ -136,7 +136,7 @@ Public NotInheritable Class SelectionForm
   Private Sub SecondRadio_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondRadio.CheckedChanged
     If SecondRadio.Checked = True Then
       ' This placeholder text stays visible only if loading fails before the data source is set.
-      SecondCombo.Text = "NO SE CARGARON ABOGADOS"
+      FirstCombo.Text = "NO SE CARGARON ABOGADOS"
       cargaabogados()
 
     End If
@@ -147,7 +147,7 @@ Public NotInheritable Class SelectionForm
   Private Sub FirstRadio_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstRadio.CheckedChanged
 
     If FirstRadio.Checked = True Then
-      FirstCombo.Text = "NO SE CARGARON Colectores"
+      SecondCombo.Text = "NO SE CARGARON Colectores"
       cargacolectores()
 
     End If
