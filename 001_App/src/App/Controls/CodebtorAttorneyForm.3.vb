@@ -123,19 +123,18 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
                                & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
         Dim comeadd As String = ("SELECT * FROM customer")
-        Dim comecnt As String = ("SELECT * FROM customer")
+        Dim comecnt As String = ("SELECT * FROM paymentagreement")
         Dim comecom As String = ("SELECT * FROM paymentagreementfrequency")
-        Dim comecomon As String = ("SELECT * FROM customer")
-        Dim comecomonn As String = ("SELECT * FROM agent")
-        Dim comecomonon As String = ("SELECT * FROM paymentagreementfrequency")
+        Dim comecomon As String = ("SELECT * FROM agent")
+        Dim comecomonn As String = ("SELECT * FROM customer")
+        Dim comecomonon As String = ("SELECT * FROM agent")
         Dim comecomonont As String = ("SELECT * FROM paymentagreement")
         Dim comecomononet As String = ("SELECT * FROM agent")
         abc.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
                                & "uid=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
                                & "port=3306;" & "pwd=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
         ' the outer Catch handles a failed Open, the inner one a failed query; Finally closes the
-        ' connection either way, and the binding below still runs against whatever tables were
-        ' filled.
+        ' connection either way, and after either failure the handler returns without binding.
         Try
             'opens the mysqlconnection
             abc.Open()
@@ -196,10 +195,12 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
             Catch myerror As MySqlException
                 'display error message
                 MsgBox("Error " & myerror.Message)
+                Return
             End Try
         Catch myerror As MySqlException
             'display error message
             MessageBox.Show("Error " & myerror.Message)
+            Return
         Finally
             If abc.State <> ConnectionState.Closed Then
                 abc.Close()
@@ -293,10 +294,10 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         Select Case i
             ' on an empty table the removal is skipped and only the count label is refreshed.
             Case Is > 0
-                ' RowNumber is a position in DataGrid2's view, which matches the index in Rows
-                ' only while that view is unsorted.
+                ' RowNumber is a position in DataGrid2's view, so the row is taken from that
+                ' view rather than by its index in Rows.
                 Dim cr As DataGridCell = Me.DataGrid2.CurrentCell
-                RecordTable.Rows.RemoveAt(cr.RowNumber)
+                RecordTable.Rows.Remove(RecordTable.DefaultView(cr.RowNumber).Row)
             Case Else
 
         End Select
@@ -337,7 +338,12 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
                 'perform select query to retrieve the administration  table details 
                 xyz.Connection = abc
                 xyz.CommandText = sqlQuery
-                xyz.Parameters.AddWithValue("?proposaldate", ClientBox.Text)
+                Dim proposalDate As Date
+                If Date.TryParse(ClientBox.Text, proposalDate) Then
+                    xyz.Parameters.AddWithValue("?proposaldate", proposalDate)
+                Else
+                    xyz.Parameters.AddWithValue("?proposaldate", ClientBox.Text)
+                End If
                 xyz.Parameters.AddWithValue("?customerid", PortfolioBox.Text)
                 zzz.SelectCommand = xyz
                 ' Fill adds any paymentagreement columns the table lacks, because the adapter's
