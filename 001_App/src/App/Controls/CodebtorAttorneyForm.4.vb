@@ -141,8 +141,11 @@ Namespace App.Controls
             If (AmountBox.Text.Trim = LookupTables3.GetString(393197369)) Then
                 Exit Sub
             End If
-            ' CDbl raises InvalidCastException on text that is not numeric. This line sits outside
-            ' the Try below, which catches only MySqlException.
+            ' CDbl raises InvalidCastException on text that is not numeric, outside the Try below,
+            ' so a record whose amounts are not numeric is left out of the batch here.
+            If Not IsNumeric(AmountBox.Text) Then
+                Exit Sub
+            End If
             Dim amount As Double = CDbl(AmountBox.Text)
             Dim amountText As String = Format(amount, Lexicon.GetString(393197059))
             Dim amount2Text As String
@@ -151,6 +154,9 @@ Namespace App.Controls
             If (Amount2Box.Text.Trim = StringTables.GetString(1577521140)) Then
                 amount2Text = LookupTables5.GetString(393196821)
             Else
+                If Not IsNumeric(Amount2Box.Text) Then
+                    Exit Sub
+                End If
                 amount2 = CDbl(Amount2Box.Text)
                 amount2Text = Format(amount2, LookupTables.GetString(393197123))
             End If
@@ -159,6 +165,9 @@ Namespace App.Controls
             If (Amount3Box.Text.Trim = Lexicon.GetString(393197374)) Then
                 amount3Text = LookupTables3.GetString(393196829)
             Else
+                If Not IsNumeric(Amount3Box.Text) Then
+                    Exit Sub
+                End If
                 amount3 = CDbl(Amount3Box.Text)
                 amount3Text = Format(amount3, StringTable.GetString(393197226))
             End If
