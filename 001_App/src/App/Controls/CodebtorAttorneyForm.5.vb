@@ -35,8 +35,11 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
 
         ' The sentinel is compared with this exact spelling after trimming.
         If AmountBox.Text.Trim = "undifined" Then Exit Sub
-        ' This runs before the Try, so non-numeric text other than the sentinel throws out of the
-        ' sub. The MySqlException handler does not catch it.
+        ' This runs before the Try, so non-numeric text other than the sentinels in the amount,
+        ' number or quantity box leaves the sub here without saving.
+        If Not IsNumeric(AmountBox.Text) Then Exit Sub
+        If NumberBox.Text.Trim <> "TBA" AndAlso Not IsNumeric(NumberBox.Text) Then Exit Sub
+        If QuantityBox.Text.Trim <> "undifined" AndAlso Not IsNumeric(QuantityBox.Text) Then Exit Sub
         Dim val As Double = CDbl(AmountBox.Text)
         ' Pads to five integer digits and two decimals, for example 12.5 gives "00012.50".
         Dim sub_val As String = Format(val, "00000.00")
@@ -76,7 +79,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
             ' column list and the values list aligned when editing either.
             command.CommandText = "INSERT INTO clienttb(clientkey,batch,fname,mname,lname,clientclass,company,socialno,dateofbirth,race,gender,maritalstatus,position,employmenttype,address,aptoffice,floor,city,state,zip," _
             & "primaryphone,fax,primaryphonezone,faxzone,secondaryphone,additionalphone,secondaryphonezone,email,url,worktype,status,nationality,language,photo,signature,biometricsignature,alerttype,tracestatus,traceempregion,sub_ackt,sub_acct,sub_num,sub_val,sub_quan,sub_det,tname) " _
-            & "values(@a,@b,@c,@d,@e,@f,@g,@h,@i,@j,@k,@l,@m,@n,@o,@p,@q,@r,@s,@t,@u,@v,@w,@x,@y,@z,@aa,@ab,@ac,@ad,@ae,@af,@ag,@ah,@ai,@aj,@ak,@al,@am,@an,@ao,@ap,@aq,@ar,@as)"
+            & "values(@a,@b,@c,@d,@e,@f,@g,@h,@i,@j,@k,@l,@m,@n,@o,@p,@q,@r,@s,@t,@u,@v,@w,@x,@y,@z,@aa,@ab,@ac,@ad,@ae,@af,@ag,@ah,@ai,@aj,@ak,@al,@am,@an,@ao,@ap,@aq,@ar,@as,@af)"
             command.Prepare()
             command.Parameters.Add("@a", IdBox.Text)
             command.Parameters.Add("@b", FileNumberBox.Text)
@@ -180,6 +183,9 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         Dim det As String
 
         If AmountBox.Text.Trim = "TBA" Then Exit Sub
+        If Not IsNumeric(AmountBox.Text) Then Exit Sub
+        If NumberBox.Text.Trim <> "TBA" AndAlso Not IsNumeric(NumberBox.Text) Then Exit Sub
+        If QuantityBox.Text.Trim <> "undifined" AndAlso Not IsNumeric(QuantityBox.Text) Then Exit Sub
         Dim val As Double = CDbl(AmountBox.Text)
         ' No decimals here, unlike InsertRecord2, for example 125 gives "0125".
         Dim sub_val As String = Format(val, "0000")
@@ -215,7 +221,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
 
             command.CommandText = "INSERT INTO clienttb(clientkey,batch,fname,mname,lname,clientclass,company,socialno,dateofbirth,race,gender,maritalstatus,position,employmenttype,address,aptoffice,floor,city,state,zip," _
             & "primaryphone,fax,primaryphonezone,faxzone,secondaryphone,additionalphone,secondaryphonezone,email,url,worktype,status,nationality,language,photo,signature,biometricsignature,alerttype,tracestatus,traceempregion,sub_ackt,sub_acct,sub_num,sub_val,sub_quan,sub_det,tname) " _
-            & "values(@a,@b,@c,@d,@e,@f,@g,@h,@i,@j,@k,@l,@m,@n,@o,@p,@q,@r,@s,@t,@u,@v,@w,@x,@y,@z,@aa,@ab,@ac,@ad,@ae,@af,@ag,@ah,@ai,@aj,@ak,@al,@am,@an,@ao,@ap,@aq,@ar,@as)"
+            & "values(@a,@b,@c,@d,@e,@f,@g,@h,@i,@j,@k,@l,@m,@n,@o,@p,@q,@r,@s,@t,@u,@v,@w,@x,@y,@z,@aa,@ab,@ac,@ad,@ae,@af,@ag,@ah,@ai,@aj,@ak,@al,@am,@an,@ao,@ap,@aq,@ar,@as,@af)"
             command.Prepare()
             command.Parameters.Add("@a", IdBox.Text)
             command.Parameters.Add("@b", FileNumberBox.Text)
