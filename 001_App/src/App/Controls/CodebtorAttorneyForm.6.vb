@@ -15,6 +15,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         Dim adaptador As MySql.Data.MySqlClient.MySqlDataAdapter = New MySql.Data.MySqlClient.MySqlDataAdapter
         RecordTable.Clear()
 
+        DataGrid2.TableStyles.Clear()
         Call BuildPrimaryGridStyle()
         conexion.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";user id=" & App.Controls.LoginForm._lastUserBox.Text & "; password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";persistsecurityinfo=True" & ";database=" & App.Controls.LoginForm._lastUserBox.Text
 
