@@ -77,7 +77,7 @@ Partial Class LoginForm
         'CancelImageButton
         '
         Me.CancelImageButton.BackColor = System.Drawing.Color.Transparent
-        Me.CancelImageButton.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.CancelImageButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.CancelImageButton.HoverImage = CType(resources.GetObject("ImageButton2.HoverImage"), System.Drawing.Image)
         Me.CancelImageButton.Location = New System.Drawing.Point(152, 136)
         Me.CancelImageButton.Name = "CancelImageButton"
@@ -182,7 +182,7 @@ Partial Class LoginForm
         Me.PasswordBox.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
         Me.PasswordBox.Size = New System.Drawing.Size(128, 26)
         Me.PasswordBox.TabIndex = 150
-        Me.PasswordBox.Text = "a"
+        Me.PasswordBox.Text = ""
         '
         'PasswordTimer
         '
