@@ -34,6 +34,11 @@ Namespace Microsoft.Office.Interop.Word
                 Return _selection
             End Get
         End Property
+
+        ''' <summary>Ends this Word session: its documents are closed.</summary>
+        Public Sub Quit(Optional ByVal SaveChanges As Object = Nothing)
+            _documents.Opened.Clear()
+        End Sub
     End Class
 
     Public Class Documents
@@ -58,6 +63,9 @@ Namespace Microsoft.Office.Interop.Word
         End Property
 
         Public Sub [Select]()
+        End Sub
+
+        Public Sub Close(Optional ByVal SaveChanges As Object = Nothing)
         End Sub
     End Class
 

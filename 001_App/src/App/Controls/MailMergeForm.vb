@@ -58,7 +58,7 @@ Public NotInheritable Class MailMergeForm
         'EMAIL ADDRESS COLUMN
         Dim EmailColumn As New DataEntry.WrappedTextColumn()
         With EmailColumn
-            .MappingName = "EMAILADDRESS"
+            .MappingName = "EMAIL"
             .HeaderText = "EMAIL ADDRESS"
             .Width = 220
             .ReadOnly = True
@@ -174,6 +174,8 @@ HAVING dbo.ClientAccounts.NAME <> '.'"
                 ' skipped.
                 act.MailMerge.Execute()
             Catch ex As Exception
+                worddoc.Close(False)
+                wordapp.Quit(False)
                 Dim popup As New App.Export.ProcessKillerForm
                 popup.ShowInTaskbar = False
                 popup.ShowDialog()
@@ -182,6 +184,8 @@ HAVING dbo.ClientAccounts.NAME <> '.'"
 
         End With
 
+        worddoc.Close(False)
+        wordapp.Quit(False)
 
         act = Nothing
         word = Nothing
@@ -271,6 +275,8 @@ HAVING dbo.ClientAccounts.NAME <> '.'"
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         ' Stopping first makes the form hide only once, 10 seconds after the merge call returns.
         Timer1.Stop()
+        Me.ImageButton1.Visible = True
+        Me.ImageButton2.Visible = True
         Me.Hide()
     End Sub
 
