@@ -352,9 +352,9 @@ Public NotInheritable Class EditDialog
               ";User Id=" & LoginForm._lastUserBox.Text & _
               ";Password=" & LoginForm._lastPasswordBox.Text & ";Database=" & LoginForm._lastUserBox.Text & ";Allow Zero Datetime=true;TreatTinyAsBoolean=false"
         ' Open failures and query failures are caught separately, so the message names the step
-        ' that failed. Either way, dt1 keeps whatever was loaded (nothing, if the fill failed) and
-        ' the handler goes on to the binding step. Only MySqlException is caught; any other
-        ' exception leaves the handler.
+        ' that failed. A failed query ends the handler after its message; a failed open leaves dt1
+        ' empty and the handler goes on to the binding step. Only MySqlException is caught; any
+        ' other exception leaves the handler.
         Try
 
             ep1.Open()
@@ -371,6 +371,7 @@ Public NotInheritable Class EditDialog
                 eadapter1.Fill(dt1)
             Catch myerror As MySqlException
                 MsgBox("Error queing to data.  Error Returned is.  " & myerror.Message)
+                Exit Sub
             End Try
 
         Catch myerror As MySqlException
@@ -497,13 +498,13 @@ Public NotInheritable Class EditDialog
         If MainForm2.LookupResult = "COMMUNICATIONSHISTORYC" Then
             Me.TYPEBOX.DataBindings.Add(New Binding("Text", dt1, "COMMUNICATIONSHISTORYC"))
         End If
-        If MainForm2.LookupResult = "PAYHISTORY" Then
+        If MainForm2.LookupResult = "PAYHISTORY" AndAlso Me.TYPEBOX.DataBindings("Text") Is Nothing Then
             Me.TYPEBOX.DataBindings.Add(New Binding("Text", dt1, "PAYHISTORY"))
         End If
-        If MainForm2.LookupResult = "CLIENTSPAYHISTORY" Then
+        If MainForm2.LookupResult = "CLIENTSPAYHISTORY" AndAlso Me.TYPEBOX.DataBindings("Text") Is Nothing Then
             Me.TYPEBOX.DataBindings.Add(New Binding("Text", dt1, "CLIENTSPAYHISTORY"))
         End If
-        If MainForm2.LookupResult = "NCLIENTSPAYHISTORY" Then
+        If MainForm2.LookupResult = "NCLIENTSPAYHISTORY" AndAlso Me.TYPEBOX.DataBindings("Text") Is Nothing Then
             Me.TYPEBOX.DataBindings.Add(New Binding("Text", dt1, "NCLIENTSPAYHISTORY"))
         End If
         '================================= Customer Address's  =================================
@@ -926,6 +927,7 @@ Public NotInheritable Class EditDialog
 
                 If MainForm2.LookupResult = "PAYHISTORY" Then
                     ecom.CommandText = "UPDATE CREDITORPAYMENTHISTORY SET ORDERR =@ORDERR,TYPERFIELD=@TYPERFIELD,ORDERRTYPE=@ORDERRTYPE WHERE CLIENTCODES =@ORDERRTYPE"
+                    ecom.Parameters.Clear()
                     ecom.Parameters.Add("@ORDERR", MainForm2.SecondaryTextBox.Text)
                     ecom.Parameters.Add("@TYPERFIELD", Me.TextBox1.Text)
                     ecom.Parameters.Add("@ORDERRTYPE", ORDERSS)
@@ -933,6 +935,7 @@ Public NotInheritable Class EditDialog
 
                 If MainForm2.LookupResult = "CLIENTSPAYHISTORY" Then
                     ecom.CommandText = "UPDATE CLIENTSPAYHISTORY SET ORDERR =@ORDERR,TYPERFIELD=@TYPERFIELD,ORDERRTYPE=@ORDERRTYPE WHERE CLIENTCODES =@ORDERRTYPE"
+                    ecom.Parameters.Clear()
                     ecom.Parameters.Add("@ORDERR", MainForm2.SecondaryTextBox.Text)
                     ecom.Parameters.Add("@TYPERFIELD", Me.TextBox1.Text)
                     ecom.Parameters.Add("@ORDERRTYPE", ORDERSS)
@@ -940,6 +943,7 @@ Public NotInheritable Class EditDialog
 
                 If MainForm2.LookupResult = "NCLIENTSPAYHISTORY" Then
                     ecom.CommandText = "UPDATE NCLIENTSPAYHISTORY SET ORDERR =@ORDERR,TYPERFIELD=@TYPERFIELD,ORDERRTYPE=@ORDERRTYPE WHERE CLIENTCODES =@ORDERRTYPE"
+                    ecom.Parameters.Clear()
                     ecom.Parameters.Add("@ORDERR", MainForm2.SecondaryTextBox.Text)
                     ecom.Parameters.Add("@TYPERFIELD", Me.TextBox1.Text)
                     ecom.Parameters.Add("@ORDERRTYPE", ORDERSS)
@@ -1110,9 +1114,10 @@ Public NotInheritable Class EditDialog
                 ecom.ExecuteNonQuery()
 
             Catch myerror As MySqlException
-                ' Only MySqlException is shown here. Execution then continues below, so the dialog
-                ' still closes.
+                ' Only MySqlException is shown here. The method then returns, so the dialog
+                ' stays open.
                 MsgBox("These is an errorr: " & myerror.Message)
+                Exit Sub
             Finally
 
                 ' If Open failed, the connection is still Closed, and Close is skipped.
@@ -1123,8 +1128,8 @@ Public NotInheritable Class EditDialog
 
             End Try
 
-            ' This runs whether or not the update succeeded, because the catch above does not
-            ' leave the method. The main form shows the text from TextBox1 either way.
+            ' This runs only when the update succeeded, because the catch above leaves the
+            ' method. The main form then shows the text from TextBox1.
             MainForm2.PrimaryTextBox.Text = Me.TextBox1.Text
             Me.Hide()
             Me.Dispose()
@@ -1372,18 +1377,21 @@ Public NotInheritable Class EditDialog
             End If
             If MainForm2.LookupResult = "PAYHISTORY" Then
                 ecom.CommandText = "UPDATE CREDITORPAYMENTHISTORY SET ORDERR =@ORDERR,TYPERFIELD=@TYPERFIELD"
+                ecom.Parameters.Clear()
                 ecom.Parameters.Add("@ORDERR", MainForm2.SecondaryTextBox.Text)
                 ecom.Parameters.Add("@TYPERFIELD", UnLimitR)
                 ecom.Parameters.Add("@ORDERRTYPE", UnLimitR)
             End If
             If MainForm2.LookupResult = "CLIENTSPAYHISTORY" Then
                 ecom.CommandText = "UPDATE CLIENTSPAYHISTORY SET ORDERR =@ORDERR,TYPERFIELD=@TYPERFIELD"
+                ecom.Parameters.Clear()
                 ecom.Parameters.Add("@ORDERR", MainForm2.SecondaryTextBox.Text)
                 ecom.Parameters.Add("@TYPERFIELD", UnLimitR)
                 ecom.Parameters.Add("@ORDERRTYPE", UnLimitR)
             End If
             If MainForm2.LookupResult = "NCLIENTSPAYHISTORY" Then
                 ecom.CommandText = "UPDATE NCLIENTSPAYHISTORY SET ORDERR =@ORDERR,TYPERFIELD=@TYPERFIELD"
+                ecom.Parameters.Clear()
                 ecom.Parameters.Add("@ORDERR", MainForm2.SecondaryTextBox.Text)
                 ecom.Parameters.Add("@TYPERFIELD", UnLimitR)
                 ecom.Parameters.Add("@ORDERRTYPE", UnLimitR)
@@ -1529,9 +1537,10 @@ Public NotInheritable Class EditDialog
 
 
         Catch myerror As MySqlException
-            ' Only MySqlException is caught. PrimaryTextBox is still set to "SELECT" below, and
-            ' the dialog closes.
+            ' Only MySqlException is caught. The method then returns, so PrimaryTextBox keeps its
+            ' value and the dialog stays open.
             MsgBox("These is an errorr: " & myerror.Message)
+            Exit Sub
         Finally
 
             If ep.State <> ConnectionState.Closed Then
