@@ -63,7 +63,7 @@ Partial Public NotInheritable Class MainForm
             Dim rowNumber As Integer = cell.RowNumber
 
 
-            ResultTable.Rows.RemoveAt(rowNumber)
+            ResultTable.Rows.Remove(ResultTable.DefaultView(rowNumber).Row)
 
         End If
 
@@ -81,6 +81,7 @@ Partial Public NotInheritable Class MainForm
         Dim ul As New SearchForm()
         ul.ShowInTaskbar = False
         ul.ShowDialog()
+        ul.Dispose()
 
     End Sub
     Private Sub OpenFilterDialog(ByVal sender As Object, ByVal e As System.EventArgs) Handles ApplyButton.Click
@@ -89,6 +90,7 @@ Partial Public NotInheritable Class MainForm
         Dim ul As New OptionsForm2()
         ul.ShowInTaskbar = False
         ul.ShowDialog()
+        ul.Dispose()
 
     End Sub
 
