@@ -70,6 +70,9 @@ Namespace Microsoft.Office.Interop.Excel
     Public Class Workbook
         Private ReadOnly _sheets As New Sheets()
 
+        ''' <summary>Whether the workbook counts as saved; nothing here prompts to save.</summary>
+        Public Property Saved As Boolean
+
         Public ReadOnly Property Worksheets As Sheets
             Get
                 Return _sheets

@@ -54,6 +54,7 @@ Partial Public NotInheritable Class MainForm
             MessageBox.Show(StringTables.GetString(1577520332), LookupTables2.GetText(393197138), MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
+        Try
         With worksheet
             'Table Column Headings
             .Columns.ColumnWidth = 30
@@ -1041,13 +1042,15 @@ Partial Public NotInheritable Class MainForm
 
             ' SaveAs takes whatever path ExportSaveDialog holds at this point, so the dialog must
             ' have been completed before this method runs. An empty or unwritable path makes Excel
-            ' raise a COMException here, and the close, quit and message steps below are then not
-            ' reached.
+            ' raise a COMException here; the close and quit steps below still run, but the message
+            ' steps are then not reached.
             workbook.SaveAs(ExportSaveDialog.FileName)
         End With
+        Finally
 
-        ' Workbooks are closed before Quit. SaveAs has just stored the workbook, so it is marked
-        ' saved and Close raises no save prompt in the hidden instance.
+        ' Workbooks are closed before Quit. The workbook is marked saved first, so Close raises
+        ' no save prompt in the hidden instance.
+        workbook.Saved = True
         excelApp.Workbooks.Close()
         ' Application is the same Excel object as excelApp. Quit ends the Excel session, but the
         ' Excel process can stay alive until the runtime callable wrappers for excelApp, workbook
@@ -1059,6 +1062,7 @@ Partial Public NotInheritable Class MainForm
         workbook = Nothing
 
         excelApp = Nothing
+        End Try
         Me.Cursor = Cursors.Default
         ' Empties the bar once the file is saved, so a finished export does not leave a full bar
         ' behind.
