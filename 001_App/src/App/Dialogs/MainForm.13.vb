@@ -184,6 +184,7 @@ Partial Public NotInheritable Class MainForm
             ' The dialog is kept out of the taskbar because it is shown modally over this form.
             startForm.ShowInTaskbar = False
             startForm.ShowDialog()
+            startForm.Dispose()
         End If
     End Sub
 
@@ -403,6 +404,7 @@ Partial Public NotInheritable Class MainForm
             Dim startForm As New StartupForm
             startForm.ShowInTaskbar = False
             startForm.ShowDialog()
+            startForm.Dispose()
         End If
     End Sub
 
