@@ -149,8 +149,8 @@ Partial Public NotInheritable Class MainForm
                     .SelectCommand = cmd
                     .Fill(tbl)
                     FilterComboBox.DataSource = tbl
-                    ' The list shows the branch, but its selected value is the manager name.
-                    FilterComboBox.DisplayMember = "branch"
+                    ' The list shows the user id, but its selected value is the manager name.
+                    FilterComboBox.DisplayMember = "userid"
                     FilterComboBox.ValueMember = "mgrname"
                 End With
             Catch myerror As MySqlException
@@ -181,11 +181,11 @@ Partial Public NotInheritable Class MainForm
 
         ' With no rows there is no current cell to read, so the removal is skipped.
         If intRow > 0 Then
-            ' RowNumber is used directly as an index into ResultTable2.Rows, so it holds only
-            ' while the grid shows the rows in table order.
+            ' RowNumber is a position in the sorted view, so the row is taken from ResultTable2's
+            ' view rather than by its index in Rows.
             dt_cel = ResultsGrid.CurrentCell
             rowIndex = dt_cel.RowNumber
-            ResultTable2.Rows.RemoveAt(rowIndex)
+            ResultTable2.Rows.Remove(ResultTable2.DefaultView(rowIndex).Row)
 
         End If
 
@@ -229,7 +229,7 @@ Partial Public NotInheritable Class MainForm
         xlWs.Name = "Pastdue_Report"
         With xlWs
             .Columns.ColumnWidth = 30
-            .Range("I4").EntireColumn.Cells.NumberFormat = "dddd, mmmm dd, yyyy"
+            .Range("E4").EntireColumn.Cells.NumberFormat = "dddd, mmmm dd, yyyy"
             .Range("A4").Value = "Acct No."
             .Range("A4").Font.Bold = True
             ' Column B is text-formatted so Excel keeps names as typed.
@@ -289,17 +289,19 @@ Partial Public NotInheritable Class MainForm
             Next
         End With
         xl.Visible = False
-        ' The file is saved under the name chosen in the dialog.
-        xlWb.SaveAs(Me.ExportFileDialog.FileName)
-        xl.Workbooks.Close()
-        ' Quit ends the Excel instance started above. The references are cleared after it.
-        xl.Application.Quit()
+        Try
+            ' The file is saved under the name chosen in the dialog.
+            xlWb.SaveAs(Me.ExportFileDialog.FileName)
+        Finally
+            xlWb.Close(False)
+            ' Quit ends the Excel instance started above. The references are cleared after it.
+            xl.Application.Quit()
+            Me.Cursor = System.Windows.Forms.Cursors.Default
+        End Try
 
         xlWs = Nothing
         xlWb = Nothing
         xl = Nothing
-
-        Me.Cursor = System.Windows.Forms.Cursors.Default
         LoadProgress.Value = 0
         ExportButton.Text = "Export Pastdue"
         MessageBox.Show("Export to Excel Saved sucessfully. ")
