@@ -180,7 +180,7 @@ Partial Public NotInheritable Class MainForm
             B2 = ""
             B4 = ""
             B3 = ""
-            dt = B1 & B2 & FilterCombo.Text & v & B3 & B4
+            dt = B1 & B2 & MySqlHelper.EscapeString(FilterCombo.Text) & v & B3 & B4
         End If
 
         If ChkMonthGen.Checked And ChkAllSite.Checked Then
@@ -188,7 +188,7 @@ Partial Public NotInheritable Class MainForm
             B2 = ""
             B4 = ""
             B3 = ""
-            dt = B1 & B2 & FilterCombo.Text & v & B3 & CmbSiteOpt.Text & v & B4
+            dt = B1 & B2 & MySqlHelper.EscapeString(FilterCombo.Text) & v & B3 & MySqlHelper.EscapeString(CmbSiteOpt.Text) & v & B4
         End If
 
         If ChkWeekGen.Checked Then
@@ -196,7 +196,7 @@ Partial Public NotInheritable Class MainForm
             B2 = ""
             B4 = ""
             B3 = ""
-            dt = B1 & B2 & FilterCombo.Text & v & B3 & B4
+            dt = B1 & B2 & MySqlHelper.EscapeString(FilterCombo.Text) & v & B3 & B4
         End If
 
         If ChkWeekGen.Checked And ChkAllSite.Checked Then
@@ -204,7 +204,7 @@ Partial Public NotInheritable Class MainForm
             B2 = ""
             B3 = ""
             B4 = ""
-            dt = B1 & B2 & CmbSiteOpt.Text & v & B3 & FilterCombo.Text & v & B4
+            dt = B1 & B2 & MySqlHelper.EscapeString(CmbSiteOpt.Text) & v & B3 & MySqlHelper.EscapeString(FilterCombo.Text) & v & B4
         End If
 
         If ChkDateName.Checked Then
@@ -212,7 +212,7 @@ Partial Public NotInheritable Class MainForm
             B2 = ""
             B4 = ""
             B3 = ""
-            dt = B1 & B2 & FilterCombo.Text & v & B3 & B4
+            dt = B1 & B2 & MySqlHelper.EscapeString(FilterCombo.Text) & v & B3 & B4
         End If
 
         If ChkDateName.Checked And ChkAllSite.Checked Then
@@ -220,7 +220,7 @@ Partial Public NotInheritable Class MainForm
             B2 = ""
             B3 = ""
             B4 = ""
-            dt = B1 & B2 & CmbSiteOpt.Text & v & B3 & FilterCombo.Text & v & B4
+            dt = B1 & B2 & MySqlHelper.EscapeString(CmbSiteOpt.Text) & v & B3 & MySqlHelper.EscapeString(FilterCombo.Text) & v & B4
         End If
 
         If ChkYearGen.Checked Then
@@ -228,7 +228,7 @@ Partial Public NotInheritable Class MainForm
             B2 = ""
             B4 = ""
             B3 = ""
-            dt = B1 & B2 & FilterCombo.Text & v & B3 & B4
+            dt = B1 & B2 & MySqlHelper.EscapeString(FilterCombo.Text) & v & B3 & B4
         End If
 
         If ChkYearGen.Checked And ChkAllSite.Checked Then
@@ -236,7 +236,7 @@ Partial Public NotInheritable Class MainForm
             B2 = ""
             B3 = ""
             B4 = ""
-            dt = B1 & B2 & CmbSiteOpt.Text & v & B3 & FilterCombo.Text & v & B4
+            dt = B1 & B2 & MySqlHelper.EscapeString(CmbSiteOpt.Text) & v & B3 & MySqlHelper.EscapeString(FilterCombo.Text) & v & B4
         End If
 
         DbTable.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";uid=" & LoginForm._lastUserBox.Text & ";" & "pwd=" & LoginForm._lastPasswordBox.Text & ""
@@ -246,7 +246,7 @@ Partial Public NotInheritable Class MainForm
                 lstcmd.Connection = DbTable
                 lstcmd.CommandText = dt
                 myDA.SelectCommand = lstcmd
-                myDA.Fill(ResultTable3)
+                If Not String.IsNullOrEmpty(dt) Then myDA.Fill(ResultTable3)
             Catch ms As MySqlException
                 MsgBox("Melvazo - Possible Connection Error, Check the DSN settings..." & ms.Message)
             End Try
@@ -283,7 +283,7 @@ Partial Public NotInheritable Class MainForm
             B2 = ""
             B4 = ""
             B3 = ""
-            dt = B1 & B2 & B3 & CmbSiteOpt.Text & v & B4
+            dt = B1 & B2 & B3 & MySqlHelper.EscapeString(CmbSiteOpt.Text) & v & B4
         End If
 
         If ChkWeekGen.Checked Then
@@ -298,7 +298,7 @@ Partial Public NotInheritable Class MainForm
             B1 = ""
             B2 = ""
             B4 = ""
-            dt = B1 & B2 & CmbSiteOpt.Text & v & B4
+            dt = B1 & B2 & MySqlHelper.EscapeString(CmbSiteOpt.Text) & v & B4
         End If
 
         If ChkDateName.Checked Then
@@ -313,7 +313,7 @@ Partial Public NotInheritable Class MainForm
             B1 = ""
             B2 = ""
             B4 = ""
-            dt = B1 & B2 & CmbSiteOpt.Text & v & B4
+            dt = B1 & B2 & MySqlHelper.EscapeString(CmbSiteOpt.Text) & v & B4
         End If
 
         If ChkYearGen.Checked Then
@@ -328,7 +328,7 @@ Partial Public NotInheritable Class MainForm
             B1 = ""
             B2 = ""
             B4 = ""
-            dt = B1 & B2 & CmbSiteOpt.Text & v & B4
+            dt = B1 & B2 & MySqlHelper.EscapeString(CmbSiteOpt.Text) & v & B4
         End If
 
         DbTable.ConnectionString = "server=" & LoginForm._lastServerBox.Text & ";uid=" & LoginForm._lastUserBox.Text & ";" & "pwd=" & LoginForm._lastPasswordBox.Text & ""
@@ -338,7 +338,7 @@ Partial Public NotInheritable Class MainForm
                 lstcmd.Connection = DbTable
                 lstcmd.CommandText = dt
                 myDA.SelectCommand = lstcmd
-                myDA.Fill(ResultTable3)
+                If Not String.IsNullOrEmpty(dt) Then myDA.Fill(ResultTable3)
             Catch ms As MySqlException
                 MsgBox("Melvazo - Possible Connection Error, Check the DSN settings..." & ms.Message)
             End Try
