@@ -124,7 +124,8 @@ Partial Public NotInheritable Class MainForm
             Dim rowNumber As Integer
             currentCell = ResultsGrid.CurrentCell
             rowNumber = currentCell.RowNumber
-            ResultTable3.Rows.RemoveAt(rowNumber)
+            Dim gridManager As CurrencyManager = CType(ResultsGrid.BindingContext(ResultsGrid.DataSource, ResultsGrid.DataMember), CurrencyManager)
+            ResultTable3.Rows.Remove(CType(gridManager.List(rowNumber), DataRowView).Row)
         End If
         UpdateRecordCount2()
     End Sub
@@ -170,15 +171,18 @@ Partial Public NotInheritable Class MainForm
         ExportToFileAndNotify()
     End Sub
 
+    Private _csvExportOk As Boolean
+
     Private Sub ExportToFileAndNotify()
         ExportCsv(ExportFileDialog.FileName, ResultTable3, -1)
         Me.Cursor = Cursors.Default
-        MessageBox.Show(LookupTables6.GetString(393195995), LookupTables4.GetString(393195599), MessageBoxButtons.OK, MessageBoxIcon.Information)
+        If _csvExportOk Then MessageBox.Show(LookupTables6.GetString(393195995), LookupTables4.GetString(393195599), MessageBoxButtons.OK, MessageBoxIcon.Information)
     End Sub
 
     Public Sub ExportCsv(ByVal fileName As String, ByVal table As DataTable, Optional ByVal skipColumn As Integer = -1)
         Dim strVal As String = StringTables.GetString(1577521140)
-        Dim writer As System.IO.StreamWriter
+        Dim writer As System.IO.StreamWriter = Nothing
+        _csvExportOk = False
         Try
             writer = New System.IO.StreamWriter(fileName, False)
             For Each column As DataColumn In table.Columns
@@ -190,38 +194,48 @@ Partial Public NotInheritable Class MainForm
             writer.WriteLine()
         Catch ex As Exception
             MessageBox.Show(LookupTables5.GetString(393195578) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
+            CloseWriterQuietly(writer)
             Return
         End Try
         For Each row As DataRow In table.Rows
 
             Dim columnIndex As Integer = 0
             strVal = LookupTables6.GetString(393197354)
-
-            For Each item As Object In row.ItemArray
-                columnIndex += 1
-                If columnIndex = skipColumn Then Continue For
-                writer.Write(strVal)
-                If TypeOf item Is String Then
-                    writer.Write(""""c)
-                    writer.Write(item)
-                    writer.Write(""""c)
-                Else
-                    writer.Write(item)
-                End If
-                strVal = LookupTables4.GetString(393197173)
-            Next
             Try
 
+                For Each item As Object In row.ItemArray
+                    columnIndex += 1
+                    If columnIndex = skipColumn Then Continue For
+                    writer.Write(strVal)
+                    If TypeOf item Is String Then
+                        writer.Write(""""c)
+                        writer.Write(CStr(item).Replace("""", """"""))
+                        writer.Write(""""c)
+                    Else
+                        writer.Write(item)
+                    End If
+                    strVal = LookupTables4.GetString(393197173)
+                Next
                 writer.WriteLine()
             Catch ex As Exception
                 MessageBox.Show(LookupTables5.GetString(393195577) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                CloseWriterQuietly(writer)
                 Return
             End Try
         Next
         Try
             writer.Close()
+            _csvExportOk = True
         Catch ex As Exception
             MessageBox.Show(LookupTables3.GetString(393195862) & ex.Message, "0", MessageBoxButtons.OK, MessageBoxIcon.Information)
+        End Try
+    End Sub
+
+    Private Shared Sub CloseWriterQuietly(ByVal writer As System.IO.StreamWriter)
+        If writer Is Nothing Then Return
+        Try
+            writer.Close()
+        Catch
         End Try
     End Sub
 
