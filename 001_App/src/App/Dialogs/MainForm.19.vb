@@ -32,10 +32,11 @@ Partial Public NotInheritable Class MainForm
         ' reached.
         excelapp = New Excel.ApplicationClass
         Dim excelbook As Excel.Workbook
+        Dim sheet1 As Excel.Worksheet = Nothing
         ' Add without a template gives a new workbook with Excel's default set of sheets.
         ' Worksheets is 1-based, so index 1 is the first sheet.
+        Try
         excelbook = excelapp.Workbooks.Add
-        Dim sheet1 As Excel.Worksheet
         sheet1 = excelbook.Worksheets(1)
         ' Excel rejects a sheet name longer than 31 characters or one containing : \ / ? * [ ], so
         ' the looked-up text must stay within those rules or this assignment throws.
@@ -418,6 +419,9 @@ Partial Public NotInheritable Class MainForm
         ' FileFormat argument is passed, so Excel picks the format from its own defaults for
         ' SaveAs.
         excelbook.SaveAs(saveExcel.FileName)
+        Finally
+        ' A workbook left unsaved by an earlier error must not hold the hidden instance open with a prompt.
+        excelapp.DisplayAlerts = False
         ' Saving first leaves the workbook with no unsaved changes, so closing the workbooks does
         ' not stop to ask about saving. Close runs before Quit so that no open workbook holds up
         ' the shutdown.
@@ -429,6 +433,7 @@ Partial Public NotInheritable Class MainForm
         sheet1 = Nothing
         excelbook = Nothing
         excelapp = Nothing
+        End Try
         ' The cursor goes back to the default here; this method never sets a different cursor
         ' itself.
         Cursor = System.Windows.Forms.Cursors.Default
