@@ -44,10 +44,12 @@ Public NotInheritable Class PrintPreviewForm
 
             Catch myerror As MySql.Data.MySqlClient.MySqlException
                 MsgBox("ERROR IN EXECUTION" & myerror.Message())
+                Exit Sub
             End Try
 
         Catch ex As MySql.Data.MySqlClient.MySqlException
             MessageBox.Show("ERROR IN CONNECTION" & ex.Message())
+            Exit Sub
 
         Finally
             If conn.State <> ConnectionState.Closed Then
