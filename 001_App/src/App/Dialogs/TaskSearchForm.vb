@@ -60,7 +60,7 @@ Partial Public NotInheritable Class TaskSearchForm
         '/////////////////////////////////////////////////////////////////
         Me.DataGrid1.TableStyles.Add(ts)
         '//////////////////////////////////////////////////////////////////
-        Dim strSQLCommand As String = "SELECT * FROM ADMINLOGINS"
+        Dim strSQLCommand As String = "SELECT USERNAME, ACTIVE FROM ADMINLOGINS"
         '///////////////////////////////////////////////////////////////////////        
         conConnection.ConnectionString = "SERVER=" & LoginForm._lastServerBox.Text & ";UID=" & LoginForm._lastUserBox.Text & ";PWD=" & LoginForm._lastPasswordBox.Text & ";DATABASE=" & App.Controls.LoginForm._lastUserBox.Text & ";"
         '////////////////////////////////////////////////////////////////////////
