@@ -169,7 +169,7 @@ Public NotInheritable Class cv
         Try
 
             ' pushdatatoform returns an empty table when ODBC fails, so a missing Record_ID,
-            ' Numbertodial, Status, Last_Note or Phone_Type column makes the binding below fail
+            ' Numbertodial, Status, Last_Note, Phone_Type or Disposition_Date column makes the binding below fail
             ' and lands in the catch.
             myDataTable = pushdatatoform(justFolder, justFile)
 
@@ -178,7 +178,7 @@ Public NotInheritable Class cv
             STATUSBOX.DataBindings.Add(New Binding("Text", myDataTable, "Status"))
             LASTNOTEBOX.DataBindings.Add(New Binding("Text", myDataTable, "Last_Note"))
             PHONETYPEBOX.DataBindings.Add(New Binding("Text", myDataTable, "Phone_Type"))
-            DISPODATEBOX.DataBindings.Add(New Binding("Text", myDataTable, "Status"))
+            DISPODATEBOX.DataBindings.Add(New Binding("Text", myDataTable, "Disposition_Date"))
 
             fullycombodatatable = myDataTable
             Me.Cursor = Cursors.Default
@@ -325,7 +325,7 @@ Public NotInheritable Class cv
 
         ' The text driver treats the Dbq folder as the database and the file name as the table.
         Dim CsvFile As String = "Driver={Microsoft Text Driver (*.txt; *.csv)};" & _
-                "Dbq=" & FOLDERLOCATION & ";" & "Extensions=txt;"
+                "Dbq=" & FOLDERLOCATION & ";" & "Extensions=asc,csv,tab,txt;"
 
 
         Dim CsvConnection As New Odbc.OdbcConnection(CsvFile)
@@ -444,12 +444,12 @@ Public NotInheritable Class cv
             command.Parameters.Add("@calltime", Date.Now.ToShortTimeString)
             command.Parameters.Add("@calldatetime", Date_ & time_ & timetime)
             command.Parameters.Add("@calldate", Date_.ToString)
-            command.Parameters.Add("@tbluserIDfield", ultracustomertable____)
+            command.Parameters.Add("@tbluserIDfield", App.Controls.LoginForm._lastUserBox.Text)
             command.Parameters.Add("@tblconsentphone_number", PHONEBOX.Text)
             command.Parameters.Add("@tbltype_descriptionfield", PHONETYPEBOX.Text)
             command.Parameters.Add("@tblstatus_descriptionfield", STATUSBOX.Text)
             command.Parameters.Add("@tblstatus_descriptionfield2", LASTNOTEBOX.Text)
-            command.Parameters.Add("@tbldispoField", DISPODATEBOX.Text)
+            command.Parameters.Add("@tbldispoField", ultracustomertable____)
             command.Parameters.Add("@calldirectiontable", Calldir)
             command.ExecuteNonQuery()
 
