@@ -31,6 +31,8 @@ Partial Public NotInheritable Class ExportForm
         Dim oExcel As New Excel.Application
         Dim oBook As Excel.Workbook
         Dim oSheet As Excel.Worksheet
+        Dim bQuit As Boolean = False
+        Try
 
 
         '------------------------------------------------------------
@@ -558,8 +560,8 @@ Partial Public NotInheritable Class ExportForm
         oExcel.Visible = False
         ' The target path comes from the save dialog's FileName, so the dialog must have been
         ' completed before this method is called. AccessMode xlNoChange keeps the workbook's
-        ' current access mode. A COM error raised here leaves the method before the workbooks are
-        ' closed and before Excel is asked to quit.
+        ' current access mode. A COM error raised here skips the steps below, and the Finally
+        ' block then closes the workbooks and asks Excel to quit.
         oBook.SaveAs(Me.SaveFileDialog1.FileName, AccessMode:=Excel.XlSaveAsAccessMode.xlNoChange)
         ' This closes every workbook of this Excel instance. It runs right after the save, so
         ' there are no unsaved changes left to prompt about.
@@ -567,6 +569,7 @@ Partial Public NotInheritable Class ExportForm
         ' Quit is called only after the workbooks are closed, so the instance has nothing open
         ' when it is asked to exit.
         oExcel.Application.Quit()
+        bQuit = True
         ' The panel is hidden only after a successful save. An exception at any earlier step
         ' leaves it visible.
         Me.ThirdPanel.Visible = False
@@ -584,6 +587,14 @@ Partial Public NotInheritable Class ExportForm
         ' The bar is reset after the export. Maximum keeps this run's count until the next call
         ' sets it again.
         Me.Progress.Value = 0
+
+        Finally
+            If oExcel IsNot Nothing AndAlso Not bQuit Then
+                oExcel.DisplayAlerts = False
+                oExcel.Workbooks.Close()
+                oExcel.Quit()
+            End If
+        End Try
 
     End Sub
 
