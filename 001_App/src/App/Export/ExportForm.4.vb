@@ -104,6 +104,7 @@ Namespace App.Export
 
             Catch myerror As MySqlException
                 MsgBox("Error is " + myerror.Message)
+                Throw
             Finally
                 If connection.State <> ConnectionState.Closed Then connection.Close()
 
@@ -121,12 +122,16 @@ Namespace App.Export
             ' The pass count is read once, before any deletes, so later changes to ResultTable do
             ' not change it; with zero rows nothing is deleted, but the reload and the success
             ' message below still run.
+            Try
             For row As Integer = 1 To CInt(count.ToString)
                 ' DeleteRecord reads ModuleNameBox, which follows the list's current row
                 ' (the loads bind it); RefreshModuleList moves the list on to the next row.
                 DeleteRecord()
                 RefreshModuleList()
             Next
+            Catch myerror As MySqlException
+                Exit Sub
+            End Try
 
             If KeywordOption.Checked = True Then
                 LoadByKeyword()
