@@ -6,9 +6,10 @@ Public NotInheritable Class NumberInputForm
     End Sub
 
     Private Sub ImageButton4_Click() Handles SubmitButton.Click
-        ' Only the literal 0.00 is refused; the text is not parsed, so 0 or any other input passes
-        ' unchanged.
-        If NumberBox.Text.Trim = "0.00" Then
+        ' The text is parsed as a number; anything that is not an amount greater than zero is
+        ' refused.
+        Dim amount As Decimal
+        If Not Decimal.TryParse(NumberBox.Text.Trim, amount) OrElse amount <= 0D Then
             MessageBox.Show("This amount is not valid.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
         Else
             ExportForm.PrimaryTextBox.Text = Me.NumberBox.Text
