@@ -59,11 +59,13 @@ Public Class ClaimForm
             Catch myerror As MySqlException
 
                 MsgBox("HAS THE FOLLOWING ERROR!" & myerror.Message)
+                Exit Sub
 
             End Try
 
         Catch myerror As MySqlException
             MessageBox.Show("Has the following error: " & myerror.Message)
+            Exit Sub
         Finally
 
             ' The inner Try catches Fill errors, so the outer Catch only sees failures from Open.
@@ -168,7 +170,7 @@ Public Class ClaimForm
 
         ' The WHERE clause reuses @taskname, so TASKNAME keeps its value and the row is picked by
         ' the main form's current code.
-        EXECUTE.CommandText = ("UPDATE  claimsmaxx1 SET TASKNAME =@taskname, TASKTYPE =@tasktype,TASKDONEBY =@taskby, TASKDONEDATE =@taskdate,TASKSTATUS =@taskstatus,TASKDONE =@taskstate WHERE TASKNAME=@taskname")
+        EXECUTE.CommandText = ("UPDATE  claimsmaxx1 SET TASKNAME =@taskname, TASKTYPE =@tasktype,TASKDONEBY =@taskby, TASKDONEDATE =@taskdate,TASKSTATUS =@taskstatus,TASKDONE =@taskdone WHERE TASKNAME=@taskname")
         EXECUTE.Parameters.Add("@taskname", Billing.MainForm.CodeBox.Text)
         EXECUTE.Parameters.Add("@tasktype", TitleLabel.Text)
         EXECUTE.Parameters.Add("@taskby", StatusTypeBox.Text)
