@@ -217,6 +217,7 @@ Public Class LetterRateForm
 
         Catch myerror As MySqlException
             MsgBox("" & myerror.Message)
+            Exit Sub
 
         Finally
 
