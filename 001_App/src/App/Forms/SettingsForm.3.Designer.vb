@@ -82,6 +82,7 @@ Partial Public NotInheritable Class SettingsForm
         Dim editor As New ProductEditorForm()
         editor.ShowInTaskbar = False
         editor.ShowDialog()
+        editor.Dispose()
     End Sub
 
     Private Sub OnConfigButtonClick(sender As Object, e As EventArgs) Handles ThirdButton.Click
