@@ -82,6 +82,7 @@ Public NotInheritable Class UpdaterForm
             Dim login As New LoginForm
             login.ShowInTaskbar = False
             login.ShowDialog()
+            login.Dispose()
             Exit Sub
         End If
 
@@ -108,14 +109,26 @@ Public NotInheritable Class UpdaterForm
                 RemoteVersion = reader.ReadToEnd()
                 reader.Close()
 
-                Dim myclient As New WebClient
-                myclient.DownloadFile(DownloadUrl, versionFilePath)
+                Try
+                    Dim myclient As New WebClient
+                    myclient.DownloadFile(DownloadUrl, versionFilePath)
+                Catch ex As WebException
+                    Me.Hide()
+                    Using login As New LoginForm
+                        login.ShowInTaskbar = False
+                        login.ShowDialog()
+                    End Using
+                    Exit Sub
+                End Try
 
                 CloseTimer.Start()
                 Exit Sub
             Else
-                Dim myclient As New WebClient
-                myclient.DownloadFile(DownloadUrl, versionFilePath)
+                Try
+                    Dim myclient As New WebClient
+                    myclient.DownloadFile(DownloadUrl, versionFilePath)
+                Catch ex As WebException
+                End Try
                 Me.Hide()
 
                 Dim login As New LoginForm
@@ -146,7 +159,11 @@ Public NotInheritable Class UpdaterForm
         reader.Close()
 
         If Not IsNumeric(localVersion) Then
-            Call Me.UpdateTimer.Start()
+            Me.Hide()
+            Using login As New LoginForm
+                login.ShowInTaskbar = False
+                login.ShowDialog()
+            End Using
             Exit Sub
         End If
 
@@ -166,7 +183,11 @@ Public NotInheritable Class UpdaterForm
             System.Diagnostics.Process.Start(Application.StartupPath & StringTables.Ⴃ(1577521065) & updaterName)
             End
         End If
-        Call UpdateTimer.Start()
+        Me.Hide()
+        Using login As New LoginForm
+            login.ShowInTaskbar = False
+            login.ShowDialog()
+        End Using
     End Sub
 
     Private Sub CloseTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles CloseTimer.Tick
