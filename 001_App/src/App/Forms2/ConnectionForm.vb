@@ -40,7 +40,9 @@ Partial Public NotInheritable Class ConnectionForm
                 dataadp.SelectCommand = comm
                 dataadp.Fill(datatable)
 
-                DatabaseCombo.Items.Add(Messages.StringTables.GetString(1577519750))
+                Dim fixedRow As DataRow = datatable.NewRow()
+                fixedRow(LookupTables3.GetString(393196788)) = Messages.StringTables.GetString(1577519750)
+                datatable.Rows.InsertAt(fixedRow, 0)
 
 
                 ' After binding, the list shows the query's rows. DisplayMember and ValueMember
@@ -95,14 +97,15 @@ Partial Public NotInheritable Class ConnectionForm
             comm.ExecuteNonQuery()
         Catch msg As MySql.Data.MySqlClient.MySqlException
             MsgBox(LookupTables3.GetString(393197368) & msg.Message)
+            Exit Sub
         Finally
             If conn.State <> ConnectionState.Closed Then
                 conn.Close()
             End If
         End Try
 
-        ' This runs whether or not the update succeeded, because a caught error only shows a
-        ' message.
+        ' This runs only when the update succeeded, because a caught error shows a message
+        ' and leaves the sub.
         MainForm4.SharedEntryBox8.Text = DatabaseCombo.Text
         Me.Hide()
     End Sub
