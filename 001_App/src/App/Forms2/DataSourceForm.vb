@@ -160,6 +160,7 @@ Namespace App.Forms2
                 Dim frmaddcredit As New App.Grids.PatientIntakeForm
                 frmaddcredit.ShowInTaskbar = False
                 frmaddcredit.ShowDialog()
+                frmaddcredit.Dispose()
                 Me.Hide()
                 Exit Sub
             End If
@@ -190,6 +191,7 @@ Namespace App.Forms2
 
             Catch ms As MySql.Data.MySqlClient.MySqlException
                 MsgBox("Error: " & ms.Message)
+                Exit Sub
 
             Finally
 
