@@ -16,6 +16,7 @@ Partial Public NotInheritable Class MainForm
         Dim objExecuteQuery As New App.Login.DetailsForm
         objExecuteQuery.ShowInTaskbar = False
         objExecuteQuery.ShowDialog()
+        objExecuteQuery.Dispose()
     End Sub
 
     Private Sub OpenFileAndStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
