@@ -1570,6 +1570,7 @@ Partial Public NotInheritable Class MainForm
             CLA.ShowInTaskbar = False
             ' ShowDialog is modal, so ValidateFile does not return until this dialog is closed.
             CLA.ShowDialog()
+            CLA.Dispose()
         End If
     End Sub
 
