@@ -207,11 +207,10 @@ Partial Public NotInheritable Class MainForm2
             Else
                 ' The second index counts the text inserted first. With one-character separators x
                 ' and y, cleaned "ABCDEFGHI" becomes "ABCxDEyFGHI", giving groups of 3, 2 and the
-                ' rest. Insert throws ArgumentOutOfRangeException when the cleaned text is shorter
-                ' than 3 characters, or shorter than 6 after the first insert. This code runs
-                ' before the Try, so no login prompt follows such an exception.
-                builder1.Insert(3, LookupTables2.Lookup(393197095))
-                builder1.Insert(6, LookupTables3.GetString(393197392))
+                ' rest. A separator is left out when the text is too short for its position,
+                ' that is shorter than 3 characters, or shorter than 6 after the first insert.
+                If builder1.Length >= 3 Then builder1.Insert(3, LookupTables2.Lookup(393197095))
+                If builder1.Length >= 6 Then builder1.Insert(6, LookupTables3.GetString(393197392))
                 formatted1 = builder1.ToString()
             End If
         End If
@@ -225,8 +224,8 @@ Partial Public NotInheritable Class MainForm2
             Dim clean5 As String = Replace(clean4, LookupTables6.GetString(393197296), LookupTables4.GetString(393197363))
             Dim clean6 As String = Replace(clean5, LookupTables2.Lookup(393196155), StringTables.GetString(1577521140))
             Dim builder2 As New System.Text.StringBuilder(clean6)
-            builder2.Insert(3, LookupTables5.GetString(393197426))
-            builder2.Insert(6, LookupTables7.GetString(393197150))
+            If builder2.Length >= 3 Then builder2.Insert(3, LookupTables5.GetString(393197426))
+            If builder2.Length >= 6 Then builder2.Insert(6, LookupTables7.GetString(393197150))
             formatted2 = builder2.ToString()
         End If
 
@@ -236,8 +235,8 @@ Partial Public NotInheritable Class MainForm2
             Dim clean8 As String = Replace(clean7, LookupTables2.Lookup(393197074), StringTables.GetString(1577521140))
             Dim clean9 As String = Replace(clean8, LookupTables5.GetString(393196067), Lexicon.GetString(393197374))
             Dim builder3 As New System.Text.StringBuilder(clean9)
-            builder3.Insert(3, LookupTables3.GetString(393197392))
-            builder3.Insert(6, LookupTables6.GetString(393197544))
+            If builder3.Length >= 3 Then builder3.Insert(3, LookupTables3.GetString(393197392))
+            If builder3.Length >= 6 Then builder3.Insert(6, LookupTables6.GetString(393197544))
             formatted3 = builder3.ToString()
         End If
 
@@ -247,8 +246,8 @@ Partial Public NotInheritable Class MainForm2
             Dim clean11 As String = Replace(clean10, LookupTables5.GetString(393197160), Lexicon.GetString(393197374))
             Dim clean12 As String = Replace(clean11, LookupTables3.GetString(393196480), LookupTables.GetString(393197369))
             Dim builder4 As New System.Text.StringBuilder(clean12)
-            builder4.Insert(3, LookupTables7.GetString(393197150))
-            builder4.Insert(6, LookupTables2.Lookup(393197095))
+            If builder4.Length >= 3 Then builder4.Insert(3, LookupTables7.GetString(393197150))
+            If builder4.Length >= 6 Then builder4.Insert(6, LookupTables2.Lookup(393197095))
             formatted4 = builder4.ToString()
         End If
 
