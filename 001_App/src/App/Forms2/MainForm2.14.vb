@@ -99,7 +99,7 @@ Partial Public NotInheritable Class MainForm2
                     myCommand.Parameters.AddWithValue("@clientno", clientNo)
                     myAdapter.SelectCommand = myCommand
                     ' Only a count above zero stops here. A MySqlException is shown and the method
-                    ' still goes on to open the dialog.
+                    ' stops without opening the dialog.
                     loopCount = CInt(myCommand.ExecuteScalar())
                     If (loopCount > 0) Then
                         MessageBox.Show("Record " & clientNo & " Found. Record Entry should be unique for every client.")
@@ -108,10 +108,12 @@ Partial Public NotInheritable Class MainForm2
 
                 Catch myerror As MySqlException
                     MsgBox("Error : " & myerror.Message)
+                    Exit Sub
                 End Try
 
             Catch myerror As MySqlException
                 MessageBox.Show("Error : " & myerror.Message)
+                Exit Sub
 
             Finally
                 ' This also runs on the Exit Sub path, so the connection is closed before
@@ -128,6 +130,7 @@ Partial Public NotInheritable Class MainForm2
             Dim cp As New DataContext()
             cp.ShowInTaskbar = False
             cp.ShowDialog()
+            cp.Dispose()
 
         End If
 
