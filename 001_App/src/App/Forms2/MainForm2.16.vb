@@ -359,9 +359,14 @@ Partial Public NotInheritable Class MainForm2
         If DetailBox8.Text.Trim() = LookupTables3.GetString(393197369) Then
             DetailBox8.Text = Lexicon.GetString(393197374)
         Else
-            ' CDbl follows the current culture and throws on non-numeric text. That happens before
-            ' any connection is opened and outside the MySqlException catch.
-            amount = CDbl(DetailBox8.Text)
+            ' CDbl follows the current culture and throws on non-numeric text. That is caught here
+            ' before any connection is opened, and this insert is then skipped.
+            Try
+                amount = CDbl(DetailBox8.Text)
+            Catch myerror As InvalidCastException
+                MsgBox(StringTable.GetString(393197426) & myerror.Message)
+                Exit Sub
+            End Try
             ' The formatted text must still parse with CDbl, because the next insert in the
             ' sequence parses DetailBox8 again.
             DetailBox8.Text = Format(amount, StringTable.GetString(393197226))
@@ -407,7 +412,12 @@ Partial Public NotInheritable Class MainForm2
         If DetailBox8.Text.Trim() = StringTables.GetString(1577521140) Then
             DetailBox8.Text = LookupTables6.GetString(393197354)
         Else
-            amount = CDbl(DetailBox8.Text)
+            Try
+                amount = CDbl(DetailBox8.Text)
+            Catch myerror As InvalidCastException
+                MsgBox(LookupTables5.GetString(393197373) & myerror.Message)
+                Exit Sub
+            End Try
             DetailBox8.Text = Format(amount, LookupTables5.GetString(393197061))
         End If
         Dim connection As New MySqlConnection
@@ -525,7 +535,12 @@ Partial Public NotInheritable Class MainForm2
         If DetailBox8.Text.Trim() = StringTable.GetString(393197363) Then
             DetailBox8.Text = LookupTables3.GetString(393197369)
         Else
-            amount = CDbl(DetailBox8.Text)
+            Try
+                amount = CDbl(DetailBox8.Text)
+            Catch myerror As InvalidCastException
+                MsgBox(LookupTables6.GetString(393197393) & myerror.Message)
+                Exit Sub
+            End Try
             DetailBox8.Text = Format(amount, LookupTables6.GetString(393197147))
         End If
         Dim connection As New MySqlConnection
