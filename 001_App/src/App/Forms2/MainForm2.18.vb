@@ -21,9 +21,13 @@ Partial Public NotInheritable Class MainForm2
         Dim CurrentAR As Double
         If txbCurrentAR.Text.Trim = LookupTables3.Ⴃ(393197369) Then
             txbCurrentAR.Text = Lexicon.Ⴃ(393197374)
+        ElseIf Not IsNumeric(txbCurrentAR.Text) Then
+            MsgBox("Current AR must be a number.")
+            txbCurrentAR.Focus()
+            Exit Sub
         Else
-            ' CDbl throws InvalidCastException on non-numeric text. Only MySqlException is caught
-            ' below, so that error leaves this method before any connection is opened.
+            ' CDbl throws InvalidCastException on non-numeric text, so such text is turned away
+            ' above, before any connection is opened.
             CurrentAR = CDbl(txbCurrentAR.Text)
             ' The field is rewritten with the formatted value, so the parameter later read from
             ' txbCurrentAR carries the formatted text, not what was typed.
@@ -79,6 +83,10 @@ Partial Public NotInheritable Class MainForm2
         Dim CurrentAR As Double
         If txbCurrentAR.Text.Trim = StringTables.Ⴃ(1577521140) Then
             txbCurrentAR.Text = LookupTables6.Ⴃ(393197354)
+        ElseIf Not IsNumeric(txbCurrentAR.Text) Then
+            MsgBox("Current AR must be a number.")
+            txbCurrentAR.Focus()
+            Exit Sub
         Else
             CurrentAR = CDbl(txbCurrentAR.Text)
             txbCurrentAR.Text = Format(CurrentAR, LookupTables5.Ⴃ(393197061))
