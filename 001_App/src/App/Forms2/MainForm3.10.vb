@@ -29,12 +29,14 @@ Namespace App.Forms2
                 Dim query As String = String.Format(App.Lookup.StringTable.GetString(393196757), System.IO.Path.GetFileName(filePath))
                 adapter = New System.Data.OleDb.OleDbDataAdapter(query, connection)
                 adapter.SelectCommand.ExecuteNonQuery()
-                ' Any read error is swallowed here, leaving whatever rows were filled.
+                ' Any read error is passed on to the caller.
                 adapter.Fill(table)
             Catch ex As System.Exception
+                Throw
+            Finally
+                adapter.Dispose()
+                connection.Dispose()
             End Try
-            adapter.Dispose()
-            connection.Dispose()
         End Function
 
         Private Sub OnRefreshTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshTimer2.Tick
