@@ -63,6 +63,7 @@ Partial Public NotInheritable Class MainForm3
         ' Assigned from the first sheet of that workbook; every write in the With block goes to
         ' this sheet.
         Dim objSheet As Excel.Worksheet
+        Try
 
         ' Adds a new workbook with Excel's default sheet set. The report is written only to the
         ' first sheet.
@@ -812,12 +813,16 @@ Partial Public NotInheritable Class MainForm3
         ' Closes every workbook of this instance. The only one has just been saved, so there are
         ' no unsaved changes to ask about.
         objApp.Workbooks.Close()
-        ' objApp.Application returns the same Application object, so this quits the instance
-        ' created above. Excel may stay in memory until every runtime callable wrapper handed out
-        ' above has been finalized. That includes the many temporary Range and Font objects made
-        ' by the header and row writes, which is why the variables are cleared and a collection is
-        ' forced below.
-        objApp.Application.Quit()
+        Finally
+            ' An unsaved workbook left by an early exit must not hold Quit at a hidden prompt.
+            objApp.DisplayAlerts = False
+            ' objApp.Application returns the same Application object, so this quits the instance
+            ' created above. Excel may stay in memory until every runtime callable wrapper handed out
+            ' above has been finalized. That includes the many temporary Range and Font objects made
+            ' by the header and row writes, which is why the variables are cleared and a collection is
+            ' forced below.
+            objApp.Application.Quit()
+        End Try
 
         ' Dropping the references lets their COM wrappers be collected. The forced collection
         ' below relies on these variables no longer holding them.
