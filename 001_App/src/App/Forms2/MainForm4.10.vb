@@ -78,13 +78,13 @@ Partial Public NotInheritable Class MainForm4
 
             Else
 
-                ' Insert needs the cleaned text to hold at least 3 characters, and 6 once the
-                ' first insert is counted. Otherwise StringBuilder throws
-                ' ArgumentOutOfRangeException outside the Try and nothing is saved. The second
+                ' Each insert is made only when the cleaned text is long enough for its index, 3
+                ' and then 6 once the first insert is counted; shorter text is saved without that
+                ' separator. The second
                 ' index counts the text added by the first: with one-character inserts, "abcdefg"
                 ' becomes "abcXdefg" and then "abcXdeYfg".
-                st2.Insert(3, LookupTables5.GetString(393197426))
-                st2.Insert(6, LookupTables7.GetString(393197150))
+                If st2.Length >= 3 Then st2.Insert(3, LookupTables5.GetString(393197426))
+                If st2.Length >= 6 Then st2.Insert(6, LookupTables7.GetString(393197150))
                 stu2 = st2.ToString
             End If
 
@@ -108,8 +108,8 @@ Partial Public NotInheritable Class MainForm4
             sts3 = Replace(sts1, LookupTables5.GetString(393196067), Lexicon.GetString(393197374))
             sts2 = New StringBuilder(sts3)
 
-            sts2.Insert(3, LookupTables3.GetString(393197392))
-            sts2.Insert(6, LookupTables6.GetString(393197544))
+            If sts2.Length >= 3 Then sts2.Insert(3, LookupTables3.GetString(393197392))
+            If sts2.Length >= 6 Then sts2.Insert(6, LookupTables6.GetString(393197544))
             stu3 = sts2.ToString
         End If
 
@@ -129,8 +129,8 @@ Partial Public NotInheritable Class MainForm4
             stu61 = Replace(stu6, LookupTables3.GetString(393196480), LookupTables.GetString(393197369))
             stu7 = New StringBuilder(stu61)
 
-            stu7.Insert(3, LookupTables7.GetString(393197150))
-            stu7.Insert(6, LookupTables2.Lookup(393197095))
+            If stu7.Length >= 3 Then stu7.Insert(3, LookupTables7.GetString(393197150))
+            If stu7.Length >= 6 Then stu7.Insert(6, LookupTables2.Lookup(393197095))
             stu4 = stu7.ToString
         End If
 
@@ -150,8 +150,8 @@ Partial Public NotInheritable Class MainForm4
             stu101 = Replace(stu10, LookupTables7.GetString(393196501), StringTable.GetString(393197363))
             stu11 = New StringBuilder(stu101)
 
-            stu11.Insert(3, LookupTables6.GetString(393197544))
-            stu11.Insert(6, LookupTables5.GetString(393197426))
+            If stu11.Length >= 3 Then stu11.Insert(3, LookupTables6.GetString(393197544))
+            If stu11.Length >= 6 Then stu11.Insert(6, LookupTables5.GetString(393197426))
             stu8 = stu11.ToString
         End If
 
