@@ -38,6 +38,7 @@ Partial Public NotInheritable Class MainForm4
         Dim dialog As New ConnectionForm
         dialog.ShowInTaskbar = False
         dialog.ShowDialog()
+        dialog.Dispose()
 
     End Sub
 
