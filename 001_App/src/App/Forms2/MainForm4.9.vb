@@ -41,10 +41,12 @@ Partial Public NotInheritable Class MainForm4
 
             Catch myerror As MySqlException
                 MsgBox("Error getting data from the server" & myerror.Message)
+                Exit Sub
             End Try
 
         Catch myerror As MySqlException
             MessageBox.Show("Error connecting to the server: " & myerror.Message)
+            Exit Sub
         Finally
             If connection.State <> ConnectionState.Closed Then connection.Close()
         End Try
