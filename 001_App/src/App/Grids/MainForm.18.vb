@@ -180,7 +180,7 @@ Partial Public NotInheritable Class MainForm
                 .Width = 160
                 .NullText = vbNullString
                 .Alignment = HorizontalAlignment.Left
-                .Format = "(c15.2)"
+                .Format = "MM/dd/yyyy"
                 .ReadOnly = False
             End With
             .GridColumnStyles.Add(lastActionDateColumn)
