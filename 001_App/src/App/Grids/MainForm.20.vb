@@ -20,21 +20,26 @@ Partial Public NotInheritable Class MainForm
         ProgressBar.Value = 0
         ' Creating the Application starts a separate Excel instance through COM interop, so Excel
         ' must be installed on the machine. This instance is the one closed and quit at the end.
-        Dim xlApp As New Excel.Application
+        Dim xlApp As Excel.Application = Nothing
+        Try
+            xlApp = New Excel.Application
+        Catch
+            xlApp = Nothing
+        End Try
         Dim xlBook As Excel.Workbook
         Dim xlSheet As Excel.Worksheet
         Dim sheet As Excel.Worksheet
+        If xlApp Is Nothing Then
+            MessageBox.Show(LookupTables.GetText(393197195), LookupTables3.GetText(393197390), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+
+        End If
         ' Workbooks.Add with no argument creates one blank workbook in the new Excel instance. It
         ' is the only workbook this method saves.
         xlBook = xlApp.Workbooks.Add()
         ' Excel collections are 1-based, so Worksheets(1) is the first sheet of the workbook Add
         ' just created. Every write below goes to that one sheet.
         xlSheet = xlBook.Worksheets(1)
-        If xlApp Is Nothing Then
-            MessageBox.Show(LookupTables.GetText(393197195), LookupTables3.GetText(393197390), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-
-        End If
 
         ' sheet and xlSheet refer to the same worksheet object. Only sheet is used inside the With
         ' block, and both are set to Nothing before the method ends.
@@ -520,10 +525,16 @@ Partial Public NotInheritable Class MainForm
         ' Keeps the Excel window out of sight while the workbook is saved and closed.
         xlApp.Visible = False
         ' This method never shows the dialog. SaveDialog.FileName must already hold the target
-        ' path when it runs, and the workbook is written to exactly that path. Nothing here
-        ' catches an exception from SaveAs, so one propagates to the caller before Close and Quit
-        ' run.
-        xlBook.SaveAs(SaveDialog.FileName)
+        ' path when it runs, and the workbook is written to exactly that path. If SaveAs throws,
+        ' the workbook is closed unsaved and Excel quits, then the exception propagates to the
+        ' caller.
+        Try
+            xlBook.SaveAs(SaveDialog.FileName)
+        Catch
+            xlBook.Close(False)
+            xlApp.Quit()
+            Throw
+        End Try
         ' Close comes after SaveAs. Closing first would throw away everything written to the
         ' sheet. The saved workbook has no pending changes, so closing it raises no save prompt.
         xlApp.Workbooks.Close()
