@@ -342,6 +342,7 @@ Partial Public NotInheritable Class MainForm
         ' The open is outside any Try, so a connection failure is raised to the caller before any
         ' record is checked.
         connection.Open()
+        Try
         For counter As Integer = 1 To limitex
             If Not DateBox.Text = "Name" Then
                 ' Apostrophes are removed before the lookup, so a name containing one is matched
@@ -383,10 +384,11 @@ Partial Public NotInheritable Class MainForm
                 Application.DoEvents()
             End If
         Next
-
+        Finally
         If connection.State <> ConnectionState.Closed Then
             connection.Close()
         End If
+        End Try
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         Call LoadData()
