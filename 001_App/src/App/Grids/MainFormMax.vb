@@ -37,8 +37,8 @@ Partial Public NotInheritable Class MainForm
         totalCount = count
 
         ' Stops before any record changes when the start number matches this guard value. Other
-        ' text that isn't an integer makes CInt throw, and so does a value outside the Integer
-        ' range.
+        ' text that isn't an integer, or a value outside the Integer range, stops it the same way
+        ' below.
         If (StartNumberBox.Text = StringTables.GetString(1577521140)) Then
             MessageBox.Show(LookupTables5.GetString(393195795), Lexicon.GetString(393197323), MessageBoxButtons.OK, MessageBoxIcon.Information)
             StartNumberBox.Focus()
@@ -46,7 +46,13 @@ Partial Public NotInheritable Class MainForm
         End If
 
         Dim TextNumber As Integer
-        TextNumber = CInt(StartNumberBox.Text)
+        Try
+            TextNumber = CInt(StartNumberBox.Text)
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            MessageBox.Show(LookupTables5.GetString(393195795), Lexicon.GetString(393197323), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            StartNumberBox.Focus()
+            Exit Sub
+        End Try
 
         Dim TextString As String
         TextString = NumberPrefixBox.Text
@@ -99,7 +105,13 @@ Partial Public NotInheritable Class MainForm
         Dim count As Integer = CInt(LookupCount.ToString)
 
         Dim TextNumber As Integer
-        TextNumber = CInt(SequenceStartBox.Text)
+        Try
+            TextNumber = CInt(SequenceStartBox.Text)
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            MessageBox.Show(LookupTables5.GetString(393195794), Lexicon.GetString(393197323), MessageBoxButtons.OK, MessageBoxIcon.Information)
+            SequenceStartBox.Focus()
+            Exit Sub
+        End Try
 
         ' Moves forward once per pass, starting from whatever record is current when this is
         ' called.
