@@ -277,7 +277,7 @@ Partial Public NotInheritable Class OptionsForm
         '
         Me.ImageButton1.BackColor = System.Drawing.Color.Transparent
         Me.ImageButton1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ImageButton1.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.ImageButton1.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.ImageButton1.HoverImage = CType(resources.GetObject("cmdCancel.HoverImage"), System.Drawing.Image)
         Me.ImageButton1.Location = New System.Drawing.Point(152, 376)
         Me.ImageButton1.Name = "ImageButton1"
