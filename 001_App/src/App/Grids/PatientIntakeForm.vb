@@ -126,6 +126,7 @@ Namespace App.Grids
             ' them together. Button3 refills it in place with Clear and Fill, which keeps these
             ' bindings.
             Records = VBDataSet
+            If VBDataSet.Columns.Count = 0 Then Exit Sub
             FILENUMBERBOX.DataBindings.Add(New System.Windows.Forms.Binding("Text", VBDataSet, "COLLECTIONS_DALNOBEX_CREDITORACCTNUM"))
             ADDRESSBOX.DataBindings.Add(New System.Windows.Forms.Binding("Text", VBDataSet, "COLLECTIONS_DALNOBEX_HOMEADDRESS"))
             ADDRESS2BOX.DataBindings.Add(New System.Windows.Forms.Binding("Text", VBDataSet, "COLLECTIONS_DALNOBEX_CURRENTADDRESS"))
@@ -156,7 +157,23 @@ Namespace App.Grids
             Timer1.Start()
         End Sub
 
+        Private Function POINTSBOXESVALID() As Boolean
+            Try
+                For Each box As Control In New Control() {ADDRESSPOINTSBOX, EXACTNAMEPOINTSBOX, LASTNAMEPOINTSBOX, SOCIALSECURITYNUMBERPOINTSBOX, PHONENUMBERPOINTSBOX, DATEOFBIRTHPOINTSBOX, MINIMUMPOINTSBOX}
+                    Dim value As Integer = CType(box.Text, Integer)
+                Next
+            Catch ex As InvalidCastException
+                Return False
+            End Try
+            Return True
+        End Function
+
         Private Sub SHOWDATA()
+            If Not POINTSBOXESVALID() Then
+                Label13.Text = "Please enter a number in every points box"
+                ImageButton1.Visible = True
+                Exit Sub
+            End If
             ' These are disabled so delete and reload can't change Records while DoEvents lets
             ' clicks through mid-loop.
             Button6.Enabled = False
@@ -543,11 +560,11 @@ SKIPDOB:
         Private Sub DELETECURRENTROW(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button6.Click
             Dim row As Integer
             Dim cell As DataGridCell = DataGrid1.CurrentCell
-            ' The grid row number is used as an index into Records.Rows, so grid order must match
-            ' table order. The row is removed from the in-memory table only; nothing here deletes
+            ' The grid row number is looked up in Records' default view, which follows the grid's
+            ' sort order. The row is removed from the in-memory table only; nothing here deletes
             ' it from the database.
             row = cell.RowNumber
-            Records.Rows.RemoveAt(row)
+            Records.Rows.Remove(Records.DefaultView(row).Row)
 
         End Sub
 
