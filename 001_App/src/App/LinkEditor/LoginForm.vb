@@ -10,8 +10,14 @@ Public Class LoginForm
 
     Private Shared Function NextSecure(ByVal minValue As Integer, ByVal maxValue As Integer) As Integer
         Dim bytes(3) As Byte
-        SecureRandom.GetBytes(bytes)
-        Return minValue + CInt(BitConverter.ToUInt32(bytes, 0) Mod CUInt(maxValue - minValue))
+        Dim range As UInteger = CUInt(maxValue - minValue + 1)
+        Dim limit As UInteger = UInteger.MaxValue - (UInteger.MaxValue Mod range)
+        Dim r As UInteger
+        Do
+            SecureRandom.GetBytes(bytes)
+            r = BitConverter.ToUInt32(bytes, 0)
+        Loop While r >= limit
+        Return minValue + CInt(r Mod range)
     End Function
 
     Public Shared Function GenerateRandomHead(ByVal VCHARS As Integer) As String
@@ -140,7 +146,7 @@ Public Class LoginForm
             Exit Sub
         End If
 
-        If (PasswordBox.Text.Trim = "pass") Then
+        If (PasswordBox.Text.Trim = "") Then
             MessageBox.Show("your password is required", "WARNING", MessageBoxButtons.OK, MessageBoxIcon.Error)
             PasswordBox.Focus()
             Exit Sub
