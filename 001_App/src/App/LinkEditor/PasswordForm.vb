@@ -28,6 +28,7 @@ Public NotInheritable Class PasswordForm
                 CONN.Close()
             End If
         End Try
+        If DT.Columns.Count = 0 Then Exit Sub
         NAMEBOX.DataBindings.Add(New System.Windows.Forms.Binding("Text", DT, "realname"))
         PASSWORDBOX.DataBindings.Add(New System.Windows.Forms.Binding("Text", DT, "password"))
         TYPEBOX.DataBindings.Add(New System.Windows.Forms.Binding("Text", DT, "user"))
@@ -54,7 +55,7 @@ Public NotInheritable Class PasswordForm
     Private Shared Function SecureNext(ByVal minValue As Integer, ByVal maxValue As Integer) As Integer
         Dim buffer(3) As Byte
         secureRandom.GetBytes(buffer)
-        Return minValue + CInt(BitConverter.ToUInt32(buffer, 0) Mod CUInt(maxValue - minValue))
+        Return minValue + CInt(BitConverter.ToUInt32(buffer, 0) Mod CUInt(maxValue - minValue + 1))
     End Function
 
     Public Shared Function GenerateRandomKey(ByVal length As Integer) As String
