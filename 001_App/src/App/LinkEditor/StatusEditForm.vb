@@ -18,6 +18,9 @@ Public NotInheritable Class StatusEditForm
     ''' </summary>
     Public Shared _selectedStatus As String
 
+    ' Set by addclaimstatus and addthestatus once the record has been written.
+    Private _saved As Boolean
+
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -60,7 +63,7 @@ Public NotInheritable Class StatusEditForm
                                             StringTables.Ⴃ(1577521044)
 
         ' The outer Try reports a failed Open and the inner Try reports a failed Fill. Neither
-        ' stops the method, so the bindings below run on whatever rows were filled, possibly none.
+        ' stops the method, but a table left without columns returns before the bindings below.
         Try
             searchconnection.Open()
 
@@ -82,6 +85,7 @@ Public NotInheritable Class StatusEditForm
             End If
         End Try
 
+        If searchtable.Columns.Count = 0 Then Return
         ' The checks that follow read the text these bindings place in the boxes, so they must
         ' come after the Add calls.
         Me.GetStatusTypeBox.DataBindings.Add(New Binding(LookupTables2.jip(393197344), searchtable, LookupTables7.Ⴃ(393197381)))
@@ -229,6 +233,7 @@ Public NotInheritable Class StatusEditForm
             End If
         End Try
 
+        If searchtable.Columns.Count = 0 Then Return
         ' These bindings must precede the checks below, which read the bound text.
         Me.GetStatusTypeBox.DataBindings.Add(New Binding(StringTable.Ⴃ(393197328), searchtable, Lexicon.Ⴃ(393197407)))
         Me.GetStatusColorBox.DataBindings.Add(New Binding(LookupTables4.Ⴃ(393197368), searchtable, LookupTables.Ⴃ(393197408)))
@@ -486,8 +491,8 @@ Public NotInheritable Class StatusEditForm
     End Sub
 
     ''' <summary>
-    ''' Checkbox changes reach GetStatusTypeBox only through this handler. The box therefore holds
-    ''' the combination as of the last time the pointer left the group.
+    ''' Checkbox changes reach GetStatusTypeBox only through this handler. It runs when the pointer
+    ''' leaves the group and again from SubmitButton_Click before saving.
     ''' </summary>
     Private Sub GroupOne_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles GetGroupOne.MouseLeave
 
@@ -541,15 +546,19 @@ Public NotInheritable Class StatusEditForm
             Return
         End If
 
+        GroupOne_MouseLeave(Nothing, System.EventArgs.Empty)
+
         ' These are separate Ifs, not ElseIf, so if both are checked both saves and both reloads
-        ' run. Each reload runs even when its save returned early on a failed check.
+        ' run. A failed save leaves the form open without reloading.
         If SecondMenuDialog.jmo.Checked Then
             addclaimstatus()
+            If Not _saved Then Return
             reloadclaimstatuslist()
         End If
 
         If SecondMenuDialog.jmp.Checked Then
             addthestatus()
+            If Not _saved Then Return
             reloadstatuslist()
         End If
 
@@ -606,10 +615,11 @@ Public NotInheritable Class StatusEditForm
 
     ''' <summary>
     ''' Checks the four fields in order against one fixed value. The first match shows its message,
-    ''' moves focus to that box and returns before any connection opens. The Return leaves only this
-    ''' method, so SubmitButton_Click still reloads, may save the default, and hides the form.
+    ''' moves focus to that box and returns before any connection opens. The Return leaves _saved
+    ''' unset, so SubmitButton_Click stops and keeps the form open.
     ''' </summary>
     Private Sub addclaimstatus()
+        _saved = False
         If Me.GetStatusNameBox.Text = StringTable.Ⴃ(393197363) Then
             MessageBox.Show(LookupTables6.Ⴃ(393197428), LookupTables4.Ⴃ(393197361), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Me.GetStatusNameBox.Focus()
@@ -660,6 +670,7 @@ Public NotInheritable Class StatusEditForm
             addcommand.Parameters.Add(StringTables.Ⴃ(1577521079), Me.GetStatusDescriptionBox.Text)
             addcommand.Parameters.Add(LookupTables4.Ⴃ(393197421), thevalue)
             addcommand.ExecuteNonQuery()
+            _saved = True
 
         Catch myerror As MySqlException
             MsgBox(LookupTables2.jip(393197394) & myerror.Message)
@@ -675,6 +686,7 @@ Public NotInheritable Class StatusEditForm
     ''' its own fixed value, and the form's own messages are shown.
     ''' </summary>
     Private Sub addthestatus()
+        _saved = False
         If Me.GetStatusNameBox.Text = LookupTables5.Ⴃ(393197341) Then
             MessageBox.Show(LookupTables.Ⴃ(393197401), LookupTables3.Ⴃ(393197379), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Me.GetStatusNameBox.Focus()
@@ -723,6 +735,7 @@ Public NotInheritable Class StatusEditForm
             addcommand.Parameters.Add(LookupTables7.Ⴃ(393197500), Me.GetStatusDescriptionBox.Text)
             addcommand.Parameters.Add(LookupTables3.Ⴃ(393197378), thevalue)
             addcommand.ExecuteNonQuery()
+            _saved = True
 
         Catch myerror As MySqlException
             MsgBox(StringTable.Ⴃ(393197426) & myerror.Message)
