@@ -197,6 +197,7 @@ Public NotInheritable Class CsvImportForm
         Dim success As Boolean = csv.LoadFile(App.Forms2.MainForm.FileOpenDialog.FileName)
         If Not success Then
             MsgBox(csv.LastErrorText)
+            csv.Dispose()
             Exit Sub
         End If
 
@@ -213,6 +214,7 @@ Public NotInheritable Class CsvImportForm
                 Kill(schemaPath)
             Catch ex As Exception
                 MsgBox(ex.Message.ToString)
+                csv.Dispose()
                 Exit Sub
             End Try
         End If
@@ -591,9 +593,8 @@ Public NotInheritable Class CsvImportForm
         Dim FullPath As String = System.IO.Path.GetDirectoryName(App.Forms2.MainForm.FileOpenDialog.FileName)
         Dim FileName As String = System.IO.Path.GetFileName(App.Forms2.MainForm.FileOpenDialog.FileName)
         Dim data_table As DataTable
-        ' LoadTableFromFolder catches query errors itself and returns the table as filled,
-        ' possibly empty. This handler sees only errors that escape it, such as building the
-        ' connection or binding the grid.
+        ' LoadTableFromFolder shows query errors itself and then passes them on. This handler
+        ' also sees other errors, such as building the connection or binding the grid.
         Try
             data_table = LoadTableFromFolder(FullPath, FileName)
             App.Forms2.MainForm.ResultGrid.DataSource = data_table
@@ -616,8 +617,7 @@ Public NotInheritable Class CsvImportForm
 
     ''' <summary>
     ''' Reads one CSV file through the ODBC text driver, which applies the schema file in the same
-    ''' folder. Errors are shown in a message box and the table is returned anyway, empty or partly
-    ''' filled.
+    ''' folder. Query errors are shown in a message box and then passed on to the caller.
     ''' </summary>
     Public Function LoadTableFromFolder(ByVal FullPath As String, ByVal fName As String) As DataTable
 
@@ -642,10 +642,9 @@ Public NotInheritable Class CsvImportForm
         Catch ex As Exception
             ' ex.ToString shows the full exception text, not only the message.
             MsgBox(ex.ToString)
-
+            Throw
         End Try
-        ' Reached after an error as well, so callers cannot tell a failed query from a file with
-        ' no matching rows.
+        ' Reached only when the query succeeded, so an empty table means no matching rows.
         Return data_source
     End Function
 
