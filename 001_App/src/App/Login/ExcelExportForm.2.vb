@@ -53,7 +53,7 @@ Partial Public NotInheritable Class ExcelExportForm
         Dim strfilename1 As String = Application.StartupPath & LookupTables4.GetString(393196729)
         Dim FileExists1 As Boolean 'Used to see if file exists
 
-        FileExists1 = File.Exists(strfilename)
+        FileExists1 = File.Exists(strfilename1)
         If FileExists1 = True Then
             Try
                 Microsoft.VisualBasic.FileSystem.Kill(Application.StartupPath & StringTables.GetString(1577520209))
@@ -790,8 +790,9 @@ Partial Public NotInheritable Class ExcelExportForm
                 v_PlusReceiptNo = FileNumberForm.CurrentNumber
             End If
             ' Assigning text to a Date converts it with the current culture and throws for text
-            ' that is not a date. This runs before the Try around the loop, so that failure leaves
-            ' this method through the exception, not through the message below.
+            ' that is not a date. This runs inside the Try around the loop, so that failure ends
+            ' the export through the message below.
+            Try
             Dim lol As Date = SessionState.DateInput.Text
             ' The date is formatted once here and the same text is written to every row.
             Dim AdDate As String = Format(lol, LookupTables.GetString(393196816))
@@ -803,7 +804,6 @@ Partial Public NotInheritable Class ExcelExportForm
             ' the table lacks or a receipt that will not convert. The workbook is then never saved
             ' and CopyFilesAndLaunch is not reached. Rows already written are lost with the
             ' unsaved workbook.
-            Try
                 ' Records start at row 2, so nothing in the loop writes row 1. Every cell address
                 ' below is a column lookup joined with this number. For example, with 3 records
                 ' the rows written are 2, 3 and 4.
@@ -1369,6 +1369,8 @@ Partial Public NotInheritable Class ExcelExportForm
                 Next
             Catch ex As Exception
                 MessageBox.Show(StringTable.GetString(393196798))
+                objBooks.Close(False)
+                objExcel.Application.Quit()
                 Me.Hide()
                 Exit Sub
             End Try
