@@ -75,9 +75,14 @@ Public NotInheritable Class FileNumberForm
 
         ProgressBar1.Maximum = 100
 
-        ' Reopened outside any Try, so a connection failure here propagates out of the click
+        ' Reopened in its own Try, so a connection failure here is shown and ends the click
         ' handler.
-        MYCONN2.Open()
+        Try
+            MYCONN2.Open()
+        Catch myerror As MySqlException
+            MessageBox.Show("Error Connecting to database: " & myerror.Message)
+            Exit Sub
+        End Try
 
         '--------------------------------------------------------------------------------------------
         '                            CONTROL POINT 50% [FILEID]
@@ -89,7 +94,7 @@ Public NotInheritable Class FileNumberForm
         CurrentNumber = FILENUMBERBOXNUMBER.Text
         Dim sqlstate As String
         Dim numberpart As Integer
-        ' With no alpha, numberpart stays 0 and later steps do their arithmetic on sqlstate
+        ' With no alpha, numberpart stays 0 and later steps do their arithmetic on the number box
         ' through CDbl. Example: "0050" becomes "149" after +99, so leading zeros are lost.
         If FILENUMBERBOXALPHA.Text.Trim = "" Then
             sqlstate = FILENUMBERBOXNUMBER.Text
@@ -113,6 +118,7 @@ Public NotInheritable Class FileNumberForm
             MessageBox.Show("" & sqlstate & "")
             ProgressBar1.Value = 0
             Label4.Text = ""
+            MYCONN2.Close()
             Exit Sub
         End If
         ProgressBar1.Value = 50
@@ -124,13 +130,13 @@ Public NotInheritable Class FileNumberForm
         Dim totalrows As Integer = CInt(rowcount.ToString())
 
         ' Each threshold block runs only when the import is larger than it, so a small import goes
-        ' straight from 50 to the final check at 100. numberpart is added to in place, so each
-        ' block's offset builds on the previous one.
+        ' straight from 50 to the final check at 100. Each block's offset is added to the entered
+        ' number, not to the value checked by the previous block.
         If totalrows > 99 Then
             If FILENUMBERBOXALPHA.Text.Trim = "" Then
-                sqlstate = CStr(CDbl(sqlstate) + 99)
+                sqlstate = CStr(CDbl(FILENUMBERBOXNUMBER.Text) + 99)
             Else
-                numberpart = numberpart + 99
+                numberpart = CInt(FILENUMBERBOXNUMBER.Text) + 99
                 sqlstate = FILENUMBERBOXALPHA.Text & numberpart.ToString()
             End If
             sqlcheck = ""
@@ -143,6 +149,7 @@ Public NotInheritable Class FileNumberForm
                 MessageBox.Show("" & sqlstate & "")
                 ProgressBar1.Value = 0
                 Label4.Text = ""
+                MYCONN2.Close()
                 Exit Sub
             End If
             ProgressBar1.Value = 60
@@ -151,9 +158,9 @@ Public NotInheritable Class FileNumberForm
 
         If totalrows > 399 Then
             If FILENUMBERBOXALPHA.Text.Trim = "" Then
-                sqlstate = CStr(CDbl(sqlstate) + 399)
+                sqlstate = CStr(CDbl(FILENUMBERBOXNUMBER.Text) + 399)
             Else
-                numberpart = numberpart + 399
+                numberpart = CInt(FILENUMBERBOXNUMBER.Text) + 399
                 sqlstate = FILENUMBERBOXALPHA.Text & numberpart.ToString()
             End If
             sqlcheck = ""
@@ -166,6 +173,7 @@ Public NotInheritable Class FileNumberForm
                 MessageBox.Show("" & sqlstate & "")
                 ProgressBar1.Value = 0
                 Label4.Text = ""
+                MYCONN2.Close()
                 Exit Sub
             End If
             ProgressBar1.Value = 70
@@ -174,9 +182,9 @@ Public NotInheritable Class FileNumberForm
 
         If totalrows > 999 Then
             If FILENUMBERBOXALPHA.Text.Trim = "" Then
-                sqlstate = CStr(CDbl(sqlstate) + 999)
+                sqlstate = CStr(CDbl(FILENUMBERBOXNUMBER.Text) + 999)
             Else
-                numberpart = numberpart + 999
+                numberpart = CInt(FILENUMBERBOXNUMBER.Text) + 999
                 sqlstate = FILENUMBERBOXALPHA.Text & numberpart.ToString()
             End If
             sqlcheck = ""
@@ -189,6 +197,7 @@ Public NotInheritable Class FileNumberForm
                 MessageBox.Show("" & sqlstate & "")
                 ProgressBar1.Value = 0
                 Label4.Text = ""
+                MYCONN2.Close()
                 Exit Sub
             End If
             ProgressBar1.Value = 75
@@ -197,9 +206,9 @@ Public NotInheritable Class FileNumberForm
 
         If totalrows > 2999 Then
             If FILENUMBERBOXALPHA.Text.Trim = "" Then
-                sqlstate = CStr(CDbl(sqlstate) + 2999)
+                sqlstate = CStr(CDbl(FILENUMBERBOXNUMBER.Text) + 2999)
             Else
-                numberpart = numberpart + 2999
+                numberpart = CInt(FILENUMBERBOXNUMBER.Text) + 2999
                 sqlstate = FILENUMBERBOXALPHA.Text & numberpart.ToString()
             End If
             sqlcheck = ""
@@ -212,6 +221,7 @@ Public NotInheritable Class FileNumberForm
                 MessageBox.Show("" & sqlstate & "")
                 ProgressBar1.Value = 0
                 Label4.Text = ""
+                MYCONN2.Close()
                 Exit Sub
             End If
             ProgressBar1.Value = 85
@@ -220,9 +230,9 @@ Public NotInheritable Class FileNumberForm
 
         If totalrows > 9999 Then
             If FILENUMBERBOXALPHA.Text.Trim = "" Then
-                sqlstate = CStr(CDbl(sqlstate) + 9999)
+                sqlstate = CStr(CDbl(FILENUMBERBOXNUMBER.Text) + 9999)
             Else
-                numberpart = numberpart + 9999
+                numberpart = CInt(FILENUMBERBOXNUMBER.Text) + 9999
                 sqlstate = FILENUMBERBOXALPHA.Text & numberpart.ToString()
             End If
             sqlcheck = ""
@@ -235,6 +245,7 @@ Public NotInheritable Class FileNumberForm
                 MessageBox.Show("" & sqlstate & "")
                 ProgressBar1.Value = 0
                 Label4.Text = ""
+                MYCONN2.Close()
                 Exit Sub
             End If
             ProgressBar1.Value = 95
@@ -243,9 +254,9 @@ Public NotInheritable Class FileNumberForm
 
         If totalrows > 12000 Then
             If FILENUMBERBOXALPHA.Text.Trim = "" Then
-                sqlstate = CStr(CDbl(sqlstate) + 12000)
+                sqlstate = CStr(CDbl(FILENUMBERBOXNUMBER.Text) + 12000)
             Else
-                numberpart = numberpart + 12000
+                numberpart = CInt(FILENUMBERBOXNUMBER.Text) + 12000
                 sqlstate = FILENUMBERBOXALPHA.Text & numberpart.ToString()
             End If
             sqlcheck = ""
@@ -258,17 +269,18 @@ Public NotInheritable Class FileNumberForm
                 MessageBox.Show("" & sqlstate & "")
                 ProgressBar1.Value = 0
                 Label4.Text = ""
+                MYCONN2.Close()
                 Exit Sub
             End If
             ProgressBar1.Value = 99
             recordcount = 0
         End If
 
-        ' The final check adds the full row count to the value left by the blocks above.
+        ' The final check adds the full row count to the entered number.
         If FILENUMBERBOXALPHA.Text.Trim = "" Then
-            sqlstate = CStr(CDbl(sqlstate) + totalrows)
+            sqlstate = CStr(CDbl(FILENUMBERBOXNUMBER.Text) + totalrows)
         Else
-            numberpart = numberpart + totalrows
+            numberpart = CInt(FILENUMBERBOXNUMBER.Text) + totalrows
             sqlstate = FILENUMBERBOXALPHA.Text & numberpart.ToString()
         End If
         sqlcheck = ""
@@ -281,6 +293,7 @@ Public NotInheritable Class FileNumberForm
             MessageBox.Show("" & sqlstate & "")
             ProgressBar1.Value = 0
             Label4.Text = ""
+            MYCONN2.Close()
             Exit Sub
         End If
         ProgressBar1.Value = 100
@@ -334,10 +347,11 @@ Public NotInheritable Class FileNumberForm
                 MYCOMMAND.Connection = MYCONN
                 MYCOMMAND.CommandText = sql
                 MyDataAdapter.SelectCommand = MYCOMMAND
-                ' DirectCast succeeds only if the scalar is boxed as UInteger; any other type,
-                ' including DBNull, throws InvalidCastException, which the MySqlException handlers
-                ' do not catch.
-                maxvalue = DirectCast(MYCOMMAND.ExecuteScalar(), UInteger)
+                ' A null maximum leaves maxvalue at 0; any numeric scalar type is converted.
+                Dim scalar As Object = MYCOMMAND.ExecuteScalar()
+                If scalar IsNot Nothing AndAlso Not IsDBNull(scalar) Then
+                    maxvalue = Convert.ToUInt32(scalar)
+                End If
             Catch ex As MySqlException
                 MsgBox("" & ex.Message)
             End Try
