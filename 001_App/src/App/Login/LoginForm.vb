@@ -51,7 +51,11 @@ Public NotInheritable Class LoginForm
             cn.Dispose()
         End Try
 
-        Import()
+        Try
+            Import()
+        Catch ex As MySqlException
+            Exit Sub
+        End Try
 
         Me.Hide()
         MessageBox.Show("Se ha resgistrado el Administrador en la Base de Datos", "Informacion", MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -72,6 +76,10 @@ Public NotInheritable Class LoginForm
             cmd.ExecuteNonQuery()
         Catch ex As MySqlException
             MsgBox("Error" + ex.Message)
+            Throw
+        Finally
+            cmd.Dispose()
+            cn.Dispose()
         End Try
 
     End Sub
