@@ -32,6 +32,7 @@ Public NotInheritable Class MainMenuForm
         Dim updt As New App.Grids.MainForm()
         updt.ShowInTaskbar = False
         updt.ShowDialog()
+        updt.Dispose()
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondaryButton.Click
