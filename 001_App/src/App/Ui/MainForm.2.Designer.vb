@@ -73,7 +73,11 @@ Partial Public NotInheritable Class MainForm
 			Dim Valor As Double
 			Campo36DIGIT4 = "."
 			Campo37DIGIT2 = "."
-			Valor = ZipTextBox.Text
+			If Not Double.TryParse(ZipTextBox.Text, Valor) Then
+				MessageBox.Show(CaptionTexts.ErrorCaptions.GetString(1577520705), MessageTexts.SharedErrorTexts.GetText(393197366), MessageBoxButtons.OK, MessageBoxIcon.Error)
+				ZipTextBox.Focus()
+				Exit Sub
+			End If
 			day = Format(Valor, "0.00")
 
 			If OptionDefaultRadio.Checked = True Then
@@ -256,13 +260,14 @@ Partial Public NotInheritable Class MainForm
 		Dim y As Integer
 		Dim i As Integer
 
-		cadena = CardNumberBox.TextLength
+		Dim digitos As String = CardNumberBox.Text.Replace(" ", "").Replace("-", "")
+		cadena = digitos.Length
 		y = cadena Mod 2
 		suma = 0
 
 		For i = 0 To cadena - 1
 
-			Dim num As Char = CardNumberBox.Text.Chars(i)
+			Dim num As Char = digitos.Chars(i)
 			nro = Char.GetNumericValue(num)
 
 			If i Mod 2 = y Then
