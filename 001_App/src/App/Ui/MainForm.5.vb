@@ -28,7 +28,7 @@ Partial Public NotInheritable Class MainForm
             ' Padding to 9 digits lets the three fixed slices below read millions, thousands and
             ' hundreds. "1234" becomes "000001234", split as 000, 001 and 234.
             Dollars = MyNumber.Substring(0, MyNumber.IndexOf("dot")).PadLeft(9, "0"c)
-            Cents = MyNumber.Substring(MyNumber.IndexOf("dot") + 1).PadRight(2, "0"c)
+            Cents = MyNumber.Substring(MyNumber.IndexOf("dot") + 3).PadRight(2, "0"c)
             If Cents = "00" Then
                 Cents = ""
             End If
@@ -41,10 +41,12 @@ Partial Public NotInheritable Class MainForm
         Millions = ConvertHundreds(CInt(Dollars.Substring(0, 3)))
         Thousands = ConvertHundreds(CInt(Dollars.Substring(3, 3)))
         Hundreds = ConvertHundreds(CInt(Dollars.Substring(6, 3)))
-        Cents = ConvertHundreds(CInt(Cents))
+        If Cents <> "" Then
+            Cents = ConvertHundreds(CInt(Cents))
+        End If
 
-        Temp = IIf(Millions.Trim = "dot", "zero", Millions & "Million ")
-        Temp = Temp + IIf(Thousands.Trim = " ", "", Thousands & "Thousand ")
+        Temp = IIf(Millions.Trim = "zero", "", Millions & "Million ")
+        Temp = Temp + IIf(Thousands.Trim = "zero", "", Thousands & "Thousand ")
         Temp = Temp + IIf(Hundreds.Trim = "", "", Hundreds)
 
         ' If the substring is still empty, make it zero text.
@@ -65,11 +67,11 @@ Partial Public NotInheritable Class MainForm
         Dim strTemp As String
         If inNumber > 99 Then
             strTemp = _codeList(Int(inNumber / 100))
-            strTemp = strTemp + ""
+            strTemp = strTemp + " Hundred"
             If inNumber - Int(inNumber / 100) * 100 <> 0 Then
                 strTemp = strTemp & " " & ConvertTens(inNumber - Int(inNumber / 100) * 100)
             Else
-                strTemp = strTemp + "zero"
+                strTemp = strTemp + ""
             End If
         Else
             strTemp = ConvertTens(inNumber)
@@ -133,14 +135,16 @@ Partial Public NotInheritable Class MainForm
                 myAdapter.Fill(ds2)
 
             Catch Exc As MySqlException
-                ' A failed select is reported but not rethrown, and the binding code below still
-                ' runs with whatever the tables hold.
+                ' A failed select is reported but not rethrown, and the binding code below is
+                ' skipped.
                 MsgBox("SQL Select statement failed: " & Exc.Message)
+                Return
 
             End Try
 
         Catch ex As MySqlException
             MessageBox.Show("Could not connect to MYSQL server Error: " & ex.Message)
+            Return
 
         Finally
             ' The adapter leaves an already open connection open, so it is closed here on every
