@@ -58,6 +58,11 @@ Namespace App.Ui
             If RadioButton22.Checked = True Then
                 TypeOfPayment = MessageTexts.FourthErrorTexts.GetText(393197222)
             End If
+            If Not IsNumeric(FilterTextBox2.Text) Then
+                MessageBox.Show(MessageTexts.SeventhErrorTexts.GetText(393197238), MessageTexts.EighthErrorTexts.GetText(393197365), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                FilterTextBox2.Focus()
+                Exit Sub
+            End If
             Dim temp = CDbl(FilterTextBox2.Text)
             Dim AmountPaid As String = Format(temp, MessageTexts.EighthErrorTexts.GetText(393197147))
             '//Adding the Account Type//
@@ -109,7 +114,7 @@ Namespace App.Ui
                 oCmd.Parameters.Add(MessageTexts.SharedErrorTexts.GetText(393197144), AmountPaid)
                 If RadioButton22.Checked = True Then
                     Dim ref = CDbl(FilterTextBox2.Text) * -1
-                    oCmd.Parameters.Add(MessageTexts.FirstErrorTexts.GetText(393197120), CInt(ref).ToString)
+                    oCmd.Parameters.Add(MessageTexts.FirstErrorTexts.GetText(393197120), ref.ToString)
                 Else
                     oCmd.Parameters.Add(MessageTexts.EighthErrorTexts.GetText(393197245), FilterTextBox2.Text)
                 End If
@@ -213,6 +218,11 @@ Namespace App.Ui
 
             Dim TypeOfPayment As String
             ''//Checking the Payment Type
+            If Not IsNumeric(SearchTextBox.Text) Then
+                MessageBox.Show(MessageTexts.SeventhErrorTexts.GetText(393197238), MessageTexts.EighthErrorTexts.GetText(393197365), MessageBoxButtons.OK, MessageBoxIcon.Error)
+                SearchTextBox.Focus()
+                Exit Sub
+            End If
             Dim amt = CDbl(SearchTextBox.Text)
             Dim AmountPaid As String = Format(amt, MessageTexts.EighthErrorTexts.GetText(393197147))
             If Me.OptionMixedRadio.Checked = True Then
