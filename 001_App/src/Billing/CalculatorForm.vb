@@ -40,7 +40,8 @@ Public NotInheritable Class CalculatorForm
   Private Sub ImageButton1_Click() Handles ImageButton1.Click
 
 
-    If Me.TextBox1.Text.Trim = "" Then
+    Dim parsedPayment As Double
+    If Me.TextBox1.Text.Trim = "" OrElse Not Double.TryParse(Me.TextBox1.Text, parsedPayment) Then
       MessageBox.Show("Ingrese algun numero diferente a cero", "Informacion", MessageBoxButtons.OK, MessageBoxIcon.Stop)
       Exit Sub
     End If
@@ -90,9 +91,10 @@ Public NotInheritable Class CalculatorForm
       conn.Open()
       cmd.ExecuteNonQuery()
     Catch es As MySqlException
-      ' Only MySqlException is caught; execution then continues, so the screens below are
-      ' refreshed even when the update failed.
+      ' Only MySqlException is caught; the handler then leaves, so the screens below are
+      ' not refreshed when the update failed.
       MsgBox("Error1 al actualizar: " & es.Message)
+      Exit Sub
     Finally
       If conn.State <> ConnectionState.Closed Then
         conn.Close()
