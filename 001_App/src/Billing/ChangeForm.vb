@@ -9,9 +9,9 @@ Public NotInheritable Class ChangeForm
 
     Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim oldformat As String
-        ' A zero amount is shown as plain "0.00"; any other value uses the current culture's
+        ' A zero or non-numeric amount is shown as plain "0.00"; any other value uses the current culture's
         ' currency format.
-        If MainForm.EntryTextBox37.Text.Trim = "0.00" Then
+        If MainForm.EntryTextBox37.Text.Trim = "0.00" OrElse Not IsNumeric(MainForm.EntryTextBox37.Text) Then
             oldformat = "0.00"
         Else
             Dim newformat As Double = CDbl(MainForm.EntryTextBox37.Text)
@@ -38,7 +38,7 @@ Public NotInheritable Class ChangeForm
 
     Private Sub ImageButton1_LinkClicked() Handles ImageButton1.Click
 
-        If TextBox1.Text.Trim = "Enter Amt Paid" Then
+        If TextBox1.Text.Trim = "Enter Amt Paid" OrElse Not IsNumeric(TextBox1.Text) Then
             MessageBox.Show("Please Enter Amount Paid", "Entry Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Exit Sub
@@ -49,8 +49,8 @@ Public NotInheritable Class ChangeForm
         Dim mydataadapter As New MySqlDataAdapter
 
 
-        ' The placeholder counts as a zero last payment so the CDbl below can parse it.
-        If MainForm.EntryTextBox37.Text.Trim = "Enter Amt Paid" Then MainForm.EntryTextBox37.Text = "0.00"
+        ' The placeholder or an empty box counts as a zero last payment so the CDbl below can parse it.
+        If MainForm.EntryTextBox37.Text.Trim = "Enter Amt Paid" OrElse MainForm.EntryTextBox37.Text.Trim = "" Then MainForm.EntryTextBox37.Text = "0.00"
         Dim dubb As Double = CDbl(MainForm.EntryTextBox37.Text)
         Dim our_double As Double = CDbl(MainForm.ContactBox2.Text)
         Dim our_double2 As Double = CDbl(TextBox1.Text)
@@ -72,7 +72,7 @@ Public NotInheritable Class ChangeForm
         mycommand.Parameters.Add("@paid_im", MainForm.CodeBox.Text)
 
         mycommand.Parameters.Add("@ast_note", TextBox1.Text)
-        mycommand.Parameters.Add("@paid_amt_paid", our_new_balance.ToString)
+        mycommand.Parameters.Add("@paid_amt_paid", TextBox1.Text)
         mycommand.Parameters.Add("@ast_bal", our_new_balance.ToString)
 
         Try
@@ -81,6 +81,7 @@ Public NotInheritable Class ChangeForm
 
         Catch myerror As MySqlException
             MsgBox("Error: " & myerror.Message)
+            Exit Sub
 
         Finally
             ' Runs on success and on error, so the connection is closed either way.
@@ -94,7 +95,7 @@ Public NotInheritable Class ChangeForm
         Dim fDubb As String = Format(aDubb, "0.00")
         Dim bDubb As Double = our_new_balance
         Dim cDubbc As String = Format(bDubb, "Currency")
-        ' These screen updates run after the Try block whether or not the update raised a
+        ' These screen updates run after the Try block only when the update raised no
         ' MySqlException.
         FeeSummaryForm.SharedPenaltyFees.Text = fDubb
         FeeSummaryForm.SharedCurrentBalance.Text = cDubbc
