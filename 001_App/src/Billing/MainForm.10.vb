@@ -44,10 +44,10 @@ Partial Public NotInheritable Class MainForm
         Dim amt As Double
         Dim TextDebit As String
         ' When ZipBox matches the blank value, TextDebit is never assigned and reaches its
-        ' parameter as Nothing. Non-numeric text makes CDbl throw InvalidCastException before the
-        ' Try, so the MySqlException handler below never sees it.
+        ' parameter as Nothing. Non-numeric text in an amount box shows the conversion error and
+        ' ends the save before the connection is opened.
         If ZipBox.Text.Trim <> LookupTables7.GetString(393197369) Then
-            amt = CDbl(ZipBox.Text)
+            If Not TryReadAmount(ZipBox, amt) Then Exit Sub
             TextDebit = Format(amt, LookupTables6.GetString(393197147))
         End If
 
@@ -61,7 +61,8 @@ Partial Public NotInheritable Class MainForm
         Else
             ' The entered credit is stored negated, so 150 becomes -150 before both formats are
             ' applied.
-            amt1 = CDbl(RegionBox.Text) * -1
+            If Not TryReadAmount(RegionBox, amt1) Then Exit Sub
+            amt1 = amt1 * -1
             TextVal = Format(amt1, Lexicon.GetString(393197059))
             TextCredit = Format(amt1, LookupTables7.GetString(393197256))
         End If
@@ -70,7 +71,8 @@ Partial Public NotInheritable Class MainForm
         If SearchTextBox.Text.Trim = LookupTables3.GetString(393197369) Then
             Fixedamt = StringTable.GetString(393196833)
         Else
-            Dim amt2 As Double = CDbl(SearchTextBox.Text)
+            Dim amt2 As Double
+            If Not TryReadAmount(SearchTextBox, amt2) Then Exit Sub
             Fixedamt = Format(amt2, LookupTables6.GetString(393197147))
         End If
 
@@ -178,7 +180,7 @@ Partial Public NotInheritable Class MainForm
         Dim amt As Double
         Dim TextDebit As String
         If ZipBox.Text.Trim <> Lexicon.GetString(393197374) Then
-            amt = CDbl(ZipBox.Text)
+            If Not TryReadAmount(ZipBox, amt) Then Exit Sub
             TextDebit = Format(amt, LookupTables.GetString(393197123))
         End If
 
@@ -191,7 +193,8 @@ Partial Public NotInheritable Class MainForm
             TextCredit = StringTable.GetString(393197307)
         Else
             ' As in InsertRecord, a credit of 150 is stored as -150.
-            amt1 = CDbl(RegionBox.Text) * -1
+            If Not TryReadAmount(RegionBox, amt1) Then Exit Sub
+            amt1 = amt1 * -1
             TextVal = Format(amt1, LookupTables6.GetString(393197147))
             TextCredit = Format(amt1, Lexicon.GetString(393197267))
         End If
@@ -200,7 +203,8 @@ Partial Public NotInheritable Class MainForm
         If SearchTextBox.Text.Trim = StringTables.GetString(1577521140) Then
             Fixedamt = LookupTables5.GetString(393196821)
         Else
-            Dim amt2 As Double = CDbl(SearchTextBox.Text)
+            Dim amt2 As Double
+            If Not TryReadAmount(SearchTextBox, amt2) Then Exit Sub
             Fixedamt = Format(amt2, LookupTables.GetString(393197123))
         End If
 
@@ -273,6 +277,16 @@ Partial Public NotInheritable Class MainForm
             End If
         End Try
     End Sub
+
+    Private Function TryReadAmount(ByVal box As TextBox, ByRef value As Double) As Boolean
+        Try
+            value = CDbl(box.Text)
+            Return True
+        Catch ex As InvalidCastException
+            MsgBox(ex.Message)
+            Return False
+        End Try
+    End Function
 
     Private Sub OnOpenRecordClick(ByVal sender As Object, ByVal e As EventArgs) Handles SubmitButton.Click
         ' The fee dialog opens only when EmailTextBox differs from the compared value. Otherwise
