@@ -24,7 +24,7 @@ Partial Public NotInheritable Class MainForm
 
 				' Shows the original amount minus the current one. For example, 150 - 40.5 shows
 				' "109.5", and 40 - 150 shows "-110", because trailing # positions drop zeros.
-				UnitLabel.Text = Format((decOrigAmt - decCurrAmt), "########.##")
+				UnitLabel.Text = Format((decOrigAmt - decCurrAmt), "#######0.##")
 			Catch ex As Exception
 				' CDbl parses using the current culture, and text it cannot convert lands here
 				' instead of changing UnitLabel.
