@@ -17,8 +17,7 @@ Partial Public NotInheritable Class MainForm
 
             StatusLabel3.Text = "MIS CHARGE WILL BE SKIPPED AFTER DEDUCTION"
             ApplyRecordMove()
-        End If
-        If ReverseBox.Text = "Include MIS Charge" Then
+        ElseIf ReverseBox.Text = "Include MIS Charge" Then
             ReverseBox.Text = "Exclude MIS Charge"
             NavigationPanel.Visible = False
             StatusLabel3.Text = "*THIS WILL BE INCLUDED ON THE DEDUCTIONS IN END OF DAY PROCESS"
