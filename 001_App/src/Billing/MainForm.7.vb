@@ -29,6 +29,10 @@ Partial Public NotInheritable Class MainForm
         Dim resd As String
         Dim XRF As String
         Dim xrfAmt As Double
+        If (ZipBox.Text.Trim <> "" AndAlso Not IsNumeric(ZipBox.Text)) OrElse (RegionBox.Text.Trim <> "" AndAlso Not IsNumeric(RegionBox.Text)) OrElse (SearchTextBox.Text.Trim <> "" AndAlso Not IsNumeric(SearchTextBox.Text)) Then
+            MsgBox("Invalid amount.")
+            Exit Sub
+        End If
         If ZipBox.Text.Trim = "" Then
 
         Else
@@ -73,14 +77,16 @@ Partial Public NotInheritable Class MainForm
             ' prepare command
             cmd.Prepare()
             'parameters
-            cmd.Parameters.Add("ClntID", NameTextBox.Text)
-            cmd.Parameters.Add("ClntName", SearchBox.Text)
+            cmd.Parameters.Add("Code", NameTextBox.Text)
+            cmd.Parameters.Add("Name", SearchBox.Text)
             cmd.Parameters.Add("Debtor", SearchTextBox2.Text)
-            cmd.Parameters.Add("PyerCellphone", TitleBox.Text)
-            cmd.Parameters.Add("PayerEmail", PayerEmailBox.Text)
-            cmd.Parameters.Add("StmtDateCount", NoteBox.Text)
+            cmd.Parameters.Add("PayerCtcNmbr", TitleBox.Text)
+            cmd.Parameters.Add("PayerEmailAdress", PayerEmailBox.Text)
+            cmd.Parameters.Add("StmtDtCount", NoteBox.Text)
             cmd.Parameters.Add("PrmSecToken", SecurityTokenBox.Text)
-            cmd.Parameters.Add("Name", PathBox.Text)
+            cmd.Parameters.Add("Name2", PathBox.Text)
+            cmd.Parameters.Add("CollStatus", CollStats)
+            cmd.Parameters.Add("AcountOrCardType", NewID)
             cmd.Parameters.Add("AcctNmbr", AccountNumberBox.Text)
             cmd.Parameters.Add("CardNmbr", UserBox.Text)
             cmd.Parameters.Add("ExpDte", Me.EmailBox3.Text)
@@ -155,6 +161,10 @@ Partial Public NotInheritable Class MainForm
         Dim resd As String
         Dim XRF As String
         Dim xrfAmt As Double
+        If (ZipBox.Text.Trim <> "" AndAlso Not IsNumeric(ZipBox.Text)) OrElse (RegionBox.Text.Trim <> "" AndAlso Not IsNumeric(RegionBox.Text)) OrElse (SearchTextBox.Text.Trim <> "" AndAlso Not IsNumeric(SearchTextBox.Text)) Then
+            MsgBox("Invalid amount.")
+            Exit Sub
+        End If
         If ZipBox.Text.Trim = "" Then
 
         Else
@@ -197,14 +207,16 @@ Partial Public NotInheritable Class MainForm
             ' prepare command
             cmd.Prepare()
             'parameters
-            cmd.Parameters.Add("ClntID", NameTextBox.Text)
-            cmd.Parameters.Add("ClntName", SearchBox.Text)
+            cmd.Parameters.Add("Code", NameTextBox.Text)
+            cmd.Parameters.Add("Name", SearchBox.Text)
             cmd.Parameters.Add("Debtor", SearchTextBox2.Text)
-            cmd.Parameters.Add("PyerCellphone", TitleBox.Text)
-            cmd.Parameters.Add("PayerEmail", PayerEmailBox.Text)
-            cmd.Parameters.Add("StmtDateCount", NoteBox.Text)
+            cmd.Parameters.Add("PayerCtcNmbr", TitleBox.Text)
+            cmd.Parameters.Add("PayerEmailAdress", PayerEmailBox.Text)
+            cmd.Parameters.Add("StmtDtCount", NoteBox.Text)
             cmd.Parameters.Add("PrmSecToken", NameTextBox2.Text)
-            cmd.Parameters.Add("Name", EmailTextBox.Text)
+            cmd.Parameters.Add("Name2", EmailTextBox.Text)
+            cmd.Parameters.Add("CollStatus", CollStats)
+            cmd.Parameters.Add("AcountOrCardType", NewID)
             cmd.Parameters.Add("AcctNmbr", PhoneTextBox.Text)
             cmd.Parameters.Add("CardNmbr", AddressTextBox.Text)
             cmd.Parameters.Add("ExpDte", CityTextBox.Text)
