@@ -17,13 +17,19 @@ Partial Public NotInheritable Class MainForm
         Dim Company As String = LookupTables2.GetString(393196819)
         Dim UserName As String = Lexicon.GetString(393196831)
 
-        ' Only blank input is stopped here; text that is not a number makes CDec throw before any
+        ' Blank input and text that is not a number are both stopped here, before any
         ' connection is made.
         If CodeTextBox.Text.Trim = "" Then
             MessageBox.Show("Must input from the list order!", "Request Form", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
-        Dim chargesTotal As Decimal = CDec(CodeTextBox.Text)
+        Dim chargesTotal As Decimal
+        Try
+            chargesTotal = CDec(CodeTextBox.Text)
+        Catch ex As InvalidCastException
+            MessageBox.Show("Amount must be a number!", "Request Form", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End Try
         Dim chargesTotalFormatted As String
         ' Currency format follows the current culture, so 1234.5 shows as $1,234.50 under en-US
         ' settings.
@@ -44,12 +50,11 @@ Partial Public NotInheritable Class MainForm
             cmdComm.Prepare()
 
             cmdComm.Parameters.Add("@ID", NameTextBox.Text)
-            cmdComm.Parameters.Add("@Company", UserName)
+            cmdComm.Parameters.Add("@Company", Company)
 
             cmdComm.Parameters.Add("@Time", Date.Now.ToShortTimeString)
-            ' @UserName receives the date, the Company value and the time joined with no
-            ' separator.
-            cmdComm.Parameters.Add("@UserName", TransDate & Company & CurDatetime)
+            ' @UserName receives the user name.
+            cmdComm.Parameters.Add("@UserName", UserName)
 
             cmdComm.Parameters.Add("@Date", TransDate.ToString)
             cmdComm.Parameters.Add("@Details", Details)
@@ -166,9 +171,9 @@ Partial Public NotInheritable Class MainForm
         cmdComm.CommandText = "Update request set order_state = ? where Order_account =? "
 
 
-        cmdComm.Parameters.Add("?", NotesTextBox.Text.ToString)
-
         cmdComm.Parameters.Add("?", WorkingState)
+
+        cmdComm.Parameters.Add("?", NotesTextBox.Text.ToString)
 
 
         Try
@@ -189,14 +194,19 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub OnAmountLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SearchTextBox.Leave
         ' Blank input shows *** in the label; any other text must convert with CDbl, so 1500 shows
-        ' as $1,500.00 under en-US settings and non-numeric text throws.
+        ' as $1,500.00 under en-US settings and non-numeric text also shows ***.
         Select Case SearchTextBox.Text.Trim
             Case ""
                 DateLabel.Text = "***"
             Case Else
                 Dim total As Double
 
-                total = CDbl(SearchTextBox.Text)
+                Try
+                    total = CDbl(SearchTextBox.Text)
+                Catch ex As InvalidCastException
+                    DateLabel.Text = "***"
+                    Exit Sub
+                End Try
                 DateLabel.Text = Format(total, "Currency")
         End Select
     End Sub
@@ -369,7 +379,7 @@ Partial Public NotInheritable Class MainForm
 
         Dim strSelection As String = "Select * from request Inner Join default_value on request.Company_state=default_value.Company_state"
 
-        strSelection = strSelection & strDate & strCriteriaDate
+        strSelection = strSelection & strCriteriaDate & strDate
 
         Try
             cnnComm.Open()
