@@ -11,7 +11,7 @@ Public NotInheritable Class PaymentForm
         Dim dblamount As Double
         Dim dblformatedamount As String
 
-        If MainForm.EmailBox2.Text.Trim = "0" Then
+        If MainForm.EmailBox2.Text.Trim = "0" OrElse MainForm.EmailBox2.Text.Trim = "" Then
             dblformatedamount = "0.00"
         Else
             dblamount = CDbl(MainForm.EmailBox2.Text)
@@ -72,6 +72,7 @@ Public NotInheritable Class PaymentForm
             objCommand.ExecuteNonQuery()
         Catch ex As MySqlException
             MsgBox("DB Failure" + vbCrLf & "Error: " & ex.Message)
+            Exit Sub
         Finally
             If objConnection.State <> ConnectionState.Closed Then
                 objConnection.Close()
