@@ -82,6 +82,7 @@ Public NotInheritable Class TotalsForm
 
         Catch myerror As MySqlException
             MsgBox("Error al conectar" & myerror.Message)
+            Exit Sub
         Finally
             If micon.State = ConnectionState.Closed Then
             Else
@@ -93,7 +94,7 @@ Public NotInheritable Class TotalsForm
         Dim mido As String = Format(mids, "###,##0.#0")
 
         Dim midt As Double = mpn
-        Dim mide As String = Format(midt, "###,###.#0")
+        Dim mide As String = Format(midt, "###,##0.#0")
 
         FeeSummaryForm.SharedNsfFees.Text = mido
         FeeSummaryForm.SharedCurrentBalance.Text = mide
