@@ -29,7 +29,7 @@ Public NotInheritable Class ClientEntryForm2
         DataCache.ClientDataSet.Clear()
 
         Dim s As String
-        s = "SELECT CLIENTNUM,NICKNAME, NAME, ADDRESS, CITY, STATE, ZIP, PHONENUM, CONTACTPERSON, NOTES FROM CMAD_ClientData where delete_DateTime is NULL order by CAST(CLIENTNUM as int)"
+        s = "SELECT CLIENTNUM,NICKNAME, NAME, ADDRESS, CITY, STATE, ZIP, PHONENUM, CONTACTPERSON, NOTES FROM CMAD_ClientData where delete_DateTime is NULL order by CAST(CLIENTNUM as SIGNED)"
         conn.ConnectionString = _
        "SERVER=" & App.Controls.LoginForm._lastServerBox.Text & _
        ";USER ID=" & App.Controls.LoginForm._lastUserBox.Text & _
@@ -128,6 +128,7 @@ Public NotInheritable Class ClientEntryForm2
 
         Catch myerror As MySqlException
             MsgBox("IN HERE OWNER0! Error connecting to the server: " & myerror.Message)
+            Exit Sub
 
         Finally
             '   closing the connection
