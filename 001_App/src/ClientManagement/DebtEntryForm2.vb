@@ -180,16 +180,17 @@ Public NotInheritable Class DebtEntryForm2
             command.Prepare()
 
             ' Parameters bind by name, so the order of these Add calls does not matter.
-            command.Parameters.Add("@PaymentAmount", Me.PortfolioCombo.Text)
-            command.Parameters.Add("@CardName", Accountinformations)
-            command.Parameters.Add("@AgentNotes", datebirth)
+            command.Parameters.Add("@PaymentAmount", Accountinformations)
+            command.Parameters.Add("@CardName", datebirth)
+            command.Parameters.Add("@AgentNotes", Me.CommentsBox.Text)
             command.Parameters.Add("@IDNumber", Me.DebtTypeBox.Text)
-            command.Parameters.Add("@LineATypeofDebt", Me.CommentsBox.Text)
+            command.Parameters.Add("@LineATypeofDebt", Me.PortfolioCombo.Text)
             command.Parameters.Add("@Dateintroduced", DatePicker.Text)
             command.ExecuteNonQuery()
 
         Catch myerror As MySqlException
             MsgBox("Error executing the query: " & myerror.Message)
+            Return
         Finally
             If connect.State <> ConnectionState.Closed Then
                 connect.Close()
