@@ -29,9 +29,9 @@ Public Class PaymentForm
     End Sub
 
     Private Sub ImageButton2_Click() Handles SubmitButton.Click
-        ' Only the literal "00.00" is rejected; other text must parse as a number at the CDbl
-        ' calls below.
-        If AmountBox.Text.Trim = "00.00" Then
+        ' The literal "00.00" and text that is not a number are rejected, so the amount parses at
+        ' the CDbl calls below.
+        If AmountBox.Text.Trim = "00.00" OrElse Not IsNumeric(AmountBox.Text) Then
             MessageBox.Show(" !!!MONTO INCORRECTO !!!", "VERIFICAR MONTO A ENVIAR", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -79,14 +79,15 @@ Public Class PaymentForm
 
         Catch ex As MySql.Data.MySqlClient.MySqlException
             MsgBox(Messages.StringTables.GetString(1577521119) & ex.Message)
+            Exit Sub
 
         Finally
             If cnx.State <> ConnectionState.Closed Then cnx.Close()
 
         End Try
 
-        ' These totals update even when the procedure call failed, since the catch only shows a
-        ' message.
+        ' These totals update only when the procedure call succeeded, since the catch leaves
+        ' early.
         Dim s02 As String = Format(CDbl(AmountBox.Text), App.Lookup.LookupTables3.GetString(393197123))
 
         Dim num02 As Double = operator1
