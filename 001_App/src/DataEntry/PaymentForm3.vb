@@ -41,7 +41,8 @@ Public NotInheritable Class PaymentForm3
     End Sub
 
     Private Sub ImageButton1_Click() Handles ImageButton1.Click
-        If Me.TextBox1.Text.Trim = s790 Then
+        Dim nuevo As Double
+        If Me.TextBox1.Text.Trim = s790 OrElse Not Double.TryParse(Me.TextBox1.Text, nuevo) Then
             MessageBox.Show(s3224, s122, MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
@@ -53,7 +54,7 @@ Public NotInheritable Class PaymentForm3
 
         Dim pmoratorio As Double = CDbl(Billing.MainForm.EntryTextBox33.Text)
         Dim residuo As Double = CDbl(Billing.MainForm.ContactBox2.Text)
-        Dim nuevo As Double = CDbl(Me.TextBox1.Text)
+
         ' The new total is the balance, minus the old charge, plus the new charge. For example,
         ' with a balance of 1000, an old charge of 50 and a new one of 80, the total is 1000 - 50
         ' + 80 = 1030.
@@ -74,14 +75,15 @@ Public NotInheritable Class PaymentForm3
             Comando.ExecuteNonQuery()
         Catch ex As MySqlException
             MsgBox(s3229 & ex.Message)
+            Exit Sub
         Finally
             ' The state check covers the case where Open itself failed.
             If Conectar.State <> ConnectionState.Closed Then
                 Conectar.Close()
             End If
         End Try
-        ' These screen updates still run after a failed save, because the catch only shows a
-        ' message.
+        ' These screen updates run only after a successful save, because the catch leaves the
+        ' method.
         Dim inter As Double = CDbl(Me.TextBox1.Text)
         Dim d_cargo As String = Format(inter, s1033)
         Dim r_debe As Double = TotalENV
