@@ -18,7 +18,7 @@ Public NotInheritable Class WrappedTextColumn
         textFormat.Alignment = StringAlignment.Near
         'TextBox Bound Column is ReadOnly by default, so you need to change it
         'so that edits will be committed to the data source
-        MyBase.ReadOnly = True
+        MyBase.ReadOnly = False
     End Sub
 
     ''' <summary>
