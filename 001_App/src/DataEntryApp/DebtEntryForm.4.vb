@@ -166,6 +166,9 @@ Partial Public NotInheritable Class DebtEntryForm
             SQL = Lexicon.GetText(393195759)
             SQL = SQL & DateTimePickerOne.Text & SQLUpdate
         End If
+        If SQL Is Nothing Then
+            Exit Sub
+        End If
 
         Try
             MyConnection.Open()
@@ -205,6 +208,9 @@ Partial Public NotInheritable Class DebtEntryForm
         If ComboBoxSix.Text = StringTable.GetText(393195670) Then
             SQL = LookupTables6.GetText(393195653)
             SQL = SQL & DateTimePickerOne.Text & SQLUpdate
+        End If
+        If SQL Is Nothing Then
+            Exit Sub
         End If
 
         Try
@@ -249,6 +255,9 @@ Partial Public NotInheritable Class DebtEntryForm
             SQL = LookupTables.GetText(393195757)
             SQL = SQL & DateTimePickerOne.Text & SQLUpdate
         End If
+        If SQL Is Nothing Then
+            Exit Sub
+        End If
 
         Try
             MyConnection.Open()
@@ -288,6 +297,9 @@ Partial Public NotInheritable Class DebtEntryForm
             SQL = LookupTables2.FetchText(393195751)
             SQL = SQL & DateTimePickerOne.Text & SQLUpdate
         End If
+        If SQL Is Nothing Then
+            Exit Sub
+        End If
 
         Try
             MyConnection.Open()
@@ -326,6 +338,9 @@ Partial Public NotInheritable Class DebtEntryForm
         If ComboBoxSix.Text = LookupTables3.GetText(393195748) Then
             SQL = StringTable.GetText(393195668)
             SQL = SQL & DateTimePickerOne.Text & SQLUpdate
+        End If
+        If SQL Is Nothing Then
+            Exit Sub
         End If
 
         Try
