@@ -69,6 +69,7 @@ Partial Public NotInheritable Class DebtEntryForm
             command.Parameters.Add("?p5", MakePayableToCityBox.Text)
             command.Parameters.Add("?p6", MakePayableToStateBox.Text)
             command.Parameters.Add("?p7", MakePayableToZipBox.Text)
+            command.Parameters.Add("?p8", DBNull.Value)
             command.ExecuteNonQuery()
         Catch ex As MySql.Data.MySqlClient.MySqlException
             MsgBox("Error in Insert CorpScreenAuth details | " & ex.Message)
@@ -300,6 +301,7 @@ Partial Public NotInheritable Class DebtEntryForm
             command.Parameters.Add("?c5", MakePayableToCityBox.Text)
             command.Parameters.Add("?c6", MakePayableToStateBox.Text)
             command.Parameters.Add("?c7", MakePayableToZipBox.Text)
+            command.Parameters.Add("?c8", DBNull.Value)
             command.ExecuteNonQuery()
         Catch ex As MySql.Data.MySqlClient.MySqlException
             MsgBox("Error in Insert OrgUserRoleAuth details | " & ex.Message)
@@ -325,10 +327,10 @@ Partial Public NotInheritable Class DebtEntryForm
             connection.Open()
             command.CommandText = "insert into billdistrib (Company_Code ,UserInit) values (?p1,?p2)"
             command.Parameters.Add("?p1", ComboBoxOne.SelectedValue)
-            command.Parameters.Add("?p", ComboBoxTwo.SelectedValue)
+            command.Parameters.Add("?p2", ComboBoxTwo.SelectedValue)
             ' DateTimePicker.Text is the date as the picker displays it in its current format and
-            ' culture, not a DateTime value. The stored form follows the picker's Format setting.
-            command.Parameters.Add("?p2", SoldDatePicker.Text)
+            ' culture, not a DateTime value. Its form follows the picker's Format setting.
+            command.Parameters.Add("?p3", SoldDatePicker.Text)
             command.ExecuteNonQuery()
         Catch ex As MySql.Data.MySqlClient.MySqlException
             MsgBox("Error in Insert BillDistrib details | " & ex.Message)
