@@ -336,7 +336,7 @@ Partial Class LoanCalculatorForm
         '
         Me.ImageButton2.BackColor = System.Drawing.Color.Transparent
         Me.ImageButton2.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.ImageButton2.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.ImageButton2.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.ImageButton2.HoverImage = CType(resources.GetObject("ImageButton2.HoverImage"), System.Drawing.Image)
         Me.ImageButton2.Location = New System.Drawing.Point(264, 528)
         Me.ImageButton2.Name = "ImageButton2"
