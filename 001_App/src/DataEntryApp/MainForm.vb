@@ -942,6 +942,7 @@ Partial Public NotInheritable Class MainForm
         Dim mybox As New SelectionForm
         mybox.ShowInTaskbar = False
         mybox.ShowDialog()
+        mybox.Dispose()
 
 
         If SelectionForm.SelectedValue = "Cancel" Then
@@ -1010,18 +1011,19 @@ Partial Public NotInheritable Class MainForm
         Dim ldate As String = Format(cdate2, LookupTables7.GetString(393195681))
         Dim hdate As String = Format(cdate2, StringTables.GetString(1577519157))
         Dim q As String = Lexicon.GetString(393197510)
+        Dim seltext As String = MySqlHelper.EscapeString(SelectionForm.SelectedTextBox.Text)
         Dim b3 As String = LookupTables3.GetString(393195752) & tdate1.ToString & q & StringTable.GetString(393197116) & edate.ToString & q & _
-        LookupTables6.GetString(393197530) & SelectionForm.SelectedTextBox.Text & q & StringTables.GetString(1577519129)
+        LookupTables6.GetString(393197530) & seltext & q & StringTables.GetString(1577519129)
         Dim b1 As String = LookupTables5.GetString(393195773) & tdate1.ToString & q & LookupTables.GetString(393197509) & edate.ToString & q & _
-        LookupTables7.GetString(393197111) & SelectionForm.SelectedTextBox.Text & q & LookupTables4.GetString(393197097)
+        LookupTables7.GetString(393197111) & seltext & q & LookupTables4.GetString(393197097)
         Dim c3 As String = LookupTables2.GetText(393195753) & tdate1.ToString & q & Lexicon.GetString(393197113) & edate.ToString & q & _
-        LookupTables3.GetString(393197511) & SelectionForm.SelectedTextBox.Text & q & StringTable.GetString(393197100)
+        LookupTables3.GetString(393197511) & seltext & q & StringTable.GetString(393197100)
         Dim c1 As String = LookupTables6.GetString(393195657) & tdate1.ToString & q & StringTables.GetString(1577520954) & edate.ToString & q & _
-        LookupTables5.GetString(393197542) & SelectionForm.SelectedTextBox.Text & q & LookupTables.GetString(393195753)
+        LookupTables5.GetString(393197542) & seltext & q & LookupTables.GetString(393195753)
         Dim d As String = LookupTables7.GetString(393195683) & tdate1.ToString & q & LookupTables4.GetString(393197504) & edate.ToString & q & _
-        LookupTables2.GetText(393197506) & SelectionForm.SelectedTextBox.Text & q & Lexicon.GetString(393195648)
+        LookupTables2.GetText(393197506) & seltext & q & Lexicon.GetString(393195648)
         Dim d1 As String = LookupTables3.GetString(393195772) & tdate1.ToString & q & StringTable.GetString(393197116) & edate.ToString & q & _
-        LookupTables6.GetString(393197530) & SelectionForm.SelectedTextBox.Text & q & StringTables.GetString(1577519158)
+        LookupTables6.GetString(393197530) & seltext & q & StringTables.GetString(1577519158)
         cn.ConnectionString = StringTables.GetString(1577521052) & App.Controls.LoginForm._lastServerBox.Text & _
         LookupTables2.GetText(393197433) & App.Controls.LoginForm._lastUserBox.Text & _
         LookupTables2.GetText(393197432) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables2.GetText(393197439)
@@ -1115,6 +1117,7 @@ Partial Public NotInheritable Class MainForm
         Dim mybox As New SelectionForm
         mybox.ShowInTaskbar = False
         mybox.ShowDialog()
+        mybox.Dispose()
 
 
         If SelectionForm.SelectedValue = "Cancel" Then
@@ -1180,14 +1183,15 @@ Partial Public NotInheritable Class MainForm
         Dim ldate As String = Format(cdate2, LookupTables6.GetString(393195661))
         Dim hdate As String = Format(cdate2, Lexicon.GetString(393195755))
         Dim q As String = LookupTables.GetString(393197329)
-        Dim b3 As String = LookupTables7.GetString(393195687) & LookupTables4.GetString(393199399) & SelectionForm.SelectedTextBox.Text & q & LookupTables2.GetText(393195760)
-        Dim b1 As String = Lexicon.GetString(393195754) & LookupTables3.GetString(393195757) & SelectionForm.SelectedTextBox.Text & q & StringTable.GetString(393197107)
+        Dim seltext As String = MySqlHelper.EscapeString(SelectionForm.SelectedTextBox.Text)
+        Dim b3 As String = LookupTables7.GetString(393195687) & LookupTables4.GetString(393199399) & seltext & q & LookupTables2.GetText(393195760)
+        Dim b1 As String = Lexicon.GetString(393195754) & LookupTables3.GetString(393195757) & seltext & q & StringTable.GetString(393197107)
         Dim c3 As String = b3
-        Dim c1 As String = LookupTables7.GetString(393195686) & LookupTables4.GetString(393199398) & SelectionForm.SelectedTextBox.Text & q
+        Dim c1 As String = LookupTables7.GetString(393195686) & LookupTables4.GetString(393199398) & seltext & q
         Dim d As String = LookupTables2.GetText(393195753) & tdate1.ToString & q & Lexicon.GetString(393197113) & edate.ToString & q & _
-        LookupTables3.GetString(393197511) & SelectionForm.SelectedTextBox.Text & q & StringTable.GetString(393195672)
+        LookupTables3.GetString(393197511) & seltext & q & StringTable.GetString(393195672)
         Dim d1 As String = LookupTables6.GetString(393195657) & tdate1.ToString & q & StringTables.GetString(1577520954) & edate.ToString & q & _
-        LookupTables5.GetString(393197542) & SelectionForm.SelectedTextBox.Text & q & LookupTables.GetString(393195652)
+        LookupTables5.GetString(393197542) & seltext & q & LookupTables.GetString(393195652)
         cn.ConnectionString = LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text & _
         LookupTables4.GetString(393197375) & App.Controls.LoginForm._lastUserBox.Text & _
         LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
@@ -1225,9 +1229,11 @@ Partial Public NotInheritable Class MainForm
                 End If
             Catch myerror As MySqlException
                 MsgBox("Error getting data : " & myerror.Message)
+                Exit Sub
             End Try
         Catch myerror As MySqlException
             MessageBox.Show("Error connecting to the server : " & myerror.Message)
+            Exit Sub
         Finally
             If cn.State <> ConnectionState.Closed Then
                 cn.Close()
