@@ -68,7 +68,9 @@ Public NotInheritable Class SelectionForm
         ResultGrid.DataSource = MyCombolist
         ' Same table object as the grid, so both share one position and the text follows the
         ' selected grid row.
-        ClientTextBox.DataBindings.Add(New Binding("text", MyCombolist, "Client_Name"))
+        If MyCombolist.Columns.Contains("Client_Name") Then
+            ClientTextBox.DataBindings.Add(New Binding("text", MyCombolist, "Client_Name"))
+        End If
     End Sub
 
     Private Sub OkButton_Click() Handles OkButton.Click
