@@ -48,7 +48,7 @@ Public NotInheritable Class PortfolioForm
         coldue.NullText = "ALL"
         TS1.GridColumnStyles.Add(coldue)
         Dim server As String = "10.1.1.113"
-        Dim SQL As String = "SELECT DISTINCT ID, DEPT, INV_ASSIGNED_TO FROM COLLECTIONS.USERS where DEPT not like('%COLLECTION%') and DEPT not like('%ACTIVATION%') and DEPT not like('%ADMIN%') and DEPT not like('%SUPERVISOR%') AND DEPT not like('%MANAGER%') and DEPT not like('%PAYMENTS AND DOCUMENTATION%') and DEPT not like('%SANCTIONS%') and DEPT not like('%CONTENT%') and DEPT not like('%COMPLIANCE%') and DEPT not like('%PAYMENTS AND DOCUMENTS%') and DEPT REGEXP 'COLLECTION.*'"
+        Dim SQL As String = "SELECT DISTINCT ID, DEPT, INV_ASSIGNED_TO FROM COLLECTIONS.USERS where DEPT not like('%ACTIVATION%') and DEPT not like('%ADMIN%') and DEPT not like('%SUPERVISOR%') AND DEPT not like('%MANAGER%') and DEPT not like('%PAYMENTS AND DOCUMENTATION%') and DEPT not like('%SANCTIONS%') and DEPT not like('%CONTENT%') and DEPT not like('%COMPLIANCE%') and DEPT not like('%PAYMENTS AND DOCUMENTS%') and DEPT REGEXP 'COLLECTION.*'"
 
         ' This reuses the server and credentials entered at login.
         MyConnection.ConnectionString = "server=" & _
