@@ -222,6 +222,7 @@ Partial Public NotInheritable Class ReportForm
         ' ShowDialog is modal, so this call blocks until the settings dialog closes. Input to this
         ' form is blocked while it is open.
         settingsForm.ShowDialog()
+        settingsForm.Dispose()
     End Sub
 
 End Class
