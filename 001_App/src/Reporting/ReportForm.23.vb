@@ -32,8 +32,8 @@ Partial Public NotInheritable Class ReportForm
                         selectPart & ReportSettings.HeaderText & table & separator & ReportSettings.SubtitleText & table &
                         valuePart & PathBox.Text.Replace("`", "``") & table & fromPart
 
-        ' A failed connect or query only shows a message. The method then carries on with an empty
-        ' table.
+        ' A failed connect or query shows a message. The method then exits without printing or
+        ' saving.
         Try
             myConn.Open()
             Try
@@ -44,9 +44,11 @@ Partial Public NotInheritable Class ReportForm
                 adapter.Fill(Dtatable)
             Catch ex1 As MySqlException
                 MsgBox("Command failed: " & ex1.Message)
+                Exit Sub
             End Try
         Catch ex As MySqlException
             MessageBox.Show("Couldn't connect to server: " & ex.Message)
+            Exit Sub
         Finally
             If myConn.State <> ConnectionState.Closed Then
                 myConn.Close()
