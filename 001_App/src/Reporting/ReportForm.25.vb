@@ -31,10 +31,12 @@ Partial Public NotInheritable Class ReportForm
                 adpMySQL.Fill(dtMySQL)
             Catch errSQL
                 MsgBox("Error filling data adapter:" & vbCrLf & errSQL.Message)
+                Exit Sub
             End Try
 
         Catch errConn
             MessageBox.Show("Error opening MYSQL connection - " & errConn.Message)
+            Exit Sub
         Finally
             If cnMySQL.State <> ConnectionState.Closed Then cnMySQL.Close()
         End Try
