@@ -127,7 +127,7 @@ Partial Public NotInheritable Class ReportForm
         ' Both bounds are inclusive. Rows with an empty allocationdate are dropped, and the rest
         ' are sorted by allocationdate.
         dbCommandString = "Select * from tblnoncreditallocation where allocationdate >= @StartDate" _
-                          & " and dateandtime <= @EndDate" _
+                          & " and allocationdate <= @EndDate" _
                           & " and allocationdate <>'' order by allocationdate"
 
         Try
@@ -465,7 +465,7 @@ Partial Public NotInheritable Class ReportForm
                                           ";PWD=" & App.Controls.LoginForm._lastPasswordBox.Text & _
                                           ";database=Collections"
         dbCommandString = "Select * from tblnoncreditallocation where allocationdate >= @StartDate" _
-                          & " and dateandtime <= @EndDate" _
+                          & " and allocationdate <= @EndDate" _
                           & " and allocationdate <>'' order by allocationdate"
 
         Try
