@@ -50,6 +50,7 @@ Namespace Reporting
             "Comparison - Dislike " & get_FooterPanel.SharedStartPicker.Text & _
             " To " & get_FooterPanel.SharedEndPicker.Text
             TotalsReport.DataSource.Recordset = table
+            dlg.Dispose()
 
             For Each report As C1.Win.C1Report.C1Report In AlternateReportCollection
                 If report.IsBusy Then
@@ -109,6 +110,7 @@ Namespace Reporting
             "Comparison - Dislike " & get_FooterPanel.SharedStartPicker.Text & _
             " To " & get_FooterPanel.SharedEndPicker.Text
             ChartReport.DataSource.Recordset = table
+            dlg.Dispose()
 
             For Each report As C1.Win.C1Report.C1Report In AlternateReportCollection
                 If report.IsBusy Then
@@ -168,6 +170,7 @@ Namespace Reporting
             "Comparison - Dislike " & get_FooterPanel.SharedStartPicker.Text & _
             " To " & get_FooterPanel.SharedEndPicker.Text
             DetailReport.DataSource.Recordset = table
+            dlg.Dispose()
 
             For Each report As C1.Win.C1Report.C1Report In AlternateReportCollection
                 If report.IsBusy Then
@@ -227,6 +230,7 @@ Namespace Reporting
             "Comparison - Dislike " & get_FooterPanel.SharedStartPicker.Text & _
             " To " & get_FooterPanel.SharedEndPicker.Text
             SummaryReport.DataSource.Recordset = table
+            dlg.Dispose()
 
             For Each report As C1.Win.C1Report.C1Report In AlternateReportCollection
                 If report.IsBusy Then
@@ -286,6 +290,7 @@ Namespace Reporting
             "Comparison - Dislike " & get_FooterPanel.SharedStartPicker.Text & _
             " To " & get_FooterPanel.SharedEndPicker.Text
             MainReport.DataSource.Recordset = table
+            dlg.Dispose()
 
             For Each report As C1.Win.C1Report.C1Report In AlternateReportCollection
                 If report.IsBusy Then
@@ -380,6 +385,7 @@ Namespace Reporting
             ListingReport.Fields(LookupTables3.GetString(393197517)).Text = FormValues.CLIENTNAME
             ListingReport.Fields(StringTables.GetString(1577520934)).Text = CStr(reportDate)
             ListingReport.DataSource.Recordset = table
+            dlg.Dispose()
 
             For Each report As C1.Win.C1Report.C1Report In _reports
                 If report.IsBusy Then
