@@ -94,7 +94,7 @@ Public NotInheritable Class ReportSettings
     End Sub
 
     ''' <summary>
-    ''' The bindings below run whether or not the fill succeeded, and they need Table to have FONT,
+    ''' The bindings below run only when the open and fill succeeded, and they need Table to have FONT,
     ''' HEADER1, STYLE and COUNT(STYLE) columns.
     ''' </summary>
     Private Sub Load_Location(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
@@ -122,9 +122,11 @@ Public NotInheritable Class ReportSettings
                 adapter.Fill(Table)
             Catch myerror As MySqlException
                 MsgBox("Error" & myerror.Message)
+                Exit Sub
             End Try
         Catch myerror As MySqlException
             MessageBox.Show("Error " & myerror.Message)
+            Exit Sub
         Finally
             If connection.State <> ConnectionState.Closed Then
                 connection.Close()
