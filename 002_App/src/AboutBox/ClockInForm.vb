@@ -43,6 +43,7 @@ Friend NotInheritable Class ClockInForm
 
         Catch eThrown As MySqlException
             MsgBox("Error " & eThrown.Message)
+            Exit Sub
         Finally
             If cnAddToRecord.State <> ConnectionState.Closed Then
                 cnAddToRecord.Close()
@@ -79,6 +80,7 @@ Friend NotInheritable Class ClockInForm
 
         Catch eThrown As MySqlException
             MsgBox(LookupTables3.DecodeString(41961807) & eThrown.Message)
+            Exit Sub
         Finally
             If cnAddToRecord.State <> ConnectionState.Closed Then
                 cnAddToRecord.Close()
