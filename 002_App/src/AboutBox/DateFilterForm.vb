@@ -71,8 +71,7 @@ Friend NotInheritable Class DateFilterForm
         End Select
 
 
-        ' Clear first; otherwise Fill would add to rows already in the table.
-        Dialer.MainForm.ArchiveTable.Clear()
+        Dim odtArchive As New DataTable
         Try
             ' Reopened because the Finally above always closes the connection; the same command
             ' and parameters run again.
@@ -81,19 +80,24 @@ Friend NotInheritable Class DateFilterForm
                 oCommand.Connection = oConn
                 oCommand.CommandText = sSql
                 ods.SelectCommand = oCommand
-                ods.Fill(Dialer.MainForm.ArchiveTable)
+                ods.Fill(odtArchive)
+                ' Clear first; otherwise the new rows would add to rows already in the table.
+                Dialer.MainForm.ArchiveTable.Clear()
+                Dialer.MainForm.ArchiveTable.Merge(odtArchive)
             Catch myerror As MySqlException
                 MsgBox(" Error al consultar la base de datos. " + myerror.Message)
+                Exit Sub
             End Try
         Catch myerror As MySqlException
             MessageBox.Show("Problemas al conectar con la base de datos. " + myerror.Message)
+            Exit Sub
         Finally
             If oConn.State <> ConnectionState.Closed Then
                 oConn.Close()
             End If
         End Try
 
-        ' The caption is set even when the second query failed.
+        ' The caption is set only when the second query succeeded.
         Dialer.MainForm.ContextBox.Text = "Créditos"
         Me.Hide()
 
