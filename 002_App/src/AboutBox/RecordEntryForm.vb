@@ -188,7 +188,7 @@ Friend NotInheritable Class RecordEntryForm
         If Me.DayTextBox2.Text = "Put Month" Then
             Exit Sub
         Else
-            If Not IsNumeric(DayTextBox2.Text) Then
+            If DayTextBox2.Text <> "" AndAlso Not IsNumeric(DayTextBox2.Text) Then
                 MessageBox.Show("Month must be in Numeric Format", "COLLECTIONSMAX", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Me.DayTextBox2.Focus()
                 Me.DayTextBox2.Clear()
@@ -205,7 +205,7 @@ Friend NotInheritable Class RecordEntryForm
         If MonthTextBox2.Text = "Put Year" Then
             Exit Sub
         Else
-            If Not IsNumeric(MonthTextBox2.Text) Then
+            If MonthTextBox2.Text <> "" AndAlso Not IsNumeric(MonthTextBox2.Text) Then
                 MessageBox.Show("Month must be in Numeric Format", "COLLECTIONSMAX", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 MonthTextBox2.Focus()
                 MonthTextBox2.Clear()
@@ -223,7 +223,7 @@ Friend NotInheritable Class RecordEntryForm
         If YearTextBox2.Text = "Put Expiry Year" Then
             Exit Sub
         Else
-            If Not IsNumeric(YearTextBox2.Text) Then
+            If YearTextBox2.Text <> "" AndAlso Not IsNumeric(YearTextBox2.Text) Then
                 MessageBox.Show("Year must be in Numeric Format", "COLLECTIONSMAX", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 YearTextBox2.Focus()
                 YearTextBox2.Clear()
