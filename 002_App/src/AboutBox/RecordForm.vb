@@ -41,6 +41,7 @@ Friend NotInheritable Class RecordForm
             cmd.Prepare()
             cmd.Parameters.Add("?Impresora", Dialer.MainForm.StatusText.ToString)
             cmd.Parameters.Add("?Remision", Dialer.LoginForm.SavedUsernameBox.Text)
+            cmd.Parameters.Add("?Usuario", Dialer.MainForm.StatusText.ToString)
             cmd.Parameters.Add("?FechaModificacion", DateTime.Now.ToShortTimeString)
             cmd.Parameters.Add("?id_factura", dateString + timestr + timeString)
             cmd.Parameters.Add("?Fecha", dateString.ToString)
@@ -126,6 +127,7 @@ Friend NotInheritable Class RecordForm
             cmd.ExecuteNonQuery()
         Catch myerror As MySql.Data.MySqlClient.MySqlException
             MsgBox("Error " & myerror.Message)
+            Return
         Finally
             If cn.State <> ConnectionState.Closed Then cn.Close()
         End Try
