@@ -134,11 +134,13 @@ Friend NotInheritable Class AddressSearchForm
         ' These boxes follow the grid's current row, because they bind to the same DataTable. The
         ' bound column is not always the one the box name suggests; the search text below takes
         ' whatever column is bound here.
-        ADDRESSBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "ADDRESS"))
-        ADDRESS2BOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "STATE"))
-        CITYBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "CELL"))
-        STATEBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "ADDRESS"))
-        ZIPBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "ADDRESS_2"))
+        If DATASET.Columns.Count > 0 Then
+            ADDRESSBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "ADDRESS"))
+            ADDRESS2BOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "STATE"))
+            CITYBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "CELL"))
+            STATEBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "ADDRESS"))
+            ZIPBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "ADDRESS_2"))
+        End If
 
     End Sub
 
@@ -150,14 +152,14 @@ Friend NotInheritable Class AddressSearchForm
     End Sub
     Private Sub IMAGEBUTTON10_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button1.Click
 
-        ' The window is hidden before any check, so it stays hidden even when the warning is
+        ' The window is hidden only after this check, so it stays open when the warning is
         ' shown.
-        Me.Hide()
 
         ' If any one of these matches, the warning is shown and no search starts.
         If (ADDRESSBOX.Text = "NONE" Or CITYBOX.Text = "CITY" Or STATEBOX.Text = "ADDRES2" Or ZIPBOX.Text = "ZIP") Then
             GoTo EXITIT
         End If
+        Me.Hide()
 
         ' ADDRESS2BOX still holding "STATE", its designer text, picks the branch that leaves that
         ' box out of the query.
@@ -178,23 +180,23 @@ EXITIT:
 SEARCHATWHATEVER:
         ' With CheckBox1 checked, the search opens in the default browser through Process.Start.
         ' Otherwise it goes to the main form's shared browser.
-        System.Diagnostics.Process.Start("http://www.google.com/search?q=" & ADDRESSBOX.Text & "+AT+" & ADDRESS2BOX.Text & "+LIVES+IN+" & CITYBOX.Text & "+""" & STATEBOX.Text & """+ON+" & ZIPBOX.Text)
+        System.Diagnostics.Process.Start("http://www.google.com/search?q=" & Uri.EscapeDataString(ADDRESSBOX.Text) & "+AT+" & Uri.EscapeDataString(ADDRESS2BOX.Text) & "+LIVES+IN+" & Uri.EscapeDataString(CITYBOX.Text) & "+""" & Uri.EscapeDataString(STATEBOX.Text) & """+ON+" & Uri.EscapeDataString(ZIPBOX.Text))
 
         Exit Sub
 SEARCHATBYBYONLY:
-        System.Diagnostics.Process.Start("http://www.google.com/search?q=" & ADDRESSBOX.Text & "+AT+" & CITYBOX.Text & "+LIVES+IN+" & STATEBOX.Text & "+""" & ZIPBOX.Text)
+        System.Diagnostics.Process.Start("http://www.google.com/search?q=" & Uri.EscapeDataString(ADDRESSBOX.Text) & "+AT+" & Uri.EscapeDataString(CITYBOX.Text) & "+LIVES+IN+" & Uri.EscapeDataString(STATEBOX.Text) & "+""" & Uri.EscapeDataString(ZIPBOX.Text))
         Exit Sub
 GOOGLEIT:
 
         If (ADDRESS2BOX.Text = "STATE") Then
             GoTo SECGOOGLEIT
         End If
-        ' The query is built by joining the box texts with "+" as they stand.
-        Dialer.MainForm.SharedWebBrowser.Navigate2("www.google.com/search?q=" & ADDRESSBOX.Text & "+" & ADDRESS2BOX.Text & "+" & CITYBOX.Text & "+" & STATEBOX.Text & "+" & ZIPBOX.Text)
+        ' The query is built by joining the encoded box texts with "+".
+        Dialer.MainForm.SharedWebBrowser.Navigate2("www.google.com/search?q=" & Uri.EscapeDataString(ADDRESSBOX.Text) & "+" & Uri.EscapeDataString(ADDRESS2BOX.Text) & "+" & Uri.EscapeDataString(CITYBOX.Text) & "+" & Uri.EscapeDataString(STATEBOX.Text) & "+" & Uri.EscapeDataString(ZIPBOX.Text))
         Exit Sub
 SECGOOGLEIT:
         If (ADDRESS2BOX.Text = "STATE") Then
-            Dialer.MainForm.SharedWebBrowser.Navigate2("www.google.com/search?q=" & ADDRESSBOX.Text & "+" & CITYBOX.Text & "+" & STATEBOX.Text & "+" & ZIPBOX.Text)
+            Dialer.MainForm.SharedWebBrowser.Navigate2("www.google.com/search?q=" & Uri.EscapeDataString(ADDRESSBOX.Text) & "+" & Uri.EscapeDataString(CITYBOX.Text) & "+" & Uri.EscapeDataString(STATEBOX.Text) & "+" & Uri.EscapeDataString(ZIPBOX.Text))
         End If
         Exit Sub
 
