@@ -66,7 +66,7 @@ Friend NotInheritable Class CustomerDialog
         Dim dgtCol4 As New DataGridTextBoxColumn
         dgtCol4.Alignment = HorizontalAlignment.Left
         dgtCol4.ReadOnly = True
-        dgtCol4.MappingName = "PO"
+        dgtCol4.MappingName = "product_type"
         dgtCol4.HeaderText = "ProductType"
         dgtCol4.Width = 63
         dgtCol4.NullText = ""
