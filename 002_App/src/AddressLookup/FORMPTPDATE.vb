@@ -23,7 +23,7 @@ Partial Friend NotInheritable Class FORMPTPDATE
 
 	''' <summary>
 	''' Runs only when CheckBox1 is checked. The main form's boxes are updated after the Try block,
-	''' so they change even when the command failed.
+	''' so they change only when the command succeeded.
 	''' </summary>
 	Private Sub SubMakePROMISETOPAY()
 		Dim GetConnect As New MySql.Data.MySqlClient.MySqlConnection
@@ -54,6 +54,7 @@ Partial Friend NotInheritable Class FORMPTPDATE
 			GetCommand.ExecuteNonQuery()
 		Catch myerror As MySql.Data.MySqlClient.MySqlException
 			MsgBox("A, EDITING PERSONAL DETAILS" & myerror.Message)
+			Exit Sub
 		Finally
 			If GetConnect.State <> ConnectionState.Closed Then
 				GetConnect.Close()
@@ -66,8 +67,8 @@ Partial Friend NotInheritable Class FORMPTPDATE
 	End Sub
 
     ''' <summary>
-    ''' The CDbl call below throws InvalidCastException on non-numeric amount text before any
-    ''' connection opens. Format "0.00" turns 1234.5 into "1234.50", with no thousands separator.
+    ''' The save handler has already rejected non-numeric amount text, so CDbl below converts it.
+    ''' Format "0.00" turns 1234.5 into "1234.50", with no thousands separator.
     ''' </summary>
     Private Sub AddDealerToLogsWHERE()
         Dim GetConnect As New MySql.Data.MySqlClient.MySqlConnection
@@ -166,8 +167,8 @@ Partial Friend NotInheritable Class FORMPTPDATE
 
     ''' <summary>
     ''' Saves the promise, optionally logs a payment note, reloads the history, writes a log entry,
-    ''' then hides. Only the literal "NONE" is rejected. Empty or non-numeric amount text passes
-    ''' that check, then CDbl below throws InvalidCastException before any connection opens.
+    ''' then hides. The literal "NONE" and empty or non-numeric amount text are rejected before
+    ''' CDbl below runs.
     ''' </summary>
     Private Sub ImageButton1_Click() Handles ImageButton1.Click
         Dim TREATAS As String = DateTimePicker1.Text
@@ -175,7 +176,7 @@ Partial Friend NotInheritable Class FORMPTPDATE
         Dim TODAYSDATE As Date = Date.Now
         Dim DATENOW As String = TODAYSDATE.ToShortDateString
 
-        If editPROMISEAMOUNT.Text = "NONE" Then
+        If editPROMISEAMOUNT.Text = "NONE" OrElse Not IsNumeric(editPROMISEAMOUNT.Text) Then
             MessageBox.Show("PLEASE ENTER A PROMISE TO PAY AMOUNT BEFORE SAVING.", "NO AMOUNT", MessageBoxButtons.OK, MessageBoxIcon.Error)
             editPROMISEAMOUNT.Focus()
             Exit Sub
@@ -226,9 +227,10 @@ Partial Friend NotInheritable Class FORMPTPDATE
 
             GetCommand.ExecuteNonQuery()
         Catch myerror As MySql.Data.MySqlClient.MySqlException
-            ' Only MySqlException is caught here. The steps after this block still run, even when
+            ' Only MySqlException is caught here. The steps after this block are skipped when
             ' the insert failed.
             MsgBox("D, ADDING PROMISE TO PAY DATE TO MYSQL" & myerror.Message)
+            Exit Sub
         Finally
             If GetConnect.State <> ConnectionState.Closed Then
                 GetConnect.Close()
