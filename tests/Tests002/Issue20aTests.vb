@@ -115,7 +115,7 @@ Public Class Issue20aTests
         main.ZipTextBox.Text = id
         Dim options As AddressLookup.OptionsDialog = Nothing
         Run(Sub() main.OptionsEntry.PerformClick(), "AddressLookup.OptionsDialog", Sub(f) options = CType(f, AddressLookup.OptionsDialog))
-        Assert.Equal("Ann", options.PHONEBOX.Text)
+        Assert.Equal("555", options.PHONEBOX.Text)
     End Sub
 
     <Fact>

@@ -102,10 +102,10 @@ CSQLSTATEMENT = CSQLSTATEMENT & "?MEMBERID" & CSQLEND
 		End If
 	End Try
 	
-	DataGrid1.DataSource = MYTABLE
+	DataGrid1.SetDataBinding(MYTABLE, "")
 	' The grid and this binding share one position on the table, so picking a row puts that row's
-	' NAME into PHONEBOX.
-	PHONEBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", MYTABLE, "NAME"))
+	' PHONENUM into PHONEBOX.
+	PHONEBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", MYTABLE, "PHONENUM"))
 End Sub
 Private Sub ADD_NUM_TO_BOX(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Button1.Click
     Dim CLEANED, h, number1 As String
