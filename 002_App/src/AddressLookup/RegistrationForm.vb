@@ -119,6 +119,7 @@ Friend Class RegistrationForm
             mySQLCOMMAND.Prepare()
 
             mySQLCOMMAND.Parameters.Add("?SYSM_ID", Dialer.MainForm.StatusText.ToString)
+            mySQLCOMMAND.Parameters.Add("?CNUMBER", CARDTEXT)
             mySQLCOMMAND.Parameters.Add("?CREATEDBY", Dialer.LoginForm.SavedUsernameBox.Text)
             mySQLCOMMAND.Parameters.Add("?CREATETIME", Date.Now.ToShortTimeString)
             ' CREATEDATE holds the short date, "@" and the short time in one string, as in
