@@ -139,9 +139,9 @@ Friend NotInheritable Class EntryForm
             myCommand.CommandText = "INSERT INTO collectionnotes(Number, Time, Date, Note) VALUES(@number, @Time, @Date, @Note)"
             myCommand.Prepare()
             myCommand.Parameters.Add("@number", Dialer.MainForm.StatusText.ToString())
-            myCommand.Parameters.Add("@Time", Dialer.LoginForm.SavedUsernameBox.Text)
+            myCommand.Parameters.Add("@Time", CTime)
             myCommand.Parameters.Add("@Call time", DateTime.Now.ToShortTimeString)
-            myCommand.Parameters.Add("@Date", [CDate] + Status + CTime)
+            myCommand.Parameters.Add("@Date", [CDate])
             myCommand.Parameters.Add("@Call date", [CDate].ToString)
             myCommand.Parameters.Add("@note", Notes)
 
@@ -205,7 +205,7 @@ Friend NotInheritable Class EntryForm
 
 
         myCommand.Connection = myConnection
-        myCommand.CommandText = "UPDATE collections SET Terms=@Terms, Status=@Status, Substatus=@Substatus WHERE Number=@Number"
+        myCommand.CommandText = "UPDATE collections SET Response=@Response, Terms=@Terms, Status=@Status, Substatus=@Substatus WHERE Number=@Number"
 
         myCommand.Parameters.Add("@number", Dialer.MainForm.StatusText.ToString())
         myCommand.Parameters.Add("@Response", Response)
