@@ -33,9 +33,9 @@ Friend NotInheritable Class ImportForm
     End Sub
 
     Private Sub ImageButton1_Click() Handles ImageButton1.Click
-        ' Only the designer's placeholder text is rejected, so this string must match
+        ' A blank name and the designer's placeholder text are rejected, so this string must match
         ' TextBox1.Text in the designer.
-        If TextBox1.Text.Trim = "DOCUMENT" Then
+        If TextBox1.Text.Trim = "DOCUMENT" OrElse TextBox1.Text.Trim = "" Then
             MessageBox.Show("Enter a valid document name.", "Empty Document Name", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             TextBox1.Focus()
         ElseIf PathBox.Text.Trim = "Location of File" Then
