@@ -16,12 +16,16 @@ Namespace App.Dialogs
         ''' <summary>
         ''' Shows the current fax. The loop body runs at most once and exits, so it acts as an If. A
         ''' numeric value such as 5551234567 shows as "(555) 123-4567". Text that cannot convert to
-        ''' Double throws here.
+        ''' Double is shown as it is.
         ''' </summary>
         Private Sub New_Cust_Contact_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
             Do While Dialer.MainForm.SharedTextBox32.Text.Trim <> "MULTIPLE CUSTOMERS"
-                Dim PhoneNumber As Double = CType(Dialer.MainForm.SharedTextBox32.Text, Double)
-                Label2.Text = Format(PhoneNumber, "(###) ###-####")
+                Dim PhoneNumber As Double
+                If Double.TryParse(Dialer.MainForm.SharedTextBox32.Text, PhoneNumber) Then
+                    Label2.Text = Format(PhoneNumber, "(###) ###-####")
+                Else
+                    Label2.Text = Dialer.MainForm.SharedTextBox32.Text
+                End If
                 Exit Sub
             Loop
             Label2.Text = "MULTIPLE CUSTOMERS"
@@ -134,6 +138,7 @@ Namespace App.Dialogs
                 cls_SQL_Command.ExecuteNonQuery()
             Catch myerror As MySqlException
                 MsgBox("Error updating data: " & myerror.Message)
+                Exit Sub
             Finally
                 If cls_SQL_Connection.State <> ConnectionState.Closed Then
                     cls_SQL_Connection.Close()
