@@ -25,6 +25,7 @@ Friend Class LoginForm
             cmd.ExecuteNonQuery()
         Catch myerror As MySqlException
             MsgBox("Error Reported : " & myerror.Message)
+            Exit Sub
         Finally
             If conn.State <> ConnectionState.Closed Then
                 conn.Close()
@@ -157,10 +158,12 @@ Friend Class LoginForm
                 Check_Count = CInt(cmd.ExecuteScalar())
             Catch myerror As MySqlException
                 MsgBox(LookupTables2.Decode(41961816) & myerror.Message)
+                Exit Sub
             End Try
 
         Catch myerror As MySqlException
             MessageBox.Show("Error Connecting to Database: " & myerror.Message)
+            Exit Sub
         Finally
             If conn.State <> ConnectionState.Closed Then
                 conn.Close()
