@@ -108,20 +108,21 @@ Friend NotInheritable Class RecordEntryForm
         connection.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & "; username= " & Dialer.LoginForm.SavedUsernameBox.Text & "; password= " & Dialer.LoginForm.SavedPasswordBox.Text & ";" & "database = salesdb"
         command.Connection = connection
         command.CommandText = "UPDATE salesinfo SET Remarks = ?r1 WHERE Salesid = ?r2"
-        command.Parameters.Add("?r1", Dialer.MainForm.StatusText.ToString)
-        command.Parameters.Add("?r2", CodeTextBox.Text)
+        command.Parameters.Add("?r1", CodeTextBox.Text)
+        command.Parameters.Add("?r2", Dialer.MainForm.StatusText.ToString)
         Try
             connection.Open()
             command.ExecuteNonQuery()
         Catch x As MySqlException
             MsgBox("Error " & x.Message)
+            Return
         Finally
             If connection.State <> ConnectionState.Closed Then
                 connection.Close()
             End If
         End Try
-        ' These run after the update's connection is closed, and even when the update failed,
-        ' because its catch only shows a message.
+        ' These run after the update's connection is closed, and only when the update succeeded,
+        ' because its catch returns after showing a message.
         LogTransaction()
         LoadSalesHistory()
         ' Set after the reload, so the next Load shows the entered code.
