@@ -94,7 +94,7 @@ Friend NotInheritable Class RecordForm
         Me.Hide()
     End Sub
     ''' <summary>
-    ''' A failed delete is reported and the steps below still run.
+    ''' A failed delete is reported and the steps below are skipped.
     ''' </summary>
     Private Sub DeletePateintsNotes() Handles ImageButton1.Click
         Dim con As New MySql.Data.MySqlClient.MySqlConnection
@@ -102,14 +102,15 @@ Friend NotInheritable Class RecordForm
         Dim adapter As New MySql.Data.MySqlClient.MySqlDataAdapter
         con.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";uid=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Database=" & Dialer.LoginForm.SavedUsernameBox.Text
         cmd.Connection = con
-        cmd.CommandText = "DELETE FROM patientmemo WHERE tMemoId = @patientID and tMemo = @passNote"
+        cmd.CommandText = "DELETE FROM patientmemo WHERE tPatientId = @patientID and tMemo = @passNote"
         cmd.Parameters.Add("@patientID", Dialer.MainForm.StatusText.ToString())
-        cmd.Parameters.Add("@passNote", Me.TextBox1.Text)
+        cmd.Parameters.Add("@passNote", Dialer.MainForm.NoteBox.Text)
         Try
             con.Open()
             cmd.ExecuteNonQuery()
         Catch Exp As MySql.Data.MySqlClient.MySqlException
             MsgBox("There was an error connecting to the MySQL database.  " + Exp.Message)
+            Return
         Finally
             If con.State <> ConnectionState.Closed Then con.Close()
         End Try
