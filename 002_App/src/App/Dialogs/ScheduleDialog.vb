@@ -36,11 +36,11 @@ Friend NotInheritable Class ScheduleDialog
             command.Parameters.Add("@account_no", MainForm.StatusText.ToString)
             command.Parameters.Add("@user", Dialer.LoginForm.SavedUsernameBox.Text)
             command.Parameters.Add("@time", DateTime.Now.ToShortTimeString)
-            ' Today's short date, the letter "a" and the short time, joined with no separators.
-            command.Parameters.Add("@date", (newdate + tablename + now))
-            ' call_date holds today's short date string; the picked date appears only in the
-            ' reason text.
-            command.Parameters.Add("@call_date", newdate.ToString)
+            ' Today's short date.
+            command.Parameters.Add("@date", newdate)
+            ' call_date holds the picked date as a short date string; the reason text
+            ' repeats it.
+            command.Parameters.Add("@call_date", DatePicker.Value.ToShortDateString())
             command.Parameters.Add("@reason", specifics)
             command.ExecuteNonQuery()
         Catch myerror As MySqlException
