@@ -220,6 +220,7 @@ Friend NotInheritable Class LoginForm
         Catch ex As MySqlException
 
             MsgBox(StringDecryptor2.GetString(41961801) & ex.Message)
+            Exit Sub
 
         Finally
             'This conditions check ensures that connection to the database is closed
