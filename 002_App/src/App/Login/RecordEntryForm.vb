@@ -133,9 +133,9 @@ Friend NotInheritable Class RecordEntryForm
             Command.Parameters.Add("@customer_id", MainForm.StatusText.ToString())
             Command.Parameters.Add("@account_id", Dialer.LoginForm.SavedUsernameBox.Text)
             Command.Parameters.Add("@transaction_time", Date.Now.ToShortTimeString())
-            Command.Parameters.Add("@transaction_description", today + dash + time)
-            Command.Parameters.Add("@first_name", today.ToString())
-            Command.Parameters.Add("@account_number", description)
+            Command.Parameters.Add("@transaction_description", description)
+            Command.Parameters.Add("@first_name", CategoryCombo.SelectedValue)
+            Command.Parameters.Add("@account_number", ItemCombo.SelectedValue)
 
             Command.ExecuteNonQuery()
         Catch ex As MySqlException
@@ -220,12 +220,13 @@ Friend NotInheritable Class RecordEntryForm
             Command.ExecuteNonQuery()
         Catch ex As MySqlException
             MsgBox("Data Error: " & ex.Message)
+            Exit Sub
         Finally
             If Connection.State <> ConnectionState.Closed Then Connection.Close()
         End Try
         ' The log runs before the main window fields are overwritten below, so its description
-        ' pairs the previous name and method with the new selection. It also runs when the update
-        ' failed, because the Catch above only shows a message.
+        ' pairs the previous name and method with the new selection. It does not run when the
+        ' update failed, because the Catch above leaves the sub.
         log_transaction()
         Select_secondary_password()
         ' CStr turns a Nothing selection into an empty string.
