@@ -129,14 +129,16 @@ Friend NotInheritable Class CoBorrowerForm
                 SQLCommand1.Parameters.AddWithValue("@CaseNo", Dialer.MainForm.StatusText.ToString())
 
                 SQLDataAdapter1.SelectCommand = SQLCommand1
-                ' On a query error the table stays empty and the bindings below still run.
+                ' On a query error the message is shown and the bindings below are skipped.
                 SQLDataAdapter1.Fill(DataTable1)
 
             Catch due As MySql.Data.MySqlClient.MySqlException
                 MsgBox("Error " & due.Message)
+                Return
             End Try
         Catch myerror As MySql.Data.MySqlClient.MySqlException
             MessageBox.Show("Error connecting to the server: " & myerror.Message)
+            Return
         Finally
             If SQLConnection1.State <> ConnectionState.Closed Then
                 SQLConnection1.Close()
@@ -208,6 +210,7 @@ Friend NotInheritable Class CoBorrowerForm
         Dim editForm As New CodebtorForm
         editForm.ShowInTaskbar = False
         editForm.ShowDialog()
+        editForm.Dispose()
     End Sub
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
@@ -233,6 +236,7 @@ Friend NotInheritable Class CoBorrowerForm
         Dim editForm As New Borrower2Dialog
         editForm.ShowInTaskbar = False
         editForm.ShowDialog()
+        editForm.Dispose()
     End Sub
 
     Private Sub codebtor1callprim_Click(ByVal Sender As System.Object, ByVal e As System.EventArgs) Handles Button20.Click
@@ -422,6 +426,7 @@ Friend NotInheritable Class CoBorrowerForm
         Dim entryForm As New Payments.RecordEntryForm
         entryForm.ShowInTaskbar = False
         entryForm.ShowDialog()
+        entryForm.Dispose()
     End Sub
 
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
@@ -457,6 +462,7 @@ Friend NotInheritable Class CoBorrowerForm
         Dim entryForm As New Payments.RecordEntryForm
         entryForm.ShowInTaskbar = False
         entryForm.ShowDialog()
+        entryForm.Dispose()
     End Sub
 
     Private Sub ImageButton1_Click() Handles ImageButton1.Click
