@@ -34,6 +34,7 @@ Friend NotInheritable Class EntryDialog
             cmd.ExecuteNonQuery()
         Catch ex As MySql.Data.MySqlClient.MySqlException
             MsgBox(LookupTables.Decode(41961793) + ex.Message)
+            Exit Sub
         Finally
 
             If (cn.State <> ConnectionState.Closed) Then
@@ -41,8 +42,8 @@ Friend NotInheritable Class EntryDialog
             End If
         End Try
 
-        ' This and the history note still run after the update above has failed, because the Catch
-        ' only shows a message.
+        ' This and the history note run only after the update above has succeeded, because the
+        ' Catch leaves the method.
         If CheckBox1.Checked Then
             InsertPhoneEntry()
         End If
