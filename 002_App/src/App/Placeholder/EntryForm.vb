@@ -202,13 +202,14 @@ Friend NotInheritable Class EntryForm
             mySQLComm.ExecuteNonQuery()
         Catch myerror As MySqlException
             MsgBox(App.Text.LookupTables.Decode(41961793) & myerror.Message)
+            Return
         Finally : If mySQLConn.State <> ConnectionState.Closed Then mySQLConn.Close()
         End Try
 
         ' All three database steps run in order: the account update, the optional related record,
-        ' then the note. Each opens and closes its own connection and only reports a
-        ' MySqlException in a message box, so a failed update does not stop the later inserts or
-        ' the closing of the dialog.
+        ' then the note. Each opens and closes its own connection and reports a
+        ' MySqlException in a message box; a failed update returns before the later inserts
+        ' and leaves the dialog open.
         If Me.CheckBox1.Checked = True Then
 
             Call InsertRelatedRecord()
