@@ -57,6 +57,7 @@ Friend Class FeedbackForm
 
         Catch ex As MySql.Data.MySqlClient.MySqlException
             MsgBox("ERROR: " + ex.Message)
+            Exit Sub
         Finally
             ' close connection to database
             If CONN.State <> ConnectionState.Closed Then
@@ -64,7 +65,7 @@ Friend Class FeedbackForm
             End If
 
         End Try
-        ' This runs whether or not the insert succeeded. Only MySqlException is caught, so any
+        ' This runs only when the insert succeeded. Only MySqlException is caught, so any
         ' other exception leaves the method before reaching here.
         Me.Hide()
         CodeEntry.TabbedDialog.NotesSavedFlag.Text = "TRUE"
