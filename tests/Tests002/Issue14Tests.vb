@@ -71,7 +71,7 @@ Public Class Issue14Tests
                                                               End Sub))
         Assert.True(rows >= 1)
         Assert.Equal("4", CStr(Ui.Sql("SELECT CLAIM_STATUS FROM ALL_MY_PATIENTS WHERE ID = '" & id & "'", "claims_max")))
-        Assert.Equal(1, Count("SELECT COUNT(*) FROM NOTES_DETAIL WHERE ID = '" & id & "'", "masterdata"))
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM NOTES_DETAIL WHERE CLAIM_ID = '" & id & "'", "masterdata"))
         Assert.False(seen.Any(Function(o) o.Message IsNot Nothing))
     End Sub
 

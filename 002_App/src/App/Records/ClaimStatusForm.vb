@@ -105,13 +105,13 @@ Namespace App.Records
                 End If
             End Try
             ' The claims query lists the three columns these boxes bind to besides the grid's two.
-            ' These bindings are added even if the queries failed. Because they share
+            ' These bindings are added only for columns the tables hold. Because they share
             ' dtCLAIMS_PRINT with the grid, they share its position and follow the selected row.
-            DetailLabel.DataBindings.Add(New Binding("Text", dtCLAIMS_PRINT, "PATIENT_NAME"))
-            StatusTypeBox.DataBindings.Add(New Binding("Text", dtCLAIMS_PRINT, "ID"))
-            StatusColorBox.DataBindings.Add(New Binding("Text", dtCLAIMS_PRINT, "FINE_STATUS_CODE"))
-            ClaimStatusBox.DataBindings.Add(New Binding("Text", dtCLAIMS_PRINT, "FILE_NUMBER"))
-            ReportFileNumberBox.DataBindings.Add(New Binding("Text", STATUS, "STATUS_CODE"))
+            If dtCLAIMS_PRINT.Columns.Contains("PATIENT_NAME") Then DetailLabel.DataBindings.Add(New Binding("Text", dtCLAIMS_PRINT, "PATIENT_NAME"))
+            If dtCLAIMS_PRINT.Columns.Contains("ID") Then StatusTypeBox.DataBindings.Add(New Binding("Text", dtCLAIMS_PRINT, "ID"))
+            If dtCLAIMS_PRINT.Columns.Contains("FINE_STATUS_CODE") Then StatusColorBox.DataBindings.Add(New Binding("Text", dtCLAIMS_PRINT, "FINE_STATUS_CODE"))
+            If dtCLAIMS_PRINT.Columns.Contains("FILE_NUMBER") Then ClaimStatusBox.DataBindings.Add(New Binding("Text", dtCLAIMS_PRINT, "FILE_NUMBER"))
+            If STATUS.Columns.Contains("STATUS_CODE") Then ReportFileNumberBox.DataBindings.Add(New Binding("Text", STATUS, "STATUS_CODE"))
             ReferenceLabel.Text = Dialer.MainForm.LastSelectedText.ToString
         End Sub
         Private Sub PRINTCLAIM_FORM_OF_FORMS_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitleLabel.Click
@@ -134,7 +134,7 @@ Namespace App.Records
 
             Try
                 conn.Open()
-                cmd.CommandText = "INSERT INTO NOTES_DETAIL (ID,NOTE,CLAIM_ID,PRACTICEGROUP,LOGIN, NOTE_DATE, PROCESS) VALUES (?id, ?note,?code,?practicegroup, ?usercode, ?time, ?notedate)"
+                cmd.CommandText = "INSERT INTO NOTES_DETAIL (ID,NOTE,CLAIM_ID,PRACTICEGROUP,LOGIN, NOTE_DATE, PROCESS) VALUES (?usercode, ?note,?id,?practicegroup, ?code, ?time, ?notedate)"
                 cmd.Prepare()
 
                 cmd.Parameters.Add("?id", Dialer.MainForm.StatusText.ToString)
@@ -301,7 +301,7 @@ Namespace App.Records
 
             Try
                 conn.Open()
-                cmd.CommandText = "INSERT INTO NOTES_DETAIL (ID,NOTE,CLAIM_ID,PRACTICEGROUP,LOGIN, NOTE_DATE, PROCESS) VALUES (?id, ?note,?code,?practicegroup, ?usercode, ?time, ?notedate)"
+                cmd.CommandText = "INSERT INTO NOTES_DETAIL (ID,NOTE,CLAIM_ID,PRACTICEGROUP,LOGIN, NOTE_DATE, PROCESS) VALUES (?usercode, ?note,?id,?practicegroup, ?code, ?time, ?notedate)"
                 cmd.Prepare()
 
                 cmd.Parameters.Add("?id", IdBox.Text)
@@ -410,7 +410,7 @@ Namespace App.Records
                 End If
             End Try
 
-            IdBox.DataBindings.Add(New Binding("Text", dtCLAIMS_HISTORY, "STATUS_CODE_HISTORY_ID"))
+            If dtCLAIMS_HISTORY.Columns.Contains("STATUS_CODE_HISTORY_ID") Then IdBox.DataBindings.Add(New Binding("Text", dtCLAIMS_HISTORY, "STATUS_CODE_HISTORY_ID"))
 
             ' With zero rows, or after a failed query, the check box and button stay hidden, so
             ' the batch path in ProcessAllClaims cannot be chosen.
