@@ -70,7 +70,7 @@ Friend NotInheritable Class SerialKeyForm
     End Sub
 
     Private Sub SubmitButton_Click() Handles SubmitButton.Click
-        If (FirstPartBox.Text.Trim = "MM") Or (SecondPartBox.Text.Trim = "MM") Or (ThirdPartBox.Text.Trim = "0410") Then
+        If (FirstPartBox.Text.Trim = "MM") Or (SecondPartBox.Text.Trim = "MM") Or (ThirdPartBox.Text.Trim = "MM") Then
             MessageBox.Show("Expiration date order cannot be empty, Please order MM/DD/YY.", "Alert", MessageBoxButtons.OK, MessageBoxIcon.Stop)
         Else
             Dim xop As String
