@@ -76,10 +76,12 @@ Friend NotInheritable Class AttorneyContactForm
                 DataAdapter.Fill(MyDataTable)
             Catch myerror As MySqlException
                 MsgBox("Error in inserting record: " & myerror.Message)
+                Exit Sub
             End Try
 
         Catch theError As MySqlException
             MessageBox.Show("Error: " + theError.Message)
+            Exit Sub
         Finally
             If dbConnection.State <> ConnectionState.Closed Then
                 dbConnection.Close()
@@ -141,7 +143,7 @@ Friend NotInheritable Class AttorneyContactForm
             .SilentMode = True
 
             Dim strTemp As String
-            strTemp = CellBox.Text.Replace("(", "")
+            strTemp = CellBox.Text.Replace("(", "").Replace(")", "").Replace(" ", "").Replace("-", "")
             ' "+1" is always prefixed, so the stored number must not already carry a country code.
             strTemp = "+1" & strTemp
 
