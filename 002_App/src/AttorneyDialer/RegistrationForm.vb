@@ -116,7 +116,7 @@ Namespace AttorneyDialer
             Dim FOLLOWUP As String
 
             ' Entries of only spaces count as empty.
-            If FullNameBox.Text.Trim = "" Or PhoneBox.Text.Trim = "" Or CodeBox.Text.Trim = "" Or NameBox.Text.Trim = "" Then
+            If FullNameBox.Text.Trim = "" Or PhoneBox.Text.Trim = "" Or CodeBox.Text.Trim = "" Or NameBox.Text.Trim = "" Or TypeCombo.SelectedIndex < 0 Or CategoryCombo.SelectedIndex < 0 Then
                 MessageBox.Show("You must complete the form in order to extend the contract", "CONTACT MANAGER", MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
