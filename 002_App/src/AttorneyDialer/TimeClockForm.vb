@@ -160,14 +160,14 @@ Friend NotInheritable Class TimeClockForm
         ' Single quotes are stripped from the note, e.g. "can't pay" becomes "cant pay".
         Dim STATUSData As String = Replace(StatusBox.Text, "'", "")
         comm.Connection = conn
-        Dim creditCardStatus As String = "CreditCardStatus ='" & STATUSData
+        Dim creditCardStatus As String = STATUSData
         Try
             conn.Open()
             comm.CommandText = "Update " & "CustomerAccounts SET " & "CreditCardStatus = @CreditCardStatus, Suspend = @Suspend, LastSusOrDisDate = @LastSusOrDisDate WHERE MEMBER_ACCOUNT = @MEMBER_ACCOUNT"
             comm.Prepare()
             comm.Parameters.Add("@MEMBER_ACCOUNT", Dialer.MainForm.CurrentUserId.ToString)
             comm.Parameters.Add("@Suspend", Dialer.LoginForm.SavedUsernameBox.Text)
-            comm.Parameters.Add("@LastSusOrDisDate", DateTime.Now.ToShortTimeString)
+            comm.Parameters.Add("@LastSusOrDisDate", DateTime.Now)
             comm.Parameters.Add("@LastSusOrDisReason", Date1 & separator & time1)
             comm.Parameters.Add("@ServeageSusOrDis", Date1.ToString)
             comm.Parameters.Add("@CreditCardStatus", creditCardStatus)
