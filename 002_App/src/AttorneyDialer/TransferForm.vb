@@ -90,13 +90,13 @@ Friend NotInheritable Class TransferForm
 
 
         If PhoneRadio.Checked Then
-            If (AreaBox.Text.Trim = "111c") Or (PrefixBox.Text.Trim) = "" Or (LineBox.Text.Trim = "1111") Then
+            If (AreaBox.Text.Trim = "") Or (PrefixBox.Text.Trim) = "" Or (LineBox.Text.Trim = "") Then
                 MessageBox.Show("complete the new number")
                 Exit Sub
 
             End If
         Else
-            If (FriendsList.SelectedItem = "choose a skype username") Then
+            If (FriendsList.SelectedItem Is Nothing) Then
                 MessageBox.Show("choose a skype username")
                 Exit Sub
             End If
@@ -163,7 +163,6 @@ Friend NotInheritable Class TransferForm
                 friendCall = New CallClass
                 mySkype.SilentMode = True
                 friendCall = mySkype.PlaceCall(myTarget, "", "0", "")
-                friendCall = Dialer.MainForm.ActiveCall
                 Do While friendCall.Status = TCallStatus.clsInProgress
                     friendCall.Join(Dialer.MainForm.ActiveCall.Id)
                 Loop
@@ -176,7 +175,6 @@ Friend NotInheritable Class TransferForm
                 numberCall = New CallClass
                 mySkype.SilentMode = True
                 numberCall = mySkype.PlaceCall(myTarget, "", "0", "")
-                numberCall = Dialer.MainForm.ActiveCall
                 Do While numberCall.Status = TCallStatus.clsInProgress
                     numberCall.Join(Dialer.MainForm.ActiveCall.Id)
                 Loop
