@@ -160,13 +160,14 @@ Namespace CodeEntry
             accescommand.Parameters.Add("@VERIFICATIONSTATUS", VerificationStatusBox.Text)
 
             ' Only MySqlException is caught and shown. Other exceptions propagate out of this
-            ' handler. After a caught error the method still goes on to update the shared record
-            ' and hide the form.
+            ' handler. After a caught error the method returns without updating the shared record
+            ' or hiding the form.
             Try
                 accesconnection.Open()
                 accescommand.ExecuteNonQuery()
             Catch myerror As MySql.Data.MySqlClient.MySqlException
                 MsgBox("There was an error processing your request. Please try again later. " & myerror.Message)
+                Exit Sub
             Finally
                 ' Runs on both success and failure, so the connection is not left open after a
                 ' failed insert.
@@ -175,7 +176,7 @@ Namespace CodeEntry
                 End If
             End Try
 
-            ' The shared record is updated from the boxes whether or not the insert succeeded.
+            ' The shared record is updated from the boxes only once the insert has succeeded.
             AttorneyLetterForm.SharedAttorneyName.Text = AttorneyNameBox.Text
             AttorneyLetterForm.SharedAttorneyAddress.Text = AttorneyAddressBox.Text
             AttorneyLetterForm.SharedAttorneyAddress2.Text = AttorneyAddress2Box.Text
