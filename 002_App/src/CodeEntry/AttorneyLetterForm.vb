@@ -66,9 +66,11 @@ Friend Class AttorneyLetterForm
                 MyDataAdapter.Fill(MysqlDataTable)
             Catch myerror As MySqlException
                 MsgBox("Error Getting Data!!!  " & myerror.Message)
+                Exit Sub
             End Try
         Catch myerror As MySqlException
             MessageBox.Show("Error connecting to the server: " & myerror.Message)
+            Exit Sub
         Finally
             ' This runs on success and on both error paths. The filled DataTable stays usable
             ' after the connection closes.
