@@ -44,7 +44,7 @@ Friend NotInheritable Class CodeEntryForm2
     Private Sub SubmitButton_Click() Handles SubmitButton.Click
 
         ' Trim makes text padded with spaces still count as the placeholder.
-        If FirstCodeBox.Text.Trim = "YYYY" Or SecondCodeBox.Text.Trim = "YYYY" Or ThirdCodeBox.Text.Trim = "MM" Then
+        If FirstCodeBox.Text.Trim = "MMYYYY" Or SecondCodeBox.Text.Trim = "MM" Or ThirdCodeBox.Text.Trim = "YYYY" Then
 
             MessageBox.Show("Fill in the validation details(Input month, year)", "COLLECTIONS MAX", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
