@@ -116,11 +116,13 @@ Partial Friend NotInheritable Class EmploymentForm
 
             Catch myError As MySqlException
                 MsgBox("Error selecting the records from the table! " + myError.Message)
+                Return
             End Try
 
 
         Catch myError As MySqlException
             MessageBox.Show("Error connecting to the server!" + myError.Message)
+            Return
 
         Finally
             ' Must always close the connection.  This is the
