@@ -319,6 +319,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         ' Fill adds to whatever rows are already there, so the table is emptied first to leave
         ' only this search's results.
         RecordTable.Clear()
+        DataGrid2.TableStyles.Clear()
         BuildSecondaryGridStyle()
         abc.ConnectionString = "datasource=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
                                & "port=3306;" & "username=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
