@@ -356,13 +356,13 @@ Partial Public NotInheritable Class OptionsForm
             For Each str As Object In dr.ItemArray
 
                 If or1 = 0 Then
-                    ' Each exported value is enclosed in double quotes. Write(Object) writes the
-                    ' value's ToString, so a DBNull field becomes an empty pair of quotes.
+                    ' Each exported value is enclosed in double quotes, its own quotes doubled. A
+                    ' DBNull field's ToString is empty, so it becomes an empty pair of quotes.
                     oWriter.Write(""""c)
 
 
                     'Then write the Value of this Field
-                    oWriter.Write(str)
+                    oWriter.Write(str.ToString.Replace("""", """"""))
                     oWriter.Write(""""c)
                     x = LookupTables6.GetString(393196607)
                     oWriter.Write(x)
@@ -373,7 +373,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                     'Then write the Value of this Field
-                    oWriter.Write(str)
+                    oWriter.Write(str.ToString.Replace("""", """"""))
                     oWriter.Write(""""c)
                     x = LookupTables6.GetString(393196607)
                     oWriter.Write(x)
@@ -383,7 +383,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                     'Then write the Value of this Field
-                    oWriter.Write(str)
+                    oWriter.Write(str.ToString.Replace("""", """"""))
                     oWriter.Write(""""c)
                     x = LookupTables6.GetString(393196607)
                     oWriter.Write(x)
@@ -395,7 +395,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                     'Then write the Value of this Field
-                    oWriter.Write(str)
+                    oWriter.Write(str.ToString.Replace("""", """"""))
                     oWriter.Write(""""c)
                     x = LookupTables3.GetString(393197029)
                     oWriter.Write(x)
@@ -405,7 +405,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                     'Then write the Value of this Field
-                    oWriter.Write(str)
+                    oWriter.Write(str.ToString.Replace("""", """"""))
                     oWriter.Write(""""c)
                     x = LookupTables2.GetText(393196847)
                     oWriter.Write(x)
@@ -415,7 +415,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                     'Then write the Value of this Field
-                    oWriter.Write(str)
+                    oWriter.Write(str.ToString.Replace("""", """"""))
                     oWriter.Write(""""c)
                     x = LookupTables7.GetString(393196828)
                     oWriter.Write(x)
@@ -425,7 +425,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                     'Then write the Value of this Field
-                    oWriter.Write(str)
+                    oWriter.Write(str.ToString.Replace("""", """"""))
                     oWriter.Write(""""c)
                     x = LookupTables4.GetString(393197173)
                     oWriter.Write(x)
@@ -435,7 +435,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                     'Then write the Value of this Field
-                    oWriter.Write(str)
+                    oWriter.Write(str.ToString.Replace("""", """"""))
                     oWriter.Write(""""c)
                     x = LookupTables2.GetText(393196847)
                     oWriter.Write(x)
@@ -445,7 +445,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                     'Then write the Value of this Field
-                    oWriter.Write(str)
+                    oWriter.Write(str.ToString.Replace("""", """"""))
                     oWriter.Write(""""c)
                     x = Lexicon.GetString(393196823)
                     oWriter.Write(x)
@@ -455,7 +455,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                     'Then write the Value of this Field
-                    oWriter.Write(str)
+                    oWriter.Write(str.ToString.Replace("""", """"""))
                     oWriter.Write(""""c)
                     x = LookupTables3.GetString(393197029)
                     oWriter.Write(x)
@@ -465,7 +465,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                     'Then write the Value of this Field
-                    oWriter.Write(str)
+                    oWriter.Write(str.ToString.Replace("""", """"""))
                     oWriter.Write(""""c)
                     x = StringTable.GetString(393196848)
                     oWriter.Write(x)
@@ -475,7 +475,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                     'Then write the Value of this Field
-                    oWriter.Write(str)
+                    oWriter.Write(str.ToString.Replace("""", """"""))
                     oWriter.Write(""""c)
                     x = LookupTables6.GetString(393196607)
                     oWriter.Write(x)
@@ -485,7 +485,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                     'Then write the Value of this Field
-                    oWriter.Write(str)
+                    oWriter.Write(str.ToString.Replace("""", """"""))
                     oWriter.Write(""""c)
                     x = StringTables.GetString(1577520779)
                     oWriter.Write(x)
@@ -506,7 +506,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                         'Then write the Value of this Field
-                        oWriter.Write(str)
+                        oWriter.Write(str.ToString.Replace("""", """"""))
                         oWriter.Write(""""c)
                         x = LookupTables7.GetString(393196828)
                         oWriter.Write(x)
@@ -523,7 +523,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                         'Then write the Value of this Field
-                        oWriter.Write(str)
+                        oWriter.Write(str.ToString.Replace("""", """"""))
                         oWriter.Write(""""c)
                         x = Lexicon.GetString(393196823)
                         oWriter.Write(x)
@@ -538,7 +538,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                         'Then write the Value of this Field
-                        oWriter.Write(str)
+                        oWriter.Write(str.ToString.Replace("""", """"""))
                         oWriter.Write(""""c)
                         x = LookupTables6.GetString(393196607)
                         oWriter.Write(x)
@@ -553,7 +553,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                         'Then write the Value of this Field
-                        oWriter.Write(str)
+                        oWriter.Write(str.ToString.Replace("""", """"""))
                         oWriter.Write(""""c)
                         x = LookupTables.GetString(393197001)
                         oWriter.Write(x)
@@ -569,7 +569,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                         'Then write the Value of this Field
-                        oWriter.Write(str)
+                        oWriter.Write(str.ToString.Replace("""", """"""))
                         oWriter.Write(""""c)
                         x = LookupTables2.GetText(393196847)
                         oWriter.Write(x)
@@ -586,7 +586,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                         'Then write the Value of this Field
-                        oWriter.Write(str)
+                        oWriter.Write(str.ToString.Replace("""", """"""))
                         oWriter.Write(""""c)
                         x = StringTable.GetString(393196848)
                         oWriter.Write(x)
@@ -603,7 +603,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                         'Then write the Value of this Field
-                        oWriter.Write(str)
+                        oWriter.Write(str.ToString.Replace("""", """"""))
                         oWriter.Write(""""c)
                         x = LookupTables5.GetString(393197021)
                         oWriter.Write(x)
@@ -619,7 +619,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                         'Then write the Value of this Field
-                        oWriter.Write(str)
+                        oWriter.Write(str.ToString.Replace("""", """"""))
                         oWriter.Write(""""c)
                         x = LookupTables4.GetString(393197173)
                         oWriter.Write(x)
@@ -634,7 +634,7 @@ Partial Public NotInheritable Class OptionsForm
 
 
                         'Then write the Value of this Field
-                        oWriter.Write(str)
+                        oWriter.Write(str.ToString.Replace("""", """"""))
                         oWriter.Write(""""c)
                         x = LookupTables3.GetString(393197029)
                         oWriter.Write(x)
