@@ -190,10 +190,10 @@ Public NotInheritable Class CreditIntakeForm
     ''' </summary>
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
         Dim c As DataGridCell = Me.ResultsGrid.CurrentCell
-        ' RowNumber is a grid position. It matches the Rows index only while the grid shows rows
-        ' in table order.
+        ' RowNumber is a grid position, so the row is taken from the table's view, which the grid
+        ' sorts, rather than by its index in Rows.
         Dim r As Integer = c.RowNumber
-        Records.Rows.RemoveAt(r)
+        Records.Rows.Remove(Records.DefaultView(r).Row)
 
     End Sub
 
