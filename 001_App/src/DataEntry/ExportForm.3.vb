@@ -231,7 +231,7 @@ Partial Public NotInheritable Class ExportForm
         If Me.BindingContext(DetailTable).Count > 0 Then
             Dim currentCell As DataGridCell = ResultsGrid.CurrentCell
             Dim rowIdx As Integer = currentCell.RowNumber ''gets the current index of the datarow based on the current cell.
-            DetailTable.Rows.RemoveAt(rowIdx) ''Removes the row.
+            DetailTable.Rows.Remove(DetailTable.DefaultView(rowIdx).Row) ''Removes the row.
         End If
         UpdateRecordCount()
     End Sub
