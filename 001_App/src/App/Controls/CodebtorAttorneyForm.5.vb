@@ -377,9 +377,9 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
             If count > 0 And term = current Then
                 Dim cell As DataGridCell = DataGrid2.CurrentCell
                 Dim rowIndex As Integer = cell.RowNumber
-                ' After RemoveAt the following row takes this index, so the loop does not advance
-                ' here.
-                RecordTable.Rows.RemoveAt(rowIndex)
+                ' After the removal the following row takes this position, so the loop does not
+                ' advance here. The row is taken from the view the grid sorts, not by its index in Rows.
+                RecordTable.Rows.Remove(RecordTable.DefaultView(rowIndex).Row)
             Else
                 AdvanceRecord()
             End If
