@@ -35,6 +35,38 @@ Public Class Issue10Tests
         lookups.Close()
     End Sub
 
+    ' With none of the month, week, date or year boxes ticked the filter search has no query to run.
+    <Fact>
+    Public Sub FilterSearchWithNoGroupingBoxRunsNoQuery()
+        Dim lookups As App.Dialogs.MainForm = Open(Function() New App.Dialogs.MainForm)
+        For Each r In {lookups.ExactMatchRadio, lookups.ShowAllRadio, lookups.ShowActiveRadio, lookups.DetailRadio, lookups.SummaryRadio, lookups.rdbseserAll}
+            r.Checked = False
+        Next
+        lookups.PrefixMatchRadio.Checked = True
+        lookups.chkSeserav.Checked = True
+        lookups.chkLoanType.Checked = True
+        Dim seen = Ui.Run(Sub() Ui.Invoke(lookups, "OnSearchClick", lookups.SearchButton, EventArgs.Empty))
+        Assert.Empty(seen)
+        Assert.StartsWith("0", lookups.RecordCountLabel.Text)
+        lookups.Close()
+    End Sub
+
+    ' Each dialled contact is logged under the login user, its summary line as the disposition notes.
+    <Fact>
+    Public Sub ContactLogStoresTheCallUserAndTheSummary()
+        SignIn()
+        Ui.Sql("DELETE FROM tblcontact_receipt")
+        Dim contacts As New App.Dialogs.cv
+        contacts.IDBOX.Text = "7"
+        contacts.PHONEBOX.Text = "5550101"
+        contacts.PHONETYPEBOX.Text = "Cell"
+        contacts.STATUSBOX.Text = "Open"
+        contacts.LASTNOTEBOX.Text = "call back"
+        contacts.DISPODATEBOX.Text = "2024-03-01"
+        Ui.Run(Sub() Ui.Invoke(contacts, "log_"))
+        Assert.Equal(1, Count("tblcontact_receipt", "root", "PHONE_NUMBER = '5550101' AND STATUS_DESCRIPTION = 'Open' AND CALL_USER = 'root' AND CALL_DIRECTION = 'outbound' AND DISPOSITION_NOTES LIKE 'Type: Cell | Phone: 5550101 | Dispo: 2024-03-01%'"))
+    End Sub
+
     <Fact>
     Public Sub ManagerFormSavesTheOneManagerItRead()
         Ui.Sql("DELETE FROM maumaurp", "maumaudb")
