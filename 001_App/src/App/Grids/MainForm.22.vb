@@ -280,7 +280,7 @@ Namespace App.Grids
                     ssnC = Replace(ssnB, Lexicon.Ⴃ(393196258), LookupTables5.Ⴃ(393197341))
                     ssnBuilder = New StringBuilder(ssnC)
                     ' The cleaned text is compared again here. A match stores a fixed value and
-                    ' skips the Inserts, which otherwise need enough characters to succeed.
+                    ' skips the Inserts, each of which is made only when the text is long enough.
                     If ssnC = LookupTables6.Ⴃ(393197354) Then
                         ssn = StringTables.Ⴃ(1577520010)
                     Else
@@ -288,8 +288,8 @@ Namespace App.Grids
                         ' has already lengthened. With a one-character separator S, the nine
                         ' characters 123456789 become 123S45S6789. The split is not after the
                         ' sixth original character.
-                        ssnBuilder.Insert(3, LookupTables2.jip(393197095))
-                        ssnBuilder.Insert(6, LookupTables3.Ⴃ(393197392))
+                        If ssnBuilder.Length >= 3 Then ssnBuilder.Insert(3, LookupTables2.jip(393197095))
+                        If ssnBuilder.Length >= 6 Then ssnBuilder.Insert(6, LookupTables3.Ⴃ(393197392))
                         ssn = ssnBuilder.ToString()
                     End If
                 End If
@@ -306,10 +306,10 @@ Namespace App.Grids
                 date1c = Replace(date1b, LookupTables7.Ⴃ(393196501), StringTable.Ⴃ(393197363))
                 date1Builder = New StringBuilder(date1c)
                 ' The date Inserts follow the same rule as the SSN: index 6 is counted after the
-                ' first insert. A cleaned date shorter than three characters throws here, before
-                ' the Try, and aborts the save.
-                date1Builder.Insert(3, LookupTables6.Ⴃ(393197544))
-                date1Builder.Insert(6, LookupTables5.Ⴃ(393197426))
+                ' first insert. A separator is left out when the cleaned date is too short for its
+                ' position.
+                If date1Builder.Length >= 3 Then date1Builder.Insert(3, LookupTables6.Ⴃ(393197544))
+                If date1Builder.Length >= 6 Then date1Builder.Insert(6, LookupTables5.Ⴃ(393197426))
                 date1 = date1Builder.ToString()
             End If
 
@@ -323,8 +323,8 @@ Namespace App.Grids
                 date2b = Replace(date2a, LookupTables5.Ⴃ(393197160), Lexicon.Ⴃ(393197374))
                 date2c = Replace(date2b, LookupTables3.Ⴃ(393196480), LookupTables.Ⴃ(393197369))
                 date2Builder = New StringBuilder(date2c)
-                date2Builder.Insert(3, LookupTables7.Ⴃ(393197150))
-                date2Builder.Insert(6, LookupTables2.jip(393197095))
+                If date2Builder.Length >= 3 Then date2Builder.Insert(3, LookupTables7.Ⴃ(393197150))
+                If date2Builder.Length >= 6 Then date2Builder.Insert(6, LookupTables2.jip(393197095))
                 date2 = date2Builder.ToString()
             End If
 
@@ -336,8 +336,8 @@ Namespace App.Grids
                 date3b = Replace(date3a, LookupTables2.jip(393197074), StringTables.Ⴃ(1577521140))
                 date3c = Replace(date3b, LookupTables5.Ⴃ(393196067), Lexicon.Ⴃ(393197374))
                 date3Builder = New StringBuilder(date3c)
-                date3Builder.Insert(3, LookupTables3.Ⴃ(393197392))
-                date3Builder.Insert(6, LookupTables6.Ⴃ(393197544))
+                If date3Builder.Length >= 3 Then date3Builder.Insert(3, LookupTables3.Ⴃ(393197392))
+                If date3Builder.Length >= 6 Then date3Builder.Insert(6, LookupTables6.Ⴃ(393197544))
                 date3 = date3Builder.ToString()
             End If
 
