@@ -227,6 +227,21 @@ Public Class Issue7Tests
         claim.Close()
     End Sub
 
+    ' A task whose status box holds "0" is marked done with today's date.
+    <Fact>
+    Public Sub ClaimSaveMarksAnOpenTaskDoneToday()
+        SignIn()
+        Ui.Sql("DELETE FROM claimsmaxx1", "teltavan")
+        Ui.Sql("INSERT INTO claimsmaxx1 (TASKNAME, TASKTYPEID, TASKTYPENAME, TASKTYPECOLOR) VALUES ('K8', '0', 'Call', 'Red')", "teltavan")
+        Billing.MainForm.CodeBox = New TextBox With {.Text = "K8"}
+        Billing.MainForm.StatusLabel = New Label With {.Text = "Open"}
+        Dim claim As New App.Forms.ClaimForm
+        claim.Show()
+        Ui.Run(Sub() Ui.Invoke(claim, "SaveButton_Click"))
+        Assert.Equal(DateTime.Now.ToShortDateString, CStr(Ui.Sql("SELECT TASKDONE FROM claimsmaxx1 WHERE TASKNAME = 'K8'", "teltavan")))
+        claim.Close()
+    End Sub
+
     <Fact>
     Public Sub AddressFormAddsAUserAndReloadsTheList()
         SignIn()
