@@ -308,14 +308,15 @@ Partial Public NotInheritable Class DataEntryForm
         End If
 
         counter = 0
-        totallen = EndBox.TextLength
+        Dim digits As String = EndBox.Text.Replace(" ", "").Replace("-", "")
+        totallen = digits.Length
         remain = totallen Mod 2
 
         ' Doubles every second digit counting from the rightmost, so the last digit is never
         ' doubled. For "18", length 2 and remain 0, so '1' doubles to 2 and '8' stays 8. The sum
         ' is 10, which passes.
         For position = 0 To totallen - 1
-            tempchar = CChar(EndBox.Text(position))
+            tempchar = CChar(digits(position))
             tempvalue = CInt(Char.GetNumericValue(tempchar))
             If position Mod 2 = remain Then
                 tempvalue = tempvalue * 2
