@@ -114,13 +114,14 @@ Partial Friend NotInheritable Class RecordForm
         End If
 
         Dim total As Integer = 0
-        Dim i As Integer = TextBox1.TextLength
+        Dim digits As String = TextBox1.Text.Replace(" ", "").Replace("-", "")
+        Dim i As Integer = digits.Length
 
         Dim x As Integer = i Mod 2
         Dim z As Integer
 
         For z = 0 To i - 1
-            Dim s As Char = TextBox1.Text.Chars(z)
+            Dim s As Char = digits.Chars(z)
             digit = CInt(Char.GetNumericValue(s))
             If z Mod 2 = x Then
                 digit = (digit * 2)
