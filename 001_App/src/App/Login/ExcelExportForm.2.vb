@@ -289,18 +289,22 @@ Partial Public NotInheritable Class ExcelExportForm
         ' Creating ApplicationClass starts a separate Excel process through COM, so Excel must be
         ' installed on the machine. An Excel started this way is not visible until Visible is set
         ' to True.
-        Dim objExcel As New Excel.ApplicationClass
+        Dim objExcel As Excel.ApplicationClass = Nothing
+        Try
+            objExcel = New Excel.ApplicationClass
+        Catch
+        End Try
+        If objExcel Is Nothing Then
+            Me.Hide()
+            MessageBox.Show(LookupTables7.GetString(393196641), StringTable.GetString(393196982), MessageBoxButtons.OK, MessageBoxIcon.Error)
+            Exit Sub
+        End If
         ' Workbooks.Add creates a workbook with the default number of sheets. Index 1 is the first
         ' sheet, since Excel collections count from 1.
         Dim objBooks As Excel.Workbook = objExcel.Workbooks.Add()
         Dim objSheets As Excel.Sheets = objBooks.Worksheets
         Dim objSheet As Excel.Worksheet = objSheets(1)
 
-        If objExcel Is Nothing Then
-            Me.Hide()
-            MessageBox.Show(LookupTables7.GetString(393196641), StringTable.GetString(393196982), MessageBoxButtons.OK, MessageBoxIcon.Error)
-            Exit Sub
-        End If
         Dim buf As Excel.Worksheet
         buf = objSheet
 
