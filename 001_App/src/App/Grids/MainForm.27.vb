@@ -27,15 +27,13 @@ Namespace App.Grids
 
             ' Each call starts a separate Excel instance through COM interop. That instance has to
             ' be closed and quit further down, or it stays running.
-            Dim xlApp As Excel.Application = New Excel.ApplicationClass
+            Dim xlApp As Excel.Application = Nothing
+            Try
+                xlApp = New Excel.ApplicationClass
+            Catch
+            End Try
             Dim wb As Excel.Workbook
             Dim ws As Excel.Worksheet
-
-            ' Workbooks.Add creates a new workbook. Office collections are indexed from 1, so
-            ' Item(1) is its first sheet, and all writes go to that sheet. The assignment converts
-            ' from Object, which compiles only with Option Strict Off.
-            wb = xlApp.Workbooks.Add
-            ws = wb.Worksheets.Item(1)
 
             ' When there is no application object, an error message is shown and the method
             ' returns without writing or saving anything.
@@ -43,6 +41,12 @@ Namespace App.Grids
                 MessageBox.Show(StringTable.GetString(393197308), LookupTables7.GetString(393197292), MessageBoxButtons.OK, MessageBoxIcon.Error)
                 Exit Sub
             End If
+
+            ' Workbooks.Add creates a new workbook. Office collections are indexed from 1, so
+            ' Item(1) is its first sheet, and all writes go to that sheet. The assignment converts
+            ' from Object, which compiles only with Option Strict Off.
+            wb = xlApp.Workbooks.Add
+            ws = wb.Worksheets.Item(1)
 
             ' All Range calls inside this block address the first worksheet through ws. The
             ' addresses are A1-style strings returned by the lookup tables.
