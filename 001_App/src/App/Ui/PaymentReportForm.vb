@@ -282,14 +282,18 @@ Dopen:
         Dim spareText As String = LookupTables.GetString(393197204)
         Dim settingsValue As String = SettingsBox2.Text
 
-        Dim excelApp As Excel.Application = New Excel.ApplicationClass
-        Dim workbook As Excel.Workbook = excelApp.Workbooks.Add()
-        Dim sheet As Excel.Worksheet = CType(workbook.Worksheets(1), Excel.Worksheet)
-        sheet.Name = LookupTables5.GetString(393197196)
+        Dim excelApp As Excel.Application = Nothing
+        Try
+            excelApp = New Excel.ApplicationClass
+        Catch
+        End Try
         If excelApp Is Nothing Then
             MessageBox.Show(LookupTables.GetString(393197195), LookupTables3.GetString(393197390), MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Exit Sub
         End If
+        Dim workbook As Excel.Workbook = excelApp.Workbooks.Add()
+        Dim sheet As Excel.Worksheet = CType(workbook.Worksheets(1), Excel.Worksheet)
+        sheet.Name = LookupTables5.GetString(393197196)
         With sheet
             .Columns.ColumnWidth = 30
             .Range(LookupTables3.GetString(393197228)).Cells(1, 1) = LookupTables7.GetString(393197309)
