@@ -255,7 +255,17 @@ Public NotInheritable Class PaymentForm
         ProgressBar1.Maximum = MYPROGRESSBAR
         ProgressBar1.Value = 0
 
-        Dim objApp As New Excel.Application
+        Dim objApp As Excel.Application = Nothing
+        Try
+            objApp = New Excel.Application
+        Catch
+        End Try
+        If objApp Is Nothing Then
+            MessageBox.Show("FAILED TO EXPORT DATA", "CLOSE ALL EXCEL WINDOWS OPEN/RESTART COMPUTER IF NECESSARY", MessageBoxButtons.OK, MessageBoxIcon.Error)
+
+            Exit Sub
+
+        End If
         Dim objWorkbook As Excel.Workbook = objApp.Workbooks.Add
         Dim Worksheet1 As Excel.Worksheet
 
@@ -263,13 +273,6 @@ Public NotInheritable Class PaymentForm
         Excel.Worksheet)
 
         Worksheet1.Name = "INVOICE TEMPLATE"
-
-        If objApp Is Nothing Then
-            MessageBox.Show("FAILED TO EXPORT DATA", "CLOSE ALL EXCEL WINDOWS OPEN/RESTART COMPUTER IF NECESSARY", MessageBoxButtons.OK, MessageBoxIcon.Error)
-
-            Exit Sub
-
-        End If
 
 
         With Worksheet1
