@@ -203,4 +203,21 @@ Public Class Issue11Tests
         matching.Close()
     End Sub
 
+    ' An emptied points box stops the run before it starts and leaves its buttons usable.
+    <Fact>
+    Public Sub StatementMatchingStopsAtAnEmptyPointsBox()
+        SignIn()
+        App.Grids.MainForm.LastRowCount = ""
+        Dim matching As App.Grids.PatientIntakeForm = Nothing
+        Ui.Run(Sub()
+                   matching = New App.Grids.PatientIntakeForm
+                   matching.Show()
+               End Sub)
+        matching.MINIMUMPOINTSBOX.Text = ""
+        Ui.Run(Sub() Ui.Invoke(matching, "STARTTIMER_Tick", Nothing, EventArgs.Empty))
+        Assert.Equal("Please enter a number in every points box", matching.Label13.Text)
+        Assert.True(matching.Button3.Enabled)
+        matching.Close()
+    End Sub
+
 End Class
