@@ -81,4 +81,36 @@ Public Class Issue12Tests
         billingForm.Dispose()
     End Sub
 
+    ' Late fee: a lone dot passes the key filter; it is refused with the message, not converted.
+    <Fact>
+    Public Sub LateFeeRefusesADotAlone()
+        Jobs.SignIn()
+        Billing.MainForm.EntryTextBox35 = New TextBox With {.Text = "30"}
+        Billing.MainForm.ContactBox2 = New TextBox With {.Text = "1000"}
+        Dim lateFee As New Billing.CalculatorForm
+        lateFee.TextBox1.Text = "."
+        Dim seen = Ui.Run(Sub() Ui.Invoke(lateFee, "ImageButton1_Click"), Function(s) s.Count > 0)
+        Assert.Equal("Ingrese algun numero diferente a cero", seen.First().Message)
+        Assert.Equal("1000", Billing.MainForm.ContactBox2.Text)
+    End Sub
+
+    ' Penalty fee: the amount paid and the new balance (1000 - 20 + 35) go to their own columns.
+    <Fact>
+    Public Sub PenaltyFeeStoresTheAmountPaidAndTheNewBalance()
+        Jobs.SignIn()
+        Ui.Sql("DELETE FROM cms_customer_pay")
+        Ui.Sql("INSERT INTO cms_customer_pay (paid_im) VALUES ('ACC1')")
+        Billing.MainForm.CodeBox = New TextBox With {.Text = "ACC1"}
+        Billing.MainForm.EntryTextBox37 = New TextBox With {.Text = "20"}
+        Billing.MainForm.ContactBox2 = New TextBox With {.Text = "1000"}
+        Billing.FeeSummaryForm.SharedPenaltyFees = New TextBox
+        Billing.FeeSummaryForm.SharedCurrentBalance = New TextBox
+        Dim penalty As New Billing.ChangeForm
+        Ui.Run(Sub() penalty.Show(), Function(s) True)
+        penalty.TextBox1.Text = "35"
+        Ui.Run(Sub() Ui.Invoke(penalty, "ImageButton1_LinkClicked"))
+        Assert.Equal(1, Count("cms_customer_pay", "root", "paid_im = 'ACC1' AND ast_note = '35' AND paid_amt_paid = '35' AND ast_bal = '1015'"))
+        penalty.Close()
+    End Sub
+
 End Class
