@@ -228,4 +228,22 @@ Public Class Issue8Tests
         editor.Close()
     End Sub
 
+    ' The payment entry saves the amount, the date and the comments into their own columns.
+    <Fact>
+    Public Sub PaymentEntrySavesTheAmountDateAndComments()
+        ServerSignIn()
+        Ui.Sql("DELETE FROM ScheduleDatePulldown", "vallarex")
+        Ui.Sql("INSERT INTO ScheduleDatePulldown (PaymentAmt) VALUES ('0')", "vallarex")
+        Ui.Sql("DELETE FROM account", "vallarex")
+        Ui.Sql("INSERT INTO account (AccountName) VALUES ('Acme')", "vallarex")
+        Dim entry As New ClientManagement.DebtEntryForm2
+        Ui.Run(Sub() entry.Show(), Function(s) True)
+        entry.PortfolioBox.Text = "150"
+        entry.DatePicker.Value = New Date(2024, 3, 7)
+        entry.CommentsBox.Text = "called"
+        Ui.Run(Sub() Ui.Invoke(entry, "SaveButton_Click"))
+        Assert.Equal(1, Count("ScheduleDatePulldown", "vallarex", "PaymentAmt = '150' AND PaymentDt = '2024-3-7' AND Notes = 'called'"))
+        entry.Close()
+    End Sub
+
 End Class
