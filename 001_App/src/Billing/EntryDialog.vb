@@ -42,7 +42,7 @@ Partial Public NotInheritable Class EntryDialog
     End Sub
 
     Private Sub ImageButton1_Click() Handles ImageButton1.Click
-        If TextBox1.Text.Trim() = "" Then
+        If TextBox1.Text.Trim() = "" OrElse Not IsNumeric(TextBox1.Text) Then
             MessageBox.Show("Please enter the court fees amount.", "Missing Amount", MessageBoxButtons.OK, MessageBoxIcon.Hand)
             Return
         End If
@@ -66,13 +66,14 @@ Partial Public NotInheritable Class EntryDialog
         cmd.Parameters.Add("?accountno", MainForm.CodeBox.Text)
         cmd.Parameters.Add("?courtfees", TextBox1.Text)
         cmd.Parameters.Add("?balance", balance.ToString())
-        ' A database error is only shown in a message. The summary and main form below are still
-        ' updated afterwards.
+        ' A database error is shown in a message and ends the save, so the summary and main form
+        ' below are updated only after a successful update.
         Try
             conn.Open()
             cmd.ExecuteNonQuery()
         Catch ex As MySqlException
             MsgBox("Error: " & ex.Message, MsgBoxStyle.OkOnly)
+            Return
         Finally
             If conn.State <> ConnectionState.Closed Then
                 conn.Close()
