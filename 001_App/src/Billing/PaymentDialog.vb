@@ -56,7 +56,7 @@ Public NotInheritable Class PaymentDialog
     Private Sub ImageButton1_Click() Handles ImageButton1.Click
 
 
-        If TextBox1.Text.Trim = "" Then
+        If TextBox1.Text.Trim = "" OrElse Not IsNumeric(TextBox1.Text) Then
 
 
             MessageBox.Show("Debe colocar la cantidad a Otorgar por Lanvira", "Datos Incompletos", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -112,6 +112,7 @@ Public NotInheritable Class PaymentDialog
         Catch myerror As MySqlException
 
             MsgBox("SE GENERO EL SIGUIENTE ERROR " & myerror.Message)
+            Exit Sub
 
         Finally
 
