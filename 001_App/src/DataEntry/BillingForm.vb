@@ -31,9 +31,8 @@ Public Class BillingForm
     End Sub
 
     Private Sub ImageButton1_Click() Handles GetSaveButton.Click
-        ' Only the exact text "0" is rejected; empty or non-numeric input reaches CDbl below and
-        ' throws.
-        If GetAmountBox.Text.Trim = "0" Then
+        ' The exact text "0" and empty or non-numeric input are rejected before CDbl below.
+        If GetAmountBox.Text.Trim = "0" OrElse Not IsNumeric(GetAmountBox.Text) Then
             MessageBox.Show("Favor de Especificar el Abono", "CANTIDAD ERRONEA", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
 
@@ -75,8 +74,8 @@ Public Class BillingForm
             cm.Parameters.Add("@factura", Billing.MainForm.CodeBox.Text)
             cm.Parameters.Add("@total", Me.GetAmountBox.Text)
             cm.Parameters.Add("@abono", Abonostotal.ToString)
-            ' Only MySqlException is caught, and the screens below are refreshed whether or not
-            ' the update succeeded.
+            ' Only MySqlException is caught; it ends the save, so the screens below are refreshed
+            ' only when the update succeeded.
             Try
                 cn.Open()
                 cm.ExecuteNonQuery()
@@ -84,6 +83,7 @@ Public Class BillingForm
 
             Catch myerror As MySqlException
                 MsgBox("error al insertar el registro" + myerror.Message)
+                Exit Sub
             Finally
                 If cn.State <> ConnectionState.Closed Then cn.Close()
 
