@@ -136,12 +136,13 @@ Public NotInheritable Class ClientEntryForm
             cmd.ExecuteNonQuery()
         Catch ex As MySqlException
             MsgBox("Database operation failed: " & ex.Message)
+            Exit Sub
         Finally
             If conn.State = ConnectionState.Closed = False Then
                 conn.Close()
             End If
         End Try
-        ' This reload runs whether or not the update succeeded.
+        ' This reload runs only after the update succeeded.
         LoadUsers()
         ' Hide keeps this instance, and Load runs only once per instance, so the bindings are not
         ' set up again if it is shown again.
