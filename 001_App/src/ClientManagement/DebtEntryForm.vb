@@ -168,12 +168,13 @@ Public NotInheritable Class DebtEntryForm
     Catch myerror As MySqlException
       MsgBox(StringTable.GetString(393197426) & _
          myerror.Message)
+      Exit Sub
     Finally
       If requestconnect.State <> ConnectionState.Closed Then
         requestconnect.Close()
       End If
     End Try
-    ' The reload and Hide run even when the update failed and only a message was shown.
+    ' The reload and Hide run only when the update succeeded.
     requestLoadData()
     Me.Hide()
 
