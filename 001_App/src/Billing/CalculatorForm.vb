@@ -8,8 +8,8 @@ Public NotInheritable Class CalculatorForm
 
   Private Sub CalculatorForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-    ' Only the exact text 0.00 skips the conversion; other non-numeric text throws.
-    If MainForm.EntryTextBox35.Text.Trim = "0.00" Then
+    ' The exact text 0.00 and a blank box skip the conversion; other non-numeric text throws.
+    If MainForm.EntryTextBox35.Text.Trim = "0.00" OrElse MainForm.EntryTextBox35.Text.Trim = "" Then
       Label2.Text = "Cancelacion"
     Else
       Dim pending As Double = MainForm.EntryTextBox35.Text
