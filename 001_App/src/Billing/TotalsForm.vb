@@ -5,9 +5,9 @@ Public NotInheritable Class TotalsForm
 
 
     Private Sub TotalsForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        ' "0.00" is shown as it is. Any other value is parsed and regrouped, so 1234.5 becomes
-        ' "1,234.50".
-        If MainForm.BatchBox.Text.Trim = "0.00" Then
+        ' "0.00" and a blank box show "0.00". Any other value is parsed and regrouped, so 1234.5
+        ' becomes "1,234.50".
+        If MainForm.BatchBox.Text.Trim = "0.00" OrElse MainForm.BatchBox.Text.Trim = "" Then
             Label2.Text = "0.00"
         Else
             Dim ccamb As Double = CDbl(MainForm.BatchBox.Text)
@@ -39,7 +39,7 @@ Public NotInheritable Class TotalsForm
 
     Private Sub ImageButton1_Click() Handles ImageButton1.Click
 
-        If TextBox1.Text.Trim = "" Then
+        If TextBox1.Text.Trim = "" OrElse Not IsNumeric(TextBox1.Text) Then
             MessageBox.Show("No puede dejar un campo vacio,", "¡Error!", MessageBoxButtons.OK, MessageBoxIcon.Error)
             Exit Sub
         End If
