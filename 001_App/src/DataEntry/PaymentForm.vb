@@ -4,7 +4,7 @@ Public Class PaymentForm
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim counter As String
-        If (Billing.MainForm.EntryTextBox39.Text.Trim = "0.00") Then
+        If (Billing.MainForm.EntryTextBox39.Text.Trim = "0.00") OrElse Billing.MainForm.EntryTextBox39.Text.Trim = "" Then
             counter = "00.00"
         Else
             counter = Format(CDbl(Billing.MainForm.EntryTextBox39.Text), "00.00")
@@ -40,7 +40,7 @@ Public Class PaymentForm
         Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
         Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
 
-        If Billing.MainForm.EntryTextBox39.Text.Trim = "00.00" Then
+        If Billing.MainForm.EntryTextBox39.Text.Trim = "00.00" OrElse Billing.MainForm.EntryTextBox39.Text.Trim = "" Then
             Billing.MainForm.EntryTextBox39.Text = "0.00"
         End If
 
