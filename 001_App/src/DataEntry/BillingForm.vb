@@ -12,7 +12,7 @@ Public Class BillingForm
     ''' </summary>
     Private Sub TextBox1_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim cambio As String
-        If Billing.MainForm.EntryTextBox41.Text.Trim = "0" Then
+        If Billing.MainForm.EntryTextBox41.Text.Trim = "0" OrElse Billing.MainForm.EntryTextBox41.Text.Trim = "" Then
             cambio = "0.00"
         Else
             Dim valor As Double = CDbl(Billing.MainForm.EntryTextBox41.Text)
@@ -48,7 +48,7 @@ Public Class BillingForm
             Dim Abonostotal As Double
             Dim Saldocapital As Double
 
-            If Billing.MainForm.EntryTextBox41.Text.Trim = "0" Then
+            If Billing.MainForm.EntryTextBox41.Text.Trim = "0" OrElse Billing.MainForm.EntryTextBox41.Text.Trim = "" Then
                 Billing.MainForm.EntryTextBox41.Text = "0.00"
             End If
 
