@@ -158,10 +158,12 @@ Partial Public NotInheritable Class ReportForm
 
             Catch myerror As MySql.Data.MySqlClient.MySqlException
                 MsgBox("There was a problem with displaying the data" & myerror.Message)
+                Exit Sub
             End Try
 
         Catch myerror As MySql.Data.MySqlClient.MySqlException
             MessageBox.Show("There was a conection prlem" & myerror.Message)
+            Exit Sub
         Finally
             ' Runs whether or not Open succeeded, so it checks the state before closing.
             If Not myConnection.State = ConnectionState.Closed Then myConnection.Close()
@@ -230,10 +232,12 @@ Partial Public NotInheritable Class ReportForm
 
             Catch myerror As MySql.Data.MySqlClient.MySqlException
                 MsgBox("There was a problem with displaying the data" & myerror.Message)
+                Exit Sub
             End Try
 
         Catch myerror As MySql.Data.MySqlClient.MySqlException
             MessageBox.Show("There was a conection prlem" & myerror.Message)
+            Exit Sub
         Finally
             If Not myConnection.State = ConnectionState.Closed Then myConnection.Close()
         End Try
@@ -296,10 +300,12 @@ Partial Public NotInheritable Class ReportForm
 
             Catch myerror As MySql.Data.MySqlClient.MySqlException
                 MsgBox("There was a problem with displaying the data" & myerror.Message)
+                Exit Sub
             End Try
 
         Catch myerror As MySql.Data.MySqlClient.MySqlException
             MessageBox.Show("There was a conection prlem" & myerror.Message)
+            Exit Sub
         Finally
             If Not myConnection.State = ConnectionState.Closed Then myConnection.Close()
         End Try
