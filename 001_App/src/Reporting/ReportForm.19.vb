@@ -30,8 +30,7 @@ Partial Public NotInheritable Class ReportForm
         Try
             DBread.Open()
             ' The inner Catch reports query and fill errors and the outer one reports a failed
-            ' Open. Either way the method goes on and binds whatever rows were filled, possibly
-            ' none.
+            ' Open. Either way the method then leaves without printing or saving.
             Try
                 COMMAND.Connection = DBread
                 COMMAND.CommandText = myStr
@@ -40,9 +39,11 @@ Partial Public NotInheritable Class ReportForm
                 oADP.Fill(oDS)
             Catch theErr
                 MsgBox("IXVAVIA MySQL Error: " & theErr.Message)
+                Exit Sub
             End Try
         Catch theErr
             MessageBox.Show("Database Error: " & theErr.Message)
+            Exit Sub
         Finally
             ' Close runs whether or not Open or Fill failed.
             If DBread.State <> ConnectionState.Closed Then
