@@ -42,9 +42,11 @@ Partial Public NotInheritable Class ReportForm
                 da.Fill(dt)
             Catch E As MySql.Data.MySqlClient.MySqlException
                 MsgBox("Couldn't Retrieve Bank Records - " & E.Message)
+                Exit Sub
             End Try
         Catch eq As MySql.Data.MySqlClient.MySqlException
             MessageBox.Show("Couldn't Retrieve Bank Records - " & eq.Message)
+            Exit Sub
         Finally
             If cs.State <> ConnectionState.Closed Then
                 cs.Close()
