@@ -121,10 +121,12 @@ Partial Public NotInheritable Class ReportForm
 
             Catch myerror As MySqlException
                 MsgBox(TextResourcesC.GetString(393197385) & myerror.Message)
+                Exit Sub
             End Try
 
         Catch myerror As MySqlException
             MessageBox.Show(TextResourcesA.GetString(393197418) & myerror.Message)
+            Exit Sub
 
         Finally
 
