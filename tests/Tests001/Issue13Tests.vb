@@ -69,6 +69,19 @@ Public Class Issue13Tests
     End Sub
 
     <Fact>
+    Public Sub PortfolioPickerListsTheCollectionAgents()
+        ServerSignIn()
+        Ui.Sql("DELETE FROM USERS", "COLLECTIONS")
+        Ui.Sql("INSERT INTO USERS (ID, DEPT, INV_ASSIGNED_TO) VALUES ('7', 'COLLECTIONS EAST', 'bob'), ('8', 'ADMIN', 'ann')", "COLLECTIONS")
+        Dim picker As New Reporting.PortfolioForm
+        Ui.Run(Sub() picker.Show(), Function(s) True)
+        Dim agents = CType(picker.PortfolioGrid.DataSource, DataTable)
+        Assert.Equal(1, agents.Rows.Count)
+        Assert.Equal("7", CStr(agents.Rows(0)("ID")))
+        picker.Close()
+    End Sub
+
+    <Fact>
     Public Sub PickerOkHandsOnTheChosenDates()
         ServerSignIn()
         Dim reports = OpenReports()

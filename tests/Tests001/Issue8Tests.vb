@@ -47,6 +47,35 @@ Public Class Issue8Tests
     End Sub
 
     <Fact>
+    Public Sub AdminRecordEntrySaveWritesThePayeeAuthorisationsAndTheBillingRow()
+        ServerSignIn()
+        Ui.Sql("DELETE FROM information_correspondence_form", "DATABASE_NAME")
+        Ui.Sql("INSERT INTO information_correspondence_form (form_id, form_name, form_owner, record_owner, name) VALUES ('F1', 'Form one', 'Owner, One', 'OWN', 'Owner, One')", "DATABASE_NAME")
+        Ui.Sql("DELETE FROM org_user_screenauth", "orgadminMF")
+        Ui.Sql("DELETE FROM org_user_roleauth", "orgadminMF")
+        Ui.Sql("DELETE FROM billdistrib", "altaria_SubscriptionMF")
+        Dim entry As New DataEntryApp.DebtEntryForm
+        Ui.Run(Sub() entry.Show(), Function(s) True)
+        Ui.Run(Sub() entry.ComboBoxOne.SelectedIndex = 0, Function(s) entry.ComboBoxTwo.Items.Count > 0)
+
+        entry.RadioButtonTwo.Checked = True
+        entry.CheckBoxTwo.Checked = True
+        entry.CheckBoxNine.Checked = True
+        entry.MakePayableToNameBox.Text = "Acme"
+        entry.MakePayableToAddressBox.Text = "1 Main St"
+        entry.MakePayableToCityBox.Text = "Austin"
+        entry.MakePayableToStateBox.Text = "TX"
+        entry.MakePayableToZipBox.Text = "2024-01-05"
+        entry.CheckBoxEight.Checked = True
+        Ui.Run(Sub() entry.ImageButtonOne.PerformClick(), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
+
+        Assert.Equal(1, Count("org_user_screenauth", "orgadminMF", "Company_Code = 'Owner, One' AND Org_Code = 'Acme'"))
+        Assert.Equal(1, Count("org_user_roleauth", "orgadminMF", "Company_Code = 'Owner, One' AND Org_Code = 'Acme'"))
+        Assert.Equal("Owner, One", CStr(Ui.Sql("SELECT UserInit FROM billdistrib", "altaria_SubscriptionMF")))
+        entry.Close()
+    End Sub
+
+    <Fact>
     Public Sub PortfolioReassignsTheAccountAndLogsTheAssignment()
         ServerSignIn()
         Ui.Sql("DELETE FROM collection", "collections")
