@@ -22,7 +22,7 @@ Friend NotInheritable Class PaymentEntryForm
         Me.Hide()
     End Sub
     Private Sub PaymentNumberBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PaymentNumberBox.TextChanged
-        If Not IsNumeric(PaymentNumberBox.Text) Then
+        If PaymentNumberBox.Text <> "" AndAlso Not IsNumeric(PaymentNumberBox.Text) Then
             PaymentNumberBox.Clear()
             MessageBox.Show("Please Enter a valid number of payments.", "INVALID DATA ON THIS FIELD", MessageBoxButtons.OK, MessageBoxIcon.Error)
             PaymentNumberBox.Focus()
@@ -31,7 +31,7 @@ Friend NotInheritable Class PaymentEntryForm
     End Sub
 
     Private Sub FirstAmountBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FirstAmountBox.TextChanged
-        If Not IsNumeric(FirstAmountBox.Text) Then
+        If FirstAmountBox.Text <> "" AndAlso Not IsNumeric(FirstAmountBox.Text) Then
             FirstAmountBox.Clear()
             MessageBox.Show("Please Enter a valid payment number to start ,format must be ('mm/yyyy') or ('m/yyyy') ", "INVALID DATA ON THIS FIELD", MessageBoxButtons.OK, MessageBoxIcon.Error)
             FirstAmountBox.Focus()
@@ -39,7 +39,7 @@ Friend NotInheritable Class PaymentEntryForm
     End Sub
 
     Private Sub RecurringAmountBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RecurringAmountBox.TextChanged
-        If Not IsNumeric(RecurringAmountBox.Text) Then
+        If RecurringAmountBox.Text <> "" AndAlso Not IsNumeric(RecurringAmountBox.Text) Then
             RecurringAmountBox.Clear()
             MessageBox.Show("Please Enter a valid first draft amount", "INVALID DATA ON THIS FIELD", MessageBoxButtons.OK, MessageBoxIcon.Error)
             RecurringAmountBox.Focus()
@@ -47,7 +47,7 @@ Friend NotInheritable Class PaymentEntryForm
     End Sub
 
     Private Sub LastAmountBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LastAmountBox.TextChanged
-        If Not IsNumeric(LastAmountBox.Text) Then
+        If LastAmountBox.Text <> "" AndAlso Not IsNumeric(LastAmountBox.Text) Then
             LastAmountBox.Clear()
             MessageBox.Show("Please Enter a valid Amount", "INVALID DATA ON THIS FIELD", MessageBoxButtons.OK, MessageBoxIcon.Error)
             LastAmountBox.Focus()
