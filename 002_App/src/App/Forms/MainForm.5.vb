@@ -418,7 +418,7 @@ Partial Friend NotInheritable Class MainForm
         End If
     End Sub
     Private Sub EnsureNumericInput(ByVal sender As System.Object, ByVal e As EventArgs) Handles TextBox2.TextChanged
-        If Not IsNumeric(TextBox2.Text) Then
+        If TextBox2.Text <> "" AndAlso Not IsNumeric(TextBox2.Text) Then
             MessageBox.Show(StringDecoder.GetString(41961971), LookupTables.Decode(41961921), MessageBoxButtons.OK, MessageBoxIcon.Error)
             TextBox2.Clear()
             TextBox2.Focus()
