@@ -212,4 +212,42 @@ Public Class Issue20aTests
         Assert.IsType(Of ArgumentException)(ex.InnerException)
         Assert.Contains("set_ConnectionString", ex.InnerException.StackTrace)
     End Sub
+
+    <Fact>
+    Public Sub VoucherCardSaveWritesTheClientsCardRow()
+        Dim main = OpenMain()
+        Dim id As String = NewId("V")
+        main.ZipTextBox.Text = id
+        Try
+            Run(Sub() main.Button5.PerformClick(), New Dictionary(Of String, Action(Of Form)) From {
+                  {"AddressLookup.MainForm", Sub(f) CType(f, AddressLookup.MainForm).RegistrationButton.PerformClick()},
+                  {"AddressLookup.RegistrationForm", Sub(f)
+                                                         Dim r = CType(f, AddressLookup.RegistrationForm)
+                                                         r.TextBox5.Text = "1234" : r.TextBox4.Text = "567" : r.TextBox3.Text = "8901"
+                                                         r.ImageButton1.PerformClick()
+                                                     End Sub}})
+        Finally
+            main.Hide()
+        End Try
+        Assert.Equal("1234-567/8901", CStr(Ui.Sql("SELECT CARD_NUMBER FROM CSTSCHEME WHERE SYSM_ID = '" & id & "'")))
+    End Sub
+
+    <Fact>
+    Public Sub PromiseToPayRefusesAnEmptyAmount()
+        Dim main = OpenMain()
+        Dim seen As List(Of OpenedForm)
+        Try
+            seen = Run(Sub() main.Button8.PerformClick(), New Dictionary(Of String, Action(Of Form)) From {
+                  {"CodeEntry.TabbedDialog", Sub(f) CType(f, CodeEntry.TabbedDialog).PromiseButton.PerformClick()},
+                  {"AddressLookup.FORMPTPDATE", Sub(f)
+                                                    Dim promise = CType(f, AddressLookup.FORMPTPDATE)
+                                                    promise.editPROMISEAMOUNT.Text = ""
+                                                    promise.ImageButton1.PerformClick()
+                                                End Sub}})
+        Finally
+            main.Hide()
+        End Try
+        Assert.DoesNotContain(seen, Function(o) o.TypeName = "report")
+        Assert.Contains(seen, Function(o) o.Message = "PLEASE ENTER A PROMISE TO PAY AMOUNT BEFORE SAVING.")
+    End Sub
 End Class
