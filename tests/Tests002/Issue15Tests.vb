@@ -183,6 +183,7 @@ Public Class Issue15Tests
                          End Sub)
         Assert.Equal("new", CStr(Ui.Sql("SELECT Password FROM usuarios WHERE Usu = '" & id & "'")))
         Assert.Equal("new", Dialer.MainForm.AddressBox2.Text)
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM LogActualizacion WHERE Usuario = '" & id & "'"))
     End Sub
     <Fact>
     Public Sub PayReportIsChosenByTheStatusText()
@@ -201,5 +202,64 @@ Public Class Issue15Tests
         Assert.Equal("DateBox", preview.PayPlanReport.Fields("lbldate").Text)
         Assert.Equal(preview.PayPlanReport.Document.DocumentName, preview.PrintPreview.Document.DocumentName)
         Assert.Equal("payadmin", Dialogs.PrintPreviewForm.CurrentReportName)
+    End Sub
+
+    <Fact>
+    Public Sub TransactionReasonIsSavedOnTheSale()
+        Login()
+        Dim id As String = NewId("S")
+        Ui.Sql("INSERT INTO salesinfo (Salesid, Remarks) VALUES ('" & id & "', 'old')", "salesdb")
+        Dialer.MainForm.StatusText = id
+        Dialer.MainForm.SharedTextBox28 = New TextBox With {.Text = "INV1"}
+        Dialer.MainForm.ContextBox = New TextBox
+        Dim form As New App.Dialogs.RecordEntryForm
+        Drive(Sub() form.ShowDialog(), "App.Dialogs.RecordEntryForm",
+              Sub(f)
+                  form.CodeTextBox.Text = "returned"
+                  form.SaveButton.PerformClick()
+              End Sub)
+        Assert.Equal("returned", CStr(Ui.Sql("SELECT Remarks FROM salesinfo WHERE Salesid = '" & id & "'", "salesdb")))
+    End Sub
+
+    <Fact>
+    Public Sub NoteEditRemovesTheStoredNote()
+        Login()
+        Dim id As String = NewId("M")
+        Ui.Sql("INSERT INTO patientmemo (tPatientId, tMemo, tMemoId) VALUES ('" & id & "', 'old note', 1)")
+        Dialer.MainForm.StatusText = id
+        Dialer.MainForm.NoteBox = New TextBox With {.Text = "old note"}
+        Dialer.MainForm.ContextBox = New TextBox
+        Dim form As New App.Dialogs.RecordForm
+        Drive(Sub() form.ShowDialog(), "App.Dialogs.RecordForm",
+              Sub(f)
+                  form.TextBox1.Text = "new note"
+                  form.ImageButton1.PerformClick()
+              End Sub)
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM patientmemo WHERE tPatientId = '" & id & "'"))
+    End Sub
+
+    <Fact>
+    Public Sub ReminderStoresThePickedCallDate()
+        Login()
+        Dim id As String = NewId("R")
+        Dialer.MainForm.StatusText = id
+        Dialer.MainForm.SharedTextBox34 = New TextBox With {.Text = id}
+        Dialer.MainForm.ContextBox = New TextBox
+        Dim form As New App.Dialogs.ScheduleDialog
+        Drive(Sub() form.ShowDialog(), "App.Dialogs.ScheduleDialog",
+              Sub(f)
+                  form.DatePicker.Value = New Date(2030, 3, 5)
+                  form.OkButton.PerformClick()
+              End Sub)
+        Assert.Equal(New Date(2030, 3, 5).ToShortDateString(), CStr(Ui.Sql("SELECT call_date FROM a WHERE account_no = '" & id & "'", "messagesfortoday")))
+        Assert.Equal(Today.ToShortDateString(), CStr(Ui.Sql("SELECT date FROM a WHERE account_no = '" & id & "'", "messagesfortoday")))
+    End Sub
+
+    <Fact>
+    Public Sub FaxWindowOpensOnAnEmptyFax()
+        Dialer.MainForm.SharedTextBox32 = New TextBox With {.Text = ""}
+        Dim form As New App.Dialogs.AmountEntryForm
+        Ui.Invoke(form, "New_Cust_Contact_Load", Nothing, EventArgs.Empty)
+        Assert.Equal("", form.Label2.Text)
     End Sub
 End Class
