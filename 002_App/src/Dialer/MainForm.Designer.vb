@@ -253,7 +253,7 @@ Partial Friend NotInheritable Class MainForm
     Friend WithEvents ImportEntry As New System.Windows.Forms.MenuItem("ADD DOCUMENTS")
     Friend WithEvents LedgerEntry As New System.Windows.Forms.MenuItem("Ledger Balance")
     Friend WithEvents SplashEntry As New System.Windows.Forms.MenuItem(App.Text.LookupTables4.Decode(41961752))
-    Friend WithEvents ConnectionEntry As New System.Windows.Forms.MenuItem("Edit Connection")
+    Friend WithEvents ConnectionEntry As New System.Windows.Forms.MenuItem("Transaction Summary")
 
     ' Creates the controls that the code of this form uses and lays them out plainly: the buttons
     ' along the top, the fields in a grid on the three pages of MainTabs, the status panel below.
