@@ -76,6 +76,26 @@ Public Class Issue14Tests
     End Sub
 
     <Fact>
+    Public Sub ResumedBillingIsLoggedWithItsDescriptionNameAndMethod()
+        Login()
+        Dim id As String = "L" & Now.Ticks.ToString()
+        Ui.Sql("INSERT INTO customer_account (first_name) VALUES ('" & id & "')")
+        Ui.Sql("INSERT INTO payment_method (Method, first_name) VALUES ('Visa', '" & id & "')")
+        Dim main As New Dialer.MainForm
+        main.ZipTextBox.Text = id
+        Drive(Sub() Ui.Invoke(main, "OpenReportDialog", Nothing, EventArgs.Empty), New Dictionary(Of String, Action(Of Form)) From {
+            {"App.Forms.LoginForm", Sub(gate) Call New App.Login.RecordEntryForm().ShowDialog()},
+            {"App.Login.RecordEntryForm", Sub(f)
+                                              Dim r = CType(f, App.Login.RecordEntryForm)
+                                              r.CategoryCombo.SelectedValue = id
+                                              Ui.Invoke(r, "Select_method")
+                                              r.SaveButton.PerformClick()
+                                          End Sub}})
+        Dim row = CType(Ui.Sql("SELECT CONCAT(first_name, '|', account_number, '|', transaction_description) FROM transaction WHERE customer_id = '" & id & "'"), String)
+        Assert.StartsWith(id & "|Visa|Resume automatic recurring billing ", row)
+    End Sub
+
+    <Fact>
     Public Sub CountdownCountsDownFromSixty()
         Dim form As New App.Records.CountdownForm
         App.Records.CountdownForm.CountdownSeconds = 60
