@@ -49,6 +49,18 @@ Public Class Issue15Tests
         Assert.Equal("12/05/2030", Dialer.MainForm.NoteBox2.Text)
     End Sub
 
+    <Fact>
+    Public Sub ContractExtensionWithoutRatesIsNotSaved()
+        Login()
+        Dim id As String = "X" & Now.Ticks.ToString()
+        Forms2.FormControls.TextBox5.Text = id : Forms2.FormControls.TextBox6.Text = "555" : Forms2.FormControls.TextBox7.Text = "C" : Forms2.FormControls.TextBox8.Text = "N"
+        Forms2.FormControls.ComboBox3.Text = "2.00%" : Forms2.FormControls.ComboBox4.Text = "2.00%"
+        Dim form As New AttorneyDialer.RegistrationForm
+        Dim seen = Drive(Sub() form.ShowDialog(), "AttorneyDialer.RegistrationForm", Sub(f) form.SaveButton.PerformClick())
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM DATASET_MAXCONTACTS WHERE `CODE#` = '" & id & "'"))
+        Assert.Contains(seen, Function(o) o.Message IsNot Nothing)
+    End Sub
+
     Private Shared Function Calculator(ByVal frequency As Integer) As Dialogs.LoanCalculatorForm
         For Each n As String In {"SharedTextBox26", "SharedTextBox27", "SharedTextBox35", "SharedTextBox36", "SharedTextBox76"}
             GetType(Dialer.MainForm).GetField(n).SetValue(Nothing, New TextBox)
