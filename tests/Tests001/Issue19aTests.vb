@@ -100,7 +100,8 @@ Public Class Issue19aTests
     Public Sub MemberRecordStartsTheReceiptSavesWhenItsQueryBoxAsksForThem()
         SignIn()
         Dim member As New App.Forms2.MainForm2
-        member.Show()
+        ' Shown and drawn first, so that the refresh timer the query box starts can't come due while the window draws.
+        Ui.Run(Sub() member.Show())
         Ui.Run(Sub() member.QueryBox.Text = "Single Payment", Function(s) Not member.OptionControl1.Visible)
         member.RefreshTimer.Stop()
         member.StartTimer.Stop()
