@@ -3,19 +3,10 @@
 <Collection("ui")>
 Public Class Issue12Tests
 
-    ' The program's server login fills the shared login boxes that every job's connection reads.
-    Private Shared Sub SignIn()
-        Dim login As New App.Controls.LoginForm
-        login.ServerTextBox.Text = Ui.Server
-        login.UserNameBox.Text = Ui.User
-        login.PasswordBox.Text = Ui.Password
-        Ui.Invoke(login, "AttemptLogin")
-    End Sub
-
     ' Billing.MainForm as built; its Load stops at the grid's hidden data member, so the jobs
     ' below run on the form the constructor gives (which already shows the day view).
     Private Shared Function OpenBilling() As Billing.MainForm
-        SignIn()
+        Jobs.ServerSignIn()
         Dim billingForm As Billing.MainForm = Nothing
         Ui.Run(Sub()
                    billingForm = New Billing.MainForm
