@@ -124,8 +124,7 @@ Partial Public NotInheritable Class MainForm
             Dim rowNumber As Integer
             currentCell = ResultsGrid.CurrentCell
             rowNumber = currentCell.RowNumber
-            Dim gridManager As CurrencyManager = CType(ResultsGrid.BindingContext(ResultsGrid.DataSource, ResultsGrid.DataMember), CurrencyManager)
-            ResultTable3.Rows.Remove(CType(gridManager.List(rowNumber), DataRowView).Row)
+            ResultTable3.Rows.Remove(ResultTable3.DefaultView(rowNumber).Row)
         End If
         UpdateRecordCount2()
     End Sub

@@ -31,8 +31,6 @@ Namespace App.Forms2
                 adapter.SelectCommand.ExecuteNonQuery()
                 ' Any read error is passed on to the caller.
                 adapter.Fill(table)
-            Catch ex As System.Exception
-                Throw
             Finally
                 adapter.Dispose()
                 connection.Dispose()

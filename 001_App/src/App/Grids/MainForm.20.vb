@@ -24,7 +24,6 @@ Partial Public NotInheritable Class MainForm
         Try
             xlApp = New Excel.Application
         Catch
-            xlApp = Nothing
         End Try
         Dim xlBook As Excel.Workbook
         Dim xlSheet As Excel.Worksheet
