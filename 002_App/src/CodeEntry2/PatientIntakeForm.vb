@@ -55,6 +55,11 @@ Friend NotInheritable Class PatientIntakeForm
 			End If
 		End Try
 
+		If dt.Columns.Count = 0 Then
+			Me.Close()
+			Return
+		End If
+
 		' Each binding needs a column of this exact name in the SELECT list. Renaming or dropping
 		' a column there breaks its box.
 		FirstNameBox.DataBindings.Add(New Windows.Forms.Binding("Text", dt, "FIRSTNAME"))
