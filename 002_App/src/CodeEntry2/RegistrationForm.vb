@@ -48,8 +48,8 @@ Namespace CodeEntry2
             'Try the database connection.
             Try
                 MyCon.Open()
-                ' Command errors are caught here and connection errors below. Both only show a
-                ' message, so Load goes on to bind against whatever DDS holds.
+                ' Command errors are caught here and connection errors below. Both show a
+                ' message and leave Load before any binding is made.
                 Try
                     SqlCmd.Connection = MyCon
                     SqlCmd.CommandText = SQLString
@@ -61,10 +61,12 @@ Namespace CodeEntry2
                     SqlDa.Fill(DDS)
                 Catch SqlEx As MySqlException
                     MsgBox("There was an error executing the SQL command: " & SqlEx.Message)
+                    Exit Sub
                 End Try
 
             Catch MyConError As MySqlException
                 MessageBox.Show("DATABASE CONNECTION FAILURE! " & MyConError.Message)
+                Exit Sub
             Finally
                 ' The Finally runs even when Open failed, so it closes only a connection that
                 ' actually opened.
