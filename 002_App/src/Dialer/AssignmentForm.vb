@@ -153,6 +153,10 @@ Namespace Dialer
             Dim chart As String = "select * from errors"
             Dim ASS As String = "select ID from reps"
 
+            ' Bound before the queries so LSFUNC has a table to clear and refill even if they fail.
+            DataGrid1.DataSource = dt0
+            GridTable = dt0
+
             ' Credentials are read from LoginForm's boxes at each query, so every method here
             ' connects as whatever those boxes hold at that moment.
             Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
