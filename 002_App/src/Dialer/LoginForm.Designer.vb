@@ -104,7 +104,7 @@ Namespace Dialer
       Me.ServerTextBox.Font = New System.Drawing.Font("ALL Family Jaddah", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
       Me.ServerTextBox.Location = New System.Drawing.Point(128, 16)
       Me.ServerTextBox.Name = "servertextbox"
-      Me.ServerTextBox.PasswordChar = Global.Microsoft.VisualBasic.ChrW(42)
+      Me.ServerTextBox.PasswordChar = Global.Microsoft.VisualBasic.ChrW(0)
       Me.ServerTextBox.Size = New System.Drawing.Size(128, 26)
       Me.ServerTextBox.TabIndex = 50
       Me.ServerTextBox.Text = "localhost"
