@@ -67,7 +67,7 @@ Namespace Dialer
       SavedUsernameBox = UsernameTextBox
       SavedPasswordBox = PasswordTextBox
       'check fields for blanks or correct input
-      If Not (ServerTextBox.Text = "localhost" Or ServerTextBox.Text = "Localhost") Then
+      If Not (ServerTextBox.Text = "localhost" Or ServerTextBox.Text = "Localhost" Or ServerTextBox.Text = "(local)" Or ServerTextBox.Text = "(Local)") Then
         If Not regexnet.IsMatch(ServerTextBox.Text) Then
           ServerTextBox.Focus()
           StatusLabel.Text = "Wrong IP Address format"
@@ -90,22 +90,28 @@ Namespace Dialer
       Dim host As String = ServerTextBox.Text
       If ServerTextBox.Text = "(local)" Or ServerTextBox.Text = "(Local)" Then
         host = "127.0.0.1"
+        ' Every form connects with this box's text, so it takes the mapped address too.
+        ServerTextBox.Text = host
       End If
       Dim tcpc As New TcpClient
-      Dim address As IPAddress = IPAddress.Parse(host)
       Try
         ' This probes port 3306 first, so a server that does not answer shows its own message
         ' before the connector is tried.
-        tcpc.Connect(address, 3306)
+        tcpc.Connect(host, 3306)
       Catch ex As Exception
         StatusLabel.Text = "Host System Actively Refusing"
         Me.Cursor = Cursors.Default
         Exit Sub
+      Finally
+        tcpc.Close()
       End Try
       Dim sqlconnect As New MySqlConnection
-      ' Uses the box text rather than host, so the "(local)" mapping above only affects the port
-      ' probe.
-      sqlconnect.ConnectionString = "Server=" & ServerTextBox.Text & ";Database=mysql" & ";UserName=" & UsernameTextBox.Text & ";Password=" & PasswordTextBox.Text & ";"
+      Dim csb As New MySqlConnectionStringBuilder
+      csb.Server = ServerTextBox.Text
+      csb.Database = "mysql"
+      csb.UserID = UsernameTextBox.Text
+      csb.Password = PasswordTextBox.Text
+      sqlconnect.ConnectionString = csb.ConnectionString
       Try
         sqlconnect.Open()
       Catch myerror As MySqlException
