@@ -149,8 +149,8 @@ Partial Friend NotInheritable Class MainForm
             ButtonSlot06.BackColor = Color.Gainsboro
         End If
 
-        ' The threshold is greater than 1, so a count of exactly 1 leaves ButtonSlot03 Gainsboro.
-        If settlementsDeposited > 1 Then
+        ' The threshold is greater than 0, so a count of 0 leaves ButtonSlot03 Gainsboro.
+        If settlementsDeposited > 0 Then
             ' When SixthBox matches, the method returns here. The later buttons, the helper calls
             ' and the FieldValue snapshot are then skipped and keep their previous state.
             If SixthBox.Text = LookupTables4.Decode(41961805) Then
