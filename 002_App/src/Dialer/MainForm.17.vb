@@ -16,7 +16,7 @@ Partial Friend NotInheritable Class MainForm
         Dim query As String = queryPrefix & MySql.Data.MySqlClient.MySqlHelper.EscapeString(ZipTextBox.Text) & querySuffix
         ' The connection string is rebuilt on every call from the login form's saved server,
         ' username and password fields, so edits made there apply to the next search.
-        DbConnection.ConnectionString = App.Text.LookupTables4.Decode(41961793) + LoginForm.SavedServerBox.Text + App.Text.StringDecoder2.GetString(41961804) + LoginForm.SavedUsernameBox.Text + App.Text.StringDecoder2.GetString(41961805) + LoginForm.SavedPasswordBox.Text + App.Text.StringDecoder2.GetString(41961806)
+        DbConnection.ConnectionString = App.Text.LookupTables4.Decode(41961793) + LoginForm.SavedServerBox.Text + App.Text.StringDecoder2.GetString(41961804) + LoginForm.SavedUsernameBox.Text + App.Text.StringDecoder2.GetString(41961805) + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + App.Text.StringDecoder2.GetString(41961806)
         ' The outer Catch reports failures from Open. The inner Catch reports failures from the
         ' command or the Fill, after the connection has opened.
         Try
