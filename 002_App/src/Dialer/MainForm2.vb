@@ -56,9 +56,11 @@ Friend NotInheritable Class MainForm2
 
             Catch ex As MySqlException
                 MsgBox("SQL Errors: " & ex.Message)
+                Return
             End Try
         Catch ex As MySqlException
             MessageBox.Show("MySQL Errors: " & ex.Message)
+            Return
         Finally
 
             If objConnection.State <> ConnectionState.Closed Then
@@ -118,10 +120,12 @@ Friend NotInheritable Class MainForm2
                 ResultTable = objDataTable
             Catch ex As MySqlException
                 MsgBox("SQL Errors: " & ex.Message)
+                Return
             End Try
         Catch ex As MySqlException
 
             MessageBox.Show("MySQL Errors: " & ex.Message)
+            Return
 
 
         Finally
@@ -280,7 +284,6 @@ Friend NotInheritable Class MainForm2
         Try
             oCONNN.Open()
             oCMD.CommandText = "INSERT INTO employee_logs (EMPNUMBER,idrecordREG,RECORDID,FORMATID,ADDRESSLOGS,MORE_LOG_INFO) VALUES (?EMPNUMBER,?idrecordREG,?RECORDID,?FORMATID,?ADDRESSLOGS,?MORE_LOG_INFO)"
-            oCMD.Prepare()
             oCMD.Parameters.Add("?EMPNUMBER", MainForm.StatusText.ToString)
             oCMD.Parameters.Add("?idrecordREG", LoginForm.SavedUsernameBox.Text)
             oCMD.Parameters.Add("?RECORDID", System.DateTime.Now.ToShortTimeString)
@@ -288,6 +291,7 @@ Friend NotInheritable Class MainForm2
             oCMD.Parameters.Add("?FORMATID", k & S & d)
             oCMD.Parameters.Add("?ADDRESSLOGS", k.ToString)
             oCMD.Parameters.Add("?MORE_LOG_INFO", asss)
+            oCMD.Prepare()
 
             oCMD.ExecuteNonQuery()
 
@@ -377,7 +381,6 @@ Friend NotInheritable Class MainForm2
         Try
             oCONNN.Open()
             oCMD.CommandText = "INSERT INTO employee_logs (EMPNUMBER,idrecordREG,RECORDID,FORMATID,ADDRESSLOGS,MORE_LOG_INFO) VALUES (?EMPNUMBER,?idrecordREG,?RECORDID,?FORMATID,?ADDRESSLOGS,?MORE_LOG_INFO)"
-            oCMD.Prepare()
 
             oCMD.Parameters.Add("?EMPNUMBER", IDBOX.Text)
             oCMD.Parameters.Add("?idrecordREG", LoginForm.SavedUsernameBox.Text)
@@ -385,6 +388,7 @@ Friend NotInheritable Class MainForm2
             oCMD.Parameters.Add("?FORMATID", k & S & d)
             oCMD.Parameters.Add("?ADDRESSLOGS", k.ToString)
             oCMD.Parameters.Add("?MORE_LOG_INFO", info)
+            oCMD.Prepare()
             oCMD.ExecuteNonQuery()
 
 
