@@ -153,12 +153,12 @@ Friend NotInheritable Class MainForm3
     End Sub
 
     Private Sub DeleteButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DeleteButton.Click
-        ' Count is the number of rows in the bound table, not the selected position. Exactly one
-        ' row stops here; any other count, zero included, goes on to void the comment whose ID is
+        ' Count is the number of rows in the bound table, not the selected position. An empty
+        ' table stops here; any other count goes on to void the comment whose ID is
         ' in IdBox.
         Dim towclick As Integer = Me.BindingContext(CurrentTable).Count
 
-        If towclick = 1 Then
+        If towclick = 0 Then
             MessageBox.Show("Select a record to edit", "INDEX", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
             Return
         Else
@@ -170,8 +170,8 @@ Friend NotInheritable Class MainForm3
     End Sub
 
     ''' <summary>
-    ''' Copies from COMMENTS into LESSERDAYS the rows whose ID equals MainForm.CurrentUserId, the
-    ''' same value the grid queries compare with ProductCode. The rows in COMMENTS are left in
+    ''' Copies from COMMENTS into LESSERDAYS the rows whose ProductCode equals MainForm.CurrentUserId,
+    ''' the same rows the grid queries show. The rows in COMMENTS are left in
     ''' place.
     ''' </summary>
     Private Sub MOVEBALL()
@@ -188,7 +188,7 @@ Friend NotInheritable Class MainForm3
         '-------------------------------------------------------------
         Dim GETCODE As String = MainForm.CurrentUserId
         'MOVE TO LESSERDAYS TABLE
-        Dim MOVETOLESSER As String = "INSERT LOW_PRIORITY INTO LESSERDAYS SELECT * FROM COMMENTS WHERE ID = ?ID"
+        Dim MOVETOLESSER As String = "INSERT LOW_PRIORITY INTO LESSERDAYS SELECT * FROM COMMENTS WHERE ProductCode = ?ID"
 
         myConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
                 "database=" & LoginForm.SavedUsernameBox.Text & ";" & _
@@ -372,6 +372,7 @@ Friend NotInheritable Class MainForm3
         COMMENTREPORTS.ShowInTaskbar = False
 
         COMMENTREPORTS.ShowDialog()
+        COMMENTREPORTS.Dispose()
     End Sub
 End Class
 End Namespace
