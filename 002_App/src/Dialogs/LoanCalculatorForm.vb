@@ -146,9 +146,9 @@ Friend Class LoanCalculatorForm
         TotalPaymentLabel.Text = aa
 
         Dim c As Integer
-        ' x was already reduced on 546, so c here is two less than the entered count. Example:
-        ' with 10 payments and 100 paid first, (1019.23 - 100) / 8 = 114.90.
-        c = x - 1
+        ' x was already reduced above, so c here is one less than the entered count. Example:
+        ' with 10 payments and 100 paid first, (1019.23 - 100) / 9 = 102.14.
+        c = x
         Me.YearsSeparatorLabel.Text = c.ToString
         Dim div As Double
         Dim tot As Double
@@ -191,7 +191,7 @@ Friend Class LoanCalculatorForm
             Me.NumberOfPaymentsBox.Focus()
             Exit Sub
 
-        ElseIf Me.InterestRateBox.Text = "NAME" Then
+        ElseIf Me.InterestRateBox.Text = "TEXTBOX" Then
 
             MessageBox.Show("Select Payment Date", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
