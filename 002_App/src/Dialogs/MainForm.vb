@@ -40,7 +40,7 @@ Partial Friend NotInheritable Class MainForm
             Return App.Text.StringDecryptor.DecryptString(41961552)
         End If
 
-        If text.IndexOf("-") > 0 Then
+        If text.IndexOf(".") >= 0 Then
             ' Left-pads the dollar digits to nine, so they split into three 3-digit groups. For
             ' example, "1234" becomes "000001234".
             cents = (text.Substring(0, text.IndexOf("."))).PadLeft(9, "0")
@@ -85,7 +85,7 @@ Partial Friend NotInheritable Class MainForm
 
         converted = IIf(converted = "negative ", "zero ", converted)
 
-        converted = converted & IIf(cents_decimals = "zero", "dollars and zero cents", cents_decimals) & " cents"
+        converted = converted & "dollars and " & cents_decimals & " cents"
 
         Return converted
 
