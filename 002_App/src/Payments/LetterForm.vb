@@ -92,6 +92,7 @@ Friend NotInheritable Class LetterForm
         '   ' bind the contact info to the textboxes
         LetterTable = Dt
         '
+        If Dt.Columns.Count = 0 Then Exit Sub
         IdBox.DataBindings.Add(New Binding("TEXT", Dt, "IDISH"))
         LetterTypeBox.DataBindings.Add(New Binding("TEXT", Dt, "ACTIONA"))
         AddressBox.DataBindings.Add(New Binding("TEXT", Dt, "ACTIONDATE"))
@@ -140,6 +141,7 @@ Friend NotInheritable Class LetterForm
             MyCommand.ExecuteNonQuery()
         Catch myerror As MySqlException
             MsgBox("insert data base Error " + myerror.Message, MsgBoxStyle.OkOnly)
+            Exit Sub
         Finally
             If Not (MySQLCon.State = ConnectionState.Closed) Then
                 MySQLCon.Close()
