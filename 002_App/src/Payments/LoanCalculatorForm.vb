@@ -28,7 +28,7 @@ Friend NotInheritable Class LoanCalculatorForm
             Exit Sub
         End If
 
-        If PAYMENTAMOUNTBOX.Text = "0" Then
+        If PAYMENTAMOUNTBOX.Text = "0" OrElse PAYMENTAMOUNTBOX.Text.Trim() = "0.00" Then
 
             MessageBox.Show("The customer's first payment amount must be greater than 0.", ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
             PAYMENTAMOUNTBOX.Focus()
@@ -51,16 +51,20 @@ Friend NotInheritable Class LoanCalculatorForm
         ' The note quotes MainForm.CodeBox.Text, which is also stored as @P2.
         NewCustomerNote = "Set new automatic payment amount to: " & MainForm.CodeBox.Text & "."
         Dim nums As Double
-        ' If the box reads "0.00", its text becomes "0" before @P43 reads it. Otherwise the value
-        ' is reformatted to two decimals, for example "12.5" becomes "12.50".
+        ' The zero check above refuses "0.00" as it does "0", so the value is reformatted to two
+        ' decimals, for example "12.5" becomes "12.50".
         If (PAYMENTAMOUNTBOX.Text.Trim()) = "0.00" Then
 
             PAYMENTAMOUNTBOX.Text = "0"
 
         Else
             ' PAYMENTAMOUNTBOX sits beside the "First Payment Amount" label, so its formatted
-            ' value goes to FIRSTPAYMENTAMOUNT (@P44). CDbl raises for text that is not numeric,
-            ' and this line is outside the Try below.
+            ' value goes to FIRSTPAYMENTAMOUNT (@P44). Text that CDbl can't read is refused first.
+            If Not IsNumeric(PAYMENTAMOUNTBOX.Text) Then
+                MessageBox.Show("The customer's first payment amount must be a number.", ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                PAYMENTAMOUNTBOX.Focus()
+                Exit Sub
+            End If
             nums = CDbl(PAYMENTAMOUNTBOX.Text)
             FIRSTPAYMENTAMOUNT = Format(nums, "0.00")
         End If
@@ -71,6 +75,11 @@ Friend NotInheritable Class LoanCalculatorForm
             FIRSTPAYMENTAMOUNTBOX.Text = "0"
 
         Else
+            If Not IsNumeric(FIRSTPAYMENTAMOUNTBOX.Text) Then
+                MessageBox.Show("The customer's payment amount must be a number.", ProductName, MessageBoxButtons.OK, MessageBoxIcon.Error)
+                FIRSTPAYMENTAMOUNTBOX.Focus()
+                Exit Sub
+            End If
             nums2 = CDbl(FIRSTPAYMENTAMOUNTBOX.Text)
             LASTPAYMENTAMOUNT = Format(nums2, "0.00")
         End If
@@ -178,6 +187,7 @@ Friend NotInheritable Class LoanCalculatorForm
             MyCommand.ExecuteNonQuery()
         Catch myerror As MySqlException
             MsgBox("An error has occured: " & myerror.Message)
+            Exit Sub
 
         Finally
 
@@ -189,8 +199,8 @@ Friend NotInheritable Class LoanCalculatorForm
             End If
 
         End Try
-        ' These run after the Try whether or not the insert succeeded. A MySqlException above is
-        ' only shown in a box, and the success message still follows.
+        ' These run after the Try only when the insert succeeded. A MySqlException above is
+        ' shown in a box and ends the handler before the notes and the success message.
         submit_notes_automatic_payments()
         UPDATECCNUMBERAFTERADPSUBMIT()
         Me.Hide()
