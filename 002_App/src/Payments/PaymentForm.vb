@@ -41,9 +41,13 @@ Friend NotInheritable Class PaymentForm
         If PAYMENTAMOUNTBOX.Text.Trim = "0.00" Then
             PAYMENTAMOUNTBOX.Text = "0"
         Else
-            ' Assigning the text to a Double uses VB conversion, so text that is not a number
-            ' raises an exception here. This is outside the Try, so nothing is saved and no note
-            ' is written.
+            ' Text that is not a number is rejected here, before the Try, so nothing is saved and
+            ' no note is written.
+            If Not IsNumeric(PAYMENTAMOUNTBOX.Text) Then
+                MessageBox.Show("MUST INCLUDE A PAYMENT AMOUNT", "SYSTEM FAILURE, DATA ENTRY FAILURE", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                PAYMENTAMOUNTBOX.Focus()
+                Exit Sub
+            End If
             PAYMENTAMOUNTDOUBLE = PAYMENTAMOUNTBOX.Text
             ' With leading # digits, 1234.5 gives "1,234.50" and 0.5 gives ".50".
             PAYMENTAMOUNTSTRING = Format(PAYMENTAMOUNTDOUBLE, "#,###,###.00")
@@ -53,6 +57,11 @@ Friend NotInheritable Class PaymentForm
         If FIRSTPAYMENTAMOUNTBOX.Text.Trim = "0" Then
             FIRSTPAYMENTAMOUNTBOX.Text = "0"
         Else
+            If Not IsNumeric(FIRSTPAYMENTAMOUNTBOX.Text) Then
+                MessageBox.Show("MUST INCLUDE A FIRST PAYMENT AMOUNT", "SYSTEM FAILURE, DATA ENTRY FAILURE", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                FIRSTPAYMENTAMOUNTBOX.Focus()
+                Exit Sub
+            End If
             FIRSTPAYMENTAMOUNTDOUBLE = FIRSTPAYMENTAMOUNTBOX.Text
             FIRSTPAYMENTAMOUNTSTRING = Format(FIRSTPAYMENTAMOUNTDOUBLE, "#,###,###.00")
         End If
@@ -143,14 +152,15 @@ Friend NotInheritable Class PaymentForm
             MYCOM.ExecuteNonQuery()
         Catch MYSQLEX As MySqlException
             MsgBox("ERROR " & MYSQLEX.Message)
+            Exit Sub
         Finally
             If (MYCON.State <> ConnectionState.Closed) Then
                 MYCON.Close()
             End If
         End Try
 
-        ' These run even when the insert above failed, because a MySqlException is only shown and
-        ' not rethrown. The notes are written whether or not the plan row was saved.
+        ' These run only when the insert above succeeded; a MySqlException is shown and ends the
+        ' handler. The notes are written only after the plan row was saved.
         Call UDFIRSTRPAYMENT()
         Call UDCONVOSENTRY()
         Call UPDATEFILENAMEPAY()
