@@ -53,7 +53,7 @@ Partial Class PaymentForm2
         '
         Me.CancelButton.BackColor = System.Drawing.Color.Transparent
         Me.CancelButton.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.OK
+        Me.CancelButton.DialogResult = System.Windows.Forms.DialogResult.Cancel
         Me.CancelButton.HoverImage = CType(resources.GetObject("ImageButton2.HoverImage"), System.Drawing.Image)
         Me.CancelButton.Location = New System.Drawing.Point(160, 176)
         Me.CancelButton.Name = "ImageButton2"
