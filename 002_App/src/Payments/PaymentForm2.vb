@@ -71,7 +71,7 @@ Friend NotInheritable Class PaymentForm2
         Dim dateseparator As String = "/"
         Dim FIRSTPAYMENTDATE As String = paymentyear & dateseparator & paymentmonth & dateseparator & paymentday
         Dim MONTHLYTASKNAME As String = "MONTHLY"
-        Dim historymessagevariable As String = Dialer.MainForm.CompanyBox.Text & " changed the Monthly Payment Amount to: " & Dialer.MainForm.CompanyBox2.Text & ", the First Payment Amount to: " & Dialer.MainForm.EmailBox.Text & ", the Payment Number" & " to: " & Dialer.MainForm.AddressBox.Text & " and the First Payment Date to: " & Dialer.MainForm.FaxBox.Text
+        Dim historymessagevariable As String = Dialer.MainForm.CompanyBox.Text & " changed the Monthly Payment Amount to: " & PaymentNumberBox.Text & ", the First Payment Amount to: " & PaymentAmountBox.Text & ", the Payment Number" & " to: " & FirstPaymentAmountBox.Text & " and the First Payment Date to: " & PaymentDatePicker.Text
 
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
@@ -159,6 +159,7 @@ Friend NotInheritable Class PaymentForm2
         Catch SQLex As MySqlException
             MsgBox(" An error has occurred in trying to access the database: " +
                                   SQLex.Message)  ' inform the user 
+            Exit Sub
 
             ' Ensure the connection is closed.
         Finally
@@ -347,7 +348,7 @@ Friend NotInheritable Class PaymentForm2
     Private Sub PaymentAmountBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles PaymentAmountBox.KeyPress
 
         If (e.KeyChar > ChrW(47) And e.KeyChar < ChrW(58)) Or e.KeyChar = ChrW(8) _
-           Or e.KeyChar = ChrW(46) Then
+           Or (e.KeyChar = ChrW(46) And (Not PaymentAmountBox.Text.Contains(".") Or PaymentAmountBox.SelectedText.Contains("."))) Then
 
             e.Handled = False
         Else
@@ -360,7 +361,7 @@ Friend NotInheritable Class PaymentForm2
     Private Sub FirstPaymentAmountBox_KeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles FirstPaymentAmountBox.KeyPress
 
         If (e.KeyChar > ChrW(47) And e.KeyChar < ChrW(58)) Or e.KeyChar = ChrW(8) _
-           Or e.KeyChar = ChrW(46) Then
+           Or (e.KeyChar = ChrW(46) And (Not FirstPaymentAmountBox.Text.Contains(".") Or FirstPaymentAmountBox.SelectedText.Contains("."))) Then
 
             e.Handled = False
         Else
