@@ -21,8 +21,9 @@ Friend NotInheritable Class SettlementForm2
     End Sub
 
     ''' <summary>
-    ''' Save button. An empty box stops here with an error and keeps the dialog open. Otherwise
-    ''' every step below runs in order, and the dialog then hides.
+    ''' Save button. An empty or unreadable amount stops here with an error and keeps the dialog
+    ''' open, as does a failed payment insert. Otherwise every step below runs in order, and the
+    ''' dialog then hides.
     ''' </summary>
     Private Sub ImageButton1_Click() Handles ImageButton1.Click
         If SETTLEMENTAMOUNTBOX.Text = "" Then
@@ -43,9 +44,12 @@ Friend NotInheritable Class SettlementForm2
             If SETTLEMENTAMOUNTBOX.Text.Trim = "" Then
                 SETTLEMENTAMOUNTBOX.Text = "0"
             Else
-                ' The text is converted to Double implicitly. Text that does not parse, such as
-                ' "1.2.3", throws InvalidCastException here, outside the Try below.
-                AMT = SETTLEMENTAMOUNTBOX.Text
+                ' Text that does not parse, such as "1.2.3", stops here with an error.
+                If Not Double.TryParse(SETTLEMENTAMOUNTBOX.Text, AMT) Then
+                    MessageBox.Show("Payment amount invalid", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                    SETTLEMENTAMOUNTBOX.Focus()
+                    Exit Sub
+                End If
                 ' Two decimals with group separators from the current culture, e.g. 1234.5 becomes
                 ' "1,234.50" and 0.5 becomes "0.50".
                 actualAmount = Format(AMT, "###,###,##0.00")
@@ -143,9 +147,10 @@ Friend NotInheritable Class SettlementForm2
                 myCommand.ExecuteNonQuery()
 
             Catch myException As MySql.Data.MySqlClient.MySqlException
-                ' Only MySqlException is caught. After it is shown, execution still continues to
-                ' the report, receivable and reload steps below.
+                ' Only MySqlException is caught. After it is shown, the report, receivable and
+                ' reload steps below are skipped and the dialog stays open.
                 MsgBox("Error !!!" & myException.Message)
+                Exit Sub
             Finally
                 ' The connection is closed whether the insert succeeded or threw.
                 If myConnect.State <> ConnectionState.Closed Then
