@@ -30,7 +30,7 @@ Friend NotInheritable Class PatientIntakeForm
 
 		' The connection string names no database, so every table reference in both queries
 		' carries the COLLECTIONSMAXMYSQL schema.
-		conn.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & "Persist Security Info=True;"
+		conn.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "Password=""" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;" & "Persist Security Info=True;"
 
 		Try
 			conn.Open()
@@ -109,7 +109,7 @@ Friend NotInheritable Class PatientIntakeForm
 		Dim comm As New MySql.Data.MySqlClient.MySqlCommand
 		Dim da As MySql.Data.MySqlClient.MySqlDataAdapter = New MySql.Data.MySqlClient.MySqlDataAdapter()
 
-		conn.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & "Persist Security Info=True;"
+		conn.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "Password=""" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;" & "Persist Security Info=True;"
 
 		comm.Connection = conn
 

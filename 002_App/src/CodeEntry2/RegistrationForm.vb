@@ -32,7 +32,7 @@ Namespace CodeEntry2
             MyCon.ConnectionString = "" _
            & "SERVER=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
            & "UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-           & "PWD=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+           & "PWD=""" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;" _
            & "DATABASE=mysql;"
 
             SQLEnd = ""
@@ -42,7 +42,7 @@ Namespace CodeEntry2
             MyCon.ConnectionString = "" _
             & "SERVER=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
             & "UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-            & "PWD=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+            & "PWD=""" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;" _
             & "DATABASE=mysql;"
 
             'Try the database connection.
@@ -132,7 +132,7 @@ Namespace CodeEntry2
             MyCon.ConnectionString = "" _
            & "SERVER=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
            & "UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-           & "PWD=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+           & "PWD=""" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;" _
            & "DATABASE=mysql;"
 
             SQLEnd = ""
@@ -142,7 +142,7 @@ Namespace CodeEntry2
             MyCon.ConnectionString = "" _
             & "SERVER=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
             & "UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-            & "PWD=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+            & "PWD=""" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;" _
             & "DATABASE=mysql;"
 
             'Try the database connection.

@@ -159,7 +159,7 @@ Namespace Dialer
 
             ' Credentials are read from LoginForm's boxes at each query, so every method here
             ' connects as whatever those boxes hold at that moment.
-            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
+            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;database=" & LoginForm.SavedUsernameBox.Text & ";"
             Try
                 Cnx.Open()
                 Try
@@ -487,7 +487,7 @@ Namespace Dialer
 
                 Dim DIS As String = "select * from errors WHERE BY_ID = @byId"
 
-                Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
+                Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;database=" & LoginForm.SavedUsernameBox.Text & ";"
                 Try
                     Cnx.Open()
                     Try
@@ -560,7 +560,7 @@ Namespace Dialer
             ResultTable.Clear()
 
             ''''PRINTS CHART'''
-            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
+            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;database=" & LoginForm.SavedUsernameBox.Text & ";"
 
             Dim histo As String = "_Log"
             Dim vt As String = "SELECT * FROM "
@@ -568,7 +568,7 @@ Namespace Dialer
             ' cannot end it.
             vt = vt & QuoteIdentifier(Convert.ToString(ComboBox2.SelectedValue) & histo)
 
-            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
+            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;database=" & LoginForm.SavedUsernameBox.Text & ";"
 
             Try
                 Cnx.Open()
@@ -1133,7 +1133,7 @@ Namespace Dialer
 
             End If
 
-            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
+            Cnx.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id=" & LoginForm.SavedUsernameBox.Text & ";password=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;database=" & LoginForm.SavedUsernameBox.Text & ";"
             Try
                 Cnx.Open()
                 Try
