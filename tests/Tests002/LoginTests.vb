@@ -22,6 +22,14 @@ Public Class LoginTests
     End Sub
 
     <Fact>
+    Public Sub LoginTakesTheDefaultServerAndLocal()
+        ' The server box starts as "localhost"; "(local)" stands for the loopback address.
+        Dim server As String = New Dialer.LoginForm().ServerTextBox.Text
+        Assert.Equal("Connection Successful", Login(server, Ui.User, Ui.Password).StatusLabel.Text)
+        Assert.Equal("Connection Successful", Login("(local)", Ui.User, Ui.Password).StatusLabel.Text)
+    End Sub
+
+    <Fact>
     Public Sub SpecialCodesOpenStartupAndActivation()
         Dim form As New Dialer.LoginForm
         form.UsernameTextBox.Text = "setup_code_placeholder"
