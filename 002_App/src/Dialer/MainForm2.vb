@@ -34,7 +34,7 @@ Friend NotInheritable Class MainForm2
 
         objConnection.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
  & ";uid=" & LoginForm.SavedUsernameBox.Text _
-& ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
+& ";pwd=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;database=" & LoginForm.SavedUsernameBox.Text & ";"
 
         Try
             objConnection.Open()
@@ -99,7 +99,7 @@ Friend NotInheritable Class MainForm2
 
         objConnection.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
  & ";uid=" & LoginForm.SavedUsernameBox.Text _
-& ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
+& ";pwd=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;database=" & LoginForm.SavedUsernameBox.Text & ";"
 
 
         Try
@@ -177,7 +177,7 @@ Friend NotInheritable Class MainForm2
 
         oCONNN.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
   & ";uid=" & LoginForm.SavedUsernameBox.Text _
-& ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
+& ";pwd=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;database=" & LoginForm.SavedUsernameBox.Text & ";"
 
         xCMM.Connection = oCONNN
         xCMM.CommandText = "INSERT INTO report (REPORTNUMBER,idrecordEEE,RECORDID) VALUES (?REPORTNUMBER,?idrecordEEE,?RECORDID)"
@@ -227,7 +227,7 @@ Friend NotInheritable Class MainForm2
 
         oCONNN.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
   & ";uid=" & LoginForm.SavedUsernameBox.Text _
-& ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
+& ";pwd=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;database=" & LoginForm.SavedUsernameBox.Text & ";"
 
         Try
             oCONNN.Open()
@@ -273,7 +273,7 @@ Friend NotInheritable Class MainForm2
 
         oCONNN.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
       & ";uid=" & LoginForm.SavedUsernameBox.Text _
-     & ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
+     & ";pwd=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;database=" & LoginForm.SavedUsernameBox.Text & ";"
 
         oCMD.Connection = oCONNN
 
@@ -371,7 +371,7 @@ Friend NotInheritable Class MainForm2
 
         oCONNN.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
         & ";uid=" & LoginForm.SavedUsernameBox.Text _
-       & ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
+       & ";pwd=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;database=" & LoginForm.SavedUsernameBox.Text & ";"
         oCMD.Connection = oCONNN
 
         ' Removes every occurrence of "EMPLOYEE INFO BAR" from the log text before prefixing it.
@@ -416,7 +416,7 @@ Friend NotInheritable Class MainForm2
 
         oCONNN.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
         & ";uid=" & LoginForm.SavedUsernameBox.Text _
-       & ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
+       & ";pwd=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;database=" & LoginForm.SavedUsernameBox.Text & ";"
         oCMD.Connection = oCONNN
         oCMD.CommandText = "INSERT INTO report (idrecordEEE,ADDRESSLOGS) VALUES (?idrecordEEE,?ADDRESSLOGS)"
         oCMD.Parameters.Add("?idrecordEEE", MainForm.StatusText.ToString)
@@ -474,7 +474,7 @@ Friend NotInheritable Class MainForm2
 
         oCONZZN.ConnectionString = "Server=" & LoginForm.SavedServerBox.Text _
         & ";uid=" & LoginForm.SavedUsernameBox.Text _
-      & ";pwd=" & LoginForm.SavedPasswordBox.Text & ";database=" & LoginForm.SavedUsernameBox.Text & ";"
+      & ";pwd=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;database=" & LoginForm.SavedUsernameBox.Text & ";"
 
         oCMDC.Connection = oCONZZN
         oCMDC.CommandText = "INSERT INTO report (REPORTNUMBER,idrecordREG,RECORDID) VALUES (?REPORTNUMBER,?idrecordREG,?RECORDID)"

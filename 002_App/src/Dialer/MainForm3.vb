@@ -102,7 +102,7 @@ Friend NotInheritable Class MainForm3
 
         myConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
                 "database=" & LoginForm.SavedUsernameBox.Text & ";" & _
-                "password=" & LoginForm.SavedPasswordBox.Text & ";"
+                "password=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;"
 
         ' The inner Try reports query failures and the outer one failures to open; Finally closes
         ' the connection in both cases.
@@ -192,7 +192,7 @@ Friend NotInheritable Class MainForm3
 
         myConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
                 "database=" & LoginForm.SavedUsernameBox.Text & ";" & _
-                "password=" & LoginForm.SavedPasswordBox.Text & ";"
+                "password=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;"
 
         Try
             myConnection.Open()
@@ -234,7 +234,7 @@ Friend NotInheritable Class MainForm3
 
         myConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
             "database=" & LoginForm.SavedUsernameBox.Text & ";" & _
-            "password=" & LoginForm.SavedPasswordBox.Text & ";"
+            "password=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;"
 
         myCommand.Connection = myConnection
         myCommand.CommandText = "UPDATE LOW_PRIORITY COMMENTS SET Comment = 'VOIDED BY AUTO SYSTEM' WHERE ID = ?ID"
@@ -340,7 +340,7 @@ Friend NotInheritable Class MainForm3
         '------------------------------------------------------
         myConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
                 "database=" & LoginForm.SavedUsernameBox.Text & ";" & _
-                "password=" & LoginForm.SavedPasswordBox.Text & ";"
+                "password=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;"
 
         Try
             myConnection.Open()
