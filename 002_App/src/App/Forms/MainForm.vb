@@ -64,9 +64,9 @@ Partial Friend NotInheritable Class MainForm
         ' the 12 characters.
         If amount.Length > 12 Then Return "ERROR"
 
-        ' Only an amount with a comma after its first character takes this branch; otherwise the
-        ' whole string is used as the dollar part and the cents are left empty.
-        If amount.IndexOf(",") > 0 Then
+        ' Only an amount with a decimal point (now X) takes this branch; otherwise the whole string
+        ' is used as the dollar part and the cents are left empty.
+        If amount.IndexOf("X") >= 0 Then
             wholePart = amount.Substring(0, amount.IndexOf("X")).PadLeft(9, "0")
             ' Cents are the digits after the X, right-padded to two places, so ".5" reads as 50
             ' cents, not 5.
