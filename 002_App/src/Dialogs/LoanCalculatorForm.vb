@@ -198,7 +198,7 @@ Friend Class LoanCalculatorForm
             Me.InterestRateBox.Focus()
             Exit Sub
 
-        ElseIf Me.FirstPaymentBox.Text = "NAME" Then
+        ElseIf Me.FirstPaymentBox.Text = "TEXTBOX" Then
             MessageBox.Show("Select Payment Day", "ERROR", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             Me.FirstPaymentBox.Focus()
