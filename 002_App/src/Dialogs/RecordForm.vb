@@ -67,7 +67,7 @@ Partial Friend NotInheritable Class RecordForm
         Dim sqlSuffix As String = StringDecryptor2.GetString(41961838)
         Dim sqlEnd As String = LookupTables4.Decode(41961553)
         Dim sql As String = StringDecoder.GetString(41961566)
-        sql = sql & Dialer.MainForm.StatusText.ToString & sqlSuffix & sqlEnd
+        sql = sql & MySqlHelper.EscapeString(Dialer.MainForm.StatusText.ToString) & sqlSuffix & sqlEnd
 
         dollars.ConnectionString = StringDecoder.GetString(41961792) & Dialer.LoginForm.SavedServerBox.Text & LookupTables.Decode(41961798) & Dialer.LoginForm.SavedUsernameBox.Text & LookupTables.Decode(41961799) & Dialer.LoginForm.SavedPasswordBox.Text & LookupTables.Decode(41961792)
 
@@ -230,6 +230,12 @@ Partial Friend NotInheritable Class RecordForm
             TextBox3.Focus()
             Exit Sub
         End If
+        'if textbox is empty alert user to enter a value
+        If TextBox6.Text.Trim = "" Then
+            MessageBox.Show("Please enter an amount.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+            TextBox6.Focus()
+            Exit Sub
+        End If
         '###########################################################################################
         'This section allows the employee to enter the information into the database as new entry
 
@@ -323,7 +329,7 @@ Partial Friend NotInheritable Class RecordForm
             documentcommand.ExecuteNonQuery()
         Catch myerror As MySql.Data.MySqlClient.MySqlException
             MsgBox(LookupTables2.Decode(41961851) & myerror.Message)
-
+            Exit Sub
         Finally
 
 
