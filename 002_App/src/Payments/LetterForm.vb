@@ -63,7 +63,7 @@ Friend NotInheritable Class LetterForm
         & ";persist security info=False"
         Dim ST As String = "SELECT * FROM OP5 "
         Dim CNT As String = Face4.Z_OP13
-        CNT = CNT & Dialer.MainForm.StatusText.ToString & ST
+        CNT = CNT & MySqlHelper.EscapeString(Dialer.MainForm.StatusText.ToString) & ST
         ' Connection with from data base
         MySQLCon.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text _
    & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text _
@@ -168,7 +168,7 @@ Friend NotInheritable Class LetterForm
         & ";persist security info=False"
         Dim ORD As String = Dialer.LoginForm.ORDERBYDATE.Text
         Dim ST As String = Dialer.LoginForm.SHOW22.Text
-        ST = ST & Dialer.MainForm.StatusText.ToString & ORD
+        ST = ST & MySqlHelper.EscapeString(Dialer.MainForm.StatusText.ToString) & ORD
 
         MySQLCon.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text _
         & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text _
@@ -204,7 +204,7 @@ Friend NotInheritable Class LetterForm
         Dim MyCommand As New MySqlCommand
         Dim MyAdp As New MySqlDataAdapter()
         Dialer.MainForm.DataTable7.Clear()
-        Dim CC32 As String = Dialer.MainForm.StatusText
+        Dim CC32 As String = MySqlHelper.EscapeString(Dialer.MainForm.StatusText)
         Dim CNT As String = ႷႲႳ5 & CC32 & ႷႲႳ67
         MySQLCon.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text _
         & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text _

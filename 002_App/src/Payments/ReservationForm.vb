@@ -149,7 +149,7 @@ Partial Friend NotInheritable Class ReservationForm
 
         Dim sqlend As String = LookupTables3.DecodeString(41961951)
         Dim sql As String = StringTable.Decode(41962353)
-        sql = sql & MainForm.StatusText.ToString & sqlend
+        sql = sql & MySqlHelper.EscapeString(MainForm.StatusText.ToString) & sqlend
 
         mysqlconn.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";user id= " & _
         LoginForm.SavedUsernameBox.Text & ";password=" & LoginForm.SavedPasswordBox.Text & StringDecryptor.DecryptString(41961801)

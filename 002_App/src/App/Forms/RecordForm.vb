@@ -131,7 +131,7 @@ Friend NotInheritable Class RecordForm
         Dim sqlTail As String = StringTable.Decode(41961833)
         Dim sqlEnd As String = LookupTables.Decode(41961486)
         Dim sql As String = LookupTables3.DecodeString(41961515)
-        sql = sql & Dialer.MainForm.StatusText.ToString() & sqlTail & sqlEnd
+        sql = sql & MySqlHelper.EscapeString(Dialer.MainForm.StatusText.ToString()) & sqlTail & sqlEnd
         conn.ConnectionString = LookupTables3.DecodeString(41961792) & Dialer.LoginForm.SavedServerBox.Text & StringDecryptor2.GetString(41961793) & Dialer.LoginForm.SavedUsernameBox.Text & StringDecryptor2.GetString(41961794) & Dialer.LoginForm.SavedPasswordBox.Text & StringDecryptor2.GetString(41961795)
         Try
             conn.Open()
