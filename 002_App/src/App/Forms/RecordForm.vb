@@ -313,6 +313,7 @@ Friend NotInheritable Class RecordForm
             cmd.ExecuteNonQuery()
         Catch ex As MySqlException
             MsgBox(LookupTables2.Decode(41961851) + ex.Message)
+            Return
         Finally
             If conn.State <> ConnectionState.Closed Then
                 conn.Close()
