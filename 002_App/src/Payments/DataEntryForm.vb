@@ -56,6 +56,7 @@ Friend Class DataEntryForm
             End If
         End Try
         Me.DataGrid.DataSource = dt
+        If dt.Columns.Count = 0 Then Exit Sub
         TitleLabel.DataBindings.Add(New Binding("Text", dt, "COMPANY"))
         TypeTextBox.DataBindings.Add(New Binding("Text", dt, "PASSWORD"))
 

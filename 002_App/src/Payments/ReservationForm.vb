@@ -79,6 +79,7 @@ Partial Friend NotInheritable Class ReservationForm
             End If
         End Try
         ResultsGrid.DataSource = dt
+        If dt.Columns.Count = 0 Then Exit Sub
         NoteLabel.DataBindings.Add(New Binding("Text", dt, "Colleciton_Name"))
         TypeTextBox.DataBindings.Add(New Binding("Text", dt, "Fullname"))
 
