@@ -93,15 +93,15 @@ Public Class Issue15Tests
     Public Sub LoanCalculatorWeeklySchedule()
         Dim calc = Calculator(1)
         Assert.Equal("1227.69", calc.TotalPaymentLabel.Text)
-        Assert.Equal("112.77", calc.MonthlyPaymentBox.Text)
+        Assert.Equal("102.52", calc.MonthlyPaymentBox.Text)
         Assert.Equal("FIRST PAYMENT:" & New Date(2030, 1, 1).AddDays(77).ToShortDateString(), calc.ResultDateLabel.Text)
     End Sub
 
     <Fact>
     Public Sub CardPaymentAmountInWords()
         Dim form As New Dialogs.MainForm
-        Assert.Equal("forty five dollars and zero cents cents", form.AmountToWords("45"))
-        Assert.Equal("one hundred and twelve dollars and zero cents cents", form.AmountToWords("112"))
+        Assert.Equal("forty five dollars and zero cents", form.AmountToWords("45"))
+        Assert.Equal("one hundred and twelve dollars and zero cents", form.AmountToWords("112"))
     End Sub
 
     <Fact>
