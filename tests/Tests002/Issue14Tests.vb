@@ -34,6 +34,12 @@ Public Class Issue14Tests
         Assert.StartsWith("FIVE", form.AmountToWords("5"))
         Assert.StartsWith("FORTY FIVE", form.AmountToWords("45"))
     End Sub
+
+    <Fact>
+    Public Sub AmountInWordsTakesDollarsAndCents()
+        Dim form As New App.Forms.MainForm
+        Assert.StartsWith("FORTY FIVE", form.AmountToWords("45.50"))
+    End Sub
     <Fact>
     Public Sub ReassignWritesTheAssigneeAndTheMailNote()
         Login()

@@ -98,6 +98,17 @@ Public Class Issue15Tests
     End Sub
 
     <Fact>
+    Public Sub LoanCalculatorWithoutARateAsksForIt()
+        Dim calc As New Dialogs.LoanCalculatorForm
+        calc.PaymentFrequencyBox.SelectedIndex = 0
+        ' No rate came with the account, so the rate box holds the sentinel the Load puts there.
+        calc.InterestRateBox.Text = "TEXTBOX"
+        calc.PrincipalBox.Text = "1200" : calc.NumberOfPaymentsBox.Text = "12" : calc.FirstPaymentBox.Text = "100"
+        Dim seen = Drive(Sub() Ui.Invoke(calc, "CalculateButton_Click", Nothing, EventArgs.Empty), Nothing)
+        Assert.Contains(seen, Function(o) o.Message = "Select Payment Date")
+    End Sub
+
+    <Fact>
     Public Sub CardPaymentAmountInWords()
         Dim form As New Dialogs.MainForm
         Assert.Equal("forty five dollars and zero cents", form.AmountToWords("45"))

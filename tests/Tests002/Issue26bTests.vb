@@ -22,6 +22,18 @@ Public Class Issue26bTests
     End Sub
 
     <Fact>
+    Public Sub CardPaymentRecordWithoutAnAmountAsksForIt()
+        Login()
+        Dim card As New Dialogs.MainForm
+        card.Show()
+        card.TextBox1.Text = "4111111111111111"
+        Dim seen = Drive(Sub() card.RecordButton.PerformClick(), "Dialogs.RecordForm",
+                         Sub(f) CType(f, Dialogs.RecordForm).ImageButton1.PerformClick())
+        card.Hide()
+        Assert.Contains(seen, Function(o) o.Message = "Please enter an amount.")
+    End Sub
+
+    <Fact>
     Public Sub FirstLettersPaymentSaveRunsToTheDatabase()
         Ui.Sql("INSERT INTO CUSTOMERS (name, COMPANY, PASSWORD) VALUES ('Ann', 'Acme', 'PAY')", "brirorix")
         Dim main = OpenDetails(NewId("FL"))
