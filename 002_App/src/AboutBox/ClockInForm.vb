@@ -28,7 +28,7 @@ Friend NotInheritable Class ClockInForm
         cnAddToRecord.ConnectionString =
             "server=" & LoginForm.SavedServerBox.Text &
             ";uid=" & LoginForm.SavedUsernameBox.Text &
-            ";pwd=" & LoginForm.SavedPasswordBox.Text &
+            ";pwd=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" &
             ";database=quadevan;convertzerodatetime=true"
 
         cmAddToRecord.Connection = cnAddToRecord
@@ -109,7 +109,7 @@ Friend NotInheritable Class ClockInForm
         cnAddToRecord.ConnectionString =
             "server=" & LoginForm.SavedServerBox.Text &
             ";uid=" & LoginForm.SavedUsernameBox.Text &
-            ";pwd=" & LoginForm.SavedPasswordBox.Text &
+            ";pwd=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" &
             ";database=quadevan;convertzerodatetime=true"
 
         cmAddToRecord.Connection = cnAddToRecord
@@ -152,7 +152,7 @@ Friend NotInheritable Class ClockInForm
         cnAddToRecord.ConnectionString =
             "server=" & LoginForm.SavedServerBox.Text &
             ";uid=" & LoginForm.SavedUsernameBox.Text &
-            ";pwd=" & LoginForm.SavedPasswordBox.Text &
+            ";pwd=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" &
             ";database=quadevan;convertzerodatetime=true"
 
         cmAddToRecord.Connection = cnAddToRecord

@@ -34,7 +34,7 @@ Friend NotInheritable Class DateFilterForm
         oConn.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text _
                 & ";Persist Security Info=yes " _
                 & ";User Id=" & Dialer.LoginForm.SavedUsernameBox.Text _
-                & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text _
+                & ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" _
                 & ";Database=sam"
 
         ' The inner Catch reports query errors; the outer one reports failures to open.

@@ -29,7 +29,7 @@ Friend NotInheritable Class RecordEntryForm
 
         'connection string.
         DBConnection.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + "; user id=" + LoginForm.SavedUsernameBox.Text + _
-        ";password=" + LoginForm.SavedPasswordBox.Text + ";database=COLLECTIONSMAX;pooling=false"
+        ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=COLLECTIONSMAX;pooling=false"
         DBCommand.Connection = DBConnection
 
         Try
@@ -80,7 +80,7 @@ Friend NotInheritable Class RecordEntryForm
         Dim invKount As String
         'connection string.
         DBConnection.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + "; user id=" + LoginForm.SavedUsernameBox.Text + _
-        ";password=" + LoginForm.SavedPasswordBox.Text + ";database=COLLECTIONSMAX;pooling=false"
+        ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=COLLECTIONSMAX;pooling=false"
 
         Dim ExpDate As String = DayTextBox2.Text + "/" + MonthTextBox2.Text + "/" + YearTextBox2.Text
 
@@ -156,7 +156,7 @@ Friend NotInheritable Class RecordEntryForm
         query = "SELECT Auth_Payments.*,Status from Auth_payments WHERE Pay_No=@Pay_No"
 
         con.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + "; user id=" + LoginForm.SavedUsernameBox.Text + _
-        ";password=" + LoginForm.SavedPasswordBox.Text + ";database=COLLECTIONSMAX;pooling=false;"
+        ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=COLLECTIONSMAX;pooling=false;"
 
         Try
             con.Open()
@@ -254,7 +254,7 @@ Friend NotInheritable Class RecordEntryForm
         End If
         'connection string.
         DBConnection.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + "; user id=" + LoginForm.SavedUsernameBox.Text + _
-        ";password=" + LoginForm.SavedPasswordBox.Text + ";database=COLLECTIONSMAX;pooling=false;convert zero datetime=True"
+        ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=COLLECTIONSMAX;pooling=false;convert zero datetime=True"
         DBCommand.Connection = DBConnection
         ' Only the entry whose Ref_no equals the joined expiry text is removed. For boxes "2011",
         ' "10" and "2012" that text is "2011/10/2012".

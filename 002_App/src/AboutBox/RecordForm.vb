@@ -22,7 +22,7 @@ Friend NotInheritable Class RecordForm
                     "userid=" _
                   + Dialer.LoginForm.SavedUsernameBox.Text _
                   + ";password=" _
-                  + Dialer.LoginForm.SavedPasswordBox.Text _
+                  + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" _
                   + ";database=" _
                   + Dialer.LoginForm.SavedUsernameBox.Text _
                   + ";server=" + Dialer.LoginForm.SavedServerBox.Text _
@@ -80,7 +80,7 @@ Friend NotInheritable Class RecordForm
                     "userid=" _
                   + Dialer.LoginForm.SavedUsernameBox.Text _
                   + ";password=" _
-                  + Dialer.LoginForm.SavedPasswordBox.Text _
+                  + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" _
                   + ";database=" _
                   + Dialer.LoginForm.SavedUsernameBox.Text _
                   + ";server=" + Dialer.LoginForm.SavedServerBox.Text _
@@ -115,7 +115,7 @@ Friend NotInheritable Class RecordForm
 
         cn.ConnectionString = "data source=" & Dialer.LoginForm.SavedServerBox.Text & _
                       ";userid=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-                    ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+                    ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                     ";database=" & Dialer.LoginForm.SavedUsernameBox.Text & _
                     ";Connect Timeout=30"
         cmd.Connection = cn

@@ -25,7 +25,7 @@ Friend NotInheritable Class StockEntryForm
 
         aConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
                                        ";userid=" & LoginForm.SavedUsernameBox.Text & _
-                                       ";password=" & LoginForm.SavedPasswordBox.Text & _
+                                       ";password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                                        ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         aCommand.Connection = aConnection
@@ -80,7 +80,7 @@ Friend NotInheritable Class StockEntryForm
 
         aConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
                                        ";userid=" & LoginForm.SavedUsernameBox.Text & _
-                                       ";password=" & LoginForm.SavedPasswordBox.Text & _
+                                       ";password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                                        ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try
@@ -130,7 +130,7 @@ Friend NotInheritable Class StockEntryForm
 
             aConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
                                        ";userid=" & LoginForm.SavedUsernameBox.Text & _
-                                       ";password=" & LoginForm.SavedPasswordBox.Text & _
+                                       ";password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                                        ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
             aCommand.Connection = aConnection
 

@@ -90,7 +90,7 @@ Friend NotInheritable Class AddressSearchForm
         GTS.GridColumnStyles.Add(EMAIL_COL)
 
 
-        CONN.ConnectionString = "DATASOURCE=" & Dialer.LoginForm.SavedServerBox.Text & ";UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";PASSWORD=" & Dialer.LoginForm.SavedPasswordBox.Text & ""
+        CONN.ConnectionString = "DATASOURCE=" & Dialer.LoginForm.SavedServerBox.Text & ";UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";PASSWORD=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ""
 
         Dim SELEC As String = ""
         Dim dbSelectString As String = "SELECT * FROM PEOPLES WHERE ACCOUNT = "
@@ -101,7 +101,7 @@ Friend NotInheritable Class AddressSearchForm
 
         ' This string replaces the one set above before Open runs, so it is the one the connection
         ' uses. Server, user and password are read from the login form's boxes.
-        CONN.ConnectionString = "SERVER=" & Dialer.LoginForm.SavedServerBox.Text & ";UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";PASSWORD=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
+        CONN.ConnectionString = "SERVER=" & Dialer.LoginForm.SavedServerBox.Text & ";UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";PASSWORD=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";"
         ' The inner Try reports fill errors and the outer one reports open errors. Either way the
         ' connection is closed, and the form goes on loading with an empty table.
         Try

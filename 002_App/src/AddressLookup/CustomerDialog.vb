@@ -100,7 +100,7 @@ Friend NotInheritable Class CustomerDialog
         dgtCol7.ReadOnly = True
         dgtSQL.GridColumnStyles.Add(dgtCol7)
 
-        conSQL.ConnectionString = "server =" & Dialer.LoginForm.SavedServerBox.Text & "; User Id =" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "password =" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & "database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        conSQL.ConnectionString = "server =" & Dialer.LoginForm.SavedServerBox.Text & "; User Id =" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "password =" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & "database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
 
         ' Only rows whose productid is still NULL are listed. The full filter reads "WHERE
@@ -109,7 +109,7 @@ Friend NotInheritable Class CustomerDialog
         Dim sqlSelect As String = "SELECT item,productid,serailnumber,product_type,description,pandingreson,cost FROM instock WHERE branchid = @branchid"
         sqlSelect = sqlSelect & sqlEnd
 
-        conSQL.ConnectionString = "server =" & Dialer.LoginForm.SavedServerBox.Text & "; User Id =" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "password =" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & "database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        conSQL.ConnectionString = "server =" & Dialer.LoginForm.SavedServerBox.Text & "; User Id =" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "password =" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & "database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try
             conSQL.Open()

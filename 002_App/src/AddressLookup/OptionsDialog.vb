@@ -66,7 +66,7 @@ Private Sub _PHONEBOOK_Load(ByVal eventSender As System.Object, ByVal eventArgs 
 	MYADAPTER = New MySql.Data.MySqlClient.MySqlDataAdapter
     MYTABLE = New System.Data.DataTable
 	
-	MYCONN.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password=" & Dialer.LoginForm.SavedPasswordBox.Text & "; database=members; pooling=false"
+	MYCONN.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & "; database=members; pooling=false"
 	
 	Dim CSQLEND As String
 	Dim CSQLSTATEMENT As String
@@ -74,7 +74,7 @@ CSQLEND = ""
 CSQLSTATEMENT = "SELECT NAME,EMAIL,PHONENUM  FROM NEW_MEMBERS WHERE MEMBERID="
 CSQLSTATEMENT = CSQLSTATEMENT & "?MEMBERID" & CSQLEND
 	
-	MYCONN.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password=" & Dialer.LoginForm.SavedPasswordBox.Text & "; database=members; pooling=false"
+	MYCONN.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & "; database=members; pooling=false"
 	
 	Try 
 		MYCONN.Open()

@@ -22,7 +22,7 @@ Friend Class RegistrationForm
         'OPEN CONNECTION TO MYSQL DB
         mySQLCONNECTION.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
                                              & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-                                             & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+                                             & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
                                              & "Convert Zero DateTime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         Dim dBNAMEstring As String = App.Text.StringDecoder3.DecodeString(41961793)
 
@@ -32,7 +32,7 @@ Friend Class RegistrationForm
         sqlSELECT = sqlSELECT & Dialer.MainForm.StatusText.ToString.Replace("\", "\\").Replace("'", "''") & dBNAMEstring
         mySQLCONNECTION.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
                                    & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-                                   & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+                                   & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
                                  & "Convert Zero DateTime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         ' The inner Catch reports command and Fill errors. The outer one only sees a failed Open.
         ' Finally closes the connection in both cases.
@@ -100,7 +100,7 @@ Friend Class RegistrationForm
 
         mySQLCONNECTION.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
                                      & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-                                     & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+                                     & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
                                    & "Convert Zero DateTime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         mySQLCOMMAND.Connection = mySQLCONNECTION
         ' The three parts are joined as first-second/third. With all fields full (MaxLength 4, 3,
@@ -257,7 +257,7 @@ Friend Class RegistrationForm
         'open mysql connection
         mySQLCONNECTION.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
                                      & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-                                     & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+                                     & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
                                    & "Convert Zero DateTime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         mySQLCOMMAND.Connection = mySQLCONNECTION
 

@@ -33,13 +33,13 @@ Friend NotInheritable Class ADDContactForm
         Dim userid As String = Dialer.MainForm.StatusText
 
         'build the command string  (declare containier for string)
-        mysqlconn.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";UserId=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";port=3306;Pooling=False;" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        mysqlconn.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";UserId=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";port=3306;Pooling=False;" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
 
         Dim mysqlqueryend As String = ""
         Dim mysqlquery As String = "SELECT * FROM contacts Where UserId ="
         mysqlquery = mysqlquery & "?userid" & mysqlqueryend
-        mysqlconn.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";UserId=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";port=3306;Pooling=False;" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        mysqlconn.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";UserId=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";port=3306;Pooling=False;" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try
             mysqlconn.Open()                 'open the connection
@@ -131,7 +131,7 @@ Friend NotInheritable Class ADDContactForm
         ' Built as day name, "~", 24-hour "HH:mm", "~", then month:day:year joined by colons.
         Dim extraentryinfo As Object = ctimestr3 & separator & ctimestr & separator & ctimestr2
         'CREATE SQL OBJECT
-        mysqlconn.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";UserId=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";port=3306;Pooling=False;" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        mysqlconn.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";UserId=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";port=3306;Pooling=False;" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         mysqlcmd.Connection = mysqlconn
 
         Try

@@ -49,7 +49,7 @@ Friend NotInheritable Class AttorneyContactForm
         dbConnection.ConnectionString = "data source=" & Dialer.LoginForm.SavedServerBox.Text & ";" & _
                                           "database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & _
                                           "userid=COLLECTION MAX" & ";" & _
-                                          "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
+                                          "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";"
 
         ' The ID goes in as a parameter rather than being joined into the SQL text.
         Dim mysql As String = "SELECT * FROM tblattorneys " & _
@@ -58,7 +58,7 @@ Friend NotInheritable Class AttorneyContactForm
         dbConnection.ConnectionString() = "data source=" & Dialer.LoginForm.SavedServerBox.Text & ";" & _
                                          "database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & _
                                          "userid=COLLECTION MAX" & ";" & _
-                                         "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
+                                         "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";"
 
         ' The outer Try catches a failed Open. The inner Try catches a failed query, so Finally
         ' still closes the connection either way.

@@ -66,7 +66,7 @@ Namespace AttorneyDialer
             Dim CLIENT_STRING As String = Dialer.MainForm.StatusText
 
             With cn
-                .ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+                .ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
             End With
 
             Dim VIEW_END As String = ""
@@ -75,7 +75,7 @@ Namespace AttorneyDialer
             cmd.Parameters.Add("@INDEXKEY", Dialer.MainForm.StatusText.ToString)
 
             With cn
-                .ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+                .ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
             End With
             ' The outer catch covers a failed Open and the inner one a failed query; Finally
             ' closes the connection in both cases.
@@ -151,7 +151,7 @@ Namespace AttorneyDialer
             Dim da As New MySql.Data.MySqlClient.MySqlDataAdapter
 
             With cn
-                .ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+                .ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
             End With
             With cmd
                 .Connection = cn

@@ -104,7 +104,7 @@ Friend NotInheritable Class TimeClockForm
         Dim adptr As New MySqlDataAdapter
         ' The reset path stores this fixed value and never the text typed in StatusBox.
         Dim statusData As String = StringDecryptor.DecryptString(41961799)
-        conn.ConnectionString = ("server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";database=ChargeBacks;")
+        conn.ConnectionString = ("server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";database=ChargeBacks;")
         comm.Connection = conn
         comm.CommandText = StringTable.Decode(41962419)
         comm.Parameters.Add(LookupTables.Decode(41961851), Dialer.MainForm.CurrentUserId.ToString)
@@ -156,7 +156,7 @@ Friend NotInheritable Class TimeClockForm
         Dim time1 As String = DateTime.Now.ToShortTimeString
         Dim Date1 As String = DateTime.Now.ToShortDateString
         Dim separator As String = StringDecoder2.GetString(41961777)
-        conn.ConnectionString = ("server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";database=sales;")
+        conn.ConnectionString = ("server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";database=sales;")
         ' Single quotes are stripped from the note, e.g. "can't pay" becomes "cant pay".
         Dim STATUSData As String = Replace(StatusBox.Text, "'", "")
         comm.Connection = conn

@@ -147,7 +147,7 @@ Friend NotInheritable Class AttorneyDetailsForm
         conn.ConnectionString = _
             "server=" & LoginForm.SavedServerBox.Text & _
             ";user id=" & LoginForm.SavedUsernameBox.Text & _
-            ";password=" & LoginForm.SavedPasswordBox.Text & _
+            ";password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
             ";database=COLLECTIONSMAXMYSQL;pooling=false;Convert Zero Datetime=True"
 
         command.Connection = conn

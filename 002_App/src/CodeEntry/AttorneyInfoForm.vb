@@ -130,7 +130,7 @@ Namespace CodeEntry
             Dim accessadapter As MySql.Data.MySqlClient.MySqlDataAdapter = New MySql.Data.MySqlClient.MySqlDataAdapter
             ' Server, user id and password come from the login form's saved boxes. The database
             ' name is fixed to data.
-            accesconnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";database=data"
+            accesconnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";database=data"
             accescommand.Connection = accesconnection
             ' No column list is given, so the table's column order must match this VALUES list.
             ' Parameters are bound by name, so the order of the Add calls below does not need to

@@ -49,14 +49,14 @@ Friend Class AttorneyLetterForm
         MyCommand = New MySqlCommand
         MyDataAdapter = New MySqlDataAdapter
         MysqlDataTable = New DataTable
-        MyConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";database=collectionsmax"
+        MyConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";database=collectionsmax"
         'Grab
         SelectSQL = "SELECT * FROM 41101docketnumberinfo WHERE id = "
         SelectSQL = SelectSQL & "@id" & ";"
         ' The row id comes from Dialer.MainForm.StatusText and is sent as the @id parameter, so it
         ' is never spliced into the SQL text.
         MyCommand.Parameters.AddWithValue("@id", Dialer.MainForm.StatusText.ToString)
-        MyConnection.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";database=collectionsmax"
+        MyConnection.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=collectionsmax"
         Try
             MyConnection.Open()
             Try

@@ -45,7 +45,7 @@ Partial Friend NotInheritable Class EmploymentForm
         Dim commandString As String = "SELECT * FROM inmate_info WHERE TimeID LIKE @TimeID"
         myConnection.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + _
                                         ";user ID=" + Dialer.LoginForm.SavedUsernameBox.Text + _
-                                        ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + _
+                                        ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + _
                                         ";Persist Security Info=False;database=teleWEB"
         Try
             myConnection.Open()
@@ -92,7 +92,7 @@ Partial Friend NotInheritable Class EmploymentForm
 
         myConnection.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + _
                                         ";user ID=" + Dialer.LoginForm.SavedUsernameBox.Text + _
-                                        ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + _
+                                        ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + _
                                         ";Persist Security Info=False;database=teleWEB"
         Dim likeSuffix As String = "%"
         Dim commandString As String = "SELECT * FROM inmate_info WHERE TimeID LIKE @TimeID"
@@ -101,7 +101,7 @@ Partial Friend NotInheritable Class EmploymentForm
         Dim timeIdPattern As String = "%" + Dialer.MainForm.StatusText.ToString() + likeSuffix
         myConnection.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + _
                                         ";user ID=" + Dialer.LoginForm.SavedUsernameBox.Text + _
-                                        ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + _
+                                        ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + _
                                         ";Persist Security Info=False;database=teleWEB"
 
         Try

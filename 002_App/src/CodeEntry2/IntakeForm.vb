@@ -82,7 +82,7 @@ Friend NotInheritable Class IntakeForm
         Dim da As New MySqlDataAdapter
 
         conn.ConnectionString = "server = " + Dialer.LoginForm.SavedServerBox.Text + ";" + "User Id = " + Dialer.LoginForm.SavedUsernameBox.Text + ";" + _
-                                "password = " + Dialer.LoginForm.SavedPasswordBox.Text + ";" + "database = mortgagedb"
+                                "password = " + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";" + "database = mortgagedb"
 
         comm.Connection = conn
         comm.CommandText = ("UPDATE primaryinfo SET X101 = ?X101, X102 = ?X102, X103 = ?X103, X104 = ?X104, X105 = ?X105, X106 = ?X106, X107 = ?X107, X108 = ?X108, X109 = ?X109, X110 = ?X110, X111 = ?X111, X112 = ?X112, X113 = ?X113, X114 = ?X114, X115 = ?X115, X116 = ?X116 WHERE ID = ?X100")

@@ -27,14 +27,14 @@ Friend NotInheritable Class NoteEditorForm
         ' rather than stale.
         NoteData.dtNOTES.Clear()
 
-        MysqlConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & "; user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+        MysqlConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & "; user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
         "; database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Dim SQLEnd As String = ""
         Dim SQLCommand As String = "SELECT * FROM ""CHECKNOTES"" "
         SQLCommand = SQLCommand & QuoteIdentifier(Dialer.LoginForm.SavedUsernameBox.Text) & SQLEnd
 
-        MysqlConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & "; user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+        MysqlConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & "; user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
         "; database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
 
@@ -92,7 +92,7 @@ Friend NotInheritable Class NoteEditorForm
         ' Same text as PromptLabel; it is stored in the USER column and copied to the main screen.
         Dim US As String = "TO DO LIST"
 
-        MysqlConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & "; user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+        MysqlConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & "; user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
         "; database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
 

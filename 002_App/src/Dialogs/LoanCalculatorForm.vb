@@ -17,7 +17,7 @@ Friend Class LoanCalculatorForm
         mysqlconn.ConnectionString = _
       "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
       & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-      & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+      & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
       & "persistsecurityinfo=True;" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try
@@ -327,7 +327,7 @@ Friend Class LoanCalculatorForm
         mysqlconn.ConnectionString = _
            "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
            & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-           & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+           & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
            & "persistsecurityinfo=True;" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try

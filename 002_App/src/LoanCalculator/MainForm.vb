@@ -121,7 +121,7 @@ Partial Friend NotInheritable Class MainForm
             End If
             Dim bn As String = Me.InputTextBox.Text & " Badge#: " & Me.SecondaryTextBox.Text
 
-            myConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text + ";userid=" & Dialer.LoginForm.SavedUsernameBox.Text + ";password=" & Dialer.LoginForm.SavedPasswordBox.Text + ";database=" & "collectionsmaxstorescustomer" & ";Allow User Variables=True"
+            myConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text + ";userid=" & Dialer.LoginForm.SavedUsernameBox.Text + ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" + ";database=" & "collectionsmaxstorescustomer" & ";Allow User Variables=True"
 
             ' The connection is not open yet. Open happens inside the Try so that connection
             ' failures reach the same handler.
@@ -230,7 +230,7 @@ Partial Friend NotInheritable Class MainForm
 
         '***************************** connects to database *********************************
 
-        myConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text + ";userid=" & Dialer.LoginForm.SavedUsernameBox.Text + ";password=" & Dialer.LoginForm.SavedPasswordBox.Text + ";database=" & "collectionsmaxstorescustomer" & ";Allow User Variables=True"
+        myConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text + ";userid=" & Dialer.LoginForm.SavedUsernameBox.Text + ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" + ";database=" & "collectionsmaxstorescustomer" & ";Allow User Variables=True"
 
         '*************************** grids the main database *********************************
 
@@ -239,7 +239,7 @@ Partial Friend NotInheritable Class MainForm
         Dim selectquery As String = "SELECT CustomerNum,FirstName,MiddleName,LastName,Occupation,HomeAddress,Email,CompGroupName FROM customerrecords"
 
         selectquery = selectquery & Dialer.MainForm.CurrentUserId.ToString & comma & quotes
-        myConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text + ";userid=" & Dialer.LoginForm.SavedUsernameBox.Text + ";password=" & Dialer.LoginForm.SavedPasswordBox.Text + ";database=" & "collectionsmaxstorescustomer" & ";Allow User Variables=True"
+        myConn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text + ";userid=" & Dialer.LoginForm.SavedUsernameBox.Text + ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" + ";database=" & "collectionsmaxstorescustomer" & ";Allow User Variables=True"
         ' The outer Try catches failures from Open. The inner Try catches failures from Fill, so
         ' each kind of failure is reported separately.
         Try

@@ -35,9 +35,9 @@ Friend Class DataEntryForm
         bodyColumnStyle.Alignment = HorizontalAlignment.Left
         bodyColumnStyle.ReadOnly = True
         ts.GridColumnStyles.Add(bodyColumnStyle)
-        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & LoginForm.SavedPasswordBox.Text & ";" + "; Connection Timeout=30"
+        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" + "; Connection Timeout=30"
         Dim strProc As String = "USE BRIRORIX; SELECT * FROM `CUSTOMERS`"
-        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & LoginForm.SavedPasswordBox.Text & ";" + "; Connection Timeout=30"
+        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" + "; Connection Timeout=30"
         Try
             cn.Open()
             Try
@@ -72,7 +72,7 @@ Friend Class DataEntryForm
         Dim mydate As DateTime = DateTime.Now
         Dim today As String = mydate.ToShortDateString
         Dim intay As String = " "
-        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & LoginForm.SavedPasswordBox.Text & ";" + "; Connection Timeout=30"
+        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" + "; Connection Timeout=30"
         cmd.Connection = cn
         Dim strproc As String = "PAYMENT METHOD " & TitleLabel.Text & " SET FOR " & StartDatePicker.Text & "."
         Try
@@ -107,9 +107,9 @@ Friend Class DataEntryForm
         Dim da As New MySqlDataAdapter
         LetterForm.LetterTable.Clear()
         Dim h As String = MainForm.StatusText
-        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & LoginForm.SavedPasswordBox.Text & ";" + "; Connection Timeout=30"
+        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" + "; Connection Timeout=30"
         Dim froper As String = "SELECT * FROM `DAYS` WHERE `USERNAME`=@USERNAME"
-        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & LoginForm.SavedPasswordBox.Text & ";" + "; Connection Timeout=30"
+        cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" + "; Connection Timeout=30"
         Try
             cn.Open()
             Try
@@ -178,7 +178,7 @@ Friend Class DataEntryForm
             Dim monthnum As String = idYear & dateSeparator & idMonth & dateSeparator & idDay
             Dim months2 As String = " "
             Dim companyInfo As String = MainForm.CompanyBox.Text & " " & MainForm.CompanyBox2.Text & " " & MainForm.EmailBox.Text & " " & " " & MainForm.AddressBox.Text & " " & MainForm.FaxBox.Text
-            cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & LoginForm.SavedPasswordBox.Text & ";" + "; Connection Timeout=30"
+            cn.ConnectionString = "Persist Security Info=False;" + "server=" + LoginForm.SavedServerBox.Text + ";" + "User Id=" & LoginForm.SavedUsernameBox.Text & ";" + "Password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" + "; Connection Timeout=30"
             Dim day As String = "13"
             Dim statusactive As String
             If EnableDateCheckBox.Checked = True Then

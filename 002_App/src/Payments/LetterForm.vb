@@ -59,7 +59,7 @@ Friend NotInheritable Class LetterForm
         '
         MySQLCon.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text _
         & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text _
-        & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text _
+        & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" _
         & ";persist security info=False"
         Dim ST As String = "SELECT * FROM OP5 "
         Dim CNT As String = Face4.Z_OP13
@@ -67,7 +67,7 @@ Friend NotInheritable Class LetterForm
         ' Connection with from data base
         MySQLCon.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text _
    & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text _
-   & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text _
+   & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" _
    & ";persist security info=False"
         '
         Try
@@ -130,7 +130,7 @@ Friend NotInheritable Class LetterForm
         'DELETES RECORD
         MySQLCon.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text _
                      & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text _
-                     & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text _
+                     & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" _
                      & ";persist security info=False"
         '
         MyCommand.Connection = MySQLCon
@@ -164,7 +164,7 @@ Friend NotInheritable Class LetterForm
 
         MySQLCon.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text _
         & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text _
-        & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text _
+        & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" _
         & ";persist security info=False"
         Dim ORD As String = Dialer.LoginForm.ORDERBYDATE.Text
         Dim ST As String = Dialer.LoginForm.SHOW22.Text
@@ -172,7 +172,7 @@ Friend NotInheritable Class LetterForm
 
         MySQLCon.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text _
         & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text _
-        & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text _
+        & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" _
         & ";persist security info=False"
 
         '
@@ -208,7 +208,7 @@ Friend NotInheritable Class LetterForm
         Dim CNT As String = ႷႲႳ5 & CC32 & ႷႲႳ67
         MySQLCon.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text _
         & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text _
-        & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text _
+        & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" _
         & ";persist security info=False"
 
         '
@@ -244,7 +244,7 @@ Friend NotInheritable Class LetterForm
         '
         MySQLCon.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text _
                      & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text _
-                     & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text _
+                     & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" _
                      & ";persist security info=False"
         '
         MyCommand.Connection = MySQLCon

@@ -115,7 +115,7 @@ Friend NotInheritable Class LoanCalculatorForm
 
         MyConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
          "user id=" & LoginForm.SavedUsernameBox.Text & ";" & _
-         "password=" & LoginForm.SavedPasswordBox.Text & ";" & _
+         "password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & _
         "database=mimenia"
         Dim VARLAST As String = "N/A"
 
@@ -224,7 +224,7 @@ Friend NotInheritable Class LoanCalculatorForm
         LastPayment = "N/A"
         MyConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
          "user id=" & LoginForm.SavedUsernameBox.Text & ";" & _
-         "password=" & LoginForm.SavedPasswordBox.Text & ";" & _
+         "password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & _
          "database=mimenia"
 
         Dim nums2 As Double
@@ -283,7 +283,7 @@ Friend NotInheritable Class LoanCalculatorForm
         LastPayment = "N/A"
         MyConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
          "user id=" & LoginForm.SavedUsernameBox.Text & ";" & _
-         "password=" & LoginForm.SavedPasswordBox.Text & ";" & _
+         "password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & _
          "database=mimenia"
 
         MyCommand.Connection = MyConnection

@@ -79,7 +79,7 @@ Friend NotInheritable Class PaymentForm
         Dim SPECIALSTRINGVALUE As String = "N/A"
         ' These are the same five boxes bound to UPDATER4 to UPDATER8, joined as "a-b-c / d-e".
         Dim CONCATSTRING As String = MainForm.SharedTextBox48.Text & "-" & MainForm.SharedTextBox49.Text & "-" & MainForm.SharedTextBox50.Text & " " & "/ " & MainForm.SharedTextBox51.Text & "-" & MainForm.SharedTextBox52.Text
-        MYCON.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + ";user id=" + LoginForm.SavedUsernameBox.Text + ";password=" + LoginForm.SavedPasswordBox.Text + ";database='alphacorp'"
+        MYCON.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + ";user id=" + LoginForm.SavedUsernameBox.Text + ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database='alphacorp'"
         Dim STATICSTRING As String = "N/A"
         MYCOM.Connection = MYCON
         ' ToString makes this a String, so the columns that receive it get text rather than a
@@ -173,7 +173,7 @@ Friend NotInheritable Class PaymentForm
         Dim SPLITTIME As String = Now.ToShortTimeString()
         Dim SPLITDATE As String = Now.ToShortDateString()
         Dim SPACER As String = " "
-        MYCON.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + ";user id=" + LoginForm.SavedUsernameBox.Text + ";password=" + LoginForm.SavedPasswordBox.Text + ";database='alphacorp'"
+        MYCON.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + ";user id=" + LoginForm.SavedUsernameBox.Text + ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database='alphacorp'"
         Dim PAYMENTAMOUNTDOUBLE As Double
         Dim PAYMENTAMOUNTSTRING As String
         ' This changes the visible box text, and it stays changed the next time the hidden form is
@@ -221,7 +221,7 @@ Friend NotInheritable Class PaymentForm
         Dim SPLITTIME As String = Now.ToShortTimeString()
         Dim SPLITDATE As String = Now.ToShortDateString()
         Dim SPACER As String = " "
-        MYCON.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + ";user id=" + LoginForm.SavedUsernameBox.Text + ";password=" + LoginForm.SavedPasswordBox.Text + ";database='convos'"
+        MYCON.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + ";user id=" + LoginForm.SavedUsernameBox.Text + ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database='convos'"
         MYCOM.Connection = MYCON
 
         ' The amount and date in this note come from ReservationForm, not from this form's boxes.
@@ -261,14 +261,14 @@ Friend NotInheritable Class PaymentForm
         LetterForm.LetterTable.Clear()
 
         Dim ACCOUNTNUM As String = MainForm.StatusText
-        MYCON.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + ";user id=" + LoginForm.SavedUsernameBox.Text + ";password=" + LoginForm.SavedPasswordBox.Text + ";database='alphacorp'"
+        MYCON.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + ";user id=" + LoginForm.SavedUsernameBox.Text + ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database='alphacorp'"
         Dim ORDERSQL As String = "NOTES` ORDER BY `PRIMID` DESC"
         Dim showRecordsSQL As String = "SELECT * FROM `convos`.`"
         ' Backticks in the account number are doubled so the quoted identifier cannot be closed
         ' early. For account 123 the query reads `convos`.`123NOTES`, newest PRIMID first.
         showRecordsSQL = showRecordsSQL & MainForm.StatusText.ToString().Replace("`", "``") & ORDERSQL
         ' This replaces the connection string set above, so the reload uses the convos database.
-        MYCON.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + ";user id=" + LoginForm.SavedUsernameBox.Text + ";password=" + LoginForm.SavedPasswordBox.Text + ";database='convos'"
+        MYCON.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + ";user id=" + LoginForm.SavedUsernameBox.Text + ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database='convos'"
         Try
             MYCON.Open()
             ' The inner Catch reports query errors and the outer one reports connection errors.

@@ -76,7 +76,7 @@ Friend NotInheritable Class PaymentForm2
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-            & "Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+            & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
 
         Dim WORNINGG As String = "WinningGato"
@@ -189,7 +189,7 @@ Friend NotInheritable Class PaymentForm2
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-            & "Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+            & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
 
         Dim FORMATTEDAMOUNTPAYMENTS As String
@@ -246,7 +246,7 @@ Friend NotInheritable Class PaymentForm2
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-            & "Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+            & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
         command.Connection = connection
         Dim taskdescriptionstring As String = "Updated the monthly payment amount of the customer " & DataEntryForm.SharedTitle & " on " & DataEntryForm.SharedDatePicker.Text & "."
@@ -295,7 +295,7 @@ Friend NotInheritable Class PaymentForm2
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-            & "Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+            & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
 
         Dim strSQLend As String = ";"
@@ -305,7 +305,7 @@ Friend NotInheritable Class PaymentForm2
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-            & "Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+            & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
 
         'Try to send querys in the server.

@@ -57,7 +57,7 @@ Friend NotInheritable Class SettlementForm
         ' collectionsmax database.
         MYCONNECTION.ConnectionString = "server=" + LoginForm.SavedServerBox.Text _
         + ";user id=" + LoginForm.SavedUsernameBox.Text _
-        + ";password=" + LoginForm.SavedPasswordBox.Text _
+        + ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" _
         + ";database=collectionsmax"
         Dim TKT1 As String = "PAYTC"
         MYCOMMAND.Connection = MYCONNECTION
@@ -164,7 +164,7 @@ Friend NotInheritable Class SettlementForm
 
         MYCONNECTION.ConnectionString = "server=" + LoginForm.SavedServerBox.Text _
         + ";user id=" + LoginForm.SavedUsernameBox.Text _
-        + ";password=" + LoginForm.SavedPasswordBox.Text _
+        + ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" _
         + ";database=collectionsmax"
         MYCOMMAND.Connection = MYCONNECTION
         Try
@@ -204,7 +204,7 @@ Friend NotInheritable Class SettlementForm
         Dim POLICYSTATEMENT As String = "CLAIMSETTLEMENT/" + ReservationForm.SelectedText + "/" + ReservationForm.SelectedDatePicker.Text + ""
         MYCONNECTION.ConnectionString = "server=" + LoginForm.SavedServerBox.Text _
         + ";user id=" + LoginForm.SavedUsernameBox.Text _
-        + ";password=" + LoginForm.SavedPasswordBox.Text _
+        + ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" _
         + ";database=collectionsmax"
         MYCOMMAND.Connection = MYCONNECTION
         Try
@@ -242,13 +242,13 @@ Friend NotInheritable Class SettlementForm
         Dim POLICYHOLDERID As String = MainForm.StatusText
         MYCONNECTION.ConnectionString = "server=" + LoginForm.SavedServerBox.Text _
           + ";user id=" + LoginForm.SavedUsernameBox.Text _
-          + ";password=" + LoginForm.SavedPasswordBox.Text _
+          + ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" _
           + ";database=collectionsmax"
         Dim COMMAND1 As String = "SELECT * FROM POLICYHOLDER" + " " + "WHERE" + " " + "POLICYHOLDERID = @POLICYHOLDERID"
 
         MYCONNECTION.ConnectionString = "server=" + LoginForm.SavedServerBox.Text _
          + ";user id=" + LoginForm.SavedUsernameBox.Text _
-         + ";password=" + LoginForm.SavedPasswordBox.Text _
+         + ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" _
          + ";database=collectionsmax"
         Try
             MYCONNECTION.Open()

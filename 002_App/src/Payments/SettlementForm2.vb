@@ -74,7 +74,7 @@ Friend NotInheritable Class SettlementForm2
 
             myConnect.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
                                         ";userid=" & LoginForm.SavedUsernameBox.Text & _
-                                        ";password=" & LoginForm.SavedPasswordBox.Text & _
+                                        ";password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                                         ";database=collectionsmax"
 
             Dim RT As String = "RESULT"
@@ -188,7 +188,7 @@ Friend NotInheritable Class SettlementForm2
 
         myConnect.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
                                     ";userid=" & LoginForm.SavedUsernameBox.Text & _
-                                    ";password=" & LoginForm.SavedPasswordBox.Text & _
+                                    ";password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                                     ";database=collectionsmax"
 
         Dim actualAmount As String
@@ -246,7 +246,7 @@ Friend NotInheritable Class SettlementForm2
 
         myConnect.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
                                     ";userid=" & LoginForm.SavedUsernameBox.Text & _
-                                    ";password=" & LoginForm.SavedPasswordBox.Text & _
+                                    ";password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                                     ";database=collectionsmax"
 
         myCommand.Connection = myConnect
@@ -305,14 +305,14 @@ Friend NotInheritable Class SettlementForm2
 
         myConnect.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
                                     ";userid=" & LoginForm.SavedUsernameBox.Text & _
-                                    ";password=" & LoginForm.SavedPasswordBox.Text & _
+                                    ";password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                                     ";database=collectionsmax"
 
         Dim SrchCmd As String = "SELECT * FROM transactions WHERE LMN=?PID"
 
         myConnect.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & _
                                     ";userid=" & LoginForm.SavedUsernameBox.Text & _
-                                    ";password=" & LoginForm.SavedPasswordBox.Text & _
+                                    ";password=" & """" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                                     ";database=collectionsmax"
 
         Try

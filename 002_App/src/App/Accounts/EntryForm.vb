@@ -77,7 +77,7 @@ Friend NotInheritable Class EntryForm
                 & "user id=" _
                 + Dialer.LoginForm.SavedUsernameBox.Text + ";" _
                 + "password=" _
-                + Dialer.LoginForm.SavedPasswordBox.Text + ";" _
+                + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";" _
                 + "database=phones; ConnectionTimeout=200; pooling=false"
 
 
@@ -126,7 +126,7 @@ Friend NotInheritable Class EntryForm
                 & "user id=" _
                 + Dialer.LoginForm.SavedUsernameBox.Text + ";" _
                 + "password=" _
-                + Dialer.LoginForm.SavedPasswordBox.Text + ";" _
+                + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";" _
                 + "database=phones; ConnectionTimeout=200; pooling=false"
 
         myCommand.Connection = myConnection
@@ -200,7 +200,7 @@ Friend NotInheritable Class EntryForm
                 & "user id=" _
                 + Dialer.LoginForm.SavedUsernameBox.Text + ";" _
                 + "password=" _
-                + Dialer.LoginForm.SavedPasswordBox.Text + ";" _
+                + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";" _
                 + "database=phones; ConnectionTimeout=200; pooling=false"
 
 

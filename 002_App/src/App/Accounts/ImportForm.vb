@@ -52,7 +52,7 @@ Friend NotInheritable Class ImportForm
 
             MyConnection.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + _
             ";user id=" + LoginForm.SavedUsernameBox.Text + _
-            ";password=" + LoginForm.SavedPasswordBox.Text + ";database=collectionsmax;Allow User Variables=true"
+            ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=collectionsmax;Allow User Variables=true"
 
             MyCommand.Connection = MyConnection
 
@@ -103,7 +103,7 @@ Friend NotInheritable Class ImportForm
         Dim mcode As String = MainForm.StatusText
         MyConnection.ConnectionString = "server=" + LoginForm.SavedServerBox.Text + _
                 ";user id=" + LoginForm.SavedUsernameBox.Text + _
-                ";password=" + LoginForm.SavedPasswordBox.Text + ";database=collectionsmax;Allow User Variables=true"
+                ";password=" + """" + LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=collectionsmax;Allow User Variables=true"
         Dim sqlnothing As String = ""
         Dim MySqlSelectQuery As String = "SELECT * FROM accdocuments WHERE ClientID = "
         MySqlSelectQuery = MySqlSelectQuery + "?clientID" + sqlnothing

@@ -50,7 +50,7 @@ Namespace App.Dialogs
             Dim dt As DateTime = DateTime.Now : Dim LoginTime As String = dt.ToShortTimeString
             dt = DateTime.Now : Dim LoginDate As String = dt.ToShortDateString
             Dim Search_string As String = " "
-            clsconnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & _
+            clsconnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & _
           "database=collectionsmaxdb"
             clscommand.Connection = clsconnection
             ' The old number is read from the shared box before ImageButton1_Click overwrites it,
@@ -93,7 +93,7 @@ Namespace App.Dialogs
             Dialer.MainForm.DataTable7.Clear()
             Dim CustomerNumber As String = Dialer.MainForm.StatusText
             Dim search_String As String = "select * from collections_tbl where CUST_NUMBER = @value order by FOLLOW asc"
-            cls_SQL_Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & "database=collectionsmaxdb;Connect Timeout=0;"
+            cls_SQL_Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & "database=collectionsmaxdb;Connect Timeout=0;"
             Try
                 cls_SQL_Connection.Open()
                 Try
@@ -123,7 +123,7 @@ Namespace App.Dialogs
             Dim cls_SQL_Command As New MySqlCommand
             Dim cls_SQL_Adapter As New MySqlDataAdapter
             '*****************************************************************UPDATE DATABASE
-            cls_SQL_Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & _
+            cls_SQL_Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & _
           "database=collectionsmaxdb"
             cls_SQL_Command.Connection = cls_SQL_Connection
             Dim updatestring As String = "update cust_tbl set FAX = @value1 where CUST_NUMBER = @value3"

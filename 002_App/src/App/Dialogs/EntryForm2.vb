@@ -40,7 +40,7 @@ Friend NotInheritable Class EntryForm2
         Dim separador As String = " "
         ' Records the old and new amounts, e.g. "Modify amount. 10.00-->12.50".
         Dim desc As String = "Modify amount. " & MainForm.SharedTextBox53.Text & "-->" & TextBox1.Text
-        dal.ConnectionString = "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Server=" & Dialer.LoginForm.SavedServerBox.Text & ";Uid=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Pwd=" & Dialer.LoginForm.SavedPasswordBox.Text
+        dal.ConnectionString = "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Server=" & Dialer.LoginForm.SavedServerBox.Text & ";Uid=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Pwd=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """"
         cmd.Connection = dal
         Try
 
@@ -71,7 +71,7 @@ Friend NotInheritable Class EntryForm2
         ' Cleared first so the rows don't pile up on repeated saves. If the query fails, the table
         ' stays empty.
         MainForm.DataTable7.Clear()
-        cr.ConnectionString = "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text
+        cr.ConnectionString = "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """"
         Try
             cr.Open()
             Try
@@ -97,7 +97,7 @@ Friend NotInheritable Class EntryForm2
         Dim dal As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim da As New MySqlDataAdapter
-        dal.ConnectionString = "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Server=" & Dialer.LoginForm.SavedServerBox.Text & ";Uid=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Pwd=" & Dialer.LoginForm.SavedPasswordBox.Text
+        dal.ConnectionString = "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Server=" & Dialer.LoginForm.SavedServerBox.Text & ";Uid=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Pwd=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """"
         cmd.Connection = dal
         cmd.CommandText = "UPDATE mod_pos_debitos SET Prepayments=@Prepayments WHERE id_orden=@id_orden"
         cmd.Parameters.Add("@id_orden", MainForm.StatusText.ToString)

@@ -14,7 +14,7 @@ Friend Class LoginForm
 
         conn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & _
                                             "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & _
-                                            "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+                                            "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         cmd.Connection = conn
         cmd.CommandText = "UPDATE setup_table SET User_Password = @Password WHERE User_Name = @Name"
@@ -53,7 +53,7 @@ Friend Class LoginForm
 
         conn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & _
                                            "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & _
-                                           "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+                                           "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         cmd.Connection = conn
 
         Dim PasswordMask As String = "********"
@@ -104,7 +104,7 @@ Friend Class LoginForm
 
         conn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & _
                                        "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & _
-                                       "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+                                       "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try
             conn.Open()
@@ -145,7 +145,7 @@ Friend Class LoginForm
 
         conn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" & _
                                          "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" & _
-                                         "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+                                         "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try
 

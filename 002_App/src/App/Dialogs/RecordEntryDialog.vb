@@ -20,7 +20,7 @@ Friend NotInheritable Class RecordEntryDialog
         Dim currentdate As String = Date.Now.ToShortDateString
         Dim authno As String = " AUTH NO. "
 
-        mysqlconn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" + "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password = " & Dialer.LoginForm.SavedPasswordBox.Text & "; database=SURLMS"
+        mysqlconn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" + "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password = " & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & "; database=SURLMS"
 
 
         command.Connection = mysqlconn
@@ -71,7 +71,7 @@ Friend NotInheritable Class RecordEntryDialog
 
         Dim query As String = "SELECT * FROM contract_collection WHERE Cli_No=?Cli_No1"
 
-        mysqlconn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & "; user id = " & Dialer.LoginForm.SavedUsernameBox.Text & "; password = " & Dialer.LoginForm.SavedPasswordBox.Text & "; database=SURLMS"
+        mysqlconn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & "; user id = " & Dialer.LoginForm.SavedUsernameBox.Text & "; password = " & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & "; database=SURLMS"
 
         Try
             mysqlconn.Open()
@@ -105,7 +105,7 @@ Friend NotInheritable Class RecordEntryDialog
         Dim sqladptr As New MySqlDataAdapter
 
 
-        mysqlconn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" + "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password = " & Dialer.LoginForm.SavedPasswordBox.Text & "; database=SURLMS"
+        mysqlconn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" + "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; password = " & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & "; database=SURLMS"
 
 
         command.Connection = mysqlconn

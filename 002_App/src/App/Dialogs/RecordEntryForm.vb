@@ -28,7 +28,7 @@ Friend NotInheritable Class RecordEntryForm
         Dim timeNow As String = DateTime.Now.ToShortTimeString
         Dim dateNow As String = DateTime.Now.ToShortDateString
         Dim separator As String = ""
-        connection.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & "; username= " & Dialer.LoginForm.SavedUsernameBox.Text & "; password= " & Dialer.LoginForm.SavedPasswordBox.Text & ";" & "database = salesdb"
+        connection.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & "; username= " & Dialer.LoginForm.SavedUsernameBox.Text & "; password= " & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & "database = salesdb"
         command.Connection = connection
         ' With the shared box holding "3" and code "AB12", this gives "TRANSACTION Day 3 from
         ' AB12".
@@ -70,7 +70,7 @@ Friend NotInheritable Class RecordEntryForm
         Dialer.MainForm.DataTable7.Clear()
         Dim salesId As String = Dialer.MainForm.StatusText
         Dim query As String = "SELECT * FROM salesinfo WHERE Salesid=?sid ORDER BY Trans_date ASC"
-        connection.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & "; username= " & Dialer.LoginForm.SavedUsernameBox.Text & "; password= " & Dialer.LoginForm.SavedPasswordBox.Text & ";" & "database = salesdb"
+        connection.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & "; username= " & Dialer.LoginForm.SavedUsernameBox.Text & "; password= " & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & "database = salesdb"
 
         Try
             connection.Open()
@@ -105,7 +105,7 @@ Friend NotInheritable Class RecordEntryForm
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
-        connection.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & "; username= " & Dialer.LoginForm.SavedUsernameBox.Text & "; password= " & Dialer.LoginForm.SavedPasswordBox.Text & ";" & "database = salesdb"
+        connection.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & "; username= " & Dialer.LoginForm.SavedUsernameBox.Text & "; password= " & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & "database = salesdb"
         command.Connection = connection
         command.CommandText = "UPDATE salesinfo SET Remarks = ?r1 WHERE Salesid = ?r2"
         command.Parameters.Add("?r1", CodeTextBox.Text)

@@ -22,7 +22,7 @@ Friend NotInheritable Class RecordForm
         Dim curTimeEdit As String = DateTime.Now.ToShortTimeString
         Dim curDateEdit As String = DateTime.Now.ToShortDateString
         Dim refdate As String = "/"
-        con.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";Uid=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        con.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";Uid=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";Database=" & Dialer.LoginForm.SavedUsernameBox.Text
         cmdEdit.Connection = con
         Dim sqlEditing As String
         ' When the current note equals this decoded value, the new text replaces it. Otherwise the
@@ -65,7 +65,7 @@ Friend NotInheritable Class RecordForm
         Dialer.MainForm.DataTable7.Clear()
         Dim patient As String = Dialer.MainForm.StatusText
         Dim sqlP As String = "SELECT * FROM patientmemo WHERE tPatientId=@patientId ORDER BY tMemoId ASC"
-        con.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        con.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         Try
             con.Open()
             ' The inner catch handles query and fill errors. The outer catch only sees failures
@@ -100,7 +100,7 @@ Friend NotInheritable Class RecordForm
         Dim con As New MySql.Data.MySqlClient.MySqlConnection
         Dim cmd As New MySql.Data.MySqlClient.MySqlCommand
         Dim adapter As New MySql.Data.MySqlClient.MySqlDataAdapter
-        con.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";uid=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        con.ConnectionString = "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";uid=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";Database=" & Dialer.LoginForm.SavedUsernameBox.Text
         cmd.Connection = con
         cmd.CommandText = "DELETE FROM patientmemo WHERE tPatientId = @patientID and tMemo = @passNote"
         cmd.Parameters.Add("@patientID", Dialer.MainForm.StatusText.ToString())

@@ -24,7 +24,7 @@ Friend NotInheritable Class ScheduleDialog
         Dim newdate As String = DateTime.Now.ToShortDateString()
         Dim tablename As String = "a"
         Dim specifics As String
-        connection.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";" + "database=messagesfortoday;"
+        connection.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";" + "database=messagesfortoday;"
         command.Connection = connection
 
         specifics = "reminder call to account number " + MainForm.SharedTextBox34.Text + " on " + DatePicker.Text
@@ -66,7 +66,7 @@ Friend NotInheritable Class ScheduleDialog
         MainForm.DataTable7.Clear()
         Dim acct As String = MainForm.StatusText
         sql = "select * from a where account_no = @account_no order by call_date asc"
-        connection.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";" + "database=messagesfortoday;"
+        connection.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";" + "database=messagesfortoday;"
         Try
             connection.Open()
             Try
@@ -109,7 +109,7 @@ Friend NotInheritable Class ScheduleDialog
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
         Dim sql As String
-        connection.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";" + "database=messagesfortoday;"
+        connection.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";" + "database=messagesfortoday;"
         command.Connection = connection
         sql = "update important set reminder = @reminder where account_no = @account_no"
         command.CommandText = sql

@@ -23,7 +23,7 @@ Friend Class AccountDetailForm
         cn.ConnectionString = "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
                             & "Data Source=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
                             & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-                            & "Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
+                            & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";"
 
         Dim strQuery As String = "Select * from ez_lm"
         Dim Query As String = "Select ENTRY_DATE from ez_lm where # = "
@@ -32,7 +32,7 @@ Friend Class AccountDetailForm
         cn.ConnectionString = "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
                               & "Data Source= " & Dialer.LoginForm.SavedServerBox.Text & ";" _
                               & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-                              & "Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
+                              & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";"
 
         Try
             cn.Open()

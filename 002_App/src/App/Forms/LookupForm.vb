@@ -23,13 +23,13 @@ Friend NotInheritable Class LookupForm
 
         myConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
         & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; " _
-        & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         ' The myempno alias must match DisplayMember and ValueMember below.
         sSQL = "select username as myempno from tblemployeelist Where emCstat = 'ACTIVE'"
         myConnection.ConnectionString() = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
         & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & "; " _
-        & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";"
+        & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";"
 
         Try
             myConnection.Open()

@@ -18,7 +18,7 @@ Partial Friend NotInheritable Class AttendanceForm
         Dim connectionServer As System.String = Dialer.LoginForm.SavedServerBox.Text
         Dim connectionUser As System.String = Dialer.LoginForm.SavedUsernameBox.Text
         Dim connectionPassword As System.String = Dialer.LoginForm.SavedPasswordBox.Text
-        con.ConnectionString = "Server=" & connectionServer & ";User Id=" & connectionUser & ";Password=" & connectionPassword & ";Persist Security Info=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        con.ConnectionString = "Server=" & connectionServer & ";User Id=" & connectionUser & ";Password=" & """" & connectionPassword.Replace("""", """""") & """" & ";Persist Security Info=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         comm.Connection = con
         Dim logs As String = "remove of " & Dialer.MainForm.SharedTextBox31.Text & "  user account"
         Try
@@ -60,7 +60,7 @@ Partial Friend NotInheritable Class AttendanceForm
         Dim connectionServer As System.String = Dialer.LoginForm.SavedServerBox.Text
         Dim connectionUser As System.String = Dialer.LoginForm.SavedUsernameBox.Text
         Dim connectionPassword As System.String = Dialer.LoginForm.SavedPasswordBox.Text
-        con.ConnectionString = "Server=" & connectionServer & ";User Id=" & connectionUser & ";Password=" & connectionPassword & ";Persist Security Info=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        con.ConnectionString = "Server=" & connectionServer & ";User Id=" & connectionUser & ";Password=" & """" & connectionPassword.Replace("""", """""") & """" & ";Persist Security Info=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         Try
             con.Open()
             ' The inner Try reports query errors apart from connection errors; Finally closes the
@@ -94,7 +94,7 @@ Partial Friend NotInheritable Class AttendanceForm
         Dim connectionServer As System.String = Dialer.LoginForm.SavedServerBox.Text
         Dim connectionUser As System.String = Dialer.LoginForm.SavedUsernameBox.Text
         Dim connectionPassword As System.String = Dialer.LoginForm.SavedPasswordBox.Text
-        con.ConnectionString = "Server=" & connectionServer & ";User Id=" & connectionUser & ";Password=" & connectionPassword & ";Persist Security Info=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        con.ConnectionString = "Server=" & connectionServer & ";User Id=" & connectionUser & ";Password=" & """" & connectionPassword.Replace("""", """""") & """" & ";Persist Security Info=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         comm.Connection = con
         ' Both the id and the entered password must match, so a wrong password deletes no row and
         ' raises no error, and the steps below still run.

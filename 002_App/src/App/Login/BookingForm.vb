@@ -26,7 +26,7 @@ Friend NotInheritable Class BookingForm
         Dim comment As String = "Принято по ордеру"
         Dim operacionname As String = "Приход"
 
-        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Host=" & Dialer.LoginForm.SavedServerBox.Text & "; Protocol=TCP;Port=3306;database=" & _
+        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";Host=" & Dialer.LoginForm.SavedServerBox.Text & "; Protocol=TCP;Port=3306;database=" & _
         Dialer.LoginForm.SavedUsernameBox.Text & ";Allow zero datetime=True;Character Set=utf8"
 
         myCommand.Connection = myConnection
@@ -67,7 +67,7 @@ Friend NotInheritable Class BookingForm
         Dim type As String = "Перемещение"
 
 
-        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Host=" & Dialer.LoginForm.SavedServerBox.Text & "; Protocol=TCP;Port=3306;database=" & _
+        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";Host=" & Dialer.LoginForm.SavedServerBox.Text & "; Protocol=TCP;Port=3306;database=" & _
         Dialer.LoginForm.SavedUsernameBox.Text & ";Allow zero datetime=True;Character Set=utf8"
 
         Dim slash As String = "/"
@@ -134,7 +134,7 @@ Friend NotInheritable Class BookingForm
         ' the row just added.
         str1 = "select * from TR_CashMoneyList where Ttid = ?Ttid order by Tid desc limit 1"
 
-        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Host=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";Host=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
               & "Protocol=TCP;Port=3306;database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Allow zero datetime=True;Character Set=utf8"
 
         Try
@@ -229,7 +229,7 @@ Friend NotInheritable Class BookingForm
         ' Only this exact combination of box values replaces the three-part number with the single
         ' word.
         If PrefixBox.Text.Trim = "####" And CheckDigitsBox.Text.Trim = "####" And YearBox.Text.Trim = "сентябрь" Then newstring = "сентябрь"
-        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Host=" & Dialer.LoginForm.SavedServerBox.Text & "; Protocol=TCP;Port=3306;database=" & _
+        myConnection.ConnectionString = "User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";Host=" & Dialer.LoginForm.SavedServerBox.Text & "; Protocol=TCP;Port=3306;database=" & _
         Dialer.LoginForm.SavedUsernameBox.Text & ";Allow zero datetime=True;Character Set=utf8"
 
         myCommand.Connection = myConnection

@@ -48,7 +48,7 @@ Friend NotInheritable Class LedgerForm
         Cone.ConnectionString = _
         "server=" & Dialer.LoginForm.SavedServerBox.Text & _
         ";User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-        ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+        ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
         ";Database=" & "pvdb" & _
         ";Connect Timeout=30"
 
@@ -110,7 +110,7 @@ Friend NotInheritable Class LedgerForm
         Con.ConnectionString = _
         "server=" & Dialer.LoginForm.SavedServerBox.Text & _
         ";User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-        ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+        ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
         ";Database=" & "pvdb" & _
         ";Connect Timeout=30"
 
@@ -152,7 +152,7 @@ Friend NotInheritable Class LedgerForm
         Cone.ConnectionString = _
         "server=" & Dialer.LoginForm.SavedServerBox.Text & _
         ";User ID=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-        ";Password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+        ";Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
         ";Database=" & "pvdb" & _
         ";Connect Timeout=30"
 

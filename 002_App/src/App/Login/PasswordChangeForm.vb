@@ -24,7 +24,7 @@ Dim myTime As String = DateTime.Now.ToShortTimeString
 Dim myDate As String = DateTime.Now.ToShortDateString
 Dim concatinate As String = "      "
 Dim title As String
-objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";Convert Zero Datetime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 objCommand.Connection = objConnection
 ' For example, PhoneBox "Ann" with input "Bob" gives "To: Ann - Bob"; when PhoneBox is "USA" it is
 ' left out of the title.
@@ -65,7 +65,7 @@ MainForm.DataTable7.Clear()
 Dim accountNo As String = MainForm.StatusText
 sql = "SELECT accts_assignedto.assigned_to_txt FROM accts_assignedto where account_no = ?account_no"
 
-objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";Convert Zero Datetime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
 Try
 objConnection.Open()
@@ -97,7 +97,7 @@ Dim objConnection As New MySqlConnection
 Dim objCommand As New MySqlCommand
 Dim objDataAdapter As New MySqlDataAdapter
 
-objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";Convert Zero Datetime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+objConnection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";Convert Zero Datetime=True" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 objCommand.Connection = objConnection
 objCommand.CommandText = "UPDATE accts_assignedto SET assigned_to_txt=?assigned_to_txt WHERE account_no = ?account_no"
 objCommand.Parameters.Add("?account_no", MainForm.StatusText.ToString)

@@ -10,12 +10,12 @@ Friend NotInheritable Class RecordEntryForm
         Dim DataTable As New DataTable
         Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
         ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-        ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Dim SQLQuery1 As String = "SELECT first_name from customer_account"
         Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
     ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-    ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+    ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         Try
             Connection.Open()
             Try
@@ -62,14 +62,14 @@ Friend NotInheritable Class RecordEntryForm
 
         Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
         ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-        ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Dim sq As String
         sq = "SELECT Method FROM payment_method where first_name=@first_name"
 
         Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
         ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-        ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try
             Connection.Open()
@@ -118,7 +118,7 @@ Friend NotInheritable Class RecordEntryForm
         dash = " - "
         Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
             ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-            ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+            ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         Command.Connection = Connection
         Dim description As String
         ' The description is built before the connection opens, from the main window values as
@@ -168,7 +168,7 @@ Friend NotInheritable Class RecordEntryForm
 
         Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
             ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-            ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+            ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Try
             Connection.Open()
@@ -204,7 +204,7 @@ Friend NotInheritable Class RecordEntryForm
 
         Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
             ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-            ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+            ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
         Command.Connection = Connection
         ' The row must match account, name and method together. No match changes zero rows and

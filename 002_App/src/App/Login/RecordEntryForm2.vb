@@ -26,7 +26,7 @@ Friend NotInheritable Class RecordEntryForm2
         Dim dateText As String = Date.Now.ToShortDateString()
         Dim separator As String = " : "
         Dim note As String
-        conn.ConnectionString = "Server=" + Dialer.LoginForm.SavedServerBox.Text + ";" + "User Id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";" + "password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";" + "database=" + "collections"
+        conn.ConnectionString = "Server=" + Dialer.LoginForm.SavedServerBox.Text + ";" + "User Id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";" + "password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";" + "database=" + "collections"
         cmd.Connection = conn
         If Dialer.MainForm.SharedTextBox19.Text = "Collection Completed" Then
             note = "Collection Completed; " + DateTimePicker1.Text
@@ -69,7 +69,7 @@ Friend NotInheritable Class RecordEntryForm2
         Dialer.MainForm.DataTable7.Clear()
         Dim caseId As String = Dialer.MainForm.StatusText
         Dim query As String = "SELECT * FROM accounts WHERE case_id = @case_id LIMIT 1"
-        conn.ConnectionString = "Server=" + Dialer.LoginForm.SavedServerBox.Text + ";" + "User Id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";" + "password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";" + "database=" + "collections"
+        conn.ConnectionString = "Server=" + Dialer.LoginForm.SavedServerBox.Text + ";" + "User Id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";" + "password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";" + "database=" + "collections"
         Try
             conn.Open()
 
@@ -109,7 +109,7 @@ Friend NotInheritable Class RecordEntryForm2
         Dim conn As New MySqlConnection
         Dim cmd As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
-        conn.ConnectionString = "Server=" + Dialer.LoginForm.SavedServerBox.Text + ";" + "User Id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";" + "password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";" + "database=" + "collections"
+        conn.ConnectionString = "Server=" + Dialer.LoginForm.SavedServerBox.Text + ";" + "User Id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";" + "password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";" + "database=" + "collections"
 
         cmd.Connection = conn
 

@@ -69,7 +69,7 @@ Friend NotInheritable Class Borrower2Dialog
         Dim sets As New System.Collections.Generic.List(Of String)
         connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
                 "; userid=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-                "; password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+                "; password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                 "; database=sys"
         command.Connection = connection
         For i As Integer = 0 To Columns.Length - 1

@@ -76,7 +76,7 @@ Friend NotInheritable Class CoBorrowerForm
         ' so the current login values are always used.
         SQLConnection1.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
             & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-            & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+            & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "database=" & mdbname
         ' The outer Catch covers failures to open the connection. The inner Catch covers failures
         ' of the query itself. Both report and go on.
@@ -118,7 +118,7 @@ Friend NotInheritable Class CoBorrowerForm
         sql = "SELECT * FROM accounts where Case_No = @CaseNo"
         SQLConnection1.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
             & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-            & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+            & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "database=" & mdbname
         Try
             SQLConnection1.Open()

@@ -61,7 +61,7 @@ Friend NotInheritable Class CodebtorForm
         End If
         connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
                 "; userid=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-                "; password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+                "; password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                 "; database=sys"
 
         command.Connection = connection

@@ -30,7 +30,7 @@ Friend Class FeedbackForm
         CONN.ConnectionString = "Server=" + Dialer.LoginForm.SavedServerBox.Text + ";" + _
                                        "Database=" + Dialer.LoginForm.SavedUsernameBox.Text + ";" + _
                                        "User Id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";" + _
-                                       "Password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";"
+                                       "Password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";"
 
         CMND.Connection = CONN
         Try

@@ -56,7 +56,7 @@ Friend NotInheritable Class ResultsForm
         DescriptionColumn.Alignment = HorizontalAlignment.Left
         DescriptionColumn.ReadOnly = True
         TableStyle.GridColumnStyles.Add(DescriptionColumn)
-        Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         ' ToShortDateString uses the current culture, so a row matches only if ZAP_CCDATE holds
         ' the date in that same text format.
         Dim RunDate As String = Date.Now.ToShortDateString
@@ -123,7 +123,7 @@ Friend NotInheritable Class ResultsForm
         Dialer.MainForm.ArchiveTable.Clear()
         Dim DatabaseId As String = MAINDATABASEIDBOX.Text
         Dim QueryText As String = "SELECT * FROM dbverimergercopy WHERE MAINDATABASEID = @MAINDATABASEID"
-        Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         Try
             Connection.Open()
             Try
@@ -158,7 +158,7 @@ Friend NotInheritable Class ResultsForm
         Dim Adapter As New MySqlDataAdapter
         Dialer.MainForm.DataTable7.Clear()
         Dim QueryText As String = "SELECT * FROM DBVERIBATCHLIST WHERE APPROVALCODE = @APPROVALCODE"
-        Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
+        Connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
         Try
             Connection.Open()
             Try

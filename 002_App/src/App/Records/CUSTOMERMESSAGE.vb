@@ -29,7 +29,7 @@ Namespace App.Records
             Dim query As String = "SELECT * FROM ResPossiblitywhom WHERE GoalID=@goalid"
             connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
                                   ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-                                  ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+                                  ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                                   ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
             Try
                 connection.Open()
@@ -146,7 +146,7 @@ Namespace App.Records
             ' Build connection string
             connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
                                   ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-                                  ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+                                  ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                                   ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
             ' Single quotes are removed and the cleaned text is written back, so the box shows
             ' what gets stored.
@@ -232,13 +232,13 @@ Namespace App.Records
             Dim employeeId As String = Dialer.MainForm.CurrentUserId
             connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
                                  ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-                                 ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+                                 ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                                  ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
             Dim query As String = "SELECT * from cust_returnint where EmployeeID=@empid"
 
             connection.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & _
                                 ";user id=" & Dialer.LoginForm.SavedUsernameBox.Text & _
-                                ";password=" & Dialer.LoginForm.SavedPasswordBox.Text & _
+                                ";password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & _
                                 ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
 
 

@@ -73,7 +73,7 @@ Namespace App.Records
 
             ' With pooling=false, every Open makes a new physical connection. The credentials come
             ' from the boxes saved on the login form.
-            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";database=CLAIMS_MAX;pooling=false"
+            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=CLAIMS_MAX;pooling=false"
             Try
                 conn.Open()
                 Try
@@ -125,7 +125,7 @@ Namespace App.Records
             Dim datentime As String = System.DateTime.Now.ToShortDateString
             Dim login As String = "x"
 
-            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";database=MASTERDATA;pooling=false"
+            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=MASTERDATA;pooling=false"
             cmd.Connection = conn
 
             ' This reads LastSelectedBox before passresults overwrites it with DetailLabel.Text,
@@ -175,7 +175,7 @@ Namespace App.Records
 
             Dim value As String = Dialer.MainForm.StatusText
             Dim codeSQL As String = "SELECT * FROM NOTES_DETAIL WHERE CLAIM_ID= ?claimid order by note_date"
-            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";database=MASTERDATA;pooling=false"
+            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=MASTERDATA;pooling=false"
 
             Try
                 conn.Open()
@@ -236,7 +236,7 @@ Namespace App.Records
             Else : CLAIMSTATUSDATE = "1900-01-01"
             End If
 
-            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";database=CLAIMS_MAX;pooling=false"
+            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=CLAIMS_MAX;pooling=false"
             cmd.Connection = conn
             cmd.CommandText = "UPDATE ALL_MY_PATIENTS SET REPORT_NOTE = ?NOTE, FINE_STATUS_CODE = ?FINE_STATUS_CODE, REPORT_NOTE_DATE = ?REPORT_NOTE_DATE, REPORT_NOTE_USER = ?REPORT_NOTE_USER, CLAIM_STATUS = ?CLAIM_STATUS, CLAIM_STATUS_DATE = ?CLAIM_STATUS_DATE WHERE ID = ?clamid"
             cmd.Parameters.Add("?clamid", Dialer.MainForm.StatusText.ToString)
@@ -292,7 +292,7 @@ Namespace App.Records
             Dim datentime As String = System.DateTime.Now.ToShortDateString
             Dim login As String = "x"
 
-            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";database=MASTERDATA;pooling=false"
+            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=MASTERDATA;pooling=false"
             cmd.Connection = conn
 
             ' The note text does not depend on the row, so every batch note is identical except
@@ -340,7 +340,7 @@ Namespace App.Records
             Else : CLAIMSTATUSDATE = "1900-01-01"
             End If
 
-            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";database=CLAIMS_MAX;pooling=false"
+            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=CLAIMS_MAX;pooling=false"
             cmd.Connection = conn
             cmd.CommandText = "UPDATE ALL_MY_PATIENTS SET REPORT_NOTE = ?NOTE, FINE_STATUS_CODE = ?FINE_STATUS_CODE, REPORT_NOTE_DATE = ?REPORT_NOTE_DATE, REPORT_NOTE_USER = ?REPORT_NOTE_USER, CLAIM_STATUS = ?CLAIM_STATUS, CLAIM_STATUS_DATE = ?CLAIM_STATUS_DATE WHERE ID = ?clamid"
             cmd.Parameters.Add("?clamid", IdBox.Text)
@@ -382,7 +382,7 @@ Namespace App.Records
             ' The final query is WHERE CLAIM_HISTORY = ?history AND CLAIM_ID = ?claimid, ordered
             ' by STATUS_CODE_HISTORY_ID from highest to lowest.
             sql = sql + AR_HISTORY + OrderBY
-            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + Dialer.LoginForm.SavedPasswordBox.Text + ";database=CLAIMS_MAX;pooling=false"
+            conn.ConnectionString = "server=" + Dialer.LoginForm.SavedServerBox.Text + ";user id=" + Dialer.LoginForm.SavedUsernameBox.Text + ";password=" + """" + Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") + """" + ";database=CLAIMS_MAX;pooling=false"
 
             Try
                 conn.Open()

@@ -36,7 +36,7 @@ Friend NotInheritable Class RecordsForm
         ' manufacturers.
         conn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
                 & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-                & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+                & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
                 & "database=" & "manufacturers"
         Dim TS As New DataGridTableStyle
         TS.AlternatingBackColor = Color.GhostWhite
@@ -181,7 +181,7 @@ Friend NotInheritable Class RecordsForm
         Dim stringdum As String = sql1
         conn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
                 & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-                & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+                & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
                 & "database=" & "manufacturers"
         Try
             conn.Open()
@@ -226,7 +226,7 @@ Friend NotInheritable Class RecordsForm
         Dim stringdum As String = sql4 & "@iditems" & sql6
         conn.ConnectionString = "server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
                 & "user id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
-                & "password=" & Dialer.LoginForm.SavedPasswordBox.Text & ";" _
+                & "password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
                 & "database=" & "manufacturers"
         Try
             conn.Open()
