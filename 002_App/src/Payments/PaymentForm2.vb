@@ -21,14 +21,14 @@ Friend NotInheritable Class PaymentForm2
             Exit Sub
         End If
 
-        If PaymentAmountBox.Text = "" Then
+        If PaymentAmountBox.Text = "" OrElse Not IsNumeric(PaymentAmountBox.Text) Then
             MessageBox.Show("Please Insert A First Payment Amount.", "GardaTor Financial Account Manager", MessageBoxButtons.OK, MessageBoxIcon.Error)
             PaymentAmountBox.Focus()
 
             Exit Sub
         End If
 
-        If FirstPaymentAmountBox.Text = "" Then
+        If FirstPaymentAmountBox.Text = "" OrElse Not IsNumeric(FirstPaymentAmountBox.Text) Then
             MessageBox.Show("Please Insert A Payment Number", "GardaTor Financial Account Manager", MessageBoxButtons.OK, MessageBoxIcon.Error)
             FirstPaymentAmountBox.Focus()
 
