@@ -32,11 +32,16 @@ Friend NotInheritable Class SettlementForm
         Dim PAYAMOUNT As Double
         Dim PAYAMOUNT1 As String
         ' On exactly "0.00" the box text becomes "0" and PAYAMOUNT1 stays Nothing. Otherwise CDbl
-        ' parses the text and Format gives two decimals, so 12.5 becomes "12.50". CDbl throws on
-        ' empty text, and only MySqlException is caught below.
+        ' parses the text and Format gives two decimals, so 12.5 becomes "12.50". Text CDbl can't
+        ' read (empty, a lone dot, "1.2.3") is refused first, as only MySqlException is caught below.
         If AmountTextBox.Text.Trim = "0.00" Then
             AmountTextBox.Text = "0"
         Else
+            If Not IsNumeric(AmountTextBox.Text) Then
+                MessageBox.Show("Enter Only Numbers(Digits)", "COLLECTIONS", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                AmountTextBox.Focus()
+                Return
+            End If
             PAYAMOUNT = CDbl(AmountTextBox.Text)
             PAYAMOUNT1 = Format(PAYAMOUNT, "0.00")
         End If
