@@ -47,6 +47,31 @@ Public Class Issue29aTests
         Assert.Equal(id & "N/" & id & "S", Ui.Sql("SELECT CONCAT(REGION, '/', CITY) FROM automaticpayments WHERE CUSTOMERID = '" & id & "'", "mimenia"))
     End Sub
 
+    ' Issue 38: a cleared first payment box is refused with its message; nothing throws and no
+    ' schedule row is written.
+    <Fact>
+    Public Sub CreditBureauAutomaticRefusesAnEmptyFirstPayment()
+        Dim id As String = NewId("E")
+        Ui.Sql("INSERT INTO Accounts (Case_No, CODEBTOR1FIRSTNAME, CODEBTOR1LASTNAME, CODEBTOR1ADDRESS, CODEBTOR1CITY, CODEBTOR1STATE, CODEBTOR1ZIP) VALUES ('" & id & "', 'Ann', 'Lee', '1 Main St', 'Ogdenville', 'OR', '97000')")
+        Dim main = OpenMain(id)
+        Dim seen As List(Of OpenedForm)
+        Try
+            seen = Answer(Sub() main.CoBorrowerButton.PerformClick(), New Dictionary(Of String, Action(Of Form)) From {
+                {"App.Placeholder.CoBorrowerForm", Sub(f) CType(f, App.Placeholder.CoBorrowerForm).Button7.PerformClick()},
+                {"Payments.RecordEntryForm", Sub(f) CType(f, Payments.RecordEntryForm).AutomaticButton.PerformClick()},
+                {"Payments.LoanCalculatorForm", Sub(f)
+                                                    Dim c = CType(f, Payments.LoanCalculatorForm)
+                                                    c.PAYMENTNUMBERBOX.Text = "3" : c.PAYMENTAMOUNTBOX.Text = "" : c.FIRSTPAYMENTAMOUNTBOX.Text = "23.50"
+                                                    c.ImageButton1.PerformClick()
+                                                End Sub}})
+        Finally
+            main.Hide()
+            Ui.Sql("DELETE FROM Accounts WHERE Case_No = '" & id & "'")
+        End Try
+        Assert.Contains(seen, Function(o) o.Message = "The customer's first payment amount must be a number.")
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM automaticpayments WHERE CUSTOMERID = '" & id & "'", "mimenia"))
+    End Sub
+
     <Fact>
     Public Sub FirstLettersSettlementWritesTheRegionCityAndDate()
         Dim id As String = "S" & Now.Ticks.ToString()
@@ -68,6 +93,30 @@ Public Class Issue29aTests
         Assert.Equal(id & "N/" & id & "S/" & id & "D", Ui.Sql("SELECT CONCAT(PNID, '/', NTXX, '/', TXXA) FROM payments WHERE LAM = '" & id & "'", "collectionsmax"))
         ' Issue 33: the letters grid, bound anew, holds the transactions row the save reloaded into its table.
         Assert.Equal(1, listed)
+    End Sub
+
+    ' Issue 38: an amount typed with a doubled dot is refused with its message; nothing throws and
+    ' no payment row is written.
+    <Fact>
+    Public Sub FirstLettersSettlementRefusesAnAmountWithTwoDots()
+        Dim id As String = NewId("D")
+        Dim main = OpenLetters(id, "MONITOR")
+        Dim seen As List(Of OpenedForm)
+        Try
+            seen = Answer(Sub() main.FirstLettersButton.PerformClick(), New Dictionary(Of String, Action(Of Form)) From {
+                {"Payments.LetterForm", Sub(f) CType(f, Payments.LetterForm).OpenButton.PerformClick()},
+                {"Payments.DataEntryForm", Sub(f) SaveCustomer(f, id)},
+                {"Payments.SettlementForm2", Sub(f)
+                                                 Dim s = CType(f, Payments.SettlementForm2)
+                                                 s.SETTLEMENTAMOUNTBOX.Text = "12..50"
+                                                 s.ImageButton1.PerformClick()
+                                             End Sub}})
+        Finally
+            main.Hide()
+        End Try
+        Ui.Sql("DELETE FROM CUSTOMERS WHERE COMPANY = '" & id & "'", "brirorix")
+        Assert.Contains(seen, Function(o) o.Message = "Payment amount invalid")
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM payments WHERE LAM = '" & id & "'", "collectionsmax"))
     End Sub
 
     ' The letters window's own save (a customer neither PAY nor MONITOR) writes its payment method row, then its request row (IN_REQUEST_INFO, BRIRORIX as the save).
