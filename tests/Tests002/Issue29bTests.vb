@@ -47,6 +47,21 @@ Public Class Issue29bTests
         Assert.Equal("Acme/555/Acme-Acme Two-a@b.c / 1 Main St-555", saved)
     End Sub
 
+    ' Issue 38: an empty monthly amount is refused with its message; nothing throws and no account
+    ' row is written.
+    <Fact>
+    Public Sub PatientPaymentRefusesAnEmptyAmount()
+        Dim id As String = NewId("Q")
+        Dim seen = OpenReservation(id, "Patient", "Payments.PaymentForm",
+                                   Sub(f)
+                                       Dim p = CType(f, Payments.PaymentForm)
+                                       p.PAYMENTNUMBERBOX.Text = "12" : p.PAYMENTAMOUNTBOX.Text = "" : p.FIRSTPAYMENTAMOUNTBOX.Text = "50"
+                                       p.ImageButton1.PerformClick()
+                                   End Sub)
+        Assert.Contains(seen, Function(o) o.Message = "MUST INCLUDE A PAYMENT AMOUNT")
+        Assert.Equal(0, Count("SELECT COUNT(*) FROM accounts WHERE ID = '" & id & "'", "alphacorp"))
+    End Sub
+
     <Fact>
     Public Sub ThirdPartySettlementWritesItsStatements()
         Dim id As String = NewId("S")
