@@ -19,7 +19,7 @@ Friend NotInheritable Class PaymentForm
             PAYMENTNUMBERBOX.Focus()
             Exit Sub
         End If
-        If PAYMENTAMOUNTBOX.Text = "0" Then
+        If PAYMENTAMOUNTBOX.Text = "0" OrElse PAYMENTAMOUNTBOX.Text.Trim = "0.00" Then
             MessageBox.Show("MUST INCLUDE A PAYMENT AMOUNT", "SYSTEM FAILURE, DATA ENTRY FAILURE", MessageBoxButtons.OK, MessageBoxIcon.Error)
             PAYMENTAMOUNTBOX.Focus()
             Exit Sub
@@ -36,8 +36,7 @@ Friend NotInheritable Class PaymentForm
         PAYMENTVALUE = "NUMBER OF PAYMENTS: " & MainForm.CodeBox.Text & " UNTIL"
         Dim PAYMENTAMOUNTDOUBLE As Double
         Dim PAYMENTAMOUNTSTRING As String
-        ' When the text is "0.00", the box is rewritten to "0" and PAYMENTAMOUNTSTRING stays
-        ' Nothing. UDFIRSTRPAYMENT then sees that "0" and turns it into "NR".
+        ' The zero check above refuses "0.00" as it does "0", so the amount is formatted below.
         If PAYMENTAMOUNTBOX.Text.Trim = "0.00" Then
             PAYMENTAMOUNTBOX.Text = "0"
         Else
