@@ -50,8 +50,13 @@ Friend NotInheritable Class SettlementForm
         If SETTLEMENTAMOUNTBOX.Text.Trim = "" Then
             SETTLEMENTAMOUNTBOX.Text = "0"
         Else
-            ' The string is converted to Double implicitly. Non-numeric text throws here, outside
-            ' the Try and before any connection is opened.
+            ' Text that is not a number, such as "1.2.3", is refused here, before any connection
+            ' is opened.
+            If Not IsNumeric(SETTLEMENTAMOUNTBOX.Text) Then
+                MessageBox.Show("Enter the reccuring payment to continue", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
+                SETTLEMENTAMOUNTBOX.Focus()
+                Exit Sub
+            End If
             parseMoney = SETTLEMENTAMOUNTBOX.Text
             ' Gives at least two integer digits and exactly two decimals, e.g. 5 becomes "05.00"
             ' and 123.456 becomes "123.46".
