@@ -30,20 +30,51 @@ Public Class Issue29aTests
         d.SaveButton.PerformClick()
     End Sub
 
+    ' A new account with a co-debtor: its Credit Bureau → Automatic, saved with the given first
+    ' payment amount.
+    Private Shared Function Automatic(ByVal account As String, ByVal firstAmount As String) As List(Of OpenedForm)
+        Ui.Sql("INSERT INTO Accounts (Case_No, CODEBTOR1FIRSTNAME, CODEBTOR1LASTNAME, CODEBTOR1ADDRESS, CODEBTOR1CITY, CODEBTOR1STATE, CODEBTOR1ZIP) VALUES ('" & account & "', 'Ann', 'Lee', '1 Main St', 'Ogdenville', 'OR', '97000')")
+        Dim main = OpenMain(account)
+        Try
+            Return Press(main, main.CoBorrowerButton, New Dictionary(Of String, Action(Of Form)) From {
+                {"App.Placeholder.CoBorrowerForm", Sub(f) CType(f, App.Placeholder.CoBorrowerForm).Button7.PerformClick()},
+                {"Payments.RecordEntryForm", Sub(f) CType(f, Payments.RecordEntryForm).AutomaticButton.PerformClick()},
+                {"Payments.LoanCalculatorForm", Sub(f)
+                                                    Dim c = CType(f, Payments.LoanCalculatorForm)
+                                                    c.PAYMENTNUMBERBOX.Text = "3" : c.PAYMENTAMOUNTBOX.Text = firstAmount : c.FIRSTPAYMENTAMOUNTBOX.Text = "23.50"
+                                                    c.ImageButton1.PerformClick()
+                                                End Sub}})
+        Finally
+            Ui.Sql("DELETE FROM Accounts WHERE Case_No = '" & account & "'")
+        End Try
+    End Function
+
+    ' First Letters' Open for a MONITOR customer of the account, through the customer list's save to
+    ' SettlementForm2, saved with the given amount; the letters window goes to the given step once
+    ' its Open has returned.
+    Private Shared Function SettleLetters(ByVal account As String, ByVal amount As String, ByVal opened As Action(Of Payments.LetterForm)) As List(Of OpenedForm)
+        Dim main = OpenLetters(account, "MONITOR")
+        Try
+            Return Press(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
+                {"Payments.LetterForm", Sub(f)
+                                            CType(f, Payments.LetterForm).OpenButton.PerformClick()
+                                            opened(CType(f, Payments.LetterForm))
+                                        End Sub},
+                {"Payments.DataEntryForm", Sub(f) SaveCustomer(f, account)},
+                {"Payments.SettlementForm2", Sub(f)
+                                                 Dim s = CType(f, Payments.SettlementForm2)
+                                                 s.SETTLEMENTAMOUNTBOX.Text = amount
+                                                 s.ImageButton1.PerformClick()
+                                             End Sub}})
+        Finally
+            Ui.Sql("DELETE FROM CUSTOMERS WHERE COMPANY = '" & account & "'", "brirorix")
+        End Try
+    End Function
+
     <Fact>
     Public Sub CreditBureauAutomaticWritesTheRegionAndCity()
         Dim id As String = "A" & Now.Ticks.ToString()
-        Ui.Sql("INSERT INTO Accounts (Case_No, CODEBTOR1FIRSTNAME, CODEBTOR1LASTNAME, CODEBTOR1ADDRESS, CODEBTOR1CITY, CODEBTOR1STATE, CODEBTOR1ZIP) VALUES ('" & id & "', 'Ann', 'Lee', '1 Main St', 'Ogdenville', 'OR', '97000')")
-        Dim main = OpenMain(id)
-        Press(main, main.CoBorrowerButton, New Dictionary(Of String, Action(Of Form)) From {
-            {"App.Placeholder.CoBorrowerForm", Sub(f) CType(f, App.Placeholder.CoBorrowerForm).Button7.PerformClick()},
-            {"Payments.RecordEntryForm", Sub(f) CType(f, Payments.RecordEntryForm).AutomaticButton.PerformClick()},
-            {"Payments.LoanCalculatorForm", Sub(f)
-                                                Dim c = CType(f, Payments.LoanCalculatorForm)
-                                                c.PAYMENTNUMBERBOX.Text = "3" : c.PAYMENTAMOUNTBOX.Text = "23.50" : c.FIRSTPAYMENTAMOUNTBOX.Text = "23.50"
-                                                c.ImageButton1.PerformClick()
-                                            End Sub}})
-        Ui.Sql("DELETE FROM Accounts WHERE Case_No = '" & id & "'")
+        Automatic(id, "23.50")
         Assert.Equal(id & "N/" & id & "S", Ui.Sql("SELECT CONCAT(REGION, '/', CITY) FROM automaticpayments WHERE CUSTOMERID = '" & id & "'", "mimenia"))
     End Sub
 
@@ -52,22 +83,7 @@ Public Class Issue29aTests
     <Fact>
     Public Sub CreditBureauAutomaticRefusesAnEmptyFirstPayment()
         Dim id As String = NewId("E")
-        Ui.Sql("INSERT INTO Accounts (Case_No, CODEBTOR1FIRSTNAME, CODEBTOR1LASTNAME, CODEBTOR1ADDRESS, CODEBTOR1CITY, CODEBTOR1STATE, CODEBTOR1ZIP) VALUES ('" & id & "', 'Ann', 'Lee', '1 Main St', 'Ogdenville', 'OR', '97000')")
-        Dim main = OpenMain(id)
-        Dim seen As List(Of OpenedForm)
-        Try
-            seen = Answer(Sub() main.CoBorrowerButton.PerformClick(), New Dictionary(Of String, Action(Of Form)) From {
-                {"App.Placeholder.CoBorrowerForm", Sub(f) CType(f, App.Placeholder.CoBorrowerForm).Button7.PerformClick()},
-                {"Payments.RecordEntryForm", Sub(f) CType(f, Payments.RecordEntryForm).AutomaticButton.PerformClick()},
-                {"Payments.LoanCalculatorForm", Sub(f)
-                                                    Dim c = CType(f, Payments.LoanCalculatorForm)
-                                                    c.PAYMENTNUMBERBOX.Text = "3" : c.PAYMENTAMOUNTBOX.Text = "" : c.FIRSTPAYMENTAMOUNTBOX.Text = "23.50"
-                                                    c.ImageButton1.PerformClick()
-                                                End Sub}})
-        Finally
-            main.Hide()
-            Ui.Sql("DELETE FROM Accounts WHERE Case_No = '" & id & "'")
-        End Try
+        Dim seen = Automatic(id, "")
         Assert.Contains(seen, Function(o) o.Message = "The customer's first payment amount must be a number.")
         Assert.Equal(0, Count("SELECT COUNT(*) FROM automaticpayments WHERE CUSTOMERID = '" & id & "'", "mimenia"))
     End Sub
@@ -75,21 +91,8 @@ Public Class Issue29aTests
     <Fact>
     Public Sub FirstLettersSettlementWritesTheRegionCityAndDate()
         Dim id As String = "S" & Now.Ticks.ToString()
-        Dim main = OpenLetters(id, "MONITOR")
         Dim listed As Integer = -1
-        Press(main, main.FirstLettersButton, New Dictionary(Of String, Action(Of Form)) From {
-            {"Payments.LetterForm", Sub(f)
-                                        Dim letters = CType(f, Payments.LetterForm)
-                                        letters.OpenButton.PerformClick()
-                                        listed = letters.LetterGrid.VisibleRowCount
-                                    End Sub},
-            {"Payments.DataEntryForm", Sub(f) SaveCustomer(f, id)},
-            {"Payments.SettlementForm2", Sub(f)
-                                             Dim s = CType(f, Payments.SettlementForm2)
-                                             s.SETTLEMENTAMOUNTBOX.Text = "40"
-                                             s.ImageButton1.PerformClick()
-                                         End Sub}})
-        Ui.Sql("DELETE FROM CUSTOMERS WHERE COMPANY = '" & id & "'", "brirorix")
+        SettleLetters(id, "40", Sub(letters) listed = letters.LetterGrid.VisibleRowCount)
         Assert.Equal(id & "N/" & id & "S/" & id & "D", Ui.Sql("SELECT CONCAT(PNID, '/', NTXX, '/', TXXA) FROM payments WHERE LAM = '" & id & "'", "collectionsmax"))
         ' Issue 33: the letters grid, bound anew, holds the transactions row the save reloaded into its table.
         Assert.Equal(1, listed)
@@ -100,21 +103,7 @@ Public Class Issue29aTests
     <Fact>
     Public Sub FirstLettersSettlementRefusesAnAmountWithTwoDots()
         Dim id As String = NewId("D")
-        Dim main = OpenLetters(id, "MONITOR")
-        Dim seen As List(Of OpenedForm)
-        Try
-            seen = Answer(Sub() main.FirstLettersButton.PerformClick(), New Dictionary(Of String, Action(Of Form)) From {
-                {"Payments.LetterForm", Sub(f) CType(f, Payments.LetterForm).OpenButton.PerformClick()},
-                {"Payments.DataEntryForm", Sub(f) SaveCustomer(f, id)},
-                {"Payments.SettlementForm2", Sub(f)
-                                                 Dim s = CType(f, Payments.SettlementForm2)
-                                                 s.SETTLEMENTAMOUNTBOX.Text = "12..50"
-                                                 s.ImageButton1.PerformClick()
-                                             End Sub}})
-        Finally
-            main.Hide()
-        End Try
-        Ui.Sql("DELETE FROM CUSTOMERS WHERE COMPANY = '" & id & "'", "brirorix")
+        Dim seen = SettleLetters(id, "12..50", Sub(letters) Return)
         Assert.Contains(seen, Function(o) o.Message = "Payment amount invalid")
         Assert.Equal(0, Count("SELECT COUNT(*) FROM payments WHERE LAM = '" & id & "'", "collectionsmax"))
     End Sub

@@ -26,6 +26,16 @@ Public Class Issue29bTests
         End Try
     End Function
 
+    ' OpenReservation to the patient payment window, saved with the given monthly amount.
+    Private Shared Function PatientPayment(ByVal account As String, ByVal amount As String) As List(Of OpenedForm)
+        Return OpenReservation(account, "Patient", "Payments.PaymentForm",
+                               Sub(f)
+                                   Dim p = CType(f, Payments.PaymentForm)
+                                   p.PAYMENTNUMBERBOX.Text = "12" : p.PAYMENTAMOUNTBOX.Text = amount : p.FIRSTPAYMENTAMOUNTBOX.Text = "50"
+                                   p.ImageButton1.PerformClick()
+                               End Sub)
+    End Function
+
     <Fact>
     Public Sub ReservationSaveRunsToItsHiddenConnection()
         Dim seen = OpenReservation(NewId("R"), "Renewal", Nothing, Nothing)
@@ -36,12 +46,7 @@ Public Class Issue29bTests
     <Fact>
     Public Sub PatientPaymentSavesTheMainWindowBoxes()
         Dim id As String = NewId("P")
-        OpenReservation(id, "Patient", "Payments.PaymentForm",
-                        Sub(f)
-                            Dim p = CType(f, Payments.PaymentForm)
-                            p.PAYMENTNUMBERBOX.Text = "12" : p.PAYMENTAMOUNTBOX.Text = "150" : p.FIRSTPAYMENTAMOUNTBOX.Text = "50"
-                            p.ImageButton1.PerformClick()
-                        End Sub)
+        PatientPayment(id, "150")
         Dim saved = Ui.Sql("SELECT CONCAT_WS('/', UPDATER4, UPDATER8, UPDATER28) FROM accounts WHERE ID = '" & id & "'", "alphacorp")
         Ui.Sql("DELETE FROM accounts WHERE ID = '" & id & "'; DELETE FROM autonotes WHERE ACCOUNTNUM = '" & id & "'; DELETE FROM convos.notes WHERE ACCOUNTNUM = '" & id & "'", "alphacorp")
         Assert.Equal("Acme/555/Acme-Acme Two-a@b.c / 1 Main St-555", saved)
@@ -52,12 +57,7 @@ Public Class Issue29bTests
     <Fact>
     Public Sub PatientPaymentRefusesAnEmptyAmount()
         Dim id As String = NewId("Q")
-        Dim seen = OpenReservation(id, "Patient", "Payments.PaymentForm",
-                                   Sub(f)
-                                       Dim p = CType(f, Payments.PaymentForm)
-                                       p.PAYMENTNUMBERBOX.Text = "12" : p.PAYMENTAMOUNTBOX.Text = "" : p.FIRSTPAYMENTAMOUNTBOX.Text = "50"
-                                       p.ImageButton1.PerformClick()
-                                   End Sub)
+        Dim seen = PatientPayment(id, "")
         Assert.Contains(seen, Function(o) o.Message = "MUST INCLUDE A PAYMENT AMOUNT")
         Assert.Equal(0, Count("SELECT COUNT(*) FROM accounts WHERE ID = '" & id & "'", "alphacorp"))
     End Sub

@@ -148,13 +148,13 @@ Friend Module Jobs
     End Function
 
     ' Presses a main-window button through Answer: an exception is reported and the window goes on.
-    Sub Press(ByVal main As Dialer.MainForm, ByVal button As Button, ByVal steps As Dictionary(Of String, Action(Of Form)))
+    Function Press(ByVal main As Dialer.MainForm, ByVal button As Button, ByVal steps As Dictionary(Of String, Action(Of Form))) As List(Of OpenedForm)
         Try
-            Answer(Sub() button.PerformClick(), steps)
+            Return Answer(Sub() button.PerformClick(), steps)
         Finally
             main.Hide()
         End Try
-    End Sub
+    End Function
 
     ' An account id no other run has used.
     Function NewId(ByVal prefix As String) As String
