@@ -1,5 +1,4 @@
 Imports System.Text.RegularExpressions
-Imports System.Net ' IPAddress
 Imports System.Net.Sockets ' TcpClient
 Imports MySql.Data ' MySql
 Imports MySql.Data.MySqlClient ' MySqlConnection
