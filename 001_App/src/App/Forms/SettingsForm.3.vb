@@ -1,6 +1,0 @@
-Namespace App.Forms
-Partial Public NotInheritable Class SettingsForm
-    Inherits System.Windows.Forms.Form
-
-End Class
-End Namespace
