@@ -21,7 +21,7 @@ Partial Public NotInheritable Class ExportForm
 
     Friend WithEvents _titleLabel As System.Windows.Forms.Label
     Public Shared ResultTable As New DataTable
-    ' Module deletion (ExportForm.4.vb): the name to delete, how the list reloads, and the list.
+    ' Module deletion (ExportForm.ModuleRecords.vb): the name to delete, how the list reloads, and the list.
     Friend WithEvents ModuleNameBox As System.Windows.Forms.TextBox
     Friend WithEvents KeywordOption As System.Windows.Forms.RadioButton
     Friend WithEvents DateRangeOption As System.Windows.Forms.RadioButton

@@ -3,7 +3,7 @@ Namespace App.Export
         Inherits System.Windows.Forms.Form
 
         ''' <summary>
-        ''' LoadResults deletes one module name per pass (ExportForm.4.vb:130-134): after each
+        ''' LoadResults deletes one module name per pass (ExportForm.ModuleRecords.vb:130-134): after each
         ''' delete the list moves on to its next row.
         ''' </summary>
         Private Sub RefreshModuleList()

@@ -2,7 +2,7 @@ Namespace App.Forms2
 Partial Public NotInheritable Class DataContext
 
     ' Values other windows read and write through the class while client settings are open
-    ' (MainForm2.13-.18, App.Login.SalesEntryForm, ClientManagement.ClientEntryForm2/DebtEntryForm2).
+    ' (MainForm2's saves and checks, App.Login.SalesEntryForm, ClientManagement.ClientEntryForm2/DebtEntryForm2).
     Public Shared SharedBox1 As New TextBox
     Public Shared SharedBox2 As New TextBox
     Public Shared SharedBox3 As New TextBox

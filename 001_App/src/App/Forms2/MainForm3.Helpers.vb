@@ -4,7 +4,7 @@ Partial Public NotInheritable Class MainForm3
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' The field rules ask whether a normalised value is a number or a date (.12-.14).
+    ''' The field rules ask whether a normalised value is a number or a date (ApplyDateFormat, ComputeDateText, RunFilter).
     ''' </summary>
     Private Function IsNumericText(ByVal text As String) As Boolean
         Return IsNumeric(text)
@@ -16,7 +16,7 @@ Partial Public NotInheritable Class MainForm3
 
     ''' <summary>
     ''' Writes the table to the chosen file, one line of comma-separated values per row, the
-    ''' column names first. maxRows -1 writes every row (ImportFile, .16.vb:38).
+    ''' column names first. maxRows -1 writes every row (ImportFile, EventHandlers.vb:38).
     ''' </summary>
     Private Sub WriteTableToFile(ByVal fileName As String, ByVal table As DataTable, ByVal maxRows As Integer)
         Using writer As New StreamWriter(fileName)
@@ -31,7 +31,7 @@ Partial Public NotInheritable Class MainForm3
     End Sub
 
     ''' <summary>
-    ''' Steps the passes and timers call (.11.vb:462,468, .14.vb:758, .15.vb:20, .17.vb:841).
+    ''' Steps the passes and timers call (NormalizeFields.vb:462,468, RunFilter.vb:758, Timers.vb:20, ExportGridToExcel.vb:846).
     ''' Nothing in the files says what more they do: the rules above already fill ItemsList, and
     ''' the grid shows the table, so they move the display to the current row.
     ''' </summary>

@@ -8,7 +8,7 @@ Partial Public NotInheritable Class ExcelExportForm
     End Sub
 
     ''' <summary>
-    ''' Runs once the export is saved (ExcelExportForm.2.vb:1398): opens the saved workbook, the
+    ''' Runs once the export is saved (ExcelExportForm.ExportToExcel.vb:1404): opens the saved workbook, the
     ''' file the export wrote under the same lookup.
     ''' </summary>
     Private Sub CopyFilesAndLaunch()
