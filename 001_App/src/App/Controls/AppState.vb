@@ -1,6 +1,6 @@
 Namespace App.Controls
 ''' <summary>
-''' Values shared by the 001 windows after sign-in. Written for issue 3 from its readers; it holds
+''' Values shared by the 001 windows after sign-in. Written from its readers; it holds
 ''' only the members they use. The sign-in's window is App.LinkEditor.MainMenuForm.
 ''' </summary>
 Public NotInheritable Class AppState

@@ -3,7 +3,7 @@ Imports App.Controls
 
 Namespace App.Export
 ''' <summary>
-''' The letters library module of the main window (its first button). Written for issue 3 from
+''' The letters library module of the main window (its first button). Written from
 ''' its children, LetterForm and ItemEditForm, which read and refill the shared members below.
 ''' </summary>
 Public NotInheritable Class FirstMenuDialog

@@ -4,7 +4,7 @@ Imports App.Controls
 Namespace App.LinkEditor
 ''' <summary>
 ''' The shortcuts module of the main window (its ninth button): users, logos and web links.
-''' Written for issue 3 from its children, PasswordForm and LoginForm (the user manager), and
+''' Written from its children, PasswordForm and LoginForm (the user manager), and
 ''' LinkEditorForm and EMAIL_CON, which read and refill the lists below and AppState's; it also
 ''' opens the user creation and access profiles, the licence agreement, the super admin lookup
 ''' tables, the co-debtor/attorney agreements and the template update (App.Ui.UpdaterForm).

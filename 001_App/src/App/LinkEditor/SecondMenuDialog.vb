@@ -3,7 +3,7 @@ Imports App.Controls
 
 Namespace App.LinkEditor
 ''' <summary>
-''' The status module of the main window (its second button). Written for issue 3 from its
+''' The status module of the main window (its second button). Written from its
 ''' children, StatusEditForm and StatusForm, which read the choices and refill the lists below.
 ''' </summary>
 Public NotInheritable Class SecondMenuDialog

@@ -1,6 +1,6 @@
 Namespace App.Login
 ''' <summary>
-''' The daily run module of the main window (its fourth button). Written for issue 3: it only
+''' The daily run module of the main window (its fourth button). It only
 ''' opens its windows: the letters generation library, the daily entry screens of App.Login,
 ''' the collections reports, the portfolios (which open the client and debt edit windows of
 ''' ClientManagement), the contact calls and the dockets.
