@@ -47,15 +47,15 @@ Public Class Issue25cTests
         Jobs.SignIn()
         Dim member As New App.Forms2.MainForm2
         member.FilteredInputBox04.Text = "Ann" : member.InputBox02.Text = "Lee" : member.InputBox01.Text = "1 Main St" : member.InputBox03.Text = "Springfield"
-        Assert.Contains("SaveContactEntry", StopOf(member, "OnResetButtonClick"))
+        Assert.Contains("SaveContactEntry", StopOf(member, "OnPollTimerTick"))
         member.InputBox03.Text = ""
         App.Forms2.MainForm2.SharedValue2 = "Monthly"
         member.txbCurrentAR.Text = "10"
-        Assert.Contains("SaveManagerEntry", StopOf(member, "OnResetButtonClick"))
+        Assert.Contains("SaveManagerEntry", StopOf(member, "OnPollTimerTick"))
         App.Forms2.MainForm2.SharedValue2 = "Generic"
         App.Forms2.MainForm2.ScanState = "Scanned"
         member.txbCurrentAR.Text = "10"
-        Assert.Contains("SaveScanEntry", StopOf(member, "OnResetButtonClick"))
+        Assert.Contains("SaveScanEntry", StopOf(member, "OnPollTimerTick"))
         member.Dispose()
     End Sub
 

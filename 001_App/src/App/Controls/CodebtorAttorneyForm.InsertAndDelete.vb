@@ -301,7 +301,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
     ''' <summary>
     ''' Whenever the checkbox changes, the combo's Enabled state follows its Checked state.
     ''' </summary>
-    Private Sub SyncFirstControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableComboCheckBox.CheckedChanged
+    Private Sub SyncComboBox1Enabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableComboCheckBox.CheckedChanged
         If EnableComboCheckBox.Checked Then
             ComboBox1.Enabled = True
         Else
@@ -309,7 +309,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         End If
     End Sub
 
-    Private Sub SyncSecondControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableOption2CheckBox.CheckedChanged
+    Private Sub SyncOptionBox2Enabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableOption2CheckBox.CheckedChanged
         If EnableOption2CheckBox.Checked Then
             OptionBox2.Enabled = True
         Else
@@ -317,7 +317,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         End If
     End Sub
 
-    Private Sub SyncThirdControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableOption3CheckBox.CheckedChanged
+    Private Sub SyncOptionBox3Enabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableOption3CheckBox.CheckedChanged
         If EnableOption3CheckBox.Checked Then
             OptionBox3.Enabled = True
         Else
@@ -325,7 +325,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         End If
     End Sub
 
-    Private Sub SyncFourthControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableCategoryCheckBox.CheckedChanged
+    Private Sub SyncCategoryComboEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableCategoryCheckBox.CheckedChanged
         If EnableCategoryCheckBox.Checked Then
             CategoryCombo.Enabled = True
         Else
@@ -333,7 +333,7 @@ Partial Public NotInheritable Class CodebtorAttorneyForm
         End If
     End Sub
 
-    Private Sub SyncFifthControlEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableTypeCheckBox.CheckedChanged
+    Private Sub SyncTypeComboEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EnableTypeCheckBox.CheckedChanged
         If Me.EnableTypeCheckBox.Checked Then
             TypeCombo.Enabled = True
         Else

@@ -21,7 +21,7 @@ Partial Public NotInheritable Class LogViewerForm
     ''' Runs once on form load. It builds the read-only column styles, loads this client's notes and
     ''' binds the detail boxes.
     ''' </summary>
-    Private Sub ButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Dim dTableStyle As New DataGridTableStyle
         dTableStyle.AlternatingBackColor = Color.GhostWhite

@@ -126,11 +126,11 @@ Partial Public NotInheritable Class SettingsForm
         reminder.ShowDialog()
     End Sub
 
-    Private Sub OnFirstLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles PromisesLinkLabel.LinkClicked
+    Private Sub OnPromisesLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles PromisesLinkLabel.LinkClicked
         Process.Start(Global.ResourceStrings.LookupTables2.GetString(393197546))
     End Sub
 
-    Private Sub OnSecondLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles InterestLinkLabel.LinkClicked
+    Private Sub OnInterestLinkClicked(sender As Object, e As LinkLabelLinkClickedEventArgs) Handles InterestLinkLabel.LinkClicked
         Process.Start(Global.ResourceStrings.StringTable.GetString(393197553))
     End Sub
 

@@ -21,7 +21,7 @@ Partial Public NotInheritable Class SettingsForm
     ''' This runs on the form's Load event. It counts the configuration rows, seeds one row when
     ''' there are none, and otherwise loads the existing rows for editing.
     ''' </summary>
-    Private Sub OnConnectClick(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
+    Private Sub LoadOrSeedConfiguration(ByVal sender As Object, ByVal e As EventArgs) Handles MyBase.Load
 
         Dim conn As MySqlConnection = New MySqlConnection
         Dim cmdQuery As MySqlCommand = New MySqlCommand

@@ -242,7 +242,7 @@ Partial Public NotInheritable Class MainForm
     ''' Has the standard event handler signature and does nothing, so any event attached to it has
     ''' no effect.
     ''' </summary>
-    Private Sub HandleIgnoredEvent(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelActionButton.Click
+    Private Sub OnCancelActionClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CancelActionButton.Click
 
     End Sub
 End Class

@@ -56,7 +56,7 @@ Partial Public NotInheritable Class MainForm
     '** Events To Add Code
     '**************************************************************************
 
-    Private Sub StopFirstTimer(ByVal sender As Object, ByVal e As System.EventArgs) Handles PollTimer.Tick
+    Private Sub OnPollTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PollTimer.Tick
 
         ' Stopped before validating so the file is validated once per pick rather than on every
         ' tick.
@@ -64,7 +64,7 @@ Partial Public NotInheritable Class MainForm
         ValidateFile()
     End Sub
 
-    Private Sub StopSecondTimer(ByVal sender As Object, ByVal e As System.EventArgs) Handles refreshTimer2.Tick
+    Private Sub OnRefreshTimer2Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles refreshTimer2.Tick
 
         refreshTimer2.Stop()
         ExportToFile()

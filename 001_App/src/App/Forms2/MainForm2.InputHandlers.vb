@@ -158,7 +158,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub OnFilterKeyPressAlternate(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ReportBox.KeyPress
+    Private Sub OnReportKeyPress(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ReportBox.KeyPress
 
 
         Dim keyChar As Char

@@ -12,7 +12,7 @@ Partial Public NotInheritable Class MainForm2
     ''' The timer is stopped first so this tick runs only once per save cycle. The status line is
     ''' shown before the save starts.
     ''' </summary>
-    Private Sub OnPhaseOneTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
+    Private Sub OnRefreshTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles RefreshTimer.Tick
         RefreshTimer.Stop()
         StatusLabel.Visible = True
         StatusLabel.Text = LookupTables2.GetText(393196130)
@@ -24,7 +24,7 @@ Partial Public NotInheritable Class MainForm2
     ''' begins. The timestamp log is written last, and only then does DelayTimer hand off to
     ''' OnCheckpointTimerTick.
     ''' </summary>
-    Private Sub OnResetButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PollTimer.Tick
+    Private Sub OnPollTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PollTimer.Tick
         PollTimer.Stop()
         StatusLabel.Text = LookupTables.GetString(393196261)
         ValidateAndSaveFields()
@@ -47,7 +47,7 @@ Partial Public NotInheritable Class MainForm2
 
     ''' <summary>
     ''' Both branches end at AutoSaveTimer and therefore at OnFinishTimerTick. When YearlyCheck is
-    ''' checked, the cycle first passes through OnSecondTimerTick, which runs YearlyClear.
+    ''' checked, the cycle first passes through OnClockTimerTick, which runs YearlyClear.
     ''' </summary>
     Private Sub OnCheckpointTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles DelayTimer.Tick
         DelayTimer.Stop()
@@ -61,7 +61,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnSecondTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClockTimer.Tick
+    Private Sub OnClockTimerTick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClockTimer.Tick
         ClockTimer.Stop()
         YearlyClear()
         AutoSaveTimer.Start()

@@ -14,7 +14,7 @@ Namespace App.Forms2
             Me.Hide()
         End Sub
 
-        Private Sub OnSecondTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles AutoSaveTimer.Tick
+        Private Sub OnAutoSaveTimerTick(ByVal sender As Object, ByVal e As EventArgs) Handles AutoSaveTimer.Tick
             ' Same one-shot pattern: one scheduled run per timer start.
             AutoSaveTimer.Stop()
             RunScheduledTask()
