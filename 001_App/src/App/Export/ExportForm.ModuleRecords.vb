@@ -17,7 +17,7 @@ Namespace App.Export
             command.CommandText = "DELETE from servermodules where Name = @MyName"
             ' The name is sent untrimmed, even though only the trimmed text was checked for being
             ' empty.
-            command.Parameters.Add("@MyName", CType(ModuleNameBox.Text, String))
+            command.Parameters.Add("@MyName", ModuleNameBox.Text)
 
             ' Only MySqlException is caught here; any other exception propagates, but Finally
             ' still runs.
@@ -96,7 +96,7 @@ Namespace App.Export
 
             command.Connection = connection
             command.CommandText = "DELETE from accessmodules where Name = @MyName"
-            command.Parameters.Add("@MyName", CType(ModuleNameBox.Text, String))
+            command.Parameters.Add("@MyName", ModuleNameBox.Text)
 
             Try
                 connection.Open()

@@ -104,8 +104,7 @@ Public NotInheritable Class UpdaterForm
 
             If versionFileExists = True Then
 
-                Dim path As String = versionFilePath
-                Dim reader As StreamReader = File.OpenText(path)
+                Dim reader As StreamReader = File.OpenText(versionFilePath)
                 RemoteVersion = reader.ReadToEnd()
                 reader.Close()
 
@@ -153,8 +152,7 @@ Public NotInheritable Class UpdaterForm
 
         Dim localVersionPath As String = Application.StartupPath & StringTable.Ⴃ(393197496)
 
-        Dim versionFile As String = localVersionPath
-        Dim reader As StreamReader = File.OpenText(versionFile)
+        Dim reader As StreamReader = File.OpenText(localVersionPath)
         Dim localVersion As String = reader.ReadToEnd()
         reader.Close()
 
