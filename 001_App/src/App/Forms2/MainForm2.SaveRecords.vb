@@ -225,7 +225,7 @@ Partial Public NotInheritable Class MainForm2
     ''' <summary>
     ''' Runs SaveRecordFive at most once per call, and only when CurrentStep is not "Generic".
     ''' </summary>
-    Private Sub RepeatStepUntilDone()
+    Private Sub SaveRecordFiveUnlessGeneric()
 
         If MainForm2.CurrentStep <> "Generic" Then
 
@@ -269,7 +269,7 @@ Partial Public NotInheritable Class MainForm2
     ''' Runs SaveScanEntry once when ScanState is anything other than "Maintenance Charge",
     ''' including Nothing.
     ''' </summary>
-    Private Sub WaitSaveLoopB()
+    Private Sub SaveScanEntryUnlessMaintenance()
 
         If MainForm2.ScanState <> "Maintenance Charge" Then
             Call SaveScanEntry()
@@ -281,7 +281,7 @@ Partial Public NotInheritable Class MainForm2
     ''' Runs SaveManagerEntry once when SharedValue2 is anything other than "Generic", including
     ''' Nothing.
     ''' </summary>
-    Private Sub WaitSaveLoopA()
+    Private Sub SaveManagerEntryUnlessGeneric()
         If MainForm2.SharedValue2 <> "Generic" Then
             Call SaveManagerEntry()
         End If
