@@ -1251,7 +1251,7 @@ CREATE TABLE IF NOT EXISTS `COLLECTIONS_DALNOBEX_STATEMENT_SUMMARY` (COLLECTIONS
 -- What the reached windows' plain SQL still named.
 -- Utilities' Sort By (App.Dialogs.EditDialog) reads CLIENT of the login user's database.
 CREATE TABLE IF NOT EXISTS `root`.`CLIENT` (`ORDERR` VARCHAR(255) NULL, `TYPERFIELD` VARCHAR(255) NULL, `ORDERRTYPE` VARCHAR(255) NULL, `CLIENTCODES` VARCHAR(255) NULL) CHARACTER SET utf8mb4;
--- Super Admin's past-due list for a date (App.Dialogs.MainForm.15.vb).
+-- Super Admin's past-due list for a date (App/Dialogs/MainForm.DueDateResults.vb).
 CREATE TABLE IF NOT EXISTS `root`.`pastdue` (`TransactionID` VARCHAR(255) NULL, `Rname` VARCHAR(255) NULL, `AccountNo` VARCHAR(255) NULL, `AccountBalance` DECIMAL(14,2) NULL, `dateclosed` VARCHAR(255) NULL, `Branch` VARCHAR(255) NULL, `Pastdue` VARCHAR(255) NULL, `Principal` VARCHAR(255) NULL, `InterestRate` VARCHAR(255) NULL, `UnearnedInterest` VARCHAR(255) NULL, `Acceleration` VARCHAR(255) NULL, `PCN` VARCHAR(255) NULL, `Level` INT NULL, `Status` VARCHAR(255) NULL, `OpenDate` DATE NULL) CHARACTER SET utf8mb4;
 CREATE TABLE IF NOT EXISTS `root`.`transactions` (`ID` VARCHAR(255) NULL, `TransactionID` VARCHAR(255) NULL, `Address` VARCHAR(255) NULL, `LTerms` VARCHAR(255) NULL, `TAmount` VARCHAR(255) NULL, `Contact` VARCHAR(255) NULL) CHARACTER SET utf8mb4;
 CREATE TABLE IF NOT EXISTS `root`.`accountinformation` (`AccountNo` VARCHAR(255) NULL, `Branch` VARCHAR(255) NULL) CHARACTER SET utf8mb4;

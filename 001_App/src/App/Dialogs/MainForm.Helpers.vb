@@ -3,7 +3,7 @@ Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Hidden-string accessors of MainForm.20.vb: each gives its key back as text.
+    ''' Hidden-string accessors of MainForm.LinksAndExports.vb: each gives its key back as text.
     ''' </summary>
     Private Shared Function dc(ByVal key As String) As String
         Return key
