@@ -2794,7 +2794,7 @@ Partial Public NotInheritable Class MainForm
         Me.LayoutPanel.Dock = System.Windows.Forms.DockStyle.Fill
         Me.Controls.Add(Me.LayoutPanel)
         ' LoadGridData selects item 0 of these lists; ModeComboBox's nine items are the fields its
-        ' index picks (MainForm.25.vb), ModeComboBox2's the two bases of the share.
+        ' index picks (MainForm.SearchAndTotals.vb), ModeComboBox2's the two bases of the share.
         Me.TypeBox.Items.AddRange(New Object() {"Type"})
         Me.ModeComboBox.Items.AddRange(New Object() {"Discount", "Tax", "Fee", "Log", "Freight", "Subtotal", "Weight", "Volume", "Primary"})
         Me.ModeComboBox2.Items.AddRange(New Object() {"Total", "Status"})
