@@ -1,6 +1,0 @@
-Namespace App.Grids
-Partial Public NotInheritable Class MainForm
-    Inherits System.Windows.Forms.Form
-
-End Class
-End Namespace
