@@ -113,7 +113,7 @@ Public Class Issue10Tests
     <Fact>
     Public Sub SortSettingsLoadStopsAtItsHiddenConnection()
         SignIn()
-        Dim ex = Assert.ThrowsAny(Of Exception)(Sub() Ui.Invoke(New App.Dialogs.MainForm2, "OnSaveClick", Nothing, EventArgs.Empty))
+        Dim ex = Assert.ThrowsAny(Of Exception)(Sub() Ui.Invoke(New App.Dialogs.MainForm2, "MainForm2_Load", Nothing, EventArgs.Empty))
         Assert.IsType(Of ArgumentException)(ex.InnerException)
     End Sub
 

@@ -96,7 +96,7 @@ Public Class Issue11Tests
         Import(grids, WriteCsv({New String() {"1", "1/1/2020", "1"}, New String() {"2", "1/1/2020", "2"}}))
         Dim target As String = Path.Combine(Path.GetTempPath(), "issue11-export-" & Guid.NewGuid().ToString("N") & ".csv")
         grids.SaveDialog01.FileName = target
-        Ui.Run(Sub() Ui.Invoke(grids, "OnExportClick", Nothing, EventArgs.Empty), Function(s) s.Count > 0)
+        Ui.Run(Sub() Ui.Invoke(grids, "Timer04_Tick", Nothing, EventArgs.Empty), Function(s) s.Count > 0)
         Assert.Equal(3, System.IO.File.ReadAllLines(target).Length)
         grids.Close()
     End Sub

@@ -116,7 +116,7 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnTimerStopClick(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshTimer2.Tick
+    Private Sub RefreshTimer2_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshTimer2.Tick
         Me.RefreshTimer2.Stop()
         ' The manager list is reloaded for the branch selected in SortComboBox each time the timer
         ' is stopped.
@@ -367,7 +367,7 @@ Partial Public NotInheritable Class MainForm
         End Try
     End Sub
 
-    Private Sub OnSecondaryStopClick(ByVal sender As Object, ByVal e As EventArgs) Handles UsersTimer.Tick
+    Private Sub UsersTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles UsersTimer.Tick
         ' The user list is reloaded for the branch in BranchComboBox each time the timer is
         ' stopped.
         Me.UsersTimer.Stop()

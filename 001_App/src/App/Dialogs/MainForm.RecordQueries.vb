@@ -61,12 +61,12 @@ Partial Public NotInheritable Class MainForm
 
     End Sub
 
-    Private Sub OnStartButtonClick(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshTimer.Tick
+    Private Sub RefreshTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshTimer.Tick
         RefreshTimer.Stop()
         LoadAllRecords()
     End Sub
 
-    Private Sub OnStopButtonClick(ByVal sender As Object, ByVal e As EventArgs) Handles AutoSaveTimer.Tick
+    Private Sub AutoSaveTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles AutoSaveTimer.Tick
         AutoSaveTimer.Stop()
         ProcessPendingRecords()
     End Sub

@@ -12,7 +12,7 @@ Partial Public NotInheritable Class MainForm
     ''' Stopping first means no later tick repeats the work. The search then runs once more with the
     ''' current box values.
     ''' </summary>
-    Private Sub OnStopTimerClick(ByVal sender As Object, ByVal e As EventArgs) Handles AutoSearchTimer.Tick
+    Private Sub AutoSearchTimer_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles AutoSearchTimer.Tick
         AutoSearchTimer.Stop()
         PerformAutoSearch()
     End Sub

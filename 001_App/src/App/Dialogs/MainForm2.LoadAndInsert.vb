@@ -14,7 +14,7 @@ Partial Public NotInheritable Class MainForm2
     ''' Runs on the form's Load event, not on a click. It checks whether the record exists, inserts
     ''' a blank one if it doesn't, and in both cases ends by calling LoadData.
     ''' </summary>
-    Private Sub OnSaveClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm2_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim dbConnection As New MySqlConnection()
         Dim dbDataAdapter As New MySqlDataAdapter()
         Dim dbCommand As New MySqlCommand()
@@ -68,7 +68,7 @@ Partial Public NotInheritable Class MainForm2
         ' rather than as a database NULL.
         Dim emptyValue As [String] = DBNull.Value.ToString()
 
-        ' This is built the same way as the connection string in OnSaveClick. Any change to one
+        ' This is built the same way as the connection string in MainForm2_Load. Any change to one
         ' must be made in the other too.
         Dim connectionString As [String] = App.Lookup.Lexicon.GetString(393197360) & App.Controls.LoginForm._lastServerBox.Text & App.Lookup.LookupTables5.GetString(393197360) & App.Controls.LoginForm._lastUserBox.Text & App.Lookup.LookupTables5.GetString(393197367) & App.Controls.LoginForm._lastPasswordBox.Text & App.Lookup.LookupTables5.GetString(393197366)
 

@@ -131,7 +131,7 @@ Namespace App.Grids
 
         End Sub
 
-        Private Sub HandleAboutClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClockTimer.Tick
+        Private Sub ClockTimer_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles ClockTimer.Tick
             ' The clock timer is stopped here and is not restarted in this handler.
             ClockTimer.Stop()
             ErrorLabel.BackColor = Color.WhiteSmoke

@@ -75,20 +75,20 @@ Partial Public NotInheritable Class MainForm
         RecordGrid.Select(0)
 
     End Sub
-    Private Sub OnStopTimerClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer01.Tick
+    Private Sub Timer01_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer01.Tick
 
         Timer01.Stop()
         ConfigureControls()
 
     End Sub
-    Private Sub OnPauseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer02.Tick
+    Private Sub Timer02_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer02.Tick
 
         Timer02.Stop()
 
         ProcessPendingStep()
 
     End Sub
-    Private Sub OnResumeClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer03.Tick
+    Private Sub Timer03_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer03.Tick
         Timer03.Stop()
         Timer02.Start()
 
@@ -133,13 +133,13 @@ Partial Public NotInheritable Class MainForm
         SaveDialog01.Filter = "Excel Files|*.xls"
         SaveDialog01.OverwritePrompt = False
         If SaveDialog01.ShowDialog = System.Windows.Forms.DialogResult.OK Then
-            ' The wait cursor stays until OnExportClick resets it.
+            ' The wait cursor stays until Timer04_Tick resets it.
             Me.Cursor = System.Windows.Forms.Cursors.WaitCursor
             Timer04.Start()
         End If
     End Sub
 
-    Private Sub OnExportClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer04.Tick
+    Private Sub Timer04_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer04.Tick
         Timer04.Stop()
         ExportToCsv(SaveDialog01.FileName, Records, -1)
         Me.Cursor = System.Windows.Forms.Cursors.Default

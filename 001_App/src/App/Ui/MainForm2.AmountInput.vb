@@ -53,12 +53,12 @@ Partial Public NotInheritable Class MainForm2
         Me.Hide()
     End Sub
 
-    Private Sub OnStopButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnimationTimer.Tick
+    Private Sub AnimationTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AnimationTimer.Tick
         AnimationTimer.Stop()
         ValidateEntries()
     End Sub
 
-    Private Sub OnStopAllButtonClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoSaveTimer.Tick
+    Private Sub AutoSaveTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AutoSaveTimer.Tick
         AutoSaveTimer.Stop()
         InsertNote()
         SaveSubscription()

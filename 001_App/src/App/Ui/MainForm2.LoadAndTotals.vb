@@ -10,7 +10,7 @@ Partial Public NotInheritable Class MainForm2
     ''' one text. Any other value must be numeric, because CDbl throws InvalidCastException and
     ''' nothing here catches it.
     ''' </summary>
-    Private Sub OnRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub MainForm2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         If Global.Billing.MainForm.EntryTextBox78.Text.Trim = MessageTexts.FifthErrorTexts.GetText(393197341) Then
             Label3.Text = CaptionTexts.ErrorCaptions.GetText(1577520804)
         Else
