@@ -77,7 +77,7 @@ Public Class Issue21Tests
     <Fact>
     Public Sub SortByOpensOnTheClientTable()
         Dim utilities = OpenModule("TenthMenuButton", "App.Dialogs.MainForm2")
-        Dim seen = Ui.Run(Sub() Ui.Invoke(utilities, "EditItem01", utilities, EventArgs.Empty), Function(s) Ui.Opened(s, "App.Dialogs.EditDialog"))
+        Dim seen = Ui.Run(Sub() Ui.Invoke(utilities, "Btn123Gen_Click", utilities, EventArgs.Empty), Function(s) Ui.Opened(s, "App.Dialogs.EditDialog"))
         Assert.True(Ui.Opened(seen, "App.Dialogs.EditDialog"))
         Assert.DoesNotContain(seen, Function(o) o.Message IsNot Nothing)
         utilities.Close()

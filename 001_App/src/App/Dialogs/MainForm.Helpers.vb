@@ -31,7 +31,7 @@ Partial Public NotInheritable Class MainForm
     ''' Runs the search by name once more with the current box values.
     ''' </summary>
     Private Sub PerformAutoSearch()
-        OnSearchClick2(Me, EventArgs.Empty)
+        SubmitButton_Click(Me, EventArgs.Empty)
     End Sub
 
     ''' <summary>

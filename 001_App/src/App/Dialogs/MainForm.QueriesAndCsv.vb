@@ -165,7 +165,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub OnExportTimerTick2(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CsvExportTimer.Tick
+    Private Sub CsvExportTimer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CsvExportTimer.Tick
         CsvExportTimer.Stop()
         ExportToFileAndNotify()
     End Sub

@@ -24,7 +24,7 @@ Partial Public NotInheritable Class MainForm
         RefreshRowCount()
     End Sub
 
-    Private Sub OnSearchClick2(ByVal sender As Object, ByVal e As EventArgs) Handles SubmitButton.Click
+    Private Sub SubmitButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles SubmitButton.Click
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter

@@ -122,7 +122,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem01(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Gen.Click
+    Private Sub Btn123Gen_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Gen.Click
 
 
         LookupResult = LookupTables.GetString(393195709)
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem02(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123AccDate.Click
+    Private Sub Btn123AccDate_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123AccDate.Click
 
 
         LookupResult = LookupTables2.GetString(393195645)
@@ -153,7 +153,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem03(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123DoB.Click
+    Private Sub Btn123DoB_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123DoB.Click
         LookupResult = StringTable.GetString(393195617)
         PrimaryTextBox = EditorTextBox31
         SecondaryTextBox = KeyTextBox
@@ -167,7 +167,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem04(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Ins1.Click
+    Private Sub Btn123Ins1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Ins1.Click
         LookupResult = LookupTables5.GetString(393195547)
         PrimaryTextBox = EditorTextBox30
         SecondaryTextBox = KeyTextBox
@@ -180,7 +180,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem05(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Ins2.Click
+    Private Sub Btn123Ins2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Ins2.Click
         LookupResult = LookupTables4.GetString(393195754)
         PrimaryTextBox = EditorTextBox29
         SecondaryTextBox = KeyTextBox
@@ -192,7 +192,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem06(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Ins3.Click
+    Private Sub Btn123Ins3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Ins3.Click
         LookupResult = LookupTables3.GetString(393195647)
         PrimaryTextBox = EditorTextBox28
         SecondaryTextBox = KeyTextBox
@@ -205,7 +205,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem07(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Ins11.Click
+    Private Sub Btn123Ins11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Ins11.Click
         LookupResult = Messages.StringTables.GetString(1577520982)
         PrimaryTextBox = EditorTextBox27
         SecondaryTextBox = KeyTextBox
@@ -218,7 +218,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem08(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Ins12.Click
+    Private Sub Btn123Ins12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Ins12.Click
         LookupResult = LookupTables7.GetString(393195561)
         PrimaryTextBox = EditorTextBox26
         SecondaryTextBox = KeyTextBox
@@ -231,7 +231,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem09(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn1Tel1.Click
+    Private Sub btn1Tel1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn1Tel1.Click
         LookupResult = Lexicon.GetString(393195527)
         PrimaryTextBox = EditorTextBox25
         SecondaryTextBox = KeyTextBox
@@ -244,7 +244,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem10(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn1Zip1.Click
+    Private Sub btn1Zip1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn1Zip1.Click
         LookupResult = LookupTables6.GetString(393195530)
         PrimaryTextBox = EditorTextBox24
         SecondaryTextBox = KeyTextBox
@@ -257,7 +257,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem11(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton04.Click
+    Private Sub ActionButton04_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton04.Click
         LookupResult = LookupTables.GetString(393197383)
         PrimaryTextBox = EditorTextBox23
         SecondaryTextBox = KeyTextBox
@@ -270,7 +270,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem12(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton03.Click
+    Private Sub ActionButton03_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton03.Click
         LookupResult = LookupTables2.GetString(393195633)
         PrimaryTextBox = EditorTextBox22
         SecondaryTextBox = KeyTextBox
@@ -283,7 +283,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem13(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton02.Click
+    Private Sub ActionButton02_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton02.Click
         LookupResult = StringTable.GetString(393195616)
         PrimaryTextBox = EditorTextBox21
         SecondaryTextBox = KeyTextBox
@@ -296,7 +296,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem14(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button12.Click
+    Private Sub Button12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button12.Click
         LookupResult = LookupTables5.GetString(393195545)
         PrimaryTextBox = EditorTextBox20
         SecondaryTextBox = KeyTextBox
@@ -310,7 +310,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem15(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn1Street1.Click
+    Private Sub Btn1Street1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn1Street1.Click
         LookupResult = LookupTables4.GetString(393195753)
         PrimaryTextBox = EditorTextBox19
         SecondaryTextBox = KeyTextBox
@@ -324,7 +324,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem16(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton09.Click
+    Private Sub ActionButton09_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton09.Click
         LookupResult = LookupTables3.GetString(393197483)
         PrimaryTextBox = EditorTextBox18
         SecondaryTextBox = KeyTextBox
@@ -337,7 +337,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem17(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton08.Click
+    Private Sub ActionButton08_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton08.Click
         LookupResult = Messages.StringTables.GetString(1577519172)
         PrimaryTextBox = EditorTextBox17
         SecondaryTextBox = KeyTextBox
@@ -350,7 +350,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem18(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton07.Click
+    Private Sub ActionButton07_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton07.Click
         LookupResult = LookupTables7.GetString(393195565)
         PrimaryTextBox = EditorTextBox16
         SecondaryTextBox = KeyTextBox
@@ -363,7 +363,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem19(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton06.Click
+    Private Sub ActionButton06_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton06.Click
         LookupResult = Lexicon.GetString(393195525)
         PrimaryTextBox = EditorTextBox15
         SecondaryTextBox = KeyTextBox
@@ -376,7 +376,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem20(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton05.Click
+    Private Sub ActionButton05_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton05.Click
         LookupResult = LookupTables6.GetString(393195534)
         PrimaryTextBox = EditorTextBox14
         SecondaryTextBox = KeyTextBox
@@ -389,7 +389,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem21(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMiddleRow1.Click
+    Private Sub btnMiddleRow1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMiddleRow1.Click
         LookupResult = LookupTables.GetString(393197382)
         PrimaryTextBox = EditorTextBox13
         SecondaryTextBox = KeyTextBox
@@ -402,7 +402,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem22(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMiddleRow2.Click
+    Private Sub btnMiddleRow2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnMiddleRow2.Click
         LookupResult = LookupTables2.GetString(393195637)
         PrimaryTextBox = EditorTextBox12
         SecondaryTextBox = KeyTextBox
@@ -415,7 +415,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem23(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton27.Click
+    Private Sub ActionButton27_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton27.Click
         LookupResult = StringTable.GetString(393195623)
         PrimaryTextBox = EditorTextBox11
         SecondaryTextBox = KeyTextBox
@@ -428,7 +428,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem24(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton26.Click
+    Private Sub ActionButton26_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton26.Click
         LookupResult = LookupTables5.GetString(393195551)
         PrimaryTextBox = EditorTextBox10
         SecondaryTextBox = KeyTextBox
@@ -441,7 +441,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem25(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton25.Click
+    Private Sub ActionButton25_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton25.Click
         LookupResult = LookupTables4.GetString(393195752)
         PrimaryTextBox = EditorTextBox09
         SecondaryTextBox = KeyTextBox
@@ -454,7 +454,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem26(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton24.Click
+    Private Sub ActionButton24_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton24.Click
         LookupResult = LookupTables3.GetString(393197482)
         PrimaryTextBox = EditorTextBox08
         SecondaryTextBox = KeyTextBox
@@ -467,7 +467,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem27(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton23.Click
+    Private Sub ActionButton23_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton23.Click
         LookupResult = Messages.StringTables.GetString(1577519173)
         PrimaryTextBox = EditorTextBox07
         SecondaryTextBox = KeyTextBox
@@ -480,7 +480,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem28(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton22.Click
+    Private Sub ActionButton22_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton22.Click
         LookupResult = LookupTables7.GetString(393195553)
         PrimaryTextBox = EditorTextBox06
         SecondaryTextBox = KeyTextBox
@@ -493,7 +493,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem29(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton21.Click
+    Private Sub ActionButton21_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton21.Click
         LookupResult = Lexicon.GetString(393195643)
         PrimaryTextBox = EditorTextBox05
         SecondaryTextBox = KeyTextBox
@@ -506,7 +506,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem30(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton20.Click
+    Private Sub ActionButton20_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton20.Click
         LookupResult = LookupTables6.GetString(393195522)
         PrimaryTextBox = EditorTextBox04
         SecondaryTextBox = KeyTextBox
@@ -519,7 +519,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem31(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton19.Click
+    Private Sub ActionButton19_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton19.Click
         LookupResult = LookupTables.GetString(393197381)
         PrimaryTextBox = EditorTextBox03
         SecondaryTextBox = KeyTextBox
@@ -532,7 +532,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem32(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton18.Click
+    Private Sub ActionButton18_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton18.Click
         LookupResult = LookupTables2.GetString(393195625)
         PrimaryTextBox = EditorTextBox02
         SecondaryTextBox = KeyTextBox
@@ -545,7 +545,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem33(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton17.Click
+    Private Sub ActionButton17_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton17.Click
         LookupResult = StringTable.GetString(393195622)
         PrimaryTextBox = InputTextBox08
         SecondaryTextBox = KeyTextBox
@@ -558,7 +558,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem34(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton16.Click
+    Private Sub ActionButton16_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton16.Click
         LookupResult = LookupTables5.GetString(393195549)
         PrimaryTextBox = FieldTextBox01
         SecondaryTextBox = KeyTextBox
@@ -571,7 +571,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem35(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton15.Click
+    Private Sub ActionButton15_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton15.Click
         LookupResult = LookupTables4.GetString(393195759)
         PrimaryTextBox = FieldTextBox02
         SecondaryTextBox = KeyTextBox
@@ -584,7 +584,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem36(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton14.Click
+    Private Sub ActionButton14_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton14.Click
         LookupResult = LookupTables3.GetString(393195637)
         PrimaryTextBox = FieldTextBox03
         SecondaryTextBox = KeyTextBox
@@ -597,7 +597,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem37(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton13.Click
+    Private Sub ActionButton13_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton13.Click
         LookupResult = Messages.StringTables.GetString(1577519174)
         PrimaryTextBox = FieldTextBox04
         SecondaryTextBox = KeyTextBox
@@ -610,7 +610,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem38(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton12.Click
+    Private Sub ActionButton12_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton12.Click
         LookupResult = LookupTables7.GetString(393195557)
         PrimaryTextBox = FieldTextBox05
         SecondaryTextBox = KeyTextBox
@@ -623,7 +623,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem39(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton11.Click
+    Private Sub ActionButton11_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton11.Click
         LookupResult = Lexicon.GetString(393195641)
         PrimaryTextBox = FieldTextBox06
         SecondaryTextBox = KeyTextBox
@@ -636,7 +636,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem40(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton10.Click
+    Private Sub ActionButton10_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ActionButton10.Click
         LookupResult = LookupTables6.GetString(393195526)
         PrimaryTextBox = FieldTextBox07
         SecondaryTextBox = KeyTextBox
@@ -649,7 +649,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem41(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRightRow1.Click
+    Private Sub btnRightRow1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRightRow1.Click
         LookupResult = LookupTables.GetString(393195708)
         PrimaryTextBox = FieldTextBox08
         SecondaryTextBox = KeyTextBox
@@ -662,7 +662,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem42(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn123User2.Click
+    Private Sub btn123User2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn123User2.Click
         LookupResult = LookupTables2.GetString(393195629)
         PrimaryTextBox = FieldTextBox09
         SecondaryTextBox = KeyTextBox
@@ -675,7 +675,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem43(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRightRow3.Click
+    Private Sub btnRightRow3_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRightRow3.Click
         LookupResult = StringTable.GetString(393195621)
         PrimaryTextBox = FieldTextBox10
         SecondaryTextBox = KeyTextBox
@@ -688,7 +688,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem44(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRightRow4.Click
+    Private Sub btnRightRow4_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRightRow4.Click
         LookupResult = LookupTables5.GetString(393195539)
         PrimaryTextBox = FieldTextBox11
         SecondaryTextBox = KeyTextBox
@@ -701,7 +701,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem45(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRightRow5.Click
+    Private Sub btnRightRow5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btnRightRow5.Click
         LookupResult = LookupTables4.GetString(393195758)
         PrimaryTextBox = FieldTextBox12
         SecondaryTextBox = KeyTextBox
@@ -714,7 +714,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem46(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Account2.Click
+    Private Sub Btn123Account2_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Btn123Account2.Click
         LookupResult = LookupTables3.GetString(393195625)
         PrimaryTextBox = FieldTextBox13
         SecondaryTextBox = KeyTextBox
@@ -727,7 +727,7 @@ Partial Public NotInheritable Class MainForm2
 
     End Sub
 
-    Private Sub EditItem47(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn123CompanyName.Click
+    Private Sub btn123CompanyName_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btn123CompanyName.Click
         LookupResult = Messages.StringTables.GetString(1577519175)
         PrimaryTextBox = FieldTextBox14
         SecondaryTextBox = KeyTextBox

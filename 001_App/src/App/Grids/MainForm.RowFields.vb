@@ -8,7 +8,7 @@ Partial Public NotInheritable Class MainForm
         Call BuildTableStyleOne()
     End Sub
 
-    Private Sub CheckFirstInputField(ByVal sender As Object, ByVal e As System.EventArgs) Handles AmountTextBox.Leave
+    Private Sub AmountTextBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles AmountTextBox.Leave
         ' Empty text is allowed. Any other non-numeric entry is cleared and focus is returned so
         ' it can be retyped.
         If IsNumeric(AmountTextBox.Text) = False And AmountTextBox.Text <> "" Then
@@ -19,7 +19,7 @@ Partial Public NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub CheckSecondInputField(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommentTextBox.Leave
+    Private Sub CommentTextBox_Leave(ByVal sender As Object, ByVal e As System.EventArgs) Handles CommentTextBox.Leave
         If IsNumeric(CommentTextBox.Text) = False And CommentTextBox.Text <> "" Then
             MessageBox.Show("Cannot Convert Caracter to Amount", "Error", MessageBoxButtons.OK, MessageBoxIcon.Error)
             CommentTextBox.Clear()

@@ -18,7 +18,7 @@ Partial Public NotInheritable Class OptionsForm
     ''' KEEPS BOTH LISTS ENABLED ONLY WHILE THEIR CHECK BOX IS TICKED. THE NEXT THREE HANDLERS
     ''' FOLLOW THE SAME PATTERN.
     ''' </summary>
-    Private Sub OnFirstCheckChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox10.CheckedChanged
+    Private Sub CheckBox10_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox10.CheckedChanged
         If CheckBox10.Checked = True Then
             Me.ComboBox1.Enabled = True
             Me.ComboBox2.Enabled = True
@@ -27,7 +27,7 @@ Partial Public NotInheritable Class OptionsForm
             Me.ComboBox2.Enabled = False
         End If
     End Sub
-    Private Sub OnSecondCheckChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox11.CheckedChanged
+    Private Sub CheckBox11_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox11.CheckedChanged
         If CheckBox11.Checked = True Then
             Me.ComboBox3.Enabled = True
             Me.ComboBox4.Enabled = True
@@ -37,7 +37,7 @@ Partial Public NotInheritable Class OptionsForm
         End If
     End Sub
 
-    Private Sub OnThirdCheckChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.CheckedChanged
+    Private Sub CheckBox12_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBox12.CheckedChanged
         If CheckBox12.Checked = True Then
             Me.ComboBox5.Enabled = True
             Me.ComboBox6.Enabled = True
@@ -46,7 +46,7 @@ Partial Public NotInheritable Class OptionsForm
             Me.ComboBox6.Enabled = False
         End If
     End Sub
-    Private Sub OnFourthCheckChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox13.CheckedChanged
+    Private Sub CheckBox13_CheckedChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles CheckBox13.CheckedChanged
         If CheckBox13.Checked = True Then
             Me.ComboBox7.Enabled = True
             Me.ComboBox8.Enabled = True

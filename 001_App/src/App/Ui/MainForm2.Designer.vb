@@ -190,7 +190,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnFirstFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles NameTextBox.KeyPress
+    Private Sub NameTextBox_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles NameTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -199,7 +199,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnSecondFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles UserTextBox.KeyPress
+    Private Sub UserTextBox_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles UserTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -208,7 +208,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnThirdFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles PasswordTextBox.KeyPress
+    Private Sub PasswordTextBox_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles PasswordTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -217,7 +217,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnFourthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles EmailTextBox.KeyPress
+    Private Sub EmailTextBox_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles EmailTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -226,7 +226,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnFifthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles PhoneTextBox.KeyPress
+    Private Sub PhoneTextBox_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles PhoneTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -235,7 +235,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnSixthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles AddressTextBox.KeyPress
+    Private Sub AddressTextBox_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles AddressTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -244,7 +244,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnSeventhFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles CityTextBox.KeyPress
+    Private Sub CityTextBox_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles CityTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -253,7 +253,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnEighthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles ZipTextBox.KeyPress
+    Private Sub ZipTextBox_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles ZipTextBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -262,7 +262,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub OnNinthFieldKeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles CityBox.KeyPress
+    Private Sub CityBox_KeyPress(ByVal sender As Object, ByVal e As KeyPressEventArgs) Handles CityBox.KeyPress
         If (e.KeyChar > "/"c And e.KeyChar < ":"c) Or e.KeyChar = ChrW(8) Or e.KeyChar = "."c Then
             e.Handled = False
         Else
@@ -349,7 +349,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateFirstField(ByVal sender As Object, ByVal e As EventArgs) Handles Label7.Click
+    Private Sub Label7_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label7.Click
         Dim entered As Decimal = CDec(Label7.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If entered >= limit Then
@@ -360,7 +360,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateSecondField(ByVal sender As Object, ByVal e As EventArgs) Handles Label15.Click
+    Private Sub Label15_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label15.Click
         Dim entered As Decimal = CDec(Label15.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If entered >= limit Then

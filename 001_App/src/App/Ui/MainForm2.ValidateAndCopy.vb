@@ -4,9 +4,9 @@ Partial Public NotInheritable Class MainForm2
 
     ''' <summary>
     ''' Accepts the amount in Label16 only if it is strictly below the limit. The other
-    ''' ValidateAndCopy handlers apply the same rule to their own label and field.
+    ''' label Click handlers of this file apply the same rule to their own label and field.
     ''' </summary>
-    Private Sub ValidateAndCopyFirst(ByVal sender As Object, ByVal e As EventArgs) Handles Label16.Click
+    Private Sub Label16_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label16.Click
         Dim amount As Decimal = CDec(Label16.Text)
         ' The limit is read from EntryTextBox78 on the Billing MainForm default instance on every
         ' call, so edits there take effect at once. CDec parses with the current culture and
@@ -24,7 +24,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateAndCopyThird(ByVal sender As Object, ByVal e As EventArgs) Handles Label17.Click
+    Private Sub Label17_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label17.Click
         Dim amount As Decimal = CDec(Label17.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If amount >= limit Then
@@ -35,7 +35,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateAndCopySecond(ByVal sender As Object, ByVal e As EventArgs) Handles Label18.Click
+    Private Sub Label18_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label18.Click
         Dim amount As Decimal = CDec(Label18.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If amount >= limit Then
@@ -46,7 +46,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateAndCopyFourth(ByVal sender As Object, ByVal e As EventArgs) Handles Label19.Click
+    Private Sub Label19_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Label19.Click
         Dim amount As Decimal = CDec(Label19.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If amount >= limit Then
@@ -57,7 +57,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ValidateAndCopyFifth(ByVal sender As Object, ByVal e As EventArgs) Handles TitleLabel.Click
+    Private Sub TitleLabel_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TitleLabel.Click
         Dim amount As Decimal = CDec(TitleLabel.Text)
         Dim limit As Decimal = CDec(Global.Billing.MainForm.EntryTextBox78.Text)
         If amount >= limit Then
@@ -68,7 +68,7 @@ Partial Public NotInheritable Class MainForm2
         End If
     End Sub
 
-    Private Sub ForwardToLoader(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshButton.Click
+    Private Sub RefreshButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles RefreshButton.Click
         RunCalculation()
     End Sub
 End Class
