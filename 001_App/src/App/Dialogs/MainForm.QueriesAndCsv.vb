@@ -114,11 +114,11 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Public Sub UpdateRecordCount2()
-        RecordCountLabel.Text = Me.BindingContext(CType(ResultTable3, System.Data.DataTable)).Count.ToString & LookupTables3.GetString(393195964)
+        RecordCountLabel.Text = Me.BindingContext(ResultTable3).Count.ToString & LookupTables3.GetString(393195964)
     End Sub
 
     Private Sub DeleteCurrentRow(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim rowCount As Integer = Me.BindingContext(CType(ResultTable3, System.Data.DataTable)).Count
+        Dim rowCount As Integer = Me.BindingContext(ResultTable3).Count
         If rowCount > 0 Then
             Dim currentCell As Windows.Forms.DataGridCell
             Dim rowNumber As Integer
@@ -131,7 +131,7 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub OpenEditor(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EditButton.Click
 
-        If Me.BindingContext(CType(ResultTable3, System.Data.DataTable)).Count >= 1 Then
+        If Me.BindingContext(ResultTable3).Count >= 1 Then
             ExportPathBox = ExportTypeBox
             Dim new_viewbatch As New ChoiceForm
             new_viewbatch.ShowInTaskbar = False

@@ -247,11 +247,11 @@ Partial Public NotInheritable Class MainForm
             Dim m1, m2, m3 As Double
             ' CDbl uses the current culture and throws on empty or non-numeric text, which stops
             ' the pass at that record.
-            m1 = CDbl(CType(CountryBox, System.Windows.Forms.TextBox).Text())
-            m2 = CDbl(CType(UserTextBox, System.Windows.Forms.TextBox).Text)
+            m1 = CDbl(CountryBox.Text())
+            m2 = CDbl(UserTextBox.Text)
             m3 = m1 - m2
             ' The result reaches the record only through InputBox19's binding to column "90".
-            CType(InputBox19, System.Windows.Forms.TextBox).Text() = m3.ToString()
+            InputBox19.Text() = m3.ToString()
             MoveToNextRecord()
             ' Messages are pumped only when GetInputState is nonzero or the radio button is
             ' checked. While pumping, other handlers can run and move the position in the middle
