@@ -3,7 +3,7 @@ Partial Public NotInheritable Class MainForm
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Hidden-string accessors of MainForm.20.vb: each gives its key back as text.
+    ''' Hidden-string accessors of MainForm.LinksAndExports.vb: each gives its key back as text.
     ''' </summary>
     Private Shared Function dc(ByVal key As String) As String
         Return key
@@ -31,7 +31,7 @@ Partial Public NotInheritable Class MainForm
     ''' Runs the search by name once more with the current box values.
     ''' </summary>
     Private Sub PerformAutoSearch()
-        OnSearchClick2(Me, EventArgs.Empty)
+        SubmitButton_Click(Me, EventArgs.Empty)
     End Sub
 
     ''' <summary>
