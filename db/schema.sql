@@ -277,7 +277,7 @@ CREATE TABLE IF NOT EXISTS `tblLoginIds` (
   `LogInID` VARCHAR(255) NULL,
   `Name` VARCHAR(255) NULL
 ) CHARACTER SET utf8mb4;
--- `<search input>`.Coins: the coins of the schema the customer search names (DataEntryForm.6.vb).
+-- `<search input>`.Coins: the coins of the schema the customer search names (DataEntryForm.Files.vb).
 CREATE TABLE IF NOT EXISTS `Coins` (
   `id` VARCHAR(255) NULL
 ) CHARACTER SET utf8mb4;
@@ -352,7 +352,7 @@ CREATE TABLE IF NOT EXISTS `rea` (
 ) CHARACTER SET utf8mb4;
 CREATE DATABASE IF NOT EXISTS `Collections` CHARACTER SET utf8mb4;
 USE `Collections`;
--- DataEntryForm.9.vb calls updatepayroll with its fourteen values.
+-- DataEntryForm.Payroll.vb calls updatepayroll with its fourteen values.
 DROP PROCEDURE IF EXISTS updatepayroll;
 CREATE TABLE IF NOT EXISTS `payroll` (
   `paydate` VARCHAR(255) NULL, `earnings` VARCHAR(255) NULL, `salary` VARCHAR(255) NULL, `hourly` VARCHAR(255) NULL,
