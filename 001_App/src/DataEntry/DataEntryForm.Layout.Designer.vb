@@ -1,4 +1,4 @@
-' Written for issue 8: DataEntryForm calls InitializeComponent, which no piece held. It creates
+' Written from its callers: DataEntryForm calls InitializeComponent, which no piece held. It creates
 ' the controls the form's code uses (and declares the 41 that no piece declared), plainly laid out.
 Namespace DataEntry
 Partial Public NotInheritable Class DataEntryForm

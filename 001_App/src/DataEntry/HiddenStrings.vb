@@ -1,4 +1,4 @@
-' Written for issue 8: the 39 constants that PaymentForm3 and WrappedTextColumn name where other
+' Written from its callers: the 39 constants that PaymentForm3 and WrappedTextColumn name where other
 ' files call the hidden-string accessors. Each holds its key's digits as text (GUIDE.md); none is decoded.
 Namespace DataEntry
 Friend Module HiddenStrings

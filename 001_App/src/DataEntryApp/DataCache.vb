@@ -1,4 +1,4 @@
-' Written for issue 8 from its callers (ClientManagement/ClientEntryForm.vb, ClientEntryForm2.vb,
+' Written from its callers (ClientManagement/ClientEntryForm.vb, ClientEntryForm2.vb,
 ' DebtEntryForm.vb, DebtEntryForm2.vb): the tables and boxes those forms share. No file held it.
 ' The two boxes are the Portfolios window's (PortfolioApp.PortfolioForm: ClientBox, PortfolioBox of
 ' the chosen portfolio row), pointed there as it opens the client and debt edit windows.

@@ -1,4 +1,4 @@
-' Written for issue 8 from its caller (DataEntryApp/LoanCalculatorForm.vb:427,443): the data set
+' Written from its caller (DataEntryApp/LoanCalculatorForm.vb:427,443): the data set
 ' that holds the reloaded UserAccessProfile rows. No file held it.
 Namespace DataEntryApp
 Public NotInheritable Class SourceControls

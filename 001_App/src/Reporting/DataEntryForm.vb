@@ -1,4 +1,4 @@
-' Written for issues 8 and 13 from its caller (DataEntry/DataEntryForm.Handlers.vb:338-344, the primary
+' Written from its caller (DataEntry/DataEntryForm.Handlers.vb:338-347, the primary
 ' picker), which only creates it and shows it as a dialog; no Reporting form matches it and what it
 ' shows is unclear.
 Namespace Reporting

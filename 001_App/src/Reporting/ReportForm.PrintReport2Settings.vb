@@ -2,7 +2,7 @@ Namespace Reporting
 Partial Public NotInheritable Class ReportForm
     Inherits System.Windows.Forms.Form
 
-    ' Declared for issue 13: the values the style pieces compare ReportSettings with. A blank
+    ' The values the style pieces compare ReportSettings with. A blank
     ' setting keeps the layout; SectionKey "DEFAULT" is what the settings dialog writes.
     Private Const gsDefault As String = ""
     Private Const gsGrid As String = "GRID"

@@ -1,4 +1,4 @@
-' Written for issue 8 from its caller (DataEntry/DataEntryForm.Handlers.vb:348-352, the secondary picker),
+' Written from its caller (DataEntry/DataEntryForm.Handlers.vb:348-354, the secondary picker),
 ' which only creates it and shows it as a dialog; no file held it and what it shows is unclear.
 Namespace App.Controls
 Public Class LogViewerForm2
