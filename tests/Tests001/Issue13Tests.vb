@@ -85,7 +85,7 @@ Public Class Issue13Tests
     Public Sub PickerOkHandsOnTheChosenDates()
         ServerSignIn()
         Dim reports = OpenReports()
-        Dim picker As New Reporting.get_FooterPanel
+        Dim picker As New Reporting.Calender
         ' Load sets both pickers to today (it once set a week text that is no date).
         Ui.Invoke(picker, "Calender_Load", Nothing, EventArgs.Empty)
         Assert.Equal(Date.Today, picker.DateTimePicker2.Value.Date)
@@ -96,8 +96,8 @@ Public Class Issue13Tests
         Assert.IsType(Of NullReferenceException)(stopped.InnerException)
         Reporting.ReportForm.StatusLabel = reports.StatusLabel2
         Ui.Invoke(picker, "ImageButton1_Click")
-        Assert.Equal("2024-3-5", Reporting.get_FooterPanel.SharedStartDateText)
-        Assert.Equal("2024-4-9", Reporting.get_FooterPanel.SharedEndDateText)
+        Assert.Equal("2024-3-5", Reporting.Calender.SharedStartDateText)
+        Assert.Equal("2024-4-9", Reporting.Calender.SharedEndDateText)
         picker.Dispose()
         reports.Close()
     End Sub

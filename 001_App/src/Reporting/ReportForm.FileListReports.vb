@@ -56,7 +56,7 @@ Partial Public NotInheritable Class ReportForm
     Private Sub FetchReportFifth()
         ' ShowDialog is modal, so the query is built only after the date dialog closes. The query
         ' runs whatever result the dialog returns.
-        Dim frm As New get_FooterPanel
+        Dim frm As New Calender
         frm.ShowInTaskbar = False
         frm.ShowDialog()
 
@@ -74,8 +74,8 @@ Partial Public NotInheritable Class ReportForm
         ' each one goes through MySqlHelper.EscapeString. They come from the shared
         ' SharedStartDateText and SharedEndDateText, while the report heading uses this dialog's
         ' StartDateBox and EndDateBox.
-        query = LookupTables2.GetText(393197107) & MySqlHelper.EscapeString(get_FooterPanel.SharedStartDateText) & LookupTables4.GetString(393197450) & _
-                      Lexicon.GetString(393197113) & MySqlHelper.EscapeString(get_FooterPanel.SharedEndDateText) & LookupTables4.GetString(393197450)
+        query = LookupTables2.GetText(393197107) & MySqlHelper.EscapeString(Calender.SharedStartDateText) & LookupTables4.GetString(393197450) & _
+                      Lexicon.GetString(393197113) & MySqlHelper.EscapeString(Calender.SharedEndDateText) & LookupTables4.GetString(393197450)
 
         ' The outer Catch handles a failed Open, and the inner one a failed command or Fill, each
         ' with its own message. Finally closes only a connection that is not already closed.
@@ -99,7 +99,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
 
         'fill report with DB info
-        AppendixReport.Fields(LookupTables2.GetText(393197106)).Text = LookupTables2.GetText(393197105) & get_FooterPanel.SharedStartDateText & LookupTables7.GetString(393197099) & get_FooterPanel.SharedEndDateText
+        AppendixReport.Fields(LookupTables2.GetText(393197106)).Text = LookupTables2.GetText(393197105) & Calender.SharedStartDateText & LookupTables7.GetString(393197099) & Calender.SharedEndDateText
         ' This is bound even when the query failed. The table then has no rows and the report
         ' prints empty.
         AppendixReport.DataSource.Recordset = chartDataTable
@@ -128,7 +128,7 @@ Partial Public NotInheritable Class ReportForm
     ''' its own query, and fills Collector8.
     ''' </summary>
     Private Sub FetchReportFirst()
-        Dim frm As New get_FooterPanel
+        Dim frm As New Calender
         frm.ShowInTaskbar = False
         frm.ShowDialog()
 
@@ -140,8 +140,8 @@ Partial Public NotInheritable Class ReportForm
         chartConnection.ConnectionString = LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & App.Controls.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) _
                        & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
         Dim query As String
-        query = StringTables.GetString(1577520939) & MySqlHelper.EscapeString(get_FooterPanel.SharedStartDateText) & LookupTables6.GetString(393197362) & _
-                      LookupTables5.GetString(393197548) & MySqlHelper.EscapeString(get_FooterPanel.SharedEndDateText) & LookupTables6.GetString(393197362) & _
+        query = StringTables.GetString(1577520939) & MySqlHelper.EscapeString(Calender.SharedStartDateText) & LookupTables6.GetString(393197362) & _
+                      LookupTables5.GetString(393197548) & MySqlHelper.EscapeString(Calender.SharedEndDateText) & LookupTables6.GetString(393197362) & _
                       LookupTables.GetString(393197099)
 
         Try
@@ -164,7 +164,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
 
         'fill report with DB info
-        Collector8.Fields(LookupTables6.GetString(393197524)).Text = LookupTables6.GetString(393197515) & get_FooterPanel.SharedStartDateText & LookupTables3.GetString(393197105) & get_FooterPanel.SharedEndDateText
+        Collector8.Fields(LookupTables6.GetString(393197524)).Text = LookupTables6.GetString(393197515) & Calender.SharedStartDateText & LookupTables3.GetString(393197105) & Calender.SharedEndDateText
         Collector8.DataSource.Recordset = chartDataTable
 
         ' No report is previewed while another in the list is still generating. Collector8 already
@@ -186,7 +186,7 @@ Partial Public NotInheritable Class ReportForm
     ''' This is the report for FileList index 6. It follows the same steps and fills Collector7.
     ''' </summary>
     Private Sub FetchReportSecond()
-        Dim frm As New get_FooterPanel
+        Dim frm As New Calender
         frm.ShowInTaskbar = False
         frm.ShowDialog()
 
@@ -198,8 +198,8 @@ Partial Public NotInheritable Class ReportForm
         chartConnection.ConnectionString = LookupTables.GetString(393197360) & App.Controls.LoginForm._lastServerBox.Text & LookupTables3.GetString(393197366) & App.Controls.LoginForm._lastUserBox.Text & LookupTables3.GetString(393197365) _
                        & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables3.GetString(393197364)
         Dim query As String
-        query = LookupTables7.GetString(393197084) & MySqlHelper.EscapeString(get_FooterPanel.SharedStartDateText) & LookupTables.GetString(393197329) & _
-                      LookupTables4.GetString(393197504) & MySqlHelper.EscapeString(get_FooterPanel.SharedEndDateText) & LookupTables.GetString(393197329) & _
+        query = LookupTables7.GetString(393197084) & MySqlHelper.EscapeString(Calender.SharedStartDateText) & LookupTables.GetString(393197329) & _
+                      LookupTables4.GetString(393197504) & MySqlHelper.EscapeString(Calender.SharedEndDateText) & LookupTables.GetString(393197329) & _
                       LookupTables2.GetText(393197116) & Lexicon.GetString(393197103)
 
         Try
@@ -222,7 +222,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
 
         'fill report with DB info
-        Collector7.Fields(LookupTables5.GetString(393197512)).Text = LookupTables5.GetString(393197519) & get_FooterPanel.SharedStartDateText & LookupTables6.GetString(393197537) & get_FooterPanel.SharedEndDateText
+        Collector7.Fields(LookupTables5.GetString(393197512)).Text = LookupTables5.GetString(393197519) & Calender.SharedStartDateText & LookupTables6.GetString(393197537) & Calender.SharedEndDateText
         Collector7.DataSource.Recordset = chartDataTable
 
         ' No report is previewed while another in the list is still generating. Collector7 already
@@ -244,7 +244,7 @@ Partial Public NotInheritable Class ReportForm
     ''' This is the report for FileList index 5. It follows the same steps and fills Collector6.
     ''' </summary>
     Private Sub FetchReportThird()
-        Dim frm3 As New get_FooterPanel
+        Dim frm3 As New Calender
         frm3.ShowInTaskbar = False
         frm3.ShowDialog()
 
@@ -256,8 +256,8 @@ Partial Public NotInheritable Class ReportForm
         chartConnection.ConnectionString = LookupTables2.GetText(393197313) & App.Controls.LoginForm._lastServerBox.Text & StringTables.GetString(1577521130) & App.Controls.LoginForm._lastUserBox.Text & StringTables.GetString(1577521131) _
                        & App.Controls.LoginForm._lastPasswordBox.Text & StringTables.GetString(1577521044)
         Dim query As String
-        query = Lexicon.GetString(393197102) & MySqlHelper.EscapeString(get_FooterPanel.SharedStartDateText) & LookupTables2.GetText(393197436) & _
-                      LookupTables3.GetString(393197504) & MySqlHelper.EscapeString(get_FooterPanel.SharedEndDateText) & LookupTables2.GetText(393197436) & _
+        query = Lexicon.GetString(393197102) & MySqlHelper.EscapeString(Calender.SharedStartDateText) & LookupTables2.GetText(393197436) & _
+                      LookupTables3.GetString(393197504) & MySqlHelper.EscapeString(Calender.SharedEndDateText) & LookupTables2.GetText(393197436) & _
                       StringTable.GetString(393197100) & LookupTables6.GetString(393197514)
 
         Try
@@ -280,7 +280,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
 
         'fill report with DB info
-        Collector6.Fields(LookupTables4.GetString(393197104)).Text = LookupTables4.GetString(393197111) & get_FooterPanel.SharedStartDateText & LookupTables.GetString(393197510) & get_FooterPanel.SharedEndDateText
+        Collector6.Fields(LookupTables4.GetString(393197104)).Text = LookupTables4.GetString(393197111) & Calender.SharedStartDateText & LookupTables.GetString(393197510) & Calender.SharedEndDateText
         Collector6.DataSource.Recordset = chartDataTable
 
         ' No report is previewed while another in the list is still generating. Collector6 already
@@ -301,7 +301,7 @@ Partial Public NotInheritable Class ReportForm
     ''' This is the report for FileList index 4. It follows the same steps and fills Collector5.
     ''' </summary>
     Private Sub FetchReportFourth()
-        Dim frm2 As New get_FooterPanel
+        Dim frm2 As New Calender
         frm2.ShowInTaskbar = False
         frm2.ShowDialog()
 
@@ -313,8 +313,8 @@ Partial Public NotInheritable Class ReportForm
         chartConnection.ConnectionString = StringTable.GetString(393197409) & App.Controls.LoginForm._lastServerBox.Text & LookupTables7.GetString(393197499) & App.Controls.LoginForm._lastUserBox.Text & LookupTables7.GetString(393197498) _
                        & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables7.GetString(393197497)
         Dim query As String
-        query = LookupTables6.GetString(393197513) & MySqlHelper.EscapeString(get_FooterPanel.SharedStartDateText) & StringTable.GetString(393197427) & _
-                      StringTables.GetString(1577520954) & MySqlHelper.EscapeString(get_FooterPanel.SharedEndDateText) & StringTable.GetString(393197427) & _
+        query = LookupTables6.GetString(393197513) & MySqlHelper.EscapeString(Calender.SharedStartDateText) & StringTable.GetString(393197427) & _
+                      StringTables.GetString(1577520954) & MySqlHelper.EscapeString(Calender.SharedEndDateText) & StringTable.GetString(393197427) & _
                       LookupTables5.GetString(393197518) & LookupTables.GetString(393197098)
 
         Try
@@ -337,7 +337,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
 
         'fill report with DB info
-        Collector5.Fields(LookupTables3.GetString(393197104)).Text = LookupTables3.GetString(393197111) & get_FooterPanel.SharedStartDateText & LookupTables2.GetText(393197518) & get_FooterPanel.SharedEndDateText
+        Collector5.Fields(LookupTables3.GetString(393197104)).Text = LookupTables3.GetString(393197111) & Calender.SharedStartDateText & LookupTables2.GetText(393197518) & Calender.SharedEndDateText
         Collector5.DataSource.Recordset = chartDataTable
 
         ' No report is previewed while another in the list is still generating. Collector5 already

@@ -8,7 +8,7 @@ Partial Public NotInheritable Class ReportForm
     ''' selected in FileList.
     ''' </summary>
     Private Sub ShowReportFromDatabase()
-        Dim dateDialog As get_FooterPanel = New get_FooterPanel
+        Dim dateDialog As Calender = New Calender
         dateDialog.ShowInTaskbar = False
         ' The dialog is modal, so the query below runs only after it closes and its shared date
         ' values are set.
@@ -32,8 +32,8 @@ Partial Public NotInheritable Class ReportForm
         Dim sql As String = selectPart & endDatePart & joinPart & orderPart
         ' The query uses the shared date values while the caption uses the dialog's text boxes, so
         ' the two must hold the same dates.
-        command.Parameters.AddWithValue("@startDate", get_FooterPanel.SharedStartDateText)
-        command.Parameters.AddWithValue("@endDate", get_FooterPanel.SharedEndDateText)
+        command.Parameters.AddWithValue("@startDate", Calender.SharedStartDateText)
+        command.Parameters.AddWithValue("@endDate", Calender.SharedEndDateText)
         ' The inner catch handles fill errors and the outer one handles open errors. Either way
         ' the code carries on and binds whatever the table holds.
         Try
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class ReportForm
                 connection.Close()
             End If
         End Try
-        ReviewReport.Fields("GROUP").Text = "GROUP 1 " & get_FooterPanel.SharedStartDateText & "       thru       " & get_FooterPanel.SharedEndDateText
+        ReviewReport.Fields("GROUP").Text = "GROUP 1 " & Calender.SharedStartDateText & "       thru       " & Calender.SharedEndDateText
         ReviewReport.DataSource.Recordset = table
         ' This check runs after the recordset is bound, so a busy report still gets the new data
         ' but is not previewed.
@@ -76,7 +76,7 @@ Partial Public NotInheritable Class ReportForm
     ''' HistoryReport under a "GROUP 2" caption.
     ''' </summary>
     Private Sub ShowAlternateReportFromDatabase()
-        Dim dateDialog As get_FooterPanel = New get_FooterPanel
+        Dim dateDialog As Calender = New Calender
         dateDialog.ShowInTaskbar = False
         dateDialog.ShowDialog()
         Dim connection As MySqlConnection = New MySqlConnection
@@ -92,8 +92,8 @@ Partial Public NotInheritable Class ReportForm
         Dim joinPart As String = " AND inv.designatedBiller=sysusers1.ID AND inv.orderTaker=sysusers2.ID"
         Dim orderPart As String = ") AS type ORDER BY type.invDate ASC"
         Dim sql As String = selectPart & endDatePart & joinPart & orderPart
-        command.Parameters.AddWithValue("@startDate", get_FooterPanel.SharedStartDateText)
-        command.Parameters.AddWithValue("@endDate", get_FooterPanel.SharedEndDateText)
+        command.Parameters.AddWithValue("@startDate", Calender.SharedStartDateText)
+        command.Parameters.AddWithValue("@endDate", Calender.SharedEndDateText)
         Try
             connection.Open()
             Try
@@ -111,7 +111,7 @@ Partial Public NotInheritable Class ReportForm
                 connection.Close()
             End If
         End Try
-        HistoryReport.Fields("GROUP").Text = "GROUP 2 " & get_FooterPanel.SharedStartDateText & " thru " & get_FooterPanel.SharedEndDateText
+        HistoryReport.Fields("GROUP").Text = "GROUP 2 " & Calender.SharedStartDateText & " thru " & Calender.SharedEndDateText
         HistoryReport.DataSource.Recordset = table
         For Each rpt As C1.Win.C1Report.C1Report In _quaternaryReports
             If rpt.IsBusy Then

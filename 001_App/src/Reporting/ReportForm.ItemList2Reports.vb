@@ -8,7 +8,7 @@ Namespace Reporting
         Inherits System.Windows.Forms.Form
 
         Private Sub RunDetailReport()
-            Dim dlg As New get_FooterPanel
+            Dim dlg As New Calender
             dlg.ShowInTaskbar = False
             dlg.ShowDialog()
 
@@ -24,8 +24,8 @@ Namespace Reporting
             Dim queryStart As String = LookupTables.GetString(393197511)
             Dim queryMiddle As String = LookupTables7.GetString(393197098)
             Dim queryEnd As String = LookupTables4.GetString(393197517)
-            Dim query As String = queryStart & get_FooterPanel.SharedStartDateText & separator & _
-                queryMiddle & get_FooterPanel.SharedEndDateText & separator & queryEnd
+            Dim query As String = queryStart & Calender.SharedStartDateText & separator & _
+                queryMiddle & Calender.SharedEndDateText & separator & queryEnd
 
             Try
                 connection.Open()
@@ -47,8 +47,8 @@ Namespace Reporting
             Dim current As Date = Now()
             Dim today As Date = current.Date
             TotalsReport.Fields(LookupTables5.GetString(393197540)).Text = _
-            "Comparison - Dislike " & get_FooterPanel.SharedStartPicker.Text & _
-            " To " & get_FooterPanel.SharedEndPicker.Text
+            "Comparison - Dislike " & Calender.SharedStartPicker.Text & _
+            " To " & Calender.SharedEndPicker.Text
             TotalsReport.DataSource.Recordset = table
             dlg.Dispose()
 
@@ -68,7 +68,7 @@ Namespace Reporting
         End Sub
 
         Private Sub RunSummaryReport()
-            Dim dlg As New get_FooterPanel
+            Dim dlg As New Calender
             dlg.ShowInTaskbar = False
             dlg.ShowDialog()
 
@@ -84,8 +84,8 @@ Namespace Reporting
             Dim queryStart As String = LookupTables2.GetString(393197519)
             Dim queryMiddle As String = Lexicon.GetString(393197113)
             Dim queryEnd As String = LookupTables3.GetString(393197516)
-            Dim query As String = queryStart & get_FooterPanel.SharedStartDateText & separator & _
-                queryMiddle & get_FooterPanel.SharedEndDateText & separator & queryEnd
+            Dim query As String = queryStart & Calender.SharedStartDateText & separator & _
+                queryMiddle & Calender.SharedEndDateText & separator & queryEnd
 
             Try
                 connection.Open()
@@ -107,8 +107,8 @@ Namespace Reporting
             Dim current As Date = Now()
             Dim today As Date = current.Date
             ChartReport.Fields(LookupTables4.GetString(393197516)).Text = _
-            "Comparison - Dislike " & get_FooterPanel.SharedStartPicker.Text & _
-            " To " & get_FooterPanel.SharedEndPicker.Text
+            "Comparison - Dislike " & Calender.SharedStartPicker.Text & _
+            " To " & Calender.SharedEndPicker.Text
             ChartReport.DataSource.Recordset = table
             dlg.Dispose()
 
@@ -128,7 +128,7 @@ Namespace Reporting
         End Sub
 
         Private Sub RunTotalsReport()
-            Dim dlg As New get_FooterPanel
+            Dim dlg As New Calender
             dlg.ShowInTaskbar = False
             dlg.ShowDialog()
 
@@ -144,8 +144,8 @@ Namespace Reporting
             Dim queryStart As String = StringTable.GetString(393197113)
             Dim queryMiddle As String = LookupTables6.GetString(393197536)
             Dim queryEnd As String = StringTables.GetString(1577520955)
-            Dim query As String = queryStart & get_FooterPanel.SharedStartDateText & separator & _
-                queryMiddle & get_FooterPanel.SharedEndDateText & separator & queryEnd
+            Dim query As String = queryStart & Calender.SharedStartDateText & separator & _
+                queryMiddle & Calender.SharedEndDateText & separator & queryEnd
 
             Try
                 connection.Open()
@@ -167,8 +167,8 @@ Namespace Reporting
             Dim current As Date = Now()
             Dim today As Date = current.Date
             DetailReport.Fields(LookupTables3.GetString(393197507)).Text = _
-            "Comparison - Dislike " & get_FooterPanel.SharedStartPicker.Text & _
-            " To " & get_FooterPanel.SharedEndPicker.Text
+            "Comparison - Dislike " & Calender.SharedStartPicker.Text & _
+            " To " & Calender.SharedEndPicker.Text
             DetailReport.DataSource.Recordset = table
             dlg.Dispose()
 
@@ -188,7 +188,7 @@ Namespace Reporting
         End Sub
 
         Private Sub RunRangeReport()
-            Dim dlg As New get_FooterPanel
+            Dim dlg As New Calender
             dlg.ShowInTaskbar = False
             dlg.ShowDialog()
 
@@ -204,8 +204,8 @@ Namespace Reporting
             Dim queryStart As String = LookupTables5.GetString(393197530)
             Dim queryMiddle As String = LookupTables.GetString(393197509)
             Dim queryEnd As String = LookupTables7.GetString(393197097)
-            Dim query As String = queryStart & get_FooterPanel.SharedStartDateText & separator & _
-                queryMiddle & get_FooterPanel.SharedEndDateText & separator & queryEnd
+            Dim query As String = queryStart & Calender.SharedStartDateText & separator & _
+                queryMiddle & Calender.SharedEndDateText & separator & queryEnd
 
             Try
                 connection.Open()
@@ -227,8 +227,8 @@ Namespace Reporting
             Dim current As Date = Now()
             Dim today As Date = current.Date
             SummaryReport.Fields(StringTables.GetString(1577520932)).Text = _
-            "Comparison - Dislike " & get_FooterPanel.SharedStartPicker.Text & _
-            " To " & get_FooterPanel.SharedEndPicker.Text
+            "Comparison - Dislike " & Calender.SharedStartPicker.Text & _
+            " To " & Calender.SharedEndPicker.Text
             SummaryReport.DataSource.Recordset = table
             dlg.Dispose()
 
@@ -248,7 +248,7 @@ Namespace Reporting
         End Sub
 
         Private Sub RunCustomerReport()
-            Dim dlg As New get_FooterPanel
+            Dim dlg As New Calender
             dlg.ShowInTaskbar = False
             dlg.ShowDialog()
 
@@ -264,8 +264,8 @@ Namespace Reporting
             Dim queryStart As String = LookupTables4.GetString(393197506)
             Dim queryMiddle As String = LookupTables2.GetString(393197517)
             Dim queryEnd As String = Lexicon.GetString(393197112)
-            Dim query As String = queryStart & get_FooterPanel.SharedStartDateText & separator & _
-                queryMiddle & get_FooterPanel.SharedEndDateText & separator & queryEnd
+            Dim query As String = queryStart & Calender.SharedStartDateText & separator & _
+                queryMiddle & Calender.SharedEndDateText & separator & queryEnd
 
             Try
                 connection.Open()
@@ -287,8 +287,8 @@ Namespace Reporting
             Dim current As Date = Now()
             Dim today As Date = current.Date
             MainReport.Fields(LookupTables7.GetString(393197096)).Text = _
-            "Comparison - Dislike " & get_FooterPanel.SharedStartPicker.Text & _
-            " To " & get_FooterPanel.SharedEndPicker.Text
+            "Comparison - Dislike " & Calender.SharedStartPicker.Text & _
+            " To " & Calender.SharedEndPicker.Text
             MainReport.DataSource.Recordset = table
             dlg.Dispose()
 

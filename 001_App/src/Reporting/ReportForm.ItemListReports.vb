@@ -379,7 +379,7 @@ Partial Public NotInheritable Class ReportForm
 
     End Sub
     Private Sub PreviewSummaryReport()
-        Dim dlg As New get_FooterPanel
+        Dim dlg As New Calender
         dlg.ShowInTaskbar = False
         dlg.ShowDialog()
 
@@ -395,10 +395,10 @@ Partial Public NotInheritable Class ReportForm
         ' The query uses the shared date text values, while the printed title below uses the
         ' picker Text, so the two can differ if they are set apart.
         sql = StringTables.GetString(1577520957) _
-        & EscapeSqlValue(get_FooterPanel.SharedStartDateText) _
+        & EscapeSqlValue(Calender.SharedStartDateText) _
         & str _
         & LookupTables5.GetString(393197548) _
-        & EscapeSqlValue(get_FooterPanel.SharedEndDateText) _
+        & EscapeSqlValue(Calender.SharedEndDateText) _
         & str _
         & LookupTables.GetString(393197513)
 
@@ -431,7 +431,7 @@ Partial Public NotInheritable Class ReportForm
         Dim z2 As Date
         z2 = z.Date
         ' Mixing & and + here still concatenates because all operands are strings.
-        ThumbnailReport.Fields(LookupTables6.GetString(393197546)).Text = LookupTables6.GetString(393197545) & get_FooterPanel.SharedStartPicker.Text + LookupTables4.GetString(393197399) & get_FooterPanel.SharedEndPicker.Text
+        ThumbnailReport.Fields(LookupTables6.GetString(393197546)).Text = LookupTables6.GetString(393197545) & Calender.SharedStartPicker.Text + LookupTables4.GetString(393197399) & Calender.SharedEndPicker.Text
 
         ThumbnailReport.DataSource.Recordset = ds
         For Each rep As C1.Win.C1Report.C1Report In ReportCollection

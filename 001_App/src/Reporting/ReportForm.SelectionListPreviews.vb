@@ -445,11 +445,11 @@ Partial Public NotInheritable Class ReportForm
     End Sub
 
     ''' <summary>
-    ''' Uses get_FooterPanel's shared start/end text for the query, with the same inclusive bounds
+    ''' Uses Calender's shared start/end text for the query, with the same inclusive bounds
     ''' and ordering as PreviewDetailReport.
     ''' </summary>
     Private Sub PreviewTotalsReport()
-        Dim f As New get_FooterPanel With {
+        Dim f As New Calender With {
       .ShowInTaskbar = False
     }
         f.ShowDialog()
@@ -475,8 +475,8 @@ Partial Public NotInheritable Class ReportForm
                 With sqlCommand1
                     .Connection = sqlConnection1
                     .CommandText = dbCommandString
-                    .Parameters.AddWithValue("@StartDate", get_FooterPanel.SharedStartDateText)
-                    .Parameters.AddWithValue("@EndDate", get_FooterPanel.SharedEndDateText)
+                    .Parameters.AddWithValue("@StartDate", Calender.SharedStartDateText)
+                    .Parameters.AddWithValue("@EndDate", Calender.SharedEndDateText)
 
                 End With
 
@@ -502,7 +502,7 @@ Partial Public NotInheritable Class ReportForm
         ' The header reads the picker texts, not the SharedStartDateText/SharedEndDateText sent to
         ' the query. They must agree for the header to describe the rows. With pickers A and B it
         ' reads "Date Range: A to B".
-        FooterReport.Fields("datefield").Text = "Date Range: " & get_FooterPanel.SharedStartPicker.Text & " to " & get_FooterPanel.SharedEndPicker.Text
+        FooterReport.Fields("datefield").Text = "Date Range: " & Calender.SharedStartPicker.Text & " to " & Calender.SharedEndPicker.Text
         FooterReport.DataSource.Recordset = dbDataSet
 
         Dim rpt As C1Report

@@ -1,6 +1,6 @@
 Namespace Reporting
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
-Partial Public NotInheritable Class get_FooterPanel
+Partial Public NotInheritable Class Calender
     Inherits System.Windows.Forms.Form
 
     'Form overrides dispose to clean up the component list.
@@ -24,7 +24,7 @@ Partial Public NotInheritable Class get_FooterPanel
     'Do not modify it using the code editor.
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
-        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(get_FooterPanel))
+        Dim resources As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Calender))
         Me.DateTimePicker1 = New System.Windows.Forms.DateTimePicker
         Me.Label1 = New System.Windows.Forms.Label
         Me.DateTimePicker2 = New System.Windows.Forms.DateTimePicker
@@ -73,7 +73,7 @@ Partial Public NotInheritable Class get_FooterPanel
         Me.ImageButton1.TabIndex = 221
         Me.ImageButton1.TextAlign = System.Drawing.ContentAlignment.BottomCenter
         '
-        'get_FooterPanel
+        'Calender
         '
         Me.AutoScaleBaseSize = New System.Drawing.Size(5, 13)
         Me.ClientSize = New System.Drawing.Size(352, 128)

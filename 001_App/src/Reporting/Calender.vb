@@ -1,5 +1,5 @@
 Namespace Reporting
-Public NotInheritable Class get_FooterPanel
+Public NotInheritable Class Calender
 
     ''' <summary>
     ''' Set only by the OK button; numbers are not zero-padded, so month 3 and day 5 give "-3-5",
