@@ -12,7 +12,7 @@ Partial Public NotInheritable Class ReportForm
     ''' and font the report layout already gives its fields. Font flags are only ever set to True
     ''' here and never cleared, so a flag already on, from the layout or an earlier call, stays on.
     ''' </summary>
-    Private Sub ApplyFontStates()
+    Private Sub ApplyDraftReportFields()
         ' This field depends only on the report type. It is set before any caption line and
         ' whatever the line settings hold.
         If FormValues.ReportType = StringTables.GetString(1577521145) Then

@@ -53,7 +53,7 @@ Partial Public NotInheritable Class ReportForm
             End If
         End Try
 
-        Me.ApplyReportStyles()
+        Me.ApplyDraftReportSettings()
         Me.DraftReport.Fields("FromAsOf").Text = "For the " & ReportSettings.DateTimePicker7_VALUE.Text & " ending " & ReportSettings.DateTimePicker8_VALUE.Text
         Me.DraftReport.DataSource.Recordset = dt
 

@@ -12,7 +12,7 @@ Partial Public NotInheritable Class ReportForm
     ''' that block's own key. Any section whose block does not run keeps the layout's existing text
     ''' and font.
     ''' </summary>
-    Private Sub ApplyReportStyles()
+    Private Sub ApplyDraftReportSettings()
         ' All four conditions must hold. If the text, font name or size equals its looked-up
         ' value, or the key does not match, none of this section's fields change, not even the
         ' style.

@@ -10,7 +10,7 @@ Namespace Reporting
         ''' alone: a line that fails its test leaves its fields as they were, and no later block
         ''' depends on an earlier one.
         ''' </summary>
-        Private Sub ApplyReportFieldFormatting()
+        Private Sub ApplyExportReport2Fields()
             ' The heading is filled only for one template. Other templates keep whatever heading
             ' text the report already holds.
             If FormValues.REPORTTYPE = LookupTables4.GetString(393197333) Then

@@ -56,7 +56,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
 
 
-        UpdateFieldFormats()
+        ApplyExportReport2Settings()
 
         ExportReport2.Fields.Item("investor").Text = PathBox.Text
         ExportReport2.Fields.Item("title").Text = ReportSettings.HeaderText & " for " & ReportSettings.SubtitleText

@@ -11,7 +11,7 @@ Partial Public NotInheritable Class ReportForm
     ''' section whose gate fails keeps whatever its fields already hold. Style flags are only ever
     ''' set to True here and no block clears them, so a flag set by an earlier call stays on.
     ''' </summary>
-    Private Sub UpdateFieldFormats()
+    Private Sub ApplyExportReport2Settings()
         ' All four tests must pass: text, font name and font size must each differ from their
         ' lookup value, and SectionKey must equal this section's key. VB's And does not
         ' short-circuit, so every lookup and comparison runs even when an earlier one already

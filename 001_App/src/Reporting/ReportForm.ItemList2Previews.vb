@@ -43,7 +43,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
 
         Dim Fiscal As Date = Now.Date
-        ApplyFieldStyles()
+        ApplySignatureReportFields()
         SignatureReport.Fields(StringTable.GetString(393197509)).Text = FormValues.REPORTTYPE
         SignatureReport.Fields(LookupTables5.GetString(393197528)).Text = Now.Date.ToShortDateString
         SignatureReport.DataSource.Recordset = dtbFiscal
@@ -100,7 +100,7 @@ Partial Public NotInheritable Class ReportForm
             End If
         End Try
         Dim Fiscal As Date = Now.Date
-        ApplyFontStates()
+        ApplyDraftReportFields()
         DraftReport.Fields(LookupTables7.GetString(393197101)).Text = LookupTables7.GetString(393197100) & FormValues.PICK1.Text & StringTable.GetString(393197112) & FormValues.PICK2.Text
         DraftReport.DataSource.Recordset = dtbFiscal
 
@@ -158,7 +158,7 @@ Partial Public NotInheritable Class ReportForm
             End If
         End Try
         Dim Fiscal As Date = Now.Date
-        ApplyReportFieldFormatting()
+        ApplyExportReport2Fields()
         ExportReport2.Fields(Lexicon.GetString(393197507)).Text = FormValues.REPORTTYPE
         ExportReport2.Fields(LookupTables6.GetString(393197541)).Text = FormValues.PICK1.Text & LookupTables6.GetString(393197537) & FormValues.PICK2.Text
         ExportReport2.DataSource.Recordset = dtbFiscal
@@ -216,7 +216,7 @@ Partial Public NotInheritable Class ReportForm
             End If
         End Try
         Dim Fiscal As Date = Now.Date
-        ApplyFieldFormatting4()
+        ApplyPrintReport2Fields()
         PrintReport2.Fields(LookupTables6.GetString(393197540)).Text = FormValues.REPORTTYPE
         PrintReport2.Fields(LookupTables.GetString(393197115)).Text = FormValues.PICK1.Text & LookupTables.GetString(393197510) & FormValues.PICK2.Text
         PrintReport2.DataSource.Recordset = dtbFiscal
@@ -349,7 +349,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
 
         Dim Fiscal As Date = Now.Date
-        ApplyFieldStyles5()
+        ApplyPreviewReport2Fields()
 
         PreviewReport2.Fields(LookupTables5.GetString(393197533)).Text = FormValues.REPORTTYPE
         PreviewReport2.Fields(LookupTables4.GetString(393197509)).Text = FormValues.PICK1.Text & LookupTables4.GetString(393197399) & FormValues.PICK2.Text

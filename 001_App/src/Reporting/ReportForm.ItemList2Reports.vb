@@ -381,7 +381,7 @@ Namespace Reporting
             Dim current As Date = Now()
             Dim today As Date = current.Date
             Dim reportDate As Date = CDate(today.ToShortDateString)
-            ApplyFieldStates()
+            ApplyListingReportFields()
             ListingReport.Fields(LookupTables3.GetString(393197517)).Text = FormValues.CLIENTNAME
             ListingReport.Fields(StringTables.GetString(1577520934)).Text = CStr(reportDate)
             ListingReport.DataSource.Recordset = table

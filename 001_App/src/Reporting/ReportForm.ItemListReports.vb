@@ -355,7 +355,7 @@ Partial Public NotInheritable Class ReportForm
 
 
         ' Field formatting runs before the field text and recordset are set below.
-        ApplyFieldFormatting()
+        ApplyNoticeReportFields()
 
 
         NoticeReport.Fields(Lexicon.GetString(393197507)).Text = FormValues.CLIENTNAME

@@ -10,7 +10,7 @@ Partial Public NotInheritable Class ReportForm
     ''' lines has its own block with the same shape: guard, text, font name, font size, then style
     ''' flags. A line whose guard fails leaves its fields exactly as they were.
     ''' </summary>
-    Private Sub ApplyFieldStates()
+    Private Sub ApplyListingReportFields()
         ' This runs before the heading blocks, so a heading block that later writes the same
         ' field's text replaces this value.
         If FormValues.REPORTTYPE = StringTable.GetString(393197321) Then

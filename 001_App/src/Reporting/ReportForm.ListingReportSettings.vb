@@ -11,7 +11,7 @@ Partial Public NotInheritable Class ReportForm
     ''' another having run. A block changes fields only when its text, font name and font size all
     ''' differ from their lookup values and SectionKey matches that block's lookup value.
     ''' </summary>
-    Private Sub ApplyFieldStyles4()
+    Private Sub ApplyListingReportSettings()
         ' VB's And does not short-circuit, so all four comparisons, and every lookup call in them,
         ' run even when an earlier one is already False. Switching to AndAlso would stop the later
         ' lookups from running.

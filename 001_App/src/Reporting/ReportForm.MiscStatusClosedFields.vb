@@ -10,7 +10,7 @@ Partial Public NotInheritable Class ReportForm
     ''' that block's value. Style flags are only ever set to True here; nothing resets them, so a
     ''' flag set earlier on a field stays set after this method.
     ''' </summary>
-    Private Sub ApplyFieldFormatting3()
+    Private Sub ApplyMiscStatusClosedFields()
         ' This runs before the blocks below. If a later block assigns Text to the same field, the
         ' later value is the one that stays.
         If FormValues.REPORTTYPE = LookupTables.Ⴃ(393197321) Then

@@ -10,7 +10,7 @@ Partial Public NotInheritable Class ReportForm
     ''' text, font name, size and style code in FormValues, plus its own expected ixt value. A field
     ''' whose settings do not qualify keeps whatever the report already holds.
     ''' </summary>
-    Private Sub ApplyFormatting()
+    Private Sub ApplyMiscStatusOpenFields()
 
         ' This fixed text for Field14 is set first, so the settings block below overwrites it
         ' whenever its conditions also hold.

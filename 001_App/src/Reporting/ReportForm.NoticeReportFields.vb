@@ -10,7 +10,7 @@ Partial Public NotInheritable Class ReportForm
     ''' checks LayoutCode on its own, so one layout can fill several lines or none. A block whose
     ''' test fails leaves its fields as they were.
     ''' </summary>
-    Private Sub ApplyFieldFormatting()
+    Private Sub ApplyNoticeReportFields()
         If FormValues.REPORTTYPE = LookupTables7.GetString(393197334) Then
             ' This is plain string concatenation, so both boxes are used exactly as typed, with no
             ' numeric check or formatting. For example, with 120 in the first box and 45 in the

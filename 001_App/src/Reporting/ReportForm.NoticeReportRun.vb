@@ -54,7 +54,7 @@ Partial Public NotInheritable Class ReportForm
         Dim RightNow As Date
         RightNow = Now()
         Dim day As Date = RightNow.Date
-        ApplyFieldFormatting2()
+        ApplyNoticeReportSettings()
         NoticeReport().Fields("Txt_localCollAdminStaff").Text = PathBox().Text
         NoticeReport().Fields("Txtcurrentdate").Text = DateTime.Now.ToShortDateString
         NoticeReport().DataSource.Recordset = oDS

@@ -13,7 +13,7 @@ Namespace Reporting
         ''' ever set to True here and never cleared. A field that was already bold, italic or
         ''' underlined before this call stays that way whatever style is saved.
         ''' </summary>
-        Private Sub ApplyFieldFormatting2()
+        Private Sub ApplyNoticeReportSettings()
 
             ' The four tests are joined with And, not AndAlso, so every lookup and comparison on
             ' this line is evaluated even after one of them is already false. HeaderFontSize is

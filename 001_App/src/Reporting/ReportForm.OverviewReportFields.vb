@@ -9,7 +9,7 @@ Partial Public NotInheritable Class ReportForm
     ''' Works on the fields of OverviewReport using FormValues as already loaded. Nothing changes
     ''' when neither the report type nor any line's values pass their checks.
     ''' </summary>
-    Private Sub ApplyFontStyles()
+    Private Sub ApplyOverviewReportFields()
         ' This text depends only on the report type, not on any line settings. It is assigned
         ' before the six line blocks run.
         If FormValues.REPORTTYPE = Lexicon.GetString(393197321) Then

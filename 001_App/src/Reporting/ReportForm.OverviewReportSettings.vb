@@ -12,7 +12,7 @@ Namespace Reporting
         ''' and a block acts only when the settings' SectionKey equals that block's key. A section
         ''' whose gate fails keeps whatever the report already holds.
         ''' </summary>
-        Private Sub ApplyStyles()
+        Private Sub ApplyOverviewReportSettings()
             ' VB's And does not short-circuit, so all four comparisons and their lookups run even
             ' after the first one fails. The font size is compared as a string here, before any
             ' numeric conversion. A Nothing setting compares as an empty string instead of

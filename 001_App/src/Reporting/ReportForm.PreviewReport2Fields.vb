@@ -8,7 +8,7 @@ Partial Public NotInheritable Class ReportForm
 	''' block below stands alone: its guard is checked on its own, and no block depends on an
 	''' earlier one having run.
 	''' </summary>
-	Private Sub ApplyFieldStyles5()
+	Private Sub ApplyPreviewReport2Fields()
 		' The title is rebuilt only for this report kind. For other kinds the field keeps whatever
 		' text it already holds.
 		If FormValues.REPORTTYPE = Messages.StringTables.GetString(1577521145) Then

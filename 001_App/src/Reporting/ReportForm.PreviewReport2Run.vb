@@ -140,7 +140,7 @@ Partial Public NotInheritable Class ReportForm
         Dim d As Date = Now()
         Dim today As Date = d.Date
         ' format the column and row splits on the grid
-        ApplyReportSettings()
+        ApplyPreviewReport2Settings()
 
 
         PreviewReport2.Fields(TextResourcesB.GetString(393197517)).Text = PathBox.Text

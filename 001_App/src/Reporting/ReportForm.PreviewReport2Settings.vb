@@ -10,7 +10,7 @@ Namespace Reporting
         ''' fields, in the order header, subtitle, body, footer, note, signature. An exception in
         ''' one section leaves every later section unapplied.
         ''' </summary>
-        Private Sub ApplyReportSettings()
+        Private Sub ApplyPreviewReport2Settings()
             ' A section is copied only when its text, font name and size each differ from their
             ' lookup values, and the saved SectionKey equals this section's own key.
             If ReportSettings.HeaderText <> LookupTables3.GetString(393197369) And ReportSettings.HeaderFontName <> LookupTables7.GetString(393197369) And ReportSettings.HeaderFontSize <> LookupTables.GetString(393197369) And ReportSettings.SectionKey = LookupTables5.GetString(393197333) Then

@@ -11,7 +11,7 @@ Namespace Reporting
         ''' value. Fields are addressed by name, and every name comes from a lookup call, so each
         ''' statement names its target field separately.
         ''' </summary>
-        Private Sub ApplyFieldFormatting4()
+        Private Sub ApplyPrintReport2Fields()
             ' The title line is rebuilt only for one section type. Otherwise the Text already on
             ' that field is left as it is.
             If FormValues.REPORTTYPE = LookupTables3.GetString(393197323) Then

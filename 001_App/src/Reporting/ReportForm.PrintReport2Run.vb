@@ -42,7 +42,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
         Dim xToday As Date = Now
         Dim xDate As Date = xToday.Date
-        ApplyFieldStyles2()
+        ApplyPrintReport2Settings()
         PrintReport2.Fields(LookupTables5.Ⴃ(393197533)).Text = PathBox.Text
         PrintReport2.Fields("Facility").Text = ReportSettings.DateTimePicker3_VALUE.Text & " - " & ReportSettings.DateTimePicker4_VALUE.Text
         PrintReport2.DataSource.Recordset = dtMySQL

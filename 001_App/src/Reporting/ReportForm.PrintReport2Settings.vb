@@ -21,7 +21,7 @@ Partial Public NotInheritable Class ReportForm
     ''' flags are only ever set to True here, never cleared. So a chosen style adds to whatever
     ''' bold, italic or underline the field already has from the layout or from an earlier call.
     ''' </summary>
-    Private Sub ApplyFieldStyles2()
+    Private Sub ApplyPrintReport2Settings()
 
         ' VB's And does not short-circuit, so all four comparisons are evaluated on every call.
         ' This is the only block gated on gsGrid; the other five require gsLetter. The setting

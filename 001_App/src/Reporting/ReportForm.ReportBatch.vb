@@ -173,7 +173,7 @@ Partial Public NotInheritable Class ReportForm
         ' Drops the time part; a run at 14:35 gives midnight of the same day. The round trip
         ' through the short date string uses the current culture.
         Dim reportDate As Date = CDate(today.ToShortDateString)
-        ApplyFieldStyles4()
+        ApplyListingReportSettings()
         Me.ListingReport.Fields("NumberFile").Text = Me.PathBox.Text
         Me.ListingReport.Fields("LoanDate").Text = reportDate
 
@@ -244,7 +244,7 @@ Partial Public NotInheritable Class ReportForm
         Dim currentTime As DateTime = Now()
         Dim today As Date = currentTime.Date
         Dim reportDate As Date = CDate(today.ToShortDateString)
-        ApplyStyles()
+        ApplyOverviewReportSettings()
         Me.OverviewReport.Fields("LoanDate").Text = Me.PathBox.Text
         Me.OverviewReport.Fields("CurrentDate").Text = reportDate
 
@@ -311,7 +311,7 @@ Partial Public NotInheritable Class ReportForm
         End Try
         Dim currentTime As DateTime = Now()
         Dim today As Date = currentTime.Date
-        ApplyFieldStyles3()
+        ApplySignatureReportSettings()
         Me.SignatureReport.Fields("CaseNumber").Text = Me.PathBox.Text
         ' Stored as a short date string in the current culture, with no time part.
         Me.SignatureReport.Fields("ClosureDate").Text = DateTime.Now().ToShortDateString

@@ -69,7 +69,7 @@ Partial Public NotInheritable Class ReportForm
         ' parsed with the current culture.
         Dim earlier As Date = CDate(today.ToShortDateString)
 
-        ApplyFieldFormatting3()
+        ApplyMiscStatusClosedFields()
 
         MiscStatusClosed.Fields("CreditAgency").Text = FormValues.CLIENTNAME
         MiscStatusClosed.Fields("datefield").Text = earlier
@@ -249,7 +249,7 @@ Partial Public NotInheritable Class ReportForm
 
         Dim pr As C1.Win.C1Report.C1Report
 
-        ApplyFontStyles()
+        ApplyOverviewReportFields()
         OverviewReport.Fields("CreditAgency").Text = FormValues.CLIENTNAME
         OverviewReport.Fields("datefield").Text = earlier
         OverviewReport.DataSource.Recordset = dbDataSet

@@ -393,7 +393,7 @@ Partial Public NotInheritable Class ReportForm
         ' Round-trips through the current culture's short date format; the result is still today
         ' at midnight, and CStr below prints it in that same culture.
         skrn = CDate(clrn.ToShortDateString())
-        ApplyFormatting()
+        ApplyMiscStatusOpenFields()
         MiscStatusOpen.Fields("SupervisorName").Text = FormValues.CLIENTNAME
         MiscStatusOpen.Fields("reportRunDate").Text = CStr(skrn)
         MiscStatusOpen.DataSource.Recordset = dtb21

@@ -9,7 +9,7 @@ Partial Public NotInheritable Class ReportForm
     ''' so every test calls its lookup again. Style flags are only ever set to True here and never
     ''' cleared, so a bold, italic or underline already set on a field stays set.
     ''' </summary>
-    Private Sub ApplyFieldStyles()
+    Private Sub ApplySignatureReportFields()
         ' Runs on its own, before the six styled blocks. It joins two form texts around a
         ' looked-up separator into one field's text, without changing any font.
         If FormValues.REPORTTYPE = App.Lookup.Lexicon.Ⴃ(393197321) Then

@@ -11,7 +11,7 @@ Partial Public NotInheritable Class ReportForm
     ''' section, and each runs only when SectionKey equals its own lookup value. A block that does
     ''' not run leaves its fields exactly as they were.
     ''' </summary>
-    Private Sub ApplyFieldStyles3()
+    Private Sub ApplySignatureReportSettings()
         ' VB's And does not short-circuit, so every comparison and lookup in this condition runs
         ' even after one has failed. The block runs only when the text, font name and font size
         ' all differ from their lookup values. If any one of them matches, none of this section's
