@@ -106,7 +106,7 @@ Partial NotInheritable Class ReportForm
     Private ReportCollection As System.Collections.ArrayList
     Private AlternateReportCollection As System.Collections.ArrayList
     Private _reports As System.Collections.ArrayList
-    Private _quaternaryReports As System.Collections.ArrayList
+    Private _fileListReports As System.Collections.ArrayList
 
     Public Sub New()
         InitializeComponent()

@@ -18,7 +18,7 @@ Partial Public NotInheritable Class ReportForm
         End If
         If FileList.SelectedIndex = 1 Then
             Cursor = Cursors.WaitCursor
-            FetchReportFifth()
+            FetchAppendixReport()
         End If
         If FileList.SelectedIndex = 2 Then
             Cursor = Cursors.WaitCursor
@@ -29,23 +29,23 @@ Partial Public NotInheritable Class ReportForm
             ' Only index 3 shows the status label here, and every fetch method hides it again at
             ' the end.
             StatusLabel2.Visible = True
-            LoadReportPreviewDirect()
+            FetchNotesReport()
         End If
         If FileList.SelectedIndex = 4 Then
             Cursor = Cursors.WaitCursor
-            FetchReportFourth()
+            FetchCollector5Report()
         End If
         If FileList.SelectedIndex = 5 Then
             Cursor = Cursors.WaitCursor
-            FetchReportThird()
+            FetchCollector6Report()
         End If
         If FileList.SelectedIndex = 6 Then
             Cursor = Cursors.WaitCursor
-            FetchReportSecond()
+            FetchCollector7Report()
         End If
         If FileList.SelectedIndex = 7 Then
             Cursor = Cursors.WaitCursor
-            FetchReportFirst()
+            FetchCollector8Report()
         End If
     End Sub
 
@@ -53,7 +53,7 @@ Partial Public NotInheritable Class ReportForm
     ''' This is the report for FileList index 1. It asks for a date range, fills AppendixReport from
     ''' the matching rows and shows it in the preview.
     ''' </summary>
-    Private Sub FetchReportFifth()
+    Private Sub FetchAppendixReport()
         ' ShowDialog is modal, so the query is built only after the date dialog closes. The query
         ' runs whatever result the dialog returns.
         Dim frm As New Calender
@@ -107,14 +107,14 @@ Partial Public NotInheritable Class ReportForm
         ' Any report in the list that is still generating blocks the switch. The recordset above
         ' is already assigned, so the chosen report holds the new rows even when this returns
         ' early.
-        For Each item As C1.Win.C1Report.C1Report In _quaternaryReports
+        For Each item As C1.Win.C1Report.C1Report In _fileListReports
             If item.IsBusy Then
                 MsgBox(LookupTables3.GetString(393197513) & item.ReportName & LookupTables7.GetString(393197104))
                 Return
             End If
         Next
-        ' For index 1 this is _quaternaryReports(1), so the list needs an entry at that position.
-        Dim rpt As C1.Win.C1Report.C1Report = _quaternaryReports(FileList.SelectedIndex)
+        ' For index 1 this is _fileListReports(1), so the list needs an entry at that position.
+        Dim rpt As C1.Win.C1Report.C1Report = _fileListReports(FileList.SelectedIndex)
         Cursor = Cursors.WaitCursor
         ' The preview shows the chosen report's Document, which is not necessarily the report
         ' filled above unless the list order matches.
@@ -124,10 +124,10 @@ Partial Public NotInheritable Class ReportForm
     End Sub
 
     ''' <summary>
-    ''' This is the report for FileList index 7. It follows the same steps as FetchReportFifth, with
+    ''' This is the report for FileList index 7. It follows the same steps as FetchAppendixReport, with
     ''' its own query, and fills Collector8.
     ''' </summary>
-    Private Sub FetchReportFirst()
+    Private Sub FetchCollector8Report()
         Dim frm As New Calender
         frm.ShowInTaskbar = False
         frm.ShowDialog()
@@ -169,13 +169,13 @@ Partial Public NotInheritable Class ReportForm
 
         ' No report is previewed while another in the list is still generating. Collector8 already
         ' holds the new data at this point.
-        For Each item As C1.Win.C1Report.C1Report In _quaternaryReports
+        For Each item As C1.Win.C1Report.C1Report In _fileListReports
             If item.IsBusy Then
                 MsgBox(LookupTables5.GetString(393197537) & item.ReportName & LookupTables3.GetString(393197519))
                 Return
             End If
         Next
-        Dim rpt As C1.Win.C1Report.C1Report = _quaternaryReports(FileList.SelectedIndex)
+        Dim rpt As C1.Win.C1Report.C1Report = _fileListReports(FileList.SelectedIndex)
         Cursor = Cursors.WaitCursor
         PrintPreview.Document = rpt.Document
         Cursor = Cursors.Default
@@ -185,7 +185,7 @@ Partial Public NotInheritable Class ReportForm
     ''' <summary>
     ''' This is the report for FileList index 6. It follows the same steps and fills Collector7.
     ''' </summary>
-    Private Sub FetchReportSecond()
+    Private Sub FetchCollector7Report()
         Dim frm As New Calender
         frm.ShowInTaskbar = False
         frm.ShowDialog()
@@ -227,13 +227,13 @@ Partial Public NotInheritable Class ReportForm
 
         ' No report is previewed while another in the list is still generating. Collector7 already
         ' holds the new data at this point.
-        For Each item As C1.Win.C1Report.C1Report In _quaternaryReports
+        For Each item As C1.Win.C1Report.C1Report In _fileListReports
             If item.IsBusy Then
                 MsgBox(LookupTables7.GetString(393197108) & item.ReportName & LookupTables6.GetString(393197550))
                 Return
             End If
         Next
-        Dim rpt As C1.Win.C1Report.C1Report = _quaternaryReports(FileList.SelectedIndex)
+        Dim rpt As C1.Win.C1Report.C1Report = _fileListReports(FileList.SelectedIndex)
         Cursor = Cursors.WaitCursor
         PrintPreview.Document = rpt.Document
         Cursor = Cursors.Default
@@ -243,7 +243,7 @@ Partial Public NotInheritable Class ReportForm
     ''' <summary>
     ''' This is the report for FileList index 5. It follows the same steps and fills Collector6.
     ''' </summary>
-    Private Sub FetchReportThird()
+    Private Sub FetchCollector6Report()
         Dim frm3 As New Calender
         frm3.ShowInTaskbar = False
         frm3.ShowDialog()
@@ -285,13 +285,13 @@ Partial Public NotInheritable Class ReportForm
 
         ' No report is previewed while another in the list is still generating. Collector6 already
         ' holds the new data at this point.
-        For Each item As C1.Win.C1Report.C1Report In _quaternaryReports
+        For Each item As C1.Win.C1Report.C1Report In _fileListReports
             If item.IsBusy Then
                 MsgBox(Lexicon.GetString(393197506) & item.ReportName & LookupTables.GetString(393197519))
                 Return
             End If
         Next
-        Dim rpt As C1.Win.C1Report.C1Report = _quaternaryReports(FileList.SelectedIndex)
+        Dim rpt As C1.Win.C1Report.C1Report = _fileListReports(FileList.SelectedIndex)
         Cursor = Cursors.WaitCursor
         PrintPreview.Document = rpt.Document
         Cursor = Cursors.Default
@@ -300,7 +300,7 @@ Partial Public NotInheritable Class ReportForm
     ''' <summary>
     ''' This is the report for FileList index 4. It follows the same steps and fills Collector5.
     ''' </summary>
-    Private Sub FetchReportFourth()
+    Private Sub FetchCollector5Report()
         Dim frm2 As New Calender
         frm2.ShowInTaskbar = False
         frm2.ShowDialog()
@@ -342,13 +342,13 @@ Partial Public NotInheritable Class ReportForm
 
         ' No report is previewed while another in the list is still generating. Collector5 already
         ' holds the new data at this point.
-        For Each item As C1.Win.C1Report.C1Report In _quaternaryReports
+        For Each item As C1.Win.C1Report.C1Report In _fileListReports
             If item.IsBusy Then
                 MsgBox(LookupTables6.GetString(393197548) & item.ReportName & LookupTables2.GetText(393197512))
                 Return
             End If
         Next
-        Dim rpt As C1.Win.C1Report.C1Report = _quaternaryReports(FileList.SelectedIndex)
+        Dim rpt As C1.Win.C1Report.C1Report = _fileListReports(FileList.SelectedIndex)
         Cursor = Cursors.WaitCursor
         PrintPreview.Document = rpt.Document
         Cursor = Cursors.Default
@@ -358,7 +358,7 @@ Partial Public NotInheritable Class ReportForm
     ''' This is the report for FileList index 3. It fills NotesReport from a query that takes no
     ''' user input.
     ''' </summary>
-    Private Sub LoadReportPreviewDirect()
+    Private Sub FetchNotesReport()
         Dim chartConnection As New MySqlConnection
         Dim chartCommand As New MySqlCommand
         Dim chartadapter As New MySqlDataAdapter
@@ -397,13 +397,13 @@ Partial Public NotInheritable Class ReportForm
 
         ' No report is previewed while another in the list is still generating. NotesReport
         ' already holds the new data at this point.
-        For Each item As C1.Win.C1Report.C1Report In _quaternaryReports
+        For Each item As C1.Win.C1Report.C1Report In _fileListReports
             If item.IsBusy Then
                 MsgBox(StringTables.GetString(1577520952) & item.ReportName & Lexicon.GetString(393197504))
                 Return
             End If
         Next
-        Dim rpt As C1.Win.C1Report.C1Report = _quaternaryReports(FileList.SelectedIndex)
+        Dim rpt As C1.Win.C1Report.C1Report = _fileListReports(FileList.SelectedIndex)
         Cursor = Cursors.WaitCursor
         PrintPreview.Document = rpt.Document
         Cursor = Cursors.Default

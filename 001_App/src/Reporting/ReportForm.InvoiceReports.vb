@@ -57,14 +57,14 @@ Partial Public NotInheritable Class ReportForm
         ReviewReport.DataSource.Recordset = table
         ' This check runs after the recordset is bound, so a busy report still gets the new data
         ' but is not previewed.
-        For Each rpt As C1.Win.C1Report.C1Report In _quaternaryReports
+        For Each rpt As C1.Win.C1Report.C1Report In _fileListReports
             If rpt.IsBusy Then
                 MsgBox("The report '" & rpt.ReportName & "' is busy.", MsgBoxStyle.OkOnly)
                 Exit Sub
             End If
         Next
         ' FileList needs a selection within the list's range.
-        Dim report As C1.Win.C1Report.C1Report = _quaternaryReports.Item(FileList.SelectedIndex)
+        Dim report As C1.Win.C1Report.C1Report = _fileListReports.Item(FileList.SelectedIndex)
         Me.Cursor = Cursors.WaitCursor
         PrintPreview.Document = report.Document
         Me.Cursor = Cursors.Default
@@ -113,13 +113,13 @@ Partial Public NotInheritable Class ReportForm
         End Try
         HistoryReport.Fields("GROUP").Text = "GROUP 2 " & Calender.SharedStartDateText & " thru " & Calender.SharedEndDateText
         HistoryReport.DataSource.Recordset = table
-        For Each rpt As C1.Win.C1Report.C1Report In _quaternaryReports
+        For Each rpt As C1.Win.C1Report.C1Report In _fileListReports
             If rpt.IsBusy Then
                 MsgBox("The report '" & rpt.ReportName & "' is busy.", MsgBoxStyle.OkOnly)
                 Exit Sub
             End If
         Next
-        Dim report As C1.Win.C1Report.C1Report = _quaternaryReports.Item(FileList.SelectedIndex)
+        Dim report As C1.Win.C1Report.C1Report = _fileListReports.Item(FileList.SelectedIndex)
         Me.Cursor = Cursors.WaitCursor
         PrintPreview.Document = report.Document
         Me.Cursor = Cursors.Default

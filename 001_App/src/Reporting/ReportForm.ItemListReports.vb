@@ -64,16 +64,16 @@ Partial Public NotInheritable Class ReportForm
             ItemList2.Items.Add(rep.ReportName)
         Next
 
-        _quaternaryReports = New ArrayList
-        _quaternaryReports.Add(HistoryReport)
-        _quaternaryReports.Add(AppendixReport)
-        _quaternaryReports.Add(ReviewReport)
-        _quaternaryReports.Add(NotesReport)
-        _quaternaryReports.Add(Collector5)
-        _quaternaryReports.Add(Collector6)
-        _quaternaryReports.Add(Collector7)
-        _quaternaryReports.Add(Collector8)
-        For Each rep As C1.Win.C1Report.C1Report In _quaternaryReports
+        _fileListReports = New ArrayList
+        _fileListReports.Add(HistoryReport)
+        _fileListReports.Add(AppendixReport)
+        _fileListReports.Add(ReviewReport)
+        _fileListReports.Add(NotesReport)
+        _fileListReports.Add(Collector5)
+        _fileListReports.Add(Collector6)
+        _fileListReports.Add(Collector7)
+        _fileListReports.Add(Collector8)
+        For Each rep As C1.Win.C1Report.C1Report In _fileListReports
             FileList.Items.Add(rep.ReportName)
         Next
 
