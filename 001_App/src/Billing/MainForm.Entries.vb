@@ -492,7 +492,7 @@ Partial Public NotInheritable Class MainForm
                 End If
 
                 If CurrentStatus = StringTables.GetString(1577521144) Then
-                    Call ApplyRecordStep()
+                    Call UpdateEntryAfterEdit()
                 End If
             End If
         End If

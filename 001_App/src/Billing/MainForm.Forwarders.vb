@@ -40,18 +40,18 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' Per row of ComputeRowTotals: the entry checks and the receivable insert of ValidateEntries.
     ''' </summary>
-    Private Sub ConnectAndCountRecords()
+    Private Sub ValidateRowEntries()
         ValidateEntries()
     End Sub
 
     ''' <summary>
     ''' The record update of UpdateEntry, which nothing else calls.
     ''' </summary>
-    Private Sub ApplyRecordMove()
+    Private Sub UpdateEntryAfterToggle()
         UpdateEntry()
     End Sub
 
-    Private Sub ApplyRecordStep()
+    Private Sub UpdateEntryAfterEdit()
         UpdateEntry()
     End Sub
 

@@ -407,7 +407,7 @@ Partial Public NotInheritable Class MainForm
 	End Sub
 
 	''' <summary>
-	''' Rewinds to the first row and calls ConnectAndCountRecords once per row. With zero rows the
+	''' Rewinds to the first row and calls ValidateRowEntries once per row. With zero rows the
 	''' loop body never runs, but the submit click and the message still happen.
 	''' </summary>
 	Private Sub ComputeRowTotals()
@@ -417,7 +417,7 @@ Partial Public NotInheritable Class MainForm
 		Dim count As Integer = Me.BindingContext(MainTable).Count
 		Dim intCount As Integer = CInt(count.ToString())
 		For i As Integer = 1 To intCount
-			ConnectAndCountRecords()
+			ValidateRowEntries()
 			MoveNext()
 		Next
 		NavigationPanel.Visible = False

@@ -16,7 +16,7 @@ Partial Public NotInheritable Class MainForm
             NavigationPanel.BackColor = System.Drawing.Color.Red
 
             StatusLabel3.Text = "MIS CHARGE WILL BE SKIPPED AFTER DEDUCTION"
-            ApplyRecordMove()
+            UpdateEntryAfterToggle()
         ElseIf ReverseBox.Text = "Include MIS Charge" Then
             ReverseBox.Text = "Exclude MIS Charge"
             NavigationPanel.Visible = False
