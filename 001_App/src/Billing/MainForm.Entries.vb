@@ -92,7 +92,7 @@ Partial Public NotInheritable Class MainForm
         cmdComm.Connection = cnnComm
         cmdComm.CommandText = "Update request set order_account = ? where Order_account =? "
 
-        cmdComm.Parameters.Add("?", NotesTextBox.Text.ToString)
+        cmdComm.Parameters.Add("?", NotesTextBox.Text)
         cmdComm.Parameters.Add("?", strSelect)
 
         Try
@@ -134,7 +134,7 @@ Partial Public NotInheritable Class MainForm
         cmdComm.CommandText = "Update request set order_status = ?, order_state =? where Company_state =? "
 
 
-        cmdComm.Parameters.Add("?", NotesTextBox.Text.ToString)
+        cmdComm.Parameters.Add("?", NotesTextBox.Text)
         cmdComm.Parameters.Add("?", strOrderAdd)
 
 
@@ -173,7 +173,7 @@ Partial Public NotInheritable Class MainForm
 
         cmdComm.Parameters.Add("?", WorkingState)
 
-        cmdComm.Parameters.Add("?", NotesTextBox.Text.ToString)
+        cmdComm.Parameters.Add("?", NotesTextBox.Text)
 
 
         Try

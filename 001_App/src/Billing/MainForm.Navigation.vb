@@ -227,9 +227,8 @@ Partial Public NotInheritable Class MainForm
 		' For a DataTable this is its row count.
 		Dim count As Integer = Me.BindingContext(DS).Count
 
-		Dim intCount As Integer = CInt(count.ToString())
 		' An empty result shows a message and never opens PaymentRecordsForm.
-		If intCount = 0 Then
+		If count = 0 Then
 			MessageBox.Show(StringTables.GetString(1577520512), LookupTables2.GetString(393196812), MessageBoxButtons.OK, MessageBoxIcon.Information)
 			DS.Clear()
 			Exit Sub
@@ -415,8 +414,7 @@ Partial Public NotInheritable Class MainForm
 		ResultsGrid.CurrentRowIndex = 0
 		ResultsGrid.Select(0)
 		Dim count As Integer = Me.BindingContext(MainTable).Count
-		Dim intCount As Integer = CInt(count.ToString())
-		For i As Integer = 1 To intCount
+		For i As Integer = 1 To count
 			ValidateRowEntries()
 			MoveNext()
 		Next

@@ -249,8 +249,7 @@ Partial Public NotInheritable Class MainForm
         Dim orig As Decimal = SearchTextBox.Text
         ' Remaining balance is original minus paid, for example 1200 - 300 = 900. Nothing stops it
         ' going negative: 300 - 500 = -200.
-        Dim rema As Decimal = CDec(orig) - CDec(ino)
-        Dim [rem] As Decimal = rema
+        Dim [rem] As Decimal = orig - ino
         Dim pc As Decimal
         ' A trimmed amount equal to this lookup string counts as zero. Any other text must convert
         ' to Decimal or the conversion throws.
@@ -260,7 +259,7 @@ Partial Public NotInheritable Class MainForm
             pc = AmountTextBox.Text
         End If
         ' Total paid is the paid amount plus the extra amount, for example 300 + 50 = 350.
-        Dim tot As Decimal = CDec(ino) + CDec(pc)
+        Dim tot As Decimal = ino + pc
 
         ' The server, database and credential values are read from the login form's controls at
         ' save time and concatenated between the looked-up fragments.

@@ -17,7 +17,7 @@ Public NotInheritable Class PaymentDialog
 
             Dim adon As Double = CDbl(MainForm.CityBox2.Text)
             ' Pads to 42 integer digits, e.g. 12.5 shows as leading zeros then 12.50.
-            adont = CStr(Format(adon, "000000000000000000000000000000000000000000.00"))
+            adont = Format(adon, "000000000000000000000000000000000000000000.00")
 
         End If
 
@@ -130,18 +130,18 @@ Public NotInheritable Class PaymentDialog
         Dim adon As String
 
         adonet = CDbl(TextBox1.Text)
-        adon = CStr(Format(adonet, "000000000000000000000000000000000000000000.00"))
+        adon = Format(adonet, "000000000000000000000000000000000000000000.00")
 
         Dim cmax As Double
 
         Dim cmp As String
 
-        cmax = CDbl(sf)
-        cmp = CStr(Format(cmax, "00000000000000.00"))
+        cmax = sf
+        cmp = Format(cmax, "00000000000000.00")
 
 
-        FeeSummaryForm.SharedMiscFees.Text = CStr(adon)
-        FeeSummaryForm.SharedCurrentBalance.Text = CStr(cmp)
+        FeeSummaryForm.SharedMiscFees.Text = adon
+        FeeSummaryForm.SharedCurrentBalance.Text = cmp
 
         ' Storing the entered amount here is what the next calculation subtracts again.
         MainForm.CityBox2.Text = TextBox1.Text

@@ -299,9 +299,7 @@ Public NotInheritable Class PortfolioForm
 
         Dim RecordCount As Integer = Me.BindingContext(PortfolioTable).Count
 
-        Dim iRecordCount As Integer = CInt(RecordCount.ToString())
-
-        If iRecordCount = 0 Then
+        If RecordCount = 0 Then
 
             MessageBox.Show("Sorry no records have been found for this search.", _
                             "Search Results", _
@@ -397,9 +395,7 @@ Public NotInheritable Class PortfolioForm
 
         Dim RecordCount As Integer = Me.BindingContext(PortfolioTable).Count
 
-        Dim iRecordCount As Integer = CInt(RecordCount.ToString())
-
-        If iRecordCount = 0 Then
+        If RecordCount = 0 Then
 
             MessageBox.Show("Sorry no records have been found for this search.", _
                             "Search Results", _
@@ -483,9 +479,7 @@ Public NotInheritable Class PortfolioForm
 
         Dim RecordCount As Integer = Me.BindingContext(PortfolioTable).Count
 
-        Dim iRecordCount As Integer = CInt(RecordCount.ToString())
-
-        If iRecordCount = 0 Then
+        If RecordCount = 0 Then
 
             MessageBox.Show("Sorry no records have been found for this search.", _
                             "Search Results", _
@@ -651,9 +645,7 @@ Public NotInheritable Class PortfolioForm
 
         Dim RecordCount As Integer = Me.BindingContext(PortfolioTable).Count
 
-        Dim iRecordCount As Integer = CInt(RecordCount.ToString())
-
-        For counter As Integer = 1 To iRecordCount
+        For counter As Integer = 1 To RecordCount
 
             SaveRecord()
 
@@ -824,9 +816,7 @@ Public NotInheritable Class PortfolioForm
 
         Dim RecordCount As Integer = Me.BindingContext(PortfolioTable).Count
 
-        Dim iRecordCount As Integer = CInt(RecordCount.ToString())
-
-        If iRecordCount = 0 Then
+        If RecordCount = 0 Then
 
             MessageBox.Show("Sorry no records have been found for this search.", _
                             "Search Results", _
@@ -921,8 +911,6 @@ Public NotInheritable Class PortfolioForm
         SearchTimer.Stop()
 
         Dim RecordCount As Integer = Me.BindingContext(PortfolioTable).Count
-
-        Dim iRecordCount As Integer = CInt(RecordCount.ToString())
 
         'number of records to update
         Dim iAssign As Integer = CInt(MultipleBox.Text)
