@@ -243,14 +243,14 @@ Partial Public NotInheritable Class DataEntryForm
     ''' Like the other radio handlers, this only switches when its option is checked. None of them
     ''' switches back when it is unchecked.
     ''' </summary>
-    Private Sub SelectFirstTabByChecks(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FifthRadio.CheckedChanged
+    Private Sub SelectSecondTabOnFifthRadio(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FifthRadio.CheckedChanged
         Select Case FifthRadio.Checked
             Case True
                 MainTabs.SelectedTab = SecondTab
         End Select
     End Sub
 
-    Private Sub SelectSecondTabByChecks(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourthRadio.CheckedChanged
+    Private Sub SelectThirdTabOnFourthRadio(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourthRadio.CheckedChanged
         Select Case FourthRadio.Checked
             Case True
                 ' Options Four, Three, Two and One all lead to ThirdTab.
@@ -258,14 +258,14 @@ Partial Public NotInheritable Class DataEntryForm
         End Select
     End Sub
 
-    Private Sub SelectThirdTabByCheck(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirdRadio.CheckedChanged
+    Private Sub SelectThirdTabOnThirdRadio(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirdRadio.CheckedChanged
         Select Case ThirdRadio.Checked
             Case True
                 MainTabs.SelectedTab = ThirdTab
         End Select
     End Sub
 
-    Private Sub SelectTabOnCheck(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondRadio.CheckedChanged
+    Private Sub SelectThirdTabOnSecondRadio(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SecondRadio.CheckedChanged
         If SecondRadio.Checked = True Then
             MainTabs.SelectedTab = ThirdTab
         End If

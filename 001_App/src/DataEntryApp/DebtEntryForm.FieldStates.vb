@@ -130,7 +130,7 @@ Partial Public NotInheritable Class DebtEntryForm
         End If
     End Sub
 
-    Private Sub UpdateLookupEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxFive.CheckedChanged
+    Private Sub UpdateAccountOpenedEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxFive.CheckedChanged
         If CheckBoxFive.Checked = True Then
             DateAccountOpenedPicker.Enabled = True
         Else
@@ -138,7 +138,7 @@ Partial Public NotInheritable Class DebtEntryForm
             Exit Sub
         End If
     End Sub
-    Private Sub UpdateLookupEnabledAlt(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxSix.CheckedChanged
+    Private Sub UpdateChargedOffEnabled(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CheckBoxSix.CheckedChanged
         If CheckBoxSix.Checked = True Then
             DateChargedOffPicker.Enabled = True
         Else
@@ -335,7 +335,7 @@ Partial Public NotInheritable Class DebtEntryForm
     ''' The exact text "Past Due" passes unchecked. Any other text that IsNumeric rejects, including
     ''' an empty box, shows the error and clears the box.
     ''' </summary>
-    Private Sub ValidateFirstInput(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InterestPercentageBox.Leave
+    Private Sub ValidateInterestPercentage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InterestPercentageBox.Leave
         If InterestPercentageBox.Text <> "Past Due" Then
             If IsNumeric(InterestPercentageBox.Text) = False Then
                 MessageBox.Show("Must be a number", "Past Due Balance", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -346,9 +346,9 @@ Partial Public NotInheritable Class DebtEntryForm
     End Sub
 
     ''' <summary>
-    ''' Same rule as ValidateFirstInput, with "Current Balance" as the text that passes.
+    ''' Same rule as ValidateInterestPercentage, with "Current Balance" as the text that passes.
     ''' </summary>
-    Private Sub ValidateSecondInput(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContingencyAmountBox.Leave
+    Private Sub ValidateContingencyAmount(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ContingencyAmountBox.Leave
         If ContingencyAmountBox.Text <> "Current Balance" Then
             If IsNumeric(ContingencyAmountBox.Text) = False Then
                 MessageBox.Show("Must be a number", "Invalid Entry", MessageBoxButtons.OK, MessageBoxIcon.Error)
@@ -361,7 +361,7 @@ Partial Public NotInheritable Class DebtEntryForm
     ''' <summary>
     ''' Same rule, with "Original Due Date" as the text that passes.
     ''' </summary>
-    Private Sub ValidateThirdInput(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesmanPercentageBox.Leave
+    Private Sub ValidateSalesmanPercentage(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SalesmanPercentageBox.Leave
         If SalesmanPercentageBox.Text <> "Original Due Date" Then
             If IsNumeric(SalesmanPercentageBox.Text) = False Then
                 MessageBox.Show("Must be a number", "Invalid Entry", MessageBoxButtons.OK, MessageBoxIcon.Error)
