@@ -37,7 +37,7 @@ Partial Friend NotInheritable Class MainForm
     Friend WithEvents SecondaryPanel As System.Windows.Forms.Panel
     Friend WithEvents QuinaryPanel As System.Windows.Forms.Panel
     Friend WithEvents TertiaryButton As System.Windows.Forms.Button
-    ' Opens Dialogs.RecordForm, which reads this form's shared boxes (MainForm.3.vb).
+    ' Opens Dialogs.RecordForm, which reads this form's shared boxes (MainForm.RecordButton.vb).
     Friend WithEvents RecordButton As System.Windows.Forms.Button
 
     <System.Diagnostics.DebuggerStepThrough()> _
