@@ -6,7 +6,7 @@
 Public Class Issue29aTests
 
     ' The main window on the account, its Details tab forward, with the boxes bound in the order of
-    ' RegionBox, CityBox and DateBox (MainForm.11.vb) filled, each with the account in it.
+    ' RegionBox, CityBox and DateBox (MainForm.AccountLoad.vb) filled, each with the account in it.
     Private Shared Function OpenMain(ByVal account As String) As Dialer.MainForm
         Dim main = OpenDetails(account)
         main.SeventhBox.Text = account & "N" : main.ModeBox.Text = account & "S" : main.SourceBox.Text = account & "D"

@@ -49,7 +49,7 @@ Public Class Issue4Tests
             timer.Dispose()
             RemoveHandler Application.ThreadException, onError
         End Try
-        ' The Load stops at its hidden connection string (MainForm.11.vb:35), outside any Try.
+        ' The Load stops at its hidden connection string (MainForm.AccountLoad.vb:35), outside any Try.
         Assert.IsType(Of ArgumentException)(report)
         Assert.NotNull(main)
         Assert.False(main.IsDisposed)

@@ -1,6 +1,6 @@
 ' Issue 5: the Skype jobs of Dialer.MainForm. There is no Skype client here: an incoming call comes
 ' from the test doubles below through SkypeApi's CallStatus. (The load's Skype step is not tested:
-' the load stops at its hidden connection string, MainForm.11.vb:36, before it gets there.)
+' the load stops at its hidden connection string, MainForm.AccountLoad.vb:36, before it gets there.)
 <Collection("ui")>
 Public Class Issue5Tests
 

@@ -19,7 +19,7 @@ Friend Module Jobs
 
     ' Logs in and shows the main window, as the login does; its Load stops at its hidden connection
     ' string (the error is handed back) and the window stays. Closing it ends the program
-    ' (MainForm.12.vb:238), so the tests only hide it.
+    ' (MainForm.CallsAndGrid.vb:238), so the tests only hide it.
     Function OpenMain(Optional ByRef report As Exception = Nothing) As Dialer.MainForm
         Login()
         Dim main As New Dialer.MainForm

@@ -1,5 +1,5 @@
 ' Written from its callers; no file held this class. Dialer.MainForm opens it
-' (Dialer/MainForm.13.vb:464); OrderForm and RegistrationForm read its record boxes and refill
+' (Dialer/MainForm.RecordActions.vb:464); OrderForm and RegistrationForm read its record boxes and refill
 ' its two tables (OrderForm.vb:6-42,87,107,222; RegistrationForm.vb:19,47): it opens them, one
 ' button each captioned with their titles, and shows the two tables as they refill them.
 Namespace AddressLookup

@@ -1,5 +1,5 @@
 ' Written from its caller; no file held this class. Dialer.MainForm opens it when EntryBox holds
-' more than two characters, after copying that text into ActiveText (Dialer/MainForm.23.vb:62-79).
+' more than two characters, after copying that text into ActiveText (Dialer/MainForm.AccountForms.vb:62-79).
 ' It shows that text and blinks it red and black every 500 ms, as CodeEntry.SplashForm does;
 ' OK closes it.
 Namespace AttorneyDialer

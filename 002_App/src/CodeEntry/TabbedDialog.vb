@@ -1,5 +1,5 @@
 ' Written from its callers; no file held this class. Dialer.MainForm opens it after setting its
-' shared boxes (Dialer/MainForm.16.vb:103-125), the very boxes that App.Placeholder.FeedbackForm
+' shared boxes (Dialer/MainForm.Navigation.vb:103-125), the very boxes that App.Placeholder.FeedbackForm
 ' and AddressLookup.FORMPTPDATE read; FeedbackForm sets its NotesSavedFlag (FeedbackForm.vb:70).
 ' It opens those two, one button each captioned with their titles.
 Namespace CodeEntry

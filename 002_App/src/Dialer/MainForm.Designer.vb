@@ -244,7 +244,7 @@ Partial Friend NotInheritable Class MainForm
     Friend WithEvents WatchedLabel As System.Windows.Forms.Label
 
     ' Entries for the windows whose shared fields this form holds and that no control
-    ' opened, each captioned with its window's title (handlers: MainForm.22.vb).
+    ' opened, each captioned with its window's title (handlers: MainForm.SkypeAndMenus.vb).
     Friend WithEvents AddressSearchEntry As New System.Windows.Forms.MenuItem("Form1")
     Friend WithEvents OptionsEntry As New System.Windows.Forms.MenuItem("COLLECTION MANAGER MAX")
     Friend WithEvents DateRangeEntry As New System.Windows.Forms.MenuItem("Date Range")
@@ -2064,7 +2064,7 @@ Partial Friend NotInheritable Class MainForm
         Me.WatchedBox09.Name = "WatchedBox09"
         Me.WatchedBox09.Size = New System.Drawing.Size(156, 20)
         Me.DetailsTab.Controls.Add(Me.WatchedBox09)
-        ' The entries of the screens nothing else opens (MainForm.23.vb), then the boxes those screens
+        ' The entries of the screens nothing else opens (MainForm.AccountForms.vb), then the boxes those screens
         ' write back into, in rows at the end of the Details tab.
         Me.CoBorrowerButton = New System.Windows.Forms.Button()
         Me.CoBorrowerButton.Text = "Co-Debtor Information"

@@ -2,7 +2,7 @@ Imports SKYPE4COMLib
 Namespace App.Placeholder
 Friend NotInheritable Class CoBorrowerForm
     ' The database of the two accounts connections below is named nowhere; like
-    ' Dialer/MainForm.17.vb:72 it is the login user's own database.
+    ' Dialer/MainForm.Search.vb:72 it is the login user's own database.
     Private ReadOnly Property mdbname As String
         Get
             Return Dialer.LoginForm.SavedUsernameBox.Text

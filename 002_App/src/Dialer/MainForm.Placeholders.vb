@@ -4,7 +4,7 @@ Namespace Dialer
 
         ''' <summary>
         ''' The account key that the section handlers copy from ZipTextBox into StatusText right before
-        ''' they open a dialog (MainForm.13.vb:474, MainForm.23.vb:54); the dialogs read it under this
+        ''' they open a dialog (MainForm.RecordActions.vb:474, MainForm.AccountForms.vb:54); the dialogs read it under this
         ''' name.
         ''' </summary>
         Public Shared ReadOnly Property CurrentUserId As String
@@ -13,8 +13,8 @@ Namespace Dialer
             End Get
         End Property
 
-        ' Called by RefreshStatsPanel (MainForm.14.vb:129, 199-201) and StopTimerClick
-        ' (MainForm.23.vb:221); no file holds their bodies or says what they did.
+        ' Called by RefreshStatsPanel (MainForm.QueueCounts.vb:129, 199-201) and StopTimerClick
+        ' (MainForm.AccountForms.vb:221); no file holds their bodies or says what they did.
         Private Sub LoadTables()
         End Sub
 
