@@ -1,4 +1,4 @@
-// Issue 5: the types the other files of this interop library name and no file declared, written in
+// The types the other files of this interop library name and no file declared, written in
 // their style (ComImport, Guid, TypeLibType, DispId, InternalCall) with only the members those
 // files and program 002 use. Where a file gives an interface's Guid, its coclass interface repeats
 // it; a type whose Guid no file gives has one of its own. Nothing here has a managed body: every

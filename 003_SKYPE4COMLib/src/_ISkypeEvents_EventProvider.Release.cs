@@ -1,4 +1,4 @@
-// Issue 5: the other piece of the event provider. C# lets the public add_/remove_ methods of the
+// The other piece of the event provider. C# lets the public add_/remove_ methods of the
 // first piece stand behind an interface event only through an explicit implementation, and it
 // refuses a call to Finalize: the finalizer and Dispose both call ReleaseSinks instead.
 using System;
