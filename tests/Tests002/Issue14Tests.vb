@@ -9,7 +9,7 @@ Public Class Issue14Tests
         Dim id As String = "T" & Now.Ticks.ToString()
         Dim main As New Dialer.MainForm
         main.ZipTextBox.Text = id
-        Dim seen = Drive(Sub() Ui.Invoke(main, "HandleFirstAction", Nothing, EventArgs.Empty),
+        Dim seen = Drive(Sub() Ui.Invoke(main, "OpenSectionOrBookingForm", Nothing, EventArgs.Empty),
                          Steps("App.Login.BookingForm", Sub(f)
                                                            Dim b = CType(f, App.Login.BookingForm)
                                                            b.PrefixBox.Text = "12" : b.CheckDigitsBox.Text = "345" : b.YearBox.Text = "2011"
@@ -48,7 +48,7 @@ Public Class Issue14Tests
         Dim main As New Dialer.MainForm
         main.ZipTextBox.Text = id
         main.PhoneTextBox.Text = "42"
-        Dim seen = Drive(Sub() Ui.Invoke(main, "HandleSecondAction", Nothing, EventArgs.Empty),
+        Dim seen = Drive(Sub() Ui.Invoke(main, "OpenSectionOrPasswordForm", Nothing, EventArgs.Empty),
                          Steps("App.Login.PasswordChangeForm", Sub(f)
                                                                    Dim p = CType(f, App.Login.PasswordChangeForm)
                                                                    p.InputTextBox.Text = "Bob"

@@ -37,7 +37,7 @@ Public Class Issue15Tests
         Dim main As New Dialer.MainForm
         main.ZipTextBox.Text = id
         main.AddressBox3.Text = "Visa"
-        Dim seen = Drive(Sub() Ui.Invoke(main, "HandleThirdAction", Nothing, EventArgs.Empty), "AboutBox.RecordEntryForm",
+        Dim seen = Drive(Sub() Ui.Invoke(main, "OpenSectionOrRecordEntryForm", Nothing, EventArgs.Empty), "AboutBox.RecordEntryForm",
                          Sub(f)
                              Dim r = CType(f, AboutBox.RecordEntryForm)
                              r.ActiveCheckBox2.Checked = False

@@ -214,7 +214,7 @@ Partial Friend NotInheritable Class MainForm
         GetTimer3.Start()
     End Sub
 
-    Private Sub StopTimerClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetTimer3.Tick
+    Private Sub StopAndApplyScheduleRules(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GetTimer3.Tick
 
         ' GetTimer3 is stopped before ApplyScheduleRules, so the rules run with the timer halted.
         GetTimer3.Stop()

@@ -258,7 +258,7 @@ Partial NotInheritable Class MainForm
         StatusLabel6.Text = (Me.BindingContext(ArchiveTable).Position + 1).ToString & App.Text.StringDecoder3.DecodeString(41961626) & Me.BindingContext(ArchiveTable).Count.ToString
     End Sub
 
-    Private Sub FormatAmountA_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles NameTextBox.Leave
+    Private Sub NameTextBox_Leave(ByVal sender As Object, ByVal e As EventArgs) Handles NameTextBox.Leave
         If NameTextBox.Text.Trim = App.Text.StringDecoder3.DecodeString(41961823) Then
             CodeBox2.Text = App.Text.StringTable.Decode(41961797)
         Else
@@ -268,7 +268,7 @@ Partial NotInheritable Class MainForm
             CodeBox2.Text = Format(amount, App.Text.LookupTables4.Decode(41961763))
         End If
     End Sub
-    Private Sub FormatAmountB_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles EmailTextBox.TextChanged
+    Private Sub EmailTextBox_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles EmailTextBox.TextChanged
         ' Runs on every text change, so a partly typed number that does not parse throws during
         ' typing.
         If EmailTextBox.Text.Trim <> App.Text.StringDecryptor2.GetString(41961846) Then
@@ -279,7 +279,7 @@ Partial NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub FormatAmountC_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles PhoneTextBox.TextChanged
+    Private Sub PhoneTextBox_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PhoneTextBox.TextChanged
         If PhoneTextBox.Text.Trim <> App.Text.StringDecoder2.GetString(41961792) Then
             Dim amount As Double = PhoneTextBox.Text
             ReferenceBox.Text = Format(amount, App.Text.LookupTables.Decode(41961751))
@@ -288,7 +288,7 @@ Partial NotInheritable Class MainForm
         End If
     End Sub
 
-    Private Sub FormatAmountD_Changed(ByVal sender As Object, ByVal e As EventArgs) Handles AddressTextBox.TextChanged
+    Private Sub AddressTextBox_TextChanged(ByVal sender As Object, ByVal e As EventArgs) Handles AddressTextBox.TextChanged
         Dim amount As Double
         If AddressTextBox.Text.Trim <> App.Text.StringTable.Decode(41961797) Then
             ' This implicit conversion throws on text that is not a number, just like the other

@@ -11,7 +11,7 @@ Partial Friend NotInheritable Class MainForm
     ''' fields as they were. Nothing here hides a marker or resets its colour, so an empty or
     ''' unknown code keeps the last state shown.
     ''' </summary>
-    Private Sub UpdateCallStateOne(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox26.TextChanged
+    Private Sub ShadeHighlightBox12(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox26.TextChanged
         ' Or does not short-circuit, so all three lookups run on every call even when the first
         ' operand already matches. Trim means leading or trailing spaces in the field never
         ' prevent a match.
@@ -41,10 +41,10 @@ Partial Friend NotInheritable Class MainForm
     End Sub
 
     ''' <summary>
-    ''' Same scheme as UpdateCallStateOne. Each watched box drives the highlight box numbered 14
+    ''' Same scheme as ShadeHighlightBox12. Each watched box drives the highlight box numbered 14
     ''' lower, so WatchedBox25 drives HighlightBox11 and TextBox11 (25 - 14 = 11).
     ''' </summary>
-    Private Sub UpdateCallStateTwo(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox25.TextChanged
+    Private Sub ShadeHighlightBox11(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox25.TextChanged
         If WatchedBox25.Text.Trim = LookupTables.Decode(41961620) Or WatchedBox25.Text.Trim = LookupTables.Decode(41961621) Or WatchedBox25.Text.Trim = StringDecoder3.DecodeString(41961657) Then
             HighlightBox11.BackColor = Color.WhiteSmoke
             HighlightBox11.Visible = True
@@ -70,7 +70,7 @@ Partial Friend NotInheritable Class MainForm
     ''' Same scheme: WatchedBox24 drives HighlightBox10 and TextBox10 (24 - 14 = 10). The first
     ''' matching group decides the colour.
     ''' </summary>
-    Private Sub UpdateCallStateThree(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox24.TextChanged
+    Private Sub ShadeHighlightBox10(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox24.TextChanged
         If WatchedBox24.Text.Trim = StringDecoder3.DecodeString(41961658) Or WatchedBox24.Text.Trim = StringDecoder3.DecodeString(41961659) Or WatchedBox24.Text.Trim = StringDecryptor2.GetString(41961613) Then
             HighlightBox10.BackColor = Color.WhiteSmoke
             HighlightBox10.Visible = True
@@ -95,7 +95,7 @@ Partial Friend NotInheritable Class MainForm
     ''' Same scheme: WatchedBox23 drives HighlightBox09 and TextBox09. An unmatched code leaves them
     ''' untouched.
     ''' </summary>
-    Private Sub UpdateCallStateFour(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox23.TextChanged
+    Private Sub ShadeHighlightBox09(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox23.TextChanged
         If WatchedBox23.Text.Trim = StringDecryptor2.GetString(41961728) Or WatchedBox23.Text.Trim = StringDecryptor2.GetString(41961607) Or WatchedBox23.Text.Trim = StringDecoder2.GetString(41961653) Then
             HighlightBox09.BackColor = Color.WhiteSmoke
             HighlightBox09.Visible = True
@@ -119,7 +119,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same scheme: WatchedBox22 drives HighlightBox08 and TextBox08.
     ''' </summary>
-    Private Sub UpdateCallStateFive(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox22.TextChanged
+    Private Sub ShadeHighlightBox08(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox22.TextChanged
         If WatchedBox22.Text.Trim = StringDecoder2.GetString(41961654) Or WatchedBox22.Text.Trim = StringDecoder2.GetString(41961655) Or WatchedBox22.Text.Trim = StringTable.Decode(41961627) Then
             HighlightBox08.BackColor = Color.WhiteSmoke
             HighlightBox08.Visible = True
@@ -143,7 +143,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same scheme: WatchedBox21 drives HighlightBox07 and TextBox07.
     ''' </summary>
-    Private Sub UpdateCallStateSix(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox21.TextChanged
+    Private Sub ShadeHighlightBox07(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox21.TextChanged
         If WatchedBox21.Text.Trim = StringTable.Decode(41961636) Or WatchedBox21.Text.Trim = StringTable.Decode(41961637) Or WatchedBox21.Text.Trim = StringDecoder.GetString(41961659) Then
             HighlightBox07.BackColor = Color.WhiteSmoke
             HighlightBox07.Visible = True
@@ -167,7 +167,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same scheme: WatchedBox20 drives HighlightBox06 and TextBox06.
     ''' </summary>
-    Private Sub UpdateCallStateSeven(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox20.TextChanged
+    Private Sub ShadeHighlightBox06(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox20.TextChanged
         If WatchedBox20.Text.Trim = StringDecoder.GetString(41962308) Or WatchedBox20.Text.Trim = StringDecoder.GetString(41962309) Or WatchedBox20.Text.Trim = LookupTables2.Decode(41961601) Then
             HighlightBox06.BackColor = Color.WhiteSmoke
             HighlightBox06.Visible = True
@@ -191,7 +191,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same scheme: WatchedBox19 drives HighlightBox05 and TextBox05.
     ''' </summary>
-    Private Sub UpdateCallStateEight(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox19.TextChanged
+    Private Sub ShadeHighlightBox05(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox19.TextChanged
         If WatchedBox19.Text.Trim = LookupTables2.Decode(41961602) Or WatchedBox19.Text.Trim = LookupTables2.Decode(41961603) Or WatchedBox19.Text.Trim = LookupTables3.DecodeString(41962332) Then
             HighlightBox05.BackColor = Color.WhiteSmoke
             HighlightBox05.Visible = True
@@ -215,7 +215,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same scheme: WatchedBox18 drives HighlightBox04 and TextBox04.
     ''' </summary>
-    Private Sub UpdateCallStateNine(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox18.TextChanged
+    Private Sub ShadeHighlightBox04(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox18.TextChanged
         If WatchedBox18.Text.Trim = LookupTables3.DecodeString(41962333) Or WatchedBox18.Text.Trim = LookupTables3.DecodeString(41961855) Or WatchedBox18.Text.Trim = LookupTables4.Decode(41961612) Then
             HighlightBox04.BackColor = Color.WhiteSmoke
             HighlightBox04.Visible = True
@@ -241,7 +241,7 @@ Partial Friend NotInheritable Class MainForm
     ''' codes change, change them in that group only, because a code that appears earlier would win
     ''' over it.
     ''' </summary>
-    Private Sub UpdateCallStateTen(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox17.TextChanged
+    Private Sub ShadeHighlightBox03(ByVal sender As Object, ByVal e As System.EventArgs) Handles WatchedBox17.TextChanged
         If WatchedBox17.Text.Trim = LookupTables4.Decode(41961613) Or WatchedBox17.Text.Trim = LookupTables4.Decode(41961614) Or WatchedBox17.Text.Trim = StringDecryptor.DecryptString(41961652) Then
             HighlightBox03.BackColor = Color.WhiteSmoke
             HighlightBox03.Visible = True

@@ -14,7 +14,7 @@ Namespace Dialer
         ''' group matches, nothing is changed, so a label shown by an earlier match stays visible
         ''' with its old shade.
         ''' </summary>
-        Private Sub HandleFirstKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox11.TextChanged
+        Private Sub ShadeTwentyEighthLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox11.TextChanged
             ' Or evaluates every operand, so all three lookups in a condition run on every click,
             ' even when the first one already matches. Trim drops surrounding spaces before each
             ' comparison. Groups are tried in order, so a code listed in two groups always takes
@@ -41,7 +41,7 @@ Namespace Dialer
         ''' Handles WatchedBox12 and drives TwentySeventhLabel and TextBox30. It uses the same shade
         ''' order and the same rule of leaving things unchanged when nothing matches.
         ''' </summary>
-        Private Sub HandleSecondKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox12.TextChanged
+        Private Sub ShadeTwentySeventhLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox12.TextChanged
             If WatchedBox12.Text.Trim = LookupTables.Decode(41961620) Or WatchedBox12.Text.Trim = LookupTables.Decode(41961621) Or WatchedBox12.Text.Trim = StringDecoder3.DecodeString(41961657) Then
                 TwentySeventhLabel.BackColor = Color.WhiteSmoke
                 TwentySeventhLabel.Visible = True
@@ -61,7 +61,7 @@ Namespace Dialer
         ''' Handles WatchedBox13 and drives TwentySixthLabel and TextBox29. A match in the first
         ''' group wins over the later groups, because the later conditions are never reached.
         ''' </summary>
-        Private Sub HandleThirdKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox13.TextChanged
+        Private Sub ShadeTwentySixthLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox13.TextChanged
             If WatchedBox13.Text.Trim = StringDecoder3.DecodeString(41961658) Or WatchedBox13.Text.Trim = StringDecoder3.DecodeString(41961659) Or WatchedBox13.Text.Trim = StringDecryptor2.GetString(41961613) Then
                 TwentySixthLabel.BackColor = Color.WhiteSmoke
                 TwentySixthLabel.Visible = True
@@ -82,7 +82,7 @@ Namespace Dialer
         ''' not follow the numbering of the earlier handlers, so keep each box matched to its label
         ''' by these pairings rather than by name.
         ''' </summary>
-        Private Sub HandleFourthKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SixteenthWatchedBox.TextChanged
+        Private Sub ShadeTwentyFifthLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SixteenthWatchedBox.TextChanged
             If SixteenthWatchedBox.Text.Trim = StringDecryptor2.GetString(41961728) Or SixteenthWatchedBox.Text.Trim = StringDecryptor2.GetString(41961607) Or SixteenthWatchedBox.Text.Trim = StringDecoder2.GetString(41961653) Then
                 TwentyFifthLabel.BackColor = Color.WhiteSmoke
                 TwentyFifthLabel.Visible = True
@@ -102,7 +102,7 @@ Namespace Dialer
         ''' Handles FifteenthWatchedBox and drives TwentyFourthLabel and TextBox27. It has the same
         ''' three groups and shade order.
         ''' </summary>
-        Private Sub HandleFifthKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FifteenthWatchedBox.TextChanged
+        Private Sub ShadeTwentyFourthLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FifteenthWatchedBox.TextChanged
             If FifteenthWatchedBox.Text.Trim = StringDecoder2.GetString(41961654) Or FifteenthWatchedBox.Text.Trim = StringDecoder2.GetString(41961655) Or FifteenthWatchedBox.Text.Trim = StringTable.Decode(41961627) Then
                 TwentyFourthLabel.BackColor = Color.WhiteSmoke
                 TwentyFourthLabel.Visible = True
@@ -122,7 +122,7 @@ Namespace Dialer
         ''' Handles FourteenthWatchedBox and drives TwentyThirdLabel and TextBox26. Adding a code
         ''' means putting it in exactly one group, because its position decides the shade.
         ''' </summary>
-        Private Sub HandleSixthKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourteenthWatchedBox.TextChanged
+        Private Sub ShadeTwentyThirdLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FourteenthWatchedBox.TextChanged
             If FourteenthWatchedBox.Text.Trim = StringTable.Decode(41961636) Or FourteenthWatchedBox.Text.Trim = StringTable.Decode(41961637) Or FourteenthWatchedBox.Text.Trim = StringDecoder.GetString(41961659) Then
                 TwentyThirdLabel.BackColor = Color.WhiteSmoke
                 TwentyThirdLabel.Visible = True
@@ -142,7 +142,7 @@ Namespace Dialer
         ''' Handles ThirteenthWatchedBox and drives TwentySecondLabel and TextBox25. An entry that
         ''' matches no group leaves both controls as they were.
         ''' </summary>
-        Private Sub HandleSeventhKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirteenthWatchedBox.TextChanged
+        Private Sub ShadeTwentySecondLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ThirteenthWatchedBox.TextChanged
             If ThirteenthWatchedBox.Text.Trim = StringDecoder.GetString(41962308) Or ThirteenthWatchedBox.Text.Trim = StringDecoder.GetString(41962309) Or ThirteenthWatchedBox.Text.Trim = LookupTables2.Decode(41961601) Then
                 TwentySecondLabel.BackColor = Color.WhiteSmoke
                 TwentySecondLabel.Visible = True
@@ -162,7 +162,7 @@ Namespace Dialer
         ''' Handles TwelfthWatchedBox and drives TwentyFirstLabel and TextBox24. It has the same
         ''' three groups and shade order.
         ''' </summary>
-        Private Sub HandleEighthKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwelfthWatchedBox.TextChanged
+        Private Sub ShadeTwentyFirstLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TwelfthWatchedBox.TextChanged
             If TwelfthWatchedBox.Text.Trim = LookupTables2.Decode(41961602) Or TwelfthWatchedBox.Text.Trim = LookupTables2.Decode(41961603) Or TwelfthWatchedBox.Text.Trim = LookupTables3.DecodeString(41962332) Then
                 TwentyFirstLabel.BackColor = Color.WhiteSmoke
                 TwentyFirstLabel.Visible = True
@@ -182,7 +182,7 @@ Namespace Dialer
         ''' Handles EleventhWatchedBox and drives TwentiethLabel and TextBox23. Every lookup in a
         ''' condition still runs after an earlier operand matches.
         ''' </summary>
-        Private Sub HandleNinthKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EleventhWatchedBox.TextChanged
+        Private Sub ShadeTwentiethLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles EleventhWatchedBox.TextChanged
             If EleventhWatchedBox.Text.Trim = LookupTables3.DecodeString(41962333) Or EleventhWatchedBox.Text.Trim = LookupTables3.DecodeString(41961855) Or EleventhWatchedBox.Text.Trim = LookupTables4.Decode(41961612) Then
                 TwentiethLabel.BackColor = Color.WhiteSmoke
                 TwentiethLabel.Visible = True
@@ -203,7 +203,7 @@ Namespace Dialer
         ''' handlers, a box is paired with the label and text box that sit one step lower each time,
         ''' from TwentyEighthLabel and TextBox31 down to these.
         ''' </summary>
-        Private Sub HandleTenthKeyClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TenthWatchedBox.TextChanged
+        Private Sub ShadeNineteenthLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TenthWatchedBox.TextChanged
             If TenthWatchedBox.Text.Trim = LookupTables4.Decode(41961613) Or TenthWatchedBox.Text.Trim = LookupTables4.Decode(41961614) Or TenthWatchedBox.Text.Trim = StringDecryptor.DecryptString(41961652) Then
                 NineteenthLabel.BackColor = Color.WhiteSmoke
                 NineteenthLabel.Visible = True

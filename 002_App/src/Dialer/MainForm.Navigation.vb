@@ -4,7 +4,7 @@ Namespace Dialer
     Partial Friend NotInheritable Class MainForm
         Inherits System.Windows.Forms.Form
 
-        Private Sub OnNavigateClick3(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button28.Click
+        Private Sub NavigateBrowser(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button28.Click
 
             ' Navigation happens only when ImportInput holds the expected value. Both boxes are
             ' reset afterwards in every case.
@@ -58,7 +58,7 @@ Namespace Dialer
 
         End Sub
 
-        Private Sub OnStopClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer2.Tick
+        Private Sub StopAndHangUp(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RefreshTimer2.Tick
             ' The timer is stopped before the hang-up. PerformClick raises the button's Click only
             ' when the button is visible and enabled.
             RefreshTimer2.Stop()
@@ -66,7 +66,7 @@ Namespace Dialer
         End Sub
 
 
-        Private Sub OnHighlightClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusInput.TextChanged
+        Private Sub ColorStatusPanel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles StatusInput.TextChanged
             ' Cases are tested in order and the first match wins. An unmatched or empty status
             ' clears the panel to transparent.
             Select Case StatusInput.Text
@@ -127,7 +127,7 @@ Namespace Dialer
         End Sub
 
 
-        Private Sub OnStopAndRefreshClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepeatTimer.Tick
+        Private Sub StopAndReloadGrid(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RepeatTimer.Tick
             ' RepeatTimer is stopped first so that no further ticks follow the manual reload.
             RepeatTimer.Stop()
             LoadRecordsGrid()

@@ -13,7 +13,7 @@ Namespace Dialer
             End Get
         End Property
 
-        ' Called by RefreshStatsPanel (MainForm.QueueCounts.vb:129, 199-201) and StopTimerClick
+        ' Called by RefreshStatsPanel (MainForm.QueueCounts.vb:129, 199-201) and StopAndApplyScheduleRules
         ' (MainForm.AccountForms.vb:221); no file holds their bodies or says what they did.
         Private Sub LoadTables()
         End Sub

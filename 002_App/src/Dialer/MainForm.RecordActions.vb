@@ -9,7 +9,7 @@ Partial Friend NotInheritable Class MainForm
     ''' Publishes the shared fields before any dialog opens, so these assignments must stay above
     ''' ShowDialog. EmailBox2 is set here but not by the other two section handlers.
     ''' </summary>
-    Private Sub HandleFirstAction(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub OpenSectionOrBookingForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button1.Click
         CodeBox = TextSlot01
         StatusText = ZipTextBox.Text
         EmailBox2 = EmailTextBox
@@ -58,7 +58,7 @@ Partial Friend NotInheritable Class MainForm
     ''' Publishes a smaller set of fields than the other section handlers. PhoneBox is assigned only
     ''' here, and fields not set here keep whatever an earlier handler left.
     ''' </summary>
-    Private Sub HandleSecondAction(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
+    Private Sub OpenSectionOrPasswordForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button2.Click
         CodeBox = TextSlot01
         StatusText = ZipTextBox.Text
         PhoneBox = PhoneTextBox
@@ -95,7 +95,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' NoteBox2 is assigned only in this handler.
     ''' </summary>
-    Private Sub HandleThirdAction(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
+    Private Sub OpenSectionOrRecordEntryForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button3.Click
         CodeBox = TextSlot01
         StatusText = ZipTextBox.Text
         NoteBox2 = AddressBox3

@@ -241,7 +241,7 @@ Partial Friend NotInheritable Class MainForm
     ''' and shows the label and its box. If nothing matches, colour and visibility are left as they
     ''' were and are not hidden, so an earlier highlight remains after the code is cleared.
     ''' </summary>
-    Private Sub UpdateHighlightOne(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox1.TextChanged
+    Private Sub ShadeTitleLabel2(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox1.TextChanged
         ' Or does not short-circuit, so every Trim and decode in the condition runs even when the
         ' first comparison already matches.
         If StatusCodeBox1.Text.Trim = App.Text.StringDecryptor2.GetString(41961728) Or StatusCodeBox1.Text.Trim = App.Text.StringDecryptor2.GetString(41961607) Or StatusCodeBox1.Text.Trim = App.Text.StringDecoder2.GetString(41961653) Then
@@ -259,9 +259,9 @@ Partial Friend NotInheritable Class MainForm
         End If
     End Sub
     ''' <summary>
-    ''' Same rule as UpdateHighlightOne, applied to StatusCodeBox2, SubtitleLabel and EleventhBox2.
+    ''' Same rule as ShadeTitleLabel2, applied to StatusCodeBox2, SubtitleLabel and EleventhBox2.
     ''' </summary>
-    Private Sub UpdateHighlightTwo(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox2.TextChanged
+    Private Sub ShadeSubtitleLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox2.TextChanged
         If StatusCodeBox2.Text.Trim = App.Text.StringDecoder2.GetString(41961654) Or StatusCodeBox2.Text.Trim = App.Text.StringDecoder2.GetString(41961655) Or StatusCodeBox2.Text.Trim = App.Text.StringTable.Decode(41961627) Then
             SubtitleLabel.BackColor = Color.WhiteSmoke
             SubtitleLabel.Visible = True
@@ -279,7 +279,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same rule, applied to StatusCodeBox3, StatusLabel2 and TenthBox.
     ''' </summary>
-    Private Sub UpdateHighlightThree(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox3.TextChanged
+    Private Sub ShadeStatusLabel2(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox3.TextChanged
         If StatusCodeBox3.Text.Trim = App.Text.StringTable.Decode(41961636) Or StatusCodeBox3.Text.Trim = App.Text.StringTable.Decode(41961637) Or StatusCodeBox3.Text.Trim = App.Text.StringDecoder.GetString(41961659) Then
             StatusLabel2.BackColor = Color.WhiteSmoke
             StatusLabel2.Visible = True
@@ -297,7 +297,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same rule, applied to StatusCodeBox4, HintLabel and NinthBox2.
     ''' </summary>
-    Private Sub UpdateHighlightFour(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox4.TextChanged
+    Private Sub ShadeHintLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox4.TextChanged
         If StatusCodeBox4.Text.Trim = App.Text.StringDecoder.GetString(41962308) Or StatusCodeBox4.Text.Trim = App.Text.StringDecoder.GetString(41962309) Or StatusCodeBox4.Text.Trim = App.Text.LookupTables2.Decode(41961601) Then
             HintLabel.BackColor = Color.WhiteSmoke
             HintLabel.Visible = True
@@ -315,7 +315,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same rule, applied to StatusCodeBox5, FooterLabel and EighthBox2.
     ''' </summary>
-    Private Sub UpdateHighlightFive(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox5.TextChanged
+    Private Sub ShadeFooterLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox5.TextChanged
         If StatusCodeBox5.Text.Trim = App.Text.LookupTables2.Decode(41961602) Or StatusCodeBox5.Text.Trim = App.Text.LookupTables2.Decode(41961603) Or StatusCodeBox5.Text.Trim = App.Text.LookupTables3.DecodeString(41962332) Then
             FooterLabel.BackColor = Color.WhiteSmoke
             FooterLabel.Visible = True
@@ -333,7 +333,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same rule, applied to StatusCodeBox6, ErrorLabel and FourteenthTextBox.
     ''' </summary>
-    Private Sub UpdateHighlightSix(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox6.TextChanged
+    Private Sub ShadeErrorLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox6.TextChanged
         If StatusCodeBox6.Text.Trim = App.Text.LookupTables3.DecodeString(41962333) Or StatusCodeBox6.Text.Trim = App.Text.LookupTables3.DecodeString(41961855) Or StatusCodeBox6.Text.Trim = App.Text.LookupTables4.Decode(41961612) Then
             ErrorLabel.BackColor = Color.WhiteSmoke
             ErrorLabel.Visible = True
@@ -351,7 +351,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Same rule, applied to StatusCodeBox7, WarningLabel and ThirteenthTextBox.
     ''' </summary>
-    Private Sub UpdateHighlightSeven(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox7.TextChanged
+    Private Sub ShadeWarningLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles StatusCodeBox7.TextChanged
         If StatusCodeBox7.Text.Trim = App.Text.LookupTables4.Decode(41961613) Or StatusCodeBox7.Text.Trim = App.Text.LookupTables4.Decode(41961614) Or StatusCodeBox7.Text.Trim = App.Text.StringDecryptor.DecryptString(41961652) Then
             WarningLabel.BackColor = Color.WhiteSmoke
             WarningLabel.Visible = True

@@ -5,7 +5,7 @@ Namespace Dialer
 Partial Friend NotInheritable Class MainForm
     Inherits Form
 
-    Private Sub OnFormLoad(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button21.Click
+    Private Sub OpenLeadsEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button21.Click
         CommandText = WatchedBox16.Text
 
         OutputBox = TextBox02
@@ -37,7 +37,7 @@ Partial Friend NotInheritable Class MainForm
         paymentDialog.ShowDialog()
 
     End Sub
-    Private Sub OnRouteClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button22.Click
+    Private Sub OpenCustomersEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button22.Click
         CommandText = WatchedBox15.Text
         OutputBox = TextBox01
         DialPrefix = "Customers"
@@ -66,7 +66,7 @@ Partial Friend NotInheritable Class MainForm
         paymentDialog.ShowInTaskbar = False
         paymentDialog.ShowDialog()
     End Sub
-    Private Sub OnNavigateClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button23.Click
+    Private Sub OpenAccountStatusEntry(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button23.Click
         CommandText = WatchedBox14.Text
         OutputBox = TextBox03
         DialPrefix = "AccountStatus"

@@ -8,7 +8,7 @@ Namespace Dialer
         ''' arguments are never read, so this handler behaves the same for any event it is attached
         ''' to.
         ''' </summary>
-        Private Sub UpdateStageOneTabs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox01.TextChanged
+        Private Sub ShadeNonaryLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox01.TextChanged
             ' Or does not short-circuit, so all three lookups run on every call, even when the
             ' first one matches. Trim removes leading and trailing whitespace, so an entry typed
             ' with stray spaces still matches. Each = follows the file's Option Compare setting
@@ -37,7 +37,7 @@ Namespace Dialer
         ''' Runs the same three-set check on WatchedBox02. A match shows DenaryLabel together with
         ''' FirstTextBox, so the control names do not follow the stage number here.
         ''' </summary>
-        Private Sub UpdateStageTwoTabs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox02.TextChanged
+        Private Sub ShadeDenaryLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox02.TextChanged
             If WatchedBox02.Text.Trim = App.Text.LookupTables.Decode(41961620) Or WatchedBox02.Text.Trim = App.Text.LookupTables.Decode(41961621) Or WatchedBox02.Text.Trim = App.Text.StringDecoder3.DecodeString(41961657) Then
                 DenaryLabel.BackColor = Color.WhiteSmoke
                 DenaryLabel.Visible = True
@@ -57,7 +57,7 @@ Namespace Dialer
         ''' Runs the same check on WatchedBox03. A match shows SixteenthLabel together with
         ''' FifteenthTextBox.
         ''' </summary>
-        Private Sub UpdateStageThreeTabs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox03.TextChanged
+        Private Sub ShadeSixteenthLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox03.TextChanged
             If WatchedBox03.Text.Trim = App.Text.StringDecoder3.DecodeString(41961658) Or WatchedBox03.Text.Trim = App.Text.StringDecoder3.DecodeString(41961659) Or WatchedBox03.Text.Trim = App.Text.StringDecryptor2.GetString(41961613) Then
                 SixteenthLabel.BackColor = Color.WhiteSmoke
                 SixteenthLabel.Visible = True
@@ -77,7 +77,7 @@ Namespace Dialer
         ''' Runs the same check on WatchedBox04. From this stage on, each handler shows the StageN
         ''' label and field of its own number.
         ''' </summary>
-        Private Sub UpdateStageFourTabs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox04.TextChanged
+        Private Sub ShadeStageFourLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox04.TextChanged
             If WatchedBox04.Text.Trim = App.Text.StringDecryptor2.GetString(41961728) Or WatchedBox04.Text.Trim = App.Text.StringDecryptor2.GetString(41961607) Or WatchedBox04.Text.Trim = App.Text.StringDecoder2.GetString(41961653) Then
                 StageFourLabel.BackColor = Color.WhiteSmoke
                 StageFourLabel.Visible = True
@@ -96,7 +96,7 @@ Namespace Dialer
         ''' <summary>
         ''' Runs the same check on WatchedBox05, which shows StageFiveLabel and StageFiveField.
         ''' </summary>
-        Private Sub UpdateStageFiveTabs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox05.TextChanged
+        Private Sub ShadeStageFiveLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox05.TextChanged
             If WatchedBox05.Text.Trim = App.Text.StringDecoder2.GetString(41961654) Or WatchedBox05.Text.Trim = App.Text.StringDecoder2.GetString(41961655) Or WatchedBox05.Text.Trim = App.Text.StringTable.Decode(41961627) Then
                 StageFiveLabel.BackColor = Color.WhiteSmoke
                 StageFiveLabel.Visible = True
@@ -115,7 +115,7 @@ Namespace Dialer
         ''' <summary>
         ''' Runs the same check on WatchedBox06, which shows StageSixLabel and StageSixField.
         ''' </summary>
-        Private Sub UpdateStageSixTabs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox06.TextChanged
+        Private Sub ShadeStageSixLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox06.TextChanged
             If WatchedBox06.Text.Trim = App.Text.StringTable.Decode(41961636) Or WatchedBox06.Text.Trim = App.Text.StringTable.Decode(41961637) Or WatchedBox06.Text.Trim = App.Text.StringDecoder.GetString(41961659) Then
                 StageSixLabel.BackColor = Color.WhiteSmoke
                 StageSixLabel.Visible = True
@@ -134,7 +134,7 @@ Namespace Dialer
         ''' <summary>
         ''' Runs the same check on WatchedBox07, which shows StageSevenLabel and StageSevenField.
         ''' </summary>
-        Private Sub UpdateStageSevenTabs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox07.TextChanged
+        Private Sub ShadeStageSevenLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox07.TextChanged
             If WatchedBox07.Text.Trim = App.Text.StringDecoder.GetString(41962308) Or WatchedBox07.Text.Trim = App.Text.StringDecoder.GetString(41962309) Or WatchedBox07.Text.Trim = App.Text.LookupTables2.Decode(41961601) Then
                 StageSevenLabel.BackColor = Color.WhiteSmoke
                 StageSevenLabel.Visible = True
@@ -153,7 +153,7 @@ Namespace Dialer
         ''' <summary>
         ''' Runs the same check on WatchedBox08, which shows StageEightLabel and StageEightField.
         ''' </summary>
-        Private Sub UpdateStageEightTabs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox08.TextChanged
+        Private Sub ShadeStageEightLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox08.TextChanged
             If WatchedBox08.Text.Trim = App.Text.LookupTables2.Decode(41961602) Or WatchedBox08.Text.Trim = App.Text.LookupTables2.Decode(41961603) Or WatchedBox08.Text.Trim = App.Text.LookupTables3.DecodeString(41962332) Then
                 StageEightLabel.BackColor = Color.WhiteSmoke
                 StageEightLabel.Visible = True
@@ -172,7 +172,7 @@ Namespace Dialer
         ''' <summary>
         ''' Runs the same check on WatchedBox09, which shows StageNineLabel and StageNineField.
         ''' </summary>
-        Private Sub UpdateStageNineTabs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox09.TextChanged
+        Private Sub ShadeStageNineLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox09.TextChanged
             If WatchedBox09.Text.Trim = App.Text.LookupTables3.DecodeString(41962333) Or WatchedBox09.Text.Trim = App.Text.LookupTables3.DecodeString(41961855) Or WatchedBox09.Text.Trim = App.Text.LookupTables4.Decode(41961612) Then
                 StageNineLabel.BackColor = Color.WhiteSmoke
                 StageNineLabel.Visible = True
@@ -193,7 +193,7 @@ Namespace Dialer
         ''' handler touches only its own label and field, so the ten stages are independent of one
         ''' another.
         ''' </summary>
-        Private Sub UpdateStageTenTabs(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox10.TextChanged
+        Private Sub ShadeStageTenLabel(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles WatchedBox10.TextChanged
             If WatchedBox10.Text.Trim = App.Text.LookupTables4.Decode(41961613) Or WatchedBox10.Text.Trim = App.Text.LookupTables4.Decode(41961614) Or WatchedBox10.Text.Trim = App.Text.StringDecryptor.DecryptString(41961652) Then
                 StageTenLabel.BackColor = Color.WhiteSmoke
                 StageTenLabel.Visible = True

@@ -10,7 +10,7 @@ Partial Friend NotInheritable Class MainForm
 	''' <summary>
 	''' Hides only the status panel; the form itself stays visible.
 	''' </summary>
-	Private Sub HideForm() Handles Button38.Click
+	Private Sub HideStatusPanel() Handles Button38.Click
 		StatusPanel.Visible = False
 	End Sub
 End Class

@@ -9,7 +9,7 @@ Partial Friend NotInheritable Class MainForm
     ''' and e parameters are never read, so any event that passes these arguments can call this
     ''' handler.
     ''' </summary>
-    Private Sub SetFirstRowState(ByVal sender As Object, ByVal e As System.EventArgs) Handles FirstStatusInput.TextChanged
+    Private Sub ShadeInfoLabel2(ByVal sender As Object, ByVal e As System.EventArgs) Handles FirstStatusInput.TextChanged
         ' The three groups are tested in order, so a code that appears in more than one group gets
         ' the shade of the first group that holds it.
         If FirstStatusInput.Text.Trim = StringDecryptor.DecryptString(41961653) Or FirstStatusInput.Text.Trim = StringDecryptor.DecryptString(41961654) Or FirstStatusInput.Text.Trim = LookupTables.Decode(41961611) Then
@@ -43,7 +43,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Handles row 2: SecondStatusInput drives NoteLabel and EleventhTextBox.
     ''' </summary>
-    Private Sub SetSecondRowState(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondStatusInput.TextChanged
+    Private Sub ShadeNoteLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondStatusInput.TextChanged
         If SecondStatusInput.Text.Trim = LookupTables.Decode(41961620) Or SecondStatusInput.Text.Trim = LookupTables.Decode(41961621) Or _
            SecondStatusInput.Text.Trim = StringDecoder3.DecodeString(41961657) Then
             NoteLabel.BackColor = Color.WhiteSmoke
@@ -71,7 +71,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Handles row 3: ThirdStatusInput drives PrimaryLabel and TenthTextBox.
     ''' </summary>
-    Private Sub SetThirdRowState(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThirdStatusInput.TextChanged
+    Private Sub ShadePrimaryLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles ThirdStatusInput.TextChanged
         If ThirdStatusInput.Text.Trim = StringDecoder3.DecodeString(41961658) _
            Or ThirdStatusInput.Text.Trim = StringDecoder3.DecodeString(41961659) _
            Or ThirdStatusInput.Text.Trim = StringDecryptor2.GetString(41961613) Then
@@ -97,7 +97,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Handles row 4: FourthStatusInput drives SecondaryLabel and NinthTextBox.
     ''' </summary>
-    Private Sub SetFourthRowState(ByVal sender As Object, ByVal e As System.EventArgs) Handles FourthStatusInput.TextChanged
+    Private Sub ShadeSecondaryLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles FourthStatusInput.TextChanged
         If FourthStatusInput.Text.Trim = StringDecryptor2.GetString(41961728) Or FourthStatusInput.Text.Trim = StringDecryptor2.GetString(41961607) Or FourthStatusInput.Text.Trim = StringDecoder2.GetString(41961653) Then
             SecondaryLabel.BackColor = Color.WhiteSmoke
             SecondaryLabel.Visible = True
@@ -116,7 +116,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Handles row 5: FifthStatusInput drives TertiaryLabel and EighthTextBox.
     ''' </summary>
-    Private Sub SetFifthRowState(ByVal sender As Object, ByVal e As System.EventArgs) Handles FifthStatusInput.TextChanged
+    Private Sub ShadeTertiaryLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles FifthStatusInput.TextChanged
         If FifthStatusInput.Text.Trim = StringDecoder2.GetString(41961654) Or FifthStatusInput.Text.Trim = StringDecoder2.GetString(41961655) Or FifthStatusInput.Text.Trim = StringTable.Decode(41961627) Then
             TertiaryLabel.BackColor = Color.WhiteSmoke
             TertiaryLabel.Visible = True
@@ -136,7 +136,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Handles row 6: SixthStatusInput drives QuaternaryLabel and SeventhTextBox.
     ''' </summary>
-    Private Sub SetSixthRowState(ByVal sender As Object, ByVal e As System.EventArgs) Handles SixthStatusInput.TextChanged
+    Private Sub ShadeQuaternaryLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles SixthStatusInput.TextChanged
         If SixthStatusInput.Text.Trim = StringTable.Decode(41961636) Or SixthStatusInput.Text.Trim = StringTable.Decode(41961637) Or SixthStatusInput.Text.Trim = StringDecoder.GetString(41961659) Then
             QuaternaryLabel.BackColor = Color.WhiteSmoke
             QuaternaryLabel.Visible = True
@@ -155,7 +155,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Handles row 7: SeventhStatusInput drives QuinaryLabel and SixthTextBox.
     ''' </summary>
-    Private Sub SetSeventhRowState(ByVal sender As Object, ByVal e As System.EventArgs) Handles SeventhStatusInput.TextChanged
+    Private Sub ShadeQuinaryLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles SeventhStatusInput.TextChanged
         If SeventhStatusInput.Text.Trim = StringDecoder.GetString(41962308) Or SeventhStatusInput.Text.Trim = StringDecoder.GetString(41962309) Or SeventhStatusInput.Text.Trim = LookupTables2.Decode(41961601) Then
             QuinaryLabel.BackColor = Color.WhiteSmoke
             QuinaryLabel.Visible = True
@@ -175,7 +175,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Handles row 8: EighthStatusInput drives SenaryLabel and FifthTextBox.
     ''' </summary>
-    Private Sub SetEighthRowState(ByVal sender As Object, ByVal e As System.EventArgs) Handles EighthStatusInput.TextChanged
+    Private Sub ShadeSenaryLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles EighthStatusInput.TextChanged
         If EighthStatusInput.Text.Trim = LookupTables2.Decode(41961602) Or EighthStatusInput.Text.Trim = LookupTables2.Decode(41961603) Or EighthStatusInput.Text.Trim = LookupTables3.DecodeString(41962332) Then
             SenaryLabel.BackColor = Color.WhiteSmoke
             SenaryLabel.Visible = True
@@ -194,7 +194,7 @@ Partial Friend NotInheritable Class MainForm
     ''' <summary>
     ''' Handles row 9: NinthStatusInput drives SeptenaryLabel and FourthTextBox.
     ''' </summary>
-    Private Sub SetNinthRowState(ByVal sender As Object, ByVal e As System.EventArgs) Handles NinthStatusInput.TextChanged
+    Private Sub ShadeSeptenaryLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles NinthStatusInput.TextChanged
         If NinthStatusInput.Text.Trim = LookupTables3.DecodeString(41962333) Or NinthStatusInput.Text.Trim = LookupTables3.DecodeString(41961855) Or NinthStatusInput.Text.Trim = LookupTables4.Decode(41961612) Then
             SeptenaryLabel.BackColor = Color.WhiteSmoke
             SeptenaryLabel.Visible = True
@@ -215,7 +215,7 @@ Partial Friend NotInheritable Class MainForm
     ''' rows, changing a group here also means editing the matching branch in the other nine
     ''' handlers.
     ''' </summary>
-    Private Sub SetTenthRowState(ByVal sender As Object, ByVal e As System.EventArgs) Handles TenthStatusInput.TextChanged
+    Private Sub ShadeOctonaryLabel(ByVal sender As Object, ByVal e As System.EventArgs) Handles TenthStatusInput.TextChanged
         If TenthStatusInput.Text.Trim = LookupTables4.Decode(41961613) _
            Or TenthStatusInput.Text.Trim = LookupTables4.Decode(41961614) _
            Or TenthStatusInput.Text.Trim = StringDecryptor.DecryptString(41961652) Then
