@@ -36,8 +36,7 @@ Friend NotInheritable Class CardDetailsForm2
             ' Two separator strings sit between the parts, giving first, separator, second,
             ' separator, third.
             Dim parts As String() = New String() {FirstTextBox.Text, My.Resources.str41961939, SecondTextBox.Text, My.Resources.str41961744, ThirdTextBox.Text}
-            Dim strstr As String = String.Concat(parts)
-            CodeEntry.AttorneyDetailsForm.FaxEditorTextBox.Text = strstr
+            CodeEntry.AttorneyDetailsForm.FaxEditorTextBox.Text = String.Concat(parts)
             ' Hidden rather than closed, so the typed parts stay in the boxes for the next
             ' showing.
             Me.Hide()

@@ -30,8 +30,7 @@ Friend NotInheritable Class CodeEntryForm
         If TextBox1.Text.Trim = "" Or TextBox2.Text.Trim = "" Or TextBox3.Text.Trim = "" Then
         Else
             ' Parts are joined untrimmed, e.g. "555", "123", "4567" gives "555-123-4567".
-            Dim code As String = TextBox1.Text & "-" & TextBox2.Text & "-" & TextBox3.Text
-            CodeEntry.AttorneyDetailsForm.CellEditorTextBox.Text = code
+            CodeEntry.AttorneyDetailsForm.CellEditorTextBox.Text = TextBox1.Text & "-" & TextBox2.Text & "-" & TextBox3.Text
             Me.Hide()
             ' Leaving here keeps a valid entry from reaching the error message.
             Exit Sub

@@ -293,8 +293,7 @@ Partial NotInheritable Class MainForm
         If AddressTextBox.Text.Trim <> App.Text.StringTable.Decode(41961797) Then
             ' This implicit conversion throws on text that is not a number, just like the other
             ' amount handlers.
-            Dim parsedAmount As Double = AddressTextBox.Text
-            amount = parsedAmount
+            amount = AddressTextBox.Text
             UserBox.Text = Format(amount, App.Text.StringDecoder3.DecodeString(41961799))
         Else
             UserBox.Text = App.Text.LookupTables3.DecodeString(41961797)

@@ -186,8 +186,7 @@ Friend Class AccountDetailForm
 
             Try
                 Dim AVERAGEDAYS1 As String = DateDiff("D", UpdateTime2, SSNNo)
-                Dim AVGDAYS As String = AVERAGEDAYS1 * -1
-                DAYSINAGENCY.Text = AVGDAYS
+                DAYSINAGENCY.Text = AVERAGEDAYS1 * -1
             Catch
             End Try
 

@@ -48,7 +48,7 @@ Partial Friend NotInheritable Class MainForm
 
         Catch ex As MySqlException
 
-            MsgBox(LookupTables3.DecodeString(41961807) & ex.Message.ToString)
+            MsgBox(LookupTables3.DecodeString(41961807) & ex.Message)
 
         Finally
 
@@ -146,7 +146,7 @@ Partial Friend NotInheritable Class MainForm
 
             Catch ex As MySqlException
 
-                MsgBox(StringDecryptor.DecryptString(41961802) & ex.Message.ToString)
+                MsgBox(StringDecryptor.DecryptString(41961802) & ex.Message)
 
             End Try
         Catch exMain As MySqlException
@@ -203,7 +203,7 @@ Partial Friend NotInheritable Class MainForm
 
             Catch ex As MySqlException
 
-                MsgBox(StringDecryptor.DecryptString(41961802) & ex.Message.ToString)
+                MsgBox(StringDecryptor.DecryptString(41961802) & ex.Message)
 
             End Try
         Catch exMain As MySqlException
@@ -289,7 +289,7 @@ Partial Friend NotInheritable Class MainForm
 
         Catch ex As MySqlException
 
-            MsgBox(StringTable.Decode(41961731) & ex.Message.ToString)
+            MsgBox(StringTable.Decode(41961731) & ex.Message)
 
         Finally
 
@@ -345,7 +345,7 @@ Partial Friend NotInheritable Class MainForm
 
         Catch ex As MySqlException
 
-            MsgBox(StringDecoder3.DecodeString(41961732) & ex.Message.ToString)
+            MsgBox(StringDecoder3.DecodeString(41961732) & ex.Message)
 
         Finally
 

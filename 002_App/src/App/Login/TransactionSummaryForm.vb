@@ -353,8 +353,7 @@ Namespace App.Login
         Public Function GetDaysInMonth(ByVal dateValue As DateTime) As Byte
             ' The DateAdd calls run from the innermost outward, and each interval is chosen by its
             ' decoded name. The final DatePart gives the returned number.
-            Dim days As Byte = CByte(DatePart(StringDecryptor2.GetString(41961787), DateAdd(LookupTables3.DecodeString(41961930), -1, DateAdd(StringDecoder3.DecodeString(41961785), 1, DateAdd(StringDecoder.GetString(41961771), -DatePart(StringDecoder3.DecodeString(41961786), dateValue) + 1, dateValue)))))
-            Return days
+            Return CByte(DatePart(StringDecryptor2.GetString(41961787), DateAdd(LookupTables3.DecodeString(41961930), -1, DateAdd(StringDecoder3.DecodeString(41961785), 1, DateAdd(StringDecoder.GetString(41961771), -DatePart(StringDecoder3.DecodeString(41961786), dateValue) + 1, dateValue)))))
         End Function
 
         ''' <summary>

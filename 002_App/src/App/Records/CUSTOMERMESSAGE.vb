@@ -150,8 +150,7 @@ Namespace App.Records
                                   ";database=" & Dialer.LoginForm.SavedUsernameBox.Text
             ' Single quotes are removed and the cleaned text is written back, so the box shows
             ' what gets stored.
-            Dim cleanText As String = SKIPBOX.Text.Replace("'", "")
-            SKIPBOX.Text = cleanText
+            SKIPBOX.Text = SKIPBOX.Text.Replace("'", "")
             command.Connection = connection
 
             ' When no PDF is attached, an empty string is stored as the attachment.
