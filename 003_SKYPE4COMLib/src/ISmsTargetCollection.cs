@@ -9,7 +9,7 @@ namespace SKYPE4COMLib
     /// COM import of a dispatch-capable interface; the GUID must match the type library, so
     /// changing it breaks binding to the client's object.
     /// </summary>
-    [Guid("A2365EF3-4805-4DD3-A9D4-1A8AE3E17D84"), TypeLibType((short) 0x10c0), ComImport]
+    [Guid("A2365EF3-4805-4DD3-A9D4-1A8AE3E17D84"), TypeLibType(0x10c0), ComImport]
     public interface ISmsTargetCollection : IEnumerable
     {
         /// <summary>

@@ -9,7 +9,7 @@ namespace SKYPE4COMLib
     /// COM import; the GUID must match the client's type library for the cast from a returned
     /// object to succeed.
     /// </summary>
-    [Guid("EC163200-44EB-483B-907F-A8C1CF56B8EE"), TypeLibType((short) 0x10c0), ComImport]
+    [Guid("EC163200-44EB-483B-907F-A8C1CF56B8EE"), TypeLibType(0x10c0), ComImport]
     public interface IUserCollection : IEnumerable
     {
         /// <summary>

@@ -8,7 +8,7 @@ namespace SKYPE4COMLib
     /// Interface-only COM import; every member maps to a DispId, so the DispId values must stay as
     /// the client defines them.
     /// </summary>
-    [TypeLibType((short) 0x10c0), Guid("120B425E-6313-4924-B5A9-3E9F2E444A00"), ComImport]
+    [TypeLibType(0x10c0), Guid("120B425E-6313-4924-B5A9-3E9F2E444A00"), ComImport]
     public interface IVoicemail
     {
         /// <summary>

@@ -8,7 +8,7 @@ namespace SKYPE4COMLib
     /// <summary>
     /// COM import; the GUID must match the type library or casts of returned objects fail.
     /// </summary>
-    [Guid("21494848-BBD5-4192-BE32-57D1A19D8E94"), TypeLibType((short) 0x10c0), ComImport]
+    [Guid("21494848-BBD5-4192-BE32-57D1A19D8E94"), TypeLibType(0x10c0), ComImport]
     public interface IVoicemailCollection : IEnumerable
     {
         [DispId(2), MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime)]

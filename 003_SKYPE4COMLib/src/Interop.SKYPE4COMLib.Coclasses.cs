@@ -12,7 +12,7 @@ namespace SKYPE4COMLib
 
     // The client object and its event interface.
 
-    [ComImport, Guid("D273A88E-211B-4092-B6B7-ECDAD3BA6581"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("D273A88E-211B-4092-B6B7-ECDAD3BA6581"), TypeLibType(0x10c0)]
     public interface ISkype
     {
         [DispId(1)]
@@ -44,7 +44,7 @@ namespace SKYPE4COMLib
     /// The managed view of _ISkypeEvents: the runtime builds the provider below the first time a
     /// handler is added to one of these events on a client object.
     /// </summary>
-    [ComVisible(false), ComEventInterface(typeof(_ISkypeEvents), typeof(_ISkypeEvents_EventProvider)), TypeLibType((short) 0x10)]
+    [ComVisible(false), ComEventInterface(typeof(_ISkypeEvents), typeof(_ISkypeEvents_EventProvider)), TypeLibType(TypeLibTypeFlags.FHidden)]
     public interface _ISkypeEvents_Event
     {
         event _ISkypeEvents_CallStatusEventHandler CallStatus;
@@ -55,7 +55,7 @@ namespace SKYPE4COMLib
     {
     }
 
-    [ComImport, Guid("626879D0-E779-43F0-9A6D-6B1D19BAB631"), TypeLibType((short) 2), ClassInterface((short) 0), ComSourceInterfaces("SKYPE4COMLib._ISkypeEvents\0\0")]
+    [ComImport, Guid("626879D0-E779-43F0-9A6D-6B1D19BAB631"), TypeLibType(TypeLibTypeFlags.FCanCreate), ClassInterface(ClassInterfaceType.None), ComSourceInterfaces("SKYPE4COMLib._ISkypeEvents\0\0")]
     public class SkypeClass : ISkype, Skype, _ISkypeEvents_Event
     {
         [DispId(1)]
@@ -85,7 +85,7 @@ namespace SKYPE4COMLib
     {
     }
 
-    [ComImport, Guid("D0EAED26-50A1-4761-A2E5-5B7ED8145151"), TypeLibType((short) 2), ClassInterface((short) 0)]
+    [ComImport, Guid("D0EAED26-50A1-4761-A2E5-5B7ED8145151"), TypeLibType(TypeLibTypeFlags.FCanCreate), ClassInterface(ClassInterfaceType.None)]
     public class CallClass : ICall, Call
     {
         [DispId(1)]
@@ -139,7 +139,7 @@ namespace SKYPE4COMLib
     /// <summary>
     /// The client's active calls, walked by position from 1 to Count.
     /// </summary>
-    [ComImport, Guid("533ED69E-9891-4C67-B90F-87797DD38350"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("533ED69E-9891-4C67-B90F-87797DD38350"), TypeLibType(0x10c0)]
     public interface ICallCollection : IEnumerable
     {
         [DispId(1)]
@@ -158,7 +158,7 @@ namespace SKYPE4COMLib
 
     // Users.
 
-    [ComImport, Guid("5DE5A6A0-FB29-4501-8F86-1082E1FF1D82"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("5DE5A6A0-FB29-4501-8F86-1082E1FF1D82"), TypeLibType(0x10c0)]
     public interface IUser
     {
         [DispId(1)]
@@ -181,7 +181,7 @@ namespace SKYPE4COMLib
 
     // The I-interfaces of the classes in the other files: the members each class declares.
 
-    [ComImport, Guid("F3F6F757-5A20-4B32-A9CD-8AE2B460176C"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("F3F6F757-5A20-4B32-A9CD-8AE2B460176C"), TypeLibType(0x10c0)]
     public interface IChatCollection : IEnumerable
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(2)]
@@ -195,7 +195,7 @@ namespace SKYPE4COMLib
         new IEnumerator GetEnumerator();
     }
 
-    [ComImport, Guid("39A6C4C4-B020-429F-AD13-4FE2D6D174B1"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("39A6C4C4-B020-429F-AD13-4FE2D6D174B1"), TypeLibType(0x10c0)]
     public interface IChatMessageCollection : IEnumerable
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(2)]
@@ -209,7 +209,7 @@ namespace SKYPE4COMLib
         new IEnumerator GetEnumerator();
     }
 
-    [ComImport, Guid("BFCD6ED1-B202-468C-9DB8-DF1EA017A066"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("BFCD6ED1-B202-468C-9DB8-DF1EA017A066"), TypeLibType(0x10c0)]
     public interface IClient
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(1)]
@@ -277,7 +277,7 @@ namespace SKYPE4COMLib
         void OpenLiveTab();
     }
 
-    [ComImport, Guid("C567EE9A-D276-482E-926B-8A100C70BA6D"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("C567EE9A-D276-482E-926B-8A100C70BA6D"), TypeLibType(0x10c0)]
     public interface IConference
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(4)]
@@ -288,7 +288,7 @@ namespace SKYPE4COMLib
         void Finish();
     }
 
-    [ComImport, Guid("A1F82CB4-E563-4D00-BD8E-2C2EFF615942"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("A1F82CB4-E563-4D00-BD8E-2C2EFF615942"), TypeLibType(0x10c0)]
     public interface IConferenceCollection : IEnumerable
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(2)]
@@ -302,7 +302,7 @@ namespace SKYPE4COMLib
         new IEnumerator GetEnumerator();
     }
 
-    [ComImport, Guid("B3F13FED-855C-4485-88F6-AD288E71E82E"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("B3F13FED-855C-4485-88F6-AD288E71E82E"), TypeLibType(0x10c0)]
     public interface ISmsChunkCollection : IEnumerable
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(2)]
@@ -316,7 +316,7 @@ namespace SKYPE4COMLib
         new IEnumerator GetEnumerator();
     }
 
-    [ComImport, Guid("C93EA8E2-088E-4254-828F-38A43C9D49DA"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("C93EA8E2-088E-4254-828F-38A43C9D49DA"), TypeLibType(0x10c0)]
     public interface ISmsMessage
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(15)]
@@ -325,7 +325,7 @@ namespace SKYPE4COMLib
         void Delete();
     }
 
-    [ComImport, Guid("518D87C5-7B24-49B8-AB9F-4E5B3994AF78"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("518D87C5-7B24-49B8-AB9F-4E5B3994AF78"), TypeLibType(0x10c0)]
     public interface ISmsMessageCollection : IEnumerable
     {
         [MethodImpl(MethodImplOptions.InternalCall, MethodCodeType=MethodCodeType.Runtime), DispId(2)]
@@ -499,7 +499,7 @@ namespace SKYPE4COMLib
     {
     }
 
-    [ComImport, Guid("B9F1ACFE-609C-4209-AE51-591D4A6ADB0D"), TypeLibType((short) 0x10c0)]
+    [ComImport, Guid("B9F1ACFE-609C-4209-AE51-591D4A6ADB0D"), TypeLibType(0x10c0)]
     public interface IChatMember
     {
     }

@@ -9,7 +9,7 @@ namespace SKYPE4COMLib
     /// The creatable coclass wrapper; extern members are bound by the runtime, and the DispIds must
     /// agree with the interface it implements.
     /// </summary>
-    [Guid("E1BC9147-C3E3-4E8A-8304-5E6B5C1C0774"), TypeLibType((short) 2), ClassInterface((short) 0), ComImport]
+    [Guid("E1BC9147-C3E3-4E8A-8304-5E6B5C1C0774"), TypeLibType(TypeLibTypeFlags.FCanCreate), ClassInterface(ClassInterfaceType.None), ComImport]
     public class ParticipantCollectionClass : IParticipantCollection, ParticipantCollection, IEnumerable
     {
         /// <summary>

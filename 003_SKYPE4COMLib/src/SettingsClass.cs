@@ -8,7 +8,7 @@ namespace SKYPE4COMLib
     /// The settings coclass; its properties appear as SpecialName get_/set_ pairs that share one
     /// DispId.
     /// </summary>
-    [Guid("B0FE88F0-C92F-46D6-878F-31599BEA944C"), TypeLibType((short) 2), ClassInterface((short) 0), ComImport]
+    [Guid("B0FE88F0-C92F-46D6-878F-31599BEA944C"), TypeLibType(TypeLibTypeFlags.FCanCreate), ClassInterface(ClassInterfaceType.None), ComImport]
     public class SettingsClass : ISettings, Settings
     {
         /// <summary>

@@ -4,8 +4,8 @@ namespace SKYPE4COMLib {
 
 
     // Classes  
-    [TypeLibType((short)2)]
-    [ClassInterface((short)0), GuidAttribute("CC461FC3-C9BE-41FB-8E47-E0115CBC01CC")]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None), GuidAttribute("CC461FC3-C9BE-41FB-8E47-E0115CBC01CC")]
     [ComImport()]
     public class SmsChunkCollectionClass : ISmsChunkCollection, SmsChunkCollection, System.Collections.IEnumerable {
         // Methods  
@@ -40,8 +40,8 @@ namespace SKYPE4COMLib {
 
 
     // Classes  
-    [TypeLibType((short)2)]
-    [ClassInterface((short)0), GuidAttribute("F278D870-7AF7-4957-96EE-E6AC72D0B109")]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None), GuidAttribute("F278D870-7AF7-4957-96EE-E6AC72D0B109")]
     [ComImport()]
     public class SmsMessageClass : ISmsMessage, SmsMessage {
         /// <summary>
@@ -57,8 +57,8 @@ namespace SKYPE4COMLib {
 
 
     // Classes  
-    [TypeLibType((short)2)]
-    [ClassInterface((short)0), GuidAttribute("1BCA4635-F1FC-44C8-B829-48229AEB32E3")]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None), GuidAttribute("1BCA4635-F1FC-44C8-B829-48229AEB32E3")]
     [ComImport()]
     public class SmsMessageCollectionClass : ISmsMessageCollection, SmsMessageCollection, System.Collections.IEnumerable {
         // Methods  
@@ -82,8 +82,8 @@ namespace SKYPE4COMLib {
 
 
     // Classes  
-    [TypeLibType((short)2)]
-    [ClassInterface((short)0), GuidAttribute("6AC51E9C-7947-4B46-A978-0AD601C4EFC9")]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None), GuidAttribute("6AC51E9C-7947-4B46-A978-0AD601C4EFC9")]
     [ComImport()]
     public class SmsTargetCollectionClass : ISmsTargetCollection, SmsTargetCollection, System.Collections.IEnumerable {
         // Methods  
@@ -110,7 +110,7 @@ namespace SKYPE4COMLib {
     /// this enum. Its members are powers of two, so they can be combined as bit flags. For example,
     /// messaging plus contacts is 2 | 8 = 10.
     /// </summary>
-    [TypeLibType((short)16)]
+    [TypeLibType(TypeLibTypeFlags.FHidden)]
     [GuidAttribute("775C273F-6B14-4AA5-B33C-83127F41BA2E")]
     public enum TApiSecurityContext {
         /// <summary>
@@ -574,8 +574,8 @@ namespace SKYPE4COMLib {
         vmtOutgoing,
     }
 
-    [TypeLibType((short)2)]
-    [ClassInterface((short)0), GuidAttribute("7B030003-037D-490D-9169-A4F391B3D831")]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None), GuidAttribute("7B030003-037D-490D-9169-A4F391B3D831")]
     [ComImport()]
     public class UserCollectionClass : IUserCollection, UserCollection, System.Collections.IEnumerable {
         // Methods  
@@ -604,8 +604,8 @@ namespace SKYPE4COMLib {
 
 
     // Classes  
-    [TypeLibType((short)2)]
-    [ClassInterface((short)0), GuidAttribute("DD0E8ED5-1494-4B87-A35C-39F6ED4B1153")]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None), GuidAttribute("DD0E8ED5-1494-4B87-A35C-39F6ED4B1153")]
     [ComImport()]
     public class VoicemailClass : IVoicemail, Voicemail {
         /// <summary>
@@ -647,8 +647,8 @@ namespace SKYPE4COMLib {
 
 
     // Classes  
-    [TypeLibType((short)2)]
-    [ClassInterface((short)0), GuidAttribute("A7DF2611-D752-4C9F-A90A-B56F18485EE9")]
+    [TypeLibType(TypeLibTypeFlags.FCanCreate)]
+    [ClassInterface(ClassInterfaceType.None), GuidAttribute("A7DF2611-D752-4C9F-A90A-B56F18485EE9")]
     [ComImport()]
     public class VoicemailCollectionClass : IVoicemailCollection, VoicemailCollection, System.Collections.IEnumerable {
         // Methods  
