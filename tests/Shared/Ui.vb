@@ -25,7 +25,7 @@ Partial Public Module Ui
     Private _reported As New List(Of Exception)
     Private _handling As Boolean
 
-    ' What the program's start installs besides its exception handler (in each test project's Issue18Tests.vb).
+    ' What the program's start installs besides its exception handler (in each test project's DialogHideTests.vb).
     Partial Private Sub ProgramStart()
     End Sub
 
