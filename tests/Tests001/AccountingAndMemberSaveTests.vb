@@ -1,4 +1,4 @@
-' Issue 25 (items 4, 7): first-commit methods that nothing called, joined to the control or step that
+' Methods that nothing called, joined to the control or step that
 ' names them: Super Admin's accounting Save, the member record's save chain.
 Imports System.Reflection
 Imports System.Runtime.InteropServices
@@ -18,7 +18,7 @@ Public Class AccountingAndMemberSaveTests
                    Dim handle As IntPtr = admin.Handle
                    admin.Show()
                End Sub)
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "issue25c-" & Guid.NewGuid().ToString("N") & ".xls")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "accounting-" & Guid.NewGuid().ToString("N") & ".xls")
         ' The user types the file name in the save dialog and presses Save.
         Dim answer As New Timer With {.Interval = 100}
         AddHandler answer.Tick, Sub()

@@ -1,4 +1,4 @@
-' Issue 12: the jobs of App/Ui and Billing.
+' The jobs of App/Ui and Billing.
 
 <Collection("ui")>
 Public Class BillingTests

@@ -1,4 +1,4 @@
-' Issue 24 (items 1 and 4): under Mono, a dialog's click on the window under it right after Me.Hide(),
+' Under Mono, a dialog's click on the window under it right after Me.Hide(),
 ' and a report of a window's stop that a timer's stop interrupts.
 Imports System.Threading
 

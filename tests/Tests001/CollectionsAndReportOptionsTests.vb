@@ -1,4 +1,4 @@
-' Issue 25 (part d): Collections closes from its own button; Reports2's module options and the
+' Collections closes from its own button; Reports2's module options and the
 ' report's Agent/Date options are separate choices.
 <Collection("ui")>
 Public Class CollectionsAndReportOptionsTests

@@ -1,4 +1,4 @@
-' Issue 8: the jobs of DataEntry, DataEntryApp, ClientManagement and PortfolioApp.
+' The jobs of DataEntry, DataEntryApp, ClientManagement and PortfolioApp.
 
 <Collection("ui")>
 Public Class DataEntryAndPortfolioTests

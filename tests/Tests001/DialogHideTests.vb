@@ -1,4 +1,4 @@
-' Issue 18: under Mono, the windows under a dialog ended by Me.Hide() take clicks again.
+' Under Mono, the windows under a dialog ended by Me.Hide() take clicks again.
 
 Partial Module Ui
     Private Sub ProgramStart()

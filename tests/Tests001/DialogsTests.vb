@@ -1,4 +1,4 @@
-' Issue 10: the jobs of App/Dialogs.
+' The jobs of App/Dialogs.
 Imports System.IO
 
 <Collection("ui")>
@@ -102,7 +102,7 @@ Public Class DialogsTests
         table.Rows.Add(Enumerable.Range(0, 16).Select(Function(i) CObj("w" & i)).ToArray())
         Dim options As New App.Dialogs.OptionsForm
         options.Column6Check.Checked = True
-        Dim file As String = Path.Combine(Path.GetTempPath(), "issue10-" & Guid.NewGuid().ToString("N") & ".csv")
+        Dim file As String = Path.Combine(Path.GetTempPath(), "options-" & Guid.NewGuid().ToString("N") & ".csv")
         Ui.Run(Sub() options.WriteCsv(file, table, -1))
         Dim lines = System.IO.File.ReadAllLines(file)
         Assert.Equal(3, lines.Length)

@@ -1,4 +1,4 @@
-' Issue 8: DataEntry.DataEntryForm (opened from the main window's fourth module). It reads the
+' DataEntry.DataEntryForm (opened from the main window's fourth module). It reads the
 ' creditor from Billing.CustomerSearchForm, so this file needs Billing in the build.
 
 <Collection("ui")>

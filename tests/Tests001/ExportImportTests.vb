@@ -1,4 +1,4 @@
-' Jobs of program 001 that rest on the stand-ins of issue 6 (stubs/): the Excel exports, a report's
+' Jobs of program 001 that rest on the stand-ins in stubs/: the Excel exports, a report's
 ' PDF and a CSV import.
 Imports System.IO
 
@@ -6,7 +6,7 @@ Imports System.IO
 Public Class ExportImportTests
 
     Private Shared Function TempPath(ByVal name As String) As String
-        Dim folder As String = Path.Combine(Path.GetTempPath(), "issue6")
+        Dim folder As String = Path.Combine(Path.GetTempPath(), "export-import")
         Directory.CreateDirectory(folder)
         Dim file As String = Path.Combine(folder, name)
         If IO.File.Exists(file) Then IO.File.Delete(file)

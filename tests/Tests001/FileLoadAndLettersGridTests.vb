@@ -1,4 +1,4 @@
-' Issue 24, items 2 and 3: Accounts' file load under Mono, and the letters grid after a Library
+' Accounts' file load under Mono, and the letters grid after a Library
 ' Wizard save.
 <Collection("ui")>
 Public Class FileLoadAndLettersGridTests
@@ -12,7 +12,7 @@ Public Class FileLoadAndLettersGridTests
         ' Mono's Form.Show throws in SetMenu for this form unless its handle exists first.
         Dim handle As IntPtr = accounts.Handle
         accounts.Show()
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "issue24b-" & Guid.NewGuid().ToString("N") & ".csv")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "accounts-" & Guid.NewGuid().ToString("N") & ".csv")
         IO.File.WriteAllLines(file, {String.Join(",", Enumerable.Range(1, 106)), String.Join(",", Enumerable.Range(1, 106))})
         App.Grids.MainForm.FileDialog.FileName = file
         ' The load runs in PollTimer's tick; its stop leaves the tick, as Mono lets it.

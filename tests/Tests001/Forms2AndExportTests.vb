@@ -1,4 +1,4 @@
-' Issue 9: the jobs of App/Forms2 and App/Export.
+' The jobs of App/Forms2 and App/Export.
 Imports System.Threading
 
 <Collection("ui")>
@@ -86,7 +86,7 @@ Public Class Forms2AndExportTests
     <Fact>
     Public Sub SavedMappingHoldsTheHeaderAndOneLinePerDropdown()
         Dim tools As New App.Forms2.MainForm
-        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "i9-mapping.txt")
+        Dim file As String = IO.Path.Combine(IO.Path.GetTempPath(), "tools-mapping.txt")
         If IO.File.Exists(file) Then IO.File.Delete(file)
         tools.SortCombo.Text = "Account"
         tools.SaveDialog.FileName = file

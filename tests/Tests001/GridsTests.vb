@@ -1,4 +1,4 @@
-' Issue 11: the jobs of App/Grids.
+' The jobs of App/Grids.
 Imports System.IO
 
 <Collection("ui")>
@@ -28,7 +28,7 @@ Public Class GridsTests
 
     ' A CSV with the headers 1 to 106; each row sets column 20 (amount), 21 (date) and 92 (rate).
     Private Shared Function WriteCsv(ByVal rows As String()()) As String
-        Dim file As String = Path.Combine(Path.GetTempPath(), "issue11-" & Guid.NewGuid().ToString("N") & ".csv")
+        Dim file As String = Path.Combine(Path.GetTempPath(), "grids-" & Guid.NewGuid().ToString("N") & ".csv")
         Dim lines As New List(Of String) From {String.Join(",", Enumerable.Range(1, 106))}
         For Each r In rows
             Dim cells(105) As String
@@ -94,7 +94,7 @@ Public Class GridsTests
     Public Sub CsvExportWritesAHeaderAndOneLinePerRow()
         Dim grids As App.Grids.MainForm = OpenGrids()
         Import(grids, WriteCsv({New String() {"1", "1/1/2020", "1"}, New String() {"2", "1/1/2020", "2"}}))
-        Dim target As String = Path.Combine(Path.GetTempPath(), "issue11-export-" & Guid.NewGuid().ToString("N") & ".csv")
+        Dim target As String = Path.Combine(Path.GetTempPath(), "grids-export-" & Guid.NewGuid().ToString("N") & ".csv")
         grids.SaveDialog01.FileName = target
         Ui.Run(Sub() Ui.Invoke(grids, "OnExportClick", Nothing, EventArgs.Empty), Function(s) s.Count > 0)
         Assert.Equal(3, System.IO.File.ReadAllLines(target).Length)

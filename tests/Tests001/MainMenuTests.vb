@@ -1,4 +1,4 @@
-' Issue 3: the main window after sign-in, its twelve module buttons and their gates.
+' The main window after sign-in, its twelve module buttons and their gates.
 ' (Sign-in and sign-up reaching the main window: LoginTests.SignUpChecksBoxesThenSetsThePasswordThatSignInAccepts.)
 Imports System.Drawing
 Imports App.LinkEditor
@@ -94,18 +94,18 @@ Public Class MainMenuTests
 
     <Fact>
     Public Sub LettersModuleListsNewestFirstAndNamesTheChosenLetter()
-        Ui.Sql("INSERT INTO bkgletters (letttert_name) VALUES ('ISSUE3 OLDER'), ('ISSUE3 NEWER')", "maxadmin")
+        Ui.Sql("INSERT INTO bkgletters (letttert_name) VALUES ('LIST OLDER'), ('LIST NEWER')", "maxadmin")
         SignIn(Ui.User)
         Dim letters As New App.Export.FirstMenuDialog
         Try
             Ui.Run(Sub() letters.Show(), Function(s) s.Count > 0)
-            Assert.Equal("ISSUE3 NEWER", App.Export.FirstMenuDialog.svr.Text)
+            Assert.Equal("LIST NEWER", App.Export.FirstMenuDialog.svr.Text)
             App.Export.FirstMenuDialog.lettgrid.CurrentRowIndex = 1
-            Assert.Equal("ISSUE3 OLDER", App.Export.FirstMenuDialog.svr.Text)
+            Assert.Equal("LIST OLDER", App.Export.FirstMenuDialog.svr.Text)
             Assert.Equal(1, App.Export.FirstMenuDialog.rowindex)
         Finally
             letters.Close()
-            Ui.Sql("DELETE FROM bkgletters WHERE letttert_name LIKE 'ISSUE3 %'", "maxadmin")
+            Ui.Sql("DELETE FROM bkgletters WHERE letttert_name LIKE 'LIST %'", "maxadmin")
         End Try
     End Sub
 

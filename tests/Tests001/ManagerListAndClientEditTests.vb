@@ -1,4 +1,4 @@
-' Issue 25, items 2 and 5: the windows whose key nothing set, User Permissions (the manager list,
+' The windows whose key nothing set, User Permissions (the manager list,
 ' ClientManagement.ManagerData) and the client edit opened from the chosen portfolio.
 
 <Collection("ui")>

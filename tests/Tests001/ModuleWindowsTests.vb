@@ -1,4 +1,4 @@
-' Issue 21: faults seen by use in program 001 (crossed buttons, swapped fields, missing tables,
+' Faults seen by use in program 001 (crossed buttons, swapped fields, missing tables,
 ' blank written windows, a grid that lost its rows).
 Imports App.LinkEditor
 

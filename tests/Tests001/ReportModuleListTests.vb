@@ -1,4 +1,4 @@
-' Issue 30 item 1: Reports2's module list shows what the Date load found, its name box follows the
+' Reports2's module list shows what the Date load found, its name box follows the
 ' chosen row, and Delete All removes the listed modules one by one.
 <Collection("ui")>
 Public Class ReportModuleListTests

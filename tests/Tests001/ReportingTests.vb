@@ -1,4 +1,4 @@
-' Issue 13: Reporting.ReportForm, its settings and pickers.
+' Reporting.ReportForm, its settings and pickers.
 
 <Collection("ui")>
 Public Class ReportingTests

@@ -1,4 +1,4 @@
-' Issue 19 (part): the windows, methods and handlers of Reports2 (App.Export.ExportForm), the super
+' The windows, methods and handlers of Reports2 (App.Export.ExportForm), the super
 ' admin window (App.Dialogs.MainForm), the agreements window and Shortcuts that nothing reached.
 Imports System.Runtime.InteropServices
 

@@ -1,4 +1,4 @@
-' Issue 7: the jobs of App/Forms, App/Controls, App/Login, App/LinkEditor and Activation.
+' The jobs of App/Forms, App/Controls, App/Login, App/LinkEditor and Activation.
 
 <Collection("ui")>
 Public Class SettingsAndActivationTests
@@ -174,7 +174,7 @@ Public Class SettingsAndActivationTests
 
     <Fact>
     Public Sub CsvImportFillsTheMappingDropdownsWithTheFilesColumns()
-        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "i7-csv")
+        Dim folder As String = IO.Path.Combine(IO.Path.GetTempPath(), "csv-import")
         IO.Directory.CreateDirectory(folder)
         Dim file As String = IO.Path.Combine(folder, "accounts.csv")
         IO.File.WriteAllText(file, "Acct,Debtor Name" & vbLf & "1001,Ann Lee" & vbLf)

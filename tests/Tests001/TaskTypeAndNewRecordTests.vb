@@ -1,4 +1,4 @@
-' Issue 19 (part c): Billing's task type window (App.Forms.ClaimForm) and the report list's new
+' Billing's task type window (App.Forms.ClaimForm) and the report list's new
 ' record (MainForm4), whose Load binds each box once.
 
 <Collection("ui")>

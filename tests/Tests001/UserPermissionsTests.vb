@@ -1,4 +1,4 @@
-' Issue 30, item 2 (and issue 33, item 2): User Permissions (ClientManagement.ManagerData) after ManagerForm.
+' User Permissions (ClientManagement.ManagerData) after ManagerForm.
 <Collection("ui")>
 Public Class UserPermissionsTests
 
@@ -41,7 +41,7 @@ Public Class UserPermissionsTests
         managers.Hide()
     End Sub
 
-    ' Issue 33, item 2: ManagerForm's Cancel refills nothing; the grid marks the manager the box holds.
+    ' ManagerForm's Cancel refills nothing; the grid marks the manager the box holds.
     <Fact>
     Public Sub AfterAManagerCancelTheGridMarksTheChosenManager()
         Ui.Sql("DELETE FROM maumaurp", "maumaudb")

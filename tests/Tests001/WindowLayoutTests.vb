@@ -1,4 +1,4 @@
-' Issue 25 (part a): Reports2's module controls and Super Admin's written controls inside their
+' Reports2's module controls and Super Admin's written controls inside their
 ' windows, Billing's payment dialog built, and Payments closing from its own button.
 Imports System.Drawing
 

@@ -1,4 +1,4 @@
-' Issue 19 (part a): the windows, handlers and timers that nothing opened, started or wired,
+' The windows, handlers and timers that nothing opened, started or wired,
 ' each opened through the control that now joins it.
 
 <Collection("ui")>

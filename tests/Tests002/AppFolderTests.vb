@@ -1,4 +1,4 @@
-' Jobs of the App folders of program 002 (issue 14), run from the main window or the supervisor gate.
+' Jobs of the App folders of program 002, run from the main window or the supervisor gate.
 
 <Collection("ui")>
 Public Class AppFolderTests

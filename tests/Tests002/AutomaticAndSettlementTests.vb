@@ -1,4 +1,4 @@
-' Issue 29 (RegionBox, CityBox, DateBox): the co-debtor's "Automatic", the letters window's settlement
+' RegionBox, CityBox, DateBox: the co-debtor's "Automatic", the letters window's settlement
 ' and own save, and the group window behind the gate read the main window's boxes in those fields'
 ' places, as their openers now point them.
 
@@ -78,7 +78,7 @@ Public Class AutomaticAndSettlementTests
         Assert.Equal(id & "N/" & id & "S", Ui.Sql("SELECT CONCAT(REGION, '/', CITY) FROM automaticpayments WHERE CUSTOMERID = '" & id & "'", "mimenia"))
     End Sub
 
-    ' Issue 38: a cleared first payment box is refused with its message; nothing throws and no
+    ' A cleared first payment box is refused with its message; nothing throws and no
     ' schedule row is written.
     <Fact>
     Public Sub CreditBureauAutomaticRefusesAnEmptyFirstPayment()
@@ -94,11 +94,11 @@ Public Class AutomaticAndSettlementTests
         Dim listed As Integer = -1
         SettleLetters(id, "40", Sub(letters) listed = letters.LetterGrid.VisibleRowCount)
         Assert.Equal(id & "N/" & id & "S/" & id & "D", Ui.Sql("SELECT CONCAT(PNID, '/', NTXX, '/', TXXA) FROM payments WHERE LAM = '" & id & "'", "collectionsmax"))
-        ' Issue 33: the letters grid, bound anew, holds the transactions row the save reloaded into its table.
+        ' The letters grid, bound anew, holds the transactions row the save reloaded into its table.
         Assert.Equal(1, listed)
     End Sub
 
-    ' Issue 38: an amount typed with a doubled dot is refused with its message; nothing throws and
+    ' An amount typed with a doubled dot is refused with its message; nothing throws and
     ' no payment row is written.
     <Fact>
     Public Sub FirstLettersSettlementRefusesAnAmountWithTwoDots()

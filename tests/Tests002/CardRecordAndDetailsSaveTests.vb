@@ -1,4 +1,4 @@
-' Issue 26 (items 2, 5, 6): Dialogs.RecordForm opened from the card payment window it records,
+' Dialogs.RecordForm opened from the card payment window it records,
 ' the Details-tab clusters' saves past the boxes their openers now point, and the tables they need.
 
 <Collection("ui")>

@@ -1,4 +1,4 @@
-' Issue 20 (part): the screens nothing opened, each opened through the control that now opens it
+' The screens nothing opened, each opened through the control that now opens it
 ' (the main window's entries on its Details tab; the search window's two buttons).
 Imports System.Threading
 

@@ -1,4 +1,4 @@
-' Program 002's main window (Dialer.MainForm) and the forms it opens: issue 4.
+' Program 002's main window (Dialer.MainForm) and the forms it opens.
 Imports System.Threading
 
 <Collection("ui")>

@@ -1,4 +1,4 @@
-' Jobs of program 002 that rest on the stand-ins of issue 6 (stubs/).
+' Jobs of program 002 that rest on the stand-ins in stubs/.
 <Collection("ui")>
 Public Class ExternalServiceTests
 

@@ -1,4 +1,4 @@
-' Windows of program 002 that nothing opened (issue 20, part a), each opened through the control
+' Windows of program 002 that nothing opened, each opened through the control
 ' that now opens it: the address hub's and the notes hub's buttons, the main window's entries,
 ' the check window's record button; and the supervisor gate with the program's key.
 Imports System.Threading

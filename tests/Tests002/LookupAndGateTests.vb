@@ -1,4 +1,4 @@
-' Issue 26 (items 1 and 3): the lookup window's options and searches, opened from the main window's
+' The lookup window's options and searches, opened from the main window's
 ' menu; the buttons AccountForm hands the supervisor gate, after the gate's success.
 
 <Collection("ui")>

@@ -1,4 +1,4 @@
-' Jobs of program 002's other folders (issue 15): from the main window, or opened as the supervisor
+' Jobs of program 002's other folders: from the main window, or opened as the supervisor
 ' gate's dispatch opens them (the gate itself stops first, see AppFolderTests).
 <Collection("ui")>
 Public Class OtherFolderTests

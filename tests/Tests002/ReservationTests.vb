@@ -1,4 +1,4 @@
-' Issue 29 (SharedTextBox48–52): First Letters → StartupForm → ReservationForm and the two saves it
+' SharedTextBox48–52: First Letters → StartupForm → ReservationForm and the two saves it
 ' opens, past the boxes the letters opener now points.
 <Collection("ui")>
 Public Class ReservationTests
@@ -52,7 +52,7 @@ Public Class ReservationTests
         Assert.Equal("Acme/555/Acme-Acme Two-a@b.c / 1 Main St-555", saved)
     End Sub
 
-    ' Issue 38: an empty monthly amount is refused with its message; nothing throws and no account
+    ' An empty monthly amount is refused with its message; nothing throws and no account
     ' row is written.
     <Fact>
     Public Sub PatientPaymentRefusesAnEmptyAmount()

@@ -1,4 +1,4 @@
-' Issue 5: the Skype jobs of Dialer.MainForm. There is no Skype client here: an incoming call comes
+' The Skype jobs of Dialer.MainForm. There is no Skype client here: an incoming call comes
 ' from the test doubles below through SkypeApi's CallStatus. (The load's Skype step is not tested:
 ' the load stops at its hidden connection string, MainForm.11.vb:36, before it gets there.)
 <Collection("ui")>

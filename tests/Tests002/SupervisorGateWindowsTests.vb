@@ -1,4 +1,4 @@
-' Issue 29 (SharedTextBox22, 27, 62, 71-76): behind the supervisor gate, the card payment's save, the
+' SharedTextBox22, 27, 62, 71-76: behind the supervisor gate, the card payment's save, the
 ' check entry's loan calculator and the Skype/e-mail choice read the main window's boxes in those
 ' fields' places, as the section buttons that open the gate now point them.
 
