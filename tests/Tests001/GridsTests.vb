@@ -11,6 +11,8 @@ Public Class GridsTests
         login.UserNameBox.Text = Ui.User
         login.PasswordBox.Text = Ui.Password
         Ui.Invoke(login, "AttemptLogin")
+        ' Only the boxes are needed; the login's own timers would go on to the sign-in.
+        login.ErrorTimer.Stop() : login.LoginTimer.Stop() : login.ServerTimer.Stop() : login.PasswordTimer.Stop()
     End Sub
 
     ' App.Grids.MainForm opened as its caller opens it; its Load fills the reference grids.
