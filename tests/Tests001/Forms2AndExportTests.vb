@@ -39,7 +39,7 @@ Public Class Forms2AndExportTests
         Ui.Sql("INSERT INTO Make (Brand, Year_start) VALUES ('Ford', '2001'), ('Ford', '2003'), ('Kia', '2010')", "viewdb")
         Ui.Sql("DELETE FROM credit", "weltevia_autos")
         Dim commission As New App.Forms2.MainForm4
-        Dim seen = Ui.Run(Sub() Ui.Invoke(commission, "OnFirstButtonClick", commission, EventArgs.Empty), Function(s) Ui.Opened(s, "App.Forms2.DataSourceForm"))
+        Dim seen = Ui.Run(Sub() Ui.Invoke(commission, "OpenDataSourceForm", commission, EventArgs.Empty), Function(s) Ui.Opened(s, "App.Forms2.DataSourceForm"))
         Dim source = CType(seen.First(Function(o) o.TypeName = "App.Forms2.DataSourceForm").Form, App.Forms2.DataSourceForm)
         source.Show()
         source.databaseComboBox2.SelectedIndex = 0

@@ -17,7 +17,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     ''' <summary>
-    ''' The delete of OnDeleteClick2: DeleteEntry, which nothing else calls.
+    ''' The delete of CancelButton_Click: DeleteEntry, which nothing else calls.
     ''' </summary>
     Private Sub DeleteRecord()
         DeleteEntry()

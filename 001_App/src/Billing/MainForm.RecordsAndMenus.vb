@@ -441,7 +441,7 @@ Partial Public NotInheritable Class MainForm
         mb.ShowDialog()
     End Sub
 
-    Private Sub OnDeleteClick2(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton.Click
+    Private Sub CancelButton_Click(ByVal sender As Object, ByVal e As EventArgs) Handles CancelButton.Click
 
         ' The checks run in order and stop at the first one that fails. The confirmation is asked
         ' only when both earlier checks pass.

@@ -90,7 +90,7 @@ Partial Friend NotInheritable Class LookupForm
     ''' Only acts when RadioButton2 is checked. There is no branch for unchecked, so leaving this
     ''' mode relies on the newly checked option's handler to reset the controls.
     ''' </summary>
-    Private Sub SetPanelStateOne(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
+    Private Sub RadioButton2_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton2.CheckedChanged
 
         Select Case RadioButton2.Checked
             Case True
@@ -117,7 +117,7 @@ Partial Friend NotInheritable Class LookupForm
 
     End Sub
 
-    Private Sub SetPanelStateTwo(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
+    Private Sub RadioButton1_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton1.CheckedChanged
 
         ' Checking RadioButton1 forces ShowHiddenCheckBox off. This stops the hidden-row query
         ' variants in RunSearch from being chosen in this mode. Unchecking it makes the box usable
@@ -155,7 +155,7 @@ Partial Friend NotInheritable Class LookupForm
 
     End Sub
 
-    Private Sub SetPanelStateThree(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
+    Private Sub RadioButton3_CheckedChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles RadioButton3.CheckedChanged
 
         ' RadioButton3 controls the six options that RunSearch reads. Disabling them when it is
         ' unchecked does not clear their Checked state, so RunSearch can still see an earlier

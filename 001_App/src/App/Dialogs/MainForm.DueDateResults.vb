@@ -374,7 +374,7 @@ Partial Public NotInheritable Class MainForm
         LoadSecondaryComboItems()
     End Sub
 
-    Private Sub OnSecondaryCheckChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PrefixMatchRadio.CheckedChanged
+    Private Sub PrefixMatchRadio_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles PrefixMatchRadio.CheckedChanged
         If Me.PrefixMatchRadio.Checked = True Then
             Me.FilterCombo.Enabled = True
         Else

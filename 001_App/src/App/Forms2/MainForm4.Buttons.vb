@@ -21,7 +21,7 @@ Partial Public NotInheritable Class MainForm4
 
     End Sub
 
-    Private Sub OnFirstButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrimaryButton2.Click
+    Private Sub OpenDataSourceForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles PrimaryButton2.Click
         FirstInput = CLIENTBOX
         SecondInput = PORTFOLIOBOX
         'ShowDialog stops the program until the modal form is closed
@@ -32,7 +32,7 @@ Partial Public NotInheritable Class MainForm4
     End Sub
 
 
-    Private Sub OnSecondButtonClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton2.Click
+    Private Sub OpenConnectionForm(ByVal sender As Object, ByVal e As System.EventArgs) Handles SecondaryButton2.Click
         SharedEntryBox8 = ThirteenthTextBox
         'ShowDialog stops the program until the modal form is closed
         Dim dialog As New ConnectionForm
