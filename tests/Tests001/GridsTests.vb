@@ -92,6 +92,25 @@ Public Class GridsTests
         grids.Close()
     End Sub
 
+    ' A box left blank takes the branch its "0" or blank takes, as the amount box's does.
+    <Fact>
+    Public Sub BoxesLeftBlankTakeTheirBlankText()
+        Dim grids As App.Grids.MainForm = OpenGrids()
+        Dim cases = {Tuple.Create("FormatAmountOnLeave", grids.ReferenceBox, " "), Tuple.Create("FormatDiscountOnLeave", grids.InputBox20, " "),
+                     Tuple.Create("FormatRateOnLeave", grids.CityBox, ""), Tuple.Create("FormatTotalOnLeave", grids.CountryBox, ""),
+                     Tuple.Create("FormatFeeOnLeave", grids.InputBox23, ""), Tuple.Create("FormatFreightOnLeave", grids.InputBox24, ""),
+                     Tuple.Create("FormatWidthOnLeave", grids.InputBox29, ""), Tuple.Create("FormatBalanceOnLeave", grids.InputBox19, "0.00"),
+                     Tuple.Create("FormatStartDateOnLeave", grids.ConfirmBox, "  "), Tuple.Create("FormatDateOnChange", grids.TitleBox, "  /  /    "),
+                     Tuple.Create("FormatEndDateOnLeave", grids.Slot34, "  /  /    "), Tuple.Create("ValidateDueDate", grids.InputBox16, "  /  /    "),
+                     Tuple.Create("ValidateReceivedDate", grids.InputBox17, "  /  /    ")}
+        For Each c In cases
+            c.Item2.Text = ""
+            Ui.Invoke(grids, c.Item1, c.Item2, EventArgs.Empty)
+            Assert.Equal(c.Item3, c.Item2.Text)
+        Next
+        grids.Close()
+    End Sub
+
     <Fact>
     Public Sub CsvExportWritesAHeaderAndOneLinePerRow()
         Dim grids As App.Grids.MainForm = OpenGrids()

@@ -15,10 +15,10 @@ Partial Public NotInheritable Class MainForm
     ''' <summary>
     ''' The Do While with an unconditional Exit Sub acts as an If: the body runs at most once.
     ''' Assigning the DateTime back to Text rewrites the entry in the current culture's short date
-    ''' format. Any other text falls through to the blank "  /  /    " mask.
+    ''' format. Blank text falls through to the blank "  /  /    " mask.
     ''' </summary>
     Private Sub FormatDateOnChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitleBox.Leave
-        Do While TitleBox.Text <> "  "
+        Do While TitleBox.Text.Trim <> ""
             Dim jc As DateTime = CDate(TitleBox.Text)
             TitleBox.Text = jc
             Exit Sub
@@ -38,9 +38,9 @@ Partial Public NotInheritable Class MainForm
     Private Sub FormatAmountOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReferenceBox.Leave
         Dim I As Double
         Dim Q As String
-        ' A bare "0" becomes a single space. Anything else is parsed as a number and shown with
-        ' two decimals and group separators, so 1234.5 becomes "1,234.50".
-        Do While ReferenceBox.Text.Trim = "0"
+        ' A bare "0" or blank becomes a single space. Anything else is parsed as a number and
+        ' shown with two decimals and group separators, so 1234.5 becomes "1,234.50".
+        Do While ReferenceBox.Text.Trim = "0" Or ReferenceBox.Text.Trim = ""
             Q = " "
             ReferenceBox.Text = Q
             Exit Sub
@@ -66,8 +66,8 @@ Partial Public NotInheritable Class MainForm
     Private Sub FormatRateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CityBox.Leave
         Dim Q As String
         ' Same numeric rule as the amount fields with a "$" prefix: 1234.5 becomes "$1,234.50". A
-        ' bare "0" clears the box.
-        Do While CityBox.Text.Trim <> "0"
+        ' bare "0" or blank clears the box.
+        Do While CityBox.Text.Trim <> "0" And CityBox.Text.Trim <> ""
             Dim i As Double = CDbl(CityBox.Text)
             Q = Format(i, "$###,###,###,##0.00")
             CityBox.Text = Q
@@ -78,7 +78,7 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub FormatTotalOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CountryBox.Leave
         Dim Q As String
-        Do While CountryBox.Text.Trim <> "0"
+        Do While CountryBox.Text.Trim <> "0" And CountryBox.Text.Trim <> ""
             Dim i As Double = CDbl(CountryBox.Text)
             Q = Format(i, "dd-MMM-yyyy")
             CountryBox.Text = Q
@@ -88,8 +88,8 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub FormatStartDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ConfirmBox.Leave
-        ' A bare "0" is replaced with two spaces. Any other text is reparsed as a date.
-        Do While ConfirmBox.Text <> "0"
+        ' A bare "0" or blank is replaced with two spaces. Any other text is reparsed as a date.
+        Do While ConfirmBox.Text <> "0" And ConfirmBox.Text.Trim <> ""
             Dim jc As DateTime = CDate(ConfirmBox.Text)
             ConfirmBox.Text = jc
             Exit Sub
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub FormatEndDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot34.Leave
-        Do While Slot34.Text <> "  "
+        Do While Slot34.Text.Trim <> ""
             Dim jc As DateTime = CDate(Slot34.Text)
             Slot34.Text = jc
             Exit Sub
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub ValidateDueDate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox16.Leave
-        Do While InputBox16.Text <> "  "
+        Do While InputBox16.Text.Trim <> ""
             Dim jc As DateTime = CDate(InputBox16.Text)
             InputBox16.Text = jc
             Exit Sub
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub ValidateReceivedDate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox17.Leave
-        Do While InputBox17.Text <> "  "
+        Do While InputBox17.Text.Trim <> ""
             Dim jc As DateTime = CDate(InputBox17.Text)
             InputBox17.Text = jc
             Exit Sub
@@ -137,7 +137,7 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub FormatBalanceOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox19.Leave
         Dim Q As String
-        Do While InputBox19.Text.Trim <> "0"
+        Do While InputBox19.Text.Trim <> "0" And InputBox19.Text.Trim <> ""
             Dim i As Double = CDbl(InputBox19.Text)
             Q = Format(i, "##,###,###,###,##0.00")
             InputBox19.Text = Q
@@ -150,7 +150,7 @@ Partial Public NotInheritable Class MainForm
     Private Sub FormatDiscountOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox20.Leave
         Dim I As Double
         Dim Q As String
-        Do While InputBox20.Text.Trim = "0"
+        Do While InputBox20.Text.Trim = "0" Or InputBox20.Text.Trim = ""
             Q = " "
             InputBox20.Text = Q
             Exit Sub
@@ -175,7 +175,7 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub FormatFeeOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox23.Leave
         Dim Q As String
-        Do While InputBox23.Text.Trim <> "0"
+        Do While InputBox23.Text.Trim <> "0" And InputBox23.Text.Trim <> ""
             Dim i As Double = CDbl(InputBox23.Text)
             Q = Format(i, "$###,###,###,##0.00")
             InputBox23.Text = Q
@@ -187,7 +187,7 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub FormatFreightOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox24.Leave
         Dim Q As String
-        Do While InputBox24.Text.Trim <> "0"
+        Do While InputBox24.Text.Trim <> "0" And InputBox24.Text.Trim <> ""
             Dim i As Double = CDbl(InputBox24.Text)
             Q = Format(i, "dd-MMM-yyyy")
             InputBox24.Text = Q
@@ -249,7 +249,7 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub FormatWidthOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox29.Leave
         Dim Q As String
-        Do While InputBox29.Text.Trim <> "  "
+        Do While InputBox29.Text.Trim <> ""
             Dim i As Double = CDbl(InputBox29.Text)
             Q = Format(i, "MM/yy")
             InputBox29.Text = Q
