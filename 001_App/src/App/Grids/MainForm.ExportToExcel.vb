@@ -20,9 +20,9 @@ Namespace App.Grids
             ' The binding manager's item count is used only to size the progress bar. It is 0 when
             ' Records is empty.
             Dim rowCount As Integer = Me.BindingContext(Records).Count
-            ' The maximum is the record count plus 5. With 100 records it is 105, and with an
-            ' empty Records it is 5. The loop below advances Value by one per record.
-            Me.ProgressBar.Maximum = rowCount + 5
+            ' The maximum is the record count plus 90: the heading stage moves Value up to 90 and
+            ' the loop below advances it by one per record, so it ends at the maximum.
+            Me.ProgressBar.Maximum = rowCount + 90
             Me.ProgressBar.Value = 0
 
             ' Each call starts a separate Excel instance through COM interop. That instance has to
