@@ -92,9 +92,9 @@ Public Class GridsTests
         grids.Close()
     End Sub
 
-    ' A box left blank takes the branch its "0" or blank takes, as the amount box's does.
+    ' A box left blank, and left again, takes the branch its "0" or blank takes, as the amount box's does.
     <Fact>
-    Public Sub BoxesLeftBlankTakeTheirBlankText()
+    Public Sub BoxesLeftBlankTwiceTakeTheirBlankText()
         Dim grids As App.Grids.MainForm = OpenGrids()
         Dim cases = {Tuple.Create("FormatAmountOnLeave", grids.ReferenceBox, " "), Tuple.Create("FormatDiscountOnLeave", grids.InputBox20, " "),
                      Tuple.Create("FormatRateOnLeave", grids.CityBox, ""), Tuple.Create("FormatTotalOnLeave", grids.CountryBox, ""),
@@ -105,6 +105,7 @@ Public Class GridsTests
                      Tuple.Create("ValidateReceivedDate", grids.InputBox17, "  /  /    ")}
         For Each c In cases
             c.Item2.Text = ""
+            Ui.Invoke(grids, c.Item1, c.Item2, EventArgs.Empty)
             Ui.Invoke(grids, c.Item1, c.Item2, EventArgs.Empty)
             Assert.Equal(c.Item3, c.Item2.Text)
         Next

@@ -18,7 +18,7 @@ Partial Public NotInheritable Class MainForm
     ''' format. Blank text falls through to the blank "  /  /    " mask.
     ''' </summary>
     Private Sub FormatDateOnChange(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TitleBox.Leave
-        Do While TitleBox.Text.Trim <> ""
+        Do While TitleBox.Text.Replace("/", "").Trim <> ""
             Dim jc As DateTime = CDate(TitleBox.Text)
             TitleBox.Text = jc
             Exit Sub
@@ -98,7 +98,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub FormatEndDateOnLeave(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Slot34.Leave
-        Do While Slot34.Text.Trim <> ""
+        Do While Slot34.Text.Replace("/", "").Trim <> ""
             Dim jc As DateTime = CDate(Slot34.Text)
             Slot34.Text = jc
             Exit Sub
@@ -118,7 +118,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub ValidateDueDate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox16.Leave
-        Do While InputBox16.Text.Trim <> ""
+        Do While InputBox16.Text.Replace("/", "").Trim <> ""
             Dim jc As DateTime = CDate(InputBox16.Text)
             InputBox16.Text = jc
             Exit Sub
@@ -127,7 +127,7 @@ Partial Public NotInheritable Class MainForm
     End Sub
 
     Private Sub ValidateReceivedDate(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles InputBox17.Leave
-        Do While InputBox17.Text.Trim <> ""
+        Do While InputBox17.Text.Replace("/", "").Trim <> ""
             Dim jc As DateTime = CDate(InputBox17.Text)
             InputBox17.Text = jc
             Exit Sub
