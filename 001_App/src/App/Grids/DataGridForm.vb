@@ -59,9 +59,11 @@ Public NotInheritable Class DataGridForm
                 Me.DataGrid1.DataSource = dt
             Catch myerror As MySqlException
                 MsgBox("Insert cannot be done " & myerror.Message)
+                Return
             End Try
         Catch myerror As MySqlException
             MessageBox.Show("Insert cannot be done " & myerror.Message)
+            Return
         Finally
             If conn.State <> ConnectionState.Closed Then
                 conn.Close()
