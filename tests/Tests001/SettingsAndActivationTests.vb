@@ -95,6 +95,18 @@ Public Class SettingsAndActivationTests
     End Sub
 
     <Fact>
+    Public Sub RemindersSaveTheEnabledBackupWithItsPath()
+        SignIn()
+        Ui.Sql("DELETE FROM preference6", "collectors")
+        Dim reminder = CType(FromSettings("AG2", "OnReportButtonClick", "App.Forms.ReminderForm"), App.Forms.ReminderForm)
+        reminder.CheckBox15.Checked = True
+        reminder.BACKUPBOX.Text = "/srv/backup"
+        Ui.Run(Sub() Ui.Invoke(reminder, "ImageButton2_Click"))
+        ' The text the reminder window's Load reads back as an enabled backup.
+        Assert.Equal(1, Count("preference6", "collectors", "nameofagent = 'AG2' AND name12 = 'نسخ احتياطي' AND name13 = '/srv/backup'"))
+    End Sub
+
+    <Fact>
     Public Sub MethodRatesInsertOneRowPerListedRatesCode()
         SignIn()
         Ui.Sql("DELETE FROM ProcessCodes")

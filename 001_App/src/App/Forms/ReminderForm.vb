@@ -283,10 +283,10 @@ Public NotInheritable Class ReminderForm
 
         Dim SETTIME1 As String, STARTINGTIME1 As String
         If CheckBox15.Checked = True Then
-            SETTIME1 = "بدون نسخ احتياطي"
+            SETTIME1 = "نسخ احتياطي"
             STARTINGTIME1 = BACKUPBOX.Text
         Else
-            SETTIME1 = "نسخ احتياطي"
+            SETTIME1 = "بدون نسخ احتياطي"
             STARTINGTIME1 = "...."
         End If
 
