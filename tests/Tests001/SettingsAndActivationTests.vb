@@ -9,7 +9,8 @@ Public Class SettingsAndActivationTests
         Ui.Sql("DELETE FROM configuration", "DATABASE_NAME")
         Dim settings As New App.Forms.SettingsForm
         Dim seen = Ui.Run(Sub() settings.Show())
-        Assert.Equal(1, Count("configuration", "DATABASE_NAME"))
+        ' The seeded row holds NULL in every column.
+        Assert.Equal(1, Count("configuration", "DATABASE_NAME", "ConfigId IS NULL AND SDDate1 IS NULL AND EMailReport9 IS NULL"))
         ' With the row in place Load binds the settings, whose column names are hidden: the
         ' binding throws and the window does not open.
         Dim again As New App.Forms.SettingsForm

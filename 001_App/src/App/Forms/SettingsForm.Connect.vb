@@ -79,9 +79,9 @@ Partial Public NotInheritable Class SettingsForm
         Dim conn As MySqlConnection = New MySqlConnection
         Dim cmdQuery As MySqlCommand = New MySqlCommand
         Dim dataAdp As MySqlDataAdapter = New MySqlDataAdapter
-        ' Every parameter below is bound to this one value, so the seeded row holds the same value
-        ' in every column.
-        Dim rocketShare As String = DBNull.Value.ToString
+        ' Every parameter below is bound to this one value, so the seeded row holds NULL in every
+        ' column.
+        Dim rocketShare As Object = DBNull.Value
         conn.ConnectionString = "server=" + App.Controls.LoginForm._lastServerBox.Text + ";database=DATABASE_NAME;User Id=" + App.Controls.LoginForm._lastUserBox.Text + ";password=" + App.Controls.LoginForm._lastPasswordBox.Text + ";"
 
         cmdQuery.Connection = conn
