@@ -9,7 +9,8 @@ Public Class SettingsAndActivationTests
         Ui.Sql("DELETE FROM configuration", "DATABASE_NAME")
         Dim settings As New App.Forms.SettingsForm
         Dim seen = Ui.Run(Sub() settings.Show())
-        Assert.Equal(1, Count("configuration", "DATABASE_NAME"))
+        ' The seeded row holds NULL in every column.
+        Assert.Equal(1, Count("configuration", "DATABASE_NAME", "ConfigId IS NULL AND SDDate1 IS NULL AND EMailReport9 IS NULL"))
         ' With the row in place Load binds the settings, whose column names are hidden: the
         ' binding throws and the window does not open.
         Dim again As New App.Forms.SettingsForm
@@ -92,6 +93,18 @@ Public Class SettingsAndActivationTests
         Ui.Run(Sub() Ui.Invoke(reminder, "ImageButton2_Click"))
         Ui.Run(Sub() Ui.Invoke(reminder, "ImageButton2_Click"))
         Assert.Equal(1, Count("preference6", "collectors", "nameofagent = 'AG1'"))
+    End Sub
+
+    <Fact>
+    Public Sub RemindersSaveTheEnabledBackupWithItsPath()
+        SignIn()
+        Ui.Sql("DELETE FROM preference6", "collectors")
+        Dim reminder = CType(FromSettings("AG2", "OnReportButtonClick", "App.Forms.ReminderForm"), App.Forms.ReminderForm)
+        reminder.CheckBox15.Checked = True
+        reminder.BACKUPBOX.Text = "/srv/backup"
+        Ui.Run(Sub() Ui.Invoke(reminder, "ImageButton2_Click"))
+        ' The text the reminder window's Load reads back as an enabled backup.
+        Assert.Equal(1, Count("preference6", "collectors", "nameofagent = 'AG2' AND name12 = 'نسخ احتياطي' AND name13 = '/srv/backup'"))
     End Sub
 
     <Fact>
