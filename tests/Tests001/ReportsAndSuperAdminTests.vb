@@ -23,7 +23,7 @@ Public Class ReportsAndSuperAdminTests
         reports.Show()
         Dim seen = Ui.Run(Sub() Ui.Invoke(choice.FirstImageButton, "OnClick", EventArgs.Empty), Function(s) Ui.Opened(s, "App.Export.PrintPreviewForm"))
         Assert.True(Ui.Opened(seen, "App.Export.PrintPreviewForm"))
-        Assert.Equal("Eviction", reports.SortLabel.Text)
+        Assert.Equal("Summery", reports.SortLabel.Text)
         Assert.True(reports.SortLabel.Visible)
         reports.Close()
     End Sub

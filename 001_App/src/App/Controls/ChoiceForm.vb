@@ -29,7 +29,7 @@ Public NotInheritable Class ChoiceForm
             SelectedTitle = "Details"
             SelectedDescription = "Details"
             ExportForm.SharedLabel.Visible = True
-            ExportForm.SharedLabel.Text = "Summery"
+            ExportForm.SharedLabel.Text = "Details"
 
         End If
 
@@ -37,21 +37,21 @@ Public NotInheritable Class ChoiceForm
             SelectedTitle = "Summery"
             SelectedDescription = "Summery"
             ExportForm.SharedLabel.Visible = True
-            ExportForm.SharedLabel.Text = "Eviction"
+            ExportForm.SharedLabel.Text = "Summery"
         End If
 
         If ThirdRadio.Checked = True Then
             SelectedTitle = "Expanded"
             SelectedDescription = "Expanded"
             ExportForm.SharedLabel.Visible = True
-            ExportForm.SharedLabel.Text = "Details"
+            ExportForm.SharedLabel.Text = "Expanded"
         End If
 
         If FourthRadio.Checked = True Then
             SelectedTitle = "Energy"
             SelectedDescription = "Energy"
             ExportForm.SharedLabel.Visible = True
-            ExportForm.SharedLabel.Text = "Expanded"
+            ExportForm.SharedLabel.Text = "Energy"
         End If
 
         ' Premium End is the only choice that hides the caption.
