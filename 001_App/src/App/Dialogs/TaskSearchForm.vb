@@ -94,20 +94,20 @@ Partial Public NotInheritable Class TaskSearchForm
         Dim strSQLCommand As String = "SELECT * FROM ADMINLOGINS WHERE "
         '///////////////////////////////////////////////////////////////////////////////        
         If RadioButton1.Checked Then
-            strSQLCommand = strSQLCommand & Me.ASSIGNEDTOBOX.Text & spliter1 & RadioButton1.Text & ";"
+            strSQLCommand = strSQLCommand & "?assignedto" & spliter1 & RadioButton1.Text & ";"
         End If
         If RadioButton2.Checked Then
-            strSQLCommand = strSQLCommand & Me.ASSIGNEDTOBOX.Text & spliter1 & RadioButton2.Text & ";"
+            strSQLCommand = strSQLCommand & "?assignedto" & spliter1 & RadioButton2.Text & ";"
         End If
         If RadioButton3.Checked Then
-            strSQLCommand = strSQLCommand & Me.ASSIGNEDTOBOX.Text & spliter1 & RadioButton3.Text & ";"
+            strSQLCommand = strSQLCommand & "?assignedto" & spliter1 & RadioButton3.Text & ";"
         End If
         If RadioButton4.Checked Then
-            strSQLCommand = strSQLCommand & Me.ASSIGNEDTOBOX.Text & spliter1 & RadioButton4.Text & ";"
+            strSQLCommand = strSQLCommand & "?assignedto" & spliter1 & RadioButton4.Text & ";"
         End If
 
         If RadioButton5.Checked Then
-            strSQLCommand = strSQLCommand & Me.ASSIGNEDTOBOX.Text & spliter1 & RadioButton5.Text & ";"
+            strSQLCommand = strSQLCommand & "?assignedto" & spliter1 & RadioButton5.Text & ";"
         End If
 
 
@@ -120,6 +120,7 @@ Partial Public NotInheritable Class TaskSearchForm
             Try
                 cmdSelect.Connection = conConnection
                 cmdSelect.CommandText = strSQLCommand
+                cmdSelect.Parameters.Add("?assignedto", Me.ASSIGNEDTOBOX.Text)
                 datAdapter.SelectCommand = cmdSelect
                 datAdapter.Fill(MainForm.ResultTable)
             Catch exMySQL As MySqlException
