@@ -104,4 +104,16 @@ Public Class BillingTests
         penalty.Close()
     End Sub
 
+    ' Display Options (App.Ui.LauncherForm; the claim window's Button1 points the shared box at its
+    ' FIREBOX, then opens it): "Set as Default" clears the other boxes, and Connect hands on "ALL".
+    <Fact>
+    Public Sub DisplayOptionsSetAsDefaultHandsOnAll()
+        App.Ui.ClaimStatusForm.SelectedTextBox = New TextBox
+        Dim options = Jobs.Open(Function() New App.Ui.LauncherForm)
+        options.ManualEntryCheckBox.Checked = True
+        Ui.Run(Sub() Ui.Invoke(options.ConnectButton, "OnClick", EventArgs.Empty))
+        Assert.Equal("ALL", App.Ui.ClaimStatusForm.SelectedTextBox.Text)
+        options.Close()
+    End Sub
+
 End Class

@@ -135,7 +135,7 @@ Public NotInheritable Class LauncherForm
 
         End If
         ' With nothing ticked, no file is written and the other form gets "BLANK".
-        If SavedDatabaseCheckBox.Checked = False And AutoConnectCheckBox.Checked = False And ReuseCredentialsCheckBox.Checked = False Then
+        If SavedDatabaseCheckBox.Checked = False And AutoConnectCheckBox.Checked = False And ReuseCredentialsCheckBox.Checked = False And ManualEntryCheckBox.Checked = False Then
             Me.Hide()
             ClaimStatusForm.SelectedTextBox.Text = "BLANK"
             Exit Sub
