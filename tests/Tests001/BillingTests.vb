@@ -116,4 +116,20 @@ Public Class BillingTests
         options.Close()
     End Sub
 
+    ' A sort choice is saved in FILES\user11.config, so the options open with it ticked next time.
+    <Fact>
+    Public Sub DisplayOptionsKeepTheSortChoiceForTheNextOpening()
+        Dim folder As String = IO.Path.Combine(Application.StartupPath, "FILES")
+        If IO.Directory.Exists(folder) Then IO.Directory.Delete(folder, True)
+        App.Ui.ClaimStatusForm.SelectedTextBox = New TextBox
+        Dim options = Jobs.Open(Function() New App.Ui.LauncherForm)
+        options.AutoConnectCheckBox.Checked = True
+        Ui.Run(Sub() Ui.Invoke(options.ConnectButton, "OnClick", EventArgs.Empty))
+        options.Close()
+        Dim again = Jobs.Open(Function() New App.Ui.LauncherForm)
+        Assert.True(again.AutoConnectCheckBox.Checked)
+        Assert.False(again.ReuseCredentialsCheckBox.Checked)
+        again.Close()
+    End Sub
+
 End Class

@@ -147,7 +147,8 @@ Public NotInheritable Class LauncherForm
         End If
         Dim sw As IO.StreamWriter
 
-        ' The FILES folder must already exist under the startup path.
+        ' The FILES folder under the startup path is made on the first save.
+        IO.Directory.CreateDirectory(Application.StartupPath & "\FILES")
         sw = New IO.StreamWriter(Application.StartupPath & "\FILES\user11.config")
         Dim sdefault As String
         Dim name1 As String
