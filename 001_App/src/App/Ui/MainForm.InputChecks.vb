@@ -134,6 +134,9 @@ Partial Public NotInheritable Class MainForm
 				sqCom.Parameters.Add("@28", ZipTextBox.Text)
 				sqCom.Parameters.Add("@29", TotalCargo)
 				sqCom.Parameters.Add("@30", Label6.Text)
+				sqCom.Parameters.Add("@31", ds)
+				sqCom.Parameters.Add("@32", ds)
+				sqCom.Parameters.Add("@33", ds)
 				sqCom.Parameters.Add("@34", ds)
 				sqCom.Parameters.Add("@38", ds)
 				sqCom.Parameters.Add("@36", ds)
@@ -142,6 +145,13 @@ Partial Public NotInheritable Class MainForm
 				sqCom.Parameters.Add("@39", ds)
 				sqCom.Parameters.Add("@40", ds)
 				sqCom.Parameters.Add("@41", ds)
+				sqCom.Parameters.Add("@42", ds)
+				sqCom.Parameters.Add("@43", ds)
+				sqCom.Parameters.Add("@44", ds)
+				sqCom.Parameters.Add("@45", ds)
+				sqCom.Parameters.Add("@46", ds)
+				sqCom.Parameters.Add("@47", ds)
+				sqCom.Parameters.Add("@48", ds)
 
 
 				sqCom.ExecuteNonQuery()
