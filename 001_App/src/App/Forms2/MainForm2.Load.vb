@@ -45,13 +45,15 @@ Partial Public Class MainForm2
                 MyAdp.SelectCommand = MyCmd
                 ' Fill leaves the connection in the state it found it, and here that state is
                 ' open, so closing is left to the Finally block below. If Fill fails, MyTable
-                ' stays without columns, yet execution still continues to the bindings.
+                ' stays without columns, so the handler returns before the bindings.
                 MyAdp.Fill(MyTable)
             Catch myerror As MySqlException
                 MsgBox(LookupTables2.Lookup(393197373) & myerror.Message)
+                Return
             End Try
         Catch myerror As MySqlException
             MessageBox.Show(LookupTables4.GetString(393197372) & myerror.Message)
+            Return
         Finally
             ' If Open threw, the state is already Closed and there is nothing to close. Otherwise
             ' this closes the connection on every path, including after a failed Fill.
@@ -63,11 +65,10 @@ Partial Public Class MainForm2
 
         ' The table is a disconnected copy, so binding after the connection has closed is fine.
         ' Each box shows the table's current row, which is the first row after Fill. Any extra
-        ' rows are never shown, and with zero rows every Text stays empty. If the load failed, the
-        ' table has no columns, so adding a binding raises an ArgumentException and the rest of
-        ' this handler does not run. Within each group of five, the bound property names come from
-        ' the same five lookups in the same order, so moving a line within its group changes which
-        ' property is bound.
+        ' rows are never shown, and with zero rows every Text stays empty. A failed load has
+        ' returned above, so the bindings are never added to a table without columns. Within each
+        ' group of five, the bound property names come from the same five lookups in the same
+        ' order, so moving a line within its group changes which property is bound.
         ReferenceBox.DataBindings.Add(New Binding(LookupTables7.GetString(393197338), MyTable, LookupTables5.GetString(393196148)))
         CodeBox.DataBindings.Add(New Binding(LookupTables6.GetString(393197342), MyTable, LookupTables3.GetString(393196042)))
         PasswordBox.DataBindings.Add(New Binding(LookupTables2.Lookup(393197344), MyTable, LookupTables7.GetString(393196048)))
