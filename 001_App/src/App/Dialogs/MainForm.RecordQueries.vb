@@ -27,20 +27,21 @@ Partial Public NotInheritable Class MainForm
         RecordGrid.Select(0)
         For z As Integer = 1 To Integer.Parse(Me.BindingContext(ResultTable).Count.ToString)
 
-            ExecuteArchiveRecord()
-            ExecuteRenameRecord()
-            ExecuteTagRecord()
+            ' A failed step has shown its error; the batch stops there, without the closing message.
+            If Not ExecuteArchiveRecord() Then Return
+            If Not ExecuteRenameRecord() Then Return
+            If Not ExecuteTagRecord() Then Return
 
-            ExecuteLinkRecord()
+            If Not ExecuteLinkRecord() Then Return
 
 
-            ExecuteSaveNote()
-            ExecuteRemoveRecord()
-            ExecuteUpdateRecord()
+            If Not ExecuteSaveNote() Then Return
+            If Not ExecuteRemoveRecord() Then Return
+            If Not ExecuteUpdateRecord() Then Return
 
-            ExecuteAddRecord()
+            If Not ExecuteAddRecord() Then Return
 
-            ExecuteClearRecord()
+            If Not ExecuteClearRecord() Then Return
             MoveNextRecord()
 
             Application.DoEvents()

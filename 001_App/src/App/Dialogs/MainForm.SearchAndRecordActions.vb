@@ -153,22 +153,23 @@ Partial Public NotInheritable Class MainForm
                 Return
             End If
             ' Each call below opens its own connection and catches its own MySqlException, so the
-            ' steps do not form one unit. A failing step shows its message, the later steps still
-            ' run, and the closing message is shown either way.
+            ' steps do not form one unit. A failing step shows its message and answers False, so
+            ' the later steps do not run and the closing message is not shown.
             If MessageBox.Show(StringTables.GetString(1577519333) & Me.NameTextBox.Text & StringTable.GetString(393195983), StringTable.GetString(393197042), MessageBoxButtons.YesNo, MessageBoxIcon.Question) = System.Windows.Forms.DialogResult.Yes Then
                 ' The steps run one after another against the same EntityNameBox value, and each
                 ' finishes before the next starts. Keep this order unless every statement is
                 ' checked for what it expects the earlier ones to have done.
-                ExecuteArchiveRecord()
-                ExecuteRenameRecord()
-                ExecuteTagRecord()
-                ExecuteLinkRecord()
-                ExecuteSaveNote()
-                ExecuteRemoveRecord()
-                ExecuteUpdateRecord()
-                ExecuteAddRecord()
-                ExecuteClearRecord()
-                MessageBox.Show(LookupTables3.GetString(393196125), LookupTables.GetString(393196246), MessageBoxButtons.OK, MessageBoxIcon.None)
+                If ExecuteArchiveRecord() AndAlso
+                        ExecuteRenameRecord() AndAlso
+                        ExecuteTagRecord() AndAlso
+                        ExecuteLinkRecord() AndAlso
+                        ExecuteSaveNote() AndAlso
+                        ExecuteRemoveRecord() AndAlso
+                        ExecuteUpdateRecord() AndAlso
+                        ExecuteAddRecord() AndAlso
+                        ExecuteClearRecord() Then
+                    MessageBox.Show(LookupTables3.GetString(393196125), LookupTables.GetString(393196246), MessageBoxButtons.OK, MessageBoxIcon.None)
+                End If
             End If
             ' This check runs whether the prompt was answered Yes or No, so the list is searched
             ' again even when nothing was changed.
@@ -190,9 +191,10 @@ Partial Public NotInheritable Class MainForm
 
     ''' <summary>
     ''' Like each Execute step, this runs one statement on its own connection and reports a
-    ''' MySqlException in a message box instead of passing it on.
+    ''' MySqlException in a message box instead of passing it on; it answers whether the statement
+    ''' ran.
     ''' </summary>
-    Private Sub ExecuteAddRecord()
+    Private Function ExecuteAddRecord() As Boolean
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
@@ -206,16 +208,18 @@ Partial Public NotInheritable Class MainForm
         Try
             connection.Open()
             command.ExecuteNonQuery()
+            Return True
         Catch ex As MySqlException
             MsgBox(LookupTables2.GetString(393197394) & ex.Message)
+            Return False
         Finally
             If connection.State <> ConnectionState.Closed Then
                 connection.Close()
             End If
         End Try
-    End Sub
+    End Function
 
-    Private Sub ExecuteUpdateRecord()
+    Private Function ExecuteUpdateRecord() As Boolean
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
@@ -227,16 +231,18 @@ Partial Public NotInheritable Class MainForm
         Try
             connection.Open()
             command.ExecuteNonQuery()
+            Return True
         Catch ex As MySqlException
             MsgBox(StringTable.GetString(393197426) & ex.Message)
+            Return False
         Finally
             If connection.State <> ConnectionState.Closed Then
                 connection.Close()
             End If
         End Try
-    End Sub
+    End Function
 
-    Private Sub ExecuteRemoveRecord()
+    Private Function ExecuteRemoveRecord() As Boolean
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
@@ -248,16 +254,18 @@ Partial Public NotInheritable Class MainForm
         Try
             connection.Open()
             command.ExecuteNonQuery()
+            Return True
         Catch ex As MySqlException
             MsgBox(LookupTables5.GetString(393197373) & ex.Message)
+            Return False
         Finally
             If connection.State <> ConnectionState.Closed Then
                 connection.Close()
             End If
         End Try
-    End Sub
+    End Function
 
-    Private Sub ExecuteSaveNote()
+    Private Function ExecuteSaveNote() As Boolean
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
@@ -269,16 +277,18 @@ Partial Public NotInheritable Class MainForm
         Try
             connection.Open()
             command.ExecuteNonQuery()
+            Return True
         Catch ex As MySqlException
             MsgBox(LookupTables4.GetString(393197312) & ex.Message)
+            Return False
         Finally
             If connection.State <> ConnectionState.Closed Then
                 connection.Close()
             End If
         End Try
-    End Sub
+    End Function
 
-    Private Sub ExecuteLinkRecord()
+    Private Function ExecuteLinkRecord() As Boolean
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
@@ -290,16 +300,18 @@ Partial Public NotInheritable Class MainForm
         Try
             connection.Open()
             command.ExecuteNonQuery()
+            Return True
         Catch ex As MySqlException
             MsgBox(LookupTables3.GetString(393197368) & ex.Message)
+            Return False
         Finally
             If connection.State <> ConnectionState.Closed Then
                 connection.Close()
             End If
         End Try
-    End Sub
+    End Function
 
-    Private Sub ExecuteClearRecord()
+    Private Function ExecuteClearRecord() As Boolean
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
@@ -311,16 +323,18 @@ Partial Public NotInheritable Class MainForm
         Try
             connection.Open()
             command.ExecuteNonQuery()
+            Return True
         Catch ex As MySqlException
             MsgBox(StringTables.GetString(1577521119) & ex.Message)
+            Return False
         Finally
             If connection.State <> ConnectionState.Closed Then
                 connection.Close()
             End If
         End Try
-    End Sub
+    End Function
 
-    Private Sub ExecuteTagRecord()
+    Private Function ExecuteTagRecord() As Boolean
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
@@ -332,16 +346,18 @@ Partial Public NotInheritable Class MainForm
         Try
             connection.Open()
             command.ExecuteNonQuery()
+            Return True
         Catch ex As MySqlException
             MsgBox(LookupTables7.GetString(393197175) & ex.Message)
+            Return False
         Finally
             If connection.State <> ConnectionState.Closed Then
                 connection.Close()
             End If
         End Try
-    End Sub
+    End Function
 
-    Private Sub ExecuteArchiveRecord()
+    Private Function ExecuteArchiveRecord() As Boolean
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
@@ -353,16 +369,18 @@ Partial Public NotInheritable Class MainForm
         Try
             connection.Open()
             command.ExecuteNonQuery()
+            Return True
         Catch ex As MySqlException
             MsgBox(Lexicon.GetString(393197557) & ex.Message)
+            Return False
         Finally
             If connection.State <> ConnectionState.Closed Then
                 connection.Close()
             End If
         End Try
-    End Sub
+    End Function
 
-    Private Sub ExecuteRenameRecord()
+    Private Function ExecuteRenameRecord() As Boolean
         Dim connection As New MySqlConnection
         Dim command As New MySqlCommand
         Dim adapter As New MySqlDataAdapter
@@ -374,14 +392,16 @@ Partial Public NotInheritable Class MainForm
         Try
             connection.Open()
             command.ExecuteNonQuery()
+            Return True
         Catch ex As MySqlException
             MsgBox(LookupTables6.GetString(393197393) & ex.Message)
+            Return False
         Finally
             If connection.State <> ConnectionState.Closed Then
                 connection.Close()
             End If
         End Try
-    End Sub
+    End Function
 
     ''' <summary>
     ''' This uses the same user check and name guard as the remove action, but it only starts a
