@@ -60,4 +60,17 @@ Public Class DocketEntryTests
         form.Close()
     End Sub
 
+    <Fact>
+    Public Sub SaveRefusesAnAmountThatIsNotANumber()
+        ServerSignIn()
+        Dim form = OpenDockets("Acme")
+        form.CodeTextBox.Text = "abc"
+        For Each pair In {Tuple.Create(form.RadioButton22, "393197151"), Tuple.Create(form.FourthRadio, "393196974")}
+            pair.Item1.Checked = True
+            Dim seen = Ui.Run(Sub() Ui.Invoke(form.SaveButton, "OnClick", EventArgs.Empty), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
+            Assert.Equal(pair.Item2, seen.First(Function(o) o.Message IsNot Nothing).Message)
+        Next
+        form.Close()
+    End Sub
+
 End Class

@@ -28,7 +28,7 @@ Partial Public NotInheritable Class DataEntryForm
             Exit Sub
         End If
 
-        If CodeTextBox.Text.Trim = LookupTables3.GetString(393197369) Then
+        If CodeTextBox.Text.Trim = LookupTables3.GetString(393197369) Or Not IsNumeric(CodeTextBox.Text) Then
             MessageBox.Show(StringTable.GetString(393197151), LookupTables7.GetString(393197363), MessageBoxButtons.OK, MessageBoxIcon.Error)
             CodeTextBox.Focus()
             Exit Sub
@@ -76,10 +76,8 @@ Partial Public NotInheritable Class DataEntryForm
         If RadioButton22.Checked Then crCheck = Lexicon.GetString(393196840)
 
         Dim HWID As String = LookupTables3.GetString(393197069)
-        ' CDbl parses with the current culture and throws InvalidCastException on non-numeric
-        ' text. This runs before the Try block, so the exception leaves SaveRecord before any
-        ' connection opens and StatusMessage is left unchanged. The field check above rejects one
-        ' value only.
+        ' CDbl parses with the current culture. The field check above has already refused text
+        ' that is not a number, so it does not throw here.
         Dim amt_paid As Double = CDbl(CodeTextBox.Text)
         Dim formatAmtPd As String = Format(amt_paid, LookupTables7.GetString(393197244))
         If RadioButton2.Checked Then mycheck = LookupTables3.GetString(393196984)
@@ -201,9 +199,9 @@ Partial Public NotInheritable Class DataEntryForm
             Exit Sub
         End If
 
-        ' As in SaveRecord, this rejects one value only. Other non-numeric text reaches CDbl below
-        ' and throws outside the Try.
-        If CodeTextBox.Text.Trim = StringTables.GetString(1577521140) Then
+        ' As in SaveRecord, this also refuses text that is not a number, which CDbl below could
+        ' not convert.
+        If CodeTextBox.Text.Trim = StringTables.GetString(1577521140) Or Not IsNumeric(CodeTextBox.Text) Then
             MessageBox.Show(LookupTables5.GetString(393196974), Lexicon.GetString(393197323), MessageBoxButtons.OK, MessageBoxIcon.Error)
             CodeTextBox.Focus()
             Exit Sub
