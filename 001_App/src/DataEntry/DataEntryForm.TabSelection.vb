@@ -152,12 +152,14 @@ Partial Public NotInheritable Class DataEntryForm
             If connection.State <> ConnectionState.Closed Then connection.Close()
         End Try
 
-        ' Everything from here runs even when loading failed, so the tables may be empty or have
-        ' no columns.
+        ' The grid and the shared tables are set even when loading failed, so the tables may be
+        ' empty or have no columns.
         ItemsGrid.DataSource = docketData
         ' ClientTable is given the docket rows, not the tblClient rows.
         DataEntryForm.ClientTable = docketData
         DataEntryForm.DebtTable = debtData
+        ' A failed open or fill leaves debtData without the columns the bindings below name.
+        If debtData.Columns.Count = 0 Then Return
 
         ' All these controls bind to the same debtData object, so they share one position and move
         ' together. The grid and TextBox17 use docketData, so selecting a grid row does not
