@@ -101,6 +101,7 @@ Friend NotInheritable Class MainForm3
         'THE CONNECTIONSTRING IS FROM LOGINSETTINGS
 
         myConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
+                "user id=" & LoginForm.SavedUsernameBox.Text & ";" & _
                 "database=" & LoginForm.SavedUsernameBox.Text & ";" & _
                 "password=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;"
 
@@ -191,6 +192,7 @@ Friend NotInheritable Class MainForm3
         Dim MOVETOLESSER As String = "INSERT LOW_PRIORITY INTO LESSERDAYS SELECT * FROM COMMENTS WHERE ProductCode = ?ID"
 
         myConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
+                "user id=" & LoginForm.SavedUsernameBox.Text & ";" & _
                 "database=" & LoginForm.SavedUsernameBox.Text & ";" & _
                 "password=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;"
 
@@ -233,6 +235,7 @@ Friend NotInheritable Class MainForm3
         Dim myAdapter As New MySqlDataAdapter
 
         myConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
+            "user id=" & LoginForm.SavedUsernameBox.Text & ";" & _
             "database=" & LoginForm.SavedUsernameBox.Text & ";" & _
             "password=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;"
 
@@ -339,6 +342,7 @@ Friend NotInheritable Class MainForm3
         Dim QUERYSEARCH As String = "SELECT ID, ProductCode, Comment FROM COMMENTS WHERE ProductCode = ?ProductCode"
         '------------------------------------------------------
         myConnection.ConnectionString = "server=" & LoginForm.SavedServerBox.Text & ";" & _
+                "user id=" & LoginForm.SavedUsernameBox.Text & ";" & _
                 "database=" & LoginForm.SavedUsernameBox.Text & ";" & _
                 "password=""" & LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """;"
 
