@@ -114,6 +114,28 @@ Public Class DetailsTabWindowsTests
     End Sub
 
     <Fact>
+    Public Sub AssignedCommentsListsTheAccountsCommentsAndGrowsALongOnesRow()
+        Dim id As String = NewId("AC")
+        Ui.Sql("INSERT INTO COMMENTS (ID, ProductCode, Comment) VALUES (1, '" & id & "', 'call back'), (2, '" & id & "', '" &
+               String.Join(" ", Enumerable.Repeat("promised to pay on Friday", 12)) & "')")
+        Dim main = OpenDetails(id)
+        Dim rows As Integer = -1
+        Dim low As Integer, tall As Integer
+        Dim seen = Press(main, main.AssignedCommentsButton, Steps("Dialer.MainForm3",
+                         Sub(f)
+                             Dim grid = CType(f, Dialer.MainForm3).Grid
+                             grid.Refresh()
+                             grid.Refresh()
+                             rows = Dialer.MainForm3.CurrentTable.Rows.Count
+                             low = grid.GetCellBounds(0, 2).Height
+                             tall = grid.GetCellBounds(1, 2).Height
+                         End Sub))
+        Assert.Equal(2, rows)
+        Assert.DoesNotContain(seen, Function(o) o.TypeName = "report")
+        Assert.True(tall > low, "long comment's row " & tall & ", short one's " & low)
+    End Sub
+
+    <Fact>
     Public Sub FirstLettersEntryOpensTheLetters()
         Dim main = OpenDetails(NewId("FL"))
         Dim seen = Opening(main, main.FirstLettersButton, "Payments.LetterForm")

@@ -60,16 +60,16 @@ Friend Class AutoHeightTextColumn
         Dim mi As System.Reflection.MethodInfo
 
         ' Get the grid rows through reflection
-        mi = dg.GetType().GetMethod("GetListManager", System.Reflection.BindingFlags.IgnoreCase Or System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Static Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.FlattenHierarchy)
+        mi = dg.GetType().GetMethod("get_DataGridRows", System.Reflection.BindingFlags.IgnoreCase Or System.Reflection.BindingFlags.Instance Or System.Reflection.BindingFlags.Static Or System.Reflection.BindingFlags.Public Or System.Reflection.BindingFlags.NonPublic Or System.Reflection.BindingFlags.FlattenHierarchy)
         Dim rows As Array = CType(mi.Invoke(dg, Nothing), Array)
 
         AllRows = New ArrayList
         Dim o As Object
 
         For Each o In rows
-            ' Only items whose text ends with "DataRowView" are kept, so row indexes count those
-            ' items alone.
-            If o.ToString.EndsWith("DataRowView") Then
+            ' Only items whose text ends with "DataGridRelationshipRow" are kept, so row indexes
+            ' count those items alone.
+            If o.ToString.EndsWith("DataGridRelationshipRow") Then
                 AllRows.Add(o)
             End If
         Next
