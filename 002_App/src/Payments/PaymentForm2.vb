@@ -75,6 +75,7 @@ Friend NotInheritable Class PaymentForm2
 
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+            & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
@@ -188,6 +189,7 @@ Friend NotInheritable Class PaymentForm2
         Dim tasknameSTRING As String = "MONTHLY"
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+            & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
@@ -245,6 +247,7 @@ Friend NotInheritable Class PaymentForm2
 
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+            & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
@@ -294,6 +297,7 @@ Friend NotInheritable Class PaymentForm2
 
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+            & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
@@ -304,6 +308,7 @@ Friend NotInheritable Class PaymentForm2
 
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+            & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
