@@ -36,7 +36,10 @@ Public Class CardRecordAndDetailsSaveTests
     <Fact>
     Public Sub FirstLettersPaymentSaveRunsToTheDatabase()
         Ui.Sql("INSERT INTO CUSTOMERS (name, COMPANY, PASSWORD) VALUES ('Ann', 'Acme', 'PAY')", "brirorix")
+        Dim customer As String = (Now.Ticks Mod 1000000000000L).ToString()
+        Ui.Sql("INSERT INTO customers (FIRSTPAYMENTAMOUNT, SUBSECUENTPAYMENTS, id) VALUES ('0', '0', '" & customer & "')")
         Dim main = OpenDetails(NewId("FL"))
+        main.TextSlot01.Text = customer
         main.TextSlot04.Text = "Acme" : main.TextSlot09.Text = "a@b.c" : main.PasswordBox.Text = "1 Main St" : main.PhoneBox2.Text = "555"
         Dim seen As List(Of OpenedForm)
         ' As the start does, an exception is reported and the window goes on (the letters window's
@@ -58,8 +61,9 @@ Public Class CardRecordAndDetailsSaveTests
             main.Hide()
         End Try
         Assert.True(Ui.Opened(seen, "Payments.PaymentForm2"))
-        ' Its connection names no user: the save reaches the server and reports the refusal.
-        Assert.Contains(seen, Function(o) o.Message IsNot Nothing AndAlso o.Message.Contains("access the database"))
+        ' The save updates the customer's payments and records the change.
+        Assert.Equal("50/100", CStr(Ui.Sql("SELECT CONCAT(FIRSTPAYMENTAMOUNT, '/', SUBSECUENTPAYMENTS) FROM customers WHERE id = '" & customer & "'")))
+        Assert.Equal(1, Count("SELECT COUNT(*) FROM customershistory WHERE CUSTOMERS_NUMBER = '" & customer & "'"))
     End Sub
 
     <Fact>

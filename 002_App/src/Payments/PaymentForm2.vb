@@ -86,6 +86,11 @@ Friend NotInheritable Class PaymentForm2
         Dim checkifchildcreditnullstring As String = DBNull.Value.ToString
         Try
             connection.Open()
+            command.CommandText = strSQL
+            command.Parameters.Add("?customers_FIRSTPAYMENTAMOUNT", PaymentAmountBox.Text)
+            command.Parameters.Add("?customers_SUBSECUENTPAYMENTS", PaymentNumberBox.Text)
+            command.ExecuteNonQuery()
+
             command.CommandText = "INSERT INTO customershistory (CUSTOMERSID, CUSTOMERS_NUMBER, REGION, COUNTRY, CITY, QUANTITY, CUSTOMERS_DATE, COMPANY, COMPANY_TWO, EMAIL, " &
                 "ADDRESS_ONE, FAX_PHONE, FIRST_NAME, SECOND_NAME, ADDRESS_TWO, MIDDLE_NAME, MOTHER_MIDDLE_NAME, BRANCH_NAME, STATE, ZIP_CODE, " &
                 "AREA_CODE, HOME_PHONE, WORK_PHONE, MONTHLYPAYMENTDATE, MONTHLYPAYMENTDATETEXT, CUSTOMERS_NAME, CUSTOMERS_COMMENT, MONTHLYTYPE, PAYMENTMONTH, PAYMENTDAY, " &
