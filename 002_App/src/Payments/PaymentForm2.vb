@@ -75,6 +75,7 @@ Friend NotInheritable Class PaymentForm2
 
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+            & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
@@ -85,6 +86,11 @@ Friend NotInheritable Class PaymentForm2
         Dim checkifchildcreditnullstring As String = DBNull.Value.ToString
         Try
             connection.Open()
+            command.CommandText = strSQL
+            command.Parameters.Add("?customers_FIRSTPAYMENTAMOUNT", PaymentAmountBox.Text)
+            command.Parameters.Add("?customers_SUBSECUENTPAYMENTS", PaymentNumberBox.Text)
+            command.ExecuteNonQuery()
+
             command.CommandText = "INSERT INTO customershistory (CUSTOMERSID, CUSTOMERS_NUMBER, REGION, COUNTRY, CITY, QUANTITY, CUSTOMERS_DATE, COMPANY, COMPANY_TWO, EMAIL, " &
                 "ADDRESS_ONE, FAX_PHONE, FIRST_NAME, SECOND_NAME, ADDRESS_TWO, MIDDLE_NAME, MOTHER_MIDDLE_NAME, BRANCH_NAME, STATE, ZIP_CODE, " &
                 "AREA_CODE, HOME_PHONE, WORK_PHONE, MONTHLYPAYMENTDATE, MONTHLYPAYMENTDATETEXT, CUSTOMERS_NAME, CUSTOMERS_COMMENT, MONTHLYTYPE, PAYMENTMONTH, PAYMENTDAY, " &
@@ -188,6 +194,7 @@ Friend NotInheritable Class PaymentForm2
         Dim tasknameSTRING As String = "MONTHLY"
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+            & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
@@ -245,6 +252,7 @@ Friend NotInheritable Class PaymentForm2
 
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+            & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
@@ -294,6 +302,7 @@ Friend NotInheritable Class PaymentForm2
 
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+            & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
@@ -304,6 +313,7 @@ Friend NotInheritable Class PaymentForm2
 
         connection.ConnectionString =
             "Server=" & Dialer.LoginForm.SavedServerBox.Text & ";" _
+            & "User Id=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Database=" & Dialer.LoginForm.SavedUsernameBox.Text & ";" _
             & "Password=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";" _
             & "Pooling=false"
