@@ -113,9 +113,9 @@ Namespace App.Grids
         ''' with amount 25 becomes 175.
         ''' </summary>
         Private Sub ComputeTotals()
-            ' Only an entry of exactly "0" after trimming is caught here. Empty or non-numeric
-            ' text reaches CDbl in the loop, which throws InvalidCastException.
-            If Me.InputTextBox.Text.Trim = "0" Then
+            ' An entry of "0" after trimming, or one that is empty or not a number, is caught here
+            ' before CDbl reads it in the loop.
+            If Me.InputTextBox.Text.Trim = "0" Or Not IsNumeric(Me.InputTextBox.Text) Then
                 MessageBox.Show(LookupTables.GetString(393195844), LookupTables3.GetString(393197379), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.InputTextBox.Focus()
                 Exit Sub
@@ -176,9 +176,9 @@ Namespace App.Grids
         ''' to a category field.
         ''' </summary>
         Private Sub ComputeByCategory()
-            ' Only this one entered value is rejected up front. Text that CDbl cannot parse throws
-            ' in the loop on the first row.
-            If Me.PathTextBox.Text.Trim = LookupTables4.GetString(393197363) Then
+            ' This one entered value, or an entry that is empty or not a number, is rejected up
+            ' front before CDbl reads it in the loop.
+            If Me.PathTextBox.Text.Trim = LookupTables4.GetString(393197363) Or Not IsNumeric(Me.PathTextBox.Text) Then
                 MessageBox.Show(LookupTables2.Lookup(393195801), StringTables.GetString(1577521116), MessageBoxButtons.OK, MessageBoxIcon.Hand)
                 Me.PathTextBox.Focus()
                 Exit Sub
