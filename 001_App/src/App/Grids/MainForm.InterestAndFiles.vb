@@ -18,7 +18,7 @@ Partial Public NotInheritable Class MainForm
         ' above.
         For rowIndex As Integer = 1 To rowCount
 
-            If Me.ZipBox.Text.Trim = "" Then
+            If Not IsDate(Me.ZipBox.Text) Then
                 Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                 Dim rowNumber As Integer = cell.RowNumber
                 Me.RecordGrid.CurrentRowIndex = rowNumber
@@ -55,8 +55,9 @@ Partial Public NotInheritable Class MainForm
         Next
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
-        ' Interest is applied only after every row has passed the checks. A single empty field
-        ' stops the loop before any row is changed and leaves the failing row selected.
+        ' Interest is applied only after every row has passed the checks. A single empty field,
+        ' or a date box that holds no date, stops the loop before any row is changed and leaves
+        ' the failing row selected.
         CalculateInterest()
 
     End Sub
@@ -124,7 +125,7 @@ Partial Public NotInheritable Class MainForm
 
         For rowIndex As Integer = 1 To rowCount
 
-            If Me.ZipBox.Text.Trim = "" Then
+            If Not IsDate(Me.ZipBox.Text) Then
                 Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                 Dim rowNumber As Integer = cell.RowNumber
                 Me.RecordGrid.CurrentRowIndex = rowNumber

@@ -24,7 +24,7 @@ Namespace App.Grids
             ' The loop runs once per bound record and advances after each one, so the text boxes
             ' hold the current row's values. With zero records the body never runs.
             For rowIndex As Integer = 1 To lastRow
-                If InputBox16.Text.Trim() = "DEFAULT" Then
+                If Not IsDate(InputBox16.Text) Then
                     Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                     ' After the earlier advances, the current cell's row is the failing record. It
                     ' stays selected while the message shows, and the pass stops there.
@@ -314,7 +314,7 @@ Namespace App.Grids
             Dim rowCount As Integer = Me.BindingContext(Records).Count
             Dim lastRow As Integer = rowCount.ToString()
             For rowIndex As Integer = 1 To lastRow
-                If InputBox16.Text.Trim() = "DEFAULT" Then
+                If Not IsDate(InputBox16.Text) Then
                     Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                     Dim currentRow As Integer = cell.RowNumber
                     Me.RecordGrid.CurrentRowIndex = currentRow
