@@ -28,7 +28,8 @@ Public Class GridsTests
         Return grids
     End Function
 
-    ' A CSV with the headers 1 to 106; each row sets column 20 (amount), 21 (date) and 92 (rate).
+    ' A CSV with the headers 1 to 106; each row sets column 20 (amount), 21 (date), 92 (rate) and,
+    ' when given, 88 (due date).
     Private Shared Function WriteCsv(ByVal rows As String()()) As String
         Dim file As String = Path.Combine(Path.GetTempPath(), "grids-" & Guid.NewGuid().ToString("N") & ".csv")
         Dim lines As New List(Of String) From {String.Join(",", Enumerable.Range(1, 106))}
@@ -40,6 +41,7 @@ Public Class GridsTests
             cells(19) = r(0)
             cells(20) = r(1)
             cells(91) = r(2)
+            If r.Length > 3 Then cells(87) = r(3)
             lines.Add(String.Join(",", cells))
         Next
         System.IO.File.WriteAllLines(file, lines)
@@ -60,6 +62,7 @@ Public Class GridsTests
         grids.ZipBox.DataBindings.Add(New Binding("Text", App.Grids.MainForm.Records, "21"))
         grids.InputBox21.DataBindings.Add(New Binding("Text", App.Grids.MainForm.Records, "92"))
         grids.DateBox.DataBindings.Add(New Binding("Text", App.Grids.MainForm.Records, "1"))
+        grids.InputBox16.DataBindings.Add(New Binding("Text", App.Grids.MainForm.Records, "88"))
     End Sub
 
     <Fact>
@@ -89,6 +92,44 @@ Public Class GridsTests
         Assert.Equal("1000", grids.CountryBox.Text)
         Ui.Run(Sub() Ui.Invoke(grids, "OnCalculateClick", grids.ApplyButton, EventArgs.Empty))
         Assert.Equal(100D, CDec(grids.InputBox19.Text))
+        grids.Close()
+    End Sub
+
+    ' A row whose date or due date is not a date stops each interest pass at that row with its
+    ' date message, before any row is changed.
+    <Fact>
+    Public Sub InterestStopsAtARowWhoseDateIsNotADate()
+        Dim yearAgo As String = Date.Now.AddDays(-365).ToShortDateString()
+        Dim cases = {Tuple.Create("OnCalculateClick", "Date Not Valid at Row. "), Tuple.Create("OnValidateClick", "Date Not Valid at Row. "),
+                     Tuple.Create("HandleNextRowClick", "NO DATE WAS FOUND"), Tuple.Create("HandleCheckRowClick", "DESCRIPTION MUST BE ENTERD ")}
+        For Each c In cases
+            Dim grids As App.Grids.MainForm = OpenGrids()
+            Import(grids, WriteCsv({New String() {"1000", yearAgo, "10", yearAgo}, New String() {"1000", "x", "10", "x"}}))
+            grids.UserTextBox.Text = "1000"
+            Dim seen = Ui.Run(Sub() Ui.Invoke(grids, c.Item1, Nothing, EventArgs.Empty), Function(s) s.Count > 0)
+            Assert.Equal(c.Item2, seen.First().Message)
+            Assert.Equal("1000", CStr(App.Grids.MainForm.Records.Rows(0)("20")))
+            grids.Close()
+        Next
+    End Sub
+
+    ' Applying totals with an amount or percent box that is blank or not a number shows the box's
+    ' message and changes no row.
+    <Fact>
+    Public Sub TotalsRefuseABlankOrNonNumericAmount()
+        Dim grids As App.Grids.MainForm = OpenGrids()
+        Import(grids, WriteCsv({New String() {"1000", "1/1/2020", "1"}}))
+        Dim amountMessage As String = App.Lookup.LookupTables.GetString(393195844)
+        Dim percentMessage As String = App.Lookup.LookupTables2.Lookup(393195801)
+        Dim cases = {Tuple.Create(grids.FirstRadio, grids.InputTextBox, "", amountMessage), Tuple.Create(grids.FirstRadio, grids.InputTextBox, "abc", amountMessage),
+                     Tuple.Create(grids.SecondRadio, grids.PathTextBox, "", percentMessage)}
+        For Each c In cases
+            c.Item1.Checked = True
+            c.Item2.Text = c.Item3
+            Dim seen = Ui.Run(Sub() Ui.Invoke(grids, "OnApplyFiltersClick", grids.ConfirmButton, EventArgs.Empty), Function(s) s.Count > 0)
+            Assert.Equal(c.Item4, seen.Single().Message)
+            Assert.Equal("1000", grids.CountryBox.Text)
+        Next
         grids.Close()
     End Sub
 
