@@ -80,12 +80,14 @@ Public Class ManagerForm
             Catch ex As MySqlException
 
                 MsgBox("Error Retrieving Data: " + ex.Message)
+                Return
 
             End Try
 
         Catch ex As MySql.Data.MySqlClient.MySqlException
 
             MessageBox.Show("CONNECTION TO DATABASE NOT ESTABLISHED : " + ex.Message)
+            Return
         Finally
             If sqlServerConnection.State <> ConnectionState.Closed Then
                 sqlServerConnection.Close()

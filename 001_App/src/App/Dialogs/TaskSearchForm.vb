@@ -73,9 +73,11 @@ Partial Public NotInheritable Class TaskSearchForm
                 datAdapter.Fill(dstData)
             Catch exMySQL As MySqlException
                 MsgBox("Error retrieving data." & exMySQL.Message)
+                Return
             End Try
         Catch exMySQL As MySqlException
             MessageBox.Show("Error connecting to the server: " & exMySQL.Message)
+            Return
         Finally
             If conConnection.State <> ConnectionState.Closed _
             Then conConnection.Close()
