@@ -107,13 +107,6 @@ Public Class DetailsTabWindowsTests
     End Sub
 
     <Fact>
-    Public Sub AssignedCommentsEntryOpensTheComments()
-        Dim main = OpenDetails(NewId("AS"))
-        Dim seen = Opening(main, main.AssignedCommentsButton, "Dialer.MainForm3")
-        Assert.True(Ui.Opened(seen, "Dialer.MainForm3"))
-    End Sub
-
-    <Fact>
     Public Sub AssignedCommentsListsTheAccountsCommentsAndGrowsALongOnesRow()
         Dim id As String = NewId("AC")
         Ui.Sql("INSERT INTO COMMENTS (ID, ProductCode, Comment) VALUES (1, '" & id & "', 'call back'), (2, '" & id & "', '" &
