@@ -27,7 +27,7 @@ Partial Public NotInheritable Class MainForm
                 Exit Sub
             End If
 
-            If Me.InputBox21.Text.Trim = "" Then
+            If Me.InputBox21.Text.Trim = "" Or Not IsNumeric(Me.InputBox21.Text) Then
                 Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                 Dim rowNumber As Integer = cell.RowNumber
                 Me.RecordGrid.CurrentRowIndex = rowNumber
@@ -36,7 +36,7 @@ Partial Public NotInheritable Class MainForm
                 Exit Sub
             End If
 
-            If Me.CountryBox.Text.Trim = "" Then
+            If Me.CountryBox.Text.Trim = "" Or Not IsNumeric(Me.CountryBox.Text) Then
                 Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                 Dim rowNumber As Integer = cell.RowNumber
                 Me.RecordGrid.CurrentRowIndex = rowNumber
@@ -55,9 +55,9 @@ Partial Public NotInheritable Class MainForm
         Next
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
-        ' Interest is applied only after every row has passed the checks. A single empty field,
-        ' or a date box that holds no date, stops the loop before any row is changed and leaves
-        ' the failing row selected.
+        ' Interest is applied only after every row has passed the checks. A single rate or
+        ' amount that is empty or not a number, or a date box that holds no date, stops the loop
+        ' before any row is changed and leaves the failing row selected.
         CalculateInterest()
 
     End Sub
@@ -134,7 +134,7 @@ Partial Public NotInheritable Class MainForm
                 Exit Sub
             End If
 
-            If Me.InputBox21.Text.Trim = "" Then
+            If Me.InputBox21.Text.Trim = "" Or Not IsNumeric(Me.InputBox21.Text) Then
                 Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                 Dim rowNumber As Integer = cell.RowNumber
                 Me.RecordGrid.CurrentRowIndex = rowNumber
@@ -143,7 +143,7 @@ Partial Public NotInheritable Class MainForm
                 Exit Sub
             End If
 
-            If Me.UserTextBox.Text.Trim = "" Then
+            If Me.UserTextBox.Text.Trim = "" Or Not IsNumeric(Me.UserTextBox.Text) Then
                 Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                 Dim rowNumber As Integer = cell.RowNumber
                 Me.RecordGrid.CurrentRowIndex = rowNumber

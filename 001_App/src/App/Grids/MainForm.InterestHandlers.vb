@@ -36,7 +36,7 @@ Namespace App.Grids
                     Exit Sub
                 End If
 
-                If InputBox21.Text.Trim() = "MEMO" Then
+                If InputBox21.Text.Trim() = "MEMO" Or Not IsNumeric(InputBox21.Text) Then
                     Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                     Dim currentRow As Integer = cell.RowNumber
                     Me.RecordGrid.CurrentRowIndex = currentRow
@@ -46,7 +46,7 @@ Namespace App.Grids
                     Exit Sub
                 End If
 
-                If CountryBox.Text.Trim() = "DELETE" Then
+                If CountryBox.Text.Trim() = "DELETE" Or Not IsNumeric(CountryBox.Text) Then
                     Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                     Dim currentRow As Integer = cell.RowNumber
                     Me.RecordGrid.CurrentRowIndex = currentRow
@@ -90,8 +90,8 @@ Namespace App.Grids
                 Try
                     ' DateDiff runs from today to the due date, so a past due date gives a
                     ' negative count. The sign flip turns 10 days ago into 10, and a future date
-                    ' gives negative days and so negative interest. If either date fails to parse,
-                    ' the empty catch leaves daysElapsed unset.
+                    ' gives negative days and so negative interest. HandleNextRowClick has already
+                    ' stopped at any row whose due date is not a date, so both dates parse here.
                     dayDiff = DateDiff(DateInterval.Day, CDate(todayText), CDate(dueText))
                     daysElapsed = ((CDbl(dayDiff) * -1))
                 Catch
@@ -324,7 +324,7 @@ Namespace App.Grids
                     Exit Sub
                 End If
 
-                If InputBox21.Text.Trim() = "DELETE" Then
+                If InputBox21.Text.Trim() = "DELETE" Or Not IsNumeric(InputBox21.Text) Then
                     Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                     Dim currentRow As Integer = cell.RowNumber
                     Me.RecordGrid.CurrentRowIndex = currentRow
@@ -334,7 +334,7 @@ Namespace App.Grids
                     Exit Sub
                 End If
 
-                If UserTextBox.Text.Trim() = "DEFAULT" Then
+                If UserTextBox.Text.Trim() = "DEFAULT" Or Not IsNumeric(UserTextBox.Text) Then
                     Dim cell As DataGridCell = Me.RecordGrid.CurrentCell
                     Dim currentRow As Integer = cell.RowNumber
                     Me.RecordGrid.CurrentRowIndex = currentRow
