@@ -55,6 +55,22 @@ Public Class WindowOpenersTests
         billingForm.Dispose()
     End Sub
 
+    ' With the manual reference ticked, the cash export refuses a reference that is no number
+    ' (the key filter lets dots through) before its save dialog, as its parse would throw later.
+    <Fact>
+    Public Sub CashExportRefusesAManualReferenceThatIsNoNumber()
+        Dim billingForm As Billing.MainForm = OpenBilling()
+        Dim menuItem = CType(GetType(Billing.MainForm).GetProperty("HelpMenuItem", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(billingForm), MenuItem)
+        Dim seen = Ui.Run(Sub() menuItem.PerformClick(), Function(s) Ui.Opened(s, "App.Ui.PaymentReportForm"))
+        Dim report = OpenedForm(Of App.Ui.PaymentReportForm)(seen)
+        report.ManualReferenceCheckBox2.Checked = True
+        report.ReferenceBox2.Text = "1.2.3"
+        seen = Ui.Run(Sub() Ui.Invoke(report, "BeginImport", report.BrowseButton2, EventArgs.Empty))
+        Assert.Equal("This is not a valid file.", seen.Single().Message)
+        report.Dispose()
+        billingForm.Dispose()
+    End Sub
+
     ' Daily Run's report list opens a new record (MainForm4), which opens its connection picker.
     <Fact>
     Public Sub ReportListOpensTheNewRecordAndItsConnectionPicker()

@@ -241,9 +241,9 @@ SkipAutoProcess:
         Billing.MainForm.MainTable.Rows.RemoveAt(R)
     End Sub
     Private Sub BeginImport(ByVal sender As Object, ByVal e As System.EventArgs) Handles BrowseButton2.Click
-        ' Export is refused only when the box is ticked and the trimmed reference reads IMPORTED.
-        ' Otherwise the save dialog is shown.
-        Select Case ManualReferenceCheckBox2.Checked = True And ReferenceBox2.Text.Trim = "IMPORTED"
+        ' Export is refused when the box is ticked and the trimmed reference reads IMPORTED or is
+        ' not a number with a '.' decimal (as the key filter takes it). Otherwise the save dialog is shown.
+        Select Case ManualReferenceCheckBox2.Checked = True And (ReferenceBox2.Text.Trim = "IMPORTED" Or Not Double.TryParse(ReferenceBox2.Text, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture, Nothing))
             Case True
                 MessageBox.Show("This is not a valid file.", "Denied Access", MessageBoxButtons.OK, MessageBoxIcon.Exclamation)
                 Exit Sub
@@ -401,7 +401,7 @@ Dopen:
                 ' When ticked, the number typed in ReferenceBox2 is added to each row's amount.
                 ' When unticked, the amount column is copied unchanged.
                 If ManualReferenceCheckBox2.Checked Then
-                    Dim addAmount As Double = CDbl(ReferenceBox2.Text)
+                    Dim addAmount As Double = Double.Parse(ReferenceBox2.Text, Globalization.NumberStyles.Float, Globalization.CultureInfo.InvariantCulture)
                     Dim totalAmount As Double = CDbl(row(LookupTables7.GetString(393197188)) + addAmount)
                     .Range(Lexicon.GetString(393197189) & rowIndex.ToString()).Value = totalAmount
                 Else
@@ -686,8 +686,8 @@ Dopen:
     End Sub
 
     Private Sub ReferenceBox2_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles ReferenceBox2.KeyPress
-        ' Accepts '0' to '9', backspace and '.', which matches the CDbl parse of this text in
-        ' Countrows.
+        ' Accepts '0' to '9', backspace and '.', which matches the invariant parse of this text in
+        ' BeginImport and Countrows.
         If (e.KeyChar > Chr(47) And e.KeyChar < Chr(58)) Or e.KeyChar = Chr(8) Or e.KeyChar = Chr(46) Then
             e.Handled = False
         Else
