@@ -123,7 +123,7 @@ Public Class DataEntryAndPortfolioTests
     Public Sub ClientEditorSavesEachBoxToItsOwnColumn()
         ServerSignIn()
         Ui.Sql("DELETE FROM client_tbl", "collections")
-        Ui.Sql("INSERT INTO client_tbl (username_txt, clientname_txt, clientstreet_txt, clientcity_txt, clientcontactperson_txt) VALUES ('u', 'Acme', '1 Main St', 'Springfield', 'Joe')", "collections")
+        Ui.Sql("INSERT INTO client_tbl (username_txt, clientname_txt, clientstreet_txt, clientaddress1_txt, clientcity_txt, clientzip_txt, clientcontactperson_txt, clientnotes_txt) VALUES ('u', 'Acme', '1 Main St', 'Suite 2', 'Springfield', '12345', 'Joe', 'pays late')", "collections")
         DataEntryApp.DataCache.SelectedClientBox.Text = "Acme"
         Dim editor As New ClientManagement.ClientEntryForm
         Ui.Run(Sub() editor.Show(), Function(s) True)
@@ -132,6 +132,11 @@ Public Class DataEntryAndPortfolioTests
         Ui.Run(Sub() editor.SaveButton.PerformClick(), Function(s) True)
         Assert.Equal("Shelbyville", CStr(Ui.Sql("SELECT clientcity_txt FROM client_tbl WHERE clientname_txt = 'Acme'", "collections")))
         Assert.Equal("1 Main St", CStr(Ui.Sql("SELECT clientstreet_txt FROM client_tbl WHERE clientname_txt = 'Acme'", "collections")))
+        Assert.Equal("Suite 2", CStr(Ui.Sql("SELECT clientaddress1_txt FROM client_tbl WHERE clientname_txt = 'Acme'", "collections")))
+        Assert.Equal("12345", CStr(Ui.Sql("SELECT clientzip_txt FROM client_tbl WHERE clientname_txt = 'Acme'", "collections")))
+        ' The owner and the notes are kept, not overwritten with the client name and the zip.
+        Assert.Equal("u", CStr(Ui.Sql("SELECT username_txt FROM client_tbl WHERE clientname_txt = 'Acme'", "collections")))
+        Assert.Equal("pays late", CStr(Ui.Sql("SELECT clientnotes_txt FROM client_tbl WHERE clientname_txt = 'Acme'", "collections")))
     End Sub
 
     Private Shared Function OpenPayments() As DataEntry.ExportForm

@@ -6,6 +6,9 @@ Namespace ClientManagement
 ''' </summary>
 Public NotInheritable Class ClientEntryForm
 
+    ' The owner (username_txt) of the loaded client, written back unchanged by the save.
+    Private ownerName As Object = DBNull.Value
+
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -19,7 +22,7 @@ Public NotInheritable Class ClientEntryForm
         Dim adapter As New MySqlDataAdapter 'adapter object
         Dim table As New DataTable
         Dim whereClause As String = "WHERE clientname_txt = @clientname"
-        Dim query As String = "SELECT username_txt,clientname_txt,clientstreet_txt,clientaddress1_txt,clientcity_txt,clientstate_txt,clientzip_txt,clientcontactperson_txt,clientphone_txt FROM collections.client_tbl "
+        Dim query As String = "SELECT username_txt,clientname_txt,clientstreet_txt,clientaddress1_txt,clientcity_txt,clientstate_txt,clientzip_txt,clientcontactperson_txt,clientphone_txt,clientnotes_txt FROM collections.client_tbl "
         query = query + whereClause
 
         conn.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & "userid=" & App.Controls.LoginForm._lastUserBox.Text & ";" & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" & "database=collections" 'connection string
@@ -34,6 +37,7 @@ Public NotInheritable Class ClientEntryForm
                 cmd.Parameters.AddWithValue("@clientname", DataEntryApp.DataCache.SelectedClientBox.Text)
                 adapter.SelectCommand = cmd 'associate data adapter with command object
                 adapter.Fill(table) 'fill datatable with the data
+                If table.Rows.Count > 0 Then ownerName = table.Rows(0)("username_txt")
             Catch ex As MySqlException
                 MsgBox("Command Failed: " & ex.Message)
             End Try
@@ -56,7 +60,7 @@ Public NotInheritable Class ClientEntryForm
         PhoneBox.DataBindings.Add(New Binding("Text", table, "clientphone_txt"))
         ContactPersonBox.DataBindings.Add(New Binding("Text", table, "clientcontactperson_txt"))
         NotesBox.DataBindings.Add(New Binding("Text", table, "clientaddress1_txt"))
-        PasswordBox.DataBindings.Add(New Binding("Text", table, "clientzip_txt"))
+        PasswordBox.DataBindings.Add(New Binding("Text", table, "clientnotes_txt"))
         NicknameBox.DataBindings.Add(New Binding("Text", table, "clientname_txt"))
 
     End Sub
@@ -120,7 +124,7 @@ Public NotInheritable Class ClientEntryForm
         ' Eleven placeholders, ten SET columns plus the WHERE key, match the eleven parameters
         ' added below in the same order.
         cmd.CommandText = "UPDATE client_tbl SET username_txt = ?, clientname_txt =? ,clientstreet_txt=?,clientaddress1_txt=?,clientcity_txt=?,clientstate_txt=?,clientzip_txt=?,clientphone_txt=?,clientcontactperson_txt=?,clientnotes_txt=? WHERE clientname_txt = ?"
-        cmd.Parameters.Add("@user", DataEntryApp.DataCache.SelectedClientBox.Text)
+        cmd.Parameters.Add("@user", ownerName)
         cmd.Parameters.Add("@name", clientName)
         cmd.Parameters.Add("@street", AddressBox.Text)
         cmd.Parameters.Add("@address", NotesBox.Text)
