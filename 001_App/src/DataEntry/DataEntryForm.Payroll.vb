@@ -173,7 +173,7 @@ Partial Public NotInheritable Class DataEntryForm
         cmd.Parameters.Add("@Salary", RegionTextBox.Text)
         cmd.Parameters.Add("@Hourly", ReplyTextBox.Text)
         cmd.Parameters.Add("@Comission", GroupTextBox.Text)
-        cmd.Parameters.Add("@Adjustments", SortTextBox.Text)
+        cmd.Parameters.Add("@Adjustments", AdjustmentsBox.Text)
         cmd.Parameters.Add("@Bonus", FilterTextBox.Text)
         cmd.Parameters.Add("@NextPlease", ConfirmTextBox.Text)
         cmd.Parameters.Add("@NavelOrange", PasswordTextBox.Text)
