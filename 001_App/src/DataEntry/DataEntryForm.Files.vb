@@ -27,7 +27,7 @@ Partial Public NotInheritable Class DataEntryForm
             PriceTextBox.Focus()
             Exit Sub
         End If
-        If QuantityTextBox.Text.Trim() = "" Then
+        If QuantityTextBox.Text.Trim() = "" Or Not IsNumeric(QuantityTextBox.Text) Then
             MessageBox.Show("Please complete the required field.", "Error", MessageBoxButtons.OK, MessageBoxIcon.Hand)
             QuantityTextBox.Focus()
             Exit Sub
@@ -102,9 +102,8 @@ Partial Public NotInheritable Class DataEntryForm
         Dim accntState As String = "∞"
         Dim branch As String = "∞"
         noaccount = "∞"
-        ' Only blankness is checked above, so text such as "abc" makes CDbl throw
-        ' InvalidCastException. This line sits outside the Try, so that exception reaches the
-        ' caller and no row is written. Parsing follows the current culture's decimal separator.
+        ' The quantity check above has already refused text that is not a number, so CDbl does
+        ' not throw here. Parsing follows the current culture's decimal separator.
         Dim amount As Double = CDbl(QuantityTextBox.Text)
         ' Keeps exactly two decimals and rounds, e.g. 1234.5 becomes "1234.50" and 0.456 becomes
         ' "0.46".

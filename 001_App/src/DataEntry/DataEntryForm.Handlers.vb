@@ -365,8 +365,8 @@ Partial Public NotInheritable Class DataEntryForm
         TextBox23.Focus()
     End Sub
     Private Sub UpdateFormattedField(ByVal sender As Object, ByVal e As EventArgs) Handles QuantityTextBox.TextChanged
-        ' An empty box leaves the label unchanged.
-        If QuantityTextBox.Text = "" Then
+        ' An empty box, or text that is not a number, leaves the label unchanged.
+        If QuantityTextBox.Text = "" Or Not IsNumeric(QuantityTextBox.Text) Then
         Else
             Label31.Text = Me.ConvertToWords(QuantityTextBox.Text)
         End If
