@@ -65,11 +65,43 @@ Public Class DocketEntryTests
         ServerSignIn()
         Dim form = OpenDockets("Acme")
         form.CodeTextBox.Text = "abc"
-        For Each pair In {Tuple.Create(form.RadioButton22, "393197151"), Tuple.Create(form.FourthRadio, "393196974")}
+        ' The file save (SixthRadio) checks its boxes in turn; all are filled but the quantity is not a number.
+        For Each box In {form.LimitTextBox, form.ReferenceTextBox, form.PriceTextBox, form.CommentTextBox, form.AddressTextBox, form.EmailTextBox, form.CodeTextBox2, form.SearchTextBox2, form.NotesTextBox}
+            box.Text = "x"
+        Next
+        form.QuantityTextBox.Text = "abc"
+        For Each pair In {Tuple.Create(form.RadioButton22, "393197151"), Tuple.Create(form.FourthRadio, "393196974"), Tuple.Create(form.SixthRadio, "Please complete the required field.")}
             pair.Item1.Checked = True
             Dim seen = Ui.Run(Sub() Ui.Invoke(form.SaveButton, "OnClick", EventArgs.Empty), Function(s) s.Any(Function(o) o.Message IsNot Nothing))
             Assert.Equal(pair.Item2, seen.First(Function(o) o.Message IsNot Nothing).Message)
         Next
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub LeavingTheAmountWithTextThatIsNotANumberClearsItsLabel()
+        ServerSignIn()
+        Dim form = OpenDockets("Acme")
+        form.QueryTextBox.Text = "12.5"
+        Ui.Invoke(form, "NormalizeAmount", Nothing, EventArgs.Empty)
+        Assert.Equal("12.50", form.AmountLabel.Text)
+        form.QueryTextBox.Text = "abc"
+        Ui.Invoke(form, "NormalizeAmount", Nothing, EventArgs.Empty)
+        Assert.Equal("", form.AmountLabel.Text)
+        form.Close()
+    End Sub
+
+    <Fact>
+    Public Sub PayrollSaveWritesTheAdjustmentsIntoTheirColumn()
+        ServerSignIn()
+        Ui.Sql("DELETE FROM payroll", "collections")
+        Dim form = OpenDockets("Acme")
+        form.NewCurrentBalanceBox.Text = "150"
+        form.SortTextBox.Text = "7"
+        form.AdjustmentsBox.Text = "25"
+        Ui.Run(Sub() Ui.Invoke(form, "SaveButtonClick", Nothing, EventArgs.Empty))
+        Assert.Equal("25", CStr(Ui.Sql("SELECT adjustments FROM payroll", "collections")))
+        Assert.Equal("150", CStr(Ui.Sql("SELECT earnings FROM payroll", "collections")))
         form.Close()
     End Sub
 

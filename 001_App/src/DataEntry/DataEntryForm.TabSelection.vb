@@ -216,8 +216,8 @@ Partial Public NotInheritable Class DataEntryForm
     End Sub
 
     ''' <summary>
-    ''' Blank or whitespace-only input clears the label. Any other text goes through CDbl, so
-    ''' non-numeric text throws.
+    ''' Blank, whitespace-only or non-numeric input clears the label. Any other text goes through
+    ''' CDbl.
     ''' </summary>
     Private Sub NormalizeAmount(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles QueryTextBox.Leave
         Select Case QueryTextBox.Text.Trim()
@@ -225,6 +225,10 @@ Partial Public NotInheritable Class DataEntryForm
                 AmountLabel.Text = ""
 
             Case Else
+                If Not IsNumeric(QueryTextBox.Text) Then
+                    AmountLabel.Text = ""
+                    Exit Sub
+                End If
                 Dim amount As Double = CDbl(QueryTextBox.Text)
                 ' The result always has two decimals and comma groups, e.g. 1234.5 gives
                 ' "1,234.50" and 0.5 gives "0.50".
