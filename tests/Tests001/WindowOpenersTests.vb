@@ -55,6 +55,21 @@ Public Class WindowOpenersTests
         billingForm.Dispose()
     End Sub
 
+    ' The cash import reads the pending payments' idreference, which its hidden box shows.
+    <Fact>
+    Public Sub CashImportShowsTheIdReferenceOfThePendingPayment()
+        Ui.Sql("DELETE FROM paymentdetails2", "billresults")
+        Ui.Sql("INSERT INTO paymentdetails2 (idreference, cardnum, status) VALUES ('R7', '4111', '1')", "billresults")
+        Dim billingForm As Billing.MainForm = OpenBilling()
+        Dim menuItem = CType(GetType(Billing.MainForm).GetProperty("HelpMenuItem", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(billingForm), MenuItem)
+        Dim seen = Ui.Run(Sub() menuItem.PerformClick(), Function(s) Ui.Opened(s, "App.Ui.PaymentReportForm"))
+        Dim report = OpenedForm(Of App.Ui.PaymentReportForm)(seen)
+        Assert.Equal("R7", report.SettingsBox2.Text)
+        report.Dispose()
+        billingForm.Dispose()
+        Ui.Sql("DELETE FROM paymentdetails2", "billresults")
+    End Sub
+
     ' With the manual reference ticked, the cash export refuses a reference that is no number
     ' (the key filter lets dots through) before its save dialog, as its parse would throw later.
     <Fact>

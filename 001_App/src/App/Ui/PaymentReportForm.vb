@@ -102,7 +102,7 @@ Public NotInheritable Class PaymentReportForm
         DataGridTableStyle1.GridColumnStyles.Add(TextCol9)
 
         Grid.DataSource = Billing.MainForm.MainTable
-        Dim sql As String = "SELECT NULL amount, NULL acctnum, NULL account, cardnum, processdate, paymentnotes, NULL paymentdate FROM paymentdetails2 WHERE status = '1'"
+        Dim sql As String = "SELECT NULL amount, NULL acctnum, NULL account, cardnum, processdate, paymentnotes, NULL paymentdate, idreference FROM paymentdetails2 WHERE status = '1'"
         connection.ConnectionString = "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" _
                     & "user id=" & App.Controls.LoginForm._lastUserBox.Text & ";" _
                     & "password=" & App.Controls.LoginForm._lastPasswordBox.Text & ";" _
