@@ -108,6 +108,20 @@ Public Class SettingsAndActivationTests
     End Sub
 
     <Fact>
+    Public Sub RemindersRefuseTheEnabledCallbackWhenItsClearedDayCountIsEmpty()
+        SignIn()
+        Ui.Sql("DELETE FROM preference6", "collectors")
+        Dim reminder = CType(FromSettings("AG3", "OnReportButtonClick", "App.Forms.ReminderForm"), App.Forms.ReminderForm)
+        reminder.CheckBox14.Checked = True
+        ' A bad entry: the box's own check shows its message and clears the box.
+        Ui.Run(Sub() reminder.CALLBACKSDAYSBOX.Text = "x", Function(s) s.Count > 0)
+        Assert.Equal("", reminder.CALLBACKSDAYSBOX.Text)
+        Dim seen = Ui.Run(Sub() Ui.Invoke(reminder, "ImageButton2_Click"), Function(s) s.Count > 0)
+        Assert.Equal("rrrr", seen.Single(Function(o) o.TypeName.Contains("MessageBox")).Caption)
+        Assert.Equal(0, Count("preference6", "collectors"))
+    End Sub
+
+    <Fact>
     Public Sub MethodRatesInsertOneRowPerListedRatesCode()
         SignIn()
         Ui.Sql("DELETE FROM ProcessCodes")

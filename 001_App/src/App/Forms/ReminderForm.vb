@@ -171,37 +171,38 @@ Public NotInheritable Class ReminderForm
 
     ''' <summary>
     ''' Checks run in order, and the first one that fails shows its message, focuses the box and
-    ''' returns before anything is written. A box only fails while it still holds the placeholder
-    ''' "....".
+    ''' returns before anything is written. A box fails while it is empty (the day boxes are
+    ''' cleared after a bad entry, the path boxes when their option is unticked) or still holds
+    ''' the placeholder "....".
     ''' </summary>
     Private Sub ImageButton2_Click() Handles ImageButton2.Click
-        If CheckBox14.Checked = True And CALLBACKSDAYSBOX.Text.Trim = "...." Then
+        If CheckBox14.Checked = True And CALLBACKSDAYSBOX.Text.Trim = "" Then
 
             MessageBox.Show("يرجى إدخال عدد ايام الدفع", "rrrr", MessageBoxButtons.OK, MessageBoxIcon.Error)
             CALLBACKSDAYSBOX.Focus()
             Exit Sub
         End If
-        If CheckBox9.Checked = True And BROKENPROMISELETTERBOX.Text.Trim = "...." Then
+        If CheckBox9.Checked = True And (BROKENPROMISELETTERBOX.Text.Trim = "...." Or BROKENPROMISELETTERBOX.Text.Trim = "") Then
 
             MessageBox.Show("يرجى اختيار ملف الكتاب المخصص", "اشعار", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             BROKENPROMISELETTERBOX.Focus()
             Exit Sub
         End If
-        If CheckBox7.Checked = True And PAYMENTREMINDERLETTERBOX.Text.Trim = "...." Then
+        If CheckBox7.Checked = True And PAYMENTREMINDERLETTERBOX.Text.Trim = "" Then
 
             MessageBox.Show("يرجى اختيار ملف الكتاب المخصص", "اشعار", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
             PAYMENTREMINDERLETTERBOX.Focus()
             Exit Sub
         End If
-        If CheckBox7.Checked = True And REMINDERBOX.Text.Trim = "...." Then
+        If CheckBox7.Checked = True And (REMINDERBOX.Text.Trim = "...." Or REMINDERBOX.Text.Trim = "") Then
 
             MessageBox.Show("يرجى اختيار مسار الاشعار المخصص", "اشعار", MessageBoxButtons.OK, MessageBoxIcon.Error)
             REMINDERBOX.Focus()
             Exit Sub
         End If
-        If CheckBox15.Checked = True And BACKUPBOX.Text.Trim = "...." Then
+        If CheckBox15.Checked = True And (BACKUPBOX.Text.Trim = "...." Or BACKUPBOX.Text.Trim = "") Then
 
             MessageBox.Show("يرجى اختيار مسار النسخ الإحتياطي", "اشعار", MessageBoxButtons.OK, MessageBoxIcon.Error)
             BACKUPBOX.Focus()
