@@ -32,11 +32,13 @@ Public NotInheritable Class EMAIL_CON
 
             Catch ex As MySqlException
                 MsgBox("Error loading database: " & ex.Message)
+                Return
             End Try
 
         Catch myerror As MySqlException
 
             MessageBox.Show("Error connecting to the server: " & myerror.Message)
+            Return
 
         Finally
             If conn.State <> ConnectionState.Closed Then conn.Close()
