@@ -21,8 +21,8 @@ Partial Public NotInheritable Class SettingsForm
         oConn.ConnectionString = LookupTables6.GetString(393197373) & App.Controls.LoginForm._lastServerBox.Text & LookupTables4.GetString(393197375) & App.Controls.LoginForm._lastUserBox.Text & LookupTables4.GetString(393197374) & App.Controls.LoginForm._lastPasswordBox.Text & LookupTables4.GetString(393197373)
         Dim sSQL As String = StringTables.GetString(1577521019)
         ' The outer Try covers opening the connection and the inner Try covers the query, so each
-        ' failure gets its own message prefix. Neither catch rethrows, so after an error the
-        ' method carries on with whatever dt holds at that point.
+        ' failure gets its own message prefix. After either message the method returns, so no
+        ' control is bound to a table that the failed load left without its columns.
         Try
             ' The connection is opened here, so Fill leaves it open. The Finally below is what
             ' closes it.
@@ -34,9 +34,11 @@ Partial Public NotInheritable Class SettingsForm
                 da.Fill(dt)
             Catch myerror As MySql.Data.MySqlClient.MySqlException
                 MsgBox(LookupTables2.Decode(393197373) + myerror.Message)
+                Return
             End Try
         Catch myerror As MySql.Data.MySqlClient.MySqlException
             MessageBox.Show(LookupTables4.GetString(393197372) & myerror.Message)
+            Return
         Finally
             ' If Open threw, the state is still Closed and Close is skipped. Otherwise the
             ' connection is closed whether or not Fill succeeded.
