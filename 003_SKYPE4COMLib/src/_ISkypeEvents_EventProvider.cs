@@ -97,7 +97,12 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                // Before the first add, or after the last remove dropped the list, no sink
+                // is registered, so there is nothing to remove.
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 // The count is taken before anything is removed. It bounds the loop and also
                 // serves as the "was this the last sink" test further down, so it must not be
@@ -201,7 +206,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -273,7 +281,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -345,7 +356,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -417,7 +431,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -488,7 +505,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -560,7 +580,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -631,7 +654,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -702,7 +728,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -773,7 +802,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -845,7 +877,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -916,7 +951,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -987,7 +1025,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1058,7 +1099,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1128,7 +1172,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1200,7 +1247,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1270,7 +1320,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1342,7 +1395,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1412,7 +1468,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1483,7 +1542,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1554,7 +1616,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1624,7 +1689,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1694,7 +1762,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1765,7 +1836,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1836,7 +1910,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1908,7 +1985,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -1979,7 +2059,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2049,7 +2132,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2119,7 +2205,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2189,7 +2278,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2260,7 +2352,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2333,7 +2428,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2403,7 +2501,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2474,7 +2575,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2545,7 +2649,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2616,7 +2723,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2687,7 +2797,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2757,7 +2870,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2828,7 +2944,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2900,7 +3019,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -2971,7 +3093,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -3041,7 +3166,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -3111,7 +3239,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
@@ -3182,7 +3313,10 @@ namespace SKYPE4COMLib
             System.Threading.Monitor.Enter(this);
             try
             {
-
+                if (m_aEventSinkHelpers == null)
+                {
+                    return;
+                }
 
                 int helperCount = m_aEventSinkHelpers.Count;
                 int i = 0;
