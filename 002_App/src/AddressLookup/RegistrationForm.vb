@@ -126,7 +126,9 @@ Friend Class RegistrationForm
             ' "<date>@<time>". CREATEDAY holds the date alone.
             mySQLCOMMAND.Parameters.Add("?CREATEDATE", DATERECORDADDED & FINDTIME & TIMERECORDADDED)
             mySQLCOMMAND.Parameters.Add("?CREATEDAY", DATERECORDADDED.ToString)
-            mySQLCOMMAND.Parameters.Add("?VALUE", SQLSALE4)
+            ' VALUE is the card's value as SQLSALE4 gives it for SCHEMES ('FOR SALE'), not that
+            ' statement's text.
+            mySQLCOMMAND.Parameters.Add("?VALUE", "FOR SALE")
 
             mySQLCOMMAND.ExecuteNonQuery()
 
@@ -265,15 +267,17 @@ Friend Class RegistrationForm
         Try
             'OPEN MYSQL CONNECTION AND RUN MYSQL ADD SALE COMMANDS
             mySQLCONNECTION.Open()
-            ' Columns are filled by position, not by their names: CREATEDATE gets PAYMENTTYPE,
-            ' CREATETIME gets PAYMENTVALUE, CREATEDAY gets PAYMENTTYPE1, and the USED columns get
-            ' MainForm fields. Anything reading SCHEMES must use this mapping.
+            ' Columns are filled by position, not by their names: VALUE gets 'FOR SALE' as in
+            ' LOADVOUCHER's SQLSALE4, CREATEDATE gets PAYMENTTYPE, CREATETIME gets PAYMENTVALUE,
+            ' CREATEDAY gets PAYMENTTYPE1, and the USED columns get MainForm fields. Anything
+            ' reading SCHEMES must use this mapping.
             mySQLCOMMAND.CommandText = "insert into SCHEMES(CNUMBER,VALUE,CREATEDBY,CREATEDATE,CREATETIME,CREATEDAY,USEDBY,USEDATE,USETIME,USEDAY)" _
                                     & " VALUES(?CNUMBER,?VALUE,?CREATEDBY,?CREATEDATE,?CREATETIME,?CREATEDAY, ?USEDBY, ?USEDATE, ?USETIME, ?USEDAY)"
             mySQLCOMMAND.Prepare()
 
             mySQLCOMMAND.Parameters.Add("?SYSM_ID", Dialer.MainForm.StatusText.ToString)
             mySQLCOMMAND.Parameters.Add("?CNUMBER", CARDTEXT)
+            mySQLCOMMAND.Parameters.Add("?VALUE", "FOR SALE")
             mySQLCOMMAND.Parameters.Add("?CREATEDBY", Dialer.MainForm.NameBox.Text)
             mySQLCOMMAND.Parameters.Add("?CREATEDATE", PAYMENTTYPE)
             mySQLCOMMAND.Parameters.Add("?CREATETIME", PAYMENTVALUE)
