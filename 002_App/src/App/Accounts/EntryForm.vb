@@ -57,19 +57,19 @@ Friend NotInheritable Class EntryForm
     End Sub
 
     ''' <summary>
-    ''' Writes the fixed values "No Terms", "Updated" and "Terms Set" for the account, then mirrors
-    ''' them onto the main form.
+    ''' Writes the terms, status and substatus that SaveButton_Click has just saved and put in the
+    ''' main form's boxes for the account, then mirrors them onto the main form.
     ''' </summary>
     Private Sub UpdateNotes()
         Dim myConnection As New MySqlConnection()
         Dim myCommand As New MySqlCommand()
         Dim mySqlDataAdapter As New MySqlDataAdapter()
         Dim Terms As String
-        Terms = "No Terms"
+        Terms = Dialer.MainForm.SharedTextBox66.Text
         Dim Status As String
-        Status = "Updated"
+        Status = Dialer.MainForm.SharedTextBox68.Text
         Dim Substatus As String
-        Substatus = "Terms Set"
+        Substatus = Dialer.MainForm.SharedTextBox67.Text
 
         ' The credentials are read from the login form at call time. pooling=false opens a fresh
         ' server connection on every call.
