@@ -55,6 +55,27 @@ Public Class WindowOpenersTests
         billingForm.Dispose()
     End Sub
 
+    ' The loan fees window adds to the case's stored ledger row and writes each total into the
+    ' column that names it.
+    <Fact>
+    Public Sub LoanFeesWriteEachTotalIntoItsOwnColumn()
+        SignIn()
+        Ui.Sql("DELETE FROM LEDGER", "collections")
+        Ui.Sql("INSERT INTO LEDGER (CASENO, AMOUNT, ATTORNEYFEES, NSFFEES, PENALTYFEES, MISCFEES) VALUES ('L1', '1', '2', '3', '4', '5')", "collections")
+        App.Ui.ClaimStatusForm.ClaimId = "L1"
+        ' Billing's entry handler points these at its boxes before the claim status opens (behind hidden values).
+        For Each box In {"EntryTextBox71", "EntryTextBox32", "EntryTextBox33", "EntryTextBox34", "EntryTextBox35", "CityBox2", "EntryTextBox37", "BatchBox", "EmailBox2", "EntryTextBox41", "EntryTextBox42", "CategoryBox2"}
+            GetType(Billing.MainForm).GetField(box).SetValue(Nothing, New TextBox)
+        Next
+        Dim fees As New App.Ui.LoanFeesForm
+        Ui.Run(Sub() fees.Show())
+        Ui.Run(Sub() Ui.Invoke(fees, "StartupTimer_Tick", fees, EventArgs.Empty))
+        Ui.Run(Sub() Ui.Invoke(fees, "LoadDataTimer_Tick", fees, EventArgs.Empty))
+        Assert.Equal("4|6|4|2", Ui.Sql("SELECT CONCAT_WS('|', ATTORNEYFEES, NSFFEES, PENALTYFEES, MISCFEES) FROM LEDGER WHERE TOTAL IS NOT NULL", "collections"))
+        fees.Dispose()
+        Ui.Sql("DELETE FROM LEDGER", "collections")
+    End Sub
+
     ' The cash import reads the pending payments' idreference, which its hidden box shows.
     <Fact>
     Public Sub CashImportShowsTheIdReferenceOfThePendingPayment()

@@ -95,14 +95,15 @@ Public NotInheritable Class LoanFeesForm
                 command.CommandText = queryText
                 command.Parameters.Add("@CASENO", ClaimStatusForm.ClaimId)
                 adapter.SelectCommand = command
-                ' A query error is shown in a message box, but execution still continues to the
-                ' bindings and both inserts below.
+                ' A query error is shown in a message box, and then nothing is bound or written.
                 adapter.Fill(ledgerTable)
             Catch objexception As MySql.Data.MySqlClient.MySqlException
                 MsgBox("BALANCE INFO QUERY ERROR : " & objexception.Message)
+                Return
             End Try
         Catch MyexError As MySqlException
             MessageBox.Show("MYSQL QUERY ERROR : " & MyexError.Message)
+            Return
         Finally
             If connection.State <> ConnectionState.Closed Then
                 connection.Close()
