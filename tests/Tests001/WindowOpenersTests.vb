@@ -91,6 +91,18 @@ Public Class WindowOpenersTests
         Ui.Sql("DELETE FROM paymentdetails2", "billresults")
     End Sub
 
+    ' Its delete button stays enabled once the list is empty: a click then removes nothing.
+    <Fact>
+    Public Sub CashImportDeleteOnAnEmptyListRemovesNothing()
+        Dim billingForm As Billing.MainForm = OpenBilling()
+        Dim menuItem = CType(GetType(Billing.MainForm).GetProperty("HelpMenuItem", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).GetValue(billingForm), MenuItem)
+        Dim report = OpenedForm(Of App.Ui.PaymentReportForm)(Ui.Run(Sub() menuItem.PerformClick(), Function(s) Ui.Opened(s, "App.Ui.PaymentReportForm")))
+        Ui.Invoke(report, "DeleteImportError", report.DeleteRowButton2, EventArgs.Empty)
+        Assert.Empty(Billing.MainForm.MainTable.Rows)
+        report.Dispose()
+        billingForm.Dispose()
+    End Sub
+
     ' With the manual reference ticked, the cash export refuses a reference that is no number
     ' (the key filter lets dots through) before its save dialog, as its parse would throw later.
     <Fact>

@@ -234,6 +234,8 @@ SkipAutoProcess:
         Me.BindingContext(PaymentTable).Position = Me.BindingContext(PaymentTable).Position + 1
     End Sub
     Private Sub DeleteImportError(ByVal sender As Object, ByVal e As System.EventArgs) Handles DeleteRowButton2.Click
+        ' The button stays enabled once the list is empty, and then there is no row to remove.
+        If Billing.MainForm.MainTable.Rows.Count = 0 Then Exit Sub
         Dim currentCellLocation As DataGridCell = Grid.CurrentCell
         Dim R As Integer = currentCellLocation.RowNumber
         ' Billing.MainForm.MainTable is PaymentTable, so this is the same removal the filters do, applied
