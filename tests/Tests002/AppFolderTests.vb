@@ -179,44 +179,28 @@ Public Class AppFolderTests
         Assert.Equal("No Terms", Dialer.MainForm.SharedTextBox66.Text)
     End Sub
     <Fact>
-    Public Sub ResponseDateIsSavedAndTheNoteRowKeepsItsDate()
+    Public Sub ChosenResponseStatusAndTermsAreSavedAndTheNoteRowKeepsItsDate()
         Login()
         Dim id As String = "N" & Now.Ticks.ToString()
         Ui.Sql("INSERT INTO collections (Number) VALUES ('" & id & "')", "phones")
         Dim main As New Dialer.MainForm
         main.ZipTextBox.Text = id
-        Dim picked As String = Nothing
-        Drive(Sub() Ui.Invoke(main, "OnOpenSummaryClick", Nothing, EventArgs.Empty),
-              Steps("App.Accounts.EntryForm", Sub(f)
-                                                  Dim en = CType(f, App.Accounts.EntryForm)
-                                                  en.TypeComboBox.SelectedIndex = 1
-                                                  en.StartDatePicker.Value = New Date(2030, 3, 5)
-                                                  picked = en.StartDatePicker.Text
-                                                  en.DefaultCheckBox.Checked = True
-                                                  en.OverrideCheckBox.Checked = False
-                                                  en.SaveButton.PerformClick()
-                                              End Sub))
-        Assert.Equal(picked, CStr(Ui.Sql("SELECT Response FROM collections WHERE Number = '" & id & "'", "phones")))
-        Assert.Equal(Today.ToShortDateString(), CStr(Ui.Sql("SELECT Date FROM collectionnotes WHERE Number = '" & id & "'", "phones")))
-    End Sub
-    <Fact>
-    Public Sub ChosenStatusAndTermsStayWhenTheNoteIsSaved()
-        Login()
-        Dim id As String = "N" & Now.Ticks.ToString()
-        Ui.Sql("INSERT INTO collections (Number) VALUES ('" & id & "')", "phones")
-        Dim main As New Dialer.MainForm
-        main.ZipTextBox.Text = id
-        Dim terms As String = Nothing
+        Dim picked As String = Nothing, terms As String = Nothing
         Drive(Sub() Ui.Invoke(main, "OnOpenSummaryClick", Nothing, EventArgs.Empty),
               Steps("App.Accounts.EntryForm", Sub(f)
                                                   Dim en = CType(f, App.Accounts.EntryForm)
                                                   en.TypeComboBox.SelectedIndex = 1
                                                   en.SubtypeComboBox.SelectedIndex = 1
+                                                  en.StartDatePicker.Value = New Date(2030, 3, 5)
+                                                  picked = en.StartDatePicker.Text
                                                   terms = en.EndDatePicker.Text
                                                   en.DefaultCheckBox.Checked = True
                                                   en.OverrideCheckBox.Checked = False
                                                   en.SaveButton.PerformClick()
                                               End Sub))
+        Assert.Equal(picked, CStr(Ui.Sql("SELECT Response FROM collections WHERE Number = '" & id & "'", "phones")))
+        ' The note's update keeps the terms, status and substatus the agent chose.
         Assert.Equal(terms & "|Relocated|* Without Descr", CStr(Ui.Sql("SELECT CONCAT(Terms, '|', Status, '|', Substatus) FROM collections WHERE Number = '" & id & "'", "phones")))
+        Assert.Equal(Today.ToShortDateString(), CStr(Ui.Sql("SELECT Date FROM collectionnotes WHERE Number = '" & id & "'", "phones")))
     End Sub
 End Class

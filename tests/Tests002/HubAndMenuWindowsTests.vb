@@ -61,27 +61,6 @@ Public Class HubAndMenuWindowsTests
     End Sub
 
     <Fact>
-    Public Sub VoucherCardSaveWritesTheCardAndTheClientsCardWithItsValue()
-        Dim main = OpenMain()
-        Dim card As String = Now.Ticks.ToString().Substring(14) & "-123/4567"
-        Dim seen As List(Of OpenedForm)
-        Try
-            seen = Run(Sub() main.Button5.PerformClick(), New Dictionary(Of String, Action(Of Form)) From {
-                  {"AddressLookup.MainForm", Sub(f) CType(f, AddressLookup.MainForm).RegistrationButton.PerformClick()},
-                  {"AddressLookup.RegistrationForm", Sub(f)
-                                                         Dim r = CType(f, AddressLookup.RegistrationForm)
-                                                         r.TextBox5.Text = card.Substring(0, 4) : r.TextBox4.Text = "123" : r.TextBox3.Text = "4567"
-                                                         r.ImageButton1.PerformClick()
-                                                     End Sub}})
-        Finally
-            main.Hide()
-        End Try
-        Assert.Equal("FOR SALE", CStr(Ui.Sql("SELECT VALUE FROM SCHEMES WHERE CNUMBER = '" & card & "'")))
-        Assert.Equal("FOR SALE", CStr(Ui.Sql("SELECT VALUE FROM CSTSCHEME WHERE CARD_NUMBER = '" & card & "'")))
-        Assert.DoesNotContain(seen, Function(o) o.Message IsNot Nothing AndAlso o.Message.StartsWith("Load Card"))
-    End Sub
-
-    <Fact>
     Public Sub NotesHubOpensEasyNotesWhoseSaveSetsItsFlag()
         Dim main = OpenMain()
         main.CountryTextBox.Text = "N" & Now.Ticks.ToString()
@@ -235,22 +214,27 @@ Public Class HubAndMenuWindowsTests
     End Sub
 
     <Fact>
-    Public Sub VoucherCardSaveWritesTheClientsCardRow()
+    Public Sub VoucherCardSaveWritesTheCardAndTheClientsCardWithItsValue()
         Dim main = OpenMain()
         Dim id As String = NewId("V")
         main.ZipTextBox.Text = id
+        Dim card As String = Now.Ticks.ToString().Substring(14) & "-123/4567"
+        Dim seen As List(Of OpenedForm)
         Try
-            Run(Sub() main.Button5.PerformClick(), New Dictionary(Of String, Action(Of Form)) From {
+            seen = Run(Sub() main.Button5.PerformClick(), New Dictionary(Of String, Action(Of Form)) From {
                   {"AddressLookup.MainForm", Sub(f) CType(f, AddressLookup.MainForm).RegistrationButton.PerformClick()},
                   {"AddressLookup.RegistrationForm", Sub(f)
                                                          Dim r = CType(f, AddressLookup.RegistrationForm)
-                                                         r.TextBox5.Text = "1234" : r.TextBox4.Text = "567" : r.TextBox3.Text = "8901"
+                                                         r.TextBox5.Text = card.Substring(0, 4) : r.TextBox4.Text = "123" : r.TextBox3.Text = "4567"
                                                          r.ImageButton1.PerformClick()
                                                      End Sub}})
         Finally
             main.Hide()
         End Try
-        Assert.Equal("1234-567/8901", CStr(Ui.Sql("SELECT CARD_NUMBER FROM CSTSCHEME WHERE SYSM_ID = '" & id & "'")))
+        Assert.Equal(card, CStr(Ui.Sql("SELECT CARD_NUMBER FROM CSTSCHEME WHERE SYSM_ID = '" & id & "'")))
+        Assert.Equal("FOR SALE", CStr(Ui.Sql("SELECT VALUE FROM CSTSCHEME WHERE SYSM_ID = '" & id & "'")))
+        Assert.Equal("FOR SALE", CStr(Ui.Sql("SELECT VALUE FROM SCHEMES WHERE CNUMBER = '" & card & "'")))
+        Assert.DoesNotContain(seen, Function(o) o.Message IsNot Nothing AndAlso o.Message.StartsWith("Load Card"))
     End Sub
 
     <Fact>
