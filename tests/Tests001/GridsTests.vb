@@ -95,38 +95,22 @@ Public Class GridsTests
         grids.Close()
     End Sub
 
-    ' A row whose date or due date is not a date stops each interest pass at that row with its
-    ' date message, before any row is changed.
+    ' A row whose date or due date is not a date, or whose amount or rate is not a number, stops
+    ' each interest pass at that row with the box's message, before any row is changed.
     <Fact>
-    Public Sub InterestStopsAtARowWhoseDateIsNotADate()
+    Public Sub InterestStopsAtARowWhoseDateAmountOrRateIsNotValid()
         Dim yearAgo As String = Date.Now.AddDays(-365).ToShortDateString()
-        Dim cases = {Tuple.Create("OnCalculateClick", "Date Not Valid at Row. "), Tuple.Create("OnValidateClick", "Date Not Valid at Row. "),
-                     Tuple.Create("HandleNextRowClick", "NO DATE WAS FOUND"), Tuple.Create("HandleCheckRowClick", "DESCRIPTION MUST BE ENTERD ")}
+        Dim cases = {Tuple.Create("OnCalculateClick", "1000", "x", "10", "Date Not Valid at Row. "), Tuple.Create("OnValidateClick", "1000", "x", "10", "Date Not Valid at Row. "),
+                     Tuple.Create("HandleNextRowClick", "1000", "x", "10", "NO DATE WAS FOUND"), Tuple.Create("HandleCheckRowClick", "1000", "x", "10", "DESCRIPTION MUST BE ENTERD "),
+                     Tuple.Create("OnCalculateClick", "abc", yearAgo, "10", "Trans Amount Not Number at Row. "), Tuple.Create("OnCalculateClick", "1000", yearAgo, "abc", "Trans Rate Not A Number at Row. "),
+                     Tuple.Create("OnValidateClick", "1000", yearAgo, "abc", "Trans Rate Not A Number at Row. "), Tuple.Create("HandleNextRowClick", "abc", yearAgo, "10", "TRANSACTION TYPE NOT FOUND"),
+                     Tuple.Create("HandleNextRowClick", "1000", yearAgo, "abc", "MULTIPLYING RATE MUST BE FILLED IN"), Tuple.Create("HandleCheckRowClick", "1000", yearAgo, "abc", "DATE WAS FOUND OUTSIDE ALLOWED RANGE")}
         For Each c In cases
             Dim grids As App.Grids.MainForm = OpenGrids()
-            Import(grids, WriteCsv({New String() {"1000", yearAgo, "10", yearAgo}, New String() {"1000", "x", "10", "x"}}))
+            Import(grids, WriteCsv({New String() {"1000", yearAgo, "10", yearAgo}, New String() {c.Item2, c.Item3, c.Item4, c.Item3}}))
             grids.UserTextBox.Text = "1000"
             Dim seen = Ui.Run(Sub() Ui.Invoke(grids, c.Item1, Nothing, EventArgs.Empty), Function(s) s.Count > 0)
-            Assert.Equal(c.Item2, seen.First().Message)
-            Assert.Equal("1000", CStr(App.Grids.MainForm.Records.Rows(0)("20")))
-            grids.Close()
-        Next
-    End Sub
-
-    ' A row whose amount or rate is not a number stops each interest pass at that row with the
-    ' box's message, before any row is changed.
-    <Fact>
-    Public Sub InterestStopsAtARowWhoseAmountOrRateIsNotANumber()
-        Dim yearAgo As String = Date.Now.AddDays(-365).ToShortDateString()
-        Dim cases = {Tuple.Create("OnCalculateClick", "abc", "10", "Trans Amount Not Number at Row. "), Tuple.Create("OnCalculateClick", "1000", "abc", "Trans Rate Not A Number at Row. "),
-                     Tuple.Create("OnValidateClick", "1000", "abc", "Trans Rate Not A Number at Row. "), Tuple.Create("HandleNextRowClick", "abc", "10", "TRANSACTION TYPE NOT FOUND"),
-                     Tuple.Create("HandleNextRowClick", "1000", "abc", "MULTIPLYING RATE MUST BE FILLED IN"), Tuple.Create("HandleCheckRowClick", "1000", "abc", "DATE WAS FOUND OUTSIDE ALLOWED RANGE")}
-        For Each c In cases
-            Dim grids As App.Grids.MainForm = OpenGrids()
-            Import(grids, WriteCsv({New String() {"1000", yearAgo, "10", yearAgo}, New String() {c.Item2, yearAgo, c.Item3, yearAgo}}))
-            grids.UserTextBox.Text = "1000"
-            Dim seen = Ui.Run(Sub() Ui.Invoke(grids, c.Item1, Nothing, EventArgs.Empty), Function(s) s.Count > 0)
-            Assert.Equal(c.Item4, seen.First().Message)
+            Assert.Equal(c.Item5, seen.First().Message)
             Assert.Equal("1000", CStr(App.Grids.MainForm.Records.Rows(0)("20")))
             grids.Close()
         Next
