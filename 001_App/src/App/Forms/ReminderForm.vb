@@ -176,7 +176,7 @@ Public NotInheritable Class ReminderForm
     ''' the placeholder "....".
     ''' </summary>
     Private Sub ImageButton2_Click() Handles ImageButton2.Click
-        If CheckBox14.Checked = True And CALLBACKSDAYSBOX.Text.Trim = "" Then
+        If CheckBox14.Checked = True And (CALLBACKSDAYSBOX.Text.Trim = "...." Or CALLBACKSDAYSBOX.Text.Trim = "") Then
 
             MessageBox.Show("يرجى إدخال عدد ايام الدفع", "rrrr", MessageBoxButtons.OK, MessageBoxIcon.Error)
             CALLBACKSDAYSBOX.Focus()
@@ -189,7 +189,7 @@ Public NotInheritable Class ReminderForm
             BROKENPROMISELETTERBOX.Focus()
             Exit Sub
         End If
-        If CheckBox7.Checked = True And PAYMENTREMINDERLETTERBOX.Text.Trim = "" Then
+        If CheckBox7.Checked = True And (PAYMENTREMINDERLETTERBOX.Text.Trim = "...." Or PAYMENTREMINDERLETTERBOX.Text.Trim = "") Then
 
             MessageBox.Show("يرجى اختيار ملف الكتاب المخصص", "اشعار", MessageBoxButtons.OK, MessageBoxIcon.Error)
 
