@@ -138,8 +138,8 @@ Friend NotInheritable Class AddressSearchForm
             ADDRESSBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "ADDRESS"))
             ADDRESS2BOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "STATE"))
             CITYBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "CELL"))
-            STATEBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "ADDRESS"))
-            ZIPBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "ADDRESS_2"))
+            STATEBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "ADDRESS_2"))
+            ZIPBOX.DataBindings.Add(New System.Windows.Forms.Binding("TEXT", DATASET, "PERZIP"))
         End If
 
     End Sub
