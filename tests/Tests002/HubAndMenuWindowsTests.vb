@@ -171,7 +171,10 @@ Public Class HubAndMenuWindowsTests
     Public Sub LedgerBalanceEntryOpensTheLedger()
         Login()
         Dim main As New Dialer.MainForm
-        Assert.True(Ui.Opened(Entry(main.LedgerEntry), "App.Forms.AccountDetailForm"))
+        Dim seen = Entry(main.LedgerEntry)
+        Assert.True(Ui.Opened(seen, "App.Forms.AccountDetailForm"))
+        ' Its query returns no amounts here: the boxes keep their text and the Load ends.
+        Assert.False(Ui.Opened(seen, "report"))
     End Sub
 
     <Fact>

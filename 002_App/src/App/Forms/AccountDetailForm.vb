@@ -62,106 +62,106 @@ Friend Class AccountDetailForm
             End If
         End Try
 
-        CUSTOMERTYPE.DataBindings.Add(New Binding("text", dt, "CUSTOMERTYPE"))
-        AUTHORIZEDUSER.DataBindings.Add(New Binding("text", dt, "AUTHValue"))
-        CREDITSCORE.DataBindings.Add(New Binding("text", dt, "CREDIT_SCORE"))
-        DATECHARGEDOFF.DataBindings.Add(New Binding("text", dt, "NRA_DATE"))
-        DATEACCOUNTOPENEDBOX.DataBindings.Add(New Binding("text", dt, "DATEACCOUNTOPENED"))
-        DATERECEIVED.DataBindings.Add(New Binding("text", dt, "DATEACCOUNTOPENED"))
-        PRINCIPALBOX.DataBindings.Add(New Binding("text", dt, "OS_PRINCIPAL"))
-        ACCRUEDINTEREST.DataBindings.Add(New Binding("text", dt, "ZIPCODE"))
-        INTERESTPERCENTAGE.DataBindings.Add(New Binding("text", dt, "PHONE1"))
-        PAIDTODATE.DataBindings.Add(New Binding("text", dt, "AMOUNTPAID"))
-        ATTORNEYFEES.DataBindings.Add(New Binding("text", dt, "SUPER_CODE"))
-        COLLECTIONFEES.DataBindings.Add(New Binding("text", dt, "STATE_CODE"))
-        COURTFEES.DataBindings.Add(New Binding("text", dt, "CITY"))
-        LATEFEES.DataBindings.Add(New Binding("text", dt, "ADDR"))
-        MISCFEES.DataBindings.Add(New Binding("text", dt, "PHONE"))
-        PENALTYFEES.DataBindings.Add(New Binding("text", dt, "TELEPHONE"))
-        NSFFEES.DataBindings.Add(New Binding("text", dt, "ZIPCODE"))
-        ADJUSTMENTS.DataBindings.Add(New Binding("text", dt, "SS_NUMBER"))
-        CURRENTBALANCE.DataBindings.Add(New Binding("text", dt, "ACCTBALANCE"))
+        If dt.Columns.Contains("CUSTOMERTYPE") Then CUSTOMERTYPE.DataBindings.Add(New Binding("text", dt, "CUSTOMERTYPE"))
+        If dt.Columns.Contains("AUTHValue") Then AUTHORIZEDUSER.DataBindings.Add(New Binding("text", dt, "AUTHValue"))
+        If dt.Columns.Contains("CREDIT_SCORE") Then CREDITSCORE.DataBindings.Add(New Binding("text", dt, "CREDIT_SCORE"))
+        If dt.Columns.Contains("NRA_DATE") Then DATECHARGEDOFF.DataBindings.Add(New Binding("text", dt, "NRA_DATE"))
+        If dt.Columns.Contains("DATEACCOUNTOPENED") Then DATEACCOUNTOPENEDBOX.DataBindings.Add(New Binding("text", dt, "DATEACCOUNTOPENED"))
+        If dt.Columns.Contains("DATEACCOUNTOPENED") Then DATERECEIVED.DataBindings.Add(New Binding("text", dt, "DATEACCOUNTOPENED"))
+        If dt.Columns.Contains("OS_PRINCIPAL") Then PRINCIPALBOX.DataBindings.Add(New Binding("text", dt, "OS_PRINCIPAL"))
+        If dt.Columns.Contains("ZIPCODE") Then ACCRUEDINTEREST.DataBindings.Add(New Binding("text", dt, "ZIPCODE"))
+        If dt.Columns.Contains("PHONE1") Then INTERESTPERCENTAGE.DataBindings.Add(New Binding("text", dt, "PHONE1"))
+        If dt.Columns.Contains("AMOUNTPAID") Then PAIDTODATE.DataBindings.Add(New Binding("text", dt, "AMOUNTPAID"))
+        If dt.Columns.Contains("SUPER_CODE") Then ATTORNEYFEES.DataBindings.Add(New Binding("text", dt, "SUPER_CODE"))
+        If dt.Columns.Contains("STATE_CODE") Then COLLECTIONFEES.DataBindings.Add(New Binding("text", dt, "STATE_CODE"))
+        If dt.Columns.Contains("CITY") Then COURTFEES.DataBindings.Add(New Binding("text", dt, "CITY"))
+        If dt.Columns.Contains("ADDR") Then LATEFEES.DataBindings.Add(New Binding("text", dt, "ADDR"))
+        If dt.Columns.Contains("PHONE") Then MISCFEES.DataBindings.Add(New Binding("text", dt, "PHONE"))
+        If dt.Columns.Contains("TELEPHONE") Then PENALTYFEES.DataBindings.Add(New Binding("text", dt, "TELEPHONE"))
+        If dt.Columns.Contains("ZIPCODE") Then NSFFEES.DataBindings.Add(New Binding("text", dt, "ZIPCODE"))
+        If dt.Columns.Contains("SS_NUMBER") Then ADJUSTMENTS.DataBindings.Add(New Binding("text", dt, "SS_NUMBER"))
+        If dt.Columns.Contains("ACCTBALANCE") Then CURRENTBALANCE.DataBindings.Add(New Binding("text", dt, "ACCTBALANCE"))
 
 
         'Format the CURRENTBALANCE
-        If CURRENTBALANCE.Text.Trim = "ACCTBALANCE" Then
+        If CURRENTBALANCE.Text.Trim = "ACCTBALANCE" OrElse Not IsNumeric(CURRENTBALANCE.Text) Then
         Else
             Dim balanceValue As Double = CURRENTBALANCE.Text
             CURRENTBALANCE.Text = Format(balanceValue, "#0.000")
         End If
 
         'Format the ADJUSTMENTS
-        If ADJUSTMENTS.Text.Trim = "SS_NUMBER" Then
+        If ADJUSTMENTS.Text.Trim = "SS_NUMBER" OrElse Not IsNumeric(ADJUSTMENTS.Text) Then
         Else
             Dim adjustmentsValue As Double = ADJUSTMENTS.Text
             ADJUSTMENTS.Text = Format(adjustmentsValue, "#0.000")
         End If
 
         'Format the NSFFEES
-        If NSFFEES.Text.Trim = "ZIPCODE" Then
+        If NSFFEES.Text.Trim = "ZIPCODE" OrElse Not IsNumeric(NSFFEES.Text) Then
         Else
             Dim nsfValue As Double = NSFFEES.Text
             NSFFEES.Text = Format(nsfValue, "#0.000")
         End If
 
         'Format the PENALTYFEES
-        If PENALTYFEES.Text.Trim = "TELEPHONE" Then
+        If PENALTYFEES.Text.Trim = "TELEPHONE" OrElse Not IsNumeric(PENALTYFEES.Text) Then
         Else
             Dim penaltyValue As Double = PENALTYFEES.Text
             PENALTYFEES.Text = Format(penaltyValue, "#0.000")
         End If
 
         'Format the MISCFEES
-        If MISCFEES.Text.Trim = "PHONE" Then
+        If MISCFEES.Text.Trim = "PHONE" OrElse Not IsNumeric(MISCFEES.Text) Then
         Else
             Dim miscValue As Double = MISCFEES.Text
             MISCFEES.Text = Format(miscValue, "#0.000")
         End If
 
         'Format the PRINCIPALBOX
-        If PRINCIPALBOX.Text.Trim = "OS_PRINCIPAL" Then
+        If PRINCIPALBOX.Text.Trim = "OS_PRINCIPAL" OrElse Not IsNumeric(PRINCIPALBOX.Text) Then
         Else
             Dim principalValue As Double = PRINCIPALBOX.Text
             PRINCIPALBOX.Text = Format(principalValue, "#0.000")
         End If
 
         'Format the ACCRUEDINTEREST
-        If ACCRUEDINTEREST.Text.Trim = "ZIPCODE" Then
+        If ACCRUEDINTEREST.Text.Trim = "ZIPCODE" OrElse Not IsNumeric(ACCRUEDINTEREST.Text) Then
         Else
             Dim interestValue As Double = ACCRUEDINTEREST.Text
             ACCRUEDINTEREST.Text = Format(interestValue, "#0.000")
         End If
 
         'Format the LATEFEES
-        If LATEFEES.Text.Trim = "ADDR" Then
+        If LATEFEES.Text.Trim = "ADDR" OrElse Not IsNumeric(LATEFEES.Text) Then
         Else
             Dim lateValue As Double = LATEFEES.Text
             LATEFEES.Text = Format(lateValue, "#0.000")
         End If
 
         'Format the COURTFEES
-        If COURTFEES.Text.Trim = "CITY" Then
+        If COURTFEES.Text.Trim = "CITY" OrElse Not IsNumeric(COURTFEES.Text) Then
         Else
             Dim courtValue As Double = COURTFEES.Text
             COURTFEES.Text = Format(courtValue, "#0.000")
         End If
 
         'Format the COLLECTIONFEES
-        If COLLECTIONFEES.Text.Trim = "STATE_CODE" Then
+        If COLLECTIONFEES.Text.Trim = "STATE_CODE" OrElse Not IsNumeric(COLLECTIONFEES.Text) Then
         Else
             Dim collectionValue As Double = COLLECTIONFEES.Text
             COLLECTIONFEES.Text = Format(collectionValue, "#0.000")
         End If
 
         'Format the ATTORNEYFEES
-        If ATTORNEYFEES.Text.Trim = "SUPER_CODE" Then
+        If ATTORNEYFEES.Text.Trim = "SUPER_CODE" OrElse Not IsNumeric(ATTORNEYFEES.Text) Then
         Else
             Dim attorneyValue As Double = ATTORNEYFEES.Text
             ATTORNEYFEES.Text = Format(attorneyValue, "#0.000")
         End If
 
         'Format the PAIDTODATE
-        If PAIDTODATE.Text.Trim = "AMOUNTPAID" Then
+        If PAIDTODATE.Text.Trim = "AMOUNTPAID" OrElse Not IsNumeric(PAIDTODATE.Text) Then
         Else
             Dim y1_y As Double = PAIDTODATE.Text
             PAIDTODATE.Text = Format(y1_y, "#0.000")
@@ -194,7 +194,7 @@ Friend Class AccountDetailForm
 
 
         'Format the DATEACCOUNTOPENEDBOX (9/9/1999 to short date)
-        If DATEACCOUNTOPENEDBOX.Text.Trim = "DATEOPENED" Then
+        If DATEACCOUNTOPENEDBOX.Text.Trim = "DATEOPENED" OrElse Not IsDate(DATEACCOUNTOPENEDBOX.Text) Then
         Else
             Dim Opened As Date = CDate(DATEACCOUNTOPENEDBOX.Text)
             DATEACCOUNTOPENEDBOX.Text = Opened.ToShortDateString
