@@ -202,6 +202,13 @@ Public Class DialerMainWindowTests
             form.ComboBox2.SelectedValue = "rep7"
             Ui.Invoke(form, "REMODEL")
             Assert.Equal("called back", CStr(Dialer.AssignmentForm.ResultTable.Rows(0)("NOTES")))
+            ' The all-logs view of the chosen table (Admin_Log for the form's first choice).
+            Ui.Sql("DELETE FROM Admin_Log")
+            Ui.Sql("INSERT INTO Admin_Log (BY_ID, NOTES) VALUES ('rep7', 'admin note')")
+            form.CheckBox4.Checked = True
+            Ui.Invoke(form, "LSFUNC")
+            Assert.Equal("EDIT ALL ASSIGNED TO LOGS", form.Text)
+            Assert.Equal("admin note", CStr(Dialer.AssignmentForm.GridTable.Rows(0)("NOTES")))
         Finally
             form.Hide()
         End Try

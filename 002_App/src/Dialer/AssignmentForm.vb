@@ -657,6 +657,7 @@ Namespace Dialer
 
             ' The style is already in TableStyles when the remaining columns are added. They still
             ' land in it because tab is the same object.
+            DataGrid1.TableStyles.Clear()
             DataGrid1.TableStyles.Add(tab)
 
             Dim RID1 As New DataGridTextBoxColumn
@@ -1196,6 +1197,7 @@ Namespace Dialer
             AID1.ReadOnly = True
             tab.GridColumnStyles.Add(AID1)
 
+            DataGrid1.TableStyles.Clear()
             DataGrid1.TableStyles.Add(tab)
 
             Dim wri1 As New DataGridTextBoxColumn
@@ -1329,6 +1331,7 @@ Namespace Dialer
             AID1.ReadOnly = True
             tab.GridColumnStyles.Add(AID1)
 
+            DataGrid1.TableStyles.Clear()
             DataGrid1.TableStyles.Add(tab)
 
             Dim nemp3 As New DataGridTextBoxColumn
@@ -1469,6 +1472,7 @@ Namespace Dialer
             AID1.ReadOnly = True
             tab.GridColumnStyles.Add(AID1)
 
+            DataGrid1.TableStyles.Clear()
             DataGrid1.TableStyles.Add(tab)
 
             Dim typ1 As New DataGridTextBoxColumn
@@ -1609,6 +1613,7 @@ Namespace Dialer
             AID1.ReadOnly = True
             tab.GridColumnStyles.Add(AID1)
 
+            DataGrid1.TableStyles.Clear()
             DataGrid1.TableStyles.Add(tab)
 
             Dim RID1 As New DataGridTextBoxColumn
@@ -1740,6 +1745,7 @@ Namespace Dialer
             AID1.ReadOnly = True
             tab.GridColumnStyles.Add(AID1)
 
+            DataGrid1.TableStyles.Clear()
             DataGrid1.TableStyles.Add(tab)
 
             Dim vale1 As New DataGridTextBoxColumn
@@ -1871,6 +1877,7 @@ Namespace Dialer
             AID1.ReadOnly = True
             tab.GridColumnStyles.Add(AID1)
 
+            DataGrid1.TableStyles.Clear()
             DataGrid1.TableStyles.Add(tab)
 
             Dim nemp As New DataGridTextBoxColumn
@@ -2002,6 +2009,7 @@ Namespace Dialer
             AID1.ReadOnly = True
             tab.GridColumnStyles.Add(AID1)
 
+            DataGrid1.TableStyles.Clear()
             DataGrid1.TableStyles.Add(tab)
 
             Dim RID1 As New DataGridTextBoxColumn
