@@ -147,7 +147,7 @@ CREATE TABLE IF NOT EXISTS `notes_mail_message` (`account_no` VARCHAR(255) NULL,
 CREATE TABLE IF NOT EXISTS `patient_telephone` (`pt_id` VARCHAR(255) NULL, `telephone_type` VARCHAR(255) NULL, `pref` VARCHAR(255) NULL) CHARACTER SET utf8mb4;
 CREATE TABLE IF NOT EXISTS `patientmemo` (`tMemo` VARCHAR(255) NULL, `tPatientId` VARCHAR(255) NULL, `tMemoId` INT NULL) CHARACTER SET utf8mb4;
 CREATE TABLE IF NOT EXISTS `payment_method` (`Method` VARCHAR(255) NULL, `first_name` VARCHAR(255) NULL) CHARACTER SET utf8mb4;
-CREATE TABLE IF NOT EXISTS `PEOPLES` (`ACCOUNT` VARCHAR(255) NULL) CHARACTER SET utf8mb4;
+CREATE TABLE IF NOT EXISTS `PEOPLES` (`ACCOUNT` VARCHAR(255) NULL, `ADDRESS` VARCHAR(255) NULL, `PERZIP` VARCHAR(255) NULL, `ADDRESS_2` VARCHAR(255) NULL, `PHONE` VARCHAR(255) NULL, `DAYEVEN` VARCHAR(255) NULL, `CELL` VARCHAR(255) NULL, `EMAIL` VARCHAR(255) NULL, `STATE` VARCHAR(255) NULL) CHARACTER SET utf8mb4;
 CREATE TABLE IF NOT EXISTS `RECIBOPAGO` (`Cuenta` VARCHAR(255) NULL, `Documento` VARCHAR(255) NULL, `Fecha` VARCHAR(255) NULL, `Valor` VARCHAR(255) NULL, `Interes` VARCHAR(255) NULL, `Seguro` VARCHAR(255) NULL, `CodigoCartera` VARCHAR(255) NULL, `Serial` VARCHAR(255) NULL, `Banco` VARCHAR(255) NULL, `Nombre_cliente` VARCHAR(255) NULL, `Doc_fiador` VARCHAR(255) NULL, `FormaPago` VARCHAR(255) NULL, `Nombre_fiador` VARCHAR(255) NULL, `Nom_Cartera` VARCHAR(255) NULL, `FechaCre` VARCHAR(255) NULL, `Cod_usu` VARCHAR(255) NULL, `Area` VARCHAR(255) NULL, `DocPdo1` VARCHAR(255) NULL, `Pdo1` VARCHAR(255) NULL, `DocPdo2` VARCHAR(255) NULL, `Pdo2` VARCHAR(255) NULL, `DocPdo3` VARCHAR(255) NULL, `Pdo3` VARCHAR(255) NULL, `DocPdo4` VARCHAR(255) NULL, `Pdo4` VARCHAR(255) NULL, `Valor_cxc` VARCHAR(255) NULL, `NotaCobro` VARCHAR(255) NULL, `NombreEmpresa` VARCHAR(255) NULL, `ConHono` VARCHAR(255) NULL, `RecargM` VARCHAR(255) NULL, `UsMod` VARCHAR(255) NULL) CHARACTER SET utf8mb4;
 CREATE TABLE IF NOT EXISTS `resposiblitywhom` (`CompanyID` VARCHAR(255) NULL, `GOALID` VARCHAR(255) NULL, `PossiblitySubject` VARCHAR(255) NULL, `Possiblity` VARCHAR(255) NULL, `DateOfTransaction` VARCHAR(255) NULL, `CustommerName` VARCHAR(255) NULL, `EmployeeID` VARCHAR(255) NULL, `FrontID` VARCHAR(255) NULL) CHARACTER SET utf8mb4;
 -- App/Records/CUSTOMERMESSAGE.vb shows the stored message.
@@ -207,6 +207,13 @@ CREATE TABLE IF NOT EXISTS errors (
 ) CHARACTER SET utf8mb4;
 -- A rep's own log is `<rep ID>_Log`, with the same columns as errors.
 CREATE TABLE IF NOT EXISTS Admin_Log LIKE errors;
+-- The Assignments window's table choices read these logs of the login user's database.
+CREATE TABLE IF NOT EXISTS Orders_Log LIKE errors;
+CREATE TABLE IF NOT EXISTS Order_Line_Log LIKE errors;
+CREATE TABLE IF NOT EXISTS Payments_Log LIKE errors;
+CREATE TABLE IF NOT EXISTS Customers_Log LIKE errors;
+CREATE TABLE IF NOT EXISTS Facilities_Log LIKE errors;
+CREATE TABLE IF NOT EXISTS Shipments_Log LIKE errors;
 -- DataEntry, DataEntryApp, ClientManagement, PortfolioApp
 -- DataEntry.ExportForm ("Payments"): the SQL names no database; the form's archive log names
 -- QUANOVANACCOUNTS, so the four payment tables live there.

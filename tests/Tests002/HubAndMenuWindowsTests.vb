@@ -103,7 +103,12 @@ Public Class HubAndMenuWindowsTests
     Public Sub AddressSearchEntryOpensTheAddressSearch()
         Dim main As New Dialer.MainForm
         Login()
-        Assert.True(Ui.Opened(Entry(main.AddressSearchEntry), "AddressLookup.AddressSearchForm"))
+        Dim id As String = "P" & Now.Ticks.ToString()
+        Ui.Sql("INSERT INTO PEOPLES (ACCOUNT, ADDRESS, ADDRESS_2, PERZIP, STATE, CELL) VALUES ('" & id & "', '1 Main St', 'Apt 2', '97000', 'OR', '555')", "root")
+        main.ZipTextBox.Text = id
+        Dim search As AddressLookup.AddressSearchForm = Nothing
+        Run(Sub() main.AddressSearchEntry.PerformClick(), "AddressLookup.AddressSearchForm", Sub(f) search = CType(f, AddressLookup.AddressSearchForm))
+        Assert.Equal("1 Main St|Apt 2|97000", search.ADDRESSBOX.Text & "|" & search.STATEBOX.Text & "|" & search.ZIPBOX.Text)
     End Sub
 
     <Fact>

@@ -100,8 +100,9 @@ Friend NotInheritable Class AddressSearchForm
 
 
         ' This string replaces the one set above before Open runs, so it is the one the connection
-        ' uses. Server, user and password are read from the login form's boxes.
-        CONN.ConnectionString = "SERVER=" & Dialer.LoginForm.SavedServerBox.Text & ";UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";PASSWORD=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";"
+        ' uses. Server, user and password are read from the login form's boxes; the database is the one
+        ' named after the login user, as the other windows of this program connect.
+        CONN.ConnectionString = "SERVER=" & Dialer.LoginForm.SavedServerBox.Text & ";UID=" & Dialer.LoginForm.SavedUsernameBox.Text & ";PASSWORD=" & """" & Dialer.LoginForm.SavedPasswordBox.Text.Replace("""", """""") & """" & ";DATABASE=" & Dialer.LoginForm.SavedUsernameBox.Text & ";"
         ' The inner Try reports fill errors and the outer one reports open errors. Either way the
         ' connection is closed, and the form goes on loading with an empty table.
         Try
