@@ -102,6 +102,8 @@ Public Class SettingsAndActivationTests
         Dim reminder = CType(FromSettings("AG2", "OnReportButtonClick", "App.Forms.ReminderForm"), App.Forms.ReminderForm)
         reminder.CheckBox15.Checked = True
         reminder.BACKUPBOX.Text = "/srv/backup"
+        ' Browsing and cancelling the folder dialog keeps the path.
+        Ui.Run(Sub() Ui.Invoke(reminder, "button13_Click", reminder, EventArgs.Empty))
         Ui.Run(Sub() Ui.Invoke(reminder, "ImageButton2_Click"))
         ' The text the reminder window's Load reads back as an enabled backup.
         Assert.Equal(1, Count("preference6", "collectors", "nameofagent = 'AG2' AND name12 = 'نسخ احتياطي' AND name13 = '/srv/backup'"))

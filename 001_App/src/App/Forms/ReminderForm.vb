@@ -145,14 +145,14 @@ Public NotInheritable Class ReminderForm
     End Sub
 
     ''' <summary>
-    ''' The dialog result is not examined. Any SelectedPath other than the placeholder is written to
-    ''' BACKUPBOX.
+    ''' The dialog result is not examined. Any SelectedPath other than the placeholder or empty (a
+    ''' cancelled dialog) is written to BACKUPBOX.
     ''' </summary>
     Private Sub button13_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button13.Click
         Dim fbd As FolderBrowserDialog
         fbd = New FolderBrowserDialog
         fbd.ShowDialog()
-        If fbd.SelectedPath.Trim = "...." Then
+        If fbd.SelectedPath.Trim = "...." Or fbd.SelectedPath.Trim = "" Then
             Exit Sub
         End If
         BACKUPBOX.Text = fbd.SelectedPath.ToString
