@@ -61,6 +61,7 @@ Public Class WindowOpenersTests
     Public Sub LoanFeesWriteEachTotalIntoItsOwnColumn()
         SignIn()
         Ui.Sql("DELETE FROM LEDGER", "collections")
+        Ui.Sql("DELETE FROM col10base", "daltenix_userdata")
         Ui.Sql("INSERT INTO LEDGER (CASENO, AMOUNT, ATTORNEYFEES, NSFFEES, PENALTYFEES, MISCFEES) VALUES ('L1', '1', '2', '3', '4', '5')", "collections")
         App.Ui.ClaimStatusForm.ClaimId = "L1"
         ' Billing's entry handler points these at its boxes before the claim status opens (behind hidden values).
@@ -72,6 +73,8 @@ Public Class WindowOpenersTests
         Ui.Run(Sub() Ui.Invoke(fees, "StartupTimer_Tick", fees, EventArgs.Empty))
         Ui.Run(Sub() Ui.Invoke(fees, "LoadDataTimer_Tick", fees, EventArgs.Empty))
         Assert.Equal("4|6|4|2", Ui.Sql("SELECT CONCAT_WS('|', ATTORNEYFEES, NSFFEES, PENALTYFEES, MISCFEES) FROM LEDGER WHERE TOTAL IS NOT NULL", "collections"))
+        ' The cash entry is dated today and holds the amount and the balance after (both read from AMOUNT) in their columns.
+        Assert.Equal(Date.Now.ToShortDateString & "|1|1", Ui.Sql("SELECT CONCAT_WS('|', TRANSDATE, AMOUNT, BALANCE) FROM col10base WHERE CASENO = 'L1'", "daltenix_userdata"))
         fees.Dispose()
         Ui.Sql("DELETE FROM LEDGER", "collections")
     End Sub

@@ -395,8 +395,8 @@ Public NotInheritable Class LoanFeesForm
 
     End Sub
     ''' <summary>
-    ''' Writes one cash row to a second database, named in the connection string, using values taken
-    ''' from the bound boxes.
+    ''' Writes one cash row to a second database, named in the connection string, dated today, using
+    ''' values taken from the bound boxes.
     ''' </summary>
     Private Sub SaveCashEntry()
 
@@ -423,10 +423,10 @@ Public NotInheritable Class LoanFeesForm
 
         command.Parameters.Add("@CASENO", ClaimStatusForm.ClaimId)
         command.Parameters.Add("@TRANSNO", transactionNumber)
-        command.Parameters.Add("@TRANSDATE", BalanceAfterBox.Text)
-        command.Parameters.Add("@AMOUNT", BalanceBeforeBox.Text)
+        command.Parameters.Add("@TRANSDATE", DateTime.Now.ToShortDateString)
+        command.Parameters.Add("@AMOUNT", AmountBox.Text)
         command.Parameters.Add("@APPLIEDTOPRINCIPAL", emptyValue)
-        command.Parameters.Add("@BALANCE", emptyValue)
+        command.Parameters.Add("@BALANCE", BalanceAfterBox.Text)
         command.Parameters.Add("@SERVICEFEES", emptyValue)
         command.Parameters.Add("@ASSFEES", emptyValue)
         command.Parameters.Add("@CCMISCFEES", AmountBox.Text)
