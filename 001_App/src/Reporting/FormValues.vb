@@ -148,8 +148,8 @@ Public NotInheritable Class FormValues
         Dim D2 As Date = CDate(D1.ToString)
         Dim EDITSTRING3 As String = Format(D2, "MM/dd/yyyy")
 
-        ' The range starts today. The picker parses the text in MM/dd/yyyy form.
-        Me.DateTimePicker1.Text = EDITSTRING3
+        ' The range starts today. The text is read back in the same MM/dd/yyyy form it was written in.
+        Me.DateTimePicker1.Value = Date.ParseExact(EDITSTRING3, "MM/dd/yyyy", Nothing)
 
 
         D1 = Date.Now
@@ -157,7 +157,7 @@ Public NotInheritable Class FormValues
         Dim week As String = CStr(DateToWeek(CDate(day)))
 
         Dim EDITSTRING4 As String = Format(D2, "MM/dd/yyyy")
-        Me.DateTimePicker2.Text = EDITSTRING4
+        Me.DateTimePicker2.Value = Date.ParseExact(EDITSTRING4, "MM/dd/yyyy", Nothing)
 
     End Sub
 
