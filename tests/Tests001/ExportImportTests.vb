@@ -117,7 +117,16 @@ Public Class ExportImportTests
         If IO.File.Exists(pdf) Then IO.File.Delete(pdf)
         reports.PathBox.Text = "CF-6"
         reports.FilterBox.Text = "CASE6"
-        Ui.Run(Sub() reports.ItemList2.SelectedIndex = 6, Function(o) o.Count > 0)
+        ' This index's report asks for its values first: under a day-first culture its window opens on today.
+        Dim culture = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            seen = Ui.Run(Sub() reports.ItemList2.SelectedIndex = 6, Function(o) o.Any(Function(w) w.Message IsNot Nothing AndAlso w.Message.StartsWith("Error: ")))
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = culture
+        End Try
+        Assert.DoesNotContain(seen, Function(o) o.TypeName = "report")
+        Assert.Equal(Date.Today, CType(seen.First(Function(o) o.TypeName = "Reporting.FormValues").Form, Reporting.FormValues).DateTimePicker1.Value.Date)
         Ui.Run(Sub() Ui.Invoke(reports, "RenderSummaryReport"), Function(o) True)
 
         Using doc = UglyToad.PdfPig.PdfDocument.Open(pdf)
@@ -125,6 +134,16 @@ Public Class ExportImportTests
             Assert.Contains("CF-6", text)
             Assert.Contains("CaseDescription", text)
             Assert.Contains("Unpaid rent", text)
+        End Using
+
+        ' The list report of the same case goes into ACCOUNT STATEMENT.
+        Directory.CreateDirectory(Path.Combine(folder, "reports", "ACCOUNT STATEMENT"))
+        pdf = Path.Combine(folder, "reports", "ACCOUNT STATEMENT", "CASE6.PDF")
+        If IO.File.Exists(pdf) Then IO.File.Delete(pdf)
+        Ui.Run(Sub() reports.ItemList2.SelectedIndex = 7, Function(o) o.Count > 0)
+        Ui.Run(Sub() Ui.Invoke(reports, "RenderListReport"), Function(o) True)
+        Using doc = UglyToad.PdfPig.PdfDocument.Open(pdf)
+            Assert.Contains("Unpaid rent", String.Join(" ", doc.GetPages().Select(Function(p) p.Text)))
         End Using
         reports.Close()
         settings.Close()

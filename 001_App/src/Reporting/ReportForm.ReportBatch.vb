@@ -217,7 +217,7 @@ Partial Public NotInheritable Class ReportForm
           "server=" & App.Controls.LoginForm._lastServerBox.Text & ";" & _
           "database=Customers; " & _
           "connection timeout=30"
-        Dim selectPart As String = "select CaseDescription, "
+        Dim selectPart As String = "select CaseDescription "
         Dim fromPart As String = "from maxdebt_cases where CaseFileNumber="
         Dim querySuffix As String = " "
         Dim caseQuery As String = selectPart & fromPart & "@CaseFileNumber" & querySuffix
