@@ -90,8 +90,13 @@ Public Class GridsTests
         Dim yearAgo As String = Date.Now.AddDays(-365).ToShortDateString()
         Import(grids, WriteCsv({New String() {"1000", yearAgo, "10"}}))
         Assert.Equal("1000", grids.CountryBox.Text)
-        Ui.Run(Sub() Ui.Invoke(grids, "OnCalculateClick", grids.ApplyButton, EventArgs.Empty))
+        ' A second click, taken by the pass's DoEvents, does not start a second pass over the row.
+        Ui.Run(Sub()
+                   grids.BeginInvoke(New Action(Sub() Ui.Invoke(grids, "OnCalculateClick", grids.ApplyButton, EventArgs.Empty)))
+                   Ui.Invoke(grids, "OnCalculateClick", grids.ApplyButton, EventArgs.Empty)
+               End Sub)
         Assert.Equal(100D, CDec(grids.InputBox19.Text))
+        Assert.Equal(1100D, CDec(grids.CountryBox.Text))
         grids.Close()
     End Sub
 
@@ -117,7 +122,8 @@ Public Class GridsTests
     End Sub
 
     ' Applying totals with an amount or percent box that is blank or not a number shows the box's
-    ' message and changes no row.
+    ' message and changes no row; a good amount is added once, though Apply is clicked again while
+    ' the pass pumps messages.
     <Fact>
     Public Sub TotalsRefuseABlankOrNonNumericAmount()
         Dim grids As App.Grids.MainForm = OpenGrids()
@@ -133,6 +139,13 @@ Public Class GridsTests
             Assert.Equal(c.Item4, seen.Single().Message)
             Assert.Equal("1000", grids.CountryBox.Text)
         Next
+        grids.FirstRadio.Checked = True
+        grids.InputTextBox.Text = "25"
+        Ui.Run(Sub()
+                   grids.BeginInvoke(New Action(Sub() Ui.Invoke(grids, "OnApplyFiltersClick", grids.ConfirmButton, EventArgs.Empty)))
+                   Ui.Invoke(grids, "OnApplyFiltersClick", grids.ConfirmButton, EventArgs.Empty)
+               End Sub)
+        Assert.Equal("1025", grids.CountryBox.Text)
         grids.Close()
     End Sub
 

@@ -7,6 +7,7 @@ Partial Public NotInheritable Class MainForm
 
     Private Sub OnCalculateClick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ApplyButton.Click
 
+        If Me.pumpingMessages Then Exit Sub
         Me.RecordGrid.CurrentRowIndex = 0
         Me.RecordGrid.Select(0)
         ' With an empty table the loop body never runs and the grid just returns to row 0.
@@ -48,9 +49,11 @@ Partial Public NotInheritable Class MainForm
             Me.MoveToNextRecord()
             ' DoEvents runs only when GetInputState reports pending input, unless RadioButton02
             ' forces it on every row. Pumping messages here lets other handlers run while the loop
-            ' still depends on the current row.
+            ' still depends on the current row; Apply, Reset and Calculate drop a click taken here.
+            Me.pumpingMessages = True
             If GetInputState() <> 0 Then Application.DoEvents()
             If Me.RadioButton02.Checked = True Then Application.DoEvents()
+            Me.pumpingMessages = False
 
         Next
         Me.RecordGrid.CurrentRowIndex = 0
@@ -107,8 +110,10 @@ Partial Public NotInheritable Class MainForm
             Me.InputBox19.Text = interest.ToString
             Me.StatusBox.Text = Me.CountryBox.Text
             Me.MoveToNextRecord()
+            Me.pumpingMessages = True
             If GetInputState() <> 0 Then Application.DoEvents()
             If Me.RadioButton02.Checked = True Then Application.DoEvents()
+            Me.pumpingMessages = False
 
         Next
         Me.RecordGrid.CurrentRowIndex = 0

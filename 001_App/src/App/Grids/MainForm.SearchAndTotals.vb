@@ -70,11 +70,16 @@ Namespace App.Grids
             Me.InitializeTableStyle()
         End Sub
 
+        ' True while an Apply, Reset or Calculate pass pumps messages: a second click on one of them,
+        ' taken there, is dropped instead of starting another pass from row 0 inside this one.
+        Private pumpingMessages As Boolean
+
         ''' <summary>
         ''' Copies the CountryBox value into the same field on every record, then leaves the grid on
         ''' the first row.
         ''' </summary>
         Private Sub OnResetGridClick(ByVal sender As Object, ByVal e As EventArgs) Handles ResetButton.Click
+            If Me.pumpingMessages Then Exit Sub
             Me.RecordGrid.CurrentRowIndex = 0
             Me.RecordGrid.Select(0)
             Dim recordCount As Integer = Me.BindingContext(Records).Count
@@ -84,12 +89,14 @@ Namespace App.Grids
             For index = 1 To rowCount
                 Me.InputBox29.Text = Me.CountryBox.Text
                 Me.MoveToNextRecord()
+                Me.pumpingMessages = True
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
                 If Me.RadioButton02.Checked Then
                     Application.DoEvents()
                 End If
+                Me.pumpingMessages = False
             Next
             Me.RecordGrid.CurrentRowIndex = 0
             Me.RecordGrid.Select(0)
@@ -100,6 +107,7 @@ Namespace App.Grids
         ''' the category pass then reads the totals they produced.
         ''' </summary>
         Private Sub OnApplyFiltersClick(ByVal sender As Object, ByVal e As EventArgs) Handles ConfirmButton.Click
+            If Me.pumpingMessages Then Exit Sub
             If Me.FirstRadio.Checked Then
                 Call Me.ComputeTotals()
             End If
@@ -160,12 +168,14 @@ Namespace App.Grids
                 End If
                 Me.CountryBox.Text = (currentTotal + amount).ToString
                 Me.MoveToNextRecord()
+                Me.pumpingMessages = True
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
                 If Me.RadioButton02.Checked Then
                     Application.DoEvents()
                 End If
+                Me.pumpingMessages = False
             Next
             Me.RecordGrid.CurrentRowIndex = 0
             Me.RecordGrid.Select(0)
@@ -231,12 +241,14 @@ Namespace App.Grids
                 End If
                 Me.CountryBox.Text = (currentTotal + share).ToString
                 Me.MoveToNextRecord()
+                Me.pumpingMessages = True
                 If GetInputState() <> 0 Then
                     Application.DoEvents()
                 End If
                 If Me.RadioButton02.Checked Then
                     Application.DoEvents()
                 End If
+                Me.pumpingMessages = False
             Next
             Me.RecordGrid.CurrentRowIndex = 0
             Me.RecordGrid.Select(0)
