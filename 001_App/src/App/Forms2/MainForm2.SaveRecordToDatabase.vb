@@ -617,6 +617,7 @@ Partial Public NotInheritable Class MainForm2
         Catch ex As Exception
             ' Every exception type ends here alike. Exit Sub skips LoadRecordCount and
             ' PollTimer.Start. The save is not retried after the user logs in.
+            MsgBox(ex.Message)
             Me.StatusLabel.Visible = False
             Me.StatusLabel.Text = LookupTables5.GetString(393197341)
             Me.clLableHC.Visible = True
