@@ -155,8 +155,12 @@ Public Class Forms2AndExportTests
         member.FilterBox.Text = "US"
         member.ReportBox.Text = "123"
         ' Client settings (DataContext) open next and stop at their hidden connection string: their
-        ' Load throws, the exception is reported and the window goes on.
-        Dim seen = Ui.Run(Sub() Ui.Invoke(member, "ValidateAndRegister"), Function(s) Ui.Opened(s, "App.Forms2.DataContext"))
+        ' Load throws, the exception is reported and the window goes on. Their Timer1 (300 ms from when they
+        ' are built) stops at the same string; when it ticks before the window is hidden, Mono ends the dialog
+        ' with that exception instead of reporting it.
+        Dim thrown As Exception = Nothing
+        Dim seen = Ui.Run(Sub() thrown = Record.Exception(Sub() Ui.Invoke(member, "ValidateAndRegister")), Function(s) Ui.Opened(s, "App.Forms2.DataContext"))
+        If thrown IsNot Nothing Then Assert.Contains("initialization string", thrown.GetBaseException().Message)
         Assert.True(Ui.Opened(seen, "report"))
         Assert.True(Ui.Opened(seen, "App.Forms2.DataContext"))
         CType(seen.First(Function(o) o.TypeName = "App.Forms2.DataContext").Form, App.Forms2.DataContext).Timer1.Stop()
